@@ -1,0 +1,56 @@
+Partial Class frmAdmin
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents msClient As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmiFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiFile_exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_data As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_company_settings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_users As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_security_per_site As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_security_per_data As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCalendar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCalendar_shift As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiEtouch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmie_touch_parameters As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmie_touch_scrapreasons As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmie_touch_printers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiAttention As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiAttention_text As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiAttention_slide_show As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_stop_reason_groups As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_stop_reasons As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_translate_stop_reason As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_departments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_machines As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_category As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiBasic_zone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCalendat_daytype As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCalendar_calendar_template As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tabAdmin As System.Windows.Forms.TabControl
+    Friend WithEvents tabpWelcome As System.Windows.Forms.TabPage
+    Friend WithEvents tabpeTouch_parameters As System.Windows.Forms.TabPage
+    Friend WithEvents lblMessage As System.Windows.Forms.Label
+    Friend WithEvents gpbeTouch_parameters_head As System.Windows.Forms.GroupBox
+    Friend WithEvents piceTouch_parameters As System.Windows.Forms.PictureBox
+    Friend WithEvents lbleTouch_parameters_head As System.Windows.Forms.Label
+    Friend WithEvents lblVersion As System.Windows.Forms.Label
+    Friend WithEvents btneTouch_parameters_save As Button
+    Friend WithEvents btneTouch_parameters_cancel As Button
+    Friend WithEvents tabpeTouch_scrap_reasons As TabPage
+    Friend WithEvents gpbeTouch_scrap_reasons_head As GroupBox
+    Friend WithEvents piceTouch_scrap_reasons As PictureBox
+    Friend WithEvents lbleTouch_scrap_reasons_head As Label
+    Friend WithEvents btneTouch_parameters_edit As Button
+    Friend WithEvents btneTouch_parameters_delete As Button
+    Friend WithEvents btneTouch_parameters_update As Button
+    Friend WithEvents gpbeTouch_scrap_reasons As GroupBox
+    Friend WithEvents lbleTouch_scrap_reasons_notes As Label
+    Friend WithEvents lbleTouch_scrap_reasons_description As Label
+    Friend WithEvents txteTouch_scrap_reasons_description As TextBox
+    Friend WithEvents txteTouch_scrap_reasons_notes As TextBox
+    Friend WithEvents lbleTouch_scrap_reason As Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmAdmin
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cmbDaytype_schedule_shift As System.Windows.Forms.ComboBox
+    Friend WithEvents lblDaytype_schedule_shift As System.Windows.Forms.Label
+    Friend WithEvents dtpDaytype_schedule_stoptime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnDaytype_schedule_update As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_schedule_edit As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_schedule_delete As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_schedule_save As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_schedule_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_update As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_edit As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_delete As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_save As System.Windows.Forms.Button
+    Friend WithEvents btnDaytype_cancel As System.Windows.Forms.Button
+    Friend WithEvents gpbCalendar_template_schedule As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCalendar_template_schedule_delete As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_schedule_cancel As System.Windows.Forms.Button
+    Friend WithEvents cmbCalendar_template_schedule_day_type As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCalendar_template_schedule_day_type As System.Windows.Forms.Label
+    Friend WithEvents lblCalendar_template_schedule_day_no As System.Windows.Forms.Label
+    Friend WithEvents dgvCalendar_template_schedule As System.Windows.Forms.DataGridView
+    Friend WithEvents gpbCalendar_name_template As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCalendar_template_update As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_edit As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_delete As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_save As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_cancel As System.Windows.Forms.Button
+    Friend WithEvents lblCalendar_template_name_id As System.Windows.Forms.Label
+    Friend WithEvents txtCalendar_template_name_id As System.Windows.Forms.TextBox
+    Friend WithEvents txtCalendar_template_name_note As System.Windows.Forms.TextBox
+    Friend WithEvents txtCalendar_template_name_description As System.Windows.Forms.TextBox
+    Friend WithEvents lblCalendar_template_name_description As System.Windows.Forms.Label
+    Friend WithEvents lblCalendar_template_name_note As System.Windows.Forms.Label
+    Friend WithEvents dgvCalendar_template_name As System.Windows.Forms.DataGridView
+    Friend WithEvents txtCalendar_template_schedule_day_no As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCalendar_template_schedule_calendar_template As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCalendar_template_schedule_calendar_template As System.Windows.Forms.Label
+    Friend WithEvents btnCalendar_template_schedule_add As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_template_schedule_show As System.Windows.Forms.Button
+    Friend WithEvents lblCalendar_template_list As System.Windows.Forms.Label
+    Friend WithEvents lblCalendar_template_schedule_calendar_template_show As System.Windows.Forms.Label
+    Friend WithEvents tabpCalendar As System.Windows.Forms.TabPage
+    Friend WithEvents gpbCalendar_name As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCalendar_name_calendar As System.Windows.Forms.Label
+    Friend WithEvents btnCalendar_name_update As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_name_edit As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_name_delete As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_name_save As System.Windows.Forms.Button
+    Friend WithEvents btnCalendar_name_cancel As System.Windows.Forms.Button
+    Friend WithEvents lblCalendar_name_calendar_id As System.Windows.Forms.Label
+    Friend WithEvents txtCalendar_name_calendar_id As System.Windows.Forms.TextBox
+    Friend WithEvents txtCalendar_name_calendar_note As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmAdmin
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnKPI_C_level_update As Button
+    Friend WithEvents btnKPI_C_level_edit As Button
+    Friend WithEvents btnKPI_C_level_delete As Button
+    Friend WithEvents btnKPI_C_level_save As Button
+    Friend WithEvents btnKPI_C_level_cancel As Button
+    Friend WithEvents btnKPI_stakeholder_level_update As Button
+    Friend WithEvents btnKPI_stakeholder_level_edit As Button
+    Friend WithEvents btnKPI_stakeholder_level_delete As Button
+    Friend WithEvents btnKPI_stakeholder_level_save As Button
+    Friend WithEvents btnKPI_stakeholder_level_cancel As Button
+    Friend WithEvents btnKPI_process_level_update As Button
+    Friend WithEvents btnKPI_process_level_edit As Button
+    Friend WithEvents btnKPI_process_level_delete As Button
+    Friend WithEvents btnKPI_process_level_save As Button
+    Friend WithEvents btnKPI_process_level_cancel As Button
+    Friend WithEvents tsmiKPI_B_level As ToolStripMenuItem
+    Friend WithEvents tsmiKPI_C_level As ToolStripMenuItem
+    Friend WithEvents tsmiKPI_stakeholder_level As ToolStripMenuItem
+    Friend WithEvents tsmiKPI_process_level As ToolStripMenuItem
+    Friend WithEvents lblKPI_B_level_color As Label
+    Friend WithEvents cmbKPI_B_level_color As ComboBox
+    Friend WithEvents lblKPI_C_level_color As Label
+    Friend WithEvents cmbKPI_C_level_color As ComboBox
+    Friend WithEvents lblKPI_stakeholder_level_color As Label
+    Friend WithEvents cmbKPI_stakeholder_level_color As ComboBox
+    Friend WithEvents lblKPI_process_level_color As Label
+    Friend WithEvents cmbKPI_process_level_color As ComboBox
+    Friend WithEvents cmbKPI_KPI_process_level As ComboBox
+    Friend WithEvents lblKPI_KPI_process_level As Label
+    Friend WithEvents cmbKPI_KPI_stakeholder_level As ComboBox
+    Friend WithEvents lblKPI_KPI_stakeholder_level As Label
+    Friend WithEvents cmbKPI_KPI_C_level As ComboBox
+    Friend WithEvents lblKPI_KPI_C_level As Label
+    Friend WithEvents cmbKPI_KPI_B_level As ComboBox
+    Friend WithEvents lblKPI_KPI_B_level As Label
+    Friend WithEvents lblKPI_KPI_target_color As Label
+    Friend WithEvents txtKPI_KPI_show_value As TextBox
+    Friend WithEvents lblKPI_KPI_show_value As Label
+    Friend WithEvents cmbKPI_KPI_owner2 As ComboBox
+    Friend WithEvents lblKPI_KPI_owner2 As Label
+    Friend WithEvents lblKPI_KPI_trend_color As Label
+    Friend WithEvents txtKPI_KPI_max_y_value As TextBox
+    Friend WithEvents lblKPI_KPI_max_y_value As Label
+    Friend WithEvents txtKPI_KPI_min_y_value As TextBox
+    Friend WithEvents lblKPI_KPI_min_y_value As Label
+    Friend WithEvents cmbKPI_KPI_trend_color As ComboBox
+    Friend WithEvents cmbKPI_KPI_target_color As ComboBox
+    Friend WithEvents cbxKPI_KPI_value_should_be As CheckBox
+    Friend WithEvents lblKPI_KPI_value_should_be As Label
+    Friend WithEvents cmbKPI_KPI_A_level As ComboBox
+    Friend WithEvents lblKPI_KPI_A_level As Label
+    Friend WithEvents tabpKPI_A_level As TabPage
+    Friend WithEvents btnKPI_A_level_update As Button
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmAdmin
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+    Friend WithEvents btnKPI_A_level_edit As Button
+    Friend WithEvents btnKPI_A_level_delete As Button
+    Friend WithEvents btnKPI_A_level_save As Button
+    Friend WithEvents btnKPI_A_level_cancel As Button
+    Friend WithEvents gpbKPI_A_level As GroupBox
+    Friend WithEvents lblKPI_A_level_color As Label
+    Friend WithEvents cmbKPI_A_level_color As ComboBox
+    Friend WithEvents dgvKPI_A_level As DataGridView
+    Friend WithEvents txtKPI_A_level_id As TextBox
+    Friend WithEvents lblKPI_A_level_description As Label
+    Friend WithEvents txtKPI_A_level_description As TextBox
+    Friend WithEvents lblKPI_A_level_id As Label
+    Friend WithEvents gpbKPI_A_level_head As GroupBox
+    Friend WithEvents picKPI_A_level As PictureBox
+    Friend WithEvents lblKPI_A_level_head As Label
+    Friend WithEvents tsmiKPI_A_level As ToolStripMenuItem
+    Friend WithEvents lblKPI_KPI_value_color As Label
+    Friend WithEvents cmbKPI_KPI_value_color As ComboBox
+    Friend WithEvents txtKPI_KPI_value_heading_w As TextBox
+    Friend WithEvents lblKPI_KPI_value_heading_w As Label
+    Friend WithEvents txtKPI_KPI_formula_decimals As TextBox
+    Friend WithEvents lblKPI_KPI_formula_decimals As Label
+    Friend WithEvents lblKPI_KPI_formula_type As Label
+    Friend WithEvents txtKPI_KPI_formula As TextBox
+    Friend WithEvents lblKPI_KPI_formula As Label
+    Friend WithEvents cmbKPI_KPI_formula_type As ComboBox
+    Friend WithEvents txtKPI_KPI_value_heading_z As TextBox
+    Friend WithEvents lblKPI_KPI_value_heading_z As Label
+    Friend WithEvents txtKPI_KPI_value_heading_y As TextBox
+    Friend WithEvents lblKPI_KPI_value_heading_y As Label
+    Friend WithEvents txtKPI_KPI_value_heading_x As TextBox
+    Friend WithEvents lblKPI_KPI_value_heading_x As Label
+    Friend WithEvents txtKPI_KPI_document_instruction As TextBox
+    Friend WithEvents lblKPI_KPI_document_instruction As Label
+    Friend WithEvents btnKPI_KPI_document_instruction As Button
+    Friend WithEvents lblKPI_KPI_symbol_type As Label
+    Friend WithEvents ofdAdminKPI_instructions_path As OpenFileDialog
+    Friend WithEvents cbxKPI_KPI_has_target As CheckBox
+    Friend WithEvents lblKPI_KPI_has_target As Label
+    Friend WithEvents cmbKPI_KPI_target_type As ComboBox
+    Friend WithEvents lblKPI_KPI_target_type As Label
+    Friend WithEvents txtKPI_KPI_target_limit As TextBox
+    Friend WithEvents lblKPI_KPI_target_limit As Label
+    Friend WithEvents tsmie_touch_label_types As ToolStripMenuItem
+    Friend WithEvents tabpeTouch_label_types As TabPage
+    Friend WithEvents gpbeTouch_label_types As GroupBox
+    Friend WithEvents cmbeTouch_label_types_selection_types As ComboBox
+    Friend WithEvents lbleTouch_label_types_path As Label
+    Friend WithEvents dgveTouch_label_types As DataGridView
+    Friend WithEvents lbleTouch_label_types_selection_types As Label
+    Friend WithEvents lbleTouch_label_types_description As Label
+    Friend WithEvents txteTouch_label_types_description As TextBox
+    Friend WithEvents lbleTouch_label_types_code As Label
+    Friend WithEvents txteTouch_label_types_code As TextBox
+    Friend WithEvents gpbeTouch_label_types_head As GroupBox
+    Friend WithEvents piceTouch_label_types As PictureBox
+    Friend WithEvents lbleTouch_label_types_head As Label
+    Friend WithEvents ofdeTouch_lable_types_path As OpenFileDialog
+    Friend WithEvents btneTouch_label_types_update As Button
+    Friend WithEvents btneTouch_label_types_edit As Button
+    Friend WithEvents btneTouch_label_types_delete As Button
+End Class

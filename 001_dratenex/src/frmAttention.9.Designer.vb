@@ -1,0 +1,52 @@
+Partial Class frmAttention
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_setup_report_v2_next_part_1 As Label
+    Friend WithEvents lbl_setup_report_v2_part_1 As Label
+    Friend WithEvents lbl_setup_report_v2_machine_1 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_10 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_14 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_9 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_13 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_8 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_12 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_7 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_11 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_6 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_5 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_4 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_3 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents lbl_setup_report_v2_margin_1 As Label
+    Friend WithEvents tabpWelcome As TabPage
+    Friend WithEvents Label2 As Label
+    Friend WithEvents pbStartup_logo As PictureBox
+    Friend WithEvents gbpStartup As GroupBox
+    Friend WithEvents tmrGarbage_collector As System.Windows.Forms.Timer
+    Friend WithEvents bgwGarbage_collector As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwSlide_change As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tabpRunning_24hours As TabPage
+    Friend WithEvents chRunning_24hours As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents tabpGT_tabular_diagram As TabPage
+    Friend WithEvents tabpGT_machine_5_and_6 As TabPage
+    Friend WithEvents gpbMachine_5 As GroupBox
+    Friend WithEvents gpbMachine_5_status As GroupBox
+    Friend WithEvents pbMachine_5 As PictureBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents lblGT56_Calc_stat_value_3_machine_5 As Label
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents lblGT56_Calc_stat_value_2_machine_5 As Label
+    Friend WithEvents GroupBox14 As GroupBox
+    Friend WithEvents lblGT56_Calc_stat_value_1_machine_5 As Label
+    Friend WithEvents chart_running_24_hours_machine_5 As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents tabpGT_machine_7_8_9 As TabPage
+    Friend WithEvents tlpGT_machine_5_and_6 As TableLayoutPanel
+    Friend WithEvents lblMachine_5_description As Label
+    Friend WithEvents tlpGT_machine_5_and_6_upper As TableLayoutPanel
+    Friend WithEvents tlpGT_machine_5_and_6_info_main As TableLayoutPanel
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents tlp As TableLayoutPanel
+    Friend WithEvents chart_running_24_hours_machine_6 As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents gpbMachine_6_status As GroupBox
+End Class

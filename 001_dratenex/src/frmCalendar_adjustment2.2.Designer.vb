@@ -1,0 +1,57 @@
+Partial Class frmCalendar_adjustment2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tabCalendar As System.Windows.Forms.TabControl
+    Friend WithEvents tabpCalendar As System.Windows.Forms.TabPage
+    Friend WithEvents scCalendar As DevExpress.XtraScheduler.SchedulerControl
+    Friend WithEvents tabpStandard As System.Windows.Forms.TabPage
+    Friend WithEvents ceStandard As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents gcCalendar As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvCalendar As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents tabpAdmin As System.Windows.Forms.TabPage
+    Friend WithEvents btnEdit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUpdate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ceAdmin As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnCreate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbxObject_type As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblObject_type As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbxCategory As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCategory As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMachine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbxZone As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbxMachine As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblZone As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStart_time As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents teStart_time As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents lblEnd_time As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbxDepartment As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents deEnd_time As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents teEnd_time As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents gcAdmin As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvAdmin As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblDepartment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblShift_code As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbxShift_code As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents deStart_time As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ssCalendar_storeage As DevExpress.XtraScheduler.SchedulerStorage
+    Friend WithEvents bgwLoad_form As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents bgwLoad_calendar_adjustments As System.ComponentModel.BackgroundWorker
+    Friend WithEvents cmbCalendar As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCalendar As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnApply_adjustment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmbLine As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblLine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tabpWeekPlanning As TabPage
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+    Friend WithEvents gcWeekPlanner As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvWeekPlanner As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblWeekPlannerStopTime As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deWeekPlannerStopTime As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents teWeekPlannerStopTime As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents lblWeekPlannerStartTime As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblWeekPlannerLineNo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbWeekPlannerCalendar As DevExpress.XtraEditors.ComboBoxEdit
+End Class

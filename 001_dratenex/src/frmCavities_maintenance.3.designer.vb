@@ -1,0 +1,4 @@
+Partial Class frmCavities_maintenance
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents pnlHist_per_day_head As Panel
+    Friend WithEvents lblHist_per_day_head7 As Label
+    Friend WithEvents lblHist_per_day_head5 As Label
+    Friend WithEvents lblHist_per_day_head6 As Label
+    Friend WithEvents lblHist_per_day_head4 As Label
+    Friend WithEvents lblHist_per_day_head3 As Label
+    Friend WithEvents lblHist_per_day_head2 As Label
+    Friend WithEvents lblHist_per_day_head1 As Label
+    Friend WithEvents gpbHistory_per_day As GroupBox
+    Friend WithEvents picHistory_per_day As PictureBox
+    Friend WithEvents lblHist_per_day As Label
+    Friend WithEvents lblHist_per_day_head9 As Label
+    Friend WithEvents lblHist_per_day_head8 As Label
+    Friend WithEvents pnlHist_per_day1 As Panel
+    Friend WithEvents lblHist_per_day_r_time1 As Label
+    Friend WithEvents lblHist_per_day_nu_stop1 As Label
+    Friend WithEvents lblHist_per_day_ctime1 As Label
+    Friend WithEvents lblHist_per_day_s_time1 As Label
+    Friend WithEvents lblHist_per_day_mk1 As Label
+    Friend WithEvents lblHist_per_day_cycle1 As Label
+    Friend WithEvents lblHist_per_day_date1 As Label
+    Friend WithEvents pnlHist_per_day5 As Panel
+    Friend WithEvents lblHist_per_day_cal_h5 As Label
+    Friend WithEvents lblHist_per_day_machine_eff5 As Label
+    Friend WithEvents lblHist_per_day_r_time5 As Label
+    Friend WithEvents lblHist_per_day_nu_stop5 As Label
+    Friend WithEvents lblHist_per_day_ctime5 As Label
+    Friend WithEvents lblHist_per_day_s_time5 As Label
+    Friend WithEvents lblHist_per_day_mk5 As Label
+    Friend WithEvents lblHist_per_day_cycle5 As Label
+    Friend WithEvents lblHist_per_day_date5 As Label
+    Friend WithEvents pnlHist_per_day6 As Panel
+    Friend WithEvents lblHist_per_day_cal_h6 As Label
+    Friend WithEvents lblHist_per_day_machine_eff6 As Label
+    Friend WithEvents lblHist_per_day_r_time6 As Label
+    Friend WithEvents lblHist_per_day_nu_stop6 As Label
+    Friend WithEvents lblHist_per_day_ctime6 As Label
+    Friend WithEvents lblHist_per_day_s_time6 As Label
+    Friend WithEvents lblHist_per_day_mk6 As Label
+    Friend WithEvents lblHist_per_day_cycle6 As Label
+    Friend WithEvents lblHist_per_day_date6 As Label
+    Friend WithEvents pnlHist_per_day7 As Panel
+    Friend WithEvents lblHist_per_day_cal_h7 As Label
+    Friend WithEvents lblHist_per_day_machine_eff7 As Label
+    Friend WithEvents lblHist_per_day_r_time7 As Label
+    Friend WithEvents lblHist_per_day_nu_stop7 As Label
+    Friend WithEvents lblHist_per_day_ctime7 As Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblHist_per_hour_s_time3 As Label
+    Friend WithEvents lblHist_per_hour_cycles3 As Label
+    Friend WithEvents lblHist_per_hour_hour3 As Label
+    Friend WithEvents pnlHist_per_hour2 As Panel
+    Friend WithEvents lblHist_per_hour_machine_eff2 As Label
+    Friend WithEvents lblHist_per_hour_r_time2 As Label
+    Friend WithEvents lblHist_per_hour_number_of_stop2 As Label
+    Friend WithEvents lblHist_per_hour_c_time2 As Label
+    Friend WithEvents lblHist_per_hour_s_time2 As Label
+    Friend WithEvents lblHist_per_hour_cycles2 As Label
+    Friend WithEvents lblHist_per_hour_hour2 As Label
+    Friend WithEvents btnHist_hour_scroll_down As Button
+    Friend WithEvents btnHist_hour_scroll_up As Button
+    Friend WithEvents lblVersion As Label
+    Friend WithEvents lblMessage As Label
+    Friend WithEvents tmrUpdate_overview As Timer
+    Friend WithEvents tabpTransactions As TabPage
+    Friend WithEvents gpbTransaction As GroupBox
+    Friend WithEvents picTransaction As PictureBox
+    Friend WithEvents lblTransactions As Label
+    Friend WithEvents btnTransactions_scroll_up As Button
+    Friend WithEvents pnlTransactions1 As Panel
+    Friend WithEvents lblTransactions_ort1 As Label
+    Friend WithEvents lblTransactions_pt1 As Label
+    Friend WithEvents lblTransactions_c2_1 As Label
+    Friend WithEvents lblTransactions_stime1 As Label
+    Friend WithEvents lblTransactions_rtime1 As Label
+    Friend WithEvents lblTransactions_time1 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents lblTransactions_head20 As Label
+    Friend WithEvents lblTransactions_head13 As Label
+    Friend WithEvents lblTransactions_head19 As Label
+    Friend WithEvents lblTransactions_head16 As Label
+    Friend WithEvents lblTransactions_head15 As Label
+    Friend WithEvents lblTransactions_head2 As Label
+    Friend WithEvents lblTransactions_head1 As Label
+    Friend WithEvents picTransactions_sr1 As PictureBox
+    Friend WithEvents lblTransactions_sq1 As Label
+    Friend WithEvents lblTransactions_head18 As Label
+    Friend WithEvents lblTransactions_head21 As Label
+    Friend WithEvents lblTransactions_c1_1 As Label
+    Friend WithEvents lblTransactions_stop1 As Label
+    Friend WithEvents lblTransactions_sr1 As Label
+    Friend WithEvents lblTransactions_head11 As Label
+    Friend WithEvents lblTransactions_head10 As Label
+    Friend WithEvents lblTransactions_head9 As Label
+    Friend WithEvents lblTransactions_head8 As Label
+    Friend WithEvents lblTransactions_head7 As Label
+    Friend WithEvents lblTransactions_head6 As Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnUpdate_transactions_save As Button
+    Friend WithEvents btnUpdate_transactions_cancel As Button
+    Friend WithEvents gpbOverview_parts_selection As GroupBox
+    Friend WithEvents btnOverview_parts_show As Button
+    Friend WithEvents cmbPart_no As ComboBox
+    Friend WithEvents lblOverview_parts_head1 As Label
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents lblOverview_parts_head8 As Label
+    Friend WithEvents lblOverview_parts_head7 As Label
+    Friend WithEvents lblOverview_parts_head6 As Label
+    Friend WithEvents lblOverview_parts_head5 As Label
+    Friend WithEvents lblOverview_parts_head10 As Label
+    Friend WithEvents lblOverview_parts_head4 As Label
+    Friend WithEvents lblOverview_parts_head3 As Label
+    Friend WithEvents lblOverview_parts_head2 As Label
+    Friend WithEvents lblOverview_parts_head9 As Label
+    Friend WithEvents lblOverview_parts_head12 As Label
+    Friend WithEvents pnlOverview_parts1 As Panel
+    Friend WithEvents lblOverview_parts_starttime1 As Label
+    Friend WithEvents lblOverview_parts_workorder1 As Label
+    Friend WithEvents lblOverview_parts_plan_ctime1 As Label
+    Friend WithEvents lblOverview_parts_ctime1 As Label
+    Friend WithEvents lblOverview_parts_run_time1 As Label
+    Friend WithEvents lblOverview_parts_machine_eff1 As Label
+    Friend WithEvents pnlOverview_parts17 As Panel
+    Friend WithEvents lblOverview_parts_plan_qty17 As Label
+    Friend WithEvents lblOverview_parts_prod_machine_qty17 As Label
+    Friend WithEvents lblOverview_parts_plan_time17 As Label
+    Friend WithEvents lblOverview_parts_tot_time17 As Label
+    Friend WithEvents lblOverview_parts_stoptime17 As Label
+    Friend WithEvents lblOverview_parts_starttime17 As Label
+    Friend WithEvents lblOverview_parts_workorder17 As Label
+    Friend WithEvents lblOverview_parts_plan_ctime17 As Label
+    Friend WithEvents lblOverview_parts_ctime17 As Label
+    Friend WithEvents lblOverview_parts_run_time17 As Label
+    Friend WithEvents lblOverview_parts_machine_eff17 As Label
+    Friend WithEvents pnlOverview_parts16 As Panel
+    Friend WithEvents lblOverview_parts_plan_qty16 As Label
+    Friend WithEvents lblOverview_parts_prod_machine_qty16 As Label
+    Friend WithEvents lblOverview_parts_plan_time16 As Label
+    Friend WithEvents lblOverview_parts_tot_time16 As Label
+    Friend WithEvents lblOverview_parts_stoptime16 As Label
+    Friend WithEvents lblOverview_parts_starttime16 As Label
+    Friend WithEvents lblOverview_parts_workorder16 As Label
+    Friend WithEvents lblOverview_parts_plan_ctime16 As Label
+    Friend WithEvents lblOverview_parts_ctime16 As Label
+End Class

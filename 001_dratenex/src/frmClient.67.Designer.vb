@@ -1,0 +1,56 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblOverview_parts_prod_machine_qty2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_plan_time2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_tot_time2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_stoptime2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_starttime2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_workorder2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_plan_ctime2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_ctime2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_run_time2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_machine_eff2 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_plan_qty1 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_prod_machine_qty1 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_plan_time1 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_tot_time1 As System.Windows.Forms.Label
+    Friend WithEvents lblOverview_parts_stoptime1 As System.Windows.Forms.Label
+    Friend WithEvents btnOverview_parts_scroll_last As System.Windows.Forms.Button
+    Friend WithEvents btnOverview_parts_scroll_first As System.Windows.Forms.Button
+    Friend WithEvents btnOverview_parts_scroll_down As System.Windows.Forms.Button
+    Friend WithEvents btnOverview_parts_scroll_up As System.Windows.Forms.Button
+    Friend WithEvents tabpWork_order As System.Windows.Forms.TabPage
+    Friend WithEvents gpbWork_order_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picWork_order As System.Windows.Forms.PictureBox
+    Friend WithEvents lblWork_order_head As System.Windows.Forms.Label
+    Friend WithEvents gpbUpdate_transaction As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbUpdate_transactions_stop_reason As System.Windows.Forms.ComboBox
+    Friend WithEvents txtUpdate_transactions_shift As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_shift_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_response_time As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_response_time_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_prod_order As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_prod_order_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_stop_reason_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_stop As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_stop_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_rtime As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_rtime_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_time_stop As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_time_stop_head As System.Windows.Forms.Label
+    Friend WithEvents txtUpdate_transactions_counter2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblUpdate_transactions_counter2_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_status_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io9 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io9_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io8 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io8_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io7 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io7_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io6 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io6_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io5 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io5_head As System.Windows.Forms.Label
+    Friend WithEvents lblUpdate_transactions_io4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblOverview_parts_prod_manual_qty7 As Label
+    Friend WithEvents lblOverview_parts_head13 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty6 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty5 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty4 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty3 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty2 As Label
+    Friend WithEvents lblOverview_parts_prod_manual_qty1 As Label
+    Friend WithEvents lblOverview_parts_head14 As Label
+    Friend WithEvents lblOverview_parts_head11 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty17 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty16 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty15 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty14 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty13 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty12 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty11 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty10 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty9 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty8 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty7 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty6 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty5 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty4 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty3 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty2 As Label
+    Friend WithEvents lblOverview_parts_scrap_qty1 As Label
+    Friend WithEvents btnMachine_s_cancel As Button
+    Friend WithEvents tsmiHelp_support As ToolStripMenuItem
+    Private WithEvents chMachine_eff2 As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents lblOverview_heading9 As Label
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents tsmiTools_download As ToolStripMenuItem
+    Friend WithEvents tabpDownload As TabPage
+    Friend WithEvents btnDownload_download As Button
+    Friend WithEvents btnDownload_cancel As Button
+    Friend WithEvents gpbDownload As GroupBox
+    Friend WithEvents picDownload As PictureBox
+    Friend WithEvents lblDownload_head As Label
+    Friend WithEvents tabpWorkorder_details As TabPage
+    Friend WithEvents gpbwork_order_details As GroupBox
+    Friend WithEvents picWork_order_detail As PictureBox
+    Friend WithEvents lblWork_order_details_head As Label
+    Friend WithEvents lblWork_orders_details_stop_date As Label
+    Friend WithEvents lblWork_orders_details_stop_date_head As Label
+    Friend WithEvents lblWork_orders_details_start_date As Label
+    Friend WithEvents lblWork_orders_details_start_date_head As Label
+    Friend WithEvents lblWork_orders_details_rest_qty As Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmClient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblCavity_reduction_insert_id2 As System.Windows.Forms.Label
+    Friend WithEvents gpbCavity_reduction4 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCavity_reduction_insert_description4 As System.Windows.Forms.Label
+    Friend WithEvents lblCavity_reduction_insert_id4 As System.Windows.Forms.Label
+    Friend WithEvents gpbCavity_reduction1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCavity_reduction_insert_description1 As System.Windows.Forms.Label
+    Friend WithEvents lblCavity_reduction_insert_id1 As System.Windows.Forms.Label
+    Friend WithEvents btnCavity_reduction_open As System.Windows.Forms.Button
+    Friend WithEvents btnCavity_reduction_close As System.Windows.Forms.Button
+    Friend WithEvents btnCavity_reduction_cancel As System.Windows.Forms.Button
+    Friend WithEvents tabpWork_order_p_r_f As System.Windows.Forms.TabPage
+    Friend WithEvents gpbWork_order_p_r_f_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picWork_order_p_r_f As System.Windows.Forms.PictureBox
+    Friend WithEvents lblWork_order_p_r_f As System.Windows.Forms.Label
+    Friend WithEvents gpbWork_order_p_r_f_planned As System.Windows.Forms.GroupBox
+    Friend WithEvents lblWork_order_p_r_f_planned_head As System.Windows.Forms.Label
+    Friend WithEvents dgvWork_order_p_r_f_planned As System.Windows.Forms.DataGridView
+    Friend WithEvents gpbWork_order_p_r_f_finished As System.Windows.Forms.GroupBox
+    Friend WithEvents lblWork_order_p_r_f_finished_head As System.Windows.Forms.Label
+    Friend WithEvents dgvWork_order_p_r_f_finished As System.Windows.Forms.DataGridView
+    Friend WithEvents gpbWork_order_p_r_f_running As System.Windows.Forms.GroupBox
+    Friend WithEvents lblWork_order_p_r_f_running_head As System.Windows.Forms.Label
+    Friend WithEvents dgvWork_order_p_r_f_running As System.Windows.Forms.DataGridView
+    Friend WithEvents tsmiView_o_per_24_h As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiView_o_calendar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmrGet_translation As System.Windows.Forms.Timer
+    Friend WithEvents bgwGet_translation As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tabpCavity_history As System.Windows.Forms.TabPage
+    Friend WithEvents gpbCavity_history_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picCavity_history As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCavity_history_head As System.Windows.Forms.Label
+    Friend WithEvents gpbCavity_history As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvCavity_history As System.Windows.Forms.DataGridView
+    Friend WithEvents btnCavity_reduction_watch As System.Windows.Forms.Button
+    Friend WithEvents gpbMachine_s_pager As System.Windows.Forms.GroupBox
+    Friend WithEvents lblMachine_s_pager_group As System.Windows.Forms.Label
+    Friend WithEvents lblMachine_s_pager_id As System.Windows.Forms.Label
+    Friend WithEvents cbxMachine_s_pager_on_off As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbMachine_s_pager_group As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMachine_s_pager_id As System.Windows.Forms.ComboBox
+    Friend WithEvents ttpOverview_dep_warning As System.Windows.Forms.ToolTip
+    Friend WithEvents tmrBrowse As Timer
+    Friend WithEvents gpbMachine_s_alarm_on_stop As GroupBox
+    Friend WithEvents cbxMachine_s_alarm_on_stop As CheckBox
+    Friend WithEvents cbxMachine_s_alarm_on_drec As CheckBox
+    Friend WithEvents gpbMachine_s_alarm_on_drec As GroupBox
+    Friend WithEvents gpbMachine_s_order_ready As GroupBox
+    Friend WithEvents cmbMachine_s_order_ready_pager_id As ComboBox
+    Friend WithEvents cmbMachine_s_order_ready_pager_group As ComboBox
+End Class

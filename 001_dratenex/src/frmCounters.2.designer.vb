@@ -1,0 +1,57 @@
+Partial Class frmCounters
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gpbCounters_header As GroupBox
+    Friend WithEvents picCounter As PictureBox
+    Friend WithEvents lblCounter_header As Label
+    Friend WithEvents btnReset_order_1 As Button
+    Friend WithEvents btnCoil_1_5 As Button
+    Friend WithEvents btnCoil_1_4 As Button
+    Friend WithEvents btnCoil_1_3 As Button
+    Friend WithEvents btnCoil_1_2 As Button
+    Friend WithEvents btnCoil_1_1 As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents lblCurrent_counter_value_header_1 As Label
+    Friend WithEvents lblCurrent_counter_value_1_1 As Label
+    Friend WithEvents lblCounters_wo1_wo_qty_value As Label
+    Friend WithEvents lblWO_counter_value_1_2 As Label
+    Friend WithEvents lblWO_counter_value_1_1 As Label
+    Friend WithEvents lblCoil_stopped_counter_value_1_5 As Label
+    Friend WithEvents lblCoil_stopped_counter_value_1_4 As Label
+    Friend WithEvents lblCoil_stopped_counter_value_1_3 As Label
+    Friend WithEvents lblCoil_stopped_counter_value_1_2 As Label
+    Friend WithEvents lblCoil_stopped_counter_value_1_1 As Label
+    Friend WithEvents lblLast_saved_counter_value_1_5 As Label
+    Friend WithEvents lblLast_saved_counter_value_1_4 As Label
+    Friend WithEvents lblLast_saved_counter_value_1_3 As Label
+    Friend WithEvents lblLast_saved_counter_value_1_2 As Label
+    Friend WithEvents lblLast_saved_counter_value_1_1 As Label
+    Friend WithEvents lblCounter_value_1_5 As Label
+    Friend WithEvents lblCounter_value_1_4 As Label
+    Friend WithEvents lblCounter_value_1_3 As Label
+    Friend WithEvents lblCounter_value_1_2 As Label
+    Friend WithEvents lblCounter_value_1_1 As Label
+    Friend WithEvents bgwUpdate_counters As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwSave_counter_values As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrUpdate_counters As Timer
+    Friend WithEvents tmrSave_values As Timer
+    Friend WithEvents lblCounters_wo2_wo_qty_value As Label
+    Friend WithEvents btnReset_order_2 As Button
+    Friend WithEvents btnCoil_2_5 As Button
+    Friend WithEvents btnCoil_2_4 As Button
+    Friend WithEvents btnCoil_2_3 As Button
+    Friend WithEvents btnCoil_2_2 As Button
+    Friend WithEvents btnCoil_2_1 As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents gbpCounter_main As GroupBox
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents btnReset_order_5 As Button
+    Friend WithEvents btnCoil_5_1 As Button
+    Friend WithEvents btnCoil_5_2 As Button
+    Friend WithEvents btnCoil_5_3 As Button
+    Friend WithEvents btnCoil_5_4 As Button
+    Friend WithEvents btnCoil_5_5 As Button
+End Class

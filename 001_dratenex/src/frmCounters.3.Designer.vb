@@ -1,0 +1,55 @@
+Partial Class frmCounters
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblCounters_wo5_wo_qty_value As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnReset_order_4 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_4_1 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_4_2 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_4_3 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_4_4 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_4_5 As System.Windows.Forms.Button
+    Friend WithEvents lblCounters_wo4_wo_qty_value As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnReset_order_3 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_3_1 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_3_2 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_3_3 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_3_4 As System.Windows.Forms.Button
+    Friend WithEvents btnCoil_3_5 As System.Windows.Forms.Button
+    Friend WithEvents lblCounters_wo3_wo_qty_value As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents tmrRed_green_coil_state As System.Windows.Forms.Timer
+    Friend WithEvents bgwRed_green_coil_state As System.ComponentModel.BackgroundWorker
+    Friend WithEvents txtCoil_wo_text_5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCoil_wo_text_4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCoil_wo_text_3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCoil_wo_text_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCoil_wo_text_1 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblWO_counter_value_1_5 As System.Windows.Forms.Label
+    Friend WithEvents lblWO_counter_value_1_4 As System.Windows.Forms.Label
+    Friend WithEvents lblWO_counter_value_1_3 As System.Windows.Forms.Label
+    Friend WithEvents lblCounters_wo5_wo_qty_header As System.Windows.Forms.Label
+    Friend WithEvents lblCounters_wo4_wo_qty_header As System.Windows.Forms.Label
+    Friend WithEvents lblCounters_wo3_wo_qty_header As System.Windows.Forms.Label
+    Friend WithEvents lblCounters_wo2_wo_qty_header As System.Windows.Forms.Label
+    Friend WithEvents lblCounters_wo1_wo_qty_header As System.Windows.Forms.Label
+    Friend WithEvents EasyDAClient1 As OpcLabs.EasyOpc.DataAccess.EasyDAClient
+    Friend WithEvents tmr_count_value_color As System.Windows.Forms.Timer
+    Friend WithEvents btnCoil_5_wo_qty As Button
+    Friend WithEvents btnCoil_4_wo_qty As Button
+    Friend WithEvents btnCoil_3_wo_qty As Button
+    Friend WithEvents btnCoil_2_wo_qty As Button
+    Friend WithEvents btnCoil_1_wo_qty As Button
+    Friend WithEvents tmrUpdate_Belleren_statistics As System.Windows.Forms.Timer
+    Friend WithEvents bgwUpdate_Belleren_statistics As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnUpdate As Button
+End Class

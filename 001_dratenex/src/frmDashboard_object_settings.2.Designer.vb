@@ -1,0 +1,56 @@
+Partial Class frmDashboard_object_settings
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnUp As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDown As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave_layout As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnChart_wizard As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtGauge_max_value As TextBox
+    Friend WithEvents lblGauge_max_value As Label
+    Friend WithEvents txtGauge_min_value As TextBox
+    Friend WithEvents lblGauge_min_value As Label
+    Friend WithEvents txtGauge_minor_tickcount As TextBox
+    Friend WithEvents lblGauge_minor_tickcount As Label
+    Friend WithEvents txtGauge_major_tickcount As TextBox
+    Friend WithEvents lblGauge_major_tickcount As Label
+    Friend WithEvents txtGauge_red_range_end As TextBox
+    Friend WithEvents lblGauge_red_range_end As Label
+    Friend WithEvents txtGauge_red_range_start As TextBox
+    Friend WithEvents lblGauge_red_range_start As Label
+    Friend WithEvents txtGauge_yellow_range_end As TextBox
+    Friend WithEvents lblGauge_yellow_range_end As Label
+    Friend WithEvents txtGauge_yellow_range_start As TextBox
+    Friend WithEvents lblGauge_yellow_range_start As Label
+    Friend WithEvents txtGauge_green_range_end As TextBox
+    Friend WithEvents lblGauge_green_range_end As Label
+    Friend WithEvents txtGauge_green_range_start As TextBox
+    Friend WithEvents lblGauge_green_range_start As Label
+    Friend WithEvents txtGauge_decimals_shown_value As TextBox
+    Friend WithEvents lblGauge_decimals_shown As Label
+    Friend WithEvents WorkspaceManager1 As DevExpress.Utils.WorkspaceManager
+    Friend WithEvents lblText_color As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbText_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblBackground_color As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRange_4_color As Label
+    Friend WithEvents lblRange_3_color As Label
+    Friend WithEvents lblRange_2_color As Label
+    Friend WithEvents lblRange_1_color As Label
+    Friend WithEvents cmbRange_4_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbRange_3_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbRange_2_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtRange_4_end As TextBox
+    Friend WithEvents lblRange_4_end As Label
+    Friend WithEvents cmbRange_1_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtRange_4_start As TextBox
+    Friend WithEvents lblRange4_start As Label
+    Friend WithEvents lblDefault_color As Label
+    Friend WithEvents cmbDefault_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnMove_left As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_right As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_down As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_up As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblHeight As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblWidth As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents seHeight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seWidth As DevExpress.XtraEditors.SpinEdit
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmDashboard_object_settings2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tabSettings As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabpLocation_and_size As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabpLimits As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents lblHeight As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblWidth As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents seHeight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblYpos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblXpos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sePosy As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents sePosx As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents btnMove_left As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_right As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_down As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMove_up As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcLimit1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcLimits4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbLimits4_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents seLimits4_high As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seLimits4_low As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblLimits4_color As Label
+    Friend WithEvents lblLimits4_high As Label
+    Friend WithEvents lblLimits4_low As Label
+    Friend WithEvents gcLimits3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbLimits3_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents seLimits3_high As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seLimits3_low As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblLimits3_color As Label
+    Friend WithEvents lblLimits3_high As Label
+    Friend WithEvents lblLimits3_low As Label
+    Friend WithEvents gcLimits2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbLimits2_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents seLimits2_high As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seLimits2_low As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblLimits2_color As Label
+    Friend WithEvents lblLimits2_high As Label
+    Friend WithEvents lblLimits2_low As Label
+    Friend WithEvents cmbLimits1_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents seLimits1_high As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seLimits1_low As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblLimits1_color As Label
+    Friend WithEvents lblLimits1_high As Label
+    Friend WithEvents lblLimits1_low As Label
+    Friend WithEvents tabpText As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcText_posiotion As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblText_size As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmDashboard_object_settings2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents seSize As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents feFont As DevExpress.XtraEditors.FontEdit
+    Friend WithEvents lblLabel_pos_y As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblLabel_pos_x As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents seLabel_pos_y As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seLabel_pos_x As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents btnLabel_left As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLabel_right As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLabel_down As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnLabel_up As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblText_font As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcText_font As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcDefault_color As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbDefault_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblDefault_color As Label
+    Friend WithEvents gcSize As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcPosition As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents tabpMin_max As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcNumber_of_decimals As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents seNumber_of_decimals As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblDecimals_shown As Label
+    Friend WithEvents gcMin_max_value As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents seMax_value As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seMin_value As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblMin_value As Label
+    Friend WithEvents lblMax_value As Label
+    Friend WithEvents gcTick_count As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents seMinor_tickcount As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seMajor_tickcount As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblMajor_tickcount As Label
+    Friend WithEvents lblMinor_tickcount As Label
+    Friend WithEvents tabpHeader As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcHeader_text_font As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblHeader_text_font As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents feHeader_text_font As DevExpress.XtraEditors.FontEdit
+    Friend WithEvents lblHeader_text_size As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents seHeader_text_size As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents gcBorderless As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblBorderless As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceBorderless As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents gcHeader_text_color As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbHeader_text_color As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblHeader_text_color As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcHeader_text As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtHeader_text As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblHeader_text As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcSplitter_position As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblSplitter_position As Label
+    Friend WithEvents seSplitter_position As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents tabpOther As DevExpress.XtraTab.XtraTabPage
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmDashboard_object_settings2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtExcel_from As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtExcel_to As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents seExcel_to As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents seExcel_from As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents lblExcel_to As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExcel_from As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcSplit_text As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ceStop_group As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblStop_group As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceMachine_description As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblMachine_description As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceMachine_and_stop_color As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblMachine_and_stop_color As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblGradient_direction As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbGradient_direction As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ceGradient_to_dark As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblGradient_to_dark As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceGradient_to_light As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblGradient_to_light As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceGradient As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblGradient As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcMachine_status_image As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ceHide_if_no_image As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblHide_if_no_image As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceShow_run_image As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblShow_run_image As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceStop_image2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblStop_image2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceStop_image1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblStop_image1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ceBottom_right As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceMid_right As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceTop_right As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceBottom_mid As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceMid_mid As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceTop_mid As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceBottom_left As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceMid_left As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ceTop_left As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblText_alignment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ceHide_text As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblHide_text As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tabpImage_from_sql As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcImage_from_sql As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblImage_from_sql5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtImage_from_sql5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbImage_from_sql5 As DevExpress.XtraEditors.ComboBoxEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmFenbenix_certificate
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

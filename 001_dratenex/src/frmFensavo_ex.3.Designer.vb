@@ -1,0 +1,67 @@
+Partial Class frmFensavo_ex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblRegister_palette_ID_label As System.Windows.Forms.Label
+    Friend WithEvents lblRegister_palette_type_label As System.Windows.Forms.Label
+    Friend WithEvents lblRegister_palette_ID As System.Windows.Forms.Label
+    Friend WithEvents lblRegister_palette_type As System.Windows.Forms.Label
+    Friend WithEvents lstRegister_palette As System.Windows.Forms.ListBox
+    Friend WithEvents btnRegister_palette_up As System.Windows.Forms.Button
+    Friend WithEvents btnRegister_palette_down As System.Windows.Forms.Button
+    Friend WithEvents tmrEmpty_palette As System.Windows.Forms.Timer
+    Friend WithEvents bgwFensavo_ex As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrFensavo_ex As System.Windows.Forms.Timer
+    Friend WithEvents tabpEject_palette As System.Windows.Forms.TabPage
+    Friend WithEvents tabpPalette_history As System.Windows.Forms.TabPage
+    Friend WithEvents gpbEject_palette_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picEject_palette As System.Windows.Forms.PictureBox
+    Friend WithEvents lblEject_palette_head As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbEject_palette_message As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_message As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_number As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_number As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_part As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_part As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_type As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_type As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_to_no As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_to_no As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_operation As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_operation As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_to_resource As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_to_resource As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_from_machine As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_from_machine As System.Windows.Forms.Label
+    Friend WithEvents gpbEject_palette_melt_batch As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEject_palette_melt_batch As System.Windows.Forms.Label
+    Friend WithEvents btnEject_palette_print As System.Windows.Forms.Button
+    Friend WithEvents btnEject_palette_history As System.Windows.Forms.Button
+    Friend WithEvents gpbPalette_history_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picPalette_history As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPalette_history_head As System.Windows.Forms.Label
+    Friend WithEvents btnPalette_history_cancel As System.Windows.Forms.Button
+    Friend WithEvents gpbPalette_history As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvPalette_history As System.Windows.Forms.DataGridView
+    Friend WithEvents lblEject_palette_id As System.Windows.Forms.Label
+    Friend WithEvents tabpInput_kuts_list As System.Windows.Forms.TabPage
+    Friend WithEvents gpbInput_kuts_list_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picInput_kuts_list As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInput_kuts_list_head As System.Windows.Forms.Label
+    Friend WithEvents gpbInput_kuts_list As System.Windows.Forms.GroupBox
+    Friend WithEvents tabpInput_kuts_new_material_all As System.Windows.Forms.TabPage
+    Friend WithEvents gpbInput_kuts_new_material_all_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picInput_kuts_new_all_batch As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInput_kuts_new_material_all_head As System.Windows.Forms.Label
+    Friend WithEvents gpbInput_kuts_new_material_all As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbInput_kuts_new_material_all_m_need As System.Windows.Forms.GroupBox
+    Friend WithEvents lblInput_kuts_new_material_all_m_need As System.Windows.Forms.Label
+    Friend WithEvents gpbInput_kuts_new_material_all_melt_batch As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbInput_kuts_new_material_all_material As System.Windows.Forms.GroupBox
+    Friend WithEvents lblInput_kuts_new_material_all_material As System.Windows.Forms.Label
+    Friend WithEvents gpbInput_kuts_new_material_all_t_order As System.Windows.Forms.GroupBox
+    Friend WithEvents lblInput_kuts_new_material_all_t_order As System.Windows.Forms.Label
+    Friend WithEvents gpbInput_kuts_new_material_all_date As System.Windows.Forms.GroupBox
+    Friend WithEvents lblInput_kuts_new_material_all_date As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmKeyboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnStop_text_minus As Button
+    Friend WithEvents button_key_shift As Button
+    Friend WithEvents button_key_ae As Button
+    Friend WithEvents button_key_space As Button
+    Friend WithEvents button_key_dot As Button
+    Friend WithEvents button_key_comma As Button
+    Friend WithEvents button_key_m As Button
+    Friend WithEvents button_key_n As Button
+    Friend WithEvents button_key_b As Button
+    Friend WithEvents button_key_v As Button
+    Friend WithEvents button_key_c As Button
+    Friend WithEvents button_key_x As Button
+    Friend WithEvents button_key_z As Button
+    Friend WithEvents button_key_oo As Button
+    Friend WithEvents button_key_l As Button
+    Friend WithEvents button_key_k As Button
+    Friend WithEvents button_key_j As Button
+    Friend WithEvents button_key_h As Button
+    Friend WithEvents button_key_g As Button
+    Friend WithEvents button_key_f As Button
+    Friend WithEvents button_key_d As Button
+    Friend WithEvents button_key_s As Button
+    Friend WithEvents button_key_a As Button
+    Friend WithEvents button_key_aa As Button
+    Friend WithEvents button_key_p As Button
+    Friend WithEvents button_key_o As Button
+    Friend WithEvents button_key_i As Button
+    Friend WithEvents button_key_u As Button
+    Friend WithEvents button_key_y As Button
+    Friend WithEvents button_key_t As Button
+    Friend WithEvents button_key_r As Button
+    Friend WithEvents button_key_e As Button
+    Friend WithEvents button_key_w As Button
+    Friend WithEvents button_key_q As Button
+    Friend WithEvents button_key_plus As Button
+    Friend WithEvents button_key_0 As Button
+    Friend WithEvents button_key_9 As Button
+    Friend WithEvents button_key_8 As Button
+    Friend WithEvents button_key_7 As Button
+    Friend WithEvents button_key_6 As Button
+    Friend WithEvents button_key_5 As Button
+    Friend WithEvents button_key_4 As Button
+    Friend WithEvents button_key_3 As Button
+    Friend WithEvents button_key_2 As Button
+    Friend WithEvents button_key_1 As Button
+    Friend WithEvents btnKeyboard_text_save As Button
+    Friend WithEvents btnKeyboard_cancel As Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmKeyboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnKeyboard_text_delete As Button
+    Friend WithEvents txtInput_text As TextBox
+    Friend WithEvents btnKeyboard_return As Button
+    Friend WithEvents tabpInput As TabControl
+    Friend WithEvents tabpInput_long_text As TabPage
+    Friend WithEvents tabpInput_numeric_only As TabPage
+    Friend WithEvents btnNumeric_only_key_1 As Button
+    Friend WithEvents btnNumeric_only_key_2 As Button
+    Friend WithEvents btnNumeric_only_key_3 As Button
+    Friend WithEvents btnNumeric_only_key_4 As Button
+    Friend WithEvents btnNumeric_only_key_5 As Button
+    Friend WithEvents btnNumeric_only_key_6 As Button
+    Friend WithEvents btnNumeric_only_key_7 As Button
+    Friend WithEvents btnNumeric_only_key_8 As Button
+    Friend WithEvents btnNumeric_only_key_9 As Button
+    Friend WithEvents btnNumeric_only_key_0 As Button
+    Friend WithEvents btnNumeric_only_delete As Button
+    Friend WithEvents btnNumeric_only_cancel As Button
+    Friend WithEvents btnNumeric_only_save As Button
+    Friend WithEvents gpbNumeric_only_header As GroupBox
+    Friend WithEvents lbltabpInput_Numeric_only_header As Label
+    Friend WithEvents txtNumeric_only_text As TextBox
+    Friend WithEvents tabpInput_single_drop_down As TabPage
+    Friend WithEvents btnInput_single_drop_down_cancel As Button
+    Friend WithEvents btnInput_single_drop_down_save As Button
+    Friend WithEvents cboInput_single_drop_down_result As ComboBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents lblInput_single_drop_down_header As Label
+    Friend WithEvents picTop As PictureBox
+    Friend WithEvents gpbInput_long_text_header As GroupBox
+    Friend WithEvents lblInput_long_text_header As Label
+    Friend WithEvents picLogga As PictureBox
+    Friend WithEvents btnNumeric_only_key_dot As Button
+    Friend WithEvents tabpInput_search As TabPage
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents lblKeyboard_search_header As Label
+    Friend WithEvents btnKeyboard_search_all As Button
+    Friend WithEvents btnKeyboard_search_key_1 As Button
+    Friend WithEvents btnKeyboard_search_key_delete As Button
+    Friend WithEvents btnKeyboard_search_key_2 As Button
+    Friend WithEvents btnKeyboard_search_cancel As Button
+    Friend WithEvents btnKeyboard_search_key_3 As Button
+    Friend WithEvents btnKeyboard_search_save As Button
+    Friend WithEvents btnKeyboard_search_key_4 As Button
+    Friend WithEvents btnKeyboard_search_key_dash As Button
+    Friend WithEvents btnKeyboard_search_key_5 As Button
+    Friend WithEvents btnKeyboard_search_key_shift As Button
+End Class

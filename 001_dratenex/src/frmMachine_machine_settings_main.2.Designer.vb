@@ -1,0 +1,49 @@
+Partial Class frmMachine_machine_settings_main
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tblpMachine_property As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents gcpPart_property As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents tblpMachine_property_search_selection As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblMachine_property_machine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSearch_machine_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblMachine_property_group As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbeMachine_machine_property_machine_id As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cbeSettings_property_group As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnRemove_selected_machine_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAdd_selected_part_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcpAvailable_machine_properties As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcAvailable_machine_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvAvailable_machine_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcpSelected_machine_properties As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcSelected_machine_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvSelected_part_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents xtpMain As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gpMachine_setting_property_grid As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcMachine_machine_setting_machine_type_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvMachine_machine_setting_machine_type_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnUpdate_machine_setting_part_type_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcpMachine_stting_part_type_property As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnAdd_part_no_part_setting As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbeMachine_machine_setting_machine_id As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnShow_machine_machine_setting_machine_type_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbeMachine_setting_machine_type As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents teMachine_setting_part_nos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblMachine_setting_machine_type As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMachine_setting_machine_id As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents xtpPart_property As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnProperty_delete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gvProperty As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcProperty As DevExpress.XtraGrid.GridControl
+    Friend WithEvents lblUnit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbeUnit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnProperty_save_as As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProperty_edit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProperty_update As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gpProperty_grid As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents bgwLoad_property As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_machine_property_machine_and_group As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_property_group As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_property_units As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_available_and_selected_machine_machine_properties As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_part_type_and_part_no As System.ComponentModel.BackgroundWorker
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmQuick_touch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnM_32 As System.Windows.Forms.Button
+    Friend WithEvents btnM_33 As System.Windows.Forms.Button
+    Friend WithEvents btnM_34 As System.Windows.Forms.Button
+    Friend WithEvents btnM_35 As System.Windows.Forms.Button
+    Friend WithEvents btnM_36 As System.Windows.Forms.Button
+    Friend WithEvents btnM_37 As System.Windows.Forms.Button
+    Friend WithEvents btnM_38 As System.Windows.Forms.Button
+    Friend WithEvents btnM_39 As System.Windows.Forms.Button
+    Friend WithEvents btnM_40 As System.Windows.Forms.Button
+    Friend WithEvents btnM_41 As System.Windows.Forms.Button
+    Friend WithEvents btnM_42 As System.Windows.Forms.Button
+    Friend WithEvents btnM_43 As System.Windows.Forms.Button
+    Friend WithEvents btnM_44 As System.Windows.Forms.Button
+    Friend WithEvents btnM_45 As System.Windows.Forms.Button
+    Friend WithEvents btnM_50 As System.Windows.Forms.Button
+    Friend WithEvents btnM_49 As System.Windows.Forms.Button
+    Friend WithEvents btnM_48 As System.Windows.Forms.Button
+    Friend WithEvents btnM_47 As System.Windows.Forms.Button
+    Friend WithEvents tlpMachines_51_to_75 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnM_71 As System.Windows.Forms.Button
+    Friend WithEvents btnM_51 As System.Windows.Forms.Button
+    Friend WithEvents btnM_52 As System.Windows.Forms.Button
+    Friend WithEvents btnM_53 As System.Windows.Forms.Button
+    Friend WithEvents btnM_54 As System.Windows.Forms.Button
+    Friend WithEvents btnM_55 As System.Windows.Forms.Button
+    Friend WithEvents btnM_56 As System.Windows.Forms.Button
+    Friend WithEvents btnM_57 As System.Windows.Forms.Button
+    Friend WithEvents btnM_58 As System.Windows.Forms.Button
+    Friend WithEvents btnM_59 As System.Windows.Forms.Button
+    Friend WithEvents btnM_60 As System.Windows.Forms.Button
+    Friend WithEvents btnM_61 As System.Windows.Forms.Button
+    Friend WithEvents btnM_62 As System.Windows.Forms.Button
+    Friend WithEvents btnM_63 As System.Windows.Forms.Button
+    Friend WithEvents btnM_64 As System.Windows.Forms.Button
+    Friend WithEvents btnM_65 As System.Windows.Forms.Button
+    Friend WithEvents btnM_66 As System.Windows.Forms.Button
+    Friend WithEvents btnM_67 As System.Windows.Forms.Button
+    Friend WithEvents btnM_68 As System.Windows.Forms.Button
+    Friend WithEvents btnM_69 As System.Windows.Forms.Button
+    Friend WithEvents btnM_70 As System.Windows.Forms.Button
+    Friend WithEvents btnM_75 As System.Windows.Forms.Button
+    Friend WithEvents btnM_74 As System.Windows.Forms.Button
+    Friend WithEvents btnM_73 As System.Windows.Forms.Button
+    Friend WithEvents btnM_72 As System.Windows.Forms.Button
+    Friend WithEvents tlpMachines_76_to_100 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnM_96 As System.Windows.Forms.Button
+    Friend WithEvents btnM_76 As System.Windows.Forms.Button
+End Class

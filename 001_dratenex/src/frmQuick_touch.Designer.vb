@@ -1,0 +1,53 @@
+Partial Class frmQuick_touch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picTop As System.Windows.Forms.PictureBox
+    Friend WithEvents picLogga As System.Windows.Forms.PictureBox
+    Friend WithEvents tabpMachines_and_stop_reasons As TabControl
+    Friend WithEvents tabpMachines_1 As TabPage
+    Friend WithEvents tabpMachines_2 As TabPage
+    Friend WithEvents tabpMachines_3 As TabPage
+    Friend WithEvents tabpMachines_4 As TabPage
+    Friend WithEvents tabpMachines_5 As TabPage
+    Friend WithEvents tlpMachines_101_to_125 As TableLayoutPanel
+    Friend WithEvents btnQuick_touch_right As Button
+    Friend WithEvents btnQuick_touch_left As Button
+    Friend WithEvents pbLast_failed_update As PictureBox
+    Friend WithEvents gpbOrder_stop_today As GroupBox
+    Friend WithEvents lblInformation_last_refresh As Label
+    Friend WithEvents tmrRefresh_machine_info As Timer
+    Friend WithEvents tlpMachines_1_to_25 As TableLayoutPanel
+    Friend WithEvents btnM_21 As Button
+    Friend WithEvents btnM_1 As Button
+    Friend WithEvents btnM_2 As Button
+    Friend WithEvents btnM_3 As Button
+    Friend WithEvents btnM_4 As Button
+    Friend WithEvents btnM_5 As Button
+    Friend WithEvents btnM_6 As Button
+    Friend WithEvents btnM_7 As Button
+    Friend WithEvents btnM_8 As Button
+    Friend WithEvents btnM_9 As Button
+    Friend WithEvents btnM_10 As Button
+    Friend WithEvents btnM_11 As Button
+    Friend WithEvents btnM_12 As Button
+    Friend WithEvents btnM_13 As Button
+    Friend WithEvents btnM_14 As Button
+    Friend WithEvents btnM_15 As Button
+    Friend WithEvents btnM_16 As Button
+    Friend WithEvents btnM_17 As Button
+    Friend WithEvents btnM_18 As Button
+    Friend WithEvents btnM_19 As Button
+    Friend WithEvents btnM_20 As Button
+    Friend WithEvents btnM_25 As Button
+    Friend WithEvents btnM_24 As Button
+    Friend WithEvents btnM_23 As Button
+    Friend WithEvents btnM_22 As Button
+    Friend WithEvents tlpMachines_26_to_50 As TableLayoutPanel
+    Friend WithEvents btnM_46 As Button
+    Friend WithEvents btnM_26 As Button
+    Friend WithEvents btnM_27 As Button
+    Friend WithEvents btnM_28 As Button
+    Friend WithEvents btnM_29 As Button
+    Friend WithEvents btnM_30 As Button
+    Friend WithEvents btnM_31 As Button
+End Class

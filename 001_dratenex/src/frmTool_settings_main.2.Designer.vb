@@ -1,0 +1,49 @@
+Partial Class frmTool_settings_main
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tblpTool_property As TableLayoutPanel
+    Friend WithEvents gcpTool_property As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents tblpMachine_property_search_selection As TableLayoutPanel
+    Friend WithEvents lblTool_property_machine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSearch_tool_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblProperty_group As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbeProperty_group As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnRemove_selected_tool_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAdd_selected_tool_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcpAvailable_machine_properties As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcAvailable_tool_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvAvailable_tool_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcpSelected_machine_properties As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcSelected_tool_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvSelected_tool_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents xtpMain As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gpTool_setting_property_grid As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gcTool_setting_tool_type_property As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvTool_setting_tool_type_property As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnUpdate_tool_setting_tool_type_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcpMachine_setting_tool_type_property As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnAdd_tool_id_tool_setting As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnShow_tool_setting_tool_type_property As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cbeTool_setting_tool_type As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents teTool_setting_tool_nos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblMachine_setting_tool_type As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMachine_setting_tool_id As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents xtpTool_property As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnProperty_delete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gvProperty As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcProperty As DevExpress.XtraGrid.GridControl
+    Friend WithEvents lblUnit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbeUnit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnProperty_save_as As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProperty_edit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProperty_update As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gpProperty_grid As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents bgwLoad_property As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_machine_property_machine_and_group As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_property_units As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_available_and_selected_tool_properties As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwLoad_tool_type_and_tool_id As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gpProperty As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents seProperty_order As DevExpress.XtraEditors.SpinEdit
+End Class

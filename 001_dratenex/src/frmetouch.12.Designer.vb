@@ -1,0 +1,54 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblStat_machine_use3 As Label
+    Friend WithEvents lblStat_order_mach_eff_head3 As Label
+    Friend WithEvents lblStat_quality2 As Label
+    Friend WithEvents lblStat_quality_head2 As Label
+    Friend WithEvents lblStat_speed2 As Label
+    Friend WithEvents lblStat_order_speed_head2 As Label
+    Friend WithEvents lblStat_machine_use2 As Label
+    Friend WithEvents lblStat_order_mach_eff_head2 As Label
+    Friend WithEvents lblStop_reason_desc_start As Label
+    Friend WithEvents lblStop_reason_description As Label
+    Friend WithEvents lblStop_reason_desc_time As Label
+    Friend WithEvents lblStop_reason_desc_stopp As Label
+    Friend WithEvents lblStop_reason_description_caption As Label
+    Friend WithEvents lblStat_order_scrap_head_qty3 As Label
+    Friend WithEvents lblStat_order_scrap_head_qty2 As Label
+    Friend WithEvents picStop_reason_hst_edit1 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit14 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit13 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit12 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit11 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit10 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit9 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit8 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit7 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit6 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit5 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit4 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit3 As PictureBox
+    Friend WithEvents picStop_reason_hst_edit2 As PictureBox
+    Friend WithEvents pict_order As PictureBox
+    Friend WithEvents picTop As PictureBox
+    Friend WithEvents picLogga As PictureBox
+    Friend WithEvents time_progress_bar As ProgressBar
+    Friend WithEvents quantity_progress_bar As ProgressBar
+    Friend WithEvents tabpStop_text As TabPage
+    Friend WithEvents gpbStop_text As GroupBox
+    Friend WithEvents button_key_1 As Button
+    Friend WithEvents button_key_a As Button
+    Friend WithEvents button_key_aa As Button
+    Friend WithEvents button_key_p As Button
+    Friend WithEvents button_key_o As Button
+    Friend WithEvents button_key_i As Button
+    Friend WithEvents button_key_u As Button
+    Friend WithEvents button_key_y As Button
+    Friend WithEvents button_key_t As Button
+    Friend WithEvents button_key_r As Button
+    Friend WithEvents button_key_e As Button
+    Friend WithEvents button_key_w As Button
+    Friend WithEvents button_key_q As Button
+    Friend WithEvents btnStop_text_delete As Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents button_key_plus As Button
+    Friend WithEvents button_key_0 As Button
+    Friend WithEvents button_key_9 As Button
+    Friend WithEvents button_key_8 As Button
+    Friend WithEvents button_key_7 As Button
+    Friend WithEvents button_key_6 As Button
+    Friend WithEvents button_key_5 As Button
+    Friend WithEvents button_key_4 As Button
+    Friend WithEvents button_key_3 As Button
+    Friend WithEvents button_key_2 As Button
+    Friend WithEvents txtStop_reason_text As TextBox
+    Friend WithEvents button_key_space As Button
+    Friend WithEvents button_key_dot As Button
+    Friend WithEvents button_key_comma As Button
+    Friend WithEvents button_key_m As Button
+    Friend WithEvents button_key_n As Button
+    Friend WithEvents button_key_b As Button
+    Friend WithEvents button_key_v As Button
+    Friend WithEvents button_key_c As Button
+    Friend WithEvents button_key_x As Button
+    Friend WithEvents button_key_z As Button
+    Friend WithEvents button_key_oo As Button
+    Friend WithEvents button_key_l As Button
+    Friend WithEvents button_key_k As Button
+    Friend WithEvents button_key_j As Button
+    Friend WithEvents button_key_h As Button
+    Friend WithEvents button_key_g As Button
+    Friend WithEvents button_key_f As Button
+    Friend WithEvents button_key_d As Button
+    Friend WithEvents button_key_s As Button
+    Friend WithEvents btnStop_text_abort As Button
+    Friend WithEvents btnStop_text_save As Button
+    Friend WithEvents button_key_ae As Button
+    Friend WithEvents gpbStop_test_head As GroupBox
+    Friend WithEvents picStop_text As PictureBox
+    Friend WithEvents lblStop_text As Label
+    Friend WithEvents button_key_shift As Button
+    Friend WithEvents button_key_special10 As Button
+    Friend WithEvents button_key_special9 As Button
+    Friend WithEvents button_key_special8 As Button
+    Friend WithEvents button_key_special7 As Button
+    Friend WithEvents button_key_special6 As Button
+    Friend WithEvents button_key_special5 As Button
+    Friend WithEvents button_key_special4 As Button
+    Friend WithEvents button_key_special3 As Button
+    Friend WithEvents button_key_special2 As Button
+    Friend WithEvents button_key_special1 As Button
+    Friend WithEvents btn_negative As Button
+    Friend WithEvents gpbOrder_scrap As GroupBox
+    Friend WithEvents Lbl_order_scrap As Label
+    Friend WithEvents btnStat_stop_reason1 As Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnStat_stop_reason3 As Button
+    Friend WithEvents btnStat_stop_reason2 As Button
+    Friend WithEvents ttpetouch As ToolTip
+    Friend WithEvents picStop_note_edit1 As PictureBox
+    Friend WithEvents picStop_note_edit4 As PictureBox
+    Friend WithEvents picStop_note_edit3 As PictureBox
+    Friend WithEvents picStop_note_edit2 As PictureBox
+    Friend WithEvents picStop_note_edit14 As PictureBox
+    Friend WithEvents picStop_note_edit13 As PictureBox
+    Friend WithEvents picStop_note_edit12 As PictureBox
+    Friend WithEvents picStop_note_edit11 As PictureBox
+    Friend WithEvents picStop_note_edit10 As PictureBox
+    Friend WithEvents picStop_note_edit9 As PictureBox
+    Friend WithEvents picStop_note_edit8 As PictureBox
+    Friend WithEvents picStop_note_edit7 As PictureBox
+    Friend WithEvents picStop_note_edit6 As PictureBox
+    Friend WithEvents picStop_note_edit5 As PictureBox
+    Friend WithEvents btnScrap_up As Button
+    Friend WithEvents btnScrap_down As Button
+    Friend WithEvents notes_menu As ToolStripButton
+    Friend WithEvents activities_sep As ToolStripSeparator
+    Friend WithEvents tabpNote As TabPage
+    Friend WithEvents gpbNotes_head As GroupBox
+    Friend WithEvents picNote As PictureBox
+    Friend WithEvents lblNote_head As Label
+    Friend WithEvents gpbNote As GroupBox
+    Friend WithEvents txtNote As TextBox
+    Friend WithEvents btnNote_shift As Button
+    Friend WithEvents btnNote_ae As Button
+    Friend WithEvents btnNote_space As Button
+    Friend WithEvents btnNote_point As Button
+    Friend WithEvents btnNote_comma As Button
+    Friend WithEvents btnNote_m As Button
+    Friend WithEvents btnNote_n As Button
+    Friend WithEvents btnNote_b As Button
+    Friend WithEvents btnNote_v As Button
+    Friend WithEvents btnNote_c As Button
+    Friend WithEvents btnNote_x As Button
+    Friend WithEvents btnNote_z As Button
+    Friend WithEvents btnNote_oo As Button
+    Friend WithEvents btnNote_l As Button
+    Friend WithEvents btnNote_k As Button
+    Friend WithEvents btnNote_j As Button
+    Friend WithEvents btnNote_h As Button
+    Friend WithEvents btnNote_g As Button
+    Friend WithEvents btnNote_f As Button
+    Friend WithEvents btnNote_d As Button
+    Friend WithEvents btnNote_s As Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnNote_a As Button
+    Friend WithEvents btnNote_aa As Button
+    Friend WithEvents btnNote_p As Button
+    Friend WithEvents btnNote_o As Button
+    Friend WithEvents btnNote_i As Button
+    Friend WithEvents btnNote_u As Button
+    Friend WithEvents btnNote_y As Button
+    Friend WithEvents btnNote_t As Button
+    Friend WithEvents btnNote_r As Button
+    Friend WithEvents btnNote_e As Button
+    Friend WithEvents btnNote_w As Button
+    Friend WithEvents btnNote_q As Button
+    Friend WithEvents btnNote_add As Button
+    Friend WithEvents btnNote_0 As Button
+    Friend WithEvents btnNote_9 As Button
+    Friend WithEvents btnNote_8 As Button
+    Friend WithEvents btnNote_7 As Button
+    Friend WithEvents btnNote_6 As Button
+    Friend WithEvents btnNote_5 As Button
+    Friend WithEvents btnNote_4 As Button
+    Friend WithEvents btnNote_3 As Button
+    Friend WithEvents btnNote_2 As Button
+    Friend WithEvents btnNote_1 As Button
+    Friend WithEvents btnNote_cancel As Button
+    Friend WithEvents btnNote_save As Button
+    Friend WithEvents btnNote_delete As Button
+    Friend WithEvents btnEnter As Button
+    Friend WithEvents btnNote_backspace As Button
+    Friend WithEvents statistics_menu As ToolStripDropDownButton
+    Friend WithEvents statistics_menu_stop_reason As ToolStripMenuItem
+    Friend WithEvents statistics_menu_stop_reason_sep As ToolStripSeparator
+    Friend WithEvents statistics_menu_order As ToolStripMenuItem
+    Friend WithEvents lblPlan_op5 As Label
+    Friend WithEvents lblPlan_op3 As Label
+    Friend WithEvents lblPlan_op2 As Label
+    Friend WithEvents lblPlan_op1 As Label
+    Friend WithEvents tabpGood_qty As TabPage
+    Friend WithEvents gpbGood_qty_head As GroupBox
+    Friend WithEvents picGood_qty As PictureBox
+    Friend WithEvents lblGood_qty As Label
+    Friend WithEvents btnGood_qty_minus As Button
+    Friend WithEvents btnGood_qty_dot As Button
+    Friend WithEvents btnGood_qty_cancel As Button
+    Friend WithEvents btnGood_qty_save As Button
+    Friend WithEvents btnGood_qty_c As Button
+    Friend WithEvents btnGood_qty_0 As Button
+    Friend WithEvents btnGood_qty_3 As Button
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnGood_qty_2 As Button
+    Friend WithEvents btnGood_qty_1 As Button
+    Friend WithEvents btnGood_qty_6 As Button
+    Friend WithEvents btnGood_qty_5 As Button
+    Friend WithEvents btnGood_qty_4 As Button
+    Friend WithEvents btnGood_qty_9 As Button
+    Friend WithEvents btnGood_qty_8 As Button
+    Friend WithEvents btnGood_qty_7 As Button
+    Friend WithEvents lblGood_qty_number As Label
+    Friend WithEvents txtGood_qty_number As TextBox
+    Friend WithEvents lblScrap_history_good_qty14 As Label
+    Friend WithEvents lblScrap_history_good_qty13 As Label
+    Friend WithEvents lblScrap_history_good_qty12 As Label
+    Friend WithEvents lblScrap_history_good_qty11 As Label
+    Friend WithEvents lblScrap_history_good_qty10 As Label
+    Friend WithEvents lblScrap_history_good_qty9 As Label
+    Friend WithEvents lblScrap_history_good_qty8 As Label
+    Friend WithEvents lblScrap_history_good_qty7 As Label
+    Friend WithEvents lblScrap_history_good_qty6 As Label
+    Friend WithEvents lblScrap_history_good_qty5 As Label
+    Friend WithEvents lblScrap_history_good_qty4 As Label
+    Friend WithEvents lblScrap_history_good_qty3 As Label
+    Friend WithEvents lblScrap_history_good_qty2 As Label
+    Friend WithEvents lblScrap_history_good_qty1 As Label
+    Friend WithEvents lblScrap_history_good_qty As Label
+    Friend WithEvents btnOverview_scroll_last As Button
+    Friend WithEvents btnOverview_scroll_first As Button
+    Friend WithEvents btnOverview_scroll_down As Button
+    Friend WithEvents btnOverview_scroll_up As Button
+    Friend WithEvents tabpEnter_start_up_scarp_confirm As TabPage
+    Friend WithEvents btnStart_up_scrap_confirm As Button
+    Friend WithEvents btnStart_up_scrap_cancel As Button
+    Friend WithEvents lblStart_up_scrap_confirm As Label
+    Friend WithEvents bgwVerify_orders As System.ComponentModel.BackgroundWorker
+    Friend WithEvents gpbEtner_start_up_scrap As GroupBox
+    Friend WithEvents picEnter_start_up_scrap As PictureBox
+    Friend WithEvents lblStart_up_scrap_scrap As Label
+    Friend WithEvents gpbEnter_start_up_scrap_confirm_head As GroupBox
+    Friend WithEvents picEnter_start_up_scrap_confirm As PictureBox
+    Friend WithEvents lblStart_up_scrap_confirm_head As Label
+    Friend WithEvents other_menu As ToolStripDropDownButton
+    Friend WithEvents other_menu_good_qty As ToolStripMenuItem
+    Friend WithEvents notes_sep As ToolStripSeparator
+    Friend WithEvents TabpSF1 As TabPage
+    Friend WithEvents btnSF1_cancel As Button
+    Friend WithEvents btnSF1_save As Button
+    Friend WithEvents btnSF1_C As Button
+    Friend WithEvents BtnSF1_0 As Button
+    Friend WithEvents btnSF1_3 As Button
+    Friend WithEvents btnSF1_2 As Button
+    Friend WithEvents btnSF1_1 As Button
+    Friend WithEvents btnSF1_6 As Button
+End Class

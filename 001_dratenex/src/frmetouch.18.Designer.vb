@@ -1,0 +1,57 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblProxy_settings_password As System.Windows.Forms.Label
+    Friend WithEvents txtProxy_settings_user As System.Windows.Forms.TextBox
+    Friend WithEvents lblProxy_settings_user As System.Windows.Forms.Label
+    Friend WithEvents btnProxy_settings_save As System.Windows.Forms.Button
+    Friend WithEvents gpbEnter_first_piece_machine_dep As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbEnter_first_piece_dep As System.Windows.Forms.GroupBox
+    Friend WithEvents btnEnter_first_p_machine_stop As System.Windows.Forms.Button
+    Friend WithEvents btnEnter_first_p_machine_suo As System.Windows.Forms.Button
+    Friend WithEvents btnEnter_first_p_machine_running As System.Windows.Forms.Button
+    Friend WithEvents gpbEnter_first_piece_machine_id As System.Windows.Forms.GroupBox
+    Friend WithEvents btnEnter_first_p_machine_status As System.Windows.Forms.Button
+    Friend WithEvents gpbEnter_first_piece As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbEnter_first_piece_planned As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEnter_first_p_plan_setup As System.Windows.Forms.Label
+    Friend WithEvents gpbEnter_first_piece_used As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEnter_first_p_used_setup As System.Windows.Forms.Label
+    Friend WithEvents gpbEnter_first_piece_reamin As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEnter_first_p_remaining_setup As System.Windows.Forms.Label
+    Friend WithEvents bgwFirst_piece_information As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnDownload_new_version As System.Windows.Forms.Button
+    Friend WithEvents tabpCavities As System.Windows.Forms.TabPage
+    Friend WithEvents gpbCavities As System.Windows.Forms.GroupBox
+    Friend WithEvents picCavities As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCavitites As System.Windows.Forms.Label
+    Friend WithEvents tmrUpdate_overview As System.Windows.Forms.Timer
+    Friend WithEvents btnCavities_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_save As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_c As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_0 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_3 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_2 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_1 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_6 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_5 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_4 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_9 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_8 As System.Windows.Forms.Button
+    Friend WithEvents btnCavities_7 As System.Windows.Forms.Button
+    Friend WithEvents lblCavities_head As System.Windows.Forms.Label
+    Friend WithEvents txtCavities As System.Windows.Forms.TextBox
+    Friend WithEvents imgOrder_pl_material5 As System.Windows.Forms.Panel
+    Friend WithEvents imgOrder_pl_material3 As System.Windows.Forms.Panel
+    Friend WithEvents imgOrder_pl_material2 As System.Windows.Forms.Panel
+    Friend WithEvents imgOrder_pl_material1 As System.Windows.Forms.Panel
+    Friend WithEvents tabpEmployee As System.Windows.Forms.TabPage
+    Friend WithEvents gpbEmployee_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picEmployee As System.Windows.Forms.PictureBox
+    Friend WithEvents lblEmployee As System.Windows.Forms.Label
+    Friend WithEvents gpbEmployee As System.Windows.Forms.GroupBox
+    Friend WithEvents btnEmployee_shift As System.Windows.Forms.Button
+    Friend WithEvents btnEmployee_ae As System.Windows.Forms.Button
+    Friend WithEvents btnEmployee_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnEmployee_ok As System.Windows.Forms.Button
+End Class

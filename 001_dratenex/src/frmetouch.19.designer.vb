@@ -1,0 +1,49 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnEmployee_space As Button
+    Friend WithEvents btnEmployee_m As Button
+    Friend WithEvents btnEmployee_n As Button
+    Friend WithEvents btnEmployee_b As Button
+    Friend WithEvents btnEmployee_v As Button
+    Friend WithEvents btnEmployee_c As Button
+    Friend WithEvents btnEmployee_x As Button
+    Friend WithEvents btnEmployee_z As Button
+    Friend WithEvents btnEmployee_oo As Button
+    Friend WithEvents btnEmployee_l As Button
+    Friend WithEvents btnEmployee_k As Button
+    Friend WithEvents btnEmployee_j As Button
+    Friend WithEvents btnEmployee_h As Button
+    Friend WithEvents btnEmployee_g As Button
+    Friend WithEvents btnEmployee_f As Button
+    Friend WithEvents btnEmployee_d As Button
+    Friend WithEvents btnEmployee_s As Button
+    Friend WithEvents btnEmployee_a As Button
+    Friend WithEvents btnEmployee_aa As Button
+    Friend WithEvents btnEmployee_p As Button
+    Friend WithEvents btnEmployee_o As Button
+    Friend WithEvents btnEmployee_i As Button
+    Friend WithEvents btnEmployee_u As Button
+    Friend WithEvents btnEmployee_y As Button
+    Friend WithEvents btnEmployee_t As Button
+    Friend WithEvents btnEmployee_r As Button
+    Friend WithEvents btnEmployee_e As Button
+    Friend WithEvents btnEmployee_w As Button
+    Friend WithEvents btnEmployee_q As Button
+    Friend WithEvents btnEmployee_delete As Button
+    Friend WithEvents btnEmployee_0 As Button
+    Friend WithEvents btnEmployee_9 As Button
+    Friend WithEvents btnEmployee_8 As Button
+    Friend WithEvents btnEmployee_7 As Button
+    Friend WithEvents btnEmployee_6 As Button
+    Friend WithEvents btnEmployee_5 As Button
+    Friend WithEvents btnEmployee_4 As Button
+    Friend WithEvents btnEmployee_3 As Button
+    Friend WithEvents btnEmployee_2 As Button
+    Friend WithEvents btnEmployee_1 As Button
+    Friend WithEvents txtEmployee As TextBox
+    Friend WithEvents btnEmployee_backspace As Button
+    Friend WithEvents lblOrder_coming_material_control As Label
+    Friend WithEvents lblOrder_coming_rapp As Label
+    Friend WithEvents lblPlan_rapp5 As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblScrap_history_work_order_no7 As System.Windows.Forms.Label
+    Friend WithEvents pnlScrap_history6 As System.Windows.Forms.Panel
+    Friend WithEvents lblScrap_history_no6 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_reason6 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_time6 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_part_no6 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_work_order_no6 As System.Windows.Forms.Label
+    Friend WithEvents pnlScrap_history5 As System.Windows.Forms.Panel
+    Friend WithEvents lblScrap_history_no5 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_reason5 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_time5 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_part_no5 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_work_order_no5 As System.Windows.Forms.Label
+    Friend WithEvents pnlScrap_history4 As System.Windows.Forms.Panel
+    Friend WithEvents lblScrap_history_no4 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_reason4 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_time4 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_part_no4 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_work_order_no4 As System.Windows.Forms.Label
+    Friend WithEvents pnlScrap_history3 As System.Windows.Forms.Panel
+    Friend WithEvents lblScrap_history_no3 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_reason3 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_time3 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_part_no3 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_work_order_no3 As System.Windows.Forms.Label
+    Friend WithEvents pnlScrap_history2 As System.Windows.Forms.Panel
+    Friend WithEvents lblScrap_history_no2 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_reason2 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_time2 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_part_no2 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_work_order_no2 As System.Windows.Forms.Label
+    Friend WithEvents scrap_menu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnStop_reason_history As System.Windows.Forms.Button
+    Friend WithEvents tabpStop_reason_history As System.Windows.Forms.TabPage
+    Friend WithEvents gpbStop_reason_history_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picStop_reason_history As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStop_reason_history As System.Windows.Forms.Label
+    Friend WithEvents pnlStop_reason9 As System.Windows.Forms.Panel
+    Friend WithEvents lblStop_reason_hst_stop_reason9 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_time9 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_stopp9 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_start9 As System.Windows.Forms.Label
+    Friend WithEvents pnlStop_reason8 As System.Windows.Forms.Panel
+    Friend WithEvents lblStop_reason_hst_stop_reason8 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_time8 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_stopp8 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_start8 As System.Windows.Forms.Label
+    Friend WithEvents pnlStop_reason7 As System.Windows.Forms.Panel
+    Friend WithEvents lblStop_reason_hst_stop_reason7 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_time7 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_stopp7 As System.Windows.Forms.Label
+    Friend WithEvents lblStop_reason_hst_start7 As System.Windows.Forms.Label
+End Class

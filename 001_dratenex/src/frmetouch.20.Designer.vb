@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblPlan_rapp3 As System.Windows.Forms.Label
+    Friend WithEvents lblPlan_rapp2 As System.Windows.Forms.Label
+    Friend WithEvents lblPlan_rapp1 As System.Windows.Forms.Label
+    Friend WithEvents lblOrder_coming As System.Windows.Forms.Label
+    Friend WithEvents picStop_note_edit_no14 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no13 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no12 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no11 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no10 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no9 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no8 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no7 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no6 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no5 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picStop_note_edit_no1 As System.Windows.Forms.PictureBox
+    Friend WithEvents other_menu_reset_cycle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblScrap_history_employee1 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee14 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee13 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee12 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee11 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee10 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee9 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee8 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee7 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee6 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee5 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee4 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee3 As System.Windows.Forms.Label
+    Friend WithEvents lblScrap_history_employee2 As System.Windows.Forms.Label
+    Friend WithEvents btnDelete_start_ini As System.Windows.Forms.Button
+    Friend WithEvents tabpStart_order_location As System.Windows.Forms.TabPage
+    Friend WithEvents gpbStart_order_location_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picStart_order_location As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStart_order_location As System.Windows.Forms.Label
+    Friend WithEvents gpbStart_order_location As System.Windows.Forms.GroupBox
+    Friend WithEvents lblStart_order_choosen_locations As System.Windows.Forms.Label
+    Friend WithEvents btnStart_order_location15 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location13 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location12 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location14 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location1 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location2 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location3 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location4 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location5 As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_location6 As System.Windows.Forms.Button
+End Class

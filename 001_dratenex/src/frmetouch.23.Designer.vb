@@ -1,0 +1,53 @@
+Partial Public Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnReg_manuell_setup_time_cancel As Button
+    Friend WithEvents lblReg_manuell_setup_time_head As Label
+    Friend WithEvents txtReg_manuell_setup_time As TextBox
+    Friend WithEvents btnReg_manuell_setup_time As Button
+    Friend WithEvents btnReg_manuell_setup_time_clear As Button
+    Friend WithEvents btnReg_manuell_setup_time0 As Button
+    Friend WithEvents btnReg_manuell_setup_time3 As Button
+    Friend WithEvents btnReg_manuell_setup_time2 As Button
+    Friend WithEvents btnReg_manuell_setup_time1 As Button
+    Friend WithEvents btnReg_manuell_setup_time6 As Button
+    Friend WithEvents btnReg_manuell_setup_time5 As Button
+    Friend WithEvents btnReg_manuell_setup_time4 As Button
+    Friend WithEvents btnReg_manuell_setup_time9 As Button
+    Friend WithEvents btnReg_manuell_setup_time8 As Button
+    Friend WithEvents btnReg_manuell_setup_time7 As Button
+    Friend WithEvents btnReg_manuell_setup_time_hst As Button
+    Friend WithEvents lblManuell_setup_time_hst_head8 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time14 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time13 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time12 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time11 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time10 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time9 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time8 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time7 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time6 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time5 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time4 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time3 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time2 As Label
+    Friend WithEvents lblManuell_setup_time_hst_time1 As Label
+    Friend WithEvents btnReg_manuell_setup_time_dot As Button
+    Friend WithEvents gpbSettings_download As GroupBox
+    Friend WithEvents gpbSettings As GroupBox
+    Friend WithEvents dgveTouch_parameters As DataGridView
+    Friend WithEvents gpbSettings_startfile As GroupBox
+    Friend WithEvents gpbSettings_login As GroupBox
+    Friend WithEvents lblSF2_time As Label
+    Friend WithEvents picScrap_history_text14 As PictureBox
+    Friend WithEvents picScrap_history_text13 As PictureBox
+    Friend WithEvents picScrap_history_text12 As PictureBox
+    Friend WithEvents picScrap_history_text11 As PictureBox
+    Friend WithEvents picScrap_history_text10 As PictureBox
+    Friend WithEvents picScrap_history_text9 As PictureBox
+    Friend WithEvents picScrap_history_text8 As PictureBox
+    Friend WithEvents picScrap_history_text7 As PictureBox
+    Friend WithEvents picScrap_history_text4 As PictureBox
+    Friend WithEvents picScrap_history_text3 As PictureBox
+    Friend WithEvents picScrap_history_text1 As PictureBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents picScrap_history_text_edit14 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit13 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit12 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit11 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit10 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit9 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit8 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit7 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit6 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit5 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit4 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit3 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit2 As Windows.Forms.PictureBox
+    Friend WithEvents picScrap_history_text_edit1 As Windows.Forms.PictureBox
+    Friend WithEvents lblFirst_piece_chosen_setup_code As Windows.Forms.Label
+    Friend WithEvents other_menu_continue_first_piece As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblRun_op2 As Windows.Forms.Label
+    Friend WithEvents lblRun_op1 As Windows.Forms.Label
+    Friend WithEvents Button1 As Windows.Forms.Button
+    Friend WithEvents btnScrap_history_cancel As Windows.Forms.Button
+    Friend WithEvents tabpFollow_up As Windows.Forms.TabPage
+    Friend WithEvents chFollow_up As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents gpbFollow_up_head As Windows.Forms.GroupBox
+    Friend WithEvents picFollow_up As Windows.Forms.PictureBox
+    Friend WithEvents lblFollow_up_head As Windows.Forms.Label
+    Friend WithEvents btnFollow_up_print As Windows.Forms.Button
+    Friend WithEvents btnFollow_up_this_week As Windows.Forms.Button
+    Friend WithEvents statistics_menu_order_sep As Windows.Forms.ToolStripSeparator
+    Friend WithEvents statistics_menu_follow_up As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnFollow_up_last_week As Windows.Forms.Button
+    Friend WithEvents btnFollow_up_this_month As Windows.Forms.Button
+    Friend WithEvents btnFollow_up_last_month As Windows.Forms.Button
+    Friend WithEvents btnStart_order_parts As Windows.Forms.Button
+    Friend WithEvents tabpStart_order_by_parts As Windows.Forms.TabPage
+    Friend WithEvents gpbStart_order_by_parts As Windows.Forms.GroupBox
+    Friend WithEvents picStart_order_by_parts As Windows.Forms.PictureBox
+    Friend WithEvents lblStart_order_by_parts As Windows.Forms.Label
+    Friend WithEvents btnStart_order_by_parts_get_part As Windows.Forms.Button
+    Friend WithEvents lblStart_order_by_parts_part_no As Windows.Forms.Label
+    Friend WithEvents txtStart_order_by_parts_part_no As Windows.Forms.TextBox
+    Friend WithEvents lblStart_order_by_parts_quantity As Windows.Forms.Label
+    Friend WithEvents txtStart_order_by_parts_quantity As Windows.Forms.TextBox
+    Friend WithEvents lblStart_order_by_parts_quantity_per_cycle As Windows.Forms.Label
+    Friend WithEvents txtStart_order_by_parts_quantity_per_cycle As Windows.Forms.TextBox
+    Friend WithEvents lblStart_order_by_parts_op_no As Windows.Forms.Label
+    Friend WithEvents lblStart_order_by_parts_planned_unit_time As Windows.Forms.Label
+End Class

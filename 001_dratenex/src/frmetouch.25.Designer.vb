@@ -1,0 +1,52 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblStart_order_by_parts_planned_setup_time As Label
+    Friend WithEvents lblStart_order_by_parts_op_name As Label
+    Friend WithEvents lblStart_order_by_parts_part_description As Label
+    Friend WithEvents lblStart_order_by_parts_planned_speed As Label
+    Friend WithEvents btnStart_order_by_parts_dot As Button
+    Friend WithEvents btnStart_order_by_parts_0 As Button
+    Friend WithEvents btnStart_order_by_parts_3 As Button
+    Friend WithEvents btnStart_order_by_parts_2 As Button
+    Friend WithEvents btnStart_order_by_parts_1 As Button
+    Friend WithEvents btnStart_order_by_parts_6 As Button
+    Friend WithEvents btnStart_order_by_parts_5 As Button
+    Friend WithEvents btnStart_order_by_parts_4 As Button
+    Friend WithEvents btnStart_order_by_parts_9 As Button
+    Friend WithEvents btnStart_order_by_parts_8 As Button
+    Friend WithEvents btnStart_order_by_parts_7 As Button
+    Friend WithEvents lblStart_order_by_parts_part_description_text As Label
+    Friend WithEvents lblStart_order_by_parts_planned_speed_text As Label
+    Friend WithEvents lblStart_order_by_parts_planned_unit_time_text As Label
+    Friend WithEvents lblStart_order_by_parts_planned_setup_time_text As Label
+    Friend WithEvents lblStart_order_by_parts_op_name_text As Label
+    Friend WithEvents lblStart_order_by_parts_op_no_text As Label
+    Friend WithEvents btnStart_order_by_parts_cancel As Button
+    Friend WithEvents btnStart_order_by_parts_clear As Button
+    Friend WithEvents btnStart_order_by_parts_start As Button
+    Friend WithEvents lblStart_order_by_parts_capacity_factor_text As Label
+    Friend WithEvents lblStart_order_by_parts_capacity_factor As Label
+    Friend WithEvents tmr_first_piece_info As Timer
+    Friend WithEvents bgwCollector_hello As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwVerify_machine_status As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnStat_stop_reason_print As Button
+    Friend WithEvents btnStat_stop_reason_last_week As Button
+    Friend WithEvents scrap_menu_sep As ToolStripSeparator
+    Friend WithEvents consumption_tool_menu As ToolStripButton
+    Friend WithEvents btnStat_stop_reason_last_month As Button
+    Friend WithEvents btnStat_stop_reason_this_month As Button
+    Friend WithEvents btnStat_stop_reason_this_week As Button
+    Friend WithEvents material_menu As ToolStripButton
+    Friend WithEvents material_sep As ToolStripSeparator
+    Friend WithEvents tabpMaterial As TabPage
+    Friend WithEvents gpbMaterial_head As GroupBox
+    Friend WithEvents picMaterial As PictureBox
+    Friend WithEvents lblMaterial_head As Label
+    Friend WithEvents gpbMaterial As GroupBox
+    Friend WithEvents dgvMateriel As DataGridView
+    Friend WithEvents btnGet_material As Button
+    Friend WithEvents good_qty_menu As ToolStripButton
+    Friend WithEvents good_qty_sep As ToolStripSeparator
+    Friend WithEvents statistics_menu_OEE_10_week_sep As ToolStripSeparator
+End Class

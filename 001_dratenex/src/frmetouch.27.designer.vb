@@ -1,0 +1,52 @@
+Partial Public Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnBatch_c As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_x As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_z As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_oo As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_l As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_k As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_j As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_h As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_g As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_f As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_d As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_s As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_a As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_aa As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_p As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_o As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_i As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_u As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_y As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_t As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_r As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_e As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_w As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_q As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_clear As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_0 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_9 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_8 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_7 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_6 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_5 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_4 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_3 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_2 As System.Windows.Forms.Button
+    Friend WithEvents btnBatch_1 As System.Windows.Forms.Button
+    Friend WithEvents txtBatch_batch_no As System.Windows.Forms.TextBox
+    Friend WithEvents gpbBatch_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picBatch As System.Windows.Forms.PictureBox
+    Friend WithEvents lblBatch_head As System.Windows.Forms.Label
+    Friend WithEvents lblBatch_batch_qty As System.Windows.Forms.Label
+    Friend WithEvents txtBatch_batch_qty As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatch_batch_supplier As System.Windows.Forms.Label
+    Friend WithEvents txtBatch_batch_supplier As System.Windows.Forms.TextBox
+    Friend WithEvents btnBatch_shift As System.Windows.Forms.Button
+    Friend WithEvents batch_menu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents batch_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tabpWarning As System.Windows.Forms.TabPage
+    Friend WithEvents gpbWarning_head As System.Windows.Forms.GroupBox
+End Class

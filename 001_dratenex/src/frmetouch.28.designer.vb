@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents picWarning As System.Windows.Forms.PictureBox
+    Friend WithEvents lblWarning_head As System.Windows.Forms.Label
+    Friend WithEvents btnWarning As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents print_menu As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents print_menu_card As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents print_menu_pallet_flag As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabpPallet As System.Windows.Forms.TabPage
+    Friend WithEvents gpbPallet_flag_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picPallet_flag As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPallet_flag_head As System.Windows.Forms.Label
+    Friend WithEvents gpbPallet_flag As System.Windows.Forms.GroupBox
+    Friend WithEvents btnPallet_flag_minus As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_dot As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_print As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_clear As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_0 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_3 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_2 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_1 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_6 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_5 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_4 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_9 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_8 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_7 As System.Windows.Forms.Button
+    Friend WithEvents lblPallet_flag_good_qty As System.Windows.Forms.Label
+    Friend WithEvents lblPallet_flag_scrap_qty As System.Windows.Forms.Label
+    Friend WithEvents lblPallet_flag_prod_qty As System.Windows.Forms.Label
+    Friend WithEvents txtPallet_flag_scrap_qty As System.Windows.Forms.TextBox
+    Friend WithEvents txtPallet_flag_good_qty As System.Windows.Forms.TextBox
+    Friend WithEvents txtPallet_flag_prod_qty As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnPallet_flag_reprint As System.Windows.Forms.Button
+    Friend WithEvents lblBatch_no As System.Windows.Forms.Label
+    Friend WithEvents tabpFunctions As System.Windows.Forms.TabPage
+    Friend WithEvents gpbFunctions_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picFunctions As System.Windows.Forms.PictureBox
+    Friend WithEvents lblFunctions_head As System.Windows.Forms.Label
+    Friend WithEvents btnFunctions_down As System.Windows.Forms.Button
+    Friend WithEvents lblFunctions As System.Windows.Forms.Label
+    Friend WithEvents btnFunctions_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnFunctions_save As System.Windows.Forms.Button
+    Friend WithEvents btnFunctions_up As System.Windows.Forms.Button
+    Friend WithEvents lstFunctions As System.Windows.Forms.ListBox
+    Friend WithEvents lblBatch_lev As System.Windows.Forms.Label
+    Friend WithEvents lblBatch_qty As System.Windows.Forms.Label
+    Friend WithEvents lblBatch_rest_qty As System.Windows.Forms.Label
+    Friend WithEvents tabpSF6 As System.Windows.Forms.TabPage
+    Friend WithEvents gpbSF6_head As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents picSF6 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblSF6_head As System.Windows.Forms.Label
+    Friend WithEvents gpbSF6 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSF6_dot As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_cancel As System.Windows.Forms.Button
+    Friend WithEvents lblSF6 As System.Windows.Forms.Label
+    Friend WithEvents txtSF6_meter As System.Windows.Forms.TextBox
+    Friend WithEvents btnSF6_save As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_clear As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_0 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_3 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_2 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_1 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_6 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_5 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_4 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_9 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_8 As System.Windows.Forms.Button
+    Friend WithEvents btnSF6_7 As System.Windows.Forms.Button
+    Friend WithEvents tabpSF7 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents picSF7 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblSF7_head As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblSF7 As System.Windows.Forms.Label
+    Friend WithEvents dgvSF7 As System.Windows.Forms.DataGridView
+    Friend WithEvents txtSF7 As System.Windows.Forms.TextBox
+    Friend WithEvents btnSF7_cancel As System.Windows.Forms.Button
+    Friend WithEvents btnStart_order_by_code As System.Windows.Forms.Button
+    Friend WithEvents lblSF7_report_no As System.Windows.Forms.Label
+    Friend WithEvents cbxProxy_settings_expect100continue As System.Windows.Forms.CheckBox
+    Friend WithEvents lblProxy_settings_expect100continue As System.Windows.Forms.Label
+    Friend WithEvents clear_selectio As System.Windows.Forms.Timer
+    Friend WithEvents btnRunning_orders_stop_all_order As System.Windows.Forms.Button
+    Friend WithEvents btnSF7_ready As System.Windows.Forms.Button
+    Friend WithEvents tmrSpecial_function8 As System.Windows.Forms.Timer
+    Friend WithEvents bgwSpecial_function8 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrBatch As System.Windows.Forms.Timer
+    Friend WithEvents bgwBatch As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tabpInformation As System.Windows.Forms.TabPage
+    Friend WithEvents gpbInformation_head As System.Windows.Forms.GroupBox
+    Friend WithEvents picInformation As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInformation_head As System.Windows.Forms.Label
+    Friend WithEvents lblInformation As System.Windows.Forms.Label
+    Friend WithEvents btnInformation_ok As System.Windows.Forms.Button
+    Friend WithEvents my_day_menu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents my_day_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents print_menu_operation_card As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnOp_card_print As System.Windows.Forms.Button
+    Friend WithEvents lblSF2_details As System.Windows.Forms.Label
+    Friend WithEvents btnOrder_function As Button
+End Class

@@ -1,0 +1,49 @@
+Public Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblStop_reason_hst_machine2 As Label
+    Friend WithEvents lblStop_reason_hst_machine1 As Label
+    Friend WithEvents lblStop_hst_machine As Label
+    Friend WithEvents lblStop_reason_hst_machine14 As Label
+    Friend WithEvents lblStop_reason_hst_machine13 As Label
+    Friend WithEvents lblStop_reason_hst_machine12 As Label
+    Friend WithEvents lblStop_reason_hst_machine11 As Label
+    Friend WithEvents lblStop_reason_hst_machine10 As Label
+    Friend WithEvents lblStop_reason_hst_machine9 As Label
+    Friend WithEvents lblStop_reason_hst_machine8 As Label
+    Friend WithEvents lblStop_reason_hst_machine7 As Label
+    Friend WithEvents lblStop_reason_hst_machine6 As Label
+    Friend WithEvents lblStop_reason_hst_machine5 As Label
+    Friend WithEvents lblStop_reason_hst_machine4 As Label
+    Friend WithEvents lblStop_reason_hst_machine3 As Label
+    Friend WithEvents error_frequency As ToolStripButton
+    Friend WithEvents error_frequency_sep As ToolStripSeparator
+    Friend WithEvents tabpError_frequency As TabPage
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents lblDeviation_frequency_header As Label
+    Friend WithEvents btnError_frequency_cancel As Button
+    Friend WithEvents btnError_frequency_save As Button
+    Friend WithEvents lblDeviation_info As Label
+    Friend WithEvents lstError_frequency_deviations As ListBox
+    Friend WithEvents other_menu_choose_production_variant As ToolStripMenuItem
+    Friend WithEvents functions_sep As ToolStripSeparator
+    Friend WithEvents tabpManage_pickinglist As TabPage
+    Friend WithEvents dgvManage_pickinglist_pickinglist As DataGridView
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents lblManage_pickinglist_header As Label
+    Friend WithEvents btnManage_picking_list_back As Button
+    Friend WithEvents btnManage_picking_list_delete_order As Button
+    Friend WithEvents Datum As DataGridViewTextBoxColumn
+    Friend WithEvents Anmärkning As DataGridViewTextBoxColumn
+    Friend WithEvents Artikelnummer As DataGridViewTextBoxColumn
+    Friend WithEvents Lagerställe As DataGridViewTextBoxColumn
+    Friend WithEvents Användar_ID As DataGridViewTextBoxColumn
+    Friend WithEvents Löpnummer As DataGridViewTextBoxColumn
+    Friend WithEvents Rad As DataGridViewTextBoxColumn
+    Friend WithEvents btnMaterial_show_order As Button
+    Friend WithEvents btnMaterial_order_return_material As Button
+    Friend WithEvents statistics_menu_deviation_statistics As ToolStripMenuItem
+    Friend WithEvents statistics_menu_deviation_statistics_sep As ToolStripSeparator
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents functions_menu As ToolStripButton
+    Friend WithEvents btnFunctions_show_manage_picking_list As Button
+    Friend WithEvents Label5 As Label
+    Friend WithEvents lblPallet_flag_print_Status As Label
+    Friend WithEvents lblError_frequency_status As Label
+    Friend WithEvents dgvManage_pickinglist_error_log As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents gbpMonitor_orders As GroupBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents btnManage_picking_list_delete_error As Button
+    Friend WithEvents picRefresh_all_running_orders As PictureBox
+    Friend WithEvents statistics_menu_OPE_statistics As ToolStripMenuItem
+    Friend WithEvents statistics_menu_OPE_statistics_sep As ToolStripSeparator
+    Friend WithEvents btnShow_pallet_flag_reporting As Button
+    Friend WithEvents statistics_menu_follow_up_sep As ToolStripSeparator
+    Friend WithEvents lblDeviation_quantity As Label
+    Friend WithEvents txtError_frequency_qty As TextBox
+    Friend WithEvents btnError_frequency_key_7 As Button
+    Friend WithEvents btnError_frequency_key_C As Button
+    Friend WithEvents btnError_frequency_key_0 As Button
+    Friend WithEvents btnError_frequency_key_3 As Button
+    Friend WithEvents btnError_frequency_key_2 As Button
+    Friend WithEvents btnError_frequency_key_1 As Button
+    Friend WithEvents btnError_frequency_key_6 As Button
+    Friend WithEvents btnError_frequency_key_5 As Button
+    Friend WithEvents btnError_frequency_key_4 As Button
+    Friend WithEvents btnError_frequency_key_9 As Button
+    Friend WithEvents btnError_frequency_key_8 As Button
+    Friend WithEvents scrap_history_scroll_last As Button
+    Friend WithEvents scrap_history_scroll_first As Button
+    Friend WithEvents scrap_history_scroll_down As Button
+    Friend WithEvents scrap_history_scroll_up As Button
+    Friend WithEvents btnStop_reason_hst_last As Button
+    Friend WithEvents btnStop_reason_hst_first As Button
+    Friend WithEvents btnStop_reason_hst_down As Button
+    Friend WithEvents btnStop_reason_hst_up As Button
+    Friend WithEvents tabpShow_info_grid As TabPage
+    Friend WithEvents dgvShow_info As DataGridView
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents picShow_info_grid As PictureBox
+End Class

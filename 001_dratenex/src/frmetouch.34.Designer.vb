@@ -1,0 +1,57 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblShow_info_header As Label
+    Friend WithEvents btnShow_info_cancel As Button
+    Friend WithEvents print_menu_consumption_tool_report As ToolStripMenuItem
+    Friend WithEvents btnShow_info_only_used As Button
+    Friend WithEvents tmrRestart_check As Timer
+    Friend WithEvents btnStart_order_by_op_id As Button
+    Friend WithEvents gpbStart_order_by_part_info As GroupBox
+    Friend WithEvents other_menu_SF34_outcome As ToolStripMenuItem
+    Friend WithEvents gpbOPE_info As GroupBox
+    Friend WithEvents gpbOPE_order_stop_reason As GroupBox
+    Friend WithEvents lblOPE_last_stop_reason As Label
+    Friend WithEvents gpbOPE_previous_week As GroupBox
+    Friend WithEvents lblOPE_previous_week As Label
+    Friend WithEvents gpbOPE_yesterday As GroupBox
+    Friend WithEvents lblOPE_yesterday As Label
+    Friend WithEvents gpbOPE_previous_shift As GroupBox
+    Friend WithEvents lblOPE_previous_shift As Label
+    Friend WithEvents gpbOPE_this_week As GroupBox
+    Friend WithEvents lblOPE_this_week As Label
+    Friend WithEvents gpbOPE_today As GroupBox
+    Friend WithEvents lblOPE_this_day As Label
+    Friend WithEvents gpbOPE_this_shift As GroupBox
+    Friend WithEvents lblOPE_this_shift As Label
+    Friend WithEvents tmrUpdate_prod_header_info As Timer
+    Friend WithEvents bgwGet_ope_info As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblScrap_shift2 As Label
+    Friend WithEvents lblScrap_shift1 As Label
+    Friend WithEvents other_menu_scrap_to_previous As ToolStripMenuItem
+    Friend WithEvents other_menu_manage_cavities As ToolStripMenuItem
+    Friend WithEvents gpbReal_time_per_piece As GroupBox
+    Friend WithEvents lblReal_time_per_piece As Label
+    Friend WithEvents gpbReal_time_per_piece3 As GroupBox
+    Friend WithEvents lblReal_time_per_piece3 As Label
+    Friend WithEvents gpbReal_time_per_piece2 As GroupBox
+    Friend WithEvents lblReal_time_per_piece2 As Label
+    Friend WithEvents lblStat_cavities3 As Label
+    Friend WithEvents lblStat_cavities_head3 As Label
+    Friend WithEvents lblStat_cavities2 As Label
+    Friend WithEvents lblStat_cavities_head2 As Label
+    Friend WithEvents lblStat_cavities As Label
+    Friend WithEvents lblStat_cavities_head As Label
+    Friend WithEvents gbpProd_header_1 As GroupBox
+    Friend WithEvents dgv_prod_header_1 As DataGridView
+    Friend WithEvents gbpProd_header_1_stop_reason As GroupBox
+    Friend WithEvents lblProd_header_1_stop_reason As Label
+    Friend WithEvents bgwGet_prod_header_1_info As System.ComponentModel.BackgroundWorker
+    Friend WithEvents txtProd_header_1 As TextBox
+    Friend WithEvents other_menu_show_operation_text As ToolStripMenuItem
+    Friend WithEvents btnStop_reason_history_split_stop_reason As Button
+    Friend WithEvents statistics_menu_scrap As ToolStripMenuItem
+    Friend WithEvents btnGood_qty_history As Button
+    Friend WithEvents tmrDefault_sorting_planned_orders As Timer
+    Friend WithEvents btnStock_balance_change_plus As Button
+End Class

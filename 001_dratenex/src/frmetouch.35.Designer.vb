@@ -1,0 +1,50 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnStock_balance_change_minus As Button
+    Friend WithEvents btnStock_scrap As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents bgwCheck_parameters As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrUpdate_planned_running_orders As Timer
+    Friend WithEvents bgwUpdate_planned_running_orders As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblSF50 As Label
+    Friend WithEvents btnScrap_by_batch As Button
+    Friend WithEvents btnStat_process_logg3 As Button
+    Friend WithEvents btnStat_process_logg2 As Button
+    Friend WithEvents btnStat_process_logg1 As Button
+    Friend WithEvents btn100_analysis_3 As Button
+    Friend WithEvents btn100_analysis_2 As Button
+    Friend WithEvents btn100_analysis_1 As Button
+    Friend WithEvents bgwUpdate_consumed_time As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrUpdate_consumed_time As Timer
+    Friend WithEvents tmrDont_update_stop_reason As Timer
+    Friend WithEvents btnSF7_keyboard As Button
+    Friend WithEvents btnSet_ADAM_output As Button
+    Friend WithEvents other_menu_show_order_info As ToolStripMenuItem
+    Friend WithEvents gpbStatistics_historical_order As GroupBox
+    Friend WithEvents btnStat_order_historical As Button
+    Friend WithEvents dgvStatistics_historical_orders As DataGridView
+    Friend WithEvents btn100_analysis_from_grid As Button
+    Friend WithEvents btnStat_process_logg_from_grid As Button
+    Friend WithEvents btnStat_stop_reason_from_grid As Button
+    Friend WithEvents btnStatistics_order_scroll_last_row As Button
+    Friend WithEvents btnStatistics_order_scroll_first_row As Button
+    Friend WithEvents btnStatistics_order_scroll_down_row As Button
+    Friend WithEvents btnStatistics_order_scroll_up_row As Button
+    Friend WithEvents btnStatistics_order_scroll_last_cell As Button
+    Friend WithEvents btnStatistics_order_scroll_right_cell As Button
+    Friend WithEvents btnStatistics_order_scroll_left_cell As Button
+    Friend WithEvents btnStatistics_order_scroll_first_cell As Button
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents statistics_menu_processdata As ToolStripMenuItem
+    Friend WithEvents tabpProcess_values As TabPage
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents GroupBox13 As GroupBox
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents lblProcess_values_heading As Label
+    Friend WithEvents gbpProcess_values As GroupBox
+    Friend WithEvents gbpProcess_values_general_info As GroupBox
+    Friend WithEvents lblProcess_values_part_description_value As Label
+End Class

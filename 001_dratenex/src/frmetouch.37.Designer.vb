@@ -1,0 +1,57 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tsbtnProcess_values As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnProcess_values_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblProcess_values_chart_4_info_average_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_4_info_average_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_average_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_average_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_average_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_average_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_average_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_average_header As System.Windows.Forms.Label
+    Friend WithEvents btnProcess_values_settings As System.Windows.Forms.Button
+    Friend WithEvents lblProcess_values_chart_4_info_lower_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_4_info_lower_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_4_info_upper_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_4_info_upper_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_lower_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_lower_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_upper_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_3_info_upper_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_lower_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_lower_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_upper_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_2_info_upper_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_lower_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_lower_bound_header As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_upper_bound_value As System.Windows.Forms.Label
+    Friend WithEvents lblProcess_values_chart_1_info_upper_bound_header As System.Windows.Forms.Label
+    Friend WithEvents tsbtnMachine_counter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnMachine_counter_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tmrSoftware_update As System.Windows.Forms.Timer
+    Friend WithEvents gbpLegend_documents As System.Windows.Forms.GroupBox
+    Friend WithEvents lblLegend_documents_part_revision As System.Windows.Forms.Label
+    Friend WithEvents lblLegend_documents_part_general As System.Windows.Forms.Label
+    Friend WithEvents lblLegend_documents_op As System.Windows.Forms.Label
+    Friend WithEvents lblLegend_documents_to As System.Windows.Forms.Label
+    Friend WithEvents gbpSF71 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSF71 As System.Windows.Forms.TextBox
+    Friend WithEvents tsbtnShow_live_process_data As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnShow_live_process_data_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtExternal_input As TextBox
+    Friend WithEvents tmrExternal_data As Timer
+    Friend WithEvents btnPush_over_test As Button
+    Friend WithEvents btnStart_order_by_search As Button
+    Friend WithEvents tsbtnRegulate_process_values As ToolStripButton
+    Friend WithEvents tsbtnRegulate_process_values_sep As ToolStripSeparator
+    Friend WithEvents dgvAll_running_orders As DataGridView
+    Friend WithEvents tsmiOverview_all_orders As ToolStripMenuItem
+    Friend WithEvents btnOverview_all_running_orders_stop_all_orders As Button
+    Friend WithEvents btnOverview_all_running_orders_stop_chosen_order As Button
+    Friend WithEvents gbpPDFViewer As GroupBox
+    Friend WithEvents dxpPDF_viewer As DevExpress.XtraPdfViewer.PdfViewer
+    Friend WithEvents lblStart_order_by_parts_wo As Label
+    Friend WithEvents txtStart_order_by_parts_workorder As TextBox
+End Class

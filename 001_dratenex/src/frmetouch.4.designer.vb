@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents pnlStop_reason10 As Panel
+    Friend WithEvents lblStop_reason_hst_stop_reason10 As Label
+    Friend WithEvents lblStop_reason_hst_time10 As Label
+    Friend WithEvents lblStop_reason_hst_stopp10 As Label
+    Friend WithEvents lblStop_reason_hst_start10 As Label
+    Friend WithEvents tabpChange_printer As TabPage
+    Friend WithEvents gpbPrint_list_head As GroupBox
+    Friend WithEvents picChange_printer As PictureBox
+    Friend WithEvents lblChange_printer As Label
+    Friend WithEvents lstPrinters As ListBox
+    Friend WithEvents btnChange_printer_tab_green As Button
+    Friend WithEvents btnChange_printer As Button
+    Friend WithEvents tabpStatistics_stop_reason As TabPage
+    Friend WithEvents chStop_reason As dotnetCHARTING.WinForms.Chart
+    Friend WithEvents gpbStatistics_stop_reason_head As GroupBox
+    Friend WithEvents picStatistics_stop_reason As PictureBox
+    Friend WithEvents lblStat_stop_reason As Label
+    Friend WithEvents pnlScrap_history14 As Panel
+    Friend WithEvents lblScrap_history_no14 As Label
+    Friend WithEvents lblScrap_history_reason14 As Label
+    Friend WithEvents lblScrap_history_time14 As Label
+    Friend WithEvents lblScrap_history_part_no14 As Label
+    Friend WithEvents lblScrap_history_work_order_no14 As Label
+    Friend WithEvents pnlScrap_history13 As Panel
+    Friend WithEvents lblScrap_history_no13 As Label
+    Friend WithEvents lblScrap_history_reason13 As Label
+    Friend WithEvents lblScrap_history_time13 As Label
+    Friend WithEvents lblScrap_history_part_no13 As Label
+    Friend WithEvents lblScrap_history_work_order_no13 As Label
+    Friend WithEvents pnlScrap_history12 As Panel
+    Friend WithEvents lblScrap_history_no12 As Label
+    Friend WithEvents lblScrap_history_reason12 As Label
+    Friend WithEvents lblScrap_history_time12 As Label
+    Friend WithEvents lblScrap_history_part_no12 As Label
+    Friend WithEvents lblScrap_history_work_order_no12 As Label
+    Friend WithEvents pnlScrap_history11 As Panel
+    Friend WithEvents lblScrap_history_no11 As Label
+    Friend WithEvents lblScrap_history_reason11 As Label
+    Friend WithEvents lblScrap_history_time11 As Label
+    Friend WithEvents lblScrap_history_part_no11 As Label
+    Friend WithEvents lblScrap_history_work_order_no11 As Label
+    Friend WithEvents pnlStop_reason12 As Panel
+    Friend WithEvents pnlStop_reason13 As Panel
+    Friend WithEvents lblStop_reason_hst_stop_reason13 As Label
+    Friend WithEvents lblStop_reason_hst_time13 As Label
+    Friend WithEvents lblStop_reason_hst_stopp13 As Label
+    Friend WithEvents lblStop_reason_hst_start13 As Label
+    Friend WithEvents lblStop_reason_hst_stop_reason12 As Label
+    Friend WithEvents lblStop_reason_hst_time12 As Label
+    Friend WithEvents lblStop_reason_hst_stopp12 As Label
+    Friend WithEvents lblStop_reason_hst_start12 As Label
+End Class

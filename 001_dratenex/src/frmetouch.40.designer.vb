@@ -1,0 +1,53 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnSF99_scroll_down As Button
+    Friend WithEvents btnSF99_scroll_top As Button
+    Friend WithEvents btnSF99_scroll_up As Button
+    Friend WithEvents btnSF99_font_size As Button
+    Friend WithEvents btnSF99_rightmost_cell As Button
+    Friend WithEvents btnSF99_single_step_right As Button
+    Friend WithEvents btnSF99_single_step_left As Button
+    Friend WithEvents btnSF99_leftmost_cell As Button
+    Friend WithEvents tsmiSF99_planned_orders As ToolStripButton
+    Friend WithEvents tsmiSF99_planned_orders_sep As ToolStripSeparator
+    Friend WithEvents tmrBlock_stopreason_label_update As Timer
+    Friend WithEvents tmrSF99 As Timer
+    Friend WithEvents other_menu_show_wo_text As ToolStripMenuItem
+    Friend WithEvents tsbtnCreate_activity As ToolStripButton
+    Friend WithEvents tsbtnCreate_activity_sep As ToolStripSeparator
+    Friend WithEvents txtPallet_flag_good_qty_3 As TextBox
+    Friend WithEvents txtPallet_flag_good_qty_2 As TextBox
+    Friend WithEvents txtPallet_flag_scrap_qty_3 As TextBox
+    Friend WithEvents txtPallet_flag_scrap_qty_2 As TextBox
+    Friend WithEvents txtPallet_flag_prod_qty_3 As TextBox
+    Friend WithEvents txtPallet_flag_prod_qty_2 As TextBox
+    Friend WithEvents btnOrder_material As Button
+    Friend WithEvents tabpSF114 As TabPage
+    Friend WithEvents tsbtnSF114 As ToolStripButton
+    Friend WithEvents tsbtnSF114_sep As ToolStripSeparator
+    Friend WithEvents tmrSF114 As Timer
+    Friend WithEvents bgwSF114 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents gpbSF114_block_info As GroupBox
+    Friend WithEvents gpbSF114_alarms As GroupBox
+    Friend WithEvents lblSF114_current_alarm As Label
+    Friend WithEvents lblSF114_previous_alarm_header As Label
+    Friend WithEvents lblSF114_current_alarm_header As Label
+    Friend WithEvents gpbSF114_running_orders As GroupBox
+    Friend WithEvents lblSF114_percent_ready As Label
+    Friend WithEvents pgbSF114_percent_ready As ProgressBar
+    Friend WithEvents lblSF114_running_orders_marker As Label
+    Friend WithEvents TableLayoutPanel38 As TableLayoutPanel
+    Friend WithEvents lblSF114_real_cycle_time_header As Label
+    Friend WithEvents lblSF114_real_cycle_time_header_value As Label
+    Friend WithEvents lblSF114_cycle_time_guideline_value_header As Label
+    Friend WithEvents lblSF114_cycle_time_guideline_value_value As Label
+    Friend WithEvents lblSF114_scrap_header As Label
+    Friend WithEvents TableLayoutPanel36 As TableLayoutPanel
+    Friend WithEvents lblSF114_block_heading As Label
+    Friend WithEvents lblSF114_machine_heading As Label
+    Friend WithEvents TableLayoutPanel13 As TableLayoutPanel
+    Friend WithEvents lblSF114_scrap_machine_target_percent_value As Label
+    Friend WithEvents lblSF114_scrap_machine_1_hour_value As Label
+    Friend WithEvents lblSF114_scrap_machine_8_hour_value As Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnSF129_hide As System.Windows.Forms.Button
+    Friend WithEvents btnSF129_config As Button
+    Friend WithEvents tsbtnSF132 As ToolStripButton
+    Friend WithEvents tsbtnSF132_sep As ToolStripSeparator
+    Friend WithEvents tmreTouch_garbage_collector As Timer
+    Friend WithEvents bgweTouch_garbage_collector As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tsbtn133 As ToolStripButton
+    Friend WithEvents tsbtnSF133_sep As ToolStripSeparator
+    Friend WithEvents vwSF137 As DevExpress.XtraPdfViewer.PdfViewer
+    Friend WithEvents tsbtnSF138_1 As ToolStripButton
+    Friend WithEvents tsbtnSF138_1_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF138_2 As ToolStripButton
+    Friend WithEvents tsbtnSF138_2_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF138_3 As ToolStripButton
+    Friend WithEvents tsbtnSF138_3_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF138_4 As ToolStripButton
+    Friend WithEvents tsbtnSF138_4_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF138_5 As ToolStripButton
+    Friend WithEvents tsbtnSF138_5_sep As ToolStripSeparator
+    Friend WithEvents btnPallet_flag_dates As Button
+    Friend WithEvents bgwWarnings As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tsbtnActivity_list As ToolStripButton
+    Friend WithEvents tsbtnActivity_list_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF144 As ToolStripMenuItem
+    Friend WithEvents tsbtnShow_tool_list As ToolStripMenuItem
+    Friend WithEvents txtLogin_alternative_webservice As TextBox
+    Friend WithEvents lblLogin_alternative_webservice As Label
+    Friend WithEvents gpbRunning_orders As GroupBox
+    Friend WithEvents TableLayoutPanel10 As TableLayoutPanel
+    Friend WithEvents tabpHistorical_orders As TabPage
+    Friend WithEvents btnCancel_rem_qty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tlpHistorical_orders As TableLayoutPanel
+    Friend WithEvents GroupBox14 As GroupBox
+    Friend WithEvents GroupBox16 As GroupBox
+    Friend WithEvents PictureBox11 As PictureBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents PictureBox12 As PictureBox
+    Friend WithEvents lblHistorical_orders_header As Label
+    Friend WithEvents lblReport_scrap_wo As Label
+    Friend WithEvents btnMaterial_cancel_rem_qty As Button
+    Friend WithEvents TableLayoutPanel33 As TableLayoutPanel
+    Friend WithEvents tlpSF129 As TableLayoutPanel
+    Friend WithEvents chkExtended_logging_enabled As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents tsbtnProcess_data_live As ToolStripButton
+    Friend WithEvents tsbtnProcess_data_live_sep As ToolStripSeparator
+    Friend WithEvents lblPlan_finished_SF152_5 As Label
+    Friend WithEvents lblPlan_finished_SF152_4 As Label
+    Friend WithEvents lblPlan_finished_SF152_3 As Label
+    Friend WithEvents lblPlan_finished_SF152_2 As Label
+    Friend WithEvents lblPlan_finished_SF152_1 As Label
+    Friend WithEvents btnLogin_save_backup_serverlist As Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblLogin_backup_ws_servers As Label
+    Friend WithEvents txtLogin_backup_ws_servers As TextBox
+    Friend WithEvents other_menu_SF153_machine As ToolStripMenuItem
+    Friend WithEvents other_menu_SF153_part As ToolStripMenuItem
+    Friend WithEvents btnSF8_test As Button
+    Friend WithEvents tlpStopreason_history_bottom As TableLayoutPanel
+    Friend WithEvents btnStopreason_hst_24h As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnStopreason_hst_shift_minus_one As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnStopreason_hst_current_shift As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tmrSign_in As Timer
+    Friend WithEvents tmrSF158 As Timer
+    Friend WithEvents bgwSF158 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwSF161 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrSF166 As Timer
+    Friend WithEvents chkbtnStat_stop_reason_pareto As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents other_menu_SF17 As ToolStripMenuItem
+    Friend WithEvents other_menu_SF176_exceptions_calendar As ToolStripMenuItem
+    Friend WithEvents other_menu_SF175 As ToolStripMenuItem
+    Friend WithEvents ssMgr As DevExpress.XtraSplashScreen.SplashScreenManager
+    Friend WithEvents picScrap_history_text6 As PictureBox
+    Friend WithEvents picScrap_history_text5 As PictureBox
+    Friend WithEvents picScrap_history_text2 As PictureBox
+    Friend WithEvents GroupBox17 As GroupBox
+    Friend WithEvents txtStart_orders_by_parts_SF180_cycle_factor As TextBox
+    Friend WithEvents lblStart_orders_by_parts_SF180_cycle_factor As Label
+    Friend WithEvents TableLayoutPanel37 As TableLayoutPanel
+    Friend WithEvents pbSF174_2 As PictureBox
+    Friend WithEvents pbSF174_1 As PictureBox
+    Friend WithEvents other_menu_SF184 As ToolStripMenuItem
+    Friend WithEvents btnCacnel_cancellation As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pbSF196_running_man As PictureBox
+    Friend WithEvents pbSF196_checked_flag As PictureBox
+    Friend WithEvents tmrBring_to_front As Timer
+    Friend WithEvents bgwSF88 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnChange_printer_tab_red As Button
+    Friend WithEvents tsbtnResume_setup As ToolStripButton
+    Friend WithEvents tsbtnResume_setup_sep As ToolStripSeparator
+    Friend WithEvents btnStart_order_by_search_RO As Button
+    Friend WithEvents tlpRunning_orders_head As TableLayoutPanel
+    Friend WithEvents gbpRO_TAK As GroupBox
+    Friend WithEvents gbpRO_SUO As GroupBox
+    Friend WithEvents gbpRunning_orders_stop_reason As GroupBox
+    Friend WithEvents tsbtnSF213 As ToolStripButton
+    Friend WithEvents tsbtnSF213_sep As ToolStripSeparator
+    Friend WithEvents btnRO_setup As Button
+    Friend WithEvents gpbRO_resource_status As GroupBox
+    Friend WithEvents gpbRO_status_machine_grouping As GroupBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnRO_resource_status_stopped As Button
+    Friend WithEvents btnRO_resource_status_uncoded_stops As Button
+    Friend WithEvents btnRO_resource_status_running As Button
+    Friend WithEvents gpbRO_resource As GroupBox
+    Friend WithEvents btnRO_resource_status_current_machine As Button
+    Friend WithEvents lblRO_last_stop_reason As Label
+    Friend WithEvents lblRO_SuO As Label
+    Friend WithEvents lblRO_TAK As Label
+    Friend WithEvents tmrSF214 As Timer
+    Friend WithEvents bgwSF214 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnSF217_add_qty As Button
+    Friend WithEvents btnSF217_subtract_qty As Button
+    Friend WithEvents tsbtnPerformance_deviations As ToolStripButton
+    Friend WithEvents tsbtnPerformance_deviations_sep As ToolStripSeparator
+    Friend WithEvents lblLegend_documents_man_doc As Label
+    Friend WithEvents btnSF220 As Button
+    Friend WithEvents btnPallet_flag_change_printer As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tsbtnQuick_reports As ToolStripMenuItem
+    Friend WithEvents tmrSF230 As Timer
+    Friend WithEvents tsddbtnMachine_note As ToolStripDropDownButton
+    Friend WithEvents tsmiMachine_note1 As ToolStripMenuItem
+    Friend WithEvents tsmiMachine_note2 As ToolStripMenuItem
+    Friend WithEvents tsmiMachine_note3 As ToolStripMenuItem
+    Friend WithEvents tsmiMachine_note4 As ToolStripMenuItem
+    Friend WithEvents tsmiMachine_note5 As ToolStripMenuItem
+    Friend WithEvents tsddbtnMachine_note_sep As ToolStripSeparator
+    Friend WithEvents tlpSF238 As TableLayoutPanel
+    Friend WithEvents tsbtnSF241 As ToolStripButton
+    Friend WithEvents tsbtnSF241_sep As ToolStripSeparator
+    Friend WithEvents TableLayoutPanel15 As TableLayoutPanel
+    Friend WithEvents lblWS_status As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnPrint_SF90_pallet_flag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TableLayoutPanel16 As TableLayoutPanel
+    Friend WithEvents btnHide_short_stops As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkGold_part As CheckBox
+    Friend WithEvents btnSF247_pallet_flag As Button
+    Friend WithEvents btnKeyboard As Button
+    Friend WithEvents tsbtnSF259_material_receipt As ToolStripButton
+    Friend WithEvents tsbtnSF259_material_receipt_sep As ToolStripSeparator
+    Friend WithEvents tsbtnLanguage As ToolStripMenuItem
+    Friend WithEvents tmrDelete_log_files As Timer
+    Friend WithEvents btnStopreason_group_choice_and_text As Button
+    Friend WithEvents tabpAlternative_startpage As TabPage
+    Friend WithEvents tsbtnSF270 As ToolStripButton
+    Friend WithEvents tsbtnSF270_sep As ToolStripSeparator
+    Friend WithEvents tsmiChange_manning As ToolStripButton
+    Friend WithEvents tsmiChange_manning_sep As ToolStripSeparator
+    Friend WithEvents tsbtnSF275 As ToolStripButton
+    Friend WithEvents tsbtnSF275_sep As ToolStripSeparator
+End Class

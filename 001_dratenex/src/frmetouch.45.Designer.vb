@@ -1,0 +1,57 @@
+Partial Class frmetouch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents tsbtnSF283 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSF283_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbtnSF285_pallet_flag As ToolStripButton
+    Friend WithEvents tsbtnSF285_pallet_flag_sep As ToolStripSeparator
+    Friend WithEvents tsmiSF291 As ToolStripMenuItem
+    Friend WithEvents print_menu_Reprint_pallet_flag As ToolStripMenuItem
+    Friend WithEvents lblLegend_documents_pg_doc As Label
+    Friend WithEvents tsbtnSF307 As ToolStripButton
+    Friend WithEvents tsbtnSF307_sep As ToolStripSeparator
+    Friend WithEvents tabpMachine_list As TabPage
+    Friend WithEvents gpbMachine_list As GroupBox
+    Friend WithEvents picMachine_list As PictureBox
+    Friend WithEvents lblMachine_list As Label
+    Friend WithEvents btnMachine_Abort As Button
+    Friend WithEvents btnSave_machine As Button
+    Friend WithEvents lblMachine_list_info As Label
+    Friend WithEvents lstMachines As ListBox
+    Friend WithEvents lblPO_config_info As Label
+    Friend WithEvents lblSF322_po_planned_setup_time_row_5 As Label
+    Friend WithEvents lblSF322_po_planned_setup_time_row_4 As Label
+    Friend WithEvents lblSF322_po_planned_setup_time_row_3 As Label
+    Friend WithEvents lblSF322_po_planned_setup_time_row_2 As Label
+    Friend WithEvents lblSF322_po_planned_setup_time_row_1 As Label
+    Friend WithEvents lblRO_config_info As Label
+    Friend WithEvents lblSF322_ro_consumed_setup_time_row_2 As Label
+    Friend WithEvents lblSF322_ro_consumed_setup_time_row_1 As Label
+    Friend WithEvents tsbtnSF336 As ToolStripButton
+    Friend WithEvents tsbtnSF336_sep As ToolStripSeparator
+    Friend WithEvents btnIA_blocking_first_piece_approval As Button
+    Friend WithEvents tlpFirst_piece_control As TableLayoutPanel
+    Friend WithEvents pbHD1 As PictureBox
+    Friend WithEvents pbHD12 As PictureBox
+    Friend WithEvents pbHD11 As PictureBox
+    Friend WithEvents pbHD10 As PictureBox
+    Friend WithEvents pbHD9 As PictureBox
+    Friend WithEvents pbHD8 As PictureBox
+    Friend WithEvents pbHD7 As PictureBox
+    Friend WithEvents pbHD6 As PictureBox
+    Friend WithEvents pbHD5 As PictureBox
+    Friend WithEvents pbHD4 As PictureBox
+    Friend WithEvents pbHD3 As PictureBox
+    Friend WithEvents pbHD2 As PictureBox
+    Friend WithEvents p_ZTHD_3 As PictureBox
+    Friend WithEvents p_ZTHD_2 As PictureBox
+    Friend WithEvents p_ZTHD_1 As PictureBox
+    Friend WithEvents p_ZTHD_5 As PictureBox
+    Friend WithEvents p_ZTHD_4 As PictureBox
+    Friend WithEvents tsmiSF374 As ToolStripMenuItem
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents tsmiSF367_pallet_flag As ToolStripMenuItem
+    Friend WithEvents tsmiSF429 As ToolStripMenuItem
+    Friend WithEvents tmrSF429 As Timer
+    Friend WithEvents print_menu_show_operation As ToolStripMenuItem
+End Class

@@ -1,0 +1,82 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucBoolean_tag_input
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblLabel = New System.Windows.Forms.Label()
+        Me.tblpPanel = New System.Windows.Forms.TableLayoutPanel()
+        Me.cbxCheckbox = New System.Windows.Forms.CheckBox()
+        Me.tblpPanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblLabel
+        '
+        Me.lblLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblLabel.Location = New System.Drawing.Point(3, 0)
+        Me.lblLabel.Name = "lblLabel"
+        Me.lblLabel.Size = New System.Drawing.Size(194, 20)
+        Me.lblLabel.TabIndex = 0
+        Me.lblLabel.Text = "Label"
+        Me.lblLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'tblpPanel
+        '
+        Me.tblpPanel.ColumnCount = 2
+        Me.tblpPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
+        Me.tblpPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.tblpPanel.Controls.Add(Me.lblLabel, 0, 0)
+        Me.tblpPanel.Controls.Add(Me.cbxCheckbox, 1, 0)
+        Me.tblpPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tblpPanel.Location = New System.Drawing.Point(0, 0)
+        Me.tblpPanel.Name = "tblpPanel"
+        Me.tblpPanel.RowCount = 1
+        Me.tblpPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.tblpPanel.Size = New System.Drawing.Size(350, 50)
+        Me.tblpPanel.TabIndex = 1
+        '
+        'cbxCheckbox
+        '
+        Me.cbxCheckbox.AutoSize = True
+        Me.cbxCheckbox.Location = New System.Drawing.Point(203, 3)
+        Me.cbxCheckbox.Name = "cbxCheckbox"
+        Me.cbxCheckbox.Size = New System.Drawing.Size(15, 14)
+        Me.cbxCheckbox.TabIndex = 1
+        Me.cbxCheckbox.UseVisualStyleBackColor = True
+        '
+        'ucBoolean_tag_input
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.tblpPanel)
+        Me.Name = "ucBoolean_tag_input"
+        Me.Size = New System.Drawing.Size(350, 50)
+        Me.tblpPanel.ResumeLayout(False)
+        Me.tblpPanel.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents lblLabel As Label
+    Friend WithEvents tblpPanel As TableLayoutPanel
+    Friend WithEvents cbxCheckbox As CheckBox
+End Class

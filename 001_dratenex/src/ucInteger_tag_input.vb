@@ -1,0 +1,36 @@
+Public Class ucInteger_tag_input
+
+    Public Overrides Property Text As [String]
+        Get
+            Return Me.lblLabel.Text
+        End Get
+        Set(Value As [String])
+            Me.lblLabel.Text = Value
+        End Set
+    End Property
+    Public Property Value As [String]
+        Get
+            Try
+                ' Returns the raw text; commas are not converted as in ucDouble_tag_input.
+                Return Me.teTextEdit.Text
+            Catch
+                Return 0
+            End Try
+        End Get
+        Set(Value As [String])
+            Me.teTextEdit.Text = Value
+        End Set
+    End Property
+
+    Private Sub ucDate_tag_input_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' Numeric mask restricts typing to numbers.
+            Me.teTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+            ' Load resets to "0", overwriting any Value set before the control loads.
+            Me.teTextEdit.Text = "0"
+
+        Catch ex As Exception
+            logg("Exception in ucInteger_tag_input - Load, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        End Try
+    End Sub
+End Class
