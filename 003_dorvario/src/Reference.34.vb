@@ -146,9 +146,6 @@ Public Class fensavo_get_current_shift_gpdCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_current_shift_gpdCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_current_shift_gpdCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -408,9 +405,6 @@ Public Class fensavo_get_consumption_tool_list_3_0_ACompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_list_3_0_ACompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_list_3_0_ACompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -440,9 +434,6 @@ Public Class fensavo_update_consumption_tool_template_infoCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_update_consumption_tool_template_infoCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_update_consumption_tool_template_infoCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -560,9 +551,6 @@ Public Class fensavo_get_consumption_tool_list_adminCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_list_adminCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_list_adminCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -589,9 +577,6 @@ Public Class fensavo_get_consumption_tool_group_adminCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_group_adminCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_group_adminCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -618,9 +603,6 @@ Public Class fensavo_get_consumption_tool_group_listCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_group_listCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_group_listCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -647,9 +629,6 @@ Public Class fensavo_get_consumption_tool_group_list_3_0_ACompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_group_list_3_0_ACompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_group_list_3_0_ACompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -676,9 +655,6 @@ Public Class fensavo_get_consumption_tool_group_list_searchable_3_0_ACompletedEv
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_group_list_searchable_3_0_ACompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_group_list_searchable_3_0_ACompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -705,9 +681,6 @@ Public Class fensavo_get_consumption_tool_group_list_searchable_3_0_A_with_excep
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_group_list_searchable_3_0_A_with_exceptionsCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_group_list_searchable_3_0_A_with_exceptionsCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -734,9 +707,6 @@ Public Class fensavo_get_consumption_tool_combinationCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_combinationCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_combinationCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -763,9 +733,6 @@ Public Class fensavo_get_consumption_tool_combination_2_6_GCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_combination_2_6_GCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_combination_2_6_GCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -821,9 +788,6 @@ Public Class fensavo_get_consumption_tool_machine_partCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_machine_partCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_machine_partCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -850,9 +814,6 @@ Public Class fensavo_get_consumption_tool_machine_part_3_0_ACompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_machine_part_3_0_ACompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_machine_part_3_0_ACompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -879,9 +840,6 @@ Public Class fensavo_get_consumption_tool_otherCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_otherCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_otherCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -908,9 +866,6 @@ Public Class fensavo_get_consumption_tool_in_groupCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_in_groupCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_in_groupCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -937,9 +892,6 @@ Public Class fensavo_get_consumption_tool_10_2_6CompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_10_2_6CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_10_2_6CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -966,9 +918,6 @@ Public Class fensavo_get_consumption_tool_searchCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_searchCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_searchCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -995,9 +944,6 @@ Public Class fensavo_get_consumption_tool_historyCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_historyCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_historyCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -1024,9 +970,6 @@ Public Class fensavo_get_consumption_tool_history_2_5CompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_history_2_5CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_history_2_5CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -1053,9 +996,6 @@ Public Class fensavo_get_consumption_tool_history_2_5_2CompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_consumption_tool_history_2_5_2CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_consumption_tool_history_2_5_2CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -1082,9 +1022,6 @@ Public Class fensavo_get_daughter_companiesCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_daughter_companiesCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_daughter_companiesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -1169,9 +1106,6 @@ Public Class fensavo_get_sys_text_dataCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_sys_text_dataCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_sys_text_dataCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
@@ -1227,6 +1161,3 @@ Public Class fensavo_get_sys_text_translation_dataCompletedEventArgs
     End Property
 End Class
 
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_sys_text_translation_dataCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_sys_text_translation_dataCompletedEventArgs)

@@ -192,8 +192,6 @@ Public Delegate Sub fensavo_get_bundle_line_work_orders_on_specific_machineCompl
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_get_bundle_linesCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_bundle_linesCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
-Public Delegate Sub fensavo_get_cabin_listCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_cabin_listCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_get_calendar_adjustmentsCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_calendar_adjustmentsCompletedEventArgs)
@@ -326,8 +324,6 @@ Public Delegate Sub fensavo_get_collation_infoCompletedEventHandler(ByVal sender
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_get_collector_messageCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_collector_messageCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
-Public Delegate Sub fensavo_get_color_listCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_color_listCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_get_company_bufferedCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_company_bufferedCompletedEventArgs)

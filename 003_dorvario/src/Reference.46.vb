@@ -46,8 +46,6 @@ Public Delegate Sub fensavo_get_list_of_stored_imagesCompletedEventHandler(ByVal
 <System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
 Public Delegate Sub fensavo_get_list_of_stored_images_informationCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_list_of_stored_images_informationCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_categoryCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_categoryCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
 Public Delegate Sub fensavo_get_log_book_listCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_listCompletedEventArgs)
@@ -72,14 +70,8 @@ Public Delegate Sub fensavo_get_log_book_list_2_4_DCompletedEventHandler(ByVal s
 <System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
 Public Delegate Sub fensavo_get_log_book_list_2_4_GCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_list_2_4_GCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_locationCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_locationCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_location_detailCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_location_detailCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_materialCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_materialCompletedEventArgs)
 
 ''' <summary>
 ''' A handler may leave out both parameters, and Visual Basic's relaxed delegate conversion still
@@ -91,11 +83,7 @@ Public Delegate Sub fensavo_get_log_book_on_machineCompletedEventHandler(ByVal s
 <System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
 Public Delegate Sub fensavo_get_log_book_recordCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_recordCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_statusCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_statusCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
-Public Delegate Sub fensavo_get_log_book_timeCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_log_book_timeCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCode("wsdl", "4.8.3928.0")>  _
 Public Delegate Sub fensavo_get_logged_in_employees_in_areaCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_logged_in_employees_in_areaCompletedEventArgs)

@@ -405,11 +405,7 @@ Public Delegate Sub fensavo_save_multitable_valueCompletedEventHandler(ByVal sen
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_save_new_improvementCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_save_new_improvementCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_save_new_manual_consumption_tool_3_0CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_save_new_manual_consumption_tool_3_0CompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_save_new_manual_consumption_tool_3_0_SCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_save_new_manual_consumption_tool_3_0_SCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_save_new_report_layoutCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_save_new_report_layoutCompletedEventArgs)

@@ -191,8 +191,6 @@ Public Delegate Sub fensavo_server_admin_get_special_functionCompletedEventHandl
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_server_admin_get_sys_statusCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_server_admin_get_sys_statusCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
-Public Delegate Sub fensavo_server_admin_get_sys_text_dataCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_server_admin_get_sys_text_dataCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
 Public Delegate Sub fensavo_server_admin_get_sys_text_translation_dataCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_server_admin_get_sys_text_translation_dataCompletedEventArgs)

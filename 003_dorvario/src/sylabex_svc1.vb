@@ -56,8 +56,6 @@ Public Delegate Sub fensavo_get_forced_stopCompletedEventHandler(ByVal sender As
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_get_formula_explanation_SF17CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_formula_explanation_SF17CompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_get_free_machine_positionsCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_free_machine_positionsCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_get_function_codesCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_function_codesCompletedEventArgs)
@@ -121,14 +119,8 @@ Public Delegate Sub fensavo_get_good_qty_transactionsCompletedEventHandler(ByVal
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_get_good_qty_transactions_16_1_44CompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_good_qty_transactions_16_1_44CompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_get_gph_current_week_shiftCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_gph_current_week_shiftCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_get_gph_current_week_shift_targetCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_gph_current_week_shift_targetCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
-Public Delegate Sub fensavo_get_gph_current_week_summaryCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_gph_current_week_summaryCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>
 Public Delegate Sub fensavo_get_graphical_history_dataCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_graphical_history_dataCompletedEventArgs)

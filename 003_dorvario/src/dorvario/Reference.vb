@@ -1,4 +1,4 @@
-Namespace dorvario
+Namespace Global
 
     ''' <summary>
     ''' Holds the outcome of one asynchronous call whose reply is a DataSet. Error, Cancelled and

@@ -1,4 +1,4 @@
-Namespace dorvario
+Namespace Global
 
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol

@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace fensavo_se_ws_Service1
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -20,17 +20,9 @@ Namespace fensavo_se_ws_Service1
         
         Private fensavo_update_orders_from_external_source_statusOperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Raised only for calls started through the Async methods. Calls made through the
-        ''' synchronous method or through Begin and End never raise it.
-        ''' </summary>
-        Public Event fensavo_receive_data_datasetCompleted As fensavo_receive_data_datasetCompletedEventHandler
         
-        Public Event fensavo_new_order_available_from_external_sourceCompleted As fensavo_new_order_available_from_external_sourceCompletedEventHandler
         
-        Public Event fensavo_get_orders_from_external_sourceCompleted As fensavo_get_orders_from_external_sourceCompletedEventHandler
         
-        Public Event fensavo_update_orders_from_external_source_statusCompleted As fensavo_update_orders_from_external_source_statusCompletedEventHandler
         
         ''' <summary>
         ''' The SOAPAction and both namespaces must match what the service declares. If any of them

@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace fensavo_ws
+Namespace Global
     
     ''' <summary>
     ''' Each delegate in this namespace is the handler signature for the Completed event of the

@@ -9,7 +9,7 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
-Namespace dorvario.temp
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol

@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace fensavo_ws.local_dorvario
+Namespace Global
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavo
+Namespace Global
     
     ''' <summary>
     ''' Carries the reply of fensavo_report_TAK_data_insert_3_0_M to its completion handler, with

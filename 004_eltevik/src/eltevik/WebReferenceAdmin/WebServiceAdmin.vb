@@ -6,45 +6,24 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.WebReferenceAdmin
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        Private fensavo_update_internal_activity_schema_in_admin_15_2_85OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_delete_internal_activity_schemaOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_process_value_groupOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_checklist_lines_checklist_id_3_0_SOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_delete_checklist_lineOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_delete_conditionsOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_create_checklist_line_16_1_123OperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_internal_activity_schema_in_admin_15_2_85Completed As fensavo_update_internal_activity_schema_in_admin_15_2_85CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_delete_internal_activity_schemaCompleted As fensavo_delete_internal_activity_schemaCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_process_value_groupCompleted As fensavo_get_process_value_groupCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_checklist_lines_checklist_id_3_0_SCompleted As fensavo_get_checklist_lines_checklist_id_3_0_SCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_delete_checklist_lineCompleted As fensavo_delete_checklist_lineCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_delete_conditionsCompleted As fensavo_delete_conditionsCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_create_checklist_line_16_1_123Completed As fensavo_create_checklist_line_16_1_123CompletedEventHandler
         
         '''<remarks/>
         Public Overloads Sub fensavo_update_internal_activity_schema_in_admin_15_2_85Async(ByVal company_id As String, ByVal company_key As String, ByVal record_no As Integer, ByVal description As String, ByVal type As String, ByVal time_type As String, ByVal time_frequency_unit As String, ByVal time_frequency_amount As Double, ByVal amount_type As String, ByVal amount_amount As Double, ByVal time_start() As String, ByVal userState As Object)

@@ -8,22 +8,12 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.WebServiceAdmin
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Holds the completion delegate handed to InvokeAsync. It stays Nothing until the first
-        ''' event-based call of the 24_6_0 operation.
-        ''' </summary>
-        Private fensavo_save_internal_activity_24_6_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Raised once per event-based call that reaches completion, with this proxy as sender.
-        ''' Handlers must check Error and Cancelled before using any result.
-        ''' </summary>
-        Public Event fensavo_save_internal_activity_24_6_0Completed As fensavo_save_internal_activity_24_6_0CompletedEventHandler
         
         ''' <summary>
         ''' With literal use and wrapped style, the request body is one element named after the

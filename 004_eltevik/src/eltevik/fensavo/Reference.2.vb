@@ -7,7 +7,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.fensavo
+Namespace Global
     
     ''' <summary>
     ''' These signatures carry the wsdl tool's GeneratedCodeAttribute, so hand edits here are lost

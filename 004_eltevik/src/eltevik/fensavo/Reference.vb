@@ -1,4 +1,4 @@
-Namespace eltevik.fensavo
+Namespace Global
 
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _

@@ -8,28 +8,13 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' This is the completion delegate for fensavo_copy_settings_machineAsync. It stays Nothing
-        ''' until the first async call and is then reused for every later one.
-        ''' </summary>
-        Private fensavo_copy_settings_machineOperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This is the completion delegate for fensavo_save_internal_activity_20_0_8Async. It stays
-        ''' Nothing until the first async call of that operation and is then reused.
-        ''' </summary>
-        Private fensavo_save_internal_activity_20_0_8OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This is the completion delegate for fensavo_save_internal_activity_20_0_14Async. It
-        ''' stays Nothing until the first async call of that operation and is then reused.
-        ''' </summary>
-        Private fensavo_save_internal_activity_20_0_14OperationCompleted As System.Threading.SendOrPostCallback
         
         Private Sub Onfensavo_get_locked_tool_properties_for_toolOperationCompleted(ByVal arg As Object)
             ' fensavo_get_locked_tool_properties_for_toolCompletedEvent is the hidden delegate

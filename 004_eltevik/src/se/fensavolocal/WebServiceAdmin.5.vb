@@ -4,28 +4,14 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Cached completion callback for the 20_0_9_2 operation. It stays Nothing until the first
-        ''' asynchronous call creates it.
-        ''' </summary>
-        Private fensavo_update_checklist_line_20_0_9_2OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Cached completion callback for the 20_0_14 operation, kept separate so each operation
-        ''' raises only its own Completed event.
-        ''' </summary>
-        Private fensavo_update_checklist_line_20_0_14OperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_checklist_line_20_0_9_2Completed As fensavo_update_checklist_line_20_0_9_2CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_checklist_line_20_0_14Completed As fensavo_update_checklist_line_20_0_14CompletedEventHandler
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://fensavolocal.se/adminws/fensavo_update_checklist_line_20_0_9_2", RequestNamespace:="http://fensavolocal.se/adminws/", ResponseNamespace:="http://fensavolocal.se/adminws/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _

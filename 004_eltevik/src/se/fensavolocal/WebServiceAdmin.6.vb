@@ -3,28 +3,13 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Holds the completion delegate for the 22_5_0 asynchronous calls. It stays Nothing until
-        ''' the first asynchronous call assigns it.
-        ''' </summary>
-        Private fensavo_update_checklist_line_22_5_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Raised once per completed asynchronous 21_12_0 call, including failed and cancelled
-        ''' ones.
-        ''' </summary>
-        Public Event fensavo_update_checklist_line_21_12_0Completed As fensavo_update_checklist_line_21_12_0CompletedEventHandler
         
-        ''' <summary>
-        ''' Raised once per completed asynchronous 22_5_0 call, on the context that started it.
-        ''' Failed and cancelled calls raise it too, with Error or Cancelled set.
-        ''' </summary>
-        Public Event fensavo_update_checklist_line_22_5_0Completed As fensavo_update_checklist_line_22_5_0CompletedEventHandler
         
         ''' <summary>
         ''' Completion callback for the 21_12_0 operation. It raises

@@ -8,44 +8,18 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Each operation keeps one completion delegate. It is created the first time its Async
-        ''' method runs and reused after that.
-        ''' </summary>
-        Private fensavo_update_checklist_line_25_4_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This is for 22_3_0 only. Keeping it apart from 25_4_0 sends each version's completion to
-        ''' its own event.
-        ''' </summary>
-        Private fensavo_update_checklist_line_22_3_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Used only by the handover fetch started through the event-based Async methods.
-        ''' </summary>
-        Private fensavo_get_shift_handoverOperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Used only by the header fetch started through the event-based Async methods.
-        ''' </summary>
-        Private fensavo_get_shift_handover_headerOperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_checklist_line_25_4_0Completed As fensavo_update_checklist_line_25_4_0CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_checklist_line_22_3_0Completed As fensavo_update_checklist_line_22_3_0CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_shift_handoverCompleted As fensavo_get_shift_handoverCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_shift_handover_headerCompleted As fensavo_get_shift_handover_headerCompletedEventHandler
         
         '''<remarks/>
         Public Function Endfensavo_update_checklist_line_25_4_0(ByVal asyncResult As System.IAsyncResult) As Boolean

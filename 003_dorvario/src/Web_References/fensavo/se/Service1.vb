@@ -7,7 +7,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Web_References.fensavo.se
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -34,32 +34,14 @@ Namespace Web_References.fensavo.se
         
         Private fensavo_update_machine_settings_2_4_EOperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_tool_inserts_open_3_0_SCompleted As fensavo_update_tool_inserts_open_3_0_SCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_tool_inserts_watchCompleted As fensavo_update_tool_inserts_watchCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_tool_inserts_closeCompleted As fensavo_update_tool_inserts_closeCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_tool_inserts_close_3_0_SCompleted As fensavo_update_tool_inserts_close_3_0_SCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_special_function2Completed As fensavo_update_special_function2CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_special_function2_3_0_SCompleted As fensavo_update_special_function2_3_0_SCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_transactionCompleted As fensavo_update_transactionCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_check_if_order_runningCompleted As fensavo_check_if_order_runningCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_machine_settings_2_4_ECompleted As fensavo_update_machine_settings_2_4_ECompletedEventHandler
         
         '''<remarks/>
         Public Overloads Sub fensavo_update_tool_inserts_open_3_0_SAsync(ByVal company_id As String, ByVal company_key As String, ByVal tool_id As String, ByVal insert_id As String, ByVal insert_location As Integer, ByVal reason As String, ByVal p_order As Integer, ByVal who As String, ByVal userState As Object)

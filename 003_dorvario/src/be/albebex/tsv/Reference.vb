@@ -7,7 +7,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace be.albebex.tsv
+Namespace Global
     
     ''' <summary>
     ''' Each delegate is the handler type for the completion event of one asynchronous web service
@@ -390,8 +390,6 @@ Namespace be.albebex.tsv
     <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
     Public Delegate Sub fensavo_eTouch_get_Monitor_supplierCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_eTouch_get_Monitor_supplierCompletedEventArgs)
     
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")>  _
-    Public Delegate Sub fensavo_eTouch_get_consumption_tool_combination_3_0_ACompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_eTouch_get_consumption_tool_combination_3_0_ACompletedEventArgs)
     
     ''' <summary>
     ''' The next and previous consumption tool position calls complete through different args

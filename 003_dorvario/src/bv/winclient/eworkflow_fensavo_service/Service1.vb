@@ -5,7 +5,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace bv.winclient.eworkflow_fensavo_service
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol

@@ -6,7 +6,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace dorvario.fensavo.se
+Namespace Global
 
     ''' <summary>
     ''' Each delegate here pairs one operation with its own CompletedEventArgs type, so a handler's
@@ -61,8 +61,6 @@ Namespace dorvario.fensavo.se
     <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
     Public Delegate Sub fensavo_get_monitor_work_order_info_from_work_order_noCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_monitor_work_order_info_from_work_order_noCompletedEventArgs)
 
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
-    Public Delegate Sub fensavo_get_mother_companyCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_mother_companyCompletedEventArgs)
 
     ''' <summary>
     ''' The all-machines MTBF report has its own delegate, apart from the per-machine ones below.
@@ -475,8 +473,6 @@ Namespace dorvario.fensavo.se
     <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
     Public Delegate Sub fensavo_get_order_stop_code_not_orderCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_order_stop_code_not_orderCompletedEventArgs)
 
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.8.3928.0")> _
-    Public Delegate Sub fensavo_get_order_types_listCompletedEventHandler(ByVal sender As Object, ByVal e As fensavo_get_order_types_listCompletedEventArgs)
 
     ''' <summary>
     ''' The mixed-case name is used as written. Renaming it in other letter case changes nothing in

@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace net.fensavo.www
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -348,23 +348,11 @@ Namespace net.fensavo.www
             End If
         End Sub
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_table_20_0_18Completed As fensavo_report_TAK_data_insert_table_20_0_18CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_table_21_11_0Completed As fensavo_report_TAK_data_insert_table_21_11_0CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_16_1_78Completed As fensavo_report_TAK_data_insert_16_1_78CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_20_0_16Completed As fensavo_report_TAK_data_insert_20_0_16CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_20_0_17Completed As fensavo_report_TAK_data_insert_20_0_17CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_report_TAK_data_insert_20_0_18Completed As fensavo_report_TAK_data_insert_20_0_18CompletedEventHandler
     End Class
     
 End Namespace

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Namespace org.w3.www
+Namespace Global
 
 End Namespace

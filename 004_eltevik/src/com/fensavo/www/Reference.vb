@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace com.fensavo.www
+Namespace Global
 
     ''' <summary>
     ''' Each class in this file wraps the outcome of one asynchronous call to the service operation

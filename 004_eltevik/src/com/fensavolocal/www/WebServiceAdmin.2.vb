@@ -7,28 +7,13 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace com.fensavolocal.www
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Holds the completion callback for event-based update calls. It stays Nothing until the
-        ''' first such call and is then kept for the life of the instance.
-        ''' </summary>
-        Private fensavo_update_process_value_limits_22_5_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Holds the completion callback for event-based create calls. It stays Nothing until the
-        ''' first such call and is then kept for the life of the instance.
-        ''' </summary>
-        Private fensavo_create_process_value_limits_16_1_77OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Raised once for each event-based update call, whether the call succeeded, failed or was
-        ''' cancelled. Failures arrive in the event arguments and are not thrown.
-        ''' </summary>
-        Public Event fensavo_update_process_value_limits_22_5_0Completed As fensavo_update_process_value_limits_22_5_0CompletedEventHandler
         
         ''' <summary>
         ''' Starts update without blocking the caller and returns at once; errors surface only in

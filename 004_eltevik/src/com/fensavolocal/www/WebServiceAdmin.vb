@@ -8,39 +8,20 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace com.fensavolocal.www
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Each completion delegate is created on the first Async call of its operation and reused
-        ''' afterwards. One delegate instance therefore serves every call of that operation on this
-        ''' client.
-        ''' </summary>
-        Private fensavo_delete_internal_activityOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_update_internal_activity_16_1_122OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_save_internal_activity_16_1_122OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_machine_process_parameters_for_companyOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_create_internal_activity_schema_15_2_85OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' These events are raised only for calls started through the Async methods. Calls made
-        ''' through a Begin/End pair report through their own callback instead.
-        ''' </summary>
-        Public Event fensavo_delete_internal_activityCompleted As fensavo_delete_internal_activityCompletedEventHandler
         
-        Public Event fensavo_update_internal_activity_16_1_122Completed As fensavo_update_internal_activity_16_1_122CompletedEventHandler
         
-        Public Event fensavo_save_internal_activity_16_1_122Completed As fensavo_save_internal_activity_16_1_122CompletedEventHandler
         
-        Public Event fensavo_get_machine_process_parameters_for_companyCompleted As fensavo_get_machine_process_parameters_for_companyCompletedEventHandler
         
-        Public Event fensavo_create_internal_activity_schema_15_2_85Completed As fensavo_create_internal_activity_schema_15_2_85CompletedEventHandler
         
         ''' <summary>
         ''' Completion is reported through the synchronization context that is current when this

@@ -7,36 +7,14 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' This is the completion delegate for the event-based 24_5_0 call. It starts as Nothing,
-        ''' is created on the first async call and is reused by every later one. All pending calls
-        ''' of this operation share one handler and are told apart only by their userState.
-        ''' </summary>
-        Private fensavo_create_checklist_line_24_5_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This is the completion delegate for the event-based 25_4_0 call, created lazily and
-        ''' shared the same way as the 24_5_0 one.
-        ''' </summary>
-        Private fensavo_create_checklist_line_25_4_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This event is raised once for each finished 24_5_0Async call, whether the call
-        ''' succeeded, failed or was cancelled.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_24_5_0Completed As fensavo_create_checklist_line_24_5_0CompletedEventHandler
         
-        ''' <summary>
-        ''' This event is raised once for each finished 25_4_0Async call. Its result is the Boolean
-        ''' the service returned, and it is only meaningful when Error is Nothing and Cancelled is
-        ''' False.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_25_4_0Completed As fensavo_create_checklist_line_25_4_0CompletedEventHandler
         
         ''' <summary>
         ''' This convenience overload starts the call with no user state. Without a state object the

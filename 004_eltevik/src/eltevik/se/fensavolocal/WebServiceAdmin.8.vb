@@ -8,28 +8,14 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' This is the completion delegate for the event-based 24_4_0 call. It stays Nothing until
-        ''' the first Async call on this instance and is then reused by every later call.
-        ''' </summary>
-        Private fensavo_update_internal_activity_24_4_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This is the completion delegate for the event-based 24_5_0 call. It is built the first
-        ''' time it is needed and kept for the life of the proxy instance.
-        ''' </summary>
-        Private fensavo_update_internal_activity_24_5_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_internal_activity_24_4_0Completed As fensavo_update_internal_activity_24_4_0CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_internal_activity_24_5_0Completed As fensavo_update_internal_activity_24_5_0CompletedEventHandler
         
         '''<remarks/>
         Public Function Beginfensavo_update_internal_activity_24_4_0(ByVal company_id As String, ByVal company_key As String, ByVal record_no As Integer, ByVal machine_id As String, ByVal description As String, ByVal part_no As String, ByVal op_no As String, ByVal duration As Integer, ByVal active As Boolean, ByVal action_type_id As Integer, ByVal schema_id As Integer, ByVal checklist_id As Integer, ByVal rules As String, ByVal pre_create As Integer, ByVal start_manually As Boolean, ByVal department As String, ByVal zone As String, ByVal category As String, ByVal tool_id As String, ByVal authentication_mode As String, ByVal special_function_number As String, ByVal part_type_id As String, ByVal alarm_period As Integer, ByVal duration_type As Integer, ByVal output_on_ok_create_activity As Integer, ByVal output_on_ok_create_after As Double, ByVal output_on_ok_enter_time As Boolean, ByVal output_on_ok_mail_address As String, ByVal output_on_ok_mail_title As String, ByVal output_on_ok_mail_message As String, ByVal output_on_deviation_create_activity As Integer, ByVal output_on_deviation_create_after As Double, ByVal output_on_deviation_enter_time As Boolean, ByVal output_on_deviation_mail_address As String, ByVal output_on_deviation_mail_title As String, ByVal output_on_deviation_mail_message As String, ByVal output_on_cancelled_mail_address As String, ByVal output_on_cancelled_mail_title As String, ByVal output_on_cancelled_mail_message As String, ByVal input_group_record_link As Integer, ByVal extra_info_1_type As Integer, ByVal output_on_ok_action_list As Integer, ByVal output_on_deviation_action_list As Integer, ByVal output_on_cancel_action_list As Integer, ByVal process_values As Integer, ByVal set_if_value_is As String, ByVal set_to_value As String, ByVal delay_after_create As Integer, ByVal block_first_piece As Boolean, ByVal order_bound As Boolean, ByVal create_later As Integer, ByVal condition As Integer, ByVal qty_to_create_ok As Integer, ByVal qty_to_create_de As Integer, ByVal block_pallet_flag As Boolean, ByVal output_on_create_create_activity As Integer, ByVal output_on_create_quantity As Integer, ByVal output_on_create_create_after As Double, ByVal output_on_create_enter_time As Boolean, ByVal output_on_create_mail_address As String, ByVal output_on_create_mail_title As String, ByVal output_on_create_mail_message As String, ByVal output_on_create_action_list As Integer, ByVal output_on_ok_message_group As String, ByVal output_on_deviation_message_group As String, ByVal output_on_cancel_message_group As String, ByVal output_on_create_message_group As String, ByVal multiple_order_settings As Integer, ByVal suppress_warning_inactive_tool As Boolean, ByVal suppress_warning_inactive_part As Boolean, ByVal unique As Boolean, ByVal maintenanceID As Integer, ByVal showExtraDescriptionInsteadOfPDF As Boolean, ByVal bolIncludeQuestionsWithDeviations As Boolean, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult

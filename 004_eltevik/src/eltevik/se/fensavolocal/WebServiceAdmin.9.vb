@@ -7,30 +7,13 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.se.fensavolocal
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Delegate handed to InvokeAsync for every 21_9_0 asynchronous call. It starts as Nothing,
-        ''' is created on the first asynchronous call and is reused after that, so all calls share
-        ''' one completion path.
-        ''' </summary>
-        Private fensavo_create_checklist_line_21_9_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' Raised when a 20_0_14 asynchronous call finishes. A failure arrives here through the
-        ''' event arguments instead of being thrown to the caller, so handlers must check the error
-        ''' before they read the result.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_20_0_14Completed As fensavo_create_checklist_line_20_0_14CompletedEventHandler
         
-        ''' <summary>
-        ''' Raised when a 21_9_0 call started through an Async overload finishes. Begin/End calls
-        ''' never raise it; they report only through their callback and End method.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_21_9_0Completed As fensavo_create_checklist_line_21_9_0CompletedEventHandler
         
         ''' <summary>
         ''' Completion bridge for 20_0_14. It receives the untyped state from the SOAP client base

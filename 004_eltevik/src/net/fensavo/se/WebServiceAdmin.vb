@@ -8,19 +8,12 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace net.fensavo.se
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' This holds the completion callback shared by all event-based 24_6_0 calls. It stays
-        ''' Nothing until the first such call assigns it.
-        ''' </summary>
-        Private fensavo_update_internal_activity_24_6_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_update_internal_activity_24_6_0Completed As fensavo_update_internal_activity_24_6_0CompletedEventHandler
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://fensavolocal.se/adminws/fensavo_update_internal_activity_24_6_0", RequestNamespace:="http://fensavolocal.se/adminws/", ResponseNamespace:="http://fensavolocal.se/adminws/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _

@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace blfwebservice.se.fensavo.www
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol

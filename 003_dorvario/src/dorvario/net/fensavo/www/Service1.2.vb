@@ -6,7 +6,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace dorvario.net.fensavo.www
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -27,25 +27,13 @@ Namespace dorvario.net.fensavo.www
         
         Public Event fensavo_get_efficiency_production_report_machine_15_2_126Completed As fensavo_get_efficiency_production_report_machine_15_2_126CompletedEventHandler
         
-        Public Event fensavo_get_mtbf_production_report_machine_15_2_126Completed As fensavo_get_mtbf_production_report_machine_15_2_126CompletedEventHandler
         
-        Public Event fensavo_get_parent_machinesCompleted As fensavo_get_parent_machinesCompletedEventHandler
         
-        Public Event fensavo_get_SF129_textsCompleted As fensavo_get_SF129_textsCompletedEventHandler
         
-        Public Event fensavo_get_efficiency_sum_production_report_machine_15_2_126Completed As fensavo_get_efficiency_sum_production_report_machine_15_2_126CompletedEventHandler
         
-        ''' <summary>
-        ''' Create and update of larm codes complete through separate events, so a handler on one
-        ''' never hears the other.
-        ''' </summary>
-        Public Event fensavo_create_larm_codeCompleted As fensavo_create_larm_codeCompletedEventHandler
         
-        Public Event fensavo_update_larm_codeCompleted As fensavo_update_larm_codeCompletedEventHandler
         
-        Public Event fensavo_get_part_typesCompleted As fensavo_get_part_typesCompletedEventHandler
         
-        Public Event fensavo_get_process_value_limitsCompleted As fensavo_get_process_value_limitsCompletedEventHandler
         
         Public Event fensavo_create_process_value_limitsCompleted As fensavo_create_process_value_limitsCompletedEventHandler
         

@@ -7,7 +7,7 @@ Imports System.Web.Services.Protocols
 Imports System.ComponentModel
 Imports System.Xml.Serialization
 
-Namespace dorvario.net.sylabexsystems.www
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol

@@ -9,7 +9,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace dorvario.net.webservicex.www
+Namespace Global
     
     ''' <summary>
     ''' Carries the outcome of one asynchronous service call to its completion handler. Result is

@@ -6,7 +6,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace dorvario.se.fensavo.pyramid
+Namespace Global
     
     ''' <summary>
     ''' Carries the outcome of one asynchronous call whose reply is a DataSet. Every class in this

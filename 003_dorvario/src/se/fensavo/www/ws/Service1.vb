@@ -5,7 +5,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace se.fensavo.www.ws
+Namespace Global
     
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
@@ -16,20 +16,10 @@ Namespace se.fensavo.www.ws
         '''<remarks/>
         Public Event fensavo_save_internal_activity_16_1_110Completed As fensavo_save_internal_activity_16_1_110CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_start_internal_activity_16_1_101Completed As fensavo_start_internal_activity_16_1_101CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_start_internal_activity_16_1_113Completed As fensavo_start_internal_activity_16_1_113CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_start_internal_activity_20_0_10Completed As fensavo_start_internal_activity_20_0_10CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_start_internal_activity_21_0_7Completed As fensavo_start_internal_activity_21_0_7CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_start_internal_activity_21_12_0Completed As fensavo_start_internal_activity_21_12_0CompletedEventHandler
         
         '''<remarks/>
         Public Event fensavo_start_internal_activity_21_12_1Completed As fensavo_start_internal_activity_21_12_1CompletedEventHandler

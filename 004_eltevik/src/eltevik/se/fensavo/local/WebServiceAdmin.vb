@@ -8,74 +8,32 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.se.fensavo.local
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' Each operation below has three entry points: a blocking call, a Begin/End pair and an
-        ''' Async overload pair that raises a Completed event. These fields hold one completion
-        ''' delegate per operation, created the first time its Async overload runs.
-        ''' </summary>
-        Private fensavo_delete_part_setting_part_propertyOperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' The suffix in this field name is part of the operation name and must stay identical to
-        ''' it in the Async overload and completion method.
-        ''' </summary>
-        Private fensavo_update_part_setting_part_property_16_1_121OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_delete_part_propertyOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_part_property_unitsOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_available_property_partsOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_selected_property_partsOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_part_propertiesOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_update_property_16_1_64OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_propertiesOperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_create_property_16_1_64OperationCompleted As System.Threading.SendOrPostCallback
         
-        Private fensavo_get_property_groupOperationCompleted As System.Threading.SendOrPostCallback
         
-        '''<remarks/>
-        Public Event fensavo_delete_part_setting_part_propertyCompleted As fensavo_delete_part_setting_part_propertyCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_part_setting_part_property_16_1_121Completed As fensavo_update_part_setting_part_property_16_1_121CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_delete_part_propertyCompleted As fensavo_delete_part_propertyCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_part_property_unitsCompleted As fensavo_get_part_property_unitsCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_available_property_partsCompleted As fensavo_get_available_property_partsCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_selected_property_partsCompleted As fensavo_get_selected_property_partsCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_part_propertiesCompleted As fensavo_get_part_propertiesCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_update_property_16_1_64Completed As fensavo_update_property_16_1_64CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_propertiesCompleted As fensavo_get_propertiesCompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_create_property_16_1_64Completed As fensavo_create_property_16_1_64CompletedEventHandler
         
-        '''<remarks/>
-        Public Event fensavo_get_property_groupCompleted As fensavo_get_property_groupCompletedEventHandler
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://webservice.example/adminws/fensavo_delete_part_setting_part_property", RequestNamespace:="http://webservice.example/adminws/", ResponseNamespace:="http://webservice.example/adminws/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _

@@ -7,34 +7,14 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace eltevik.se.fensavolocal.lh01
+Namespace Global
     
     Partial Public Class WebServiceAdmin
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        ''' <summary>
-        ''' This field holds the cached completion delegate for the 21_12_0 operation. It stays
-        ''' Nothing until the first asynchronous call.
-        ''' </summary>
-        Private fensavo_create_checklist_line_21_12_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This field holds the cached completion delegate for the 23_4_0 operation. It is kept
-        ''' apart from the 21_12_0 delegate so each completion reaches its own event.
-        ''' </summary>
-        Private fensavo_create_checklist_line_23_4_0OperationCompleted As System.Threading.SendOrPostCallback
         
-        ''' <summary>
-        ''' This event is raised once per finished 21_12_0 asynchronous call, but only while a
-        ''' handler is attached.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_21_12_0Completed As fensavo_create_checklist_line_21_12_0CompletedEventHandler
         
-        ''' <summary>
-        ''' This event is raised once per finished 23_4_0 asynchronous call. Calls to the 21_12_0
-        ''' operation never raise it.
-        ''' </summary>
-        Public Event fensavo_create_checklist_line_23_4_0Completed As fensavo_create_checklist_line_23_4_0CompletedEventHandler
         
         ''' <summary>
         ''' This sub takes 78 parameters plus userState. The completion is reported only through the
