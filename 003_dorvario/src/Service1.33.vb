@@ -5,7 +5,7 @@ Partial Public Class Service1
     ''' Event-based form; the result arrives through the matching Completed event, never as a return
     ''' value.
     ''' </summary>
-    Public Sub fensavo_report_TAK_data_16_1_124Async(company_id As String, company_key As String, username As String, strFom_shift As String, strTom_shift As String, strOrder_by_criteria As String, group_by As Integer, machine_filter As String, min_order_time As Double, userState As Object)
+    Public Overloads Sub fensavo_report_TAK_data_16_1_124Async(company_id As String, company_key As String, username As String, strFom_shift As String, strTom_shift As String, strOrder_by_criteria As String, group_by As Integer, machine_filter As String, min_order_time As Double, userState As Object)
         ' The delegate is built once and then reused for every later call of this operation.
         If (Me.fensavo_report_TAK_data_16_1_124OperationCompleted Is Nothing) Then
             Me.fensavo_report_TAK_data_16_1_124OperationCompleted = AddressOf Me.Onfensavo_report_TAK_data_16_1_124OperationCompleted
