@@ -1,0 +1,1415 @@
+' Stand-in for DevExpress DevExpress.XtraEditors.Repository (not served by any registry):
+' the RepositoryItem* classes hold an editor's settings (the editor's Properties, or a grid column's editor).
+' Settings that change what an editor does (read-only, max length, items, caption, ranges, data source) are
+' handed to the editor that owns the item; appearance settings are kept and do nothing.
+Imports System.Drawing
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+
+Namespace DevExpress.XtraEditors.Mask
+
+    Public Enum MaskType
+        None = 0
+        DateTime = 1
+        DateTimeAdvancingCaret = 2
+        Numeric = 3
+        RegEx = 4
+        Regular = 5
+        Simple = 6
+        Custom = 7
+        DateTimeOffset = 8
+        TimeSpan = 9
+    End Enum
+
+    Public Enum AutoCompleteType
+        [Default] = 0
+        None = 1
+        Strong = 2
+        Optimistic = 3
+    End Enum
+
+    Public Class MaskProperties
+        Public Property EditMask As String = ""
+        Public Property MaskType As MaskType = MaskType.None
+        Public Property UseMaskAsDisplayFormat As Boolean
+        Public Property BeepOnError As Boolean
+        Public Property IgnoreMaskBlank As Boolean = True
+        Public Property SaveLiteral As Boolean = True
+        Public Property ShowPlaceHolders As Boolean = True
+        Public Property PlaceHolder As Char = "_"c
+        Public Property AutoComplete As AutoCompleteType
+        Public Property Culture As Globalization.CultureInfo
+    End Class
+
+    ' Mask settings set by name; kept in a dictionary.
+    Public Class MaskSettings
+        Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Public Property MaskManagerType As Type
+        Public Sub [Set](name As String, value As Object)
+            _values(name) = value
+        End Sub
+        Public Function [Get](name As String) As Object
+            Dim v As Object = Nothing
+            _values.TryGetValue(name, v)
+            Return v
+        End Function
+        Public Sub Configure(Of T)(Optional settings As Action(Of T) = Nothing)
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    Public Class RepositoryItem
+        Inherits Component
+        Implements ISupportInitialize
+
+        Private _readOnly As Boolean
+        Private _owner As BaseEdit
+
+        Public Sub New()
+        End Sub
+
+        ' The editor whose Properties this item is (Nothing for a grid's repository item).
+        Public ReadOnly Property OwnerEdit As BaseEdit
+            Get
+                Return _owner
+            End Get
+        End Property
+
+        Public Sub SetOwnerEdit(edit As BaseEdit)
+            _owner = edit
+        End Sub
+
+        Public Property Name As String = ""
+        Public Property Tag As Object
+        Public Property AutoHeight As Boolean = True
+        Public Property AllowFocused As Boolean = True
+        Public Property Enabled As Boolean = True
+        Public Property UseParentBackground As Boolean
+        Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
+        Public Property AccessibleName As String
+        Public Property NullText As String = ""
+        Public Property EditValueChangedFiringMode As EditValueChangedFiringMode = EditValueChangedFiringMode.Default
+        Public Property EditValueChangedDelay As Integer
+        Public Property BorderStyle As BorderStyles = BorderStyles.Default
+        Public Property UseReadOnlyAppearance As Boolean = True
+        Public Property ExportMode As Integer
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
+        Public ReadOnly Property AppearanceFocused As New AppearanceObject()
+        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject()
+        Public ReadOnly Property DisplayFormat As New FormatInfo()
+        Public ReadOnly Property EditFormat As New FormatInfo()
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel(Me)
+
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return _readOnly
+            End Get
+            Set(value As Boolean)
+                _readOnly = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Overridable ReadOnly Property EditorTypeName As String
+            Get
+                Return "BaseEdit"
+            End Get
+        End Property
+
+        Public Event EditValueChanged As EventHandler
+        Public Event EditValueChanging As ChangingEventHandler
+        Public Event CustomDisplayText As CustomDisplayTextEventHandler
+        Public Event ParseEditValue As ConvertEditValueEventHandler
+        Public Event FormatEditValue As ConvertEditValueEventHandler
+        Public Event Click As EventHandler
+        Public Event DoubleClick As EventHandler
+        Public Event KeyDown As KeyEventHandler
+        Public Event KeyUp As KeyEventHandler
+        Public Event KeyPress As KeyPressEventHandler
+        Public Event Enter As EventHandler
+        Public Event Leave As EventHandler
+        Public Event Validating As CancelEventHandler
+        Public Event MouseDown As MouseEventHandler
+        Public Event MouseUp As MouseEventHandler
+
+        ' Raisers: called by the editor that owns the item (or a grid's in-place editor).
+        Public Sub RaiseEditValueChanged(sender As Object, e As EventArgs)
+            RaiseEvent EditValueChanged(sender, e)
+        End Sub
+        Public Sub RaiseEditValueChanging(sender As Object, e As ChangingEventArgs)
+            RaiseEvent EditValueChanging(sender, e)
+        End Sub
+        Public Sub RaiseCustomDisplayText(sender As Object, e As CustomDisplayTextEventArgs)
+            RaiseEvent CustomDisplayText(sender, e)
+        End Sub
+        Public Sub RaiseParseEditValue(sender As Object, e As ConvertEditValueEventArgs)
+            RaiseEvent ParseEditValue(sender, e)
+        End Sub
+        Public Sub RaiseFormatEditValue(sender As Object, e As ConvertEditValueEventArgs)
+            RaiseEvent FormatEditValue(sender, e)
+        End Sub
+        Public Sub RaiseClick(sender As Object, e As EventArgs)
+            RaiseEvent Click(sender, e)
+        End Sub
+        Public Sub RaiseDoubleClick(sender As Object, e As EventArgs)
+            RaiseEvent DoubleClick(sender, e)
+        End Sub
+        Public Sub RaiseKeyDown(sender As Object, e As KeyEventArgs)
+            RaiseEvent KeyDown(sender, e)
+        End Sub
+        Public Sub RaiseKeyUp(sender As Object, e As KeyEventArgs)
+            RaiseEvent KeyUp(sender, e)
+        End Sub
+        Public Sub RaiseKeyPress(sender As Object, e As KeyPressEventArgs)
+            RaiseEvent KeyPress(sender, e)
+        End Sub
+        Public Sub RaiseEnter(sender As Object, e As EventArgs)
+            RaiseEvent Enter(sender, e)
+        End Sub
+        Public Sub RaiseLeave(sender As Object, e As EventArgs)
+            RaiseEvent Leave(sender, e)
+        End Sub
+        Public Sub RaiseValidating(sender As Object, e As CancelEventArgs)
+            RaiseEvent Validating(sender, e)
+        End Sub
+        Public Sub RaiseMouseDown(sender As Object, e As MouseEventArgs)
+            RaiseEvent MouseDown(sender, e)
+        End Sub
+        Public Sub RaiseMouseUp(sender As Object, e As MouseEventArgs)
+            RaiseEvent MouseUp(sender, e)
+        End Sub
+
+        ' The text shown for a value: the display format, then CustomDisplayText handlers.
+        Public Overridable Function GetDisplayText(editValue As Object) As String
+            Return GetDisplayText(DisplayFormat, editValue)
+        End Function
+
+        Public Overridable Function GetDisplayText(format As FormatInfo, editValue As Object) As String
+            Dim text As String = If(format, DisplayFormat).GetDisplayText(editValue)
+            If (editValue Is Nothing OrElse editValue Is DBNull.Value) AndAlso NullText <> "" Then text = NullText
+            Dim e As New CustomDisplayTextEventArgs(editValue, text)
+            RaiseEvent CustomDisplayText(Me, e)
+            Return e.DisplayText
+        End Function
+
+        ' Tells the owning editor to show changed settings.
+        Protected Sub OnPropertiesChanged()
+            If _owner IsNot Nothing Then _owner.ApplyProperties()
+        End Sub
+
+        Public Overridable Sub Assign(item As RepositoryItem)
+            If item Is Nothing Then Return
+            Name = item.Name : Tag = item.Tag : AutoHeight = item.AutoHeight : _readOnly = item.ReadOnly : NullText = item.NullText
+            Appearance.Assign(item.Appearance) : AppearanceReadOnly.Assign(item.AppearanceReadOnly)
+            DisplayFormat.FormatType = item.DisplayFormat.FormatType : DisplayFormat.FormatString = item.DisplayFormat.FormatString
+            EditFormat.FormatType = item.EditFormat.FormatType : EditFormat.FormatString = item.EditFormat.FormatString
+        End Sub
+
+        Public Overridable Function Clone() As Object
+            Dim c = DirectCast(Activator.CreateInstance(Me.GetType()), RepositoryItem)
+            c.Assign(Me)
+            Return c
+        End Function
+
+        ' Makes an editor of this item's kind with a copy of its settings.
+        Public Overridable Function CreateEditor() As BaseEdit
+            Dim e As New TextEdit()
+            Return e
+        End Function
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            OnPropertiesChanged()
+        End Sub
+
+        Public Sub BeginUpdate()
+        End Sub
+
+        Public Sub EndUpdate()
+            OnPropertiesChanged()
+        End Sub
+
+        Public Sub CancelUpdate()
+        End Sub
+    End Class
+
+    Public Class RepositoryItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
+
+        Public Sub AddRange(items As RepositoryItem())
+            For Each i In items
+                Add(i)
+            Next
+        End Sub
+
+        Default Public Overloads ReadOnly Property Item(name As String) As RepositoryItem
+            Get
+                Return Me.FirstOrDefault(Function(i) i.Name = name)
+            End Get
+        End Property
+    End Class
+
+    ' Holds repository items shared by several controls.
+    Public Class PersistentRepository
+        Inherits Component
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+        Public ReadOnly Property Items As New RepositoryItemCollection()
+    End Class
+
+    Public Class RepositoryItemTextEdit
+        Inherits RepositoryItem
+
+        Private _maxLength As Integer
+        Private _passwordChar As Char = ChrW(0)
+        Private _useSystemPasswordChar As Boolean
+        Private _charCasing As CharacterCasing = CharacterCasing.Normal
+
+        Public ReadOnly Property Mask As New DevExpress.XtraEditors.Mask.MaskProperties()
+        Public ReadOnly Property MaskSettings As New DevExpress.XtraEditors.Mask.MaskSettings()
+        Public Property EditMask As String
+            Get
+                Return Mask.EditMask
+            End Get
+            Set(value As String)
+                Mask.EditMask = value
+            End Set
+        End Property
+        Public Property UseMaskAsDisplayFormat As Boolean
+            Get
+                Return Mask.UseMaskAsDisplayFormat
+            End Get
+            Set(value As Boolean)
+                Mask.UseMaskAsDisplayFormat = value
+            End Set
+        End Property
+        Public Property BeepOnError As Boolean
+        Public Property HideSelection As Boolean = True
+        Public Property ValidateOnEnterKey As Boolean
+        Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
+        Public Property NullValuePrompt As String = ""
+        Public Property NullValuePromptShowForEmptyValue As Boolean
+        Public Property ShowNullValuePrompt As Integer
+        Public Property AdvancedModeOptions As New Object()
+        Public Property UseAdvancedMode As DefaultBoolean = DefaultBoolean.Default
+        Public Property ContextImageOptions As New DevExpress.Utils.ImageOptions()
+        Public Property AutoComplete As Boolean = True
+        Public Property XlsxFormatString As String
+
+        Public Property MaxLength As Integer
+            Get
+                Return _maxLength
+            End Get
+            Set(value As Integer)
+                _maxLength = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property PasswordChar As Char
+            Get
+                Return _passwordChar
+            End Get
+            Set(value As Char)
+                _passwordChar = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property UseSystemPasswordChar As Boolean
+            Get
+                Return _useSystemPasswordChar
+            End Get
+            Set(value As Boolean)
+                _useSystemPasswordChar = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property CharacterCasing As CharacterCasing
+            Get
+                Return _charCasing
+            End Get
+            Set(value As CharacterCasing)
+                _charCasing = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Event Spin As SpinEventHandler
+
+        Public Sub RaiseSpin(sender As Object, e As SpinEventArgs)
+            RaiseEvent Spin(sender, e)
+        End Sub
+
+        Public Overrides ReadOnly Property EditorTypeName As String
+            Get
+                Return "TextEdit"
+            End Get
+        End Property
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim t = TryCast(item, RepositoryItemTextEdit)
+            If t Is Nothing Then Return
+            _maxLength = t.MaxLength : _passwordChar = t.PasswordChar : _useSystemPasswordChar = t.UseSystemPasswordChar
+            _charCasing = t.CharacterCasing
+            Mask.EditMask = t.Mask.EditMask : Mask.MaskType = t.Mask.MaskType : Mask.UseMaskAsDisplayFormat = t.Mask.UseMaskAsDisplayFormat
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New TextEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemButtonEdit
+        Inherits RepositoryItemTextEdit
+
+        Private _textEditStyle As TextEditStyles = TextEditStyles.Standard
+
+        Public Sub New()
+            AddHandler Buttons.Changed, Sub(s, e) OnPropertiesChanged()
+        End Sub
+
+        Public ReadOnly Property Buttons As New EditorButtonCollection()
+        Public Property ButtonsStyle As BorderStyles = BorderStyles.Default
+        Public Property ButtonsBorderStyle As BorderStyles = BorderStyles.Default
+
+        Public Property TextEditStyle As TextEditStyles
+            Get
+                Return _textEditStyle
+            End Get
+            Set(value As TextEditStyles)
+                _textEditStyle = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Event ButtonClick As ButtonPressedEventHandler
+        Public Event ButtonPressed As ButtonPressedEventHandler
+
+        Public Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
+            RaiseEvent ButtonClick(sender, e)
+        End Sub
+        Public Sub RaiseButtonPressed(sender As Object, e As ButtonPressedEventArgs)
+            RaiseEvent ButtonPressed(sender, e)
+        End Sub
+
+        Public Overrides ReadOnly Property EditorTypeName As String
+            Get
+                Return "ButtonEdit"
+            End Get
+        End Property
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim b = TryCast(item, RepositoryItemButtonEdit)
+            If b Is Nothing Then Return
+            _textEditStyle = b.TextEditStyle
+            If Not Object.ReferenceEquals(b.Buttons, Buttons) Then
+                Buttons.Clear()
+                For Each x In b.Buttons
+                    Buttons.Add(x)
+                Next
+            End If
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ButtonEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemPopupBase
+        Inherits RepositoryItemButtonEdit
+        Public Property PopupSizeable As Boolean = True
+        Public Property PopupFormSize As Size
+        Public Property PopupFormMinSize As Size
+        Public Property PopupFormWidth As Integer
+        Public Property PopupResizeMode As ResizeMode
+        Public Property ShowPopupShadow As Boolean = True
+        Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
+        Public Property CloseOnOuterMouseClick As Boolean = True
+        Public Property ImmediatePopup As Boolean
+        Public Property ActionButtonIndex As Integer
+        Public Property PopupBorderStyle As Integer
+        Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
+
+        Public Event Popup As EventHandler
+        Public Event QueryPopUp As CancelEventHandler
+        Public Event QueryCloseUp As CancelEventHandler
+        Public Event CloseUp As CloseUpEventHandler
+        Public Event Closed As ClosedEventHandler
+
+        Public Sub RaisePopup(sender As Object, e As EventArgs)
+            RaiseEvent Popup(sender, e)
+        End Sub
+        Public Sub RaiseQueryPopUp(sender As Object, e As CancelEventArgs)
+            RaiseEvent QueryPopUp(sender, e)
+        End Sub
+        Public Sub RaiseQueryCloseUp(sender As Object, e As CancelEventArgs)
+            RaiseEvent QueryCloseUp(sender, e)
+        End Sub
+        Public Sub RaiseCloseUp(sender As Object, e As CloseUpEventArgs)
+            RaiseEvent CloseUp(sender, e)
+        End Sub
+        Public Sub RaiseClosed(sender As Object, e As ClosedEventArgs)
+            RaiseEvent Closed(sender, e)
+        End Sub
+    End Class
+
+    Public Class RepositoryItemPopupBaseAutoSearchEdit
+        Inherits RepositoryItemPopupBase
+        Public Property PopupFilterMode As PopupFilterMode
+    End Class
+
+    Public Class RepositoryItemComboBox
+        Inherits RepositoryItemPopupBaseAutoSearchEdit
+
+        Public Sub New()
+            AddHandler _items.Changed, Sub(s, e) OnPropertiesChanged()
+        End Sub
+
+        Protected _items As ComboBoxItemCollection = CreateItemCollection()
+
+        Protected Overridable Function CreateItemCollection() As ComboBoxItemCollection
+            Return New ComboBoxItemCollection()
+        End Function
+
+        Public ReadOnly Property Items As ComboBoxItemCollection
+            Get
+                Return _items
+            End Get
+        End Property
+
+        Public Property DropDownRows As Integer = 7
+        Public Property DropDownItemHeight As Integer
+        Public Property Sorted As Boolean
+        Public Property CycleOnDblClick As Boolean = True
+        Public Property UseCtrlScroll As Boolean
+        Public Property HighlightedItemStyle As Integer
+        Public Property HotTrackItems As Boolean = True
+        Public Property ShowToolTipForTrimmedText As DefaultBoolean
+        Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
+
+        Public Event DrawItem As ListBoxDrawItemEventHandler
+        Public Event SelectedIndexChanged As EventHandler
+        Public Event SelectedValueChanged As EventHandler
+
+        Public Sub RaiseDrawItem(sender As Object, e As ListBoxDrawItemEventArgs)
+            RaiseEvent DrawItem(sender, e)
+        End Sub
+        Public Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
+            RaiseEvent SelectedIndexChanged(sender, e)
+        End Sub
+        Public Sub RaiseSelectedValueChanged(sender As Object, e As EventArgs)
+            RaiseEvent SelectedValueChanged(sender, e)
+        End Sub
+
+        Public Overrides ReadOnly Property EditorTypeName As String
+            Get
+                Return "ComboBoxEdit"
+            End Get
+        End Property
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim c = TryCast(item, RepositoryItemComboBox)
+            If c Is Nothing OrElse Object.ReferenceEquals(c.Items, Items) Then Return
+            Items.BeginUpdate()
+            Items.Clear()
+            For Each x In c.Items
+                Items.Add(x)
+            Next
+            Items.EndUpdate()
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ComboBoxEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemMRUEdit
+        Inherits RepositoryItemComboBox
+        Public Property MaxItemCount As Integer = 10
+    End Class
+
+    Public Class RepositoryItemFontEdit
+        Inherits RepositoryItemComboBox
+        Public Property ShowOnlyRegularFonts As Boolean
+    End Class
+
+    Public Class RepositoryItemImageComboBox
+        Inherits RepositoryItemComboBox
+
+        Protected Overrides Function CreateItemCollection() As ComboBoxItemCollection
+            Return New ImageComboBoxItemCollection()
+        End Function
+
+        Public Shadows ReadOnly Property Items As ImageComboBoxItemCollection
+            Get
+                Return DirectCast(_items, ImageComboBoxItemCollection)
+            End Get
+        End Property
+
+        Public Property SmallImages As Object
+        Public Property LargeImages As Object
+        Public Property GlyphAlignment As HorzAlignment
+
+        Public Overrides Function GetDisplayText(format As FormatInfo, editValue As Object) As String
+            Dim it = Items.GetItem(editValue)
+            If it IsNot Nothing Then Return it.Description
+            Return MyBase.GetDisplayText(format, editValue)
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ImageComboBoxEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemCheckedComboBoxEdit
+        Inherits RepositoryItemPopupBase
+
+        Public Sub New()
+            AddHandler Items.Changed, Sub(s, e) OnPropertiesChanged()
+        End Sub
+
+        Public ReadOnly Property Items As New CheckedListBoxItemCollection()
+        Public Property SeparatorChar As Char = ","c
+        Public Property IncrementalSearch As Boolean
+        Public Property SelectAllItemVisible As Boolean = True
+        Public Property SelectAllItemCaption As String = "(Select All)"
+        Public Property ShowButtons As Boolean = True
+        Public Property DropDownRows As Integer = 7
+        Public Property DataSource As Object
+        Public Property DisplayMember As String = ""
+        Public Property ValueMember As String = ""
+        Public Property EditValueType As Integer
+        Public Property AllowMultiSelect As Boolean = True
+
+        Public Event ItemCheck As ItemCheckEventHandler
+        Public Event DrawItem As ListBoxDrawItemEventHandler
+
+        Public Sub RaiseItemCheck(sender As Object, e As ItemCheckEventArgs)
+            RaiseEvent ItemCheck(sender, e)
+        End Sub
+
+        Public Sub SetFlags(enumType As Type)
+            Items.BeginUpdate()
+            Items.Clear()
+            For Each v In [Enum].GetValues(enumType)
+                Items.Add(v)
+            Next
+            Items.EndUpdate()
+        End Sub
+
+        ' The text of the checked items, joined by the separator.
+        Public Function GetCheckedItems() As Object
+            Return String.Join(SeparatorChar & " ", Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New CheckedComboBoxEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim c = TryCast(item, RepositoryItemCheckedComboBoxEdit)
+            If c Is Nothing OrElse Object.ReferenceEquals(c.Items, Items) Then Return
+            SeparatorChar = c.SeparatorChar
+            Items.BeginUpdate()
+            Items.Clear()
+            For Each x In c.Items
+                Items.Add(New CheckedListBoxItem(x.Value, x.Description, x.CheckState))
+            Next
+            Items.EndUpdate()
+        End Sub
+    End Class
+
+    Public Class RepositoryItemLookUpEditBase
+        Inherits RepositoryItemPopupBase
+
+        Private _dataSource As Object
+        Private _displayMember As String = ""
+        Private _valueMember As String = ""
+
+        Public Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                _dataSource = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property DisplayMember As String
+            Get
+                Return _displayMember
+            End Get
+            Set(value As String)
+                _displayMember = If(value, "")
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property ValueMember As String
+            Get
+                Return _valueMember
+            End Get
+            Set(value As String)
+                _valueMember = If(value, "")
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property ShowFooter As Boolean
+        Public Property ShowHeader As Boolean = True
+        Public Property ImmediatePopup As Boolean
+        Public Property BestFitMode As BestFitMode
+        Public Property SearchMode As SearchMode
+        Public Property AutoSearchColumnIndex As Integer
+        Public Property CaseSensitiveSearch As Boolean
+        Public Property PopupWidth As Integer
+        Public Property ThrowExceptionOnInvalidLookUpEditValueType As Boolean
+
+        Public Event ProcessNewValue As ProcessNewValueEventHandler
+
+        Public Sub RaiseProcessNewValue(sender As Object, e As ProcessNewValueEventArgs)
+            RaiseEvent ProcessNewValue(sender, e)
+        End Sub
+
+        ' The rows of the data source (DataRowView for a DataTable or DataView, else the list's items).
+        Public Function GetRows() As IList
+            Dim ds = _dataSource
+            If TypeOf ds Is DataSet Then
+                Dim dset = DirectCast(ds, DataSet)
+                If dset.Tables.Count = 0 Then Return New List(Of Object)()
+                ds = dset.Tables(0)
+            End If
+            If TypeOf ds Is DataTable Then Return DirectCast(ds, DataTable).DefaultView
+            If TypeOf ds Is IListSource Then Return DirectCast(ds, IListSource).GetList()
+            If TypeOf ds Is IList Then Return DirectCast(ds, IList)
+            If TypeOf ds Is IEnumerable Then Return DirectCast(ds, IEnumerable).Cast(Of Object)().ToList()
+            Return New List(Of Object)()
+        End Function
+
+        ' The value of a field (column or property) of a row.
+        Public Shared Function GetFieldValue(row As Object, field As String) As Object
+            If row Is Nothing Then Return Nothing
+            If String.IsNullOrEmpty(field) Then Return row
+            If TypeOf row Is DataRowView Then
+                Dim drv = DirectCast(row, DataRowView)
+                If drv.Row.Table.Columns.Contains(field) Then Return drv(field)
+                Return Nothing
+            End If
+            If TypeOf row Is DataRow Then
+                Dim dr = DirectCast(row, DataRow)
+                If dr.Table.Columns.Contains(field) Then Return dr(field)
+                Return Nothing
+            End If
+            Dim p = TypeDescriptor.GetProperties(row).Find(field, True)
+            If p Is Nothing Then Return Nothing
+            Return p.GetValue(row)
+        End Function
+
+        Private Shared Function SameValue(a As Object, b As Object) As Boolean
+            If a Is Nothing OrElse a Is DBNull.Value Then Return b Is Nothing OrElse b Is DBNull.Value
+            If b Is Nothing OrElse b Is DBNull.Value Then Return False
+            If a.Equals(b) Then Return True
+            Return String.Equals(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Convert.ToString(b, Globalization.CultureInfo.InvariantCulture))
+        End Function
+
+        Public Function GetIndexByKeyValue(keyValue As Object) As Integer
+            Dim rows = GetRows()
+            For i = 0 To rows.Count - 1
+                If SameValue(GetFieldValue(rows(i), ValueMember), keyValue) Then Return i
+            Next
+            Return -1
+        End Function
+
+        Public Function GetDataSourceRowByKeyValue(keyValue As Object) As Object
+            Dim i = GetIndexByKeyValue(keyValue)
+            If i < 0 Then Return Nothing
+            Return GetRows()(i)
+        End Function
+
+        Public Function GetDataSourceRowByDisplayValue(displayValue As Object) As Object
+            For Each r In GetRows()
+                If SameValue(GetFieldValue(r, DisplayMember), displayValue) Then Return r
+            Next
+            Return Nothing
+        End Function
+
+        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
+            Dim rows = GetRows()
+            If rowIndex < 0 OrElse rowIndex >= rows.Count Then Return Nothing
+            Return GetFieldValue(rows(rowIndex), fieldName)
+        End Function
+
+        Public Function GetDisplayValueByKeyValue(keyValue As Object) As Object
+            Dim r = GetDataSourceRowByKeyValue(keyValue)
+            If r Is Nothing Then Return Nothing
+            Return GetFieldValue(r, DisplayMember)
+        End Function
+
+        Public Function GetKeyValueByDisplayValue(displayValue As Object) As Object
+            Dim r = GetDataSourceRowByDisplayValue(displayValue)
+            If r Is Nothing Then Return Nothing
+            Return GetFieldValue(r, ValueMember)
+        End Function
+
+        Public Function GetKeyValueByDisplayText(displayText As String) As Object
+            Return GetKeyValueByDisplayValue(displayText)
+        End Function
+
+        Public Overrides Function GetDisplayText(format As FormatInfo, editValue As Object) As String
+            If _dataSource IsNot Nothing AndAlso editValue IsNot Nothing AndAlso editValue IsNot DBNull.Value Then
+                Dim d = GetDisplayValueByKeyValue(editValue)
+                If d IsNot Nothing Then Return MyBase.GetDisplayText(format, d)
+            End If
+            Return MyBase.GetDisplayText(format, editValue)
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim l = TryCast(item, RepositoryItemLookUpEditBase)
+            If l Is Nothing Then Return
+            _dataSource = l.DataSource : _displayMember = l.DisplayMember : _valueMember = l.ValueMember
+        End Sub
+    End Class
+
+    Public Class RepositoryItemLookUpEdit
+        Inherits RepositoryItemLookUpEditBase
+        Public ReadOnly Property Columns As New LookUpColumnInfoCollection()
+        Public Property DropDownRows As Integer = 7
+        Public Property SortColumnIndex As Integer
+        Public Property ShowLines As Boolean = True
+        Public Property HeaderClickMode As Integer
+        Public Property KeyMember As String = ""
+        Public Property AllowDropDownWhenReadOnly As DefaultBoolean
+        Public Property PopupFilterMode As PopupFilterMode
+        Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
+
+        Public Sub PopulateColumns()
+            Columns.Clear()
+            Dim rows = GetRows()
+            If TypeOf rows Is DataView Then
+                For Each c As DataColumn In DirectCast(rows, DataView).Table.Columns
+                    Columns.Add(New LookUpColumnInfo(c.ColumnName))
+                Next
+            End If
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New LookUpEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    ' The drop-down of these lookups is a grid view; it is kept as given (an XtraGrid view object).
+    Public Class RepositoryItemGridLookUpEditBase
+        Inherits RepositoryItemLookUpEditBase
+        Public Property View As Object
+        Public Property PopupView As Object
+            Get
+                Return View
+            End Get
+            Set(value As Object)
+                View = value
+            End Set
+        End Property
+        Public Property PopupFilterMode As PopupFilterMode
+        Public Property KeyMember As String = ""
+        Public Property AutoComplete As Boolean
+        Public Property ShowAddNewButton As Boolean
+        Public Property ShowClearButton As Boolean = True
+    End Class
+
+    Public Class RepositoryItemGridLookUpEdit
+        Inherits RepositoryItemGridLookUpEditBase
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New GridLookUpEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemSearchLookUpEdit
+        Inherits RepositoryItemGridLookUpEditBase
+        Public Property ShowFindPanel As Boolean = True
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New SearchLookUpEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Enum CalendarView
+        [Default] = 0
+        Classic = 1
+        Vista = 2
+        TouchUI = 3
+        Fluent = 4
+    End Enum
+
+    Public Class RepositoryItemDateEdit
+        Inherits RepositoryItemPopupBase
+
+        Public Sub New()
+            DisplayFormat.FormatType = FormatType.DateTime : DisplayFormat.FormatString = "d"
+            EditFormat.FormatType = FormatType.DateTime : EditFormat.FormatString = "d"
+        End Sub
+
+        Public Property MinValue As Date = Date.MinValue
+        Public Property MaxValue As Date = Date.MaxValue
+        Public Property NullDate As Object
+        Public Property ShowToday As Boolean = True
+        Public Property ShowClear As Boolean = True
+        Public Property ShowWeekNumbers As Boolean
+        Public Property ShowOk As DefaultBoolean
+        Public Property CalendarView As CalendarView
+        Public Property VistaDisplayMode As DefaultBoolean
+        Public Property VistaEditTime As DefaultBoolean
+        Public Property VistaCalendarViewStyle As VistaCalendarViewStyle
+        Public Property VistaCalendarInitialViewStyle As VistaCalendarViewStyle
+        Public Property CalendarTimeEditing As DefaultBoolean
+        Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
+        Public Property WeekNumberRule As Integer
+        Public Property DateTimeChangingMode As Integer
+        Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
+        Public ReadOnly Property AppearanceCalendar As New Object()
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New DateEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemBaseSpinEdit
+        Inherits RepositoryItemButtonEdit
+        Public Property SpinStyle As Integer
+        Public Property AllowMouseWheel As Boolean = True
+    End Class
+
+    Public Enum TimeEditStyle
+        SpinButtons = 0
+        TouchUI = 1
+    End Enum
+
+    Public Class RepositoryItemTimeEdit
+        Inherits RepositoryItemBaseSpinEdit
+
+        Public Sub New()
+            DisplayFormat.FormatType = FormatType.DateTime : DisplayFormat.FormatString = "T"
+            EditFormat.FormatType = FormatType.DateTime : EditFormat.FormatString = "T"
+        End Sub
+
+        Public Property TimeEditStyle As TimeEditStyle
+        Public Property ShowToday As Boolean
+        Public Property TimeFormat As Integer
+        Public Property HourFormat As Integer
+        Public Property NullDate As Object
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New TimeEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemTimeSpanEdit
+        Inherits RepositoryItemTimeEdit
+        Public Property AllowEditDays As Boolean
+        Public Property AllowEditSeconds As Boolean = True
+    End Class
+
+    Public Enum SpinStyles
+        Vertical = 0
+        Horizontal = 1
+    End Enum
+
+    Public Class RepositoryItemSpinEdit
+        Inherits RepositoryItemBaseSpinEdit
+
+        Private _min As Decimal
+        Private _max As Decimal
+
+        Public Property MinValue As Decimal
+            Get
+                Return _min
+            End Get
+            Set(value As Decimal)
+                _min = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property MaxValue As Decimal
+            Get
+                Return _max
+            End Get
+            Set(value As Decimal)
+                _max = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property Increment As Decimal = 1D
+        Public Property IsFloatValue As Boolean = True
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New SpinEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim s = TryCast(item, RepositoryItemSpinEdit)
+            If s Is Nothing Then Return
+            _min = s.MinValue : _max = s.MaxValue : Increment = s.Increment : IsFloatValue = s.IsFloatValue
+        End Sub
+    End Class
+
+    Public Class RepositoryItemCalcEdit
+        Inherits RepositoryItemPopupBase
+        Public Property Precision As Integer = 6
+        Public Property ShowCloseButton As Boolean
+    End Class
+
+    Public Class RepositoryItemMemoEdit
+        Inherits RepositoryItemTextEdit
+        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
+        Public Property WordWrap As Boolean = True
+        Public Property AcceptsReturn As Boolean = True
+        Public Property AcceptsTab As Boolean
+        Public Property LinesCount As Integer
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New MemoEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemMemoExEdit
+        Inherits RepositoryItemPopupBase
+        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
+        Public Property WordWrap As Boolean = True
+        Public Property ShowIcon As Boolean = True
+    End Class
+
+    Public Enum CheckStyles
+        Standard = 0
+        Radio = 1
+        UserDefined = 2
+    End Enum
+
+    Public Class RepositoryItemCheckEdit
+        Inherits RepositoryItem
+
+        Private _caption As String = ""
+
+        Public Property Caption As String
+            Get
+                Return _caption
+            End Get
+            Set(value As String)
+                _caption = If(value, "")
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property ValueChecked As Object = True
+        Public Property ValueUnchecked As Object = False
+        Public Property ValueGrayed As Object
+        Public Property AllowGrayed As Boolean
+        Public Property CheckStyle As CheckStyles = CheckStyles.Standard
+        Public Property CheckBoxOptions As New Object()
+        Public Property GlyphAlignment As HorzAlignment = HorzAlignment.Near
+        Public Property GlyphVAlignment As VertAlignment
+        Public Property ImageOptions As New DevExpress.Utils.ImageOptions()
+        Public Property PictureChecked As Image
+        Public Property PictureUnchecked As Image
+        Public Property RadioGroupIndex As Integer = -1
+        Public Property NullStyle As Integer
+        Public Property FullFocusRect As Boolean
+
+        Public Event CheckedChanged As EventHandler
+        Public Event CheckStateChanged As EventHandler
+        Public Event QueryCheckStateByValue As EventHandler
+        Public Event QueryValueByCheckState As EventHandler
+
+        Public Sub RaiseCheckedChanged(sender As Object, e As EventArgs)
+            RaiseEvent CheckedChanged(sender, e)
+        End Sub
+        Public Sub RaiseCheckStateChanged(sender As Object, e As EventArgs)
+            RaiseEvent CheckStateChanged(sender, e)
+        End Sub
+
+        ' Maps an edit value to a check state.
+        Public Function CheckStateByValue(value As Object) As CheckState
+            If value Is Nothing OrElse value Is DBNull.Value Then Return If(AllowGrayed, CheckState.Indeterminate, CheckState.Unchecked)
+            If Object.Equals(value, ValueChecked) Then Return CheckState.Checked
+            If Object.Equals(value, ValueUnchecked) Then Return CheckState.Unchecked
+            If TypeOf value Is Boolean Then Return If(CBool(value), CheckState.Checked, CheckState.Unchecked)
+            Dim s = value.ToString()
+            If s = "1" OrElse String.Equals(s, "true", StringComparison.OrdinalIgnoreCase) Then Return CheckState.Checked
+            If AllowGrayed AndAlso Object.Equals(value, ValueGrayed) Then Return CheckState.Indeterminate
+            Return CheckState.Unchecked
+        End Function
+
+        Public Function ValueByCheckState(state As CheckState) As Object
+            Select Case state
+                Case CheckState.Checked : Return ValueChecked
+                Case CheckState.Indeterminate : Return ValueGrayed
+                Case Else : Return ValueUnchecked
+            End Select
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New CheckEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim c = TryCast(item, RepositoryItemCheckEdit)
+            If c Is Nothing Then Return
+            _caption = c.Caption : ValueChecked = c.ValueChecked : ValueUnchecked = c.ValueUnchecked : AllowGrayed = c.AllowGrayed
+        End Sub
+    End Class
+
+    Public Class RepositoryItemToggleSwitch
+        Inherits RepositoryItemCheckEdit
+        Public Property OnText As String = "On"
+        Public Property OffText As String = "Off"
+        Public Property ShowText As Boolean = True
+
+        Public Event Toggled As EventHandler
+        Public Sub RaiseToggled(sender As Object, e As EventArgs)
+            RaiseEvent Toggled(sender, e)
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ToggleSwitch()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemRadioGroup
+        Inherits RepositoryItem
+
+        Public Sub New()
+            AddHandler Items.Changed, Sub(s, e) OnPropertiesChanged()
+        End Sub
+
+        Public ReadOnly Property Items As New RadioGroupItemCollection()
+        Public Property Columns As Integer
+        Public Property ItemsLayout As Integer
+        Public Property GlyphAlignment As HorzAlignment
+        Public Property EnableFocusRect As Boolean
+        Public Property ItemHorzAlignment As Integer
+
+        Public Event SelectedIndexChanged As EventHandler
+        Public Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
+            RaiseEvent SelectedIndexChanged(sender, e)
+        End Sub
+
+        Public Overrides Function GetDisplayText(format As FormatInfo, editValue As Object) As String
+            Dim i = Items.GetItemIndexByValue(editValue)
+            If i >= 0 Then Return Items(i).Description
+            Return MyBase.GetDisplayText(format, editValue)
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New RadioGroup()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim r = TryCast(item, RepositoryItemRadioGroup)
+            If r Is Nothing OrElse Object.ReferenceEquals(r.Items, Items) Then Return
+            Items.Clear()
+            For Each x In r.Items
+                Items.Add(x)
+            Next
+            Columns = r.Columns
+        End Sub
+    End Class
+
+    Public Class RepositoryItemPictureEdit
+        Inherits RepositoryItem
+
+        Private _sizeMode As PictureSizeMode = PictureSizeMode.Clip
+
+        Public Property SizeMode As PictureSizeMode
+            Get
+                Return _sizeMode
+            End Get
+            Set(value As PictureSizeMode)
+                _sizeMode = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
+        Public Property PictureStoreMode As Integer
+        Public Property ShowMenu As Boolean = True
+        Public Property ShowCameraMenuItem As CameraMenuItemVisibility
+        Public Property ShowZoomSubMenu As DefaultBoolean
+        Public Property ShowEditMenuItem As DefaultBoolean
+        Public Property ShowScrollBars As Boolean
+        Public Property ZoomAccelerationFactor As Double = 1
+        Public Property ZoomPercent As Double = 100
+        Public Property AllowScrollViaMouseDrag As Boolean
+        Public Property AllowZoomOnMouseWheel As DefaultBoolean
+        Public Property ErrorImageOptions As New DevExpress.Utils.ImageOptions()
+        Public Property InitialImageOptions As New DevExpress.Utils.ImageOptions()
+        Public Property CustomHeight As Integer
+        Public Property AllowAnimationOnValueChanged As DefaultBoolean
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New PictureEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim p = TryCast(item, RepositoryItemPictureEdit)
+            If p IsNot Nothing Then _sizeMode = p.SizeMode
+        End Sub
+    End Class
+
+    Public Class RepositoryItemImageEdit
+        Inherits RepositoryItemPopupBase
+        Public Property SizeMode As PictureSizeMode
+    End Class
+
+    Public Enum ProgressViewStyle
+        [Default] = 0
+        Solid = 1
+        Broken = 2
+    End Enum
+
+    Public Class RepositoryItemBaseProgressBar
+        Inherits RepositoryItem
+        Public Property ProgressViewStyle As ProgressViewStyle
+        Public Property ShowTitle As Boolean
+        Public Property ProgressKind As Integer
+        Public Property StartColor As Color
+        Public Property EndColor As Color
+        Public Property FlowAnimationEnabled As Boolean
+    End Class
+
+    Public Class RepositoryItemProgressBar
+        Inherits RepositoryItemBaseProgressBar
+
+        Private _min As Integer
+        Private _max As Integer = 100
+
+        Public Property Minimum As Integer
+            Get
+                Return _min
+            End Get
+            Set(value As Integer)
+                _min = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property Maximum As Integer
+            Get
+                Return _max
+            End Get
+            Set(value As Integer)
+                _max = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property [Step] As Integer = 10
+        Public Property PercentView As Boolean = True
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ProgressBarControl()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim p = TryCast(item, RepositoryItemProgressBar)
+            If p Is Nothing Then Return
+            _min = p.Minimum : _max = p.Maximum : [Step] = p.Step : PercentView = p.PercentView : ShowTitle = p.ShowTitle
+        End Sub
+    End Class
+
+    Public Class RepositoryItemMarqueeProgressBar
+        Inherits RepositoryItemBaseProgressBar
+        Public Property MarqueeAnimationSpeed As Integer = 100
+        Public Property MarqueeWidth As Integer
+        Public Property Stopped As Boolean
+    End Class
+
+    Public Enum SmallChangeUseMode
+        ArrowKeys = 0
+        ArrowKeysAndMouse = 1
+    End Enum
+
+    Public Class RepositoryItemTrackBar
+        Inherits RepositoryItem
+
+        Private _min As Integer
+        Private _max As Integer = 10
+
+        Public Property Minimum As Integer
+            Get
+                Return _min
+            End Get
+            Set(value As Integer)
+                _min = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property Maximum As Integer
+            Get
+                Return _max
+            End Get
+            Set(value As Integer)
+                _max = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
+        Public Property TickFrequency As Integer = 1
+        Public Property SmallChange As Integer = 1
+        Public Property LargeChange As Integer = 5
+        Public Property SmallChangeUseMode As SmallChangeUseMode
+        Public Property ShowLabels As Boolean
+        Public Property Orientation As Orientation = Orientation.Horizontal
+        Public Property TickStyle As TickStyle = TickStyle.BottomRight
+        Public ReadOnly Property LabelAppearance As New AppearanceObject()
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New TrackBarControl()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemZoomTrackBar
+        Inherits RepositoryItemTrackBar
+    End Class
+
+    Public Class RepositoryItemColorEdit
+        Inherits RepositoryItemPopupBase
+        Public Property ShowSystemColors As Boolean = True
+        Public Property ShowCustomColors As Boolean = True
+        Public Property ShowWebColors As Boolean = True
+        Public Property StoreColorAsInteger As Boolean
+        Public Property ColorAlignment As HorzAlignment
+        Public Property ColorDialogType As Integer
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ColorEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemColorPickEdit
+        Inherits RepositoryItemColorEdit
+        Public Property AutomaticColor As Color = Color.Black
+        Public Property ShowMoreColorsButton As Boolean = True
+        Public Property ShowWebSafeColors As Boolean
+        Public Property ShowMakeWebSafeButton As Boolean
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New ColorPickEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemHyperLinkEdit
+        Inherits RepositoryItemButtonEdit
+        Public Property SingleClick As Boolean
+        Public Property Caption As String = ""
+        Public Property LinkColor As Color
+        Public Event OpenLink As EventHandler
+    End Class
+
+    Public Class RepositoryItemPopupContainerEdit
+        Inherits RepositoryItemPopupBase
+        Public Property PopupControl As PopupContainerControl
+        Public Property ShowPopupCloseButton As Boolean = True
+        Public Property CloseOnLostFocus As Boolean = True
+        Public Event QueryResultValue As QueryResultValueEventHandler
+        Public Event QueryDisplayText As QueryDisplayTextEventHandler
+
+        Public Sub RaiseQueryResultValue(sender As Object, e As QueryResultValueEventArgs)
+            RaiseEvent QueryResultValue(sender, e)
+        End Sub
+        Public Sub RaiseQueryDisplayText(sender As Object, e As QueryDisplayTextEventArgs)
+            RaiseEvent QueryDisplayText(sender, e)
+        End Sub
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Dim e As New PopupContainerEdit()
+            e.Properties.Assign(Me)
+            Return e
+        End Function
+    End Class
+
+    Public Class RepositoryItemPopupGalleryEdit
+        Inherits RepositoryItemPopupBase
+        Public Property Gallery As New Object()
+    End Class
+
+    Public Class RepositoryItemRichTextEdit
+        Inherits RepositoryItem
+        Public Property DocumentFormat As Integer
+    End Class
+
+    Public Class RepositoryItemBreadCrumbEdit
+        Inherits RepositoryItemPopupBase
+    End Class
+
+    Public Class RepositoryItemRatingControl
+        Inherits RepositoryItem
+        Public Property ItemCount As Integer = 5
+    End Class
+
+    Public Class RepositoryItemTokenEdit
+        Inherits RepositoryItem
+    End Class
+
+End Namespace
