@@ -1,0 +1,141 @@
+' The login job of the client (modLogin.login, then modShared.load_machines as ucLogin does for the
+' client) against the back-end stand-in stubs/SoapBackend, started here on a free port with a copy
+' of its shipped data folder.
+Imports System.Data
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Runtime.CompilerServices
+
+Public Class BackendLoginTests
+    Implements IDisposable
+
+    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Login_with_the_shipped_data_is_OK_and_lists_two_machines()
+        StartServer()
+        Dim company_id As String = PointClientAtServer()
+
+        StrLogin_result = ""
+        Dim ds As DataSet = login("demo", "demo", company_id, "", "")
+
+        Assert.Equal("OK", StrLogin_result)
+        Assert.NotNull(ds)
+        Assert.Equal("demo", usFensavo.Username)
+        Assert.Equal("1", StrCompany_id)
+        Assert.Equal("standin-key-1", StrCompany_key)
+        Assert.Equal("Stand-in company", StrCompany_name)
+
+        ' What ucLogin does next for the client.
+        dictMachines.Clear()
+        load_machines()
+        Assert.Equal(New String() {"M1", "M2"}, dictMachines.Keys.OrderBy(Function(k) k).ToArray())
+
+        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Assert.Contains("Service1.fensavo_execute_json(company_id=""1"", company_key="""", ", journal)
+        Assert.Contains("function_name=""verify_login""", journal)
+        Assert.Contains("""username"":""demo""", journal)
+        Assert.Contains("<- fensavo_execute_json.verify_login.xml", journal)
+        Assert.Contains("Service1.fensavo_get_available_machines_15_2_18(company_id=""1"", company_key=""standin-key-1"")", journal)
+    End Sub
+
+    <Theory>
+    <InlineData(0, "Wrong")>
+    <InlineData(7635, "7635")>
+    Public Sub Login_refused_by_the_backend_takes_the_refusal_path(translation As Integer, expected As String)
+        ' The back-end's refusal: a call_status row with a non-zero call_code and no user table.
+        Dim refusal As New DataSet("NewDataSet")
+        Dim status As DataTable = refusal.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Columns.Add("call_message_translation", GetType(Integer))
+        status.Rows.Add(1, "Wrong username or password", translation)
+        refusal.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
+        StartServer()
+        Dim company_id As String = PointClientAtServer()
+
+        StrLogin_result = ""
+        Dim ds As DataSet = login("demo", "wrong", company_id, "", "")
+
+        Assert.Equal(expected, StrLogin_result)
+        Assert.Null(ds)
+        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Assert.Contains("function_name=""verify_login""", journal)
+        Assert.Contains("""password"":""wrong""", journal)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
+    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
+    ''' </summary>
+    Private Function PointClientAtServer() As String
+        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
+        Dim outputs() As String = line.Split(New Char() {Server_Item.Separator})
+        Dim item As New Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
+        BolProxy = False
+        objws.Url = item.FensavoAddress
+        objwsAdmin.Url = item.FensavoAdminAddress
+        Return item.Company_id
+    End Function
+
+    Private Sub StartServer()
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
+        Dim arguments As String = port & " """ & dataFolder & """"
+        Dim info As ProcessStartInfo
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
+        Else
+            info = New ProcessStartInfo(exe, arguments)
+        End If
+        info.UseShellExecute = False
+        info.RedirectStandardError = True
+        server = Process.Start(info)
+
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do
+            Try
+                Using client As New TcpClient()
+                    client.Connect(IPAddress.Loopback, port)
+                    Return
+                End Using
+            Catch ex As SocketException
+                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
+                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
+                Threading.Thread.Sleep(200)
+            End Try
+        Loop
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return p
+    End Function
+
+    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
+        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(dataFolder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
