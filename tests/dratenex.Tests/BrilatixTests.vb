@@ -151,7 +151,7 @@ Public Class BrilatixTests
                 Assert.True(Directory.Exists(Path.Combine(folder, d)), "missing folder " & d)
             Next
             Dim log = LogText(folder)
-            Assert.Contains("Started download from " & "http://127.0.0.1", log)
+            Assert.Contains("Started download from http://127.0.0.1:", log)
             Assert.Contains("company_id-inparameter was [1001]", log)
             Assert.Contains("Successfully started dratenex.exe", log)
         Finally
