@@ -6,6 +6,25 @@ Imports DevExpress.Utils
 
 Namespace DevExpress.XtraEditors
 
+    Public Class ListBoxDrawItemEventArgs
+        Inherits EventArgs
+        Public Sub New(graphics As Graphics, appearance As AppearanceObject, bounds As Rectangle, item As Object, index As Integer, state As DrawItemState)
+            Me.Graphics = graphics : Me.Appearance = appearance : Me.Bounds = bounds : Me.Item = item : Me.Index = index : Me.State = state
+            Me.Cache = New DevExpress.Utils.Drawing.GraphicsCache(graphics)
+        End Sub
+        Public ReadOnly Property Graphics As Graphics
+        Public ReadOnly Property Cache As DevExpress.Utils.Drawing.GraphicsCache
+        Public ReadOnly Property Appearance As AppearanceObject
+        Public ReadOnly Property Bounds As Rectangle
+        Public ReadOnly Property Item As Object
+        Public ReadOnly Property Index As Integer
+        Public ReadOnly Property State As DrawItemState
+        Public Property Handled As Boolean
+        Public Property AllowDrawSkinBackground As Boolean = True
+    End Class
+
+    Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
+
     Public Enum ImageLocation
         [Default] = 0
         TopCenter = 1
@@ -643,24 +662,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub ProcessNewValueEventHandler(sender As Object, e As ProcessNewValueEventArgs)
 
-    Public Class ListBoxDrawItemEventArgs
-        Inherits EventArgs
-        Public Sub New(graphics As Graphics, appearance As AppearanceObject, bounds As Rectangle, item As Object, index As Integer, state As DrawItemState)
-            Me.Graphics = graphics : Me.Appearance = appearance : Me.Bounds = bounds : Me.Item = item : Me.Index = index : Me.State = state
-            Me.Cache = New DevExpress.Utils.Drawing.GraphicsCache(graphics)
-        End Sub
-        Public ReadOnly Property Graphics As Graphics
-        Public ReadOnly Property Cache As DevExpress.Utils.Drawing.GraphicsCache
-        Public ReadOnly Property Appearance As AppearanceObject
-        Public ReadOnly Property Bounds As Rectangle
-        Public ReadOnly Property Item As Object
-        Public ReadOnly Property Index As Integer
-        Public ReadOnly Property State As DrawItemState
-        Public Property Handled As Boolean
-        Public Property AllowDrawSkinBackground As Boolean = True
-    End Class
-
-    Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
 
     Public Class ItemCheckEventArgs
         Inherits EventArgs
