@@ -7,9 +7,18 @@ Imports System.Drawing
 
 Namespace DevExpress.Utils
 
-    Public Enum OptionsLayoutBase
-        FullLayout = 0
-    End Enum
+    ' Which parts of a layout are saved and restored; FullLayout means all.
+    Public Class OptionsLayoutBase
+        Private Shared ReadOnly _full As New OptionsLayoutBase()
+
+        Public Shared ReadOnly Property FullLayout As OptionsLayoutBase
+            Get
+                Return _full
+            End Get
+        End Property
+
+        Public Property LayoutVersion As String = ""
+    End Class
 
     Public Enum EditorShowMode
         [Default] = 0

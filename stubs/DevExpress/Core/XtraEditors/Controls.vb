@@ -25,6 +25,24 @@ Namespace DevExpress.XtraEditors
 
     Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
 
+    Public Enum FindMode
+        [Default] = 0
+        Always = 1
+        FindClick = 2
+    End Enum
+
+    Public Enum FindPanelBehavior
+        [Default] = 0
+        Filter = 1
+        Search = 2
+    End Enum
+
+    Public Enum FilterCriteriaDisplayStyle
+        [Default] = 0
+        Text = 1
+        Visual = 2
+    End Enum
+
     Public Enum ImageLocation
         [Default] = 0
         TopCenter = 1
