@@ -1,0 +1,211 @@
+' Stand-in for DevExpress XtraGrid (namespace DevExpress.XtraGrid; not served by any registry):
+' the WinForms DataGridView that a GridControl hosts to show its main view's rows. It passes the
+' user's clicks, keys, focus and selection changes to the view.
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid.Views.Base
+
+Namespace DevExpress.XtraGrid
+
+    Friend Class GridDataGridView
+        Inherits DataGridView
+
+        Private ReadOnly m_owner As GridControl
+        ''' True while the user's mouse or key input is being handled.
+        Friend UserInput As Boolean
+
+        Public Sub New(owner As GridControl)
+            m_owner = owner
+            AutoGenerateColumns = False
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+            RowHeadersWidth = 24
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            MultiSelect = False
+            Me.ReadOnly = True
+            BackgroundColor = SystemColors.Window
+        End Sub
+
+        Private ReadOnly Property View As ColumnView
+            Get
+                Return TryCast(m_owner.MainView, ColumnView)
+            End Get
+        End Property
+
+        ' The handlers see the mouse down first; one that sets Handled keeps the grid from moving
+        ' the focus and selection.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim dx As New DevExpress.Utils.DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            m_owner.ForwardMouseDown(dx)
+            Dim v = View
+            If v IsNot Nothing Then v.RaiseMouseDown(dx)
+            If dx.Handled Then Return
+            UserInput = True
+            Try
+                MyBase.OnMouseDown(e)
+            Finally
+                UserInput = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            m_owner.ForwardMouseUp(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            m_owner.ForwardMouseMove(e)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            m_owner.ForwardClick(e)
+            Dim v = View
+            If v IsNot Nothing Then v.RaiseClick(e)
+        End Sub
+
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            m_owner.ForwardDoubleClick(e)
+            Dim v = View
+            If v IsNot Nothing Then
+                Dim p = PointToClient(Control.MousePosition)
+                Dim me2 = TryCast(e, MouseEventArgs)
+                If me2 IsNot Nothing Then p = me2.Location
+                v.RaiseDoubleClick(New DevExpress.Utils.DXMouseEventArgs(MouseButtons.Left, 2, p.X, p.Y, 0))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            UserInput = True
+            Try
+                m_owner.RaiseProcessGridKey(e)
+                If Not e.Handled Then
+                    m_owner.ForwardKeyDown(e)
+                    Dim v = View
+                    If v IsNot Nothing Then v.RaiseKeyDown(e)
+                End If
+                If Not e.Handled Then MyBase.OnKeyDown(e)
+            Finally
+                UserInput = False
+            End Try
+        End Sub
+
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            UserInput = True
+            Try
+                Return MyBase.ProcessDataGridViewKey(e)
+            Finally
+                UserInput = False
+            End Try
+        End Function
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            MyBase.OnLostFocus(e)
+            Dim v = View
+            If v IsNot Nothing Then v.RaiseLostFocus(e)
+        End Sub
+
+        Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
+            MyBase.OnCurrentCellChanged(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso UserInput AndAlso CurrentCell IsNot Nothing Then
+                v.OnGridFocusChanged(CurrentCell.RowIndex, TryCast(Columns(CurrentCell.ColumnIndex).Tag, Columns.GridColumn), SelectedRowIndexes())
+            End If
+        End Sub
+
+        Private Function SelectedRowIndexes() As List(Of Integer)
+            Dim rowHandles As New List(Of Integer)
+            For Each r As DataGridViewRow In SelectedRows
+                rowHandles.Add(r.Index)
+            Next
+            For Each c As DataGridViewCell In SelectedCells
+                If Not rowHandles.Contains(c.RowIndex) Then rowHandles.Add(c.RowIndex)
+            Next
+            rowHandles.Sort()
+            Return rowHandles
+        End Function
+
+        Protected Overrides Sub OnSelectionChanged(e As EventArgs)
+            MyBase.OnSelectionChanged(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso UserInput Then v.OnGridSelectionChanged(SelectedRowIndexes())
+        End Sub
+
+        Protected Overrides Sub OnCellMouseClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseClick(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.RowIndex >= 0 Then
+                Dim col As Columns.GridColumn = Nothing
+                If e.ColumnIndex >= 0 Then col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+                Dim loc = PointToClient(Control.MousePosition)
+                v.RaiseRowClick(e.RowIndex, col, e.Button, e.Clicks, loc)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellMouseDoubleClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseDoubleClick(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.RowIndex >= 0 Then
+                Dim col As Columns.GridColumn = Nothing
+                If e.ColumnIndex >= 0 Then col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+                v.RaiseRowClick(e.RowIndex, col, e.Button, 2, PointToClient(Control.MousePosition))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            Dim v = View
+            If v Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+            If col Is Nothing Then Return
+            Try
+                e.Value = v.GetRowCellDisplayText(e.RowIndex, col)
+                e.FormattingApplied = True
+                v.ApplyCellStyle(e.RowIndex, col, e.CellStyle)
+            Catch ex As Exception
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso Not e.Cancel Then
+                Dim ce As New System.ComponentModel.CancelEventArgs()
+                v.RaiseShowingEditor(ce)
+                e.Cancel = ce.Cancel
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellParsing(e As DataGridViewCellParsingEventArgs)
+            MyBase.OnCellParsing(e)
+        End Sub
+
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
+                Dim col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+                If col IsNot Nothing Then v.RaiseCellValueChanged(e.RowIndex, col, v.GetRowCellValue(e.RowIndex, col))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then v.RaiseTopRowChanged()
+        End Sub
+
+        Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            Dim v = View
+            If v IsNot Nothing Then v.PushStateToGrid()
+        End Sub
+
+        Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+        End Sub
+    End Class
+
+End Namespace
