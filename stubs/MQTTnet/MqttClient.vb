@@ -120,6 +120,8 @@ Namespace MQTTnet.Client
         Private stream As NetworkStream
         Private options As MqttClientOptions
         Private ReadOnly writeLock As New Object
+        ' SUBACK and PINGRESP waiters, completed by the reader thread. Their continuations run on the
+        ' thread pool, so code awaiting them never runs on (and blocks) the reader thread.
         Private ReadOnly pending As New Dictionary(Of Integer, TaskCompletionSource(Of Byte()))
         Private pingWaiter As TaskCompletionSource(Of Boolean)
         Private nextPacketId As Integer = 0
@@ -170,7 +172,7 @@ Namespace MQTTnet.Client
         Public Async Function SubscribeAsync(topic As String) As Task
             If Not connected Then Throw New InvalidOperationException("The MQTT client is not connected.")
             Dim id As Integer = Interlocked.Increment(nextPacketId) Mod 65535 + 1
-            Dim waiter As New TaskCompletionSource(Of Byte())()
+            Dim waiter As New TaskCompletionSource(Of Byte())(TaskCreationOptions.RunContinuationsAsynchronously)
             SyncLock pending
                 pending(id) = waiter
             End SyncLock
@@ -192,7 +194,7 @@ Namespace MQTTnet.Client
 
         Public Async Function TryPingAsync() As Task(Of Boolean)
             If Not connected Then Return False
-            Dim waiter As New TaskCompletionSource(Of Boolean)()
+            Dim waiter As New TaskCompletionSource(Of Boolean)(TaskCreationOptions.RunContinuationsAsynchronously)
             pingWaiter = waiter
             Try
                 Send(New Byte() {&HC0, 0})
