@@ -385,8 +385,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             SyncGridColumns()
         End Sub
 
+        ''' Rebuilds the DataGridView's columns if column changes wait for it.
+        Friend Sub FlushColumnSync()
+            If m_syncPending Then
+                m_syncPending = False
+                SyncGridColumns()
+            End If
+        End Sub
+
         Friend Sub SyncGridColumns()
             If Not IsShown() OrElse IsUpdating Then Return
+            m_syncPending = False
             Dim g = m_grid.Grid
             Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
             g.Columns.Clear()
@@ -465,8 +474,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             If m_grid IsNot Nothing Then m_grid.RefreshDataSource()
         End Sub
 
+        Private m_syncPending As Boolean
+
+        ''' Column changes come in runs (caption, visibility, order ...): the DataGridView's columns
+        ''' are rebuilt once, when the run is over.
         Friend Sub OnColumnsChanged()
-            SyncGridColumns()
+            If Not IsShown() OrElse m_syncPending Then Return
+            m_syncPending = True
+            If Not m_grid.IsHandleCreated Then Return
+            m_grid.BeginInvoke(New MethodInvoker(Sub()
+                                                     m_syncPending = False
+                                                     SyncGridColumns()
+                                                 End Sub))
         End Sub
 
         Protected Overrides Sub OnUpdateEnded()
@@ -632,6 +651,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             If row Is Nothing Then Return -1
             If m_rows Is m_baseList Then Return rowHandle
             Dim drv = TryCast(row, DataRowView)
+            Dim bdv = TryCast(m_baseList, DataView)
+            If drv IsNot Nothing AndAlso bdv IsNot Nothing AndAlso bdv.Sort = "" AndAlso bdv.RowFilter = "" AndAlso bdv.RowStateFilter = DataViewRowState.CurrentRows AndAlso drv.Row.RowState <> DataRowState.Deleted Then
+                If bdv.Count = bdv.Table.Rows.Count Then Return bdv.Table.Rows.IndexOf(drv.Row)
+            End If
             For i = 0 To m_baseList.Count - 1
                 Dim o = m_baseList(i)
                 If o Is row Then Return i

@@ -221,17 +221,21 @@ Namespace DevExpress.XtraGrid.Columns
 
         ''' Width that fits the caption and the shown rows' texts.
         Public Function GetBestWidth() As Integer
-            Dim f = System.Windows.Forms.Control.DefaultFont
-            Dim w = System.Windows.Forms.TextRenderer.MeasureText(GetCaption(), f).Width + 20
-            If m_view IsNot Nothing Then
-                Dim n = Math.Min(m_view.RowCount, 200)
-                For i = 0 To n - 1
-                    Dim t = m_view.GetRowCellDisplayText(i, Me)
-                    w = Math.Max(w, System.Windows.Forms.TextRenderer.MeasureText(If(t, ""), f).Width + 10)
-                Next
-            End If
+            Dim w = m_width
+            Try
+                Dim f = System.Windows.Forms.Control.DefaultFont
+                w = System.Windows.Forms.TextRenderer.MeasureText(GetCaption(), f).Width + 20
+                If m_view IsNot Nothing Then
+                    Dim n = Math.Min(m_view.RowCount, 200)
+                    For i = 0 To n - 1
+                        Dim t = m_view.GetRowCellDisplayText(i, Me)
+                        w = Math.Max(w, System.Windows.Forms.TextRenderer.MeasureText(If(t, ""), f).Width + 10)
+                    Next
+                End If
+            Catch ex As Exception
+            End Try
             If MaxWidth > 0 Then w = Math.Min(w, MaxWidth)
-            Return w
+            Return Math.Max(w, MinWidth)
         End Function
 
         ''' Groups the view by this column (after the columns already grouped).

@@ -153,6 +153,12 @@ Namespace DevExpress.XtraGrid
         Public Sub ExportToPdf(filePath As String)
         End Sub
 
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Dim cv = TryCast(m_mainView, ColumnView)
+            If cv IsNot Nothing Then cv.FlushColumnSync()
+        End Sub
+
         Protected Overridable Sub OnProcessGridKey(e As KeyEventArgs)
             RaiseEvent ProcessGridKey(Me, e)
         End Sub
