@@ -493,6 +493,18 @@ Namespace Global.DevExpress.Spreadsheet
             Return Tuple.Create(Integer.Parse(m.Groups(2).Value) - 1, col - 1)
         End Function
 
+        Default Public ReadOnly Property Item(row As Integer, column As Integer) As Cell
+            Get
+                Return GetCell(row, column)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(reference As String) As Cell
+            Get
+                Return Cells(reference)
+            End Get
+        End Property
+
         Public Function Range(reference As String) As CellRange
             Dim parts = reference.Split(":"c)
             Dim first = ParseReference(parts(0))
