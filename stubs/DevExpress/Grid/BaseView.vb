@@ -400,7 +400,16 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
             g.Columns.Clear()
             For Each c In VisibleOrder
-                Dim dc As New DataGridViewTextBoxColumn()
+                Dim ft = If(GetFieldType(c.FieldName), c.ColumnType)
+                Dim dc As DataGridViewColumn
+                If TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit OrElse ft Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(ft) Then
+                    dc = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+                    dc.DefaultCellStyle.NullValue = Nothing
+                ElseIf TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse ft Is GetType(Boolean) Then
+                    dc = New DataGridViewCheckBoxColumn()
+                Else
+                    dc = New DataGridViewTextBoxColumn()
+                End If
                 dc.Tag = c
                 dc.Name = If(c.Name <> "", c.Name, c.FieldName)
                 dc.HeaderText = c.GetCaption()
@@ -453,7 +462,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim dv = TryCast(m_baseList, DataView)
             If dv IsNot Nothing Then table = dv.Table
             For Each p As PropertyDescriptor In m_props
-                If GetType(IList).IsAssignableFrom(p.PropertyType) Then Continue For
+                If Not p.PropertyType.IsArray AndAlso GetType(IList).IsAssignableFrom(p.PropertyType) Then Continue For
                 Dim c = CreateColumn()
                 c.FieldName = p.Name
                 c.Name = "col" & p.Name

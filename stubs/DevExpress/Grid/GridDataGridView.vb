@@ -161,12 +161,35 @@ Namespace DevExpress.XtraGrid
             Dim col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
             If col Is Nothing Then Return
             Try
-                e.Value = v.GetRowCellDisplayText(e.RowIndex, col)
+                If TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                    e.Value = ToImage(v.GetRowCellValue(e.RowIndex, col))
+                ElseIf TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
+                    Dim b = v.GetRowCellValue(e.RowIndex, col)
+                    e.Value = b IsNot Nothing AndAlso b IsNot DBNull.Value AndAlso CBool(b)
+                Else
+                    e.Value = v.GetRowCellDisplayText(e.RowIndex, col)
+                End If
                 e.FormattingApplied = True
                 v.ApplyCellStyle(e.RowIndex, col, e.CellStyle)
             Catch ex As Exception
             End Try
         End Sub
+
+        Private Shared Function ToImage(value As Object) As Image
+            If TypeOf value Is Image Then Return DirectCast(value, Image)
+            Dim bytes = TryCast(value, Byte())
+            If bytes Is Nothing OrElse bytes.Length = 0 Then Return Nothing
+            Return s_images.GetValue(bytes, Function(b)
+                                                Try
+                                                    Return Image.FromStream(New IO.MemoryStream(b))
+                                                Catch ex As Exception
+                                                    Return Nothing
+                                                End Try
+                                            End Function)
+        End Function
+
+        ' Images made from byte arrays, kept while the array lives.
+        Private Shared ReadOnly s_images As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Byte(), Image)
 
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
