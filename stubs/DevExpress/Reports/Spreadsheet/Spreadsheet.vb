@@ -360,21 +360,37 @@ Namespace Global.DevExpress.Spreadsheet
     End Class
 
     Public Class Column
-        Friend Sub New(index As Integer)
+        Private ReadOnly _sheet As Worksheet
+
+        Friend Sub New(sheet As Worksheet, index As Integer)
+            _sheet = sheet
             Me.Index = index
         End Sub
 
         Public ReadOnly Property Index As Integer
+
+        ''' <summary>The cells of this column that hold a value, top to bottom.</summary>
+        Public ReadOnly Property ExistingCells As IEnumerable(Of Cell)
+            Get
+                Return _sheet.CellsInColumn(Index)
+            End Get
+        End Property
+
         Public Property Width As Double = 64
         Public Property Visible As Boolean = True
     End Class
 
     Public Class ColumnCollection
+        Private ReadOnly _sheet As Worksheet
         Private ReadOnly _columns As New Dictionary(Of Integer, Column)
+
+        Friend Sub New(sheet As Worksheet)
+            _sheet = sheet
+        End Sub
 
         Default Public ReadOnly Property Item(index As Integer) As Column
             Get
-                If Not _columns.ContainsKey(index) Then _columns(index) = New Column(index)
+                If Not _columns.ContainsKey(index) Then _columns(index) = New Column(_sheet, index)
                 Return _columns(index)
             End Get
         End Property
@@ -444,6 +460,7 @@ Namespace Global.DevExpress.Spreadsheet
             Me.Name = name
             Cells = New CellCollection(Me)
             Rows = New RowCollection(Me)
+            Columns = New ColumnCollection(Me)
         End Sub
 
         Public ReadOnly Property Workbook As IWorkbook
@@ -451,7 +468,7 @@ Namespace Global.DevExpress.Spreadsheet
         Public Property Visible As Boolean = True
         Public ReadOnly Property Cells As CellCollection
         Public ReadOnly Property Rows As RowCollection
-        Public ReadOnly Property Columns As New ColumnCollection()
+        Public ReadOnly Property Columns As ColumnCollection
         Public ReadOnly Property ActiveView As New WorksheetView()
         Public ReadOnly Property Charts As New List(Of DevExpress.Spreadsheet.Charts.Chart)()
 
@@ -467,6 +484,10 @@ Namespace Global.DevExpress.Spreadsheet
                 _store(k) = c
             End If
             Return c
+        End Function
+
+        Friend Function CellsInColumn(column As Integer) As List(Of Cell)
+            Return _store.Values.Where(Function(c) c.ColumnIndex = column AndAlso Not c.Value.IsEmpty).OrderBy(Function(c) c.RowIndex).ToList()
         End Function
 
         ''' <summary>Moves every cell at or below the row one row down.</summary>
