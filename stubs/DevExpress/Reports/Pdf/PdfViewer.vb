@@ -229,11 +229,7 @@ End Namespace
 Namespace Global.DevExpress.XtraPdfViewer.Bars
 
     Public Class PdfFileOpenBarItem
-        Inherits Component
-
-        Public Property Id As Integer
-        Public Property Name As String = ""
-        Public Property ItemShortcut As Object
+        Inherits DevExpress.XtraBars.BarButtonItem
     End Class
 
     Public Class PdfBarController
@@ -248,7 +244,7 @@ Namespace Global.DevExpress.XtraPdfViewer.Bars
         End Sub
 
         Public Property Control As PdfViewer
-        Public ReadOnly Property BarItems As New List(Of Component)()
+        Public ReadOnly Property BarItems As New List(Of DevExpress.XtraBars.BarItem)()
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
