@@ -43,7 +43,9 @@ Namespace DevExpress.Utils
 
     Public Class ToolTipItem
         Public Property Text As String = ""
+        Public Property Font As Font
         Public Property Image As Image
+        Public ReadOnly Property ImageOptions As New DevExpress.Utils.ImageOptions()
         Public Property Appearance As New AppearanceObject()
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default
     End Class

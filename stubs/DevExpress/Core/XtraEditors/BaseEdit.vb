@@ -102,6 +102,15 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property IsModified As Boolean
+
+        Public Property BorderStyle As BorderStyles
+            Get
+                Return _properties.BorderStyle
+            End Get
+            Set(value As BorderStyles)
+                _properties.BorderStyle = value
+            End Set
+        End Property
         Public Property ErrorText As String = ""
         Public Property ErrorIcon As Image
         Public Property ErrorIconAlignment As ErrorIconAlignment

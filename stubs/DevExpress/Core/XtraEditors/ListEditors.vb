@@ -353,7 +353,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OpenDropDown()
-            _list = New CheckedListBox() With {.CheckOnClick = True, .Width = Math.Max(Width, 150), .BorderStyle = BorderStyle.None}
+            _list = New CheckedListBox() With {.CheckOnClick = True, .Width = Math.Max(Width, 150), .BorderStyle = System.Windows.Forms.BorderStyle.None}
             For Each it In Properties.Items
                 _list.Items.Add(it.ToString(), it.CheckState = CheckState.Checked)
             Next

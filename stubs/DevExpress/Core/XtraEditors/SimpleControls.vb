@@ -16,7 +16,7 @@ Namespace DevExpress.XtraEditors
         Vertical = 3
     End Enum
 
-    Public Enum LabelLineLocation
+    Public Enum LineLocation
         [Default] = 0
         Center = 1
         Bottom = 2
@@ -157,7 +157,7 @@ Namespace DevExpress.XtraEditors
         Public Property StyleController As Object
         Public Property AllowHtmlString As Boolean
         Public Property ImageAlignToText As ImageAlignToText
-        Public Property LineLocation As LabelLineLocation
+        Public Property LineLocation As LineLocation
         Public Property LineVisible As Boolean
         Public Property LineOrientation As Integer
         Public Property ShowLineShadow As Boolean

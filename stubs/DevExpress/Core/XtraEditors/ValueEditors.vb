@@ -253,6 +253,11 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' Puts the focus into the time box (its up/down buttons take the place of a drop-down).
+        Public Sub ShowPopup()
+            Picker.Focus()
+        End Sub
+
         Public Property Time As Date
             Get
                 If TypeOf EditValue Is Date Then Return CDate(EditValue)
