@@ -70,6 +70,8 @@ Public Class MqttTests
 
             Dim config As New StringBuilder()
             config.AppendLine("listener " & Port & " 127.0.0.1")
+            config.AppendLine("log_type error")
+            config.AppendLine("log_type warning")
             If username Is Nothing Then
                 config.AppendLine("allow_anonymous true")
             Else
