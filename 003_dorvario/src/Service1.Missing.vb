@@ -8,7 +8,13 @@ Imports System.Web.Services.Protocols
 ''' The part of Service1 that no piece holds: the callback fields that the XxxAsync methods of the
 ''' pieces keep their completion delegate in, the completion callback of one operation whose
 ''' XxxAsync method names it, and four operations that the client calls.
+''' No piece carries the class attributes either; SoapHttpClientProtocol refuses to build a proxy
+''' without a WebServiceBinding, so they are given here once, as WebServiceAdmin's beside it.
 ''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="Service1Soap", [Namespace]:="http://www.fensavo.se/ws/Service1"),  _
+ System.Xml.Serialization.XmlIncludeAttribute(GetType(Object()))>  _
 Partial Public Class Service1
     
     Private Fensavo_check_reported_qty_greater_than_0_21_6_0OperationCompleted As System.Threading.SendOrPostCallback
