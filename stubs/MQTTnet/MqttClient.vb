@@ -242,8 +242,7 @@ Namespace MQTTnet.Client
             End Try
 
             If s IsNot stream Then Return ' closed by a new ConnectAsync
-            connected = False
-            If keepAliveTimer IsNot Nothing Then keepAliveTimer.Dispose()
+            CloseSocket()
             Dim waiterOnClose = pingWaiter
             If waiterOnClose IsNot Nothing Then waiterOnClose.TrySetResult(False)
             RaiseEvent DisconnectedAsync(New MqttClientDisconnectedEventArgs(If(failure Is Nothing, MqttClientDisconnectReason.NormalDisconnection, MqttClientDisconnectReason.UnspecifiedError), failure))
@@ -255,7 +254,11 @@ Namespace MQTTnet.Client
             Dim offset As Integer = 2 + topicLength
             If ((header >> 1) And 3) > 0 Then offset += 2 ' packet identifier (QoS 1 and 2)
             Dim message As New MqttApplicationMessage() With {.Topic = topic, .PayloadSegment = New ArraySegment(Of Byte)(body, offset, body.Length - offset)}
-            RaiseEvent ApplicationMessageReceivedAsync(New MqttApplicationMessageReceivedEventArgs(message))
+            Try
+                RaiseEvent ApplicationMessageReceivedAsync(New MqttApplicationMessageReceivedEventArgs(message))
+            Catch ex As Exception
+                ' A handler that fails on one message does not end the connection.
+            End Try
         End Sub
 
         Private Shared Function BuildConnect(o As MqttClientOptions) As Byte()
