@@ -71,8 +71,8 @@ Module modStart
                             logg("Starting up dashboard with input args ")
                             bolStart = True
                             Exit For
-                        Case "SF90_printout", "-SF90_printout", "/SF90_printout"
-                            StrApp = "SF90_printout"
+                        Case "sf90_printout", "-sf90_printout", "/sf90_printout"
+                            StrApp = "fensavo_SF90_printout"
                             logg("Starting up SF90_printout with input args")
                             bolStart = True
                             Exit For
