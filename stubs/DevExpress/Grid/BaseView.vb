@@ -421,7 +421,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Else
                     dc.SortMode = DataGridViewColumnSortMode.NotSortable
                 End If
-                dc.ReadOnly = Not (bound AndAlso editable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
+                dc.ReadOnly = Not (editable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly AndAlso (bound OrElse c.UnboundType <> DevExpress.Data.UnboundColumnType.Bound))
                 g.Columns.Add(dc)
             Next
             g.ReadOnly = Not editable
@@ -1049,6 +1049,10 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub RaiseCellValueChanged(rowHandle As Integer, column As GridColumn, value As Object)
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+        End Sub
+
+        Friend Sub RaiseCellValueChanging(rowHandle As Integer, column As GridColumn, value As Object)
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, column, value))
         End Sub
 
         Friend Sub RaiseShowingEditor(e As CancelEventArgs)

@@ -191,26 +191,90 @@ Namespace DevExpress.XtraGrid
         ' Images made from byte arrays, kept while the array lives.
         Private Shared ReadOnly s_images As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Byte(), Image)
 
+        ' A user's edit of a cell: ShowingEditor may cancel it; while it lasts the view's ActiveEditor
+        ' holds the cell's old and new value; CellValueChanging comes before the value is written to
+        ' the row, CellValueChanged after (an unbound column's value goes to CustomUnboundColumnData).
+        Private m_editColumn As Columns.GridColumn
+        Private m_editRow As Integer = -1
+
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
             Dim v = View
-            If v IsNot Nothing AndAlso Not e.Cancel Then
-                Dim ce As New System.ComponentModel.CancelEventArgs()
-                v.RaiseShowingEditor(ce)
-                e.Cancel = ce.Cancel
+            If v Is Nothing OrElse e.Cancel OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim ce As New System.ComponentModel.CancelEventArgs()
+            v.RaiseShowingEditor(ce)
+            e.Cancel = ce.Cancel
+            If e.Cancel Then Return
+            m_editColumn = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+            m_editRow = e.RowIndex
+            If m_editColumn IsNot Nothing Then
+                Dim ed As New DevExpress.XtraEditors.TextEdit()
+                ed.EditValue = v.GetRowCellValue(e.RowIndex, m_editColumn)
+                v.ActiveEditor = ed
             End If
         End Sub
 
-        Protected Overrides Sub OnCellParsing(e As DataGridViewCellParsingEventArgs)
-            MyBase.OnCellParsing(e)
+        Private Sub EditorValueChanging(newValue As Object)
+            Dim v = View
+            If v Is Nothing OrElse m_editColumn Is Nothing OrElse m_editRow < 0 Then Return
+            If v.ActiveEditor IsNot Nothing Then v.ActiveEditor.EditValue = newValue
+            v.RaiseCellValueChanging(m_editRow, m_editColumn, newValue)
+        End Sub
+
+        ' A check box's new state is written at once.
+        Private Sub CommitCheckBox()
+            Dim v = View
+            If v Is Nothing OrElse m_editColumn Is Nothing OrElse Not TypeOf CurrentCell Is DataGridViewCheckBoxCell Then Return
+            Dim newValue = CBool(CurrentCell.EditedFormattedValue)
+            Dim old = v.GetRowCellValue(m_editRow, m_editColumn)
+            If old IsNot Nothing AndAlso old IsNot DBNull.Value AndAlso CBool(old) = newValue Then Return
+            EditorValueChanging(newValue)
+            CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
+            MyBase.OnCurrentCellDirtyStateChanged(e)
+            If IsCurrentCellDirty Then CommitCheckBox()
+        End Sub
+
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            CommitCheckBox()
+        End Sub
+
+        Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(e)
+            If e.Cancel OrElse m_editColumn Is Nothing OrElse e.RowIndex <> m_editRow OrElse Not IsCurrentCellInEditMode Then Return
+            If TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn OrElse Not IsCurrentCellDirty Then Return
+            EditorValueChanging(e.FormattedValue)
         End Sub
 
         Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
             Dim v = View
-            If v IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
-                Dim col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
-                If col IsNot Nothing Then v.RaiseCellValueChanged(e.RowIndex, col, v.GetRowCellValue(e.RowIndex, col))
+            If v Is Nothing OrElse m_editColumn Is Nothing OrElse e.RowIndex <> m_editRow OrElse e.ColumnIndex < 0 Then Return
+            Dim col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
+            If col Is Nothing Then Return
+            Dim ed = v.ActiveEditor
+            If ed IsNot Nothing AndAlso Not TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn AndAlso Not Object.Equals(ed.EditValue, Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
+                ed.EditValue = Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            End If
+            If String.IsNullOrEmpty(Columns(e.ColumnIndex).DataPropertyName) Then
+                v.SetRowCellValue(e.RowIndex, col, Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            Else
+                v.RaiseCellValueChanged(e.RowIndex, col, v.GetRowCellValue(e.RowIndex, col))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            m_editColumn = Nothing
+            m_editRow = -1
+            Dim v = View
+            If v IsNot Nothing AndAlso v.ActiveEditor IsNot Nothing Then
+                Dim ed = v.ActiveEditor
+                v.ActiveEditor = Nothing
+                ed.Dispose()
             End If
         End Sub
 
