@@ -8,7 +8,14 @@ Imports System.Windows.Forms
 Namespace dotnetCHARTING.WinForms
 
     Public Class Chart
-        Inherits Control
+        Inherits UserControl
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             FileManager = New FileManager(Me)

@@ -219,6 +219,12 @@ Namespace dotnetCHARTING.WinForms
     Public Class LegendEntryCollection
         Inherits List(Of LegendEntry)
 
+        Public Sub New()
+        End Sub
+        Public Sub New(entries As LegendEntry())
+            AddRange(entries)
+        End Sub
+
         Public Overloads Sub Add(entries As LegendEntryCollection)
             AddRange(entries)
         End Sub

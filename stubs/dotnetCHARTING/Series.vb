@@ -15,9 +15,9 @@ Namespace dotnetCHARTING.WinForms
             Me.YValue = yValue
         End Sub
         Public Property Name As String = ""
-        Public Property YValue As Double = Double.NaN
-        Public Property XValue As Double = Double.NaN
-        Public Property YValueStart As Double = Double.NaN
+        Public Property YValue As Double
+        Public Property XValue As Double
+        Public Property YValueStart As Double
         Public Property Volume As Double
         Public Property XDateTime As Date
         Public Property YDateTime As Date

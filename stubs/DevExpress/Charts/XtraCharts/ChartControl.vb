@@ -49,6 +49,9 @@ Namespace DevExpress.XtraCharts
         Public Property AnimationStartMode As ChartAnimationMode
         Public Property EmptyChartText As New EmptyChartText
 
+        ' Settable, as the designer clears it; the control's own WinForms bindings are apart.
+        Public Shadows Property DataBindings As ControlBindingsCollection
+
         ' The series that a designer wrote out.
         Public Property SeriesSerializable As Series()
             Get
@@ -222,6 +225,7 @@ Namespace DevExpress.XtraCharts
 
     Public Class PieDrawOptions
         Inherits DrawOptions
+        Public Property FillStyle As New FillStyle2D
     End Class
 
     Public Class CustomDrawSeriesEventArgsBase
@@ -269,7 +273,19 @@ Namespace DevExpress.XtraCharts
         Inherits EventArgs
     End Class
 
+    Public Enum ChartHitTest
+        None
+        Chart
+        Diagram
+        Series
+        SeriesPoint
+        Legend
+        ChartTitle
+        Axis
+    End Enum
+
     Public Class ChartHitInfo
+        Public Property HitTest As ChartHitTest
         Public Property SeriesPoint As SeriesPoint
         Public Property Series As Object
         Public Property InSeries As Boolean

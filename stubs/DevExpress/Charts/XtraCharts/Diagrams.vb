@@ -8,6 +8,13 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraCharts
 
     Public MustInherit Class Diagram
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         ' The diagram a chart makes for its first series' view.
         Friend Shared Function ForView(view As SeriesViewBase) As Diagram
             If TypeOf view Is SwiftPlotSeriesView Then Return New SwiftPlotDiagram
@@ -56,12 +63,32 @@ Namespace DevExpress.XtraCharts
         Public Property EnableAxisXScrolling As Boolean
         Public Property EnableAxisYScrolling As Boolean
         Public Property Margins As New RectangleFillStyle
+
+        ' The primary axes, whatever their kind in the derived diagram.
+        Public ReadOnly Property AxisX As Axis2D
+            Get
+                Return AxisXCore()
+            End Get
+        End Property
+        Public ReadOnly Property AxisY As Axis2D
+            Get
+                Return AxisYCore()
+            End Get
+        End Property
+        Protected MustOverride Function AxisXCore() As Axis2D
+        Protected MustOverride Function AxisYCore() As Axis2D
     End Class
 
     Public Class XYDiagram
         Inherits XYDiagram2D
-        Public Property AxisX As New AxisX
-        Public Property AxisY As New AxisY
+        Public Shadows Property AxisX As New AxisX
+        Public Shadows Property AxisY As New AxisY
+        Protected Overrides Function AxisXCore() As Axis2D
+            Return AxisX
+        End Function
+        Protected Overrides Function AxisYCore() As Axis2D
+            Return AxisY
+        End Function
         Public Property SecondaryAxesX As New SecondaryAxisXCollection
         Public Property SecondaryAxesY As New SecondaryAxisYCollection
         Public Property Rotated As Boolean
@@ -73,8 +100,14 @@ Namespace DevExpress.XtraCharts
 
     Public Class SwiftPlotDiagram
         Inherits XYDiagram2D
-        Public Property AxisX As New SwiftPlotDiagramAxisX
-        Public Property AxisY As New SwiftPlotDiagramAxisY
+        Public Shadows Property AxisX As New SwiftPlotDiagramAxisX
+        Public Shadows Property AxisY As New SwiftPlotDiagramAxisY
+        Protected Overrides Function AxisXCore() As Axis2D
+            Return AxisX
+        End Function
+        Protected Overrides Function AxisYCore() As Axis2D
+            Return AxisY
+        End Function
         Public Property SecondaryAxesX As New SwiftPlotDiagramSecondaryAxisXCollection
         Public Property SecondaryAxesY As New SwiftPlotDiagramSecondaryAxisYCollection
         Public Property RangeControlDateTimeGridOptions As New ChartRangeControlClientDateTimeGridOptions
@@ -221,6 +254,8 @@ Namespace DevExpress.XtraCharts
         Public Property MinorVisible As Boolean
         Public Property Color As Color
         Public Property LineStyle As New LineStyle
+        Public Property MinorColor As Color
+        Public Property MinorLineStyle As New LineStyle
     End Class
 
     Public Class AxisTitle
@@ -236,12 +271,14 @@ Namespace DevExpress.XtraCharts
         Public Property ScaleMode As ScaleMode
         Public Property AutoGrid As Boolean = True
         Public Property GridSpacing As Double = 1
+        Public Property GridOffset As Double
         Public Property AggregateFunction As AggregateFunction
     End Class
 
     Public Class NumericScaleOptions
         Public Property AutoGrid As Boolean = True
         Public Property GridSpacing As Double = 1
+        Public Property GridOffset As Double
         Public Property ScaleMode As ScaleMode
     End Class
 
@@ -254,6 +291,7 @@ Namespace DevExpress.XtraCharts
         Public Property CrossAxis As Boolean
         Public Property Visible As Boolean = True
         Public Property MinorVisible As Boolean = True
+        Public Property Thickness As Integer = 1
     End Class
 
     Public Class AutoScaleBreaks
@@ -318,6 +356,13 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class AxisBase
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly hiddenPanes As New HashSet(Of XYDiagramPaneBase)
 
         Public Property Name As String = ""
@@ -437,6 +482,12 @@ Namespace DevExpress.XtraCharts
                 Add(a)
             Next
         End Sub
+
+        ' Adds the axis and gives its index.
+        Public Shadows Function Add(axis As T) As Integer
+            MyBase.Add(axis)
+            Return Count - 1
+        End Function
     End Class
 
     Public Class SecondaryAxisXCollection

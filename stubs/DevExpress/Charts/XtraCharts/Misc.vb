@@ -8,6 +8,12 @@ Imports DevExpress.Utils
 Namespace DevExpress.XtraCharts
 
     Public Class CustomLegendItem
+        Public Sub New()
+        End Sub
+        Public Sub New(text As String, name As String)
+            Me.Text = text
+            Me.Name = name
+        End Sub
         Public Property Text As String
         Public Property MarkerColor As Color
         Public Property Name As String

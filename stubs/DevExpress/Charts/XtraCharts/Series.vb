@@ -108,7 +108,13 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class SeriesBase
-        Implements ICloneable
+        Implements ICloneable, System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Private viewValue As SeriesViewBase = New SideBySideBarSeriesView
 
@@ -215,6 +221,12 @@ Namespace DevExpress.XtraCharts
                 Dim vals As Object() = ValueDataMembers.Select(Function(m) DataRows.Field(row, m)).ToArray()
                 Dim p As New SeriesPoint(arg, vals)
                 p.Tag = row
+                Dim c As Object = DataRows.Field(row, ColorDataMember)
+                If TypeOf c Is Color Then
+                    p.Color = DirectCast(c, Color)
+                ElseIf TypeOf c Is String Then
+                    p.Color = Color.FromName(DirectCast(c, String))
+                End If
                 ownPoints.Add(p)
             Next
         End Sub

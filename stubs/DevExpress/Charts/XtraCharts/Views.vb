@@ -39,6 +39,13 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class SeriesViewBase
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Color As Color
         Public Property Animation As SeriesAnimationBase
     End Class
@@ -62,8 +69,13 @@ Namespace DevExpress.XtraCharts
         Public Property Shadow As New Shadow
     End Class
 
-    Public Class LineSeriesView
+    Public Class SeriesViewColorEachSupportBase
         Inherits XYDiagramSeriesViewBase
+        Public Property ColorEach As Boolean
+    End Class
+
+    Public Class LineSeriesView
+        Inherits SeriesViewColorEachSupportBase
         Public Property LineStyle As New LineStyle
         Public Property MarkerVisibility As DefaultBoolean
         Public Property LineMarkerOptions As New Marker
@@ -86,12 +98,12 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class PointSeriesView
-        Inherits XYDiagramSeriesViewBase
+        Inherits SeriesViewColorEachSupportBase
         Public Property PointMarkerOptions As New Marker
     End Class
 
     Public Class AreaSeriesView
-        Inherits XYDiagramSeriesViewBase
+        Inherits SeriesViewColorEachSupportBase
         Public Property Transparency As Byte
         Public Property Border As New RectangularBorder
         Public Property FillStyle As New FillStyle2D
@@ -116,11 +128,10 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class BarSeriesView
-        Inherits XYDiagramSeriesViewBase
+        Inherits SeriesViewColorEachSupportBase
         Public Property BarWidth As Double = 0.6
         Public Property Border As New RectangularBorder
         Public Property FillStyle As New FillStyle2D
-        Public Property ColorEach As Boolean
         Public Property Transparency As Byte
     End Class
 
@@ -219,6 +230,13 @@ Namespace DevExpress.XtraCharts
     ' --- Labels -----------------------------------------------------------------
 
     Public Class SeriesLabelBase
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property TextPattern As String
         Public Property Visible As Boolean
         Public Property TextColor As Color
@@ -257,6 +275,13 @@ Namespace DevExpress.XtraCharts
     ' --- Indicators -----------------------------------------------------------------
 
     Public Class Indicator
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Name As String
         Public Property Color As Color
         Public Property Visible As Boolean = True

@@ -18,6 +18,14 @@ Namespace DevExpress.XtraGauges.Core.Base
         End Sub
         Public Property X As Single
         Public Property Y As Single
+
+        Public Shared Widening Operator CType(p As Point) As PointF2D
+            Return New PointF2D(p.X, p.Y)
+        End Operator
+
+        Public Shared Widening Operator CType(p As PointF) As PointF2D
+            Return New PointF2D(p.X, p.Y)
+        End Operator
     End Structure
 
     Public Structure Thickness
@@ -183,6 +191,8 @@ Namespace DevExpress.XtraGauges.Core.Model
     Public Interface ILabel
         Property Name As String
         Property Text As String
+        Property Position As Base.PointF2D
+        Property AppearanceText As Drawing.BaseTextAppearance
     End Interface
 
     Public MustInherit Class ScaleRange
@@ -219,8 +229,8 @@ Namespace DevExpress.XtraGauges.Core.Model
         Public Property Text As String Implements ILabel.Text
         Public Property FormatString As String
         Public Property Size As SizeF
-        Public Property Position As Base.PointF2D
-        Public Property AppearanceText As New Drawing.BaseTextAppearance
+        Public Property Position As Base.PointF2D Implements ILabel.Position
+        Public Property AppearanceText As New Drawing.BaseTextAppearance Implements ILabel.AppearanceText
     End Class
 
     Public Class LabelCollection
@@ -256,6 +266,13 @@ Namespace DevExpress.XtraGauges.Core.Model
 
     ' What every scale keeps: limits, value, ticks and ranges.
     Public Class ScaleBase
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Name As String
         Public Property MinValue As Single
         Public Property MaxValue As Single = 100
@@ -325,7 +342,13 @@ Namespace DevExpress.XtraGauges.Win
 
     Public Class GaugeControlBase
         Inherits Control
-        Implements XtraGauges.Base.IGaugeContainer
+        Implements XtraGauges.Base.IGaugeContainer, System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public ReadOnly Property Gauges As New GaugeCollection Implements XtraGauges.Base.IGaugeContainer.Gauges
         Public Property BorderStyle As XtraEditors.Controls.BorderStyles
@@ -394,6 +417,13 @@ End Namespace
 
 Namespace DevExpress.XtraGauges.Win.Base
     Public Class GaugeComponent
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Name As String
         Public Property ZOrder As Integer
     End Class
@@ -414,7 +444,13 @@ Namespace DevExpress.XtraGauges.Win.Base
 
     ' A gauge's place in the control; nothing is drawn.
     Public Class GaugeBase
-        Implements XtraGauges.Base.IGauge
+        Implements XtraGauges.Base.IGauge, System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Name As String Implements XtraGauges.Base.IGauge.Name
         Public Property Bounds As Rectangle Implements XtraGauges.Base.IGauge.Bounds
         Public Property AutoSize As DefaultBoolean

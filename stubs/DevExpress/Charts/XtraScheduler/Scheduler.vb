@@ -87,6 +87,13 @@ Namespace DevExpress.XtraScheduler
 
     Public Class SchedulerDataStorage
         Inherits Component
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
         End Sub
@@ -170,6 +177,13 @@ Namespace DevExpress.XtraScheduler
 
     Public Class SchedulerControl
         Inherits Control
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Property DataStorage As SchedulerDataStorage
         Public ReadOnly Property Views As New SchedulerViewRepository
