@@ -288,7 +288,8 @@ Namespace DevExpress.XtraBars.Docking2010
                 c.Dispose()
             Next
             _flow.Controls.Clear()
-            Dim side = Math.Max(24, If(_orientation = Orientation.Vertical, Width - 6, Height - 6))
+            ' Buttons fill the panel across its direction and take the length their text and image need.
+            Dim across = If(_orientation = Orientation.Vertical, New Size(Math.Max(24, ClientSize.Width - 6), 0), New Size(0, Math.Max(24, ClientSize.Height - 6)))
             For Each b In Buttons
                 Dim p = b.Properties
                 If Not p.Visible Then Continue For
@@ -313,7 +314,7 @@ Namespace DevExpress.XtraBars.Docking2010
                 If p.Appearance.FontIfSet IsNot Nothing Then ctl.Font = p.Appearance.FontIfSet
                 If AppearanceButton.Normal.FontIfSet IsNot Nothing Then ctl.Font = AppearanceButton.Normal.FontIfSet
                 ctl.AutoSize = True
-                ctl.MinimumSize = New Size(side, side)
+                ctl.MinimumSize = across
                 ctl.Tag = b
                 Dim btn = b
                 AddHandler ctl.Click, Sub(s, e) PerformClick(btn)
