@@ -891,7 +891,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim args As New RowAllowEventArgs(m_focused, True)
             RaiseEvent BeforeLeaveRow(Me, args)
             If Not args.Allow Then
-                If push Then PushStateToGrid()
+                If push Then
+                    PushStateToGrid()
+                ElseIf IsShown() AndAlso m_grid.IsHandleCreated Then
+                    ' the user's move is undone once the DataGridView has finished it
+                    m_grid.BeginInvoke(New MethodInvoker(AddressOf PushStateToGrid))
+                End If
                 Return
             End If
             Dim prev = m_focused
@@ -947,21 +952,27 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' Called when the user moves the DataGridView's current cell.
         Friend Sub OnGridFocusChanged(rowIndex As Integer, column As GridColumn, selectedRows As List(Of Integer))
-            If OptionsSelection.MultiSelect Then
-                m_selected.Clear()
-                m_selected.AddRange(selectedRows)
-            End If
             SetFocusedRow(rowIndex, False)
             If column IsNot Nothing Then FocusedColumn = column
+            OnGridSelectionChanged(selectedRows)
         End Sub
 
         ''' Called when the user changes the DataGridView's selection.
         Friend Sub OnGridSelectionChanged(rowHandles As List(Of Integer))
             If Not OptionsSelection.MultiSelect Then Return
             If rowHandles.SequenceEqual(m_selected) Then Return
+            Dim added = rowHandles.Except(m_selected).ToList()
+            Dim removed = m_selected.Except(rowHandles).ToList()
             m_selected.Clear()
             m_selected.AddRange(rowHandles)
-            RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, m_focused))
+            ' One row more or less is an Add or Remove of that row, as a click with Ctrl gives.
+            If added.Count = 1 AndAlso removed.Count = 0 Then
+                RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Add, added(0)))
+            ElseIf removed.Count = 1 AndAlso added.Count = 0 Then
+                RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Remove, removed(0)))
+            Else
+                RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, m_focused))
+            End If
         End Sub
 
         ''' The selected rows' handles; the focused row when the view selects one row only.
