@@ -243,13 +243,19 @@ Namespace DevExpress.XtraPivotGrid
             Set(value As PivotArea)
                 If m_area = value Then Return
                 m_area = value
-                If m_owner IsNot Nothing Then m_owner.OnFieldAreaChanged(Me)
+                If m_owner IsNot Nothing Then
+                    ' a field moved to another area goes to its end
+                    AreaIndex = m_owner.Fields.Where(Function(f) f IsNot Me AndAlso f.Area = value AndAlso f.Visible).Count()
+                    m_owner.OnFieldAreaChanged(Me)
+                End If
             End Set
         End Property
 
         Public Sub SetAreaPosition(area As PivotArea, areaIndex As Integer)
-            Me.Area = area
+            Dim changed = m_area <> area
+            m_area = area
             Me.AreaIndex = areaIndex
+            If changed AndAlso m_owner IsNot Nothing Then m_owner.OnFieldAreaChanged(Me)
         End Sub
 
         Public Overrides Function ToString() As String
