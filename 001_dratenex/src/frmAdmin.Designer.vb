@@ -856,4 +856,5 @@ Partial Class frmAdmin
         Me.InitializeComponentPart40()
         Me.InitializeComponentPart41()
     End Sub
+    Private components As System.ComponentModel.IContainer
 End Class
