@@ -11,5 +11,5 @@ Public Interface IOverview
     Property updateFrequency As Integer
     Property ShowSettings As Boolean
     Property OverviewName As String
-    Property objectWs As dorvario.Service1
+    Property objectWs As Service1
 End Interface

@@ -2,7 +2,7 @@
 ''' Web service client that turns off keep-alive for each request.
 ''' </summary>
 Public Class fensavolocal_webservice
-    Inherits dorvario.Service1
+    Inherits Service1
 
     ''' <summary>
     ''' Keep-alive is off, so each web service call opens and closes its own connection. If the base
