@@ -415,11 +415,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 dc.HeaderText = c.GetCaption()
                 dc.Width = Math.Max(20, c.Width)
                 Dim bound = c.UnboundType = DevExpress.Data.UnboundColumnType.Bound AndAlso m_props IsNot Nothing AndAlso m_props.Find(c.FieldName, True) IsNot Nothing
-                If bound Then
-                    dc.DataPropertyName = c.FieldName
-                    dc.SortMode = DataGridViewColumnSortMode.Automatic
-                Else
-                    dc.SortMode = DataGridViewColumnSortMode.NotSortable
+                ' a header click sorts through the column's SortOrder (see OnHeaderClick)
+                dc.SortMode = DataGridViewColumnSortMode.Programmatic
+                If bound Then dc.DataPropertyName = c.FieldName
+                If c.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending Then
+                    dc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
+                ElseIf c.SortOrder = DevExpress.Data.ColumnSortOrder.Descending Then
+                    dc.HeaderCell.SortGlyphDirection = SortOrder.Descending
                 End If
                 dc.ReadOnly = Not (editable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly AndAlso (bound OrElse c.UnboundType <> DevExpress.Data.UnboundColumnType.Bound))
                 g.Columns.Add(dc)
@@ -1076,6 +1078,24 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Overridable Sub RaiseRowClick(rowHandle As Integer, column As GridColumn, button As MouseButtons, clicks As Integer, location As Point)
+        End Sub
+
+        Friend Overridable Sub ShowContextMenu(location As Point)
+        End Sub
+
+        ''' A left click on a column header sorts by that column (again: the other way round).
+        Friend Sub OnHeaderClick(column As GridColumn)
+            If column Is Nothing OrElse Not OptionsCustomization.AllowSort OrElse column.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.False Then Return
+            Dim order = If(column.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending, DevExpress.Data.ColumnSortOrder.Descending, DevExpress.Data.ColumnSortOrder.Ascending)
+            BeginSort()
+            Try
+                For Each c In m_columns
+                    If c IsNot column Then c.SortOrder = DevExpress.Data.ColumnSortOrder.None
+                Next
+                column.SortOrder = order
+            Finally
+                EndSort()
+            End Try
         End Sub
 
         Friend Overridable Sub ApplyCellStyle(rowHandle As Integer, column As GridColumn, style As DataGridViewCellStyle)

@@ -39,7 +39,7 @@ Namespace DevExpress.XtraGrid
             m_owner.ForwardMouseDown(dx)
             Dim v = View
             If v IsNot Nothing Then v.RaiseMouseDown(dx)
-            If dx.Handled Then Return
+            If dx.Handled OrElse (e.Button <> MouseButtons.Left AndAlso OnHeader(e)) Then Return
             UserInput = True
             Try
                 MyBase.OnMouseDown(e)
@@ -48,9 +48,22 @@ Namespace DevExpress.XtraGrid
             End Try
         End Sub
 
+        Private Function OnHeader(e As MouseEventArgs) As Boolean
+            Dim t = HitTest(e.X, e.Y).Type
+            Return t = DataGridViewHitTestType.ColumnHeader OrElse t = DataGridViewHitTestType.TopLeftHeader
+        End Function
+
+        Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnColumnHeaderMouseClick(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso e.ColumnIndex >= 0 Then v.OnHeaderClick(TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn))
+        End Sub
+
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
-            MyBase.OnMouseUp(e)
+            If e.Button = MouseButtons.Left OrElse Not OnHeader(e) Then MyBase.OnMouseUp(e)
             m_owner.ForwardMouseUp(e)
+            Dim v = View
+            If v IsNot Nothing AndAlso e.Button = MouseButtons.Right Then v.ShowContextMenu(e.Location)
         End Sub
 
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
@@ -162,7 +175,7 @@ Namespace DevExpress.XtraGrid
             If col Is Nothing Then Return
             Try
                 If TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
-                    e.Value = ToImage(v.GetRowCellValue(e.RowIndex, col))
+                    e.Value = If(ToImage(v.GetRowCellValue(e.RowIndex, col)), s_noImage)
                 ElseIf TypeOf Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
                     Dim b = v.GetRowCellValue(e.RowIndex, col)
                     e.Value = b IsNot Nothing AndAlso b IsNot DBNull.Value AndAlso CBool(b)
@@ -187,6 +200,8 @@ Namespace DevExpress.XtraGrid
                                                 End Try
                                             End Function)
         End Function
+
+        Private Shared ReadOnly s_noImage As New Bitmap(1, 1)
 
         ' Images made from byte arrays, kept while the array lives.
         Private Shared ReadOnly s_images As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Byte(), Image)

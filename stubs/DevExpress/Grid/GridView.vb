@@ -197,6 +197,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent RowClick(Me, New RowClickEventArgs(New DevExpress.Utils.DXMouseEventArgs(button, clicks, location.X, location.Y, 0), rowHandle, hi))
         End Sub
 
+        ''' Right click: a column header gets the column menu, a row gets none of its own; the
+        ''' PopupMenuShowing handlers fill it, and it is shown if it holds items.
+        Friend Overrides Sub ShowContextMenu(location As Point)
+            Dim hi = CalcHitInfo(location)
+            Dim menuType = GridMenuType.User
+            Dim menu As DevExpress.XtraGrid.Menu.GridViewMenu = Nothing
+            If hi.InColumnPanel Then
+                menuType = GridMenuType.Column
+                menu = New DevExpress.XtraGrid.Menu.GridViewColumnMenu(Me) With {.Column = hi.Column}
+            ElseIf hi.InRow Then
+                menuType = GridMenuType.Row
+            End If
+            Dim e As New PopupMenuShowingEventArgs(menuType, menu, hi)
+            RaiseEvent PopupMenuShowing(Me, e)
+            If e.Allow AndAlso e.Menu IsNot Nothing AndAlso e.Menu.Items.Count > 0 AndAlso m_grid IsNot Nothing Then e.Menu.ShowPopup(m_grid, location)
+        End Sub
+
         ''' Odd-row colour and fonts of the view's appearances, on the DataGridView.
         Friend Overrides Sub ApplyViewStyle(g As DataGridView)
             If OptionsView.EnableAppearanceOddRow AndAlso Not Appearance.OddRow.BackColor.IsEmpty Then

@@ -198,6 +198,16 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub ExportToPdf(filePath As String)
         End Sub
 
+        ' Right click: PopupMenuShowing handlers fill the menu (no field is under the cursor, as no
+        ' field is drawn), and it is shown if it holds items.
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If e.Button <> MouseButtons.Right Then Return
+            Dim args As New PopupMenuShowingEventArgs(Nothing, New DevExpress.Utils.Menu.DXPopupMenu())
+            RaiseEvent PopupMenuShowing(Me, args)
+            If args.Allow AndAlso args.Menu IsNot Nothing AndAlso args.Menu.Items.Count > 0 Then args.Menu.ShowPopup(Me, e.Location)
+        End Sub
+
         Friend Sub OnFieldAreaChanged(field As PivotGridField)
             RaiseEvent FieldAreaChanged(Me, New PivotFieldEventArgs(field))
         End Sub
