@@ -4,7 +4,6 @@ Imports System.Threading.Thread
 Partial Public Class frmCounters
     Inherits System.Windows.Forms.Form
 
-    Public Property machine_id As String
 
     ''' <summary>
     ''' Doubles single quotes so a value can sit inside a quoted SQL literal. Other characters pass

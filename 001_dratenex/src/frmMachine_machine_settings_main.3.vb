@@ -305,7 +305,6 @@ Partial Public Class frmMachine_machine_settings_main
         clear_property_fields()
     End Sub
 
-    Public Property Property_record_no As Integer
 
     ''' <summary>
     ''' Works only with exactly one selected row. Each field has its own Try, so one bad column does

@@ -4,7 +4,6 @@ Imports System.Security.Permissions
 Partial Public Class frmPlanned_order
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Machine_id As String
 
     ''' <summary>
     ''' Listeners get no arguments and must re-read orders themselves.

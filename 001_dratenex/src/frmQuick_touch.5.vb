@@ -6,14 +6,6 @@ Partial Public Class frmQuick_touch
 
 #End Region
 
-    Public Delegate Sub del_quick_touch_set_status_text(ByVal strText As String)
-
-    Enum stop_reason_loaded
-
-        ALL_OK
-        NO_STOPREASONS_FOUND
-
-    End Enum
 
 
     ''' <summary>

@@ -29,7 +29,6 @@ Imports DevExpress.XtraGrid.Views.Tile
 Partial Public Class frmReport_viewer
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property AvailabilityDataType As String
 
     ''' <summary>
     ''' Picks the layout by the form's strName, not by anything on the report; a name with no Case

@@ -69,7 +69,6 @@ Partial Public Class frmReport_viewer
         End Try
     End Sub
 
-    Public Property forced_title As String
 
     Private Function get_filtered_data() As DataView
         ' With no active, enabled filter expression, the grid's own view is returned. Otherwise a

@@ -430,7 +430,7 @@ Partial Public Class frmScheduler
         Dim currentProc As Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
         ' DangerousGetHandle hands out the raw handle, so myFile has to stay open until this call
         ' returns. That is why Close comes after it.
-        MiniDumpWriteDump(currentProc.Handle, currentProc.Id, myFile.SafeFileHandle.DangerousGetHandle(), MINIDUMP_TYPE.DumpNormal, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero)
+        MiniDumpWriteDump(currentProc.Handle, currentProc.Id, myFile.SafeFileHandle.DangerousGetHandle(), MINIDUMP_TYPE.MiniDumpNormal, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero)
         myFile.Close()
     End Sub
 

@@ -3,23 +3,6 @@ Imports System.IO
 Partial Public Class frmScheduler
     Inherits System.Windows.Forms.Form
 
-    Public Enum MINIDUMP_TYPE As Integer
-        DumpNormal = 0
-        DumpWithDataSegs = 1
-        DumpWithFullMemory = 2
-        DumpWithHandleData = 4
-        DumpFilterMemory = 8
-        DumpScanMemory = 10
-        DumpWithUnloadedModules = 20
-        DumpWithIndirectlyReferencedMemory = 40
-        DumpFilterModulePaths = 80
-        DumpWithProcessThreadData = 100
-        DumpWithPrivateReadWriteMemory = 200
-        DumpWithoutOptionalData = 400
-        DumpWithFullMemoryInfo = 800
-        DumpWithThreadInfo = 1000
-        DumpWithCodeSegs = 2000
-    End Enum
 
     Public Structure mail_attachment
         Public file As Byte()

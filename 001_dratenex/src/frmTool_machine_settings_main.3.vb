@@ -5,7 +5,6 @@ Imports System.ComponentModel
 Partial Public Class frmTool_machine_settings_main
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Property_record_no As Integer
 
     Private Sub adjust_property_columns()
         Try

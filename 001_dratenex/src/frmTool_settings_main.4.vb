@@ -8,7 +8,6 @@ Imports System.ComponentModel
 Partial Public Class frmTool_settings_main
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Property_record_no As Integer
     ''' <summary>
     ''' After the group data reloads, the combo is rebuilt and the group chosen before the reload is
     ''' reselected.

@@ -2,11 +2,7 @@ Imports System.Net
 
 Partial Module modShared
 
-    Public StrProxy_password As String
-    Public StrProxy_domain As String
-    Public StrProxy_IP_address As String
 
-    Private Property AlSecurity As ArrayList
 
 
     Public Function get_checklist(ByVal chosen_combobox As ComboBox) As Boolean

@@ -21,7 +21,6 @@ Partial Module modShared
 
     'Used when user is logged on, employee.
 
-    Private Property AlSecurity As ArrayList
 
     'Printers
 

@@ -1,7 +1,6 @@
 Partial Public Class ucOverviewTable
     Inherits System.Windows.Forms.UserControl
 
-    Public Property grheader_color As Color
 
 #Region "Style"
 

@@ -22,8 +22,6 @@ Partial Public Class ucStopReason
     ' hantering av layout
 
 
-    Private Property MachineID As String
-    Private Property stopReasonFunction As enmStopReasonFunction
 
 
     Private Sub EditSelectedStopReason()
