@@ -114,5 +114,31 @@ Partial Public Class ucStopReason
     ''' RaiseEvent does nothing when no handler is attached, so the panel works without a listener.
     ''' </summary>
     Public Event StopsCoded As StopsCodedEventHandler
+    Public Delegate Sub StopsCodedEventHandler()
+
+    ''' <summary>
+    ''' The program that hosts the panel: it sets the look (touch mode) and where a coded stop is reported.
+    ''' </summary>
+    Public Enum enmStopReasonApplication
+        Client
+        Station
+        Maintenance
+        Dashboard
+        eTouch
+    End Enum
+
+    ''' <summary>
+    ''' What the panel is opened for: code the uncoded stops, a given stop or the current stop, or edit a coded one.
+    ''' </summary>
+    Public Enum enmStopReasonFunction
+        uncodedStops
+        codeSpecificStop
+        codeCurrentStop
+        Code
+        EditText
+        EditStopReason
+        uscStopReasons
+        uscAlternativeInterval
+    End Enum
 
 End Class
