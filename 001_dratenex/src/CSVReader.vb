@@ -1,6 +1,6 @@
 Public Class CSVReader
     Private fileManager As CSVFileManager
-    Public Event ValueParsed(ByRef sender, ByVal value As CSVValue)
+    Public Event ValueParsed(ByRef sender As Object, ByVal value As CSVValue)
     Private _readerId As Integer = -1
     Public ReadOnly Property ReaderID As Integer
         Get

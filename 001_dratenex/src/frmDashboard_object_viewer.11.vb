@@ -12,7 +12,7 @@ Partial Public Class frmDashboard_object_viewer
     Public Delegate Sub evtUseStatusViewClientEventHandler(status As Boolean)
     Public Delegate Sub object_updatedEventHandler()
     Public Delegate Sub remove_object_from_dashboardEventHandler(object_id As Integer)
-    Private Delegate Sub splitter_position_updatedEventHandler()
+    Public Delegate Sub splitter_position_updatedEventHandler()
 
     Public Sub updateChildFromMenu(name As String, description As String, type As String, ByVal location As Point, ByVal size As Point, update_frequency As Integer, machine_id As String, header_text_active As Boolean, header_text As String, header_text_font As String, header_text_size As Double, header_text_color As String, background_color As String, borderless As Boolean, splitter_position As Integer) Implements IDashboardObject.updateChildFromMenu
         Try

@@ -30,7 +30,7 @@ Partial Public Class ucOverviewTable
     ''' The images are disposed in order inside one Try, so an exception on one image skips the ones
     ''' after it.
     ''' </summary>
-    Public Sub Dispose()
+    Public Overloads Sub Dispose()
         Try
             imgWrench.Dispose()
             imgWarning.Dispose()
