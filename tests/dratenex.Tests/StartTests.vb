@@ -1,0 +1,83 @@
+' The start choice of the client (modStart.save_start_ini and read_start_ini, and the chooser
+' frmStart). modStart is a Friend module, so its members are reached by reflection. The start files
+' live in the working folder, so each test works in a temp folder of its own and restores the old
+' one; the collection keeps these tests from running beside each other.
+' modStart builds the file names with "\": on Windows they name files in the folder; under Mono
+' they do so only with MONO_IOMAP=all (as .ci/run sets it); otherwise Linux makes files named
+' "<folder>\fensavo_start_ini.txt" beside the folder, and these tests say so.
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class StartTests
+    Implements IDisposable
+
+    Private Shared ReadOnly modStart As Type = GetType(Global.dratenex.frmStart).Assembly.GetType("dratenex.modStart", True)
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "start_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldApp As Object = GetValue("StrApp")
+    Private ReadOnly oldUser As Object = GetValue("StrWindows_user")
+
+    Public Sub New()
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Assert.True(Environment.GetEnvironmentVariable("MONO_IOMAP") = "all",
+                        "modStart joins the start file names with ""\"": under Mono run the tests with MONO_IOMAP=all, as .ci/run does")
+        End If
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        SetValue("StrWindows_user", "tester")
+        SetValue("StrApp", "")
+    End Sub
+
+    <Fact>
+    Public Sub A_saved_choice_is_the_one_the_next_start_reads()
+        modStart.GetMethod("save_start_ini").Invoke(Nothing, New Object() {"fensavo_landavia"})
+
+        Assert.Equal("fensavo_landavia" & Environment.NewLine, File.ReadAllText(Path.Combine(folder, "fensavo_start_ini.txt")))
+        Assert.Equal("fensavo_landavia" & Environment.NewLine, File.ReadAllText(Path.Combine(folder, "tester_fensavo_start_ini.txt")))
+
+        ' The next start: Main calls read_start_ini when no keyword named a start mode.
+        SetValue("bolStart", False)
+        modStart.GetMethod("read_start_ini", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, Nothing)
+
+        Assert.Equal("fensavo_landavia", GetValue("StrApp"))
+        Assert.True(CBool(GetValue("bolStart")))
+    End Sub
+
+    <Fact>
+    Public Sub Picking_a_start_mode_in_the_chooser_sets_and_stores_it()
+        Using frm As New Global.dratenex.frmStart
+            frm.Show()
+            Dim button As Button = AllControls(frm).OfType(Of Button)().Single(Function(b) CStr(b.Tag) = "fensavo_KPI")
+
+            button.PerformClick()
+
+            Assert.Equal("fensavo_KPI", GetValue("StrApp"))
+            Assert.Equal("fensavo_KPI", File.ReadAllLines(Path.Combine(folder, "fensavo_start_ini.txt")).First())
+            Assert.Equal("fensavo_KPI", File.ReadAllLines(Path.Combine(folder, "tester_fensavo_start_ini.txt")).First())
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Private Shared Function GetValue(name As String) As Object
+        Return modStart.GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
+    End Function
+
+    Private Shared Sub SetValue(name As String, value As Object)
+        modStart.GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Nothing, value)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(oldFolder)
+        SetValue("StrApp", oldApp)
+        SetValue("StrWindows_user", oldUser)
+        Try
+            Directory.Delete(folder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+End Class
