@@ -522,9 +522,33 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub OnSortChanged()
             If m_sortLock > 0 Then Return
             RaiseEvent StartSorting(Me, EventArgs.Empty)
+            ' the focused and selected rows stay the same rows, at their new places
+            Dim focusedRow = RowKey(GetRow(m_focused))
+            Dim selectedRows = m_selected.Select(Function(h) RowKey(GetRow(h))).ToList()
             ApplyRows()
+            Dim nf = FindHandle(focusedRow)
+            If nf >= 0 Then m_focused = nf
+            m_selected.Clear()
+            For Each r In selectedRows
+                Dim h = FindHandle(r)
+                If h >= 0 Then m_selected.Add(h)
+            Next
+            PushStateToGrid()
             RaiseEvent EndSorting(Me, EventArgs.Empty)
         End Sub
+
+        Private Shared Function RowKey(row As Object) As Object
+            Dim drv = TryCast(row, DataRowView)
+            Return If(drv IsNot Nothing, drv.Row, row)
+        End Function
+
+        Private Function FindHandle(key As Object) As Integer
+            If key Is Nothing OrElse m_rows Is Nothing Then Return -1
+            For h = 0 To m_rows.Count - 1
+                If RowKey(m_rows(h)) Is key Then Return h
+            Next
+            Return -1
+        End Function
 
         Public Sub BeginSort()
             m_sortLock += 1

@@ -341,9 +341,13 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
+        ''' The column of the field (an exact match first, then one that differs only in case).
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             For Each c In Me
                 If c.FieldName = fieldName Then Return c
+            Next
+            For Each c In Me
+                If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
             Return Nothing
         End Function
