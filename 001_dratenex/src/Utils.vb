@@ -427,6 +427,7 @@ Public Class Opc_connector_update_cycle_time
 End Class
 
 Module ExceptionExtension
+    <System.Runtime.CompilerServices.Extension()>
     Public Function GetInnerExceptionMessage(ByVal exception As Exception) As String
         ' The outer exception's own message is not included; the first level reported is its
         ' InnerException. A Nothing argument throws here.

@@ -317,15 +317,6 @@ Partial Module modShared
     Public LoggLevel As Integer
 
 
-    ''' <summary>
-    ''' Writes only when the configured LoggLevel is at least logg_level, so a higher logg_level
-    ''' means a more detailed message that needs a higher LoggLevel.
-    ''' </summary>
-    Public Sub logg(ByVal logg_data As String, ByVal logg_level As Integer, Optional ByVal file_name As String = Nothing)
-        If (LoggLevel >= logg_level) Then
-            logg(logg_data, file_name)
-        End If
-    End Sub
     Public Sub logg(ByVal logg_data As String, Optional ByVal file_name As String = Nothing, Optional ByVal time_stamp_format As String = "yyyy-MM-dd HH:mm:ss", Optional ByVal subfolder As String = "")
 
 
