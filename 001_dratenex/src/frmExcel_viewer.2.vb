@@ -285,7 +285,7 @@ Partial Public Class frmExcel_viewer
     ''' sheet index N-1, and sheets are added until that index exists. The first exception stops the
     ''' remaining sets and is not reported.
     ''' </summary>
-    Public Sub enter_datasources(dsResult1 As DataSet, dsResult2 As DataSet, dsResult3 As DataSet, dsResult4 As DataSet, dsResult5 As DataSet)
+    Public Sub enter_datasources(dsResult1 As DataSet, Optional dsResult2 As DataSet = Nothing, Optional dsResult3 As DataSet = Nothing, Optional dsResult4 As DataSet = Nothing, Optional dsResult5 As DataSet = Nothing)
         Try
             Dim worksheet As Worksheet
             worksheet = scControl.ActiveWorksheet
