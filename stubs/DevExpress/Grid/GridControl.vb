@@ -2,7 +2,7 @@
 ' GridControl is a WinForms control that hosts a DataGridView and shows the rows of its DataSource
 ' (DataTable, DataView, DataSet + DataMember, list) through its MainView; clicks, focus and
 ' selection in the DataGridView are handed to the view. Format rules and the navigator keep
-' their values and do nothing.
+' their values; ExportToXls/Xlsx/Pdf write no file.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms

@@ -1,8 +1,9 @@
 ' Stand-in for DevExpress XtraGrid grid view (namespace DevExpress.XtraGrid.Views.Grid; not served by
 ' any registry): GridView shows its columns over the bound rows in the grid control's DataGridView
 ' and raises RowClick/RowCellClick from the user's clicks and RowStyle/RowCellStyle when a cell is
-' formatted; hit tests find the row and column under a point. Options and appearances keep their
-' values.
+' formatted; hit tests find the row and column under a point; a right click raises
+' PopupMenuShowing and shows the menu its handlers filled. Options and appearances keep their
+' values (odd-row colour and fonts are shown); groups are kept as settings, not drawn.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
