@@ -171,6 +171,8 @@ Namespace DevExpress.XtraCharts
 
         Public Sub LoadFromStream(stream As Stream)
             Dim x As XElement = XElement.Load(stream)
+            ' Only what SaveToStream wrote is read; any other layout leaves the chart as it is.
+            If x.Name.LocalName <> "ChartLayout" Then Return
             PaletteName = CStr(x.Attribute("PaletteName"))
             Titles.Clear()
             For Each t As XElement In x.Element("Titles").Elements()

@@ -380,6 +380,7 @@ Namespace DevExpress.XtraGauges.Win
         ' Reads back what SaveLayoutToStream wrote, scale by scale; anything else is left alone.
         Public Sub RestoreLayoutFromStream(stream As Stream)
             Dim x As XElement = XElement.Load(stream)
+            If x.Name.LocalName <> "GaugeLayout" Then Return
             Dim saved As List(Of XElement) = x.Elements("Scale").ToList()
             Dim i As Integer = 0
             For Each s As Core.Model.ScaleBase In AllScales()
