@@ -126,6 +126,7 @@ Namespace DevExpress.XtraCharts
             End Get
             Set(value As SeriesViewBase)
                 viewValue = value
+                If value IsNot Nothing AndAlso TypeOf Me Is Series Then value.OwnerSeries = DirectCast(Me, Series)
                 Dim fit As Type = LabelTypeFor(value)
                 If Label Is Nothing OrElse Not fit.IsInstanceOfType(Label) Then Label = DirectCast(Activator.CreateInstance(fit), SeriesLabelBase)
             End Set
@@ -189,6 +190,7 @@ Namespace DevExpress.XtraCharts
         Private boundSource As Object
 
         Public Sub New()
+            View.OwnerSeries = Me
         End Sub
         Public Sub New(name As String, viewType As ViewType)
             Me.Name = name

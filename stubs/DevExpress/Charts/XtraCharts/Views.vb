@@ -48,6 +48,14 @@ Namespace DevExpress.XtraCharts
         End Sub
         Public Property Color As Color
         Public Property Animation As SeriesAnimationBase
+
+        ' The series that shows this view, whose chart's diagram gives the default axes and pane.
+        Friend Property OwnerSeries As Series
+
+        Friend Function OwnerDiagram() As Diagram
+            If OwnerSeries Is Nothing OrElse OwnerSeries.Owner Is Nothing Then Return Nothing
+            Return OwnerSeries.Owner.Diagram
+        End Function
     End Class
 
     Public Class SeriesAnimationBase
@@ -60,9 +68,38 @@ Namespace DevExpress.XtraCharts
 
     Public Class XYDiagramSeriesViewBase
         Inherits SeriesViewBase
+        Private paneValue As XYDiagramPaneBase
+        Private axisXValue As AxisXBase
+        Private axisYValue As AxisYBase
+
+        ' Unless set, the pane and axes are the diagram's default pane and primary axes.
         Public Property Pane As XYDiagramPaneBase
+            Get
+                Dim d As XYDiagram = TryCast(OwnerDiagram(), XYDiagram)
+                Return If(paneValue, d?.DefaultPane)
+            End Get
+            Set(value As XYDiagramPaneBase)
+                paneValue = value
+            End Set
+        End Property
         Public Property AxisX As AxisXBase
+            Get
+                Dim d As XYDiagram = TryCast(OwnerDiagram(), XYDiagram)
+                Return If(axisXValue, d?.AxisX)
+            End Get
+            Set(value As AxisXBase)
+                axisXValue = value
+            End Set
+        End Property
         Public Property AxisY As AxisYBase
+            Get
+                Dim d As XYDiagram = TryCast(OwnerDiagram(), XYDiagram)
+                Return If(axisYValue, d?.AxisY)
+            End Get
+            Set(value As AxisYBase)
+                axisYValue = value
+            End Set
+        End Property
         Public Property AxisXName As String
         Public Property AxisYName As String
         Public Property Indicators As New IndicatorCollection
@@ -115,9 +152,38 @@ Namespace DevExpress.XtraCharts
 
     Public Class SwiftPlotSeriesViewBase
         Inherits SeriesViewBase
+        Private paneValue As XYDiagramPaneBase
+        Private axisXValue As SwiftPlotDiagramAxisX
+        Private axisYValue As SwiftPlotDiagramAxisY
+
+        ' Unless set, the pane and axes are the diagram's default pane and primary axes.
         Public Property Pane As XYDiagramPaneBase
+            Get
+                Dim d As SwiftPlotDiagram = TryCast(OwnerDiagram(), SwiftPlotDiagram)
+                Return If(paneValue, d?.DefaultPane)
+            End Get
+            Set(value As XYDiagramPaneBase)
+                paneValue = value
+            End Set
+        End Property
         Public Property AxisX As SwiftPlotDiagramAxisX
+            Get
+                Dim d As SwiftPlotDiagram = TryCast(OwnerDiagram(), SwiftPlotDiagram)
+                Return If(axisXValue, d?.AxisX)
+            End Get
+            Set(value As SwiftPlotDiagramAxisX)
+                axisXValue = value
+            End Set
+        End Property
         Public Property AxisY As SwiftPlotDiagramAxisY
+            Get
+                Dim d As SwiftPlotDiagram = TryCast(OwnerDiagram(), SwiftPlotDiagram)
+                Return If(axisYValue, d?.AxisY)
+            End Get
+            Set(value As SwiftPlotDiagramAxisY)
+                axisYValue = value
+            End Set
+        End Property
         Public Property Indicators As New IndicatorCollection
     End Class
 
