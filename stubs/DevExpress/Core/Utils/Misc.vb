@@ -106,6 +106,13 @@ Namespace DevExpress.Utils
 
     Public Class ImageCollection
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private _stream As ImageCollectionStreamer
 

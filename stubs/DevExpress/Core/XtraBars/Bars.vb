@@ -276,6 +276,13 @@ Namespace DevExpress.XtraBars
 
     Public Class BarManager
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
         End Sub
@@ -309,6 +316,13 @@ Namespace DevExpress.XtraBars
     ' A context menu of bar item links.
     Public Class PopupMenu
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
         End Sub

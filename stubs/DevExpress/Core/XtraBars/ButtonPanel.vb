@@ -239,6 +239,13 @@ Namespace DevExpress.XtraBars.Docking2010
 
     Public Class WindowsUIButtonPanel
         Inherits Panel
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private ReadOnly _flow As New FlowLayoutPanel() With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = False}
         Private _orientation As Orientation = Orientation.Horizontal
