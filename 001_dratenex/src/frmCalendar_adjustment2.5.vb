@@ -7,7 +7,6 @@ Partial Public Class frmCalendar_adjustment2
 
 #Region "Variables"
 
-    Private Property lhLayout_handler_week_planner As Layout_Handler
 
 #End Region
 

@@ -4,7 +4,6 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Partial Public Class frmMachine_settings_main
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Property lhLayout_handler As Layout_Handler
 
 
     Private Class TextToId

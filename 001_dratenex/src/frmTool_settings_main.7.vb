@@ -13,7 +13,6 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Partial Public Class frmTool_settings_main
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Property lhLayout_handler As Layout_Handler
 
     Private Sub bgwLoad_property_units_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_property_units.RunWorkerCompleted
         Dim strCurrent_unit As String = Nothing
