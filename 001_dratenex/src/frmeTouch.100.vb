@@ -510,9 +510,7 @@ Partial Public Class frmetouch
     Private Delegate Sub update_dashboard_location_and_size_delegate()
     Public Delegate Sub del_planned_orders_reloaded(ByVal bolStatus As Boolean)
     Private Delegate Sub planned_orders_reloaded_with_statusEventHandler(ByVal bolStatus As Boolean)
-    Public Delegate Sub show_or_hide_loading_message(ByVal bolShow_text As Boolean)
     Private Delegate Sub evtRunning_orders_reload_requiredEventHandler()
-    Private Delegate Sub delegate_refresh_etouch_running_order_externally()
     Public Enum employeeVerificationTypes
         currently_signed_in_at_machine
         is_signed_in_at_ERP_system

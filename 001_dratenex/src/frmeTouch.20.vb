@@ -29,7 +29,6 @@ Partial Public Class frmetouch
     'SF174
     Dim dblSF123_last_selected_recalc_factor As Double 'SF123 post deduction 
 
-    Private Const WM_SETREDRAW = 11
 
     Private dsStop_reason As DataSet
     Private bolApp_started As Boolean

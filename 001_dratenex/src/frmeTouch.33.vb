@@ -1,7 +1,6 @@
 Partial Public Class frmetouch
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Const WM_SETREDRAW As Int32 = &HB
 
     Dim strMachine_stop_note_selected As String
 

@@ -39,7 +39,6 @@ Partial Public Class frmetouch
     Private r_scrapqty() As Double
     Private r_remainingqty() As Double
     Private r_b_scrapqty() As Double
-    Public Property machine_id As String
 
     Private Sub start_eTouch()
         ' last_unit marks how far startup got, and the catch below logs it as Progress.

@@ -43,7 +43,6 @@ Partial Public Class frmetouch
     Public strGarronex_special_card_no As String
     Public strGarronex_special_tmp() As String
 
-    Public Property machine_id As String
 
 #Region "eTouch_v2"
     Private Sub init_historical_orders()

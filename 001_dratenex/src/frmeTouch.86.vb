@@ -8,9 +8,7 @@ Partial Public Class frmetouch
     ''' </summary>
     Dim r_SF407() As String
 
-    Private Property ucMaterials As ucOverviewTable
 
-    Public Property machine_id As String
 
     Private ucSF114_running_orders As ucOverviewTable
 

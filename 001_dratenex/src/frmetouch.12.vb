@@ -1,7 +1,6 @@
 Partial Public Class frmetouch
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Const WM_SETREDRAW = &HB
     Public WithEvents objRunning_planned_orders_eTouch As ucRunning_planned_orders_eTouch
     Private dtLast_clock_synch As Date
     Public Property machine_id As String

@@ -4,7 +4,6 @@ Partial Public Class frmetouch
 #Region "Variables"
     Public bolBack_to_running_orders As Boolean
     Public bolSF3_first_load As Boolean
-    Private Const WM_SETREDRAW = 11
     Public bolSF67_form_is_showing As Boolean
 
 #End Region

@@ -27,7 +27,6 @@ Partial Public Class frmetouch
     Inherits DevExpress.XtraEditors.XtraForm
 
     Dim imgHD As Image
-    Const WM_SETREDRAW As Integer = 11
     Dim intShow_first As Integer
     Dim intShow_last As Integer
     Dim intShow_total As Integer

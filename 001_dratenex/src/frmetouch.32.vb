@@ -18,7 +18,6 @@ Partial Public Class frmetouch
 
     Private stop_reason_hst_machine_desc() As String
 
-    Public Property machine_id As String
 
 
     ''' <summary>

@@ -12,8 +12,6 @@ Imports System.Net.Mime.MediaTypeNames
 Partial Public Class frmetouch
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Property ucRunning_orders As ucOverviewTable
-    Public Property machine_id As String
 
     Dim strDocument_card_no As String
     Dim strDocument_part_no As String

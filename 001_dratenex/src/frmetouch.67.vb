@@ -9,7 +9,6 @@ Partial Public Class frmetouch
     Dim special_function401_status As String
     Dim strPlannedOrderSorting As String
 
-    Public Property machine_id As String
 
     ''' <summary>
     ''' Returns True once the job is handed to the print service. It returns False when the file is

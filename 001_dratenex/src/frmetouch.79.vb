@@ -14,7 +14,6 @@ Partial Public Class frmetouch
     Public Event evteTouch_stopreason_text_changed As evteTouch_stopreason_text_changedEventHandler
     Dim machine_priority As String
     Private special_function58_status As String
-    Public Property machine_id As String
 
     Private Sub tmrUpdate_consumed_time_Tick(sender As Object, e As EventArgs) Handles tmrUpdate_consumed_time.Tick
         If bolApp_started Then

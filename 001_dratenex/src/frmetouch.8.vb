@@ -27,7 +27,6 @@ Partial Public Class frmetouch
     Public intSF158_value As Integer
     Public strFirst_signed_in_employee As String
     Dim strCurrent_stop_reason_description As String
-    Const WM_SETREDRAW As Int32 = &HB
     Dim intStop_countdown_time As Integer
     Dim bolBlock_stopreason_label_update As Boolean
     Dim bolDont_update_stop_reason As Boolean
