@@ -5,11 +5,6 @@ Imports OpcLabs.EasyOpc.DataAccess
 Partial Public Class frmAssembly_instructor
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' 1-based position of the running action in lstAction_list.
-    ''' </summary>
-    Private intCurrent_action As Object
-    Private Property Order() As Started_Order
 
     Private Sub set_user_panel(userPanel As UserControl)
         Try

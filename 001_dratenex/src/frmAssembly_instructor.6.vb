@@ -71,9 +71,9 @@ Partial Public Class frmAssembly_instructor
                 End Try
             End If
             If has_order And Not has_instructions Then
-                MsgBoxTouch("Inga instruktioner för artikel " & part_no & " hittades. Välj en annan artikel att köra eller lägg till instruktioner för artikel.", frmMsgBoxTouch.Type.Warning, tlFensavo.Tl(2061), -1, Me)
+                JalvonorBoxTouch("Inga instruktioner för artikel " & part_no & " hittades. Välj en annan artikel att köra eller lägg till instruktioner för artikel.", frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2061), -1, Me)
             ElseIf Not has_order Then
-                MsgBoxTouch("Ingen order hittades på maskin " & strLinked_machine, frmMsgBoxTouch.Type.Warning, "Order saknas", -1, Me)
+                JalvonorBoxTouch("Ingen order hittades på maskin " & strLinked_machine, frmJalvonorBoxTouch.Type.Warning, "Order saknas", -1, Me)
             End If
         End If
 
@@ -107,7 +107,7 @@ Partial Public Class frmAssembly_instructor
 
     Private Sub btnAdmin_Click(sender As Object, e As EventArgs) Handles btnAdmin.Click
         Try
-            Dim admin As New frmLogin
+            Dim admin As New frmLogin_empty
             Dim temp_usfensavo As User = usFensavo
             ' A successful admin login is kept in usAdmin, so later clicks skip the login dialog.
             ' usFensavo is swapped in only for the admin session and restored from temp_usfensavo
@@ -228,10 +228,10 @@ Partial Public Class frmAssembly_instructor
                 ' order cleared.
                 end_current_order()
                 event_logg(Now, intCurrent_cycle, Nothing, "STOP_ORDER", Me.Order.Record_no)
-                MsgBoxTouch(tlFensavo.Tl(24) & " " & currentOrder.ToString & " " & tlFensavo.Tl(2353), frmMsgBoxTouch.Type.Information, tlFensavo.Tl(758), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(24) & " " & currentOrder.ToString & " " & tlFensavo.Tl(2353), frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(758), 2000, Me)
                 Me.Order = Nothing
             Else
-                MsgBoxTouch(tlFensavo.Tl(2354) & ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(2355), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(2354) & ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(2355), 2000, Me)
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - btnStop_order_Click, message: " & ex.Message)
@@ -305,7 +305,7 @@ Partial Public Class frmAssembly_instructor
                 unsubscribe_to_validate()
                 lstAction_list.Clear()
             Else
-                MsgBoxTouch(tlFensavo.Tl(2361) & ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(2355), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(2361) & ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(2355), 2000, Me)
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - btnPause_order_Click, message: " & ex.Message)
@@ -405,7 +405,7 @@ Partial Public Class frmAssembly_instructor
                     Dim entered_part_no As String = userInput.User_text
                     userInput.User_text = ""
 
-                    MsgBoxTouch(tlFensavo.Tl(107) & " " & entered_part_no & " " & tlFensavo.Tl(1624) & ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(107), 2000, Me)
+                    JalvonorBoxTouch(tlFensavo.Tl(107) & " " & entered_part_no & " " & tlFensavo.Tl(1624) & ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(107), 2000, Me)
                 End If
             End If
         Catch ex As Exception
@@ -456,7 +456,7 @@ Partial Public Class frmAssembly_instructor
                         ' OPC actions need an item id to read or write. The first one missing it
                         ' rejects the instructions.
                         If String.IsNullOrEmpty(opc_item) Then
-                            MsgBoxTouch(tlFensavo.Tl(2364) & ". " & tlFensavo.Tl(2365) & ": " & action_order & " " & tlFensavo.Tl(2366) & ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(1189), 2000, Me)
+                            JalvonorBoxTouch(tlFensavo.Tl(2364) & ". " & tlFensavo.Tl(2365) & ": " & action_order & " " & tlFensavo.Tl(2366) & ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(1189), 2000, Me)
                             Return False
                         End If
                     End If
@@ -512,7 +512,7 @@ Partial Public Class frmAssembly_instructor
                     bolScrap_cycle = False
                 End If
             Else
-                MsgBoxTouch(tlFensavo.Tl(2372) & ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(65), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(2372) & ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(65), 2000, Me)
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - btnScrap_cycle_Click, message: " & ex.Message)

@@ -27,7 +27,7 @@ Partial Public Class frmAssembly_instructor
             logg("Scrap_current_cycle.")
             initialize_actions(intLoop_start)
             bolScrap_cycle = False
-            MsgBoxTouch(tlFensavo.Tl(2373) + ".", frmMsgBoxTouch.Type.Information, tlFensavo.Tl(65), 2000, Me)
+            JalvonorBoxTouch(tlFensavo.Tl(2373) + ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(65), 2000, Me)
             ucAction.Action.event_logg(Date.Now, intCurrent_cycle, Nothing, "SCRAP", IIf(Order Is Nothing, -1, Order.Order_no))
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - scrap_current_cycle, message: " & ex.Message)
@@ -241,10 +241,10 @@ Partial Public Class frmAssembly_instructor
     Private Sub pdfController_SaveSettingsClicked() Handles pdfController.SaveSettingsClicked
         Try
             If Order Is Nothing Then
-                MsgBoxTouch(tlFensavo.Tl(2367) + " " + tlFensavo.Tl(2368) + ".", frmMsgBoxTouch.Type.Warning, tlFensavo.Tl(2369), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(2367) + " " + tlFensavo.Tl(2368) + ".", frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2369), 2000, Me)
                 Exit Sub
             ElseIf aaCurrent_pdf_action Is Nothing Then
-                MsgBoxTouch(tlFensavo.Tl(2370) + " " + tlFensavo.Tl(2368) + ".", frmMsgBoxTouch.Type.Warning, tlFensavo.Tl(2369), 2000, Me)
+                JalvonorBoxTouch(tlFensavo.Tl(2370) + " " + tlFensavo.Tl(2368) + ".", frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2369), 2000, Me)
                 Exit Sub
             End If
 
@@ -261,7 +261,7 @@ Partial Public Class frmAssembly_instructor
             aaCurrent_pdf_action.commit()
             aaCurrent_pdf_action.commitToSource()
 
-            MsgBoxTouch(tlFensavo.Tl(1992), frmMsgBoxTouch.Type.Information, tlFensavo.Tl(2058), 1000, Me)
+            JalvonorBoxTouch(tlFensavo.Tl(1992), frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(2058), 1000, Me)
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - pdfController_SaveSettingsClicked, message: " + ex.Message)
         End Try

@@ -138,7 +138,7 @@ Partial Public Class frmAttention
                 i = 0
 
                 .Type = ChartType.Combo
-                .YAxis.Scale = Scale.Stacked
+                .YAxis.Scale = dotnetCHARTING.WinForms.Scale.Stacked
                 .XAxis.TickLabelMode = TickLabelMode.Staggered
                 .XAxis.TickLabelAngle = 45
                 yAxis.NumberPercision = 1

@@ -70,7 +70,7 @@ Partial Public Class frmAttention
 
             ch_1 = chart_running_24_hours_machine_5
             ch_1.Type = ChartType.Combo
-            ch_1.YAxis.Scale = Scale.Stacked
+            ch_1.YAxis.Scale = dotnetCHARTING.WinForms.Scale.Stacked
             ch_1.XAxis.TickLabelMode = TickLabelMode.Angled
             ch_1.XAxis.TickLabelAngle = 45
 
@@ -115,7 +115,7 @@ Partial Public Class frmAttention
 
             ch_2 = chart_running_24_hours_machine_6
             ch_2.Type = ChartType.Combo
-            ch_2.YAxis.Scale = Scale.Stacked
+            ch_2.YAxis.Scale = dotnetCHARTING.WinForms.Scale.Stacked
             ch_2.XAxis.TickLabelMode = TickLabelMode.Angled
             ch_2.XAxis.TickLabelAngle = 45
 
@@ -265,7 +265,7 @@ Partial Public Class frmAttention
             fill_light_colors()
             ch = chRunning_24hours
             ch.Type = ChartType.Combo
-            ch.YAxis.Scale = Scale.Stacked
+            ch.YAxis.Scale = dotnetCHARTING.WinForms.Scale.Stacked
             ch.XAxis.TickLabelMode = TickLabelMode.Angled
             ch.XAxis.TickLabelAngle = 45
             yAxis.NumberPercision = 1

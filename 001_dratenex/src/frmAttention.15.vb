@@ -5,7 +5,6 @@ Imports System.ComponentModel
 Partial Public Class frmAttention
     Inherits System.Windows.Forms.Form
 
-    Private Property AlKPI As ArrayList
 
 #Region "Setup report v2"
     ''' <summary>

@@ -9,8 +9,6 @@ Imports System.Web.Services
 Partial Public Class frmAttention
     Inherits Form
 
-    Private Property AlKPI As ArrayList
-    Private Property AlKPI_controls As ArrayList
 
     ''' <summary>
     ''' Fetches one to four KPIs for the current slide and appends them to AlKPI. The count comes
@@ -236,7 +234,7 @@ Partial Public Class frmAttention
     ''' Any failure is logged and clears BolNetwork.
     ''' </summary>
     Private Sub load_webpage()
-        Dim reply As String
+        Dim reply As DataSet
 
         Try
             If BolProxy Then

@@ -6,9 +6,6 @@ Imports dorvario.Fensavo
 Partial Public Class frmAttention
     Inherits System.Windows.Forms.Form
 
-    Private imgPriority_attention As Object
-    Private strPriority_description_attention As Object
-    Private strPriority_code_attention As Object
 
     Private Sub tmrScreen_update_60_sec_Tick(sender As System.Object, e As System.EventArgs) Handles tmrScreen_update_60_sec.Tick
         Try
@@ -210,7 +207,7 @@ Partial Public Class frmAttention
 
     Private Sub tabpDynamic_load(ByRef item As Attention_slide_show, ByVal page_to_load As Integer)
         Dim ds As New DataSet()
-        Dim ws As File_Manager = New File_Manager
+        Dim ws As File_Manager = New File_Manager("")
         Try
             Select Case page_to_load
                 Case 1

@@ -12,7 +12,6 @@ Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraScheduler
 
-Imports System.String
 
 Partial Public Class frmAttention
     Inherits System.Windows.Forms.Form

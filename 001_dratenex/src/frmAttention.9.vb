@@ -339,7 +339,7 @@ Partial Public Class frmAttention
                 End If
             Else
                 If IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_3")) Then
-                    legend_entry_value = Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_3"), 0)
+                    legend_entry_value = Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_3")), 0)
                 Else
                     legend_entry_value = "0"
                 End If
@@ -364,7 +364,7 @@ Partial Public Class frmAttention
             produktion_legendentry_2.Visible = True
             If company_id = "5066" Then
                 If IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "6", "calculated_statistical_value_2")) Then
-                    legend_entry_value = Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "6", "calculated_statistical_value_2"), 0)
+                    legend_entry_value = Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "6", "calculated_statistical_value_2")), 0)
                 Else
                     legend_entry_value = "0"
                 End If
@@ -372,18 +372,18 @@ Partial Public Class frmAttention
                     ' legend_entry_value is a String, so += with a Double makes VB convert the
                     ' string to a number and add: "12" += 3 stores "15". The string must already
                     ' hold a number, which the branches above always ensure.
-                    legend_entry_value += Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "10", "calculated_statistical_value_2"), 0)
+                    legend_entry_value += Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "10", "calculated_statistical_value_2")), 0)
                 Else
                     legend_entry_value += CDbl("0")
                 End If
             Else
                 If IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")) Then
-                    legend_entry_value = Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2"), 0) + IIf(IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_2"), 0), 0)
+                    legend_entry_value = Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), 0) + IIf(IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_2")), 0), 0)
                 Else
                     legend_entry_value = "0"
                 End If
                 If IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "B200", "calculated_statistical_value_2")) Then
-                    legend_entry_value += Math.Round(get_ds_value(ds_stat_values, 0, "machine_id", "B200", "calculated_statistical_value_2"), 0)
+                    legend_entry_value += Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "B200", "calculated_statistical_value_2")), 0)
                 Else
                     legend_entry_value += CDbl("0")
                 End If

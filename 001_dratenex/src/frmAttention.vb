@@ -17,31 +17,6 @@ Partial Public Class frmAttention
     ''' </summary>
     Private imgDynamic_background_1_from_db As Image
     Private imgDynamic_background_2_from_db As Image
-    Private WithEvents lblMixed_smartgrid_header_1_1 As Label
-    Private WithEvents lblMixed_smartgrid_header_1_2 As Label
-    Private WithEvents lblMixed_smartgrid_header_1_3 As Label
-    Private WithEvents lblMixed_smartgrid_header_1_4 As Label
-    Private WithEvents lblMixed_smartgrid_header_1_5 As Label
-    Private WithEvents lblMixed_smartgrid_header_1_6 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_1 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_2 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_3 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_4 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_5 As Label
-    Private WithEvents lblMixed_smartgrid_header_2_6 As Label
-
-    ''' <summary>
-    ''' The same WithEvents rule applies to these chart controls. They are Nothing until they are
-    ''' created and assigned.
-    ''' </summary>
-    Private WithEvents ucSmart_graph_1_1 As ucSmart_chart
-    Private WithEvents ucSmart_graph_2_1 As ucSmart_chart
-    Private WithEvents ucSmart_graph_3_1 As ucSmart_chart
-    Private WithEvents ucSmart_graph_4_1 As ucSmart_chart
-    Private WithEvents ucSmart_graph_1_2 As ucSmart_chart
-    Private WithEvents ucSmart_graph_2_2 As ucSmart_chart
-    Private WithEvents ucSmart_graph_3_2 As ucSmart_chart
-    Private WithEvents ucSmart_graph_4_2 As ucSmart_chart
 
     ''' <summary>
     ''' A negative constant: adding it to a height makes the height 15 smaller, so 600 becomes 585.

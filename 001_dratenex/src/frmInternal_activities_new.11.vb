@@ -193,16 +193,16 @@ Partial Public Class frmInternal_activities_new
                             End If
                             set_pdf_new(getPdfForCurrentRow())
                         Else
-                            MsgBoxTouch("Misslyckades med att binda PDF-filen. Vänligen försök igen!", frmMsgBoxTouch.Type.Warning, "Skanna", -1, Me)
+                            JalvonorBoxTouch("Misslyckades med att binda PDF-filen. Vänligen försök igen!", frmJalvonorBoxTouch.Type.Warning, "Skanna", -1, Me)
                         End If
 
                     Else
-                        MsgBoxTouch("Misslyckades med att spara PDF-filen. Vänligen försök igen!", frmMsgBoxTouch.Type.Warning, "Skanna", -1, Me)
+                        JalvonorBoxTouch("Misslyckades med att spara PDF-filen. Vänligen försök igen!", frmJalvonorBoxTouch.Type.Warning, "Skanna", -1, Me)
                     End If
 
 
                 Else
-                    MsgBoxTouch("Raden är låst och går ej att redigera.", frmMsgBoxTouch.Type.Information, "Låst", -1, Me)
+                    JalvonorBoxTouch("Raden är låst och går ej att redigera.", frmJalvonorBoxTouch.Type.Information, "Låst", -1, Me)
 
                 End If
             End If

@@ -311,7 +311,7 @@ Partial Public Class frmInternal_activities_new
             ' again.
             If close_after_ws_write Then
                 close_after_ws_write = False
-                MsgBoxTouch("På grund av föregående svar kommer aktivitet nu att avslutas.", frmMsgBoxTouch.Type.Information, "Avsluta aktivitet", 6000, Me)
+                JalvonorBoxTouch("På grund av föregående svar kommer aktivitet nu att avslutas.", frmJalvonorBoxTouch.Type.Information, "Avsluta aktivitet", 6000, Me)
 
                 Me.Close()
             End If

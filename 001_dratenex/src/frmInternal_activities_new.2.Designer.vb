@@ -22,8 +22,5 @@ Partial Class frmInternal_activities_new
     Public Event Activitylist_reload_needed As Activitylist_reload_neededEventHandler
     Friend WithEvents keypad As ucInternal_activities_keypad
     Friend WithEvents yes_no_pad As ucInternal_activities_yes_no_pad
-    Friend WithEvents text_input As ucInternal_activities_text_input
-    Friend WithEvents timestamp As ucInternal_activity_timestamp
     Friend WithEvents file_scanner As ucInternal_activities_file_scan_input
-    Friend WithEvents no_input As ucInternal_activities_no_input
 End Class

@@ -61,9 +61,9 @@ Partial Public Class frmInternal_activities_new
 
     Private intStatus As Integer = 0
 
-    Private text_input As New ucInternal_activities_text_input
-    Private timestamp As New ucInternal_activity_timestamp
-    Private no_input As New ucInternal_activities_no_input
+    Private WithEvents text_input As New ucInternal_activities_text_input
+    Private WithEvents timestamp As New ucInternal_activity_timestamp
+    Private WithEvents no_input As New ucInternal_activities_no_input
     Friend WithEvents list_input As New dratenex.ucInternal_activity_list_input
     Friend WithEvents measurement_input As New dratenex.ucInternal_activity_start_measurement
 
@@ -564,7 +564,7 @@ Partial Public Class frmInternal_activities_new
 
                     End If
                 Else
-                    MsgBoxTouch("Raden är låst och går ej att redigera.", frmMsgBoxTouch.Type.Information, "Låst")
+                    JalvonorBoxTouch("Raden är låst och går ej att redigera.", frmJalvonorBoxTouch.Type.Information, "Låst")
                 End If
             End If
         Catch ex As Exception

@@ -1,7 +1,6 @@
 Partial Public Class frmInternal_activities_new
     Inherits System.Windows.Forms.Form
 
-    Dim strLayout_name As String
 
     Private Sub btnTimestamp_input_Click(input As String) Handles timestamp.InputPressed
         Try
@@ -15,7 +14,7 @@ Partial Public Class frmInternal_activities_new
                     gvLines.SetRowCellValue(gvLines.GetSelectedRows()(0), gvLines.Columns("entered_value"), input)
                     gvLines.GetFocusedDataRow.EndEdit()
                 Else
-                    modShared.MsgBoxTouch("Raden är låst och går ej att redigera.", frmMsgBoxTouch.Type.Information, "Låst")
+                    modShared.JalvonorBoxTouch("Raden är låst och går ej att redigera.", frmJalvonorBoxTouch.Type.Information, "Låst")
                 End If
             End If
         Catch ex As Exception
@@ -90,7 +89,7 @@ Partial Public Class frmInternal_activities_new
 
                     gvLines.GetFocusedDataRow.EndEdit()
                 Else
-                    modShared.MsgBoxTouch("Raden är låst och får ej ändras.", frmMsgBoxTouch.Type.Information, "Låst")
+                    modShared.JalvonorBoxTouch("Raden är låst och får ej ändras.", frmJalvonorBoxTouch.Type.Information, "Låst")
                 End If
             End If
         Catch ex As Exception

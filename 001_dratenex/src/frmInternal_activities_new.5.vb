@@ -1,6 +1,6 @@
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraBars.Docking
-Imports dratenex.frmMsgBoxTouch
+Imports dratenex.frmJalvonorBoxTouch
 Imports System.Security.Policy
 Imports DevExpress.XtraEditors.Filtering.Templates
 Imports DevExpress.Utils.Menu
@@ -143,7 +143,7 @@ Partial Public Class frmInternal_activities_new
 
                         'Print operator message
                         If Not String.IsNullOrEmpty(output_on_yes_operator_message) Then
-                            MsgBoxTouch(replaceTags(output_on_yes_operator_message, dicCurrent), Type.Information, "", -1, Me)
+                            JalvonorBoxTouch(replaceTags(output_on_yes_operator_message, dicCurrent), Type.Information, "", -1, Me)
                         End If
 
                         ' -1 (also used for DBNull) means no sequence. Any other value, including
@@ -217,7 +217,7 @@ Partial Public Class frmInternal_activities_new
 
                         'Print operator message
                         If Not String.IsNullOrEmpty(output_on_no_operator_message) Then
-                            MsgBoxTouch(replaceTags(output_on_no_operator_message, dicCurrent), Type.Information, "", -1, Me)
+                            JalvonorBoxTouch(replaceTags(output_on_no_operator_message, dicCurrent), Type.Information, "", -1, Me)
                         End If
 
                         If output_on_no_action_list <> -1 Then

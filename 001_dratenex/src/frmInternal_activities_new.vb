@@ -6,7 +6,6 @@ Partial Public Class frmInternal_activities_new
     Private components As System.ComponentModel.IContainer
 
     ' Events
-    Private strLayout_name As String
     Private ttTranslate As Translate_Tables
 
 

@@ -20,7 +20,7 @@ Partial Public Class frmKPI
     ''' <summary>
     ''' Indexed by slot number. Positions 80 to 99 are the twenty trend icons set by fill_KPI_trend.
     ''' </summary>
-    Private Property AlKPI_controls As ArrayList
+    Private Property AlKPI_controls As New ArrayList
 
 
     ''' <summary>

@@ -30,16 +30,9 @@ Partial Public Class frmKPI
     Public usKPI As User
 
     ''' <summary>
-    ''' Dim at class level is Private in Visual Basic, the same as the Private fields around it. The
-    ''' list is Nothing until it is created.
-    ''' </summary>
-    Dim WithEvents AlKPI_controls As ArrayList
-
-    ''' <summary>
     ''' An ArrayList is untyped, so items come back as Object and must be cast to their real type.
-    ''' It is Nothing until assigned.
     ''' </summary>
-    Private AlKPI As ArrayList
+    Private AlKPI As New ArrayList
 
     ''' <summary>
     ''' Starts at 0 until set.
