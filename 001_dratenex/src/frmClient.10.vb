@@ -235,7 +235,7 @@ Partial Public Class frmClient
                         ' by its text, and the item text is the key into the map.
                         If smiMenu.OwnerItem.Text.Equals(tsmiPivotGrid.Text) Then
                             If (dictOwnPivotPivotGraphMap.ContainsKey(smiMenu.Text)) Then
-                                x.Initialize(frmOverviewViewer.OverviewType.PivotPlusGraphOverview, dictOwnPivotPivotGraphMap.Item(smiMenu.Text), smiMenu.Text)
+                                x.Initialize(frmOverviewViewer.OverviewType.PivotPlusGraphOverview, dictOwnPivotPivotGraphMap.Item(smiMenu.Text), smiMenu.Text, 0)
                                 ' The viewer is 90% of the main window. For example, a 1000 x 800
                                 ' window gives a 900 x 720 viewer.
                                 x.Size = New Point(Me.Width * 0.9, Me.Height * 0.9)
@@ -364,7 +364,7 @@ Partial Public Class frmClient
                 ' The header starts at the full form width, and the left/right anchor keeps it
                 ' stretched when the form is resized.
                 .Size = New Size(Me.Size.Width, 32)
-                .Location = New Drawing.Point(-1, 23)
+                .Location = New System.Drawing.Point(-1, 23)
                 .Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Top
             End With
             Me.Controls.Add(newHeader)

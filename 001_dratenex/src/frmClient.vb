@@ -30,7 +30,7 @@ Partial Public Class frmClient
     ''' The two True arguments turn on the splash screen's fade-in and fade-out. Me is passed as the
     ''' parent form.
     ''' </summary>
-    Dim SplashScreenManager1 As New SplashScreenManager(Me, GetType(SplashScreen3), True, True)
+    Dim SplashScreenManager1 As New SplashScreenManager(Me, GetType(SplashScreen1), True, True)
 
     Private WithEvents bmBarmanager As New BarManager() ' declaration of RightClickMenu
     Private WithEvents pumPopup_menu As New PopupMenu()
