@@ -1,16 +1,21 @@
 ' The login job of the client (modLogin.login, then modShared.load_machines as ucLogin does for the
 ' client) against the back-end stand-in stubs/SoapBackend, started here on a free port with a copy
-' of its shipped data folder.
+' of its shipped data folder. modLogin and modShared are Friend modules, so they are reached by
+' reflection.
+Imports System.Collections
 Imports System.Data
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Reflection
 Imports System.Runtime.CompilerServices
 
 Public Class BackendLoginTests
     Implements IDisposable
 
+    Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
+    Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
@@ -27,20 +32,20 @@ Public Class BackendLoginTests
         StartServer()
         Dim company_id As String = PointClientAtServer()
 
-        StrLogin_result = ""
-        Dim ds As DataSet = login("demo", "demo", company_id, "", "")
+        Dim ds As DataSet = Login("demo", "demo", company_id)
 
-        Assert.Equal("OK", StrLogin_result)
+        Assert.Equal("OK", GetValue(modShared, "StrLogin_result"))
         Assert.NotNull(ds)
-        Assert.Equal("demo", usFensavo.Username)
-        Assert.Equal("1", StrCompany_id)
-        Assert.Equal("standin-key-1", StrCompany_key)
-        Assert.Equal("Stand-in company", StrCompany_name)
+        Assert.Equal("demo", DirectCast(GetValue(modLogin, "usFensavo"), Global.dratenex.User).Username)
+        Assert.Equal("1", GetValue(modShared, "StrCompany_id"))
+        Assert.Equal("standin-key-1", GetValue(modShared, "StrCompany_key"))
+        Assert.Equal("Stand-in company", GetValue(modShared, "StrCompany_name"))
 
         ' What ucLogin does next for the client.
-        dictMachines.Clear()
-        load_machines()
-        Assert.Equal(New String() {"M1", "M2"}, dictMachines.Keys.OrderBy(Function(k) k).ToArray())
+        Dim machines As IDictionary = DirectCast(GetValue(modShared, "dictMachines"), IDictionary)
+        machines.Clear()
+        modShared.GetMethod("load_machines").Invoke(Nothing, Nothing)
+        Assert.Equal(New String() {"M1", "M2"}, machines.Keys.Cast(Of String)().OrderBy(Function(k) k).ToArray())
 
         Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
         Assert.Contains("Service1.fensavo_execute_json(company_id=""1"", company_key="""", ", journal)
@@ -65,10 +70,9 @@ Public Class BackendLoginTests
         StartServer()
         Dim company_id As String = PointClientAtServer()
 
-        StrLogin_result = ""
-        Dim ds As DataSet = login("demo", "wrong", company_id, "", "")
+        Dim ds As DataSet = Login("demo", "wrong", company_id)
 
-        Assert.Equal(expected, StrLogin_result)
+        Assert.Equal(expected, GetValue(modShared, "StrLogin_result"))
         Assert.Null(ds)
         Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
         Assert.Contains("function_name=""verify_login""", journal)
@@ -81,12 +85,22 @@ Public Class BackendLoginTests
     ''' </summary>
     Private Function PointClientAtServer() As String
         Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
-        Dim outputs() As String = line.Split(New Char() {Server_Item.Separator})
-        Dim item As New Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
-        BolProxy = False
-        objws.Url = item.FensavoAddress
-        objwsAdmin.Url = item.FensavoAdminAddress
+        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
+        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        DirectCast(GetValue(modShared, "objws"), Global.Service1).Url = item.FensavoAddress
+        DirectCast(GetValue(modShared, "objwsAdmin"), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
         Return item.Company_id
+    End Function
+
+    ''' <summary>modLogin.login with no domain user, after clearing StrLogin_result as its callers must.</summary>
+    Private Shared Function Login(username As String, password As String, company_id As String) As DataSet
+        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
+        Return DirectCast(modLogin.GetMethod("login").Invoke(Nothing, New Object() {username, password, company_id, "", ""}), DataSet)
+    End Function
+
+    Private Shared Function GetValue(t As Type, name As String) As Object
+        Return t.GetField(name, BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing)
     End Function
 
     Private Sub StartServer()
