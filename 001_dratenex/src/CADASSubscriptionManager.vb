@@ -151,7 +151,7 @@ Public Class CADASSubscriptionManager
                     If value.GetType Is cadasSubscriptionMapping.type AndAlso cadasSubscriptionMapping.StartPosition = startPosition AndAlso cadasSubscriptionMapping.Length = length AndAlso
                         (cadasSubscriptionMapping.LastValue = Nothing Or cadasSubscriptionMapping.LastValue <> value) Then
                         cadasSubscriptionMapping.LastValue = value
-                        RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(cadasSubscriptionMapping.Record_no, New ValueTimestampQuality(value, Now, ProcessValueQuality.GOOD)))
+                        RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(cadasSubscriptionMapping.Record_no, New ValueTimestampQuality(value, Now, ValueTimestampQuality.GOOD_QUALITY)))
                     End If
                 Next
             End If

@@ -668,7 +668,7 @@ Public Class CYDERIAOrderModule
         ' WaitForMachineChanged event is raised only when the stop call returns code 0.
         ' wait_for_machine is not cleared here; every caller follows with
         ' UpdateWaitForMachineOnRecordNo.
-        Dim stopWorkOrder As New FensavoJsonSendData(Functions.stop_work_order)
+        Dim stopWorkOrder As New FensavoJsonSendData(FensavoJsonFunctions.Functions.stop_work_order)
         stopWorkOrder.AddValue("machine_id", machine_id)
         stopWorkOrder.AddValue("all", True)
         Dim stopWorkOrderReply As FensavoReturnData = stopWorkOrder.Execute
@@ -939,7 +939,7 @@ Public Class CYDERIAOrderModule
     ''' </summary>
     Private Function UpdateIntegrationLog(status As String, message As String, note As String, Optional record_no As Integer = -1) As Integer
         Try
-            Dim package As New FensavoJsonSendData(Functions.integration_log)
+            Dim package As New FensavoJsonSendData(FensavoJsonFunctions.Functions.integration_log)
 
             If record_no > -1 Then
                 package.AddValue("feature", "update")

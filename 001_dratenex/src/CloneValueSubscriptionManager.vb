@@ -246,7 +246,7 @@ Public Class CloneValueSubscriptionManager
                             ' ends this drain.
                             Dim value = dictProcess_parameters(process_value_evetnargs.Record_no).vtqItem.Value
                             ' Reported under the target Record_no, always with Good quality.
-                            If s.SetValue(value) Then RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(s.Record_no, New ValueTimestampQuality(s.Value, s.Timestamp, ValueQuality.Good)))
+                            If s.SetValue(value) Then RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(s.Record_no, New ValueTimestampQuality(s.Value, s.Timestamp, ValueTimestampQuality.GOOD_QUALITY)))
                         Next
                     End If
                     process_value_evetnargs = queueProcessValueChanged.Pop

@@ -159,7 +159,7 @@ Public Class HttpSubscriptionManager
                         subscription.Value = myObject
                         subscription.HasValue = True
                         subscription.successfulValueRead = True
-                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, fensavo_service.AdvantechConstants.OpcItemStatus.Good))
+                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, ValueTimestampQuality.GOOD_QUALITY))
                     End If
                 Else
                     ' Bad is reported once, on the change from success to failure.
@@ -167,13 +167,13 @@ Public Class HttpSubscriptionManager
                     ' too.
                     If subscription.successfulValueRead Then
                         subscription.successfulValueRead = False
-                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now, fensavo_service.AdvantechConstants.OpcItemStatus.Bad))
+                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now, ValueTimestampQuality.FAILED_TO_READ_HTTP_DATA))
                     End If
                 End If
             Else
                 If subscription.successfulValueRead Then
                     subscription.successfulValueRead = False
-                    lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now, fensavo_service.AdvantechConstants.OpcItemStatus.Bad))
+                    lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now, ValueTimestampQuality.FAILED_TO_READ_HTTP_DATA))
                 End If
             End If
             ' The next read is timed from the end of this read. If anything above throws, this is

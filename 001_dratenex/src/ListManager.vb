@@ -17,7 +17,7 @@ Public Class ListManager
         Dim LReturnData As FensavoReturnData = bjs.Execute()
         Dim ds As DataSet = Nothing
         ' If the server call fails, ds stays Nothing and this call adds no values.
-        If LReturnData.call_code = FensavoReturnData.Returncode.NoError Then
+        If LReturnData.call_code = FensavoReturnData.Errors.NoError Then
             ds = LReturnData.GetReturnValue()
         End If
         ' The Tags table goes to every stored query in this load. When Tags is Nothing, each query

@@ -225,7 +225,7 @@ Public Class MqTTSubscriptionManager
                     ' This keeps ProcessValueChange on the thread that started the worker rather
                     ' than on the message thread.
                     SyncLock (objSyncLock)
-                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscriber.Broker.RecordNo, subscriber.Broker.value, Now(), ITEM_EVENT.DATA_CHANGE))      'Raised when update value from theread from MQTT
+                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscriber.Broker.RecordNo, subscriber.Broker.value, Now(), ValueTimestampQuality.GOOD_QUALITY))      'Raised when update value from theread from MQTT
                     End SyncLock
                 End If
             End If

@@ -37,9 +37,9 @@ Public Class StandardEvent
     End Function
     Private Sub getComplementaryInfo()
         Try
-            ' tool_status is looked up only for Unknown and StopWorkOrder events. Every other type
+            ' tool_status is looked up only for InvalidEvent and StopWorkOrder events. Every other type
             ' passes an empty string on.
-            If event_type = BaseEvent.EventType.Unknown Or event_type = BaseEvent.EventType.StopWorkOrder Then
+            If event_type = BaseEvent.EventType.InvalidEvent Or event_type = BaseEvent.EventType.StopWorkOrder Then
                 Dim ds As DataSet = objws.fensavo_get_work_order_information(company_id, company_key, machine_id, card_no, p_order)
                 If ds_is_valid(ds) Then
                     ' A DB null becomes the string "0" through implicit conversion, unlike the
@@ -91,7 +91,7 @@ Public Class StandardEvent
                     json_send_data.AddValue("work_order_no", work_order_no)
                     json_send_data.AddValue("status", EventTypeString)
                     json_send_data.AddValue("part_no", part_no)
-                    Dim exe_result As FensavoJsonExecuteResult = json_send_data.Execute
+                    Dim exe_result As FensavoReturnData = json_send_data.Execute
                     If exe_result.call_code = 0 Then
                         ' Success is logged only for company 1001, while failures are logged for
                         ' every company.

@@ -203,7 +203,7 @@ Public Class StatusViewManager
                 subscription.Value = New_val
                 subscription.FirstTime = False
 
-                Me.lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, enmUpdateStatus.Updated))
+                Me.lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, ValueTimestampQuality.GOOD_QUALITY))
             End If
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in SQLSubscriptionManager - GetSubscriptionValue, message: " & ex.Message)

@@ -224,7 +224,7 @@ Public Class StopReasonSubscriptionManager
 
                 Dim lstMachinesUpdated As New List(Of String)
 
-                balthserv().fensavo_report_stop_list_16_1_44(StrCompany_id, StrCompany_key, "", Now.ToString("yyyy-MM-dd HH:mm:ss"),
+                objws.fensavo_report_stop_list_16_1_44(StrCompany_id, StrCompany_key, "", Now.ToString("yyyy-MM-dd HH:mm:ss"),
                                                             Now.ToString("yyyy-MM-dd HH:mm:ss"), "", "opc_connector", 1, 998, "", "", "", "", 0,
                                                             1, 0)
 
@@ -242,7 +242,7 @@ Public Class StopReasonSubscriptionManager
                         If Not lstMachinesUpdated.Contains(strMachine_id) Then
                             lstMachinesUpdated.Add(strMachine_id)
                             RaiseEvent LoggValue("Getting data for machine: " & strMachine_id & ", CurrentShiftStartTime: " & strCurrentShiftStartTime & ", now: " & Now.ToString("yyyy-MM-dd HH:mm:ss"))
-                            balthserv().fensavo_report_stop_list_16_1_44(StrCompany_id, StrCompany_key, strMachine_id, strCurrentShiftStartTime,
+                            objws.fensavo_report_stop_list_16_1_44(StrCompany_id, StrCompany_key, strMachine_id, strCurrentShiftStartTime,
                                                               Now.ToString("yyyy-MM-dd HH:mm:ss"), "", "opc_connector", 1, 998, "", "", "", "", 0,
                                                               0, 0)
                         Else

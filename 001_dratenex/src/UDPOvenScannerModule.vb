@@ -21,7 +21,7 @@ Public Class UDPOvenScannerModule
 
                 ' -1 means the link setting was missing or unreadable when settings were loaded.
                 If oven_record_link <> -1 Then
-                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(oven_record_link, New ValueTimestampQuality(strCurrent_oven, Now, TcOPCDataQuality.OPCQualityGood)))
+                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(oven_record_link, New ValueTimestampQuality(strCurrent_oven, Now, ValueTimestampQuality.GOOD_QUALITY)))
                 End If
             End If
         End Set
@@ -36,7 +36,7 @@ Public Class UDPOvenScannerModule
                 strCurrent_pallet_flag = value
 
                 If pallet_record_link <> -1 Then
-                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(pallet_record_link, New ValueTimestampQuality(strCurrent_pallet_flag, Now, TcOPCDataQuality.OPCQualityGood)))
+                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(pallet_record_link, New ValueTimestampQuality(strCurrent_pallet_flag, Now, ValueTimestampQuality.GOOD_QUALITY)))
                 End If
             End If
         End Set
@@ -52,7 +52,7 @@ Public Class UDPOvenScannerModule
                 strCurrent_employee = value
 
                 If employee_record_link <> -1 Then
-                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(employee_record_link, New ValueTimestampQuality(strCurrent_employee, Now, TcOPCDataQuality.OPCQualityGood)))
+                    RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(employee_record_link, New ValueTimestampQuality(strCurrent_employee, Now, ValueTimestampQuality.GOOD_QUALITY)))
                 End If
             End If
         End Set

@@ -210,18 +210,18 @@ Public Class WittraSubscriptionManager
                         subscription.value = value
                         subscription.HasValue = True
                         subscription.successfulValueRead = True
-                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.value, Now(), dratenex.ProcessValueChangeEventArgs.DataQualityType.dqtGood))
+                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.value, Now(), ValueTimestampQuality.GOOD_QUALITY))
                     End If
                 Else
                     If subscription.successfulValueRead Then
                         subscription.successfulValueRead = False
-                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now(), dratenex.ProcessValueChangeEventArgs.DataQualityType.dqtValueNotFound))
+                        lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now(), ValueTimestampQuality.FAILED_TO_READ_WITTRA_DATA))
                     End If
                 End If
             Else
                 If subscription.successfulValueRead Then
                     subscription.successfulValueRead = False
-                    lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now(), dratenex.ProcessValueChangeEventArgs.DataQualityType.dqtDeviceNotFound))
+                    lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, Nothing, Now(), ValueTimestampQuality.FAILED_TO_READ_WITTRA_DATA))
                 End If
             End If
             ' An exception skips this, so the subscription stays due and is polled again on the

@@ -74,6 +74,12 @@ Partial Public Class clsReport_production_report_details
         End Try
 
     End Sub
+    ' The stop list is built on the server under this key (the username parameter), so that
+    ' each report object reads back only its own rows.
+    Private ReadOnly strObject_ID As String = Guid.NewGuid().ToString("N")
+    Private Function GetObject_ID() As String
+        Return strObject_ID
+    End Function
     ''' <summary>
     ''' Needs a "machines" table with an object_no column in dsDataset. Calling this twice fails,
     ''' because a "stop_list" table would already be in the dataset.

@@ -163,7 +163,7 @@ Public Class clsReport_production_report_parts_per_day
             Dim result As FensavoReturnData = perform.Execute
 
             ' Only an OK call code replaces dsDataset.
-            If result.call_code = FensavoReturnData.enmCallCode.OK Then
+            If result.call_code = FensavoReturnData.Errors.NoError Then
                 dsDataset = result.GetReturnValue
             End If
 

@@ -195,7 +195,7 @@ Public Class frmFensavo_Process_data_live_MDI
             Dim jsd As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_machine_list)
             jsd.AddValue("machine_id", "")
             retval = jsd.Execute
-            If retval.call_code = FensavoErrorcode.no_error Then
+            If retval.call_code = FensavoReturnData.Errors.NoError Then
                 dsMachine_list = retval.GetReturnValue
 
             End If

@@ -36,7 +36,7 @@ Public Class frmImportOrderResult
 
             returnData = callData.Execute()
 
-            If returnData.call_code = clsReturnData.enmReturnCodes.Ok Then
+            If returnData.call_code = FensavoReturnData.Errors.NoError Then
                 dsResult = returnData.GetReturnValue()
                 If ds_is_valid(dsResult) Then
                     ' Only the first row's result_message is used.

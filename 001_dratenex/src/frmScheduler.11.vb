@@ -441,7 +441,7 @@ Partial Public Class frmScheduler
             js.AddValue("source", "file_archive")
             js.AddValue("feature", "delete_files")
             ' A reply without valid data is only logged. Nothing is retried here.
-            Dim dr As FensavoDataRet = js.Execute()
+            Dim dr As FensavoReturnData = js.Execute()
             If dr.ValidReturnData() = False Then
                 logg("Failed to delete old files", Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End If

@@ -38,7 +38,7 @@ Partial Module modShared
             ' on the next line then throws, and the outer Catch logs it. Everything else,
             ' language, special functions and op card printer included, is skipped, and the
             ' function returns False after saving the ini file.
-            If result.call_code = FensavoReturnData.call_codes.OK Then
+            If result.call_code = FensavoReturnData.Errors.NoError Then
                 dsTouch_parameters = result.GetReturnValue()
             End If
 

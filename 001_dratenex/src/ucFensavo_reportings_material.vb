@@ -61,11 +61,11 @@ Public Class ucFensavo_reportings_material
 
 
     Private Sub translate_form()
-        btnDelete.Text = tlFensavo.Tl(tl_enum.Delete)
-        btnSend_transaction.Text = tlFensavo.Tl(tl_enum.Send)
-        btnCompress_transactions.Text = tlFensavo.Tl(tl_enum.Compress)
-        btnSendAll.Text = tlFensavo.Tl(tl_enum.Send_all)
-        btnUpdate.Text = tlFensavo.Tl(tl_enum.Update)
+        btnDelete.Text = tlFensavo.Tl(1981)
+        btnSend_transaction.Text = tlFensavo.Tl(6305)
+        btnCompress_transactions.Text = tlFensavo.Tl(6306)
+        btnSendAll.Text = tlFensavo.Tl(6627)
+        btnUpdate.Text = tlFensavo.Tl(169)
     End Sub
 
     Private Sub bgwLoad_transactions_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_transactions.DoWork

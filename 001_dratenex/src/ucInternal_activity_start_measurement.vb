@@ -72,8 +72,8 @@ Public Class ucInternal_activity_start_measurement
 
     Private Sub translate_form()
         btnPerformMeasurement.Text = tlFensavo.Tl(KeysFensavo.Start_measurement)
-        btnExit.Text = tlFensavo.Tl(KeysFensavo.Exit_str)
-        btnDisplay_details.Text = tlFensavo.Tl(KeysFensavo.Addition_info)
+        btnExit.Text = tlFensavo.Tl(428)
+        btnDisplay_details.Text = tlFensavo.Tl(4163)
         btnAbortMeasurement.Text = tlFensavo.Tl(KeysFensavo.Abort_measurement)
         btnManual_measurement.Text = "Manuell mätning"
     End Sub

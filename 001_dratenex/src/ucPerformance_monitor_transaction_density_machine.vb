@@ -36,7 +36,7 @@ Public Class ucPerformance_monitor_transaction_density_machine
             Dim brdResult As FensavoReturnData
             Dim bsdSend_data As New FensavoJsonSendData(FensavoJsonFunctions.Functions.transaction_density)
             brdResult = bsdSend_data.Execute()
-            If brdResult.call_code = FensavoReturnData.CallResults.OK Then
+            If brdResult.call_code = FensavoReturnData.Errors.NoError Then
                 ' dsData is written here on the worker thread and read in RunWorkerCompleted on
                 ' the UI thread; the IsBusy checks keep only one load running at a time.
                 dsData = brdResult.GetReturnValue

@@ -27,7 +27,7 @@ Namespace fensavo_message
             MyBase.New
             ' The endpoint is read from application settings, so each new instance picks up the
             ' configured value.
-            Me.Url = Global.dratenex.My.MySettings.Default.dratenex_fensavo_message_fensavo_message
+            Me.Url = Global.dratenex.My.MySettings.Default.dratenex_fensavo_message_Service1
             ' A localhost endpoint on port 1024 or above turns on default Windows credentials, but
             ' this does not count as an explicit choice.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
