@@ -1,7 +1,8 @@
 ' The login job of the client (modLogin.login, then modShared.load_machines as ucLogin does for the
 ' client) against the back-end stand-in stubs/SoapBackend, started here on a free port with a copy
 ' of its shipped data folder. modLogin and modShared are Friend modules, so they are reached by
-' reflection.
+' reflection. login writes its log under the working folder, hence the collection shared with the
+' tests that change that folder.
 Imports System.Collections
 Imports System.Data
 Imports System.Diagnostics
@@ -11,6 +12,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
 
+<Collection("Working folder")>
 Public Class BackendLoginTests
     Implements IDisposable
 
