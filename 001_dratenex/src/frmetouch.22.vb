@@ -259,7 +259,7 @@ Partial Public Class frmetouch
                     strStopreason_text = ""
                     Dim getSetupTypes As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_setup_types)
                     Dim datareturned As FensavoReturnData = getSetupTypes.Execute()
-                    If datareturned.call_code = Retval.OK Then
+                    If datareturned.call_code = FensavoReturnData.Errors.NoError Then
                         dsUSer = datareturned.GetReturnValue()
                     End If
                     rows_setup = dataset_to_arraylist(dsUSer, 1)
@@ -392,7 +392,7 @@ Partial Public Class frmetouch
                     datasetreturned = get_operation_texts_cmd.Execute()
                     dataset_plan_instructions = datasetreturned.GetReturnValue()
 
-                    If datasetreturned.call_code = Retval.OK AndAlso ds_is_valid(dataset_plan_instructions) Then
+                    If datasetreturned.call_code = FensavoReturnData.Errors.NoError AndAlso ds_is_valid(dataset_plan_instructions) Then
                         strMsg = CType(dataset_plan_instructions.Tables(0).Rows(0)(0), String)
                     Else
                         strMsg = ""
