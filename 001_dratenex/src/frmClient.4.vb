@@ -4,6 +4,11 @@ Partial Public Class frmClient
 
 #Region "add_overview_controls"
     ''' <summary>
+    ''' Rows shown in the department overview: above 13, rows 14 to 20 join each group of controls.
+    ''' </summary>
+    Private intOverview_rows As Integer
+
+    ''' <summary>
     ''' Places the overview table on the department tab, then fills AlOverview_dep_controls with
     ''' every per-row control of the overview. It adds one group of a kind after another. Each group
     ''' holds rows 1 to 13, and also rows 14 to 20 when intOverview_rows is above 13, so

@@ -6,7 +6,7 @@ Partial Class frmClient
     ''' <summary>
     ''' Sets the Text of the main window's headings, menu items, group boxes, check boxes and
     ''' buttons from tlFensavo. Each call rewrites every caption listed here, so it can be run again
-    ''' after the language changes. It reads bolMy_machines and the usClient show flags, so those
+    ''' after the language changes. It reads bolPrivate_my_machines and the usClient show flags, so those
     ''' must already hold the current mode before the call.
     ''' </summary>
     Private Sub translate_form()
@@ -32,7 +32,7 @@ Partial Class frmClient
             lblOverview_heading13.Text = tlFensavo.Tl(1640)
             ' In the my-machines view the department combo label and its button get fixed texts.
             ' In every other view the label names whichever grouping is active.
-            If bolMy_machines = True Then
+            If bolPrivate_my_machines = True Then
                 lblOverview_combobox_dep.Text = tlFensavo.Tl(280)
                 btnOverview_show_dep.Text = tlFensavo.Tl(401)
             Else
