@@ -3,7 +3,6 @@ Partial Public Class frmetouch
 
     Public WithEvents objRunning_planned_orders_eTouch As ucRunning_planned_orders_eTouch
     Private dtLast_clock_synch As Date
-    Public Property machine_id As String
     Private bring_to_front_interval As Integer
 
     Private special_function42_status As String
