@@ -80,12 +80,10 @@ Namespace Global.DevExpress.XtraPrinting
 
     Public Class XlsExportOptions
         Public Property RawDataMode As Boolean
-        Public Property SheetName As String = ""
     End Class
 
     Public Class XlsxExportOptions
         Public Property RawDataMode As Boolean
-        Public Property SheetName As String = ""
     End Class
 
     ''' <summary>The export settings a report or printing system keeps per format.</summary>

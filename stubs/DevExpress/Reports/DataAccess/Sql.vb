@@ -5,7 +5,6 @@ Namespace Global.DevExpress.DataAccess.Sql
 
     Public Class Table
         Public Property Name As String = ""
-        Public Property [Alias] As String = ""
         Public Property MetaSerializable As String = ""
     End Class
 
@@ -16,7 +15,6 @@ Namespace Global.DevExpress.DataAccess.Sql
 
     Public Class Column
         Public Property Expression As ColumnExpression
-        Public Property [Alias] As String = ""
     End Class
 
     Public MustInherit Class SqlQuery

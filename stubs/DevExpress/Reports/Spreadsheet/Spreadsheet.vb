@@ -38,10 +38,6 @@ Namespace Global.DevExpress.Spreadsheet
 
         Public Shared ReadOnly Empty As New CellValue(Nothing)
 
-        Public Shared Function FromObject(value As Object) As CellValue
-            Return New CellValue(value)
-        End Function
-
         Public ReadOnly Property IsEmpty As Boolean
             Get
                 Return _value Is Nothing OrElse (TypeOf _value Is String AndAlso CStr(_value) = "")
@@ -55,50 +51,12 @@ Namespace Global.DevExpress.Spreadsheet
             End Get
         End Property
 
-        Public ReadOnly Property IsText As Boolean
-            Get
-                Return TypeOf _value Is String
-            End Get
-        End Property
-
-        Public ReadOnly Property IsBoolean As Boolean
-            Get
-                Return TypeOf _value Is Boolean
-            End Get
-        End Property
-
-        Public ReadOnly Property IsDateTime As Boolean
-            Get
-                Return TypeOf _value Is DateTime
-            End Get
-        End Property
-
         Public ReadOnly Property NumericValue As Double
             Get
                 If IsNumeric Then Return Convert.ToDouble(_value)
-                If IsDateTime Then Return CDate(_value).ToOADate()
-                If IsBoolean Then Return If(CBool(_value), 1, 0)
+                If TypeOf _value Is DateTime Then Return CDate(_value).ToOADate()
+                If TypeOf _value Is Boolean Then Return If(CBool(_value), 1, 0)
                 Return 0
-            End Get
-        End Property
-
-        Public ReadOnly Property TextValue As String
-            Get
-                Return If(IsText, CStr(_value), Nothing)
-            End Get
-        End Property
-
-        Public ReadOnly Property BooleanValue As Boolean
-            Get
-                Return IsBoolean AndAlso CBool(_value)
-            End Get
-        End Property
-
-        Public ReadOnly Property DateTimeValue As DateTime
-            Get
-                If IsDateTime Then Return CDate(_value)
-                If IsNumeric Then Return DateTime.FromOADate(NumericValue)
-                Return DateTime.MinValue
             End Get
         End Property
 

@@ -43,7 +43,6 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Property UseBorders As Boolean = True
         Public Property UseBorderColor As Boolean = True
         Public Property UseBorderWidth As Boolean = True
-        Public Property UseBorderDashStyle As Boolean = True
         Public Property UseBackColor As Boolean = True
         Public Property UseForeColor As Boolean = True
         Public Property UsePadding As Boolean = True
@@ -52,7 +51,6 @@ Namespace Global.DevExpress.XtraReports.UI
     Public Class XRControlStyles
         Public Property Style As XRControlStyle
         Public Property OddStyle As XRControlStyle
-        Public Property EvenStyle As XRControlStyle
     End Class
 
     ''' <summary>Base of every report element: keeps its layout, look, bindings and child controls.</summary>
@@ -75,7 +73,6 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Property BackColor As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
         Public Property BorderWidth As Single = 1
-        Public Property BorderDashStyle As Integer
         Public Property Borders As BorderSide = BorderSide.None
         Public Property Padding As PaddingInfo
         Public Property TextAlignment As TextAlignment = TextAlignment.TopLeft
@@ -89,14 +86,11 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Property WordWrap As Boolean = True
         Public Property TextFormatString As String = ""
         Public Property TextFitMode As TextFitMode
-        Public Property StyleName As String = ""
         Public Property OddStyleName As String = ""
-        Public Property EvenStyleName As String = ""
         Public ReadOnly Property StylePriority As New StylePriority()
         Public ReadOnly Property Styles As New XRControlStyles()
         Public ReadOnly Property ExpressionBindings As New ExpressionBindingCollection()
         Public ReadOnly Property DataBindings As New XRBindingCollection()
-        Public ReadOnly Property FormattingRules As New List(Of FormattingRule)()
 
         Public ReadOnly Property Controls As XRControlCollection
             Get
@@ -129,15 +123,6 @@ Namespace Global.DevExpress.XtraReports.UI
             End Get
             Set(value As PointF)
                 LocationFloat = New PointFloat(value.X, value.Y)
-            End Set
-        End Property
-
-        Public Property LeftF As Single
-            Get
-                Return LocationFloat.X
-            End Get
-            Set(value As Single)
-                LocationFloat = New PointFloat(value, LocationFloat.Y)
             End Set
         End Property
 
@@ -186,30 +171,13 @@ Namespace Global.DevExpress.XtraReports.UI
             End Set
         End Property
 
-        Public ReadOnly Property RightF As Single
-            Get
-                Return LeftF + WidthF
-            End Get
-        End Property
-
         Public ReadOnly Property BottomF As Single
             Get
                 Return TopF + HeightF
             End Get
         End Property
 
-        Public Property BoundsF As RectangleF
-            Get
-                Return New RectangleF(LeftF, TopF, WidthF, HeightF)
-            End Get
-            Set(value As RectangleF)
-                LocationFloat = New PointFloat(value.X, value.Y)
-                SizeF = value.Size
-            End Set
-        End Property
-
         Public Event BeforePrint As PrintEventHandler
-        Public Event AfterPrint As EventHandler
         Public Event TextChanged As EventHandler
 
         ''' <summary>Raises BeforePrint for this control, as a print engine would before it lays it out.</summary>
@@ -222,15 +190,6 @@ Namespace Global.DevExpress.XtraReports.UI
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-
-        Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
-            For Each c As XRControl In Controls
-                If String.Compare(c.Name, name, ignoreCase) = 0 Then Return c
-                Dim found = c.FindControl(name, ignoreCase)
-                If found IsNot Nothing Then Return found
-            Next
-            Return Nothing
-        End Function
 
         ''' <summary>This control's children and all theirs, depth first.</summary>
         Friend Iterator Function Descendants() As IEnumerable(Of XRControl)
@@ -312,7 +271,6 @@ Namespace Global.DevExpress.XtraReports.UI
         Inherits XRLabel
 
         Public Property Weight As Double = 1
-        Public Property RowSpan As Integer = 1
 
         Public ReadOnly Property Row As XRTableRow
             Get
@@ -420,12 +378,6 @@ Namespace Global.DevExpress.XtraReports.UI
             End Get
         End Property
 
-        Public ReadOnly Property FirstRow As XRTableRow
-            Get
-                Return If(List.Count > 0, CType(List(0), XRTableRow), Nothing)
-            End Get
-        End Property
-
         Public Function Add(row As XRTableRow) As Integer
             row.Parent = _table
             _table.Controls.Add(row)
@@ -471,15 +423,12 @@ Namespace Global.DevExpress.XtraReports.UI
 
         Public Property Format As String = ""
         Public Property PageInfo As Integer
-        Public Property StartPageNumber As Integer = 1
     End Class
 
     Public Class XRRichText
         Inherits XRControl
 
         Public Property SerializableRtfString As String = ""
-        Public Property Rtf As String = ""
-        Public Property Html As String = ""
     End Class
 
     Public Class XRBarCode
@@ -487,8 +436,6 @@ Namespace Global.DevExpress.XtraReports.UI
 
         Public Property Symbology As DevExpress.XtraPrinting.BarCode.BarCodeGeneratorBase
         Public Property ShowText As Boolean = True
-        Public Property AutoModule As Boolean
-        Public Property [Module] As Single = 2
     End Class
 
     ''' <summary>Places another report inside this one; keeps the report it was given.</summary>
@@ -496,7 +443,6 @@ Namespace Global.DevExpress.XtraReports.UI
         Inherits XRControl
 
         Public Property ReportSource As XtraReport
-        Public Property ReportSourceUrl As String = ""
     End Class
 
 End Namespace

@@ -233,11 +233,6 @@ Namespace Global.DevExpress.XtraReports.UI
     Public Class SummaryGetResultEventArgs
         Inherits EventArgs
 
-        Public Sub New(calculatedValues As ArrayList)
-            Me.CalculatedValues = calculatedValues
-        End Sub
-
-        Public ReadOnly Property CalculatedValues As ArrayList
         Public Property Result As Object
         Public Property Handled As Boolean
     End Class

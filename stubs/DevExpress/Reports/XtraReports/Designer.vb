@@ -39,9 +39,6 @@ Namespace Global.DevExpress.XtraReports.UserDesigner
             CommandHandlers.Add(handler)
         End Sub
 
-        Public Sub RemoveCommandHandler(handler As ICommandHandler)
-            CommandHandlers.Remove(handler)
-        End Sub
     End Class
 
     Public Class DesignerLoadedEventArgs
@@ -60,7 +57,6 @@ Namespace Global.DevExpress.XtraReports.UserDesigner
         Inherits Component
 
         Public Event DesignPanelLoaded As DesignerLoadedEventHandler
-        Public Property ActiveDesignPanel As XRDesignPanel
     End Class
 
     Public Class XRDesignForm
@@ -83,23 +79,15 @@ Namespace Global.DevExpress.XtraReports.UI
 
         Public ReadOnly Property Report As XtraReport
         Public ReadOnly Property DesignForm As New DevExpress.XtraReports.UserDesigner.XRDesignForm()
-        Public ReadOnly Property DesignRibbonForm As New DevExpress.XtraReports.UserDesigner.XRDesignForm()
 
         Public Sub ShowDesigner()
-        End Sub
-
-        Public Sub ShowDesignerDialog()
         End Sub
 
         Public Sub ShowRibbonDesigner()
         End Sub
 
-        Public Sub ShowRibbonDesignerDialog()
-        End Sub
-
         Public Sub Dispose() Implements IDisposable.Dispose
             DesignForm.Dispose()
-            DesignRibbonForm.Dispose()
         End Sub
     End Class
 

@@ -91,8 +91,6 @@ Namespace Global.DevExpress.XtraReports.UI
 
     Public Class HierarchyPrintOptions
         Public Property Indent As Single
-        Public Property KeyFieldName As String = ""
-        Public Property ParentFieldName As String = ""
     End Class
 
     ''' <summary>A horizontal strip of a report; its Controls are the elements it holds.</summary>
@@ -256,7 +254,6 @@ Namespace Global.DevExpress.XtraReports.UI
 
         Public Property DataSource As Object
         Public Property DataMember As String = ""
-        Public Property DataAdapter As Object
         Public Property FilterString As String = ""
 
         ''' <summary>The row the report is at; 0 while no engine moves through the rows.</summary>
@@ -431,16 +428,13 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Property PageWidth As Integer = 850
         Public Property PageHeight As Integer = 1100
         Public Property PaperKind As PaperKind = PaperKind.Letter
-        Public Property PaperName As String = ""
         Public Property Landscape As Boolean
         Public Property Version As String = ""
         Public Property DataSourceSchema As String = ""
         Public Property ScriptLanguage As ScriptLanguage
-        Public Property ScriptsSource As String = ""
         Public Property ReportUnit As ReportUnit
         Public Property SnapGridSize As Single
         Public Property DisplayName As String = ""
-        Public Property RequestParameters As Boolean = True
         Public ReadOnly Property CalculatedFields As New CalculatedFieldCollection()
         Public ReadOnly Property StyleSheet As New XRControlStyleSheet()
         Public ReadOnly Property FormattingRuleSheet As New FormattingRuleSheet()
@@ -568,15 +562,6 @@ Namespace Global.DevExpress.XtraReports.UI
         End Sub
 
         Public Sub ShowRibbonPreview(lookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel)
-        End Sub
-
-        Public Sub ShowRibbonPreviewDialog()
-        End Sub
-
-        Public Sub ShowPreview()
-        End Sub
-
-        Public Sub ShowPreviewDialog()
         End Sub
 
         Public Sub Print()

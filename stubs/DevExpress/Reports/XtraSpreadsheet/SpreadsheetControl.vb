@@ -102,22 +102,18 @@ Namespace Global.DevExpress.XtraSpreadsheet.UI
 
     Public Class SpreadsheetCommandBarButtonItem
         Inherits Component
-        Public Property CommandName As String = ""
     End Class
 
     Public Class SpreadsheetCommandBarCheckItem
         Inherits Component
-        Public Property CommandName As String = ""
     End Class
 
     Public Class SpreadsheetCommandBarSubItem
         Inherits Component
-        Public Property CommandName As String = ""
     End Class
 
     Public Class SpreadsheetCommandBarButtonGalleryDropDownItem
         Inherits Component
-        Public Property CommandName As String = ""
     End Class
 
     Public Class ChangeSheetTabColorItem
