@@ -534,10 +534,10 @@ Partial Public Class frmetouch
             ' The row number is taken from the end of the control name: two digits for rows 10-12,
             ' otherwise the last character. For example, lblMachine12 gives 12, while imgStatus3
             ' and tlpOverview_row_1 give 3 and 1.
-            If IsNumeric(Right(sender.name, 2)) Then
-                intI = Right(sender.name, 2)
+            If IsNumeric(Strings.Right(sender.name, 2)) Then
+                intI = Strings.Right(sender.name, 2)
             Else
-                intI = Right(sender.name, 1)
+                intI = Strings.Right(sender.name, 1)
             End If
 
             Dim i_AlOverview As Integer = AlOverview.Count

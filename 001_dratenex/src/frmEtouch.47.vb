@@ -528,12 +528,12 @@ Partial Public Class frmetouch
                     strDescription_part = Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("part_no") & " " & Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("part_description")
                     ' Part number and description are joined and cut to 46 characters to fit the
                     ' cell.
-                    scrap_hst_part_no(intRows) = Left(strDescription_part, 46)
+                    scrap_hst_part_no(intRows) = Strings.Left(strDescription_part, 46)
                     scrap_hst_work_order_no(intRows) = Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("work_order_no")
                     scrap_hst_setup_time(intRows) = Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("time")
                     strDescription_part = Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("trans_time")
                     ' Only the first 16 characters of trans_time are kept.
-                    scrap_hst_trans_time(intRows) = Left(strDescription_part, 16)
+                    scrap_hst_trans_time(intRows) = Strings.Left(strDescription_part, 16)
                     If Not IsDBNull(Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("employee")) Then
                         scrap_hst_employee(intRows) = Dataset_hist.Tables("object_manuell_setup_time_view").Rows(intRows)("employee")
                     Else

@@ -369,8 +369,8 @@ Partial Public Class frmetouch
 
     Private Sub tsmiSF429_Click(sender As Object, e As EventArgs) Handles tsmiSF429.Click
         Try
-            Dim clSendSF429ToServer As Okuma.ToolDataSystem.Fensavo.CustomSettings.FensavoJsonSendData
-            Dim clReturned_value As Okuma.ToolDataSystem.Fensavo.CustomSettings.FensavoReturnData
+            Dim clSendSF429ToServer As FensavoJsonSendData
+            Dim clReturned_value As FensavoReturnData
             Dim ds_return_value As DataSet
             clSendSF429ToServer = New FensavoJsonSendData(FensavoJsonFunctions.Functions.sf429)
             ds_return_value = New DataSet

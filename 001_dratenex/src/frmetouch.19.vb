@@ -47,9 +47,9 @@ Partial Public Class frmetouch
             ' to mark the default order. Each call builds a new Font from the current one, and
             ' this method never removes the underline.
             If strPlannedOrderSorting = "" Then
-                lblOrder_coming_part.Font = New Drawing.Font(lblOrder_coming_part.Font, FontStyle.Underline)
-                lblOrder_coming_torder.Font = New Drawing.Font(lblOrder_coming_torder.Font, FontStyle.Underline)
-                lblOrder_coming_plan_start.Font = New Drawing.Font(lblOrder_coming_plan_start.Font, FontStyle.Underline)
+                lblOrder_coming_part.Font = New System.Drawing.Font(lblOrder_coming_part.Font, FontStyle.Underline)
+                lblOrder_coming_torder.Font = New System.Drawing.Font(lblOrder_coming_torder.Font, FontStyle.Underline)
+                lblOrder_coming_plan_start.Font = New System.Drawing.Font(lblOrder_coming_plan_start.Font, FontStyle.Underline)
             End If
 
             Dim number_of_orders As Integer
@@ -147,12 +147,12 @@ Partial Public Class frmetouch
                             ' operation description, cut to 200 characters. A line break follows,
                             ' then the part description cut to 200 characters, five spaces, and
                             ' the extra description when SF267 is active.
-                            p_partno_1.Text = Left(IIf(IsNothing(p_part_no(first_planned_order)), "", p_part_no(first_planned_order)) & " " & IIf(IsNothing(p_op_desc(first_planned_order)), "", p_op_desc(first_planned_order)), 200) + vbCrLf + Left(IIf(IsNothing(p_part_description(first_planned_order)), "", p_part_description(first_planned_order)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order), "")
+                            p_partno_1.Text = Strings.Left(IIf(IsNothing(p_part_no(first_planned_order)), "", p_part_no(first_planned_order)) & " " & IIf(IsNothing(p_op_desc(first_planned_order)), "", p_op_desc(first_planned_order)), 200) + vbCrLf + Strings.Left(IIf(IsNothing(p_part_description(first_planned_order)), "", p_part_description(first_planned_order)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order), "")
                         Else
                             ' Without SF87, DBNull values (not Nothing) are mapped to an empty
                             ' string. The part number is not shortened, and only the description
                             ' is cut to 200 characters.
-                            p_partno_1.Text = IIf(IsDBNull(p_part_no(first_planned_order)), "", p_part_no(first_planned_order)) & vbCrLf & Left(IIf(IsDBNull(p_part_description(first_planned_order)), "", p_part_description(first_planned_order)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order), "")
+                            p_partno_1.Text = IIf(IsDBNull(p_part_no(first_planned_order)), "", p_part_no(first_planned_order)) & vbCrLf & Strings.Left(IIf(IsDBNull(p_part_description(first_planned_order)), "", p_part_description(first_planned_order)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order), "")
                         End If
 
                         ''----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------
@@ -300,19 +300,19 @@ Partial Public Class frmetouch
                         progress = "10"
                         'set default fontsetting
                         p_porder_1.ForeColor = Color.Black
-                        p_porder_1.Font = New Drawing.Font(p_porder_1.Font, FontStyle.Regular)
+                        p_porder_1.Font = New System.Drawing.Font(p_porder_1.Font, FontStyle.Regular)
                         lblPlan_op1.ForeColor = Color.Black
-                        lblPlan_op1.Font = New Drawing.Font(lblPlan_op1.Font, FontStyle.Regular)
+                        lblPlan_op1.Font = New System.Drawing.Font(lblPlan_op1.Font, FontStyle.Regular)
                         p_partno_1.ForeColor = Color.Black
-                        p_partno_1.Font = New Drawing.Font(p_partno_1.Font, FontStyle.Regular)
+                        p_partno_1.Font = New System.Drawing.Font(p_partno_1.Font, FontStyle.Regular)
                         p_planqty_1.ForeColor = Color.Black
-                        p_planqty_1.Font = New Drawing.Font(p_planqty_1.Font, FontStyle.Regular)
+                        p_planqty_1.Font = New System.Drawing.Font(p_planqty_1.Font, FontStyle.Regular)
                         lblPlan_rapp1.ForeColor = Color.Black
-                        lblPlan_rapp1.Font = New Drawing.Font(lblPlan_rapp1.Font, FontStyle.Regular)
+                        lblPlan_rapp1.Font = New System.Drawing.Font(lblPlan_rapp1.Font, FontStyle.Regular)
                         p_plan_start_1.ForeColor = Color.Black
-                        p_plan_start_1.Font = New Drawing.Font(p_plan_start_1.Font, FontStyle.Regular)
+                        p_plan_start_1.Font = New System.Drawing.Font(p_plan_start_1.Font, FontStyle.Regular)
                         lblPlan_goods1.ForeColor = Color.Black
-                        lblPlan_goods1.Font = New Drawing.Font(lblPlan_goods1.Font, FontStyle.Regular)
+                        lblPlan_goods1.Font = New System.Drawing.Font(lblPlan_goods1.Font, FontStyle.Regular)
 
                         progress = "11"
                         'if colorfunction is active color in red if start date is before now
@@ -322,19 +322,19 @@ Partial Public Class frmetouch
                             ' bold.
                             If p_start_date(first_planned_order) < Now Then
                                 p_porder_1.ForeColor = Color.Red
-                                p_porder_1.Font = New Drawing.Font(p_porder_1.Font, FontStyle.Bold)
+                                p_porder_1.Font = New System.Drawing.Font(p_porder_1.Font, FontStyle.Bold)
                                 lblPlan_op1.ForeColor = Color.Red
-                                lblPlan_op1.Font = New Drawing.Font(lblPlan_op1.Font, FontStyle.Bold)
+                                lblPlan_op1.Font = New System.Drawing.Font(lblPlan_op1.Font, FontStyle.Bold)
                                 p_partno_1.ForeColor = Color.Red
-                                p_partno_1.Font = New Drawing.Font(p_partno_1.Font, FontStyle.Bold)
+                                p_partno_1.Font = New System.Drawing.Font(p_partno_1.Font, FontStyle.Bold)
                                 p_planqty_1.ForeColor = Color.Red
-                                p_planqty_1.Font = New Drawing.Font(p_planqty_1.Font, FontStyle.Bold)
+                                p_planqty_1.Font = New System.Drawing.Font(p_planqty_1.Font, FontStyle.Bold)
                                 lblPlan_rapp1.ForeColor = Color.Red
-                                lblPlan_rapp1.Font = New Drawing.Font(lblPlan_rapp1.Font, FontStyle.Bold)
+                                lblPlan_rapp1.Font = New System.Drawing.Font(lblPlan_rapp1.Font, FontStyle.Bold)
                                 p_plan_start_1.ForeColor = Color.Red
-                                p_plan_start_1.Font = New Drawing.Font(p_plan_start_1.Font, FontStyle.Bold)
+                                p_plan_start_1.Font = New System.Drawing.Font(p_plan_start_1.Font, FontStyle.Bold)
                                 lblPlan_goods1.ForeColor = Color.Red
-                                lblPlan_goods1.Font = New Drawing.Font(lblPlan_goods1.Font, FontStyle.Bold)
+                                lblPlan_goods1.Font = New System.Drawing.Font(lblPlan_goods1.Font, FontStyle.Bold)
                             End If
                         End If
                         '----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------
@@ -394,9 +394,9 @@ Partial Public Class frmetouch
                     p_porder_2.Text = p_porder(first_planned_order + 1)
                     progress = "13_1"
                     If special_function87_status = "active" Then
-                        p_partno_2.Text = Left(IIf(IsNothing(p_part_no(first_planned_order + 1)), "", p_part_no(first_planned_order + 1)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 1)), "", p_op_desc(first_planned_order + 1)), 200) + vbCrLf + Left(IIf(IsNothing(p_part_description(first_planned_order + 1)), "", p_part_description(first_planned_order + 1)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 1), "")
+                        p_partno_2.Text = Strings.Left(IIf(IsNothing(p_part_no(first_planned_order + 1)), "", p_part_no(first_planned_order + 1)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 1)), "", p_op_desc(first_planned_order + 1)), 200) + vbCrLf + Strings.Left(IIf(IsNothing(p_part_description(first_planned_order + 1)), "", p_part_description(first_planned_order + 1)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 1), "")
                     Else
-                        p_partno_2.Text = IIf(IsDBNull(p_part_no(first_planned_order + 1)), "", p_part_no(first_planned_order + 1)) & vbCrLf & Left(IIf(IsDBNull(p_part_description(first_planned_order + 1)), "", p_part_description(first_planned_order + 1)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 1), "")
+                        p_partno_2.Text = IIf(IsDBNull(p_part_no(first_planned_order + 1)), "", p_part_no(first_planned_order + 1)) & vbCrLf & Strings.Left(IIf(IsDBNull(p_part_description(first_planned_order + 1)), "", p_part_description(first_planned_order + 1)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 1), "")
                     End If
 
                     '-----------------------
@@ -504,37 +504,37 @@ Partial Public Class frmetouch
                     set_SF174_tool_status(imgOrder_pl_material2, tlpPlanned_order_row_2, p_SF174_status(first_planned_order + 1))
                     'set default fontsetting
                     p_porder_2.ForeColor = Color.Black
-                    p_porder_2.Font = New Drawing.Font(p_porder_2.Font, FontStyle.Regular)
+                    p_porder_2.Font = New System.Drawing.Font(p_porder_2.Font, FontStyle.Regular)
                     lblPlan_op2.ForeColor = Color.Black
-                    lblPlan_op2.Font = New Drawing.Font(lblPlan_op2.Font, FontStyle.Regular)
+                    lblPlan_op2.Font = New System.Drawing.Font(lblPlan_op2.Font, FontStyle.Regular)
                     p_partno_2.ForeColor = Color.Black
-                    p_partno_2.Font = New Drawing.Font(p_partno_2.Font, FontStyle.Regular)
+                    p_partno_2.Font = New System.Drawing.Font(p_partno_2.Font, FontStyle.Regular)
                     p_planqty_2.ForeColor = Color.Black
-                    p_planqty_2.Font = New Drawing.Font(p_planqty_2.Font, FontStyle.Regular)
+                    p_planqty_2.Font = New System.Drawing.Font(p_planqty_2.Font, FontStyle.Regular)
                     lblPlan_rapp2.ForeColor = Color.Black
-                    lblPlan_rapp2.Font = New Drawing.Font(lblPlan_rapp2.Font, FontStyle.Regular)
+                    lblPlan_rapp2.Font = New System.Drawing.Font(lblPlan_rapp2.Font, FontStyle.Regular)
                     p_plan_start_2.ForeColor = Color.Black
-                    p_plan_start_2.Font = New Drawing.Font(p_plan_start_2.Font, FontStyle.Regular)
+                    p_plan_start_2.Font = New System.Drawing.Font(p_plan_start_2.Font, FontStyle.Regular)
                     lblPlan_goods2.ForeColor = Color.Black
-                    lblPlan_goods2.Font = New Drawing.Font(lblPlan_goods2.Font, FontStyle.Regular)
+                    lblPlan_goods2.Font = New System.Drawing.Font(lblPlan_goods2.Font, FontStyle.Regular)
 
                     'if colorfunction is active color in red if start date is before now
                     If special_function42_status = "active" Then
                         If p_start_date(first_planned_order + 1) < Now Then
                             p_porder_2.ForeColor = Color.Red
-                            p_porder_2.Font = New Drawing.Font(p_porder_2.Font, FontStyle.Bold)
+                            p_porder_2.Font = New System.Drawing.Font(p_porder_2.Font, FontStyle.Bold)
                             lblPlan_op2.ForeColor = Color.Red
-                            lblPlan_op2.Font = New Drawing.Font(lblPlan_op2.Font, FontStyle.Bold)
+                            lblPlan_op2.Font = New System.Drawing.Font(lblPlan_op2.Font, FontStyle.Bold)
                             p_partno_2.ForeColor = Color.Red
-                            p_partno_2.Font = New Drawing.Font(p_partno_2.Font, FontStyle.Bold)
+                            p_partno_2.Font = New System.Drawing.Font(p_partno_2.Font, FontStyle.Bold)
                             p_planqty_2.ForeColor = Color.Red
-                            p_planqty_2.Font = New Drawing.Font(p_planqty_2.Font, FontStyle.Bold)
+                            p_planqty_2.Font = New System.Drawing.Font(p_planqty_2.Font, FontStyle.Bold)
                             lblPlan_rapp2.ForeColor = Color.Red
-                            lblPlan_rapp2.Font = New Drawing.Font(lblPlan_rapp2.Font, FontStyle.Bold)
+                            lblPlan_rapp2.Font = New System.Drawing.Font(lblPlan_rapp2.Font, FontStyle.Bold)
                             p_plan_start_2.ForeColor = Color.Red
-                            p_plan_start_2.Font = New Drawing.Font(p_plan_start_2.Font, FontStyle.Bold)
+                            p_plan_start_2.Font = New System.Drawing.Font(p_plan_start_2.Font, FontStyle.Bold)
                             lblPlan_goods2.ForeColor = Color.Red
-                            lblPlan_goods2.Font = New Drawing.Font(lblPlan_goods2.Font, FontStyle.Bold)
+                            lblPlan_goods2.Font = New System.Drawing.Font(lblPlan_goods2.Font, FontStyle.Bold)
                         End If
                     End If
 
@@ -591,9 +591,9 @@ Partial Public Class frmetouch
                     p_porder_3.Text = p_porder(first_planned_order + 2)
 
                     If special_function87_status = "active" Then
-                        p_partno_3.Text = Left(IIf(IsNothing(p_part_no(first_planned_order + 2)), "", p_part_no(first_planned_order + 2)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 2)), "", p_op_desc(first_planned_order + 2)), 200) + vbCrLf + Left(IIf(IsNothing(p_part_description(first_planned_order + 2)), "", p_part_description(first_planned_order + 2)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 2), "")
+                        p_partno_3.Text = Strings.Left(IIf(IsNothing(p_part_no(first_planned_order + 2)), "", p_part_no(first_planned_order + 2)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 2)), "", p_op_desc(first_planned_order + 2)), 200) + vbCrLf + Strings.Left(IIf(IsNothing(p_part_description(first_planned_order + 2)), "", p_part_description(first_planned_order + 2)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 2), "")
                     Else
-                        p_partno_3.Text = IIf(IsDBNull(p_part_no(first_planned_order + 2)), "", p_part_no(first_planned_order + 2)) & vbCrLf & Left(IIf(IsDBNull(p_part_description(first_planned_order + 2)), "", p_part_description(first_planned_order + 2)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 2), "")
+                        p_partno_3.Text = IIf(IsDBNull(p_part_no(first_planned_order + 2)), "", p_part_no(first_planned_order + 2)) & vbCrLf & Strings.Left(IIf(IsDBNull(p_part_description(first_planned_order + 2)), "", p_part_description(first_planned_order + 2)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 2), "")
                     End If
                     ' Rows 3 to 5 read quantities, dates and goods location without fallbacks. A
                     ' Nothing value, or a date shorter than 10 characters, goes to the outer Catch
@@ -670,36 +670,36 @@ Partial Public Class frmetouch
                     set_SF174_tool_status(imgOrder_pl_material3, tlpPlanned_order_row_3, p_SF174_status(first_planned_order + 2))
                     'set default fontsetting
                     p_porder_3.ForeColor = Color.Black
-                    p_porder_3.Font = New Drawing.Font(p_porder_3.Font, FontStyle.Regular)
+                    p_porder_3.Font = New System.Drawing.Font(p_porder_3.Font, FontStyle.Regular)
                     lblPlan_op3.ForeColor = Color.Black
-                    lblPlan_op3.Font = New Drawing.Font(lblPlan_op3.Font, FontStyle.Regular)
+                    lblPlan_op3.Font = New System.Drawing.Font(lblPlan_op3.Font, FontStyle.Regular)
                     p_partno_3.ForeColor = Color.Black
-                    p_partno_3.Font = New Drawing.Font(p_partno_3.Font, FontStyle.Regular)
+                    p_partno_3.Font = New System.Drawing.Font(p_partno_3.Font, FontStyle.Regular)
                     p_planqty_3.ForeColor = Color.Black
-                    p_planqty_3.Font = New Drawing.Font(p_planqty_3.Font, FontStyle.Regular)
+                    p_planqty_3.Font = New System.Drawing.Font(p_planqty_3.Font, FontStyle.Regular)
                     lblPlan_rapp3.ForeColor = Color.Black
-                    lblPlan_rapp3.Font = New Drawing.Font(lblPlan_rapp3.Font, FontStyle.Regular)
+                    lblPlan_rapp3.Font = New System.Drawing.Font(lblPlan_rapp3.Font, FontStyle.Regular)
                     p_plan_start_3.ForeColor = Color.Black
-                    p_plan_start_3.Font = New Drawing.Font(p_plan_start_3.Font, FontStyle.Regular)
+                    p_plan_start_3.Font = New System.Drawing.Font(p_plan_start_3.Font, FontStyle.Regular)
                     lblPlan_goods3.ForeColor = Color.Black
-                    lblPlan_goods3.Font = New Drawing.Font(lblPlan_goods3.Font, FontStyle.Regular)
+                    lblPlan_goods3.Font = New System.Drawing.Font(lblPlan_goods3.Font, FontStyle.Regular)
                     'if colorfunction is active color in red if start date is before now
                     If special_function42_status = "active" Then
                         If p_start_date(first_planned_order + 2) < Now Then
                             p_porder_3.ForeColor = Color.Red
-                            p_porder_3.Font = New Drawing.Font(p_porder_3.Font, FontStyle.Bold)
+                            p_porder_3.Font = New System.Drawing.Font(p_porder_3.Font, FontStyle.Bold)
                             lblPlan_op3.ForeColor = Color.Red
-                            lblPlan_op3.Font = New Drawing.Font(lblPlan_op3.Font, FontStyle.Bold)
+                            lblPlan_op3.Font = New System.Drawing.Font(lblPlan_op3.Font, FontStyle.Bold)
                             p_partno_3.ForeColor = Color.Red
-                            p_partno_3.Font = New Drawing.Font(p_partno_3.Font, FontStyle.Bold)
+                            p_partno_3.Font = New System.Drawing.Font(p_partno_3.Font, FontStyle.Bold)
                             p_planqty_3.ForeColor = Color.Red
-                            p_planqty_3.Font = New Drawing.Font(p_planqty_3.Font, FontStyle.Bold)
+                            p_planqty_3.Font = New System.Drawing.Font(p_planqty_3.Font, FontStyle.Bold)
                             lblPlan_rapp3.ForeColor = Color.Red
-                            lblPlan_rapp3.Font = New Drawing.Font(lblPlan_rapp3.Font, FontStyle.Bold)
+                            lblPlan_rapp3.Font = New System.Drawing.Font(lblPlan_rapp3.Font, FontStyle.Bold)
                             p_plan_start_3.ForeColor = Color.Red
-                            p_plan_start_3.Font = New Drawing.Font(p_plan_start_3.Font, FontStyle.Bold)
+                            p_plan_start_3.Font = New System.Drawing.Font(p_plan_start_3.Font, FontStyle.Bold)
                             lblPlan_goods3.ForeColor = Color.Red
-                            lblPlan_goods3.Font = New Drawing.Font(lblPlan_goods3.Font, FontStyle.Bold)
+                            lblPlan_goods3.Font = New System.Drawing.Font(lblPlan_goods3.Font, FontStyle.Bold)
                         End If
                     End If
                 End If
@@ -753,9 +753,9 @@ Partial Public Class frmetouch
                     p_porder_4.Text = p_porder(first_planned_order + 3)
 
                     If special_function87_status = "active" Then
-                        p_partno_4.Text = Left(IIf(IsNothing(p_part_no(first_planned_order + 3)), "", p_part_no(first_planned_order + 3)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 3)), "", p_op_desc(first_planned_order + 3)), 200) + vbCrLf + Left(IIf(IsNothing(p_part_description(first_planned_order + 3)), "", p_part_description(first_planned_order + 3)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 3), "")
+                        p_partno_4.Text = Strings.Left(IIf(IsNothing(p_part_no(first_planned_order + 3)), "", p_part_no(first_planned_order + 3)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 3)), "", p_op_desc(first_planned_order + 3)), 200) + vbCrLf + Strings.Left(IIf(IsNothing(p_part_description(first_planned_order + 3)), "", p_part_description(first_planned_order + 3)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 3), "")
                     Else
-                        p_partno_4.Text = IIf(IsDBNull(p_part_no(first_planned_order + 3)), "", p_part_no(first_planned_order + 3)) & vbCrLf & Left(IIf(IsDBNull(p_part_description(first_planned_order + 3)), "", p_part_description(first_planned_order + 3)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 3), "")
+                        p_partno_4.Text = IIf(IsDBNull(p_part_no(first_planned_order + 3)), "", p_part_no(first_planned_order + 3)) & vbCrLf & Strings.Left(IIf(IsDBNull(p_part_description(first_planned_order + 3)), "", p_part_description(first_planned_order + 3)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 3), "")
                     End If
 
                     ' Same unguarded reads as row 3.
@@ -831,36 +831,36 @@ Partial Public Class frmetouch
                     set_SF174_tool_status(imgOrder_pl_material4, tlpPlanned_order_row_4, p_SF174_status(first_planned_order + 3))
                     'set default fontsetting
                     p_porder_4.ForeColor = Color.Black
-                    p_porder_4.Font = New Drawing.Font(p_porder_4.Font, FontStyle.Regular)
+                    p_porder_4.Font = New System.Drawing.Font(p_porder_4.Font, FontStyle.Regular)
                     lblPlan_op4.ForeColor = Color.Black
-                    lblPlan_op4.Font = New Drawing.Font(lblPlan_op4.Font, FontStyle.Regular)
+                    lblPlan_op4.Font = New System.Drawing.Font(lblPlan_op4.Font, FontStyle.Regular)
                     p_partno_4.ForeColor = Color.Black
-                    p_partno_4.Font = New Drawing.Font(p_partno_4.Font, FontStyle.Regular)
+                    p_partno_4.Font = New System.Drawing.Font(p_partno_4.Font, FontStyle.Regular)
                     p_planqty_4.ForeColor = Color.Black
-                    p_planqty_4.Font = New Drawing.Font(p_planqty_4.Font, FontStyle.Regular)
+                    p_planqty_4.Font = New System.Drawing.Font(p_planqty_4.Font, FontStyle.Regular)
                     lblPlan_rapp4.ForeColor = Color.Black
-                    lblPlan_rapp4.Font = New Drawing.Font(lblPlan_rapp4.Font, FontStyle.Regular)
+                    lblPlan_rapp4.Font = New System.Drawing.Font(lblPlan_rapp4.Font, FontStyle.Regular)
                     p_plan_start_4.ForeColor = Color.Black
-                    p_plan_start_4.Font = New Drawing.Font(p_plan_start_4.Font, FontStyle.Regular)
+                    p_plan_start_4.Font = New System.Drawing.Font(p_plan_start_4.Font, FontStyle.Regular)
                     lblPlan_goods4.ForeColor = Color.Black
-                    lblPlan_goods4.Font = New Drawing.Font(lblPlan_goods4.Font, FontStyle.Regular)
+                    lblPlan_goods4.Font = New System.Drawing.Font(lblPlan_goods4.Font, FontStyle.Regular)
                     'if colorfunction is active color in red if start date is before now
                     If special_function42_status = "active" Then
                         If p_start_date(first_planned_order + 3) < Now Then
                             p_porder_4.ForeColor = Color.Red
-                            p_porder_4.Font = New Drawing.Font(p_porder_4.Font, FontStyle.Bold)
+                            p_porder_4.Font = New System.Drawing.Font(p_porder_4.Font, FontStyle.Bold)
                             lblPlan_op4.ForeColor = Color.Red
-                            lblPlan_op4.Font = New Drawing.Font(lblPlan_op4.Font, FontStyle.Bold)
+                            lblPlan_op4.Font = New System.Drawing.Font(lblPlan_op4.Font, FontStyle.Bold)
                             p_partno_4.ForeColor = Color.Red
-                            p_partno_4.Font = New Drawing.Font(p_partno_4.Font, FontStyle.Bold)
+                            p_partno_4.Font = New System.Drawing.Font(p_partno_4.Font, FontStyle.Bold)
                             p_planqty_4.ForeColor = Color.Red
-                            p_planqty_4.Font = New Drawing.Font(p_planqty_4.Font, FontStyle.Bold)
+                            p_planqty_4.Font = New System.Drawing.Font(p_planqty_4.Font, FontStyle.Bold)
                             lblPlan_rapp4.ForeColor = Color.Red
-                            lblPlan_rapp4.Font = New Drawing.Font(lblPlan_rapp4.Font, FontStyle.Bold)
+                            lblPlan_rapp4.Font = New System.Drawing.Font(lblPlan_rapp4.Font, FontStyle.Bold)
                             p_plan_start_4.ForeColor = Color.Red
-                            p_plan_start_4.Font = New Drawing.Font(p_plan_start_4.Font, FontStyle.Bold)
+                            p_plan_start_4.Font = New System.Drawing.Font(p_plan_start_4.Font, FontStyle.Bold)
                             lblPlan_goods4.ForeColor = Color.Red
-                            lblPlan_goods4.Font = New Drawing.Font(lblPlan_goods4.Font, FontStyle.Bold)
+                            lblPlan_goods4.Font = New System.Drawing.Font(lblPlan_goods4.Font, FontStyle.Bold)
                         End If
                     End If
                 End If
@@ -914,9 +914,9 @@ Partial Public Class frmetouch
                     p_porder_5.Text = p_porder(first_planned_order + 4)
 
                     If special_function87_status = "active" Then
-                        p_partno_5.Text = Left(IIf(IsNothing(p_part_no(first_planned_order + 4)), "", p_part_no(first_planned_order + 4)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 4)), "", p_op_desc(first_planned_order + 4)), 200) + vbCrLf + Left(IIf(IsNothing(p_part_description(first_planned_order + 4)), "", p_part_description(first_planned_order + 4)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 4), "")
+                        p_partno_5.Text = Strings.Left(IIf(IsNothing(p_part_no(first_planned_order + 4)), "", p_part_no(first_planned_order + 4)) & " " & IIf(IsNothing(p_op_desc(first_planned_order + 4)), "", p_op_desc(first_planned_order + 4)), 200) + vbCrLf + Strings.Left(IIf(IsNothing(p_part_description(first_planned_order + 4)), "", p_part_description(first_planned_order + 4)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 4), "")
                     Else
-                        p_partno_5.Text = IIf(IsDBNull(p_part_no(first_planned_order + 4)), "", p_part_no(first_planned_order + 4)) & vbCrLf & Left(IIf(IsDBNull(p_part_description(first_planned_order + 4)), "", p_part_description(first_planned_order + 4)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 4), "")
+                        p_partno_5.Text = IIf(IsDBNull(p_part_no(first_planned_order + 4)), "", p_part_no(first_planned_order + 4)) & vbCrLf & Strings.Left(IIf(IsDBNull(p_part_description(first_planned_order + 4)), "", p_part_description(first_planned_order + 4)), 200) + Space(5) & IIf(special_function267_status = "active", p_extra_description_1(first_planned_order + 4), "")
                     End If
 
                     ' Same unguarded reads as row 3.
@@ -991,36 +991,36 @@ Partial Public Class frmetouch
                     set_SF174_tool_status(imgOrder_pl_material5, tlpPlanned_order_row_5, p_SF174_status(first_planned_order + 4))
                     'set default fontsetting
                     p_porder_5.ForeColor = Color.Black
-                    p_porder_5.Font = New Drawing.Font(p_porder_5.Font, FontStyle.Regular)
+                    p_porder_5.Font = New System.Drawing.Font(p_porder_5.Font, FontStyle.Regular)
                     lblPlan_op5.ForeColor = Color.Black
-                    lblPlan_op5.Font = New Drawing.Font(lblPlan_op5.Font, FontStyle.Regular)
+                    lblPlan_op5.Font = New System.Drawing.Font(lblPlan_op5.Font, FontStyle.Regular)
                     p_partno_5.ForeColor = Color.Black
-                    p_partno_5.Font = New Drawing.Font(p_partno_5.Font, FontStyle.Regular)
+                    p_partno_5.Font = New System.Drawing.Font(p_partno_5.Font, FontStyle.Regular)
                     p_planqty_5.ForeColor = Color.Black
-                    p_planqty_5.Font = New Drawing.Font(p_planqty_5.Font, FontStyle.Regular)
+                    p_planqty_5.Font = New System.Drawing.Font(p_planqty_5.Font, FontStyle.Regular)
                     lblPlan_rapp5.ForeColor = Color.Black
-                    lblPlan_rapp5.Font = New Drawing.Font(lblPlan_rapp5.Font, FontStyle.Regular)
+                    lblPlan_rapp5.Font = New System.Drawing.Font(lblPlan_rapp5.Font, FontStyle.Regular)
                     p_plan_start_5.ForeColor = Color.Black
-                    p_plan_start_5.Font = New Drawing.Font(p_plan_start_5.Font, FontStyle.Regular)
+                    p_plan_start_5.Font = New System.Drawing.Font(p_plan_start_5.Font, FontStyle.Regular)
                     lblPlan_goods5.ForeColor = Color.Black
-                    lblPlan_goods5.Font = New Drawing.Font(lblPlan_goods5.Font, FontStyle.Regular)
+                    lblPlan_goods5.Font = New System.Drawing.Font(lblPlan_goods5.Font, FontStyle.Regular)
                     'if colorfunction is active color in red if start date is before now
                     If special_function42_status = "active" Then
                         If p_start_date(first_planned_order + 4) < Now Then
                             p_porder_5.ForeColor = Color.Red
-                            p_porder_5.Font = New Drawing.Font(p_porder_5.Font, FontStyle.Bold)
+                            p_porder_5.Font = New System.Drawing.Font(p_porder_5.Font, FontStyle.Bold)
                             lblPlan_op5.ForeColor = Color.Red
-                            lblPlan_op5.Font = New Drawing.Font(lblPlan_op5.Font, FontStyle.Bold)
+                            lblPlan_op5.Font = New System.Drawing.Font(lblPlan_op5.Font, FontStyle.Bold)
                             p_partno_5.ForeColor = Color.Red
-                            p_partno_5.Font = New Drawing.Font(p_partno_5.Font, FontStyle.Bold)
+                            p_partno_5.Font = New System.Drawing.Font(p_partno_5.Font, FontStyle.Bold)
                             p_planqty_5.ForeColor = Color.Red
-                            p_planqty_5.Font = New Drawing.Font(p_planqty_5.Font, FontStyle.Bold)
+                            p_planqty_5.Font = New System.Drawing.Font(p_planqty_5.Font, FontStyle.Bold)
                             lblPlan_rapp5.ForeColor = Color.Red
-                            lblPlan_rapp5.Font = New Drawing.Font(lblPlan_rapp5.Font, FontStyle.Bold)
+                            lblPlan_rapp5.Font = New System.Drawing.Font(lblPlan_rapp5.Font, FontStyle.Bold)
                             p_plan_start_5.ForeColor = Color.Red
-                            p_plan_start_5.Font = New Drawing.Font(p_plan_start_5.Font, FontStyle.Bold)
+                            p_plan_start_5.Font = New System.Drawing.Font(p_plan_start_5.Font, FontStyle.Bold)
                             lblPlan_goods5.ForeColor = Color.Red
-                            lblPlan_goods5.Font = New Drawing.Font(lblPlan_goods5.Font, FontStyle.Bold)
+                            lblPlan_goods5.Font = New System.Drawing.Font(lblPlan_goods5.Font, FontStyle.Bold)
                         End If
                     End If
                 End If

@@ -467,7 +467,7 @@ Partial Public Class frmetouch
                 ' Descriptions longer than 12 characters are cut to their first 12, so a
                 ' 15-character name keeps 12.
                 If Len(strCategory_desc) > 12 Then
-                    strCategory_desc = Left(strCategory_desc, 12)
+                    strCategory_desc = Strings.Left(strCategory_desc, 12)
                 End If
             Else
                 strCategory = ""
@@ -477,7 +477,7 @@ Partial Public Class frmetouch
                 strZone = ds_temp.Tables("object_machines").Rows(0)("zone")
                 strZone_desc = ds_temp.Tables("object_machines").Rows(0)("zone_description")
                 If Len(strZone_desc) > 12 Then
-                    strZone_desc = Left(strZone_desc, 12)
+                    strZone_desc = Strings.Left(strZone_desc, 12)
                 End If
             Else
                 strZone = ""

@@ -86,7 +86,7 @@ Partial Public Class frmetouch
             ElseIf Not IsNumeric(sGood_Qty) Then
                 MsgBox(tlFensavo.Tl(1077) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(581))
                 Exit Sub
-            ElseIf Right(sGood_Qty, 1) = "-" Then
+            ElseIf Strings.Right(sGood_Qty, 1) = "-" Then
                 MsgBox(tlFensavo.Tl(1250) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(581))
                 Exit Sub
             Else

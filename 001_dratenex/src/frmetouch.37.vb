@@ -189,13 +189,13 @@ Partial Public Class frmetouch
                 ' shows as 12 and "13.5" as 14. Text that is not numeric, such as "", is left as
                 ' it is.
                 If special_function271_status = "active" Then
-                    r_runqty_1.Text = IIf(IsNumeric(r_runqty_1.Text), Math.Round(r_runqty_1.Text), r_runqty_1.Text)
-                    r_runqty_2.Text = IIf(IsNumeric(r_runqty_2.Text), Math.Round(r_runqty_2.Text), r_runqty_2.Text)
-                    r_remainingqty_1.Text = IIf(IsNumeric(r_remainingqty_1.Text), Math.Round(r_remainingqty_1.Text), r_remainingqty_1.Text)
-                    r_remainingqty_2.Text = IIf(IsNumeric(r_remainingqty_2.Text), Math.Round(r_remainingqty_2.Text), r_remainingqty_2.Text)
+                    r_runqty_1.Text = IIf(IsNumeric(r_runqty_1.Text), Math.Round(Val(r_runqty_1.Text)), r_runqty_1.Text)
+                    r_runqty_2.Text = IIf(IsNumeric(r_runqty_2.Text), Math.Round(Val(r_runqty_2.Text)), r_runqty_2.Text)
+                    r_remainingqty_1.Text = IIf(IsNumeric(r_remainingqty_1.Text), Math.Round(Val(r_remainingqty_1.Text)), r_remainingqty_1.Text)
+                    r_remainingqty_2.Text = IIf(IsNumeric(r_remainingqty_2.Text), Math.Round(Val(r_remainingqty_2.Text)), r_remainingqty_2.Text)
 
-                    r_scrapqty_1.Text = IIf(IsNumeric(r_scrapqty_1.Text), Math.Round(r_scrapqty_1.Text), r_scrapqty_1.Text)
-                    r_scrapqty_2.Text = IIf(IsNumeric(r_scrapqty_2.Text), Math.Round(r_scrapqty_2.Text), r_scrapqty_2.Text)
+                    r_scrapqty_1.Text = IIf(IsNumeric(r_scrapqty_1.Text), Math.Round(Val(r_scrapqty_1.Text)), r_scrapqty_1.Text)
+                    r_scrapqty_2.Text = IIf(IsNumeric(r_scrapqty_2.Text), Math.Round(Val(r_scrapqty_2.Text)), r_scrapqty_2.Text)
 
                 End If
             Catch ex As Exception

@@ -34,8 +34,8 @@ Partial Public Class frmetouch
 
             ' Only the last character of the button name is read, so slot numbers run 1 to 9. A
             ' name not ending in a digit leaves int_btn at 0 and clears every selection.
-            If IsNumeric(Right(sender.name, 1)) Then
-                int_btn = Right(sender.name, 1)
+            If IsNumeric(Strings.Right(sender.name, 1)) Then
+                int_btn = Strings.Right(sender.name, 1)
                 ' selected_running changes even when the clicked slot turns out empty. The scrap
                 ' path in btnEmployee_ok_Click falls back to it when bolChoose_running_orders is
                 ' False.

@@ -4,7 +4,6 @@ Imports System.Runtime.CompilerServices
 Imports Newtonsoft.Json
 Imports System.Web.Script.Serialization
 Imports System.ComponentModel
-Imports Bugsnag.Payload
 Imports dratenex.FileManager
 Imports System.IO
 Imports System.Net.Mime.MediaTypeNames
@@ -310,7 +309,7 @@ Partial Public Class frmetouch
 
                             ' A shortcut whose target ends in "pdf" opens in the built-in viewer.
                             ' Any other target is started through the shortcut itself.
-                            If Right(file_type, 3) = "pdf" Then
+                            If Strings.Right(file_type, 3) = "pdf" Then
                                 logg("Loading document [" & strPdf & "]")
                                 frmDocument_viewer.devPDFDocument_viewer.LoadDocument(file_type)
                                 frmDocument_viewer.ShowDialog()

@@ -461,21 +461,21 @@ Partial Public Class frmetouch
                         bolSF109_ok_to_proceed_next_print = False
                         Exit Sub
 
-                    ElseIf Right(strProd_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strProd_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(7)")
                         bolSF109_ok_to_proceed_next_print = False
                         btnPallet_flag_print.Enabled = True
                         Exit Sub
 
-                    ElseIf Right(strGood_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strGood_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(8)")
                         bolSF109_ok_to_proceed_next_print = False
                         btnPallet_flag_print.Enabled = True
                         Exit Sub
 
-                    ElseIf Right(strScrap_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strScrap_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(9)")
                         bolSF109_ok_to_proceed_next_print = False
@@ -1112,17 +1112,17 @@ Partial Public Class frmetouch
                         MsgBox(tlFensavo.Tl(1077) & "!", vbOKOnly, tlFensavo.Tl(628) & "(16)")
                         bolSF109_ok_to_proceed_next_print = False
 
-                    ElseIf Right(strProd_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strProd_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(17)")
                         bolSF109_ok_to_proceed_next_print = False
 
-                    ElseIf Right(strGood_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strGood_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(18)")
                         bolSF109_ok_to_proceed_next_print = False
 
-                    ElseIf Right(strScrap_qty, 1) = "-" Then
+                    ElseIf Strings.Right(strScrap_qty, 1) = "-" Then
 
                         MsgBox(tlFensavo.Tl(1250) & "!", vbOKOnly, tlFensavo.Tl(628) & "(19)")
                         bolSF109_ok_to_proceed_next_print = False
