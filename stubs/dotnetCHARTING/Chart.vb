@@ -176,7 +176,6 @@ Namespace dotnetCHARTING.WinForms
                 Case ImageFormat.Jpg : Return Imaging.ImageFormat.Jpeg
                 Case ImageFormat.Gif : Return Imaging.ImageFormat.Gif
                 Case ImageFormat.Bmp : Return Imaging.ImageFormat.Bmp
-                Case ImageFormat.Tif : Return Imaging.ImageFormat.Tiff
                 Case Else : Return Imaging.ImageFormat.Png
             End Select
         End Function
@@ -227,8 +226,6 @@ Namespace dotnetCHARTING.WinForms
         Public Property Shadow As New Shadow
         Public Property Label As New Label
         Public Property CornerTopLeft As BoxCorner
-        Public Property CornerTopRight As BoxCorner
-        Public Property CornerBottomLeft As BoxCorner
         Public Property CornerBottomRight As BoxCorner
         Public Property StartDateOfYear As Date
         Public Property Padding As Integer

@@ -7,8 +7,6 @@ Namespace dotnetCHARTING.WinForms
         Combo
         ComboHorizontal
         Pie
-        Pies
-        Donut
         Gauges
         Radar
         Bar
@@ -21,7 +19,6 @@ Namespace dotnetCHARTING.WinForms
         Bar
         Line
         Spline
-        AreaLine
         Marker
         Scatter
         Bubble
@@ -34,8 +31,6 @@ Namespace dotnetCHARTING.WinForms
         Normal
         Range
         Stacked
-        FullStacked
-        Logarithmic
         Time
     End Enum
 
@@ -100,17 +95,7 @@ Namespace dotnetCHARTING.WinForms
         Five
         Six
         Seven
-        Style1
-        Style2
-        Style3
-        Style4
-        Style5
-        Style6
         Style7
-        Style8
-        Style9
-        Style10
-        Style11
         Style12
     End Enum
 
@@ -140,7 +125,6 @@ Namespace dotnetCHARTING.WinForms
     Public Enum ScaleBreakStyle
         Line
         DoubleLine
-        ZigZag
         Gap
     End Enum
 
@@ -155,7 +139,6 @@ Namespace dotnetCHARTING.WinForms
         TopLeft
         BottomRight
         BottomLeft
-        OutsideTop
     End Enum
 
     Public Enum ElementMarkerType
@@ -180,7 +163,6 @@ Namespace dotnetCHARTING.WinForms
         Jpg
         Gif
         Bmp
-        Tif
         Pdf
     End Enum
 
@@ -188,7 +170,6 @@ Namespace dotnetCHARTING.WinForms
         Circular
         Horizontal
         Vertical
-        DigitalReadout
         Bars
         Speedometer
     End Enum
@@ -197,7 +178,6 @@ Namespace dotnetCHARTING.WinForms
         [Default]
         Circle
         Square
-        RoundedSquare
         None
     End Enum
 

@@ -112,7 +112,6 @@ Namespace dotnetCHARTING.WinForms
         Public Property LineAlignment As StringAlignment
         Public Property AutoWrap As Boolean
         Public Property Padding As Integer
-        Public Property OutlineColor As Color
     End Class
 
     Public Class Truncation
@@ -163,8 +162,6 @@ Namespace dotnetCHARTING.WinForms
         Public Property Visible As Boolean = True
         Public Property Position As Object
         Public Property CornerTopLeft As BoxCorner
-        Public Property CornerTopRight As BoxCorner
-        Public Property CornerBottomLeft As BoxCorner
         Public Property CornerBottomRight As BoxCorner
         Public Property DefaultCorner As BoxCorner
     End Class

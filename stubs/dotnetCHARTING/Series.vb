@@ -17,21 +17,16 @@ Namespace dotnetCHARTING.WinForms
         Public Property Name As String = ""
         Public Property YValue As Double
         Public Property XValue As Double
-        Public Property YValueStart As Double
         Public Property Volume As Double
         Public Property XDateTime As Date
-        Public Property YDateTime As Date
         Public Property Color As Drawing.Color
         Public Property ShowValue As Boolean
         Public Property Transparency As Integer
         Public Property ToolTip As String
-        Public Property Hotspot As New Hotspot
         Public Property SmartLabel As New SmartLabel
         Public Property LegendEntry As New LegendEntry
         Public Property DefaultSubValue As New SubValue
         Public Property Marker As New ElementMarker
-        Public Property Outline As New Line
-        Public Property CustomAttributes As New Hashtable
     End Class
 
     Public Class ElementCollection
@@ -150,8 +145,5 @@ Namespace dotnetCHARTING.WinForms
         Public Property Visible As Boolean = True
     End Class
 
-    Public Class Hotspot
-        Public Property ToolTip As String
-    End Class
 
 End Namespace

@@ -47,7 +47,6 @@ Namespace DevExpress.XtraCharts
         Public Property AutoLayout As Boolean
         Public Property BackImage As New BackgroundImage
         Public Property AnimationStartMode As ChartAnimationMode
-        Public Property EmptyChartText As New EmptyChartText
 
         ' Settable, as the designer clears it; the control's own WinForms bindings are apart.
         Public Shadows Property DataBindings As ControlBindingsCollection
@@ -202,7 +201,6 @@ Namespace DevExpress.XtraCharts
         End Function
 
         Public Event CustomDrawSeriesPoint As CustomDrawSeriesPointEventHandler
-        Public Event CustomDrawSeries As CustomDrawSeriesEventHandler
         Public Event BoundDataChanged As BoundDataChangedEventHandler
         Public Event LegendItemChecked As LegendItemCheckedEventHandler
         Public Event ObjectSelected As HotTrackEventHandler
@@ -213,7 +211,6 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Delegate Sub CustomDrawSeriesPointEventHandler(sender As Object, e As CustomDrawSeriesPointEventArgs)
-    Public Delegate Sub CustomDrawSeriesEventHandler(sender As Object, e As CustomDrawSeriesEventArgs)
     Public Delegate Sub BoundDataChangedEventHandler(sender As Object, e As EventArgs)
     Public Delegate Sub LegendItemCheckedEventHandler(sender As Object, e As LegendItemCheckedEventArgs)
     Public Delegate Sub HotTrackEventHandler(sender As Object, e As HotTrackEventArgs)
@@ -238,10 +235,6 @@ Namespace DevExpress.XtraCharts
         Public Property SeriesDrawOptions As New DrawOptions
     End Class
 
-    Public Class CustomDrawSeriesEventArgs
-        Inherits CustomDrawSeriesEventArgsBase
-    End Class
-
     Public Class CustomDrawSeriesPointEventArgs
         Inherits CustomDrawSeriesEventArgsBase
         Public Property SeriesPoint As SeriesPoint
@@ -264,7 +257,6 @@ Namespace DevExpress.XtraCharts
 
     Public Class ChartZoomEventArgs
         Inherits EventArgs
-        Public Property Type As ChartZoomEventType
     End Class
 
     Public Class CustomDrawCrosshairEventArgs
@@ -290,11 +282,6 @@ Namespace DevExpress.XtraCharts
         Public Property HitTest As ChartHitTest
         Public Property SeriesPoint As SeriesPoint
         Public Property Series As Object
-        Public Property InSeries As Boolean
-        Public Property InSeriesPoint As Boolean
-        Public Property InLegend As Boolean
-        Public Property InChartTitle As Boolean
-        Public Property HitObject As Object
     End Class
 
     Friend Module BlankPdf

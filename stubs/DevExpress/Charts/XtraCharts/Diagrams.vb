@@ -28,7 +28,6 @@ Namespace DevExpress.XtraCharts
     Public Class SimpleDiagram
         Inherits Diagram
         Public Property Dimension As Integer
-        Public Property LayoutDirection As LayoutDirection
     End Class
 
     Public Class SimpleDiagram3D
@@ -43,13 +42,6 @@ Namespace DevExpress.XtraCharts
         Public Property UseKeyboard As Boolean
     End Class
 
-    Public Class ScrollingOptions
-        Public Property UseTouchDevice As Boolean
-        Public Property UseMouse As Boolean
-        Public Property UseKeyboard As Boolean
-        Public Property UseScrollBars As Boolean
-    End Class
-
     Public MustInherit Class XYDiagram2D
         Inherits Diagram
         Public Property DefaultPane As New XYDiagramDefaultPane
@@ -57,7 +49,6 @@ Namespace DevExpress.XtraCharts
         Public Property PaneLayoutDirection As PaneLayoutDirection
         Public Property PaneDistance As Integer = 10
         Public Property ZoomingOptions As New ZoomingOptions
-        Public Property ScrollingOptions As New ScrollingOptions
         Public Property EnableAxisXZooming As Boolean
         Public Property EnableAxisYZooming As Boolean
         Public Property EnableAxisXScrolling As Boolean
@@ -137,7 +128,6 @@ Namespace DevExpress.XtraCharts
         Public Property EnableAxisYZooming As DefaultBoolean
         Public Property EnableAxisXScrolling As DefaultBoolean
         Public Property EnableAxisYScrolling As DefaultBoolean
-        Public Property PaneID As Integer
     End Class
 
     Public Class XYDiagramPane
@@ -234,8 +224,6 @@ Namespace DevExpress.XtraCharts
 
     Public Class ResolveOverlappingOptions
         Public Property AllowHide As Boolean = True
-        Public Property AllowRotate As Boolean = True
-        Public Property AllowStagger As Boolean = True
         Public Property MinIndent As Integer
     End Class
 
@@ -272,7 +260,6 @@ Namespace DevExpress.XtraCharts
         Public Property AutoGrid As Boolean = True
         Public Property GridSpacing As Double = 1
         Public Property GridOffset As Double
-        Public Property AggregateFunction As AggregateFunction
     End Class
 
     Public Class NumericScaleOptions
@@ -296,17 +283,9 @@ Namespace DevExpress.XtraCharts
 
     Public Class AutoScaleBreaks
         Public Property Enabled As Boolean
-        Public Property MaxCount As Integer
     End Class
 
     Public Class Strip
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String, minValue As Object, maxValue As Object)
-            Me.Name = name
-            Me.MinLimit.AxisValue = minValue
-            Me.MaxLimit.AxisValue = maxValue
-        End Sub
         Public Property Name As String
         Public Property Color As Color
         Public Property Visible As Boolean = True
@@ -314,13 +293,6 @@ Namespace DevExpress.XtraCharts
         Public Property AxisLabelText As String
         Public Property ShowInLegend As Boolean
         Public Property FillStyle As New RectangleFillStyle
-        Public Property MinLimit As New StripLimit
-        Public Property MaxLimit As New StripLimit
-    End Class
-
-    Public Class StripLimit
-        Public Property AxisValue As Object
-        Public Property Enabled As Boolean = True
     End Class
 
     Public Class StripCollection
@@ -331,28 +303,6 @@ Namespace DevExpress.XtraCharts
                 Add(s)
             Next
         End Sub
-    End Class
-
-    Public Class ConstantLine
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String, value As Object)
-            Me.Name = name
-            AxisValue = value
-        End Sub
-        Public Property Name As String
-        Public Property AxisValue As Object
-        Public Property Color As Color
-        Public Property Visible As Boolean = True
-        Public Property ShowInLegend As Boolean
-        Public Property LineStyle As New LineStyle
-        Public Property Title As New ConstantLineTitle
-    End Class
-
-    Public Class ConstantLineTitle
-        Public Property Text As String
-        Public Property TextColor As Color
-        Public Property Visible As Boolean = True
     End Class
 
     Public Class AxisBase
@@ -378,14 +328,12 @@ Namespace DevExpress.XtraCharts
         Public Property Tickmarks As New AxisTickmarks
         Public Property AutoScaleBreaks As New AutoScaleBreaks
         Public Property Strips As New StripCollection
-        Public Property ConstantLines As New List(Of ConstantLine)
         Public Property Visibility As DefaultBoolean
         Public Property Visible As Boolean = True
         Public Property VisibleInPanesSerializable As String
         Public Property Alignment As AxisAlignment
         Public Property Thickness As Integer = 1
         Public Property Interlaced As Boolean
-        Public Property InterlacedColor As Color
         Public Property MinorCount As Integer = 2
         Public Property Color As Color
         Public Property Reverse As Boolean

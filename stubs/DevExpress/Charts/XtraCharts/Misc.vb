@@ -31,7 +31,6 @@ Namespace DevExpress.XtraCharts
         Public Property Visibility As DefaultBoolean
         Public Property Visible As Boolean = True
         Public Property MaxHorizontalPercentage As Double = 100
-        Public Property MaxVerticalPercentage As Double = 100
         Public Property Direction As LegendDirection
         Public Property AlignmentVertical As LegendAlignmentVertical
         Public Property AlignmentHorizontal As LegendAlignmentHorizontal
@@ -42,7 +41,6 @@ Namespace DevExpress.XtraCharts
         Public Property TextColor As Color
         Public Property BackColor As Color
         Public Property Border As New RectangularBorder
-        Public Property MarkerSize As Size
     End Class
 
     Public Class ChartTitle
@@ -74,9 +72,7 @@ Namespace DevExpress.XtraCharts
         Public Property ShowValueLine As Boolean
         Public Property ShowArgumentLabels As Boolean
         Public Property ShowValueLabels As Boolean
-        Public Property ShowCrosshairLabels As Boolean = True
         Public Property ArgumentLineColor As Color
-        Public Property ValueLineColor As Color
         Public Property GroupHeaderPattern As String
     End Class
 
@@ -85,19 +81,14 @@ Namespace DevExpress.XtraCharts
 
     Public Class ToolTipRelativePosition
         Inherits ToolTipPosition
-        Public Property OffsetX As Integer
-        Public Property OffsetY As Integer
     End Class
 
-    Public Class ToolTipMousePosition
-        Inherits ToolTipPosition
-    End Class
 
     Public Class ToolTipOptions
         Public Property ShowForSeries As Boolean
         Public Property ShowForPoints As Boolean = True
         Public Property Tag As Object
-        Public Property ToolTipPosition As ToolTipPosition = New ToolTipMousePosition
+        Public Property ToolTipPosition As ToolTipPosition
     End Class
 
     Public Class ChartOptionsPrint
@@ -113,18 +104,11 @@ Namespace DevExpress.XtraCharts
     Public Class PivotGridDataSourceOptions
         Public Property MaxAllowedPointCountInSeries As Integer
         Public Property RetrieveDataByColumns As Boolean = True
-        Public Property AutoBindingSettingsEnabled As Boolean = True
     End Class
 
     Public Class BackgroundImage
         Public Property Image As Image
         Public Property Stretch As Boolean
-    End Class
-
-    Public Class EmptyChartText
-        Public Property Text As String
-        Public Property TextColor As Color
-        Public Property Font As Font = Windows.Forms.Control.DefaultFont
     End Class
 
     Public Class PaletteEntry
@@ -133,12 +117,7 @@ Namespace DevExpress.XtraCharts
         Public Sub New(color As Color)
             Me.Color = color
         End Sub
-        Public Sub New(color As Color, color2 As Color)
-            Me.Color = color
-            Me.Color2 = color2
-        End Sub
         Public Property Color As Color
-        Public Property Color2 As Color
     End Class
 
     Public Class Palette
@@ -161,10 +140,6 @@ Namespace DevExpress.XtraCharts
         Public Overloads Sub Add(color As Color)
             Add(New PaletteEntry(color))
         End Sub
-
-        Public Overloads Sub Add(color As Color, color2 As Color)
-            Add(New PaletteEntry(color, color2))
-        End Sub
     End Class
 
     Public Class PaletteRepository
@@ -183,12 +158,6 @@ Namespace DevExpress.XtraCharts
                 Dim p As Palette = Nothing
                 palettes.TryGetValue(name, p)
                 Return p
-            End Get
-        End Property
-
-        Public ReadOnly Property PaletteNames As String()
-            Get
-                Return palettes.Keys.ToArray()
             End Get
         End Property
     End Class
@@ -221,18 +190,12 @@ Namespace DevExpress.XtraCharts
 
     Public Enum ViewType
         Bar
-        StackedBar
-        FullStackedBar
         SideBySideStackedBar
-        SideBySideFullStackedBar
         Point
         Line
         StackedLine
-        FullStackedLine
         Spline
-        StepLine
         Area
-        StackedArea
         Pie
         Doughnut
         NestedDoughnut
@@ -240,8 +203,6 @@ Namespace DevExpress.XtraCharts
         Doughnut3D
         Funnel
         Funnel3D
-        RangeBar
-        SideBySideRangeBar
         Gantt
         SideBySideGantt
         SwiftPlot
@@ -265,7 +226,6 @@ Namespace DevExpress.XtraCharts
         Value_1
         Value_2
         Value_3
-        Value_4
     End Enum
 
     Public Enum ValueLevel
@@ -310,7 +270,6 @@ Namespace DevExpress.XtraCharts
         Dash
         Dot
         DashDot
-        DashDotDot
     End Enum
 
     Public Enum DateTimeGridAlignment
@@ -344,20 +303,10 @@ Namespace DevExpress.XtraCharts
         Interval
     End Enum
 
-    Public Enum AggregateFunction
-        None
-        Average
-        Sum
-        Minimum
-        Maximum
-        Count
-    End Enum
-
     Public Enum FillMode
         Empty
         Solid
         Gradient
-        Hatch
     End Enum
 
     Public Enum PaneSizeMode
@@ -370,17 +319,10 @@ Namespace DevExpress.XtraCharts
         Horizontal
     End Enum
 
-    Public Enum LayoutDirection
-        Horizontal
-        Vertical
-    End Enum
-
     Public Enum LegendAlignmentHorizontal
-        LeftOutside
         Left
         Center
         Right
-        RightOutside
     End Enum
 
     Public Enum LegendAlignmentVertical
@@ -388,12 +330,9 @@ Namespace DevExpress.XtraCharts
         Top
         Center
         Bottom
-        BottomOutside
     End Enum
 
     Public Enum LegendDirection
-        TopToBottom
-        BottomToTop
         LeftToRight
         RightToLeft
     End Enum
@@ -407,79 +346,20 @@ Namespace DevExpress.XtraCharts
     Public Enum ChartAnimationMode
         OnLoad
         OnDataChanged
-        OnLoadAndDataChanged
     End Enum
 
     Public Enum ChartRangeControlClientGridMode
         Auto
-        ChartGrid
         Manual
     End Enum
 
     Public Enum ChartRangeControlClientSnapMode
         Auto
-        ChartSnap
         Manual
     End Enum
 
-    Public Enum ChartZoomEventType
-        ZoomIn
-        ZoomOut
-        Undo
-    End Enum
-
-    Public Enum MarkerKind
-        Square
-        Diamond
-        Triangle
-        Circle
-        Cross
-        Star
-    End Enum
-
-    Public Enum PieExplodeMode
-        None
-        All
-        MinValue
-        MaxValue
-    End Enum
-
-    Public Enum ResolveOverlappingMode
-        None
-        [Default]
-        HideOverlapped
-        JustifyAroundPoint
-        JustifyAllAroundPoint
-    End Enum
-
-    Public Enum BarSeriesLabelPosition
-        Auto
-        Top
-        Center
-        TopInside
-        BottomInside
-    End Enum
-
-    Public Enum PieSeriesLabelPosition
-        Inside
-        Outside
-        TwoColumns
-        Radial
-        Tangent
-    End Enum
-
     Public Enum RangeBarLabelKind
-        AllLabels
-        MinValueLabel
-        MaxValueLabel
         TwoLabels
-        OneLabel
-    End Enum
-
-    Public Enum RangeBarLabelPosition
-        Outside
-        Inside
-        Center
     End Enum
 
 End Namespace

@@ -55,15 +55,6 @@ Namespace DevExpress.XtraCharts
             End Set
         End Property
 
-        Public Property NumericalArgument As Double
-            Get
-                Return ToDouble(argObj)
-            End Get
-            Set(value As Double)
-                argObj = value
-            End Set
-        End Property
-
         Public Property Values As Double() = New Double() {}
         Public Property DateTimeValues As Date() = New Date() {}
         Public Property Color As Color
@@ -150,7 +141,6 @@ Namespace DevExpress.XtraCharts
         Public Property ToolTipEnabled As DefaultBoolean
         Public Property ShowInLegend As Boolean = True
         Public Property CheckedInLegend As Boolean = True
-        Public Property CheckableInLegend As Boolean = True
         Public Property Visible As Boolean = True
         Public Property LegendName As String
         Public Property FilterString As String

@@ -32,12 +32,6 @@ Namespace DevExpress.XtraCharts
         Public Property FillMode As FillMode
     End Class
 
-    Public Class Marker
-        Public Property Kind As MarkerKind
-        Public Property Size As Integer
-        Public Property Color As Color
-    End Class
-
     Public Class SeriesViewBase
         Implements System.ComponentModel.ISupportInitialize
 
@@ -100,7 +94,6 @@ Namespace DevExpress.XtraCharts
                 axisYValue = value
             End Set
         End Property
-        Public Property AxisXName As String
         Public Property AxisYName As String
         Public Property Indicators As New IndicatorCollection
         Public Property Shadow As New Shadow
@@ -115,14 +108,9 @@ Namespace DevExpress.XtraCharts
         Inherits SeriesViewColorEachSupportBase
         Public Property LineStyle As New LineStyle
         Public Property MarkerVisibility As DefaultBoolean
-        Public Property LineMarkerOptions As New Marker
     End Class
 
     Public Class StackedLineSeriesView
-        Inherits LineSeriesView
-    End Class
-
-    Public Class FullStackedLineSeriesView
         Inherits LineSeriesView
     End Class
 
@@ -130,13 +118,8 @@ Namespace DevExpress.XtraCharts
         Inherits LineSeriesView
     End Class
 
-    Public Class StepLineSeriesView
-        Inherits LineSeriesView
-    End Class
-
     Public Class PointSeriesView
         Inherits SeriesViewColorEachSupportBase
-        Public Property PointMarkerOptions As New Marker
     End Class
 
     Public Class AreaSeriesView
@@ -144,10 +127,6 @@ Namespace DevExpress.XtraCharts
         Public Property Transparency As Byte
         Public Property Border As New RectangularBorder
         Public Property FillStyle As New FillStyle2D
-    End Class
-
-    Public Class StackedAreaSeriesView
-        Inherits AreaSeriesView
     End Class
 
     Public Class SwiftPlotSeriesViewBase
@@ -190,7 +169,6 @@ Namespace DevExpress.XtraCharts
     Public Class SwiftPlotSeriesView
         Inherits SwiftPlotSeriesViewBase
         Public Property LineStyle As New LineStyle
-        Public Property Antialiasing As Boolean
     End Class
 
     Public Class BarSeriesView
@@ -204,35 +182,15 @@ Namespace DevExpress.XtraCharts
     Public Class SideBySideBarSeriesView
         Inherits BarSeriesView
         Public Property BarDistance As Double
-        Public Property BarDistanceFixed As Integer
-    End Class
-
-    Public Class StackedBarSeriesView
-        Inherits BarSeriesView
-    End Class
-
-    Public Class FullStackedBarSeriesView
-        Inherits BarSeriesView
     End Class
 
     Public Class SideBySideStackedBarSeriesView
         Inherits BarSeriesView
-        Public Property StackedGroup As Object
         Public Property BarDistance As Double
-    End Class
-
-    Public Class SideBySideFullStackedBarSeriesView
-        Inherits SideBySideStackedBarSeriesView
     End Class
 
     Public Class RangeBarSeriesView
         Inherits BarSeriesView
-        Public Property MinValueMarkerVisibility As DefaultBoolean
-        Public Property MaxValueMarkerVisibility As DefaultBoolean
-    End Class
-
-    Public Class SideBySideRangeBarSeriesView
-        Inherits RangeBarSeriesView
     End Class
 
     Public Class GanttSeriesView
@@ -250,7 +208,6 @@ Namespace DevExpress.XtraCharts
     Public Class PieSeriesViewBase
         Inherits SeriesViewBase
         Public Property Titles As New SeriesTitleCollection
-        Public Property ExplodeMode As PieExplodeMode
         Public Property Border As New RectangularBorder
     End Class
 
@@ -260,7 +217,6 @@ Namespace DevExpress.XtraCharts
 
     Public Class DoughnutSeriesView
         Inherits PieSeriesView
-        Public Property HoleRadiusPercent As Integer = 60
     End Class
 
     Public Class NestedDoughnutSeriesView
@@ -309,7 +265,6 @@ Namespace DevExpress.XtraCharts
         Public Property BackColor As Color
         Public Property Font As Font = Windows.Forms.Control.DefaultFont
         Public Property Border As New RectangularBorder
-        Public Property ResolveOverlappingMode As ResolveOverlappingMode
     End Class
 
     Public Class BarSeriesLabel
@@ -318,7 +273,6 @@ Namespace DevExpress.XtraCharts
 
     Public Class SideBySideBarSeriesLabel
         Inherits BarSeriesLabel
-        Public Property Position As BarSeriesLabelPosition
     End Class
 
     Public Class PointSeriesLabel
@@ -328,13 +282,11 @@ Namespace DevExpress.XtraCharts
 
     Public Class PieSeriesLabel
         Inherits SeriesLabelBase
-        Public Property Position As PieSeriesLabelPosition
     End Class
 
     Public Class RangeBarSeriesLabel
         Inherits SeriesLabelBase
         Public Property Kind As RangeBarLabelKind
-        Public Property Position As RangeBarLabelPosition
         Public Property Indent As Integer
     End Class
 
@@ -385,16 +337,11 @@ Namespace DevExpress.XtraCharts.Native
     ' Maps a view to its ViewType and back.
     Public NotInheritable Class SeriesViewFactory
         Private Shared ReadOnly map As New Dictionary(Of ViewType, Type) From {
-            {ViewType.Bar, GetType(SideBySideBarSeriesView)}, {ViewType.StackedBar, GetType(StackedBarSeriesView)},
-            {ViewType.FullStackedBar, GetType(FullStackedBarSeriesView)}, {ViewType.SideBySideStackedBar, GetType(SideBySideStackedBarSeriesView)},
-            {ViewType.SideBySideFullStackedBar, GetType(SideBySideFullStackedBarSeriesView)},
+            {ViewType.Bar, GetType(SideBySideBarSeriesView)}, {ViewType.SideBySideStackedBar, GetType(SideBySideStackedBarSeriesView)},
             {ViewType.Point, GetType(PointSeriesView)}, {ViewType.Line, GetType(LineSeriesView)}, {ViewType.StackedLine, GetType(StackedLineSeriesView)},
-            {ViewType.FullStackedLine, GetType(FullStackedLineSeriesView)}, {ViewType.Spline, GetType(SplineSeriesView)}, {ViewType.StepLine, GetType(StepLineSeriesView)},
-            {ViewType.Area, GetType(AreaSeriesView)}, {ViewType.StackedArea, GetType(StackedAreaSeriesView)},
-            {ViewType.Pie, GetType(PieSeriesView)}, {ViewType.Doughnut, GetType(DoughnutSeriesView)}, {ViewType.NestedDoughnut, GetType(NestedDoughnutSeriesView)},
+            {ViewType.Spline, GetType(SplineSeriesView)}, {ViewType.Area, GetType(AreaSeriesView)}, {ViewType.Pie, GetType(PieSeriesView)}, {ViewType.Doughnut, GetType(DoughnutSeriesView)}, {ViewType.NestedDoughnut, GetType(NestedDoughnutSeriesView)},
             {ViewType.Pie3D, GetType(Pie3DSeriesView)}, {ViewType.Doughnut3D, GetType(Doughnut3DSeriesView)},
             {ViewType.Funnel, GetType(FunnelSeriesView)}, {ViewType.Funnel3D, GetType(Funnel3DSeriesView)},
-            {ViewType.RangeBar, GetType(RangeBarSeriesView)}, {ViewType.SideBySideRangeBar, GetType(SideBySideRangeBarSeriesView)},
             {ViewType.Gantt, GetType(OverlappedGanttSeriesView)}, {ViewType.SideBySideGantt, GetType(SideBySideGanttSeriesView)},
             {ViewType.SwiftPlot, GetType(SwiftPlotSeriesView)}}
 

@@ -118,15 +118,9 @@ End Namespace
 Namespace DevExpress.XtraGauges.Core.Model
     Public Enum TickmarkShapeType
         [Default]
-        Circular1
-        Circular2
         Circular3
         Circular4
-        Rectangular1
-        Rectangular2
         Rectangular3
-        Rectangular4
-        Rectangular5
         Rectangular6
         BarFull
         BarRectangular_4_0_1
@@ -153,27 +147,16 @@ Namespace DevExpress.XtraGauges.Core.Model
 
     Public Enum DigitalBackgroundShapeSetType
         [Default]
-        Style1
-        Style2
     End Enum
 
     Public Enum DigitalGaugeDisplayMode
-        SevenSegment
-        FourteenSegment
-        Matrix5x8
         Matrix8x14
     End Enum
 
     Public Enum LabelOrientation
         [Default]
         LeftToRight
-        BottomToTop
-        TopToBottom
         Circular
-        Radial
-        Tangent
-        Rotation90
-        Rotation180
         Rotation270
         [On]
     End Enum
@@ -546,7 +529,6 @@ Namespace DevExpress.XtraGauges.Win.Gauges.Linear
 
     Public Class OptionsToolTip
         Public Property TooltipTitleFormat As String
-        Public Property TooltipFormat As String
     End Class
 
     Public Class LinearGauge

@@ -11,20 +11,16 @@ Namespace DevExpress.XtraScheduler
         Normal
         Pattern
         Occurrence
-        ChangedOccurrence
-        DeletedOccurrence
     End Enum
 
     Public Enum UsedAppointmentType
         None
         Recurring
-        NonRecurring
         All
         [Custom]
     End Enum
 
     Public Enum FirstDayOfWeek
-        SystemDefault
         Sunday
         Monday
         Tuesday
@@ -46,11 +42,9 @@ Namespace DevExpress.XtraScheduler
         Week
         Month
         Timeline
-        WorkWeek
         FullWeek
         Year
         Gantt
-        Agenda
     End Enum
 
     Public Class Appointment
@@ -63,10 +57,6 @@ Namespace DevExpress.XtraScheduler
         Public Property Subject As String = ""
         Public Property Description As String = ""
         Public Property Location As String = ""
-        Public Property AllDay As Boolean
-        Public Property LabelKey As Object
-        Public Property StatusKey As Object
-        Public Property ResourceId As Object
         Public Property Duration As TimeSpan
             Get
                 Return [End] - Start
@@ -81,9 +71,6 @@ Namespace DevExpress.XtraScheduler
         Inherits Collection(Of Appointment)
     End Class
 
-    Public Class AppointmentStorage
-        Public ReadOnly Property Items As New AppointmentCollection
-    End Class
 
     Public Class SchedulerDataStorage
         Inherits Component
@@ -204,10 +191,7 @@ Namespace DevExpress.XtraScheduler
             End Set
         End Property
 
-        Public Event AppointmentViewInfoCustomizing As AppointmentViewInfoCustomizingEventHandler
     End Class
-
-    Public Delegate Sub AppointmentViewInfoCustomizingEventHandler(sender As Object, e As AppointmentViewInfoCustomizingEventArgs)
 
     Public Class AppointmentViewInfoCustomizingEventArgs
         Inherits EventArgs
