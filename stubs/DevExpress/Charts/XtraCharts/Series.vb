@@ -60,13 +60,7 @@ Namespace DevExpress.XtraCharts
         Public Property Color As Color
         Public Property Tag As Object
         Public Property ToolTipHint As String
-        Public Property IsEmpty As Boolean
         Public Property Annotations As New AnnotationCollection
-
-        Public Function GetValue(key As ValueLevel) As Double
-            Dim i As Integer = CInt(key)
-            Return If(i < Values.Length, Values(i), 0)
-        End Function
 
         Friend Shared Function ToDouble(v As Object) As Double
             If v Is Nothing OrElse v Is DBNull.Value Then Return 0
