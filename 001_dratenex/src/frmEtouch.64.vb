@@ -493,7 +493,7 @@ Partial Public Class frmetouch
                     intChoose_running_orders = 1
                     bolChoose_running_orders = True
                     ucRunning_orders.gvGrid_view.SelectRow(0)
-                    bResult = stop_work_order()
+                    bResult = stop_work_order(False)
                     after_stop_work_order(bResult)
                     refresh_etouch_running_order_externally()
                     Application.DoEvents()
@@ -585,7 +585,7 @@ Partial Public Class frmetouch
                     fensavoRequest.AddValue("all", True)
                     fensavoServiceReturnData = fensavoRequest.Execute()
 
-                    Dim sError As String = fensavoServiceReturnData.GetReturnValue
+                    strErrors = fensavoServiceReturnData.call_message
                     ' A non-zero call_code means the stop failed. The message shown depends on
                     ' whether SF343 is empty.
                     If fensavoServiceReturnData.call_code <> 0 Then

@@ -354,7 +354,7 @@ Partial Public Class frmetouch
                             enable_locations()
                             ' selected_planned counts from 1 within the page starting at
                             ' first_planned_order: first 10 and selected 3 read item 12.
-                            lblStart_order_location.Text = tlFensavo.Tl(1017) & ": " & p_porder.Item(first_planned_order + selected_planned - 1)
+                            lblStart_order_location.Text = tlFensavo.Tl(1017) & ": " & p_porder(first_planned_order + selected_planned - 1)
                             tabeTouch.SelectTab(tabpStart_order_location)
                             btnCavities_save.Enabled = True
                             Exit Sub
@@ -370,7 +370,7 @@ Partial Public Class frmetouch
                             ' With bolProxy, the service object is swapped for the proxy before
                             ' this call.
                             If bolProxy Then objws = webservicelocal_proxy()
-                            dblAmount_to_start = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno.Item(selected_planned))
+                            dblAmount_to_start = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno(selected_planned))
 
                             ' A planned quantity of 0 means the operator must enter a meter value
                             ' on the SF6 tab first.
@@ -557,14 +557,14 @@ Partial Public Class frmetouch
                     bolScrap_new = True
                     ' scrap_code and scrap_text_flag are read one above the list index, so list
                     ' row 0 maps to item 1. Both must stay aligned with lstScrap_reason.
-                    strscrap_reason = scrap_code.Item(lstScrap_reason.SelectedIndex + 1)
+                    strscrap_reason = scrap_code(lstScrap_reason.SelectedIndex + 1)
                     dblEdit_qty_scrap = Val(scrap_qty.Text)
                     ' With intTime_diff 30, the date sent is 30 seconds before local time; a
                     ' negative value moves it ahead.
                     strSend_date = date_to_string(DateAdd(DateInterval.Second, -intTime_diff, Now))
                     ' For reasons that need a text, nothing is sent from here. The stop-text tab
                     ' takes over, and the send and result handling below are skipped.
-                    If scrap_text_flag.Item(lstScrap_reason.SelectedIndex + 1) Then
+                    If scrap_text_flag(lstScrap_reason.SelectedIndex + 1) Then
                         back_to_main_tab.Enabled = False
                         bolText = False
                         bolScrap_prev_op = False
@@ -677,7 +677,7 @@ Partial Public Class frmetouch
                 show_tab(False)
             End If
 
-            If bolReload_history And Not scrap_text_flag.Item(lstScrap_reason.SelectedIndex + 1) Then
+            If bolReload_history And Not scrap_text_flag(lstScrap_reason.SelectedIndex + 1) Then
                 ' bolReload_history is reset after one reload so later saves do not raise the
                 ' event again.
                 RaiseEvent Historical_orders_reload_needed(scrap_card)

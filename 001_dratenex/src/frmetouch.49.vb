@@ -41,7 +41,7 @@ Partial Public Class frmetouch
             chart_default(chFollow_up, strCím, tlFensavo.Tl(782), tlFensavo.Tl(633), 836, 437)
             follow_up_report_machine(chFollow_up, 1, dtmOD, dtmDo, strMachine_id, strMachine_id,
                   bolStopreason_by_group, False, tlFensavo.Tl(689) & " " & tlFensavo.Tl(1209),
-                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "")
+                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "", bolProd_time)
 
             chFollow_up.Visible = True
         Catch ex As Exception
@@ -85,7 +85,7 @@ Partial Public Class frmetouch
             chart_default(chFollow_up, strCím, tlFensavo.Tl(332), tlFensavo.Tl(633))
             follow_up_report_machine(chFollow_up, 1, dtmOD, dtmDo, strMachine_id, strMachine_id,
                   bolStopreason_by_group, False, tlFensavo.Tl(689) & " " & tlFensavo.Tl(1209),
-                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "")
+                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "", bolProd_time)
 
             chFollow_up.Visible = True
         Catch ex As Exception
@@ -134,7 +134,7 @@ Partial Public Class frmetouch
             chart_default(chFollow_up, strCím, tlFensavo.Tl(332), tlFensavo.Tl(633))
             follow_up_report_machine(chFollow_up, 1, dtmOD, dtmDo, strMachine_id, strMachine_id,
                   bolStopreason_by_group, False, tlFensavo.Tl(689) & " " & tlFensavo.Tl(1209),
-                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "")
+                  tlFensavo.Tl(687), tlFensavo.Tl(690), tlFensavo.Tl(688) & " " & tlFensavo.Tl(206), False, "", bolProd_time)
 
             chFollow_up.Visible = True
         Catch ex As Exception

@@ -459,15 +459,15 @@ Partial Public Class frmetouch
             ElseIf tabeTouch.SelectedTab.Name = "tabpHistorical_orders" Then
                 ' Uses the first selected row. With no selection this throws and the result stays
                 ' False.
-                strLast_card_no_selected = ucHistorical_orders.selected_rows(0)("card_no")
+                strLast_card_no_selected = ucHistorical_orders.get_selected_rows(0)("card_no")
 
                 scrap_card = strLast_card_no_selected
-                strLast_wo_selected = ucHistorical_orders.selected_rows(0)("work_order_no")
-                strLast_part_no_selected = ucHistorical_orders.selected_rows(0)("part_no")
-                strLast_part_desc_selected = ucHistorical_orders.selected_rows(0)("part_description")
-                strLast_op_selected = ucHistorical_orders.selected_rows(0)("op_number")
+                strLast_wo_selected = ucHistorical_orders.get_selected_rows(0)("work_order_no")
+                strLast_part_no_selected = ucHistorical_orders.get_selected_rows(0)("part_no")
+                strLast_part_desc_selected = ucHistorical_orders.get_selected_rows(0)("part_description")
+                strLast_op_selected = ucHistorical_orders.get_selected_rows(0)("op_number")
                 ' A null alternative unit recalc factor counts as 1.
-                dblSF123_last_selected_recalc_factor = IIf(IsDBNull(ucHistorical_orders.selected_rows(0)("alternative_unit2_recalc_factor")), 1, ucHistorical_orders.selected_rows(0)("alternative_unit2_recalc_factor"))
+                dblSF123_last_selected_recalc_factor = IIf(IsDBNull(ucHistorical_orders.get_selected_rows(0)("alternative_unit2_recalc_factor")), 1, ucHistorical_orders.get_selected_rows(0)("alternative_unit2_recalc_factor"))
                 If special_function123_status = "active" Then
                     bolSF123_scrap_selected = True
                 End If

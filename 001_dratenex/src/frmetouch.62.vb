@@ -164,7 +164,7 @@ Partial Public Class frmetouch
 
             Try
                 If bolPrint_pallet_flag_from_historical_order = True Then
-                    Dim selectedRow As DataRow = CType((ucHistorical_orders.selected_rows()(0)), DataRow)
+                    Dim selectedRow As DataRow = CType((ucHistorical_orders.get_selected_rows()(0)), DataRow)
                     If IsNothing(selectedRow) Then
                         MsgBox(tlFensavo.Tl(2570), vbExclamation)
                         If btnPallet_flag_print.Enabled = False Then

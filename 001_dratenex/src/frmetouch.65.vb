@@ -290,7 +290,7 @@ Partial Public Class frmetouch
                 If bolSame_batch_no = True Then
                     'Stop and start order again
                     logg("Batchnr på order som körs finns, starta om ordern med nytt batchnr")
-                    restart_order(strBatch_no)
+                    restart_order(strBatch_no, r_batch_qty(1), r_batch_supplier(1), 1)
                 Else
                     If BolProxy = True Then objws = webservicelocal_proxy()
                     objws.fensavo_update_work_order_batch_no(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(1), strBatch_no)
@@ -450,7 +450,7 @@ Partial Public Class frmetouch
         Try
             If special_function208_status = "active" Then
                 Try
-                    generate_report_op_card_analysis_xml()
+                    generate_report_op_card_analysis_xml(strLast_wo_selected, strLast_op_selected)
                     ' With SF208 the command goes straight to fensavo_save_print_command. An empty
                     ' document_printer falls back to the pallet flag printer.
                     cmdString = "print_op_card_sf208;" + strLast_wo_selected + ";" + strLast_op_selected + ";" & IIf(document_printer = "", strPallet_flag_printer, document_printer) & ";"

@@ -197,7 +197,7 @@ Partial Public Class frmetouch
         Finally
         End Try
         Try
-            read_running_orders()
+            read_running_orders(0)
         Catch exe As Exception
             logg("Errors occurred in bgwUpdate_planned_running_orders_DoWork, RUNNING_orders got an exception, message : " + exe.Message)
         Finally

@@ -471,7 +471,7 @@ Partial Public Class frmetouch
                 ' r_cardno(1) selects the running order's card. The settings dataset is reused to
                 ' hold the chart data.
                 ds_graph_values_settings = objws.fensavo_running_order_cadas_analysis_3_0_S(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(1), arr_process_value_info(0), arr_measured_values(0))
-                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_1, ds_graph_values_settings, arr_process_value_info)
+                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_1, ds_graph_values_settings, arr_process_value_info, r_porder(1))
                 ' The analysis runs on the chart after it has been filled, so it must follow the
                 ' update call.
                 eTouch_process_values_analysis(chProcess_values_chart_1)
@@ -483,7 +483,7 @@ Partial Public Class frmetouch
             If Not IsNothing(arr_process_value_info_2(0)) And Not IsNothing(r_part) Then
                 gbpProcess_values_chart_2.Visible = True
                 ds_graph_values_settings = objws.fensavo_running_order_cadas_analysis_3_0_S(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(1), arr_process_value_info_2(0), arr_measured_values(1))
-                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_2, ds_graph_values_settings, arr_process_value_info_2)
+                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_2, ds_graph_values_settings, arr_process_value_info_2, r_porder(1))
                 eTouch_process_values_analysis(chProcess_values_chart_2)
 
                 chProcess_values_chart_2.Title = arr_process_value_info_2(1)
@@ -493,7 +493,7 @@ Partial Public Class frmetouch
             If Not IsNothing(arr_process_value_info_3(0)) And Not IsNothing(r_part) Then
                 gbpProcess_values_chart_3.Visible = True
                 ds_graph_values_settings = objws.fensavo_running_order_cadas_analysis_3_0_S(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(1), arr_process_value_info_3(0), arr_measured_values(2))
-                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_3, ds_graph_values_settings, arr_process_value_info_3)
+                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_3, ds_graph_values_settings, arr_process_value_info_3, r_porder(1))
                 eTouch_process_values_analysis(chProcess_values_chart_3)
 
                 chProcess_values_chart_3.Title = arr_process_value_info_3(1)
@@ -503,7 +503,7 @@ Partial Public Class frmetouch
             If Not IsNothing(arr_process_value_info_4(0)) And Not IsNothing(r_part) Then
                 gbpProcess_values_chart_4.Visible = True
                 ds_graph_values_settings = objws.fensavo_running_order_cadas_analysis_3_0_S(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(1), arr_process_value_info_4(0), arr_measured_values(3))
-                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_4, ds_graph_values_settings, arr_process_value_info_4)
+                eTouch_update_process_values_running_order_cadas(chProcess_values_chart_4, ds_graph_values_settings, arr_process_value_info_4, r_porder(1))
                 eTouch_process_values_analysis(chProcess_values_chart_4)
 
                 chProcess_values_chart_4.Title = arr_process_value_info_4(1)

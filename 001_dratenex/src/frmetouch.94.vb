@@ -14,7 +14,7 @@ Partial Public Class frmetouch
     'SF158
 
     Private Sub ucPlanned_orders_row_selected(sender As Object, e As EventArgs) Handles ucPlanned_orders.RowSelected, ucPlanned_orders.RowClicked
-        Dim objDr As DataRow = ucPlanned_orders.selected_row
+        Dim objDr As DataRow = ucPlanned_orders.get_selected_row
         Try
             If Not IsNothing(objDr) Then
                 If objDr.Table.Columns.Contains("part_type_id") Then

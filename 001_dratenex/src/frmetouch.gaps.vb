@@ -403,6 +403,8 @@ Partial Public Class frmetouch
     Private arlProcess_logging As ArrayList
     Private SF2_location() As Integer
     Private SF114_sync_lock As Object
+    ' Whether the current stop reason counts as production time (stop_reason_prod_time from the machine status).
+    Private bolProd_time As Boolean
     Private p_o_selected As Integer
     Private r_o_selected As Integer
 
