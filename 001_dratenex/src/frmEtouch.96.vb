@@ -389,7 +389,7 @@ Partial Public Class frmetouch
 
                 alEntered_ids.Add("verktyg_nr")
 
-                alDisplayed_ids = modShared.dataset_to_arraylist(dsTool_ids)
+                alDisplayed_ids = modShared.dataset_to_arraylist(dsTool_ids, 0)
                 alDisplayed_text = modShared.dataset_to_arraylist(dsTool_ids, 1)
 
                 frmkeyboard.show_input_form(strTool_id, "tabpInput_choose_by_grid", tlFensavo, alDisplayed_text, alDisplayed_ids, 200, "Fensavo eTouch", modShared.tlFensavo.Tl(1519), , , dsTool_ids, , alEntered_ids, alColumn_headers)
@@ -424,7 +424,7 @@ Partial Public Class frmetouch
 
             ' Only an ok call code counts as reachable. Exceptions and any other return code both
             ' show the failure message.
-            If brd.call_code = FensavoReturnData.call_codes.ok Then
+            If brd.call_code = FensavoReturnData.Errors.NoError Then
                 strWebService_status = "OK"
             End If
         Catch ex As Exception

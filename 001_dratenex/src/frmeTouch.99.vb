@@ -299,9 +299,7 @@ Partial Public Class frmetouch
 
             ' "KATEGORI" maps to CAT, "ZON" to ZONE, and anything else to DEP.
             str_Groupby = IIf(UCase(strDefaultGroupBy) = "KATEGORI", "CAT", IIf((UCase(strDefaultGroupBy) = "ZON"), "ZONE", "DEP"))
-            ' IIf evaluates all its arguments, so strCategory, strZone and strDepartment are all
-            ' called every time, whichever one is chosen.
-            strGroupby_department = IIf(UCase(strDefaultGroupBy) = "KATEGORI", strCategory(), IIf((UCase(strDefaultGroupBy) = "ZON"), strZone(), strDepartment()))
+            strGroupby_department = IIf(UCase(strDefaultGroupBy) = "KATEGORI", strCategory, IIf((UCase(strDefaultGroupBy) = "ZON"), strZone, strDepartment))
 
             ' If either value came back empty, both fall back to the department grouping so they
             ' stay consistent.

@@ -213,7 +213,7 @@ Partial Public Class frmetouch
                     ' The stored error is shown once and cleared; without one, a fixed message
                     ' names the card number.
                     If strSF184_error_message <> "" Then
-                        show_three_second_message(strSF184_error_message, parent_control:=Parent)
+                        show_three_second_message(strSF184_error_message, ctrParent:=Parent)
                         strSF184_error_message = ""
                     Else
                         MsgBox("Hittar ingen tillverkningsorder med rapportnummer " & strSF184_card_no & ". Ingen order kunde startas.", vbExclamation, tlFensavo.Tl(1189))
