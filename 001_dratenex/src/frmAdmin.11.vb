@@ -54,7 +54,7 @@ Partial Public Class frmAdmin
             Dim printer_name As String = txteTouch_printer_name.Text.Replace("'", "''")
             Dim printer_description As String = txteTouch_printer_description.Text.Replace("'", "''")
             Dim printer_no As String = txteTouch_printer_no.Text.Replace("'", "''")
-            Dim printer_choice As String = Left(cmbeTouch_printer_choice.Text, 1).Replace("'", "''")
+            Dim printer_choice As String = Strings.Left(cmbeTouch_printer_choice.Text, 1).Replace("'", "''")
             If create_new Then
                 StrQuery = "insert into object_printer (company_id, printer_no, printer_name, printer_description, printer_choice) values ('" + StrCompany_id + "', '" + printer_no + "', '" + printer_name + "', '" + printer_description + "', '" + printer_choice + "')"
             Else
@@ -189,7 +189,7 @@ Partial Public Class frmAdmin
                             StrTmp = cmbeTouch_printer_choice.Items(intIndex).ToString
                             If StrTmp <> "-" Then
                                 intNumero = InStr(StrTmp, ":", CompareMethod.Binary) - 1
-                                StrTmp = Trim(Left(StrTmp, intNumero))
+                                StrTmp = Trim(Strings.Left(StrTmp, intNumero))
                                 If StrTmp = StrSearch Then
                                     cmbeTouch_printer_choice.SelectedIndex = intIndex
                                     Exit For

@@ -152,7 +152,7 @@ Partial Public Class frmAdmin
                         ' Example: for "A1 : text", InStr gives 4 and m is 3. Left gives "A1 ",
                         ' which trims to "A1".
                         m = InStr(value, ":") - 1
-                        If Trim(Left(value, m)) = user_cat Then
+                        If Trim(Strings.Left(value, m)) = user_cat Then
                             cmbUser_category.SelectedIndex = i
                             Exit For
                         End If
@@ -169,7 +169,7 @@ Partial Public Class frmAdmin
                     For i = 0 To y - 1
                         value = cmbUser_zone.Items(i).ToString
                         m = InStr(value, ":") - 1
-                        If Trim(Left(value, m)) = user_zone Then
+                        If Trim(Strings.Left(value, m)) = user_zone Then
                             cmbUser_zone.SelectedIndex = i
                             Exit For
                         End If
@@ -191,7 +191,7 @@ Partial Public Class frmAdmin
                     For i = 0 To y - 1
                         value = cmbUser_department.Items(i).ToString
                         m = InStr(value, ":") - 1
-                        If Trim(Left(value, m)) = user_dep Then
+                        If Trim(Strings.Left(value, m)) = user_dep Then
                             cmbUser_department.SelectedIndex = i
                             Exit For
                         End If
@@ -209,7 +209,7 @@ Partial Public Class frmAdmin
                     For i = 0 To y - 1
                         value = cmbUser_language.Items(i).ToString
                         m = InStr(value, ":") - 1
-                        If Trim(Left(value, m)) = user_lang Then
+                        If Trim(Strings.Left(value, m)) = user_lang Then
                             cmbUser_language.SelectedIndex = i
                             Exit For
                         End If

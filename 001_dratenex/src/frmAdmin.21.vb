@@ -1,7 +1,6 @@
 Imports DevExpress.XtraEditors
 Partial Public Class frmAdmin
     Inherits XtraForm
-    Private Property DataManager As clsDataManager
 
     Private Sub btnMachine_delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMachine_delete.Click
         Try

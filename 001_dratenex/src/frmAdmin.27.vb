@@ -191,7 +191,7 @@ Partial Public Class frmAdmin
 
             ' loadData runs on every call, even when the container was already registered, so the
             ' list is refreshed each time.
-            DataManager.loadData(eltevik.clsData.enmDataType.StopStatisticGroup)
+            DataManager.loadData(clsData.enmDataType.StopStatisticGroup)
 
             ' The column is found by its translated caption, so pinning it left depends on the
             ' caption matching Tl(1951).
@@ -214,7 +214,7 @@ Partial Public Class frmAdmin
 
             End If
 
-            DataManager.loadData(eltevik.clsData.enmDataType.Machine)
+            DataManager.loadData(clsData.enmDataType.Machine)
 
             'stop message group
             If Not dictDataManagerObjects.ContainsKey(cmbStop_reason_message_group.Name) Then
@@ -228,7 +228,7 @@ Partial Public Class frmAdmin
 
             End If
 
-            DataManager.loadData(eltevik.clsData.enmDataType.MessageGroup)
+            DataManager.loadData(clsData.enmDataType.MessageGroup)
 
         Catch ex As Exception
             ' GetFileLineNumber returns 0 when no line information is available, so the logged

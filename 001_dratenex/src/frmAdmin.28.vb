@@ -140,7 +140,7 @@ Partial Public Class frmAdmin
             strCategory = cmbStopreason_group.Text
             If strCategory <> "" Then
                 intPosition = InStr(strCategory, ":")
-                strTemp1 = Left(strCategory, intPosition - 1)
+                strTemp1 = Strings.Left(strCategory, intPosition - 1)
                 strGroup_id = Replace(Trim(strTemp1), "'", "''")
             Else
                 strGroup_id = ""
@@ -149,7 +149,7 @@ Partial Public Class frmAdmin
             strCategory = cmbStop_reason_category.Text
             If strCategory <> "" And strCategory <> "All" Then
                 intPosition = InStr(strCategory, ":")
-                strTemp1 = Left(strCategory, intPosition - 1)
+                strTemp1 = Strings.Left(strCategory, intPosition - 1)
                 strStop_reason_category = Replace(Trim(strTemp1), "'", "''")
             Else
                 strStop_reason_category = "All"
@@ -235,7 +235,7 @@ Partial Public Class frmAdmin
             strCategory = cmbStopreason_log_book_category.Text
             If strCategory <> "" Then
                 intPosition = InStr(strCategory, ":")
-                strTemp1 = Left(strCategory, intPosition - 1)
+                strTemp1 = Strings.Left(strCategory, intPosition - 1)
                 strLogbook_category = Replace(Trim(strTemp1), "'", "''")
             Else
                 strLogbook_category = ""

@@ -33,7 +33,7 @@ Partial Public Class frmAdmin
                         For c = 0 To intCmb_cnt - 1
                             strTemp = cmbLog_book_location_detail_location.Items(c).ToString()
                             d = InStr(strTemp, ":") - 1
-                            If Trim(Left(strTemp, d)) = strCmb Then
+                            If Trim(Strings.Left(strTemp, d)) = strCmb Then
                                 cmbLog_book_location_detail_location.SelectedIndex = c
                                 Exit For
                             End If
@@ -183,7 +183,7 @@ Partial Public Class frmAdmin
                 If cmbTarget_overview_department1.Items.Count > 0 Then
                     Dim strCmb As String = cmbTarget_overview_department1.Text
                     intCmb_hit = InStr(strCmb, ":") - 1
-                    strTarget_overview_department1 = Trim(Left(strCmb, intCmb_hit))
+                    strTarget_overview_department1 = Trim(Strings.Left(strCmb, intCmb_hit))
                 End If
             Else
                 strTarget_overview_department1 = ""
@@ -193,7 +193,7 @@ Partial Public Class frmAdmin
                 If cmbTarget_overview_department2.Items.Count > 0 Then
                     Dim strCmb As String = cmbTarget_overview_department2.Text
                     intCmb_hit = InStr(strCmb, ":") - 1
-                    strTarget_overview_department2 = Trim(Left(strCmb, intCmb_hit))
+                    strTarget_overview_department2 = Trim(Strings.Left(strCmb, intCmb_hit))
                 End If
             Else
                 strTarget_overview_department2 = ""
@@ -203,7 +203,7 @@ Partial Public Class frmAdmin
                 If cmbTarget_overview_department3.Items.Count > 0 Then
                     Dim strCmb As String = cmbTarget_overview_department3.Text
                     intCmb_hit = InStr(strCmb, ":") - 1
-                    strTarget_overview_department3 = Trim(Left(strCmb, intCmb_hit))
+                    strTarget_overview_department3 = Trim(Strings.Left(strCmb, intCmb_hit))
                 End If
             Else
                 strTarget_overview_department3 = ""
@@ -213,7 +213,7 @@ Partial Public Class frmAdmin
                 If cmbTarget_overview_department4.Items.Count > 0 Then
                     Dim strCmb As String = cmbTarget_overview_department4.Text
                     intCmb_hit = InStr(strCmb, ":") - 1
-                    strTarget_overview_department4 = Trim(Left(strCmb, intCmb_hit))
+                    strTarget_overview_department4 = Trim(Strings.Left(strCmb, intCmb_hit))
                 End If
             Else
                 strTarget_overview_department4 = ""
@@ -223,7 +223,7 @@ Partial Public Class frmAdmin
                 If cmbTarget_overview_department5.Items.Count > 0 Then
                     Dim strCmb As String = cmbTarget_overview_department5.Text
                     intCmb_hit = InStr(strCmb, ":") - 1
-                    strTarget_overview_department5 = Trim(Left(strCmb, intCmb_hit))
+                    strTarget_overview_department5 = Trim(Strings.Left(strCmb, intCmb_hit))
                 End If
             Else
                 strTarget_overview_department5 = ""

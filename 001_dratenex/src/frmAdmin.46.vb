@@ -3,7 +3,6 @@ Imports System.Resources
 Imports System.IO.File
 Imports System.Net.Mail
 Imports System.IO
-Imports System.Data.SqlClient.SqlDataReader
 Imports System.Web.Services.Protocols
 Imports System.IO.Ports
 Imports System.Drawing.Printing

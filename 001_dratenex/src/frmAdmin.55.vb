@@ -5,7 +5,6 @@ Imports OpcLabs.EasyOpc.UA.OperationModel
 Imports OpcLabs.EasyOpc.UA.OperationModel.Implementation
 Imports Bugsnag
 Imports Newtonsoft.Json
-Imports Bugsnag.Payload
 Imports System.Data.OleDb
 Imports System.Management
 Imports System.Security.Cryptography

@@ -96,7 +96,7 @@ Partial Public Class frmAdmin
                 cbxProcess_values_special_function.Items.Add(New TextToID(6, tlFensavo.Tl(4092))) '"Skicka ID-etikett till Wittra")
                 cbxProcess_values_special_function.Items.Add(New TextToID(7, tlFensavo.Tl(5143))) '"Skicka kundspecifik Wittraetikett till Wittra")
                 cbxProcess_values_special_function.Items.Add(New TextToID(19, "Receptrapport")) 'För wittra Case: 4630
-                cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.BELVOZA_PRINT_PALLET_FLAG, "Pallflagga"))
+                cbxProcess_values_special_function.Items.Add(New TextToID(BELVOZA_PRINT_PALLET_FLAG, "Pallflagga"))
             End If
             ' Only this block compares the value returned by real_or_test; the other company
             ' checks compare StrCompany_id directly.
@@ -118,49 +118,49 @@ Partial Public Class frmAdmin
                 ' so the option is still offered. The same pattern is used for the other wrapped
                 ' entries below.
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.SEND_ORDER_TO_BIZTALK_MODULE, tlFensavo.Tl(6877))) '"Order till Biztalk")
+                    cbxProcess_values_special_function.Items.Add(New TextToID(SEND_ORDER_TO_BIZTALK_MODULE, tlFensavo.Tl(6877))) '"Order till Biztalk")
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.SEND_ORDER_TO_BIZTALK_MODULE, "Order till Biztalk"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(SEND_ORDER_TO_BIZTALK_MODULE, "Order till Biztalk"))
                 End Try
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.DRANOVIK_AGV_PRINT_MODULE, tlFensavo.Tl(7961))) 'Utskrift via AGV
+                    cbxProcess_values_special_function.Items.Add(New TextToID(DRANOVIK_AGV_PRINT_MODULE, tlFensavo.Tl(7961))) 'Utskrift via AGV
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.DRANOVIK_AGV_PRINT_MODULE, "Utskrift via AGV"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(DRANOVIK_AGV_PRINT_MODULE, "Utskrift via AGV"))
                 End Try
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.DRANOVIK_AGV_ORDER_MODULE, tlFensavo.Tl(7962))) 'Skicka Körande order till AGV
+                    cbxProcess_values_special_function.Items.Add(New TextToID(DRANOVIK_AGV_ORDER_MODULE, tlFensavo.Tl(7962))) 'Skicka Körande order till AGV
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.DRANOVIK_AGV_ORDER_MODULE, "Skicka körande order till AGV"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(DRANOVIK_AGV_ORDER_MODULE, "Skicka körande order till AGV"))
                 End Try
             End If
 
             If StrCompany_id = "1001" Or StrCompany_id = "5047" Then
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.FRONT_EVO_LABEL_PRINTER, "Skriv ut från Front till EvoLabel"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(FRONT_EVO_LABEL_PRINTER, "Skriv ut från Front till EvoLabel"))
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.FRONT_EVO_LABEL_PRINTER, "Skriv ut från Front till EvoLabel"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(FRONT_EVO_LABEL_PRINTER, "Skriv ut från Front till EvoLabel"))
                 End Try
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_CLEAR_PALLET_POSITION, "Rensa pall-position"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_CLEAR_PALLET_POSITION, "Rensa pall-position"))
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_CLEAR_PALLET_POSITION, "Rensa pall-position"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_CLEAR_PALLET_POSITION, "Rensa pall-position"))
                 End Try
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_FRONT_REPORT_PALLET, "Rapportera pall från Front"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_FRONT_REPORT_PALLET, "Rapportera pall från Front"))
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_FRONT_REPORT_PALLET, "Rapportera pall från Front"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_FRONT_REPORT_PALLET, "Rapportera pall från Front"))
                 End Try
                 Try
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_FRONT_LOAD_PALLET_DATA, "Ladda pall till Front"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_FRONT_LOAD_PALLET_DATA, "Ladda pall till Front"))
                 Catch ex As Exception
-                    cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.RALVIVO_FRONT_LOAD_PALLET_DATA, "Ladda pall till Front"))
+                    cbxProcess_values_special_function.Items.Add(New TextToID(RALVIVO_FRONT_LOAD_PALLET_DATA, "Ladda pall till Front"))
                 End Try
             End If
 
             cbxProcess_values_special_function.Items.Add(New TextToID(16, tlFensavo.Tl(7119))) 'Klocka/Tidrapportering
-            cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.START_WORK_ORDER_FROM_CARD_NO_MODULE, tlFensavo.Tl(7471)))
-            cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.START_WORK_ORDER_FROM_WORK_ORDER_NO_MODULE, tlFensavo.Tl(7472))) 'Starta arbetsorder från arbetsorderno
-            cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.START_WORK_ORDER_FROM_PART_IN_PLANNING_MODULE, tlFensavo.Tl(7473))) 'Starta arbetsorder från artikel i planeringen
+            cbxProcess_values_special_function.Items.Add(New TextToID(START_WORK_ORDER_FROM_CARD_NO_MODULE, tlFensavo.Tl(7471)))
+            cbxProcess_values_special_function.Items.Add(New TextToID(START_WORK_ORDER_FROM_WORK_ORDER_NO_MODULE, tlFensavo.Tl(7472))) 'Starta arbetsorder från arbetsorderno
+            cbxProcess_values_special_function.Items.Add(New TextToID(START_WORK_ORDER_FROM_PART_IN_PLANNING_MODULE, tlFensavo.Tl(7473))) 'Starta arbetsorder från artikel i planeringen
             If StrCompany_id = "1001" Or StrCompany_id = "5119" Then
                 cbxProcess_values_special_function.Items.Add(New TextToID(20, "EuroMap")) '"EuroMap")
                 Try
@@ -168,11 +168,11 @@ Partial Public Class frmAdmin
                 Catch ex As Exception
                     cbxProcess_values_special_function.Items.Add(New TextToID(21, "Verify empty container"))
                 End Try
-                cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.FRONT_REPORT_QUANTITY, "Rapportera från Front till M3")) '"Från Front till M3")
+                cbxProcess_values_special_function.Items.Add(New TextToID(FRONT_REPORT_QUANTITY, "Rapportera från Front till M3")) '"Från Front till M3")
             End If
             If StrCompany_id = "1001" Or StrCompany_id = "5062" Then
-                cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.FRONT_PACKING_CELL_ORDER_MODULE, "Packcell Växjö - Ordrar")) '"Packcell Växjö")
-                cbxProcess_values_special_function.Items.Add(New TextToID(frmOpc_connector.FRONT_PACKING_CELL_PALLET_MODULE, "Packcell Växjö - Pall")) '"Packcell Växjö")
+                cbxProcess_values_special_function.Items.Add(New TextToID(FRONT_PACKING_CELL_ORDER_MODULE, "Packcell Växjö - Ordrar")) '"Packcell Växjö")
+                cbxProcess_values_special_function.Items.Add(New TextToID(FRONT_PACKING_CELL_PALLET_MODULE, "Packcell Växjö - Pall")) '"Packcell Växjö")
             End If
             cbxProcess_values_special_function.SelectedIndex = 0
             ' With only the "<None>" entry (ID 0) present, the list is disabled so no special

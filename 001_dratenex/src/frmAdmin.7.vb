@@ -127,7 +127,7 @@ Partial Public Class frmAdmin
             End If
 
             'Fill language code
-            Dim dseLocal As DataSet = objwsAdmin.fensavo_get_language(StrCompany_id, StrCompany_key())
+            Dim dseLocal As DataSet = objwsAdmin.fensavo_get_language(StrCompany_id, StrCompany_key)
             cmbeTouch_parameters_lang_code.Items.Clear()
             i = 0
 
@@ -174,7 +174,7 @@ Partial Public Class frmAdmin
                 If BolProxy Then
                     objws = webservicelocal_proxy()
                 End If
-                Dim dseLocal2 As DataSet = objws.fensavo_get_cabin_list(StrCompany_id, StrCompany_key())
+                Dim dseLocal2 As DataSet = objws.fensavo_get_cabin_list(StrCompany_id, StrCompany_key)
                 Try
                     For Each dtrTemp As DataRow In dseLocal2.Tables("object_consumption_tool_cabin").Rows
                         cmbeTouch_parameters_consumption_tool_cabin.Items.Add(dseLocal2.Tables("object_consumption_tool_cabin").Rows(i).Item("tool_cabin_id") & " : " & dseLocal2.Tables("object_consumption_tool_cabin").Rows(i).Item("description"))

@@ -293,7 +293,7 @@ Partial Public Class frmAdmin
 
             brd = bjsd.Execute
 
-            If brd.call_code = FensavoJsonReturnCodes.SystemOK Then
+            If brd.call_code = FensavoReturnData.Errors.NoError Then
                 ds = brd.GetReturnValue
             End If
 

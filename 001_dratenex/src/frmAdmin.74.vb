@@ -15,8 +15,6 @@ Partial Public Class frmAdmin
     ''' </summary>
     Dim intPart_type_update_record_no As Integer
 
-    Private Property DataManager As clsDataManager
-
     Private Sub ToggleCustomSubscriptionRateControls()
 
         '*Enable or disable the custom subcription rate controls (cbxUse_custom, nudCustom) depending on the selected collect type

@@ -78,7 +78,7 @@ Partial Public Class frmAdmin
     ''' The form listens to the application's shared data manager. Its dataLoaded event drives every
     ''' list and grid refresh in this form.
     ''' </summary>
-    Private WithEvents DataManager As dataManager = usFensavo.dataManager
+    Private WithEvents DataManager As clsDataManager = usFensavo.dataManager
     ''' <summary>
     ''' Holds the controls that DataManagerDataLoaded refreshes. Only controls registered here
     ''' follow shared data reloads.

@@ -287,7 +287,7 @@ Partial Public Class frmAdmin
             MachineData = DataManager.loadSynchronusDataClass(New clsDataDescriptor(clsData.enmDataType.Machine, False))
 
             If Not IsNothing(MachineData) Then
-                dsMachine_data = MachineData.loadSynchronusData
+                dsMachine_data = MachineData.loadSynchronusData(False)
                 If Not IsNothing(dsMachine_data) AndAlso dsMachine_data.Tables.Count > 0 AndAlso dsMachine_data.Tables(0).Rows.Count > 0 Then
                     convertFromLocalToDBTime(dsMachine_data)
                     multiselect.Properties.Items.Clear()
@@ -314,7 +314,7 @@ Partial Public Class frmAdmin
             Dim params As New List(Of String)
             ' The parameter names in the formula are passed on so the test control can take a
             ' value for each one.
-            params = ExpressionExtension.GetParameterKeys(teProcess_value_data_collection_formula_formula.Text)
+            params = ExpressionExtension.GetParameterKeys(teProcess_value_data_collection_formula_formula.Text, 0)
             Dim OneForm As New frmEmpty_user_control_form
             Dim ucForm_test As ucFormula_test
             ucForm_test = New ucFormula_test(params, teProcess_value_data_collection_formula_formula.Text)

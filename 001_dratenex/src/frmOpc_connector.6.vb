@@ -37,7 +37,7 @@ Partial Public Class frmOpc_connector
                 End If
             Next
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwUpdate_process_value_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - bwUpdate_process_value_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
 
@@ -51,7 +51,7 @@ Partial Public Class frmOpc_connector
                 bwUpdate_process_value.RunWorkerAsync()
             End If
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrOpdate_process_value_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrOpdate_process_value_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub tmrLogg_one_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLogg_one.Tick
@@ -60,7 +60,7 @@ Partial Public Class frmOpc_connector
                 bwLogg_one.RunWorkerAsync()
             End If
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_one_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_one_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub tmrLogg_five_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLogg_five.Tick
@@ -69,7 +69,7 @@ Partial Public Class frmOpc_connector
                 bwLogg_five.RunWorkerAsync()
             End If
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_five, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_five, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
 
@@ -79,13 +79,13 @@ Partial Public Class frmOpc_connector
                 bwLogg_sixtie.RunWorkerAsync()
             End If
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_sixtie_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrLogg_sixtie_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub bwLogg_one_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwLogg_one.DoWork
         Try
 
-            modFrom_gui.add_to_logg_queue("frmOpc_connector - bwLogg_one_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
+            add_to_logg_queue("frmOpc_connector - bwLogg_one_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
             Dim tmp_opc_trigger As String
             Dim tmp_machine_id As String
             Dim tmpVtq As ValueTimestampQuality
@@ -139,17 +139,17 @@ Partial Public Class frmOpc_connector
                         End If
                     End If
                 Catch ex As Exception
-                    modFrom_gui.add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_one_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+                    add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_one_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
                 End Try
             Next
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwLogg_one_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - bwLogg_one_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub bwLogg_five_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwLogg_five.DoWork
         Try
 
-            modFrom_gui.add_to_logg_queue("frmOpc_connector - bwLogg_five_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
+            add_to_logg_queue("frmOpc_connector - bwLogg_five_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
             Dim tmp_opc_trigger As String
             Dim tmp_machine_id As String
             Dim tmpVtq As ValueTimestampQuality
@@ -183,16 +183,16 @@ Partial Public Class frmOpc_connector
                         End If
                     End If
                 Catch ex As Exception
-                    modFrom_gui.add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_five_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+                    add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_five_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
                 End Try
             Next
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwLogg_five_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - bwLogg_five_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub bwLogg_sixtie_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwLogg_sixtie.DoWork
         Try
-            modFrom_gui.add_to_logg_queue("frmOpc_connector - bwLogg_sixtie_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
+            add_to_logg_queue("frmOpc_connector - bwLogg_sixtie_DoWork is running", LOGG_LOG_TIMER, Nothing, "")
             Dim tmp_opc_trigger As String
             Dim tmp_machine_id As String
             Dim tmpVtq As ValueTimestampQuality
@@ -227,11 +227,11 @@ Partial Public Class frmOpc_connector
                     End If
 
                 Catch ex As Exception
-                    modFrom_gui.add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_sixtie_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+                    add_to_logg_queue("Exception in frmOpc_connect - bgwLogg_sixtie_DoWork, on machine " & kvp.Value.Machine_id & " and item " & kvp.Value.Parameter_name & ", message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
                 End Try
             Next
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwLogg_sixtie_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - bwLogg_sixtie_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
     Private Sub tmrOpc_machines_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrOpc_machines.Tick
@@ -244,15 +244,15 @@ Partial Public Class frmOpc_connector
             ' a set connection string skips all three checks.
             If String.IsNullOrEmpty(strFensavo_local_connection_string) Then
                 If String.IsNullOrEmpty(strFensavo_local_login) Then
-                    modFrom_gui.add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_login set in company settings.", LOGG_MACHINES, Nothing, "")
+                    add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_login set in company settings.", LOGG_MACHINES, Nothing, "")
                     Exit Sub
                 End If
                 If String.IsNullOrEmpty(strFensavo_local_password) Then
-                    modFrom_gui.add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_password set in company settings.", LOGG_MACHINES, Nothing, "")
+                    add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_password set in company settings.", LOGG_MACHINES, Nothing, "")
                     Exit Sub
                 End If
                 If String.IsNullOrEmpty(strFensavo_local_server) Then
-                    modFrom_gui.add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_server set in company settings.", LOGG_MACHINES, Nothing, "")
+                    add_to_logg_queue("frmOpc_connector - tmrOpc_machines_Tick: Unable to update fensavo_local. No fensavo_local_server set in company settings.", LOGG_MACHINES, Nothing, "")
                     Exit Sub
                 End If
             End If
@@ -263,19 +263,19 @@ Partial Public Class frmOpc_connector
             tmrOpc_machines.Enabled = True
 
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrOpc_machines_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrOpc_machines_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
 
     Private Sub bwCopy_to_fensavo_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwCopy_to_fensavo.DoWork
-        modFrom_gui.add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, new backgorund worker started.", LOGG_EXCEPTION, Nothing, "")
+        add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, new backgorund worker started.", LOGG_EXCEPTION, Nothing, "")
         Dim ts As TimeSpan
         Dim tmpStart_time As DateTime
         ' One pass per loop, repeated until cancelled. The counters are reset on each pass, so the
         ' labels show the last pass only, not a running total.
         Do While Not Me.bwCopy_to_fensavo.CancellationPending
             Try
-                modFrom_gui.add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, Started copying to fensavo.", LOGG_COPY_TO_FENSAVO, Nothing, "")
+                add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, Started copying to fensavo.", LOGG_COPY_TO_FENSAVO, Nothing, "")
                 tmpStart_time = Now()
                 intTransactions_copied = 0
                 intTransactions_failed = 0
@@ -289,7 +289,7 @@ Partial Public Class frmOpc_connector
                             ' Checked is read again for each table, so unchecking the box part-way
                             ' through skips the remaining tables in this pass.
                             If Not logg_table Is Nothing And Me.cbxCopy_data.Checked = True Then
-                                modFrom_gui.add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, Copying from logg table: " & logg_table.ToString(), LOGG_COPY_TO_FENSAVO, Nothing, "")
+                                add_to_logg_queue("frmOpc_connector - bwCopy_to_fensavo_DoWork, Copying from logg table: " & logg_table.ToString(), LOGG_COPY_TO_FENSAVO, Nothing, "")
                                 logg_table.CopyData(1000)
                                 intTransactions_copied = intTransactions_copied + logg_table.Completed_Transactions
                                 intTransactions_failed = intTransactions_failed + logg_table.Failed_Transactions
@@ -312,7 +312,7 @@ Partial Public Class frmOpc_connector
                     Thread.Sleep(1000)
                 End If
             Catch ex As Exception
-                modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwCopy_to_fensavo_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+                add_to_logg_queue("Exception in frmOpc_connector - bwCopy_to_fensavo_DoWork, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
             End Try
         Loop
     End Sub
@@ -346,7 +346,7 @@ Partial Public Class frmOpc_connector
 
 
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - bwCopy_to_fensavo_ProgressChanged, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - bwCopy_to_fensavo_ProgressChanged, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class frmOpc_connector
                 modShared.logg("Machine status - Machine: " + kvp.Value.MachineId + " " + IIf(kvp.Value.LoggingEnabled, "has logging enabled.", "has not logging enabled.") + IIf(String.IsNullOrEmpty(kvp.Value.OPC_Trigger_Item) = False, " Item: " + kvp.Value.OPC_Trigger_Item + " has value " + kvp.Value.OPC_Trigger_Item_Value, "") + " Quality: " + kvp.Value.OPC_Trigger_Item_Quality, LOGG_MACHINES, kvp.Value.MachineId)
             Next
         Catch ex As Exception
-            modFrom_gui.add_to_logg_queue("Exception in frmOpc_connector - tmrPrint_machine_status_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+            add_to_logg_queue("Exception in frmOpc_connector - tmrPrint_machine_status_Tick, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
         End Try
     End Sub
 

@@ -278,10 +278,10 @@ Partial Public Class frmOpc_connector
             ElseIf e.Control And e.KeyCode.ToString() = "P" Then
                 ' ToArray takes a snapshot, so items popped by the SQL worker meanwhile do not
                 ' disturb this dump.
-                For Each write In sqlHigh_priority_write_queue.ToArray
+                For Each write As SQL_Write In sqlHigh_priority_write_queue.ToArray
                     add_to_logg_queue(write.Query, modOpc_logg_level.LOGG_EXCEPTION, "high_priority_queue")
                 Next
-                For Each write In sqlLow_priority_write_queue.ToArray
+                For Each write As SQL_Write In sqlLow_priority_write_queue.ToArray
                     add_to_logg_queue(write.Query, modOpc_logg_level.LOGG_EXCEPTION, "low_priority_queue")
                 Next
             ElseIf e.Control And e.KeyCode.ToString() = "Z" Then

@@ -58,8 +58,8 @@ Partial Public Class frmOpc_connector
     Friend WithEvents tbxEndPointDescriptor As TextBox
     Friend WithEvents tbxNodeDescriptor As TextBox
     Friend WithEvents lblOPC_ua_timestamp As Label
-    Friend WithEvents tmrDelete_log_files As Timer
-    Friend WithEvents tmrValue_on_change_new_value As Timer
+    Friend WithEvents tmrDelete_log_files As System.Windows.Forms.Timer
+    Friend WithEvents tmrValue_on_change_new_value As System.Windows.Forms.Timer
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents cbxCheck_signal_quality As CheckBox
     Friend WithEvents gbxFensavo_local_settings As GroupBox

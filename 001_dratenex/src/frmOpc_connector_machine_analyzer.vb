@@ -38,14 +38,14 @@ Public Class frmOpc_connector_machine_analyzer
         Try
             ' Channels 0 to 7 are read by fixed index. If the list is shorter, the exception stops
             ' this section, leaving later labels with the text from the previous tick.
-            lblCounter_0.Text = opcMachine.CounterValues.Item(0).Value.ToString
-            lblCounter_1.Text = opcMachine.CounterValues.Item(1).Value.ToString
-            lblCounter_2.Text = opcMachine.CounterValues.Item(2).Value.ToString
-            lblCounter_3.Text = opcMachine.CounterValues.Item(3).Value.ToString
-            lblCounter_4.Text = opcMachine.CounterValues.Item(4).Value.ToString
-            lblCounter_5.Text = opcMachine.CounterValues.Item(5).Value.ToString
-            lblCounter_6.Text = opcMachine.CounterValues.Item(6).Value.ToString
-            lblCounter_7.Text = opcMachine.CounterValues.Item(7).Value.ToString
+            lblCounter_0.Text = opcMachine.CounterValues(0).Value.ToString
+            lblCounter_1.Text = opcMachine.CounterValues(1).Value.ToString
+            lblCounter_2.Text = opcMachine.CounterValues(2).Value.ToString
+            lblCounter_3.Text = opcMachine.CounterValues(3).Value.ToString
+            lblCounter_4.Text = opcMachine.CounterValues(4).Value.ToString
+            lblCounter_5.Text = opcMachine.CounterValues(5).Value.ToString
+            lblCounter_6.Text = opcMachine.CounterValues(6).Value.ToString
+            lblCounter_7.Text = opcMachine.CounterValues(7).Value.ToString
         Catch ex As Exception
             logg("Exception in frmOpc_connector_machine_analyzer - refreshCounterValues, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
@@ -57,52 +57,52 @@ Public Class frmOpc_connector_machine_analyzer
     ''' </summary>
     Private Sub refreshIoValues()
         Try
-            lblIO_0.Text = opcMachine.CounterValues.Item(0).Initialized.ToString
-            lblIO_1.Text = opcMachine.CounterValues.Item(1).Initialized.ToString
-            lblIO_2.Text = opcMachine.CounterValues.Item(2).Initialized.ToString
-            lblIO_3.Text = opcMachine.CounterValues.Item(3).Initialized.ToString
-            lblIO_4.Text = opcMachine.CounterValues.Item(4).Initialized.ToString
-            lblIO_5.Text = opcMachine.CounterValues.Item(5).Initialized.ToString
-            lblIO_6.Text = opcMachine.CounterValues.Item(6).Initialized.ToString
-            lblIO_7.Text = opcMachine.CounterValues.Item(7).Initialized.ToString
+            lblIO_0.Text = opcMachine.CounterValues(0).Initialized.ToString
+            lblIO_1.Text = opcMachine.CounterValues(1).Initialized.ToString
+            lblIO_2.Text = opcMachine.CounterValues(2).Initialized.ToString
+            lblIO_3.Text = opcMachine.CounterValues(3).Initialized.ToString
+            lblIO_4.Text = opcMachine.CounterValues(4).Initialized.ToString
+            lblIO_5.Text = opcMachine.CounterValues(5).Initialized.ToString
+            lblIO_6.Text = opcMachine.CounterValues(6).Initialized.ToString
+            lblIO_7.Text = opcMachine.CounterValues(7).Initialized.ToString
 
             ' Anything other than True, including False, becomes red.
-            If opcMachine.CounterValues.Item(0).GoodQuality = True Then
+            If opcMachine.CounterValues(0).GoodQuality = True Then
                 lblIO_0.BackColor = Color.Green
             Else
                 lblIO_0.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(1).GoodQuality = True Then
+            If opcMachine.CounterValues(1).GoodQuality = True Then
                 lblIO_1.BackColor = Color.Green
             Else
                 lblIO_1.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(2).GoodQuality = True Then
+            If opcMachine.CounterValues(2).GoodQuality = True Then
                 lblIO_2.BackColor = Color.Green
             Else
                 lblIO_2.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(3).GoodQuality = True Then
+            If opcMachine.CounterValues(3).GoodQuality = True Then
                 lblIO_3.BackColor = Color.Green
             Else
                 lblIO_3.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(4).GoodQuality = True Then
+            If opcMachine.CounterValues(4).GoodQuality = True Then
                 lblIO_4.BackColor = Color.Green
             Else
                 lblIO_4.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(5).GoodQuality = True Then
+            If opcMachine.CounterValues(5).GoodQuality = True Then
                 lblIO_5.BackColor = Color.Green
             Else
                 lblIO_5.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(6).GoodQuality = True Then
+            If opcMachine.CounterValues(6).GoodQuality = True Then
                 lblIO_6.BackColor = Color.Green
             Else
                 lblIO_6.BackColor = Color.Red
             End If
-            If opcMachine.CounterValues.Item(7).GoodQuality = True Then
+            If opcMachine.CounterValues(7).GoodQuality = True Then
                 lblIO_7.BackColor = Color.Green
             Else
                 lblIO_7.BackColor = Color.Red
