@@ -9,7 +9,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class frmetouch
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub get_stop_reason_history()
+    Private Sub get_extended_stop_reason_history(ByVal bolFill_history As Boolean, ByVal interval As stop_reason_history_alternative_interval)
         Dim dsh As DataSet
         Dim i As Integer = 0
         Dim elapsed_time As Double
@@ -20,7 +20,9 @@ Partial Public Class frmetouch
                 modShared.objws = webservicelocal_proxy()
             End If
 
-            dsh = objws.fensavo_get_extended_stop_reason_history_3_0_T(modShared.StrCompany_id, modShared.StrCompany_key, modShared.strMachine_id)
+            dsh = objws.fensavo_get_extended_stop_reason_history_alt_interval_16_1_12(modShared.StrCompany_id, modShared.StrCompany_key, modShared.strMachine_id, interval)
+            If dsh IsNot Nothing AndAlso Not bolShow_short_stops Then remove_short_stops(dsh)
+            dsStop_reason = dsh
         Catch ex As Exception
             ' If the call fails, dsh stays Nothing and the second block skips everything. In that
             ' case the arrays and controls keep their previous contents.
@@ -97,8 +99,10 @@ Partial Public Class frmetouch
                     i = i + 1
                 Next
 
-                Call fill_stop_reason_history(numberOfRows)
-                Call navigate_stop_reason_history(False, False, False, False)
+                If bolFill_history Then
+                    Call fill_stop_reason_history(numberOfRows)
+                    Call navigate_stop_reason_history(False, False, False, False)
+                End If
             End If
 
         Catch ex As Exception
