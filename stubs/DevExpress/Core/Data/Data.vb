@@ -138,12 +138,6 @@ Namespace DevExpress.Data.Linq
     ' A data source for server-mode grids; keeps what it is given.
     Public Class EntityInstantFeedbackSource
         Inherits Component
-        Public Property KeyExpression As String
-        Public Property DesignTimeElementType As Type
-        Public Property DefaultSorting As String
-        Public Property AreSourceRowsThreadSafe As Boolean
-        Public Event GetQueryable As EventHandler
-        Public Event DismissQueryable As EventHandler
     End Class
 
 End Namespace

@@ -32,13 +32,9 @@ Namespace DevExpress.LookAndFeel
 
         Public ReadOnly Property Owner As Object
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = ""
         Public Property TouchUIMode As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property TouchScaleFactor As Single = 1.0F
-        Public Property SkinMaskColor As System.Drawing.Color
-        Public Property SkinMaskColor2 As System.Drawing.Color
 
         Public ReadOnly Property ActiveSkinName As String
             Get
@@ -67,18 +63,6 @@ Namespace DevExpress.LookAndFeel
             SetSkinStyle(skinName)
         End Sub
 
-        Public Sub SetFlatStyle()
-            Style = LookAndFeelStyle.Flat : UseDefaultLookAndFeel = False
-        End Sub
-
-        Public Sub SetUltraFlatStyle()
-            Style = LookAndFeelStyle.UltraFlat : UseDefaultLookAndFeel = False
-        End Sub
-
-        Public Sub SetDefaultStyle()
-            UseDefaultLookAndFeel = True
-        End Sub
-
         Public Sub Assign(source As UserLookAndFeel)
             If source Is Nothing Then Return
             UseDefaultLookAndFeel = source.UseDefaultLookAndFeel : Style = source.Style
@@ -102,8 +86,6 @@ Namespace DevExpress.LookAndFeel
     End Class
 
     Public Class LookAndFeelHelper
-        Public Shared Sub ForceDefaultLookAndFeelChanged()
-        End Sub
     End Class
 
 End Namespace
@@ -158,12 +140,6 @@ Namespace DevExpress.Skins
         Public Shared Sub EnableMdiFormSkins()
         End Sub
 
-        Public Shared Sub EnableFormSkinsIfNotVista()
-        End Sub
-
-        Public Sub RegisterSkin(skinName As String)
-            If Skins.GetSkin(skinName) Is Nothing Then Skins.Add(New SkinContainer(skinName))
-        End Sub
     End Class
 
 End Namespace

@@ -225,7 +225,6 @@ Namespace DevExpress.Utils
 
         Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
-        Public Property GradientMode As LinearGradientMode = LinearGradientMode.Horizontal
         Public Property Image As Image
         Public Property FontSizeDelta As Integer
         Public Property FontStyleDelta As FontStyle = FontStyle.Regular
@@ -249,17 +248,9 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        Public Function GetFont() As Font
-            Return Font
-        End Function
-
         Public Function GetForeColor() As Color
             If _foreColor.IsEmpty Then Return SystemColors.ControlText
             Return _foreColor
-        End Function
-
-        Public Function GetBackColor() As Color
-            Return _backColor
         End Function
 
         Public Function GetStringFormat() As StringFormat
@@ -383,14 +374,6 @@ Namespace DevExpress.Utils.Drawing
 
         Public Property Graphics As Graphics
 
-        Public Function GetSolidBrush(color As Color) As Brush
-            Return New SolidBrush(color)
-        End Function
-
-        Public Function GetPen(color As Color) As Pen
-            Return New Pen(color)
-        End Function
-
         Public Sub FillRectangle(brush As Brush, r As Rectangle)
             Graphics.FillRectangle(brush, r)
         End Sub
@@ -439,15 +422,10 @@ Namespace DevExpress.Utils
 
         Public Property LargeImage As Image
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property ImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
-        Public Property ImageList As Object
         Public Property Images As Object
-        Public Property ImageUri As Object
         Public Property Location As DevExpress.XtraEditors.ImageLocation
         Public Property ImageToTextAlignment As DevExpress.XtraEditors.ImageAlignToText
-        Public Property ImageToTextIndent As Integer = -1
         Public Property Alignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
         Public Property EnableTransparency As Boolean

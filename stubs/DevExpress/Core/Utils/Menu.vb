@@ -105,9 +105,6 @@ Namespace DevExpress.Utils.Menu
             Next
         End Sub
 
-        Public Function FindItem(caption As String) As DXMenuItem
-            Return Me.FirstOrDefault(Function(i) i.Caption = caption)
-        End Function
     End Class
 
     Public Class DXSubMenuItem
@@ -165,9 +162,6 @@ Namespace DevExpress.Utils.Menu
     End Class
 
     Public Class MenuManagerHelper
-        Public Shared Function GetMenuManager(lookAndFeel As Object) As Object
-            Return Nothing
-        End Function
     End Class
 
 End Namespace

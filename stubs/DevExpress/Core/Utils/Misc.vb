@@ -17,7 +17,6 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        Public Property LayoutVersion As String = ""
     End Class
 
     Public Enum EditorShowMode
@@ -38,7 +37,6 @@ Namespace DevExpress.Utils
         End Sub
 
         Public Property Handled As Boolean
-        Public Property IsHMouseWheel As Boolean
 
         Public Shared Function GetMouseArgs(e As MouseEventArgs) As DXMouseEventArgs
             Dim dx = TryCast(e, DXMouseEventArgs)
@@ -124,7 +122,6 @@ Namespace DevExpress.Utils
 
         Public ReadOnly Property Images As New ImageCollectionImages()
         Public Property ImageSize As Size = New Size(16, 16)
-        Public Property TransparentColor As Color
 
         ' Loading a stream puts its images in the collection.
         Public Property ImageStream As ImageCollectionStreamer
@@ -201,8 +198,6 @@ Namespace DevExpress.Utils
         End Sub
         Public Property TargetControl As Control
         Public Property TransitionType As DevExpress.Utils.Animation.BaseTransition
-        Public Property CloseStreamOnWorkspaceSaving As DefaultBoolean
-        Public Property SaveTargetControlSettings As Boolean
     End Class
 
 End Namespace
@@ -239,13 +234,8 @@ Namespace DevExpress.Utils.Animation
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
-        Public ReadOnly Property Transitions As New List(Of Transition)
         Public Property ShowWaitingIndicator As Boolean
         Public Property FrameCount As Integer
-        Public Property FrameInterval As Integer
-
-        Public Sub StartTransition(control As Control)
-        End Sub
 
         Public Sub EndTransition()
         End Sub
@@ -287,9 +277,6 @@ Namespace DevExpress.Images
             Return Nothing
         End Function
 
-        Public Function GetSvgImage(path As String) As DevExpress.Utils.Svg.SvgImage
-            Return Nothing
-        End Function
     End Class
 
 End Namespace

@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress DevExpress.Utils tool tips (not served by any registry):
 ' ToolTipController keeps its settings and raises its events to the handlers; SuperToolTip keeps its items.
-' Showing a hint is visual: ShowHint keeps the shown info and does not draw a balloon.
+' ShowHint raises BeforeShow and shows the text in a WinForms tool tip at the mouse on the active form.
 Imports System.Drawing
 
 Namespace DevExpress.Utils
@@ -95,7 +95,6 @@ Namespace DevExpress.Utils
         Public Property ToolTipPosition As Point
         Public Property ToolTipLocation As ToolTipLocation
         Public Property Interval As Integer
-        Public Property ImmediateToolTip As Boolean
     End Class
 
     Public Class ToolTipControllerGetActiveObjectInfoEventArgs
@@ -124,7 +123,6 @@ Namespace DevExpress.Utils
 
     Public Class ToolTipControllerCalcSizeEventArgs
         Inherits EventArgs
-        Public Property ShowInfo As ToolTipControllerShowEventArgs
         Public Property Size As Size
         Public Property Position As Point
     End Class
@@ -145,19 +143,11 @@ Namespace DevExpress.Utils
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        Public Shared ReadOnly Property DefaultController As ToolTipController
-            Get
-                If _default Is Nothing Then _default = New ToolTipController()
-                Return _default
-            End Get
-        End Property
-
         Public Property ShowBeak As Boolean
         Public Property ShowShadow As Boolean = True
         Public Property ReshowDelay As Integer = 100
         Public Property InitialDelay As Integer = 500
         Public Property AutoPopDelay As Integer = 5000
-        Public Property KeepWhileHovered As Boolean
         Public Property Rounded As Boolean
         Public Property AllowHtmlText As Boolean
         Public Property ToolTipType As ToolTipType = ToolTipType.Default
@@ -165,10 +155,6 @@ Namespace DevExpress.Utils
         Public Property IconType As ToolTipIconType = ToolTipIconType.None
         Public Property Active As Boolean = True
         Public Property Appearance As New AppearanceObject()
-        Public Property AppearanceTitle As New AppearanceObject()
-
-        ' The info of the hint shown last (Nothing once hidden).
-        Public ReadOnly Property ActiveInfo As ToolTipControlInfo
 
         Public ReadOnly Property ClientControls As New List(Of Control)
 
@@ -180,16 +166,17 @@ Namespace DevExpress.Utils
             If c IsNot Nothing AndAlso Not ClientControls.Contains(c) Then ClientControls.Add(c)
         End Sub
 
-        Public Sub RemoveClientControl(c As Control)
-            ClientControls.Remove(c)
-        End Sub
-
         Public Sub ShowHint(info As ToolTipControlInfo)
             Dim args As New ToolTipControllerShowEventArgs With {.SelectedObject = If(info Is Nothing, Nothing, info.Object),
                 .ToolTip = If(info Is Nothing, Nothing, info.Text), .Title = If(info Is Nothing, Nothing, info.Title),
                 .SuperTip = If(info Is Nothing, Nothing, info.SuperTip)}
             RaiseEvent BeforeShow(Me, args)
-            If args.Show Then _ActiveInfo = info
+            If Not args.Show OrElse info Is Nothing Then Return
+            Dim target = Form.ActiveForm
+            If target Is Nothing Then Return
+            _shownOn = target
+            Dim text = If(String.IsNullOrEmpty(info.Title), info.Text, info.Title & Environment.NewLine & info.Text)
+            _tip.Show(text, target, target.PointToClient(Cursor.Position + New Size(12, 16)), AutoPopDelay)
         End Sub
 
         Public Sub ShowHint(text As String)
@@ -210,23 +197,18 @@ Namespace DevExpress.Utils
         End Sub
 
         Public Sub HideHint()
-            _ActiveInfo = Nothing
+            If _shownOn IsNot Nothing Then _tip.Hide(_shownOn)
+            _shownOn = Nothing
         End Sub
 
-        ' Asks the handlers for the info of the object under the mouse in a client control.
-        Public Function RequestInfo(control As Control, position As Point) As ToolTipControlInfo
-            Dim e As New ToolTipControllerGetActiveObjectInfoEventArgs(control, Nothing, Nothing, position)
-            RaiseEvent GetActiveObjectInfo(Me, e)
-            Return e.Info
-        End Function
+        ' The hint is shown by a WinForms tool tip on the active form.
+        Private ReadOnly _tip As New ToolTip()
+        Private _shownOn As Form
 
         Public Sub SetToolTip(c As Control, text As String)
             AddClientControl(c)
         End Sub
 
-        Public Sub SetSuperTip(c As Control, tip As SuperToolTip)
-            AddClientControl(c)
-        End Sub
     End Class
 
 End Namespace

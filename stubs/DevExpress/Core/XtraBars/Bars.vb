@@ -77,7 +77,6 @@ Namespace DevExpress.XtraBars
         Public Property RibbonStyle As Integer
         Public Property Manager As BarManager
         Public ReadOnly Property ImageOptions As New DevExpress.Utils.ImageOptions()
-        Public ReadOnly Property ItemAppearance As New StateAppearances()
 
         ' The links that show this item (in groups, menus and sub items).
         Public ReadOnly Property Links As New List(Of BarItemLink)
@@ -145,7 +144,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Public Property Edit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public Property EditValue As Object
-        Public Property EditWidth As Integer
         Public Event EditValueChanged As EventHandler
     End Class
 
@@ -253,10 +251,8 @@ Namespace DevExpress.XtraBars
         Public Property Text As String = ""
         Public Property DockStyle As BarDockStyle
         Public Property DockCol As Integer
-        Public Property DockRow As Integer
         Public Property Offset As Integer
         Public Property Visible As Boolean = True
-        Public ReadOnly Property OptionsBar As New BarOptions()
         Public ReadOnly Property LinksPersistInfo As New List(Of LinkPersistInfo)
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
 
@@ -266,12 +262,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class BarOptions
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property DrawDragBorder As Boolean = True
         Public Property MultiLine As Boolean
-        Public Property UseWholeRow As Boolean
-        Public Property DisableClose As Boolean
-        Public Property DrawBorder As Boolean = True
     End Class
 
     Public Class BarManager
@@ -294,7 +285,6 @@ Namespace DevExpress.XtraBars
         Public Property MaxItemId As Integer
         Public ReadOnly Property Items As New List(Of BarItem)
         Public ReadOnly Property Bars As New List(Of Bar)
-        Public Property MainMenu As Bar
         Public Property StatusBar As Bar
         Public Property AllowCustomization As Boolean = True
         Public Property Images As Object
@@ -375,8 +365,6 @@ Namespace DevExpress.XtraBars
             ShowPopup(screenPoint)
         End Sub
 
-        Public Sub HidePopup()
-        End Sub
     End Class
 
 End Namespace
@@ -426,8 +414,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
-        Public Property AllowTextClipping As Boolean = True
-        Public Property ShowCaptionButton As Boolean = True
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
     End Class
 
@@ -509,7 +495,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property PageCategories As New RibbonPageCategoryCollection()
         Public ReadOnly Property ExpandCollapseItem As New BarButtonItem()
         Public ReadOnly Property SearchEditItem As New BarButtonItem()
-        Public ReadOnly Property ApplicationButtonDropDownControl As Object
         Public ReadOnly Property Manager As BarManager
             Get
                 Return _manager
@@ -524,8 +509,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property RibbonStyle As RibbonControlStyle
         Public Property SelectedPage As RibbonPage
         Public Property Minimized As Boolean
-        Public Property ShowExpandCollapseButton As DefaultBoolean
-        Public Property ShowToolbarCustomizeItem As Boolean
         Public Property Images As Object
         Public Property LargeImages As Object
 
@@ -575,7 +558,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
-        Public Property RibbonVisibility As Integer
     End Class
 
     Public Class GalleryItem
@@ -624,7 +606,6 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class GalleryAppearances
         Public ReadOnly Property ItemCaptionAppearance As New StateAppearances()
         Public ReadOnly Property ItemDescriptionAppearance As New StateAppearances()
-        Public ReadOnly Property GroupCaption As New AppearanceObject()
     End Class
 
     ' Settings of a gallery (kept only).

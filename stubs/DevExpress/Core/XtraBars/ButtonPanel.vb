@@ -262,7 +262,6 @@ Namespace DevExpress.XtraBars.Docking2010
         Public Property ButtonBackgroundImages As Object
         Public Property AllowGlyphSkinning As Boolean
         Public Property Images As Object
-        Public Property ButtonInterval As Integer
         Public Property ContentAlignment As ContentAlignment = ContentAlignment.MiddleCenter
 
         Public Property Orientation As Orientation

@@ -160,8 +160,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property AllowItemSelection As Boolean
         Public Property ElementPositionOnExpanding As ElementPositionOnExpanding
         Public Property ScrollBarMode As ScrollBarMode
-        Public Property ExpandGroupOnHeaderClick As Boolean = True
-        Public Property ExpandElementMode As Integer
 
         Public Event SelectedElementChanged As EventHandler
         Public Event ElementClick As ElementClickEventHandler
@@ -225,16 +223,8 @@ Namespace DevExpress.XtraBars.Navigation
             If element IsNot Nothing Then element.Expanded = True
         End Sub
 
-        Public Sub CollapseElement(element As AccordionControlElement)
-            If element IsNot Nothing Then element.Expanded = False
-        End Sub
-
         Public Sub CollapseAll()
             SetExpanded(Elements, False)
-        End Sub
-
-        Public Sub ExpandAll()
-            SetExpanded(Elements, True)
         End Sub
 
         Private Sub SetExpanded(list As AccordionControlElementCollection, value As Boolean)
@@ -374,8 +364,6 @@ Namespace DevExpress.XtraBars.Navigation
 
         Public ReadOnly Property Pages As NavigationPageCollection
         Public Property RegularSize As Size
-        Public Property AllowCollapse As DefaultBoolean
-        Public Property PageProperties As New Object()
 
         Public Event SelectedPageChanged As SelectedPageChangedEventHandler
 
@@ -385,15 +373,6 @@ Namespace DevExpress.XtraBars.Navigation
             End Get
             Set(value As NavigationPageBase)
                 If value IsNot Nothing AndAlso TabPages.Contains(value) Then SelectedTab = value
-            End Set
-        End Property
-
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
             End Set
         End Property
 
@@ -438,7 +417,6 @@ Namespace DevExpress.XtraBars.Alerter
 
     Public Class AlertButtons
         Public ReadOnly Property PinButton As New AlertButton()
-        Public ReadOnly Property CloseButton As New AlertButton()
     End Class
 
     ' The window an alert is shown in.
@@ -521,7 +499,6 @@ Namespace DevExpress.XtraBars.Alerter
 
         Public Property FormLocation As AlertFormLocation = AlertFormLocation.BottomRight
         Public Property AutoFormDelay As Integer = 7000
-        Public Property ShowPinButton As Boolean = True
         Public Property ShowCloseButton As Boolean = True
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
         Public ReadOnly Property AppearanceText As New AppearanceObject()

@@ -61,7 +61,6 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipIconType As ToolTipIconType
         Public Property ToolTipController As ToolTipController
         Public Property SuperTip As SuperToolTip
-        Public Property AllowHtmlTextInToolTip As DefaultBoolean
 
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -112,9 +111,7 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Public Property ErrorText As String = ""
-        Public Property ErrorIcon As Image
         Public Property ErrorIconAlignment As ErrorIconAlignment
-        Public Property InplaceType As Integer
 
         Public ReadOnly Property OldEditValue As Object
             Get
@@ -128,7 +125,6 @@ Namespace DevExpress.XtraEditors
         Public Event ParseEditValue As ConvertEditValueEventHandler
         Public Event FormatEditValue As ConvertEditValueEventHandler
         Public Event Modified As EventHandler
-        Public Event InvalidValue As EventHandler
 
         Public Overridable Property EditValue As Object
             Get
@@ -221,22 +217,11 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Overridable Function DoValidate() As Boolean
-            Dim e As New CancelEventArgs()
-            OnValidating(e)
-            If e.Cancel Then Return False
-            OnValidated(EventArgs.Empty)
-            Return True
-        End Function
-
         Public Overridable Sub Reset()
             EditValue = Nothing
         End Sub
 
         Public Overridable Sub SelectAll()
-        End Sub
-
-        Public Sub SendKey(e As KeyEventArgs)
         End Sub
 
         Public Sub RefreshEditValue()
@@ -306,12 +291,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Focused As Boolean
             Get
                 Return MyBase.Focused OrElse (_inner IsNot Nothing AndAlso _inner.Focused)
-            End Get
-        End Property
-
-        Public ReadOnly Property EditorContainsFocus As Boolean
-            Get
-                Return ContainsFocus
             End Get
         End Property
 
@@ -654,18 +633,6 @@ Namespace DevExpress.XtraEditors
             _popupOpen = True
             OpenDropDown()
             RaisePopup()
-        End Sub
-
-        Public Overridable Sub ClosePopup()
-            If Not _popupOpen Then Return
-            CloseDropDown()
-            RaiseClosed(PopupCloseMode.Normal)
-        End Sub
-
-        Public Sub CancelPopup()
-            If Not _popupOpen Then Return
-            CloseDropDown()
-            RaiseClosed(PopupCloseMode.Cancel)
         End Sub
 
         Protected Overridable Sub OpenDropDown()

@@ -20,7 +20,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Index As Integer
         Public ReadOnly Property State As DrawItemState
         Public Property Handled As Boolean
-        Public Property AllowDrawSkinBackground As Boolean = True
     End Class
 
     Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
@@ -68,11 +67,6 @@ Namespace DevExpress.Utils
         End Sub
         Public Property Key As Keys
         Public Shared ReadOnly Property Empty As New KeyShortcut(Keys.None)
-        Public ReadOnly Property IsExist As Boolean
-            Get
-                Return Key <> Keys.None
-            End Get
-        End Property
     End Class
 
 End Namespace
@@ -219,7 +213,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
         Public Property IsLeft As Boolean
-        Public Property IsDefaultButton As Boolean
         Public Property ImageLocation As ImageLocation
         Public Property Image As Image
         Public Property ImageOptions As New DevExpress.Utils.ImageOptions()
@@ -363,13 +356,6 @@ Namespace DevExpress.XtraEditors.Controls
             Return Nothing
         End Function
 
-        Public Overloads Sub AddEnum(enumType As Type)
-            BeginUpdate()
-            For Each v In [Enum].GetValues(enumType)
-                Add(New ImageComboBoxItem(v.ToString(), v))
-            Next
-            EndUpdate()
-        End Sub
     End Class
 
     Public Class CheckedListBoxItem
@@ -460,10 +446,6 @@ Namespace DevExpress.XtraEditors.Controls
                 Return MyBase.Item(i)
             End Get
         End Property
-
-        Public Function GetCheckedValues() As List(Of Object)
-            Return Me.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.Value).ToList()
-        End Function
 
         Public Sub BeginUpdate()
             _lock += 1

@@ -53,11 +53,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
         Public ReadOnly Property IconOptions As FormIconOptions
         Public Property FormBorderEffect As FormBorderEffect
-        Public Property AllowFormGlass As DefaultBoolean
-        Public Property AllowMdiBar As Boolean
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
-        Public Property InactiveGlowColor As Color
-        Public Property ActiveGlowColor As Color
         Public Property HtmlText As String
     End Class
 
@@ -79,7 +74,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraMessageBox
         Public Shared Property AllowHtmlText As Boolean
-        Public Shared Property SmartTextWrap As Boolean
 
         Public Shared Function Show(text As String) As DialogResult
             Return MessageBox.Show(text)

@@ -485,12 +485,6 @@ Namespace DevExpress.XtraEditors
             Return RepositoryItemLookUpEditBase.GetFieldValue(GetSelectedDataRow(), fieldName)
         End Function
 
-        Public ReadOnly Property ItemIndex As Integer
-            Get
-                Return SelectedRowIndex()
-            End Get
-        End Property
-
         Protected Overrides Sub OpenDropDown()
             Combo.DroppedDown = True
         End Sub

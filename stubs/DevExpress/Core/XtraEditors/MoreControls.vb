@@ -77,7 +77,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class StepProgressBarIndicatorOptions
         Public ReadOnly Property ActiveStateImageOptions As New DevExpress.Utils.ImageOptions()
-        Public ReadOnly Property InactiveStateImageOptions As New DevExpress.Utils.ImageOptions()
         Public Property Width As Integer
     End Class
 
@@ -88,8 +87,6 @@ Namespace DevExpress.XtraEditors
     Public Class StepProgressBarItemAppearance
         Public Property ActiveIndicatorColor As Color
         Public Property InactiveIndicatorColor As Color
-        Public Property ActiveProgressLineColor As Color
-        Public Property InactiveProgressLineColor As Color
     End Class
 
     Public Class StepProgressBarItem
@@ -158,7 +155,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Items As New StepProgressBarItemCollection()
         Public Property Orientation As Orientation
-        Public Property ItemOptions As New StepProgressBarItemOptions()
 
         Public Event SelectedItemChanged As StepProgressBarSelectedItemChangedEventHandler
 

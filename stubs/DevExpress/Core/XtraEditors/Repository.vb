@@ -33,9 +33,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType = MaskType.None
         Public Property UseMaskAsDisplayFormat As Boolean
         Public Property BeepOnError As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
         Public Property PlaceHolder As Char = "_"c
         Public Property AutoComplete As AutoCompleteType
         Public Property Culture As Globalization.CultureInfo
@@ -44,7 +41,6 @@ Namespace DevExpress.XtraEditors.Mask
     ' Mask settings set by name; kept in a dictionary.
     Public Class MaskSettings
         Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-        Public Property MaskManagerType As Type
         Public Sub [Set](name As String, value As Object)
             _values(name) = value
         End Sub
@@ -87,15 +83,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoHeight As Boolean = True
         Public Property AllowFocused As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property UseParentBackground As Boolean
-        Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
         Public Property AccessibleName As String
         Public Property NullText As String = ""
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode = EditValueChangedFiringMode.Default
-        Public Property EditValueChangedDelay As Integer
         Public Property BorderStyle As BorderStyles = BorderStyles.Default
         Public Property UseReadOnlyAppearance As Boolean = True
-        Public Property ExportMode As Integer
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
         Public ReadOnly Property AppearanceFocused As New AppearanceObject()
@@ -143,15 +135,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub RaiseEditValueChanging(sender As Object, e As ChangingEventArgs)
             RaiseEvent EditValueChanging(sender, e)
         End Sub
-        Public Sub RaiseCustomDisplayText(sender As Object, e As CustomDisplayTextEventArgs)
-            RaiseEvent CustomDisplayText(sender, e)
-        End Sub
-        Public Sub RaiseParseEditValue(sender As Object, e As ConvertEditValueEventArgs)
-            RaiseEvent ParseEditValue(sender, e)
-        End Sub
-        Public Sub RaiseFormatEditValue(sender As Object, e As ConvertEditValueEventArgs)
-            RaiseEvent FormatEditValue(sender, e)
-        End Sub
         Public Sub RaiseClick(sender As Object, e As EventArgs)
             RaiseEvent Click(sender, e)
         End Sub
@@ -161,26 +144,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub RaiseKeyDown(sender As Object, e As KeyEventArgs)
             RaiseEvent KeyDown(sender, e)
         End Sub
-        Public Sub RaiseKeyUp(sender As Object, e As KeyEventArgs)
-            RaiseEvent KeyUp(sender, e)
-        End Sub
-        Public Sub RaiseKeyPress(sender As Object, e As KeyPressEventArgs)
-            RaiseEvent KeyPress(sender, e)
-        End Sub
-        Public Sub RaiseEnter(sender As Object, e As EventArgs)
-            RaiseEvent Enter(sender, e)
-        End Sub
-        Public Sub RaiseLeave(sender As Object, e As EventArgs)
-            RaiseEvent Leave(sender, e)
-        End Sub
-        Public Sub RaiseValidating(sender As Object, e As CancelEventArgs)
-            RaiseEvent Validating(sender, e)
-        End Sub
         Public Sub RaiseMouseDown(sender As Object, e As MouseEventArgs)
             RaiseEvent MouseDown(sender, e)
-        End Sub
-        Public Sub RaiseMouseUp(sender As Object, e As MouseEventArgs)
-            RaiseEvent MouseUp(sender, e)
         End Sub
 
         ' The text shown for a value: the display format, then CustomDisplayText handlers.
@@ -296,14 +261,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property HideSelection As Boolean = True
         Public Property ValidateOnEnterKey As Boolean
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
-        Public Property NullValuePrompt As String = ""
-        Public Property NullValuePromptShowForEmptyValue As Boolean
-        Public Property ShowNullValuePrompt As Integer
-        Public Property AdvancedModeOptions As New Object()
-        Public Property UseAdvancedMode As DefaultBoolean = DefaultBoolean.Default
-        Public Property ContextImageOptions As New DevExpress.Utils.ImageOptions()
         Public Property AutoComplete As Boolean = True
-        Public Property XlsxFormatString As String
 
         Public Property MaxLength As Integer
             Get
@@ -347,10 +305,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Event Spin As SpinEventHandler
 
-        Public Sub RaiseSpin(sender As Object, e As SpinEventArgs)
-            RaiseEvent Spin(sender, e)
-        End Sub
-
         Public Overrides ReadOnly Property EditorTypeName As String
             Get
                 Return "TextEdit"
@@ -383,8 +337,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Public ReadOnly Property Buttons As New EditorButtonCollection()
-        Public Property ButtonsStyle As BorderStyles = BorderStyles.Default
-        Public Property ButtonsBorderStyle As BorderStyles = BorderStyles.Default
 
         Public Property TextEditStyle As TextEditStyles
             Get
@@ -436,15 +388,10 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Property PopupSizeable As Boolean = True
         Public Property PopupFormSize As Size
-        Public Property PopupFormMinSize As Size
         Public Property PopupFormWidth As Integer
         Public Property PopupResizeMode As ResizeMode
-        Public Property ShowPopupShadow As Boolean = True
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-        Public Property CloseOnOuterMouseClick As Boolean = True
         Public Property ImmediatePopup As Boolean
-        Public Property ActionButtonIndex As Integer
-        Public Property PopupBorderStyle As Integer
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
 
         Public Event Popup As EventHandler
@@ -458,9 +405,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         Public Sub RaiseQueryPopUp(sender As Object, e As CancelEventArgs)
             RaiseEvent QueryPopUp(sender, e)
-        End Sub
-        Public Sub RaiseQueryCloseUp(sender As Object, e As CancelEventArgs)
-            RaiseEvent QueryCloseUp(sender, e)
         End Sub
         Public Sub RaiseCloseUp(sender As Object, e As CloseUpEventArgs)
             RaiseEvent CloseUp(sender, e)
@@ -497,11 +441,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property DropDownItemHeight As Integer
         Public Property Sorted As Boolean
-        Public Property CycleOnDblClick As Boolean = True
-        Public Property UseCtrlScroll As Boolean
         Public Property HighlightedItemStyle As Integer
         Public Property HotTrackItems As Boolean = True
-        Public Property ShowToolTipForTrimmedText As DefaultBoolean
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
 
         Public Event DrawItem As ListBoxDrawItemEventHandler
@@ -545,12 +486,10 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemMRUEdit
         Inherits RepositoryItemComboBox
-        Public Property MaxItemCount As Integer = 10
     End Class
 
     Public Class RepositoryItemFontEdit
         Inherits RepositoryItemComboBox
-        Public Property ShowOnlyRegularFonts As Boolean
     End Class
 
     Public Class RepositoryItemImageComboBox
@@ -566,7 +505,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Property SmallImages As Object
         Public Property LargeImages As Object
         Public Property GlyphAlignment As HorzAlignment
 
@@ -593,15 +531,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property Items As New CheckedListBoxItemCollection()
         Public Property SeparatorChar As Char = ","c
         Public Property IncrementalSearch As Boolean
-        Public Property SelectAllItemVisible As Boolean = True
-        Public Property SelectAllItemCaption As String = "(Select All)"
-        Public Property ShowButtons As Boolean = True
         Public Property DropDownRows As Integer = 7
         Public Property DataSource As Object
         Public Property DisplayMember As String = ""
         Public Property ValueMember As String = ""
-        Public Property EditValueType As Integer
-        Public Property AllowMultiSelect As Boolean = True
 
         Public Event ItemCheck As ItemCheckEventHandler
         Public Event DrawItem As ListBoxDrawItemEventHandler
@@ -609,20 +542,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub RaiseItemCheck(sender As Object, e As ItemCheckEventArgs)
             RaiseEvent ItemCheck(sender, e)
         End Sub
-
-        Public Sub SetFlags(enumType As Type)
-            Items.BeginUpdate()
-            Items.Clear()
-            For Each v In [Enum].GetValues(enumType)
-                Items.Add(v)
-            Next
-            Items.EndUpdate()
-        End Sub
-
-        ' The text of the checked items, joined by the separator.
-        Public Function GetCheckedItems() As Object
-            Return String.Join(SeparatorChar & " ", Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))
-        End Function
 
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New CheckedComboBoxEdit()
@@ -686,16 +605,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ImmediatePopup As Boolean
         Public Property BestFitMode As BestFitMode
         Public Property SearchMode As SearchMode
-        Public Property AutoSearchColumnIndex As Integer
-        Public Property CaseSensitiveSearch As Boolean
-        Public Property PopupWidth As Integer
-        Public Property ThrowExceptionOnInvalidLookUpEditValueType As Boolean
 
         Public Event ProcessNewValue As ProcessNewValueEventHandler
-
-        Public Sub RaiseProcessNewValue(sender As Object, e As ProcessNewValueEventArgs)
-            RaiseEvent ProcessNewValue(sender, e)
-        End Sub
 
         ' The rows of the data source (DataRowView for a DataTable or DataView, else the list's items).
         Public Function GetRows() As IList
@@ -759,12 +670,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return Nothing
         End Function
 
-        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
-            Dim rows = GetRows()
-            If rowIndex < 0 OrElse rowIndex >= rows.Count Then Return Nothing
-            Return GetFieldValue(rows(rowIndex), fieldName)
-        End Function
-
         Public Function GetDisplayValueByKeyValue(keyValue As Object) As Object
             Dim r = GetDataSourceRowByKeyValue(keyValue)
             If r Is Nothing Then Return Nothing
@@ -801,11 +706,8 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemLookUpEditBase
         Public ReadOnly Property Columns As New LookUpColumnInfoCollection()
         Public Property DropDownRows As Integer = 7
-        Public Property SortColumnIndex As Integer
         Public Property ShowLines As Boolean = True
-        Public Property HeaderClickMode As Integer
         Public Property KeyMember As String = ""
-        Public Property AllowDropDownWhenReadOnly As DefaultBoolean
         Public Property PopupFilterMode As PopupFilterMode
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
 
@@ -841,7 +743,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PopupFilterMode As PopupFilterMode
         Public Property KeyMember As String = ""
         Public Property AutoComplete As Boolean
-        Public Property ShowAddNewButton As Boolean
         Public Property ShowClearButton As Boolean = True
     End Class
 
@@ -884,20 +785,13 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MaxValue As Date = Date.MaxValue
         Public Property NullDate As Object
         Public Property ShowToday As Boolean = True
-        Public Property ShowClear As Boolean = True
         Public Property ShowWeekNumbers As Boolean
-        Public Property ShowOk As DefaultBoolean
         Public Property CalendarView As CalendarView
         Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
         Public Property VistaCalendarViewStyle As VistaCalendarViewStyle
-        Public Property VistaCalendarInitialViewStyle As VistaCalendarViewStyle
         Public Property CalendarTimeEditing As DefaultBoolean
         Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
-        Public Property WeekNumberRule As Integer
-        Public Property DateTimeChangingMode As Integer
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
-        Public ReadOnly Property AppearanceCalendar As New Object()
 
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New DateEdit()
@@ -908,8 +802,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemBaseSpinEdit
         Inherits RepositoryItemButtonEdit
-        Public Property SpinStyle As Integer
-        Public Property AllowMouseWheel As Boolean = True
     End Class
 
     Public Enum TimeEditStyle
@@ -927,8 +819,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property TimeEditStyle As TimeEditStyle
         Public Property ShowToday As Boolean
-        Public Property TimeFormat As Integer
-        Public Property HourFormat As Integer
         Public Property NullDate As Object
 
         Public Overrides Function CreateEditor() As BaseEdit
@@ -940,8 +830,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemTimeSpanEdit
         Inherits RepositoryItemTimeEdit
-        Public Property AllowEditDays As Boolean
-        Public Property AllowEditSeconds As Boolean = True
     End Class
 
     Public Enum SpinStyles
@@ -1045,21 +933,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
         Public Property AllowGrayed As Boolean
-        Public Property CheckStyle As CheckStyles = CheckStyles.Standard
-        Public Property CheckBoxOptions As New Object()
         Public Property GlyphAlignment As HorzAlignment = HorzAlignment.Near
-        Public Property GlyphVAlignment As VertAlignment
         Public Property ImageOptions As New DevExpress.Utils.ImageOptions()
-        Public Property PictureChecked As Image
-        Public Property PictureUnchecked As Image
-        Public Property RadioGroupIndex As Integer = -1
-        Public Property NullStyle As Integer
-        Public Property FullFocusRect As Boolean
 
         Public Event CheckedChanged As EventHandler
         Public Event CheckStateChanged As EventHandler
-        Public Event QueryCheckStateByValue As EventHandler
-        Public Event QueryValueByCheckState As EventHandler
 
         Public Sub RaiseCheckedChanged(sender As Object, e As EventArgs)
             RaiseEvent CheckedChanged(sender, e)
@@ -1129,10 +1007,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public ReadOnly Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
-        Public Property ItemsLayout As Integer
         Public Property GlyphAlignment As HorzAlignment
-        Public Property EnableFocusRect As Boolean
-        Public Property ItemHorzAlignment As Integer
 
         Public Event SelectedIndexChanged As EventHandler
         Public Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
@@ -1179,20 +1054,7 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property PictureStoreMode As Integer
-        Public Property ShowMenu As Boolean = True
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property ShowZoomSubMenu As DefaultBoolean
-        Public Property ShowEditMenuItem As DefaultBoolean
-        Public Property ShowScrollBars As Boolean
-        Public Property ZoomAccelerationFactor As Double = 1
-        Public Property ZoomPercent As Double = 100
-        Public Property AllowScrollViaMouseDrag As Boolean
-        Public Property AllowZoomOnMouseWheel As DefaultBoolean
-        Public Property ErrorImageOptions As New DevExpress.Utils.ImageOptions()
-        Public Property InitialImageOptions As New DevExpress.Utils.ImageOptions()
-        Public Property CustomHeight As Integer
-        Public Property AllowAnimationOnValueChanged As DefaultBoolean
 
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New PictureEdit()
@@ -1222,10 +1084,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public Property ProgressViewStyle As ProgressViewStyle
         Public Property ShowTitle As Boolean
-        Public Property ProgressKind As Integer
-        Public Property StartColor As Color
-        Public Property EndColor As Color
-        Public Property FlowAnimationEnabled As Boolean
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1273,8 +1131,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemMarqueeProgressBar
         Inherits RepositoryItemBaseProgressBar
-        Public Property MarqueeAnimationSpeed As Integer = 100
-        Public Property MarqueeWidth As Integer
         Public Property Stopped As Boolean
     End Class
 
@@ -1333,10 +1189,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
         Public Property ShowSystemColors As Boolean = True
         Public Property ShowCustomColors As Boolean = True
-        Public Property ShowWebColors As Boolean = True
-        Public Property StoreColorAsInteger As Boolean
-        Public Property ColorAlignment As HorzAlignment
-        Public Property ColorDialogType As Integer
 
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New ColorEdit()
@@ -1348,9 +1200,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemColorPickEdit
         Inherits RepositoryItemColorEdit
         Public Property AutomaticColor As Color = Color.Black
-        Public Property ShowMoreColorsButton As Boolean = True
-        Public Property ShowWebSafeColors As Boolean
-        Public Property ShowMakeWebSafeButton As Boolean
 
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New ColorPickEdit()
@@ -1363,15 +1212,12 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Property SingleClick As Boolean
         Public Property Caption As String = ""
-        Public Property LinkColor As Color
         Public Event OpenLink As EventHandler
     End Class
 
     Public Class RepositoryItemPopupContainerEdit
         Inherits RepositoryItemPopupBase
         Public Property PopupControl As PopupContainerControl
-        Public Property ShowPopupCloseButton As Boolean = True
-        Public Property CloseOnLostFocus As Boolean = True
         Public Event QueryResultValue As QueryResultValueEventHandler
         Public Event QueryDisplayText As QueryDisplayTextEventHandler
 
@@ -1405,7 +1251,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemRatingControl
         Inherits RepositoryItem
-        Public Property ItemCount As Integer = 5
     End Class
 
     Public Class RepositoryItemTokenEdit

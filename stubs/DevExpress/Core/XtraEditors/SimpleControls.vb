@@ -58,9 +58,7 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTip As String = ""
         Public Property ToolTipController As ToolTipController
         Public Property AllowFocus As Boolean = True
-        Public Property ShowFocusRectangle As DefaultBoolean
         Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
         Public Property PaintStyle As Integer
         Public Property ButtonStyle As BorderStyles
 
@@ -110,7 +108,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property GroupIndex As Integer = -1
-        Public Property AllowAllUnchecked As Boolean
 
         Protected Overrides Sub OnClick(e As EventArgs)
             Checked = Not Checked
@@ -124,8 +121,6 @@ Namespace DevExpress.XtraEditors
 
         Public Property DropDownControl As Object
         Public Property ActAsDropDown As Boolean
-        Public Property DropDownArrowStyle As Integer
-        Public Event ArrowButtonClick As EventHandler
 
         Public Sub ShowDropDown()
             Dim m = TryCast(DropDownControl, DevExpress.Utils.Menu.DXPopupMenu)
@@ -158,9 +153,7 @@ Namespace DevExpress.XtraEditors
         Public Property AllowHtmlString As Boolean
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
-        Public Property LineVisible As Boolean
         Public Property LineOrientation As Integer
-        Public Property ShowLineShadow As Boolean
         Public Property SuperTip As SuperToolTip
         Public Property ToolTip As String = ""
         Public Property ToolTipController As ToolTipController
@@ -196,7 +189,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class HyperlinkLabelControl
         Inherits LabelControl
-        Public Event HyperlinkClick As EventHandler
     End Class
 
     Public Class GroupControl
@@ -240,8 +232,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property ContentImage As Image
-        Public Property ContentImageAlignment As ContentAlignment
 
         Public Shadows Property BorderStyle As BorderStyles
             Get
@@ -283,7 +273,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
         Public Property AlwaysScrollActiveControlIntoView As Boolean = True
-        Public Property FireScrollEventOnMouseWheel As Boolean
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -294,8 +283,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class SeparatorControl
         Inherits Control
-        Public Property LineColor As Color
-        Public Property LineThickness As Integer = 1
         Public Property LineOrientation As Orientation
         Public Property LineStyle As Drawing2D.DashStyle
     End Class
@@ -391,8 +378,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property CollapsePanel As SplitFixedPanel
-        Public Property ShowSplitGlyph As DefaultBoolean
     End Class
 
     ' A ListBox whose Items, SelectedItem(s) and SelectedIndex hand back what was added and picked.
@@ -409,7 +394,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
         Public Property HotTrackItems As Boolean
         Public Property HighlightedItemStyle As Integer
-        Public Property ItemAutoHeight As Boolean
 
         Public Shadows Property SortOrder As SortOrder
             Get

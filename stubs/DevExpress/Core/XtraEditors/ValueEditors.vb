@@ -737,12 +737,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Sub LoadImage()
-            Using dlg As New OpenFileDialog() With {.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.png;*.gif|All files|*.*"}
-                If dlg.ShowDialog() = DialogResult.OK Then Image = Image.FromFile(dlg.FileName)
-            End Using
-        End Sub
-
         Public Sub SaveImage()
             If Image Is Nothing Then Return
             Using dlg As New SaveFileDialog() With {.Filter = "PNG|*.png"}
@@ -814,10 +808,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub Increment(value As Integer)
             Position += value
-        End Sub
-
-        Public Sub ResetPosition()
-            Position = Properties.Minimum
         End Sub
 
         Protected Overrides Sub UpdateDisplay()

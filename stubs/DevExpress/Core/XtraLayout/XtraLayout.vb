@@ -34,7 +34,6 @@ Namespace DevExpress.XtraLayout
     Public Class OptionsTableLayoutItem
         Public Property RowIndex As Integer
         Public Property ColumnIndex As Integer
-        Public Property RowSpan As Integer = 1
         Public Property ColumnSpan As Integer = 1
     End Class
 
@@ -67,7 +66,6 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
         Public Property Control As Control
         Public Property ControlAlignment As ContentAlignment
-        Public Property SizeConstraintsType As Integer
         Public Property MinSize As Size
         Public Property MaxSize As Size
     End Class
@@ -90,7 +88,6 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property Items As New LayoutItemCollection()
         Public Property GroupBordersVisible As Boolean = True
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
-        Public Property LayoutMode As Integer
 
         Public Function AddItem() As LayoutControlItem
             Dim i As New LayoutControlItem()
@@ -101,13 +98,11 @@ Namespace DevExpress.XtraLayout
 
     Public Class OptionsView
         Public Property UseDefaultDragAndDropRendering As Boolean = True
-        Public Property DrawItemBorders As Boolean
         Public Property AlwaysScrollActiveControlIntoView As Boolean = True
     End Class
 
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle?
-        Public Property ShowPropertyGrid As Boolean
     End Class
 
     Public Class LayoutControl

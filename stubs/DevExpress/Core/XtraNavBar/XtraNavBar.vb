@@ -192,9 +192,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class OptionsNavPane
         Public Property ExpandedWidth As Integer
-        Public Property ShowExpandButton As Boolean = True
-        Public Property ShowOverflowPanel As Boolean = True
-        Public Property NavPaneState As Integer
     End Class
 
     Public Class NavBarControl

@@ -133,8 +133,6 @@ Namespace DevExpress.XtraSplashScreen
         End Sub
 
         Public Property ClosingDelay As Integer
-        Public Property SplashFormStartPosition As Integer
-        Public Property SplashFormLocation As Point
 
         Public ReadOnly Property IsSplashFormVisible As Boolean
             Get

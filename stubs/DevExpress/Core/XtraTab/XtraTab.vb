@@ -31,9 +31,6 @@ Namespace DevExpress.XtraTab
 
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject()
-        Public ReadOnly Property HeaderActive As New AppearanceObject()
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject()
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject()
         Public ReadOnly Property PageClient As New AppearanceObject()
     End Class
 
@@ -68,14 +65,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(value As Boolean)
-                Enabled = value
-            End Set
-        End Property
     End Class
 
     ' All pages of an XtraTabControl, shown or hidden, in their order.
@@ -158,21 +147,13 @@ Namespace DevExpress.XtraTab
 
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearancePage As New PageAppearance()
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property BorderStylePage As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property HeaderLocation As TabHeaderLocation
-        Public Property HeaderOrientation As TabOrientation
-        Public Property HeaderAutoFill As DefaultBoolean
-        Public Property ClosePageButtonShowMode As Integer
-        Public Property PageImagePosition As Integer
         Public Property TabPageWidth As Integer
         Public Property Images As Object
         Public Property CustomHeaderButtons As New Object()
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
         Public Event SelectedPageChanging As TabPageChangingEventHandler
-        Public Event CloseButtonClick As EventHandler
 
         ' Puts the visible pages, in their order, into the WinForms tab row.
         Friend Sub SyncPages()
@@ -269,10 +250,6 @@ Namespace DevExpress.XtraTab
                 MyBase.Appearance = value
             End Set
         End Property
-
-        Public Sub MakePageVisible(page As XtraTabPage)
-            If page IsNot Nothing Then page.PageVisible = True
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
