@@ -75,18 +75,18 @@ Partial Public Class frmOpc_connector
     Dim dtProcess_value_limits As DataTable
     Dim intSuccessfull_subscriptions As Integer
 
-    Dim opcWrite_queue As SingleQueue(Of OPC_Write_Value)
-    Dim sqlHigh_priority_write_queue As SingleQueue(Of SQL_Write)
-    Dim sqlLow_priority_write_queue As SingleQueue(Of SQL_Write)
-    Dim logWrite_queue As SingleQueue(Of Logg_Write)
+    Dim opcWrite_queue As New SingleQueue(Of OPC_Write_Value)
+    Dim sqlHigh_priority_write_queue As New SingleQueue(Of SQL_Write)
+    Dim sqlLow_priority_write_queue As New SingleQueue(Of SQL_Write)
+    Dim logWrite_queue As New SingleQueue(Of Logg_Write)
 
-    Dim wsWrite_queue As SingleQueue(Of Webservice_Write)
+    Dim wsWrite_queue As New SingleQueue(Of Webservice_Write)
 
     ''' <summary>
     ''' Integer keys are looked up exactly. A record number with no entry makes the indexer throw
     ''' KeyNotFoundException, whereas TryGetValue returns False.
     ''' </summary>
-    Dim dictProcess_value_address As Dictionary(Of Integer, OPC_Address)
+    Dim dictProcess_value_address As New Dictionary(Of Integer, OPC_Address)
 
 
     Dim strCurrdir As String
@@ -105,13 +105,13 @@ Partial Public Class frmOpc_connector
     ''' configuration that repeats a key fails at that entry unless the indexer or ContainsKey is
     ''' used.
     ''' </summary>
-    Dim dictServer_map As Dictionary(Of String, OpcLabs.EasyOpc.ServerDescriptor)
+    Dim dictServer_map As New Dictionary(Of String, OpcLabs.EasyOpc.ServerDescriptor)
     ''' <summary>
     ''' Each key holds a list, so several items can share one key. That list has to exist before
     ''' items are appended to it.
     ''' </summary>
-    Dim dictItem_map As Dictionary(Of String, List(Of DAItemGroupArguments))
-    Dim dictMachines As Dictionary(Of String, OPC_Machine)
+    Dim dictItem_map As New Dictionary(Of String, List(Of DAItemGroupArguments))
+    Dim dictMachines As New Dictionary(Of String, OPC_Machine)
 
     Dim company_id As String
     Dim company_key As String
@@ -122,7 +122,7 @@ Partial Public Class frmOpc_connector
     Dim strFensavo_local_login As String
     Dim strFensavo_local_password As String
 
-    Dim lstOpc_logg_tables As List(Of OPC_logg_table)
+    Dim lstOpc_logg_tables As New List(Of OPC_logg_table)
 
     Dim intOPC_copy_time As Integer
 
@@ -160,7 +160,7 @@ Partial Public Class frmOpc_connector
 
     Dim dtLatest_opc_write_run As DateTime
 
-    Dim dictProcess_parameters As Dictionary(Of Integer, ProcessParameter)
+    Dim dictProcess_parameters As New Dictionary(Of Integer, ProcessParameter)
 
     ''' <summary>
     ''' Entries are found only when the lookup key counts as equal to the stored DAItemDescriptor
@@ -168,13 +168,13 @@ Partial Public Class frmOpc_connector
     ''' always works; an equal-looking new descriptor matches only if the type defines value
     ''' equality.
     ''' </summary>
-    Dim dictRecord_no_Item_descriptor_map As Dictionary(Of DAItemDescriptor, Integer)
+    Dim dictRecord_no_Item_descriptor_map As New Dictionary(Of DAItemDescriptor, Integer)
 
-    Dim lstModules As List(Of ProcessValueModule)
+    Dim lstModules As New List(Of ProcessValueModule)
 
     Dim strCSV_source_folder As String
 
-    Dim dictChange_on_other_values As Dictionary(Of Integer, List(Of LogOnChangeValue))
+    Dim dictChange_on_other_values As New Dictionary(Of Integer, List(Of LogOnChangeValue))
 
 
     ''' <summary>
@@ -192,18 +192,14 @@ Partial Public Class frmOpc_connector
     Friend WithEvents mqttSubscriptionManager As MqTTSubscriptionManager
     Friend WithEvents formulaSubscriptionManager As FormulaSubscriptionManager
 
-    ''' <summary>
-    ''' This list is Nothing until it is created. Iterating over it before then throws
-    ''' NullReferenceException.
-    ''' </summary>
-    Dim ActiveManagers As List(Of SubscriptionManager)
+    Dim ActiveManagers As New List(Of SubscriptionManager)
 
 
     Private dataManager As DataManager
 
     Dim dmDataManager As clsDataManager
 
-    Dim lstValue_on_change As List(Of ProcessParameter)
+    Dim lstValue_on_change As New List(Of ProcessParameter)
 
 
 End Class
