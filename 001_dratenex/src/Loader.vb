@@ -457,4 +457,16 @@ Public Module Loader
     End Sub
 
 
+    ''' <summary>
+    ''' One copy job for GotData: the chunks read from InputStream into Data are written to
+    ''' OutputStream until the input ends; Response, if any, is closed then.
+    ''' </summary>
+    Private Class State
+        Public Data(8191) As Byte
+        Public InputStream As System.IO.Stream
+        Public OutputStream As System.IO.Stream
+        Public Response As System.Net.HttpWebResponse
+        Public DontCloseInputStream As Boolean = False
+    End Class
+
 End Module

@@ -53,7 +53,7 @@ Public MustInherit Class SeggerAction
         AddActions()
         Try
             StartTime = Now
-            For Each command In Commands
+            For Each command As SeggerCommand In Commands
                 LastPerformedCommand = command
                 LastResponse = Await command.Execute()
                 If Not LastResponse.Ok Then

@@ -205,7 +205,7 @@ Public Class VideojetPrinterModule
 
 	Protected Overrides Sub ReloadSettings()
 		MyBase.ReloadSettings()
-		Dim settings As String = Me.ModuleSettings
+		Dim settings As Dictionary(Of String, String) = Me.ModuleSettings
 
 	End Sub
 

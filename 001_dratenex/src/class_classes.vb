@@ -132,7 +132,7 @@ Public Class clsStaticData
             ds.Tables("dataTable").Columns.Add("value")
             ds.Tables("dataTable").Columns.Add("text")
             If Not IsNothing(lstData) Then
-                For Each data In lstData
+                For Each data As TextToValue In lstData
                     Dim dr As DataRow = ds.Tables("dataTable").NewRow
                     dr.Item("value") = data.value
                     dr.Item("text") = data.text

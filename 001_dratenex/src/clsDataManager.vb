@@ -69,7 +69,7 @@ Public Class clsDataManager
     ''' </summary>
     Private Function GetDataClass(ByRef dataDescriptor As clsDataDescriptor) As clsData
         Dim ddo As clsData = Nothing
-        For Each data In lstData
+        For Each data As clsData In lstData
             If data.Equals(dataDescriptor) Then
                 ddo = data
                 Exit For
@@ -125,7 +125,7 @@ Public Class clsDataManager
         Dim tmsLastUpdate As New Date(1, 1, 1)
         Try
             Dim tmpClass As clsData = Nothing
-            For Each data In lstData
+            For Each data As clsData In lstData
                 If data.Equals(dataType) Then
                     tmpClass = data
                     Exit For

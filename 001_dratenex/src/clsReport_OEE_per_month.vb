@@ -464,7 +464,7 @@ Public Class clsReport_OEE_per_month
     ''' ceShowMpq.
     ''' </summary>
     Protected Overrides Sub addReportSelectionControls()
-        Dim intRow As Integer = add_selection_standard_controls("date", "standard")
+        Dim intRow As Integer = add_selection_standard_controls("date", "standard", True)
         lstSelection_components.Add(New clsDataObjectContainer("ucReport_layout", New Point(0, intRow), clsDataObjectContainer.enmContainerType.ReportLayoutSelector, clsData.enmDataType.None, tlFensavo.Tl(2062)))
         intRow += 1
 

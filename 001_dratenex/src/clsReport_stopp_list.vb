@@ -348,7 +348,7 @@ Public Class clsReport_stopp_list
 
                 arrString = Split(get_tag_from_dictionary("cmbMulti_select_stopreason", ""), strString_separator)
 
-                For Each val In arrString
+                For Each val As String In arrString
                     If Not val = "" Then
                         lstStopreasons.Add(val)
                     End If
@@ -364,7 +364,7 @@ Public Class clsReport_stopp_list
 
                 arrString = Split(get_tag_from_dictionary("cmbMulti_select_stopreason_group", ""), strString_separator)
 
-                For Each val In arrString
+                For Each val As String In arrString
                     If Not val = "" Then
                         lstStopreason_groups.Add(val)
                     End If
@@ -380,7 +380,7 @@ Public Class clsReport_stopp_list
 
                 arrString = Split(get_tag_from_dictionary("cmbMulti_select_parts", ""), strString_separator)
 
-                For Each val In arrString
+                For Each val As String In arrString
                     If Not val = "" Then
                         lstParts.Add(val)
                     End If

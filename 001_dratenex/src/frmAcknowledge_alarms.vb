@@ -182,7 +182,7 @@ Public Class frmAcknowledge_alarms
                 ' This local shadows the form's gvAlarms field. It is the first view of the grid
                 ' passed in, so the acknowledged grid goes through it too.
                 Dim gvAlarms As GridView = CType(gcTable.ViewCollection(0), GridView)
-                For Each gccol As GridColumn In gvAlarms.Columns
+                For Each gccol As DevExpress.XtraGrid.Columns.GridColumn In gvAlarms.Columns
                     gccol.Visible = False
                 Next
 

@@ -130,7 +130,7 @@ Public Class frmCounters_enter_wo_info
 
                 Dim frmK2 As New frmKeyboard
 
-                dataOp = objWs.fensavo_search_part_belleren(StrCompany_id, StrCompany_key, frmetouch.current_machine_eTouch)
+                dataOp = objWs.fensavo_search_part_belleren(StrCompany_id, StrCompany_key, frmetouch.get_current_machine_eTouch())
 
                 frmK2.show_input_form(strDummy, "tabpInput_search", tlFensavo,
                                     Nothing, Nothing, 200, "Fensavo - eTouch",

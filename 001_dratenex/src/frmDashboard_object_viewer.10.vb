@@ -296,12 +296,12 @@ Partial Public Class frmDashboard_object_viewer
     ''' The palette is registered under the fixed name "CustomPalette". When none is passed, a
     ''' 21-colour default is built.
     ''' </summary>
-    Private Sub colorize_charts(fieldname As String, colorfield As String, Optional palette As Palette = Nothing)
+    Private Sub colorize_charts(fieldname As String, colorfield As String, Optional palette As DevExpress.XtraCharts.Palette = Nothing)
         Dim point_color As String
         Dim color_index As Integer = 0
 
         If palette Is Nothing Then
-            Dim customPalette As New Palette("CustomPalette")
+            Dim customPalette As New DevExpress.XtraCharts.Palette("CustomPalette")
             customPalette.Add(New PaletteEntry(Color.Black))
             customPalette.Add(New PaletteEntry(Color.Gray))
             customPalette.Add(New PaletteEntry(Color.LightGray))

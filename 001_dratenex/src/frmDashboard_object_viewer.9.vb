@@ -28,7 +28,7 @@ Partial Public Class frmDashboard_object_viewer
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Try
-            If m.Jalvonor = WM_SYSCOMMAND Then
+            If m.Msg = WM_SYSCOMMAND Then
                 ' This system command opens the settings window only in edit mode and only for the
                 ' listed types; other types ignore it.
                 If m.WParam.ToInt32() = &H1FFF AndAlso bolEdit_mode Then

@@ -604,7 +604,7 @@ Public Class frmDocument_viewer
                     ' Records strNew_hash as the acknowledged version, together with the path the
                     ' PDF viewer holds.
                     If Not objws.fensavo_create_document_history(StrCompany_id, StrCompany_key, strMachine_id, strEmployee_number, strDocument_type, strNew_hash, devPDFDocument_viewer.DocumentFilePath) Then
-                        MsgBoxTouch("Misslyckades med att kvittera dokumentet.", frmMsgBoxTouch.Type.Warning, "Kvittera dokument", 5000, Me)
+                        JalvonorBoxTouch("Misslyckades med att kvittera dokumentet.", frmJalvonorBoxTouch.Type.Warning, "Kvittera dokument", 5000, Me)
                     End If
                 End If
 

@@ -240,7 +240,7 @@ Public Class frmOverviewViewer
 
     Protected Overrides Sub WndProc(ByRef m As Message)
 
-        If m.Jalvonor = Me.WM_SYSCOMMAND Then
+        If m.Msg = Me.WM_SYSCOMMAND Then
 
             Dim cmdSelected As Integer = m.WParam.ToInt32
             If cmdSelected = 8191 Then

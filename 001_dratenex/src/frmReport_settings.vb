@@ -524,7 +524,7 @@ Public Class frmReport_settings
             ' With no printer selected, the cast yields Nothing and reading its value throws, so
             ' the printer falls back to the empty string.
             Try
-                strPrinter = CType(cbxPrinter.SelectedItem, TextToValue).value()
+                strPrinter = CType(cbxPrinter.SelectedItem, TextToValue).value
             Catch ex As Exception
                 strPrinter = ""
             End Try
@@ -533,7 +533,7 @@ Public Class frmReport_settings
 
 
             If cmbMessage_group.Items.Count > 0 AndAlso cmbMessage_group.SelectedIndex <> 0 Then
-                strMessage_group = CType(cmbMessage_group.SelectedItem, TextToValue).value()
+                strMessage_group = CType(cmbMessage_group.SelectedItem, TextToValue).value
             End If
 
             Dim d As New FensavoJsonSendData(FensavoJsonFunctions.Functions.save_report_settings)
@@ -589,7 +589,7 @@ Public Class frmReport_settings
             Dim intPrint_pages As Integer
 
             Try
-                strPrinter = CType(cbxPrinter.SelectedItem, TextToValue).value()
+                strPrinter = CType(cbxPrinter.SelectedItem, TextToValue).value
             Catch ex As Exception
                 strPrinter = ""
             End Try
@@ -598,7 +598,7 @@ Public Class frmReport_settings
 
 
             If cmbMessage_group.Items.Count > 0 AndAlso cmbMessage_group.SelectedIndex <> 0 Then
-                strMessage_group = CType(cmbMessage_group.SelectedItem, TextToValue).value()
+                strMessage_group = CType(cmbMessage_group.SelectedItem, TextToValue).value
             End If
 
 

@@ -20,7 +20,7 @@ Partial Public Class frmReport_viewer
     Inherits XtraForm
 
     ''' <summary>
-    ''' Colours the charts of every item in lstPivots according to its strName, then applies
+    ''' Colours the charts of every item in lstPivots according to the report's strName, then applies
     ''' strForced_title when it is set. The rotation index c is shared by all items, so automatic
     ''' colours continue from one chart to the next instead of restarting. Any exception not caught
     ''' inside a case stops the remaining items and is logged below.
@@ -32,14 +32,14 @@ Partial Public Class frmReport_viewer
 
         Try
             For Each itm As clsReport_viewer_item In lstPivots
-                Select Case itm.strName
+                Select Case strName
                     ' VB Select Case does not fall through, so an empty Case like this one leaves
                     ' the chart's colours untouched and only the title handling below runs for it.
                     Case "day_analysis_2"
                     Case "time_distribution_department_graph_2"
                         ' The 21 fixed colours form the chart's base palette. The point and series
                         ' colours set below are assigned on top of it.
-                        Dim pal As New Palette("StopreasonPalette")
+                        Dim pal As New DevExpress.XtraCharts.Palette("StopreasonPalette")
                         pal.Add(New PaletteEntry(Color.Black))
                         pal.Add(New PaletteEntry(Color.Gray))
                         pal.Add(New PaletteEntry(Color.LightGray))
@@ -239,7 +239,7 @@ Partial Public Class frmReport_viewer
                         Next
                     Case "availability_per_week_report_2"
                     Case "scrap_pivot_graph"
-                        Dim pal As New Palette("StopreasonPalette")
+                        Dim pal As New DevExpress.XtraCharts.Palette("StopreasonPalette")
                         pal.Add(New PaletteEntry(Color.Black))
                         pal.Add(New PaletteEntry(Color.Gray))
                         pal.Add(New PaletteEntry(Color.LightGray))
@@ -352,7 +352,7 @@ Partial Public Class frmReport_viewer
                     Case "stop_reason_analysis"
                         ' This palette starts empty and collects, in series order, only the
                         ' colours actually given to series.
-                        Dim pal As New Palette("StopreasonPalette")
+                        Dim pal As New DevExpress.XtraCharts.Palette("StopreasonPalette")
                         pal.Clear()
                         ' Declared outside the series loop, so a name coloured once is not
                         ' coloured again by a later series with the same name.
@@ -447,7 +447,7 @@ Partial Public Class frmReport_viewer
                         End If
 
                     Case "machine_stop_pivot_graph"
-                        Dim pal As New Palette("StopreasonPalette")
+                        Dim pal As New DevExpress.XtraCharts.Palette("StopreasonPalette")
                         pal.Add(New PaletteEntry(Color.Black))
                         pal.Add(New PaletteEntry(Color.Gray))
                         pal.Add(New PaletteEntry(Color.LightGray))
@@ -568,7 +568,7 @@ Partial Public Class frmReport_viewer
                         change_chart_color(itm, strFilterField, strColorField)
                     Case "performance_deviation_pivot_graph"
                         Dim palname As String = "DeviationPalette"
-                        Dim pal As New Palette(palname)
+                        Dim pal As New DevExpress.XtraCharts.Palette(palname)
                         pal.Add(New PaletteEntry(Color.Black))
                         pal.Add(New PaletteEntry(Color.Gray))
                         pal.Add(New PaletteEntry(Color.LightGray))

@@ -20,9 +20,9 @@ Public Class frmSF16_statistics
 
         ' Default period is the 24-hour day from yesterday 06:00 to today 06:00. Opened on a
         ' Wednesday afternoon, it covers Tuesday 06:00 to Wednesday 06:00.
-        dtStart_date = DateAdd(DateInterval.Hour, 6, DateAdd(DateInterval.Day, -1, Today.ToString()))
+        dtStart_date = DateAdd(DateInterval.Hour, 6, DateAdd(DateInterval.Day, -1, Today))
         Dim dtEnd_time As Date
-        dtEnd_time = DateAdd(DateInterval.Hour, 6, Today.ToString())
+        dtEnd_time = DateAdd(DateInterval.Hour, 6, Today)
 
         'Anta att detta skall komma från ComboBox1/ListBox motsv.
         Dim current_machine_id As String
@@ -37,8 +37,8 @@ Public Class frmSF16_statistics
         lblSF16_statistics_grid_header.Text = "Antal producerade detaljer i cellen från " & dtStart_date.ToString() & " till " & dtEnd_time.ToString()
     End Sub
     Private Sub show_OPE_statistics()
-        Dim dtStart_date As Date = DateAdd(DateInterval.Hour, 6, DateAdd(DateInterval.Day, -1, Today.ToString()))
-        Dim dtEnd_time As Date = DateAdd(DateInterval.Hour, 6, Today.ToString())
+        Dim dtStart_date As Date = DateAdd(DateInterval.Hour, 6, DateAdd(DateInterval.Day, -1, Today))
+        Dim dtEnd_time As Date = DateAdd(DateInterval.Hour, 6, Today)
 
         Dim machine_id = frmEtouch.get_current_machine_eTouch()
         If (BolProxy = True) Then

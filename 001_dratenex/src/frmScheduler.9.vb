@@ -179,7 +179,7 @@ Partial Public Class frmScheduler
     End Sub
 
 
-    Private Sub DebugLog(message As String, strFile As String)
+    Private Sub DebugLog(message As String, Optional strFile As String = "")
         Try
             ' Nothing is written unless the debug checkbox is ticked.
             If cbxDebug_log.Checked Then

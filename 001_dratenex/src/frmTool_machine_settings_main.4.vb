@@ -53,7 +53,7 @@ Partial Public Class frmTool_machine_settings_main
             Dim dr_current As DataRowView
             Dim intProperty_id As Integer
 
-            For Each int In gvAvailable_tool_machine_property.GetSelectedRows()
+            For Each int As Integer In gvAvailable_tool_machine_property.GetSelectedRows()
                 dr_current = gvAvailable_tool_machine_property.GetRow(int)
                 If dr_current IsNot Nothing Then
                     intProperty_id = dr_current("record_no")
@@ -91,7 +91,7 @@ Partial Public Class frmTool_machine_settings_main
             Dim dr_current As DataRowView
             Dim intRecord_no As Integer
 
-            For Each int In gvSelected_tool_machine_property.GetSelectedRows()
+            For Each int As Integer In gvSelected_tool_machine_property.GetSelectedRows()
                 dr_current = gvSelected_tool_machine_property.GetRow(int)
                 If dr_current IsNot Nothing Then
                     intRecord_no = dr_current("record_no")

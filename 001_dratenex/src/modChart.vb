@@ -44,7 +44,7 @@ Module modChart
     ''' Resets the chart and applies the common look. Errors are logged and swallowed, so the
     ''' chart may be left partly set up.
     ''' </summary>
-    Sub chart_default(ByVal the_chart As Chart, ByVal chart_title As String, ByVal xaxis_text As String, ByVal yaxis_text As String, ByVal size_width As Integer, ByVal size_height As Integer)
+    Sub chart_default(ByVal the_chart As Chart, ByVal chart_title As String, Optional ByVal xaxis_text As String = "", Optional ByVal yaxis_text As String = "", Optional ByVal size_width As Integer = 0, Optional ByVal size_height As Integer = 0)
         Try
             the_chart.Application = "YOUR_DOTNETCHARTING_LICENSE_KEY"
             the_chart.SeriesCollection.Clear()

@@ -11,7 +11,6 @@ Imports Newtonsoft.Json
 Imports System.Net.Http
 Imports System.Net.Http.Headers
 Imports System.Web.Script.Serialization
-Imports Bugsnag.Payload
 
 Partial Module modReport
 

@@ -13,7 +13,7 @@ Imports MQTTnet.Client
 
 Partial Module modShared
 
-    Public Sub restore_xml_settings(ByRef gcTable As GridControl, ByRef lhLayout_handler As Layout_Handler, table As String)
+    Public Sub restore_xml_settings(ByRef gcTable As GridControl, ByRef lhLayout_handler As Layout_Handler, Optional table As String = "")
         Dim sgView As GridView
         Try
             If gcTable IsNot Nothing AndAlso lhLayout_handler IsNot Nothing Then

@@ -188,7 +188,7 @@ Partial Module modShared
 
         Collector.AddRange(FoundFiles)
 
-        For Each dir In subDirs
+        For Each dir As IO.DirectoryInfo In subDirs
             FindFiles(dir, FilePattern, Collector)
         Next
 

@@ -5,7 +5,6 @@ Imports OpcLabs.EasyOpc.DataAccess
 Imports OpcLabs.EasyOpc
 Imports System.IO
 Imports System.Windows.Forms
-Imports System.String
 Imports Microsoft.Office.Interop
 Imports dotnetCHARTING
 

@@ -37,7 +37,7 @@ Public Class Print_Job_Report_sf208
             ParsePrintText()
 
             If work_order <> "" And op_no <> "" Then
-                report = New clsReport_operation_card("op_card_analysis", generate_report_op_card_analysis_xml(work_order, op_no))
+                report = New clsReport_operation_card("op_card_analysis", generate_report_op_card_analysis_xml(work_order, op_no), True, "", "", False, "", False)
                 report.CreateReport()
                 ' Success here effectively means CreateReport returned without throwing.
                 If report IsNot Nothing Then

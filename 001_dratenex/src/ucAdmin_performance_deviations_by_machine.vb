@@ -293,7 +293,7 @@ Public Class ucAdmin_performance_deviations_by_machine
 
         Dim oproc As New frmThree_second_message
         Try
-            oproc.message_font = modShared.get_font(True, , font_name, font_size)
+            oproc.message_font = modShared.get_font(True, False, font_name, font_size)
             ' The first number is the width and the second is the height, so the defaults give a
             ' 400 x 120 form.
             oproc.Size = New System.Drawing.Size(size_height, size_width)

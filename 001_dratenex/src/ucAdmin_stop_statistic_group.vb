@@ -212,7 +212,7 @@ Public Class ucAdmin_stop_statistic_group
 
     Private Sub DataManagerDataLoaded(data As clsData) Handles DataManager.dataLoaded
         Try
-            For Each container In dictDataManagerObjects
+            For Each container As KeyValuePair(Of String, clsDataObjectContainer) In dictDataManagerObjects
                 ' The data manager is shared, and dataLoaded fires for every data type. A
                 ' container is refilled only when the type matches and the data's tmsLastUpdate
                 ' differs from the stamp it last received. The Load methods set that stamp after

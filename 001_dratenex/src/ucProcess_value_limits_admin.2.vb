@@ -428,7 +428,7 @@ Partial Public Class ucProcess_value_limits_admin
                 gcLimits.DataSource = ds.Tables(0)
                 ' The layout is restored after binding, so it acts on the columns of the new
                 ' table.
-                restore_xml_settings(gcLimits, lhLayout_handler, lhLayout_handler.function_name)
+                modShared.restore_xml_settings(gcLimits, lhLayout_handler, lhLayout_handler.function_name)
                 gvLimits.TopRowIndex = intTop
                 ' After a new record is saved, focus moves one row past the old handle, e.g.
                 ' handle 4 becomes 5.
