@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
 Imports OpcLabs.EasyOpc
 Imports OpcLabs.EasyOpc.DataAccess
+Imports OpcLabs.EasyOpc.DataAccess.OperationModel
 
 Partial Public Class frmOpc_connector
     Inherits System.Windows.Forms.Form
@@ -145,7 +146,7 @@ Partial Public Class frmOpc_connector
     ''' <summary>
     ''' An OPC item change: the value goes on as the change of the process value whose item it is.
     ''' </summary>
-    Private Sub subscription_handler(ByVal sender As Object, ByVal e As EasyDAItemChangedEventArgs)
+    Private Sub subscription_handler(ByVal sender As Object, ByVal e As OpcLabs.EasyOpc.DataAccess.OperationModel.EasyDAItemChangedEventArgs)
         Try
             If e.Exception IsNot Nothing Then
                 add_to_logg_queue("frmOpc_connector - subscription_handler, item " & e.Arguments.ItemDescriptor.ToString & ": " & e.Exception.Message, LOGG_SUBSCRIPTION, Nothing, "")
