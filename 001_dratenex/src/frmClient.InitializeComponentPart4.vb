@@ -444,5 +444,6 @@ Partial Class frmClient
         Me.lblVersion = New System.Windows.Forms.Label()
         Me.lblMessage = New System.Windows.Forms.Label()
         Me.lblMessage2 = New System.Windows.Forms.Label()
+        Me.create_timers_and_workers()
     End Sub
 End Class

@@ -1,0 +1,141 @@
+' The client's first screen after login: frmClient's load path (Me.Load, its start workers and the
+' overview table) against the back-end stand-in stubs/SoapBackend, started on a free port with a
+' copy of its shipped data folder. The stand-in answers the overview call from a data file; the
+' test writes that file from the stand-in's own machine list (one status row per machine), so the
+' overview must end up holding those machines. modLogin/modShared are Friend modules and the
+' overview table a Private field, so they are reached by reflection. The client writes its logs
+' under the working folder, so the test works in a temp folder of its own.
+Imports System.Data
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Runtime.CompilerServices
+Imports System.Threading
+
+<Collection("Working folder")>
+Public Class ClientLoadTests
+    Implements IDisposable
+
+    Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
+    Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub First_screen_after_login_shows_the_overview_of_the_backends_machines()
+        ' The stand-in's overview answer: a status row for each machine of its machine list.
+        Dim machines As New DataSet()
+        machines.ReadXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlReadMode.ReadSchema)
+        Dim overview As New DataSet("NewDataSet")
+        Dim status As DataTable = overview.Tables.Add("object_status_view")
+        status.Columns.Add("machine_id", GetType(String))
+        status.Columns.Add("object_description", GetType(String))
+        status.Columns.Add("status", GetType(String))
+        For Each machine As DataRow In machines.Tables("object_machines").Rows
+            status.Rows.Add(machine("object_no"), machine("object_description"), "R")
+        Next
+        overview.WriteXml(Path.Combine(dataFolder, "fensavo_get_overview_client_3_0_Q.xml"), XmlWriteMode.WriteSchema)
+
+        StartServer()
+        Dim company_id As String = PointClientAtServer()
+        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
+        modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
+        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
+
+        ' The workers hand their completion back through the form thread's message loop.
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim client As New Global.dratenex.frmClient()
+        client.Show()
+
+        Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
+        Dim shown As DataTable = DirectCast(table, Global.dratenex.ucOverviewTable).data_source
+        Assert.NotNull(shown)
+        Assert.Equal(New String() {"M1", "M2"}, shown.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("machine_id"))).OrderBy(Function(m) m).ToArray())
+
+        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Assert.Contains("Service1.fensavo_get_overview_client_3_0_Q(company_id=""1"", company_key=""standin-key-1""", journal)
+        Assert.Contains("<- fensavo_get_overview_client_3_0_Q.xml", journal)
+        client.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
+    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
+    ''' </summary>
+    Private Function PointClientAtServer() As String
+        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
+        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
+        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
+        DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
+        Return item.Company_id
+    End Function
+
+    Private Sub StartServer()
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
+        Dim arguments As String = port & " """ & dataFolder & """"
+        Dim info As ProcessStartInfo
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
+        Else
+            info = New ProcessStartInfo(exe, arguments)
+        End If
+        info.UseShellExecute = False
+        info.RedirectStandardError = True
+        server = Process.Start(info)
+
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do
+            Try
+                Using client As New TcpClient()
+                    client.Connect(IPAddress.Loopback, port)
+                    Return
+                End Using
+            Catch ex As SocketException
+                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
+                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
+                Threading.Thread.Sleep(200)
+            End Try
+        Loop
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return p
+    End Function
+
+    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
+        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        For Each folder As String In {dataFolder, workFolder}
+            Try
+                Directory.Delete(folder, True)
+            Catch ex As IOException
+            End Try
+        Next
+    End Sub
+
+End Class
