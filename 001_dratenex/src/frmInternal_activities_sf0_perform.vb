@@ -62,7 +62,7 @@ Partial Public Class frmInternal_activities_sf0_perform
     Private ReadOnly dictColumn_map As New Dictionary(Of Integer, Integer)
     Private ReadOnly dictOther_record_link_map As New Dictionary(Of Integer, Integer)
     Private ReadOnly dictCustomer_parts As New Dictionary(Of String, String)
-    Private ReadOnly lstTemplate_required_fields As New List(Of String)
+    Private lstTemplate_required_fields As New List(Of String)
     Private ReadOnly lstChecklistMapItem As New List(Of ChecklistMapItem)
     ''' <summary>
     ''' These strings name cells in the template. Changing one here without renaming the cell in the

@@ -415,6 +415,17 @@ Partial Public Class frmInternal_activities_sf1_perform
         Return status_is_valid(intStatus)
     End Function
 
+    ''' <summary>
+    ''' The values of the template's status cell, the same activity statuses the other perform
+    ''' forms check as numbers: 0 saves the test and keeps it open, 1, 3 and 4 close it.
+    ''' </summary>
+    Private Enum FensavoResultStatus
+        Fail = 0
+        Success = 1
+        Scrap = 3
+        Warning = 4
+    End Enum
+
     Private Function status_is_valid(ByVal intStatus As Integer) As Boolean
         Select Case intStatus
             Case FensavoResultStatus.Fail, FensavoResultStatus.Success, FensavoResultStatus.Scrap, FensavoResultStatus.Warning
@@ -489,9 +500,9 @@ Partial Public Class frmInternal_activities_sf1_perform
                         Dim intStatus As Integer
 
                         If Not (String.IsNullOrEmpty(strEntered_value)) Then
-                            intStatus = FensavoCheckPointResultStatus.Green
+                            intStatus = Activities.en_LineStataus.Kaikki_ok
                         Else
-                            intStatus = FensavoCheckPointResultStatus.NoResult
+                            intStatus = Activities.en_LineStataus.ei_suoritettu
                         End If
 
                         Dim bsd As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_checklist)
@@ -514,7 +525,7 @@ Partial Public Class frmInternal_activities_sf1_perform
 
             ' The tag and dimension items from map_other are saved by name after the cell values.
             For Each checklistMapItem As ChecklistMapItem In lstChecklistMapItem
-                Call objws.fensavo_update_internal_activity_checklist_value_by_name_16_1_15(StrCompany_id, StrCompany_key, checklistMapItem.Record_no, checklistMapItem.Entered_Value, FensavoCheckPointResultStatus.Green, checklistMapItem.Question_note, strEmployee)
+                Call objws.fensavo_update_internal_activity_checklist_value_by_name_16_1_15(StrCompany_id, StrCompany_key, checklistMapItem.Record_no, checklistMapItem.Entered_Value, Activities.en_LineStataus.Kaikki_ok, checklistMapItem.Question_note, strEmployee)
             Next
             Return True
         Catch ex As Exception
