@@ -20,7 +20,7 @@ Partial Class frmInternal_activities_new
     Friend WithEvents bgwLoad_sql_default_value As System.ComponentModel.BackgroundWorker
     Friend WithEvents bgwReload_entered_values As System.ComponentModel.BackgroundWorker
     Public Event Activitylist_reload_needed As Activitylist_reload_neededEventHandler
-    Friend WithEvents keypad As ucInternal_activities_keypad
-    Friend WithEvents yes_no_pad As ucInternal_activities_yes_no_pad
-    Friend WithEvents file_scanner As ucInternal_activities_file_scan_input
+    Friend WithEvents keypad As New ucInternal_activities_keypad
+    Friend WithEvents yes_no_pad As New ucInternal_activities_yes_no_pad
+    Friend WithEvents file_scanner As New ucInternal_activities_file_scan_input
 End Class
