@@ -111,6 +111,8 @@ Namespace dotnetCHARTING.WinForms
         Public Property View3D As New View3D
         Public Property DateGrouping As TimeInterval
         Public Property ChartAreaSpacing As Integer
+        ' The chart's margin as text (the code sets "-1"); the control's own Margin is apart.
+        Public Shadows Property Margin As String
         Public Property MarginTop As Integer
         Public Property MarginBottom As Integer
         Public Property MarginLeft As Integer

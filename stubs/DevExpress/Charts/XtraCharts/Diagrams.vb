@@ -286,6 +286,15 @@ Namespace DevExpress.XtraCharts
     End Class
 
     Public Class Strip
+        Public Sub New()
+        End Sub
+        Public Sub New(name As String, minValue As Object, maxValue As Object)
+            Me.Name = name
+            MinLimit.AxisValue = minValue
+            MaxLimit.AxisValue = maxValue
+        End Sub
+        Public Property MinLimit As New StripLimit
+        Public Property MaxLimit As New StripLimit
         Public Property Name As String
         Public Property Color As Color
         Public Property Visible As Boolean = True
@@ -293,6 +302,10 @@ Namespace DevExpress.XtraCharts
         Public Property AxisLabelText As String
         Public Property ShowInLegend As Boolean
         Public Property FillStyle As New RectangleFillStyle
+    End Class
+
+    Public Class StripLimit
+        Public Property AxisValue As Object
     End Class
 
     Public Class StripCollection

@@ -131,6 +131,7 @@ Namespace DevExpress.XtraCharts
         Public Property ColorDataMember As String = ""
         Public Property CrosshairLabelPattern As String
         Public Property LegendTextPattern As String
+        Public Property LegendText As String
         Public Property LabelsVisibility As DefaultBoolean
         Public Property ToolTipEnabled As DefaultBoolean
         Public Property ShowInLegend As Boolean = True
