@@ -162,6 +162,20 @@ Partial Public Class frmOpc_connector
     End Sub
 
     ''' <summary>
+    ''' Sets a stop reason on a machine the way StopReasonModule does: an RSR message
+    ''' (RSR;company;#OPC;machine;timestamp;code;note;) to the service, with an empty note.
+    ''' </summary>
+    Private Sub put_stop_message_to_machine_data(strStop_reason As String, strMachine_id As String, strCompany_id As String)
+        Try
+            Dim message As String = "RSR;" & strCompany_id & ";#OPC;" & strMachine_id & ";" & Now.ToString("yyyy-MM-dd HH:mm:ss") & ";" & strStop_reason & ";;"
+            add_to_logg_queue("frmOpc_connector - put_stop_message_to_machine_data, message: " & message, LOGG_READ_OPC, strMachine_id, "")
+            objws.fensavo_receive_data_3_0(company_id, company_key, message)
+        Catch ex As Exception
+            add_to_logg_queue("Exception in frmOpc_connector - put_stop_message_to_machine_data, message: " & ex.Message, LOGG_EXCEPTION, Nothing, "")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Writes a breached limit's set values to the OPC items of the process values it links to
     ''' (a link of 0 or below, or an empty set value, writes nothing).
     ''' </summary>
