@@ -54,7 +54,7 @@ Public Class ucAdmin_tools
             If BolProxy Then
                 objws = webservicelocal_proxy()
             End If
-            If objws.fensavo_delete_tool(StrCompany_id, StrCompany_key, strTool_id, usFensavo.Username) Then
+            If objwsAdmin.fensavo_delete_tool(StrCompany_id, StrCompany_key, strTool_id, usFensavo.Username) Then
                 load_tools()
             Else
                 logg("ucAdmin_tools - btnDelete_Click, the service did not delete tool " & strTool_id)
