@@ -655,7 +655,7 @@ Public Class frmLivedata
 
                 ' An unknown name such as "Automatic" still gives a Color whose Name is that text.
                 ' That is what the check below relies on to pick the next palette color.
-                Dim clrColor As Color = Drawing.Color.FromName(color)
+                Dim clrColor As Color = System.Drawing.Color.FromName(color)
 
                 If clrColor.Name = "Automatic" Then
                     clrColor = calculate_color()
@@ -720,7 +720,7 @@ Public Class frmLivedata
                         End If
 
                         view.Pane = diagram.Panes(numAddPosition)
-                        diagram.Panes(numAddPosition).BackColor = Drawing.Color.FromName(strBackground_color)
+                        diagram.Panes(numAddPosition).BackColor = System.Drawing.Color.FromName(strBackground_color)
 
                         number_of_series += 1
                         diagram.PaneDistance = 1
@@ -1770,11 +1770,11 @@ Public Class frmLivedata
         If color <> "Automatic" Then 'Viktigt kolla automatic här, är också en färg i vektorn.
             strBackground_color = color
             If Not CType(chartLivedata.Diagram, XYDiagram) Is Nothing Then
-                CType(chartLivedata.Diagram, XYDiagram).DefaultPane.BackColor = Drawing.Color.FromName(strBackground_color)
+                CType(chartLivedata.Diagram, XYDiagram).DefaultPane.BackColor = System.Drawing.Color.FromName(strBackground_color)
 
 
                 For Each pane As XYDiagramPane In CType(chartLivedata.Diagram, XYDiagram).Panes
-                    pane.BackColor = Drawing.Color.FromName(strBackground_color)
+                    pane.BackColor = System.Drawing.Color.FromName(strBackground_color)
                 Next
             End If
         End If

@@ -501,8 +501,8 @@ Public Class frmQuick_reports
                 gvTable.Columns("next_report_run").VisibleIndex = 4
 
                 If boleTouch Then
-                    gvTable.Appearance.Row.Font = New Drawing.Font(gvTable.Appearance.Row.Font.FontFamily.Name, 15)
-                    gvTable.Appearance.HeaderPanel.Font = New Drawing.Font(gvTable.Appearance.HeaderPanel.Font.FontFamily.Name, 15)
+                    gvTable.Appearance.Row.Font = New System.Drawing.Font(gvTable.Appearance.Row.Font.FontFamily.Name, 15)
+                    gvTable.Appearance.HeaderPanel.Font = New System.Drawing.Font(gvTable.Appearance.HeaderPanel.Font.FontFamily.Name, 15)
                 End If
 
 

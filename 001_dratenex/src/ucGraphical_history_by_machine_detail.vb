@@ -586,14 +586,14 @@ Public Class ucGraphical_history_by_machine_detail
 
                     Dim tiTool_tip As New ToolTipTitleItem()
                     Dim t As New ToolTipItem With {.Text = strTool_tip}
-                    t.Font = New System.Drawing.Font(t.Font.FontFamily, 10, Drawing.FontStyle.Regular)
+                    t.Font = New System.Drawing.Font(t.Font.FontFamily, 10, System.Drawing.FontStyle.Regular)
                     t.Appearance.TextOptions.WordWrap = WordWrap.Wrap
                     t.AllowHtmlText = DefaultBoolean.True
 
                     tiTool_tip.Text = tlFensavo.Tl(2487)
                     tiTool_tip.AllowHtmlText = DefaultBoolean.True
                     tiTool_tip.ImageOptions.Image = CType(resources.GetObject("resource.Image1"), System.Drawing.Image)
-                    tiTool_tip.Font = New System.Drawing.Font("Microsoft Sans Serif", 16, Drawing.FontStyle.Regular)
+                    tiTool_tip.Font = New System.Drawing.Font("Microsoft Sans Serif", 16, System.Drawing.FontStyle.Regular)
                     tiTool_tip.Appearance.BackColor = Color.WhiteSmoke
                     tiTool_tip.Appearance.TextOptions.WordWrap = WordWrap.Wrap
 

@@ -260,7 +260,7 @@ Public Class ucPivotGridPlusGraphOverview
             ' Creates the message window
             SettingsSavedMessageBox = New frmThree_second_message
             SettingsSavedMessageBox.message = tlFensavo.Tl(1992)
-            SettingsSavedMessageBox.Font = New Drawing.Font("Microsoft Sans Serif", 14.25, Drawing.FontStyle.Bold)
+            SettingsSavedMessageBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25, System.Drawing.FontStyle.Bold)
             SettingsSavedMessageBox.text_align = "middlecenter"
             SettingsSavedMessageBox.Size = New Point(285, 100)
             SettingsSavedMessageBox.parent_control = Me
@@ -296,7 +296,7 @@ Public Class ucPivotGridPlusGraphOverview
             ' Creates the message window
             SettingsSavedMessageBox = New frmThree_second_message
             SettingsSavedMessageBox.message = tlFensavo.Tl(2082)
-            SettingsSavedMessageBox.Font = New Drawing.Font("Microsoft Sans Serif", 14.25, Drawing.FontStyle.Bold)
+            SettingsSavedMessageBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25, System.Drawing.FontStyle.Bold)
             SettingsSavedMessageBox.text_align = "middlecenter"
             SettingsSavedMessageBox.Size = New Point(285, 100)
             SettingsSavedMessageBox.parent_control = Me
