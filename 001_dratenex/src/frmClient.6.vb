@@ -116,7 +116,7 @@ Partial Public Class frmClient
     ''' Department version of the 10-week report. It requires a chosen department, calls
     ''' fensavo_report_oee_department_per_week and titles the chart with the department description.
     ''' </summary>
-    Public Sub tsbtnDepartment_OEE_stat_10w_Click(sender As Object, e As EventArgs)
+    Public Sub tsbtnDepartment_OEE_stat_10w_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_OEE_stat_10w.Click
         Dim intSecurity As Integer = -1
         Try
             ' Only the department is checked here. bolChoose is not consulted, but it is still
@@ -262,7 +262,7 @@ Partial Public Class frmClient
     ''' Department version of the 20-week report, with the same flow as the 10-week department
     ''' handler.
     ''' </summary>
-    Public Sub tsbtnDepartment_OEE_stat_20w_Click(sender As Object, e As EventArgs)
+    Public Sub tsbtnDepartment_OEE_stat_20w_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_OEE_stat_20w.Click
         Dim intSecurity As Integer = -1
         Try
             If usClient.Chosen_department <> "" Then
@@ -402,7 +402,7 @@ Partial Public Class frmClient
     ''' Department version of the 30-week report, with the same flow as the 10-week department
     ''' handler.
     ''' </summary>
-    Public Sub tsbtnDepartment_OEE_stat_30w_Click(sender As Object, e As EventArgs)
+    Public Sub tsbtnDepartment_OEE_stat_30w_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_OEE_stat_30w.Click
         Dim intSecurity As Integer = -1
         Try
             If usClient.Chosen_department <> "" Then
