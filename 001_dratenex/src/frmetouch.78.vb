@@ -25,7 +25,7 @@ Partial Public Class frmetouch
         Try
 
             'default chart settings, bro!
-            chart_default(the_chart)
+            chart_default(the_chart, the_chart.Title)
 
             the_chart.TitleBox.Position = dotnetCHARTING.WinForms.TitleBoxPosition.FullWithLegendTop
             the_chart.TitleBox.Background.Color = Color.WhiteSmoke
@@ -308,7 +308,7 @@ Partial Public Class frmetouch
 
 
             'default chart settings, bro!
-            chart_default(the_chart)
+            chart_default(the_chart, the_chart.Title)
 
             the_chart.TitleBox.Position = dotnetCHARTING.WinForms.TitleBoxPosition.FullWithLegendTop
             the_chart.TitleBox.Background.Color = Color.WhiteSmoke
@@ -608,7 +608,7 @@ Partial Public Class frmetouch
             strheader = tlFensavo.Tl(1661)
 
 
-            chart_default_process_analysis(frm.chReports, strheader, "Tid", "Processvärde")
+            chart_default_process_analysis(frm.chReports, strheader, "Tid", "Processvärde", 0, 0)
             frm.chReports.LegendBox.Header.Label.Text = ""
             frm.chReports.LegendBox.Background.Color = Color.WhiteSmoke
             frm.chReports.TitleBox.Background.Color = Color.WhiteSmoke
