@@ -566,7 +566,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub OnEditValueChanged()
-            Dim before = Box.Checked
             MyBase.OnEditValueChanged()
             RaiseEvent Toggled(Me, EventArgs.Empty)
             Properties.RaiseToggled(Me, EventArgs.Empty)
