@@ -756,6 +756,14 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
+    ''' The GPH overview tab; bgwGPH_overview_calculate computes what it shows.
+    ''' </summary>
+    Private Sub tsbtnGPH_overview_Click(sender As Object, e As EventArgs) Handles tsbtnGPH_overview.Click
+        tabClient.SelectTab(tabpGPHOverview)
+        If Not bgwGPH_overview_calculate.IsBusy Then bgwGPH_overview_calculate.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
     ''' The machine overview grouped by department, zone or category (the user's show flags and the
     ''' overview's combo box of that data type), by the user's own machines or by priority.
     ''' </summary>

@@ -1,0 +1,184 @@
+' frmClient's toolbar and menu commands, clicked through the form's own Handles clauses against the
+' back-end stand-in stubs/SoapBackend (started on a free port with a copy of its shipped data
+' folder; its journal shows the calls the client made). The designer pieces declare these items
+' but create none of them, so each test creates the item the form declares (WithEvents: assigning
+' it wires the form's handlers) and clicks it. modLogin/modShared are Friend modules and the items,
+' charts and tabs Friend or Private members, so they are reached by reflection. The client writes
+' its logs under the working folder, so each test works in a temp folder of its own.
+Imports System.Data
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Runtime.CompilerServices
+Imports System.Threading
+
+<Collection("Working folder")>
+Public Class ClientCommandTests
+    Implements IDisposable
+
+    Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
+    Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private client As Global.dratenex.frmClient
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub Create_work_order_opens_the_planned_order_form_for_the_chosen_machine()
+        StartClient()
+        client.usClient.Chosen_machine_id = "M2"
+
+        Click("tsbtnCreate_work_order", New ToolStripButton())
+
+        Dim planned As Global.dratenex.frmPlanned_order = DirectCast(GetType(Global.dratenex.frmClient).GetProperty("frmPlanned_wo", Members).GetValue(client), Global.dratenex.frmPlanned_order)
+        Assert.NotNull(planned)
+        Assert.True(planned.Visible)
+        Assert.Same(client, planned.Owner)
+        Assert.True(planned.bolCreate)
+        Assert.Equal("M2", planned.Machine_id)
+        ' Its load asked the back-end for the machines to plan on.
+        Assert.Contains("Service1.fensavo_get_machine_list_3_0(company_id=""1"", company_key=""standin-key-1"")", Journal())
+        planned.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Machine_efficiency_of_the_last_7_days_charts_what_the_backend_returns_for_that_period()
+        ' The back-end's answer: machine efficiency per day of the week.
+        Dim eff As New DataSet("NewDataSet")
+        Dim hours As DataTable = eff.Tables.Add("object_transaction_hour")
+        hours.Columns.Add("day_of_week", GetType(String))
+        hours.Columns.Add("machine_efficiency", GetType(Double))
+        hours.Rows.Add("Mon", 81.5)
+        hours.Rows.Add("Tue", 64.0)
+        hours.Rows.Add("Wed", 92.25)
+        eff.WriteXml(Path.Combine(dataFolder, "fensavo_get_statistics_machine_divided_new_15_2_37.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+
+        Dim before As Date = Date.Now
+        Click("tsbtnMachine_eff_7d", New ToolStripMenuItem("7 days"))
+
+        ' Asked for machine M1, per day (grouping 2), from 7 days back until now.
+        Dim calls As String = Journal()
+        Dim call_start As String = "Service1.fensavo_get_statistics_machine_divided_new_15_2_37(company_id=""1"", company_key=""standin-key-1"", choice=""2"", machine_id=""M1"", start_date="""
+        Assert.Contains(call_start, calls)
+        Dim start_date As String = calls.Substring(calls.IndexOf(call_start) + call_start.Length, 19)
+        Dim start As Date = Date.ParseExact(start_date, "yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        Assert.InRange(start, before.AddDays(-7).AddSeconds(-1), Date.Now.AddDays(-7))
+        Assert.Contains("<- fensavo_get_statistics_machine_divided_new_15_2_37.xml", calls)
+
+        ' The chart on the machine efficiency tab holds the returned days and values.
+        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member("chMachine_eff"), Global.dotnetCHARTING.WinForms.Chart)
+        Dim days As Global.dotnetCHARTING.WinForms.ElementCollection = chart.SeriesCollection(0).Elements
+        Assert.Equal(New String() {"Mon", "Tue", "Wed"}, days.Select(Function(d) d.Name).ToArray())
+        Assert.Equal(New Double() {81.5, 64.0, 92.25}, days.Select(Function(d) d.YValue).ToArray())
+        Assert.True(chart.Visible)
+        Assert.Same(Member("tabpStatistics_machine_eff"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+    End Sub
+
+    ''' <summary>
+    ''' Logs in to the stand-in and shows the client, as the start does after a login.
+    ''' </summary>
+    Private Sub StartClient()
+        StartServer()
+        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
+        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
+        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
+        DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
+        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
+        modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", item.Company_id, "", ""})
+        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
+
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        client = New Global.dratenex.frmClient()
+        client.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the item into the form's WithEvents member of that name (which wires the form's
+    ''' Handles clauses to it) and clicks it.
+    ''' </summary>
+    Private Sub Click(name As String, item As ToolStripItem)
+        item.Name = name
+        GetType(Global.dratenex.frmClient).GetProperty(name, Members).SetValue(client, item)
+        item.PerformClick()
+    End Sub
+
+    Private Function Member(name As String) As Object
+        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
+    End Function
+
+    Private Function Journal() As String
+        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+    End Function
+
+    Private Sub StartServer()
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
+        Dim arguments As String = port & " """ & dataFolder & """"
+        Dim info As ProcessStartInfo
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
+        Else
+            info = New ProcessStartInfo(exe, arguments)
+        End If
+        info.UseShellExecute = False
+        info.RedirectStandardError = True
+        server = Process.Start(info)
+
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do
+            Try
+                Using tcp As New TcpClient()
+                    tcp.Connect(IPAddress.Loopback, port)
+                    Return
+                End Using
+            Catch ex As SocketException
+                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
+                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
+                Threading.Thread.Sleep(200)
+            End Try
+        Loop
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return p
+    End Function
+
+    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
+        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If client IsNot Nothing Then client.Hide()
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        For Each folder As String In {dataFolder, workFolder}
+            Try
+                Directory.Delete(folder, True)
+            Catch ex As IOException
+            End Try
+        Next
+    End Sub
+
+End Class
