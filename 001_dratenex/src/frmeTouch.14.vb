@@ -679,7 +679,7 @@ Partial Public Class frmetouch
 
                 If strResult = "OK" Then
                 Else
-                    Dim warning_frmMsgBoxTouch As New frmMsgBoxTouch(strResult, tlFensavo.Tl(756), frmMsgBoxTouch.Type.Warning, -1)
+                    Dim warning_frmMsgBoxTouch As New frmJalvonorBoxTouch(strResult, tlFensavo.Tl(756), frmJalvonorBoxTouch.Type.Warning, -1)
                     warning_frmMsgBoxTouch.ShowDialog()
                 End If
 
