@@ -472,6 +472,9 @@ Partial Public Class frmetouch
     Public Enum cancellation_reasons
         from_qty
         from_request
+        order_stopped = from_request
+        done_scrap = from_qty
+        visma_236_Avbrott_serviceavbrott = from_request
     End Enum
     Public Delegate Sub Historical_orders_reload_neededEventHandler(ByVal strCard_no As String)
     Public Delegate Sub Activitylist_reload_neededEventHandler()
