@@ -6,7 +6,8 @@ Imports System.Windows.Forms
 ' first shown row (first, up, down, last; held down, the form's scroll timer repeats up and down).
 ' The row is read from the control's name as the add_*_controls methods name the controls: the
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
-' Also the proxy settings and download tabs' buttons.
+' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
+' the overview refresh and the work order lists.
 Partial Public Class frmClient
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -513,6 +514,112 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnDownload_cancel_Click(sender As Object, e As EventArgs) Handles btnDownload_cancel.Click
         tabClient.SelectTab(tabpOverview_department)
+    End Sub
+
+#End Region
+
+#Region "Login, logo, overview refresh, update transaction, work order lists"
+
+    ''' <summary>
+    ''' The login tab's user and password log in as the start's login does (modLogin.login, the
+    ''' company the client runs for); the user becomes the client's user and the overview shows.
+    ''' A refused login says so and empties the fields, as ucLogin does.
+    ''' </summary>
+    Private Sub btnLogin_ok_Click(sender As Object, e As EventArgs) Handles btnLogin_ok.Click
+        Try
+            login(txtLogin_username.Text, txtLogin_password.Text, StrCompany_id, "")
+            If StrLogin_result = "OK" Then
+                usClient = usFensavo
+                tabClient.SelectTab(tabpOverview_department)
+            Else
+                MsgBox("Wrong username and/or password.", MsgBoxStyle.Exclamation, "Login")
+                txtLogin_username.Text = ""
+                txtLogin_password.Text = ""
+                txtLogin_username.Select()
+            End If
+        Catch ex As Exception
+            logg("Error btnLogin_ok_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The logo (and the new header's logo, through logo_clicked) opens the download tab, as
+    ''' frmKPI's logo does.
+    ''' </summary>
+    Private Sub picLogga_Click(sender As Object, e As EventArgs) Handles picLogga.Click
+        tabClient.SelectTab(tabpDownload)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the overview now (bgwLoad_overview, as the update timer starts it) and shows it.
+    ''' </summary>
+    Private Sub btnRefresh_overview_Click(sender As Object, e As EventArgs) Handles btnRefresh_overview.Click
+        Try
+            If Not bgwLoad_overview.IsBusy Then bgwLoad_overview.RunWorkerAsync()
+            Do While bgwLoad_overview.IsBusy
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+            show_overview()
+        Catch ex As Exception
+            logg("Error btnRefresh_overview_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The update transaction tab's fields are sent as the transaction's new values
+    ''' (fensavo_update_transaction, for the record and machine the tab shows); the service's
+    ''' answer is shown in the status bar.
+    ''' </summary>
+    Private Sub btnUpdate_transactions_save_Click(sender As Object, e As EventArgs) Handles btnUpdate_transactions_save.Click
+        Try
+            lblMessage.Text = objws.fensavo_update_transaction(StrCompany_id, StrCompany_key, lblUpdate_transactions_machine.Text,
+                Val(txtUpdate_transactions_stop.Text), cmbUpdate_transactions_stop_reason.Text, cmbUpdate_transactions_status.Text,
+                Val(txtUpdate_transactions_counter1.Text), CInt(Val(txtUpdate_transactions_rtime.Text)), Val(txtUpdate_transactions_time_stop.Text),
+                CInt(Val(txtUpdate_transactions_prod_order.Text)), Val(txtUpdate_transactions_response_time.Text), Val(txtUpdate_transactions_counter2.Text),
+                CInt(Val(txtUpdate_transactions_shift.Text)), CLng(Val(lblUpdate_transactions_record_nr.Text)), usClient.Username)
+        Catch ex As Exception
+            logg("Error btnUpdate_transactions_save_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Leaves the update transaction tab unsaved, back to the transactions.
+    ''' </summary>
+    Private Sub btnUpdate_transactions_cancel_Click(sender As Object, e As EventArgs) Handles btnUpdate_transactions_cancel.Click
+        tabClient.SelectTab(tabpTransactions)
+    End Sub
+
+    ''' <summary>
+    ''' A work order clicked in the planned, running or finished list: its list is the last
+    ''' selected one (as ucClient_workorders records it) and its card is the chosen card.
+    ''' </summary>
+    Private Sub dgvWork_order_p_r_f_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvWork_order_p_r_f_finished.CellClick, dgvWork_order_p_r_f_planned.CellClick, dgvWork_order_p_r_f_running.CellClick, dgvWork_order_p_r_f_planned.CellContentClick, dgvWork_order_p_r_f_running.CellContentClick
+        Try
+            If e.RowIndex < 0 Then Return
+            If sender Is dgvWork_order_p_r_f_planned Then
+                ucClient_workorders.last_selected_function = ucClient_workorders.WO_type.planned_workorder
+            ElseIf sender Is dgvWork_order_p_r_f_running Then
+                ucClient_workorders.last_selected_function = ucClient_workorders.WO_type.running_work_order
+            Else
+                ucClient_workorders.last_selected_function = ucClient_workorders.WO_type.finished_workorder
+            End If
+            usClient.Chosen_card_no = CStr(CType(sender, DataGridView).Rows(e.RowIndex).Cells("card_no").Value)
+        Catch ex As Exception
+            logg("Error dgvWork_order_p_r_f_CellClick(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A work order double-clicked in one of the lists opens its details (loadWorkOrderDetails).
+    ''' </summary>
+    Private Sub dgvWork_order_p_r_f_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvWork_order_p_r_f_finished.CellDoubleClick, dgvWork_order_p_r_f_planned.CellDoubleClick, dgvWork_order_p_r_f_running.CellDoubleClick
+        Try
+            If e.RowIndex < 0 Then Return
+            loadWorkOrderDetails(CStr(CType(sender, DataGridView).Rows(e.RowIndex).Cells("card_no").Value), usClient.Chosen_machine_id, False)
+        Catch ex As Exception
+            logg("Error dgvWork_order_p_r_f_CellDoubleClick(), " & ex.Message)
+        End Try
     End Sub
 
 #End Region

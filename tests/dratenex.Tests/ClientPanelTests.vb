@@ -1,0 +1,160 @@
+' frmClient's row lists and tab buttons, through the form's own handlers: each event is raised on
+' the control itself (its protected On<Event>), so the Handles clauses are what carries it to the
+' form. The lists (AlOverview, AlHist) and the controls are the form's Private/Friend members,
+' reached by reflection. The form is created, not shown: nothing loads from a back-end.
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ClientPanelTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_panels_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly client As Global.dratenex.frmClient
+
+    Public Sub New()
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        client = New Global.dratenex.frmClient()
+    End Sub
+
+    Private Function Ctl(strName As String) As Control
+        Return DirectCast(GetType(Global.dratenex.frmClient).GetProperty(strName, Members).GetValue(client), Control)
+    End Function
+
+    Private Function List(strName As String) As ArrayList
+        Return DirectCast(GetType(Global.dratenex.frmClient).GetField(strName, Members).GetValue(client), ArrayList)
+    End Function
+
+    ''' <summary>Raises an event on a control the way WinForms does, through its On&lt;Event&gt;.</summary>
+    Private Shared Sub Raise(c As Control, strEvent As String, Optional e As EventArgs = Nothing)
+        GetType(Control).GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
+    End Sub
+
+    Private Shared Function Machine_row(strMachine As String) As Global.dratenex.Transaction
+        Dim tr As New Global.dratenex.Transaction()
+        tr.Machine_id = strMachine
+        tr.Machine_description = "Machine " & strMachine
+        Return tr
+    End Function
+
+    Private Shared Function Day_row(intDay As Integer) As Global.dratenex.Transaction
+        Dim tr As New Global.dratenex.Transaction()
+        tr.Trans_date_to_string = "2026-12-" & intDay.ToString("00")
+        tr.Trans_week = 50
+        Return tr
+    End Function
+
+    <Fact>
+    Public Sub A_click_on_any_control_of_an_overview_row_chooses_that_rows_machine()
+        Dim alOverview As ArrayList = List("AlOverview")
+        For Each strMachine As String In {"M1", "M2", "M3"}
+            alOverview.Add(Machine_row(strMachine))
+        Next
+
+        Raise(Ctl("lblOverview_dep_machine2"), "Click")
+        Assert.Equal("M2", client.usClient.Chosen_machine_id)
+        Assert.Equal("Machine M2", client.usClient.Chosen_machine_description)
+        Assert.Equal({False, True, False}, alOverview.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Choosen).ToArray())
+
+        ' Another control of another row (its status picture) moves the choice to that row.
+        Raise(Ctl("imgOverview_dep_status3"), "Click")
+        Assert.Equal("M3", client.usClient.Chosen_machine_id)
+        Assert.Equal({False, False, True}, alOverview.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Choosen).ToArray())
+
+        ' A row below the list's end chooses nothing.
+        Raise(Ctl("pnlOverview_dep_eff7"), "Click")
+        Assert.Equal("M3", client.usClient.Chosen_machine_id)
+    End Sub
+
+    <Fact>
+    Public Sub The_scroll_buttons_page_the_history_per_day_and_its_rows_show_the_paged_items()
+        Dim alHist As ArrayList = List("AlHist")
+        For intDay As Integer = 1 To 25
+            alHist.Add(Day_row(intDay))
+        Next
+        ' 25 days, 20 rows: row 1 shows day 1 until the list is paged.
+        Raise(Ctl("lblHist_per_day_date1"), "Click")
+        Assert.Equal("2026-12-01", client.usClient.Chosen_trans_date)
+
+        Raise(Ctl("btnHist_scroll_down"), "Click")
+        Raise(Ctl("lblHist_per_day_date1"), "Click")
+        Assert.Equal("2026-12-02", client.usClient.Chosen_trans_date)
+
+        ' Last: the last full page, days 6 to 25; further down stays there.
+        Raise(Ctl("btnHist_scroll_last"), "Click")
+        Raise(Ctl("btnHist_scroll_down"), "Click")
+        Raise(Ctl("pnlHist_per_day20"), "Click")
+        Assert.Equal("2026-12-25", client.usClient.Chosen_trans_date)
+        Raise(Ctl("lblHist_per_day_c2_1"), "Click")
+        Assert.Equal("2026-12-06", client.usClient.Chosen_trans_date)
+
+        Raise(Ctl("btnHist_scroll_up"), "Click")
+        Raise(Ctl("lblHist_per_day_mk1"), "Click")
+        Assert.Equal("2026-12-05", client.usClient.Chosen_trans_date)
+
+        Raise(Ctl("btnHist_scroll_first"), "Click")
+        Raise(Ctl("btnHist_scroll_up"), "Click")
+        Raise(Ctl("lblHist_per_day_date1"), "Click")
+        Assert.Equal("2026-12-01", client.usClient.Chosen_trans_date)
+
+        ' Held down: the button names its list for the scroll timer until it is let go.
+        Dim fldHeld As FieldInfo = GetType(Global.dratenex.frmClient).GetField("bolMouse_down_scroll_down", Members)
+        Raise(Ctl("btnHist_scroll_down"), "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.True(CBool(fldHeld.GetValue(client)))
+        Assert.Equal("Hist", GetType(Global.dratenex.frmClient).GetField("strTab_to_scroll", Members).GetValue(client))
+        Raise(Ctl("btnHist_scroll_down"), "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.False(CBool(fldHeld.GetValue(client)))
+    End Sub
+
+    <Fact>
+    Public Sub The_proxy_settings_tab_saves_its_fields_and_cancel_puts_the_saved_ones_back()
+        DirectCast(Ctl("cbxProxy_settings_on_off"), CheckBox).Checked = True
+        Ctl("txtProxy_settings_user").Text = "proxyuser"
+        Ctl("txtProxy_settings_password").Text = "secret"
+        Ctl("txtProxy_settings_domain").Text = "WORK"
+        Ctl("txtProxy_settings_IP_address").Text = "127.0.0.1"
+        Ctl("txtProxy_settings_port").Text = "3128"
+        DirectCast(Ctl("cbxProxy_settings_expect100continue"), CheckBox).Checked = True
+        Raise(Ctl("btnProxy_settings_save"), "Click")
+
+        ' Saved: the settings read back from the proxy file are the tab's.
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        modShared.GetField("StrProxy_user").SetValue(Nothing, "")
+        modShared.GetField("IntProxy_port").SetValue(Nothing, 0)
+        modShared.GetField("BolExpect100Continue").SetValue(Nothing, False)
+        modShared.GetMethod("read_proxy_settings").Invoke(Nothing, Nothing)
+        Assert.True(CBool(modShared.GetField("BolProxy").GetValue(Nothing)))
+        Assert.Equal("proxyuser", modShared.GetField("StrProxy_user").GetValue(Nothing))
+        Assert.Equal("secret", modShared.GetField("StrProxy_password").GetValue(Nothing))
+        Assert.Equal("WORK", modShared.GetField("StrProxy_domain").GetValue(Nothing))
+        Assert.Equal("127.0.0.1", modShared.GetField("StrProxy_IP_address").GetValue(Nothing))
+        Assert.Equal(3128, CInt(modShared.GetField("IntProxy_port").GetValue(Nothing)))
+        Assert.True(CBool(modShared.GetField("BolExpect100Continue").GetValue(Nothing)))
+
+        ' Edited, then cancelled: the fields show the saved settings again.
+        Ctl("txtProxy_settings_user").Text = "someone else"
+        Ctl("txtProxy_settings_port").Text = "8080"
+        DirectCast(Ctl("cbxProxy_settings_on_off"), CheckBox).Checked = False
+        Raise(Ctl("btnProxy_settings_cancel"), "Click")
+        Assert.Equal("proxyuser", Ctl("txtProxy_settings_user").Text)
+        Assert.Equal("3128", Ctl("txtProxy_settings_port").Text)
+        Assert.True(DirectCast(Ctl("cbxProxy_settings_on_off"), CheckBox).Checked)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' The form is not disposed: its Disposed handler ends the application.
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        ' The client names its proxy file with a backslash (workFolder & "\fensavo_proxy_ini.txt").
+        File.Delete(workFolder & "\fensavo_proxy_ini.txt")
+        Directory.SetCurrentDirectory(oldFolder)
+        Try
+            Directory.Delete(workFolder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
