@@ -44,7 +44,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub HookInner(inner As Control)
             Dim p = DirectCast(inner, DateTimePicker)
             AddHandler p.ValueChanged, Sub(s, e)
-                                           If _updating = 0 Then SetEditValueFromInner(p.Value)
+                                           If _updating > 0 Then Return
+                                           SetEditValueFromInner(p.Value)
+                                           ' A picked date shows in the date format (no longer blank).
+                                           UpdateDisplay()
                                        End Sub
             AddHandler p.DropDown, Sub(s, e) RaisePopup()
             AddHandler p.CloseUp, Sub(s, e) RaiseClosed(PopupCloseMode.Normal)
@@ -191,8 +194,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub HookInner(inner As Control)
             Dim p = DirectCast(inner, DateTimePicker)
             AddHandler p.ValueChanged, Sub(s, e)
-                                           If _updating = 0 Then SetEditValueFromInner(p.Value)
-                                           OnTextChanged(EventArgs.Empty)
+                                           If _updating > 0 Then Return
+                                           SetEditValueFromInner(p.Value)
+                                           ' A picked time shows in the time format (no longer blank).
+                                           UpdateDisplay()
                                        End Sub
         End Sub
 
