@@ -48,6 +48,9 @@ Namespace OpcLabs.EasyOpc.DataAccess
         Public Sub New(itemId As String)
             MyBase.New(itemId)
         End Sub
+
+        ' The data type the item's value is asked for in; kept, no server converts it.
+        Public Property RequestedDataType As System.Runtime.InteropServices.VarEnum
     End Class
 
     Public Class DAQuality

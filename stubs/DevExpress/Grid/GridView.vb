@@ -78,6 +78,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
         Public Property RowHeight As Integer = -1
+        Public Property UserCellPadding As Padding
         Public Property ColumnPanelRowHeight As Integer = -1
         Public Property GroupFormat As String = "{0}: [#image]{1} {2}"
         Public Property BestFitMaxRowCount As Integer = -1
@@ -250,14 +251,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Class
 
     Public Class CustomizationForm
-        Public ReadOnly Property ActiveListBox As New CustomizationListBox()
+        Inherits DevExpress.XtraEditors.Customization.CustomizationFormBase
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle
         Public Property Location As Point
         Public Property Size As Size
-    End Class
-
-    Public Class CustomizationListBox
-        Public Property SortOrder As SortOrder
     End Class
 
     ' ---- options (they keep their values) ----

@@ -435,6 +435,11 @@ Namespace DevExpress.XtraPivotGrid
         End Sub
     End Class
 
+    ' A row of the data the pivot grid hands a chart: its argument text.
+    Public Class PivotChartDataSourceRowItem
+        Public Property Argument As Object
+    End Class
+
     ' ---- options (they keep their values) ----
 
     Public Class PivotGridOptionsChartDataSource
