@@ -709,6 +709,15 @@ Namespace Global.DevExpress.Spreadsheet
         Public Sub SaveDocument(stream As IO.Stream, format As DocumentFormat)
         End Sub
 
+        ' The document's bytes in the given format: no file writer, so empty.
+        Public Function SaveDocument(format As DocumentFormat) As Byte()
+            Return New Byte() {}
+        End Function
+
+        Public Sub LoadDocument(bytes As Byte(), format As DocumentFormat)
+            CreateNewDocument()
+        End Sub
+
         Public Sub Print()
         End Sub
 

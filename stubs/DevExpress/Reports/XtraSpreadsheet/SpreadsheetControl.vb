@@ -77,6 +77,20 @@ Namespace Global.DevExpress.XtraSpreadsheet
             Return True
         End Function
 
+        Public Function LoadDocument(stream As IO.Stream) As Boolean
+            Return LoadDocument(stream, DevExpress.Spreadsheet.DocumentFormat.Undefined)
+        End Function
+
+        Public Function LoadDocument(bytes As Byte()) As Boolean
+            Return LoadDocument(bytes, DevExpress.Spreadsheet.DocumentFormat.Undefined)
+        End Function
+
+        Public Function LoadDocument(bytes As Byte(), format As DevExpress.Spreadsheet.DocumentFormat) As Boolean
+            Document.LoadDocument(bytes, format)
+            Modified = False
+            Return True
+        End Function
+
         Public Sub SaveDocument(fileName As String)
             Document.SaveDocument(fileName)
             Modified = False
@@ -86,6 +100,9 @@ Namespace Global.DevExpress.XtraSpreadsheet
         End Sub
 
         Public Sub Print()
+        End Sub
+
+        Public Sub Print(settings As System.Drawing.Printing.PrinterSettings)
         End Sub
     End Class
 
