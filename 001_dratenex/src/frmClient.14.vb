@@ -56,4 +56,20 @@ Partial Public Class frmClient
         finished
     End Enum
     Public Delegate Sub set_status_textCallback(strText As String)
+    ''' <summary>
+    ''' Shows a progress text in the title bar. Can be called from any thread: off the UI thread it
+    ''' re-invokes itself through set_status_textCallback.
+    ''' </summary>
+    Public Sub set_status_text(strText As String)
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New set_status_textCallback(AddressOf set_status_text), strText)
+            Else
+                Me.Text = strText
+                Me.Refresh()
+            End If
+        Catch ex As Exception
+            logg("Errors occurred in frmClient - set_status_text, message : " & ex.Message)
+        End Try
+    End Sub
 End Class

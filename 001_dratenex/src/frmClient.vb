@@ -120,7 +120,7 @@ Partial Public Class frmClient
     Private AlOverview_variant1_KPI As New ArrayList
     Private AlOverview_variant1_EE As New ArrayList
 
-    Private AlTools As New ArrayList
+    Friend AlTools As New ArrayList
     Private AlCavity_reduction As New ArrayList
     Private AlParts_average As New ArrayList
 
@@ -129,7 +129,7 @@ Partial Public Class frmClient
     Private BolWatch As Boolean = False
 
 
-    Private bolLog_book_show_number_of_new_posts As Boolean = False
+    Friend bolLog_book_show_number_of_new_posts As Boolean = False
     Private bolAbort_creation_of_report_data As Boolean = False
     Private bolImport_orders_from_excel As Boolean = False
 

@@ -55,7 +55,7 @@ Partial Public Class frmInternal_activities_new
     Private fileManager As New File_Manager(System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "internal_activities" & System.IO.Path.DirectorySeparatorChar)
     Private strSplitter_file_name As String = ""
     Private strLayout_name = "internal_activities_checklist"
-    Private strLayout_owner As String = ""
+    Friend strLayout_owner As String = ""
 
     Private bolLoaded As Boolean = False
 
