@@ -140,14 +140,25 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' Hands the overview bgwLoad_overview fetched to the overview table; a failed or empty load
-    ''' leaves the table as it was.
+    ''' Hands the overview bgwLoad_overview fetched to the overview table, and its machines to
+    ''' AlOverview, the list the overview's rows and scroll buttons read; a failed or empty load
+    ''' leaves both as they were.
     ''' </summary>
     Private Sub show_overview()
         Dim ds As DataSet = dsOverview
         dsOverview = Nothing
         If ds_is_valid(ds) Then
             ttOverview_table.data_source = ds.Tables(0)
+            AlOverview.Clear()
+            For Each row As DataRow In ds.Tables(0).Rows
+                Dim workTransaction As New Transaction
+                workTransaction.Machine_id = row("machine_id").ToString
+                If ds.Tables(0).Columns.Contains("object_description") Then
+                    workTransaction.Machine_description = row("object_description").ToString
+                End If
+                workTransaction.Status = row("status").ToString
+                AlOverview.Add(workTransaction)
+            Next
         End If
     End Sub
 
@@ -212,7 +223,7 @@ Partial Public Class frmClient
 
 #End Region
 
-#Region "Internal activity warning, software update, log files"
+#Region "Internal activity warning, software update, scroll buttons, log files"
 
     Private Sub tmrShow_internal_activity_warning_Tick(sender As Object, e As EventArgs) Handles tmrShow_internal_activity_warning.Tick
         If Not bgwShow_internal_activity_warning.IsBusy Then bgwShow_internal_activity_warning.RunWorkerAsync()
@@ -254,6 +265,13 @@ Partial Public Class frmClient
         Catch ex As Exception
             logg("Exception in frmClient - bgwCheck_software_update_DoWork, message: " & ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' While a scroll button is held down, its list moves one more row (frmClient.panels).
+    ''' </summary>
+    Private Sub tmrGUI_scroll_list_Tick(sender As Object, e As EventArgs) Handles tmrGUI_scroll_list.Tick
+        scroll_held_list()
     End Sub
 
     ''' <summary>

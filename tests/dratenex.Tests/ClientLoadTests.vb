@@ -65,6 +65,9 @@ Public Class ClientLoadTests
         Dim shown As DataTable = DirectCast(table, Global.dratenex.ucOverviewTable).data_source
         Assert.NotNull(shown)
         Assert.Equal(New String() {"M1", "M2"}, shown.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("machine_id"))).OrderBy(Function(m) m).ToArray())
+        ' The overview's machines, as the overview rows and their clicks read them.
+        Dim listed As IEnumerable = DirectCast(GetType(Global.dratenex.frmClient).GetField("AlOverview", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client), IEnumerable)
+        Assert.Equal(New String() {"M1 Press 1", "M2 Lathe 2"}, listed.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Machine_id & " " & t.Machine_description).OrderBy(Function(m) m).ToArray())
 
         Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
         Assert.Contains("Service1.fensavo_get_overview_client_3_0_Q(company_id=""1"", company_key=""standin-key-1""", journal)
