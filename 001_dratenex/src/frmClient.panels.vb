@@ -7,7 +7,8 @@ Imports System.Windows.Forms
 ' The row is read from the control's name as the add_*_controls methods name the controls: the
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
 ' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
-' the overview refresh and the work order lists.
+' the overview refresh, the work order lists, the statistics charts' PDF buttons and the machine
+' settings' pager groups.
 Partial Public Class frmClient
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -620,6 +621,35 @@ Partial Public Class frmClient
         Catch ex As Exception
             logg("Error dgvWork_order_p_r_f_CellDoubleClick(), " & ex.Message)
         End Try
+    End Sub
+
+#End Region
+
+#Region "Statistics charts, machine settings' pager groups"
+
+    ''' <summary>
+    ''' The PDF button on a statistics chart saves that chart (the button's parent) as PDF and
+    ''' opens it, as frmReports_graph's PDF button does.
+    ''' </summary>
+    Private Sub btnStatistics_pdf_Click(sender As Object, e As EventArgs) Handles btnStatistics_stop_reason_pdf.Click, btnStatistics_stop_reason_machine_pdf.Click, btnStatistics_machine_eff_pdf.Click, btnStatistics_machine_eff_pdf2.Click
+        Try
+            lblMessage.Text = tlFensavo.Tl(551)
+            print_chart_to_pdf(CType(sender, Control).Parent, "fensavo_pdf" & Replace(Now.ToString(), ":", ""), True, Nothing)
+            lblMessage.Text = ""
+        Catch ex As Exception
+            logg("Error btnStatistics_pdf_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A pager group chosen on the machine settings tab fills the pager list beside it with the
+    ''' group's pagers (get_pager_id_list, as frmAdmin's pager groups do).
+    ''' </summary>
+    Private Sub cmbMachine_s_pager_group_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMachine_s_pager_group.SelectedIndexChanged, cmbMachine_s_order_ready_pager_group.SelectedIndexChanged
+        Dim strPager_group As String = get_value_in_combobox(CType(sender, ComboBox))
+        If strPager_group <> "" Then
+            get_pager_id_list(strPager_group, IIf(sender Is cmbMachine_s_pager_group, cmbMachine_s_pager_id, cmbMachine_s_order_ready_pager_id))
+        End If
     End Sub
 
 #End Region
