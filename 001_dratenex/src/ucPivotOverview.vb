@@ -278,7 +278,7 @@ Public Class ucPivotOverview
             Dim as_memorystream As New MemoryStream()
             ' FullLayout is used so that restoring gives back fields, appearance and options, not
             ' only positions.
-            pgcOverview.SaveLayoutToStream(as_memorystream, OptionsLayoutBase.FullLayout)
+            pgcOverview.SaveLayoutToStream(as_memorystream, DevExpress.Utils.OptionsLayoutBase.FullLayout)
             ' The stream must be rewound, or ReadToEnd returns an empty string.
             as_memorystream.Position = 0
             Dim sr As StreamReader = New StreamReader(as_memorystream)
@@ -297,7 +297,7 @@ Public Class ucPivotOverview
         Try
             Try
                 Dim as_memorystream As New MemoryStream()
-                pgcOverview.SaveLayoutToStream(as_memorystream, OptionsLayoutBase.FullLayout)
+                pgcOverview.SaveLayoutToStream(as_memorystream, DevExpress.Utils.OptionsLayoutBase.FullLayout)
                 as_memorystream.Position = 0
                 Dim sr As StreamReader = New StreamReader(as_memorystream)
                 strLayout1 = sr.ReadToEnd()

@@ -640,25 +640,25 @@ Public Class ucSF270
         Try
             ' The font size is tied to the group box height, for example a height of 100 gives
             ' about 45.5 points. It is recalculated on every resize.
-            lblValue_1.Font = New Drawing.Font(lblValue_1.Font.FontFamily, gbValue_1.Height / 2.2, Drawing.FontStyle.Bold)
-            lblValue_2.Font = New Drawing.Font(lblValue_2.Font.FontFamily, gbValue_2.Height / 2.2, Drawing.FontStyle.Bold)
-            lblValue_3.Font = New Drawing.Font(lblValue_3.Font.FontFamily, gbValue_3.Height / 2.2, Drawing.FontStyle.Bold)
-            lblValue_4.Font = New Drawing.Font(lblValue_4.Font.FontFamily, gbValue_4.Height / 2.2, Drawing.FontStyle.Bold)
+            lblValue_1.Font = New Drawing.Font(lblValue_1.Font.FontFamily, CSng(gbValue_1.Height / 2.2), Drawing.FontStyle.Bold)
+            lblValue_2.Font = New Drawing.Font(lblValue_2.Font.FontFamily, CSng(gbValue_2.Height / 2.2), Drawing.FontStyle.Bold)
+            lblValue_3.Font = New Drawing.Font(lblValue_3.Font.FontFamily, CSng(gbValue_3.Height / 2.2), Drawing.FontStyle.Bold)
+            lblValue_4.Font = New Drawing.Font(lblValue_4.Font.FontFamily, CSng(gbValue_4.Height / 2.2), Drawing.FontStyle.Bold)
 
             Dim dblRelation_running As Double = 1.3
             Dim dblRelation_planned As Double = 0.7
 
             ' The order label is scaled up by 1.3 and the description down by 0.7. Example: height
             ' 31 gives about 18.3 points for the order and 9.9 points for the description.
-            lblRunning_order.Font = New Drawing.Font(lblRunning_order.Font.FontFamily, lblRunning_order.Height * dblRelation_running / 2.2, Drawing.FontStyle.Bold)
-            lblRunning_part.Font = New Drawing.Font(lblRunning_part.Font.FontFamily, lblRunning_part.Height / 2.2, Drawing.FontStyle.Bold)
-            lblRunning_part_description.Font = New Drawing.Font(lblRunning_part_description.Font.FontFamily, lblRunning_part_description.Height * dblRelation_planned / 2.2, Drawing.FontStyle.Bold)
-            lblRunning_quantity.Font = New Drawing.Font(lblRunning_quantity.Font.FontFamily, lblRunning_part_description.Height * dblRelation_running / 2.2, Drawing.FontStyle.Bold)
+            lblRunning_order.Font = New Drawing.Font(lblRunning_order.Font.FontFamily, CSng(lblRunning_order.Height * dblRelation_running / 2.2), Drawing.FontStyle.Bold)
+            lblRunning_part.Font = New Drawing.Font(lblRunning_part.Font.FontFamily, CSng(lblRunning_part.Height / 2.2), Drawing.FontStyle.Bold)
+            lblRunning_part_description.Font = New Drawing.Font(lblRunning_part_description.Font.FontFamily, CSng(lblRunning_part_description.Height * dblRelation_planned / 2.2), Drawing.FontStyle.Bold)
+            lblRunning_quantity.Font = New Drawing.Font(lblRunning_quantity.Font.FontFamily, CSng(lblRunning_part_description.Height * dblRelation_running / 2.2), Drawing.FontStyle.Bold)
 
-            lblPlanned_order.Font = New Drawing.Font(lblPlanned_order.Font.FontFamily, lblPlanned_order.Height * dblRelation_running / 2.2, Drawing.FontStyle.Bold)
-            lblPlanned_part.Font = New Drawing.Font(lblPlanned_part.Font.FontFamily, lblPlanned_part.Height / 2.2, Drawing.FontStyle.Bold)
-            lblPlanned_part_description.Font = New Drawing.Font(lblPlanned_part_description.Font.FontFamily, lblPlanned_part_description.Height * dblRelation_planned / 2.2, Drawing.FontStyle.Bold)
-            lblPlanned_quantity.Font = New Drawing.Font(lblPlanned_quantity.Font.FontFamily, lblPlanned_quantity.Height / 2.2, Drawing.FontStyle.Bold)
+            lblPlanned_order.Font = New Drawing.Font(lblPlanned_order.Font.FontFamily, CSng(lblPlanned_order.Height * dblRelation_running / 2.2), Drawing.FontStyle.Bold)
+            lblPlanned_part.Font = New Drawing.Font(lblPlanned_part.Font.FontFamily, CSng(lblPlanned_part.Height / 2.2), Drawing.FontStyle.Bold)
+            lblPlanned_part_description.Font = New Drawing.Font(lblPlanned_part_description.Font.FontFamily, CSng(lblPlanned_part_description.Height * dblRelation_planned / 2.2), Drawing.FontStyle.Bold)
+            lblPlanned_quantity.Font = New Drawing.Font(lblPlanned_quantity.Font.FontFamily, CSng(lblPlanned_quantity.Height / 2.2), Drawing.FontStyle.Bold)
 
         Catch ex As Exception
             logg("exception occured in ucSF270 - ucSF270_Resize, message :" & ex.Message)
