@@ -30,18 +30,6 @@ Namespace DevExpress.Data
         None = 6
     End Enum
 
-    Public Enum SummaryMode
-        Mixed = 0
-        AllRows = 1
-        Selection = 2
-    End Enum
-
-    Public Enum CustomSummaryProcess
-        Start = 0
-        Calculate = 1
-        Finalize = 2
-    End Enum
-
     Public Class SelectionChangedEventArgs
         Inherits EventArgs
         Public Sub New()
@@ -60,12 +48,6 @@ Namespace DevExpress.Data
     Public Class DataController
         Public Const InvalidRow As Integer = Integer.MinValue + 1
         Public Const NewItemRow As Integer = Integer.MinValue + 2
-    End Class
-
-    Public Class UnboundColumnInfo
-        Public Property Name As String
-        Public Property DataType As Type
-        Public Property Expression As String
     End Class
 
 End Namespace
@@ -106,20 +88,6 @@ Namespace DevExpress.Data.Filtering
 
         Public Overloads Overrides Function ToString() As String
             Return Text
-        End Function
-    End Class
-
-    Public Class BinaryOperator
-        Inherits CriteriaOperator
-        Public Sub New(propertyName As String, value As Object)
-            MyBase.New("[" & propertyName & "] = " & FormatValue(value))
-        End Sub
-        Friend Shared Function FormatValue(value As Object) As String
-            If value Is Nothing OrElse value Is DBNull.Value Then Return "NULL"
-            If TypeOf value Is String Then Return "'" & CStr(value).Replace("'", "''") & "'"
-            If TypeOf value Is Date Then Return "#" & CDate(value).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#"
-            If TypeOf value Is Boolean Then Return If(CBool(value), "True", "False")
-            Return Convert.ToString(value, Globalization.CultureInfo.InvariantCulture)
         End Function
     End Class
 

@@ -70,24 +70,6 @@ Namespace DevExpress.LookAndFeel
         End Sub
     End Class
 
-    ' Component that holds the application's default look and feel.
-    Public Class DefaultLookAndFeel
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property LookAndFeel As UserLookAndFeel
-            Get
-                Return UserLookAndFeel.Default
-            End Get
-        End Property
-    End Class
-
-    Public Class LookAndFeelHelper
-    End Class
-
 End Namespace
 
 Namespace DevExpress.Skins
@@ -117,9 +99,6 @@ Namespace DevExpress.Skins
     Public Class SkinContainerCollection
         Inherits System.Collections.ObjectModel.Collection(Of SkinContainer)
 
-        Public Function GetSkin(skinName As String) As SkinContainer
-            Return Me.FirstOrDefault(Function(s) s.SkinName = skinName)
-        End Function
     End Class
 
     ' Holds the skins that were registered; none are built in.

@@ -296,10 +296,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class AppearanceObjectEx
-        Inherits AppearanceObject
-    End Class
-
     Public Class SerializableAppearanceObject
         Inherits AppearanceObject
     End Class

@@ -53,43 +53,6 @@ Namespace DevExpress.Utils.Menu
         End Function
     End Class
 
-    Public Class DXMenuCheckItem
-        Inherits DXMenuItem
-        Public Sub New()
-        End Sub
-        Public Sub New(caption As String)
-            MyBase.New(caption)
-        End Sub
-        Public Sub New(caption As String, check As Boolean)
-            MyBase.New(caption)
-            Checked = check
-        End Sub
-        Public Sub New(caption As String, check As Boolean, image As Image, checkedChanged As EventHandler)
-            MyBase.New(caption, Nothing, image)
-            Checked = check
-            If checkedChanged IsNot Nothing Then AddHandler Me.CheckedChanged, checkedChanged
-        End Sub
-
-        Private _checked As Boolean
-        Public Property Checked As Boolean
-            Get
-                Return _checked
-            End Get
-            Set(value As Boolean)
-                If _checked = value Then Return
-                _checked = value
-                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Public Event CheckedChanged As EventHandler
-
-        Protected Overrides Sub OnClick()
-            Checked = Not Checked
-            MyBase.OnClick()
-        End Sub
-    End Class
-
     Public Class DXMenuItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of DXMenuItem)
 
@@ -159,9 +122,6 @@ Namespace DevExpress.Utils.Menu
             AddHandler cms.Closed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             cms.Show(control, pos)
         End Sub
-    End Class
-
-    Public Class MenuManagerHelper
     End Class
 
 End Namespace

@@ -212,20 +212,6 @@ Namespace DevExpress.Utils.Animation
         Inherits BaseTransition
     End Class
 
-    Public Class FadeTransition
-        Inherits BaseTransition
-    End Class
-
-    Public Class SlideFadeTransition
-        Inherits BaseTransition
-    End Class
-
-    Public Class Transition
-        Public Property Control As Control
-        Public Property TransitionType As BaseTransition
-        Public Property ShowWaitingIndicator As DefaultBoolean
-    End Class
-
     ' Animates changes of controls; the stand-in changes them at once, so Start and EndTransition do nothing.
     Public Class TransitionManager
         Inherits Component
@@ -234,7 +220,6 @@ Namespace DevExpress.Utils.Animation
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
-        Public Property ShowWaitingIndicator As Boolean
         Public Property FrameCount As Integer
 
         Public Sub EndTransition()

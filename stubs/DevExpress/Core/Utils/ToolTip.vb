@@ -54,10 +54,6 @@ Namespace DevExpress.Utils
         Inherits ToolTipItem
     End Class
 
-    Public Class ToolTipSeparatorItem
-        Inherits ToolTipItem
-    End Class
-
     Public Class SuperToolTip
         Public ReadOnly Property Items As New List(Of ToolTipItem)
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default

@@ -125,26 +125,9 @@ Namespace DevExpress.XtraBars
         Public Property DropDownControl As Object
     End Class
 
-    Public Class BarStaticItem
-        Inherits BarItem
-    End Class
-
-    Public Class BarCheckItem
-        Inherits BarItem
-        Public Property Checked As Boolean
-        Public Event CheckedChanged As ItemClickEventHandler
-    End Class
-
     Public Class BarButtonGroup
         Inherits BarItem
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
-    End Class
-
-    Public Class BarEditItem
-        Inherits BarItem
-        Public Property Edit As DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Property EditValue As Object
-        Public Event EditValueChanged As EventHandler
     End Class
 
     ' A link to an item from a group, menu or sub item.
@@ -259,10 +242,6 @@ Namespace DevExpress.XtraBars
         Public Sub AddItem(item As BarItem)
             ItemLinks.Add(item)
         End Sub
-    End Class
-
-    Public Class BarOptions
-        Public Property MultiLine As Boolean
     End Class
 
     Public Class BarManager

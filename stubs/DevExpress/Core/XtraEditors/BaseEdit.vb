@@ -43,9 +43,6 @@ Namespace DevExpress.XtraEditors
         Public Property BorderStyle As BorderStyles
     End Class
 
-    Public Interface IStyleController
-    End Interface
-
     Public Class BaseControl
         Inherits Control
         Implements ISupportInitialize
@@ -485,10 +482,6 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    Public Class MemoExEdit
-        Inherits MemoEdit
-    End Class
-
     Public Class ButtonEdit
         Inherits TextEdit
 
@@ -571,19 +564,6 @@ Namespace DevExpress.XtraEditors
             MyBase.ApplyProperties()
             If InnerControl IsNot Nothing Then InnerControl.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
         End Sub
-    End Class
-
-    Public Class HyperLinkEdit
-        Inherits ButtonEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemHyperLinkEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemHyperLinkEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemHyperLinkEdit)
-            End Get
-        End Property
-        Public Event OpenLink As EventHandler
     End Class
 
     ' An editor with a drop-down. The hosted control's own drop-down serves where it has one.

@@ -184,10 +184,6 @@ Namespace DevExpress.XtraEditors.Controls
         All = 5
     End Enum
 
-    Public Enum EditorButtonCollectionChanged
-        Add = 0
-    End Enum
-
     Public Class EditorButton
         Public Sub New()
             Me.New(ButtonPredefines.Ellipsis)
@@ -673,18 +669,6 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Delegate Sub ItemCheckEventHandler(sender As Object, e As ItemCheckEventArgs)
-
-    Public Class ItemCheckingEventArgs
-        Inherits CancelEventArgs
-        Public Sub New(index As Integer, newValue As CheckState, oldValue As CheckState)
-            Me.Index = index : Me.NewValue = newValue : Me.OldValue = oldValue
-        End Sub
-        Public ReadOnly Property Index As Integer
-        Public Property NewValue As CheckState
-        Public ReadOnly Property OldValue As CheckState
-    End Class
-
-    Public Delegate Sub ItemCheckingEventHandler(sender As Object, e As ItemCheckingEventArgs)
 
     Public Class SpinEventArgs
         Inherits EventArgs

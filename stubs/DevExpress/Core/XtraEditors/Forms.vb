@@ -213,62 +213,6 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    Public Class XtraSaveFileDialog
-        Inherits Component
-
-        Private ReadOnly _dlg As New SaveFileDialog()
-
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Property FileName As String
-            Get
-                Return _dlg.FileName
-            End Get
-            Set(value As String)
-                _dlg.FileName = value
-            End Set
-        End Property
-
-        Public Property Filter As String
-            Get
-                Return _dlg.Filter
-            End Get
-            Set(value As String)
-                _dlg.Filter = value
-            End Set
-        End Property
-
-        Public Property RestoreDirectory As Boolean
-            Get
-                Return _dlg.RestoreDirectory
-            End Get
-            Set(value As Boolean)
-                _dlg.RestoreDirectory = value
-            End Set
-        End Property
-
-        Public Property InitialDirectory As String
-            Get
-                Return _dlg.InitialDirectory
-            End Get
-            Set(value As String)
-                _dlg.InitialDirectory = value
-            End Set
-        End Property
-
-        Public Function ShowDialog() As DialogResult
-            Return _dlg.ShowDialog()
-        End Function
-
-        Public Function ShowDialog(owner As IWin32Window) As DialogResult
-            Return _dlg.ShowDialog(owner)
-        End Function
-    End Class
-
     Public Class XtraFolderBrowserDialog
         Inherits Component
 

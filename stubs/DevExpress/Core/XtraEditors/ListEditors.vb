@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress DevExpress.XtraEditors list editors (not served by any registry):
-' ComboBoxEdit (and ImageComboBoxEdit, FontEdit, MRUEdit) host a ComboBox that shows Properties.Items;
+' ComboBoxEdit (and FontEdit) host a ComboBox that shows Properties.Items;
 ' CheckedComboBoxEdit shows its checked items and drops down a CheckedListBox; LookUpEdit, SearchLookUpEdit
 ' and GridLookUpEdit host a ComboBox that lists the DataSource rows by DisplayMember and keep the
 ' ValueMember of the picked row as EditValue.
@@ -198,18 +198,6 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    Public Class MRUEdit
-        Inherits ComboBoxEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemMRUEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemMRUEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemMRUEdit)
-            End Get
-        End Property
-    End Class
-
     ' Lists the installed font names; EditValue is the picked name.
     Public Class FontEdit
         Inherits ComboBoxEdit
@@ -231,34 +219,6 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(MyBase.Properties, RepositoryItemFontEdit)
             End Get
         End Property
-    End Class
-
-    ' Items are ImageComboBoxItem: the list shows Description, EditValue is the item's Value.
-    Public Class ImageComboBoxEdit
-        Inherits ComboBoxEdit
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemImageComboBox()
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemImageComboBox
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemImageComboBox)
-            End Get
-        End Property
-
-        Protected Overrides Function ItemValue(item As Object) As Object
-            Dim it = TryCast(item, ImageComboBoxItem)
-            If it IsNot Nothing Then Return it.Value
-            Return item
-        End Function
-
-        Protected Overrides Function IndexOfValue(value As Object) As Integer
-            For i = 0 To Properties.Items.Count - 1
-                If SameValue(ItemValue(Properties.Items(i)), value) Then Return i
-            Next
-            Return -1
-        End Function
     End Class
 
     ' EditValue is the checked items' values joined by SeparatorChar; the text shows the same.

@@ -166,25 +166,7 @@ Namespace DevExpress.XtraEditors.Repository
             If _owner IsNot Nothing Then _owner.ApplyProperties()
         End Sub
 
-        Public Overridable Sub Assign(item As RepositoryItem)
-            If item Is Nothing Then Return
-            Name = item.Name : Tag = item.Tag : AutoHeight = item.AutoHeight : _readOnly = item.ReadOnly : NullText = item.NullText
-            Appearance.Assign(item.Appearance) : AppearanceReadOnly.Assign(item.AppearanceReadOnly)
-            DisplayFormat.FormatType = item.DisplayFormat.FormatType : DisplayFormat.FormatString = item.DisplayFormat.FormatString
-            EditFormat.FormatType = item.EditFormat.FormatType : EditFormat.FormatString = item.EditFormat.FormatString
-        End Sub
-
-        Public Overridable Function Clone() As Object
-            Dim c = DirectCast(Activator.CreateInstance(Me.GetType()), RepositoryItem)
-            c.Assign(Me)
-            Return c
-        End Function
-
         ' Makes an editor of this item's kind with a copy of its settings.
-        Public Overridable Function CreateEditor() As BaseEdit
-            Dim e As New TextEdit()
-            Return e
-        End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -218,17 +200,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return Me.FirstOrDefault(Function(i) i.Name = name)
             End Get
         End Property
-    End Class
-
-    ' Holds repository items shared by several controls.
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection()
     End Class
 
     Public Class RepositoryItemTextEdit
@@ -311,20 +282,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim t = TryCast(item, RepositoryItemTextEdit)
-            If t Is Nothing Then Return
-            _maxLength = t.MaxLength : _passwordChar = t.PasswordChar : _useSystemPasswordChar = t.UseSystemPasswordChar
-            _charCasing = t.CharacterCasing
-            Mask.EditMask = t.Mask.EditMask : Mask.MaskType = t.Mask.MaskType : Mask.UseMaskAsDisplayFormat = t.Mask.UseMaskAsDisplayFormat
-        End Sub
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New TextEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemButtonEdit
@@ -364,24 +321,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim b = TryCast(item, RepositoryItemButtonEdit)
-            If b Is Nothing Then Return
-            _textEditStyle = b.TextEditStyle
-            If Not Object.ReferenceEquals(b.Buttons, Buttons) Then
-                Buttons.Clear()
-                For Each x In b.Buttons
-                    Buttons.Add(x)
-                Next
-            End If
-        End Sub
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ButtonEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemPopupBase
@@ -465,27 +404,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim c = TryCast(item, RepositoryItemComboBox)
-            If c Is Nothing OrElse Object.ReferenceEquals(c.Items, Items) Then Return
-            Items.BeginUpdate()
-            Items.Clear()
-            For Each x In c.Items
-                Items.Add(x)
-            Next
-            Items.EndUpdate()
-        End Sub
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ComboBoxEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-    End Class
-
-    Public Class RepositoryItemMRUEdit
-        Inherits RepositoryItemComboBox
     End Class
 
     Public Class RepositoryItemFontEdit
@@ -514,11 +432,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(format, editValue)
         End Function
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ImageComboBoxEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemCheckedComboBoxEdit
@@ -543,24 +456,6 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent ItemCheck(sender, e)
         End Sub
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New CheckedComboBoxEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim c = TryCast(item, RepositoryItemCheckedComboBoxEdit)
-            If c Is Nothing OrElse Object.ReferenceEquals(c.Items, Items) Then Return
-            SeparatorChar = c.SeparatorChar
-            Items.BeginUpdate()
-            Items.Clear()
-            For Each x In c.Items
-                Items.Add(New CheckedListBoxItem(x.Value, x.Description, x.CheckState))
-            Next
-            Items.EndUpdate()
-        End Sub
     End Class
 
     Public Class RepositoryItemLookUpEditBase
@@ -694,12 +589,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(format, editValue)
         End Function
 
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim l = TryCast(item, RepositoryItemLookUpEditBase)
-            If l Is Nothing Then Return
-            _dataSource = l.DataSource : _displayMember = l.DisplayMember : _valueMember = l.ValueMember
-        End Sub
     End Class
 
     Public Class RepositoryItemLookUpEdit
@@ -721,11 +610,6 @@ Namespace DevExpress.XtraEditors.Repository
             End If
         End Sub
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New LookUpEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     ' The drop-down of these lookups is a grid view; it is kept as given (an XtraGrid view object).
@@ -748,21 +632,11 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemGridLookUpEdit
         Inherits RepositoryItemGridLookUpEditBase
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New GridLookUpEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemSearchLookUpEdit
         Inherits RepositoryItemGridLookUpEditBase
         Public Property ShowFindPanel As Boolean = True
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New SearchLookUpEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Enum CalendarView
@@ -793,11 +667,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New DateEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemBaseSpinEdit
@@ -821,21 +690,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowToday As Boolean
         Public Property NullDate As Object
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New TimeEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
-
-    Public Class RepositoryItemTimeSpanEdit
-        Inherits RepositoryItemTimeEdit
-    End Class
-
-    Public Enum SpinStyles
-        Vertical = 0
-        Horizontal = 1
-    End Enum
 
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemBaseSpinEdit
@@ -866,24 +721,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Increment As Decimal = 1D
         Public Property IsFloatValue As Boolean = True
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New SpinEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim s = TryCast(item, RepositoryItemSpinEdit)
-            If s Is Nothing Then Return
-            _min = s.MinValue : _max = s.MaxValue : Increment = s.Increment : IsFloatValue = s.IsFloatValue
-        End Sub
-    End Class
-
-    Public Class RepositoryItemCalcEdit
-        Inherits RepositoryItemPopupBase
-        Public Property Precision As Integer = 6
-        Public Property ShowCloseButton As Boolean
     End Class
 
     Public Class RepositoryItemMemoEdit
@@ -894,25 +731,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AcceptsTab As Boolean
         Public Property LinesCount As Integer
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New MemoEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
-
-    Public Class RepositoryItemMemoExEdit
-        Inherits RepositoryItemPopupBase
-        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
-        Public Property WordWrap As Boolean = True
-        Public Property ShowIcon As Boolean = True
-    End Class
-
-    Public Enum CheckStyles
-        Standard = 0
-        Radio = 1
-        UserDefined = 2
-    End Enum
 
     Public Class RepositoryItemCheckEdit
         Inherits RepositoryItem
@@ -966,18 +785,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Select
         End Function
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New CheckEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim c = TryCast(item, RepositoryItemCheckEdit)
-            If c Is Nothing Then Return
-            _caption = c.Caption : ValueChecked = c.ValueChecked : ValueUnchecked = c.ValueUnchecked : AllowGrayed = c.AllowGrayed
-        End Sub
     End Class
 
     Public Class RepositoryItemToggleSwitch
@@ -991,11 +798,6 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent Toggled(sender, e)
         End Sub
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ToggleSwitch()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemRadioGroup
@@ -1020,22 +822,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(format, editValue)
         End Function
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New RadioGroup()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim r = TryCast(item, RepositoryItemRadioGroup)
-            If r Is Nothing OrElse Object.ReferenceEquals(r.Items, Items) Then Return
-            Items.Clear()
-            For Each x In r.Items
-                Items.Add(x)
-            Next
-            Columns = r.Columns
-        End Sub
     End Class
 
     Public Class RepositoryItemPictureEdit
@@ -1056,22 +842,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New PictureEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim p = TryCast(item, RepositoryItemPictureEdit)
-            If p IsNot Nothing Then _sizeMode = p.SizeMode
-        End Sub
-    End Class
-
-    Public Class RepositoryItemImageEdit
-        Inherits RepositoryItemPopupBase
-        Public Property SizeMode As PictureSizeMode
     End Class
 
     Public Enum ProgressViewStyle
@@ -1083,7 +853,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemBaseProgressBar
         Inherits RepositoryItem
         Public Property ProgressViewStyle As ProgressViewStyle
-        Public Property ShowTitle As Boolean
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1115,23 +884,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property [Step] As Integer = 10
         Public Property PercentView As Boolean = True
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ProgressBarControl()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-
-        Public Overrides Sub Assign(item As RepositoryItem)
-            MyBase.Assign(item)
-            Dim p = TryCast(item, RepositoryItemProgressBar)
-            If p Is Nothing Then Return
-            _min = p.Minimum : _max = p.Maximum : [Step] = p.Step : PercentView = p.PercentView : ShowTitle = p.ShowTitle
-        End Sub
-    End Class
-
-    Public Class RepositoryItemMarqueeProgressBar
-        Inherits RepositoryItemBaseProgressBar
-        Public Property Stopped As Boolean
     End Class
 
     Public Enum SmallChangeUseMode
@@ -1174,15 +926,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property TickStyle As TickStyle = TickStyle.BottomRight
         Public ReadOnly Property LabelAppearance As New AppearanceObject()
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New TrackBarControl()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-    End Class
-
-    Public Class RepositoryItemZoomTrackBar
-        Inherits RepositoryItemTrackBar
     End Class
 
     Public Class RepositoryItemColorEdit
@@ -1190,29 +933,12 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowSystemColors As Boolean = True
         Public Property ShowCustomColors As Boolean = True
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ColorEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemColorPickEdit
         Inherits RepositoryItemColorEdit
         Public Property AutomaticColor As Color = Color.Black
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New ColorPickEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
-    End Class
-
-    Public Class RepositoryItemHyperLinkEdit
-        Inherits RepositoryItemButtonEdit
-        Public Property SingleClick As Boolean
-        Public Property Caption As String = ""
-        Public Event OpenLink As EventHandler
     End Class
 
     Public Class RepositoryItemPopupContainerEdit
@@ -1228,33 +954,11 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent QueryDisplayText(sender, e)
         End Sub
 
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New PopupContainerEdit()
-            e.Properties.Assign(Me)
-            Return e
-        End Function
     End Class
 
     Public Class RepositoryItemPopupGalleryEdit
         Inherits RepositoryItemPopupBase
         Public Property Gallery As New Object()
-    End Class
-
-    Public Class RepositoryItemRichTextEdit
-        Inherits RepositoryItem
-        Public Property DocumentFormat As Integer
-    End Class
-
-    Public Class RepositoryItemBreadCrumbEdit
-        Inherits RepositoryItemPopupBase
-    End Class
-
-    Public Class RepositoryItemRatingControl
-        Inherits RepositoryItem
-    End Class
-
-    Public Class RepositoryItemTokenEdit
-        Inherits RepositoryItem
     End Class
 
 End Namespace

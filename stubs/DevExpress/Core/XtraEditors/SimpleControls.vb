@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress DevExpress.XtraEditors plain controls (not served by any registry):
 ' SimpleButton/CheckButton/DropDownButton derive from Button, LabelControl from Label, GroupControl from
 ' GroupBox, PanelControl from Panel, XtraScrollableControl from Panel, ListBoxControl from ListBox,
-' CheckedListBoxControl from CheckedListBox, SplitContainerControl hosts a SplitContainer. Their Appearance
+' SplitContainerControl hosts a SplitContainer. Their Appearance
 ' (font, colours, alignment) is shown on the WinForms control; other visual settings are kept only.
 Imports System.Drawing
 Imports DevExpress.Utils
@@ -153,7 +153,6 @@ Namespace DevExpress.XtraEditors
         Public Property AllowHtmlString As Boolean
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
-        Public Property LineOrientation As Integer
         Public Property SuperTip As SuperToolTip
         Public Property ToolTip As String = ""
         Public Property ToolTipController As ToolTipController
@@ -185,10 +184,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-    End Class
-
-    Public Class HyperlinkLabelControl
-        Inherits LabelControl
     End Class
 
     Public Class GroupControl
@@ -279,12 +274,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-    End Class
-
-    Public Class SeparatorControl
-        Inherits Control
-        Public Property LineOrientation As Orientation
-        Public Property LineStyle As Drawing2D.DashStyle
     End Class
 
     Public Class SplitGroupPanel
@@ -413,47 +402,6 @@ Namespace DevExpress.XtraEditors
             For i = 0 To Items.Count - 1
                 SetSelected(i, True)
             Next
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
-    End Class
-
-    Public Class ImageListBoxControl
-        Inherits ListBoxControl
-    End Class
-
-    ' A CheckedListBox; item check states are those of the WinForms list.
-    Public Class CheckedListBoxControl
-        Inherits CheckedListBox
-        Implements ISupportInitialize
-
-        Public Sub New()
-            CheckOnClick = True
-            LookAndFeel = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
-            AppearanceBinder.Bind(Appearance, Me)
-        End Sub
-
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
-
-        Public Sub CheckAll()
-            For i = 0 To Items.Count - 1
-                SetItemChecked(i, True)
-            Next
-        End Sub
-
-        Public Sub UnCheckAll()
-            For i = 0 To Items.Count - 1
-                SetItemChecked(i, False)
-            Next
-        End Sub
-
-        Public Sub UnSelectAll()
-            ClearSelected()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

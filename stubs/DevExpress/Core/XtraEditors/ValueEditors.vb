@@ -284,10 +284,6 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    Public Class TimeSpanEdit
-        Inherits TimeEdit
-    End Class
-
     ' EditValue and Value are a Decimal, shown in a NumericUpDown within MinValue..MaxValue (none when both are 0).
     Public Class SpinEdit
         Inherits BaseSpinEdit
@@ -411,36 +407,6 @@ Namespace DevExpress.XtraEditors
                 Return Spinner.Text
             End Get
             Set(value As String)
-                EditValue = value
-            End Set
-        End Property
-    End Class
-
-    Public Class CalcEdit
-        Inherits PopupBaseEdit
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemCalcEdit()
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemCalcEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemCalcEdit)
-            End Get
-        End Property
-
-        Protected Overrides Sub OnInnerTextTyped(text As String)
-            Dim d As Decimal
-            If Decimal.TryParse(text, d) Then SetEditValueFromInner(d) Else SetEditValueFromInner(text)
-        End Sub
-
-        Public Property Value As Decimal
-            Get
-                Dim d As Decimal
-                If EditValue IsNot Nothing AndAlso Decimal.TryParse(Convert.ToString(EditValue), d) Then Return d
-                Return 0D
-            End Get
-            Set(value As Decimal)
                 EditValue = value
             End Set
         End Property
@@ -749,21 +715,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class ImageEdit
-        Inherits PopupBaseEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemImageEdit()
-        End Function
-        Public Property Image As Image
-            Get
-                Return TryCast(EditValue, Image)
-            End Get
-            Set(value As Image)
-                EditValue = value
-            End Set
-        End Property
-    End Class
-
     Public Class BaseProgressBarControl
         Inherits BaseEdit
     End Class
@@ -830,24 +781,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnEditValueChanged()
             RaiseEvent PositionChanged(Me, EventArgs.Empty)
         End Sub
-    End Class
-
-    Public Class MarqueeProgressBarControl
-        Inherits BaseProgressBarControl
-
-        Public Sub New()
-            HostControl(New ProgressBar() With {.Style = ProgressBarStyle.Marquee})
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemMarqueeProgressBar()
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemMarqueeProgressBar
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemMarqueeProgressBar)
-            End Get
-        End Property
     End Class
 
     ' Value (EditValue) is shown by a TrackBar.
@@ -919,10 +852,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnEditValueChanged()
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
-    End Class
-
-    Public Class ZoomTrackBarControl
-        Inherits TrackBarControl
     End Class
 
     ' Color (EditValue) is shown as the box's colour and name; the button opens a ColorDialog.

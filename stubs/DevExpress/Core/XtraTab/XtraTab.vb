@@ -259,17 +259,4 @@ Namespace DevExpress.XtraTab
         End Sub
     End Class
 
-    Public Enum TabHeaderLocation
-        Top = 0
-        Bottom = 1
-        Left = 2
-        Right = 3
-    End Enum
-
-    Public Enum TabOrientation
-        [Default] = 0
-        Horizontal = 1
-        Vertical = 2
-    End Enum
-
 End Namespace
