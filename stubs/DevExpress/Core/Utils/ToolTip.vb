@@ -162,6 +162,11 @@ Namespace DevExpress.Utils
             If c IsNot Nothing AndAlso Not ClientControls.Contains(c) Then ClientControls.Add(c)
         End Sub
 
+        ' A client control whose hints another object works out (kept with the control).
+        Public Sub AddClientControl(c As Control, provider As Object)
+            AddClientControl(c)
+        End Sub
+
         Public Sub ShowHint(info As ToolTipControlInfo)
             Dim args As New ToolTipControllerShowEventArgs With {.SelectedObject = If(info Is Nothing, Nothing, info.Object),
                 .ToolTip = If(info Is Nothing, Nothing, info.Text), .Title = If(info Is Nothing, Nothing, info.Title),
@@ -172,7 +177,8 @@ Namespace DevExpress.Utils
             If target Is Nothing Then Return
             _shownOn = target
             Dim text = If(String.IsNullOrEmpty(info.Title), info.Text, info.Title & Environment.NewLine & info.Text)
-            _tip.Show(text, target, target.PointToClient(Cursor.Position + New Size(12, 16)), AutoPopDelay)
+            Dim at = If(info.ToolTipPosition.IsEmpty, Cursor.Position + New Size(12, 16), info.ToolTipPosition)
+            _tip.Show(text, target, target.PointToClient(at), AutoPopDelay)
         End Sub
 
         Public Sub ShowHint(text As String)
@@ -185,6 +191,14 @@ Namespace DevExpress.Utils
 
         Public Sub ShowHint(text As String, title As String)
             ShowHint(New ToolTipControlInfo(Nothing, text, title))
+        End Sub
+
+        ' Shows the super tip (or text) of prepared show arguments at a screen point.
+        Public Sub ShowHint(args As ToolTipControllerShowEventArgs, location As Point)
+            If args Is Nothing Then Return
+            Dim text = args.ToolTip
+            If args.SuperTip IsNot Nothing Then text = String.Join(Environment.NewLine, args.SuperTip.Items.Select(Function(i) i.Text))
+            ShowHint(New ToolTipControlInfo(args.SelectedObject, text, args.Title) With {.SuperTip = args.SuperTip, .ToolTipType = args.ToolTipType}, location)
         End Sub
 
         Public Sub ShowHint(info As ToolTipControlInfo, location As Point)

@@ -300,9 +300,13 @@ Namespace DevExpress.XtraEditors
             If a.Options.UseForeColor AndAlso Not a.ForeColor.IsEmpty Then _inner.ForeColor = a.ForeColor
         End Sub
 
+        Private _appearanceHooked As Boolean
+
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             ApplyAppearance()
+            If _appearanceHooked Then Return
+            _appearanceHooked = True
             AddHandler _properties.Appearance.Changed, Sub(s, ev) ApplyAppearance()
         End Sub
     End Class

@@ -511,10 +511,14 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public ReadOnly Property SelectedText As String
+        ' The text of the lookup; setting it picks the row whose display text it is.
+        Public Shadows Property SelectedText As String
             Get
                 Return Text
             End Get
+            Set(value As String)
+                Text = value
+            End Set
         End Property
     End Class
 

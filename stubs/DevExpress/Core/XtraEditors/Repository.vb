@@ -155,7 +155,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Overridable Function GetDisplayText(format As FormatInfo, editValue As Object) As String
             Dim text As String = If(format, DisplayFormat).GetDisplayText(editValue)
-            If (editValue Is Nothing OrElse editValue Is DBNull.Value) AndAlso NullText <> "" Then text = NullText
             Dim e As New CustomDisplayTextEventArgs(editValue, text)
             RaiseEvent CustomDisplayText(Me, e)
             Return e.DisplayText
