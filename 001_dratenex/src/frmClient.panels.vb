@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
 ' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
 ' the overview refresh, the work order lists, the statistics charts' PDF buttons and the machine
-' settings' pager groups.
+' settings' save, cancel and pager groups.
 Partial Public Class frmClient
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -650,6 +650,44 @@ Partial Public Class frmClient
         If strPager_group <> "" Then
             get_pager_id_list(strPager_group, IIf(sender Is cmbMachine_s_pager_group, cmbMachine_s_pager_id, cmbMachine_s_order_ready_pager_id))
         End If
+    End Sub
+
+#End Region
+
+#Region "Machine settings"
+
+    ''' <summary>
+    ''' The machine settings tab's fields (e-mail and SMS alarms and their start times, machine
+    ''' block, pager, alarms on DREC and on stop, order-ready alarm, escalation levels) become the
+    ''' chosen machine's settings (fensavo_update_machine_settings_21_9_0, whose parameters are
+    ''' these fields one by one). Pager and message groups are the codes before ":" in their lists.
+    ''' </summary>
+    Private Sub btnMachine_s_save_Click(sender As Object, e As EventArgs) Handles btnMachine_s_save.Click
+        Try
+            Dim strEmail_start As String = Format(dtpMachine_s_email_startdate.Value.Date + dtpMachine_s_email_starttime.Value.TimeOfDay, "yyyy-MM-dd HH:mm:ss")
+            Dim strSms_start As String = Format(dtpMachine_s_sms_startdate.Value.Date + dtpMachine_s_sms_starttime.Value.TimeOfDay, "yyyy-MM-dd HH:mm:ss")
+            If Not objws.fensavo_update_machine_settings_21_9_0(StrCompany_id, StrCompany_key, usClient.Chosen_machine_id, usClient.Username,
+                    txtMachine_s_email1.Text, txtMachine_s_email2.Text, txtMachine_s_sms.Text, strEmail_start, strSms_start,
+                    cbxMachine_s_alarm_email.Checked, cbxMachine_s_alarm_sms.Checked, cbxMachine_e_block.Checked,
+                    cbxMachine_s_pager_on_off.Checked, get_value_in_combobox(cmbMachine_s_pager_id), get_value_in_combobox(cmbMachine_s_pager_group),
+                    cbxMachine_s_alarm_on_drec.Checked, cbxMachine_s_alarm_on_stop.Checked,
+                    cbxMachine_s_order_ready_on_off.Checked, CInt(Val(txtMachine_s_order_ready_min.Text)), txtMachine_s_order_ready_sms.Text, txtMachine_s_order_ready_email.Text,
+                    get_value_in_combobox(cmbMachine_s_order_ready_pager_id), get_value_in_combobox(cmbMachine_s_order_ready_pager_group),
+                    cbxMachine_setting_use_escalation.Checked, cbxMachine_settings_mail_on_deescalation.Checked,
+                    CInt(nudMachine_setting_escalation_level1_minutes.Value), CInt(nudMachine_setting_escalation_level2_minutes.Value), CInt(nudMachine_setting_escalation_level3_minutes.Value),
+                    get_value_in_combobox(cmbMachine_settings_level1_message_group), get_value_in_combobox(cmbMachine_settings_level2_message_group), get_value_in_combobox(cmbMachine_settings_level3_message_group)) Then
+                logg("frmClient - btnMachine_s_save_Click, the settings of machine " & usClient.Chosen_machine_id & " were not saved")
+            End If
+        Catch ex As Exception
+            logg("Error btnMachine_s_save_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Leaves the machine settings tab unsaved, back to the overview.
+    ''' </summary>
+    Private Sub btnMachine_s_cancel_Click(sender As Object, e As EventArgs) Handles btnMachine_s_cancel.Click
+        tabClient.SelectTab(tabpOverview_department)
     End Sub
 
 #End Region
