@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
 ' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
 ' the overview refresh, the work order lists, the statistics charts' PDF buttons and the machine
-' settings' save, cancel and pager groups.
+' settings' save, cancel and pager groups, the parts selection and list.
 Partial Public Class frmClient
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -688,6 +688,49 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnMachine_s_cancel_Click(sender As Object, e As EventArgs) Handles btnMachine_s_cancel.Click
         tabClient.SelectTab(tabpOverview_department)
+    End Sub
+
+#End Region
+
+#Region "Parts"
+
+    ''' <summary>
+    ''' The parts selection's fields (part, work order, tool, op number and setup type ranges,
+    ''' machines, dates) ask for the parts produced (fensavo_get_part_info_3_0_R, whose parameters
+    ''' are these fields one by one); the answer fills the parts list.
+    ''' </summary>
+    Private Sub btnPart_selection_show_Click(sender As Object, e As EventArgs) Handles btnPart_selection_show.Click
+        Try
+            lblMessage.Text = tlFensavo.Tl(470)
+            Application.DoEvents()
+            Dim ds As DataSet = objws.fensavo_get_part_info_3_0_R(StrCompany_id, StrCompany_key, usClient.Username,
+                txtParts_selection_part_no_from.Text, txtParts_selection_part_no_to.Text,
+                txtParts_selection_work_order_no_from.Text, txtParts_selection_work_order_no_to.Text,
+                txtParts_selection_tool_id_from.Text, txtParts_selection_tool_id_to.Text,
+                dtpParts_selection_start_date.Value, dtpParts_selection_stop_date.Value,
+                get_value_in_combobox(cmbParts_selection_machine_id_from), get_value_in_combobox(cmbParts_selection_machine_id_to),
+                CInt(Val(txtParts_selection_op_number_from.Text)), CInt(Val(txtParts_selection_op_number_to.Text)),
+                get_value_in_combobox(cmbParts_selection_setup_type_from), get_value_in_combobox(cmbParts_selection_setup_type_to))
+            If ds_is_valid(ds) Then dgvParts.DataSource = ds.Tables(0)
+            lblMessage.Text = ""
+        Catch ex As Exception
+            logg("Error btnPart_selection_show_Click(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A part chosen in the parts list: its machine, work order card and part become the chosen
+    ''' ones the parts toolbar (order statistics, article query, part settings) reads.
+    ''' </summary>
+    Private Sub dgvParts_SelectionChanged(sender As Object, e As EventArgs) Handles dgvParts.SelectionChanged, dgvParts.CellClick
+        Try
+            If dgvParts.CurrentRow Is Nothing Then Return
+            usClient.Chosen_machine_id = CStr(dgvParts.CurrentRow.Cells("machine_id").Value)
+            usClient.Chosen_card_no = CStr(dgvParts.CurrentRow.Cells("card_no").Value)
+            usClient.Chosen_part_no = CStr(dgvParts.CurrentRow.Cells("part_no").Value)
+        Catch ex As Exception
+            logg("Error dgvParts_SelectionChanged(), " & ex.Message)
+        End Try
     End Sub
 
 #End Region
