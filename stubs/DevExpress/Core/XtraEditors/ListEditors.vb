@@ -279,7 +279,16 @@ Namespace DevExpress.XtraEditors
             Return JoinChecked(True)
         End Function
 
+        ' Items added after EditValue was set take their check states from it.
+        Private ReadOnly _known As New HashSet(Of CheckedListBoxItem)
+
         Private Sub ItemsChanged()
+            Dim kept = Convert.ToString(MyBase.EditValue)
+            Dim parts = kept.Split(Properties.SeparatorChar).Select(Function(p) p.Trim()).ToList()
+            For Each it In Properties.Items
+                If _known.Add(it) AndAlso kept <> "" AndAlso parts.Contains(Convert.ToString(it.Value)) Then it.CheckState = CheckState.Checked
+            Next
+            _known.IntersectWith(Properties.Items)
             UpdateDisplay()
         End Sub
 
@@ -308,6 +317,7 @@ Namespace DevExpress.XtraEditors
 
         Private Sub ListChecked()
             Dim before = _lastValue
+            _editValue = JoinChecked(False)
             UpdateDisplay()
             If Convert.ToString(EditValue) <> before Then OnEditValueChanged()
         End Sub
