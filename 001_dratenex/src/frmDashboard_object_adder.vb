@@ -78,9 +78,13 @@ Public Class frmDashboard_object_adder
 
     Private Sub cbxType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxType.SelectedIndexChanged
         If bolCreate OrElse dtObjects Is Nothing OrElse cbxType.SelectedItem Is Nothing Then Exit Sub
-        Dim dvObjects As New DataView(dtObjects)
-        dvObjects.RowFilter = "object_type = '" & CType(cbxType.SelectedItem, DashboardType).type.Replace("'", "''") & "'"
-        dgvObjects.DataSource = dvObjects
+        Try
+            Dim dvObjects As New DataView(dtObjects)
+            dvObjects.RowFilter = "object_type = '" & CType(cbxType.SelectedItem, DashboardType).type.Replace("'", "''") & "'"
+            dgvObjects.DataSource = dvObjects
+        Catch ex As Exception
+            logg("Exception in frmDashboard_object_adder - cbxType_SelectedIndexChanged, message: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
