@@ -4,8 +4,10 @@
 ' but create none of them, so each test creates the item the form declares (WithEvents: assigning
 ' it wires the form's handlers) and clicks it. modLogin/modShared are Friend modules and the items,
 ' charts and tabs Friend or Private members, so they are reached by reflection. The client writes
-' its logs under the working folder, so each test works in a temp folder of its own.
+' its logs under the working folder and opens its images from there, so each test works in a temp
+' folder of its own that gets a placeholder for each image the client asks for.
 Imports System.Data
+Imports System.Drawing
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
@@ -21,8 +23,9 @@ Public Class ClientCommandTests
     Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
-    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientcommands_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
@@ -106,7 +109,22 @@ Public Class ClientCommandTests
         Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
 
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        client = New Global.dratenex.frmClient()
+        For attempt As Integer = 1 To 500
+            Try
+                client = New Global.dratenex.frmClient()
+                Exit For
+            Catch ex As FileNotFoundException When If(ex.FileName, ex.Message).StartsWith(workFolder)
+                ' An image the client opens from its working folder: a 1x1 placeholder under the
+                ' name asked for and, for a name with "", under the "/" name Mono maps it to.
+                Dim image As String = If(ex.FileName, ex.Message)
+                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
+                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+                Using placeholder As New Bitmap(1, 1)
+                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
+                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
+                End Using
+            End Try
+        Next
         client.Show()
     End Sub
 
@@ -173,12 +191,10 @@ Public Class ClientCommandTests
         Directory.SetCurrentDirectory(oldFolder)
         If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
         If server IsNot Nothing Then server.WaitForExit(5000)
-        For Each folder As String In {dataFolder, workFolder}
-            Try
-                Directory.Delete(folder, True)
-            Catch ex As IOException
-            End Try
-        Next
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
     End Sub
 
 End Class
