@@ -72,4 +72,16 @@ Partial Public Class frmClient
             logg("Errors occurred in frmClient - set_status_text, message : " & ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' Readies the right-click menu for the overview just shown (the statistics charts pass
+    ''' "Statistics"): it belongs to the form's bar manager and starts without items.
+    ''' </summary>
+    Private Sub create_overview_menu(ByVal strOverview As String)
+        Try
+            pumPopup_menu.Manager = bmBarmanager
+            pumPopup_menu.ItemLinks.Clear()
+        Catch ex As Exception
+            logg("Errors occurred in frmClient - create_overview_menu (" & strOverview & "), message : " & ex.Message)
+        End Try
+    End Sub
 End Class
