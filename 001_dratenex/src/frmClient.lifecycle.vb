@@ -61,6 +61,8 @@ Partial Public Class frmClient
             tlFensavo.Lang_code = usClient.Lang_code
 
             add_overview_department_controls()
+            ' The table takes the place of the designer's overview rows, which it covers.
+            ttOverview_table.BringToFront()
             add_overview_parts_controls()
             add_transactions_controls()
 

@@ -4,8 +4,10 @@
 ' test writes that file from the stand-in's own machine list (one status row per machine), so the
 ' overview must end up holding those machines. modLogin/modShared are Friend modules and the
 ' overview table a Private field, so they are reached by reflection. The client writes its logs
-' under the working folder, so the test works in a temp folder of its own.
+' under the working folder and opens its images from there, so the test works in a temp folder of
+' its own that gets a placeholder for each image.
 Imports System.Data
+Imports System.Drawing
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
@@ -20,8 +22,9 @@ Public Class ClientLoadTests
 
     Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
-    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientload_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
@@ -58,7 +61,7 @@ Public Class ClientLoadTests
 
         ' The workers hand their completion back through the form thread's message loop.
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Dim client As New Global.dratenex.frmClient()
+        Dim client As Global.dratenex.frmClient = CreateClient()
         client.Show()
 
         Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
@@ -74,6 +77,34 @@ Public Class ClientLoadTests
         Assert.Contains("<- fensavo_get_overview_client_3_0_Q.xml", journal)
         client.Hide()
     End Sub
+
+    ''' <summary>
+    ''' The client's install folder holds the images its controls open from the working folder
+    ''' (Image.FromFile in their constructors); the test's working folder gets a 1x1 placeholder for
+    ''' each one the client asks for.
+    ''' </summary>
+    Private Function CreateClient() As Global.dratenex.frmClient
+        For attempt As Integer = 1 To 500
+            Try
+                Return New Global.dratenex.frmClient()
+            Catch ex As FileNotFoundException When IsImageOfWorkFolder(If(ex.FileName, ex.Message))
+                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
+                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
+                Dim image As String = If(ex.FileName, ex.Message)
+                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
+                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+                Using placeholder As New Bitmap(1, 1)
+                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
+                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
+                End Using
+            End Try
+        Next
+        Throw New InvalidOperationException("frmClient still misses images after 500 placeholders")
+    End Function
+
+    Private Function IsImageOfWorkFolder(file As String) As Boolean
+        Return file.StartsWith(workFolder) AndAlso file.Substring(workFolder.Length).Replace("\", "/").StartsWith("/images/")
+    End Function
 
     ''' <summary>
     ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
@@ -133,12 +164,10 @@ Public Class ClientLoadTests
         Directory.SetCurrentDirectory(oldFolder)
         If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
         If server IsNot Nothing Then server.WaitForExit(5000)
-        For Each folder As String In {dataFolder, workFolder}
-            Try
-                Directory.Delete(folder, True)
-            Catch ex As IOException
-            End Try
-        Next
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
     End Sub
 
 End Class
