@@ -104,6 +104,13 @@ Public Class Translate
 
 
     ''' <summary>
+    ''' Named numbers of the translation table, for the callers that name a text rather than number it.
+    ''' </summary>
+    Public Enum Txt
+        _Edit_pallet_flag = 7217
+    End Enum
+
+    ''' <summary>
     ''' Out-of-range numbers give "?". An in-range slot that was never filled returns Nothing.
     ''' </summary>
     Public Function Tl(ByVal int As Integer) As String
@@ -232,3 +239,12 @@ Public Class Translate
     End Sub
 
 End Class
+
+''' <summary>
+''' Named numbers of the translation table used by the measurement pads. Their numbers are not in this
+''' tree, so they are out of the table's range and Tl gives its "?" for them.
+''' </summary>
+Public Enum KeysFensavo
+    Start_measurement = -1
+    Abort_measurement = -1
+End Enum
