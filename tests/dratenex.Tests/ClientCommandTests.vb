@@ -97,6 +97,18 @@ Public Class ClientCommandTests
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
     Private Sub StartClient()
+        ' The back-end's texts (get_language_translation): the client's translation worker replaces
+        ' the texts with what it gets, and the forms read them as they open.
+        Dim texts As New DataSet("NewDataSet")
+        Dim status As DataTable = texts.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Rows.Add(0, "")
+        Dim translation As DataTable = texts.Tables.Add("translation")
+        translation.Columns.Add("text", GetType(String))
+        translation.Rows.Add("")
+        translation.Rows.Add("Machine")
+        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
         StartServer()
         Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
         Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
