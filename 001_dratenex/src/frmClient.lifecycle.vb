@@ -180,11 +180,12 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' Translates the form once the texts are there; while they are missing (text 1 empty, as
-    ''' ucSF238 tests), tmrGet_translation asks again later.
+    ''' Translates the form once the texts are there; while they are missing (translate_texts leaves
+    ''' no table when the download gave none, or text 1 empty, as ucSF238 tests), the form keeps its
+    ''' own texts and tmrGet_translation asks again later.
     ''' </summary>
     Private Sub bgwGet_translation_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGet_translation.RunWorkerCompleted
-        If tlFensavo.Tl(1) <> "" Then
+        If tlFensavo.strTl IsNot Nothing AndAlso tlFensavo.Tl(1) <> "" Then
             translate_form()
         Else
             tmrGet_translation.Enabled = True
