@@ -21,10 +21,10 @@ Public Class ClientPanelTests
         ' The pictures the form's tables load from the working folder as they are created: some
         ' by workFolder & "/images/...", some by workFolder & "\images\..." (a file of that name
         ' beside the folder under Mono, the folder itself under Windows).
-        For Each strImage As String In {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg"}
+        ' Under MONO_IOMAP=all, FromFile's existence check maps "\" and the load itself does not, so
+        ' each picture is there by both names.
+        For Each strImage As String In {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg"}.Concat(backslashImages)
             Save_image(workFolder & "/images/" & strImage)
-        Next
-        For Each strImage As String In backslashImages
             Save_image(workFolder & "\images\" & strImage)
         Next
         Directory.SetCurrentDirectory(workFolder)
