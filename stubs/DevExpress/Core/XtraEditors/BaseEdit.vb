@@ -221,7 +221,7 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub SelectAll()
         End Sub
 
-        Public Sub RefreshEditValue()
+        Public Overridable Sub RefreshEditValue()
             UpdateDisplay()
         End Sub
 

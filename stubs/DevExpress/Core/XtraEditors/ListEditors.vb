@@ -302,7 +302,7 @@ Namespace DevExpress.XtraEditors
             UpdateDisplay()
         End Sub
 
-        Public Sub RefreshEditValue()
+        Public Overrides Sub RefreshEditValue()
             Dim v = Convert.ToString(EditValue)
             UpdateDisplay()
             If v <> _lastValue Then OnEditValueChanged()

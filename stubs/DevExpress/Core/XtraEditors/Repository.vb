@@ -496,7 +496,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property ShowFooter As Boolean
         Public Property ShowHeader As Boolean = True
-        Public Property ImmediatePopup As Boolean
         Public Property BestFitMode As BestFitMode
         Public Property SearchMode As SearchMode
 
@@ -625,7 +624,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property PopupFilterMode As PopupFilterMode
         Public Property KeyMember As String = ""
-        Public Property AutoComplete As Boolean
         Public Property ShowClearButton As Boolean = True
     End Class
 

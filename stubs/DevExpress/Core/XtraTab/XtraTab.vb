@@ -146,7 +146,7 @@ Namespace DevExpress.XtraTab
         End Property
 
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
-        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public Shadows ReadOnly Property Appearance As New AppearanceObject()
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property TabPageWidth As Integer
         Public Property Images As Object
