@@ -28,6 +28,11 @@ Public Class ClientLoadTests
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
+    Private client As Global.dratenex.frmClient
+    ' The load replaces the client's shared translation table (modShared.tlFensavo); the next
+    ' test gets the one it had.
+    Private ReadOnly translation As Object = modShared.GetField("tlFensavo").GetValue(Nothing)
+    Private ReadOnly texts As Object = translation.GetType().GetField("strTl").GetValue(translation)
 
     Public Sub New()
         Directory.CreateDirectory(dataFolder)
@@ -61,7 +66,7 @@ Public Class ClientLoadTests
 
         ' The workers hand their completion back through the form thread's message loop.
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Dim client As Global.dratenex.frmClient = CreateClient()
+        client = CreateClient()
         client.Show()
 
         Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
@@ -75,7 +80,6 @@ Public Class ClientLoadTests
         Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
         Assert.Contains("Service1.fensavo_get_overview_client_3_0_Q(company_id=""1"", company_key=""standin-key-1""", journal)
         Assert.Contains("<- fensavo_get_overview_client_3_0_Q.xml", journal)
-        client.Hide()
     End Sub
 
     ''' <summary>
@@ -161,6 +165,16 @@ Public Class ClientLoadTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The form stays undisposed (disposing it ends the application): hidden, with its timers
+        ' stopped, so that it does nothing while later tests pump messages.
+        If client IsNot Nothing Then
+            client.Hide()
+            For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                Dim timer As Windows.Forms.Timer = TryCast(field.GetValue(client), Windows.Forms.Timer)
+                If timer IsNot Nothing Then timer.Enabled = False
+            Next
+        End If
+        translation.GetType().GetField("strTl").SetValue(translation, texts)
         Directory.SetCurrentDirectory(oldFolder)
         If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
         If server IsNot Nothing Then server.WaitForExit(5000)
