@@ -6,7 +6,7 @@ Public Class ucPerformance_monitor_index
 #Region "Variables"
 
     ' DataSet
-    Private dsData As DataSet
+    Protected dsData As DataSet
 
     ' Translations
     Private ttTranslate As New Translate_Tables
@@ -51,7 +51,7 @@ Public Class ucPerformance_monitor_index
     ''' Runs on the worker thread, so it must not touch controls. A failed call leaves dsData as
     ''' Nothing, which makes the completed handler clear the grid.
     ''' </summary>
-    Private Sub bgwWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWorker.DoWork
+    Protected Overridable Sub bgwWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWorker.DoWork
 
         Try
 
