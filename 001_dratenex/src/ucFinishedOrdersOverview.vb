@@ -3,12 +3,12 @@ Public Class ucFinishedOrdersOverview
     Implements IOverview
     Public Event evtSettingsLoaded As IOverview.evtSettingsLoadedEventHandler Implements IOverview.evtSettingsLoaded
     Public Property updateFrequency As Integer Implements IOverview.updateFrequency
-    Private Property OverviewName As String Implements IOverview.OverviewName
+    Protected Property OverviewName As String Implements IOverview.OverviewName
 
-    Dim dsResult1 As DataSet
+    Protected dsResult1 As DataSet
 
-    Dim ucOverview As ucOverviewTable
-    Private intSelectedDays As Integer
+    Protected ucOverview As ucOverviewTable
+    Protected intSelectedDays As Integer
 
     Private _objectWS As Service1
     Public Property objectWs() As Service1 Implements IOverview.objectWs
@@ -21,7 +21,7 @@ Public Class ucFinishedOrdersOverview
     End Property
 #Region "initalize_data"
     Public Property ShowSettings As Boolean Implements IOverview.ShowSettings
-    Public Function Initialize(recordNo As Integer, name As String, days As Integer) As Boolean Implements IOverview.Initialize
+    Public Overridable Function Initialize(recordNo As Integer, name As String, days As Integer) As Boolean Implements IOverview.Initialize
         Dim success As Boolean = False
         Try
             objectWs.Timeout = 600000
@@ -40,7 +40,7 @@ Public Class ucFinishedOrdersOverview
 #End Region
 
 #Region "download data"
-    Sub DownloadData() Implements IOverview.DownloadData
+    Overridable Sub DownloadData() Implements IOverview.DownloadData
         Try
             dsResult1 = objectWs.fensavo_get_overview_finished_orders_2(StrCompany_id, StrCompany_key, "", intSelectedDays)
         Catch ex As Exception

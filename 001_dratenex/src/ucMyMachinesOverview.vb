@@ -3,11 +3,11 @@ Public Class ucMyMachinesOverview
     Implements IOverview
     Public Event evtSettingsLoaded As IOverview.evtSettingsLoadedEventHandler Implements IOverview.evtSettingsLoaded
     Public Property updateFrequency As Integer Implements IOverview.updateFrequency
-    Private Property OverviewName As String Implements IOverview.OverviewName
+    Protected Property OverviewName As String Implements IOverview.OverviewName
 
-    Dim dsResult1 As DataSet
+    Protected dsResult1 As DataSet
 
-    Dim ucOverview As ucOverviewTable
+    Protected ucOverview As ucOverviewTable
 
     Private _objectWS As Service1
     Public Property objectWs() As Service1 Implements IOverview.objectWs
@@ -20,7 +20,7 @@ Public Class ucMyMachinesOverview
     End Property
 #Region "initalize_data"
     Public Property ShowSettings As Boolean Implements IOverview.ShowSettings
-    Public Function Initialize(recordNo As Integer, name As String, days As Integer) As Boolean Implements IOverview.Initialize
+    Public Overridable Function Initialize(recordNo As Integer, name As String, days As Integer) As Boolean Implements IOverview.Initialize
         Dim success As Boolean = False
         Try
             objectWs.Timeout = 600000
@@ -39,7 +39,7 @@ Public Class ucMyMachinesOverview
 #End Region
 
 #Region "download data"
-    Sub DownloadData() Implements IOverview.DownloadData
+    Overridable Sub DownloadData() Implements IOverview.DownloadData
         Try
             dsResult1 = objectWs.fensavo_get_overview_machine(StrCompany_id, StrCompany_key, "")
         Catch ex As Exception
