@@ -27,7 +27,12 @@ Partial Public Class frmClient
         dtStop = Now
         Select Case strPeriod
             Case "today"
-                dtStart = get_today_start_time(dtDaybreak_time)
+                ' The day starts at the chosen machine's day break (the client's when the machine is
+                ' not known): today at that time, or yesterday's before it.
+                Dim dtDay_break As Date = dtDaybreak_time
+                If dictMachines.ContainsKey(usClient.Chosen_machine_id) Then dtDay_break = dictMachines(usClient.Chosen_machine_id).Day_break_time
+                dtStart = Today.Add(dtDay_break.TimeOfDay)
+                If dtStart > dtStop Then dtStart = dtStart.AddDays(-1)
             Case "shift", "previous_shift"
                 Dim dsShift As DataSet = objws.fensavo_get_shift_interval_shifts_back(StrCompany_id, StrCompany_key, usClient.Chosen_machine_id, IIf(strPeriod = "shift", 0, -1))
                 dtStart = dsShift.Tables(0).Rows(0).Item("start_time")
