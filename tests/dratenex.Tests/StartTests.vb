@@ -1,7 +1,8 @@
 ' The start choice of the client (modStart.save_start_ini and read_start_ini, and the chooser
-' frmStart). modStart is a Friend module, so its members are reached by reflection. The start files
-' live in the working folder, so each test works in a temp folder of its own and restores the old
-' one; the collection keeps these tests from running beside each other.
+' frmStart), and which start mode wins: the per-user start file over the general one, a keyword on
+' the command line over both. modStart is a Friend module, so its members are reached by
+' reflection. The start files live in the working folder, so each test works in a temp folder of
+' its own and restores the old one; the collection keeps these tests from running beside each other.
 ' modStart builds the file names with "\": on Windows they name files in the folder; under Mono
 ' they do so only with MONO_IOMAP=all (as .ci/run sets it); otherwise Linux makes files named
 ' "<folder>\fensavo_start_ini.txt" beside the folder, and these tests say so.
@@ -58,6 +59,64 @@ Public Class StartTests
             Assert.False(frm.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_users_own_start_file_is_chosen_over_the_general_one()
+        File.WriteAllText(Path.Combine(folder, "fensavo_start_ini.txt"), "fensavo_dashboard" & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "tester_fensavo_start_ini.txt"), "fensavo_KPI" & Environment.NewLine)
+        SetValue("bolStart", False)
+
+        modStart.GetMethod("read_start_ini", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, Nothing)
+
+        Assert.Equal("fensavo_KPI", GetValue("StrApp"))
+        Assert.True(CBool(GetValue("bolStart")))
+    End Sub
+
+    ''' <summary>
+    ''' Main reads the keyword from the process's own command line (Command()), so the program is
+    ''' started as a process in the temp folder, with both start files naming other modes. Main's
+    ''' branch for the opc connector logs "starting opc_connector place1" before its form opens; the
+    ''' test waits for that line and then ends the process.
+    ''' </summary>
+    <Fact>
+    Public Sub A_keyword_on_the_command_line_is_chosen_over_both_start_files()
+        File.WriteAllText(Path.Combine(folder, "fensavo_start_ini.txt"), "fensavo_tiles" & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, Environment.UserName & "_fensavo_start_ini.txt"), "fensavo_SF90_printout" & Environment.NewLine)
+        Dim exe As String = New Uri(modStart.Assembly.CodeBase).LocalPath ' where it was built, beside its libraries (Location may be a shadow copy)
+        Dim start As New ProcessStartInfo() With {.WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            start.FileName = "mono"
+            start.Arguments = """" & exe & """ opc_connector"
+        Else
+            start.FileName = exe
+            start.Arguments = "opc_connector"
+        End If
+        Dim log As String = ""
+        Dim errs As String = ""
+        Using program As Process = Process.Start(start)
+            Try
+                Dim deadline As DateTime = DateTime.Now.AddSeconds(90)
+                Do Until log.Contains("starting opc_connector place1") OrElse program.HasExited OrElse DateTime.Now > deadline
+                    Threading.Thread.Sleep(500)
+                    If Directory.Exists(Path.Combine(folder, "fensavo_log")) Then
+                        log = String.Concat(Directory.GetFiles(Path.Combine(folder, "fensavo_log")).Select(Function(f) ReadShared(f)))
+                    End If
+                Loop
+            Finally
+                If Not program.HasExited Then program.Kill()
+                program.WaitForExit()
+                errs = program.StandardOutput.ReadToEnd() & program.StandardError.ReadToEnd()
+            End Try
+        End Using
+
+        Assert.True(log.Contains("starting opc_connector place1"), log & errs)
+    End Sub
+
+    Private Shared Function ReadShared(file As String) As String
+        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
 
     Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
