@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ucClientWorkOrderDetails
+Partial Class ucDataSetTabs
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -34,12 +34,12 @@ Partial Class ucClientWorkOrderDetails
         Me.tabTables.Size = New System.Drawing.Size(800, 500)
         Me.tabTables.TabIndex = 0
         '
-        'ucClientWorkOrderDetails
+        'ucDataSetTabs
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.tabTables)
-        Me.Name = "ucClientWorkOrderDetails"
+        Me.Name = "ucDataSetTabs"
         Me.Size = New System.Drawing.Size(800, 500)
         Me.ResumeLayout(False)
 
