@@ -59,10 +59,15 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipController As ToolTipController
         Public Property SuperTip As SuperToolTip
 
+        ' Between the designer's BeginInit and EndInit, values are set without change events.
+        Protected _initCount As Integer
+
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initCount += 1
         End Sub
 
         Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+            If _initCount > 0 Then _initCount -= 1
         End Sub
     End Class
 
@@ -141,6 +146,11 @@ Namespace DevExpress.XtraEditors
         ' Changes the value: EditValueChanging (may cancel), then the hosted control shows it, then EditValueChanged.
         Protected Sub SetEditValue(value As Object)
             If SameValue(_editValue, value) Then Return
+            If _initCount > 0 Then
+                _editValue = value
+                UpdateDisplay()
+                Return
+            End If
             Dim e As New ChangingEventArgs(_editValue, value)
             RaiseEvent EditValueChanging(Me, e)
             _properties.RaiseEditValueChanging(Me, e)

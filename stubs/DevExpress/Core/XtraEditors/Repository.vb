@@ -167,11 +167,15 @@ Namespace DevExpress.XtraEditors.Repository
 
         ' Makes an editor of this item's kind with a copy of its settings.
 
+        ' The designer brackets an editor's settings with its Properties' BeginInit/EndInit: the editor
+        ' is initializing then.
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            If _owner IsNot Nothing Then _owner.BeginInit()
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             OnPropertiesChanged()
+            If _owner IsNot Nothing Then _owner.EndInit()
         End Sub
 
         Public Sub BeginUpdate()

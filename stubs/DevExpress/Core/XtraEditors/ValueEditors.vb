@@ -195,7 +195,9 @@ Namespace DevExpress.XtraEditors
             Dim p = DirectCast(inner, DateTimePicker)
             AddHandler p.ValueChanged, Sub(s, e)
                                            If _updating > 0 Then Return
-                                           SetEditValueFromInner(p.Value)
+                                           ' The picked time of day on the date the value had (none: the first day, as a TimeSpan gives).
+                                           Dim day = If(TypeOf EditValue Is Date, CDate(EditValue).Date, Date.MinValue)
+                                           SetEditValueFromInner(day + p.Value.TimeOfDay)
                                            ' A picked time shows in the time format (no longer blank).
                                            UpdateDisplay()
                                        End Sub
@@ -251,7 +253,8 @@ Namespace DevExpress.XtraEditors
                     Dim d As Date
                     If Date.TryParse(CStr(value), d) Then value = d Else If CStr(value) = "" Then value = Nothing
                 ElseIf TypeOf value Is TimeSpan Then
-                    value = Date.Today + CType(value, TimeSpan)
+                    ' A time of day alone: its Ticks are the time's, so callers add them to a date's.
+                    value = New Date(CType(value, TimeSpan).Ticks)
                 End If
                 If value Is DBNull.Value Then value = Nothing
                 MyBase.EditValue = value
@@ -472,6 +475,11 @@ Namespace DevExpress.XtraEditors
             Finally
                 _updating -= 1
             End Try
+        End Sub
+
+        Public Overrides Sub EndInit()
+            MyBase.EndInit()
+            _lastState = CheckState
         End Sub
 
         Protected Overrides Sub OnEditValueChanged()
