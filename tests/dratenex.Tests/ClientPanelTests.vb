@@ -14,7 +14,7 @@ Public Class ClientPanelTests
     Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_panels_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly client As Global.dratenex.frmClient
-    Private ReadOnly backslashImages() As String = {"wrench_small.png", "sign_warning.png", "alarm.png", "error.png", "delete.png"}
+    Private ReadOnly pictures() As String = {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png", "sign_warning.png", "alarm.png", "error.png", "delete.png"}
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(workFolder, "images"))
@@ -23,7 +23,7 @@ Public Class ClientPanelTests
         ' beside the folder under Mono, the folder itself under Windows).
         ' Under MONO_IOMAP=all, FromFile's existence check maps "\" and the load itself does not, so
         ' each picture is there by both names.
-        For Each strImage As String In {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg"}.Concat(backslashImages)
+        For Each strImage As String In pictures
             Save_image(workFolder & "/images/" & strImage)
             Save_image(workFolder & "\images\" & strImage)
         Next
@@ -166,7 +166,7 @@ Public Class ClientPanelTests
         modShared.GetField("BolProxy").SetValue(Nothing, False)
         ' The client names its proxy file with a backslash (workFolder & "\fensavo_proxy_ini.txt").
         File.Delete(workFolder & "\fensavo_proxy_ini.txt")
-        For Each strImage As String In backslashImages
+        For Each strImage As String In pictures
             File.Delete(workFolder & "\images\" & strImage)
         Next
         Directory.SetCurrentDirectory(oldFolder)
