@@ -22,14 +22,7 @@ Public Class fensavo_report_tool_list_2
     End Sub
 
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        Dim drv As DataRowView = TryCast(GetCurrentRow(), DataRowView)
-        For i As Integer = 0 To rowDetail.Cells.Count - 1
-            If drv IsNot Nothing AndAlso i < drv.Row.Table.Columns.Count Then
-                rowDetail.Cells(i).Text = If(IsDBNull(drv.Row(i)), "", drv.Row(i).ToString)
-            Else
-                rowDetail.Cells(i).Text = ""
-            End If
-        Next
+        show_row_by_position(rowDetail.Cells, TryCast(GetCurrentRow(), DataRowView))
     End Sub
 
 End Class
