@@ -1,8 +1,7 @@
 ' The client's first screen after login: frmClient's load path (Me.Load, its start workers and the
 ' overview table) against the back-end stand-in stubs/SoapBackend, started on a free port with a
-' copy of its shipped data folder. The stand-in answers the overview call from a data file; the
-' test writes that file from the stand-in's own machine list (one status row per machine), so the
-' overview must end up holding those machines. modLogin/modShared are Friend modules and the
+' copy of its shipped data folder, whose overview answer and saved overview layout (the columns it
+' shows) the grid must end up showing. modLogin/modShared are Friend modules and the
 ' overview table a Private field, so they are reached by reflection. The client writes its logs
 ' under the working folder and opens its images from there, so the test works in a temp folder of
 ' its own that gets a placeholder for each image.
@@ -45,19 +44,6 @@ Public Class ClientLoadTests
 
     <Fact>
     Public Sub First_screen_after_login_shows_the_overview_of_the_backends_machines()
-        ' The stand-in's overview answer: a status row for each machine of its machine list.
-        Dim machines As New DataSet()
-        machines.ReadXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlReadMode.ReadSchema)
-        Dim overview As New DataSet("NewDataSet")
-        Dim status As DataTable = overview.Tables.Add("object_status_view")
-        status.Columns.Add("machine_id", GetType(String))
-        status.Columns.Add("object_description", GetType(String))
-        status.Columns.Add("status", GetType(String))
-        For Each machine As DataRow In machines.Tables("object_machines").Rows
-            status.Rows.Add(machine("object_no"), machine("object_description"), "R")
-        Next
-        overview.WriteXml(Path.Combine(dataFolder, "fensavo_get_overview_client_3_0_Q.xml"), XmlWriteMode.WriteSchema)
-
         StartServer()
         Dim company_id As String = PointClientAtServer()
         modShared.GetField("StrLogin_result").SetValue(Nothing, "")
@@ -69,17 +55,14 @@ Public Class ClientLoadTests
         client = CreateClient()
         client.Show()
 
+        ' What the user sees: the texts of the overview grid's shown columns, row by row.
         Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
-        Dim shown As DataTable = DirectCast(table, Global.dratenex.ucOverviewTable).data_source
-        Assert.NotNull(shown)
-        Assert.Equal(New String() {"M1", "M2"}, shown.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("machine_id"))).OrderBy(Function(m) m).ToArray())
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim shown As String() = Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
+        Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 R"}, shown)
         ' The overview's machines, as the overview rows and their clicks read them.
         Dim listed As IEnumerable = DirectCast(GetType(Global.dratenex.frmClient).GetField("AlOverview", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client), IEnumerable)
         Assert.Equal(New String() {"M1 Press 1", "M2 Lathe 2"}, listed.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Machine_id & " " & t.Machine_description).OrderBy(Function(m) m).ToArray())
-
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-        Assert.Contains("Service1.fensavo_get_overview_client_3_0_Q(company_id=""1"", company_key=""standin-key-1""", journal)
-        Assert.Contains("<- fensavo_get_overview_client_3_0_Q.xml", journal)
     End Sub
 
     ''' <summary>

@@ -2,7 +2,8 @@
 ' any registry): BaseView and ColumnView hold the bound rows of a GridControl's data source (row
 ' handle = index into the view's current rows, after its filter and sort), the focused and selected
 ' rows, and read and write cell values; the unbound-column and display-text events are raised when a
-' value or text is asked for. Layout saving, appearance and options keep their values.
+' value or text is asked for. A layout restored from a stream puts back the columns' places;
+' appearance and options keep their values.
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Drawing
@@ -131,11 +132,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             IsLoadingPanelVisible = False
         End Sub
 
-        ' ---- layout: saved as a small XML of the columns; restoring applies nothing ----
+        ' ---- layout: saved as a small XML of the columns; restoring from a stream puts back the
+        ' columns' places and widths ----
         Protected Overridable Sub WriteLayout(stream As Stream)
             Dim doc As New Xml.XmlDocument()
             doc.AppendChild(doc.CreateElement("XtraSerializer"))
             doc.Save(stream)
+        End Sub
+
+        Protected Overridable Sub ReadLayout(stream As Stream)
         End Sub
 
         Public Sub SaveLayoutToXml(xmlFile As String)
@@ -163,9 +168,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub RestoreLayoutFromStream(stream As Stream)
+            ReadLayout(stream)
         End Sub
 
         Public Sub RestoreLayoutFromStream(stream As Stream, options As DevExpress.Utils.OptionsLayoutBase)
+            ReadLayout(stream)
         End Sub
 
         Public Sub SaveLayoutToRegistry(path As String)
@@ -1138,6 +1145,19 @@ Namespace DevExpress.XtraGrid.Views.Base
                 root.AppendChild(el)
             Next
             doc.Save(stream)
+        End Sub
+
+        ''' Reads what WriteLayout writes: each named column takes its VisibleIndex (-1 hides it) and
+        ''' Width; columns the layout does not name keep theirs.
+        Protected Overrides Sub ReadLayout(stream As Stream)
+            Dim doc As New Xml.XmlDocument()
+            doc.Load(stream)
+            For Each el In doc.SelectNodes("/XtraSerializer/Column").Cast(Of Xml.XmlElement)().OrderBy(Function(x) CInt(x.GetAttribute("VisibleIndex")))
+                Dim c = m_columns.ColumnByFieldName(el.GetAttribute("FieldName"))
+                If c Is Nothing Then Continue For
+                c.VisibleIndex = CInt(el.GetAttribute("VisibleIndex"))
+                If el.HasAttribute("Width") Then c.Width = CInt(el.GetAttribute("Width"))
+            Next
         End Sub
     End Class
 

@@ -225,6 +225,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             If Appearance.Row.Options.UseFont Then g.DefaultCellStyle.Font = Appearance.Row.Font
             If Appearance.HeaderPanel.Options.UseFont Then g.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
+            ' Rows and headers RowHeight / ColumnPanelRowHeight high, or (-1) as high as their fonts
+            ' need, as the grid sizes them (a DataGridView under Mono draws no text that overflows).
+            Dim h As Integer = If(RowHeight > 0, RowHeight, g.DefaultCellStyle.Font.Height + 4)
+            g.RowTemplate.Height = h
+            For Each r As DataGridViewRow In g.Rows
+                r.Height = h
+            Next
+            g.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+            g.ColumnHeadersHeight = If(ColumnPanelRowHeight > 0, ColumnPanelRowHeight, g.ColumnHeadersDefaultCellStyle.Font.Height + 4)
             If Not Appearance.SelectedRow.BackColor.IsEmpty Then g.DefaultCellStyle.SelectionBackColor = Appearance.SelectedRow.BackColor
         End Sub
 
