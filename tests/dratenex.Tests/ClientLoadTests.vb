@@ -44,6 +44,39 @@ Public Class ClientLoadTests
 
     <Fact>
     Public Sub First_screen_after_login_shows_the_overview_of_the_backends_machines()
+        ShowClientAfterLogin()
+
+        Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 R"}, ShownOverview())
+        ' The overview's machines, as the overview rows and their clicks read them.
+        Dim listed As IEnumerable = DirectCast(GetType(Global.dratenex.frmClient).GetField("AlOverview", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client), IEnumerable)
+        Assert.Equal(New String() {"M1 Press 1", "M2 Lathe 2"}, listed.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Machine_id & " " & t.Machine_description).OrderBy(Function(m) m).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Overview_timer_shows_what_the_backend_answers_next()
+        ShowClientAfterLogin()
+        ' M2 has stopped since.
+        Dim file As String = Path.Combine(dataFolder, "fensavo_get_overview_client_3_0_Q.xml")
+        Dim overview As New DataSet()
+        overview.ReadXml(file, XmlReadMode.ReadSchema)
+        overview.Tables(0).Select("machine_id = 'M2'")(0)("status") = "S"
+        overview.WriteXml(file, XmlWriteMode.WriteSchema)
+
+        ' A tick shows what the last load fetched and starts the next load: two ticks fetch and show.
+        Dim timer As Windows.Forms.Timer = DirectCast(ClientMember("tmrUpdate_overview"), Windows.Forms.Timer)
+        Dim worker As ComponentModel.BackgroundWorker = DirectCast(ClientMember("bgwLoad_overview"), ComponentModel.BackgroundWorker)
+        For tick As Integer = 1 To 2
+            GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, New Object() {EventArgs.Empty})
+            Dim deadline As Date = Date.Now.AddSeconds(30)
+            Do While worker.IsBusy AndAlso Date.Now < deadline
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+        Next
+        Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 S"}, ShownOverview())
+    End Sub
+
+    Private Sub ShowClientAfterLogin()
         StartServer()
         Dim company_id As String = PointClientAtServer()
         modShared.GetField("StrLogin_result").SetValue(Nothing, "")
@@ -54,16 +87,20 @@ Public Class ClientLoadTests
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         client = CreateClient()
         client.Show()
+    End Sub
 
-        ' What the user sees: the texts of the overview grid's shown columns, row by row.
+    Private Function ClientMember(name As String) As Object
+        Return GetType(Global.dratenex.frmClient).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
+    End Function
+
+    ''' <summary>
+    ''' What the user sees: the texts of the overview grid's shown columns, row by row.
+    ''' </summary>
+    Private Function ShownOverview() As String()
         Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim shown As String() = Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
-        Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 R"}, shown)
-        ' The overview's machines, as the overview rows and their clicks read them.
-        Dim listed As IEnumerable = DirectCast(GetType(Global.dratenex.frmClient).GetField("AlOverview", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client), IEnumerable)
-        Assert.Equal(New String() {"M1 Press 1", "M2 Lathe 2"}, listed.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Machine_id & " " & t.Machine_description).OrderBy(Function(m) m).ToArray())
-    End Sub
+        Return Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
+    End Function
 
     ''' <summary>
     ''' The client's install folder holds the images its controls open from the working folder
