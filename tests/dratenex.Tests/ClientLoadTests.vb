@@ -1,8 +1,9 @@
 ' The client's first screen after login: frmClient's load path (Me.Load, its start workers and the
 ' overview table) against the back-end stand-in stubs/SoapBackend, started on a free port with a
 ' copy of its shipped data folder, whose overview answer and saved overview layout (the columns it
-' shows) the grid must end up showing. modLogin/modShared are Friend modules and the
-' overview table a Private field, so they are reached by reflection. The client writes its logs
+' shows) the grid must end up showing, and whose next answer the overview's timer must show.
+' modLogin/modShared are Friend modules and the form's members Private or Friend, so they are
+' reached by reflection. The client writes its logs
 ' under the working folder and opens its images from there, so the test works in a temp folder of
 ' its own that gets a placeholder for each image.
 Imports System.Data
