@@ -1,0 +1,91 @@
+' frmClient's tab buttons (frmClient.tabs.vb), through the form's own handlers: each event is
+' raised on the form's control (its protected On<Event>), so the Handles clauses carry it to the
+' form. The form is created, not shown, in a working folder with the pictures it loads as it is
+' created; its lists and controls are Private/Friend members, reached by reflection.
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ClientTabTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_tabs_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly client As Global.dratenex.frmClient
+    Private ReadOnly pictures() As String = {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png", "sign_warning.png", "alarm.png", "error.png", "delete.png"}
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(workFolder, "images"))
+        ' Each picture by both names, as ClientPanelTests explains.
+        For Each strImage As String In pictures
+            For Each strPath As String In {workFolder & "/images/" & strImage, workFolder & "\images\" & strImage}
+                Using bmp As New Bitmap(1, 1)
+                    bmp.Save(strPath)
+                End Using
+            Next
+        Next
+        Directory.SetCurrentDirectory(workFolder)
+        client = New Global.dratenex.frmClient()
+    End Sub
+
+    Private Function Member(strName As String) As Object
+        Dim t As Type = GetType(Global.dratenex.frmClient)
+        Dim p As PropertyInfo = t.GetProperty(strName, Members)
+        Return If(p IsNot Nothing, p.GetValue(client), t.GetField(strName, Members).GetValue(client))
+    End Function
+
+    Private Shared Sub Raise(c As Control, strEvent As String)
+        GetType(Control).GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Hovering_an_overview_row_shows_a_labels_whole_text_and_the_cycle_lights_planned_cycle_time()
+        Dim tr As New Global.dratenex.Transaction()
+        tr.Machine_id = "M1"
+        tr.Plan_cycle_time = 42.5
+        DirectCast(Member("AlOverview"), ArrayList).Add(tr)
+        Dim lblStop_reason As Control = DirectCast(Member("lblOverview_dep_stop_reason2"), Control)
+        lblStop_reason.Text = "Tool change, waiting for the setter"
+
+        Raise(lblStop_reason, "MouseHover")
+        Dim ttpGeneral As ToolTip = DirectCast(Member("ttpOverview_general"), ToolTip)
+        Assert.Equal("Tool change, waiting for the setter", ttpGeneral.GetToolTip(lblStop_reason))
+
+        Dim imgC_time As Control = DirectCast(Member("imgOverview_dep_c_time1"), Control)
+        Raise(imgC_time, "MouseHover")
+        Assert.Equal(CStr(42.5), ttpGeneral.GetToolTip(imgC_time))
+    End Sub
+
+    <Fact>
+    Public Sub Previous_and_next_hour_step_through_the_hour_list_to_its_ends_and_choose_the_hour()
+        Dim cmbHour As ComboBox = DirectCast(Member("cmbTransactions_hour"), ComboBox)
+        cmbHour.Items.AddRange(New Object() {"07", "08", "09"})
+        cmbHour.SelectedIndex = 1
+        Dim btnNext As Control = DirectCast(Member("btnTransaction_next_hour"), Control)
+        Dim btnPrevious As Control = DirectCast(Member("btnTransaction_previous_hour"), Control)
+
+        Raise(btnNext, "Click")
+        Assert.Equal("09", client.usClient.Chosen_trans_hour)
+        Raise(btnNext, "Click")
+        Assert.Equal("09", cmbHour.Text)
+        Raise(btnPrevious, "Click")
+        Raise(btnPrevious, "Click")
+        Raise(btnPrevious, "Click")
+        Assert.Equal("07", cmbHour.Text)
+        Assert.Equal("07", client.usClient.Chosen_trans_hour)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' The form is not disposed: its Disposed handler ends the application.
+        For Each strImage As String In pictures
+            File.Delete(workFolder & "\images\" & strImage)
+        Next
+        Directory.SetCurrentDirectory(oldFolder)
+        Try
+            Directory.Delete(workFolder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
