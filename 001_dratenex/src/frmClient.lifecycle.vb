@@ -78,6 +78,7 @@ Partial Public Class frmClient
             Loop
 
             show_overview()
+            create_overview_menu("Overview")
 
             rfReportFactory = New clsReportFactory(DataManager)
             bgwReports.RunWorkerAsync()
