@@ -1,8 +1,8 @@
 ' frmClient's toolbar and menu commands, clicked through the form's own Handles clauses against the
 ' back-end stand-in stubs/SoapBackend (started on a free port with a copy of its shipped data
-' folder; its journal shows the calls the client made). The designer pieces declare these items
-' but create none of them, so each test creates the item the form declares (WithEvents: assigning
-' it wires the form's handlers) and clicks it. modLogin/modShared are Friend modules and the items,
+' folder; its journal shows the calls the client made). The form builds its side toolbar
+' (tsOverview_dep) for the overview shown, and each test clicks the item the form put into its
+' WithEvents member there. modLogin/modShared are Friend modules and the items,
 ' charts and tabs Friend or Private members, so they are reached by reflection. The client writes
 ' its logs under the working folder and opens its images from there, so each test works in a temp
 ' folder of its own that gets a placeholder for each image the client asks for.
@@ -45,7 +45,8 @@ Public Class ClientCommandTests
         StartClient()
         client.usClient.Chosen_machine_id = "M2"
 
-        Click("tsbtnCreate_work_order", New ToolStripButton())
+        Click("tsbtnWork_order")
+        Click("tsbtnCreate_work_order")
 
         Dim planned As Global.dratenex.frmPlanned_order = DirectCast(GetType(Global.dratenex.frmClient).GetProperty("frmPlanned_wo", Members).GetValue(client), Global.dratenex.frmPlanned_order)
         Assert.NotNull(planned)
@@ -73,7 +74,7 @@ Public Class ClientCommandTests
         client.usClient.Chosen_machine_id = "M1"
 
         Dim before As Date = Date.Now
-        Click("tsbtnMachine_eff_7d", New ToolStripMenuItem("7 days"))
+        Click("tsbtnMachine_eff_7d")
 
         ' Asked for machine M1, per day (grouping 2), from 7 days back until now.
         Dim calls As String = Journal()
@@ -91,6 +92,25 @@ Public Class ClientCommandTests
         Assert.Equal(New Double() {81.5, 64.0, 92.25}, days.Select(Function(d) d.YValue).ToArray())
         Assert.True(chart.Visible)
         Assert.Same(Member("tabpStatistics_machine_eff"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub The_side_toolbar_follows_the_tab_shown()
+        StartClient()
+        Dim tabs As TabControl = DirectCast(Member("tabClient"), TabControl)
+
+        tabs.SelectTab(DirectCast(Member("tabpWork_order_p_r_f"), TabPage))
+
+        Dim toolbar As ToolStrip = DirectCast(client.Controls("tsOverview_dep"), ToolStrip)
+        Assert.Same(Member("tsOverview_dep"), toolbar)
+        Assert.Contains(DirectCast(Member("tsbtnCreate_work_order"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
+        Assert.DoesNotContain(DirectCast(Member("tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
+
+        ' Back on the overview: a new toolbar with the statistics, the work order one gone.
+        tabs.SelectTab(DirectCast(Member("tabpOverview_department"), TabPage))
+        Assert.True(toolbar.IsDisposed)
+        toolbar = DirectCast(client.Controls("tsOverview_dep"), ToolStrip)
+        Assert.Contains(DirectCast(Member("tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
     End Sub
 
     ''' <summary>
@@ -141,12 +161,15 @@ Public Class ClientCommandTests
     End Sub
 
     ''' <summary>
-    ''' Puts the item into the form's WithEvents member of that name (which wires the form's
-    ''' Handles clauses to it) and clicks it.
+    ''' Clicks the item the form put into its member of that name, on the toolbar it shows.
     ''' </summary>
-    Private Sub Click(name As String, item As ToolStripItem)
-        item.Name = name
-        GetType(Global.dratenex.frmClient).GetProperty(name, Members).SetValue(client, item)
+    Private Sub Click(name As String)
+        Dim item As ToolStripItem = DirectCast(Member(name), ToolStripItem)
+        Dim top As ToolStripItem = item
+        Do While top.OwnerItem IsNot Nothing
+            top = top.OwnerItem
+        Loop
+        Assert.Same(client.Controls("tsOverview_dep"), top.Owner)
         item.PerformClick()
     End Sub
 
