@@ -170,11 +170,52 @@ Partial Public Class frmClient
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Stop reasons of the chosen department over the current shift, charted on chStop_reason
+    ''' beside the department's run time. No service gives a department's shift, so the shift is
+    ''' the chosen machine's, as get_statistics_period reads it.
+    ''' </summary>
+    Private Sub tsbtnDepartment_stop_reason_stat_shift_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_stop_reason_stat_shift.Click
+        Try
+            If usClient.Chosen_department = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            lblMessage.Text = tlFensavo.Tl(470)
+            Application.DoEvents()
+            chStop_reason.Visible = False
+            chStat_stop_reason_machine.Visible = False
+
+            Dim dtStart, dtStop As Date
+            get_statistics_period("shift", dtStart, dtStop)
+            Dim ds As DataSet = objws.fensavo_get_statistics_stop_reason_department_start_and_stop_date_3_0_C(StrCompany_id, StrCompany_key, usClient.Chosen_department, dtStart, dtStop)
+            Dim dblRun_time As Double = 0
+            Dim dsRun_time As DataSet = objws.fensavo_get_statistics_run_time_stop_time(StrCompany_id, StrCompany_key, Nothing, dtStart.ToString("yyyy-MM-dd HH:mm:ss"), dtStop.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Chosen_department, Nothing, Nothing)
+            If ds_is_valid(dsRun_time) Then dblRun_time = dsRun_time.Tables(0).Rows(0).Item("run_time")
+
+            Dim strTitle As String = tlFensavo.Tl(451) & " " & CType(sender, ToolStripItem).Text & vbNewLine & dtStart.ToString & " - " & dtStop.ToString & vbNewLine & tlFensavo.Tl(2) & " " & usClient.Chosen_department_description
+            chart_default(chStop_reason, strTitle, "", "", 0, 0)
+            If ds_is_valid(ds) Then
+                convertFromLocalToDBTime(ds)
+                update_statistics_stop_reason(chStop_reason, ds, False, ds.Tables(0).TableName, dblRun_time)
+            End If
+            chStop_reason.RefreshChart()
+            chStop_reason.Visible = True
+            show_statistics_tab(tabpStatistics_stop_reason, lblStat_stop_reason, strTitle.Replace(vbNewLine, " "))
+            lblMessage.Text = ""
+        Catch ex As Exception
+            logg("Error tsbtnDepartment_stop_reason_stat_shift_Click(), " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred in frmClient - tsbtnDepartment_stop_reason_stat_shift_Click")
+            bugsnagClient.Notify(ex)
+        End Try
+    End Sub
+
     Private Sub tsbtnMachine_eff_period_Click(sender As Object, e As EventArgs) Handles tsbtnMachine_eff_today.Click, tsbtnMachine_eff_shift.Click, tsbtnMachine_eff_previous_shift.Click, tsbtnMachine_eff_24h.Click, tsbtnMachine_eff_this_week.Click, tsbtnMachine_eff_7d.Click, tsbtnMachine_eff_prev_week.Click, tsbtnMachine_eff_this_month.Click, tsbtnMachine_eff_30d.Click, tsbtnMachine_eff_prev_month.Click, tsbtnMachine_eff_60d.Click, tsbtnMachine_eff_90d.Click, tsbtnMachine_eff_365d.Click
         show_efficiency_statistics(command_suffix(sender, "tsbtnMachine_eff_"), False, CType(sender, ToolStripItem).Text)
     End Sub
 
-    Private Sub tsbtnDepartment_eff_period_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_eff_today.Click, tsbtnDepartment_eff_24h.Click, tsbtnDepartment_eff_this_week.Click, tsbtnDepartment_eff_7d.Click, tsbtnDepartment_eff_prev_week.Click, tsbtnDepartment_eff_this_month.Click, tsbtnDepartment_eff_30d.Click, tsbtnDepartment_eff_prev_month.Click, tsbtnDepartment_eff_60d.Click, tsbtnDepartment_eff_90d.Click, tsbtnDepartment_eff_365d.Click
+    ' A department's shift is the chosen machine's, as get_statistics_period reads it.
+    Private Sub tsbtnDepartment_eff_period_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_eff_today.Click, tsbtnDepartment_eff_shift.Click, tsbtnDepartment_eff_24h.Click, tsbtnDepartment_eff_this_week.Click, tsbtnDepartment_eff_7d.Click, tsbtnDepartment_eff_prev_week.Click, tsbtnDepartment_eff_this_month.Click, tsbtnDepartment_eff_30d.Click, tsbtnDepartment_eff_prev_month.Click, tsbtnDepartment_eff_60d.Click, tsbtnDepartment_eff_90d.Click, tsbtnDepartment_eff_365d.Click
         show_efficiency_statistics(command_suffix(sender, "tsbtnDepartment_eff_"), True, CType(sender, ToolStripItem).Text)
     End Sub
 
@@ -731,12 +772,213 @@ Partial Public Class frmClient
 
 #End Region
 
+#Region "orders, parts details, traceability, attention slide"
+
+    ''' <summary>
+    ''' The chosen machine's work orders and their batches (frmTraceability; the user's
+    ''' traceability is usClient.Batch).
+    ''' </summary>
+    Private Sub tsbtnBatch_Click(sender As Object, e As EventArgs) Handles tsbtnBatch.Click
+        Try
+            Dim frmTrace As New frmTraceability
+            frmTrace.bolMachine = True
+            frmTrace.StrTraceability_machine_id = usClient.Chosen_machine_id
+            frmTrace.StrCard_no = usClient.Chosen_card_no
+            frmTrace.Show(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnBatch_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The chosen work order card's order info (frmOrder_info), or the chosen machine's finished
+    ''' orders with their produced quantities (frmShow_order).
+    ''' </summary>
+    Private Sub tsbtnProd_order_Click(sender As Object, e As EventArgs) Handles tsbtnProd_order.Click, tsbtnProd_order_list.Click
+        Try
+            If IIf(sender Is tsbtnProd_order, usClient.Chosen_card_no, usClient.Chosen_machine_id) = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            If sender Is tsbtnProd_order Then
+                Dim frmInfo As New frmOrder_info
+                frmInfo.card_no = CInt(usClient.Chosen_card_no)
+                frmInfo.app_starting_me = StrApp
+                frmInfo.Show(Me)
+            Else
+                Dim frmOrders As New frmShow_order
+                frmOrders.StrShow_order_machine_id = usClient.Chosen_machine_id
+                frmOrders.Show(Me)
+            End If
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnProd_order_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The process values of the part chosen in the parts list (its machine and work order card),
+    ''' in frmShow_process_values' client grid.
+    ''' </summary>
+    Private Sub tsbtnParts_details2_process_details_Click(sender As Object, e As EventArgs) Handles tsbtnParts_details2_process_details.Click
+        Try
+            If usClient.Chosen_machine_id = "" Or usClient.Chosen_card_no = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            Dim frmProcess_values As New frmShow_process_values
+            frmProcess_values.machine_id = usClient.Chosen_machine_id
+            frmProcess_values.card_no = usClient.Chosen_card_no
+            frmProcess_values.app_starting_me = StrApp
+            frmProcess_values.ShowDialog(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnParts_details2_process_details_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Scrap, or scrap as a share of the good quantity (the _percent item), of the chosen part's
+    ''' machine over the parts selection's dates (modChart.scrap_chart).
+    ''' </summary>
+    Private Sub tsbtnParts_details2_scrap_chart_Click(sender As Object, e As EventArgs) Handles tsbtnParts_details2_scrap_chart.Click, tsbtnParts_details2_scrap_chart_percent.Click
+        Try
+            If usClient.Chosen_machine_id = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            Dim strResult As String = modChart.scrap_chart(usClient.Chosen_machine_id, usClient.Chosen_machine_id, "", "", "", "", "", "", "", "", dtpParts_selection_start_date.Value, dtpParts_selection_stop_date.Value, sender Is tsbtnParts_details2_scrap_chart_percent)
+            If strResult <> "ok" Then lblMessage.Text = strResult
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnParts_details2_scrap_chart_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' One attention slide, chosen among the slides (fensavo_get_mixed_slides), in
+    ''' frmSlide_display's client layout, as frmetouch's slide display button chooses and opens it.
+    ''' </summary>
+    Private Sub tsmiAttention_slide_Click(sender As Object, e As EventArgs) Handles tsmiAttention_slide.Click
+        Try
+            Dim strSlide As String = ""
+            Dim alFields As New ArrayList From {"slide_id", "slide_description"}
+            Dim frmChoose As New frmKeyboard
+            frmChoose.show_input_form(strSlide, "tabpInput_choose_by_grid", tlFensavo, Nothing, Nothing, 200, tlFensavo.Tl(172) & " " & tlFensavo.Tl(373), tlFensavo.Tl(172) & " " & tlFensavo.Tl(373), 0, 0, objwsAdmin.fensavo_get_mixed_slides(StrCompany_id, StrCompany_key), "", alFields, alFields)
+            If strSlide = "" Then Return
+            Dim frmSlide As New frmSlide_display
+            frmSlide.slide_id = CInt(divide(strSlide, ":")(0))
+            frmSlide.Header = divide(strSlide, ":")(1)
+            frmSlide.app_starting_me = "Client"
+            frmSlide.user = usClient.Username
+            frmSlide.ShowDialog(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsmiAttention_slide_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "history and transactions"
+
+    ''' <summary>
+    ''' The chosen machine's history per week or per day (one table), per hour, or its
+    ''' transactions, each on its tab. A row chosen in a table narrows the next: per day shows the
+    ''' days of the chosen week, per hour the hours of the chosen day, transactions the chosen hour;
+    ''' transactions today show the current hour of today. With nothing chosen, per week covers
+    ''' the last 365 days and per day the last 30 (the statistics periods of those names: the tree
+    ''' names no history period), per hour today.
+    ''' </summary>
+    Private Sub tsbtnHistory_Click(sender As Object, e As EventArgs) Handles tsbtnHistory_per_week.Click, tsbtnHistory_per_day.Click, tsbtnHistory_per_hour.Click, tsbtnTransactions.Click, tsbtnTransactions_today.Click
+        Try
+            Dim strMachine As String = usClient.Chosen_machine_id
+            If strMachine = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            lblMessage.Text = tlFensavo.Tl(470)
+            Application.DoEvents()
+            Dim strHead As String = CType(sender, ToolStripItem).Text & " : " & tlFensavo.Tl(1) & " " & strMachine & " " & usClient.Chosen_machine_description
+            Dim dtStart, dtStop As Date
+            If sender Is tsbtnHistory_per_week Or sender Is tsbtnHistory_per_day Then
+                Dim ds As DataSet
+                If sender Is tsbtnHistory_per_week Then
+                    get_statistics_period("365d", dtStart, dtStop)
+                    ds = objws.fensavo_get_transaction_history_per_week_3_0_2(StrCompany_id, StrCompany_key, strMachine, dtStart, dtStop)
+                Else
+                    get_statistics_period("30d", dtStart, dtStop)
+                    ds = objws.fensavo_get_transaction_history_per_day_15_2_26(StrCompany_id, StrCompany_key, strMachine, dtStart.ToString("yyyy-MM-dd HH:mm:ss"), dtStop.ToString("yyyy-MM-dd HH:mm:ss"), ttTransaction_table_transactions_historical.get_selected_week())
+                End If
+                show_transaction_table(ttTransaction_table_transactions_historical, ds, tabpHistory_per_day, lblHist_per_day, strHead)
+            ElseIf sender Is tsbtnHistory_per_hour Then
+                Dim strDate As String = ttTransaction_table_transactions_historical.get_selected_date()
+                If strDate = "" Then strDate = Today.ToString("yyyy-MM-dd HH:mm:ss")
+                Dim bolManual_machine As Boolean = dictMachines.ContainsKey(strMachine) AndAlso dictMachines(strMachine).Manual_machine
+                show_transaction_table(ttTransaction_table_transactions_historical_hour, objws.fensavo_get_transaction_history_per_hour_15_2_26(StrCompany_id, StrCompany_key, strMachine, strDate, bolManual_machine), tabpHist_per_hour, lblHist_per_hour, strHead)
+            Else
+                Dim dtDate As Date = Today
+                Dim strHour As String = Now.ToString("HH")
+                Dim strChosen_hour As String = ttTransaction_table_transactions_historical_hour.get_selected_date()
+                If sender Is tsbtnTransactions And strChosen_hour <> "" Then
+                    dtDate = CDate(strChosen_hour).Date
+                    strHour = ttTransaction_table_transactions_historical_hour.get_selected_hour()
+                End If
+                show_transaction_table(ttTransaction_table_transactions_today, objws.fensavo_get_transaction_history_detail(StrCompany_id, StrCompany_key, strMachine, dtDate, strHour), tabpTransactions, lblTransactions, strHead)
+            End If
+            lblMessage.Text = ""
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnHistory_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub show_transaction_table(ttTable As ucTransactionTable, ds As DataSet, tabPage As TabPage, lblHead As Label, strHead As String)
+        If ds_is_valid(ds) Then
+            convertFromLocalToDBTime(ds)
+            ttTable.data_source = ds.Tables(0)
+        End If
+        lblHead.Text = strHead
+        tabClient.SelectTab(tabPage)
+    End Sub
+
+    ''' <summary>
+    ''' The transaction chosen in the transactions table, on the update transaction tab, whose save
+    ''' sends these fields back (btnUpdate_transactions_save_Click).
+    ''' </summary>
+    Private Sub tsbtnUpdate_transaction_Click(sender As Object, e As EventArgs) Handles tsbtnUpdate_transaction.Click
+        Try
+            Dim trChosen As Transaction = ttTransaction_table_transactions_today.get_selected_transaction()
+            If trChosen.Record_nr = 0 Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            lblUpdate_transactions_record_nr.Text = trChosen.Record_nr
+            lblUpdate_transactions_company_id.Text = StrCompany_id
+            lblUpdate_transactions_machine.Text = trChosen.Machine_id
+            lblUpdate_transactions_trans_time.Text = trChosen.Trans_time.ToString("yyyy-MM-dd HH:mm:ss")
+            For i As Integer = 0 To 9
+                gpbUpdate_transaction.Controls("lblUpdate_transactions_io" & i).Text = CallByName(trChosen, "io" & i, CallType.Get)
+            Next
+            txtUpdate_transactions_counter1.Text = trChosen.Cycle
+            txtUpdate_transactions_counter2.Text = trChosen.C2
+            txtUpdate_transactions_rtime.Text = trChosen.Run_time
+            txtUpdate_transactions_time_stop.Text = trChosen.Stop_time
+            txtUpdate_transactions_stop.Text = trChosen.Stop_nr
+            txtUpdate_transactions_prod_order.Text = trChosen.P_order
+            txtUpdate_transactions_response_time.Text = trChosen.ORT
+            txtUpdate_transactions_shift.Text = trChosen.Shift_code
+            cmbUpdate_transactions_stop_reason.Text = trChosen.Stop_reason
+            cmbUpdate_transactions_status.Text = trChosen.Status
+            tabClient.SelectTab(tabpUpdate_transaction)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnUpdate_transaction_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
 #Region "tabs"
 
     ''' <summary>
     ''' Items that show one of the client's own tabs (the report list is fetched by bgwReports).
     ''' </summary>
-    Private Sub show_tab_Click(sender As Object, e As EventArgs) Handles tsbtnOverview_dep.Click, tsbtnOverview_parts.Click, tsmiOverview_part.Click, tsbtnParts_overview2.Click, tsmiOverview_part2.Click, tsbtnParts_details2.Click, tsbtnParts_average.Click, tsmiReport_machine.Click, tsmiReport_department.Click, tsmiReport_settings.Click, tsmiTools_download.Click, tsmiFile_login.Click
+    Private Sub show_tab_Click(sender As Object, e As EventArgs) Handles tsbtnOverview_dep.Click, tsbtnOverview_parts.Click, tsmiOverview_part.Click, tsbtnParts_overview2.Click, tsmiOverview_part2.Click, tsbtnParts_details2.Click, tsbtnParts_average.Click, tsmiReport_machine.Click, tsmiReport_department.Click, tsmiReport_shift.Click, tsmiReport_settings.Click, tsmiTools_download.Click, tsmiFile_login.Click
         Dim tabPage As TabPage = Nothing
         If sender Is tsbtnOverview_dep Then
             tabPage = tabpOverview_department
@@ -748,7 +990,7 @@ Partial Public Class frmClient
             tabPage = tabpParts_detail
         ElseIf sender Is tsbtnParts_average Then
             tabPage = tabpParts_average
-        ElseIf sender Is tsmiReport_machine Or sender Is tsmiReport_department Then
+        ElseIf sender Is tsmiReport_machine Or sender Is tsmiReport_department Or sender Is tsmiReport_shift Then
             tabPage = tabpReports
         ElseIf sender Is tsmiReport_settings Then
             tabPage = tabpReport_settings
@@ -816,6 +1058,18 @@ Partial Public Class frmClient
         Catch ex As Exception
             logg("Error occured in frmClient - set_grouping, message: " & ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The overview's period: 1 per day (today), 2 per shift, 3 per 24 h, 4 per calendar, the
+    ''' numbers the user's overview type (usClient.Overview) and the overview table's column sets
+    ''' (overview_info) take.
+    ''' </summary>
+    Private Sub tsmiView_o_period_Click(sender As Object, e As EventArgs) Handles tsmiView_o_per_day.Click, tsmiView_o_per_shift.Click, tsmiView_o_per_24_h.Click, tsmiView_o_calendar.Click
+        Dim intOverview As Integer = Array.IndexOf(New Object() {tsmiView_o_per_day, tsmiView_o_per_shift, tsmiView_o_per_24_h, tsmiView_o_calendar}, sender) + 1
+        usClient.Overview = CStr(intOverview)
+        ttOverview_table.overview_info = intOverview
+        tabClient.SelectTab(tabpOverview_department)
     End Sub
 
     ''' <summary>
