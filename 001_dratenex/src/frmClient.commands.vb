@@ -171,16 +171,18 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' Stop reasons of the chosen department over the current shift, charted on chStop_reason
-    ''' beside the department's run time. No service gives a department's shift, so the shift is
-    ''' the chosen machine's, as get_statistics_period reads it.
+    ''' Stop reasons or stop reason groups of the chosen department over the current shift, charted
+    ''' on chStop_reason beside the department's run time, read as ucClient_report_viewer reads a
+    ''' department's. No service gives a department's shift, so the shift is the chosen machine's,
+    ''' as get_statistics_period reads it.
     ''' </summary>
-    Private Sub tsbtnDepartment_stop_reason_stat_shift_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_stop_reason_stat_shift.Click
+    Private Sub tsbtnDepartment_stop_reason_stat_shift_Click(sender As Object, e As EventArgs) Handles tsbtnDepartment_stop_reason_stat_shift.Click, tsbtnDepartment_stop_reason_group_stat_shift.Click
         Try
             If usClient.Chosen_department = "" Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
                 Return
             End If
+            Dim bolGroup As Boolean = sender Is tsbtnDepartment_stop_reason_group_stat_shift
             lblMessage.Text = tlFensavo.Tl(470)
             Application.DoEvents()
             chStop_reason.Visible = False
@@ -188,16 +190,24 @@ Partial Public Class frmClient
 
             Dim dtStart, dtStop As Date
             get_statistics_period("shift", dtStart, dtStop)
-            Dim ds As DataSet = objws.fensavo_get_statistics_stop_reason_department_start_and_stop_date_3_0_C(StrCompany_id, StrCompany_key, usClient.Chosen_department, dtStart, dtStop)
+            Dim strStart As String = dtStart.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim strStop As String = dtStop.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim ds As DataSet = objws.fensavo_get_statistics_stop_reasons_by_stop_group(StrCompany_id, StrCompany_key, Nothing, strStart, strStop, usClient.Chosen_department, Nothing, Nothing, bolGroup, Nothing)
             Dim dblRun_time As Double = 0
-            Dim dsRun_time As DataSet = objws.fensavo_get_statistics_run_time_stop_time(StrCompany_id, StrCompany_key, Nothing, dtStart.ToString("yyyy-MM-dd HH:mm:ss"), dtStop.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Chosen_department, Nothing, Nothing)
+            Dim dsRun_time As DataSet = objws.fensavo_get_statistics_run_time_stop_time(StrCompany_id, StrCompany_key, Nothing, strStart, strStop, usClient.Chosen_department, Nothing, Nothing)
             If ds_is_valid(dsRun_time) Then dblRun_time = dsRun_time.Tables(0).Rows(0).Item("run_time")
 
             Dim strTitle As String = tlFensavo.Tl(451) & " " & CType(sender, ToolStripItem).Text & vbNewLine & dtStart.ToString & " - " & dtStop.ToString & vbNewLine & tlFensavo.Tl(2) & " " & usClient.Chosen_department_description
             chart_default(chStop_reason, strTitle, "", "", 0, 0)
             If ds_is_valid(ds) Then
-                convertFromLocalToDBTime(ds)
-                update_statistics_stop_reason(chStop_reason, ds, False, ds.Tables(0).TableName, dblRun_time)
+                If bolGroup Then
+                    ' The group chart names a group by group_code; this service (as the viewer reads
+                    ' it) gives the code as stop_group.
+                    ds.Tables(0).Columns("stop_group").ColumnName = "group_code"
+                    update_statistics_stop_group(chStop_reason, ds, False, ds.Tables(0).TableName, dblRun_time)
+                Else
+                    update_statistics_stop_reason(chStop_reason, ds, False, ds.Tables(0).TableName, dblRun_time)
+                End If
             End If
             chStop_reason.RefreshChart()
             chStop_reason.Visible = True
