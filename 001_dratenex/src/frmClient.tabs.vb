@@ -24,6 +24,19 @@ Partial Public Class frmClient
 #Region "Overview"
 
     ''' <summary>
+    ''' The machine of the overview table's focused row becomes the chosen one the machine
+    ''' commands, reports and statistics read, as a click on a department overview row makes it.
+    ''' </summary>
+    Private Sub ttOverview_table_RowSelected(sender As Object, e As EventArgs) Handles ttOverview_table.RowSelected
+        Dim trChosen As Transaction = ttOverview_table.get_selected_transaction()
+        If trChosen.Machine_id <> "" Then
+            usClient.Chosen_machine_id = trChosen.Machine_id
+            usClient.Chosen_machine_description = trChosen.Machine_description
+            bolChoose = True
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Hovering a machine, cycle, C2, stop reason or stop time label of an overview row shows its
     ''' whole text in the overview's tooltip (the columns are narrow); the row's cycle time light,
     ''' red or green by the cycle time against the planned one, shows the row's planned cycle time.

@@ -138,7 +138,7 @@ Partial Public Class frmClient
     Private ttTransaction_table_transactions_historical As New ucTransactionTable(ucTransactionTable.HISTORICAL_TRANSACTIONS_DAY_AND_WEEK, "historical_transactions_day")
     Private ttTransaction_table_transactions_historical_hour As New ucTransactionTable(ucTransactionTable.HISTORICAL_TRANSACTIONS_HOUR, "historical_transactions_hour")
 
-    Private ttOverview_table As New ucOverviewTable(ucOverviewTable.OVERVIEW_STANDARD, "overview")
+    Private WithEvents ttOverview_table As New ucOverviewTable(ucOverviewTable.OVERVIEW_STANDARD, "overview")
     Private ttParts_table As New ucPartsTable(ucPartsTable.OVERVIEW_STANDARD, "parts")
 
     Private ttReport_list As New ucReport_list

@@ -76,6 +76,22 @@ Public Class ClientTabTests
         Assert.Equal("07", client.usClient.Chosen_trans_hour)
     End Sub
 
+    <Fact>
+    Public Sub Focusing_a_row_of_the_overview_table_chooses_its_machine()
+        Dim dtOverview As New System.Data.DataTable()
+        dtOverview.Columns.Add("machine_id")
+        dtOverview.Columns.Add("object_description")
+        dtOverview.Rows.Add("M1", "Press 1")
+        dtOverview.Rows.Add("M2", "Press 2")
+        Dim ttOverview_table As Object = Member("ttOverview_table")
+        ttOverview_table.data_source = dtOverview
+
+        Dim gvGrid_view As Object = GetType(Global.dratenex.ucOverviewTable).GetProperty("gvGrid_view", Members).GetValue(ttOverview_table)
+        gvGrid_view.FocusedRowHandle = 1
+        Assert.Equal("M2", client.usClient.Chosen_machine_id)
+        Assert.Equal("Press 2", client.usClient.Chosen_machine_description)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' The form is not disposed: its Disposed handler ends the application.
         For Each strImage As String In pictures
