@@ -4,6 +4,7 @@ Imports System.Windows.Forms
 ' overview, the transactions, the history per day and per hour, and the cavity slots. A row's
 ' labels, pictures and panels choose the item the row shows; the scroll buttons move the list's
 ' first shown row (first, up, down, last; held down, the form's scroll timer repeats up and down).
+' The transactions and the history rows then show the items from the first shown row (show_list).
 ' The row is read from the control's name as the add_*_controls methods name the controls: the
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
 ' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
@@ -48,6 +49,60 @@ Partial Public Class frmClient
         Next
         Return alItems(intChosen)
     End Function
+
+    ''' <summary>
+    ''' The labels of a row of the transactions, the history per day and the history per hour (the
+    ''' label's name without its row number) and the Transaction property each shows ("": the label
+    ''' is emptied).
+    ''' </summary>
+    Private Shared ReadOnly strTransactions_columns(,) As String = {{"lblTransactions_time", "Trans_time"}, {"lblTransactions_io0_", "io0"}, {"lblTransactions_io1_", "io1"},
+        {"lblTransactions_io2_", "io2"}, {"lblTransactions_io3_", "io3"}, {"lblTransactions_io4_", "io4"}, {"lblTransactions_io5_", "io5"}, {"lblTransactions_io6_", "io6"},
+        {"lblTransactions_io7_", "io7"}, {"lblTransactions_io8_", "io8"}, {"lblTransactions_io9_", "io9"}, {"lblTransactions_c1_", "Cycle"}, {"lblTransactions_c2_", "C2"},
+        {"lblTransactions_rtime", "Run_time"}, {"lblTransactions_stime", "Stop_time"}, {"lblTransactions_stop", "Stop_nr"}, {"lblTransactions_sr", "Stop_reason"},
+        {"lblTransactions_ort", "ORT"}, {"lblTransactions_sq", "Scrap_qty"}, {"lblTransactions_pt", "Record_type"}}
+    Private Shared ReadOnly strHist_per_day_columns(,) As String = {{"lblHist_per_day_date", "Trans_date_to_string"}, {"lblHist_per_day_cycle", "Cycle"},
+        {"lblHist_per_day_r_time", "Run_time"}, {"lblHist_per_day_s_time", "Stop_time"}, {"lblHist_per_day_ctime", "Cycle_time"}, {"lblHist_per_day_machine_eff", "Run_percent"},
+        {"lblHist_per_day_mk", ""}, {"lblHist_per_day_cal_h", "Available_hours"}, {"lblHist_per_day_nu_stop", "Number_of_stops"}, {"lblHist_per_day_c2_", "C2"}}
+    Private Shared ReadOnly strHist_per_hour_columns(,) As String = {{"lblHist_per_hour_hour", "Trans_hour"}, {"lblHist_per_hour_cycles", "Cycle"},
+        {"lblHist_per_hour_r_time", "Run_time"}, {"lblHist_per_hour_s_time", "Stop_time"}, {"lblHist_per_hour_c_time", "Cycle_time"}, {"lblHist_per_hour_machine_eff", "Run_percent"},
+        {"lblHist_per_hour_number_of_stop", "Number_of_stops"}, {"lblHist_per_hour_c2_", "C2"}}
+
+    ''' <summary>
+    ''' Shows a list (Transactions, Hist, Hist_hour, as scroll_list names them) from its first shown
+    ''' row: each of its 20 rows shows the next item, the chosen item's row green and the others
+    ''' silver (as frmetouch marks its overview rows); rows past the list's end are hidden.
+    ''' </summary>
+    Private Sub show_list(strList As String)
+        Select Case strList
+            Case "Transactions"
+                show_rows(AlTransactions, intTransactions_first_row, tabpTransactions, "pnlTransactions", strTransactions_columns)
+            Case "Hist"
+                show_rows(AlHist, intHist_first_row, tabpHistory_per_day, "pnlHist_per_day", strHist_per_day_columns)
+            Case "Hist_hour"
+                show_rows(AlHist_hour, intHist_hour_first_row, tabpHist_per_hour, "pnlHist_per_hour", strHist_per_hour_columns)
+        End Select
+    End Sub
+
+    Private Shared Sub show_rows(alItems As ArrayList, intFirst_row As Integer, tabPage As Control, strPanel As String, strColumns(,) As String)
+        For intRow As Integer = 1 To 20
+            Dim pnlRow As Control = tabPage.Controls(strPanel & intRow)
+            Dim intItem As Integer = intFirst_row + intRow - 1
+            Dim bolShown As Boolean = intItem < alItems.Count
+            pnlRow.Visible = bolShown
+            If Not bolShown Then Continue For
+            pnlRow.BackColor = IIf(alItems(intItem).Choosen, Color.Green, Color.Silver)
+            For i As Integer = 0 To strColumns.GetUpperBound(0)
+                Dim value As Object = ""
+                If strColumns(i, 1) <> "" Then value = CallByName(alItems(intItem), strColumns(i, 1), CallType.Get)
+                If TypeOf value Is Date Then
+                    value = Format(value, "yyyy-MM-dd HH:mm:ss")
+                ElseIf TypeOf value Is Double Then
+                    value = Math.Round(CDbl(value), 2)
+                End If
+                pnlRow.Controls(strColumns(i, 0) & intRow).Text = CStr(value)
+            Next
+        Next
+    End Sub
 
     ''' <summary>
     ''' A machine of the department overview: its machine becomes the chosen one the machine
@@ -217,6 +272,7 @@ Partial Public Class frmClient
             pnlTransactions13.Click, pnlTransactions14.Click, pnlTransactions15.Click, pnlTransactions16.Click, pnlTransactions17.Click, pnlTransactions18.Click, pnlTransactions19.Click, pnlTransactions20.Click
         Try
             choose_row(AlTransactions, intTransactions_first_row, row_of(sender))
+            show_list("Transactions")
         Catch ex As Exception
             logg("Error Transactions_row_Click(), " & ex.Message)
         End Try
@@ -255,6 +311,7 @@ Partial Public Class frmClient
             pnlHist_per_day17.Click, pnlHist_per_day18.Click, pnlHist_per_day19.Click, pnlHist_per_day20.Click
         Try
             Dim trChosen As Object = choose_row(AlHist, intHist_first_row, row_of(sender))
+            show_list("Hist")
             If trChosen IsNot Nothing Then
                 usClient.Chosen_trans_date = trChosen.Trans_date_to_string
                 usClient.Chosen_trans_week = trChosen.Trans_week
@@ -292,6 +349,7 @@ Partial Public Class frmClient
             pnlHist_per_hour18.Click, pnlHist_per_hour19.Click, pnlHist_per_hour20.Click
         Try
             Dim trChosen As Object = choose_row(AlHist_hour, intHist_hour_first_row, row_of(sender))
+            show_list("Hist_hour")
             If trChosen IsNot Nothing Then
                 usClient.Chosen_trans_date = trChosen.Trans_date_to_string
                 usClient.Chosen_trans_hour = trChosen.Trans_hour
@@ -417,7 +475,7 @@ Partial Public Class frmClient
 
     ''' <summary>
     ''' Moves the first shown row of a list (Overview_department, Overview_parts, Transactions,
-    ''' Hist, Hist_hour) a row up or down, or to the first or the last page.
+    ''' Hist, Hist_hour) a row up or down, or to the first or the last page, and shows the list.
     ''' </summary>
     Private Sub scroll_list(strList As String, strStep As String)
         Select Case strList
@@ -432,6 +490,7 @@ Partial Public Class frmClient
             Case "Hist_hour"
                 intHist_hour_first_row = scrolled_first_row(AlHist_hour.Count, 20, intHist_hour_first_row, strStep)
         End Select
+        show_list(strList)
     End Sub
 
     ''' <summary>

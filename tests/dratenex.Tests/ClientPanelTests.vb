@@ -1,6 +1,6 @@
 ' frmClient's row lists and tab buttons, through the form's own handlers: each event is raised on
 ' the control itself (its protected On<Event>), so the Handles clauses are what carries it to the
-' form. The lists (AlOverview, AlHist) and the controls are the form's Private/Friend members,
+' form. The lists (AlOverview, AlHist, ...) and the controls are the form's Private/Friend members,
 ' reached by reflection. The form is created, not shown: nothing loads from a back-end.
 Imports System.IO
 Imports System.Reflection
@@ -60,7 +60,6 @@ Public Class ClientPanelTests
     Private Shared Function Day_row(intDay As Integer) As Global.dratenex.Transaction
         Dim tr As New Global.dratenex.Transaction()
         tr.Trans_date_to_string = "2026-12-" & intDay.ToString("00")
-        tr.Trans_week = 50
         Return tr
     End Function
 
@@ -87,35 +86,28 @@ Public Class ClientPanelTests
     End Sub
 
     <Fact>
-    Public Sub The_scroll_buttons_page_the_history_per_day_and_its_rows_show_the_paged_items()
+    Public Sub The_scroll_buttons_page_the_history_per_day_and_a_clicked_row_turns_green()
         Dim alHist As ArrayList = List("AlHist")
         For intDay As Integer = 1 To 25
             alHist.Add(Day_row(intDay))
         Next
-        ' 25 days, 20 rows: row 1 shows day 1 until the list is paged.
-        Raise(Ctl("lblHist_per_day_date1"), "Click")
-        Assert.Equal("2026-12-01", client.usClient.Chosen_trans_date)
-
+        ' 25 days, 20 rows: down shows day 2 in row 1; last shows days 6 to 25.
         Raise(Ctl("btnHist_scroll_down"), "Click")
-        Raise(Ctl("lblHist_per_day_date1"), "Click")
-        Assert.Equal("2026-12-02", client.usClient.Chosen_trans_date)
-
-        ' Last: the last full page, days 6 to 25; further down stays there.
+        Assert.Equal("2026-12-02", Ctl("lblHist_per_day_date1").Text)
         Raise(Ctl("btnHist_scroll_last"), "Click")
         Raise(Ctl("btnHist_scroll_down"), "Click")
-        Raise(Ctl("pnlHist_per_day20"), "Click")
-        Assert.Equal("2026-12-25", client.usClient.Chosen_trans_date)
-        Raise(Ctl("lblHist_per_day_c2_1"), "Click")
-        Assert.Equal("2026-12-06", client.usClient.Chosen_trans_date)
+        Assert.Equal("2026-12-06", Ctl("lblHist_per_day_date1").Text)
+        Assert.Equal("2026-12-25", Ctl("lblHist_per_day_date20").Text)
 
-        Raise(Ctl("btnHist_scroll_up"), "Click")
-        Raise(Ctl("lblHist_per_day_mk1"), "Click")
-        Assert.Equal("2026-12-05", client.usClient.Chosen_trans_date)
+        ' A click on any label of row 2 chooses its day and marks its row.
+        Raise(Ctl("lblHist_per_day_mk2"), "Click")
+        Assert.Equal("2026-12-07", client.usClient.Chosen_trans_date)
+        Assert.Equal(Color.Green, Ctl("pnlHist_per_day2").BackColor)
+        Assert.Equal(Color.Silver, Ctl("pnlHist_per_day1").BackColor)
 
         Raise(Ctl("btnHist_scroll_first"), "Click")
         Raise(Ctl("btnHist_scroll_up"), "Click")
-        Raise(Ctl("lblHist_per_day_date1"), "Click")
-        Assert.Equal("2026-12-01", client.usClient.Chosen_trans_date)
+        Assert.Equal("2026-12-01", Ctl("lblHist_per_day_date1").Text)
 
         ' Held down: the button names its list for the scroll timer until it is let go.
         Dim fldHeld As FieldInfo = GetType(Global.dratenex.frmClient).GetField("bolMouse_down_scroll_down", Members)
@@ -124,6 +116,40 @@ Public Class ClientPanelTests
         Assert.Equal("Hist", GetType(Global.dratenex.frmClient).GetField("strTab_to_scroll", Members).GetValue(client))
         Raise(Ctl("btnHist_scroll_down"), "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.False(CBool(fldHeld.GetValue(client)))
+    End Sub
+
+    <Fact>
+    Public Sub The_scroll_buttons_page_the_history_per_hour()
+        Dim alHist_hour As ArrayList = List("AlHist_hour")
+        For intHour As Integer = 0 To 23
+            Dim tr As New Global.dratenex.Transaction()
+            tr.Trans_hour = intHour.ToString("00")
+            tr.Cycle = intHour * 10
+            alHist_hour.Add(tr)
+        Next
+        Raise(Ctl("btnHist_hour_scroll_down"), "Click")
+        Assert.Equal("01", Ctl("lblHist_per_hour_hour1").Text)
+        Assert.Equal("10", Ctl("lblHist_per_hour_cycles1").Text)
+        Raise(Ctl("btnHist_hour_scroll_last"), "Click")
+        Assert.Equal("23", Ctl("lblHist_per_hour_hour20").Text)
+    End Sub
+
+    <Fact>
+    Public Sub The_scroll_buttons_page_the_transactions_and_a_clicked_row_turns_green()
+        Dim alTransactions As ArrayList = List("AlTransactions")
+        For intMinute As Integer = 0 To 20
+            Dim tr As New Global.dratenex.Transaction()
+            tr.Trans_time = New Date(2026, 12, 14, 8, intMinute, 0)
+            tr.Stop_reason = "R" & intMinute
+            alTransactions.Add(tr)
+        Next
+        Raise(Ctl("btnTransactions_scroll_down"), "Click")
+        Assert.Equal("2026-12-14 08:01:00", Ctl("lblTransactions_time1").Text)
+        Assert.Equal("R20", Ctl("lblTransactions_sr20").Text)
+
+        Raise(Ctl("lblTransactions_io0_3"), "Click")
+        Assert.Equal(Color.Green, Ctl("pnlTransactions3").BackColor)
+        Assert.True(CBool(CallByName(alTransactions(3), "Choosen", CallType.Get)))
     End Sub
 
     <Fact>
