@@ -434,7 +434,7 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnScroll_Click(sender As Object, e As EventArgs) Handles btnHist_hour_scroll_down.Click, btnHist_hour_scroll_first.Click, btnHist_hour_scroll_last.Click, btnHist_hour_scroll_up.Click, btnHist_scroll_down.Click, btnHist_scroll_first.Click, btnHist_scroll_last.Click, btnHist_scroll_up.Click,
             btnOverview_department_scroll_down.Click, btnOverview_department_scroll_first.Click, btnOverview_department_scroll_last.Click, btnOverview_department_scroll_up.Click, btnOverview_parts_scroll_down.Click, btnOverview_parts_scroll_first.Click, btnOverview_parts_scroll_last.Click, btnOverview_parts_scroll_up.Click,
-            btnTransactions_scroll_down.Click, btnTransactions_scroll_first.Click, btnTransactions_scroll_last.Click, btnTransactions_scroll_up.Click
+            btnTransactions_scroll_down.Click, btnTransactions_scroll_first.Click, btnTransactions_scroll_last.Click, btnTransactions_scroll_up.Click, btnActivities_scroll_down.Click
         Try
             Dim strName As String = CType(sender, Control).Name
             Dim intAt As Integer = strName.LastIndexOf("_scroll_")
@@ -450,7 +450,7 @@ Partial Public Class frmClient
     ''' until the button is let go or loses the focus.
     ''' </summary>
     Private Sub btnScroll_MouseDown(sender As Object, e As MouseEventArgs) Handles btnHist_hour_scroll_down.MouseDown, btnHist_hour_scroll_up.MouseDown, btnHist_scroll_down.MouseDown, btnHist_scroll_up.MouseDown, btnOverview_department_scroll_down.MouseDown, btnOverview_department_scroll_up.MouseDown, btnOverview_parts_scroll_down.MouseDown, btnOverview_parts_scroll_up.MouseDown,
-            btnTransactions_scroll_down.MouseDown, btnTransactions_scroll_up.MouseDown
+            btnTransactions_scroll_down.MouseDown, btnTransactions_scroll_up.MouseDown, btnActivities_scroll_down.MouseDown, btnActivities_scroll_up.MouseDown
         Dim strName As String = CType(sender, Control).Name
         strTab_to_scroll = strName.Substring(3, strName.LastIndexOf("_scroll_") - 3)
         bolMouse_down_scroll_up = strName.EndsWith("_scroll_up")
@@ -459,7 +459,7 @@ Partial Public Class frmClient
 
     Private Sub btnScroll_release(sender As Object, e As EventArgs) Handles btnHist_hour_scroll_down.LostFocus, btnHist_hour_scroll_up.LostFocus, btnHist_scroll_down.LostFocus, btnOverview_parts_scroll_down.LostFocus, btnOverview_parts_scroll_up.LostFocus, btnTransactions_scroll_down.LostFocus, btnTransactions_scroll_first.LostFocus, btnTransactions_scroll_up.LostFocus,
             btnHist_hour_scroll_down.MouseUp, btnHist_hour_scroll_up.MouseUp, btnHist_scroll_down.MouseUp, btnHist_scroll_up.MouseUp, btnOverview_department_scroll_down.MouseUp, btnOverview_department_scroll_up.MouseUp, btnOverview_parts_scroll_down.MouseUp, btnOverview_parts_scroll_up.MouseUp,
-            btnTransactions_scroll_down.MouseUp, btnTransactions_scroll_up.MouseUp
+            btnTransactions_scroll_down.MouseUp, btnTransactions_scroll_up.MouseUp, btnActivities_scroll_down.LostFocus, btnActivities_scroll_up.LostFocus, btnActivities_scroll_down.MouseUp, btnActivities_scroll_up.MouseUp, btnTransactions_show_hour.LostFocus
         bolMouse_down_scroll_up = False
         bolMouse_down_scroll_down = False
     End Sub
@@ -489,6 +489,8 @@ Partial Public Class frmClient
                 intHist_first_row = scrolled_first_row(AlHist.Count, 20, intHist_first_row, strStep)
             Case "Hist_hour"
                 intHist_hour_first_row = scrolled_first_row(AlHist_hour.Count, 20, intHist_hour_first_row, strStep)
+            Case "Activities"
+                intActivities_first_row = scrolled_first_row(AlActivities.Count, 20, intActivities_first_row, strStep)
         End Select
         show_list(strList)
     End Sub

@@ -134,27 +134,6 @@ Partial Public Class frmClient
 #Region "Activities, transactions"
 
     ''' <summary>
-    ''' The activities list's down button moves its first shown row one activity on.
-    ''' </summary>
-    Private Sub btnActivities_scroll_Click(sender As Object, e As EventArgs) Handles btnActivities_scroll_down.Click
-        intActivities_first_row = scrolled_first_row(AlActivities.Count, 20, intActivities_first_row, "down")
-    End Sub
-
-    ''' <summary>
-    ''' Held down, the activities' up and down buttons scroll as the other lists' buttons do.
-    ''' </summary>
-    Private Sub btnActivities_scroll_MouseDown(sender As Object, e As MouseEventArgs) Handles btnActivities_scroll_down.MouseDown, btnActivities_scroll_up.MouseDown
-        btnScroll_MouseDown(sender, e)
-    End Sub
-
-    ''' <summary>
-    ''' Let go or left, a held scroll button stops scrolling, as the other lists' buttons do.
-    ''' </summary>
-    Private Sub btnActivities_scroll_release(sender As Object, e As EventArgs) Handles btnActivities_scroll_down.LostFocus, btnActivities_scroll_up.LostFocus, btnActivities_scroll_down.MouseUp, btnActivities_scroll_up.MouseUp, btnTransactions_show_hour.LostFocus
-        btnScroll_release(sender, e)
-    End Sub
-
-    ''' <summary>
     ''' The hour in the transactions' hour list becomes the chosen hour, shown from the
     ''' transactions list's first row.
     ''' </summary>
