@@ -98,7 +98,7 @@ Public Class ClientLoadTests
     ''' What the user sees: the texts of the overview grid's shown columns, row by row.
     ''' </summary>
     Private Function ShownOverview() As String()
-        Dim table As Object = GetType(Global.dratenex.frmClient).GetField("ttOverview_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
+        Dim table As Object = ClientMember("ttOverview_table")
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
         Return Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
     End Function
