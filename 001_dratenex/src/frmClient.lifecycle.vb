@@ -61,10 +61,13 @@ Partial Public Class frmClient
             tlFensavo.Lang_code = usClient.Lang_code
 
             add_overview_department_controls()
-            ' The table takes the place of the designer's overview rows, which it covers.
+            ' Each table takes the place of the designer's rows of its tab, which it covers.
             ttOverview_table.BringToFront()
             add_overview_parts_controls()
             add_transactions_controls()
+            ttTransaction_table_transactions_today.BringToFront()
+            ttTransaction_table_transactions_historical.BringToFront()
+            ttTransaction_table_transactions_historical_hour.BringToFront()
 
             Dim start_loads() As BackgroundWorker = {bgwGet_translation, bgwLoad_company_settings, bgwLoad_users, bgwLoad_stopreason_array, bgwLoad_overview, bgwLoad_other}
             For Each bgw As BackgroundWorker In start_loads
