@@ -253,6 +253,7 @@ Partial Public Class frmCavities_maintenance
             If load_cavity_reduction() = False Then
                 Me.Close()
                 Me.Dispose()
+                Return
             End If
             Me.Text = tlFensavo.Tl(1518)
             show_menu()

@@ -1,0 +1,78 @@
+' frmCavities_maintenance (cavity reduction), created and shown as frmClient's Cavity reduction item
+' does (tsbtnCavity_reduction_Click), against the back-end stand-in stubs/SoapBackend started on a
+' free port with an empty data folder (every call gets an empty answer; its journal shows the calls).
+Imports System.Diagnostics
+Imports System.Drawing
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+
+<Collection("Working folder")>
+Public Class CavityTests
+    Implements IDisposable
+
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "cavity_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private server As Process
+
+    <Fact>
+    Public Sub Cavity_reduction_with_no_running_order_closes_its_form_without_a_UI_thread_exception()
+        Dim work As String = Path.Combine(root, "work")
+        Directory.CreateDirectory(Path.Combine(work, "images"))
+        Directory.CreateDirectory(Path.Combine(root, "backend"))
+        ' The pictures it opens by "\images\..." paths: under the mapped name and the literal one.
+        For Each picture As String In {"earth.png", "document_zoom_out.png"}
+            Using placeholder As New Bitmap(1, 1)
+                placeholder.Save(Path.Combine(work, "images", picture), Imaging.ImageFormat.Png)
+                placeholder.Save(work & "\images\" & picture, Imaging.ImageFormat.Png)
+            End Using
+        Next
+        Directory.SetCurrentDirectory(work)
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe") & """ " & port & " """ & Path.Combine(root, "backend") & """") With {.UseShellExecute = False})
+        Dim modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
+        For attempt As Integer = 1 To 300
+            Try
+                Using tcp As New TcpClient()
+                    tcp.Connect(IPAddress.Loopback, port)
+                End Using
+                Exit For
+            Catch ex As SocketException
+                Thread.Sleep(200)
+            End Try
+        Next
+
+        ' The program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart).
+        Dim errors As New List(Of Exception)
+        Dim handler As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, handler
+        Dim frmCavities As New Global.dratenex.frmCavities_maintenance
+        Try
+            frmCavities.prpMachine_id = "M1"
+            frmCavities.prpCard_no = "C1"
+            AddHandler frmCavities.Shown, Sub() frmCavities.Close()
+            frmCavities.show_frmCavities_maintenance("demo", "dratenex", "M1", "C1")
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+
+        Assert.Empty(errors)
+        Assert.True(frmCavities.IsDisposed)
+        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=", File.ReadAllText(Path.Combine(root, "backend", "journal.txt")))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
