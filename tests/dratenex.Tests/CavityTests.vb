@@ -47,7 +47,8 @@ Public Class CavityTests
             End Try
         Next
 
-        ' The program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart).
+        ' No running order (the stand-in's empty answer): Load closes and disposes the form. The
+        ' program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart), which ends it.
         Dim errors As New List(Of Exception)
         Dim handler As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
         AddHandler Application.ThreadException, handler
@@ -69,6 +70,7 @@ Public Class CavityTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.SetCurrentDirectory(oldFolder)
         If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
         Try
             Directory.Delete(root, True)
         Catch ex As IOException
