@@ -113,6 +113,90 @@ Public Class ClientCommandTests
         Assert.Contains(DirectCast(Member("tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
     End Sub
 
+    <Fact>
+    Public Sub Department_stop_reasons_of_the_shift_ask_for_the_department_over_the_chosen_machines_shift()
+        Dim shiftStart As Date = Date.Today.AddHours(-2)
+        Dim shift As New DataSet("NewDataSet")
+        Dim interval As DataTable = shift.Tables.Add("shift_interval")
+        interval.Columns.Add("start_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        interval.Columns.Add("end_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        interval.Rows.Add(shiftStart, shiftStart.AddHours(8))
+        shift.WriteXml(Path.Combine(dataFolder, "fensavo_get_shift_interval_shifts_back.xml"), XmlWriteMode.WriteSchema)
+        Dim stops As New DataSet("NewDataSet")
+        Dim reasons As DataTable = stops.Tables.Add("stop_reasons")
+        reasons.Columns.Add("stop_reason", GetType(String))
+        reasons.Columns.Add("stop_description", GetType(String))
+        reasons.Columns.Add("stop_time", GetType(Double))
+        reasons.Rows.Add("S1", "Tool change", 5400)
+        reasons.Rows.Add("S2", "Material", 1800)
+        stops.WriteXml(Path.Combine(dataFolder, "fensavo_get_statistics_stop_reasons_by_stop_group.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+        client.usClient.Chosen_department = "D1"
+
+        Click("tsbtnDepartment_stop_reason_stat_shift")
+
+        ' The current shift (0 back) of machine M1, then department D1's stop reasons (no group) and
+        ' run time from that shift's start until now (the shift has not ended).
+        Dim calls As String = Journal()
+        Assert.Contains("Service1.fensavo_get_shift_interval_shifts_back(company_id=""1"", company_key=""standin-key-1"", strMachine_id=""M1"", iShifts_back=""0"")", calls)
+        Dim call_start As String = "Service1.fensavo_get_statistics_stop_reasons_by_stop_group(company_id=""1"", company_key=""standin-key-1"", machine_id=Nothing, start_date=""" & shiftStart.ToString("yyyy-MM-dd HH:mm:ss") & """, stop_date="""
+        Assert.Contains(call_start, calls)
+        Assert.Contains(""", department=""D1"", zone=Nothing, category=Nothing, stop_group=""False"", stop_code=Nothing)", calls.Substring(calls.IndexOf(call_start)))
+        Assert.Contains("Service1.fensavo_get_statistics_run_time_stop_time(company_id=""1"", company_key=""standin-key-1"", machine_id=Nothing, start_date=""" & shiftStart.ToString("yyyy-MM-dd HH:mm:ss") & """", calls)
+
+        ' The stop reasons, in hours, on the stop reason tab.
+        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member("chStop_reason"), Global.dotnetCHARTING.WinForms.Chart)
+        Dim slices As Global.dotnetCHARTING.WinForms.ElementCollection = chart.SeriesCollection(0).Elements
+        Assert.Equal(New String() {"Tool change", "Material"}, slices.Select(Function(s) s.Name).ToArray())
+        Assert.Equal(New Double() {1.5, 0.5}, slices.Select(Function(s) s.YValue).ToArray())
+        Assert.Same(Member("tabpStatistics_stop_reason"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub Transactions_today_are_those_of_the_current_hour_and_update_transaction_shows_the_chosen_one()
+        Dim transactions As New DataSet("NewDataSet")
+        Dim rows As DataTable = transactions.Tables.Add("object_transaction")
+        rows.Columns.Add("record_no", GetType(Long))
+        rows.Columns.Add("machine_id", GetType(String))
+        rows.Columns.Add("trans_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        For Each numeric As String In {"io1", "io2", "io3", "io4", "io5", "io6", "io7", "io8", "io9", "cycles", "counter2", "run_time", "stop_time", "stop", "p_order", "ort", "shift"}
+            rows.Columns.Add(numeric, GetType(Double)).DefaultValue = 0
+        Next
+        rows.Columns.Add("status", GetType(String))
+        rows.Columns.Add("stop_reason", GetType(String))
+        Dim row As DataRow = rows.NewRow()
+        row("record_no") = 4711L
+        row("machine_id") = "M1"
+        row("trans_time") = New Date(2026, 12, 14, 9, 15, 0)
+        row("io3") = 2
+        row("cycles") = 12
+        row("shift") = 1
+        row("status") = "R"
+        row("stop_reason") = "S1"
+        rows.Rows.Add(row)
+        transactions.WriteXml(Path.Combine(dataFolder, "fensavo_get_transaction_history_detail.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+
+        Dim hour As String = Date.Now.ToString("HH")
+        Click("tsbtnTransactions_today")
+
+        Assert.Contains("Service1.fensavo_get_transaction_history_detail(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", the_date=""" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00.000"", hour=""" & hour & """)", Journal())
+        Assert.Same(Member("tabpTransactions"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+
+        Click("tsbtnUpdate_transaction")
+
+        ' The transaction the table shows first, field by field, ready to be saved back.
+        Assert.Same(Member("tabpUpdate_transaction"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+        Assert.Equal("4711", DirectCast(Member("lblUpdate_transactions_record_nr"), Control).Text)
+        Assert.Equal("M1", DirectCast(Member("lblUpdate_transactions_machine"), Control).Text)
+        Assert.Equal("2026-12-14 09:15:00", DirectCast(Member("lblUpdate_transactions_trans_time"), Control).Text)
+        Assert.Equal("2", DirectCast(Member("lblUpdate_transactions_io3"), Control).Text)
+        Assert.Equal("12", DirectCast(Member("txtUpdate_transactions_counter1"), Control).Text)
+        Assert.Equal("1", DirectCast(Member("txtUpdate_transactions_shift"), Control).Text)
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
