@@ -224,7 +224,7 @@ Public Class ClientCommandTests
         modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", item.Company_id, "", ""})
         Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
 
-        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        UiThread.UseThisThread()
         For attempt As Integer = 1 To 500
             Try
                 client = New Global.dratenex.frmClient()

@@ -85,7 +85,7 @@ Public Class ClientLoadTests
         Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
 
         ' The workers hand their completion back through the form thread's message loop.
-        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        UiThread.UseThisThread()
         client = CreateClient()
         client.Show()
     End Sub
