@@ -25,6 +25,12 @@ Partial Public Class frmClient
     Private intHist_hour_first_row As Integer = 0
 
     ''' <summary>
+    ''' Index in AlCavity_reduction of the chosen cavity slot, as frmCavities_maintenance's
+    ''' intChoose; -1 while none is chosen.
+    ''' </summary>
+    Private intCavity_choose As Integer = -1
+
+    ''' <summary>
     ''' The row a control belongs to: the number its name ends with.
     ''' </summary>
     Private Shared Function row_of(sender As Object) As Integer
@@ -395,6 +401,7 @@ Partial Public Class frmClient
         Try
             Dim intSlot As Integer = row_of(sender)
             If intSlot > AlCavity_reduction.Count Then Return
+            intCavity_choose = intSlot - 1
             For i As Integer = 1 To 72
                 For Each ctrSlot As Control In gpbCavity_reduction.Controls.Find("gpbCavity_reduction" & i, False)
                     ctrSlot.BackColor = IIf(i = intSlot, Color.Green, Color.Transparent)

@@ -157,19 +157,6 @@ Partial Public Class frmClient
 #Region "Cavity reduction"
 
     ''' <summary>
-    ''' Index in AlCavity_reduction of the chosen cavity slot, the one Cavity_reduction_Click
-    ''' coloured green; -1 while none is.
-    ''' </summary>
-    Private Function chosen_cavity() As Integer
-        For i As Integer = 1 To AlCavity_reduction.Count
-            For Each ctrSlot As Control In gpbCavity_reduction.Controls.Find("gpbCavity_reduction" & i, False)
-                If ctrSlot.BackColor = Color.Green Then Return i - 1
-            Next
-        Next
-        Return -1
-    End Function
-
-    ''' <summary>
     ''' The running work order of the chosen machine and card (p_order, work_order_no, card_no),
     ''' as frmCavities_maintenance reads it; Nothing unless exactly one runs.
     ''' </summary>
@@ -187,9 +174,8 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnCavity_reduction_open_Click(sender As Object, e As EventArgs) Handles btnCavity_reduction_open.Click
         Try
-            Dim intChoose As Integer = chosen_cavity()
-            If intChoose < 0 Then Return
-            Dim tlSlot As Tools = AlCavity_reduction(intChoose)
+            If intCavity_choose < 0 Then Return
+            Dim tlSlot As Tools = AlCavity_reduction(intCavity_choose)
             Dim drOrder As DataRow = running_order()
             Dim Cavity As New frmCavity_reduction_open
             Cavity.machine_id = usClient.Chosen_machine_id
@@ -230,9 +216,8 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnCavity_reduction_close_Click(sender As Object, e As EventArgs) Handles btnCavity_reduction_close.Click
         Try
-            Dim intChoose As Integer = chosen_cavity()
-            If intChoose < 0 Then Return
-            Dim tlSlot As Tools = AlCavity_reduction(intChoose)
+            If intCavity_choose < 0 Then Return
+            Dim tlSlot As Tools = AlCavity_reduction(intCavity_choose)
             Dim drOrder As DataRow = running_order()
             Dim frmTool_close As New frmCavity_reduction_close
             frmTool_close.strTool_id = tlSlot.Tool_id
@@ -265,9 +250,8 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub btnCavity_reduction_watch_Click(sender As Object, e As EventArgs) Handles btnCavity_reduction_watch.Click
         Try
-            Dim intChoose As Integer = chosen_cavity()
-            If intChoose < 0 Then Return
-            Dim tlSlot As Tools = AlCavity_reduction(intChoose)
+            If intCavity_choose < 0 Then Return
+            Dim tlSlot As Tools = AlCavity_reduction(intCavity_choose)
             Dim drOrder As DataRow = running_order()
             Dim frmTemp As New frmCavity_reduction_watch()
             frmTemp.strTool_id = tlSlot.Tool_id
