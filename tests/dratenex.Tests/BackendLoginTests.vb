@@ -31,7 +31,7 @@ Public Class BackendLoginTests
 
     <Fact>
     Public Sub Login_with_the_shipped_data_is_OK_and_lists_two_machines()
-        StartServer()
+        server = StandInBackend.Start(port, dataFolder)
         Dim company_id As String = PointClientAtServer()
 
         Dim ds As DataSet = Login("demo", "demo", company_id)
@@ -69,7 +69,7 @@ Public Class BackendLoginTests
         status.Columns.Add("call_message_translation", GetType(Integer))
         status.Rows.Add(1, "Wrong username or password", translation)
         refusal.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
-        StartServer()
+        server = StandInBackend.Start(port, dataFolder)
         Dim company_id As String = PointClientAtServer()
 
         Dim ds As DataSet = Login("demo", "wrong", company_id)
@@ -103,46 +103,6 @@ Public Class BackendLoginTests
 
     Private Shared Function GetValue(t As Type, name As String) As Object
         Return t.GetField(name, BindingFlags.Public Or BindingFlags.Static).GetValue(Nothing)
-    End Function
-
-    Private Sub StartServer()
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
-        Dim arguments As String = port & " """ & dataFolder & """"
-        Dim info As ProcessStartInfo
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
-        Else
-            info = New ProcessStartInfo(exe, arguments)
-        End If
-        info.UseShellExecute = False
-        info.RedirectStandardError = True
-        server = Process.Start(info)
-
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do
-            Try
-                Using client As New TcpClient()
-                    client.Connect(IPAddress.Loopback, port)
-                    Return
-                End Using
-            Catch ex As SocketException
-                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
-                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
-                Threading.Thread.Sleep(200)
-            End Try
-        Loop
-    End Sub
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return p
-    End Function
-
-    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -29,23 +29,10 @@ Public Class CavityTests
             End Using
         Next
         Directory.SetCurrentDirectory(work)
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe") & """ " & port & " """ & Path.Combine(root, "backend") & """") With {.UseShellExecute = False})
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, Path.Combine(root, "backend"))
         Dim modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
         DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
-        For attempt As Integer = 1 To 300
-            Try
-                Using tcp As New TcpClient()
-                    tcp.Connect(IPAddress.Loopback, port)
-                End Using
-                Exit For
-            Catch ex As SocketException
-                Thread.Sleep(200)
-            End Try
-        Next
 
         ' No running order (the stand-in's empty answer): Load closes and disposes the form. The
         ' program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart), which ends it.

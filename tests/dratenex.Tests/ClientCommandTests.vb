@@ -213,7 +213,7 @@ Public Class ClientCommandTests
         translation.Rows.Add("")
         translation.Rows.Add("Machine")
         texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
-        StartServer()
+        server = StandInBackend.Start(port, dataFolder)
         Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
         Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
         Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
@@ -263,46 +263,6 @@ Public Class ClientCommandTests
 
     Private Function Journal() As String
         Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-    End Function
-
-    Private Sub StartServer()
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
-        Dim arguments As String = port & " """ & dataFolder & """"
-        Dim info As ProcessStartInfo
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
-        Else
-            info = New ProcessStartInfo(exe, arguments)
-        End If
-        info.UseShellExecute = False
-        info.RedirectStandardError = True
-        server = Process.Start(info)
-
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do
-            Try
-                Using tcp As New TcpClient()
-                    tcp.Connect(IPAddress.Loopback, port)
-                    Return
-                End Using
-            Catch ex As SocketException
-                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
-                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
-                Threading.Thread.Sleep(200)
-            End Try
-        Loop
-    End Sub
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return p
-    End Function
-
-    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -78,7 +78,7 @@ Public Class ClientLoadTests
     End Sub
 
     Private Sub ShowClientAfterLogin()
-        StartServer()
+        server = StandInBackend.Start(port, dataFolder)
         Dim company_id As String = PointClientAtServer()
         modShared.GetField("StrLogin_result").SetValue(Nothing, "")
         modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
@@ -143,46 +143,6 @@ Public Class ClientLoadTests
         DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
         DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
         Return item.Company_id
-    End Function
-
-    Private Sub StartServer()
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoapBackend.exe")
-        Dim arguments As String = port & " """ & dataFolder & """"
-        Dim info As ProcessStartInfo
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            info = New ProcessStartInfo("mono", """" & exe & """ " & arguments)
-        Else
-            info = New ProcessStartInfo(exe, arguments)
-        End If
-        info.UseShellExecute = False
-        info.RedirectStandardError = True
-        server = Process.Start(info)
-
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do
-            Try
-                Using client As New TcpClient()
-                    client.Connect(IPAddress.Loopback, port)
-                    Return
-                End Using
-            Catch ex As SocketException
-                If server.HasExited Then Throw New InvalidOperationException("SoapBackend ended: " & server.StandardError.ReadToEnd())
-                If Date.Now > deadline Then Throw New TimeoutException("SoapBackend did not answer on port " & port)
-                Threading.Thread.Sleep(200)
-            End Try
-        Loop
-    End Sub
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim p As Integer = DirectCast(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return p
-    End Function
-
-    Private Shared Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -20,14 +20,6 @@ Public Class ProxyTests
         Public Path As String
     End Class
 
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
     ''' <summary>Answers one request with the given SOAP body content and records what came in.</summary>
     Private Shared Function ServeOnce(listener As HttpListener, responseBodyXml As String, seen As Seen) As Task
         Return Task.Run(
