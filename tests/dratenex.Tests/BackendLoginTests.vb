@@ -32,7 +32,7 @@ Public Class BackendLoginTests
     <Fact>
     Public Sub Login_with_the_shipped_data_is_OK_and_lists_two_machines()
         server = StandInBackend.Start(port, dataFolder)
-        Dim company_id As String = PointClientAtServer()
+        Dim company_id As String = PointClientAtServer(port)
 
         Dim ds As DataSet = Login("demo", "demo", company_id)
 
@@ -70,7 +70,7 @@ Public Class BackendLoginTests
         status.Rows.Add(1, "Wrong username or password", translation)
         refusal.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
-        Dim company_id As String = PointClientAtServer()
+        Dim company_id As String = PointClientAtServer(port)
 
         Dim ds As DataSet = Login("demo", "wrong", company_id)
 
@@ -80,20 +80,6 @@ Public Class BackendLoginTests
         Assert.Contains("function_name=""verify_login""", journal)
         Assert.Contains("""password"":""wrong""", journal)
     End Sub
-
-    ''' <summary>
-    ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
-    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
-    ''' </summary>
-    Private Function PointClientAtServer() As String
-        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
-        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
-        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
-        modShared.GetField("BolProxy").SetValue(Nothing, False)
-        DirectCast(GetValue(modShared, "objws"), Global.Service1).Url = item.FensavoAddress
-        DirectCast(GetValue(modShared, "objwsAdmin"), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
-        Return item.Company_id
-    End Function
 
     ''' <summary>modLogin.login with no domain user, after clearing StrLogin_result as its callers must.</summary>
     Private Shared Function Login(username As String, password As String, company_id As String) As DataSet

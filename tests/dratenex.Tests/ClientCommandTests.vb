@@ -20,8 +20,6 @@ Imports System.Threading
 Public Class ClientCommandTests
     Implements IDisposable
 
-    Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
-    Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientcommands_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -214,34 +212,7 @@ Public Class ClientCommandTests
         translation.Rows.Add("Machine")
         texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
-        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
-        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
-        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
-        modShared.GetField("BolProxy").SetValue(Nothing, False)
-        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
-        DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
-        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
-        modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", item.Company_id, "", ""})
-        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
-
-        UiThread.UseThisThread()
-        For attempt As Integer = 1 To 500
-            Try
-                client = New Global.dratenex.frmClient()
-                Exit For
-            Catch ex As FileNotFoundException When If(ex.FileName, ex.Message).StartsWith(workFolder)
-                ' An image the client opens from its working folder: a 1x1 placeholder under the
-                ' name asked for and, for a name with "", under the "/" name Mono maps it to.
-                Dim image As String = If(ex.FileName, ex.Message)
-                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
-                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
-                Using placeholder As New Bitmap(1, 1)
-                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
-                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
-                End Using
-            End Try
-        Next
-        client.Show()
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
     ''' <summary>

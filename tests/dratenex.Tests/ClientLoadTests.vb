@@ -20,7 +20,6 @@ Imports System.Threading
 Public Class ClientLoadTests
     Implements IDisposable
 
-    Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientload_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -79,15 +78,7 @@ Public Class ClientLoadTests
 
     Private Sub ShowClientAfterLogin()
         server = StandInBackend.Start(port, dataFolder)
-        Dim company_id As String = PointClientAtServer()
-        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
-        modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
-        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
-
-        ' The workers hand their completion back through the form thread's message loop.
-        UiThread.UseThisThread()
-        client = CreateClient()
-        client.Show()
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
     Private Function ClientMember(name As String) As Object
@@ -101,48 +92,6 @@ Public Class ClientLoadTests
         Dim table As Object = ClientMember("ttOverview_table")
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
         Return Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
-    End Function
-
-    ''' <summary>
-    ''' The client's install folder holds the images its controls open from the working folder
-    ''' (Image.FromFile in their constructors); the test's working folder gets a 1x1 placeholder for
-    ''' each one the client asks for.
-    ''' </summary>
-    Private Function CreateClient() As Global.dratenex.frmClient
-        For attempt As Integer = 1 To 500
-            Try
-                Return New Global.dratenex.frmClient()
-            Catch ex As FileNotFoundException When IsImageOfWorkFolder(If(ex.FileName, ex.Message))
-                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
-                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
-                Dim image As String = If(ex.FileName, ex.Message)
-                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
-                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
-                Using placeholder As New Bitmap(1, 1)
-                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
-                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
-                End Using
-            End Try
-        Next
-        Throw New InvalidOperationException("frmClient still misses images after 500 placeholders")
-    End Function
-
-    Private Function IsImageOfWorkFolder(file As String) As Boolean
-        Return file.StartsWith(workFolder) AndAlso file.Substring(workFolder.Length).Replace("\", "/").StartsWith("/images/")
-    End Function
-
-    ''' <summary>
-    ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
-    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
-    ''' </summary>
-    Private Function PointClientAtServer() As String
-        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
-        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
-        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
-        modShared.GetField("BolProxy").SetValue(Nothing, False)
-        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
-        DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
-        Return item.Company_id
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

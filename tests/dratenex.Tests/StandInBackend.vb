@@ -1,11 +1,14 @@
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Drawing
 Imports System.Runtime.CompilerServices
 
 ' The back-end stand-in (stubs/SoapBackend) as the tests start it: on a free port of 127.0.0.1,
-' answering from a data folder.
+' answering from a data folder; and the client pointed at it and logged in.
 Public Module StandInBackend
+
+    Private ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
 
     Public Function FreePort() As Integer
         Dim l As New TcpListener(IPAddress.Loopback, 0)
@@ -48,6 +51,55 @@ Public Module StandInBackend
                 Threading.Thread.Sleep(200)
             End Try
         Loop
+    End Function
+
+    ''' <summary>
+    ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
+    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
+    ''' </summary>
+    Public Function PointClientAtServer(port As Integer) As String
+        Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
+        Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
+        Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
+        modShared.GetField("BolProxy").SetValue(Nothing, False)
+        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = item.FensavoAddress
+        DirectCast(modShared.GetField("objwsAdmin").GetValue(Nothing), Global.WebServiceAdmin).Url = item.FensavoAdminAddress
+        Return item.Company_id
+    End Function
+
+    ''' <summary>
+    ''' Logs in as demo to the stand-in on the port and shows frmClient, as the start does after a
+    ''' login. The client opens images from its working folder (Image.FromFile in its controls'
+    ''' constructors): workFolder gets a 1x1 placeholder for each one it asks for.
+    ''' </summary>
+    Public Function ShowClientAfterLogin(port As Integer, workFolder As String) As Global.dratenex.frmClient
+        Dim company_id As String = PointClientAtServer(port)
+        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
+        GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True).GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
+        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
+
+        ' The workers hand their completion back through the form thread's message loop.
+        UiThread.UseThisThread()
+        Dim client As Global.dratenex.frmClient = Nothing
+        For attempt As Integer = 1 To 500
+            Try
+                client = New Global.dratenex.frmClient()
+                Exit For
+            Catch ex As FileNotFoundException When If(ex.FileName, ex.Message).StartsWith(workFolder) AndAlso If(ex.FileName, ex.Message).Substring(workFolder.Length).Replace("\", "/").StartsWith("/images/")
+                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
+                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
+                Dim image As String = If(ex.FileName, ex.Message)
+                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
+                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+                Using placeholder As New Bitmap(1, 1)
+                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
+                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
+                End Using
+            End Try
+        Next
+        If client Is Nothing Then Throw New InvalidOperationException("frmClient still misses images after 500 placeholders")
+        client.Show()
+        Return client
     End Function
 
 End Module
