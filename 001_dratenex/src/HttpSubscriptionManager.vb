@@ -354,11 +354,13 @@ Public Class HttpSubscriptionManager
                 myRequest.KeepAlive = False
                 myRequest.ReadWriteTimeout = 1000
                 myRequest.Timeout = 2000
-                Dim myStream = CType(myRequest.GetResponse(), Net.HttpWebResponse).GetResponseStream()
-                Dim myReader As New IO.StreamReader(myStream)
-                Dim myContent = myReader.ReadToEnd()
+                Using myResponse As Net.HttpWebResponse = CType(myRequest.GetResponse(), Net.HttpWebResponse)
+                    Using myReader As New IO.StreamReader(myResponse.GetResponseStream())
+                        Dim myContent = myReader.ReadToEnd()
 
-                StringToValue(myContent)
+                        StringToValue(myContent)
+                    End Using
+                End Using
 
                 Return True
             Catch ex As Exception
