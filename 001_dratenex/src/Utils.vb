@@ -389,8 +389,8 @@ Public Class Opc_connector_update_cycle_time
     Public Sub New(Company_id As String, Company_key As String, machine_id As String, cycle_time As Double)
         Me.Company_id = Company_id
         Me.Company_key = Company_key
-        Machine_id = machine_id
-        Cycle_time = cycle_time
+        Me.Machine_id = machine_id
+        Me.Cycle_time = cycle_time
         Me.TTL = 1
     End Sub
 
