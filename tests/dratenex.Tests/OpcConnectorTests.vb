@@ -1,0 +1,111 @@
+Imports System.Data
+Imports System.IO
+
+' The opc connector (frmOpc_connector) started as the program starts it: dratenex.exe with the
+' keyword opc_connector, as a process in a working folder of its own, against the back-end
+' stand-in. Its settings files are the ones its first start writes (company and subscription rate,
+' in <working folder>/opc_connector) and the CSV manager's source folder; the stand-in answers
+' fensavo_get_opc_process_values with two CSV signals: an order number and a good quantity that
+' reports on that order.
+Public Class OpcConnectorTests
+
+    <Fact>
+    Public Sub The_values_of_a_csv_file_reach_the_back_end()
+        Dim port As Integer = StandInBackend.FreePort()
+        Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
+        Dim source As String = Path.Combine(folder, "csv_in")
+        Directory.CreateDirectory(data)
+        Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
+        Directory.CreateDirectory(source)
+        For Each f As String In Directory.GetFiles(StandInBackend.ShippedDataFolder())
+            File.Copy(f, Path.Combine(data, Path.GetFileName(f)))
+        Next
+        WriteProcessValues(data)
+
+        Dim service As String = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
+        File.WriteAllText(Path.Combine(folder, "fensavo_alternate_webservice_ini.txt"), service & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_ini.txt"), "1%standin-key-1%" & service & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_subscription_time.txt"), "1000" & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "csv_manager_setting.txt"), source)
+        File.WriteAllText(Path.Combine(source, "line_1.csv"), Date.Now.ToString("dd.MM.yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & ";ORD-4711;17" & Environment.NewLine)
+
+        Dim journal As String = Path.Combine(data, "journal.txt")
+        Dim calls As String = ""
+        Using backend As Process = StandInBackend.Start(port, data)
+            Dim exe As String = New Uri(GetType(Global.dratenex.frmOpc_connector).Assembly.CodeBase).LocalPath
+            Dim start As New ProcessStartInfo() With {.WorkingDirectory = folder, .UseShellExecute = False}
+            start.EnvironmentVariables("MONO_IOMAP") = "all"
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                start.FileName = "mono"
+                start.Arguments = """" & exe & """ opc_connector"
+            Else
+                start.FileName = exe
+                start.Arguments = "opc_connector"
+            End If
+            Using program As Process = Process.Start(start)
+                Try
+                    Dim deadline As Date = Date.Now.AddSeconds(240)
+                    Do Until calls.Contains("fensavo_report_on_latest_order(") OrElse program.HasExited OrElse Date.Now > deadline
+                        Threading.Thread.Sleep(1000)
+                        If File.Exists(journal) Then calls = ReadShared(journal)
+                    Loop
+                Finally
+                    If Not program.HasExited Then program.Kill()
+                    program.WaitForExit()
+                    backend.Kill()
+                    backend.WaitForExit()
+                End Try
+            End Using
+        End Using
+
+        Assert.Contains("fensavo_get_opc_process_values(company_id=""1"", company_key=""standin-key-1""", calls)
+        Assert.Contains("fensavo_report_on_latest_order(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", order_no=""ORD-4711"", good_qty=""17""", calls)
+        Try
+            Directory.Delete(folder, True)
+            Directory.Delete(data, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The process values as the back-end hands them out: the columns subscribe_to_processes reads
+    ''' without a default of its own, and those the two CSV signals set.
+    ''' </summary>
+    Private Shared Sub WriteProcessValues(data As String)
+        Dim table As New DataTable("process_values")
+        For Each column As String In {"OPC_server", "process_field_name", "OPC_server_class", "OPC_item", "parameter_name", "machine_id", "record_no",
+                "process_db_name", "process_table_name", "process_field_name_name", "process_field_value_name", "process_date_field",
+                "distance_recalc_factor", "enable_narrow_logging", "narrow_logging_interval_seconds", "collector_counter_value",
+                "collector_io_value", "numericid_field_name", "quality_field_name", "opc_item_log_trigger_upper", "opc_item_log_trigger_lower",
+                "opc_item_log_trigger", "trigger_stop_reason_value", "stop_reason_for_trigger", "machine_log_trigger",
+                "machine_log_trigger_upper", "machine_log_trigger_lower", "collector_io_high_from_value", "collector_io_high_to_value",
+                "process_parameter_type", "requested_data_type", "csv_value_field_number", "csv_time_stamp_field_number",
+                "report_good_qty", "report_good_qty_link"}
+            table.Columns.Add(column, GetType(String))
+        Next
+        table.Rows.Add(Row(table, "record_no", "1", "machine_id", "M1", "parameter_name", "Order", "process_parameter_type", "csv",
+                           "requested_data_type", "default", "csv_value_field_number", "1", "csv_time_stamp_field_number", "0"))
+        table.Rows.Add(Row(table, "record_no", "2", "machine_id", "M1", "parameter_name", "Good quantity", "process_parameter_type", "csv",
+                           "requested_data_type", "decimal", "csv_value_field_number", "2", "csv_time_stamp_field_number", "0",
+                           "report_good_qty", "True", "report_good_qty_link", "1"))
+        Dim ds As New DataSet()
+        ds.Tables.Add(table)
+        ds.WriteXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlWriteMode.WriteSchema)
+    End Sub
+
+    Private Shared Function Row(table As DataTable, ParamArray namesAndValues() As String) As DataRow
+        Dim r As DataRow = table.NewRow()
+        For i As Integer = 0 To namesAndValues.Length - 1 Step 2
+            r(namesAndValues(i)) = namesAndValues(i + 1)
+        Next
+        Return r
+    End Function
+
+    Private Shared Function ReadShared(file As String) As String
+        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+End Class
