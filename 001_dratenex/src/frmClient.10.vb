@@ -253,6 +253,95 @@ Partial Public Class frmClient
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The user's saved machine, finished orders, running orders and scrap overviews (as
+    ''' frmNameAndDaysInput lists them) and own overviews and own pivot graphs (as
+    ''' ucSql_query_input lists them): each one a menu item, by name, before its kind's add item.
+    ''' </summary>
+    Private Sub PopulateOverviews()
+        Try
+            dictOverview_machine_map.Clear()
+            dictOverview_finished_orders_map.Clear()
+            dictOverview_running_orders_map.Clear()
+            dictOverview_scrap_map.Clear()
+            dictOwn_overview_map.Clear()
+            dictOwn_pivot_graph_map.Clear()
+            For Each tsmiKind As ToolStripMenuItem In New ToolStripMenuItem() {tsmiOverview_machine, tsmiOverview_finished_orders, tsmiOverview_running_orders, tsmiOverview_scrap, tsmiOwn_overview, tsmiOwn_pivot_graph}
+                Dim tsmiAdd As ToolStripItem = tsmiKind.DropDownItems(tsmiKind.DropDownItems.Count - 1)
+                tsmiKind.DropDownItems.Clear()
+                Dim ds As DataSet
+                If tsmiKind Is tsmiOwn_overview Then
+                    ds = objwsAdmin.fensavo_get_sql_overview_16_1_0(StrCompany_id, StrCompany_key, usClient.Username)
+                ElseIf tsmiKind Is tsmiOwn_pivot_graph Then
+                    ds = objwsAdmin.fensavo_get_pivot_graph_overview_16_1_0(StrCompany_id, StrCompany_key, usClient.Username)
+                Else
+                    Dim js As New FensavoJsonSendData(FensavoJsonFunctions.Functions.overview_information)
+                    js.AddValue("username", usClient.Username)
+                    js.AddValue("feature", "get")
+                    js.AddValue("system_function", command_suffix(tsmiKind, "tsmiOverview_") & "_overview")
+                    js.AddValue("function_variable", "user_overview_menu")
+                    Dim rd As FensavoReturnData = js.Execute
+                    ds = IIf(rd.call_code = 0, rd.GetReturnValue, Nothing)
+                End If
+                If ds_is_valid(ds) Then
+                    For Each row As DataRow In ds.Tables(0).Rows
+                        Dim strName As String = row(IIf(ds.Tables(0).Columns.Contains("overview_name"), "overview_name", "string_value")).ToString
+                        Dim intRecord_no As Integer = CInt(row("record_no"))
+                        Dim intDays As Integer = 0
+                        If ds.Tables(0).Columns.Contains("days") AndAlso Not IsDBNull(row("days")) Then intDays = CInt(row("days"))
+                        If tsmiKind Is tsmiOverview_machine Then
+                            dictOverview_machine_map(strName) = intRecord_no
+                        ElseIf tsmiKind Is tsmiOverview_finished_orders Then
+                            dictOverview_finished_orders_map(strName) = New OverviewRecordNoDays(intRecord_no, intDays)
+                        ElseIf tsmiKind Is tsmiOverview_running_orders Then
+                            dictOverview_running_orders_map(strName) = intRecord_no
+                        ElseIf tsmiKind Is tsmiOverview_scrap Then
+                            dictOverview_scrap_map(strName) = New OverviewRecordNoDays(intRecord_no, intDays)
+                        ElseIf tsmiKind Is tsmiOwn_overview Then
+                            dictOwn_overview_map(strName) = intRecord_no
+                        Else
+                            dictOwn_pivot_graph_map(strName) = intRecord_no
+                        End If
+                        tsmiKind.DropDownItems.Add(strName, Nothing, AddressOf OverviewSelected)
+                    Next
+                    tsmiKind.DropDownItems.Add(New ToolStripSeparator)
+                End If
+                tsmiKind.DropDownItems.Add(tsmiAdd)
+            Next
+        Catch ex As Exception
+            logg("Exception in frmClient - PopulateOverviews, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A saved overview chosen from its menu opens in frmOverviewViewer, as PivotGridSelected
+    ''' opens a pivot.
+    ''' </summary>
+    Private Sub OverviewSelected(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            Dim smiMenu As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+            Dim strName As String = smiMenu.Text
+            Dim x As New frmOverviewViewer
+            If smiMenu.OwnerItem Is tsmiOverview_machine Then
+                x.Initialize(frmOverviewViewer.OverviewType.MyMachines, dictOverview_machine_map(strName), strName, 0)
+            ElseIf smiMenu.OwnerItem Is tsmiOverview_finished_orders Then
+                x.Initialize(frmOverviewViewer.OverviewType.FinishedOrders, dictOverview_finished_orders_map(strName).record_no, strName, dictOverview_finished_orders_map(strName).days)
+            ElseIf smiMenu.OwnerItem Is tsmiOverview_running_orders Then
+                x.Initialize(frmOverviewViewer.OverviewType.RunningOrders, dictOverview_running_orders_map(strName), strName, 0)
+            ElseIf smiMenu.OwnerItem Is tsmiOverview_scrap Then
+                x.Initialize(frmOverviewViewer.OverviewType.Scrap, dictOverview_scrap_map(strName).record_no, strName, dictOverview_scrap_map(strName).days)
+            ElseIf smiMenu.OwnerItem Is tsmiOwn_overview Then
+                x.Initialize(frmOverviewViewer.OverviewType.OwnOverview, dictOwn_overview_map(strName), strName, 0)
+            Else
+                x.Initialize(frmOverviewViewer.OverviewType.PivotOverview, dictOwn_pivot_graph_map(strName), strName, 0)
+            End If
+            x.Size = New Point(Me.Width * 0.9, Me.Height * 0.9)
+            x.Show(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - OverviewSelected, message: " & ex.Message)
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Orders"
@@ -471,6 +560,42 @@ Partial Public Class frmClient
         ucPlanned_wo.load_data()
         ucrunning_wo.load_data()
         ucfinished_wo.load_data()
+    End Sub
+
+    ''' <summary>
+    ''' The planned, running and finished work orders of the chosen machine, each list in its group
+    ''' box of the work order tab (ucClient_workorders loads its orders as it is created); for
+    ''' the machine the lists already show, they are reloaded.
+    ''' </summary>
+    Private Sub load_work_order_lists()
+        If bolNew_WO_component AndAlso ucPlanned_wo.machine_id = usClient.Chosen_machine_id Then
+            btnRefresh_orders_Click(Nothing, Nothing)
+            Return
+        End If
+        If bolNew_WO_component Then
+            ucPlanned_wo.Dispose()
+            ucrunning_wo.Dispose()
+            ucfinished_wo.Dispose()
+        End If
+        ucPlanned_wo = New ucClient_workorders(usClient.Chosen_machine_id, ucClient_workorders.WO_type.planned_workorder)
+        ucrunning_wo = New ucClient_workorders(usClient.Chosen_machine_id, ucClient_workorders.WO_type.running_work_order)
+        ucfinished_wo = New ucClient_workorders(usClient.Chosen_machine_id, ucClient_workorders.WO_type.finished_workorder)
+        Dim gpbLists() As GroupBox = {gpbWork_order_p_r_f_planned, gpbWork_order_p_r_f_running, gpbWork_order_p_r_f_finished}
+        Dim ucLists() As ucClient_workorders = {ucPlanned_wo, ucrunning_wo, ucfinished_wo}
+        For i As Integer = 0 To 2
+            ucLists(i).Dock = DockStyle.Fill
+            gpbLists(i).Controls.Add(ucLists(i))
+            gpbLists(i).Visible = True
+        Next
+        bolNew_WO_component = True
+    End Sub
+
+    ''' <summary>
+    ''' frmPlanned_order has closed after creating, changing or deleting orders: the planned list
+    ''' shows them.
+    ''' </summary>
+    Private Sub frmPlanned_wo_evtWO_created() Handles frmPlanned_wo.evtWO_created
+        If bolNew_WO_component Then ucPlanned_wo.load_data()
     End Sub
 
 #End Region

@@ -412,7 +412,7 @@ Partial Public Class frmClient
     Private Sub tsbtnWork_order_Click(sender As Object, e As EventArgs) Handles tsbtnWork_order.Click
         Try
             tabClient.SelectTab(tabpWork_order_p_r_f)
-            If bolNew_WO_component Then btnRefresh_orders_Click(sender, e)
+            load_work_order_lists()
         Catch ex As Exception
             logg("Error occured in frmClient - tsbtnWork_order_Click, message: " & ex.Message)
         End Try
@@ -520,6 +520,25 @@ Partial Public Class frmClient
             If bolNew_WO_component Then btnRefresh_orders_Click(sender, e)
         Catch ex As Exception
             logg("Error occured in frmClient - tsbtnWork_order_edit_run_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The planned quantity of the selected work order (frmEdit_work_order_planned_amount, by
+    ''' its record_no); the lists then show it.
+    ''' </summary>
+    Private Sub tsbtnWork_order_edit_date_Click(sender As Object, e As EventArgs) Handles tsbtnWork_order_edit_date.Click
+        Try
+            Dim strRecord_no As String = selected_work_order_value("record_no")
+            If strRecord_no = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            Dim frmEdit As New frmEdit_work_order_planned_amount(CInt(strRecord_no))
+            frmEdit.ShowDialog(Me)
+            If bolNew_WO_component Then btnRefresh_orders_Click(sender, e)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnWork_order_edit_date_Click, message: " & ex.Message)
         End Try
     End Sub
 
@@ -1057,6 +1076,15 @@ Partial Public Class frmClient
                     Return
                 Case Else
                     lblGroup.Text = tlFensavo.Tl(702)
+                    ' The machine priorities (code, description), as frmAdmin lists them.
+                    dictDataManagerObjects.Remove(cmbGroup.Name)
+                    cmbGroup.Items.Clear()
+                    Dim dsPriority As DataSet = objws.fensavo_get_machine_priority(StrCompany_id, StrCompany_key)
+                    If ds_is_valid(dsPriority) Then
+                        For Each row As DataRow In dsPriority.Tables(0).Rows
+                            cmbGroup.Items.Add(New TextToValue(row("code").ToString, row("code") & " - " & row("description")))
+                        Next
+                    End If
                     Return
             End Select
             ' DataManager_dataLoaded fills the combo box once the data of its type is loaded.
@@ -1073,13 +1101,14 @@ Partial Public Class frmClient
     ''' <summary>
     ''' The overview's period: 1 per day (today), 2 per shift, 3 per 24 h, 4 per calendar, the
     ''' numbers the user's overview type (usClient.Overview) and the overview table's column sets
-    ''' (overview_info) take.
+    ''' (overview_info) take; the overview is then loaded for that period.
     ''' </summary>
     Private Sub tsmiView_o_period_Click(sender As Object, e As EventArgs) Handles tsmiView_o_per_day.Click, tsmiView_o_per_shift.Click, tsmiView_o_per_24_h.Click, tsmiView_o_calendar.Click
         Dim intOverview As Integer = Array.IndexOf(New Object() {tsmiView_o_per_day, tsmiView_o_per_shift, tsmiView_o_per_24_h, tsmiView_o_calendar}, sender) + 1
         usClient.Overview = CStr(intOverview)
         ttOverview_table.overview_info = intOverview
         tabClient.SelectTab(tabpOverview_department)
+        btnRefresh_overview_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -1200,6 +1229,7 @@ Partial Public Class frmClient
             Dim strKind As String = command_suffix(sender, "tsmiOverview_")
             Dim frmNew_overview As New frmNameAndDaysInput(-1, strKind.Substring(0, strKind.Length - "_add".Length) & "_overview")
             frmNew_overview.ShowDialog(Me)
+            PopulateOverviews()
         Catch ex As Exception
             logg("Error occured in frmClient - tsmiOverview_add_Click, message: " & ex.Message)
         End Try
@@ -1212,6 +1242,7 @@ Partial Public Class frmClient
         Try
             Dim x As New ucSql_query_input(-1, IIf(sender Is tsmiAdd_own_overview, "custom_overview", "pivot_graph"))
             x.ShowDialog()
+            PopulateOverviews()
         Catch ex As Exception
             logg("Error occured in frmClient - tsmiOwn_add_Click, message: " & ex.Message)
         End Try

@@ -82,6 +82,10 @@ Partial Public Class frmClient
 
             show_overview()
             create_overview_menu("Overview")
+            ' The saved overviews and pivots, each in its menu.
+            PopulateOverviews()
+            bolSql_overview = True
+            PopulatePivotGrid()
 
             rfReportFactory = New clsReportFactory(DataManager)
             bgwReports.RunWorkerAsync()
@@ -135,14 +139,43 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' The status of every machine today, as the dashboard asks for it, for the user's sites.
+    ''' The status of the machines over the user's overview period (usClient.Overview: 1 per day,
+    ''' 2 per shift, 3 per 24 h, 4 per calendar), for the user's sites: the user's own machines,
+    ''' those of the chosen priority, or those of the chosen department, zone or category (all
+    ''' machines while none is chosen).
     ''' </summary>
     Private Sub bgwLoad_overview_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwLoad_overview.DoWork
         Try
-            dsOverview = objws.fensavo_get_overview_client_3_0_Q(StrCompany_id, StrCompany_key, usClient.Site, usClient.Username, "Today", "all", "")
+            Dim strTime_span As String = Choose(Math.Max(1, Math.Min(4, CInt(Val(usClient.Overview)))), "Today", "Shift", "24h", "Calendar")
+            Dim strCriteria As String = "all"
+            Dim strCriteria_value As String = ""
+            If usClient.Department_show AndAlso usClient.Chosen_department <> "" Then
+                strCriteria = "department"
+                strCriteria_value = usClient.Chosen_department
+            ElseIf usClient.Zone_show AndAlso usClient.Chosen_zone <> "" Then
+                strCriteria = "zone"
+                strCriteria_value = usClient.Chosen_zone
+            ElseIf usClient.Category_show AndAlso usClient.Chosen_category <> "" Then
+                strCriteria = "category"
+                strCriteria_value = usClient.Chosen_category
+            End If
+            If bolPrivate_my_machines Then
+                dsOverview = objws.fensavo_get_my_machines_3_0_R(StrCompany_id, StrCompany_key, usClient.Username, strTime_span)
+            ElseIf bolPriority Then
+                dsOverview = objws.fensavo_get_priority_overview_3_0_R(StrCompany_id, StrCompany_key, usClient.Chosen_priority, usClient.Username, strTime_span)
+            Else
+                dsOverview = objws.fensavo_get_overview_client_3_0_Q(StrCompany_id, StrCompany_key, usClient.Site, usClient.Username, strTime_span, strCriteria, strCriteria_value)
+            End If
         Catch ex As Exception
             logg("Exception in frmClient - bgwLoad_overview_DoWork, message: " & ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The overview is shown as soon as its load has ended.
+    ''' </summary>
+    Private Sub bgwLoad_overview_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwLoad_overview.RunWorkerCompleted
+        show_overview()
     End Sub
 
     ''' <summary>
@@ -169,10 +202,7 @@ Partial Public Class frmClient
     End Sub
 
     Private Sub tmrUpdate_overview_Tick(sender As Object, e As EventArgs) Handles tmrUpdate_overview.Tick
-        If Not bgwLoad_overview.IsBusy Then
-            show_overview()
-            bgwLoad_overview.RunWorkerAsync()
-        End If
+        If Not bgwLoad_overview.IsBusy Then bgwLoad_overview.RunWorkerAsync()
     End Sub
 
 #End Region

@@ -75,7 +75,9 @@ Partial Public Class frmClient
     ''' the user's chosen one.
     ''' </summary>
     Private Sub cmbOverview_dep_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOverview_dep.SelectedIndexChanged
-        If usClient.Department_show Then
+        If bolPriority Then
+            usClient.Chosen_priority = chosen_code(cmbOverview_dep)
+        ElseIf usClient.Department_show Then
             usClient.Chosen_department = chosen_code(cmbOverview_dep)
         ElseIf usClient.Category_show Then
             usClient.Chosen_category = chosen_code(cmbOverview_dep)

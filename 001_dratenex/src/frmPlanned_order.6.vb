@@ -224,7 +224,7 @@ Partial Public Class frmPlanned_order
             End If
             rcount = 0
             For ccount = 40 To 49 - posts_drop_down
-                AlPlanned_order_controls.Item(ccount).text = AlPlanned_order.Item(rcount).Starttime
+                AlPlanned_order_controls.Item(ccount).value = AlPlanned_order.Item(rcount).Starttime
                 rcount = rcount + 1
             Next
             rcount = 0
@@ -322,7 +322,7 @@ Partial Public Class frmPlanned_order
                             empty_planned_order()
                             txtPlanned_order_part_no.Text = ""
                             txtPlanned_order_part_quantity.Text = ""
-                            dtpStart_date.Text = Now()
+                            dtpStart_date.Value = Now()
                             txtPlanned_order_work_order_no.Text = ""
                             lblPlanned_order_part_description.Text = ""
                         End If

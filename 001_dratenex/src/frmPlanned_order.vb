@@ -85,8 +85,8 @@ Partial Public Class frmPlanned_order
     ''' ArrayList stores items as Object, so whatever is read back has to be cast to its real type.
     ''' A wrong cast fails only at run time.
     ''' </summary>
-    Dim AlPlanned_order_controls As ArrayList
-    Dim AlPlanned_order As ArrayList
+    Dim AlPlanned_order_controls As New ArrayList
+    Dim AlPlanned_order As New ArrayList
 
     ''' <summary>
     ''' String fields here start as Nothing, not as an empty string. VB's = operator treats Nothing
