@@ -1028,6 +1028,13 @@ Partial Public Class frmClient
         ElseIf sender Is tsmiFile_login Then
             tabPage = tabpLogin
         End If
+        ' The parts overview's part list: DataManager_dataLoaded fills it once the parts are loaded.
+        If tabPage Is tabpOverview_parts AndAlso Not dictDataManagerObjects.ContainsKey(cmbPart_no.Name) Then
+            Dim datObject As New clsDataObjectContainer(cmbPart_no.Name, clsDataObjectContainer.enmContainerType.ComboBox, clsData.enmDataType.Part)
+            datObject.setContainer(cmbPart_no)
+            dictDataManagerObjects.Add(cmbPart_no.Name, datObject)
+            DataManager.loadData(clsData.enmDataType.Part)
+        End If
         tabClient.SelectTab(tabPage)
     End Sub
 

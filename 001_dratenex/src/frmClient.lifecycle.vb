@@ -64,6 +64,7 @@ Partial Public Class frmClient
             ' Each table takes the place of the designer's rows of its tab, which it covers.
             ttOverview_table.BringToFront()
             add_overview_parts_controls()
+            show_list("Overview_parts")
             add_transactions_controls()
             ttTransaction_table_transactions_today.BringToFront()
             ttTransaction_table_transactions_historical.BringToFront()

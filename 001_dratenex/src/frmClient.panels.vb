@@ -4,7 +4,8 @@ Imports System.Windows.Forms
 ' overview, the transactions, the history per day and per hour, and the cavity slots. A row's
 ' labels, pictures and panels choose the item the row shows; the scroll buttons move the list's
 ' first shown row (first, up, down, last; held down, the form's scroll timer repeats up and down).
-' The transactions and the history rows then show the items from the first shown row (show_list).
+' The transactions, the history and the parts overview rows then show the items from the first
+' shown row (show_list).
 ' The row is read from the control's name as the add_*_controls methods name the controls: the
 ' number it ends with (lblOverview_dep_machine13: row 13, lblTransactions_io0_5: row 5).
 ' Also the buttons of the proxy settings, download, login and update transaction tabs, the logo,
@@ -20,6 +21,11 @@ Partial Public Class frmClient
     ''' </summary>
     Private intOverview_dep_first_row As Integer = 0
     Private intOverview_parts_first_row As Integer = 0
+    ''' <summary>
+    ''' The parts overview's rows as fensavo_get_part_overview answered them, one per item of
+    ''' AlOverview_parts.
+    ''' </summary>
+    Private dtOverview_parts As DataTable
     Private intTransactions_first_row As Integer = 0
     Private intHist_first_row As Integer = 0
     Private intHist_hour_first_row As Integer = 0
@@ -72,14 +78,25 @@ Partial Public Class frmClient
     Private Shared ReadOnly strHist_per_hour_columns(,) As String = {{"lblHist_per_hour_hour", "Trans_hour"}, {"lblHist_per_hour_cycles", "Cycle"},
         {"lblHist_per_hour_r_time", "Run_time"}, {"lblHist_per_hour_s_time", "Stop_time"}, {"lblHist_per_hour_c_time", "Cycle_time"}, {"lblHist_per_hour_machine_eff", "Run_percent"},
         {"lblHist_per_hour_number_of_stop", "Number_of_stops"}, {"lblHist_per_hour_c2_", "C2"}}
+    ''' <summary>
+    ''' The labels of a parts overview row and the column of the part overview's rows each shows.
+    ''' </summary>
+    Private Shared ReadOnly strOverview_parts_columns(,) As String = {{"lblOverview_parts_workorder", "work_order_no"}, {"lblOverview_parts_op", "op_number"},
+        {"lblOverview_parts_starttime", "start_time"}, {"lblOverview_parts_stoptime", "stop_time"}, {"lblOverview_parts_plan_qty", "planned_qty"},
+        {"lblOverview_parts_prod_machine_qty", "produced_machine_qty"}, {"lblOverview_parts_prod_manual_qty", "produced_manual_qty"}, {"lblOverview_parts_scrap_qty", "scrap_qty"},
+        {"lblOverview_parts_plan_ctime", "plan_cycle_time"}, {"lblOverview_parts_ctime", "cycle_time"}, {"lblOverview_parts_run_time", "run_time"},
+        {"lblOverview_parts_tot_time", "tot_time"}, {"lblOverview_parts_plan_time", "plan_time"}, {"lblOverview_parts_machine_eff", "machine_eff"}}
 
     ''' <summary>
-    ''' Shows a list (Transactions, Hist, Hist_hour, as scroll_list names them) from its first shown
-    ''' row: each of its 20 rows shows the next item, the chosen item's row green and the others
-    ''' silver (as frmetouch marks its overview rows); rows past the list's end are hidden.
+    ''' Shows a list (Transactions, Hist, Hist_hour, Overview_parts, as scroll_list names them) from
+    ''' its first shown row: each of its 20 rows (the parts overview's 17) shows the next item, the
+    ''' chosen item's row green and the others silver (as frmetouch marks its overview rows); rows
+    ''' past the list's end are hidden. The parts overview's rows show their part overview row.
     ''' </summary>
     Private Sub show_list(strList As String)
         Select Case strList
+            Case "Overview_parts"
+                show_rows(AlOverview_parts, intOverview_parts_first_row, tabpOverview_parts, "pnlOverview_parts", strOverview_parts_columns, 17, dtOverview_parts)
             Case "Transactions"
                 show_rows(AlTransactions, intTransactions_first_row, tabpTransactions, "pnlTransactions", strTransactions_columns)
             Case "Hist"
@@ -89,8 +106,8 @@ Partial Public Class frmClient
         End Select
     End Sub
 
-    Private Shared Sub show_rows(alItems As ArrayList, intFirst_row As Integer, tabPage As Control, strPanel As String, strColumns(,) As String)
-        For intRow As Integer = 1 To 20
+    Private Shared Sub show_rows(alItems As ArrayList, intFirst_row As Integer, tabPage As Control, strPanel As String, strColumns(,) As String, Optional intRows As Integer = 20, Optional dtRows As DataTable = Nothing)
+        For intRow As Integer = 1 To intRows
             Dim pnlRow As Control = tabPage.Controls(strPanel & intRow)
             Dim intItem As Integer = intFirst_row + intRow - 1
             Dim bolShown As Boolean = intItem < alItems.Count
@@ -99,7 +116,11 @@ Partial Public Class frmClient
             pnlRow.BackColor = IIf(alItems(intItem).Choosen, Color.Green, Color.Silver)
             For i As Integer = 0 To strColumns.GetUpperBound(0)
                 Dim value As Object = ""
-                If strColumns(i, 1) <> "" Then value = CallByName(alItems(intItem), strColumns(i, 1), CallType.Get)
+                If dtRows IsNot Nothing Then
+                    If dtRows.Columns.Contains(strColumns(i, 1)) AndAlso Not IsDBNull(dtRows.Rows(intItem)(strColumns(i, 1))) Then value = dtRows.Rows(intItem)(strColumns(i, 1))
+                ElseIf strColumns(i, 1) <> "" Then
+                    value = CallByName(alItems(intItem), strColumns(i, 1), CallType.Get)
+                End If
                 If TypeOf value Is Date Then
                     value = Format(value, "yyyy-MM-dd HH:mm:ss")
                 ElseIf TypeOf value Is Double Then
@@ -211,6 +232,7 @@ Partial Public Class frmClient
             pnlOverview_parts11.Click, pnlOverview_parts12.Click, pnlOverview_parts13.Click, pnlOverview_parts14.Click, pnlOverview_parts15.Click, pnlOverview_parts16.Click, pnlOverview_parts17.Click
         Try
             choose_row(AlOverview_parts, intOverview_parts_first_row, row_of(sender))
+            show_list("Overview_parts")
         Catch ex As Exception
             logg("Error Overview_parts_row_Click(), " & ex.Message)
         End Try

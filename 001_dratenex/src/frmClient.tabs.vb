@@ -95,7 +95,8 @@ Partial Public Class frmClient
 
     ''' <summary>
     ''' The part chosen in the parts overview's selection becomes the chosen part, and its
-    ''' machines (fensavo_get_part_overview) become the parts overview's list, from its first row.
+    ''' machines (fensavo_get_part_overview) become the parts overview's list, shown from its first
+    ''' row.
     ''' </summary>
     Private Sub btnOverview_parts_show_Click(sender As Object, e As EventArgs) Handles btnOverview_parts_show.Click
         Try
@@ -103,7 +104,9 @@ Partial Public Class frmClient
             Dim ds As DataSet = objws.fensavo_get_part_overview(StrCompany_id, StrCompany_key, usClient.Chosen_part_no)
             AlOverview_parts.Clear()
             intOverview_parts_first_row = 0
+            dtOverview_parts = Nothing
             If ds_is_valid(ds) Then
+                dtOverview_parts = ds.Tables(0)
                 For Each row As DataRow In ds.Tables(0).Rows
                     Dim workTransaction As New Transaction
                     workTransaction.Machine_id = row("machine_id").ToString
@@ -111,6 +114,7 @@ Partial Public Class frmClient
                     AlOverview_parts.Add(workTransaction)
                 Next
             End If
+            show_list("Overview_parts")
         Catch ex As Exception
             logg("Error btnOverview_parts_show_Click(), " & ex.Message)
         End Try
