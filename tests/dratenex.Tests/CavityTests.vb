@@ -19,15 +19,9 @@ Public Class CavityTests
     <Fact>
     Public Sub Cavity_reduction_with_no_running_order_closes_its_form_without_a_UI_thread_exception()
         Dim work As String = Path.Combine(root, "work")
-        Directory.CreateDirectory(Path.Combine(work, "images"))
         Directory.CreateDirectory(Path.Combine(root, "backend"))
-        ' The pictures it opens by "\images\..." paths: under the mapped name and the literal one.
-        For Each picture As String In {"earth.png", "document_zoom_out.png"}
-            Using placeholder As New Bitmap(1, 1)
-                placeholder.Save(Path.Combine(work, "images", picture), Imaging.ImageFormat.Png)
-                placeholder.Save(work & "\images\" & picture, Imaging.ImageFormat.Png)
-            End Using
-        Next
+        ' The pictures it opens by "\images\..." paths: the shipped ones, by both names.
+        CopyShippedPictures(work)
         Directory.SetCurrentDirectory(work)
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, Path.Combine(root, "backend"))

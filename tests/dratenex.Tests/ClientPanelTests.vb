@@ -14,27 +14,14 @@ Public Class ClientPanelTests
     Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_panels_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly client As Global.dratenex.frmClient
-    Private ReadOnly pictures() As String = {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png", "sign_warning.png", "alarm.png", "error.png", "delete.png"}
+    Private ReadOnly pictures() As String
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(workFolder, "images"))
-        ' The pictures the form's tables load from the working folder as they are created: some
-        ' by workFolder & "/images/...", some by workFolder & "\images\..." (a file of that name
-        ' beside the folder under Mono, the folder itself under Windows).
-        ' Under MONO_IOMAP=all, FromFile's existence check maps "\" and the load itself does not, so
-        ' each picture is there by both names.
-        For Each strImage As String In pictures
-            Save_image(workFolder & "/images/" & strImage)
-            Save_image(workFolder & "\images\" & strImage)
-        Next
+        ' The pictures the form's tables load from the working folder as they are created: the
+        ' shipped ones, by both names (StandInBackend.CopyShippedPictures).
+        pictures = CopyShippedPictures(workFolder)
         Directory.SetCurrentDirectory(workFolder)
         client = New Global.dratenex.frmClient()
-    End Sub
-
-    Private Shared Sub Save_image(strPath As String)
-        Using bmp As New Bitmap(1, 1)
-            bmp.Save(strPath)
-        End Using
     End Sub
 
     Private Function Ctl(strName As String) As Control
@@ -193,7 +180,7 @@ Public Class ClientPanelTests
         ' The client names its proxy file with a backslash (workFolder & "\fensavo_proxy_ini.txt").
         File.Delete(workFolder & "\fensavo_proxy_ini.txt")
         For Each strImage As String In pictures
-            File.Delete(workFolder & "\images\" & strImage)
+            File.Delete(strImage)
         Next
         Directory.SetCurrentDirectory(oldFolder)
         Try

@@ -13,18 +13,11 @@ Public Class ClientTabTests
     Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_tabs_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly client As Global.dratenex.frmClient
-    Private ReadOnly pictures() As String = {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png", "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png", "sign_warning.png", "alarm.png", "error.png", "delete.png"}
+    Private ReadOnly pictures() As String
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(workFolder, "images"))
-        ' Each picture by both names, as ClientPanelTests explains.
-        For Each strImage As String In pictures
-            For Each strPath As String In {workFolder & "/images/" & strImage, workFolder & "\images\" & strImage}
-                Using bmp As New Bitmap(1, 1)
-                    bmp.Save(strPath)
-                End Using
-            Next
-        Next
+        ' The shipped pictures, by both names (StandInBackend.CopyShippedPictures).
+        pictures = CopyShippedPictures(workFolder)
         Directory.SetCurrentDirectory(workFolder)
         client = New Global.dratenex.frmClient()
     End Sub
@@ -95,7 +88,7 @@ Public Class ClientTabTests
     Public Sub Dispose() Implements IDisposable.Dispose
         ' The form is not disposed: its Disposed handler ends the application.
         For Each strImage As String In pictures
-            File.Delete(workFolder & "\images\" & strImage)
+            File.Delete(strImage)
         Next
         Directory.SetCurrentDirectory(oldFolder)
         Try

@@ -68,9 +68,32 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
+    ''' Copies the placeholder pictures shipped beside dratenex.exe (images/) into workFolder/images,
+    ''' as the README's start recipe does. Under Mono, Image.FromFile looks for a "\" name with "/"
+    ''' (MONO_IOMAP) and then opens it by the name as it is, so each is also saved under
+    ''' workFolder &amp; "\images\..." (a file beside the folder); returns those names.
+    ''' </summary>
+    Public Function CopyShippedPictures(workFolder As String) As String()
+        Dim shipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images")
+        Dim literal As New List(Of String)
+        For Each picture As String In Directory.GetFiles(shipped, "*", SearchOption.AllDirectories)
+            Dim name As String = picture.Substring(shipped.Length + 1)
+            Dim mapped As String = Path.Combine(workFolder, "images", name)
+            Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+            File.Copy(picture, mapped, True)
+            ' Saved by the native library: File.Copy would map the "\" name back to the folder's file.
+            literal.Add(workFolder & "\images\" & name.Replace("/", "\"))
+            Using placeholder As Image = Image.FromFile(mapped)
+                placeholder.Save(literal.Last(), placeholder.RawFormat)
+            End Using
+        Next
+        Return literal.ToArray()
+    End Function
+
+    ''' <summary>
     ''' Logs in as demo to the stand-in on the port and shows frmClient, as the start does after a
     ''' login. The client opens images from its working folder (Image.FromFile in its controls'
-    ''' constructors): workFolder gets a 1x1 placeholder for each one it asks for.
+    ''' constructors): workFolder gets the shipped pictures.
     ''' </summary>
     Public Function ShowClientAfterLogin(port As Integer, workFolder As String) As Global.dratenex.frmClient
         Dim company_id As String = PointClientAtServer(port)
@@ -80,24 +103,8 @@ Public Module StandInBackend
 
         ' The workers hand their completion back through the form thread's message loop.
         UiThread.UseThisThread()
-        Dim client As Global.dratenex.frmClient = Nothing
-        For attempt As Integer = 1 To 500
-            Try
-                client = New Global.dratenex.frmClient()
-                Exit For
-            Catch ex As FileNotFoundException When If(ex.FileName, ex.Message).StartsWith(workFolder) AndAlso If(ex.FileName, ex.Message).Substring(workFolder.Length).Replace("\", "/").StartsWith("/images/")
-                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
-                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
-                Dim image As String = If(ex.FileName, ex.Message)
-                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
-                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
-                Using placeholder As New Bitmap(1, 1)
-                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
-                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
-                End Using
-            End Try
-        Next
-        If client Is Nothing Then Throw New InvalidOperationException("frmClient still misses images after 500 placeholders")
+        CopyShippedPictures(workFolder)
+        Dim client As New Global.dratenex.frmClient()
         client.Show()
         Return client
     End Function
