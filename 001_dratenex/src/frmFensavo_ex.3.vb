@@ -35,11 +35,6 @@ Partial Public Class frmFensavo_ex
 
             read_parameters_WS()
 
-            ' Registering polls the new-palette reader and ejecting polls the out reader. Both
-            ' readers are fixed here, not read from the ini file.
-            strIP_new_palette = "192.168.2.235"
-            strIP_out_palette = "192.168.2.234"
-
             ' Select the view which matchas strFunction
             Select Case strFunction
                 Case "tabpRegister_palette"
@@ -118,6 +113,10 @@ Partial Public Class frmFensavo_ex
         strCompany_id = ""
         strCompany_key = ""
         strFunction = ""
+        ' Registering polls the new-palette reader and ejecting polls the out reader: lines 4 and 5
+        ' of the ini file, these addresses when the file has no such lines.
+        strIP_new_palette = "192.168.2.235"
+        strIP_out_palette = "192.168.2.234"
 
         ' Read filestream setup
         Dim fs_read As IO.FileStream
@@ -140,6 +139,10 @@ Partial Public Class frmFensavo_ex
                 strCompany_id = sr_read.ReadLine()
                 strCompany_key = sr_read.ReadLine()
                 strFunction = sr_read.ReadLine()
+                Dim strIP As String = sr_read.ReadLine()
+                If strIP <> "" Then strIP_new_palette = strIP
+                strIP = sr_read.ReadLine()
+                If strIP <> "" Then strIP_out_palette = strIP
 
                 bol = True
 
@@ -189,6 +192,8 @@ Partial Public Class frmFensavo_ex
                 sr_write.WriteLine(strCompany_id)
                 sr_write.WriteLine(strCompany_key)
                 sr_write.WriteLine(strFunction)
+                sr_write.WriteLine(strIP_new_palette)
+                sr_write.WriteLine(strIP_out_palette)
 
                 sr_write.Close()
                 sr_write = Nothing

@@ -415,12 +415,13 @@ Partial Public Class frmFensavo_ex
     End Sub
 
     ''' <summary>
-    ''' Errors never reach the caller. A failed open is logged and the command skipped, and a failed
-    ''' execute is dropped without a log entry.
+    ''' Errors never reach the caller. With no connection string nothing is run; a failed open is
+    ''' logged and the command skipped, and a failed execute is dropped without a log entry.
     ''' </summary>
     Public Sub ExecSqlNoReturn(ByVal strSql As String)
         'This is quite dirty, but just guaranteed not to crash the software!!!
 
+        If strConnection = "" Then Return
         Dim cn As OleDb.OleDbConnection
         cn = New OleDb.OleDbConnection(strConnection)
         Try
@@ -444,13 +445,14 @@ Partial Public Class frmFensavo_ex
         cn.Dispose()
     End Sub
     ''' <summary>
-    ''' If the open or the fill fails, the DataSet comes back without the "ds" table, so Tables(0)
-    ''' is not guaranteed to exist.
+    ''' With no connection string, or if the open or the fill fails, the DataSet comes back without
+    ''' the "ds" table, so Tables(0) is not guaranteed to exist.
     ''' </summary>
     Public Function ExecSql(ByVal strSql As String) As DataSet
         Dim cn As OleDb.OleDbConnection
-        cn = New OleDb.OleDbConnection(strConnection)
         Dim ds As New DataSet
+        If strConnection = "" Then Return ds
+        cn = New OleDb.OleDbConnection(strConnection)
         Dim da As OleDb.OleDbDataAdapter
         Try
             cn.Open()
@@ -514,7 +516,7 @@ Partial Public Class frmFensavo_ex
         ' from the last 6 hours, newest first.
         strSQL = "select isnull(value, 2) value from fensavo_ex_multiTable where tableName='ExtendedLoggTime' and fieldname = 'ExtendedLoggTime'"
         ds = ExecSql(strSQL)
-        If ds.Tables(0).Rows.Count > 0 Then
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
             strExtendedLoggTime = ds.Tables(0).Rows(0)(0).ToString
         End If
         ' An empty string here means no settings row was found, and the same 2-hour window is
@@ -533,7 +535,7 @@ Partial Public Class frmFensavo_ex
             ds = ExecSql(strSQL)
         End If
 
-        If ds.Tables(0).Rows.Count > 0 Then
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
             For iRow = 0 To ds.Tables(0).Rows.Count - 1
                 ' Five values per row in select order: time, object, text, warning flag, error
                 ' flag. The grid needs five columns in that order. NULL flags arrive as "False".

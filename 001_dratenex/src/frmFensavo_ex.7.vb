@@ -131,7 +131,7 @@ Partial Public Class frmFensavo_ex
         lvDemand.Columns.Item(1).Width = CInt((lvDemand.Width - 1) / 2)
 
         lvDemand.SuspendLayout()
-        While (lds.IsInitialized And (liInd < lds.Tables(0).Rows.Count))
+        While (lds.IsInitialized AndAlso lds.Tables.Count > 0 AndAlso (liInd < lds.Tables(0).Rows.Count))
             lvlsv = New ListViewItem
             lvitem = New ListViewItem
 

@@ -14,8 +14,8 @@ Partial Public Class frmFensavo_ex
 
     Private strFunction As String
     Private bolNew_eject_palette As Boolean
-    Private plRegister As Palette
-    Private plEject As Palette
+    Private plRegister As New Palette
+    Private plEject As New Palette
     Private strFokus As String
     Private kutsCurrent As Kuts
     Private strScannedText As String
@@ -32,7 +32,7 @@ Partial Public Class frmFensavo_ex
     ''' Microsoft.VisualBasic.Collection is indexed from 1, so Item(0) throws. Its string keys
     ''' compare case-insensitively, so two buttons keyed "a" and "A" would collide.
     ''' </summary>
-    Private colButton_keyboard As Collection
+    Private colButton_keyboard As New Collection
     Public glstrTest As String
     Private strConnection As String
     Private imgBackspace As Image

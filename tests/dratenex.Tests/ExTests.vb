@@ -1,0 +1,96 @@
+' The fensavo_ex mode (frmFensavo_ex) as modStart starts it, from its start file fensavo_ex_ini.txt
+' in a working folder of its own, against the back-end stand-in stubs/SoapBackend on a free port
+' with a planned material in its data folder. The form's controls are Friend members, reached by
+' reflection; each click is raised on the control itself (its protected OnClick).
+Imports System.Data
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ExTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "ex_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private server As Process
+    Private ex As Global.dratenex.frmFensavo_ex
+
+    <Fact>
+    Public Sub Ex_from_its_start_file_stays_up_past_its_timers_and_saves_a_picking()
+        Directory.CreateDirectory(dataFolder)
+        Dim planned As New DataSet("NewDataSet")
+        Dim list As DataTable = planned.Tables.Add("fensavo_ex_planned_material_list")
+        For Each column As String In {"company_id", "palett", "prod_order", "material_no", "material_description", "melt_batch", "prod_batch"}
+            list.Columns.Add(column, GetType(String))
+        Next
+        list.Columns.Add("qty_demand", GetType(Double))
+        list.Columns.Add("batch_qty", GetType(Double))
+        list.Columns.Add("demand_date", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        list.Rows.Add("1", "12, Euro", "T100", "MAT1", "Kuts 50", "", "", 40, 0, Date.Today)
+        planned.WriteXml(Path.Combine(dataFolder, "fensavo_ex_planned_material_list.xml"), XmlWriteMode.WriteSchema)
+        Directory.CreateDirectory(workFolder)
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_ex_ini.txt"), {"1", "standin-key-1", "tabpInput_kuts_ongoing"})
+        CopyShippedPictures(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+
+        ' As modStart's fensavo_ex branch: the splash it made first, then the form.
+        Dim modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
+        modStart.GetField("frmSplash").SetValue(Nothing, New Global.dratenex.SplashScreen1())
+        UiThread.UseThisThread()
+        ex = New Global.dratenex.frmFensavo_ex()
+        ex.Show()
+        ' Past the designer's timers: the demand list's (5 s) and the warnings' (15 s).
+        Dim deadline As Date = Date.Now.AddSeconds(17)
+        Do While Date.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.False(ex.IsDisposed)
+
+        ' New order material, Starta on the planned row, then the picking with its three values.
+        Click("btnInput_kuts_ongoing_new_order_material")
+        Click("btnInput_kuts_list_start")
+        DirectCast(Ctl("txtInput_kuts_new_material_all_melt_batch"), TextBox).Text = "MB7"
+        DirectCast(Ctl("txtInput_kuts_new_material_all_prod_batch"), TextBox).Text = "PB3"
+        DirectCast(Ctl("txtInput_kuts_new_material_all_qty"), TextBox).Text = "12"
+        Click("btnInput_kuts_new_material_all_start")
+
+        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Assert.Contains("Service1.fensavo_ex_save_picking_material(company_id=""1"", company_key=""standin-key-1"", pick_location=""1"", type_id=""12"", prod_order=""T100"", material_no=""MAT1"", material_description=""Kuts 50"", melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", journal)
+    End Sub
+
+    Private Function Ctl(name As String) As Control
+        Return DirectCast(GetType(Global.dratenex.frmFensavo_ex).GetProperty(name, Members).GetValue(ex), Control)
+    End Function
+
+    Private Sub Click(name As String)
+        GetType(Control).GetMethod("OnClick", Members).Invoke(Ctl(name), New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' The form stays undisposed (its Disposed handler ends the application): hidden, with its
+        ' timers stopped.
+        If ex IsNot Nothing Then
+            ex.Hide()
+            Dim components As ComponentModel.IContainer = DirectCast(GetType(Global.dratenex.frmFensavo_ex).GetField("components", Members).GetValue(ex), ComponentModel.IContainer)
+            For Each timer As Windows.Forms.Timer In components.Components.OfType(Of Windows.Forms.Timer)()
+                timer.Stop()
+            Next
+        End If
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch e As IOException
+        End Try
+    End Sub
+
+End Class
