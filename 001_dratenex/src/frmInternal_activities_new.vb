@@ -6,7 +6,7 @@ Partial Public Class frmInternal_activities_new
     Private components As System.ComponentModel.IContainer
 
     ' Events
-    Private ttTranslate As Translate_Tables
+    Private ttTranslate As New Translate_Tables
 
 
     Private intRecord_link As Integer

@@ -6,6 +6,8 @@ Public Class frmLandavia
     Private WithEvents scanner As FormInputScanner
 
     Private Sub frmLandavia_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' This mode works on the SF90 pallets: the company is that site's, as the SF90 printout sets it.
+        frmSF90_printout.read_ini()
         ' Created here, on the UI thread, whose message loop its keyboard hook listens to.
         scanner = New FormInputScanner
         show_screen(tblpMain)

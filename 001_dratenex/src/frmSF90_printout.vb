@@ -487,7 +487,7 @@ Partial Public Class frmSF90_printout
 
     End Function
 
-    Private Sub read_ini()
+    Friend Shared Sub read_ini()
         Try
             If System.Environment.MachineName = "DEV-PC-01" Or System.Environment.MachineName = "DEV-PC-02" Then
                 StrCompany_id = "<dev_company_id>"
