@@ -226,8 +226,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Appearance.Row.Options.UseFont Then g.DefaultCellStyle.Font = Appearance.Row.Font
             If Appearance.HeaderPanel.Options.UseFont Then g.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
             ' Rows and headers RowHeight / ColumnPanelRowHeight high, or (-1) as high as their fonts
-            ' need, as the grid sizes them (a DataGridView under Mono draws no text that overflows).
-            Dim h As Integer = If(RowHeight > 0, RowHeight, g.DefaultCellStyle.Font.Height + 4)
+            ' need, as the grid sizes them (a DataGridView under Mono draws no text that overflows:
+            ' a row needs the text's measured height and 4 more).
+            Dim h As Integer = If(RowHeight > 0, RowHeight, TextRenderer.MeasureText("Ag", g.DefaultCellStyle.Font).Height + 4)
             g.RowTemplate.Height = h
             For Each r As DataGridViewRow In g.Rows
                 r.Height = h
