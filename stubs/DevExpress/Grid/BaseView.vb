@@ -2,7 +2,7 @@
 ' any registry): BaseView and ColumnView hold the bound rows of a GridControl's data source (row
 ' handle = index into the view's current rows, after its filter and sort), the focused and selected
 ' rows, and read and write cell values; the unbound-column and display-text events are raised when a
-' value or text is asked for. A layout restored from a stream puts back the columns' places;
+' value or text is asked for. A layout restored from a stream or file puts back the columns' places;
 ' appearance and options keep their values.
 Imports System.ComponentModel
 Imports System.Data
@@ -132,8 +132,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             IsLoadingPanelVisible = False
         End Sub
 
-        ' ---- layout: saved as a small XML of the columns; restoring from a stream puts back the
-        ' columns' places and widths ----
+        ' ---- layout: saved as a small XML of the columns; restoring from a stream or file puts back
+        ' the columns' places and widths ----
         Protected Overridable Sub WriteLayout(stream As Stream)
             Dim doc As New Xml.XmlDocument()
             doc.AppendChild(doc.CreateElement("XtraSerializer"))
@@ -162,9 +162,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub RestoreLayoutFromXml(xmlFile As String)
+            Using fs As New FileStream(xmlFile, FileMode.Open, FileAccess.Read)
+                ReadLayout(fs)
+            End Using
         End Sub
 
         Public Sub RestoreLayoutFromXml(xmlFile As String, options As DevExpress.Utils.OptionsLayoutBase)
+            RestoreLayoutFromXml(xmlFile)
         End Sub
 
         Public Sub RestoreLayoutFromStream(stream As Stream)
