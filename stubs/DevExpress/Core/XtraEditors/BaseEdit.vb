@@ -576,7 +576,9 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            If InnerControl IsNot Nothing Then InnerControl.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+            ' Without a text editor only the buttons show; a hosted list or date picker stays, as it
+            ' opens the list and shows the chosen item (typing is kept out by the editor).
+            If InnerControl IsNot Nothing Then InnerControl.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor OrElse Not TypeOf InnerControl Is TextBox
         End Sub
     End Class
 
