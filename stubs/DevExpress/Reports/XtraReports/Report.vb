@@ -1,7 +1,8 @@
 ' Stand-in for DevExpress XtraReports.UI (not served by any registry): the report itself, its
 ' bands and their collections. A report keeps its bands, controls, DataSource/DataMember, fields
-' and styles; GetCurrentColumnValue reads the current row of its data source. CreateDocument,
-' Print and the exports lay nothing out: an export to a path writes an empty file there.
+' and styles; GetCurrentColumnValue reads the current row of its data source. CreateDocument and
+' Print lay nothing out; ExportToPdf writes a plain PDF of the report's texts and rows (PlainPdf.vb),
+' an export to Excel an empty file to a path.
 Imports System.Drawing.Printing
 Imports DevExpress.XtraPrinting
 
@@ -417,7 +418,7 @@ Namespace Global.DevExpress.XtraReports.UI
         End Function
     End Class
 
-    ''' <summary>The report: page settings, fields, styles and parameters it keeps; exports write nothing but an empty file to a path.</summary>
+    ''' <summary>The report: page settings, fields, styles and parameters it keeps; a PDF export writes its texts and rows, an Excel export an empty file to a path.</summary>
     Public Class XtraReport
         Inherits XtraReportBase
 
@@ -510,18 +511,75 @@ Namespace Global.DevExpress.XtraReports.UI
         End Sub
 
         Public Sub ExportToPdf(path As String)
-            IO.File.WriteAllBytes(path, New Byte() {})
+            Using fs As New IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.Write)
+                ExportToPdf(fs)
+            End Using
         End Sub
 
         Public Sub ExportToPdf(path As String, options As PdfExportOptions)
             ExportToPdf(path)
         End Sub
 
+        ''' <summary>Writes a plain PDF of the report's texts (TextLines), pages as large as PageWidth/PageHeight.</summary>
         Public Sub ExportToPdf(stream As IO.Stream)
+            PlainPdf.Write(stream, TextLines(), PageWidth * 0.72F, PageHeight * 0.72F)
         End Sub
 
         Public Sub ExportToPdf(stream As IO.Stream, options As PdfExportOptions)
+            ExportToPdf(stream)
         End Sub
+
+        ' Bands in the order they print.
+        Private Shared ReadOnly s_bandOrder As Type() = {GetType(TopMarginBand), GetType(ReportHeaderBand), GetType(PageHeaderBand), GetType(GroupHeaderBand),
+            GetType(DetailBand), GetType(DetailReportBand), GetType(GroupFooterBand), GetType(ReportFooterBand), GetType(PageFooterBand), GetType(BottomMarginBand)}
+
+        ''' <summary>The report's texts, a line per band: the detail band once per row of the data
+        ''' source, its controls bound to a field ("Text" binding or a "[field]" expression) showing
+        ''' the row's value; the other bands' controls their Text.</summary>
+        Friend Function TextLines() As List(Of String)
+            Dim lines As New List(Of String)
+            Dim rows = GetRows()
+            For Each b In Bands.Cast(Of Band)().OrderBy(Function(x) Array.FindIndex(s_bandOrder, Function(t) t.IsInstanceOfType(x)))
+                If TypeOf b Is DetailBand AndAlso rows IsNot Nothing Then
+                    For Each row In rows
+                        lines.Add(String.Join("  ", BandControls(b).Select(Function(c) ControlText(c, row)).Where(Function(t) t <> "")))
+                    Next
+                Else
+                    lines.Add(String.Join("  ", BandControls(b).Select(Function(c) ControlText(c, Nothing)).Where(Function(t) t <> "")))
+                End If
+            Next
+            lines.RemoveAll(Function(l) l = "")
+            Return lines
+        End Function
+
+        Private Shared Function ControlText(c As XRControl, row As Object) As String
+            If Not c.Visible Then Return ""
+            If row IsNot Nothing Then
+                For Each b As XRBinding In c.DataBindings
+                    If b.PropertyName = "Text" Then Return FieldText(row, b.DataMember, b.FormatString)
+                Next
+                For Each e As ExpressionBinding In c.ExpressionBindings
+                    Dim m = System.Text.RegularExpressions.Regex.Match(e.Expression, "^\[([^\]]+)\]$")
+                    If e.PropertyName = "Text" AndAlso m.Success Then Return FieldText(row, m.Groups(1).Value, c.TextFormatString)
+                Next
+            End If
+            Return If(c.Text, "")
+        End Function
+
+        ' The row's value of the field (the last part of "table.field"), formatted as a "{0:...}" format says.
+        Private Shared Function FieldText(row As Object, member As String, format As String) As String
+            Dim name = member.Substring(member.LastIndexOf("."c) + 1)
+            Dim value As Object = Nothing
+            Dim drv = TryCast(row, DataRowView)
+            If drv IsNot Nothing Then
+                If drv.Row.Table.Columns.Contains(name) Then value = drv(name)
+            Else
+                Dim prop = TypeDescriptor.GetProperties(row).Find(name, True)
+                If prop IsNot Nothing Then value = prop.GetValue(row)
+            End If
+            If value Is Nothing OrElse value Is DBNull.Value Then Return ""
+            Return If(String.IsNullOrEmpty(format), value.ToString(), String.Format(format, value))
+        End Function
 
         Public Sub ExportToXls(path As String)
             IO.File.WriteAllBytes(path, New Byte() {})
