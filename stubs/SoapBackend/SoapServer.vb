@@ -181,7 +181,8 @@ Public Class SoapServer
 
     ''' <summary>
     ''' The data folder's answer for the call: &lt;method&gt;.xml (DataSet with schema) or &lt;method&gt;.txt
-    ''' (text of a scalar); with a function_name parameter, &lt;method&gt;.&lt;function_name&gt;.xml/.txt.
+    ''' (text of a scalar); with a function_name parameter, &lt;method&gt;.&lt;function_name&gt;.xml/.txt;
+    ''' with a system_function parameter, &lt;method&gt;.&lt;system_function&gt;.xml/.txt where it exists.
     ''' Without a file: an empty value of the return type. source tells which.
     ''' </summary>
     Private Function ResultFor(op As Operation, values As Object(), ByRef source As String) As Object
@@ -190,6 +191,13 @@ Public Class SoapServer
         For i As Integer = 0 To op.RequestParameters.Length - 1
             If op.RequestParameters(i).Name = "function_name" AndAlso TypeOf values(i) Is String Then
                 baseName &= "." & CStr(values(i))
+            End If
+        Next
+        ' A system_function's own file, where there is one, comes before the method's.
+        For i As Integer = 0 To op.RequestParameters.Length - 1
+            If op.RequestParameters(i).Name = "system_function" AndAlso TypeOf values(i) Is String Then
+                Dim own As String = baseName & "." & CStr(values(i))
+                If IO.File.Exists(Path.Combine(dataFolder, own & ".xml")) OrElse IO.File.Exists(Path.Combine(dataFolder, own & ".txt")) Then baseName = own
             End If
         Next
 
