@@ -1,8 +1,7 @@
 ' Stand-in for DevExpress Spreadsheet (not served by any registry): a workbook of worksheets that
 ' keeps the cell values the code writes and hands them back (Cells(r, c) or Cells("A1"), Range,
 ' Search, Import of a DataTable, inserted rows). No formula is calculated; LoadDocument starts an
-' empty workbook and keeps the path, SaveDocument writes the cells' values as an .xlsx (EPPlus),
-' Print prints nothing.
+' empty workbook and keeps the path, SaveDocument writes an empty file, Print prints nothing.
 Imports System.Text.RegularExpressions
 
 Namespace Global.DevExpress.Spreadsheet
@@ -445,12 +444,6 @@ Namespace Global.DevExpress.Spreadsheet
             Return c
         End Function
 
-        Friend ReadOnly Property StoredCells As IEnumerable(Of Cell)
-            Get
-                Return _store.Values
-            End Get
-        End Property
-
         Friend Function CellsInColumn(column As Integer) As List(Of Cell)
             Return _store.Values.Where(Function(c) c.ColumnIndex = column AndAlso Not c.Value.IsEmpty).OrderBy(Function(c) c.RowIndex).ToList()
         End Function
@@ -705,7 +698,7 @@ Namespace Global.DevExpress.Spreadsheet
         End Sub
 
         Public Sub SaveDocument(fileName As String) Implements IWorkbook.SaveDocument
-            IO.File.WriteAllBytes(fileName, SaveDocument(DocumentFormat.Xlsx))
+            IO.File.WriteAllBytes(fileName, New Byte() {})
             DocumentPath = fileName
         End Sub
 
@@ -714,22 +707,11 @@ Namespace Global.DevExpress.Spreadsheet
         End Sub
 
         Public Sub SaveDocument(stream As IO.Stream, format As DocumentFormat)
-            Dim bytes = SaveDocument(format)
-            stream.Write(bytes, 0, bytes.Length)
         End Sub
 
-        ' The document's bytes: an .xlsx (written by EPPlus, whatever the format) of the worksheets
-        ' and the values of their cells.
+        ' The document's bytes in the given format: no file writer, so empty.
         Public Function SaveDocument(format As DocumentFormat) As Byte()
-            Using package As New Global.OfficeOpenXml.ExcelPackage()
-                For Each sheet In Worksheets
-                    Dim ws = package.Workbook.Worksheets.Add(sheet.Name)
-                    For Each c In sheet.StoredCells.Where(Function(x) Not x.Value.IsEmpty)
-                        ws.Cells(c.RowIndex + 1, c.ColumnIndex + 1).Value = c.Value.Raw
-                    Next
-                Next
-                Return package.GetAsByteArray()
-            End Using
+            Return New Byte() {}
         End Function
 
         Public Sub LoadDocument(bytes As Byte(), format As DocumentFormat)
