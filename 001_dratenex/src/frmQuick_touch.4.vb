@@ -1,4 +1,4 @@
-Imports System.Data.SqlClient
+﻿Imports System.Data.SqlClient
 Imports Google.Apis.Logging
 Imports OKUMA_ACSKIT_specific_functions
 Imports System.Threading.Thread
@@ -381,9 +381,12 @@ Partial Public Class frmQuick_touch
         Dim strData As String = ""
         Dim bolSend_succes As Boolean = False
         Try
+            ' The clicked button's Tag holds its stop code (set in show_stop_reasons).
+            strLast_selected_stop_reason = sender.Tag.ToString
             ' The record is semicolon-separated: RSR, company id, company key, the last selected
-            ' machine, and the local time as yyyy-MM-dd HH:mm:ss, with a trailing semicolon.
-            strData = "RSR;" & strCompany_id & ";" & StrCompany_key & ";" & strLast_selected_machine & ";" & Format(Now, "yyyy-MM-dd HH:mm:ss") & ";"
+            ' machine, the local time as yyyy-MM-dd HH:mm:ss and the stop code, with a trailing
+            ' semicolon.
+            strData = "RSR;" & strCompany_id & ";" & StrCompany_key & ";" & strLast_selected_machine & ";" & Format(Now, "yyyy-MM-dd HH:mm:ss") & ";" & strLast_selected_stop_reason & ";"
 
             ' Only a reply of "OK", in any letter case, counts as success. Any other reply shows
             ' the failure message and keeps the stop reasons on screen.

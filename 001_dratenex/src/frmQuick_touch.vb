@@ -50,7 +50,7 @@ Partial Public Class frmQuick_touch
     ''' The name has no directory part, so a path built from it alone resolves against the process's
     ''' current directory, not necessarily the program folder.
     ''' </summary>
-    Const FENSAVO_QUICKTOUCH_LOGGFILE_NAME As String = "fensavo_quick_touch_logg.txt"
+    Const FENSAVO_QUICKTOUCH_LOGGFILE_NAME As String = "fensavo_quick_touch"
     ''' <summary>
     ''' Holds Date.MinValue until the first failed retrieval, so before any failure a comparison
     ''' with dtLast_good_data_retrieval ranks this as the oldest.
