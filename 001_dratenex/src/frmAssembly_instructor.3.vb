@@ -68,7 +68,7 @@ Partial Public Class frmAssembly_instructor
             Dim ds As New DataSet
             If validate_instructions(part_no) Then
                 ds = objws.fensavo_start_assembly_parts_3_0_S(StrCompany_id, StrCompany_key,
-                                                           part_no, planned_cycles, "", order_no)
+                                                           part_no, planned_cycles, settings("username"), order_no)
                 If ds_is_valid(ds) Then
                     Dim started_record_no As Integer = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("value")), -1, ds.Tables(0).Rows(0).Item("value"))
                     ' Only a record number of 1 or more counts as started. A null value was mapped
@@ -239,7 +239,7 @@ Partial Public Class frmAssembly_instructor
         End If
         Order.Stop_time = Now
         Order.commit()
-        Dim out_order_no As Integer = Order.Order_no
+        Dim out_order_no As String = Order.Order_no
         Dim out_completed_cycles As Integer = Order.Completed_cycles
         Dim out_part_no As String = Order.Part_no
         ' The values shown to the operator are copied first, because Order is cleared before the

@@ -238,11 +238,11 @@ Partial Public Class frmAssembly_instructor
                     ' A pending stop takes precedence over a pending pause, and both replace the
                     ' read value in the event. A missing Order is sent as order number -1.
                     If bolStop_pending Then
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     ElseIf bolPause_pending Then
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     Else
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, intValue, "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, intValue, "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     End If
                 End If
             End If
@@ -278,11 +278,11 @@ Partial Public Class frmAssembly_instructor
                         readValue = EasyDA.ReadItem(server, item)
                     End While
                     If bolStop_pending Then
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     ElseIf bolPause_pending Then
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     Else
-                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, intValue, "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, intValue, "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
                     End If
                 End If
             End If
@@ -326,7 +326,7 @@ Partial Public Class frmAssembly_instructor
             End Select
             ' This is queued even when SkipCurrentAction is set, since this method does not check
             ' it.
-            add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, , "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+            add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, , "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_end_loop, message: " & ex.Message)
         End Try
@@ -344,7 +344,7 @@ Partial Public Class frmAssembly_instructor
                 End Select
                 ' The event is queued for any action type once the wait returns, but only when the
                 ' action is not skipped.
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, , "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, , "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_wait, message: " & ex.Message)
@@ -433,12 +433,12 @@ Partial Public Class frmAssembly_instructor
                 End If
             Loop While Not validation And Not SkipCurrentAction
             If bolStop_pending Then
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             ElseIf bolPause_pending Then
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             Else
                 ' The expected value is logged, not the answer that was received.
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, strExpected, "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, strExpected, "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_vision_succeed_or_scrap, message: " & ex.Message)
@@ -484,12 +484,12 @@ Partial Public Class frmAssembly_instructor
                 End If
             Loop While bolCheck_vision And Not SkipCurrentAction
             If bolStop_pending Then
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             ElseIf bolPause_pending Then
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             Else
                 ' The expected value is logged even when the operator chose to skip.
-                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, strExpected, "EXECUTE", If(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(assemblyAction.get_event_logg(Now, intCurrent_cycle, strExpected, "EXECUTE", If(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_vision_retry_or_skip, message: " & ex.Message)

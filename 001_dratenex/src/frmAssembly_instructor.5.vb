@@ -45,7 +45,7 @@ Partial Public Class frmAssembly_instructor
                         DoEventsTime(200)
                         ' Every wrong attempt queues its own ERROR event. The single EXECUTE event
                         ' is queued after the loop.
-                        add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, If(userInput Is Nothing, "", userInput.User_text), "ERROR", IIf(Order Is Nothing, -1, Order.Order_no)))
+                        add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, If(userInput Is Nothing, "", userInput.User_text), "ERROR", IIf(Order Is Nothing, -1, Order.Record_no)))
                     End If
                     ' The text is cleared after every attempt so the next comparison sees only new
                     ' input.
@@ -57,11 +57,11 @@ Partial Public Class frmAssembly_instructor
 
             ' A pending stop or pause takes precedence over the entered text in the logged value.
             If bolStop_pending = True Then
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             ElseIf bolPause_pending = True Then
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             Else
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, strUser_confirmed_input, "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, strUser_confirmed_input, "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             End If
 
             userInput.User_text = ""
@@ -86,11 +86,11 @@ Partial Public Class frmAssembly_instructor
 
             set_user_panel(userInput)
             If bolStop_pending = True Then
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             ElseIf bolPause_pending = True Then
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             Else
-                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "CONFIRMED", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, "CONFIRMED", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_validate_confirmation, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -114,7 +114,7 @@ Partial Public Class frmAssembly_instructor
                 End Select
             End If
 
-            add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, Nothing, "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+            add_to_webservice_queue(ucAction.Action.get_event_logg(Now, intCurrent_cycle, Nothing, "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_view, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
@@ -181,7 +181,7 @@ Partial Public Class frmAssembly_instructor
                 frmCycle_confirmation.Owner = Me
                 frmCycle_confirmation.ShowDialog()
                 ' The event is queued as OK after the dialog closes, whatever the dialog result.
-                add_to_webservice_queue(aaCycle_confirmation.get_event_logg(Now, intCurrent_cycle, "OK", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(aaCycle_confirmation.get_event_logg(Now, intCurrent_cycle, "OK", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_cycle_counter_OK_CONFIRMATION, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -212,7 +212,7 @@ Partial Public Class frmAssembly_instructor
                 textConfirmed.Owner = Me
                 textConfirmed.ShowDialog()
                 ' The event records whatever the dialog returned as Input.
-                add_to_webservice_queue(aaCycle_confirmation.get_event_logg(Now, intCurrent_cycle, textConfirmed.Input, "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(aaCycle_confirmation.get_event_logg(Now, intCurrent_cycle, textConfirmed.Input, "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_cycle_counter_TEXT_CONFIRMATION, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -323,7 +323,7 @@ Partial Public Class frmAssembly_instructor
                 dictValidate_values.Add(strOpc_item, strValue_to_be_set)
             End If
 
-            add_to_webservice_queue(aaSet_opc.get_event_logg(Now, intCurrent_cycle, strValue_to_be_set, "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+            add_to_webservice_queue(aaSet_opc.get_event_logg(Now, intCurrent_cycle, strValue_to_be_set, "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
 
 
         Catch ex As Exception
@@ -366,11 +366,11 @@ Partial Public Class frmAssembly_instructor
             Loop While strCurrent_value.ToLower <> strExpected_value.ToLower And Order IsNot Nothing And SkipCurrentAction = False
 
             If bolStop_pending = True Then
-                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, "STOP_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             ElseIf bolPause_pending = True Then
-                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, "PAUSE_PENDING", "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             Else
-                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, strCurrent_value, "EXECUTE", IIf(Order Is Nothing, -1, Order.Order_no)))
+                add_to_webservice_queue(aaOPC_validation.get_event_logg(Now, intCurrent_cycle, strCurrent_value, "EXECUTE", IIf(Order Is Nothing, -1, Order.Record_no)))
             End If
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - execute_validate_opc, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")

@@ -495,9 +495,13 @@ Partial Public Class frmAssembly_instructor
     End Sub
 
     Private Sub tmrFocus_input_Tick(sender As Object, e As EventArgs) Handles tmrFocus_input.Tick
-        If userInput IsNot Nothing And IsForegroundWindow And Not userInput.Focused Then
-            userInput.Focus()
-        End If
+        Try
+            If userInput IsNot Nothing And IsForegroundWindow And Not userInput.Focused Then
+                userInput.Focus()
+            End If
+        Catch ex As Exception
+            logg("Exception in frmAssembly_instructor - tmrFocus_input_Tick, message: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub btnScrap_cycle_Click(sender As Object, e As EventArgs) Handles btnScrap_cycle.Click

@@ -28,7 +28,7 @@ Partial Public Class frmAssembly_instructor
             initialize_actions(intLoop_start)
             bolScrap_cycle = False
             JalvonorBoxTouch(tlFensavo.Tl(2373) + ".", frmJalvonorBoxTouch.Type.Information, tlFensavo.Tl(65), 2000, Me)
-            ucAction.Action.event_logg(Date.Now, intCurrent_cycle, Nothing, "SCRAP", IIf(Order Is Nothing, -1, Order.Order_no))
+            ucAction.Action.event_logg(Date.Now, intCurrent_cycle, Nothing, "SCRAP", IIf(Order Is Nothing, -1, Order.Record_no))
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - scrap_current_cycle, message: " & ex.Message)
         End Try
