@@ -14,7 +14,7 @@ Partial Public Class frmAttention
 
         Try
             'hide the header labels of the top 14 machines
-            For count = 224 To 237
+            For count = 0 To 13
                 ' All fourteen headers are hidden first, and only the filled columns are shown
                 ' again at the end.
                 AlControls(count).Visible = False
@@ -28,7 +28,7 @@ Partial Public Class frmAttention
             iCounter = 0
 
             'ad names
-            For count = 238 To 251 - icount
+            For count = 14 To 27 - icount
 
                 AlControls(count).text = AlOverview1(iCounter).Machine
 
@@ -36,13 +36,13 @@ Partial Public Class frmAttention
             Next
             'add part description
             iCounter = 0
-            For count = 252 To 265 - icount
+            For count = 28 To 41 - icount
                 AlControls(count).text = AlOverview1(iCounter).part
                 iCounter = iCounter + 1
             Next
             'add plan cycle time
             iCounter = 0
-            For count = 266 To 279 - icount
+            For count = 42 To 55 - icount
                 If AlOverview1(iCounter).plannedcycles <> 0 Then
                     AlControls(count).text = AlOverview1(iCounter).plannedcycles
                 Else
@@ -52,7 +52,7 @@ Partial Public Class frmAttention
             Next
             'add run cycle
             iCounter = 0
-            For count = 280 To 293 - icount
+            For count = 56 To 69 - icount
                 If AlOverview1(iCounter).runcycles > -1 Then
                     AlControls(count).text = AlOverview1(iCounter).runcycles
                     If AlOverview1(iCounter).runcycles > AlOverview1(iCounter).plannedcycles Then
@@ -75,7 +75,7 @@ Partial Public Class frmAttention
             Next
             'add progress bar
             iCounter = 0
-            For count = 294 To 307 - icount
+            For count = 70 To 83 - icount
                 ' The bar is capped at 100, its full value; more than 100 percent done still shows
                 ' a full bar.
                 If AlOverview1(iCounter).PercentDoneProduced <= 100 Then
@@ -87,7 +87,7 @@ Partial Public Class frmAttention
             Next
             'add next order
             iCounter = 0
-            For count = 308 To 321 - icount
+            For count = 84 To 97 - icount
                 ' And binds tighter than Or, so this reads (set setup And setup after order start)
                 ' Or setup before Now; a past setup time turns the label red on its own.
                 If (AlOverview1(iCounter).nextsetup <> "#1/1/1900#") And AlOverview1(iCounter).nextsetup > AlOverview1(iCounter).nextorderstart Or AlOverview1(iCounter).nextsetup < Now Then
@@ -104,7 +104,7 @@ Partial Public Class frmAttention
             Next
             'add next order start time
             iCounter = 0
-            For count = 322 To 335 - icount
+            For count = 98 To 111 - icount
                 If AlOverview1(iCounter).NextSetup <> "#1/1/1900#" Then
                     If AlOverview1(iCounter).nextsetup > Now() Then 'not started yet
                         ' Month and day run together, then hour:minute, so 7 March 14:05 gives
@@ -128,7 +128,7 @@ Partial Public Class frmAttention
             Next
             'add margin
             iCounter = 0
-            For count = 336 To 349 - icount
+            For count = 112 To 125 - icount
                 If AlOverview1(iCounter).margin < 0 Then
 
                     AlControls(count).forecolor = Fensavo_Red
@@ -146,7 +146,7 @@ Partial Public Class frmAttention
                 iCounter = iCounter + 1
             Next
             'show upper header labels if needed - temp labels
-            For count = 224 To 237 - icount
+            For count = 0 To 13 - icount
                 AlControls(count).Visible = True
             Next
 
