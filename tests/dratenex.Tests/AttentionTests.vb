@@ -1,0 +1,149 @@
+' The slide show (start file fensavo_attention: modStart shows frmAttention) against the back-end
+' stand-in stubs/SoapBackend, started on a free port with a copy of its shipped data folder and the
+' show's rows written into that copy. The form reads fensavo_attention_ini.txt (company, key, show)
+' from its working folder and writes its logs there, so the test works in a temp folder of its own.
+' The form's controls are Friend members, so they are reached by reflection.
+Imports System.Data
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class AttentionTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "attention_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private attention As Global.dratenex.frmAttention
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub A_message_slide_shows_its_texts_and_the_next_slide_follows_after_its_duration()
+        ' Show 7: a message slide of 10 s (the shortest the show allows), then a department
+        ' overview of 10 s.
+        File.WriteAllText(Path.Combine(workFolder, "fensavo_attention_ini.txt"), "1" & vbCrLf & "standin-key-1" & vbCrLf & "7" & vbCrLf)
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_attention_verify_company_slide.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_attention_valid_start_date_3_0_S.txt"), "true")
+        Dim show As New DataSet("NewDataSet")
+        Dim slides As DataTable = show.Tables.Add("object_attention_slide_show_view")
+        For Each c As String In {"slide_id", "backdropsize_width", "backdropsize_height", "slide_type_id", "slide_duration", "header_percent"}
+            slides.Columns.Add(c, GetType(Integer))
+        Next
+        For Each c As String In {"slide_content", "heading", "backdrop", "grid_color1", "grid_color2", "text_color_heading", "text_color_grid", "grid_header_background_color", "grid_background_color"}
+            slides.Columns.Add(c, GetType(String))
+        Next
+        slides.Rows.Add(501, 0, 0, 4, 10, 0, "", "Notice")
+        slides.Rows.Add(502, 0, 0, 8, 10, 0, "10", "Department 10")
+        show.WriteXml(Path.Combine(dataFolder, "fensavo_get_slide_show_3_0_R.xml"), XmlWriteMode.WriteSchema)
+        Dim texts As New DataSet("NewDataSet")
+        Dim text As DataTable = texts.Tables.Add("object_attention_fixed_text_view")
+        For Each c As String In {"text1", "text2", "text3", "text4", "text5", "name"}
+            text.Columns.Add(c, GetType(String))
+        Next
+        text.Columns.Add("start_date", GetType(Date))
+        text.Columns.Add("stop_date", GetType(Date))
+        text.Rows.Add("Safety first", "Wear your glasses", "Team meeting at 14:00", DBNull.Value, DBNull.Value, "Notice", Date.Today.AddDays(-1), Date.Today.AddDays(1))
+        texts.WriteXml(Path.Combine(dataFolder, "fensavo_get_attention_text.xml"), XmlWriteMode.WriteSchema)
+        server = Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+
+        ' Its overview tables open these images from the working folder as they are made (a
+        ' failed construction would be disposed later, and the form's Disposed ends the program);
+        ' each gets a 1x1 placeholder, as StandInBackend gives frmClient.
+        Directory.CreateDirectory(Path.Combine(workFolder, "images"))
+        For Each image As String In {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png",
+                                         "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png",
+                                         "sign_warning.png", "alarm.png", "error.png", "delete.png", "earth.png", "document_zoom_out.png"}
+            Using placeholder As New Drawing.Bitmap(1, 1)
+                placeholder.Save(Path.Combine(workFolder, "images", image), Drawing.Imaging.ImageFormat.Png)
+                ' Under Mono a picture opened by a "\" path is read by its name as written.
+                placeholder.Save(workFolder & "\images\" & image, Drawing.Imaging.ImageFormat.Png)
+            End Using
+        Next
+
+        ' As Main and its fensavo_attention branch start it: the splash screen the form reports
+        ' its progress on, then the form.
+        Dim splash As New Global.dratenex.SplashScreen1()
+        GetType(Global.dratenex.frmAttention).Assembly.GetType("dratenex.modStart", True).GetField("frmSplash").SetValue(Nothing, splash)
+        splash.Show()
+        attention = New Global.dratenex.frmAttention()
+        attention.Show()
+
+        Dim tabs As TabControl = DirectCast(Member("tabAttention"), TabControl)
+        Dim textPage As TabPage = DirectCast(Member("tabpText"), TabPage)
+        Dim overviewPage As TabPage = DirectCast(Member("tabpOverview1"), TabPage)
+        Dim body As Label = DirectCast(Member("lblText"), Label)
+        Dim heading As Label = DirectCast(Member("lblText_heading"), Label)
+
+        Dim shown As Date = WaitFor(Function() tabs.SelectedTab Is textPage, 90)
+        ' The message slide: its heading and its three texts, on its page of the show.
+        Assert.Equal("Notice", heading.Text)
+        Assert.Equal({"Safety first", "Wear your glasses", "Team meeting at 14:00"}, body.Text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
+        Assert.True(body.Visible AndAlso heading.Visible)
+        Assert.Same(textPage, body.Parent.Parent)
+        Assert.Same(textPage, heading.Parent)
+
+        ' The overview follows once the message's 10 s are over.
+        Dim followed As Date = WaitFor(Function() tabs.SelectedTab Is overviewPage, 30)
+        Assert.InRange((followed - shown).TotalSeconds, 9.0, 14.0)
+        Assert.Contains("Service1.fensavo_get_attention_text(company_id=""1"", company_key=""standin-key-1"", slide=""501"")", Journal())
+    End Sub
+
+    ''' <summary>
+    ''' Lets the form's timers run until the condition holds; returns the time it first held.
+    ''' </summary>
+    Private Function WaitFor(condition As Func(Of Boolean), seconds As Integer) As Date
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException("waited " & seconds & " s; shown: " & DirectCast(Member("tabAttention"), TabControl).SelectedTab.Name & vbLf & Journal())
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return Date.Now
+    End Function
+
+    Private Function Member(name As String) As Object
+        Return GetType(Global.dratenex.frmAttention).GetProperty(name, Members).GetValue(attention)
+    End Function
+
+    Private Function Journal() As String
+        Dim file As String = Path.Combine(dataFolder, "journal.txt")
+        If Not IO.File.Exists(file) Then Return ""
+        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Disposing the form ends the program (its Disposed handler calls Application.Exit, which
+        ' under Mono disposes the open forms again, without end): its timers are stopped and it is
+        ' hidden instead.
+        If attention IsNot Nothing Then
+            DirectCast(Member("tmrScreen_update_60_sec"), Timer).Enabled = False
+            DirectCast(Member("tmrUpdate_slide"), Timer).Enabled = False
+            attention.Hide()
+        End If
+        If server IsNot Nothing Then
+            If Not server.HasExited Then server.Kill()
+            server.Dispose()
+        End If
+        Directory.SetCurrentDirectory(oldFolder)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+End Class
