@@ -100,7 +100,6 @@ Partial Class frmAssembly_instructor
         Me.tbpAction_panel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 10.0!))
         Me.tbpAction_panel.Size = New System.Drawing.Size(318, 204)
         Me.tbpAction_panel.TabIndex = 2
-        Me.tbpAction_panel.Visible = False
         '
         'pnlHeader
         '

@@ -141,7 +141,10 @@ Public Class frmStart_new_cycle
             Try
                 ' Amount and Order_number are stored before the part check. If no part is selected
                 ' they can still hold values, so Start is the only sign that a run was confirmed.
-                intAmount = Convert.ToInt32(nudAmount.Value)
+                ' The keypad writes the amount into the box's text; Mono's NumericUpDown stops taking
+                ' such text into Value once Value has been read (each keypad press reads it), so the
+                ' amount is taken from the text shown.
+                intAmount = Convert.ToInt32(nudAmount.Text)
                 strOrder_number = tbxOrder_number.Text
                 If selectedPart IsNot Nothing Then 'if there is a selected part then proceed
 
