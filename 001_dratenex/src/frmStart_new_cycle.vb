@@ -126,7 +126,7 @@ Public Class frmStart_new_cycle
     Private Function validate_input() As Boolean
         ' All three conditions must hold: there is text, the value is not zero, and the order
         ' number is not empty. A quantity of 0 or a blank order number cannot start a run.
-        If Not String.IsNullOrEmpty(nudAmount.Text) And nudAmount.Value <> 0 And Not String.IsNullOrEmpty(tbxOrder_number.Text) Then
+        If Not String.IsNullOrEmpty(nudAmount.Text) And Val(nudAmount.Text) <> 0 And Not String.IsNullOrEmpty(tbxOrder_number.Text) Then
             Return True
         Else
             Return False
@@ -141,9 +141,9 @@ Public Class frmStart_new_cycle
             Try
                 ' Amount and Order_number are stored before the part check. If no part is selected
                 ' they can still hold values, so Start is the only sign that a run was confirmed.
-                ' The keypad writes the amount into the box's text; Mono's NumericUpDown stops taking
-                ' such text into Value once Value has been read (each keypad press reads it), so the
-                ' amount is taken from the text shown.
+                ' The keypad writes the amount into the box's text, and the dialog reads it there:
+                ' Mono's NumericUpDown stops taking text set by code into Value once Value has been
+                ' read, so Value could miss the digits shown.
                 intAmount = Convert.ToInt32(nudAmount.Text)
                 strOrder_number = tbxOrder_number.Text
                 If selectedPart IsNot Nothing Then 'if there is a selected part then proceed
@@ -255,7 +255,7 @@ Public Class frmStart_new_cycle
             ' A value of 0 has its text replaced rather than extended, so pressing 0 and then 5
             ' gives "5", not "05". Otherwise the digit is appended, so 12 followed by 3 becomes
             ' "123". The control caps the value at 100000.
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "1"
             Else
                 nudAmount.Text &= "1"
@@ -277,7 +277,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "2"
             Else
                 nudAmount.Text &= "2"
@@ -297,7 +297,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "3"
             Else
                 nudAmount.Text &= "3"
@@ -317,7 +317,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "4"
             Else
                 nudAmount.Text &= "4"
@@ -337,7 +337,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "5"
             Else
                 nudAmount.Text &= "5"
@@ -357,7 +357,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "6"
             Else
                 nudAmount.Text &= "6"
@@ -377,7 +377,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "7"
             Else
                 nudAmount.Text &= "7"
@@ -397,7 +397,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "8"
             Else
                 nudAmount.Text &= "8"
@@ -417,7 +417,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "9"
             Else
                 nudAmount.Text &= "9"
@@ -437,7 +437,7 @@ Public Class frmStart_new_cycle
             tbxOrder_number.Focus()
         End If
         If nudAmount.Focused Then
-            If nudAmount.Value = 0 Then
+            If nudAmount.Text = "0" Then
                 nudAmount.Text = "0"
             Else
                 nudAmount.Text &= "0"
