@@ -863,6 +863,19 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
+    ''' The dashboard editor: the user's dashboards, of which Show opens the chosen one (in edit
+    ''' mode for its owner).
+    ''' </summary>
+    Private Sub tsmiDashboard_Click(sender As Object, e As EventArgs) Handles tsmiDashboard.Click
+        Try
+            frmDashboard_editor = New frmDashboard_edit(usClient.Username, usClient.Usertype)
+            frmDashboard_editor.Show(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsmiDashboard_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' One attention slide, chosen among the slides (fensavo_get_mixed_slides), in
     ''' frmSlide_display's client layout, as frmetouch's slide display button chooses and opens it.
     ''' </summary>

@@ -1126,7 +1126,6 @@ Public Class frmDashboard
 
                     Dim graph As frmLivedata = New frmLivedata(StrCompany_id, StrCompany_key, machine_id, True, bolEdit_mode, row, strUsername, False)
 
-                    Controls.Add(graph)
                     graph.MdiParent = Me
                     graph.bolVisibleInLayer1 = visible_layer1
                     graph.bolVisibleInLayer2 = visible_layer2
@@ -1178,8 +1177,6 @@ Public Class frmDashboard
                     graph.bolVisibleInLayer3 = visible_layer3
                     graph.bolVisibleInLayer4 = visible_layer4
                     graph.bolVisibleInLayer5 = visible_layer5
-
-                    Controls.Add(graph)
 
                     graph.MdiParent = Me
                     graph.AutoSizeMode = AutoSizeMode.GrowOnly
@@ -1314,7 +1311,7 @@ Public Class frmDashboard
                 ' Reading from the company file only creates the user file for the next start;
                 ' create_standalone_file rewrites the company file as well.
                 If Not user_settings_exists Then
-                    create_standalone_file(company_id, company_key, -1)
+                    create_standalone_file(company_id, company_key, dashboard_id)
                 End If
             Else
                 logg("load_company_settings, No company settings file exist, create a new one. ")
@@ -2062,13 +2059,13 @@ Public Class frmDashboard
             tmrDelay_windowstate.Interval = 10000
             tmrDelay_windowstate.Stop()
             ' A saved user location of exactly 0, 0 is also IsEmpty and falls back to
-            ' starting_size.
+            ' starting_size. Without a saved layout row the form keeps its own size and state.
             If Not user_location.IsEmpty Then
                 Me.Location = user_location
                 Me.Size = user_size
                 Me.WindowState = user_state
 
-            Else
+            ElseIf runDelayedWindowState Then
                 Me.Size = starting_size
                 Me.WindowState = starting_state
             End If

@@ -309,7 +309,11 @@ Public Class frmDashboard_edit
                 drwDashboard = gvDashboards.GetDataRow(gvDashboards.GetSelectedRows(0))
                 Dim intRecordno As Integer = drwDashboard("record_no")
                 Dim strDashboard_name As String = drwDashboard("dashboard_name")
-                FindWindow(Nothing, "Process data")
+                Try
+                    FindWindow(Nothing, "Process data")
+                Catch ex As Exception
+                    logg("Exception in frmDashboard_edit - btnShow_dashboard_Click, FindWindow, message: " & ex.Message)
+                End Try
                 ' In this argument list the third value is a comparison, not an assignment: it is
                 ' True only when the current username equals the row owner.
                 Dim f As New frmDashboard(strUsername, intUsertype, strUsername = drwDashboard("username"), intRecordno, False)

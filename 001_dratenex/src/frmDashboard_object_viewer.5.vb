@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports System.Text
 Imports DevExpress.XtraCharts
 Imports DevExpress.XtraPivotGrid
@@ -200,7 +200,11 @@ Partial Public Class frmDashboard_object_viewer
 
             ' Grid, grid_multiline and website windows get no extra system menu entry. The command
             ' id identifies this entry when it is clicked.
-            AppendMenu(GetSystemMenu(Me.Handle, False), MenuFlags.MF_STRING, 8191, tlFensavo.Tl(45))
+            Try
+                AppendMenu(GetSystemMenu(Me.Handle, False), MenuFlags.MF_STRING, 8191, tlFensavo.Tl(45))
+            Catch ex As Exception
+                logg("Errors occurred in frmDashboard_object_viewer, add_system_menu_item, message : " & ex.Message)
+            End Try
 
         End If
 
