@@ -84,6 +84,13 @@ Partial Public Class frmClient
             create_overview_menu("Overview")
 
             rfReportFactory = New clsReportFactory(DataManager)
+            ' The report list takes the place of the designer's list box on the reports tab, right
+            ' of the side toolbar's 166 pixels as the other tabs' tables.
+            ttReport_list.Bounds = lstReports.Bounds
+            ttReport_list.Left = 166
+            ttReport_list.Anchor = lstReports.Anchor
+            tabpReports.Controls.Add(ttReport_list)
+            ttReport_list.BringToFront()
             bgwReports.RunWorkerAsync()
 
             tmrUpdate_overview.Enabled = True
@@ -226,6 +233,38 @@ Partial Public Class frmClient
 
     Private Sub rfReportFactory_ReportMessageUpdated(strReportMessage As String) Handles rfReportFactory.ReportMessageUpdated
         lblMessage.Text = strReportMessage
+    End Sub
+
+    ''' <summary>
+    ''' A report picked in the list: the report factory's selection viewer for it goes beside the
+    ''' list (once; a report the factory does not know leaves none), as frmLog_book shows the log
+    ''' book list's; its show button builds and shows the report.
+    ''' </summary>
+    Private Sub ttReport_list_RowSelected(sender As Object, e As EventArgs) Handles ttReport_list.RowSelected
+        Try
+            rfReportFactory.selectReport(ttReport_list.Selected_report_identity)
+            rfReportFactory.loadSelectedReportSelection()
+            Dim ctlViewer As Control = rfReportFactory.ucReportSelectionViewer
+            If ctlViewer IsNot Nothing AndAlso Not ctlViewer.IsDisposed AndAlso Not tabpReports.Controls.Contains(ctlViewer) Then
+                ctlViewer.Location = New Point(ttReport_list.Right + intReport_component_x_dist, ttReport_list.Top)
+                ctlViewer.Height = lstReports.Height
+                ctlViewer.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
+                tabpReports.Controls.Add(ctlViewer)
+            End If
+        Catch ex As Exception
+            logg("Exception in frmClient - ttReport_list_RowSelected, message: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub reportButtonClicked(sender As Object, e As EventArgs) Handles rfReportFactory.buttonClickedEvent
+        Try
+            Select Case CType(sender, DevExpress.XtraEditors.SimpleButton).Name
+                Case "btnShow_report"
+                    rfReportFactory.ucReportSelectionViewerShowReportClicked(Nothing, Nothing)
+            End Select
+        Catch ex As Exception
+            logg("Exception in frmClient - reportButtonClicked, message: " & ex.Message)
+        End Try
     End Sub
 
 #End Region

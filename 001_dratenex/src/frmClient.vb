@@ -141,7 +141,7 @@ Partial Public Class frmClient
     Private WithEvents ttOverview_table As New ucOverviewTable(ucOverviewTable.OVERVIEW_STANDARD, "overview")
     Private ttParts_table As New ucPartsTable(ucPartsTable.OVERVIEW_STANDARD, "parts")
 
-    Private ttReport_list As New ucReport_list
+    Private WithEvents ttReport_list As New ucReport_list
 
     'Pivot graph selection
     Private dictOverview_machine_map As New Dictionary(Of String, Integer)

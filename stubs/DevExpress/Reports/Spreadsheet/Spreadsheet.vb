@@ -1,7 +1,8 @@
 ' Stand-in for DevExpress Spreadsheet (not served by any registry): a workbook of worksheets that
 ' keeps the cell values the code writes and hands them back (Cells(r, c) or Cells("A1"), Range,
 ' Search, Import of a DataTable, inserted rows). No formula is calculated; LoadDocument starts an
-' empty workbook and keeps the path, SaveDocument writes an empty file, Print prints nothing.
+' empty workbook and keeps the path, SaveDocument writes the cell values as an .xlsx file (EPPlus),
+' Print prints nothing.
 Imports System.Text.RegularExpressions
 
 Namespace Global.DevExpress.Spreadsheet
@@ -444,6 +445,10 @@ Namespace Global.DevExpress.Spreadsheet
             Return c
         End Function
 
+        Friend Function UsedCells() As List(Of Cell)
+            Return _store.Values.Where(Function(c) Not c.Value.IsEmpty).ToList()
+        End Function
+
         Friend Function CellsInColumn(column As Integer) As List(Of Cell)
             Return _store.Values.Where(Function(c) c.ColumnIndex = column AndAlso Not c.Value.IsEmpty).OrderBy(Function(c) c.RowIndex).ToList()
         End Function
@@ -697,8 +702,17 @@ Namespace Global.DevExpress.Spreadsheet
             CreateNewDocument()
         End Sub
 
+        ''' <summary>Writes the sheets' cell values as an .xlsx file (EPPlus): no formats, formulas or charts.</summary>
         Public Sub SaveDocument(fileName As String) Implements IWorkbook.SaveDocument
-            IO.File.WriteAllBytes(fileName, New Byte() {})
+            Using package As New OfficeOpenXml.ExcelPackage()
+                For Each sheet As Worksheet In Worksheets
+                    Dim target = package.Workbook.Worksheets.Add(sheet.Name)
+                    For Each c As Cell In sheet.UsedCells()
+                        target.Cells(c.RowIndex + 1, c.ColumnIndex + 1).Value = c.Value.Raw
+                    Next
+                Next
+                IO.File.WriteAllBytes(fileName, package.GetAsByteArray())
+            End Using
             DocumentPath = fileName
         End Sub
 
