@@ -638,6 +638,47 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
+    ''' A new stop reason for the chosen machine (frmStop_report, which refuses an empty choice
+    ''' with StrMess).
+    ''' </summary>
+    Private Sub tsbtnStop_reason_update_Click(sender As Object, e As EventArgs) Handles tsbtnStop_reason_update.Click
+        Try
+            Dim frmStop As New frmStop_report
+            frmStop.StrStop_report_machine_id = usClient.Chosen_machine_id
+            frmStop.StrHead = CType(sender, ToolStripItem).Text
+            frmStop.StrMess = tlFensavo.Tl(172) & " " & tlFensavo.Tl(4764)
+            frmStop.ShowDialog(Me)
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnStop_reason_update_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Signs the employee whose number the keyboard asks for in at the chosen machine, or out of
+    ''' it where they are signed in there already, as the eTouch's employee card does; an empty
+    ''' number is refused as the eTouch's employee page refuses it. The service's answer is shown
+    ''' in the status bar.
+    ''' </summary>
+    Private Sub tsbtnLog_in_out_employee_Click(sender As Object, e As EventArgs) Handles tsbtnLog_in_out_employee.Click
+        Try
+            Dim strEmployee As String = ""
+            Dim frmInput As New frmKeyboard
+            frmInput.show_input_form(strEmployee, "tabpInput_long_text", tlFensavo, Nothing, Nothing, 10, CType(sender, ToolStripItem).Text, tlFensavo.Tl(582) & " " & LCase(tlFensavo.Tl(763)))
+            If Trim(strEmployee) = "" Then
+                MsgBox(tlFensavo.Tl(763) & tlFensavo.Tl(1350), MsgBoxStyle.Exclamation, CType(sender, ToolStripItem).Text)
+                Return
+            End If
+            If objws.fensavo_get_employee_signed_in_Fensavo(StrCompany_id, StrCompany_key, strEmployee) = usClient.Chosen_machine_id Then
+                lblMessage.Text = objws.fensavo_sign_out_employee_at_machine_3_0(StrCompany_id, StrCompany_key, strEmployee, usClient.Chosen_machine_id, "Caller : Client")
+            Else
+                lblMessage.Text = objws.fensavo_sign_in_employee_at_machine(StrCompany_id, StrCompany_key, strEmployee, usClient.Chosen_machine_id, "")
+            End If
+        Catch ex As Exception
+            logg("Error occured in frmClient - tsbtnLog_in_out_employee_Click, message: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Cavity reduction of the chosen machine's work order in frmCavities_maintenance (as frmetouch
     ''' opens it); the history item opens it on its cavity history.
     ''' </summary>
@@ -728,12 +769,15 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' The documents of the client's user (frmDocument_list reads them through user_Client).
+    ''' The documents of the client's user (frmDocument_list reads the document type through
+    ''' user_Client): the files of the user's document folder, or the chosen card's order documents.
     ''' </summary>
     Private Sub tsbtnDocument_viewer_Click(sender As Object, e As EventArgs) Handles tsbtnDocument_viewer.Click
         Try
             Dim frmDocuments As New frmDocument_list
             frmDocuments.user_Client = usClient
+            frmDocuments.StrDocument_folder = usClient.Document_base_folder
+            frmDocuments.StrCard_no = usClient.Chosen_card_no
             frmDocuments.Show(Me)
         Catch ex As Exception
             logg("Error occured in frmClient - tsbtnDocument_viewer_Click, message: " & ex.Message)
@@ -826,10 +870,10 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' The process values of the part chosen in the parts list (its machine and work order card),
-    ''' in frmShow_process_values' client grid.
+    ''' The process values of the chosen machine and work order card (the part chosen in the parts
+    ''' list, or the machine chosen in the overview), in frmShow_process_values' client grid.
     ''' </summary>
-    Private Sub tsbtnParts_details2_process_details_Click(sender As Object, e As EventArgs) Handles tsbtnParts_details2_process_details.Click
+    Private Sub tsbtnParts_details2_process_details_Click(sender As Object, e As EventArgs) Handles tsbtnParts_details2_process_details.Click, tsbtnProcess_values_analysis_order.Click, tsmiOverview_dep_process_details_machine_today.Click
         Try
             If usClient.Chosen_machine_id = "" Or usClient.Chosen_card_no = "" Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
@@ -939,10 +983,10 @@ Partial Public Class frmClient
     End Sub
 
     Private Sub show_transaction_table(ttTable As ucTransactionTable, ds As DataSet, tabPage As TabPage, lblHead As Label, strHead As String)
-        If ds_is_valid(ds) Then
-            convertFromLocalToDBTime(ds)
-            ttTable.data_source = ds.Tables(0)
-        End If
+        If ds_is_valid(ds) Then convertFromLocalToDBTime(ds)
+        ' An empty answer empties the table: no rows of the machine shown before stay under the
+        ' new heading.
+        ttTable.data_source = If(ds IsNot Nothing AndAlso ds.Tables.Count > 0, ds.Tables(0), Nothing)
         lblHead.Text = strHead
         tabClient.SelectTab(tabPage)
     End Sub
@@ -973,7 +1017,8 @@ Partial Public Class frmClient
             txtUpdate_transactions_prod_order.Text = trChosen.P_order
             txtUpdate_transactions_response_time.Text = trChosen.ORT
             txtUpdate_transactions_shift.Text = trChosen.Shift_code
-            cmbUpdate_transactions_stop_reason.Text = trChosen.Stop_reason
+            get_stopreason_list(cmbUpdate_transactions_stop_reason)
+            choose_value_in_combobox_dual_data(cmbUpdate_transactions_stop_reason, trChosen.Stop_reason, ":")
             cmbUpdate_transactions_status.Text = trChosen.Status
             tabClient.SelectTab(tabpUpdate_transaction)
         Catch ex As Exception
@@ -1018,6 +1063,13 @@ Partial Public Class frmClient
     Private Sub tsbtnGPH_overview_Click(sender As Object, e As EventArgs) Handles tsbtnGPH_overview.Click
         tabClient.SelectTab(tabpGPHOverview)
         If Not bgwGPH_overview_calculate.IsBusy Then bgwGPH_overview_calculate.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' The machine settings tab, whose save sends its fields as the chosen machine's settings.
+    ''' </summary>
+    Private Sub tsbtnMachine_settings_Click(sender As Object, e As EventArgs) Handles tsbtnMachine_settings.Click
+        tabClient.SelectTab(tabpMachine_settings)
     End Sub
 
     ''' <summary>

@@ -252,9 +252,9 @@ Partial Class frmLog_book
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(580))
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(570))
                 load_category(cmbLog_book_filter1)
-                ' Setting SelectedIndex to 0 throws if load_category added no items, and this
-                ' method has no Try.
-                cmbLog_book_filter1.SelectedIndex = 0
+                ' Setting SelectedIndex to 0 throws on an empty list (no categories), and this
+                ' method has no Try: the first item is chosen only where there is one.
+                If cmbLog_book_filter1.Items.Count > 0 Then cmbLog_book_filter1.SelectedIndex = 0
                 load_category(cmbLog_book_filter4)
                 ' Selecting the last item makes the default category range span the whole list.
                 ' For example, 5 categories give indexes 0 to 4.
@@ -281,7 +281,7 @@ Partial Class frmLog_book
                 cmbLog_book_filter2.Items.Add(tlFensavo.Tl(580))
                 cmbLog_book_filter2.Items.Add(tlFensavo.Tl(570))
                 load_category(cmbLog_book_filter1)
-                cmbLog_book_filter1.SelectedIndex = 0
+                If cmbLog_book_filter1.Items.Count > 0 Then cmbLog_book_filter1.SelectedIndex = 0
                 load_category(cmbLog_book_filter4)
                 Dim count1 As Integer = cmbLog_book_filter4.Items.Count - 1
                 cmbLog_book_filter4.SelectedIndex = count1
@@ -307,7 +307,7 @@ Partial Class frmLog_book
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(580))
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(570))
                 load_category(cmbLog_book_filter1)
-                cmbLog_book_filter1.SelectedIndex = 0
+                If cmbLog_book_filter1.Items.Count > 0 Then cmbLog_book_filter1.SelectedIndex = 0
                 load_category(cmbLog_book_filter4)
                 Dim count1 As Integer = cmbLog_book_filter4.Items.Count - 1
                 cmbLog_book_filter4.SelectedIndex = count1
@@ -365,7 +365,7 @@ Partial Class frmLog_book
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(580))
                 cmbLog_book_filter3.Items.Add(tlFensavo.Tl(570))
                 load_category(cmbLog_book_filter1)
-                cmbLog_book_filter1.SelectedIndex = 0
+                If cmbLog_book_filter1.Items.Count > 0 Then cmbLog_book_filter1.SelectedIndex = 0
                 load_category(cmbLog_book_filter4)
                 Dim count1 As Integer = cmbLog_book_filter4.Items.Count - 1
                 cmbLog_book_filter4.SelectedIndex = count1
@@ -418,7 +418,7 @@ Partial Class frmLog_book
                 ' Tools are filtered by the department from the last load, which may differ from
                 ' the one currently shown in combo 3.
                 fill_tool_combobox(cmbLog_book_filter2, False, strLog_book_department)
-                cmbLog_book_filter2.SelectedIndex = 0
+                If cmbLog_book_filter2.Items.Count > 0 Then cmbLog_book_filter2.SelectedIndex = 0
                 fill_tool_combobox(cmbLog_book_filter5, False, strLog_book_department)
                 ' On an empty tool list, the index becomes -1, which clears the selection without
                 ' throwing.
@@ -481,7 +481,7 @@ Partial Class frmLog_book
             empty_new_log_book_materiel()
             empty_new_log_book_time()
 
-            dtpNew_planned_start_date.Text = Now()
+            dtpNew_planned_start_date.Value = Now()
             dtpNew_planned_start_time.Text = Now()
             txtNew_created_by.Text = frmClient.usClient.Employee
             lblNew_created_by2.Text = Trim(frmClient.usClient.First_name) & " " & Trim(frmClient.usClient.Last_name)

@@ -181,8 +181,9 @@ Public Class frmOverviewViewer
     Private Sub frmOverviewViewer_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         CenterForm(Me, Me.Owner)
         ' Clearing Owner after centering stops the viewer from minimizing or closing along with
-        ' that form.
+        ' that form. Mono unmaps a shown window whose owner is cleared; a new handle maps it again.
         Me.Owner = Nothing
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then RecreateHandle()
     End Sub
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
