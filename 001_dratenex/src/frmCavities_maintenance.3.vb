@@ -168,6 +168,8 @@ Partial Public Class frmCavities_maintenance
             .lblHead.Text = tlFensavo.Tl(388) & " " & tlFensavo.Tl(785) & ": " & AlCavity_reduction.Item(intChoose).Location
             .strApp_starting_me = "eTouch"
             .card_no = prpCard_no
+            ' The running order, whose card the close form's order restart sends.
+            .Detail_order = Detail_order
             .ShowDialog()
             ' The dialog values are read before Dispose. A form shown with ShowDialog is not
             ' disposed when it closes, so the explicit Dispose frees it.

@@ -83,10 +83,6 @@ Public Class frmCavity_reduction_close
         Try
             Dim Employee As String = txtEmployee.Text
             Dim Reason As String = txtReason.Text
-            ' For a close action, the current insert is sent as old_insert_id and "0" as the new
-            ' insert.
-            strOld_insert_id = strInsert_id
-            strInsert_id = "0"
 
             Dim sample As Boolean
             If Me.cbxSample.Checked = True Then
@@ -120,10 +116,13 @@ Public Class frmCavity_reduction_close
                     Dim call_function = New FensavoJsonSendData(FensavoJsonFunctions.Functions.tool_inserts)
                     Dim json_data = New FensavoReturnData
 
+                    ' For a close action, the current insert is sent as old_insert_id and "0" as
+                    ' the new insert; both fields take these values once the server accepted it,
+                    ' so a refused or unsent save leaves the insert for the next try.
                     call_function.AddValue("tool_id", strTool_id)
-                    call_function.AddValue("old_insert_id", strOld_insert_id)
+                    call_function.AddValue("old_insert_id", strInsert_id)
                     call_function.AddValue("action", "close")
-                    call_function.AddValue("insert_id", strInsert_id)
+                    call_function.AddValue("insert_id", "0")
                     call_function.AddValue("insert_location", intLocation)
                     call_function.AddValue("reason", Reason)
                     call_function.AddValue("p_order", intP_order)
@@ -148,6 +147,8 @@ Public Class frmCavity_reduction_close
                     ' Set only after the server accepted the close. Load resets it to False, so a
                     ' reused instance starts clean.
                     bolNew_cavity = True
+                    strOld_insert_id = strInsert_id
+                    strInsert_id = "0"
 
                     If IsNothing(Detail_order) Then
                         Detail_order = New Order

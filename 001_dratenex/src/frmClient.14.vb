@@ -280,6 +280,7 @@ Partial Public Class frmClient
             Case page Is tabpTransactions, page Is tabpUpdate_transaction
                 create_overview_menu("Transactions")
             Case page Is tabpCavity_reduction, page Is tabpCavity_history
+                If page Is tabpCavity_reduction Then load_cavity_reduction()
                 create_overview_menu("Cavities")
             Case page Is tabpMachine_settings
                 create_overview_menu("Machine settings")

@@ -636,7 +636,7 @@ Partial Public Class frmClient
     Private Sub btnUpdate_transactions_save_Click(sender As Object, e As EventArgs) Handles btnUpdate_transactions_save.Click
         Try
             lblMessage.Text = objws.fensavo_update_transaction(StrCompany_id, StrCompany_key, lblUpdate_transactions_machine.Text,
-                Val(txtUpdate_transactions_stop.Text), cmbUpdate_transactions_stop_reason.Text, cmbUpdate_transactions_status.Text,
+                Val(txtUpdate_transactions_stop.Text), get_value_in_combobox(cmbUpdate_transactions_stop_reason), cmbUpdate_transactions_status.Text,
                 Val(txtUpdate_transactions_counter1.Text), CInt(Val(txtUpdate_transactions_rtime.Text)), Val(txtUpdate_transactions_time_stop.Text),
                 CInt(Val(txtUpdate_transactions_prod_order.Text)), Val(txtUpdate_transactions_response_time.Text), Val(txtUpdate_transactions_counter2.Text),
                 CInt(Val(txtUpdate_transactions_shift.Text)), CLng(Val(lblUpdate_transactions_record_nr.Text)), usClient.Username)

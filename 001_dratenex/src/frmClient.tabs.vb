@@ -72,11 +72,13 @@ Partial Public Class frmClient
     ''' <summary>
     ''' The department, zone or category chosen in the overview's combo box (whichever grouping
     ''' the overview shows, department first as the form's translation reads the flags) becomes
-    ''' the user's chosen one.
+    ''' the user's chosen one; a department's description (its item shows "code - description") is
+    ''' the one the department statistics' titles show.
     ''' </summary>
     Private Sub cmbOverview_dep_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbOverview_dep.SelectedIndexChanged
         If usClient.Department_show Then
             usClient.Chosen_department = chosen_code(cmbOverview_dep)
+            usClient.Chosen_department_description = Replace(cmbOverview_dep.Text, usClient.Chosen_department & " - ", "", 1, 1)
         ElseIf usClient.Category_show Then
             usClient.Chosen_category = chosen_code(cmbOverview_dep)
         ElseIf usClient.Zone_show Then
@@ -166,6 +168,65 @@ Partial Public Class frmClient
         If ds.Tables("object_running_work_order_view").Rows.Count <> 1 Then Return Nothing
         Return ds.Tables("object_running_work_order_view").Rows(0)
     End Function
+
+    ''' <summary>
+    ''' The inserts of the running order's tool on the chosen machine (get_work_order_tool_inserts)
+    ''' become AlCavity_reduction, as frmCavities_maintenance.load_cavity_reduction loads them, and
+    ''' its slots show them: one slot an insert, its id, and by its status "new cavity", "change"
+    ''' or its description; the other slots are hidden. No running order, no tool or no inserts
+    ''' give that form's messages.
+    ''' </summary>
+    Private Sub load_cavity_reduction()
+        Try
+            AlCavity_reduction.Clear()
+            intCavity_choose = -1
+            Dim drOrder As DataRow = running_order()
+            If drOrder Is Nothing Then
+                MsgBox(tlFensavo.Tl(1234) & " " & tlFensavo.Tl(1448), vbInformation, tlFensavo.Tl(388))
+            ElseIf drOrder("tool_id").ToString = "" AndAlso Not IsDBNull(drOrder("tool_id")) Then
+                MsgBox(tlFensavo.Tl(800), vbInformation, tlFensavo.Tl(388))
+            Else
+                ' A null tool is sent as "0", as frmCavities_maintenance sends it.
+                Dim bwt As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_work_order_tool_inserts)
+                bwt.AddValue("tool_id", IIf(IsDBNull(drOrder("tool_id")), "0", drOrder("tool_id").ToString))
+                bwt.AddValue("machine_id", usClient.Chosen_machine_id)
+                Dim retObj As FensavoReturnData = bwt.Execute()
+                If retObj.call_code = 0 AndAlso retObj.GetReturnValue().Tables.Contains("object_work_order_tool_inserts_view") Then
+                    For Each dr As DataRow In retObj.GetReturnValue().Tables("object_work_order_tool_inserts_view").Rows
+                        Dim tlSlot As New Tools
+                        tlSlot.Tool_id = dr("tool_id")
+                        tlSlot.Insert_id = dr("insert_id")
+                        tlSlot.Description = IIf(IsDBNull(dr("tool_description")), "", dr("tool_description"))
+                        tlSlot.Status = IIf(IsDBNull(dr("status")), 0, dr("status"))
+                        tlSlot.Old_insert_id = IIf(IsDBNull(dr("old_insert_id")), "", dr("old_insert_id"))
+                        tlSlot.Location = CInt(dr("insert_location"))
+                        AlCavity_reduction.Add(tlSlot)
+                    Next
+                    If AlCavity_reduction.Count = 0 Then MsgBox(tlFensavo.Tl(929), vbInformation, tlFensavo.Tl(388))
+                Else
+                    logg("frmClient - load_cavity_reduction, get_work_order_tool_inserts, call_code: " & retObj.call_code & ", call_message: " & retObj.call_message)
+                    lblMessage.Text = tlFensavo.Tl(555)
+                End If
+            End If
+            For i As Integer = 1 To 72
+                For Each ctrSlot As Control In gpbCavity_reduction.Controls.Find("gpbCavity_reduction" & i, False)
+                    ctrSlot.Visible = i <= AlCavity_reduction.Count
+                    ctrSlot.BackColor = Color.Transparent
+                    If i > AlCavity_reduction.Count Then Continue For
+                    Dim tlSlot As Tools = AlCavity_reduction(i - 1)
+                    ctrSlot.ForeColor = Choose(tlSlot.Status + 1, Color.Red, Color.DarkGray, Color.Blue)
+                    For Each lblId As Control In ctrSlot.Controls.Find("lblCavity_reduction_insert_id" & i, False)
+                        lblId.Text = tlSlot.Insert_id
+                    Next
+                    For Each lblDescription As Control In ctrSlot.Controls.Find("lblCavity_reduction_insert_description" & i, False)
+                        lblDescription.Text = Choose(tlSlot.Status + 1, tlFensavo.Tl(793), tlSlot.Description, tlFensavo.Tl(821))
+                    Next
+                Next
+            Next
+        Catch ex As Exception
+            logg("Error load_cavity_reduction(), " & ex.Message)
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Fits an insert in the chosen slot (frmCavity_reduction_open), as frmCavities_maintenance's

@@ -266,9 +266,11 @@ Namespace DevExpress.XtraEditors
             Picker.Focus()
         End Sub
 
+        ' The edited time of day, on the first day (whatever date the value holds, e.g. a designer's
+        ' initial value): its callers add its Ticks to a date's, or read its TimeOfDay.
         Public Property Time As Date
             Get
-                If TypeOf EditValue Is Date Then Return CDate(EditValue)
+                If TypeOf EditValue Is Date Then Return Date.MinValue + CDate(EditValue).TimeOfDay
                 Return Date.MinValue
             End Get
             Set(value As Date)

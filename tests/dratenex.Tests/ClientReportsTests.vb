@@ -1,0 +1,273 @@
+' frmClient's reports and corrections (the report list on the reports tab, a quick report built in
+' frmExcel_viewer, employee sign-in at a machine, the update transaction's stop reason, the cavity
+' reduction tab), started as the program starts them against the back-end stand-in stubs/SoapBackend
+' (a free port, a copy of its shipped data folder with each test's own rows; its journal shows
+' what the client sent). As ClientCommandTests, each test works in a temp folder of its own and
+' reaches the form's Friend members by reflection.
+Imports System.Data
+Imports System.IO
+Imports System.IO.Compression
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ClientReportsTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientreports_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private client As Global.dratenex.frmClient
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub The_report_list_shows_the_backends_reports_and_a_pick_shows_its_selection_viewer()
+        WriteJsonAnswer("get_report_list", "report_list", {"report_identity", "record_no", "report_name"},
+                        {"sql_excel", "1", "SQL to Excel"}, {"log_book_list", "2", "Log book list"})
+        StartClient()
+        Dim list As Global.dratenex.ucReport_list = DirectCast(Member("ttReport_list"), Global.dratenex.ucReport_list)
+        WaitFor(Function() list.data_source IsNot Nothing)
+
+        ' The list is on the reports tab with the back-end's reports.
+        Assert.Same(Member("tabpReports"), list.Parent)
+        Assert.Equal(New String() {"SQL to Excel", "Log book list"}, list.data_source.Rows.Cast(Of DataRow)().Select(Function(r) r("report_name").ToString()).ToArray())
+
+        ' A click on the second report: the report factory's selection viewer beside the list.
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GetType(Global.dratenex.ucReport_list).GetProperty("gvGrid_view", Members).GetValue(list), DevExpress.XtraGrid.Views.Grid.GridView)
+        view.FocusedRowHandle = 1
+        list.gvGrid_view_Selection_Changed(view, New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), 1, Nothing))
+
+        Assert.Equal("log_book_list", list.Selected_report_identity)
+        Dim viewer As Control = DirectCast(Member("tabpReports"), TabPage).Controls("ucReportSelectionViewer")
+        Assert.NotNull(viewer)
+        Assert.IsType(Of Global.dratenex.ucReport_selection_viewer)(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub A_sql_excel_quick_report_builds_frmExcel_viewer_with_the_rows_the_backend_returned()
+        Dim today As String = Date.Today.ToString("yyyy-MM-dd")
+        WriteJsonAnswer("get_quick_reports_list", "quick_reports", {"report_name", "xml_data"},
+                        {"sql_excel", "<Root><dtpStart_date>" & today & " 00:00:00</dtpStart_date><dtpStop_date>" & today & " 23:59:59</dtpStop_date><cmbSql_query_1>7</cmbSql_query_1></Root>"})
+        Dim result As New DataSet("NewDataSet")
+        Dim parts As DataTable = result.Tables.Add("result")
+        parts.Columns.Add("part_no", GetType(String))
+        parts.Columns.Add("qty", GetType(Integer))
+        parts.Rows.Add("P-100", 12)
+        parts.Rows.Add("P-200", 7)
+        result.WriteXml(Path.Combine(dataFolder, "fensavo_execute_sql_with_tags_16_1_54.xml"), XmlWriteMode.WriteSchema)
+        ' The client's folder holds user_files, where the report's workbook is saved.
+        Directory.CreateDirectory(Path.Combine(workFolder, "user_files"))
+        StartClient()
+
+        Click("tsbtnQuick_reports")
+        Dim quick As Global.dratenex.frmQuick_reports = client.OwnedForms.OfType(Of Global.dratenex.frmQuick_reports)().Single()
+        Dim schedules As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GetType(Global.dratenex.frmQuick_reports).GetProperty("gvSchedules", Members).GetValue(quick), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() schedules.RowCount = 1)
+        schedules.SelectRow(0)
+        DirectCast(GetType(Global.dratenex.frmQuick_reports).GetProperty("btnShow_report", Members).GetValue(quick), Button).PerformClick()
+
+        ' Query 7 with the report's period; the workbook the viewer saved holds the rows returned.
+        Assert.Contains("Service1.fensavo_execute_sql_with_tags_16_1_54(company_id=""1"", company_key=""standin-key-1"", sql_query_no=""7""", Journal())
+        Dim workbook As String = Path.Combine(workFolder, "user_files", "report_sql_to_excel.xlsx")
+        Assert.True(File.Exists(workbook))
+        Using zip As ZipArchive = ZipFile.OpenRead(workbook)
+            Dim strings As String = New StreamReader(zip.GetEntry("xl/sharedStrings.xml").Open()).ReadToEnd()
+            Dim sheet As String = New StreamReader(zip.GetEntry("xl/worksheets/sheet1.xml").Open()).ReadToEnd()
+            Assert.Contains("P-100", strings)
+            Assert.Contains("P-200", strings)
+            Assert.Contains("<v>12</v>", sheet)
+            Assert.Contains("<v>7</v>", sheet)
+        End Using
+        quick.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Employee_sign_in_through_the_toolbar_sends_the_machine_and_the_employee()
+        StartClient()
+        client.usClient.Chosen_machine_id = "M2"
+
+        ' The employee number typed into the keyboard form the command opens.
+        AnswerKeyboard("E7")
+        Click("tsbtnLog_in_out_employee")
+
+        ' Signed in nowhere (the stand-in's empty answer): signed in at M2.
+        Dim calls As String = Journal()
+        Assert.Contains("Service1.fensavo_get_employee_signed_in_Fensavo(company_id=""1"", company_key=""standin-key-1"", employee_id=""E7"")", calls)
+        Assert.Contains("Service1.fensavo_sign_in_employee_at_machine(company_id=""1"", company_key=""standin-key-1"", employee_id=""E7"", machine_id=""M2""", calls)
+        Assert.DoesNotContain("fensavo_sign_out_employee_at_machine_3_0", calls)
+    End Sub
+
+    <Fact>
+    Public Sub The_update_transaction_saves_the_stop_reason_chosen()
+        Dim transactions As New DataSet("NewDataSet")
+        Dim rows As DataTable = transactions.Tables.Add("object_transaction")
+        rows.Columns.Add("record_no", GetType(Long))
+        rows.Columns.Add("machine_id", GetType(String))
+        rows.Columns.Add("trans_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        For Each numeric As String In {"io1", "io2", "io3", "io4", "io5", "io6", "io7", "io8", "io9", "cycles", "counter2", "run_time", "stop_time", "stop", "p_order", "ort", "shift"}
+            rows.Columns.Add(numeric, GetType(Double)).DefaultValue = 0
+        Next
+        rows.Columns.Add("status", GetType(String))
+        rows.Columns.Add("stop_reason", GetType(String))
+        Dim row As DataRow = rows.NewRow()
+        row("record_no") = 4711L
+        row("machine_id") = "M1"
+        row("trans_time") = New Date(2026, 12, 14, 9, 15, 0)
+        row("status") = "S"
+        row("stop_reason") = "S1"
+        rows.Rows.Add(row)
+        transactions.WriteXml(Path.Combine(dataFolder, "fensavo_get_transaction_history_detail.xml"), XmlWriteMode.WriteSchema)
+        Dim reasons As New DataSet("NewDataSet")
+        Dim stops As DataTable = reasons.Tables.Add("object_stop_reasons")
+        stops.Columns.Add("stop_code", GetType(String))
+        stops.Columns.Add("stop_description", GetType(String))
+        stops.Rows.Add("S1", "Tool change")
+        stops.Rows.Add("S2", "Material")
+        reasons.WriteXml(Path.Combine(dataFolder, "fensavo_get_stop_reason_list.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+        Click("tsbtnTransactions_today")
+        Click("tsbtnUpdate_transaction")
+
+        ' The back-end's stop reasons, the row's own chosen; then another one chosen and saved.
+        Dim reason As ComboBox = DirectCast(Member("cmbUpdate_transactions_stop_reason"), ComboBox)
+        Assert.Equal("S1 : Tool change", reason.Text)
+        reason.SelectedItem = "S2 : Material"
+        DirectCast(Member("btnUpdate_transactions_save"), Button).PerformClick()
+
+        Assert.Contains("Service1.fensavo_update_transaction(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", stop_number=""0"", stop_reason=""S2"", status=""S""", Journal())
+    End Sub
+
+    <Fact>
+    Public Sub The_cavity_reduction_tab_shows_the_backends_inserts()
+        Dim order As New DataSet("NewDataSet")
+        Dim running As DataTable = order.Tables.Add("object_running_work_order_view")
+        running.Columns.Add("p_order", GetType(Integer))
+        running.Columns.Add("work_order_no", GetType(String))
+        running.Columns.Add("card_no", GetType(String))
+        running.Columns.Add("tool_id", GetType(String))
+        running.Rows.Add(501, "WO-501", "C501", "T1")
+        order.WriteXml(Path.Combine(dataFolder, "fensavo_get_running_order_by_card_no.xml"), XmlWriteMode.WriteSchema)
+        WriteJsonAnswer("get_work_order_tool_inserts", "object_work_order_tool_inserts_view", {"tool_id", "insert_id", "tool_description", "status", "old_insert_id", "insert_location"},
+                        {"T1", "I-11", "Insert A", "1", "", "1"}, {"T1", "I-12", "Insert B", "0", "I-10", "2"})
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+        client.usClient.Chosen_card_no = "C501"
+
+        DirectCast(Member("tabClient"), TabControl).SelectTab(DirectCast(Member("tabpCavity_reduction"), TabPage))
+
+        ' The inserts of the running order's tool on M1, one slot each; the other slots hidden.
+        Assert.Contains("function_name=""get_work_order_tool_inserts"", json_data=""{""tool_id"":""T1"",""machine_id"":""M1""}""", Journal())
+        Assert.Equal(New String() {"I-11", "I-12"}, DirectCast(Member("AlCavity_reduction"), ArrayList).Cast(Of Global.dratenex.Tools)().Select(Function(t) t.Insert_id).ToArray())
+        Dim slots As Control = DirectCast(Member("gpbCavity_reduction"), Control)
+        Assert.True(slots.Controls("gpbCavity_reduction1").Visible)
+        Assert.True(slots.Controls("gpbCavity_reduction2").Visible)
+        Assert.False(slots.Controls("gpbCavity_reduction3").Visible)
+        Assert.Equal("I-11", slots.Controls("gpbCavity_reduction1").Controls("lblCavity_reduction_insert_id1").Text)
+        Assert.Equal("Insert A", slots.Controls("gpbCavity_reduction1").Controls("lblCavity_reduction_insert_description1").Text)
+        Assert.Equal("I-12", slots.Controls("gpbCavity_reduction2").Controls("lblCavity_reduction_insert_id2").Text)
+    End Sub
+
+    ''' <summary>
+    ''' A fensavo_execute_json answer: call_status 0 and one table of text columns.
+    ''' </summary>
+    Private Sub WriteJsonAnswer(functionName As String, tableName As String, columns() As String, ParamArray rows()() As String)
+        Dim answer As New DataSet("NewDataSet")
+        Dim status As DataTable = answer.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Columns.Add("call_message_translation", GetType(Integer))
+        status.Rows.Add(0, "", 0)
+        Dim table As DataTable = answer.Tables.Add(tableName)
+        For Each column As String In columns
+            table.Columns.Add(column, GetType(String))
+        Next
+        For Each values() As String In rows
+            table.Rows.Add(values)
+        Next
+        answer.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json." & functionName & ".xml"), XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>
+    ''' Types the text into the next frmKeyboard that opens and saves it.
+    ''' </summary>
+    Private Sub AnswerKeyboard(text As String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim keyboard As Global.dratenex.frmKeyboard = Application.OpenForms.OfType(Of Global.dratenex.frmKeyboard)().FirstOrDefault()
+                                   If keyboard Is Nothing OrElse Not keyboard.Visible Then Return
+                                   timer.Stop()
+                                   Dim type As Type = GetType(Global.dratenex.frmKeyboard)
+                                   DirectCast(type.GetProperty("txtInput_text", Members).GetValue(keyboard), TextBox).Text = text
+                                   DirectCast(type.GetProperty("btnKeyboard_text_save", Members).GetValue(keyboard), Button).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Sub WaitFor(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException()
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Sub StartClient()
+        Dim texts As New DataSet("NewDataSet")
+        Dim status As DataTable = texts.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Rows.Add(0, "")
+        Dim translation As DataTable = texts.Tables.Add("translation")
+        translation.Columns.Add("text", GetType(String))
+        translation.Rows.Add("")
+        translation.Rows.Add("Machine")
+        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
+        server = StandInBackend.Start(port, dataFolder)
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
+    End Sub
+
+    Private Sub Click(name As String)
+        Dim item As ToolStripItem = DirectCast(Member(name), ToolStripItem)
+        Dim top As ToolStripItem = item
+        Do While top.OwnerItem IsNot Nothing
+            top = top.OwnerItem
+        Loop
+        Assert.Same(client.Controls("tsOverview_dep"), top.Owner)
+        item.PerformClick()
+    End Sub
+
+    Private Function Member(name As String) As Object
+        Dim field As FieldInfo = GetType(Global.dratenex.frmClient).GetField(name, Members)
+        If field IsNot Nothing Then Return field.GetValue(client)
+        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
+    End Function
+
+    Private Function Journal() As String
+        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If client IsNot Nothing Then client.Hide()
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
