@@ -482,7 +482,7 @@ Partial Class frmLog_book
             empty_new_log_book_time()
 
             dtpNew_planned_start_date.Value = Now()
-            dtpNew_planned_start_time.Text = Now()
+            dtpNew_planned_start_time.Value = Now()
             txtNew_created_by.Text = frmClient.usClient.Employee
             lblNew_created_by2.Text = Trim(frmClient.usClient.First_name) & " " & Trim(frmClient.usClient.Last_name)
 
