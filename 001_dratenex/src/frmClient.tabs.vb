@@ -285,6 +285,8 @@ Partial Public Class frmClient
             frmTool_close.strInsert_id = tlSlot.Insert_id
             frmTool_close.intLocation = tlSlot.Location
             If drOrder IsNot Nothing Then frmTool_close.intP_order = CInt(drOrder("p_order"))
+            ' The running order, whose card the close form's order restart sends.
+            If drOrder IsNot Nothing Then frmTool_close.Detail_order = New Order With {.P_order = CLng(drOrder("p_order")), .Card_no = drOrder("card_no").ToString}
             frmTool_close.intOld_status = tlSlot.Status
             frmTool_close.machine_id = usClient.Chosen_machine_id
             frmTool_close.intNew_status = 0

@@ -608,7 +608,7 @@ Public Class frmInternal_activities_chooser
                     strPdf_name = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "pdf_name")), "", gvActivities.GetRowCellValue(intSelected_row_handle, "pdf_name"))
                     intPdf_number = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "document_link")), -1, gvActivities.GetRowCellValue(intSelected_row_handle, "document_link"))
 
-                    Dim intAction_id As Integer = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "action_id")), "", gvActivities.GetRowCellValue(intSelected_row_handle, "action_id"))
+                    Dim intAction_id As Integer = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "action_id")), -1, gvActivities.GetRowCellValue(intSelected_row_handle, "action_id"))
                     Dim sglZoom As Single = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "zoom")), 100, gvActivities.GetRowCellValue(intSelected_row_handle, "zoom"))
                     Dim sglPosX As Single = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "horizontal_scroll")), 0, gvActivities.GetRowCellValue(intSelected_row_handle, "horizontal_scroll"))
                     Dim sglPosY As Single = IIf(IsDBNull(gvActivities.GetRowCellValue(intSelected_row_handle, "vertical_scroll")), 0, gvActivities.GetRowCellValue(intSelected_row_handle, "vertical_scroll"))
