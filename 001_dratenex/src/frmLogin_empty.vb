@@ -5,9 +5,19 @@
 Public Class frmLogin_empty
     ''' <summary>
     ''' Set when the dialog ends without a login (Cancel, the close box, or disposal), so modStart
-    ''' stops showing it. modStart clears it again when the result is "retry".
+    ''' stops showing it. ShowDialog clears it again when the result is "retry".
     ''' </summary>
     Public bolClose As Boolean = False
+
+    ''' <summary>
+    ''' A refused login ("retry") clears bolClose after the dialog has closed, so every login loop of
+    ''' modStart shows it again (under Mono, FormClosing runs as soon as OK sets the DialogResult,
+    ''' before the login's result is known).
+    ''' </summary>
+    Public Overloads Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        If StrLogin_result = "retry" Then bolClose = False
+    End Function
 
     ''' <summary>
     ''' login has already set StrLogin_result to "OK" and filled usFensavo and the StrCompany

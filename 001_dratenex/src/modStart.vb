@@ -541,11 +541,11 @@ Module modStart
                 }
                 Process.Start(start)
             Case Else
-                ' With no known choice, the chooser is shown again and a bare message loop is
-                ' started.
+                ' With no known choice, the chooser is shown again and the mode chosen there is
+                ' started; closed again without a choice, nothing starts.
                 frmStart.ShowDialog()
                 Windows.Forms.Application.EnableVisualStyles()
-                Windows.Forms.Application.Run()
+                If StrApp <> "" Then start_chosen_app()
         End Select
     End Sub
     ''' <summary>
