@@ -2,7 +2,8 @@ Imports System.Net
 
 ' Downloads a file asynchronously (System.Net.WebClient does the work) and keeps the progress
 ' that Form1's timer reads: file_size, received_file_size and percent_complete.
-' percent_complete reaches 100 only when the file is written completely.
+' percent_complete reaches 100 when the download ends, also on an error (which is logged), so
+' Form1 goes on and starts the client already in the folder.
 Public Class clsWeb_client
     Inherits WebClient
 
@@ -17,7 +18,10 @@ Public Class clsWeb_client
     End Sub
 
     Private Sub clsWeb_client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles Me.DownloadFileCompleted
-        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+        If e.Error IsNot Nothing Then
+            Form1.logg("Errors occurred in the download, message : " & e.Error.Message)
+        End If
+        If Not e.Cancelled Then
             percent_complete = 100
         End If
     End Sub
