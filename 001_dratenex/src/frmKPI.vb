@@ -60,9 +60,9 @@ Partial Public Class frmKPI
     Dim strKPI_owner As String
 
     ''' <summary>
-    ''' Nothing until assigned. Code that reads it must run after it is set.
+    ''' The KPI of the edit tab: Edit fills it from the grid's row, Update saves it.
     ''' </summary>
-    Dim NewKPI As KPI
+    Dim NewKPI As New KPI
 
     ''' <summary>
     ''' Public, so the group can be set from outside the form. It is Nothing until then.
