@@ -80,6 +80,13 @@ Public MustInherit Class JsonSendData
         Me.AddValue(name, Encoding.UTF8.GetString(value))
     End Sub
 
+    ''' <summary>
+    ''' The values as the JSON text that Execute sends.
+    ''' </summary>
+    Public Function ToJson() As String
+        Return Values.ToJson
+    End Function
+
     Public Overrides Function ToString() As String
         Dim sb = New StringBuilder
         sb.AppendLine("Function: " & function_name)

@@ -83,15 +83,15 @@ Public Class ucServer_status
             tmr30_sec.Enabled = True
             tmr5_min.Enabled = True
             tmr10_min.Enabled = True
+            ' update_datasource calls ssServer_status; it runs in bgw30_sec's worker, which the
+            ' first tick call below starts.
+            ssServer_status = New clsServer_switch(False)
+            ssServer_status.enable_server_switch(True, 120)
             ' Calling the ticks directly fills the panel now instead of after the first 30
             ' seconds, 5 minutes and 10 minutes.
             tmr30_sec_Tick(Nothing, Nothing)
             tmr5_min_Tick(Nothing, Nothing)
             tmr10_min_Tick(Nothing, Nothing)
-            ' update_datasource calls ssServer_status, and it only runs from
-            ' bgw30_sec_RunWorkerCompleted, not from the tick calls above.
-            ssServer_status = New clsServer_switch(False)
-            ssServer_status.enable_server_switch(True, 120)
         Catch ex As Exception
             logg("Errors occurred in ucServer_status, New(), message : " & ex.Message)
             If Not IsNothing(ex.InnerException) Then
@@ -380,7 +380,7 @@ Public Class ucServer_status
     End Sub
 
     Private Sub bgw30_sec_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgw30_sec.DoWork
-
+        update_datasource()
     End Sub
 
     ''' <summary>
@@ -488,7 +488,7 @@ Public Class ucServer_status
             Dim rtn_data As New FensavoReturnData
             json_data.AddValue("company_id", "<bypass")
             json_data.AddValue("company_key", "validation>")
-            rtn_data = json_data.Execute
+            rtn_data = New FensavoReturnData(ws_test.fensavo_execute_json(json_data.company_id, json_data.company_key, usFensavo.SessionID, FensavoJsonFunctions.Functions.get_compiled_version.ToString, json_data.ToJson))
             If rtn_data.call_code = 0 Then
                 Dim tmpDs As DataSet = rtn_data.GetReturnValue
                 If ds_is_valid(tmpDs) AndAlso Not String.IsNullOrEmpty(tmpDs.Tables(0).Rows(0).Item(0).ToString) Then
@@ -703,7 +703,7 @@ Public Class ucServer_status
     End Sub
 
     ''' <summary>
-    ''' Raised on the thread that started the worker, so the grid table and labels are changed here.
+    ''' Raised on the thread that started the worker, after its probes (bgw30_sec_DoWork).
     ''' </summary>
     Private Sub bgw30_sec_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw30_sec.RunWorkerCompleted
         Try
@@ -711,7 +711,6 @@ Public Class ucServer_status
             If Not ParentForm.Visible Then
                 ParentForm.Visible = True
             End If
-            update_datasource()
         Catch ex As Exception
             logg("Errors occurred in bgw30_sec_RunWorkerCompleted, message : " & ex.Message)
         End Try
