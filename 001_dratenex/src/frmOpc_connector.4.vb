@@ -19,6 +19,7 @@ Partial Public Class frmOpc_connector
                 Dim fssr As New StreamReader(fs)
                 Dim strRead As String
                 strRead = fssr.ReadLine()
+                fssr.Close()
 
 
                 Try
@@ -30,7 +31,6 @@ Partial Public Class frmOpc_connector
                     create_subscription_rate_settings()
                 End Try
 
-                fssr.Close()
                 fssr = Nothing
                 fs = Nothing
             Else

@@ -89,6 +89,7 @@ Partial Public Class frmScheduler
                 Dim fs As New FileStream(strCompany_file, FileMode.Open, FileAccess.Read)
                 Dim sr As New StreamReader(fs)
                 Dim line As String = sr.ReadLine()
+                sr.Close()
                 ' The file holds one line with id, key and an optional service URL, split on '%'.
                 ' create_company_settings joins them with strSplit_constant, so that character
                 ' must stay '%' for the file to read back.
@@ -108,7 +109,6 @@ Partial Public Class frmScheduler
                 Catch ex As Exception
                     create_company_settings()
                 End Try
-                sr.Close()
                 sr = Nothing
                 fs = Nothing
             Else
@@ -259,6 +259,7 @@ Partial Public Class frmScheduler
                 Dim fs As New FileStream(strTimer_file, FileMode.Open, FileAccess.Read)
                 Dim sr As New StreamReader(fs)
                 Dim line As String = sr.ReadLine()
+                sr.Close()
                 Try
                     ' An unreadable interval makes the operator enter a new one instead of
                     ' stopping the startup.
@@ -266,7 +267,6 @@ Partial Public Class frmScheduler
                 Catch ex As Exception
                     create_timer_settings()
                 End Try
-                sr.Close()
                 sr = Nothing
                 fs = Nothing
             Else
