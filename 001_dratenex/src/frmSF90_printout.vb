@@ -289,13 +289,13 @@ Partial Public Class frmSF90_printout
                     Dim dsSF90_row As DataSet = New DataSet()
 
                     dsSF90_row = objws.fensavo_get_sf90_row_from_moulding(StrCompany_id, StrCompany_key, strIndata)
-                    intMax_qty = IIf(IsDBNull(dsSF90_row.Tables(0).Rows(0)("internal_pallet_qty")), 0, dsSF90_row.Tables(0).Rows(0)("internal_pallet_qty"))
-                    txtPallet_qty.Text = intMax_qty
                     If Not ds_is_valid(dsSF90_row) Then
                         show_three_second_message("Pall ID [" + strIndata + "] verkar inte komma från Gjuteriet.", Me.ParentForm, Nothing, 6)
                         txtScan_data.Text = ""
                         Exit Sub
                     Else
+                        intMax_qty = IIf(IsDBNull(dsSF90_row.Tables(0).Rows(0)("internal_pallet_qty")), 0, dsSF90_row.Tables(0).Rows(0)("internal_pallet_qty"))
+                        txtPallet_qty.Text = intMax_qty
                         lblSelected_pallet_no.Text = strIndata
                         If lblPallet_type.Text = "" Then
                             Dim jd As FensavoJsonSendData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.sf90_printout_reprint)
@@ -578,6 +578,11 @@ Exit_sub:
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         Try
+            Dim strVerify_message As String = verify_input_data()
+            If strVerify_message <> "" Then
+                show_three_second_message(strVerify_message, Me.ParentForm, Nothing, 3)
+                Exit Sub
+            End If
             Dim br As FensavoReturnData
             Dim jd As FensavoJsonSendData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.sf90_printout_reprint)
             br = New FensavoReturnData()
@@ -924,6 +929,11 @@ Exit_sub:
 
     Private Sub btnReprint_Click(sender As Object, e As EventArgs) Handles btnReprint.Click
         Try
+            Dim strVerify_message As String = verify_input_data()
+            If strVerify_message <> "" Then
+                show_three_second_message(strVerify_message, Me.ParentForm, Nothing, 3)
+                Exit Sub
+            End If
             Dim br As FensavoReturnData
             Dim jd As FensavoJsonSendData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.sf90_printout_reprint)
             br = New FensavoReturnData()
@@ -934,7 +944,7 @@ Exit_sub:
             jd.AddValue("scanned_next_package_actual", lblPallet_type.Text)
             jd.AddValue("next_package_ordinal", lblOrdinal.Text)
             jd.AddValue("machine_id", lblSelected_machine_id.Text)
-            jd.AddValue("internal_pallet_qty", lblPallet_qty.Text)
+            jd.AddValue("internal_pallet_qty", txtPallet_qty.Text)
             jd.AddValue("print_by_parameters", True)
             jd.AddValue("path_to_place_file_at", lblPath_where_file_is_created.Text)
             jd.AddValue("btw_file", btw_file)
