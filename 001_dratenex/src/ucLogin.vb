@@ -511,8 +511,22 @@ Public Class ucLogin
     End Sub
 
     Private Sub btnProxy_settings_save_Click(sender As Object, e As EventArgs) Handles btnProxy_settings_save.Click
+        If IsNumeric(txtProxy_settings_port.Text) Then
+            StrProxy_user = txtProxy_settings_user.Text
+            StrProxy_password = txtProxy_settings_password.Text
+            StrProxy_domain = txtProxy_settings_domain.Text
+            StrProxy_IP_address = txtProxy_settings_IP_address.Text
+            IntProxy_port = CInt(txtProxy_settings_port.Text)
+            BolExpect100Continue = cbxProxy_settings_expect100continue.Checked
+            BolProxy = cbxProxy_settings_on_off.Checked
+            save_proxy()
+            tabLogin.SelectedTab = tabpSupport_list
+        Else
+            MsgBox("Port must be a number!", MsgBoxStyle.Exclamation, "Proxy")
+        End If
     End Sub
     Private Sub btnProxy_settings_cancel_Click(sender As Object, e As EventArgs) Handles btnProxy_settings_cancel.Click
+        tabLogin.SelectedTab = tabpSupport_list
     End Sub
     Private Sub txtLogin_password_KeyDown(sender As Object, e As KeyEventArgs) Handles txtLogin_password.KeyDown
         If e.KeyCode = Keys.Enter Then
