@@ -5088,11 +5088,61 @@ Partial Public Class frmetouch
         Me.ToolStrip1.Items.Add(Me.p_order_menu)
         Me.ToolStrip1.Items.Add(Me.stop_reason_menu)
         Me.ToolStrip1.Items.Add(Me.machine_list_sep)
+        Me.tmrCollector_hello.Interval = 30000
+        Me.tmrClock.Interval = 10000
+        Me.tmrStatus_TCP.Interval = 3000
+        Me.tmrUpdate_overview.Interval = 60000
+        Me.update_time_timer.Interval = 1000
+        Me.tmr_first_piece_info.Interval = 60000
+        Me.tmrManual_machine.Interval = 60000
+        Me.back_to_main_tab.Interval = 120000
+        Me.clear_selectio.Interval = 30000
+        Me.tmrSpecial_function8.Interval = 10000
+        Me.tmrBatch.Interval = 30000
+        Me.tmrGet_translation.Interval = 60000
+        Me.tmrBarCode.Interval = 15000
+        Me.tmrUncodedStops.Interval = 60000
+        Me.tmrDebugInfo.Interval = 1000
+        Me.tmrScrollPlannedOrders.Interval = 300
+        Me.tmrShowbtnOrder_function.Interval = 1000
+        Me.tmrStatistics.Interval = 60000
+        Me.tmrRestart_check.Interval = 300000
+        Me.tmrUpdate_prod_header_info.Interval = 60000
+        Me.tmrDefault_sorting_planned_orders.Interval = 300000
+        Me.tmrUpdate_planned_running_orders.Interval = 60000
+        Me.tmrUpdate_consumed_time.Interval = 60000
+        Me.tmrDont_update_stop_reason.Interval = 10000
+        Me.tmrSoftware_update.Interval = 1800000
+        Me.tmrExternal_data.Interval = 1000
+        Me.tmrSF93.Interval = 900000
+        Me.tmrSmart_slide.Interval = 10000
+        Me.tmrBlock_stopreason_label_update.Interval = 5000
+        Me.tmrSF99.Interval = 60000
+        Me.tmrSF114.Interval = 60000
+        Me.tmrFlash_warning.Interval = 500
+        Me.tmrRemove_logg_files.Interval = 86400000
+        Me.tmrSF88.Interval = 60000
+        Me.tmrSF129.Interval = 10000
+        Me.tmreTouch_garbage_collector.Interval = 3600000
+        Me.tmrSign_in.Interval = 60000
+        Me.tmrSF158.Interval = 60000
+        Me.tmrSF166.Interval = 60000
+        Me.tmrBring_to_front.Interval = 60000
+        Me.tmrSF214.Interval = 20000
+        Me.tmrSF230.Interval = 60000
+        Me.tmrDelete_log_files.Interval = 10000
+        Me.Timer1.Interval = 60000
+        Me.tmrSF429.Interval = 60000
+        Me.verify_machine_status.Interval = 3000
+        Me.tmrCheck_parameters.Interval = 300000
+        Me.tmrVerify_orders.Interval = 60000
+        Me.tmrControl.Interval = 5000
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Top
         Me.tabeTouch.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Controls.Add(Me.tabeTouch)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Name = "frmetouch"
+        Me.Size = New System.Drawing.Size(1063, 738)
         Me.ResumeLayout(False)
     End Sub
 End Class
