@@ -196,7 +196,7 @@ Partial Public Class frmetouch
     End Sub
 
 
-    Private Sub machine_list_menu_Click(sender As Object, e As System.EventArgs)
+    Private Sub machine_list_menu_Click(sender As Object, e As System.EventArgs) Handles machine_list_menu.Click
         bolPallet = False
 
         bolEnter_scrap = False

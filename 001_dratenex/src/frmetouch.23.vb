@@ -104,7 +104,7 @@ Partial Public Class frmetouch
             End If
         End If
     End Sub
-    Private Sub btnGreen_card_print_Click(sender As Object, e As EventArgs)
+    Private Sub btnGreen_card_print_Click(sender As Object, e As EventArgs) Handles btnGreen_card_print.Click
         Try
             ' With no card selected a message is shown and no print is sent.
             If Trim(strLast_card_no_selected) = "" Then
@@ -156,7 +156,7 @@ Partial Public Class frmetouch
         End Try
         print_green_card = ret_val
     End Function
-    Private Sub btnRed_card_print_Click(sender As Object, e As EventArgs)
+    Private Sub btnRed_card_print_Click(sender As Object, e As EventArgs) Handles btnRed_card_print.Click
         Try
             ' Fields are separated by ';' and the string ends with one. r_cardno(1) throws if
             ' r_cardno is Nothing or has fewer than two entries; the Catch below then shows the
