@@ -1,0 +1,161 @@
+' The machine terminal (frmetouch) as the etouch keyword starts it: StrApp fensavo_etouch, the
+' terminal's settings file for company 1 and machine M1 in the working folder, the client pointed at
+' the back-end stand-in (started on a free port with a copy of its shipped data folder, whose touch
+' parameters, running order and two planned orders the terminal reads), then frmetouch shown. The
+' test clicks the controls the form placed on its pages; the stand-in's journal shows what the
+' terminal sent.
+' The form's controls are Friend WithEvents members and modStart a Friend module, so they are
+' reached by reflection. The terminal writes its logs under the working folder and opens its images
+' from there, so the test works in a temp folder that gets a placeholder for each image it asks for.
+Imports System.Drawing
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class EtouchTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "etouch_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly oldApp As Object = modStart.GetField("StrApp").GetValue(Nothing)
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private etouch As Global.dratenex.frmetouch
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub A_planned_order_started_and_its_good_quantity_reported_reach_the_backend()
+        StartEtouch()
+        ' The terminal shows the running order (ro_Panel1) and the planned ones (po_panel1..) once
+        ' it has read them.
+        WaitFor(Function() Text("p_porder_1") = "WO1002" AndAlso Text("r_porder_1") = "WO1001")
+
+        ' A click on the planned row chooses the order; the start key starts it. Both are on the
+        ' order page, in the form.
+        Assert.Same(etouch, DirectCast(Member("p_porder_1"), Control).TopLevelControl)
+        Assert.Same(Member("tabpOrder"), DirectCast(Member("start_torder"), Control).Parent)
+        Raise("p_porder_1", "OnClick")
+        DirectCast(Member("start_torder"), Button).PerformClick()
+        WaitFor(Function() Journal().Contains("function_name=""start_work_order"""))
+        Assert.Contains("json_data=""{""machine_id"":""M1"",""card_no"":""C1002""", Journal())
+
+        ' The running order chosen, its good quantity page: 1, 2 on its keypad, then save.
+        Raise("r_porder_1", "OnClick")
+        DirectCast(Member("good_qty_menu"), ToolStripButton).PerformClick()
+        Assert.Same(Member("tabpGood_qty"), DirectCast(Member("tabeTouch"), TabControl).SelectedTab)
+        ' The keys sit on the page shown, in the form, named by their text.
+        For Each key As String In {"btnGood_qty_1", "btnGood_qty_2", "btnGood_qty_save"}
+            Assert.Same(Member("tabpGood_qty"), DirectCast(Member(key), Control).Parent)
+        Next
+        Assert.Equal("1", Text("btnGood_qty_1"))
+        DirectCast(Member("btnGood_qty_1"), Button).PerformClick()
+        DirectCast(Member("btnGood_qty_2"), Button).PerformClick()
+        DirectCast(Member("btnGood_qty_save"), Button).PerformClick()
+
+        WaitFor(Function() Journal().Contains("function_name=""receive_good_qty"""))
+        Dim good As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("function_name=""receive_good_qty"""))
+        Assert.Contains("""machine_id"":""M1"",""card_no"":""C1001""", good)
+        Assert.Contains("""good_qty"":""12""", good)
+    End Sub
+
+    Private Sub StartEtouch()
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        modStart.GetField("StrApp").SetValue(Nothing, "fensavo_etouch")
+        UiThread.UseThisThread()
+        ' Main makes the splash form that the terminal's load shows its progress on.
+        Dim splash As Type = GetType(Global.dratenex.frmetouch).Assembly.GetType("dratenex.SplashScreen1", True)
+        modStart.GetField("frmSplash").SetValue(Nothing, WithImages(Function() Activator.CreateInstance(splash)))
+        etouch = WithImages(Function() New Global.dratenex.frmetouch())
+        etouch.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Makes the form; for each image under the working folder that its making misses, a 1x1
+    ''' placeholder, and again.
+    ''' </summary>
+    Private Function WithImages(Of T)(make As Func(Of T)) As T
+        For attempt As Integer = 1 To 500
+            Try
+                Return make()
+            Catch ex As Exception When MissingImage(ex) IsNot Nothing
+                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
+                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
+                Dim image As String = MissingImage(ex)
+                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
+                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
+                Using placeholder As New Bitmap(1, 1)
+                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
+                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
+                End Using
+            End Try
+        Next
+        Throw New InvalidOperationException("still missing images after 500 placeholders")
+    End Function
+
+    ''' <summary>The image under the working folder that the making of a form missed.</summary>
+    Private Function MissingImage(ex As Exception) As String
+        Do While ex IsNot Nothing
+            Dim name As String = If(TryCast(ex, FileNotFoundException)?.FileName, ex.Message)
+            If name IsNot Nothing AndAlso name.StartsWith(workFolder) Then Return name
+            ex = ex.InnerException
+        Loop
+        Return Nothing
+    End Function
+
+    Private Sub WaitFor(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException("The terminal did not get there; journal:" & vbLf & Journal() & vbLf & "log:" & vbLf &
+                String.Join(vbLf, Directory.GetFiles(workFolder, "*.txt", SearchOption.AllDirectories).Select(Function(f) f & vbLf & File.ReadAllText(f))))
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    Private Function Member(name As String) As Object
+        Return GetType(Global.dratenex.frmetouch).GetProperty(name, Members).GetValue(etouch)
+    End Function
+
+    Private Function Text(name As String) As String
+        Return DirectCast(Member(name), Control).Text
+    End Function
+
+    Private Sub Raise(name As String, method As String)
+        GetType(Control).GetMethod(method, Members).Invoke(Member(name), New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Function Journal() As String
+        Dim f As String = Path.Combine(dataFolder, "journal.txt")
+        If Not File.Exists(f) Then Return ""
+        Using reader As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If etouch IsNot Nothing Then etouch.Hide()
+        modStart.GetField("StrApp").SetValue(Nothing, oldApp)
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
