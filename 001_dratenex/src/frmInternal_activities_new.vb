@@ -48,7 +48,7 @@ Partial Public Class frmInternal_activities_new
     Private currentPDFSetting As PDFSettings
     Private dtPdf_table As DataTable
 
-    Private queueRow_updates As SingleQueue(Of Webservice_Write)
+    Private queueRow_updates As New SingleQueue(Of Webservice_Write)
 
     Private previous_row_handle As Integer
     Private close_after_ws_write As Boolean
