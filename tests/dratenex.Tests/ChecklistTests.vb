@@ -1,0 +1,187 @@
+' The internal activities mode (start file fensavo_internal_activities) as modStart opens it: the
+' chooser in stand-alone mode, shown modal, against the back-end stand-in stubs/SoapBackend on a
+' free port with a checklist activity in a copy of its data folder. A timer plays the user in the
+' modal forms: the employee number in the keyboard the chooser asks with, Perform on the activity
+' (signature with verification), a value on each checklist row with the keypad, then its exit.
+' Controls are Friend members, reached by reflection; each click is raised on the control itself.
+Imports System.Data
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ChecklistTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "checklist_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private server As Process
+
+    Private step_no As Integer = 0
+    Private questions As New List(Of String)
+
+    <Fact>
+    Public Sub A_checklist_activity_shows_its_rows_and_its_signing_is_sent()
+        Directory.CreateDirectory(dataFolder)
+        For Each file_name As String In Directory.GetFiles(ShippedDataFolder())
+            File.Copy(file_name, Path.Combine(dataFolder, Path.GetFileName(file_name)))
+        Next
+        ' The shipped layout shows the overview's columns only; this grid has its own.
+        File.Delete(Path.Combine(dataFolder, "fensavo_get_user_settings.xml"))
+
+        Dim activities As DataSet = CallStatus()
+        Dim list As DataTable = activities.Tables.Add("activities")
+        list.Columns.Add("record_no", GetType(Integer))
+        list.Columns.Add("action_description", GetType(String))
+        list.Columns.Add("use_checklist", GetType(Boolean))
+        list.Columns.Add("action_id", GetType(Integer))
+        list.Columns.Add("authentication_mode", GetType(String))
+        list.Columns.Add("special_function_number", GetType(Integer))
+        list.Columns.Add("machine_id", GetType(String))
+        list.Columns.Add("perform", GetType(Integer))
+        list.Rows.Add(501, "Daily press check", True, 77, "USER_WITH_VERIFICATION", -1, "M1", 1)
+        activities.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_internal_activity_action_list.xml"), XmlWriteMode.WriteSchema)
+
+        Dim checklist As DataSet = CallStatus()
+        Dim rows As DataTable = checklist.Tables.Add("checklist")
+        For Each column As String In {"question", "entered_value", "exception_note", "value_unit", "work_order_no", "card_no", "machine_id", "part_no", "part_type_id", "tool_id", "p_order"}
+            rows.Columns.Add(column, GetType(String))
+        Next
+        For Each column As String In {"record_no", "row_number", "input_type", "checklist_status"}
+            rows.Columns.Add(column, GetType(Integer))
+        Next
+        For Each column As String In {"checklist_row_locked", "locked", "allow_user_edit"}
+            rows.Columns.Add(column, GetType(Boolean))
+        Next
+        For Each column As String In {"nominal_value", "lower_limit", "upper_limit", "lower_reasonable_limit", "upper_reasonable_limit"}
+            rows.Columns.Add(column, GetType(Double))
+        Next
+        AddRow(rows, 9001, 1, "Oil level (mm)", 50, 40, 60, "mm")
+        AddRow(rows, 9002, 2, "Pressure (bar)", 6, 4, 8, "bar")
+        checklist.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_internal_activity_action_list_checklist.xml"), XmlWriteMode.WriteSchema)
+        CallStatus().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.update_internal_activity_owner.xml"), XmlWriteMode.WriteSchema)
+        CallStatus().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.fensavo_update_internal_activity_action_list_status.xml"), XmlWriteMode.WriteSchema)
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_is_valid_employee_number.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_verify_employee.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_employee_lang_code.txt"), "ENG")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_internal_activity_action_list_checklist_21_8_0.txt"), "OK")
+
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        modShared.GetField("StrCompany_id").SetValue(Nothing, "1")
+        modShared.GetField("StrCompany_key").SetValue(Nothing, "standin-key-1")
+
+        UiThread.UseThisThread()
+        Dim user As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler user.Tick, AddressOf Play_the_user
+        user.Start()
+        ' As modStart's fensavo_internal_activities branch.
+        Dim frm As New Global.dratenex.frmInternal_activities_chooser("standalone", "", -1)
+        frm.ShowDialog()
+        frm.Dispose()
+        user.Stop()
+
+        Assert.Equal({"Oil level (mm)", "Pressure (bar)"}, questions)
+        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Assert.Contains("Service1.fensavo_verify_employee(company_id=""1"", company_key=""standin-key-1"", machine_id="""", employee_id=""123"")", journal)
+        Assert.Contains("function_name=""update_internal_activity_owner"", json_data=""{""record_no"":""501"",""owner"":""123"",""user"":""123""", journal)
+        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9001"", entered_value=""50"", who=""123""", journal)
+        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9002"", entered_value=""6"", who=""123""", journal)
+        Assert.Matches("function_name=""fensavo_update_internal_activity_action_list_status"", json_data=""\{""record_no"":""501"",""who"":""123"",""finished_date"":""[^""]+"",""status"":""1""\}""", journal)
+    End Sub
+
+    ''' <summary>
+    ''' One step a tick; a click that opens a modal form returns only when that form closes, and the
+    ''' ticks go on inside it.
+    ''' </summary>
+    Private Sub Play_the_user(sender As Object, e As EventArgs)
+        Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToArray()
+        Select Case step_no
+            Case 0
+                ' The chooser asks for the employee number first.
+                Dim keyboard As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmKeyboard)
+                If keyboard Is Nothing Then Return
+                step_no = 1
+                DirectCast(Member(keyboard, "txtInput_text"), TextBox).Text = "123"
+                Click(Member(keyboard, "btnKeyboard_text_save"))
+            Case 1
+                Dim chooser As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmInternal_activities_chooser)
+                If chooser Is Nothing OrElse DirectCast(Member(chooser, "gvActivities"), DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Return
+                step_no = 2
+                ' Clicked from the form's message loop: the checklist opens modal, and the ticks
+                ' go on only outside this handler.
+                chooser.BeginInvoke(New MethodInvoker(Sub()
+                                                          Click(Member(chooser, "btnPerform"))
+                                                          ' Back from Perform: the activity is done.
+                                                          chooser.Close()
+                                                      End Sub))
+            Case 2
+                Dim checklist As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmInternal_activities_new)
+                If checklist Is Nothing Then Return
+                step_no = 3
+                Dim lines As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(checklist, "gvLines"), DevExpress.XtraGrid.Views.Grid.GridView)
+                For row As Integer = 0 To lines.RowCount - 1
+                    questions.Add(CStr(lines.GetRowCellValue(row, "question")))
+                Next
+                Dim keypad As Object = Member(checklist, "keypad")
+                Click(Member(keypad, "btnFive"))
+                Click(Member(keypad, "btnZero"))
+                Click(Member(keypad, "btnEnter"))
+                lines.FocusedRowHandle = 1
+                Click(Member(keypad, "btnSix"))
+                step_no = 4
+                Click(Member(keypad, "btnExit"))
+        End Select
+    End Sub
+
+    Private Shared Function CallStatus() As DataSet
+        Dim ds As New DataSet("NewDataSet")
+        Dim status As DataTable = ds.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Columns.Add("call_message_translation", GetType(Integer))
+        status.Rows.Add(0, "", 0)
+        Return ds
+    End Function
+
+    Private Shared Sub AddRow(rows As DataTable, record_no As Integer, row_number As Integer, question As String, nominal As Double, lower As Double, upper As Double, unit As String)
+        Dim row As DataRow = rows.NewRow()
+        row("record_no") = record_no
+        row("row_number") = row_number
+        row("question") = question
+        row("input_type") = 0
+        row("machine_id") = "M1"
+        row("nominal_value") = nominal
+        row("lower_limit") = lower
+        row("upper_limit") = upper
+        row("value_unit") = unit
+        rows.Rows.Add(row)
+    End Sub
+
+    Private Shared Function Member(owner As Object, name As String) As Object
+        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Members)
+        If p IsNot Nothing Then Return p.GetValue(owner)
+        Return owner.GetType().GetField(name, Members).GetValue(owner)
+    End Function
+
+    Private Shared Sub Click(control As Object)
+        GetType(Control).GetMethod("OnClick", Members).Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch e As IOException
+        End Try
+    End Sub
+
+End Class
