@@ -141,7 +141,8 @@ Public Class DashboardTests
         Dim ds As New DataSet("NewDataSet")
         Dim t As DataTable = ds.Tables.Add("t")
         For i As Integer = 0 To columns.Length - 1
-            Dim sample As Object = rows.Select(Function(r) r(i)).FirstOrDefault(Function(v) Not IsDBNull(v))
+            Dim column As Integer = i
+            Dim sample As Object = rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) Not IsDBNull(v))
             t.Columns.Add(columns(i), If(sample Is Nothing, GetType(Integer), sample.GetType()))
         Next
         For Each r As Object() In rows
