@@ -60,19 +60,9 @@ Public Class AttentionTests
         PointClientAtServer(port)
         UiThread.UseThisThread()
 
-        ' Its overview tables open these images from the working folder as they are made (a
-        ' failed construction would be disposed later, and the form's Disposed ends the program);
-        ' each gets a 1x1 placeholder, as StandInBackend gives frmClient.
-        Directory.CreateDirectory(Path.Combine(workFolder, "images"))
-        For Each image As String In {"HD_whiteSmoke.png", "nav_down_right_red.png", "nav_right_blue.png", "nav_up_right_green.png", "running-man-icon-32_32.png",
-                                         "signal_flag_checkered.png", "tool_status_green.jpg", "tool_status_yellow.jpg", "transparent.png", "white_empty_image.jpg", "wrench_small.png",
-                                         "sign_warning.png", "alarm.png", "error.png", "delete.png", "earth.png", "document_zoom_out.png"}
-            Using placeholder As New Drawing.Bitmap(1, 1)
-                placeholder.Save(Path.Combine(workFolder, "images", image), Drawing.Imaging.ImageFormat.Png)
-                ' Under Mono a picture opened by a "\" path is read by its name as written.
-                placeholder.Save(workFolder & "\images\" & image, Drawing.Imaging.ImageFormat.Png)
-            End Using
-        Next
+        ' Its overview tables open their images from the working folder as they are made (a
+        ' failed construction would be disposed later, and the form's Disposed ends the program).
+        CopyShippedPictures(workFolder)
 
         ' As Main and its fensavo_attention branch start it: the splash screen the form reports
         ' its progress on, then the form.

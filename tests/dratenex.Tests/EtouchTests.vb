@@ -6,8 +6,7 @@
 ' terminal sent.
 ' The form's controls are Friend WithEvents members and modStart a Friend module, so they are
 ' reached by reflection. The terminal writes its logs under the working folder and opens its images
-' from there, so the test works in a temp folder that gets a placeholder for each image it asks for.
-Imports System.Drawing
+' from there, so the test works in a temp folder that gets the shipped pictures (StandInBackend).
 Imports System.IO
 Imports System.Reflection
 
@@ -78,43 +77,11 @@ Public Class EtouchTests
         UiThread.UseThisThread()
         ' Main makes the splash form that the terminal's load shows its progress on.
         Dim splash As Type = GetType(Global.dratenex.frmetouch).Assembly.GetType("dratenex.SplashScreen1", True)
-        modStart.GetField("frmSplash").SetValue(Nothing, WithImages(Function() Activator.CreateInstance(splash)))
-        etouch = WithImages(Function() New Global.dratenex.frmetouch())
+        CopyShippedPictures(workFolder)
+        modStart.GetField("frmSplash").SetValue(Nothing, Activator.CreateInstance(splash))
+        etouch = New Global.dratenex.frmetouch()
         etouch.Show()
     End Sub
-
-    ''' <summary>
-    ''' Makes the form; for each image under the working folder that its making misses, a 1x1
-    ''' placeholder, and again.
-    ''' </summary>
-    Private Function WithImages(Of T)(make As Func(Of T)) As T
-        For attempt As Integer = 1 To 500
-            Try
-                Return make()
-            Catch ex As Exception When MissingImage(ex) IsNot Nothing
-                ' Some are named with "\": under Mono, Image.FromFile looks for the file with "/"
-                ' (MONO_IOMAP) and then opens it by the name as it is, so both get the placeholder.
-                Dim image As String = MissingImage(ex)
-                Dim mapped As String = workFolder & image.Substring(workFolder.Length).Replace("\", "/")
-                Directory.CreateDirectory(Path.GetDirectoryName(mapped))
-                Using placeholder As New Bitmap(1, 1)
-                    placeholder.Save(mapped, Imaging.ImageFormat.Png)
-                    If image <> mapped Then placeholder.Save(image, Imaging.ImageFormat.Png)
-                End Using
-            End Try
-        Next
-        Throw New InvalidOperationException("still missing images after 500 placeholders")
-    End Function
-
-    ''' <summary>The image under the working folder that the making of a form missed.</summary>
-    Private Function MissingImage(ex As Exception) As String
-        Do While ex IsNot Nothing
-            Dim name As String = If(TryCast(ex, FileNotFoundException)?.FileName, ex.Message)
-            If name IsNot Nothing AndAlso name.StartsWith(workFolder) Then Return name
-            ex = ex.InnerException
-        Loop
-        Return Nothing
-    End Function
 
     Private Sub WaitFor(condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(60)
