@@ -1065,7 +1065,7 @@ Partial Public Class frmClient
     ''' <summary>
     ''' Items that show one of the client's own tabs (the report list is fetched by bgwReports).
     ''' </summary>
-    Private Sub show_tab_Click(sender As Object, e As EventArgs) Handles tsbtnOverview_dep.Click, tsbtnOverview_parts.Click, tsmiOverview_part.Click, tsbtnParts_overview2.Click, tsmiOverview_part2.Click, tsbtnParts_details2.Click, tsbtnParts_average.Click, tsmiReport_machine.Click, tsmiReport_department.Click, tsmiReport_shift.Click, tsmiReport_settings.Click, tsmiTools_download.Click, tsmiFile_login.Click
+    Private Sub show_tab_Click(sender As Object, e As EventArgs) Handles tsbtnOverview_dep.Click, tsbtnOverview_parts.Click, tsmiOverview_part.Click, tsbtnParts_overview2.Click, tsmiOverview_part2.Click, tsbtnParts_details2.Click, tsbtnParts_average.Click, tsmiReport_machine.Click, tsmiReport_department.Click, tsmiReport_shift.Click, tsmiReport_settings.Click, tsmiTools_download.Click, tsmiFile_login.Click, tsbtnMachine_settings.Click
         Dim tabPage As TabPage = Nothing
         If sender Is tsbtnOverview_dep Then
             tabPage = tabpOverview_department
@@ -1085,6 +1085,8 @@ Partial Public Class frmClient
             tabPage = tabpDownload
         ElseIf sender Is tsmiFile_login Then
             tabPage = tabpLogin
+        ElseIf sender Is tsbtnMachine_settings Then
+            tabPage = tabpMachine_settings
         End If
         ' The parts overview's part list: DataManager_dataLoaded fills it once the parts are loaded.
         If tabPage Is tabpOverview_parts AndAlso Not dictDataManagerObjects.ContainsKey(cmbPart_no.Name) Then
@@ -1102,13 +1104,6 @@ Partial Public Class frmClient
     Private Sub tsbtnGPH_overview_Click(sender As Object, e As EventArgs) Handles tsbtnGPH_overview.Click
         tabClient.SelectTab(tabpGPHOverview)
         If Not bgwGPH_overview_calculate.IsBusy Then bgwGPH_overview_calculate.RunWorkerAsync()
-    End Sub
-
-    ''' <summary>
-    ''' The machine settings tab, whose save sends its fields as the chosen machine's settings.
-    ''' </summary>
-    Private Sub tsbtnMachine_settings_Click(sender As Object, e As EventArgs) Handles tsbtnMachine_settings.Click
-        tabClient.SelectTab(tabpMachine_settings)
     End Sub
 
     ''' <summary>
