@@ -456,67 +456,18 @@ Partial Public Class frmCavities_maintenance
                         ' ===================================
                         ' Get inserts
                         ' ===================================
-                        Dim dsTool As DataSet
                         If BolProxy Then
 
 
                             objws = webservicelocal_proxy()
 
                         End If
-                        Dim bwt As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_work_order_tool_inserts)
-                        bwt.AddValue("tool_id", Detail_order.Tool_id)
-                        bwt.AddValue("machine_id", prpMachine_id)
-
-                        Dim retObj As FensavoReturnData = bwt.Execute()
-
-                        ' call_code 0 is the only success. Any other code is logged and then
-                        ' handled the same way as a lost connection.
-                        If retObj.call_code = 0 Then
-
-                            dsTool = retObj.GetReturnValue()
-
-                        Else
-                            logg("frmCavities_maintenance - load_cavity_reduction, get_work_order_tool_inserts, call_code: " & retObj.call_code & ", call_message: " & retObj.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-
-                            dsTool = Nothing
-
-                        End If
+                        If load_tool_inserts(Detail_order.Tool_id, prpMachine_id, AlCavity_reduction) Then
 
 
-                        If dsTool IsNot Nothing Then
-
-
-                            ' Reused to hold the insert row count, which equals
-                            ' AlCavity_reduction.Count after the loop and is passed to fill as the
-                            ' slot count.
-                            intCounter_post = dsTool.Tables("object_work_order_tool_inserts_view").Rows.Count
-
-                            ' intCount steps with dr, so Rows(intCount) is the current row.
-                            ' tool_id, insert_id and insert_location have no DBNull check, and one
-                            ' null there aborts the whole load through the catch.
-                            For Each dr As DataRow In dsTool.Tables("object_work_order_tool_inserts_view").Rows
-                                Dim TToolitem As New Tools
-                                TToolitem.Tool_id = dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_id")
-                                TToolitem.Insert_id = dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("insert_id")
-                                If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_description")) Then
-                                    TToolitem.Description = CStr(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_description"))
-                                Else
-                                    TToolitem.Description = ""
-                                End If
-                                If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("status")) Then
-                                    TToolitem.Status = CInt(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("status"))
-                                Else
-                                    TToolitem.Status = 0
-                                End If
-                                If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("old_insert_id")) Then
-                                    TToolitem.Old_insert_id = CStr(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("old_insert_id"))
-                                Else
-                                    TToolitem.Old_insert_id = ""
-                                End If
-                                TToolitem.Location = CInt(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("insert_location"))
-                                AlCavity_reduction.Add(TToolitem)
-                                intCount = intCount + 1
-                            Next
+                            ' Reused to hold the insert count, which is passed to fill as the slot
+                            ' count.
+                            intCounter_post = AlCavity_reduction.Count
                             If intCounter_post <> 0 Then
                                 ' empty cavity reduction fields 
                                 empty_cavity_reduction()
@@ -560,6 +511,55 @@ Partial Public Class frmCavities_maintenance
             logg("Error load_cavity_reduction(), " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Adds the inserts of the tool on the machine (get_work_order_tool_inserts) to alInserts, one
+    ''' Tools a row; False when the call fails. frmClient's cavity reduction tab loads its slots
+    ''' through it too.
+    ''' </summary>
+    Friend Shared Function load_tool_inserts(strTool_id As String, strMachine_id As String, alInserts As ArrayList) As Boolean
+        Dim intCount As Integer = 0
+        Dim bwt As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_work_order_tool_inserts)
+        bwt.AddValue("tool_id", strTool_id)
+        bwt.AddValue("machine_id", strMachine_id)
+
+        Dim retObj As FensavoReturnData = bwt.Execute()
+
+        ' call_code 0 is the only success. Any other code is logged and then
+        ' handled the same way as a lost connection.
+        If retObj.call_code <> 0 Then
+            logg("frmCavities_maintenance - load_cavity_reduction, get_work_order_tool_inserts, call_code: " & retObj.call_code & ", call_message: " & retObj.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return False
+        End If
+        Dim dsTool As DataSet = retObj.GetReturnValue()
+        ' intCount steps with dr, so Rows(intCount) is the current row.
+        ' tool_id, insert_id and insert_location have no DBNull check, and one
+        ' null there aborts the whole load through the catch.
+        For Each dr As DataRow In dsTool.Tables("object_work_order_tool_inserts_view").Rows
+            Dim TToolitem As New Tools
+            TToolitem.Tool_id = dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_id")
+            TToolitem.Insert_id = dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("insert_id")
+            If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_description")) Then
+                TToolitem.Description = CStr(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("tool_description"))
+            Else
+                TToolitem.Description = ""
+            End If
+            If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("status")) Then
+                TToolitem.Status = CInt(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("status"))
+            Else
+                TToolitem.Status = 0
+            End If
+            If Not IsDBNull(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("old_insert_id")) Then
+                TToolitem.Old_insert_id = CStr(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("old_insert_id"))
+            Else
+                TToolitem.Old_insert_id = ""
+            End If
+            TToolitem.Location = CInt(dsTool.Tables("object_work_order_tool_inserts_view").Rows(intCount).Item("insert_location"))
+            alInserts.Add(TToolitem)
+            intCount = intCount + 1
+        Next
+        Return True
     End Function
 
     Private Sub empty_cavity_reduction()

@@ -191,28 +191,11 @@ Partial Public Class frmClient
                 MsgBox(tlFensavo.Tl(1234) & " " & tlFensavo.Tl(1448), vbInformation, tlFensavo.Tl(388))
             ElseIf drOrder("tool_id").ToString = "" AndAlso Not IsDBNull(drOrder("tool_id")) Then
                 MsgBox(tlFensavo.Tl(800), vbInformation, tlFensavo.Tl(388))
-            Else
-                ' A null tool is sent as "0", as frmCavities_maintenance sends it.
-                Dim bwt As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_work_order_tool_inserts)
-                bwt.AddValue("tool_id", IIf(IsDBNull(drOrder("tool_id")), "0", drOrder("tool_id").ToString))
-                bwt.AddValue("machine_id", usClient.Chosen_machine_id)
-                Dim retObj As FensavoReturnData = bwt.Execute()
-                If retObj.call_code = 0 AndAlso retObj.GetReturnValue().Tables.Contains("object_work_order_tool_inserts_view") Then
-                    For Each dr As DataRow In retObj.GetReturnValue().Tables("object_work_order_tool_inserts_view").Rows
-                        Dim tlSlot As New Tools
-                        tlSlot.Tool_id = dr("tool_id")
-                        tlSlot.Insert_id = dr("insert_id")
-                        tlSlot.Description = IIf(IsDBNull(dr("tool_description")), "", dr("tool_description"))
-                        tlSlot.Status = IIf(IsDBNull(dr("status")), 0, dr("status"))
-                        tlSlot.Old_insert_id = IIf(IsDBNull(dr("old_insert_id")), "", dr("old_insert_id"))
-                        tlSlot.Location = CInt(dr("insert_location"))
-                        AlCavity_reduction.Add(tlSlot)
-                    Next
-                    If AlCavity_reduction.Count = 0 Then MsgBox(tlFensavo.Tl(929), vbInformation, tlFensavo.Tl(388))
-                Else
-                    logg("frmClient - load_cavity_reduction, get_work_order_tool_inserts, call_code: " & retObj.call_code & ", call_message: " & retObj.call_message)
-                    lblMessage.Text = tlFensavo.Tl(555)
-                End If
+            ' A null tool is sent as "0", as frmCavities_maintenance sends it.
+            ElseIf Not frmCavities_maintenance.load_tool_inserts(IIf(IsDBNull(drOrder("tool_id")), "0", drOrder("tool_id").ToString), usClient.Chosen_machine_id, AlCavity_reduction) Then
+                lblMessage.Text = tlFensavo.Tl(555)
+            ElseIf AlCavity_reduction.Count = 0 Then
+                MsgBox(tlFensavo.Tl(929), vbInformation, tlFensavo.Tl(388))
             End If
             For i As Integer = 1 To 72
                 For Each ctrSlot As Control In gpbCavity_reduction.Controls.Find("gpbCavity_reduction" & i, False)
