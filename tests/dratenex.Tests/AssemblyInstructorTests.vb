@@ -20,10 +20,7 @@ Public Class AssemblyInstructorTests
     Private instructor As Global.dratenex.frmAssembly_instructor
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -56,14 +53,6 @@ Public Class AssemblyInstructorTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If instructor IsNot Nothing Then instructor.Dispose()
-        If server IsNot Nothing Then
-            If Not server.HasExited Then server.Kill()
-            server.Dispose()
-        End If
-        Directory.SetCurrentDirectory(oldFolder)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 End Class

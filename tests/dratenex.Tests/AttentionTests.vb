@@ -5,13 +5,11 @@
 ' The form's controls are Friend members, so they are reached by reflection.
 Imports System.Data
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class AttentionTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "attention_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -21,10 +19,7 @@ Public Class AttentionTests
     Private attention As Global.dratenex.frmAttention
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -72,11 +67,11 @@ Public Class AttentionTests
         attention = New Global.dratenex.frmAttention()
         attention.Show()
 
-        Dim tabs As TabControl = DirectCast(Member("tabAttention"), TabControl)
-        Dim textPage As TabPage = DirectCast(Member("tabpText"), TabPage)
-        Dim overviewPage As TabPage = DirectCast(Member("tabpOverview1"), TabPage)
-        Dim body As Label = DirectCast(Member("lblText"), Label)
-        Dim heading As Label = DirectCast(Member("lblText_heading"), Label)
+        Dim tabs As TabControl = DirectCast(Member(attention, "tabAttention"), TabControl)
+        Dim textPage As TabPage = DirectCast(Member(attention, "tabpText"), TabPage)
+        Dim overviewPage As TabPage = DirectCast(Member(attention, "tabpOverview1"), TabPage)
+        Dim body As Label = DirectCast(Member(attention, "lblText"), Label)
+        Dim heading As Label = DirectCast(Member(attention, "lblText_heading"), Label)
 
         Dim shown As Date = WaitFor(Function() tabs.SelectedTab Is textPage, 90)
         ' The message slide: its heading and its three texts, on its page of the show.
@@ -89,51 +84,18 @@ Public Class AttentionTests
         ' The overview follows once the message's 10 s are over.
         Dim followed As Date = WaitFor(Function() tabs.SelectedTab Is overviewPage, 30)
         Assert.InRange((followed - shown).TotalSeconds, 9.0, 14.0)
-        Assert.Contains("Service1.fensavo_get_attention_text(company_id=""1"", company_key=""standin-key-1"", slide=""501"")", Journal())
+        Assert.Contains("Service1.fensavo_get_attention_text(company_id=""1"", company_key=""standin-key-1"", slide=""501"")", Journal(dataFolder))
     End Sub
-
-    ''' <summary>
-    ''' Lets the form's timers run until the condition holds; returns the time it first held.
-    ''' </summary>
-    Private Function WaitFor(condition As Func(Of Boolean), seconds As Integer) As Date
-        Dim deadline As Date = Date.Now.AddSeconds(seconds)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException("waited " & seconds & " s; shown: " & DirectCast(Member("tabAttention"), TabControl).SelectedTab.Name & vbLf & Journal())
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return Date.Now
-    End Function
-
-    Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmAttention).GetProperty(name, Members).GetValue(attention)
-    End Function
-
-    Private Function Journal() As String
-        Dim file As String = Path.Combine(dataFolder, "journal.txt")
-        If Not IO.File.Exists(file) Then Return ""
-        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Disposing the form ends the program (its Disposed handler calls Application.Exit, which
         ' under Mono disposes the open forms again, without end): its timers are stopped and it is
         ' hidden instead.
         If attention IsNot Nothing Then
-            DirectCast(Member("tmrScreen_update_60_sec"), Timer).Enabled = False
-            DirectCast(Member("tmrUpdate_slide"), Timer).Enabled = False
+            DirectCast(Member(attention, "tmrScreen_update_60_sec"), Timer).Enabled = False
+            DirectCast(Member(attention, "tmrUpdate_slide"), Timer).Enabled = False
             attention.Hide()
         End If
-        If server IsNot Nothing Then
-            If Not server.HasExited Then server.Kill()
-            server.Dispose()
-        End If
-        Directory.SetCurrentDirectory(oldFolder)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 End Class

@@ -23,10 +23,7 @@ Public Class BackendLoginTests
     Private server As Process
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
     End Sub
 
     <Fact>
@@ -49,7 +46,7 @@ Public Class BackendLoginTests
         modShared.GetMethod("load_machines").Invoke(Nothing, Nothing)
         Assert.Equal(New String() {"M1", "M2"}, machines.Keys.Cast(Of String)().OrderBy(Function(k) k).ToArray())
 
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Dim journal As String = StandInBackend.Journal(dataFolder)
         Assert.Contains("Service1.fensavo_execute_json(company_id=""1"", company_key="""", ", journal)
         Assert.Contains("function_name=""verify_login""", journal)
         Assert.Contains("""username"":""demo""", journal)
@@ -62,13 +59,7 @@ Public Class BackendLoginTests
     <InlineData(7635, "7635")>
     Public Sub Login_refused_by_the_backend_takes_the_refusal_path(translation As Integer, expected As String)
         ' The back-end's refusal: a call_status row with a non-zero call_code and no user table.
-        Dim refusal As New DataSet("NewDataSet")
-        Dim status As DataTable = refusal.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Columns.Add("call_message_translation", GetType(Integer))
-        status.Rows.Add(1, "Wrong username or password", translation)
-        refusal.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
+        JsonAnswer(1, "Wrong username or password", translation).WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         Dim company_id As String = PointClientAtServer(port)
 
@@ -76,7 +67,7 @@ Public Class BackendLoginTests
 
         Assert.Equal(expected, GetValue(modShared, "StrLogin_result"))
         Assert.Null(ds)
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Dim journal As String = StandInBackend.Journal(dataFolder)
         Assert.Contains("function_name=""verify_login""", journal)
         Assert.Contains("""password"":""wrong""", journal)
     End Sub

@@ -1,7 +1,6 @@
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Reflection.Emit
 Imports System.Threading
@@ -18,10 +17,7 @@ Public Class BrilatixTests
         Public ReadOnly Url As String
 
         Public Sub New(company As String, body As Byte())
-            Dim probe As New TcpListener(IPAddress.Loopback, 0)
-            probe.Start()
-            Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
-            probe.Stop()
+            Dim port = FreePort()
             Url = "http://127.0.0.1:" & port
             listener.Prefixes.Add(Url & "/")
             listener.Start()

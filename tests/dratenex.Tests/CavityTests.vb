@@ -1,11 +1,7 @@
 ' frmCavities_maintenance (cavity reduction), created and shown as frmClient's Cavity reduction item
 ' does (tsbtnCavity_reduction_Click), against the back-end stand-in stubs/SoapBackend started on a
 ' free port with an empty data folder (every call gets an empty answer; its journal shows the calls).
-Imports System.Diagnostics
-Imports System.Drawing
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Threading
 
 <Collection("Working folder")>
@@ -45,17 +41,11 @@ Public Class CavityTests
 
         Assert.Empty(errors)
         Assert.True(frmCavities.IsDisposed)
-        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=", File.ReadAllText(Path.Combine(root, "backend", "journal.txt")))
+        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=", Journal(Path.Combine(root, "backend")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -6,13 +6,11 @@
 ' Controls are Friend members, reached by reflection; each click is raised on the control itself.
 Imports System.Data
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ChecklistTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "checklist_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -25,14 +23,11 @@ Public Class ChecklistTests
 
     <Fact>
     Public Sub A_checklist_activity_shows_its_rows_and_its_signing_is_sent()
-        Directory.CreateDirectory(dataFolder)
-        For Each file_name As String In Directory.GetFiles(ShippedDataFolder())
-            File.Copy(file_name, Path.Combine(dataFolder, Path.GetFileName(file_name)))
-        Next
+        CopyShippedData(dataFolder)
         ' The shipped layout shows the overview's columns only; this grid has its own.
         File.Delete(Path.Combine(dataFolder, "fensavo_get_user_settings.xml"))
 
-        Dim activities As DataSet = CallStatus()
+        Dim activities As DataSet = JsonAnswer()
         Dim list As DataTable = activities.Tables.Add("activities")
         list.Columns.Add("record_no", GetType(Integer))
         list.Columns.Add("action_description", GetType(String))
@@ -45,7 +40,7 @@ Public Class ChecklistTests
         list.Rows.Add(501, "Daily press check", True, 77, "USER_WITH_VERIFICATION", -1, "M1", 1)
         activities.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_internal_activity_action_list.xml"), XmlWriteMode.WriteSchema)
 
-        Dim checklist As DataSet = CallStatus()
+        Dim checklist As DataSet = JsonAnswer()
         Dim rows As DataTable = checklist.Tables.Add("checklist")
         For Each column As String In {"question", "entered_value", "exception_note", "value_unit", "work_order_no", "card_no", "machine_id", "part_no", "part_type_id", "tool_id", "p_order"}
             rows.Columns.Add(column, GetType(String))
@@ -62,8 +57,8 @@ Public Class ChecklistTests
         AddRow(rows, 9001, 1, "Oil level (mm)", 50, 40, 60, "mm")
         AddRow(rows, 9002, 2, "Pressure (bar)", 6, 4, 8, "bar")
         checklist.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_internal_activity_action_list_checklist.xml"), XmlWriteMode.WriteSchema)
-        CallStatus().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.update_internal_activity_owner.xml"), XmlWriteMode.WriteSchema)
-        CallStatus().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.fensavo_update_internal_activity_action_list_status.xml"), XmlWriteMode.WriteSchema)
+        JsonAnswer().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.update_internal_activity_owner.xml"), XmlWriteMode.WriteSchema)
+        JsonAnswer().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.fensavo_update_internal_activity_action_list_status.xml"), XmlWriteMode.WriteSchema)
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_is_valid_employee_number.txt"), "true")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_verify_employee.txt"), "true")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_employee_lang_code.txt"), "ENG")
@@ -88,7 +83,7 @@ Public Class ChecklistTests
         user.Stop()
 
         Assert.Equal({"Oil level (mm)", "Pressure (bar)"}, questions)
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Dim journal As String = StandInBackend.Journal(dataFolder)
         Assert.Contains("Service1.fensavo_verify_employee(company_id=""1"", company_key=""standin-key-1"", machine_id="""", employee_id=""123"")", journal)
         Assert.Contains("function_name=""update_internal_activity_owner"", json_data=""{""record_no"":""501"",""owner"":""123"",""user"":""123""", journal)
         Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9001"", entered_value=""50"", who=""123""", journal)
@@ -109,7 +104,7 @@ Public Class ChecklistTests
                 If keyboard Is Nothing Then Return
                 step_no = 1
                 DirectCast(Member(keyboard, "txtInput_text"), TextBox).Text = "123"
-                Click(Member(keyboard, "btnKeyboard_text_save"))
+                Raise(Member(keyboard, "btnKeyboard_text_save"), "Click")
             Case 1
                 Dim chooser As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmInternal_activities_chooser)
                 If chooser Is Nothing OrElse DirectCast(Member(chooser, "gvActivities"), DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Return
@@ -117,7 +112,7 @@ Public Class ChecklistTests
                 ' Clicked from the form's message loop: the checklist opens modal, and the ticks
                 ' go on only outside this handler.
                 chooser.BeginInvoke(New MethodInvoker(Sub()
-                                                          Click(Member(chooser, "btnPerform"))
+                                                          Raise(Member(chooser, "btnPerform"), "Click")
                                                           ' Back from Perform: the activity is done.
                                                           chooser.Close()
                                                       End Sub))
@@ -130,25 +125,15 @@ Public Class ChecklistTests
                     questions.Add(CStr(lines.GetRowCellValue(row, "question")))
                 Next
                 Dim keypad As Object = Member(checklist, "keypad")
-                Click(Member(keypad, "btnFive"))
-                Click(Member(keypad, "btnZero"))
-                Click(Member(keypad, "btnEnter"))
+                Raise(Member(keypad, "btnFive"), "Click")
+                Raise(Member(keypad, "btnZero"), "Click")
+                Raise(Member(keypad, "btnEnter"), "Click")
                 lines.FocusedRowHandle = 1
-                Click(Member(keypad, "btnSix"))
+                Raise(Member(keypad, "btnSix"), "Click")
                 step_no = 4
-                Click(Member(keypad, "btnExit"))
+                Raise(Member(keypad, "btnExit"), "Click")
         End Select
     End Sub
-
-    Private Shared Function CallStatus() As DataSet
-        Dim ds As New DataSet("NewDataSet")
-        Dim status As DataTable = ds.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Columns.Add("call_message_translation", GetType(Integer))
-        status.Rows.Add(0, "", 0)
-        Return ds
-    End Function
 
     Private Shared Sub AddRow(rows As DataTable, record_no As Integer, row_number As Integer, question As String, nominal As Double, lower As Double, upper As Double, unit As String)
         Dim row As DataRow = rows.NewRow()
@@ -164,24 +149,8 @@ Public Class ChecklistTests
         rows.Rows.Add(row)
     End Sub
 
-    Private Shared Function Member(owner As Object, name As String) As Object
-        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Members)
-        If p IsNot Nothing Then Return p.GetValue(owner)
-        Return owner.GetType().GetField(name, Members).GetValue(owner)
-    End Function
-
-    Private Shared Sub Click(control As Object)
-        GetType(Control).GetMethod("OnClick", Members).Invoke(control, New Object() {EventArgs.Empty})
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch e As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

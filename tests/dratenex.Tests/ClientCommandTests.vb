@@ -7,20 +7,12 @@
 ' its logs under the working folder and opens its images from there, so each test works in a temp
 ' folder of its own that gets a placeholder for each image the client asks for.
 Imports System.Data
-Imports System.Drawing
-Imports System.Diagnostics
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Reflection
-Imports System.Runtime.CompilerServices
-Imports System.Threading
 
 <Collection("Working folder")>
 Public Class ClientCommandTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientcommands_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -30,10 +22,7 @@ Public Class ClientCommandTests
     Private client As Global.dratenex.frmClient
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -43,17 +32,17 @@ Public Class ClientCommandTests
         StartClient()
         client.usClient.Chosen_machine_id = "M2"
 
-        Click("tsbtnWork_order")
-        Click("tsbtnCreate_work_order")
+        Click(client, "tsbtnWork_order")
+        Click(client, "tsbtnCreate_work_order")
 
-        Dim planned As Global.dratenex.frmPlanned_order = DirectCast(GetType(Global.dratenex.frmClient).GetProperty("frmPlanned_wo", Members).GetValue(client), Global.dratenex.frmPlanned_order)
+        Dim planned As Global.dratenex.frmPlanned_order = DirectCast(Member(client, "frmPlanned_wo"), Global.dratenex.frmPlanned_order)
         Assert.NotNull(planned)
         Assert.True(planned.Visible)
         Assert.Same(client, planned.Owner)
         Assert.True(planned.bolCreate)
         Assert.Equal("M2", planned.Machine_id)
         ' Its load asked the back-end for the machines to plan on.
-        Assert.Contains("Service1.fensavo_get_machine_list_3_0(company_id=""1"", company_key=""standin-key-1"")", Journal())
+        Assert.Contains("Service1.fensavo_get_machine_list_3_0(company_id=""1"", company_key=""standin-key-1"")", Journal(dataFolder))
         planned.Close()
     End Sub
 
@@ -72,10 +61,10 @@ Public Class ClientCommandTests
         client.usClient.Chosen_machine_id = "M1"
 
         Dim before As Date = Date.Now
-        Click("tsbtnMachine_eff_7d")
+        Click(client, "tsbtnMachine_eff_7d")
 
         ' Asked for machine M1, per day (grouping 2), from 7 days back until now.
-        Dim calls As String = Journal()
+        Dim calls As String = Journal(dataFolder)
         Dim call_start As String = "Service1.fensavo_get_statistics_machine_divided_new_15_2_37(company_id=""1"", company_key=""standin-key-1"", choice=""2"", machine_id=""M1"", start_date="""
         Assert.Contains(call_start, calls)
         Dim start_date As String = calls.Substring(calls.IndexOf(call_start) + call_start.Length, 19)
@@ -84,31 +73,31 @@ Public Class ClientCommandTests
         Assert.Contains("<- fensavo_get_statistics_machine_divided_new_15_2_37.xml", calls)
 
         ' The chart on the machine efficiency tab holds the returned days and values.
-        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member("chMachine_eff"), Global.dotnetCHARTING.WinForms.Chart)
+        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member(client, "chMachine_eff"), Global.dotnetCHARTING.WinForms.Chart)
         Dim days As Global.dotnetCHARTING.WinForms.ElementCollection = chart.SeriesCollection(0).Elements
         Assert.Equal(New String() {"Mon", "Tue", "Wed"}, days.Select(Function(d) d.Name).ToArray())
         Assert.Equal(New Double() {81.5, 64.0, 92.25}, days.Select(Function(d) d.YValue).ToArray())
         Assert.True(chart.Visible)
-        Assert.Same(Member("tabpStatistics_machine_eff"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+        Assert.Same(Member(client, "tabpStatistics_machine_eff"), DirectCast(Member(client, "tabClient"), TabControl).SelectedTab)
     End Sub
 
     <Fact>
     Public Sub The_side_toolbar_follows_the_tab_shown()
         StartClient()
-        Dim tabs As TabControl = DirectCast(Member("tabClient"), TabControl)
+        Dim tabs As TabControl = DirectCast(Member(client, "tabClient"), TabControl)
 
-        tabs.SelectTab(DirectCast(Member("tabpWork_order_p_r_f"), TabPage))
+        tabs.SelectTab(DirectCast(Member(client, "tabpWork_order_p_r_f"), TabPage))
 
         Dim toolbar As ToolStrip = DirectCast(client.Controls("tsOverview_dep"), ToolStrip)
-        Assert.Same(Member("tsOverview_dep"), toolbar)
-        Assert.Contains(DirectCast(Member("tsbtnCreate_work_order"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
-        Assert.DoesNotContain(DirectCast(Member("tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
+        Assert.Same(Member(client, "tsOverview_dep"), toolbar)
+        Assert.Contains(DirectCast(Member(client, "tsbtnCreate_work_order"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
+        Assert.DoesNotContain(DirectCast(Member(client, "tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
 
         ' Back on the overview: a new toolbar with the statistics, the work order one gone.
-        tabs.SelectTab(DirectCast(Member("tabpOverview_department"), TabPage))
+        tabs.SelectTab(DirectCast(Member(client, "tabpOverview_department"), TabPage))
         Assert.True(toolbar.IsDisposed)
         toolbar = DirectCast(client.Controls("tsOverview_dep"), ToolStrip)
-        Assert.Contains(DirectCast(Member("tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
+        Assert.Contains(DirectCast(Member(client, "tsddMachine"), ToolStripItem), toolbar.Items.Cast(Of ToolStripItem)())
     End Sub
 
     <Fact>
@@ -132,11 +121,11 @@ Public Class ClientCommandTests
         client.usClient.Chosen_machine_id = "M1"
         client.usClient.Chosen_department = "D1"
 
-        Click("tsbtnDepartment_stop_reason_stat_shift")
+        Click(client, "tsbtnDepartment_stop_reason_stat_shift")
 
         ' The current shift (0 back) of machine M1, then department D1's stop reasons (no group) and
         ' run time from that shift's start until now (the shift has not ended).
-        Dim calls As String = Journal()
+        Dim calls As String = Journal(dataFolder)
         Assert.Contains("Service1.fensavo_get_shift_interval_shifts_back(company_id=""1"", company_key=""standin-key-1"", strMachine_id=""M1"", iShifts_back=""0"")", calls)
         Dim call_start As String = "Service1.fensavo_get_statistics_stop_reasons_by_stop_group(company_id=""1"", company_key=""standin-key-1"", machine_id=Nothing, start_date=""" & shiftStart.ToString("yyyy-MM-dd HH:mm:ss") & """, stop_date="""
         Assert.Contains(call_start, calls)
@@ -144,11 +133,11 @@ Public Class ClientCommandTests
         Assert.Contains("Service1.fensavo_get_statistics_run_time_stop_time(company_id=""1"", company_key=""standin-key-1"", machine_id=Nothing, start_date=""" & shiftStart.ToString("yyyy-MM-dd HH:mm:ss") & """", calls)
 
         ' The stop reasons, in hours, on the stop reason tab.
-        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member("chStop_reason"), Global.dotnetCHARTING.WinForms.Chart)
+        Dim chart As Global.dotnetCHARTING.WinForms.Chart = DirectCast(Member(client, "chStop_reason"), Global.dotnetCHARTING.WinForms.Chart)
         Dim slices As Global.dotnetCHARTING.WinForms.ElementCollection = chart.SeriesCollection(0).Elements
         Assert.Equal(New String() {"Tool change", "Material"}, slices.Select(Function(s) s.Name).ToArray())
         Assert.Equal(New Double() {1.5, 0.5}, slices.Select(Function(s) s.YValue).ToArray())
-        Assert.Same(Member("tabpStatistics_stop_reason"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+        Assert.Same(Member(client, "tabpStatistics_stop_reason"), DirectCast(Member(client, "tabClient"), TabControl).SelectedTab)
     End Sub
 
     <Fact>
@@ -178,73 +167,34 @@ Public Class ClientCommandTests
         client.usClient.Chosen_machine_id = "M1"
 
         Dim hour As String = Date.Now.ToString("HH")
-        Click("tsbtnTransactions_today")
+        Click(client, "tsbtnTransactions_today")
 
-        Assert.Contains("Service1.fensavo_get_transaction_history_detail(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", the_date=""" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00.000"", hour=""" & hour & """)", Journal())
-        Assert.Same(Member("tabpTransactions"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
+        Assert.Contains("Service1.fensavo_get_transaction_history_detail(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", the_date=""" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00.000"", hour=""" & hour & """)", Journal(dataFolder))
+        Assert.Same(Member(client, "tabpTransactions"), DirectCast(Member(client, "tabClient"), TabControl).SelectedTab)
 
-        Click("tsbtnUpdate_transaction")
+        Click(client, "tsbtnUpdate_transaction")
 
         ' The transaction the table shows first, field by field, ready to be saved back.
-        Assert.Same(Member("tabpUpdate_transaction"), DirectCast(Member("tabClient"), TabControl).SelectedTab)
-        Assert.Equal("4711", DirectCast(Member("lblUpdate_transactions_record_nr"), Control).Text)
-        Assert.Equal("M1", DirectCast(Member("lblUpdate_transactions_machine"), Control).Text)
-        Assert.Equal("2026-12-14 09:15:00", DirectCast(Member("lblUpdate_transactions_trans_time"), Control).Text)
-        Assert.Equal("2", DirectCast(Member("lblUpdate_transactions_io3"), Control).Text)
-        Assert.Equal("12", DirectCast(Member("txtUpdate_transactions_counter1"), Control).Text)
-        Assert.Equal("1", DirectCast(Member("txtUpdate_transactions_shift"), Control).Text)
+        Assert.Same(Member(client, "tabpUpdate_transaction"), DirectCast(Member(client, "tabClient"), TabControl).SelectedTab)
+        Assert.Equal("4711", DirectCast(Member(client, "lblUpdate_transactions_record_nr"), Control).Text)
+        Assert.Equal("M1", DirectCast(Member(client, "lblUpdate_transactions_machine"), Control).Text)
+        Assert.Equal("2026-12-14 09:15:00", DirectCast(Member(client, "lblUpdate_transactions_trans_time"), Control).Text)
+        Assert.Equal("2", DirectCast(Member(client, "lblUpdate_transactions_io3"), Control).Text)
+        Assert.Equal("12", DirectCast(Member(client, "txtUpdate_transactions_counter1"), Control).Text)
+        Assert.Equal("1", DirectCast(Member(client, "txtUpdate_transactions_shift"), Control).Text)
     End Sub
 
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
     Private Sub StartClient()
-        ' The back-end's texts (get_language_translation): the client's translation worker replaces
-        ' the texts with what it gets, and the forms read them as they open.
-        Dim texts As New DataSet("NewDataSet")
-        Dim status As DataTable = texts.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "")
-        Dim translation As DataTable = texts.Tables.Add("translation")
-        translation.Columns.Add("text", GetType(String))
-        translation.Rows.Add("")
-        translation.Rows.Add("Machine")
-        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
-    ''' <summary>
-    ''' Clicks the item the form put into its member of that name, on the toolbar it shows.
-    ''' </summary>
-    Private Sub Click(name As String)
-        Dim item As ToolStripItem = DirectCast(Member(name), ToolStripItem)
-        Dim top As ToolStripItem = item
-        Do While top.OwnerItem IsNot Nothing
-            top = top.OwnerItem
-        Loop
-        Assert.Same(client.Controls("tsOverview_dep"), top.Owner)
-        item.PerformClick()
-    End Sub
-
-    Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
-    End Function
-
-    Private Function Journal() As String
-        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        If client IsNot Nothing Then client.Hide()
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        HideClient(client)
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -7,14 +7,8 @@
 ' under the working folder and opens its images from there, so the test works in a temp folder of
 ' its own that gets a placeholder for each image.
 Imports System.Data
-Imports System.Drawing
-Imports System.Diagnostics
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
-Imports System.Runtime.CompilerServices
-Imports System.Threading
 
 <Collection("Working folder")>
 Public Class ClientLoadTests
@@ -34,10 +28,7 @@ Public Class ClientLoadTests
     Private ReadOnly texts As Object = translation.GetType().GetField("strTl").GetValue(translation)
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -48,7 +39,7 @@ Public Class ClientLoadTests
 
         Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 R"}, ShownOverview())
         ' The overview's machines, as the overview rows and their clicks read them.
-        Dim listed As IEnumerable = DirectCast(GetType(Global.dratenex.frmClient).GetField("AlOverview", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client), IEnumerable)
+        Dim listed As IEnumerable = DirectCast(Member(client, "AlOverview"), IEnumerable)
         Assert.Equal(New String() {"M1 Press 1", "M2 Lathe 2"}, listed.Cast(Of Global.dratenex.Transaction)().Select(Function(t) t.Machine_id & " " & t.Machine_description).OrderBy(Function(m) m).ToArray())
     End Sub
 
@@ -63,15 +54,11 @@ Public Class ClientLoadTests
         overview.WriteXml(file, XmlWriteMode.WriteSchema)
 
         ' A tick shows what the last load fetched and starts the next load: two ticks fetch and show.
-        Dim timer As Windows.Forms.Timer = DirectCast(ClientMember("tmrUpdate_overview"), Windows.Forms.Timer)
-        Dim worker As ComponentModel.BackgroundWorker = DirectCast(ClientMember("bgwLoad_overview"), ComponentModel.BackgroundWorker)
+        Dim timer As Windows.Forms.Timer = DirectCast(Member(client, "tmrUpdate_overview"), Windows.Forms.Timer)
+        Dim worker As ComponentModel.BackgroundWorker = DirectCast(Member(client, "bgwLoad_overview"), ComponentModel.BackgroundWorker)
         For tick As Integer = 1 To 2
             GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, New Object() {EventArgs.Empty})
-            Dim deadline As Date = Date.Now.AddSeconds(30)
-            Do While worker.IsBusy AndAlso Date.Now < deadline
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop
+            WaitFor(Function() Not worker.IsBusy)
         Next
         Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 S"}, ShownOverview())
     End Sub
@@ -81,37 +68,19 @@ Public Class ClientLoadTests
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
-    Private Function ClientMember(name As String) As Object
-        Return GetType(Global.dratenex.frmClient).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(client)
-    End Function
-
     ''' <summary>
     ''' What the user sees: the texts of the overview grid's shown columns, row by row.
     ''' </summary>
     Private Function ShownOverview() As String()
-        Dim table As Object = ClientMember("ttOverview_table")
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim table As Object = Member(client, "ttOverview_table")
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(table, "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
         Return Enumerable.Range(0, view.RowCount).Select(Function(h) String.Join(" ", view.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) view.GetRowCellDisplayText(h, c)))).OrderBy(Function(t) t).ToArray()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' The form stays undisposed (disposing it ends the application): hidden, with its timers
-        ' stopped, so that it does nothing while later tests pump messages.
-        If client IsNot Nothing Then
-            client.Hide()
-            For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                Dim timer As Windows.Forms.Timer = TryCast(field.GetValue(client), Windows.Forms.Timer)
-                If timer IsNot Nothing Then timer.Enabled = False
-            Next
-        End If
+        HideClient(client)
         translation.GetType().GetField("strTl").SetValue(translation, texts)
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

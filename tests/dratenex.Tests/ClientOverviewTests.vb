@@ -7,13 +7,11 @@
 Imports System.Data
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientOverviewTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientoverview_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -23,10 +21,7 @@ Public Class ClientOverviewTests
     Private client As Global.dratenex.frmClient
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -43,13 +38,13 @@ Public Class ClientOverviewTests
         StartClient()
 
         ' Overview - Department: the combo box lists the back-end's departments.
-        DirectCast(Member("tsmiOverview_department"), ToolStripMenuItem).PerformClick()
-        Dim combo As ComboBox = DirectCast(Member("cmbOverview_dep"), ComboBox)
+        DirectCast(Member(client, "tsmiOverview_department"), ToolStripMenuItem).PerformClick()
+        Dim combo As ComboBox = DirectCast(Member(client, "cmbOverview_dep"), ComboBox)
         WaitFor(Function() combo.Items.Count = 2)
         combo.SelectedIndex = 1
-        DirectCast(Member("btnOverview_show_dep"), Button).PerformClick()
+        DirectCast(Member(client, "btnOverview_show_dep"), Button).PerformClick()
 
-        Dim calls As String = Journal()
+        Dim calls As String = Journal(dataFolder)
         Dim shown As String = calls.Substring(calls.LastIndexOf("Service1.fensavo_get_overview_client_3_0_Q("))
         Assert.StartsWith("Service1.fensavo_get_overview_client_3_0_Q(company_id=""1"", company_key=""standin-key-1"", ", shown)
         Assert.Contains(", who=""demo"", strTime_span=""Today"", strCriteria=""department"", strCriteria_value=""D2"")", shown.Substring(0, shown.IndexOf(vbLf)))
@@ -68,10 +63,10 @@ Public Class ClientOverviewTests
         StartClient()
 
         ' Overview - Machine overview lists it before its add item.
-        Dim menu As ToolStripMenuItem = DirectCast(Member("tsmiOverview_machine"), ToolStripMenuItem)
+        Dim menu As ToolStripMenuItem = DirectCast(Member(client, "tsmiOverview_machine"), ToolStripMenuItem)
         Assert.Equal("Press line", menu.DropDownItems(0).Text)
-        Assert.Same(Member("tsmiOverview_machine_add"), menu.DropDownItems(menu.DropDownItems.Count - 1))
-        Assert.Contains("""system_function"":""machine_overview""", Journal())
+        Assert.Same(Member(client, "tsmiOverview_machine_add"), menu.DropDownItems(menu.DropDownItems.Count - 1))
+        Assert.Contains("""system_function"":""machine_overview""", Journal(dataFolder))
         menu.DropDownItems(0).PerformClick()
 
         Dim viewer As Global.dratenex.frmOverviewViewer = Application.OpenForms.OfType(Of Global.dratenex.frmOverviewViewer)().Single()
@@ -80,73 +75,20 @@ Public Class ClientOverviewTests
             Assert.Equal("Press line", viewer.Text)
             Assert.Single(AllControls(viewer).OfType(Of Global.dratenex.ucMyMachinesOverview)())
             ' The viewer loads the machine overview.
-            WaitFor(Function() Journal().Contains("Service1.fensavo_get_overview_machine("))
+            WaitFor(Function() Journal(dataFolder).Contains("Service1.fensavo_get_overview_machine("))
         Finally
             viewer.Close()
         End Try
     End Sub
-
-    ''' <summary>
-    ''' A DataSet as fensavo_execute_json answers a successful call: its call_status (call_code 0).
-    ''' </summary>
-    Private Shared Function JsonAnswer() As DataSet
-        Dim answer As New DataSet("NewDataSet")
-        Dim status As DataTable = answer.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "")
-        Return answer
-    End Function
-
-    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
 
     Private Sub StartClient()
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
-    ''' <summary>
-    ''' Pumps the form thread's messages until the condition holds (the client's loads hand their
-    ''' results back through them), at most 30 s.
-    ''' </summary>
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(30)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException()
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
-    Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
-    End Function
-
-    Private Function Journal() As String
-        Using reader As New StreamReader(New FileStream(Path.Combine(dataFolder, "journal.txt"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' The form stays undisposed (disposing it ends the application): hidden, with its timers
-        ' stopped, so that it does nothing while later tests pump messages.
-        If client IsNot Nothing Then
-            client.Hide()
-            For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                Dim timer As Windows.Forms.Timer = TryCast(field.GetValue(client), Windows.Forms.Timer)
-                If timer IsNot Nothing Then timer.Enabled = False
-            Next
-        End If
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        HideClient(client)
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -3,13 +3,11 @@
 ' form. The lists (AlOverview, AlHist, ...) and the controls are the form's Private/Friend members,
 ' reached by reflection. The form is created, not shown: nothing loads from a back-end.
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientPanelTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_panels_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
@@ -25,17 +23,12 @@ Public Class ClientPanelTests
     End Sub
 
     Private Function Ctl(strName As String) As Control
-        Return DirectCast(GetType(Global.dratenex.frmClient).GetProperty(strName, Members).GetValue(client), Control)
+        Return DirectCast(Member(client, strName), Control)
     End Function
 
     Private Function List(strName As String) As ArrayList
-        Return DirectCast(GetType(Global.dratenex.frmClient).GetField(strName, Members).GetValue(client), ArrayList)
+        Return DirectCast(Member(client, strName), ArrayList)
     End Function
-
-    ''' <summary>Raises an event on a control the way WinForms does, through its On&lt;Event&gt;.</summary>
-    Private Shared Sub Raise(c As Control, strEvent As String, Optional e As EventArgs = Nothing)
-        GetType(Control).GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
-    End Sub
 
     Private Shared Function Machine_row(strMachine As String) As Global.dratenex.Transaction
         Dim tr As New Global.dratenex.Transaction()
@@ -97,12 +90,11 @@ Public Class ClientPanelTests
         Assert.Equal("2026-12-01", Ctl("lblHist_per_day_date1").Text)
 
         ' Held down: the button names its list for the scroll timer until it is let go.
-        Dim fldHeld As FieldInfo = GetType(Global.dratenex.frmClient).GetField("bolMouse_down_scroll_down", Members)
         Raise(Ctl("btnHist_scroll_down"), "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Assert.True(CBool(fldHeld.GetValue(client)))
-        Assert.Equal("Hist", GetType(Global.dratenex.frmClient).GetField("strTab_to_scroll", Members).GetValue(client))
+        Assert.True(CBool(Member(client, "bolMouse_down_scroll_down")))
+        Assert.Equal("Hist", Member(client, "strTab_to_scroll"))
         Raise(Ctl("btnHist_scroll_down"), "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Assert.False(CBool(fldHeld.GetValue(client)))
+        Assert.False(CBool(Member(client, "bolMouse_down_scroll_down")))
     End Sub
 
     <Fact>
@@ -182,11 +174,7 @@ Public Class ClientPanelTests
         For Each strImage As String In pictures
             File.Delete(strImage)
         Next
-        Directory.SetCurrentDirectory(oldFolder)
-        Try
-            Directory.Delete(workFolder, True)
-        Catch ex As IOException
-        End Try
+        EndTest(Nothing, oldFolder, workFolder)
     End Sub
 
 End Class

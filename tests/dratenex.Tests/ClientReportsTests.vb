@@ -7,13 +7,11 @@
 Imports System.Data
 Imports System.IO
 Imports System.IO.Compression
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientReportsTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientreports_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -23,10 +21,7 @@ Public Class ClientReportsTests
     Private client As Global.dratenex.frmClient
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -36,20 +31,20 @@ Public Class ClientReportsTests
         WriteJsonAnswer("get_report_list", "report_list", {"report_identity", "record_no", "report_name"},
                         {"sql_excel", "1", "SQL to Excel"}, {"log_book_list", "2", "Log book list"})
         StartClient()
-        Dim list As Global.dratenex.ucReport_list = DirectCast(Member("ttReport_list"), Global.dratenex.ucReport_list)
+        Dim list As Global.dratenex.ucReport_list = DirectCast(Member(client, "ttReport_list"), Global.dratenex.ucReport_list)
         WaitFor(Function() list.data_source IsNot Nothing)
 
         ' The list is on the reports tab with the back-end's reports.
-        Assert.Same(Member("tabpReports"), list.Parent)
+        Assert.Same(Member(client, "tabpReports"), list.Parent)
         Assert.Equal(New String() {"SQL to Excel", "Log book list"}, list.data_source.Rows.Cast(Of DataRow)().Select(Function(r) r("report_name").ToString()).ToArray())
 
         ' A click on the second report: the report factory's selection viewer beside the list.
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GetType(Global.dratenex.ucReport_list).GetProperty("gvGrid_view", Members).GetValue(list), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(list, "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
         view.FocusedRowHandle = 1
         list.gvGrid_view_Selection_Changed(view, New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), 1, Nothing))
 
         Assert.Equal("log_book_list", list.Selected_report_identity)
-        Dim viewer As Control = DirectCast(Member("tabpReports"), TabPage).Controls("ucReportSelectionViewer")
+        Dim viewer As Control = DirectCast(Member(client, "tabpReports"), TabPage).Controls("ucReportSelectionViewer")
         Assert.NotNull(viewer)
         Assert.IsType(Of Global.dratenex.ucReport_selection_viewer)(viewer)
     End Sub
@@ -70,15 +65,15 @@ Public Class ClientReportsTests
         Directory.CreateDirectory(Path.Combine(workFolder, "user_files"))
         StartClient()
 
-        Click("tsbtnQuick_reports")
+        Click(client, "tsbtnQuick_reports")
         Dim quick As Global.dratenex.frmQuick_reports = client.OwnedForms.OfType(Of Global.dratenex.frmQuick_reports)().Single()
-        Dim schedules As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GetType(Global.dratenex.frmQuick_reports).GetProperty("gvSchedules", Members).GetValue(quick), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim schedules As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(quick, "gvSchedules"), DevExpress.XtraGrid.Views.Grid.GridView)
         WaitFor(Function() schedules.RowCount = 1)
         schedules.SelectRow(0)
-        DirectCast(GetType(Global.dratenex.frmQuick_reports).GetProperty("btnShow_report", Members).GetValue(quick), Button).PerformClick()
+        DirectCast(Member(quick, "btnShow_report"), Button).PerformClick()
 
         ' Query 7 with the report's period; the workbook the viewer saved holds the rows returned.
-        Assert.Contains("Service1.fensavo_execute_sql_with_tags_16_1_54(company_id=""1"", company_key=""standin-key-1"", sql_query_no=""7""", Journal())
+        Assert.Contains("Service1.fensavo_execute_sql_with_tags_16_1_54(company_id=""1"", company_key=""standin-key-1"", sql_query_no=""7""", Journal(dataFolder))
         Dim workbook As String = Path.Combine(workFolder, "user_files", "report_sql_to_excel.xlsx")
         Assert.True(File.Exists(workbook))
         Using zip As ZipArchive = ZipFile.OpenRead(workbook)
@@ -99,10 +94,10 @@ Public Class ClientReportsTests
 
         ' The employee number typed into the keyboard form the command opens.
         AnswerKeyboard("E7")
-        Click("tsbtnLog_in_out_employee")
+        Click(client, "tsbtnLog_in_out_employee")
 
         ' Signed in nowhere (the stand-in's empty answer): signed in at M2.
-        Dim calls As String = Journal()
+        Dim calls As String = Journal(dataFolder)
         Assert.Contains("Service1.fensavo_get_employee_signed_in_Fensavo(company_id=""1"", company_key=""standin-key-1"", employee_id=""E7"")", calls)
         Assert.Contains("Service1.fensavo_sign_in_employee_at_machine(company_id=""1"", company_key=""standin-key-1"", employee_id=""E7"", machine_id=""M2""", calls)
         Assert.DoesNotContain("fensavo_sign_out_employee_at_machine_3_0", calls)
@@ -137,16 +132,16 @@ Public Class ClientReportsTests
         reasons.WriteXml(Path.Combine(dataFolder, "fensavo_get_stop_reason_list.xml"), XmlWriteMode.WriteSchema)
         StartClient()
         client.usClient.Chosen_machine_id = "M1"
-        Click("tsbtnTransactions_today")
-        Click("tsbtnUpdate_transaction")
+        Click(client, "tsbtnTransactions_today")
+        Click(client, "tsbtnUpdate_transaction")
 
         ' The back-end's stop reasons, the row's own chosen; then another one chosen and saved.
-        Dim reason As ComboBox = DirectCast(Member("cmbUpdate_transactions_stop_reason"), ComboBox)
+        Dim reason As ComboBox = DirectCast(Member(client, "cmbUpdate_transactions_stop_reason"), ComboBox)
         Assert.Equal("S1 : Tool change", reason.Text)
         reason.SelectedItem = "S2 : Material"
-        DirectCast(Member("btnUpdate_transactions_save"), Button).PerformClick()
+        DirectCast(Member(client, "btnUpdate_transactions_save"), Button).PerformClick()
 
-        Assert.Contains("Service1.fensavo_update_transaction(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", stop_number=""0"", stop_reason=""S2"", status=""S""", Journal())
+        Assert.Contains("Service1.fensavo_update_transaction(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", stop_number=""0"", stop_reason=""S2"", status=""S""", Journal(dataFolder))
     End Sub
 
     <Fact>
@@ -165,12 +160,12 @@ Public Class ClientReportsTests
         client.usClient.Chosen_machine_id = "M1"
         client.usClient.Chosen_card_no = "C501"
 
-        DirectCast(Member("tabClient"), TabControl).SelectTab(DirectCast(Member("tabpCavity_reduction"), TabPage))
+        DirectCast(Member(client, "tabClient"), TabControl).SelectTab(DirectCast(Member(client, "tabpCavity_reduction"), TabPage))
 
         ' The inserts of the running order's tool on M1, one slot each; the other slots hidden.
-        Assert.Contains("function_name=""get_work_order_tool_inserts"", json_data=""{""tool_id"":""T1"",""machine_id"":""M1""}""", Journal())
-        Assert.Equal(New String() {"I-11", "I-12"}, DirectCast(Member("AlCavity_reduction"), ArrayList).Cast(Of Global.dratenex.Tools)().Select(Function(t) t.Insert_id).ToArray())
-        Dim slots As Control = DirectCast(Member("gpbCavity_reduction"), Control)
+        Assert.Contains("function_name=""get_work_order_tool_inserts"", json_data=""{""tool_id"":""T1"",""machine_id"":""M1""}""", Journal(dataFolder))
+        Assert.Equal(New String() {"I-11", "I-12"}, DirectCast(Member(client, "AlCavity_reduction"), ArrayList).Cast(Of Global.dratenex.Tools)().Select(Function(t) t.Insert_id).ToArray())
+        Dim slots As Control = DirectCast(Member(client, "gpbCavity_reduction"), Control)
         Assert.True(slots.Controls("gpbCavity_reduction1").Visible)
         Assert.True(slots.Controls("gpbCavity_reduction2").Visible)
         Assert.False(slots.Controls("gpbCavity_reduction3").Visible)
@@ -183,12 +178,7 @@ Public Class ClientReportsTests
     ''' A fensavo_execute_json answer: call_status 0 and one table of text columns.
     ''' </summary>
     Private Sub WriteJsonAnswer(functionName As String, tableName As String, columns() As String, ParamArray rows()() As String)
-        Dim answer As New DataSet("NewDataSet")
-        Dim status As DataTable = answer.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Columns.Add("call_message_translation", GetType(Integer))
-        status.Rows.Add(0, "", 0)
+        Dim answer As DataSet = JsonAnswer()
         Dim table As DataTable = answer.Tables.Add(tableName)
         For Each column As String In columns
             table.Columns.Add(column, GetType(String))
@@ -208,66 +198,20 @@ Public Class ClientReportsTests
                                    Dim keyboard As Global.dratenex.frmKeyboard = Application.OpenForms.OfType(Of Global.dratenex.frmKeyboard)().FirstOrDefault()
                                    If keyboard Is Nothing OrElse Not keyboard.Visible Then Return
                                    timer.Stop()
-                                   Dim type As Type = GetType(Global.dratenex.frmKeyboard)
-                                   DirectCast(type.GetProperty("txtInput_text", Members).GetValue(keyboard), TextBox).Text = text
-                                   DirectCast(type.GetProperty("btnKeyboard_text_save", Members).GetValue(keyboard), Button).PerformClick()
+                                   DirectCast(Member(keyboard, "txtInput_text"), TextBox).Text = text
+                                   DirectCast(Member(keyboard, "btnKeyboard_text_save"), Button).PerformClick()
                                End Sub
         timer.Start()
     End Sub
 
-    Private Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(30)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException()
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     Private Sub StartClient()
-        Dim texts As New DataSet("NewDataSet")
-        Dim status As DataTable = texts.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "")
-        Dim translation As DataTable = texts.Tables.Add("translation")
-        translation.Columns.Add("text", GetType(String))
-        translation.Rows.Add("")
-        translation.Rows.Add("Machine")
-        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
-    Private Sub Click(name As String)
-        Dim item As ToolStripItem = DirectCast(Member(name), ToolStripItem)
-        Dim top As ToolStripItem = item
-        Do While top.OwnerItem IsNot Nothing
-            top = top.OwnerItem
-        Loop
-        Assert.Same(client.Controls("tsOverview_dep"), top.Owner)
-        item.PerformClick()
-    End Sub
-
-    Private Function Member(name As String) As Object
-        Dim field As FieldInfo = GetType(Global.dratenex.frmClient).GetField(name, Members)
-        If field IsNot Nothing Then Return field.GetValue(client)
-        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
-    End Function
-
-    Private Function Journal() As String
-        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        If client IsNot Nothing Then client.Hide()
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        HideClient(client)
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -3,13 +3,11 @@
 ' form. The form is created, not shown, in a working folder with the pictures it loads as it is
 ' created; its lists and controls are Private/Friend members, reached by reflection.
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientTabTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly workFolder As String = Path.Combine(Path.GetTempPath(), "client_tabs_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly client As Global.dratenex.frmClient
@@ -22,41 +20,31 @@ Public Class ClientTabTests
         client = New Global.dratenex.frmClient()
     End Sub
 
-    Private Function Member(strName As String) As Object
-        Dim t As Type = GetType(Global.dratenex.frmClient)
-        Dim p As PropertyInfo = t.GetProperty(strName, Members)
-        Return If(p IsNot Nothing, p.GetValue(client), t.GetField(strName, Members).GetValue(client))
-    End Function
-
-    Private Shared Sub Raise(c As Control, strEvent As String)
-        GetType(Control).GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub Hovering_an_overview_row_shows_a_labels_whole_text_and_the_cycle_lights_planned_cycle_time()
         Dim tr As New Global.dratenex.Transaction()
         tr.Machine_id = "M1"
         tr.Plan_cycle_time = 42.5
-        DirectCast(Member("AlOverview"), ArrayList).Add(tr)
-        Dim lblStop_reason As Control = DirectCast(Member("lblOverview_dep_stop_reason2"), Control)
+        DirectCast(Member(client, "AlOverview"), ArrayList).Add(tr)
+        Dim lblStop_reason As Control = DirectCast(Member(client, "lblOverview_dep_stop_reason2"), Control)
         lblStop_reason.Text = "Tool change, waiting for the setter"
 
         Raise(lblStop_reason, "MouseHover")
-        Dim ttpGeneral As ToolTip = DirectCast(Member("ttpOverview_general"), ToolTip)
+        Dim ttpGeneral As ToolTip = DirectCast(Member(client, "ttpOverview_general"), ToolTip)
         Assert.Equal("Tool change, waiting for the setter", ttpGeneral.GetToolTip(lblStop_reason))
 
-        Dim imgC_time As Control = DirectCast(Member("imgOverview_dep_c_time1"), Control)
+        Dim imgC_time As Control = DirectCast(Member(client, "imgOverview_dep_c_time1"), Control)
         Raise(imgC_time, "MouseHover")
         Assert.Equal(CStr(42.5), ttpGeneral.GetToolTip(imgC_time))
     End Sub
 
     <Fact>
     Public Sub Previous_and_next_hour_step_through_the_hour_list_to_its_ends_and_choose_the_hour()
-        Dim cmbHour As ComboBox = DirectCast(Member("cmbTransactions_hour"), ComboBox)
+        Dim cmbHour As ComboBox = DirectCast(Member(client, "cmbTransactions_hour"), ComboBox)
         cmbHour.Items.AddRange(New Object() {"07", "08", "09"})
         cmbHour.SelectedIndex = 1
-        Dim btnNext As Control = DirectCast(Member("btnTransaction_next_hour"), Control)
-        Dim btnPrevious As Control = DirectCast(Member("btnTransaction_previous_hour"), Control)
+        Dim btnNext As Control = DirectCast(Member(client, "btnTransaction_next_hour"), Control)
+        Dim btnPrevious As Control = DirectCast(Member(client, "btnTransaction_previous_hour"), Control)
 
         Raise(btnNext, "Click")
         Assert.Equal("09", client.usClient.Chosen_trans_hour)
@@ -76,10 +64,10 @@ Public Class ClientTabTests
         dtOverview.Columns.Add("object_description")
         dtOverview.Rows.Add("M1", "Press 1")
         dtOverview.Rows.Add("M2", "Press 2")
-        Dim ttOverview_table As Object = Member("ttOverview_table")
+        Dim ttOverview_table As Object = Member(client, "ttOverview_table")
         ttOverview_table.data_source = dtOverview
 
-        Dim gvGrid_view As Object = GetType(Global.dratenex.ucOverviewTable).GetProperty("gvGrid_view", Members).GetValue(ttOverview_table)
+        Dim gvGrid_view As Object = Member(ttOverview_table, "gvGrid_view")
         gvGrid_view.FocusedRowHandle = 1
         Assert.Equal("M2", client.usClient.Chosen_machine_id)
         Assert.Equal("Press 2", client.usClient.Chosen_machine_description)
@@ -90,11 +78,7 @@ Public Class ClientTabTests
         For Each strImage As String In pictures
             File.Delete(strImage)
         Next
-        Directory.SetCurrentDirectory(oldFolder)
-        Try
-            Directory.Delete(workFolder, True)
-        Catch ex As IOException
-        End Try
+        EndTest(Nothing, oldFolder, workFolder)
     End Sub
 
 End Class

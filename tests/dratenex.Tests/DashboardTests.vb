@@ -22,10 +22,7 @@ Public Class DashboardTests
     Private ReadOnly shown As New List(Of Form)
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
 
@@ -62,7 +59,7 @@ Public Class DashboardTests
                     If Viewer(dashboard, "grid") IsNot Nothing Then grid = DirectCast(Member(Viewer(dashboard, "grid"), "gcGrid"), DevExpress.XtraGrid.GridControl)
                     If Viewer(dashboard, "gauge") IsNot Nothing Then gauge = DirectCast(Member(Viewer(dashboard, "gauge"), "ucGauge"), Global.dratenex.ucGauge)
                     Return grid IsNot Nothing AndAlso gauge IsNot Nothing AndAlso TypeOf grid.DataSource Is DataTable AndAlso gauge.gauge_value = 73.5
-                End Function)
+                End Function, 60)
         Assert.Equal({"M1", "M2"}, DirectCast(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("machine"))).ToArray())
         Assert.Equal(3, dashboard.MdiChildren.Length)
 
@@ -89,7 +86,7 @@ Public Class DashboardTests
         Dim editor As Global.dratenex.frmDashboard_edit = DirectCast(Member(client, "frmDashboard_editor"), Global.dratenex.frmDashboard_edit)
         shown.Add(editor)
         Dim list As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(editor, "gvDashboards"), DevExpress.XtraGrid.Views.Grid.GridView)
-        WaitFor(Function() list.RowCount = 2)
+        WaitFor(Function() list.RowCount = 2, 60)
         list.FocusedRowHandle = 0
         DirectCast(Member(editor, "btnShow_dashboard"), Button).PerformClick()
 
@@ -97,7 +94,7 @@ Public Class DashboardTests
         shown.Add(dashboard)
         ' A grid or chart saves its layout once its data is bound (else the save warns).
         WaitFor(Function() dashboard.MdiChildren.Length = 3 AndAlso TypeOf DirectCast(Member(Viewer(dashboard, "grid"), "gcGrid"), DevExpress.XtraGrid.GridControl).DataSource Is DataTable AndAlso
-                           DirectCast(Member(Viewer(dashboard, "graph"), "pgGrid"), DevExpress.XtraPivotGrid.PivotGridControl).DataSource IsNot Nothing)
+                           DirectCast(Member(Viewer(dashboard, "graph"), "pgGrid"), DevExpress.XtraPivotGrid.PivotGridControl).DataSource IsNot Nothing, 60)
 
         ' Ctrl+M opens the dashboard's menu; in edit mode it offers Create window, whose dialog
         ' creates the object "Scrap" and links it to the dashboard.
@@ -120,7 +117,7 @@ Public Class DashboardTests
 
         DirectCast(Member(menu, "bbiSaveSettings"), DevExpress.XtraBars.BarItem).PerformClick()
 
-        Dim calls As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Dim calls As String = Journal(dataFolder)
         Assert.Contains("Service1.fensavo_create_dashboard_links_20_0_2(company_id=""1"", company_key=""standin-key-1"", dashboard_id=""1"", dashboard_object_id=""16""", calls)
         Dim added As Form = dashboard.MdiChildren.OfType(Of Global.dratenex.frmDashboard_object_viewer)().Single(Function(c) c.object_id = 16)
         Assert.Contains("Service1.fensavo_save_dashboard_settings(company_id=""1"", company_key=""standin-key-1"", dashboard_id=""1"", settings=""dashboard-:-", calls)
@@ -129,12 +126,6 @@ Public Class DashboardTests
 
     Private Shared Function Viewer(dashboard As Form, type As String) As Global.dratenex.frmDashboard_object_viewer
         Return dashboard.MdiChildren.OfType(Of Global.dratenex.frmDashboard_object_viewer)().FirstOrDefault(Function(v) v.strType = type)
-    End Function
-
-    Private Shared Function Member(owner As Object, name As String) As Object
-        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Members)
-        If p IsNot Nothing Then Return p.GetValue(owner)
-        Return owner.GetType().GetField(name, Members).GetValue(owner)
     End Function
 
     Private Sub WriteTable(method As String, columns As String(), ParamArray rows As Object()())
@@ -151,34 +142,11 @@ Public Class DashboardTests
         ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
     End Sub
 
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException("the dashboard did not get there in 60 s")
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
-    Private Shared Sub Pump(seconds As Integer)
-        Dim until As Date = Date.Now.AddSeconds(seconds)
-        Do While Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In shown
             If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Hide()
         Next
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -58,10 +58,7 @@ Public Class DevExpressStandInTests
     <Fact>
     Public Sub Scheduled_stop_list_writes_a_pdf_of_its_rows()
         Dim dataFolder As String = Path.Combine(root, "backend")
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         ' The machines chosen (none more) and the stops the report lists.
         Dim machines As New DataSet("NewDataSet")
         machines.Tables.Add("machines").Columns.Add("object_no", GetType(String))
@@ -99,13 +96,7 @@ Public Class DevExpressStandInTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If form IsNot Nothing Then form.Dispose()
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

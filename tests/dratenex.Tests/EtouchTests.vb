@@ -8,13 +8,11 @@
 ' reached by reflection. The terminal writes its logs under the working folder and opens its images
 ' from there, so the test works in a temp folder that gets the shipped pictures (StandInBackend).
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class EtouchTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "etouch_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -26,10 +24,7 @@ Public Class EtouchTests
     Private etouch As Global.dratenex.frmetouch
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -39,32 +34,32 @@ Public Class EtouchTests
         StartEtouch()
         ' The terminal shows the running order (ro_Panel1) and the planned ones (po_panel1..) once
         ' it has read them.
-        WaitFor(Function() Text("p_porder_1") = "WO1002" AndAlso Text("r_porder_1") = "WO1001")
+        WaitFor(Function() Text("p_porder_1") = "WO1002" AndAlso Text("r_porder_1") = "WO1001", 60)
 
         ' A click on the planned row chooses the order; the start key starts it. Both are on the
         ' order page, in the form.
-        Assert.Same(etouch, DirectCast(Member("p_porder_1"), Control).TopLevelControl)
-        Assert.Same(Member("tabpOrder"), DirectCast(Member("start_torder"), Control).Parent)
-        Raise("p_porder_1", "OnClick")
-        DirectCast(Member("start_torder"), Button).PerformClick()
-        WaitFor(Function() Journal().Contains("function_name=""start_work_order"""))
-        Assert.Contains("json_data=""{""machine_id"":""M1"",""card_no"":""C1002""", Journal())
+        Assert.Same(etouch, DirectCast(Member(etouch, "p_porder_1"), Control).TopLevelControl)
+        Assert.Same(Member(etouch, "tabpOrder"), DirectCast(Member(etouch, "start_torder"), Control).Parent)
+        Raise(DirectCast(Member(etouch, "p_porder_1"), Control), "Click")
+        DirectCast(Member(etouch, "start_torder"), Button).PerformClick()
+        WaitFor(Function() Journal(dataFolder).Contains("function_name=""start_work_order"""), 60)
+        Assert.Contains("json_data=""{""machine_id"":""M1"",""card_no"":""C1002""", Journal(dataFolder))
 
         ' The running order chosen, its good quantity page: 1, 2 on its keypad, then save.
-        Raise("r_porder_1", "OnClick")
-        DirectCast(Member("good_qty_menu"), ToolStripButton).PerformClick()
-        Assert.Same(Member("tabpGood_qty"), DirectCast(Member("tabeTouch"), TabControl).SelectedTab)
+        Raise(DirectCast(Member(etouch, "r_porder_1"), Control), "Click")
+        DirectCast(Member(etouch, "good_qty_menu"), ToolStripButton).PerformClick()
+        Assert.Same(Member(etouch, "tabpGood_qty"), DirectCast(Member(etouch, "tabeTouch"), TabControl).SelectedTab)
         ' The keys sit on the page shown, in the form, named by their text.
         For Each key As String In {"btnGood_qty_1", "btnGood_qty_2", "btnGood_qty_save"}
-            Assert.Same(Member("tabpGood_qty"), DirectCast(Member(key), Control).Parent)
+            Assert.Same(Member(etouch, "tabpGood_qty"), DirectCast(Member(etouch, key), Control).Parent)
         Next
         Assert.Equal("1", Text("btnGood_qty_1"))
-        DirectCast(Member("btnGood_qty_1"), Button).PerformClick()
-        DirectCast(Member("btnGood_qty_2"), Button).PerformClick()
-        DirectCast(Member("btnGood_qty_save"), Button).PerformClick()
+        DirectCast(Member(etouch, "btnGood_qty_1"), Button).PerformClick()
+        DirectCast(Member(etouch, "btnGood_qty_2"), Button).PerformClick()
+        DirectCast(Member(etouch, "btnGood_qty_save"), Button).PerformClick()
 
-        WaitFor(Function() Journal().Contains("function_name=""receive_good_qty"""))
-        Dim good As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("function_name=""receive_good_qty"""))
+        WaitFor(Function() Journal(dataFolder).Contains("function_name=""receive_good_qty"""), 60)
+        Dim good As String = Journal(dataFolder).Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("function_name=""receive_good_qty"""))
         Assert.Contains("""machine_id"":""M1"",""card_no"":""C1001""", good)
         Assert.Contains("""good_qty"":""12""", good)
     End Sub
@@ -83,46 +78,14 @@ Public Class EtouchTests
         etouch.Show()
     End Sub
 
-    Private Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException("The terminal did not get there; journal:" & vbLf & Journal() & vbLf & "log:" & vbLf &
-                String.Join(vbLf, Directory.GetFiles(workFolder, "*.txt", SearchOption.AllDirectories).Select(Function(f) f & vbLf & File.ReadAllText(f))))
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
-    Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmetouch).GetProperty(name, Members).GetValue(etouch)
-    End Function
-
     Private Function Text(name As String) As String
-        Return DirectCast(Member(name), Control).Text
-    End Function
-
-    Private Sub Raise(name As String, method As String)
-        GetType(Control).GetMethod(method, Members).Invoke(Member(name), New Object() {EventArgs.Empty})
-    End Sub
-
-    Private Function Journal() As String
-        Dim f As String = Path.Combine(dataFolder, "journal.txt")
-        If Not File.Exists(f) Then Return ""
-        Using reader As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
+        Return DirectCast(Member(etouch, name), Control).Text
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If etouch IsNot Nothing Then etouch.Hide()
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -4,13 +4,11 @@
 ' reflection; each click is raised on the control itself (its protected OnClick).
 Imports System.Data
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ExTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "ex_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -46,11 +44,7 @@ Public Class ExTests
         ex = New Global.dratenex.frmFensavo_ex()
         ex.Show()
         ' Past the designer's timers: the demand list's (5 s) and the warnings' (15 s).
-        Dim deadline As Date = Date.Now.AddSeconds(17)
-        Do While Date.Now < deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        Pump(17)
         Assert.False(ex.IsDisposed)
 
         ' New order material, Starta on the planned row, then the picking with its three values.
@@ -61,16 +55,15 @@ Public Class ExTests
         DirectCast(Ctl("txtInput_kuts_new_material_all_qty"), TextBox).Text = "12"
         Click("btnInput_kuts_new_material_all_start")
 
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-        Assert.Contains("Service1.fensavo_ex_save_picking_material(company_id=""1"", company_key=""standin-key-1"", pick_location=""1"", type_id=""12"", prod_order=""T100"", material_no=""MAT1"", material_description=""Kuts 50"", melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", journal)
+        Assert.Contains("Service1.fensavo_ex_save_picking_material(company_id=""1"", company_key=""standin-key-1"", pick_location=""1"", type_id=""12"", prod_order=""T100"", material_no=""MAT1"", material_description=""Kuts 50"", melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", Journal(dataFolder))
     End Sub
 
     Private Function Ctl(name As String) As Control
-        Return DirectCast(GetType(Global.dratenex.frmFensavo_ex).GetProperty(name, Members).GetValue(ex), Control)
+        Return DirectCast(Member(ex, name), Control)
     End Function
 
     Private Sub Click(name As String)
-        GetType(Control).GetMethod("OnClick", Members).Invoke(Ctl(name), New Object() {EventArgs.Empty})
+        Raise(Ctl(name), "Click")
         Application.DoEvents()
     End Sub
 
@@ -79,18 +72,12 @@ Public Class ExTests
         ' timers stopped.
         If ex IsNot Nothing Then
             ex.Hide()
-            Dim components As ComponentModel.IContainer = DirectCast(GetType(Global.dratenex.frmFensavo_ex).GetField("components", Members).GetValue(ex), ComponentModel.IContainer)
+            Dim components As ComponentModel.IContainer = DirectCast(Member(ex, "components"), ComponentModel.IContainer)
             For Each timer As Windows.Forms.Timer In components.Components.OfType(Of Windows.Forms.Timer)()
                 timer.Stop()
             Next
         End If
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch e As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -23,10 +23,7 @@ Public Class ModeSlipTests
     Private server As Process
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -78,8 +75,7 @@ Public Class ModeSlipTests
             Click(kpi, "btnKPI_edit_update")
         End Using
 
-        Dim journal As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
-        Dim update As String = journal.Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_update_KPI_transactions_2_6_C("))
+        Dim update As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_update_KPI_transactions_2_6_C("))
         Assert.Contains("code=""K2""", update)
         Assert.Contains("record_no=""12""", update)
         Assert.Contains("value=""42""", update)
@@ -117,7 +113,7 @@ Public Class ModeSlipTests
             Assert.Equal(0, CInt(live("bad_calls_total")))
             status.Dispose()
         End Using
-        Assert.Contains("/backup/Service1.asmx", File.ReadAllText(Path.Combine(dataFolder, "journal.txt")))
+        Assert.Contains("/backup/Service1.asmx", Journal(dataFolder))
     End Sub
 
     <Fact>
@@ -166,11 +162,7 @@ Public Class ModeSlipTests
         Save(pallet, "fensavo_get_sf90_row_from_moulding")
         ' One answer for every action of sf90_printout_reprint: the machine is valid ("1"), the
         ' next package ordinal 1, the printer and media; a print is accepted.
-        Dim answer As New DataSet("NewDataSet")
-        Dim status As DataTable = answer.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "")
+        Dim answer As DataSet = JsonAnswer()
         answer.Tables.Add("result").Columns.Add("value")
         answer.Tables("result").Rows.Add("1")
         answer.Tables.Add(Table("tblPrinter", "printer", "media", "trigger_file", "place_file_at", "excel_mapped_row"))
@@ -192,13 +184,13 @@ Public Class ModeSlipTests
             Find(frm, "txtPallet_qty").Text = "500"
             Click(frm, "btnReprint")
             Assert.Contains(Application.OpenForms.OfType(Of Global.dratenex.frmThree_second_message)(), Function(m) m.message = "Pallantal får inte vara större än 48.")
-            Assert.DoesNotContain("print_pallet_flag_v2", File.ReadAllText(Path.Combine(dataFolder, "journal.txt")))
+            Assert.DoesNotContain("print_pallet_flag_v2", Journal(dataFolder))
 
             Find(frm, "txtPallet_qty").Text = "12"
             Click(frm, "btnReprint")
         End Using
 
-        Dim print As String = File.ReadAllText(Path.Combine(dataFolder, "journal.txt")).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("print_pallet_flag_v2"))
+        Dim print As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("print_pallet_flag_v2"))
         Assert.Contains("""reprint"":""True""", print)
         Assert.Contains("""internal_pallet_qty"":""12""", print)
         Assert.Contains("""record_no"":""123456""", print)
@@ -249,13 +241,7 @@ Public Class ModeSlipTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.SetCurrentDirectory(oldFolder)
         app.GetType("dratenex.modStart").GetField("StrApp").SetValue(Nothing, oldApp)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 End Class

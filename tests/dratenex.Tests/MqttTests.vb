@@ -63,10 +63,7 @@ Public Class MqttTests
             Me.password = password
             folder = Path.Combine(Path.GetTempPath(), "dratenex-mqtt-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(folder)
-            Dim listener As New TcpListener(IPAddress.Loopback, 0)
-            listener.Start()
-            Port = CType(listener.LocalEndpoint, IPEndPoint).Port
-            listener.Stop()
+            Port = FreePort()
 
             Dim config As New StringBuilder()
             config.AppendLine("listener " & Port & " 127.0.0.1")

@@ -48,7 +48,7 @@ Public Class OpcConnectorTests
                     Dim deadline As Date = Date.Now.AddSeconds(240)
                     Do Until calls.Contains("fensavo_report_on_latest_order(") OrElse program.HasExited OrElse Date.Now > deadline
                         Threading.Thread.Sleep(1000)
-                        If File.Exists(journal) Then calls = ReadShared(journal)
+                        calls = ReadShared(journal)
                     Loop
                 Finally
                     If Not program.HasExited Then program.Kill()
@@ -100,12 +100,6 @@ Public Class OpcConnectorTests
             r(namesAndValues(i)) = namesAndValues(i + 1)
         Next
         Return r
-    End Function
-
-    Private Shared Function ReadShared(file As String) As String
-        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
     End Function
 
 End Class

@@ -5,13 +5,11 @@
 ' the test works in a temp folder of its own. Its buttons are Friend members, reached by reflection.
 Imports System.Data
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class QuickTouchTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "quicktouch_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -21,10 +19,7 @@ Public Class QuickTouchTests
     Private terminal As Global.dratenex.frmQuick_touch
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -63,21 +58,16 @@ Public Class QuickTouchTests
         ' As modStart's fensavo_quick_touch branch starts it; its worker loads each machine's reasons.
         terminal = New Global.dratenex.frmQuick_touch()
         terminal.Show()
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do Until Journal().Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("fensavo_quick_touch_get_stop_reasons_by_machine(")) = 3 AndAlso terminal.Text = "Fensavo QuickTouch"
-            If Date.Now > deadline Then Throw New TimeoutException(Journal())
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        WaitFor(Function() Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("fensavo_quick_touch_get_stop_reasons_by_machine(")) = 3 AndAlso terminal.Text = "Fensavo QuickTouch", 60)
 
         ' Machine M2, then its second reason, "Tool change".
-        DirectCast(Member("btnM_2"), Button).PerformClick()
-        Dim reason As Button = DirectCast(Member("btnStop_reason_2"), Button)
+        DirectCast(Member(terminal, "btnM_2"), Button).PerformClick()
+        Dim reason As Button = DirectCast(Member(terminal, "btnStop_reason_2"), Button)
         Assert.Equal("Tool change", reason.Text)
         Dim before As Date = Date.Now
         reason.PerformClick()
 
-        Dim sent As String = Journal().Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_receive_data_16_1_19("))
+        Dim sent As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_receive_data_16_1_19("))
         Dim record As String = sent.Substring(sent.IndexOf("RSR;"))
         Dim fields() As String = record.Substring(0, record.IndexOf(""""c)).Split(";"c)
         Assert.Equal({"RSR", "1", "standin-key-1", "M2"}, fields.Take(4).ToArray())
@@ -85,28 +75,8 @@ Public Class QuickTouchTests
         Assert.Equal({"12", ""}, fields.Skip(5).ToArray())
     End Sub
 
-    Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmQuick_touch).GetProperty(name, Members).GetValue(terminal)
-    End Function
-
-    Private Function Journal() As String
-        Dim file As String = Path.Combine(dataFolder, "journal.txt")
-        If Not IO.File.Exists(file) Then Return ""
-        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         If terminal IsNot Nothing Then terminal.Dispose()
-        If server IsNot Nothing Then
-            If Not server.HasExited Then server.Kill()
-            server.Dispose()
-        End If
-        Directory.SetCurrentDirectory(oldFolder)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 End Class

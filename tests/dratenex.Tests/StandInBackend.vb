@@ -1,14 +1,18 @@
+Imports System.Data
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Drawing
+Imports System.Reflection
 Imports System.Runtime.CompilerServices
 
 ' The back-end stand-in (stubs/SoapBackend) as the tests start it: on a free port of 127.0.0.1,
-' answering from a data folder; and the client pointed at it and logged in.
+' answering from a data folder; and the client pointed at it and logged in. Also what the tests do
+' with the forms they show: wait for them, reach their members, read the journal.
 Public Module StandInBackend
 
     Private ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Function FreePort() As Integer
         Dim l As New TcpListener(IPAddress.Loopback, 0)
@@ -20,6 +24,29 @@ Public Module StandInBackend
 
     Public Function ShippedDataFolder(<CallerFilePath> Optional thisFile As String = "") As String
         Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", "..", "stubs", "SoapBackend", "data"))
+    End Function
+
+    ''' <summary>
+    ''' dataFolder made with a copy of the shipped data, for a test's own rows.
+    ''' </summary>
+    Public Sub CopyShippedData(dataFolder As String)
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A DataSet as fensavo_execute_json answers: its call_status (by default a success, code 0).
+    ''' </summary>
+    Public Function JsonAnswer(Optional code As Integer = 0, Optional message As String = "", Optional translation As Integer = 0) As DataSet
+        Dim answer As New DataSet("NewDataSet")
+        Dim status As DataTable = answer.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Columns.Add("call_message_translation", GetType(Integer))
+        status.Rows.Add(code, message, translation)
+        Return answer
     End Function
 
     ''' <summary>
@@ -107,6 +134,106 @@ Public Module StandInBackend
         Dim client As New Global.dratenex.frmClient()
         client.Show()
         Return client
+    End Function
+
+    ''' <summary>
+    ''' The test's frmClient left undisposed (disposing it ends the application): hidden, with its
+    ''' timers stopped, so that it does nothing while later tests pump messages.
+    ''' </summary>
+    Public Sub HideClient(client As Global.dratenex.frmClient)
+        If client Is Nothing Then Return
+        client.Hide()
+        For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim timer As Windows.Forms.Timer = TryCast(field.GetValue(client), Windows.Forms.Timer)
+            If timer IsNot Nothing Then timer.Enabled = False
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The end of a test that started the stand-in and worked in root: the stand-in ended, the
+    ''' working folder it had back, and root deleted (unless a file in it is still open).
+    ''' </summary>
+    Public Sub EndTest(server As Process, oldFolder As String, root As String)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Directory.SetCurrentDirectory(oldFolder)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lets the forms' timers and workers run until the condition holds; returns the time it first
+    ''' held.
+    ''' </summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30) As Date
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException("waited " & seconds & " s")
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return Date.Now
+    End Function
+
+    Public Sub Pump(seconds As Integer)
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' A file another process may be writing (the stand-in's journal, the program's log); "" while
+    ''' it is missing.
+    ''' </summary>
+    Public Function ReadShared(file As String) As String
+        If Not IO.File.Exists(file) Then Return ""
+        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The calls the stand-in answering from dataFolder got.
+    ''' </summary>
+    Public Function Journal(dataFolder As String) As String
+        Return ReadShared(Path.Combine(dataFolder, "journal.txt"))
+    End Function
+
+    ''' <summary>
+    ''' A property (a form's WithEvents control) or field of owner, of any access.
+    ''' </summary>
+    Public Function Member(owner As Object, name As String) As Object
+        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Members)
+        If p IsNot Nothing Then Return p.GetValue(owner)
+        Return owner.GetType().GetField(name, Members).GetValue(owner)
+    End Function
+
+    ''' <summary>
+    ''' Raises the control's event as a user's act does (its On&lt;event&gt; method).
+    ''' </summary>
+    Public Sub Raise(c As Control, strEvent As String, Optional e As EventArgs = Nothing)
+        GetType(Control).GetMethod("On" & strEvent, Members).Invoke(c, New Object() {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the item frmClient put into its member of that name, on the side toolbar it shows.
+    ''' </summary>
+    Public Sub Click(client As Global.dratenex.frmClient, name As String)
+        Dim item As ToolStripItem = DirectCast(Member(client, name), ToolStripItem)
+        Dim top As ToolStripItem = item
+        Do While top.OwnerItem IsNot Nothing
+            top = top.OwnerItem
+        Loop
+        Assert.Same(client.Controls("tsOverview_dep"), top.Owner)
+        item.PerformClick()
+    End Sub
+
+    Public Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
 End Module

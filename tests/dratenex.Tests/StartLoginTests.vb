@@ -22,10 +22,7 @@ Public Class StartLoginTests
     Private server As Process
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
         File.WriteAllText(Path.Combine(workFolder, "fensavo_server_addresses.txt"), "http://127.0.0.1:" & port & "&Stand-in back-end&True&1" & Environment.NewLine)
@@ -34,13 +31,7 @@ Public Class StartLoginTests
     <Fact>
     Public Sub A_refused_login_from_the_chooser_shows_the_login_again()
         ' The back-end's refusal: call_status with a non-zero call_code and no user.
-        Dim refusal As New DataSet("NewDataSet")
-        Dim status As DataTable = refusal.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Columns.Add("call_message_translation", GetType(Integer))
-        status.Rows.Add(1, "Wrong username or password", 0)
-        refusal.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
+        JsonAnswer(1, "Wrong username or password", 0).WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_login.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         UiThread.UseThisThread()
         modStart.GetField("StrApp").SetValue(Nothing, "dratenex")
@@ -86,17 +77,11 @@ Public Class StartLoginTests
         Assert.Equal(1, messages)
         Assert.Equal(2, showings)
         Assert.Equal("close_app", modShared.GetField("StrLogin_result").GetValue(Nothing))
-        Assert.Contains("""password"":""wrong""", File.ReadAllText(Path.Combine(dataFolder, "journal.txt")))
+        Assert.Contains("""password"":""wrong""", Journal(dataFolder))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.SetCurrentDirectory(oldFolder)
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 End Class

@@ -112,16 +112,6 @@ Public Class StartTests
         Assert.True(log.Contains("starting opc_connector place1"), log & errs)
     End Sub
 
-    Private Shared Function ReadShared(file As String) As String
-        Using reader As New StreamReader(New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
-    End Function
-
-    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
-
     Private Shared Function GetValue(name As String) As Object
         Return modStart.GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
     End Function
@@ -131,12 +121,8 @@ Public Class StartTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.SetCurrentDirectory(oldFolder)
         SetValue("StrApp", oldApp)
         SetValue("StrWindows_user", oldUser)
-        Try
-            Directory.Delete(folder, True)
-        Catch ex As IOException
-        End Try
+        EndTest(Nothing, oldFolder, folder)
     End Sub
 End Class
