@@ -8757,6 +8757,10 @@ Partial Public Class frmetouch
         Me.btnMan_at_machine_key_C.Location = New System.Drawing.Point(6, 220)
         Me.btnMan_at_machine_key_C.Size = New System.Drawing.Size(64, 52)
         Me.btnMan_at_machine_key_C.Text = "C"
+        Me.gpbMan_at_machine.Controls.Add(Me.btnKeyboard)
+        Me.btnKeyboard.Location = New System.Drawing.Point(142, 220)
+        Me.btnKeyboard.Size = New System.Drawing.Size(64, 52)
+        Me.btnKeyboard.Text = "Keyboard"
         Me.tabpError_frequency.AutoScroll = True
         Me.tabpError_frequency.Controls.Add(Me.PictureBox3)
         Me.tabpError_frequency.Controls.Add(Me.lblDeviation_frequency_header)
@@ -10082,7 +10086,6 @@ Partial Public Class frmetouch
         Me.tabpAlternative_startpage.Controls.Add(Me.lblWS_status)
         Me.tabpAlternative_startpage.Controls.Add(Me.btnHide_short_stops)
         Me.tabpAlternative_startpage.Controls.Add(Me.btnSF247_pallet_flag)
-        Me.tabpAlternative_startpage.Controls.Add(Me.btnKeyboard)
         Me.tlpSF238.Location = New System.Drawing.Point(6, 6)
         Me.tlpSF238.Size = New System.Drawing.Size(840, 400)
         Me.TableLayoutPanel15.Location = New System.Drawing.Point(6, 412)
@@ -10113,9 +10116,6 @@ Partial Public Class frmetouch
         Me.btnHide_short_stops.Size = New System.Drawing.Size(144, 48)
         Me.btnSF247_pallet_flag.Location = New System.Drawing.Point(378, 606)
         Me.btnSF247_pallet_flag.Size = New System.Drawing.Size(152, 48)
-        Me.btnKeyboard.Location = New System.Drawing.Point(536, 606)
-        Me.btnKeyboard.Size = New System.Drawing.Size(90, 48)
-        Me.btnKeyboard.Text = "Keyboard"
         Me.tlpSF238.ColumnCount = 3
         Me.tlpSF238.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.AutoSize))
         Me.tlpSF238.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.AutoSize))
