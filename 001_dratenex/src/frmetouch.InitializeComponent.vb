@@ -8168,6 +8168,7 @@ Partial Public Class frmetouch
         Me.btnBatch_w.Text = "W"
         Me.btnBatch_q.Location = New System.Drawing.Point(6, 122)
         Me.btnBatch_q.Size = New System.Drawing.Size(52, 44)
+        Me.btnBatch_q.Text = "Q"
         Me.btnBatch_clear.Location = New System.Drawing.Point(678, 74)
         Me.btnBatch_clear.Size = New System.Drawing.Size(52, 44)
         Me.btnBatch_0.Location = New System.Drawing.Point(510, 74)
