@@ -597,7 +597,7 @@ Partial Public Class frmetouch
         colButton_batch.Add(btnBatch_a)
         colButton_batch.Add(btnBatch_b)
         colButton_batch.Add(btnBatch_c)
-        colButton_batch.Add(btnBatch_v)
+        colButton_batch.Add(btnBatch_d)
         colButton_batch.Add(btnBatch_e)
         colButton_batch.Add(btnBatch_f)
         colButton_batch.Add(btnBatch_g)
