@@ -5,13 +5,11 @@
 ' reflection.
 Imports System.Drawing
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientEmployeeTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientemployee_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -21,10 +19,7 @@ Public Class ClientEmployeeTests
     Private client As Global.dratenex.frmClient
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -46,29 +41,22 @@ Public Class ClientEmployeeTests
                                    Dim keyboard As Global.dratenex.frmKeyboard = Application.OpenForms.OfType(Of Global.dratenex.frmKeyboard)().FirstOrDefault()
                                    If keyboard Is Nothing OrElse Not keyboard.Visible Then Return
                                    timer.Stop()
-                                   Dim type As Type = GetType(Global.dratenex.frmKeyboard)
-                                   Dim button As Button = DirectCast(type.GetProperty("btnKeyboard_text_save", Members).GetValue(keyboard), Button)
+                                   Dim button As Button = DirectCast(Member(keyboard, "btnKeyboard_text_save"), Button)
                                    save = button.Bounds
                                    page = button.Parent.ClientRectangle
-                                   DirectCast(type.GetProperty("txtInput_text", Members).GetValue(keyboard), TextBox).Text = "4711"
+                                   DirectCast(Member(keyboard, "txtInput_text"), TextBox).Text = "4711"
                                    button.PerformClick()
                                End Sub
         timer.Start()
-        DirectCast(GetType(Global.dratenex.frmClient).GetProperty("tsbtnLog_in_out_employee", Members).GetValue(client), ToolStripItem).PerformClick()
+        DirectCast(Member(client, "tsbtnLog_in_out_employee"), ToolStripItem).PerformClick()
 
         Assert.True(page.Contains(save), "Save " & save.ToString() & " outside its page " & page.ToString())
-        Assert.Contains("Service1.fensavo_sign_out_employee_at_machine_3_0(company_id=""1"", company_key=""standin-key-1"", employee_id=""4711"", machine_id=""M2""", File.ReadAllText(Path.Combine(dataFolder, "journal.txt")))
+        Assert.Contains("Service1.fensavo_sign_out_employee_at_machine_3_0(company_id=""1"", company_key=""standin-key-1"", employee_id=""4711"", machine_id=""M2""", Journal(dataFolder))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If client IsNot Nothing Then client.Hide()
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        HideClient(client)
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -5,13 +5,11 @@
 ' sign_in_at_machine (accepted) and get_signed_in_at_machine (the employees at the machine). The
 ' journal shows what the terminal sent.
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class EtouchEmployeeTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "etouch_employee_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -23,17 +21,14 @@ Public Class EtouchEmployeeTests
     Private etouch As Global.dratenex.frmetouch
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
 
-        Dim functions As DataSet = CallStatus()
+        Dim functions As DataSet = JsonAnswer(0, "OK")
         functions.Tables.Add("machine_special_functions").Columns.Add("sf", GetType(Integer))
         functions.Tables(1).Rows.Add(18)
         functions.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_machine_special_functions.xml"), XmlWriteMode.WriteSchema)
 
-        Dim verify As DataSet = CallStatus()
+        Dim verify As DataSet = JsonAnswer(0, "OK")
         Dim employee As DataTable = verify.Tables.Add("employee_verification")
         employee.Columns.Add("currently_signed_in_at_machine", GetType(String))
         employee.Columns.Add("is_signed_in_at_ERP_system", GetType(Boolean))
@@ -41,9 +36,9 @@ Public Class EtouchEmployeeTests
         employee.Rows.Add(DBNull.Value, True, True)
         verify.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.verify_employee.xml"), XmlWriteMode.WriteSchema)
 
-        CallStatus().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.sign_in_at_machine.xml"), XmlWriteMode.WriteSchema)
+        JsonAnswer(0, "OK").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.sign_in_at_machine.xml"), XmlWriteMode.WriteSchema)
 
-        Dim signed_in As DataSet = CallStatus()
+        Dim signed_in As DataSet = JsonAnswer(0, "OK")
         Dim at_machine As DataTable = signed_in.Tables.Add("object_man_at_machine")
         at_machine.Columns.Add("employee_number", GetType(String))
         at_machine.Columns.Add("employee_name", GetType(String))
@@ -57,7 +52,7 @@ Public Class EtouchEmployeeTests
     <Fact>
     Public Sub An_employee_signed_in_from_the_keypad_reaches_the_backend_with_the_machine()
         StartEtouch()
-        WaitFor(Function() Text("p_porder_1") = "WO1002")
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
 
         DirectCast(Member("man_at_machine"), ToolStripButton).PerformClick()
         Assert.Same(Member("tabpMan_at_machine"), DirectCast(Member("tabeTouch"), TabControl).SelectedTab)
@@ -76,21 +71,12 @@ Public Class EtouchEmployeeTests
         Assert.Equal("4711", Text("txtMan_at_machine_id"))
         DirectCast(Member("btnManAtMachine_sign_in"), Button).PerformClick()
 
-        WaitFor(Function() Journal().Contains("function_name=""sign_in_at_machine"""))
+        WaitFor(Function() Journal().Contains("function_name=""sign_in_at_machine"""), 60)
         Dim lines As String() = Journal().Split(New String() {vbLf}, StringSplitOptions.None)
         Assert.Contains("json_data=""{""machine_id"":""M1"",""employee"":""4711""}""", lines.Single(Function(l) l.Contains("function_name=""verify_employee""")))
         Assert.Contains("json_data=""{""machine_id"":""M1"",""employee"":""4711""}""", lines.Single(Function(l) l.Contains("function_name=""sign_in_at_machine""")))
         Assert.Contains("Anna Berg", DirectCast(Member("lstManAtMachine_signed_in"), ListBox).Items.Cast(Of Object)().Select(Function(i) i.ToString()))
     End Sub
-
-    Private Shared Function CallStatus() As DataSet
-        Dim ds As New DataSet()
-        Dim status As DataTable = ds.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "OK")
-        Return ds
-    End Function
 
     Private Sub StartEtouch()
         File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
@@ -105,17 +91,8 @@ Public Class EtouchEmployeeTests
         etouch.Show()
     End Sub
 
-    Private Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException("The terminal did not get there; journal:" & vbLf & Journal())
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
     Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmetouch).GetProperty(name, Members).GetValue(etouch)
+        Return StandInBackend.Member(etouch, name)
     End Function
 
     Private Function Text(name As String) As String
@@ -123,23 +100,13 @@ Public Class EtouchEmployeeTests
     End Function
 
     Private Function Journal() As String
-        Dim f As String = Path.Combine(dataFolder, "journal.txt")
-        If Not File.Exists(f) Then Return ""
-        Using reader As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
+        Return StandInBackend.Journal(dataFolder)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If etouch IsNot Nothing Then etouch.Hide()
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class
