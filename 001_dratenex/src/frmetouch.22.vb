@@ -107,7 +107,7 @@ Partial Public Class frmetouch
         End Try
     End Sub
 
-    Private Sub tmrCheck_parameters_Tick(sender As Object, e As EventArgs)
+    Private Sub tmrCheck_parameters_Tick(sender As Object, e As EventArgs) Handles tmrCheck_parameters.Tick
         If bolApp_StArted Then
             ' Ticks that arrive while the worker is still running are dropped, not queued.
             ' RunWorkerAsync on a busy worker would throw.
@@ -118,7 +118,7 @@ Partial Public Class frmetouch
     End Sub
 
 
-    Private Sub btnFirst_piece_control_ready_Click(sender As Object, e As EventArgs)
+    Private Sub btnFirst_piece_control_ready_Click(sender As Object, e As EventArgs) Handles btnFirst_piece_control_ready.Click
         Dim strSetup_note As String = ""
         Dim strMsg As String = ""
         Dim frmLong_text As New frmKeyboard
@@ -464,7 +464,7 @@ Partial Public Class frmetouch
             logg("Generic catch-clause caught an exception in btnFirst_piece_control_ready (*** This should never occur! ***), message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
-    Private Sub btnSave_scrap_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_scrap_Click(sender As Object, e As EventArgs) Handles btnSave_scrap.Click
         Dim intProd_qty As Double = 0
 
         Try

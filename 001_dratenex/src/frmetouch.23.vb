@@ -88,7 +88,7 @@ Partial Public Class frmetouch
         End If
     End Sub
 
-    Private Sub update_time_timer_Tick(sender As Object, e As EventArgs)
+    Private Sub update_time_timer_Tick(sender As Object, e As EventArgs) Handles update_time_timer.Tick
         If bolApp_started = True Then
             ' Zero or negative duration shows "---".
             If dblCurrent_stop_calendar_duration > 0 Then
@@ -191,12 +191,12 @@ Partial Public Class frmetouch
 
     End Sub
 
-    Private Sub btnAccept_Click(sender As Object, e As EventArgs)
+    Private Sub btnAccept_Click(sender As Object, e As EventArgs) Handles btnAccept.Click
         show_tab()
         tmrControl.Enabled = False
         tmrControl.Enabled = True
     End Sub
-    Private Sub back_to_main_tab_Tick(sender As Object, e As EventArgs)
+    Private Sub back_to_main_tab_Tick(sender As Object, e As EventArgs) Handles back_to_main_tab.Tick
         ' The warning page is never left automatically.
         If tabeTouch.SelectedTab.Name <> "tabpWarning" Then
 

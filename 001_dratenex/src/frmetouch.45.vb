@@ -588,7 +588,7 @@ Partial Public Class frmetouch
         tmrControl.Enabled = True
     End Sub
 
-    Private Sub btnFirst_piece_control_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnFirst_piece_control_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst_piece_control_cancel.Click
         tmrControl.Enabled = False
         tmrControl.Enabled = True
         bolStop_reason_history_edit = False
