@@ -1,0 +1,155 @@
+' The machine terminal (frmetouch) as the etouch keyword starts it (see EtouchTests), on a machine
+' that does one order at a time with first piece control and special function 61, whose status
+' (fensavo_get_machine_status_20_0_12) says preparation is on: the terminal shows its first piece
+' page, its ready button leads to the start-up scrap page, and the quantity entered there is saved
+' through btnSave_scrap and its confirm page. The stand-in's journal shows what was sent.
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class EtouchScrapTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "etouch_scrap_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly oldApp As Object = modStart.GetField("StrApp").GetValue(Nothing)
+    Private server As Process
+    Private etouch As Global.dratenex.frmetouch
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub The_start_up_quantity_saved_after_the_first_piece_reaches_the_backend_as_scrap()
+        ' One order at a time, first piece control on, special function 61 (the start-up scrap page).
+        Dim parameters As String = Path.Combine(dataFolder, "fensavo_execute_json.get_object_touch_parameters.xml")
+        File.WriteAllText(parameters, File.ReadAllText(parameters).Replace("<multi_orders>True</multi_orders>", "<multi_orders>False</multi_orders>") _
+            .Replace("<first_piece_control>False</first_piece_control>", "<first_piece_control>True</first_piece_control>"))
+        Dim functions As New DataSet("NewDataSet")
+        functions.Tables.Add("call_status").Columns.Add("call_code", GetType(Integer))
+        functions.Tables("call_status").Columns.Add("call_message", GetType(String))
+        functions.Tables("call_status").Rows.Add(0, "")
+        functions.Tables.Add("special_functions").Columns.Add("sf", GetType(String))
+        functions.Tables("special_functions").Rows.Add("61")
+        functions.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_machine_special_functions.xml"), XmlWriteMode.WriteSchema)
+        ' The machine runs, preparing; every other figure of its status 0, its times and texts null.
+        Dim status As New DataSet("NewDataSet")
+        Dim s As DataTable = status.Tables.Add("object_status")
+        For Each c As String In ("Oee_1h Oee_24h Oee_8h Unacknowledged_alarms_line Uncoded_performance_24h Uncoded_performance_24h_line Uncoded_performance_24h_shift " &
+                "Uncoded_stops_24h Uncoded_stops_24h_category Uncoded_stops_24h_line Uncoded_stops_24h_zone Uncoded_stops_shift24h Uncoded_stops_shift24h_category " &
+                "Uncoded_stops_shift24h_line Uncoded_stops_shift24h_zone calendar_setup_time_duration calendar_stop_time_duration calvavo_value current_shift_code " &
+                "current_shift_counter2 current_shift_cycles cycle_time_1h ee_24h ee_target ee_today_calendar last_known_cycle_time last_known_cycle_time_percent " &
+                "last_known_stop_stop_number m_order m_shift m_today_calendar machine_priority my_cycles_today oee_1h_machine oee_8h_machine oee_target order_rem_hours " &
+                "p_shift p_today planned_speed q_shift q_target real_speed remaining_batch_qty scrap_1h scrap_1h_machine scrap_24h scrap_24h_machine scrap_8h " &
+                "scrap_8h_machine stop_number stop_reason_prod_time today_calendar_stoptime today_cycles today_order_counter2 today_order_cycles today_order_run_time " &
+                "today_runtime today_stops today_stoptime unacknowledged_alarms_machine uncoded_performance_24h_shift_line uncoded_stops_24h_department " &
+                "uncoded_stops_shift24h_department zone_scrap_target").Split(" "c)
+            s.Columns.Add(c, GetType(String)).DefaultValue = "0"
+        Next
+        For Each c As String In {"barcode_verified", "setup_aborted", "machine_note1_updated", "machine_note2_updated", "machine_note3_updated", "machine_note4_updated", "machine_note5_updated"}
+            s.Columns.Add(c, GetType(String)).DefaultValue = "False"
+        Next
+        For Each c As String In {"current_shift_start_time", "previous_stop_time", "order_finished", "last_id_key", "current_stop_reason", "stop_description", "status", "prepare_status", "force_stop_enabled"}
+            s.Columns.Add(c, GetType(String))
+        Next
+        Dim row As DataRow = s.NewRow()
+        row("current_shift_code") = "1"
+        row("status") = "R"
+        row("prepare_status") = "on"
+        row("force_stop_enabled") = "no"
+        s.Rows.Add(row)
+        status.WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_status_20_0_12.xml"), XmlWriteMode.WriteSchema)
+        ' The running order C1001 has produced 20.
+        Dim summary As New DataSet("NewDataSet")
+        Dim w As DataTable = summary.Tables.Add("object_work_order")
+        For Each c As String In {"card_scrap_qty", "prod_qty", "current_target_qty", "consumed_time_percentage"}
+            w.Columns.Add(c, GetType(Double))
+        Next
+        w.Rows.Add(0, 20, 0, 0)
+        summary.WriteXml(Path.Combine(dataFolder, "fensavo_get_card_summary_running_order_eTouch_16_1_10.xml"), XmlWriteMode.WriteSchema)
+        ' The first piece code, the prepare status, the setup time and the scrap are taken.
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_receive_data_3_0.txt"), "OK")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_prepare_status_16_1_98.txt"), "OK")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_setup_time_now_3_0_S.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_receive_scrap_16_1_112.txt"), "OK")
+
+        StartEtouch()
+        Dim tabs As TabControl = DirectCast(Member("tabeTouch"), TabControl)
+        WaitFor(Function() tabs.SelectedTab Is Member("tabpFirst_piece") AndAlso Text("r_porder_1") = "WO1001")
+        DirectCast(Member("btnFirst_piece_control_ready"), Button).PerformClick()
+        Assert.Same(Member("tabpEnter_start_up_scarp"), tabs.SelectedTab)
+
+        ' 5 good of the 20 produced: the confirm page, then the other 15 go to the back-end as start-up scrap.
+        Assert.Same(Member("tabpEnter_start_up_scarp"), DirectCast(Member("btnSave_scrap"), Control).Parent)
+        DirectCast(Member("txtScrap_qty"), TextBox).Text = "5"
+        DirectCast(Member("btnSave_scrap"), Button).PerformClick()
+        Assert.Same(Member("tabpEnter_start_up_scarp_confirm"), tabs.SelectedTab)
+        DirectCast(Member("btnStart_up_scrap_confirm"), Button).PerformClick()
+
+        WaitFor(Function() Journal().Contains("fensavo_receive_scrap_16_1_112("))
+        Dim scrap As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("fensavo_receive_scrap_16_1_112("))
+        Assert.Contains("card_no=""C1001"", scrap_reason=""SS"", scrap_qty=""15""", scrap)
+    End Sub
+
+    Private Sub StartEtouch()
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        modStart.GetField("StrApp").SetValue(Nothing, "fensavo_etouch")
+        UiThread.UseThisThread()
+        Dim splash As Type = GetType(Global.dratenex.frmetouch).Assembly.GetType("dratenex.SplashScreen1", True)
+        CopyShippedPictures(workFolder)
+        modStart.GetField("frmSplash").SetValue(Nothing, Activator.CreateInstance(splash))
+        etouch = New Global.dratenex.frmetouch()
+        etouch.Show()
+    End Sub
+
+    Private Sub WaitFor(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException("The terminal did not get there; journal:" & vbLf & Journal())
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    Private Function Member(name As String) As Object
+        Return GetType(Global.dratenex.frmetouch).GetProperty(name, Members).GetValue(etouch)
+    End Function
+
+    Private Function Text(name As String) As String
+        Return DirectCast(Member(name), Control).Text
+    End Function
+
+    Private Function Journal() As String
+        Dim f As String = Path.Combine(dataFolder, "journal.txt")
+        If Not File.Exists(f) Then Return ""
+        Using reader As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If etouch IsNot Nothing Then etouch.Hide()
+        modStart.GetField("StrApp").SetValue(Nothing, oldApp)
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
