@@ -35,7 +35,7 @@ Partial Public Class frmetouch
 #End Region
 
 #Region "Form functions"
-    Private Sub accept_stop_Click(sender As Object, e As EventArgs)
+    Private Sub accept_stop_Click(sender As Object, e As EventArgs) Handles btnMachine_stopped_accept_stop.Click
         'empty the stop reason history no text
         bolStop_reason_history_edit = False
         bolAccept_stop = True

@@ -6054,7 +6054,6 @@ Partial Public Class frmetouch
         Me.btnFirst_piece_control_cancel.Size = New System.Drawing.Size(128, 48)
         Me.tabpEnter_start_up_scarp.AutoScroll = True
         Me.tabpEnter_start_up_scarp.Controls.Add(Me.txtScrap_qty)
-        Me.tabpEnter_start_up_scarp.Controls.Add(Me.btnStart_up_scrap_cancel)
         Me.tabpEnter_start_up_scarp.Controls.Add(Me.gpbEtner_start_up_scrap)
         Me.tabpEnter_start_up_scarp.Controls.Add(Me.picEnter_start_up_scrap)
         Me.tabpEnter_start_up_scarp.Controls.Add(Me.lblStart_up_scrap_scrap)
@@ -6066,8 +6065,6 @@ Partial Public Class frmetouch
         Me.tabpEnter_start_up_scarp.Controls.Add(Me.btnSave_scrap)
         Me.txtScrap_qty.Location = New System.Drawing.Point(6, 6)
         Me.txtScrap_qty.Size = New System.Drawing.Size(220, 26)
-        Me.btnStart_up_scrap_cancel.Location = New System.Drawing.Point(232, 6)
-        Me.btnStart_up_scrap_cancel.Size = New System.Drawing.Size(184, 48)
         Me.gpbEtner_start_up_scrap.Location = New System.Drawing.Point(422, 6)
         Me.gpbEtner_start_up_scrap.Size = New System.Drawing.Size(120, 44)
         Me.picEnter_start_up_scrap.Location = New System.Drawing.Point(548, 6)
@@ -6090,6 +6087,7 @@ Partial Public Class frmetouch
         Me.tabpEnter_start_up_scarp_confirm.Controls.Add(Me.btnStart_up_scrap_confirm)
         Me.tabpEnter_start_up_scarp_confirm.Controls.Add(Me.lblStart_up_scrap_confirm)
         Me.tabpEnter_start_up_scarp_confirm.Controls.Add(Me.gpbEnter_start_up_scrap_confirm_head)
+        Me.tabpEnter_start_up_scarp_confirm.Controls.Add(Me.btnStart_up_scrap_cancel)
         Me.btnStart_up_scrap_confirm.Location = New System.Drawing.Point(6, 6)
         Me.btnStart_up_scrap_confirm.Size = New System.Drawing.Size(192, 48)
         Me.lblStart_up_scrap_confirm.Location = New System.Drawing.Point(204, 6)
@@ -6102,6 +6100,8 @@ Partial Public Class frmetouch
         Me.picEnter_start_up_scrap_confirm.Size = New System.Drawing.Size(32, 32)
         Me.lblStart_up_scrap_confirm_head.Location = New System.Drawing.Point(44, 20)
         Me.lblStart_up_scrap_confirm_head.Size = New System.Drawing.Size(120, 24)
+        Me.btnStart_up_scrap_cancel.Location = New System.Drawing.Point(6, 76)
+        Me.btnStart_up_scrap_cancel.Size = New System.Drawing.Size(184, 48)
         Me.TabpSF1.AutoScroll = True
         Me.TabpSF1.Controls.Add(Me.btnSF1_cancel)
         Me.TabpSF1.Controls.Add(Me.btnSF1_save)
