@@ -889,18 +889,24 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' The process values of the chosen machine and work order card (the part chosen in the parts
-    ''' list, or the machine chosen in the overview), in frmShow_process_values' client grid.
+    ''' The process values of the chosen machine and work order card, in frmShow_process_values'
+    ''' client grid: the part chosen in the parts list; from the overview, whose rows choose a
+    ''' machine only, the machine's running order (running_order, else the chosen card) for the
+    ''' order analysis, and no card for the machine's values of today.
     ''' </summary>
     Private Sub tsbtnParts_details2_process_details_Click(sender As Object, e As EventArgs) Handles tsbtnParts_details2_process_details.Click, tsbtnProcess_values_analysis_order.Click, tsmiOverview_dep_process_details_machine_today.Click
         Try
-            If usClient.Chosen_machine_id = "" Or usClient.Chosen_card_no = "" Then
+            Dim strCard_no As String = usClient.Chosen_card_no
+            Dim drOrder As DataRow = If(sender Is tsbtnProcess_values_analysis_order, running_order(), Nothing)
+            If drOrder IsNot Nothing Then strCard_no = drOrder("card_no").ToString
+            If sender Is tsmiOverview_dep_process_details_machine_today Then strCard_no = ""
+            If usClient.Chosen_machine_id = "" Or (strCard_no = "" And sender IsNot tsmiOverview_dep_process_details_machine_today) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
                 Return
             End If
             Dim frmProcess_values As New frmShow_process_values
             frmProcess_values.machine_id = usClient.Chosen_machine_id
-            frmProcess_values.card_no = usClient.Chosen_card_no
+            frmProcess_values.card_no = strCard_no
             frmProcess_values.app_starting_me = StrApp
             frmProcess_values.ShowDialog(Me)
         Catch ex As Exception

@@ -1,0 +1,145 @@
+' frmClient's process value items on the overview's side toolbar, against the back-end stand-in
+' stubs/SoapBackend (a copy of its shipped data folder plus the answers the test writes; its journal
+' shows the calls the client made): a machine is chosen by focusing its row in the overview grid, as
+' a user's click does, and the items open frmShow_process_values for it.
+Imports System.Data
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class ClientProcessValuesTests
+    Implements IDisposable
+
+    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientprocess_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private client As Global.dratenex.frmClient
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
+            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
+        Next
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    <Fact>
+    Public Sub The_overview_items_open_the_process_values_of_the_chosen_machine_and_its_running_order()
+        ' The machine's running order, and its process values with the header the form shows.
+        Dim order As New DataSet("NewDataSet")
+        Dim running As DataTable = order.Tables.Add("object_running_work_order_view")
+        running.Columns.Add("p_order", GetType(Integer))
+        running.Columns.Add("work_order_no", GetType(String))
+        running.Columns.Add("card_no", GetType(String))
+        running.Rows.Add(2001, "WO2001", "C2001")
+        order.WriteXml(Path.Combine(dataFolder, "fensavo_get_running_order_by_card_no.xml"), XmlWriteMode.WriteSchema)
+        Dim values As New DataSet("NewDataSet")
+        values.Tables.Add("process_values").Columns.Add("value", GetType(Double))
+        values.Tables(0).Rows.Add(71.5)
+        values.Tables.Add("process_values_display").Columns.Add("temperature", GetType(Double))
+        values.Tables(1).Rows.Add(71.5)
+        Dim header As DataTable = values.Tables.Add("header_info")
+        header.Columns.Add("work_order_no", GetType(String))
+        header.Columns.Add("part_no", GetType(String))
+        header.Columns.Add("part_description", GetType(String))
+        header.Rows.Add("WO2001", "P-210", "Cover")
+        values.WriteXml(Path.Combine(dataFolder, "fensavo_get_process_values_for_display_3_0_T.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+
+        ' Machine M2 chosen in the overview grid.
+        Dim table As Object = Member("ttOverview_table")
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", Members).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() view.RowCount = 2)
+        view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(h) CStr(view.GetRowCellValue(h, "machine_id")) = "M2")
+        Assert.Equal("M2", client.usClient.Chosen_machine_id)
+
+        ' The order analysis: M2's running order, then its card's values, in frmShow_process_values.
+        Dim shown As List(Of Form) = CloseNextDialog()
+        DirectCast(Member("tsbtnProcess_values_analysis_order"), ToolStripItem).PerformClick()
+        Dim calls As String = Journal()
+        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", strCard_no=Nothing)", calls)
+        Assert.Contains("Service1.fensavo_get_process_values_for_display_3_0_T(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", card_no=""C2001"", username=""demo"")", calls)
+        Assert.IsType(Of Global.dratenex.frmShow_process_values)(shown.Single())
+
+        ' The machine's values of today: M2 with no order's card.
+        shown = CloseNextDialog()
+        DirectCast(Member("tsmiOverview_dep_process_details_machine_today"), ToolStripItem).PerformClick()
+        Assert.Contains("Service1.fensavo_get_process_values_for_display_3_0_T(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", card_no="""", username=""demo"")", Journal())
+        Assert.IsType(Of Global.dratenex.frmShow_process_values)(shown.Single())
+    End Sub
+
+    ''' <summary>
+    ''' Closes the next dialog shown over the client, which the list then holds (the items open
+    ''' theirs modally; a refusal is a message box).
+    ''' </summary>
+    Private Function CloseNextDialog() As List(Of Form)
+        Dim shown As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f IsNot client)
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   shown.Add(dialog)
+                                   dialog.Close()
+                               End Sub
+        timer.Start()
+        Return shown
+    End Function
+
+    Private Sub WaitFor(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException()
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Sub StartClient()
+        Dim texts As New DataSet("NewDataSet")
+        Dim status As DataTable = texts.Tables.Add("call_status")
+        status.Columns.Add("call_code", GetType(Integer))
+        status.Columns.Add("call_message", GetType(String))
+        status.Rows.Add(0, "")
+        Dim translation As DataTable = texts.Tables.Add("translation")
+        translation.Columns.Add("text", GetType(String))
+        translation.Rows.Add("")
+        translation.Rows.Add("Machine")
+        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
+        server = StandInBackend.Start(port, dataFolder)
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
+    End Sub
+
+    Private Function Member(name As String) As Object
+        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
+    End Function
+
+    Private Function Journal() As String
+        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' The form stays undisposed (disposing it ends the application): hidden, with its timers
+        ' stopped, so that it does nothing while later tests pump messages.
+        If client IsNot Nothing Then
+            client.Hide()
+            For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                Dim timer As Timer = TryCast(field.GetValue(client), Timer)
+                If timer IsNot Nothing Then timer.Enabled = False
+            Next
+        End If
+        Directory.SetCurrentDirectory(oldFolder)
+        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        If server IsNot Nothing Then server.WaitForExit(5000)
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+End Class
