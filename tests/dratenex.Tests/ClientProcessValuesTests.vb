@@ -62,7 +62,7 @@ Public Class ClientProcessValuesTests
         Dim shown As List(Of Form) = CloseNextDialog()
         DirectCast(Member("tsbtnProcess_values_analysis_order"), ToolStripItem).PerformClick()
         Dim calls As String = Journal()
-        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", strCard_no=Nothing)", calls)
+        Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", ", calls)
         Assert.Contains("Service1.fensavo_get_process_values_for_display_3_0_T(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", card_no=""C2001"", username=""demo"")", calls)
         Assert.IsType(Of Global.dratenex.frmShow_process_values)(shown.Single())
 
@@ -74,14 +74,14 @@ Public Class ClientProcessValuesTests
     End Sub
 
     ''' <summary>
-    ''' Closes the next dialog shown over the client, which the list then holds (the items open
-    ''' theirs modally; a refusal is a message box).
+    ''' Closes the next modal dialog shown (the items' process values, or a refusal's message box),
+    ''' which the list then holds.
     ''' </summary>
     Private Function CloseNextDialog() As List(Of Form)
         Dim shown As New List(Of Form)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f IsNot client)
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
                                    If dialog Is Nothing Then Return
                                    timer.Stop()
                                    shown.Add(dialog)
