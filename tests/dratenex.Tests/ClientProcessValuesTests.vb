@@ -4,13 +4,11 @@
 ' a user's click does, and the items open frmShow_process_values for it.
 Imports System.Data
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class ClientProcessValuesTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientprocess_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
@@ -20,10 +18,7 @@ Public Class ClientProcessValuesTests
     Private client As Global.dratenex.frmClient
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -53,7 +48,7 @@ Public Class ClientProcessValuesTests
 
         ' Machine M2 chosen in the overview grid.
         Dim table As Object = Member("ttOverview_table")
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(table.GetType().GetProperty("gvGrid_view", Members).GetValue(table), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(StandInBackend.Member(table, "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
         WaitFor(Function() view.RowCount = 2)
         view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(h) CStr(view.GetRowCellValue(h, "machine_id")) = "M2")
         Assert.Equal("M2", client.usClient.Chosen_machine_id)
@@ -91,55 +86,22 @@ Public Class ClientProcessValuesTests
         Return shown
     End Function
 
-    Private Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(30)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException()
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     Private Sub StartClient()
-        Dim texts As New DataSet("NewDataSet")
-        Dim status As DataTable = texts.Tables.Add("call_status")
-        status.Columns.Add("call_code", GetType(Integer))
-        status.Columns.Add("call_message", GetType(String))
-        status.Rows.Add(0, "")
-        Dim translation As DataTable = texts.Tables.Add("translation")
-        translation.Columns.Add("text", GetType(String))
-        translation.Rows.Add("")
-        translation.Rows.Add("Machine")
-        texts.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_language_translation.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
     End Sub
 
     Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmClient).GetProperty(name, Members).GetValue(client)
+        Return StandInBackend.Member(client, name)
     End Function
 
     Private Function Journal() As String
-        Return File.ReadAllText(Path.Combine(dataFolder, "journal.txt"))
+        Return StandInBackend.Journal(dataFolder)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' The form stays undisposed (disposing it ends the application): hidden, with its timers
-        ' stopped, so that it does nothing while later tests pump messages.
-        If client IsNot Nothing Then
-            client.Hide()
-            For Each field As FieldInfo In GetType(Global.dratenex.frmClient).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                Dim timer As Timer = TryCast(field.GetValue(client), Timer)
-                If timer IsNot Nothing Then timer.Enabled = False
-            Next
-        End If
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        HideClient(client)
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

@@ -79,16 +79,8 @@ Public Class EtouchEmployeeTests
     End Sub
 
     Private Sub StartEtouch()
-        File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
         server = StandInBackend.Start(port, dataFolder)
-        PointClientAtServer(port)
-        modStart.GetField("StrApp").SetValue(Nothing, "fensavo_etouch")
-        UiThread.UseThisThread()
-        Dim splash As Type = GetType(Global.dratenex.frmetouch).Assembly.GetType("dratenex.SplashScreen1", True)
-        CopyShippedPictures(workFolder)
-        modStart.GetField("frmSplash").SetValue(Nothing, Activator.CreateInstance(splash))
-        etouch = New Global.dratenex.frmetouch()
-        etouch.Show()
+        etouch = ShowEtouch(port, workFolder)
     End Sub
 
     Private Function Member(name As String) As Object

@@ -4,13 +4,11 @@
 ' page, its ready button leads to the start-up scrap page, and the quantity entered there is saved
 ' through btnSave_scrap and its confirm page. The stand-in's journal shows what was sent.
 Imports System.IO
-Imports System.Reflection
 
 <Collection("Working folder")>
 Public Class EtouchScrapTests
     Implements IDisposable
 
-    Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private ReadOnly modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
     Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "etouch_scrap_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
@@ -21,10 +19,7 @@ Public Class EtouchScrapTests
     Private etouch As Global.dratenex.frmetouch
 
     Public Sub New()
-        Directory.CreateDirectory(dataFolder)
-        For Each f As String In Directory.GetFiles(ShippedDataFolder(), "*.xml")
-            File.Copy(f, Path.Combine(dataFolder, Path.GetFileName(f)))
-        Next
+        CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
     End Sub
@@ -35,10 +30,7 @@ Public Class EtouchScrapTests
         Dim parameters As String = Path.Combine(dataFolder, "fensavo_execute_json.get_object_touch_parameters.xml")
         File.WriteAllText(parameters, File.ReadAllText(parameters).Replace("<multi_orders>True</multi_orders>", "<multi_orders>False</multi_orders>") _
             .Replace("<first_piece_control>False</first_piece_control>", "<first_piece_control>True</first_piece_control>"))
-        Dim functions As New DataSet("NewDataSet")
-        functions.Tables.Add("call_status").Columns.Add("call_code", GetType(Integer))
-        functions.Tables("call_status").Columns.Add("call_message", GetType(String))
-        functions.Tables("call_status").Rows.Add(0, "")
+        Dim functions As DataSet = JsonAnswer()
         functions.Tables.Add("special_functions").Columns.Add("sf", GetType(String))
         functions.Tables("special_functions").Rows.Add("61")
         functions.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_machine_special_functions.xml"), XmlWriteMode.WriteSchema)
@@ -85,7 +77,7 @@ Public Class EtouchScrapTests
 
         StartEtouch()
         Dim tabs As TabControl = DirectCast(Member("tabeTouch"), TabControl)
-        WaitFor(Function() tabs.SelectedTab Is Member("tabpFirst_piece") AndAlso Text("r_porder_1") = "WO1001")
+        WaitFor(Function() tabs.SelectedTab Is Member("tabpFirst_piece") AndAlso Text("r_porder_1") = "WO1001", 60)
         DirectCast(Member("btnFirst_piece_control_ready"), Button).PerformClick()
         Assert.Same(Member("tabpEnter_start_up_scarp"), tabs.SelectedTab)
 
@@ -96,36 +88,19 @@ Public Class EtouchScrapTests
         Assert.Same(Member("tabpEnter_start_up_scarp_confirm"), tabs.SelectedTab)
         DirectCast(Member("btnStart_up_scrap_confirm"), Button).PerformClick()
 
-        WaitFor(Function() Journal().Contains("fensavo_receive_scrap_16_1_112("))
+        WaitFor(Function() Journal().Contains("fensavo_receive_scrap_16_1_112("), 60)
         Dim scrap As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("fensavo_receive_scrap_16_1_112("))
         Assert.Contains("card_no=""C1001"", scrap_reason=""SS"", scrap_qty=""15""", scrap)
     End Sub
 
     Private Sub StartEtouch()
-        File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)
-        PointClientAtServer(port)
-        modStart.GetField("StrApp").SetValue(Nothing, "fensavo_etouch")
-        UiThread.UseThisThread()
-        Dim splash As Type = GetType(Global.dratenex.frmetouch).Assembly.GetType("dratenex.SplashScreen1", True)
-        CopyShippedPictures(workFolder)
-        modStart.GetField("frmSplash").SetValue(Nothing, Activator.CreateInstance(splash))
-        etouch = New Global.dratenex.frmetouch()
-        etouch.Show()
-    End Sub
-
-    Private Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline As Date = Date.Now.AddSeconds(60)
-        Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException("The terminal did not get there; journal:" & vbLf & Journal())
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
+        etouch = ShowEtouch(port, workFolder)
     End Sub
 
     Private Function Member(name As String) As Object
-        Return GetType(Global.dratenex.frmetouch).GetProperty(name, Members).GetValue(etouch)
+        Return StandInBackend.Member(etouch, name)
     End Function
 
     Private Function Text(name As String) As String
@@ -133,23 +108,13 @@ Public Class EtouchScrapTests
     End Function
 
     Private Function Journal() As String
-        Dim f As String = Path.Combine(dataFolder, "journal.txt")
-        If Not File.Exists(f) Then Return ""
-        Using reader As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
+        Return StandInBackend.Journal(dataFolder)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If etouch IsNot Nothing Then etouch.Hide()
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)
-        Directory.SetCurrentDirectory(oldFolder)
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(root, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, root)
     End Sub
 
 End Class

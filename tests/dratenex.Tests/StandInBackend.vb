@@ -137,6 +137,24 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
+    ''' Shows the machine terminal for company 1, machine M1, as the etouch keyword starts it
+    ''' (StrApp fensavo_etouch) against the stand-in on the port. Main makes the splash form that
+    ''' the terminal's load shows its progress on.
+    ''' </summary>
+    Public Function ShowEtouch(port As Integer, workFolder As String) As Global.dratenex.frmetouch
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_touch_ini.txt"), New String() {"1", "standin-key-1", "", "M1"})
+        PointClientAtServer(port)
+        Dim modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
+        modStart.GetField("StrApp").SetValue(Nothing, "fensavo_etouch")
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+        modStart.GetField("frmSplash").SetValue(Nothing, Activator.CreateInstance(modStart.Assembly.GetType("dratenex.SplashScreen1", True)))
+        Dim etouch As New Global.dratenex.frmetouch()
+        etouch.Show()
+        Return etouch
+    End Function
+
+    ''' <summary>
     ''' The test's frmClient left undisposed (disposing it ends the application): hidden, with its
     ''' timers stopped, so that it does nothing while later tests pump messages.
     ''' </summary>
