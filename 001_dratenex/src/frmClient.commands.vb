@@ -1095,12 +1095,7 @@ Partial Public Class frmClient
             tabPage = tabpMachine_settings
         End If
         ' The parts overview's part list: DataManager_dataLoaded fills it once the parts are loaded.
-        If tabPage Is tabpOverview_parts AndAlso Not dictDataManagerObjects.ContainsKey(cmbPart_no.Name) Then
-            Dim datObject As New clsDataObjectContainer(cmbPart_no.Name, clsDataObjectContainer.enmContainerType.ComboBox, clsData.enmDataType.Part)
-            datObject.setContainer(cmbPart_no)
-            dictDataManagerObjects.Add(cmbPart_no.Name, datObject)
-            DataManager.loadData(clsData.enmDataType.Part)
-        End If
+        If tabPage Is tabpOverview_parts AndAlso Not dictDataManagerObjects.ContainsKey(cmbPart_no.Name) Then load_combo_box(cmbPart_no, clsData.enmDataType.Part)
         tabClient.SelectTab(tabPage)
     End Sub
 
@@ -1160,15 +1155,21 @@ Partial Public Class frmClient
                     End If
                     Return
             End Select
-            ' DataManager_dataLoaded fills the combo box once the data of its type is loaded.
-            dictDataManagerObjects.Remove(cmbGroup.Name)
-            Dim datObject As New clsDataObjectContainer(cmbGroup.Name, clsDataObjectContainer.enmContainerType.ComboBox, dataType)
-            datObject.setContainer(cmbGroup)
-            dictDataManagerObjects.Add(cmbGroup.Name, datObject)
-            DataManager.loadData(dataType)
+            load_combo_box(cmbGroup, dataType)
         Catch ex As Exception
             logg("Error occured in frmClient - set_grouping, message: " & ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' DataManager_dataLoaded fills the combo box once the data of its type is loaded.
+    ''' </summary>
+    Private Sub load_combo_box(cmbData As ComboBox, dataType As clsData.enmDataType)
+        dictDataManagerObjects.Remove(cmbData.Name)
+        Dim datObject As New clsDataObjectContainer(cmbData.Name, clsDataObjectContainer.enmContainerType.ComboBox, dataType)
+        datObject.setContainer(cmbData)
+        dictDataManagerObjects.Add(cmbData.Name, datObject)
+        DataManager.loadData(dataType)
     End Sub
 
     ''' <summary>
