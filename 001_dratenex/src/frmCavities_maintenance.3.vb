@@ -515,8 +515,8 @@ Partial Public Class frmCavities_maintenance
 
     ''' <summary>
     ''' Adds the inserts of the tool on the machine (get_work_order_tool_inserts) to alInserts, one
-    ''' Tools a row; False when the call fails. frmClient's cavity reduction tab loads its slots
-    ''' through it too.
+    ''' Tools a row; False when the call fails or answers no data set. frmClient's cavity reduction
+    ''' tab loads its slots through it too.
     ''' </summary>
     Friend Shared Function load_tool_inserts(strTool_id As String, strMachine_id As String, alInserts As ArrayList) As Boolean
         Dim intCount As Integer = 0
@@ -533,6 +533,7 @@ Partial Public Class frmCavities_maintenance
             Return False
         End If
         Dim dsTool As DataSet = retObj.GetReturnValue()
+        If dsTool Is Nothing Then Return False
         ' intCount steps with dr, so Rows(intCount) is the current row.
         ' tool_id, insert_id and insert_location have no DBNull check, and one
         ' null there aborts the whole load through the catch.
