@@ -320,6 +320,11 @@ Namespace Global.DevExpress.XtraReports.UI
         Public Function GetCurrentColumnValue(columnName As String) As Object
             Dim row = GetCurrentRow()
             If row Is Nothing Then Return Nothing
+            Return ColumnValue(row, columnName)
+        End Function
+
+        ''' <summary>The row's value of the column (a DataRowView's column or the object's property); Nothing without one.</summary>
+        Protected Shared Function ColumnValue(row As Object, columnName As String) As Object
             Dim drv = TryCast(row, DataRowView)
             If drv IsNot Nothing Then
                 If drv.Row.Table.Columns.Contains(columnName) Then Return drv(columnName)
@@ -568,15 +573,7 @@ Namespace Global.DevExpress.XtraReports.UI
 
         ' The row's value of the field (the last part of "table.field"), formatted as a "{0:...}" format says.
         Private Shared Function FieldText(row As Object, member As String, format As String) As String
-            Dim name = member.Substring(member.LastIndexOf("."c) + 1)
-            Dim value As Object = Nothing
-            Dim drv = TryCast(row, DataRowView)
-            If drv IsNot Nothing Then
-                If drv.Row.Table.Columns.Contains(name) Then value = drv(name)
-            Else
-                Dim prop = TypeDescriptor.GetProperties(row).Find(name, True)
-                If prop IsNot Nothing Then value = prop.GetValue(row)
-            End If
+            Dim value = ColumnValue(row, member.Substring(member.LastIndexOf("."c) + 1))
             If value Is Nothing OrElse value Is DBNull.Value Then Return ""
             Return If(String.IsNullOrEmpty(format), value.ToString(), String.Format(format, value))
         End Function
