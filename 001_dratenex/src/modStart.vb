@@ -136,11 +136,11 @@ Module modStart
                         Case "dratenex" 'standard fensavo client
                             Windows.Forms.Application.EnableVisualStyles()
                             ' The loop ends only on OK, or when the login form sets bolClose. A
-                            ' "retry" result clears bolClose so the dialog is shown again.
+                            ' "retry" result clears bolClose (frmLogin_empty.ShowDialog) so the
+                            ' dialog is shown again.
                             Do Until (StrLogin_result = "OK" AndAlso StrLogin_result <> "retry")
                                 If frm_empty_login.bolClose Then Exit Do
                                 frm_empty_login.ShowDialog()
-                                If StrLogin_result = "retry" Then frm_empty_login.bolClose = False
                             Loop
                             If StrLogin_result = "OK" Then
                                 frm_empty_login.Dispose()
