@@ -15,12 +15,9 @@ Public Class OpcConnectorTests
         Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
         Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
         Dim source As String = Path.Combine(folder, "csv_in")
-        Directory.CreateDirectory(data)
         Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
         Directory.CreateDirectory(source)
-        For Each f As String In Directory.GetFiles(StandInBackend.ShippedDataFolder())
-            File.Copy(f, Path.Combine(data, Path.GetFileName(f)))
-        Next
+        CopyShippedData(data)
         WriteProcessValues(data)
 
         Dim service As String = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
