@@ -40,12 +40,12 @@ Public Class AssemblyInstructorTests
         GetType(Global.dratenex.frmAssembly_instructor).GetMethod("execute_view", Members).Invoke(instructor, New Object() {stepControl})
 
         ' The queue worker sends what the step queued.
-        Dim queue As Object = GetType(Global.dratenex.frmAssembly_instructor).GetField("sqWebservice_queue", Members).GetValue(instructor)
+        Dim queue As Object = Member(instructor, "sqWebservice_queue")
         Dim queued() As Global.dratenex.Webservice_Write = DirectCast(queue.GetType().GetMethod("ToArray").Invoke(queue, Nothing), Global.dratenex.Webservice_Write())
         Assert.Single(queued)
         queued(0).Execute()
 
-        Dim sent As String = File.ReadAllLines(Path.Combine(dataFolder, "journal.txt")).Single(Function(l) l.Contains("Service1.fensavo_assembly_event_logg("))
+        Dim sent As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_assembly_event_logg("))
         Assert.Contains("machine_id=""A1""", sent)
         Assert.Contains("instructions_record_link=""31"", status=""EXECUTE""", sent)
         Assert.EndsWith("orders_record_link=""7001"")", sent.Substring(0, sent.IndexOf(")"c) + 1))
