@@ -97,7 +97,7 @@ Public Class ModeSlipTests
             frm.Controls.Add(status)
             status.Dock = DockStyle.Fill
             frm.Show()
-            Dim rows As DataTable = DirectCast(GetType(Global.dratenex.ucServer_status).GetField("dtData_source_status", Members).GetValue(status), DataTable)
+            Dim rows As DataTable = DirectCast(Member(status, "dtData_source_status"), DataTable)
             Dim deadline As Date = Date.Now.AddSeconds(60)
             Do Until rows.Rows.Cast(Of DataRow)().All(Function(r) CStr(r("currently_used_ws")) = "*" OrElse CInt(r("total_calls")) > 0) OrElse Date.Now > deadline
                 Application.DoEvents()
@@ -145,7 +145,7 @@ Public Class ModeSlipTests
         Assert.Equal("240000", File.ReadAllText(timerFile).Trim())
         Using second As New Global.dratenex.frmScheduler
             load_timer_settings.Invoke(second, Nothing)
-            Assert.Equal(240000, CInt(GetType(Global.dratenex.frmScheduler).GetField("intTimer_intervall", Members).GetValue(second)))
+            Assert.Equal(240000, CInt(Member(second, "intTimer_intervall")))
         End Using
         answer.Stop()
         Assert.Equal(1, asked)
@@ -236,7 +236,7 @@ Public Class ModeSlipTests
     Private Shared Sub Scan(frm As Form, text As String)
         Dim box As Control = Find(frm, "txtScan_data")
         box.Text = text
-        GetType(Control).GetMethod("OnKeyDown", Members).Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
+        Raise(box, "KeyDown", New KeyEventArgs(Keys.Enter))
         Application.DoEvents()
     End Sub
 
