@@ -54,7 +54,8 @@ Public Class ModeSlipTests
         Save(kpis, "fensavo_get_KPI_2_6_C")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_KPI_transactions_2_6_C.txt"), "OK")
         server = StandInBackend.Start(port, dataFolder)
-        Login()
+        LoginAsDemo(port)
+        UiThread.UseThisThread()
         ' As Main starts the KPI mode after its login.
         Dim modStart As Type = app.GetType("dratenex.modStart")
         modStart.GetField("StrApp").SetValue(Nothing, "fensavo_KPI")
@@ -211,14 +212,6 @@ Public Class ModeSlipTests
         Dim ds As New DataSet("NewDataSet")
         ds.Tables.Add(t)
         ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
-    End Sub
-
-    Private Sub Login()
-        Dim company_id As String = PointClientAtServer(port)
-        app.GetType("dratenex.modShared").GetField("StrLogin_result").SetValue(Nothing, "")
-        app.GetType("dratenex.modLogin").GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
-        Assert.Equal("OK", app.GetType("dratenex.modShared").GetField("StrLogin_result").GetValue(Nothing))
-        UiThread.UseThisThread()
     End Sub
 
     Private Shared Function Find(frm As Form, name As String) As Control

@@ -118,15 +118,22 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
+    ''' Logs in as demo to the stand-in on the port (modLogin.login, with no domain user).
+    ''' </summary>
+    Public Sub LoginAsDemo(port As Integer)
+        Dim company_id As String = PointClientAtServer(port)
+        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
+        GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True).GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
+        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
+    End Sub
+
+    ''' <summary>
     ''' Logs in as demo to the stand-in on the port and shows frmClient, as the start does after a
     ''' login. The client opens images from its working folder (Image.FromFile in its controls'
     ''' constructors): workFolder gets the shipped pictures.
     ''' </summary>
     Public Function ShowClientAfterLogin(port As Integer, workFolder As String) As Global.dratenex.frmClient
-        Dim company_id As String = PointClientAtServer(port)
-        modShared.GetField("StrLogin_result").SetValue(Nothing, "")
-        GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True).GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
-        Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
+        LoginAsDemo(port)
 
         ' The workers hand their completion back through the form thread's message loop.
         UiThread.UseThisThread()
