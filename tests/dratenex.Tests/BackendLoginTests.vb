@@ -19,6 +19,7 @@ Public Class BackendLoginTests
     Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
 
@@ -83,12 +84,7 @@ Public Class BackendLoginTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(dataFolder, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, dataFolder)
     End Sub
 
 End Class
