@@ -7,10 +7,7 @@ Imports System.Collections
 Imports System.Data
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
-Imports System.Runtime.CompilerServices
 
 <Collection("Working folder")>
 Public Class BackendLoginTests
