@@ -21,8 +21,7 @@ Public Class CavityTests
         Directory.SetCurrentDirectory(work)
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, Path.Combine(root, "backend"))
-        Dim modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
-        DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
+        PointClientAtServer(port)
 
         ' No running order (the stand-in's empty answer): Load closes and disposes the form. The
         ' program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart), which ends it.
