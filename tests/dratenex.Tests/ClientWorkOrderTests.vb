@@ -37,7 +37,6 @@ Public Class ClientWorkOrderTests
         rows.Rows.Add("WO-5001", "C-5001", "P-100", 250.0)
         rows.Rows.Add("WO-5002", "C-5002", "P-200", 400.0)
         planned.WriteXml(Path.Combine(dataFolder, "fensavo_get_planned_orders_machine_16_1_62.xml"), XmlWriteMode.WriteSchema)
-        JsonAnswer().WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.start_work_order.xml"), XmlWriteMode.WriteSchema)
         StartClient()
         client.usClient.Chosen_machine_id = "M7"
 
