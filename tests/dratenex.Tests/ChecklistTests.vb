@@ -24,8 +24,6 @@ Public Class ChecklistTests
     <Fact>
     Public Sub A_checklist_activity_shows_its_rows_and_its_signing_is_sent()
         CopyShippedData(dataFolder)
-        ' The shipped layout shows the overview's columns only; this grid has its own.
-        File.Delete(Path.Combine(dataFolder, "fensavo_get_user_settings.xml"))
 
         Dim activities As DataSet = JsonAnswer()
         Dim list As DataTable = activities.Tables.Add("activities")
