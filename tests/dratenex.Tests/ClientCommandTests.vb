@@ -142,16 +142,8 @@ Public Class ClientCommandTests
 
     <Fact>
     Public Sub Transactions_today_are_those_of_the_current_hour_and_update_transaction_shows_the_chosen_one()
-        Dim transactions As New DataSet("NewDataSet")
-        Dim rows As DataTable = transactions.Tables.Add("object_transaction")
-        rows.Columns.Add("record_no", GetType(Long))
-        rows.Columns.Add("machine_id", GetType(String))
-        rows.Columns.Add("trans_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
-        For Each numeric As String In {"io1", "io2", "io3", "io4", "io5", "io6", "io7", "io8", "io9", "cycles", "counter2", "run_time", "stop_time", "stop", "p_order", "ort", "shift"}
-            rows.Columns.Add(numeric, GetType(Double)).DefaultValue = 0
-        Next
-        rows.Columns.Add("status", GetType(String))
-        rows.Columns.Add("stop_reason", GetType(String))
+        Dim transactions As DataSet = TransactionHistoryDetail()
+        Dim rows As DataTable = transactions.Tables("object_transaction")
         Dim row As DataRow = rows.NewRow()
         row("record_no") = 4711L
         row("machine_id") = "M1"

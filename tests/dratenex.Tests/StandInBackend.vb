@@ -50,6 +50,24 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
+    ''' A fensavo_get_transaction_history_detail answer with no rows yet: table object_transaction
+    ''' with the columns of a transaction, its numbers 0 by default.
+    ''' </summary>
+    Public Function TransactionHistoryDetail() As DataSet
+        Dim transactions As New DataSet("NewDataSet")
+        Dim rows As DataTable = transactions.Tables.Add("object_transaction")
+        rows.Columns.Add("record_no", GetType(Long))
+        rows.Columns.Add("machine_id", GetType(String))
+        rows.Columns.Add("trans_time", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        For Each numeric As String In {"io1", "io2", "io3", "io4", "io5", "io6", "io7", "io8", "io9", "cycles", "counter2", "run_time", "stop_time", "stop", "p_order", "ort", "shift"}
+            rows.Columns.Add(numeric, GetType(Double)).DefaultValue = 0
+        Next
+        rows.Columns.Add("status", GetType(String))
+        rows.Columns.Add("stop_reason", GetType(String))
+        Return transactions
+    End Function
+
+    ''' <summary>
     ''' Starts the stand-in and returns once it answers on the port.
     ''' </summary>
     Public Function Start(port As Integer, dataFolder As String) As Process
