@@ -7,10 +7,7 @@ Imports System.Collections
 Imports System.Data
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
-Imports System.Runtime.CompilerServices
 
 <Collection("Working folder")>
 Public Class BackendLoginTests
@@ -19,6 +16,7 @@ Public Class BackendLoginTests
     Private Shared ReadOnly modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
     Private Shared ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "soapbackend_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
 
@@ -83,12 +81,7 @@ Public Class BackendLoginTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
-        If server IsNot Nothing Then server.WaitForExit(5000)
-        Try
-            Directory.Delete(dataFolder, True)
-        Catch ex As IOException
-        End Try
+        EndTest(server, oldFolder, dataFolder)
     End Sub
 
 End Class

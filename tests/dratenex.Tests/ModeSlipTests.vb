@@ -54,7 +54,8 @@ Public Class ModeSlipTests
         Save(kpis, "fensavo_get_KPI_2_6_C")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_KPI_transactions_2_6_C.txt"), "OK")
         server = StandInBackend.Start(port, dataFolder)
-        Login()
+        LoginAsDemo(port)
+        UiThread.UseThisThread()
         ' As Main starts the KPI mode after its login.
         Dim modStart As Type = app.GetType("dratenex.modStart")
         modStart.GetField("StrApp").SetValue(Nothing, "fensavo_KPI")
@@ -97,7 +98,7 @@ Public Class ModeSlipTests
             frm.Controls.Add(status)
             status.Dock = DockStyle.Fill
             frm.Show()
-            Dim rows As DataTable = DirectCast(GetType(Global.dratenex.ucServer_status).GetField("dtData_source_status", Members).GetValue(status), DataTable)
+            Dim rows As DataTable = DirectCast(Member(status, "dtData_source_status"), DataTable)
             Dim deadline As Date = Date.Now.AddSeconds(60)
             Do Until rows.Rows.Cast(Of DataRow)().All(Function(r) CStr(r("currently_used_ws")) = "*" OrElse CInt(r("total_calls")) > 0) OrElse Date.Now > deadline
                 Application.DoEvents()
@@ -145,7 +146,7 @@ Public Class ModeSlipTests
         Assert.Equal("240000", File.ReadAllText(timerFile).Trim())
         Using second As New Global.dratenex.frmScheduler
             load_timer_settings.Invoke(second, Nothing)
-            Assert.Equal(240000, CInt(GetType(Global.dratenex.frmScheduler).GetField("intTimer_intervall", Members).GetValue(second)))
+            Assert.Equal(240000, CInt(Member(second, "intTimer_intervall")))
         End Using
         answer.Stop()
         Assert.Equal(1, asked)
@@ -213,14 +214,6 @@ Public Class ModeSlipTests
         ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
     End Sub
 
-    Private Sub Login()
-        Dim company_id As String = PointClientAtServer(port)
-        app.GetType("dratenex.modShared").GetField("StrLogin_result").SetValue(Nothing, "")
-        app.GetType("dratenex.modLogin").GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
-        Assert.Equal("OK", app.GetType("dratenex.modShared").GetField("StrLogin_result").GetValue(Nothing))
-        UiThread.UseThisThread()
-    End Sub
-
     Private Shared Function Find(frm As Form, name As String) As Control
         Return frm.Controls.Find(name, True).Single()
     End Function
@@ -236,7 +229,7 @@ Public Class ModeSlipTests
     Private Shared Sub Scan(frm As Form, text As String)
         Dim box As Control = Find(frm, "txtScan_data")
         box.Text = text
-        GetType(Control).GetMethod("OnKeyDown", Members).Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
+        Raise(box, "KeyDown", New KeyEventArgs(Keys.Enter))
         Application.DoEvents()
     End Sub
 
