@@ -13,8 +13,10 @@ Partial Public Class frmFensavo_ex
             ' the earlier scan's data and message remain.
             If dsView IsNot Nothing Then
                 ' The palette is cleared before the row is read, so fields not assigned below do
-                ' not carry over from the previous scan.
+                ' not carry over from the previous scan. The RFID just read is kept.
+                Dim strRFID As String = plEject.RFID
                 Call plEject.empty_palette()
+                plEject.RFID = strRFID
                 ' Only the first row of the view is read, and any further rows are ignored. A
                 ' missing view table raises an exception that is reported as a communication
                 ' error.
