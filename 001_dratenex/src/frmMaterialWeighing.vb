@@ -363,7 +363,7 @@ Public Class frmMaterialWeighing
 
                 dblMaterial_weight = get_material_weight()
                 dblMaterial_width = get_material_width()
-                dblMaterial_weight_to_scrap = If(IsNumeric(txtMaterialWeighing_scrap_weight.Text), CDbl(txtMaterialWeighing_scrap_weight.Text), 0)
+                dblMaterial_weight_to_scrap = If(IsNumeric(txtMaterialWeighing_scrap_weight.Text), CDbl(txtMaterialWeighing_scrap_weight.Text.Replace(".", ",")), 0)
                 ' The value sent is the rounded metre count from the label, not a fresh
                 ' calculation. Weight and width come from the button colours, so an unselected
                 ' group sends -1. Any reply other than "OK" (in any case) is treated as a failure.
