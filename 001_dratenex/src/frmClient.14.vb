@@ -283,6 +283,7 @@ Partial Public Class frmClient
                 If page Is tabpCavity_reduction Then load_cavity_reduction()
                 create_overview_menu("Cavities")
             Case page Is tabpMachine_settings
+                load_machine_settings()
                 create_overview_menu("Machine settings")
             Case Else
                 create_overview_menu(page.Name)

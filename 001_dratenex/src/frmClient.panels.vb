@@ -740,10 +740,65 @@ Partial Public Class frmClient
 #Region "Machine settings"
 
     ''' <summary>
+    ''' The machine settings tab shown: its lists filled as frmAdmin's machine page fills its own
+    ''' (calendar, category, zone and message groups by the data manager, unselected; pager groups
+    ''' by get_pager_group_list), then its fields set from the chosen machine's row of the machine
+    ''' list (fensavo_get_machine_list, the columns of frmAdmin's machine grid). With no machine
+    ''' chosen it says so and loads nothing.
+    ''' </summary>
+    Private Sub load_machine_settings()
+        Try
+            If usClient.Chosen_machine_id = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
+            For Each kvList As KeyValuePair(Of ComboBox, clsData.enmDataType) In New Dictionary(Of ComboBox, clsData.enmDataType) From {
+                    {cmbMachine_calendar, clsData.enmDataType.Calendar}, {cmbMachine_s_category, clsData.enmDataType.Category}, {cmbMachine_s_zone, clsData.enmDataType.Zone},
+                    {cmbMachine_settings_level1_message_group, clsData.enmDataType.MessageGroup}, {cmbMachine_settings_level2_message_group, clsData.enmDataType.MessageGroup}, {cmbMachine_settings_level3_message_group, clsData.enmDataType.MessageGroup}}
+                dictDataManagerObjects.Remove(kvList.Key.Name)
+                Dim datObject As New clsDataObjectContainer(kvList.Key.Name, clsDataObjectContainer.enmContainerType.ComboBox, kvList.Value)
+                datObject.setContainer(kvList.Key)
+                datObject.skipSelection = True
+                dictDataManagerObjects.Add(kvList.Key.Name, datObject)
+                ' Loaded on this thread: DataManager_dataLoaded fills the list before its value is chosen.
+                DataManager.loadSynchronusData(New clsDataDescriptor(kvList.Value))
+            Next
+            get_pager_group_list(cmbMachine_s_pager_group)
+            get_pager_group_list(cmbMachine_s_order_ready_pager_group)
+
+            Dim drMachine As DataRow = objws.fensavo_get_machine_list(StrCompany_id, StrCompany_key).Tables("object_machines").Rows.Cast(Of DataRow)().First(Function(r) r("object_no").ToString = usClient.Chosen_machine_id)
+            For Each kvField As KeyValuePair(Of Control, String) In New Dictionary(Of Control, String) From {
+                    {txtMachine_s_email1, "email_1"}, {txtMachine_s_email2, "email_2"}, {txtMachine_s_sms, "sms_nr"}, {txtMachine_s_order_ready_min, "remaining_time_order_ready"},
+                    {txtMachine_s_order_ready_sms, "sms_order_ready"}, {txtMachine_s_order_ready_email, "email_order_ready"}, {cbxMachine_s_alarm_email, "email_on_off"},
+                    {cbxMachine_s_alarm_sms, "sms_on_off"}, {cbxMachine_e_block, "machine_block_on_off"}, {cbxMachine_s_pager_on_off, "pager_on_off"},
+                    {cbxMachine_s_alarm_on_drec, "alarm_on_drec"}, {cbxMachine_s_alarm_on_stop, "alarm_on_stop"}, {cbxMachine_s_order_ready_on_off, "alarm_order_ready"}}
+                If TypeOf kvField.Key Is CheckBox Then
+                    CType(kvField.Key, CheckBox).Checked = Not IsDBNull(drMachine(kvField.Value)) AndAlso CBool(drMachine(kvField.Value))
+                Else
+                    kvField.Key.Text = drMachine(kvField.Value).ToString
+                End If
+            Next
+            For Each kvList As KeyValuePair(Of ComboBox, String) In New Dictionary(Of ComboBox, String) From {{cmbMachine_calendar, "shift_calendar"}, {cmbMachine_s_category, "category"}, {cmbMachine_s_zone, "zone"}}
+                kvList.Key.SelectedIndex = kvList.Key.Items.IndexOf(drMachine(kvList.Value).ToString)
+            Next
+            ' The group first: choosing it fills its pager list (cmbMachine_s_pager_group_SelectedIndexChanged).
+            choose_value_in_combobox_dual_data(cmbMachine_s_pager_group, drMachine("pager_group").ToString, ":")
+            choose_value_in_combobox_dual_data(cmbMachine_s_pager_id, drMachine("pager_id").ToString, ":")
+            choose_value_in_combobox_dual_data(cmbMachine_s_order_ready_pager_group, drMachine("pager_group_order_ready").ToString, ":")
+            choose_value_in_combobox_dual_data(cmbMachine_s_order_ready_pager_id, drMachine("pager_id_order_ready").ToString, ":")
+            If Not IsDBNull(drMachine("start_time_elarm")) Then dtpMachine_s_email_startdate.Value = drMachine("start_time_elarm") : dtpMachine_s_email_starttime.Value = drMachine("start_time_elarm")
+            If Not IsDBNull(drMachine("start_time_smslarm")) Then dtpMachine_s_sms_startdate.Value = drMachine("start_time_smslarm") : dtpMachine_s_sms_starttime.Value = drMachine("start_time_smslarm")
+        Catch ex As Exception
+            logg("Error load_machine_settings(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The machine settings tab's fields (e-mail and SMS alarms and their start times, machine
     ''' block, pager, alarms on DREC and on stop, order-ready alarm, escalation levels) become the
     ''' chosen machine's settings (fensavo_update_machine_settings_21_9_0, whose parameters are
-    ''' these fields one by one). Pager and message groups are the codes before ":" in their lists.
+    ''' these fields one by one). Pagers and pager groups are the codes before ":" in their lists,
+    ''' message groups their chosen item's code.
     ''' </summary>
     Private Sub btnMachine_s_save_Click(sender As Object, e As EventArgs) Handles btnMachine_s_save.Click
         Try
@@ -758,7 +813,7 @@ Partial Public Class frmClient
                     get_value_in_combobox(cmbMachine_s_order_ready_pager_id), get_value_in_combobox(cmbMachine_s_order_ready_pager_group),
                     cbxMachine_setting_use_escalation.Checked, cbxMachine_settings_mail_on_deescalation.Checked,
                     CInt(nudMachine_setting_escalation_level1_minutes.Value), CInt(nudMachine_setting_escalation_level2_minutes.Value), CInt(nudMachine_setting_escalation_level3_minutes.Value),
-                    get_value_in_combobox(cmbMachine_settings_level1_message_group), get_value_in_combobox(cmbMachine_settings_level2_message_group), get_value_in_combobox(cmbMachine_settings_level3_message_group)) Then
+                    chosen_code(cmbMachine_settings_level1_message_group), chosen_code(cmbMachine_settings_level2_message_group), chosen_code(cmbMachine_settings_level3_message_group)) Then
                 logg("frmClient - btnMachine_s_save_Click, the settings of machine " & usClient.Chosen_machine_id & " were not saved")
             End If
         Catch ex As Exception

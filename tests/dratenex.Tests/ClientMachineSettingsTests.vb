@@ -1,0 +1,95 @@
+' frmClient's machine settings tab against the back-end stand-in stubs/SoapBackend (started on a
+' free port with a copy of its shipped data folder, to which the test adds its machines' settings
+' and the tab's lists): shown from the side toolbar for the chosen machine, it shows that machine's
+' saved values. The form's members are Friend or Private, so they are reached by reflection.
+Imports System.Data
+Imports System.IO
+
+<Collection("Working folder")>
+Public Class ClientMachineSettingsTests
+    Implements IDisposable
+
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "clientmachinesettings_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private client As Global.dratenex.frmClient
+
+    Public Sub New()
+        CopyShippedData(dataFolder)
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+    End Sub
+
+    ''' <summary>
+    ''' A data file of the stand-in: one table of string columns with its rows.
+    ''' </summary>
+    Private Sub Answer(strFile As String, strTable As String, strColumns() As String, ParamArray rows()() As Object)
+        Dim ds As New DataSet("NewDataSet")
+        Dim dt As DataTable = ds.Tables.Add(strTable)
+        For Each strColumn As String In strColumns
+            dt.Columns.Add(strColumn)
+        Next
+        For Each row() As Object In rows
+            dt.Rows.Add(row)
+        Next
+        ds.WriteXml(Path.Combine(dataFolder, strFile), XmlWriteMode.WriteSchema)
+    End Sub
+
+    <Fact>
+    Public Sub The_machine_settings_tab_shows_the_chosen_machines_saved_values()
+        Dim machines As New DataSet("NewDataSet")
+        Dim dt As DataTable = machines.Tables.Add("object_machines")
+        For Each strColumn As String In {"object_no", "object_description", "email_1", "email_2", "sms_nr", "pager_group", "pager_id", "sms_order_ready", "email_order_ready", "pager_id_order_ready", "pager_group_order_ready", "category", "zone", "shift_calendar"}
+            dt.Columns.Add(strColumn)
+        Next
+        For Each strColumn As String In {"email_on_off", "sms_on_off", "machine_block_on_off", "pager_on_off", "alarm_on_stop", "alarm_on_drec", "alarm_order_ready"}
+            dt.Columns.Add(strColumn, GetType(Boolean))
+        Next
+        dt.Columns.Add("remaining_time_order_ready", GetType(Integer))
+        dt.Columns.Add("start_time_elarm", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        dt.Columns.Add("start_time_smslarm", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        dt.Rows.Add("M1", "Press 1", "press1@plant.test", "", "+4611", "PG1", "P11", "", "", "", "", "CAT1", "Z1", "CAL1", False, False, False, False, False, False, False, 10, #2026-01-01 06:00#, #2026-01-01 06:00#)
+        dt.Rows.Add("M2", "Lathe 2", "lathe2@plant.test", "shift2@plant.test", "+4622", "PG2", "P21", "+4633", "ready2@plant.test", "P11", "PG1", "CAT2", "Z2", "CAL2", True, False, True, True, True, False, True, 45, #2026-03-04 06:30#, #2026-03-05 22:15#)
+        machines.WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlWriteMode.WriteSchema)
+        Answer("fensavo_get_calendars.xml", "object_shift_calendar", {"calendar_id", "calendar_description"}, New Object() {"CAL1", "Two shifts"}, New Object() {"CAL2", "Three shifts"})
+        Answer("fensavo_get_message_group.xml", "object_message_group", {"group_id", "group_description"}, New Object() {"MG1", "Setters"}, New Object() {"MG2", "Foremen"})
+        Answer("fensavo_get_pager_group_list.xml", "object_pager_groups", {"group_id", "description"}, New Object() {"PG1", "Hall A"}, New Object() {"PG2", "Hall B"})
+        Answer("fensavo_get_pager.xml", "object_pager", {"pager_id", "description"}, New Object() {"P11", "Setter A"}, New Object() {"P21", "Setter B"})
+        Dim locations As DataSet = JsonAnswer()
+        For Each strTable As String In {"object_machine_categories", "object_zones"}
+            Dim dtLocations As DataTable = locations.Tables.Add(strTable)
+            dtLocations.Columns.Add("code")
+            dtLocations.Columns.Add("description")
+            dtLocations.Rows.Add(If(strTable = "object_zones", "Z1", "CAT1"), "First")
+            dtLocations.Rows.Add(If(strTable = "object_zones", "Z2", "CAT2"), "Second")
+        Next
+        locations.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_location_type.xml"), XmlWriteMode.WriteSchema)
+        server = StandInBackend.Start(port, dataFolder)
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
+        client.usClient.Chosen_machine_id = "M2"
+
+        Click(client, "tsbtnMachine_settings")
+
+        Dim ctl As Func(Of String, Control) = Function(strName) DirectCast(Member(client, strName), Control)
+        Dim chosen As Func(Of String, String) = Function(strName) CType(DirectCast(ctl(strName), ComboBox).SelectedItem, Global.dratenex.TextToValue).value
+        Assert.Equal({"lathe2@plant.test", "shift2@plant.test", "+4622", "45", "+4633", "ready2@plant.test"},
+                     {"txtMachine_s_email1", "txtMachine_s_email2", "txtMachine_s_sms", "txtMachine_s_order_ready_min", "txtMachine_s_order_ready_sms", "txtMachine_s_order_ready_email"}.Select(Function(n) ctl(n).Text).ToArray())
+        Assert.Equal({True, False, True, True, True, False, True},
+                     {"cbxMachine_s_alarm_email", "cbxMachine_s_alarm_sms", "cbxMachine_e_block", "cbxMachine_s_pager_on_off", "cbxMachine_s_alarm_on_stop", "cbxMachine_s_alarm_on_drec", "cbxMachine_s_order_ready_on_off"}.Select(Function(n) DirectCast(ctl(n), CheckBox).Checked).ToArray())
+        Assert.Equal({"CAL2", "CAT2", "Z2"}, {"cmbMachine_calendar", "cmbMachine_s_category", "cmbMachine_s_zone"}.Select(chosen).ToArray())
+        Assert.Equal({"PG2 : Hall B", "P21 : Setter B", "PG1 : Hall A", "P11 : Setter A"},
+                     {"cmbMachine_s_pager_group", "cmbMachine_s_pager_id", "cmbMachine_s_order_ready_pager_group", "cmbMachine_s_order_ready_pager_id"}.Select(Function(n) ctl(n).Text).ToArray())
+        Assert.Equal(#2026-03-04 06:30#, DirectCast(ctl("dtpMachine_s_email_startdate"), DateTimePicker).Value)
+        Assert.Equal(#2026-03-05 22:15#, DirectCast(ctl("dtpMachine_s_sms_starttime"), DateTimePicker).Value)
+        Assert.Equal(2, DirectCast(ctl("cmbMachine_settings_level1_message_group"), ComboBox).Items.Count)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HideClient(client)
+        EndTest(server, oldFolder, root)
+    End Sub
+
+End Class
