@@ -197,10 +197,22 @@ Partial Public Class frmClient
             ElseIf AlCavity_reduction.Count = 0 Then
                 MsgBox(tlFensavo.Tl(929), vbInformation, tlFensavo.Tl(388))
             End If
+            draw_cavity_reduction()
+        Catch ex As Exception
+            logg("Error load_cavity_reduction(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Draws the slots from AlCavity_reduction as they stand, the chosen one green: as
+    ''' load_cavity_reduction shows them, and again after an open, close or watch has changed a slot.
+    ''' </summary>
+    Private Sub draw_cavity_reduction()
+        Try
             For i As Integer = 1 To 72
                 For Each ctrSlot As Control In gpbCavity_reduction.Controls.Find("gpbCavity_reduction" & i, False)
                     ctrSlot.Visible = i <= AlCavity_reduction.Count
-                    ctrSlot.BackColor = Color.Transparent
+                    ctrSlot.BackColor = IIf(i - 1 = intCavity_choose, Color.Green, Color.Transparent)
                     If i > AlCavity_reduction.Count Then Continue For
                     Dim tlSlot As Tools = AlCavity_reduction(i - 1)
                     ctrSlot.ForeColor = Choose(tlSlot.Status + 1, Color.Red, Color.DarkGray, Color.Blue)
@@ -213,7 +225,7 @@ Partial Public Class frmClient
                 Next
             Next
         Catch ex As Exception
-            logg("Error load_cavity_reduction(), " & ex.Message)
+            logg("Error draw_cavity_reduction(), " & ex.Message)
         End Try
     End Sub
 
@@ -253,6 +265,7 @@ Partial Public Class frmClient
                     bolCavity = True
                 End If
                 btnCavity_reduction_cancel.Text = tlFensavo.Tl(795)
+                draw_cavity_reduction()
             End If
             Cavity.Dispose()
         Catch ex As Exception
@@ -289,6 +302,7 @@ Partial Public Class frmClient
                 tlSlot.Status = 0
                 bolCavity = True
                 btnCavity_reduction_cancel.Text = tlFensavo.Tl(795)
+                draw_cavity_reduction()
             End If
             frmTool_close.Dispose()
         Catch ex As Exception
@@ -317,6 +331,7 @@ Partial Public Class frmClient
             If frmTemp.bolNew_cavity Then
                 tlSlot.Status = 2
                 btnCavity_reduction_cancel.Text = tlFensavo.Tl(795)
+                draw_cavity_reduction()
             End If
             frmTemp.Dispose()
         Catch ex As Exception
