@@ -16,7 +16,7 @@ Partial Public Class frmClient
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "variables"
-    Private ucPlanned_wo, ucfinished_wo, ucrunning_wo As ucClient_workorders
+    Private WithEvents ucPlanned_wo, ucfinished_wo, ucrunning_wo As ucClient_workorders
     Private dsWork_order As DataSet
 #End Region
 

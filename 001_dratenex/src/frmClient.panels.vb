@@ -695,6 +695,19 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
+    ''' A work order picked in the planned, running or finished list of the work order tab
+    ''' (ucClient_workorders, which records its list as the last selected one): its card is the
+    ''' chosen card.
+    ''' </summary>
+    Private Sub ucWork_order_row_selected(row As DataRow) Handles ucPlanned_wo.planned_row_selected, ucrunning_wo.running_row_selected, ucfinished_wo.finished_row_selected
+        Try
+            usClient.Chosen_card_no = CStr(row("card_no"))
+        Catch ex As Exception
+            logg("Error ucWork_order_row_selected(), " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A work order double-clicked in one of the lists opens its details (loadWorkOrderDetails).
     ''' </summary>
     Private Sub dgvWork_order_p_r_f_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvWork_order_p_r_f_finished.CellDoubleClick, dgvWork_order_p_r_f_planned.CellDoubleClick, dgvWork_order_p_r_f_running.CellDoubleClick
