@@ -32,7 +32,11 @@ Public Class ucPivotOverview
     Public Property updateFrequency As Integer Implements IOverview.updateFrequency
 
     Public Function Initialize(ByVal recordNo As Integer, ByVal name As String, ByVal days As Integer) As Boolean Implements IOverview.Initialize
-
+        Try
+            Return Initialize(recordNo, name, objwsAdmin.fensavo_get_pivot_graph_overview_record_no(StrCompany_id, StrCompany_key, usFensavo.Username, recordNo), 1, "")
+        Catch ex As Exception
+            logg("Exception occured in ucPivotOverview - Initialize, message: " & ex.Message)
+        End Try
     End Function
 
     ''' <summary>
