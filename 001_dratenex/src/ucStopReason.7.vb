@@ -271,7 +271,7 @@ Partial Public Class ucStopReason
                                                 ' count is only ever 0 or 1. It means "some stops
                                                 ' remain", which reloads the list and keeps the
                                                 ' window open instead of closing it.
-                                                If dr.Item("selected") <> "1" Then
+                                                If IIf(IsDBNull(dr("selected")), 0, dr("selected")) <> "1" Then
                                                     intNoOfUncodedStops += 1
                                                     Exit For
                                                 End If
