@@ -557,7 +557,7 @@ Partial Class frmLog_book
             Dim planned_start_date_dt As String
 
             ' An empty or unparsable date falls back to the current time, so the pickers never get
-            ' an invalid Text.
+            ' an invalid Value.
             If planned_start_date <> "" And IsDate(planned_start_date) Then
                 planned_start_date_dt = planned_start_date
             Else
@@ -565,8 +565,8 @@ Partial Class frmLog_book
             End If
 
             ' The date and time pickers both receive the same full value.
-            dtpNew_planned_start_date.Text = planned_start_date_dt
-            dtpNew_planned_start_time.Text = planned_start_date_dt
+            dtpNew_planned_start_date.Value = CDate(planned_start_date_dt)
+            dtpNew_planned_start_time.Value = CDate(planned_start_date_dt)
             choose_value_in_combobox(cmbNew_status, status)
             ' Selections run in this order: category, choose_locations, location,
             ' choose_location_details, then location detail. Each location choice is made only
