@@ -459,6 +459,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Dim ci = If(g.CurrentCell IsNot Nothing, g.CurrentCell.ColumnIndex, 0)
                     If ci < 0 OrElse ci >= g.Columns.Count Then ci = 0
                     If g.CurrentCell Is Nothing OrElse g.CurrentCell.RowIndex <> m_focused Then g.CurrentCell = g.Rows(m_focused).Cells(ci)
+                Else
+                    ' no focused row: no current cell, so that a click on any row focuses it
+                    g.CurrentCell = Nothing
                 End If
                 g.ClearSelection()
                 For Each h In GetSelectedRows()
