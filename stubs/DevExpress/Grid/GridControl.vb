@@ -2,7 +2,7 @@
 ' GridControl is a WinForms control that hosts a DataGridView and shows the rows of its DataSource
 ' (DataTable, DataView, DataSet + DataMember, list) through its MainView; clicks, focus and
 ' selection in the DataGridView are handed to the view. Format rules and the navigator keep
-' their values; ExportToXls/Xlsx/Pdf write no file.
+' their values; ExportToXls/Xlsx/Pdf write the shown columns and rows.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -141,17 +141,47 @@ Namespace DevExpress.XtraGrid
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property UseEmbeddedNavigator As Boolean
 
-        ' Export writes no file in this stand-in.
+        ' Export writes the main view's shown columns, a line of captions and then its rows: a
+        ' spreadsheet (.xls too) as the workbook stand-in saves one, a PDF of the rows' texts as
+        ' the report stand-in writes one.
         Public Sub ExportToXlsx(filePath As String)
+            Dim book As New DevExpress.Spreadsheet.Workbook()
+            Dim lines = ExportLines(False)
+            For r = 0 To lines.Count - 1
+                For c = 0 To lines(r).Length - 1
+                    book.Worksheets(0)(r, c).SetValue(lines(r)(c))
+                Next
+            Next
+            book.SaveDocument(filePath)
         End Sub
         Public Sub ExportToXlsx(filePath As String, options As Object)
+            ExportToXlsx(filePath)
         End Sub
         Public Sub ExportToXls(filePath As String)
+            ExportToXlsx(filePath)
         End Sub
         Public Sub ExportToXls(filePath As String, options As Object)
+            ExportToXlsx(filePath)
         End Sub
         Public Sub ExportToPdf(filePath As String)
+            Using fs = IO.File.Create(filePath)
+                DevExpress.XtraReports.UI.PlainPdf.Write(fs, ExportLines(True).Select(Function(l) String.Join(" | ", l)), 595, 842)
+            End Using
         End Sub
+
+        ' The captions of the view's shown columns, then each row's values (or display texts).
+        Private Function ExportLines(texts As Boolean) As List(Of Object())
+            Dim lines As New List(Of Object())
+            Dim v = TryCast(m_mainView, ColumnView)
+            If v Is Nothing Then Return lines
+            Dim cols = v.VisibleColumns
+            lines.Add(cols.Select(Function(c) CObj(c.GetCaption())).ToArray())
+            For h = 0 To v.RowCount - 1
+                Dim row = h
+                lines.Add(cols.Select(Function(c) If(texts, v.GetRowCellDisplayText(row, c), v.GetRowCellValue(row, c))).ToArray())
+            Next
+            Return lines
+        End Function
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)

@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress XtraPrinting (not served by any registry): the printing and export
 ' types that 001's reports, grids, pivots and charts use. No document is laid out or printed:
-' a PrintingSystem keeps its settings, and an export to a path writes an empty file there.
+' a PrintingSystem keeps its settings, and an export to a path writes an empty file there (a PDF
+' export, the file its component's own ExportToPdf writes).
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -99,7 +100,7 @@ Namespace Global.DevExpress.XtraPrinting
         Public Property Margins As New Margins(100, 100, 100, 100)
     End Class
 
-    ''' <summary>Holds a document's settings; exports write an empty file to the given path.</summary>
+    ''' <summary>Holds a document's settings; exports write an empty file (or the component's PDF) to the given path.</summary>
     Public Class PrintingSystem
         Inherits Component
 
@@ -114,8 +115,10 @@ Namespace Global.DevExpress.XtraPrinting
             IO.File.WriteAllBytes(path, New Byte() {})
         End Sub
 
+        ' A component with a PDF export of its own (a grid: its rows) writes its file itself.
         Public Sub ExportToPdf(path As String)
             WriteEmptyFile(path)
+            If Source IsNot Nothing AndAlso Source.GetType().GetMethod("ExportToPdf", {GetType(String)}) IsNot Nothing Then Source.ExportToPdf(path)
         End Sub
 
         Public Sub ExportToPdf(path As String, options As PdfExportOptions)

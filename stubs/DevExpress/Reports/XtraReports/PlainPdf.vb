@@ -1,8 +1,10 @@
 ' Part of the stand-in for DevExpress XtraReports (not served by any registry): the smallest PDF
-' writer the report's ExportToPdf needs. It writes lines of text, top down, in Helvetica 9 pt
+' writer the report's (and the grid's) ExportToPdf needs. It writes lines of text, top down, in Helvetica 9 pt
 ' (Latin-1 characters; others become "?"), as many lines to a page as fit; a PDF 1.4 file with one
 ' font, a page object and content stream per page, and its cross-reference table.
 Imports System.Globalization
+
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("DevExpress.Grid")>
 
 Namespace Global.DevExpress.XtraReports.UI
 
