@@ -245,12 +245,15 @@ Namespace DevExpress.XtraNavBar
                 For Each l In g.ItemLinks
                     l.Group = g
                     If l.Item Is Nothing OrElse Not l.Item.Visible Then Continue For
-                    Dim ll As New LinkLabel() With {.Text = l.Item.Caption, .AutoSize = True, .Enabled = l.Item.Enabled, .Image = l.Item.SmallImage,
-                        .ImageAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(If(l.Item.SmallImage Is Nothing, 0, l.Item.SmallImage.Width + 2), 0, 0, 0)}
+                    Dim ll As New LinkLabel() With {.Text = l.Item.Caption, .AutoSize = True, .Enabled = l.Item.Enabled}
                     If l Is _selectedLink Then ll.Font = New Font(Font, FontStyle.Bold)
                     Dim link = l
                     AddHandler ll.LinkClicked, Sub(s, e) ClickLink(link)
-                    _flow.Controls.Add(ll)
+                    ' The image beside the link, in a row of their own.
+                    Dim row As New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False, .Margin = Padding.Empty}
+                    If l.Item.SmallImage IsNot Nothing Then row.Controls.Add(New PictureBox() With {.Image = l.Item.SmallImage, .SizeMode = PictureBoxSizeMode.AutoSize})
+                    row.Controls.Add(ll)
+                    _flow.Controls.Add(row)
                 Next
             Next
             _flow.ResumeLayout()
