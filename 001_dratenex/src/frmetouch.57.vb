@@ -347,9 +347,9 @@ Partial Public Class frmetouch
                                     intBatch_running = selected_running
                                 End If
                                 objws.fensavo_update_work_order_batch(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(intBatch_running), strBatch_no, dblBatch_qty, strBatch_supplier)
-                                r_batch_no(intBatch_running + 1) = strBatch_no
-                                r_batch_qty(intBatch_running + 1) = dblBatch_qty
-                                r_batch_supplier(intBatch_running + 1) = strBatch_supplier
+                                r_batch_no(intBatch_running) = strBatch_no
+                                r_batch_qty(intBatch_running) = dblBatch_qty
+                                r_batch_supplier(intBatch_running) = strBatch_supplier
                             End If
 
                             objws.fensavo_update_remaining_batch_qty(StrCompany_id, StrCompany_key, strMachine_id, dblBatch_qty)
