@@ -40,6 +40,7 @@ Partial Public Class frmetouch
         Me.lblTime = New Label()
         Me.tmrClock = New Timer(Me.components)
         Me.lblClock = New Label()
+        Me.chMachine_today_rapport = New dotnetCHARTING.WinForms.Chart()
         Me.tabpScrap_history = New TabPage()
         Me.pivScrap_history = New GroupBox()
         Me.picScrap_history = New PictureBox()
@@ -2506,6 +2507,7 @@ Partial Public Class frmetouch
         Me.lblInfo.Name = "lblInfo"
         Me.lblTime.Name = "lblTime"
         Me.lblClock.Name = "lblClock"
+        Me.chMachine_today_rapport.Name = "chMachine_today_rapport"
         Me.tabpScrap_history.Name = "tabpScrap_history"
         Me.pivScrap_history.Name = "pivScrap_history"
         Me.picScrap_history.Name = "picScrap_history"
@@ -10275,6 +10277,7 @@ Partial Public Class frmetouch
         Me.tabpOrder.Controls.Add(Me.gpbOrder_used_time)
         Me.tabpOrder.Controls.Add(Me.gpbOrder_TAK_today)
         Me.tabpOrder.Controls.Add(Me.lblprod_qty)
+        Me.tabpOrder.Controls.Add(Me.chMachine_today_rapport)
         Me.start_torder.Location = New System.Drawing.Point(6, 6)
         Me.start_torder.Size = New System.Drawing.Size(112, 190)
         Me.stop_torder.Location = New System.Drawing.Point(124, 6)
@@ -10398,6 +10401,8 @@ Partial Public Class frmetouch
         Me.gpbOrder_TAK_today.Size = New System.Drawing.Size(120, 44)
         Me.lblprod_qty.Location = New System.Drawing.Point(384, 1004)
         Me.lblprod_qty.Size = New System.Drawing.Size(120, 24)
+        Me.chMachine_today_rapport.Location = New System.Drawing.Point(510, 1004)
+        Me.chMachine_today_rapport.Size = New System.Drawing.Size(90, 134)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_torder, 0, 0)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_part, 1, 0)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_plan, 2, 0)
