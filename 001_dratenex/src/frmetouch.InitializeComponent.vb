@@ -2268,6 +2268,7 @@ Partial Public Class frmetouch
         Me.gpbOrder_prod_no_procent = New GroupBox()
         Me.gpbOrder_used_time = New GroupBox()
         Me.gpbOrder_TAK_today = New GroupBox()
+        Me.chMachine_today_tak_report = New dotnetCHARTING.WinForms.Chart()
         Me.dep_head_panel = New Panel()
         Me.lblOverview_head5 = New Label()
         Me.lblOverview_head6 = New Label()
@@ -4651,6 +4652,7 @@ Partial Public Class frmetouch
         Me.gpbOrder_prod_no_procent.Name = "gpbOrder_prod_no_procent"
         Me.gpbOrder_used_time.Name = "gpbOrder_used_time"
         Me.gpbOrder_TAK_today.Name = "gpbOrder_TAK_today"
+        Me.chMachine_today_tak_report.Name = "chMachine_today_tak_report"
         Me.dep_head_panel.Name = "dep_head_panel"
         Me.lblOverview_head5.Name = "lblOverview_head5"
         Me.lblOverview_head6.Name = "lblOverview_head6"
@@ -10278,6 +10280,7 @@ Partial Public Class frmetouch
         Me.tabpOrder.Controls.Add(Me.gpbOrder_TAK_today)
         Me.tabpOrder.Controls.Add(Me.lblprod_qty)
         Me.tabpOrder.Controls.Add(Me.chMachine_today_rapport)
+        Me.tabpOrder.Controls.Add(Me.chMachine_today_tak_report)
         Me.start_torder.Location = New System.Drawing.Point(6, 6)
         Me.start_torder.Size = New System.Drawing.Size(112, 190)
         Me.stop_torder.Location = New System.Drawing.Point(124, 6)
@@ -10403,6 +10406,8 @@ Partial Public Class frmetouch
         Me.lblprod_qty.Size = New System.Drawing.Size(120, 24)
         Me.chMachine_today_rapport.Location = New System.Drawing.Point(510, 1004)
         Me.chMachine_today_rapport.Size = New System.Drawing.Size(90, 134)
+        Me.chMachine_today_tak_report.Location = New System.Drawing.Point(606, 1004)
+        Me.chMachine_today_tak_report.Size = New System.Drawing.Size(90, 134)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_torder, 0, 0)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_part, 1, 0)
         Me.tlpRunning_order_header.Controls.Add(Me.lblOrder_running_plan, 2, 0)
