@@ -1142,6 +1142,7 @@ Public Class frmDashboard
                     graph.machine_id = machine_id
                     ' Centred in the dashboard: with width 1008 and a 500-wide child, x is 504 -
                     ' 250 = 254.
+                    graph.StartPosition = FormStartPosition.Manual
                     graph.Location = New Point(Me.Width / 2 - width / 2, Me.Height / 2 - height / 2)
                     graph.Size = New Point(width, height)
                     graph.WindowState = FormWindowState.Normal
@@ -1186,6 +1187,7 @@ Public Class frmDashboard
                         graph.scPivot_grid_split.Panel2Collapsed = True
                     End If
 
+                    graph.StartPosition = FormStartPosition.Manual
                     graph.Location = New Point(Me.Width / 2 - width / 2, Me.Height / 2 - height / 2)
                     graph.WindowState = FormWindowState.Normal
 
