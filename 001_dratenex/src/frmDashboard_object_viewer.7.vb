@@ -89,8 +89,8 @@ Partial Public Class frmDashboard_object_viewer
 
             ElseIf ucObject IsNot Nothing Then
 
-                strXmlLayout1 = ucObject.xmlLayout1
-                strXmlLayout2 = ucObject.xmlLayout2
+                strXmlLayout1 = ucObject.get_xmlLayout1()
+                strXmlLayout2 = ucObject.get_xmlLayout2()
 
                 Try
                     ' The layout strings are already copied. A failing SaveSettings is swallowed,
