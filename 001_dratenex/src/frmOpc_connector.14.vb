@@ -17,6 +17,7 @@ Partial Public Class frmOpc_connector
         strCheck_signal_quality_file = strOpc_connector_dir & Path.DirectorySeparatorChar & "fensavo_opc_connector_check_signal_quality.txt"
         strHeartbeat_restart_file = strOpc_connector_dir & Path.DirectorySeparatorChar & "fensavo_opc_connector_heartbeat_restart.bat"
         strSplit_constant = "%"
+        lngMax_time_without_subscription = 600
         ' company_id and the service address are loaded first: every call below depends on them.
         load_company_settings()
         load_subscription_rate_settings()
