@@ -83,6 +83,7 @@ Partial Public Class frmOpc_connector
                 Dim fssr As New StreamReader(fs)
                 Dim strRead As String
                 strRead = fssr.ReadLine()
+                fssr.Close()
 
 
                 Dim arrString() As String
@@ -111,7 +112,6 @@ Partial Public Class frmOpc_connector
                     create_company_settings()
                 End Try
 
-                fssr.Close()
                 fssr = Nothing
                 fs = Nothing
             Else
