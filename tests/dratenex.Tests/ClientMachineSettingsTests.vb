@@ -23,21 +23,6 @@ Public Class ClientMachineSettingsTests
         Directory.SetCurrentDirectory(workFolder)
     End Sub
 
-    ''' <summary>
-    ''' A data file of the stand-in: one table of string columns with its rows.
-    ''' </summary>
-    Private Sub Answer(strFile As String, strTable As String, strColumns() As String, ParamArray rows()() As Object)
-        Dim ds As New DataSet("NewDataSet")
-        Dim dt As DataTable = ds.Tables.Add(strTable)
-        For Each strColumn As String In strColumns
-            dt.Columns.Add(strColumn)
-        Next
-        For Each row() As Object In rows
-            dt.Rows.Add(row)
-        Next
-        ds.WriteXml(Path.Combine(dataFolder, strFile), XmlWriteMode.WriteSchema)
-    End Sub
-
     <Fact>
     Public Sub The_machine_settings_tab_shows_the_chosen_machines_saved_values()
         Dim machines As New DataSet("NewDataSet")
@@ -54,10 +39,10 @@ Public Class ClientMachineSettingsTests
         dt.Rows.Add("M1", "Press 1", "press1@plant.test", "", "+4611", "PG1", "P11", "", "", "", "", "CAT1", "Z1", "CAL1", False, False, False, False, False, False, False, 10, #2026-01-01 06:00#, #2026-01-01 06:00#)
         dt.Rows.Add("M2", "Lathe 2", "lathe2@plant.test", "shift2@plant.test", "+4622", "PG2", "P21", "+4633", "ready2@plant.test", "P11", "PG1", "CAT2", "Z2", "CAL2", True, False, True, True, True, False, True, 45, #2026-03-04 06:30#, #2026-03-05 22:15#)
         machines.WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlWriteMode.WriteSchema)
-        Answer("fensavo_get_calendars.xml", "object_shift_calendar", {"calendar_id", "calendar_description"}, New Object() {"CAL1", "Two shifts"}, New Object() {"CAL2", "Three shifts"})
-        Answer("fensavo_get_message_group.xml", "object_message_group", {"group_id", "group_description"}, New Object() {"MG1", "Setters"}, New Object() {"MG2", "Foremen"})
-        Answer("fensavo_get_pager_group_list.xml", "object_pager_groups", {"group_id", "description"}, New Object() {"PG1", "Hall A"}, New Object() {"PG2", "Hall B"})
-        Answer("fensavo_get_pager.xml", "object_pager", {"pager_id", "description"}, New Object() {"P11", "Setter A"}, New Object() {"P21", "Setter B"})
+        WriteTable(dataFolder, "fensavo_get_calendars", "object_shift_calendar", {"calendar_id", "calendar_description"}, New Object() {"CAL1", "Two shifts"}, New Object() {"CAL2", "Three shifts"})
+        WriteTable(dataFolder, "fensavo_get_message_group", "object_message_group", {"group_id", "group_description"}, New Object() {"MG1", "Setters"}, New Object() {"MG2", "Foremen"})
+        WriteTable(dataFolder, "fensavo_get_pager_group_list", "object_pager_groups", {"group_id", "description"}, New Object() {"PG1", "Hall A"}, New Object() {"PG2", "Hall B"})
+        WriteTable(dataFolder, "fensavo_get_pager", "object_pager", {"pager_id", "description"}, New Object() {"P11", "Setter A"}, New Object() {"P21", "Setter B"})
         Dim locations As DataSet = JsonAnswer()
         For Each strTable As String In {"object_machine_categories", "object_zones"}
             Dim dtLocations As DataTable = locations.Tables.Add(strTable)

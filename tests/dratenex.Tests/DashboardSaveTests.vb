@@ -22,10 +22,10 @@ Public Class DashboardSaveTests
         CopyShippedData(dataFolder)
         Directory.CreateDirectory(workFolder)
         Directory.SetCurrentDirectory(workFolder)
-        WriteTable("fensavo_get_available_dashboard_list", {"dashboard_name", "record_no", "username"}, {"Hall C", 3, "demo"})
-        WriteTable("fensavo_load_selected_dashboard_objects_16_1_35", {"record_no", "name", "object_type", "description", "machine_id", "username", "sql_id", "update_frequency", "dashboard_panel"},
+        WriteTable(dataFolder, "fensavo_get_available_dashboard_list", "t", {"dashboard_name", "record_no", "username"}, {"Hall C", 3, "demo"})
+        WriteTable(dataFolder, "fensavo_load_selected_dashboard_objects_16_1_35", "t", {"record_no", "name", "object_type", "description", "machine_id", "username", "sql_id", "update_frequency", "dashboard_panel"},
                    {21, "Good parts", "sql_text", "good parts today", "M1", "demo", 7, 10, 1})
-        WriteTable("fensavo_get_user_defined_sql", {"sql_query", "query_type"}, {"select value from good_parts", "local"})
+        WriteTable(dataFolder, "fensavo_get_user_defined_sql", "t", {"sql_query", "query_type"}, {"select value from good_parts", "local"})
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_dashboard_objects_20_0_24.txt"), "true")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_save_dashboard_settings.txt"), "true")
         server = StandInBackend.Start(port, dataFolder)
@@ -54,18 +54,6 @@ Public Class DashboardSaveTests
         Assert.Contains("(company_id=""1"", company_key=""standin-key-1"", username=""demo"", record_no=""21"", name=""Good parts"", description=""good parts today"", object_type=""sql_text"", sql_query=""7""", saved)
         Assert.Contains(", layout_1="""", layout_2="""", ", saved)
         Assert.Contains(":-:sql_text-:-21-:-", calls.Substring(calls.IndexOf("Service1.fensavo_save_dashboard_settings(")))
-    End Sub
-
-    Private Sub WriteTable(method As String, columns As String(), ParamArray rows As Object()())
-        Dim ds As New DataSet("NewDataSet")
-        Dim t As DataTable = ds.Tables.Add("t")
-        For i As Integer = 0 To columns.Length - 1
-            t.Columns.Add(columns(i), rows(0)(i).GetType())
-        Next
-        For Each r As Object() In rows
-            t.Rows.Add(r)
-        Next
-        ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -28,17 +28,17 @@ Public Class DashboardTests
 
         ' Dashboard 1 "Hall A" of user demo: layer 1 (a grid and a gauge) and layer 2 (a chart),
         ' every object showing the same query's answer: value 73.5 for M1, 41 for M2.
-        WriteTable("fensavo_get_available_dashboard_list", {"dashboard_name", "record_no", "username"}, {"Hall A", 1, "demo"}, {"Hall B", 2, "demo"})
-        WriteTable("fensavo_get_dashboard_layer_settings", {"dashboard_name", "background_color", "skin", "data", "layer_active_1", "layer_time_1", "layer_active_2", "layer_time_2", "layer_active_3", "layer_time_3", "layer_active_4", "layer_time_4", "layer_active_5", "layer_time_5"},
+        WriteTable(dataFolder, "fensavo_get_available_dashboard_list", "t", {"dashboard_name", "record_no", "username"}, {"Hall A", 1, "demo"}, {"Hall B", 2, "demo"})
+        WriteTable(dataFolder, "fensavo_get_dashboard_layer_settings", "t", {"dashboard_name", "background_color", "skin", "data", "layer_active_1", "layer_time_1", "layer_active_2", "layer_time_2", "layer_active_3", "layer_time_3", "layer_active_4", "layer_time_4", "layer_active_5", "layer_time_5"},
                    {"Hall A", "automatic", "<Standard>", DBNull.Value, True, 20, True, 20, False, 20, False, 20, False, 20})
         Dim objects As String() = {"record_no", "name", "object_type", "description", "machine_id", "username", "sql_id", "update_frequency", "dashboard_panel", "dashboard_layer_1", "dashboard_layer_2", "dashboard_layer_3", "dashboard_layer_4", "dashboard_layer_5"}
-        WriteTable("fensavo_load_selected_dashboard_objects_16_1_35", objects,
+        WriteTable(dataFolder, "fensavo_load_selected_dashboard_objects_16_1_35", "t", objects,
                    {11, "Orders", "grid", "orders", "M1", "demo", 5, 10, DBNull.Value, True, False, False, False, False},
                    {12, "OEE", "gauge", "oee", "M1", "demo", 5, 10, DBNull.Value, True, False, False, False, False},
                    {13, "Output", "graph", "output", "M1", "demo", 5, 10, DBNull.Value, False, True, False, False, False})
-        WriteTable("fensavo_get_dashboard_objects_list", objects, {16, "Scrap", "counter", "scrap", "M2", "demo", 5, 10, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value})
-        WriteTable("fensavo_get_user_defined_sql", {"sql_query", "query_type"}, {"select value, machine from oee", "local"})
-        WriteTable("fensavo_execute_sql_overview_text", {"value", "machine"}, {73.5, "M1"}, {41.0, "M2"})
+        WriteTable(dataFolder, "fensavo_get_dashboard_objects_list", "t", objects, {16, "Scrap", "counter", "scrap", "M2", "demo", 5, 10, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value})
+        WriteTable(dataFolder, "fensavo_get_user_defined_sql", "t", {"sql_query", "query_type"}, {"select value, machine from oee", "local"})
+        WriteTable(dataFolder, "fensavo_execute_sql_overview_text", "t", {"value", "machine"}, {73.5, "M1"}, {41.0, "M2"})
     End Sub
 
     <Fact>
@@ -127,20 +127,6 @@ Public Class DashboardTests
     Private Shared Function Viewer(dashboard As Form, type As String) As Global.dratenex.frmDashboard_object_viewer
         Return dashboard.MdiChildren.OfType(Of Global.dratenex.frmDashboard_object_viewer)().FirstOrDefault(Function(v) v.strType = type)
     End Function
-
-    Private Sub WriteTable(method As String, columns As String(), ParamArray rows As Object()())
-        Dim ds As New DataSet("NewDataSet")
-        Dim t As DataTable = ds.Tables.Add("t")
-        For i As Integer = 0 To columns.Length - 1
-            Dim column As Integer = i
-            Dim sample As Object = rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) Not IsDBNull(v))
-            t.Columns.Add(columns(i), If(sample Is Nothing, GetType(Integer), sample.GetType()))
-        Next
-        For Each r As Object() In rows
-            t.Rows.Add(r)
-        Next
-        ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In shown

@@ -50,6 +50,24 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
+    ''' A data file of the stand-in, method &amp; ".xml" in dataFolder: one table whose columns take the
+    ''' type of their first value that is not DBNull (Integer when there is none), with its rows.
+    ''' </summary>
+    Public Sub WriteTable(dataFolder As String, method As String, table As String, columns As String(), ParamArray rows As Object()())
+        Dim ds As New DataSet("NewDataSet")
+        Dim t As DataTable = ds.Tables.Add(table)
+        For i As Integer = 0 To columns.Length - 1
+            Dim column As Integer = i
+            Dim sample As Object = rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) Not IsDBNull(v))
+            t.Columns.Add(columns(i), If(sample Is Nothing, GetType(Integer), sample.GetType()))
+        Next
+        For Each r As Object() In rows
+            t.Rows.Add(r)
+        Next
+        ds.WriteXml(Path.Combine(dataFolder, method & ".xml"), XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>
     ''' A fensavo_get_transaction_history_detail answer with no rows yet: table object_transaction
     ''' with the columns of a transaction, its numbers 0 by default.
     ''' </summary>
