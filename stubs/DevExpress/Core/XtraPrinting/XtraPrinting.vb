@@ -117,8 +117,11 @@ Namespace Global.DevExpress.XtraPrinting
 
         ' A component with a PDF export of its own (a grid: its rows) writes its file itself.
         Public Sub ExportToPdf(path As String)
-            WriteEmptyFile(path)
-            If Source IsNot Nothing AndAlso Source.GetType().GetMethod("ExportToPdf", {GetType(String)}) IsNot Nothing Then Source.ExportToPdf(path)
+            If Source IsNot Nothing AndAlso Source.GetType().GetMethod("ExportToPdf", {GetType(String)}) IsNot Nothing Then
+                Source.ExportToPdf(path)
+            Else
+                WriteEmptyFile(path)
+            End If
         End Sub
 
         Public Sub ExportToPdf(path As String, options As PdfExportOptions)
