@@ -246,8 +246,8 @@ Partial Public Class frmClient
             If drOrder IsNot Nothing Then
                 Cavity.intP_order = CInt(drOrder("p_order"))
                 Cavity.work_order_no = drOrder("work_order_no").ToString
+                Cavity.card_no = drOrder("card_no").ToString
             End If
-            Cavity.card_no = usClient.Chosen_card_no
             Dim intStatus As Integer = tlSlot.Status
             Cavity.intStatus = tlSlot.Status
             Cavity.strDescription = tlSlot.Description
