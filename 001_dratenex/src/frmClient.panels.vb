@@ -811,10 +811,14 @@ Partial Public Class frmClient
     ''' block, pager, alarms on DREC and on stop, order-ready alarm, escalation levels) become the
     ''' chosen machine's settings (fensavo_update_machine_settings_21_9_0, whose parameters are
     ''' these fields one by one). Pagers and pager groups are the codes before ":" in their lists,
-    ''' message groups their chosen item's code.
+    ''' message groups their chosen item's code. With no machine chosen it says so and sends nothing.
     ''' </summary>
     Private Sub btnMachine_s_save_Click(sender As Object, e As EventArgs) Handles btnMachine_s_save.Click
         Try
+            If usClient.Chosen_machine_id = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
             Dim strEmail_start As String = Format(dtpMachine_s_email_startdate.Value.Date + dtpMachine_s_email_starttime.Value.TimeOfDay, "yyyy-MM-dd HH:mm:ss")
             Dim strSms_start As String = Format(dtpMachine_s_sms_startdate.Value.Date + dtpMachine_s_sms_starttime.Value.TimeOfDay, "yyyy-MM-dd HH:mm:ss")
             If Not objws.fensavo_update_machine_settings_21_9_0(StrCompany_id, StrCompany_key, usClient.Chosen_machine_id, usClient.Username,

@@ -404,10 +404,14 @@ Partial Public Class frmClient
 
     ''' <summary>
     ''' The calendar chosen on the machine settings tab becomes the chosen machine's calendar
-    ''' (fensavo_update_machine_calendar_3_0_S).
+    ''' (fensavo_update_machine_calendar_3_0_S). With no machine chosen it says so and sends nothing.
     ''' </summary>
     Private Sub btnMachine_calendar_change_Click(sender As Object, e As EventArgs) Handles btnMachine_calendar_change.Click
         Try
+            If usClient.Chosen_machine_id = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
             If Not objws.fensavo_update_machine_calendar_3_0_S(StrCompany_id, StrCompany_key, usClient.Chosen_machine_id, usClient.Username, chosen_code(cmbMachine_calendar)) Then
                 logg("frmClient - btnMachine_calendar_change_Click, the calendar of machine " & usClient.Chosen_machine_id & " was not changed")
             End If
@@ -418,10 +422,14 @@ Partial Public Class frmClient
 
     ''' <summary>
     ''' The category and zone chosen on the machine settings tab become the chosen machine's
-    ''' (fensavo_update_machine_cat_zone).
+    ''' (fensavo_update_machine_cat_zone). With no machine chosen it says so and sends nothing.
     ''' </summary>
     Private Sub btnMachine_s_change_Click(sender As Object, e As EventArgs) Handles btnMachine_s_change.Click
         Try
+            If usClient.Chosen_machine_id = "" Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
+                Return
+            End If
             If Not objws.fensavo_update_machine_cat_zone(StrCompany_id, StrCompany_key, usClient.Chosen_machine_id, usClient.Username, chosen_code(cmbMachine_s_category), chosen_code(cmbMachine_s_zone)) Then
                 logg("frmClient - btnMachine_s_change_Click, the category and zone of machine " & usClient.Chosen_machine_id & " were not changed")
             End If
