@@ -784,15 +784,22 @@ Partial Public Class frmClient
                     {txtMachine_s_email1, "email_1"}, {txtMachine_s_email2, "email_2"}, {txtMachine_s_sms, "sms_nr"}, {txtMachine_s_order_ready_min, "remaining_time_order_ready"},
                     {txtMachine_s_order_ready_sms, "sms_order_ready"}, {txtMachine_s_order_ready_email, "email_order_ready"}, {cbxMachine_s_alarm_email, "email_on_off"},
                     {cbxMachine_s_alarm_sms, "sms_on_off"}, {cbxMachine_e_block, "machine_block_on_off"}, {cbxMachine_s_pager_on_off, "pager_on_off"},
-                    {cbxMachine_s_alarm_on_drec, "alarm_on_drec"}, {cbxMachine_s_alarm_on_stop, "alarm_on_stop"}, {cbxMachine_s_order_ready_on_off, "alarm_order_ready"}}
+                    {cbxMachine_s_alarm_on_drec, "alarm_on_drec"}, {cbxMachine_s_alarm_on_stop, "alarm_on_stop"}, {cbxMachine_s_order_ready_on_off, "alarm_order_ready"},
+                    {cbxMachine_setting_use_escalation, "escalation_active"}, {cbxMachine_settings_mail_on_deescalation, "escalation_mail_on_de_escalation"}, {nudMachine_setting_escalation_level1_minutes, "escalation_level1_minutes"},
+                    {nudMachine_setting_escalation_level2_minutes, "escalation_level2_minutes"}, {nudMachine_setting_escalation_level3_minutes, "escalation_level3_minutes"}}
                 If TypeOf kvField.Key Is CheckBox Then
-                    CType(kvField.Key, CheckBox).Checked = Not IsDBNull(drMachine(kvField.Value)) AndAlso CBool(drMachine(kvField.Value))
+                    CType(kvField.Key, CheckBox).Checked = drMachine.Table.Columns.Contains(kvField.Value) AndAlso Not IsDBNull(drMachine(kvField.Value)) AndAlso CBool(drMachine(kvField.Value))
+                ElseIf TypeOf kvField.Key Is NumericUpDown Then
+                    With CType(kvField.Key, NumericUpDown)
+                        .Value = Math.Max(.Minimum, Math.Min(.Maximum, CDec(If(drMachine.Table.Columns.Contains(kvField.Value), Val(drMachine(kvField.Value).ToString), 0))))
+                    End With
                 Else
                     kvField.Key.Text = drMachine(kvField.Value).ToString
                 End If
             Next
-            For Each kvList As KeyValuePair(Of ComboBox, String) In New Dictionary(Of ComboBox, String) From {{cmbMachine_calendar, "shift_calendar"}, {cmbMachine_s_category, "category"}, {cmbMachine_s_zone, "zone"}}
-                kvList.Key.SelectedIndex = kvList.Key.Items.IndexOf(drMachine(kvList.Value).ToString)
+            For Each kvList As KeyValuePair(Of ComboBox, String) In New Dictionary(Of ComboBox, String) From {{cmbMachine_calendar, "shift_calendar"}, {cmbMachine_s_category, "category"}, {cmbMachine_s_zone, "zone"},
+                    {cmbMachine_settings_level1_message_group, "escalation_level1_message_group"}, {cmbMachine_settings_level2_message_group, "escalation_level2_message_group"}, {cmbMachine_settings_level3_message_group, "escalation_level3_message_group"}}
+                kvList.Key.SelectedIndex = If(drMachine.Table.Columns.Contains(kvList.Value), kvList.Key.Items.IndexOf(drMachine(kvList.Value).ToString), -1)
             Next
             ' The group first: choosing it fills its pager list (cmbMachine_s_pager_group_SelectedIndexChanged).
             choose_value_in_combobox_dual_data(cmbMachine_s_pager_group, drMachine("pager_group").ToString, ":")

@@ -1,7 +1,8 @@
 ' frmClient's machine settings tab against the back-end stand-in stubs/SoapBackend (started on a
 ' free port with a copy of its shipped data folder, to which the test adds its machines' settings
 ' and the tab's lists): shown from the side toolbar for the chosen machine, it shows that machine's
-' saved values. The form's members are Friend or Private, so they are reached by reflection.
+' saved values, and its Save sends them. The form's members are Friend or Private, so they are
+' reached by reflection.
 Imports System.Data
 Imports System.IO
 
@@ -23,8 +24,10 @@ Public Class ClientMachineSettingsTests
         Directory.SetCurrentDirectory(workFolder)
     End Sub
 
-    <Fact>
-    Public Sub The_machine_settings_tab_shows_the_chosen_machines_saved_values()
+    ''' <summary>
+    ''' The tab's lists written to the stand-in's data; returns the machine list (M1, M2) to be written.
+    ''' </summary>
+    Private Function Machines_and_lists() As DataSet
         Dim machines As New DataSet("NewDataSet")
         Dim dt As DataTable = machines.Tables.Add("object_machines")
         For Each strColumn As String In {"object_no", "object_description", "email_1", "email_2", "sms_nr", "pager_group", "pager_id", "sms_order_ready", "email_order_ready", "pager_id_order_ready", "pager_group_order_ready", "category", "zone", "shift_calendar"}
@@ -38,7 +41,6 @@ Public Class ClientMachineSettingsTests
         dt.Columns.Add("start_time_smslarm", GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
         dt.Rows.Add("M1", "Press 1", "press1@plant.test", "", "+4611", "PG1", "P11", "", "", "", "", "CAT1", "Z1", "CAL1", False, False, False, False, False, False, False, 10, #2026-01-01 06:00#, #2026-01-01 06:00#)
         dt.Rows.Add("M2", "Lathe 2", "lathe2@plant.test", "shift2@plant.test", "+4622", "PG2", "P21", "+4633", "ready2@plant.test", "P11", "PG1", "CAT2", "Z2", "CAL2", True, False, True, True, True, False, True, 45, #2026-03-04 06:30#, #2026-03-05 22:15#)
-        machines.WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlWriteMode.WriteSchema)
         WriteTable(dataFolder, "fensavo_get_calendars", "object_shift_calendar", {"calendar_id", "calendar_description"}, New Object() {"CAL1", "Two shifts"}, New Object() {"CAL2", "Three shifts"})
         WriteTable(dataFolder, "fensavo_get_message_group", "object_message_group", {"group_id", "group_description"}, New Object() {"MG1", "Setters"}, New Object() {"MG2", "Foremen"})
         WriteTable(dataFolder, "fensavo_get_pager_group_list", "object_pager_groups", {"group_id", "description"}, New Object() {"PG1", "Hall A"}, New Object() {"PG2", "Hall B"})
@@ -52,6 +54,12 @@ Public Class ClientMachineSettingsTests
             dtLocations.Rows.Add(If(strTable = "object_zones", "Z2", "CAT2"), "Second")
         Next
         locations.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_location_type.xml"), XmlWriteMode.WriteSchema)
+        Return machines
+    End Function
+
+    <Fact>
+    Public Sub The_machine_settings_tab_shows_the_chosen_machines_saved_values()
+        Machines_and_lists().WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlWriteMode.WriteSchema)
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
         client.usClient.Chosen_machine_id = "M2"
@@ -70,6 +78,32 @@ Public Class ClientMachineSettingsTests
         Assert.Equal(#2026-03-04 06:30#, DirectCast(ctl("dtpMachine_s_email_startdate"), DateTimePicker).Value)
         Assert.Equal(#2026-03-05 22:15#, DirectCast(ctl("dtpMachine_s_sms_starttime"), DateTimePicker).Value)
         Assert.Equal(2, DirectCast(ctl("cmbMachine_settings_level1_message_group"), ComboBox).Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Save_sends_the_chosen_machines_own_escalation_settings()
+        Dim machines As DataSet = Machines_and_lists()
+        Dim m2 As Object() = {True, True, 15, 30, 60, "MG2", "MG1", "MG2"}
+        For i As Integer = 0 To m2.Length - 1
+            Dim strColumn As String = {"escalation_active", "escalation_mail_on_de_escalation", "escalation_level1_minutes", "escalation_level2_minutes", "escalation_level3_minutes",
+                                       "escalation_level1_message_group", "escalation_level2_message_group", "escalation_level3_message_group"}(i)
+            machines.Tables("object_machines").Columns.Add(strColumn, m2(i).GetType())
+            machines.Tables("object_machines").Rows(1)(strColumn) = m2(i)
+        Next
+        machines.WriteXml(Path.Combine(dataFolder, "fensavo_get_machine_list.xml"), XmlWriteMode.WriteSchema)
+        server = StandInBackend.Start(port, dataFolder)
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
+
+        For Each strMachine As String In {"M2", "M1"}
+            client.usClient.Chosen_machine_id = strMachine
+            Click(client, "tsbtnMachine_settings")
+            DirectCast(Member(client, "btnMachine_s_save"), Button).PerformClick()
+            DirectCast(Member(client, "btnMachine_s_cancel"), Button).PerformClick()
+        Next
+
+        Dim sent As String() = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("Service1.fensavo_update_machine_settings_21_9_0(")).Select(Function(l) l.Substring(l.IndexOf("escalation_active=")).Split(vbTab)(0)).ToArray()
+        Assert.Equal({"escalation_active=""True"", escalation_mail_on_de_escalation=""True"", escalation_level1_minutes=""15"", escalation_level2_minutes=""30"", escalation_level3_minutes=""60"", escalation_level1_message_group=""MG2"", escalation_level2_message_group=""MG1"", escalation_level3_message_group=""MG2"")",
+                      "escalation_active=""False"", escalation_mail_on_de_escalation=""False"", escalation_level1_minutes=""0"", escalation_level2_minutes=""0"", escalation_level3_minutes=""0"", escalation_level1_message_group="""", escalation_level2_message_group="""", escalation_level3_message_group="""")"}, sent)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
