@@ -790,9 +790,7 @@ Partial Public Class frmClient
                 If TypeOf kvField.Key Is CheckBox Then
                     CType(kvField.Key, CheckBox).Checked = drMachine.Table.Columns.Contains(kvField.Value) AndAlso Not IsDBNull(drMachine(kvField.Value)) AndAlso CBool(drMachine(kvField.Value))
                 ElseIf TypeOf kvField.Key Is NumericUpDown Then
-                    With CType(kvField.Key, NumericUpDown)
-                        .Value = Math.Max(.Minimum, Math.Min(.Maximum, CDec(If(drMachine.Table.Columns.Contains(kvField.Value), Val(drMachine(kvField.Value).ToString), 0))))
-                    End With
+                    CType(kvField.Key, NumericUpDown).Value = If(drMachine.Table.Columns.Contains(kvField.Value), Val(drMachine(kvField.Value).ToString), 0)
                 Else
                     kvField.Key.Text = drMachine(kvField.Value).ToString
                 End If
