@@ -84,11 +84,12 @@ Public Class CavityTests
         Try
             client = ShowClientAfterLogin(port, work)
 
-            ' M2 picked in the overview grid, no work order row: no chosen card.
+            ' M2 picked in the overview grid, no work order row: no chosen card (the user settings
+            ' are shared, an earlier test may have picked one).
+            client.usClient.Chosen_card_no = Nothing
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(Member(client, "ttOverview_table"), "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
             WaitFor(Function() view.RowCount = 2)
             view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(h) CStr(view.GetRowCellValue(h, "machine_id")) = "M2")
-            Assert.Null(client.usClient.Chosen_card_no)
             DirectCast(Member(client, "tabClient"), TabControl).SelectedTab = DirectCast(Member(client, "tabpCavity_reduction"), TabPage)
             Raise(DirectCast(Member(client, "gpbCavity_reduction1"), Control), "Click")
 
