@@ -756,8 +756,9 @@ Partial Public Class frmClient
     ''' The machine settings tab shown: its lists filled as frmAdmin's machine page fills its own
     ''' (calendar, category, zone and message groups by the data manager, unselected; pager groups
     ''' by get_pager_group_list), then its fields set from the chosen machine's row of the machine
-    ''' list (fensavo_get_machine_list, the columns of frmAdmin's machine grid). With no machine
-    ''' chosen it says so and loads nothing.
+    ''' list (fensavo_get_machine_list, the columns of frmAdmin's machine grid; the escalation fields
+    ''' by the names Save sends them under, off / 0 / none where the row has no such column). With no
+    ''' machine chosen it says so and loads nothing.
     ''' </summary>
     Private Sub load_machine_settings()
         Try
