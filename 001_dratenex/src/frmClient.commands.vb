@@ -1162,14 +1162,16 @@ Partial Public Class frmClient
     End Sub
 
     ''' <summary>
-    ''' DataManager_dataLoaded fills the combo box once the data of its type is loaded.
+    ''' DataManager_dataLoaded fills the combo box once the data of its type is loaded; with
+    ''' bolNow loaded on this thread and left unselected, so that the caller chooses its value after.
     ''' </summary>
-    Private Sub load_combo_box(cmbData As ComboBox, dataType As clsData.enmDataType)
+    Private Sub load_combo_box(cmbData As ComboBox, dataType As clsData.enmDataType, Optional bolNow As Boolean = False)
         dictDataManagerObjects.Remove(cmbData.Name)
         Dim datObject As New clsDataObjectContainer(cmbData.Name, clsDataObjectContainer.enmContainerType.ComboBox, dataType)
         datObject.setContainer(cmbData)
+        datObject.skipSelection = bolNow
         dictDataManagerObjects.Add(cmbData.Name, datObject)
-        DataManager.loadData(dataType)
+        If bolNow Then DataManager.loadSynchronusData(New clsDataDescriptor(dataType)) Else DataManager.loadData(dataType)
     End Sub
 
     ''' <summary>

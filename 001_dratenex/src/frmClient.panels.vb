@@ -769,13 +769,7 @@ Partial Public Class frmClient
             For Each kvList As KeyValuePair(Of ComboBox, clsData.enmDataType) In New Dictionary(Of ComboBox, clsData.enmDataType) From {
                     {cmbMachine_calendar, clsData.enmDataType.Calendar}, {cmbMachine_s_category, clsData.enmDataType.Category}, {cmbMachine_s_zone, clsData.enmDataType.Zone},
                     {cmbMachine_settings_level1_message_group, clsData.enmDataType.MessageGroup}, {cmbMachine_settings_level2_message_group, clsData.enmDataType.MessageGroup}, {cmbMachine_settings_level3_message_group, clsData.enmDataType.MessageGroup}}
-                dictDataManagerObjects.Remove(kvList.Key.Name)
-                Dim datObject As New clsDataObjectContainer(kvList.Key.Name, clsDataObjectContainer.enmContainerType.ComboBox, kvList.Value)
-                datObject.setContainer(kvList.Key)
-                datObject.skipSelection = True
-                dictDataManagerObjects.Add(kvList.Key.Name, datObject)
-                ' Loaded on this thread: DataManager_dataLoaded fills the list before its value is chosen.
-                DataManager.loadSynchronusData(New clsDataDescriptor(kvList.Value))
+                load_combo_box(kvList.Key, kvList.Value, True)
             Next
             get_pager_group_list(cmbMachine_s_pager_group)
             get_pager_group_list(cmbMachine_s_order_ready_pager_group)
