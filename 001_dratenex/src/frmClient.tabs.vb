@@ -180,12 +180,16 @@ Partial Public Class frmClient
     ''' become AlCavity_reduction, as frmCavities_maintenance.load_cavity_reduction loads them, and
     ''' its slots show them: one slot an insert, its id, and by its status "new cavity", "change"
     ''' or its description; the other slots are hidden. No running order, no tool or no inserts
-    ''' give that form's messages.
+    ''' give that form's messages. Each showing starts with no change or watch pending, as a new
+    ''' frmCavities_maintenance does, and the cancel button as the form's translation gives it.
     ''' </summary>
     Private Sub load_cavity_reduction()
         Try
             AlCavity_reduction.Clear()
             intCavity_choose = -1
+            bolCavity = False
+            BolWatch = False
+            btnCavity_reduction_cancel.Text = tlFensavo.Tl(484)
             Dim drOrder As DataRow = running_order()
             If drOrder Is Nothing Then
                 MsgBox(tlFensavo.Tl(1234) & " " & tlFensavo.Tl(1448), vbInformation, tlFensavo.Tl(388))
