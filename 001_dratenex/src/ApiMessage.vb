@@ -42,12 +42,15 @@ Public Class ApiMessage
             dataStream.Write(dataArray, 0, dataArray.Length)
             dataStream.Close()
 
-            Dim response As HttpWebResponse = request.GetResponse()
-            Dim responseStream As Stream = response.GetResponseStream()
-            Dim responseReader As StreamReader = New StreamReader(responseStream)
-            Dim responseContent As String = responseReader.ReadToEnd()
+            Using response As HttpWebResponse = request.GetResponse()
+                Using responseStream As Stream = response.GetResponseStream()
+                    Using responseReader As StreamReader = New StreamReader(responseStream)
+                        Dim responseContent As String = responseReader.ReadToEnd()
 
-            Return New ApiResponse(response.StatusCode, responseContent)
+                        Return New ApiResponse(response.StatusCode, responseContent)
+                    End Using
+                End Using
+            End Using
 
         Catch ex As WebException
             exceptionMessage = "<Error> - " + ex.Message
