@@ -22,6 +22,8 @@ Public Class ArithmeticSubscriptionManager
     ''' </summary>
     Private lstNewSubscriptions As New List(Of ArithmeticSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
+    Private objSubscriptionLock As New Object
+    Private blnManagerStopped As Boolean = False
     Private lstValuesChanged As New System.Collections.Generic.List(Of ProcessValueChangeEventArgs)
     Private dictProcess_parameters As New Dictionary(Of Integer, ProcessParameter)
     ''' <summary>
@@ -201,7 +203,7 @@ Public Class ArithmeticSubscriptionManager
                 Changed = True
                 Me.IsFirstTime = False
             Else
-                Changed = False
+                ' Changed is kept, so a value held back by the rate limit is still reported.
             End If
         End Sub
 
@@ -265,11 +267,13 @@ Public Class ArithmeticSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        blnManagerStopped = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then
             bgwSubscriber.CancelAsync()
@@ -298,12 +302,16 @@ Public Class ArithmeticSubscriptionManager
         If Record_no <= 0 OrElse ProcessValue1 < 0 OrElse ProcessValue2 < 0 Then
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with ProcessValue1: " & ProcessValue1 & " and ProcessValue2: " & ProcessValue2)
         End If
-        RemoveSubscription(Record_no)
-        lstNewSubscriptions.Add(New ArithmeticSubscription(Record_no, ProcessValue1, ProcessValue2, Type, subscriptionRate, RequestedDataType))
+        SyncLock objSubscriptionLock
+            RemoveSubscription(Record_no)
+            lstNewSubscriptions.Add(New ArithmeticSubscription(Record_no, ProcessValue1, ProcessValue2, Type, subscriptionRate, RequestedDataType))
+        End SyncLock
     End Sub
 
     Public Sub RemoveSubscription(ByVal Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock objSubscriptionLock
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
     Private Sub PerformSubscriptionRemoval()
@@ -315,9 +323,9 @@ Public Class ArithmeticSubscriptionManager
                 For Each dictPair As KeyValuePair(Of Integer, List(Of ArithmeticSubscription)) In dictCompare_subscriptions
                     ' Matches only on Record_no, so the other constructor arguments have no
                     ' effect.
-                    If dictPair.Value.Remove(New ArithmeticSubscription(record_no, 1, 1, ArithmeticType.INVALID, 0, Nothing)) = True Then
+                    While dictPair.Value.Remove(New ArithmeticSubscription(record_no, 1, 1, ArithmeticType.INVALID, 0, Nothing)) = True
                         subscriptionRemoved = True
-                    End If
+                    End While
                     ' Empty keys are collected and removed after the loop because the dictionary
                     ' cannot change while it is being enumerated. A key may be collected more than
                     ' once, and removing it again does nothing.
@@ -360,10 +368,12 @@ Public Class ArithmeticSubscriptionManager
     Private Sub bgwSubscriber_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
             'Perform the subscription changes
-            PerformSubscriptionRemoval()
-            ' Removals run before additions, so a resubscribe replaces the old entry instead of
-            ' the new entry being removed.
-            PerformSubscription()
+            SyncLock objSubscriptionLock
+                PerformSubscriptionRemoval()
+                ' Removals run before additions, so a resubscribe replaces the old entry instead of
+                ' the new entry being removed.
+                PerformSubscription()
+            End SyncLock
 
             'Handle the Process_values that have changed since last loop
             HandleProcessValuesChanged()
@@ -422,9 +432,11 @@ Public Class ArithmeticSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in ArithmeticSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' The timer is re-enabled after each pass, including a failed one, so the next pass
-            ' starts one interval after this one ends.
-            tmrSubscriber.Enabled = True
+            ' The timer is re-enabled after each pass, including a failed one, unless the manager
+            ' was stopped, so the next pass starts one interval after this one ends.
+            If Not blnManagerStopped Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
 
