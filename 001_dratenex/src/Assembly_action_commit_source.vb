@@ -33,7 +33,7 @@ Public Class Assembly_action_commit_source
             Dim record_no As Integer = IIf(IsDBNull(ds_actions.Tables(0).Rows(0).Item("record_no")), -1, ds_actions.Tables(0).Rows(0).Item("record_no"))
             If record_no <> -1 Then
                 ' Single values are sent as text in the current culture's number format.
-                objws.fensavo_update_specific_assembly_instruction(StrCompany_id, StrCompany_key, record_no, zoom.ToString, horizontal_scroll.ToString, vertical_scroll.ToString)
+                objws.fensavo_update_specific_assembly_instruction(company_id, company_key, record_no, zoom.ToString, horizontal_scroll.ToString, vertical_scroll.ToString)
             End If
         End If
         ' Success is set even when no matching instruction was found.
