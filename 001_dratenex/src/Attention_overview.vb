@@ -36,7 +36,7 @@ Public Class Attention_overview
     ''' </summary>
     Public ReadOnly Property Current_order_margin() As Double
         Get
-            If IsDate(dtOrder_finished) And IsDate(dtPlanned_end_time) Then
+            If dtOrder_finished <> Date.MinValue And dtPlanned_end_time <> Date.MinValue Then
                 Current_order_margin = Math.Round(DateDiff(DateInterval.Minute, Me.dtOrder_finished, Me.dtPlanned_end_time) / 60, 2)
             Else
                 Current_order_margin = Math.Round(0, 2)
