@@ -456,7 +456,7 @@ Public Class BELVOZAFlasherModule
     Private Function ExecuteFile(ByVal psi As System.Diagnostics.ProcessStartInfo) As String
         Try
             Me.OnLoggValue("Start .exe-file: " & psi.FileName & " with arguments " & psi.Arguments)
-            Dim pExe As New Process()
+            Using pExe As New Process()
             pExe.StartInfo = psi
             pExe.Start()
             Me.OnLoggValue(".exe file started as new process")
@@ -468,6 +468,7 @@ Public Class BELVOZAFlasherModule
             Loop
 
             Return Output
+            End Using
         Catch ex As Exception
             Me.OnLoggValue("Exception in ExecuteFile - Message: " & ex.Message)
         End Try
@@ -782,7 +783,7 @@ Public Class BELVOZAFlasherModule
                                     Me.OnLoggValue("Valve id hex: " & id_str)
 
 
-                                    If String.IsNullOrEmpty(id_int) = False Then
+                                    If id_int <> 0 Then
 
 
                                         ' A value too large for that width gives more digits and
