@@ -343,6 +343,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
 
             ' Keys run from "flasher_folder1" to "flasher_folder10". Each key is checked on its
             ' own, so gaps in the numbering are allowed.
+            listFlasherFolders.Clear()
             For nDx As Integer = 1 To 10
 
                 Try
@@ -541,7 +542,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
     Private Function ExecuteFile(ByVal psi As System.Diagnostics.ProcessStartInfo) As String
         Try
             OnLoggValue("Start .exe-file: " & psi.FileName & " with arguments " & psi.Arguments)
-            Dim process As System.Diagnostics.Process = New System.Diagnostics.Process()
+            Using process As System.Diagnostics.Process = New System.Diagnostics.Process()
 
             process.StartInfo = psi
             process.Start()
@@ -555,7 +556,9 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
                 strOutput &= process.StandardOutput.ReadLine()
                 OnLoggValue("Output:" & strOutput)
             End While
+            process.WaitForExit()
             Return strOutput
+            End Using
 
         Catch ex As Exception
             OnLoggValue("Exception in ExecuteFile - Message: " & ex.Message)
@@ -1047,6 +1050,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
 
             End If
 
+            If bolReturn Then bolReturn = bolWrite
             markstrang_2_number_of_characters = 0
             If markstrang_2_record_link <> -1 Then
                 If dictProcess_parameters.ContainsKey(markstrang_2_record_link) Then
@@ -1103,6 +1107,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
             End If
 
 
+            If bolReturn Then bolReturn = bolWrite
             If markstrang_2_number_of_characters_link <> -1 Then
                 If dictProcess_parameters.ContainsKey(markstrang_2_number_of_characters_link) Then
                     bolWrite = WriteOpcValue(dictProcess_parameters(markstrang_2_number_of_characters_link), markstrang_2_number_of_characters, 10, e1)
