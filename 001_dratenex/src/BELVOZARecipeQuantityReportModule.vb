@@ -134,6 +134,7 @@ Public Class BELVOZARecipeQuantityReportModule
                             End If
                         Catch ex As Exception
                             OnLoggValue("Unable to report " & quantity & ". Message: " & ex.Message)
+                            WriteOPCFlag(VB_EVENT_FAILED_TO_REPORT)
                         End Try
                     Else
                         Try
@@ -146,6 +147,7 @@ Public Class BELVOZARecipeQuantityReportModule
                             End If
                         Catch ex As Exception
                             OnLoggValue("Failed to report " & quantity & " scrap with code " & Scrap_reason_prefix & scrap_code & ". Message: " & ex.Message)
+                            WriteOPCFlag(VB_EVENT_FAILED_TO_REPORT)
                         End Try
                     End If
                 End If
