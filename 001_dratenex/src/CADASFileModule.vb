@@ -41,7 +41,7 @@ Public Class CADASFileModule
             ' the reload is retried on the next run.
             If Now.AddMinutes(-deviceSearchIntervalMinutes) >= lastDeviceSearch Then
 
-                lstDevices.Clear()
+                If lstDevices IsNot Nothing Then lstDevices.Clear()
 
                 If My.Computer.FileSystem.FileExists(deviceFileName) Then
                     fileContent = My.Computer.FileSystem.ReadAllText(deviceFileName)
