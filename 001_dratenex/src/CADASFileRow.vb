@@ -55,6 +55,8 @@ Public Class CADASFileRow
         End Sub
 
         Public Sub Parse(ByRef line As String)
+            parsed = False
+            value = Nothing
             If String.IsNullOrEmpty(line) Then
                 Exit Sub
             End If
