@@ -50,7 +50,7 @@ Public Class CADASLocalFileManager
         If IO.File.Exists(toLocation) Then IO.File.Delete(toLocation)
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(toLocation))
         IO.File.Move(fromLocation, toLocation)
-        Return IO.File.Exists(fromLocation)
+        Return IO.File.Exists(toLocation)
     End Function
     ''' <summary>
     ''' Reads the number after the last '-' as time since 1970-01-01, with no time-zone conversion.
@@ -63,8 +63,8 @@ Public Class CADASLocalFileManager
                 Dim index As Integer = fileName.LastIndexOf("-") + 1
                 If index > 0 Then
                     Dim timeLong As String = fileName.Substring(index)
-                    If timeLong.Contains(".") Then timeLong = timeLong.Replace(".", ",")
-                    Dim resultLong As Double = Double.Parse(timeLong)
+                    If timeLong.Contains(",") Then timeLong = timeLong.Replace(",", ".")
+                    Dim resultLong As Double = Double.Parse(timeLong, Globalization.CultureInfo.InvariantCulture)
                     If resultLong < 139028954565 Then resultLong = resultLong * 1000 'smaller values are timestamps in seconds and are converted to ms
                     Dim dt As DateTime = (New DateTime(1970, 1, 1)).AddMilliseconds(resultLong)
                     Return dt.ToString("yyyy-MM-dd HH:mm:ss.fff")
