@@ -13,11 +13,13 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
-        Dim responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-        Dim reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-        response = reader.ReadToEnd()
-        responseStream.Close()
-        reader.Close()
+        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
+            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
+                response = reader.ReadToEnd()
+                responseStream.Close()
+                reader.Close()
+            End Using
+        End Using
         If response Is Nothing Then
             Return Nothing
         Else
@@ -37,11 +39,13 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
-        Dim responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-        Dim reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-        response = reader.ReadToEnd()
-        responseStream.Close()
-        reader.Close()
+        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
+            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
+                response = reader.ReadToEnd()
+                responseStream.Close()
+                reader.Close()
+            End Using
+        End Using
         Return response
     End Function
     Public Shared Function deleteFile(ByVal ipAddress As String, ByVal fileName As String) As String
@@ -54,11 +58,13 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
-        Dim responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-        Dim reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-        response = reader.ReadToEnd()
-        responseStream.Close()
-        reader.Close()
+        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
+            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
+                response = reader.ReadToEnd()
+                responseStream.Close()
+                reader.Close()
+            End Using
+        End Using
         Return response
     End Function
 End Class
