@@ -40,6 +40,7 @@ Public Class CADASSubscriptionManager
     Private dtLatest_run As Date
 
     Private objSyncLock As New Object
+    Private blnStopped As Boolean = False
 
     ''' <summary>
     ''' Keyed by file manager ID, so one folder's manager serves many record numbers.
@@ -61,6 +62,7 @@ Public Class CADASSubscriptionManager
     Public Sub StartManager()
         ' The first pass starts at once. It exits early until SubscribeValue has run, because
         ' AddFileManager alone does not raise SubscriptionCount.
+        blnStopped = False
         StartSubscriber()
         LoadFilesToMonitor()
         tmrSubscriber.Enabled = True
@@ -68,6 +70,7 @@ Public Class CADASSubscriptionManager
 
     Public Sub StopManager()
         ' Turn the timer off first so no tick starts another pass.
+        blnStopped = True
         tmrSubscriber.Enabled = False
 
         If bgwSubscriber.IsBusy Then
@@ -149,7 +152,7 @@ Public Class CADASSubscriptionManager
                     ' A mapping fires only when the value's runtime type and the field position
                     ' and length match exactly. An Int32 mapping never matches a Double value.
                     If value.GetType Is cadasSubscriptionMapping.type AndAlso cadasSubscriptionMapping.StartPosition = startPosition AndAlso cadasSubscriptionMapping.Length = length AndAlso
-                        (cadasSubscriptionMapping.LastValue = Nothing Or cadasSubscriptionMapping.LastValue <> value) Then
+                        (cadasSubscriptionMapping.LastValue Is Nothing OrElse Not value.Equals(cadasSubscriptionMapping.LastValue)) Then
                         cadasSubscriptionMapping.LastValue = value
                         RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(cadasSubscriptionMapping.Record_no, New ValueTimestampQuality(value, Now, ValueTimestampQuality.GOOD_QUALITY)))
                     End If
@@ -225,6 +228,10 @@ Public Class CADASSubscriptionManager
             ' is read.
             SyncLock objSyncLock
                 For Each manager In lstCadasFilesManagers
+                    If bgwSubscriber.CancellationPending Then
+                        e.Cancel = True
+                        Exit For
+                    End If
                     ' Read and cleanup are caught separately. A failing folder neither stops the
                     ' other managers nor skips its own cleanup.
                     Try
@@ -259,7 +266,9 @@ Public Class CADASSubscriptionManager
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
 
         Finally
-            tmrSubscriber.Enabled = True
+            If Not blnStopped Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
 
