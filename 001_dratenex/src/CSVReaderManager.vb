@@ -25,6 +25,7 @@ Public Class CSVReaderManager
     End Property
 
     Private objSyncLock As New Object
+    Private blnManagerStopped As Boolean = False
     Private dictSubscriptions As New Dictionary(Of Integer, List(Of CSVSubscriptionMapping))
 
     Public ReadOnly Property SubscriptionCount As Integer
@@ -41,6 +42,7 @@ Public Class CSVReaderManager
 
     Public Sub New()
         tmrSubscriber.Interval = intSubscription_rate
+        bgwSubscriber.WorkerSupportsCancellation = True
 
         AddHandler bgwSubscriber.DoWork, AddressOf bgwSubscriber_DoWork
         AddHandler bgwSubscriber.RunWorkerCompleted, AddressOf bgwSubscriber_RunWorkerCompleted
@@ -48,11 +50,13 @@ Public Class CSVReaderManager
     End Sub
 
     Public Sub StartManager()
+        blnManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        blnManagerStopped = True
         tmrSubscriber.Enabled = False
 
         If bgwSubscriber.IsBusy Then bgwSubscriber.CancelAsync()
@@ -104,7 +108,7 @@ Public Class CSVReaderManager
 
                 For Each _csvSubscriptionMapping As CSVSubscriptionMapping In dictSubscriptions(value.ReaderId)
                     If _csvSubscriptionMapping.Column_index = value.ColumnIndex Then
-                        If _csvSubscriptionMapping.LastValue = Nothing Or _csvSubscriptionMapping.LastValue <> value.Value Then
+                        If _csvSubscriptionMapping.LastValue Is Nothing OrElse _csvSubscriptionMapping.LastValue <> value.Value Then
                             _csvSubscriptionMapping.LastValue = value.Value
 
                             RaiseEvent ProcessValueChange(New ProcessValueChangeEventArgs(_csvSubscriptionMapping.Record_no, New ValueTimestampQuality(value.Value, value.Timestamp, 192)))
@@ -166,8 +170,8 @@ Public Class CSVReaderManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            'restart the timer 
-            tmrSubscriber.Enabled = True
+            'restart the timer unless the manager was stopped
+            If Not blnManagerStopped Then tmrSubscriber.Enabled = True
         End Try
 
 
