@@ -14,6 +14,8 @@ Public Class CSVSubscriptionManager
     Private lstNewSubscriptions As New List(Of CSVSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
+    Private objSubscriptionLock As New Object
+    Private bolManager_stopped As Boolean = False
 
     Private bgwSubscriber As New System.ComponentModel.BackgroundWorker
     Private tmrSubscriber As New Timer
@@ -81,10 +83,12 @@ Public Class CSVSubscriptionManager
         AddHandler tmrSubscriber.Tick, AddressOf tmrSubscription_Tick
     End Sub
     Sub StartManager()
+        bolManager_stopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
     Sub StopManager()
+        bolManager_stopped = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then
             bgwSubscriber.CancelAsync()
@@ -104,25 +108,30 @@ Public Class CSVSubscriptionManager
         ' of -1 disables the scrap check.
         If Record_no > 0 AndAlso CSVValueField >= 0 AndAlso CSVTimestampField >= 0 Then
             ' Queue a new subscription
-            lstNewSubscriptions.Add(New CSVSubscription(Record_no, CSVValueField, CSVTimestampField, CSVQualityField, CSVScrapQualityValue, RequestedDataType))
+            SyncLock objSubscriptionLock
+                lstNewSubscriptions.Add(New CSVSubscription(Record_no, CSVValueField, CSVTimestampField, CSVQualityField, CSVScrapQualityValue, RequestedDataType))
 
-            ' Queue possible old subscriptions for removal
-            RemoveSubscription(Record_no)
+                ' Queue possible old subscriptions for removal
+                RemoveSubscription(Record_no)
+            End SyncLock
         Else
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with CSVValueField: " & CSVValueField & " and CSVTimestampField: " & CSVTimestampField)
         End If
     End Sub
     Sub RemoveSubscription(ByVal Record_no As Integer)
         ' Queue possible old subscriptions for removal
-        For Each kvp As KeyValuePair(Of Integer, CSVSubscription) In dictSubscriptions
-            If kvp.Value.Record_no = Record_no Then
-                lstPendingRemovalSubscriptions.Add(kvp.Key)
-            End If
-        Next
+        SyncLock objSubscriptionLock
+            For Each kvp As KeyValuePair(Of Integer, CSVSubscription) In dictSubscriptions
+                If kvp.Value.Record_no = Record_no Then
+                    lstPendingRemovalSubscriptions.Add(kvp.Key)
+                End If
+            Next
+        End SyncLock
     End Sub
     Private Sub bgwSubscriber_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
         Try
+            SyncLock objSubscriptionLock
             ' 1. Remove subscriptions queued for removal
             If lstPendingRemovalSubscriptions.Count > 0 Then
                 ' Removals run before additions. A re-subscribe of the same Record_no therefore
@@ -147,6 +156,7 @@ Public Class CSVSubscriptionManager
                 Next
             End If
             lstNewSubscriptions.Clear()
+            End SyncLock
             ' 3. Copy files from source folder to processing folder
             CopyFiles()
             ' 4. Read CSV file and send events
@@ -308,7 +318,9 @@ Public Class CSVSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " + ex.Message)
         Finally
-            tmrSubscriber.Enabled = True
+            If Not bolManager_stopped Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
     Private Sub tmrSubscription_Tick(ByVal myObject As Object, ByVal myEventArgs As EventArgs)
@@ -328,8 +340,8 @@ Public Class CSVSubscriptionManager
                 Return False
             End If
             Dim line As String = CSVLine(subscription.CSVValueField).Trim
-            ' An unknown type name matches no case. Value then keeps whatever it held from the
-            ' previous line, or Nothing, and the method still returns True.
+            ' An unknown type name matches no case and is handled like "default", so Value is the
+            ' trimmed text of the current line.
             Select Case subscription.RequestedDataType.ToLower
                 Case "default"
                     subscription.Value = line
@@ -345,7 +357,7 @@ Public Class CSVSubscriptionManager
                     subscription.Value = StringToDouble(line)
                 Case "int"
                     ' CInt rounds half to even and throws OverflowException outside the Int32
-                    ' range, including for i8, ui8 and uint. The Catch below turns that into a
+                    ' range. The Catch below turns that into a
                     ' logged False, so no event is raised.
                     subscription.Value = CInt(StringToDouble(line))
                 Case "i1"
@@ -355,17 +367,19 @@ Public Class CSVSubscriptionManager
                 Case "i4"
                     subscription.Value = CInt(StringToDouble(line))
                 Case "i8"
-                    subscription.Value = CInt(StringToDouble(line))
+                    subscription.Value = CLng(StringToDouble(line))
                 Case "uint"
-                    subscription.Value = CInt(StringToDouble(line))
+                    subscription.Value = CUInt(StringToDouble(line))
                 Case "ui1"
                     subscription.Value = CInt(StringToDouble(line))
                 Case "ui2"
                     subscription.Value = CInt(StringToDouble(line))
                 Case "ui4"
-                    subscription.Value = CInt(StringToDouble(line))
+                    subscription.Value = CUInt(StringToDouble(line))
                 Case "ui8"
-                    subscription.Value = CInt(StringToDouble(line))
+                    subscription.Value = CULng(StringToDouble(line))
+                Case Else
+                    subscription.Value = line
             End Select
             ' The timestamp column must use the same format as the row validator. A parse failure
             ' throws and the value is skipped.
