@@ -692,7 +692,7 @@ Public Class CYDERIAOrderModule
         Dim ds As DataSet = ExecuteSqlQuery(sb.ToString(), connection_string, "", "NewDataTable", 15)
 
         If ds_is_valid(ds) Then
-            Dim mappedScales As String = ds.Tables(0).Rows(0)("string_value")
+            Dim mappedScales As String = IIf(IsDBNull(ds.Tables(0).Rows(0)("string_value")), "", ds.Tables(0).Rows(0)("string_value"))
 
             If Not String.IsNullOrEmpty(mappedScales) Then
                 Try
