@@ -133,8 +133,10 @@ Public Class CYDERIAQuantityModule
                                 OnLoggValue("Exception while assigning scales. Message: " & ex.Message)
                                 OnLoggValue("Scales: " & mappedScales.ToString())
                                 OnLoggValue("Stopping order and remove waiting flag.")
-                                ' Returns without clearing the new-data flag or closing the
-                                ' integration log entry started above.
+                                ' Clears the new-data flag and closes the integration log entry
+                                ' started above before returning.
+                                WriteOpcValue(dictProcess_parameters(new_data_available_record_link), False)
+                                UpdateIntegrationLog("F", "Report 1 on " & machine_id, "Unable to assign scales to order materials.", integration_log_record_no)
                                 Return
                             End Try
 
@@ -240,6 +242,7 @@ Public Class CYDERIAQuantityModule
                                     ' INSERT per material that has a scale map. trace_number is
                                     ' always NULL.
                                     sql.AppendLine("BEGIN TRANSACTION")
+                                    sql.AppendLine("DECLARE @count int SET @count = 0")
                                     For Each item As WorkOrderMaterial In runningWorkOrder.WorkOrderMaterials
                                         If Not item.ScaleMap Is Nothing Then
                                             sqlCreated = True
@@ -255,9 +258,10 @@ Public Class CYDERIAQuantityModule
                                             sql.Append(modShared.DoubleToString(dictProcess_parameters(item.ScaleMap.on_report_weight).vtqItem.Value) & ", ")
                                             sql.Append(modShared.DoubleToString(dictProcess_parameters(item.ScaleMap.on_report_box_qty).vtqItem.Value) & ", ")
                                             sql.AppendLine("NULL")
+                                            sql.AppendLine("SET @count = @count + @@ROWCOUNT")
                                         End If
                                     Next
-                                    sql.AppendLine("SELECT @@ROWCOUNT as COUNT")
+                                    sql.AppendLine("SELECT @count as COUNT")
                                     sql.AppendLine("COMMIT TRANSACTION")
                                     ' Executes only when at least one material had a scale map;
                                     ' otherwise the batch would contain no INSERT.
@@ -274,9 +278,10 @@ Public Class CYDERIAQuantityModule
 
                             'Reset flag for enabeling writing into opc.
                             If returnedData.call_code = 0 Then
-                                ' The new-data flag is cleared only when the good-quantity call
-                                ' returns code 0. On every other path through DoWork it stays
-                                ' True, including the early Return above, so IsNewDataAvailable
+                                ' The new-data flag is cleared here only when the good-quantity
+                                ' call returns code 0, and above only when scale assignment
+                                ' fails. On every other path through DoWork it stays
+                                ' True, so IsNewDataAvailable
                                 ' starts the whole report again on the next DoWork, print
                                 ' included.
                                 WriteOpcValue(dictProcess_parameters(new_data_available_record_link), False)
