@@ -26,12 +26,12 @@ Public Class CalculateHistoryPerDayEvent
                 Dim ds_machines As DataSet = objws.fensavo_get_status_view_client_buffered(company_id, company_key, False)
                 Dim lstDates As New List(Of DateTime)
                 'convert from and to dates, and create a list of days between those days.
-                Dim dtFrom As DateTime = dateFrom
-                Dim dtTo As DateTime = dateTo
+                Dim dtFrom As DateTime = ParseEventDate(dateFrom)
+                Dim dtTo As DateTime = ParseEventDate(dateTo)
                 ' The start is cut to midnight but the end keeps its time. From day 4 at 11:22 to
                 ' day 6 at 08:00 this queues days 4, 5 and 6.
                 Dim dtDate As New DateTime(dtFrom.Year, dtFrom.Month, dtFrom.Day)
-                If dtTo > dtFrom Then
+                If dtTo >= dtFrom Then
                     While dtDate <= dtTo
                         If Not lstDates.Contains(dtDate) Then
                             If dtDate <= dtTo Then
@@ -83,6 +83,13 @@ Public Class CalculateHistoryPerDayEvent
             logg("Exception in CalculateHistoryPerDayEvent - handleEvent, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
         Return False
+    End Function
+    Private Function ParseEventDate(value As String) As DateTime
+        Dim dt As DateTime
+        If DateTime.TryParseExact(value, "yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dt) Then
+            Return dt
+        End If
+        Return CDate(value)
     End Function
     Private Function ReadEventMessage() As Boolean
         ' read the event message
