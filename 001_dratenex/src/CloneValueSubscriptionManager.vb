@@ -58,6 +58,8 @@ Public Class CloneValueSubscriptionManager
     End Class
 
 
+    Private ReadOnly lockSubscriptions As New Object
+    Private blnManagerStopped As Boolean = False
     Private lstNewSubscriptions As New List(Of CloneValueSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
@@ -124,10 +126,12 @@ Public Class CloneValueSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
     Public Sub StopManager()
+        blnManagerStopped = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then
             bgwSubscriber.CancelAsync()
@@ -166,12 +170,16 @@ Public Class CloneValueSubscriptionManager
     ''' </summary>
     Public Sub SubscribeValue(ByVal Record_no As Integer, ByVal ProcessValue1 As Integer)
         If Record_no <= 0 OrElse ProcessValue1 < 0 Then Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with ProcessValue1: " & ProcessValue1)
-        RemoveSubscription(Record_no)
-        lstNewSubscriptions.Add(New CloneValueSubscription(Record_no, ProcessValue1))
+        SyncLock lockSubscriptions
+            RemoveSubscription(Record_no)
+            lstNewSubscriptions.Add(New CloneValueSubscription(Record_no, ProcessValue1))
+        End SyncLock
     End Sub
 
     Public Sub RemoveSubscription(ByVal Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockSubscriptions
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
     ''' <summary>
     ''' A removal knows only the target, so every source list is searched. Emptied keys are removed
@@ -223,8 +231,14 @@ Public Class CloneValueSubscriptionManager
     ''' </summary>
     Private Sub bgwSubscriber_DoWork(sender As Object, e As DoWorkEventArgs)
         Try
-            PerformSubscriptionRemoval()
-            PerformSubscription()
+            SyncLock lockSubscriptions
+                PerformSubscriptionRemoval()
+                PerformSubscription()
+            End SyncLock
+            If bgwSubscriber.CancellationPending Then
+                e.Cancel = True
+                Return
+            End If
             HandleProcessValuesChanged()
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CloneValueSubscriptionManager - bgwSubscriber_DoWork, message: " & ex.Message)
@@ -263,9 +277,9 @@ Public Class CloneValueSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CloneValueSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' Re-enabling here means the next pass starts Subscription_rate after this run ends,
-            ' whoever started it.
-            tmrSubscriber.Enabled = True
+            ' Re-enabling here, unless stopped, means the next pass starts Subscription_rate after
+            ' this run ends, whoever started it.
+            If Not blnManagerStopped Then tmrSubscriber.Enabled = True
         End Try
     End Sub
 
