@@ -217,6 +217,8 @@ Public MustInherit Class CommunicationModule
                 OnLoggValue("Exception in CommuncationModule - ExecuteSqlQuery, *** error executing query in fensavo_execsql_no_return, SQL : " & _
                     sql_text & " error : " & ex.Message & vbNewLine & "CommandTimeout = " & intTimeout)
             End If
+        Finally
+            SqlConnection.Dispose()
         End Try
     End Function
 
