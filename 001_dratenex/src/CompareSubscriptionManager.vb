@@ -25,6 +25,10 @@ Public Class CompareSubscriptionManager
 
     Private dtLatest_run As Date
 
+    Private blnManagerRunning As Boolean = False
+
+    Private ReadOnly lockSubscriptions As New Object()
+
     Private intSubscription_rate As Integer = 200 'milliseconds
     Public ReadOnly Property Latest_run() As Date
         Get
@@ -155,7 +159,7 @@ Public Class CompareSubscriptionManager
                 Case Else
                     Return False
             End Select
-            If Value <> oldValue Then
+            If (oldValue Is Nothing) <> (Value Is Nothing) OrElse Value <> oldValue Then
                 Timestamp = Now()
                 Return True
             Else
@@ -184,11 +188,13 @@ Public Class CompareSubscriptionManager
     ''' Starts a run immediately; the timer then schedules the following ones.
     ''' </summary>
     Public Sub StartManager()
+        blnManagerRunning = True
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        blnManagerRunning = False
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then bgwSubscriber.CancelAsync()
     End Sub
@@ -215,13 +221,18 @@ Public Class CompareSubscriptionManager
         If Record_no <= 0 OrElse ProcessValue1 < 0 OrElse ProcessValue2 < 0 Then
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with ProcessValue1: " & ProcessValue1 & " and ProcessValue2: " & ProcessValue2)
         Else
-            RemoveSubscription(Record_no)
-            lstNewSubscriptions.Add(New CompareSubscription(Record_no, ProcessValue1, ProcessValue2, Type, TrueValue, FalseValue, RequestedDataType))
+            SyncLock lockSubscriptions
+                RemoveSubscription(Record_no)
+                lstNewSubscriptions.RemoveAll(Function(s) s.Record_no = Record_no)
+                lstNewSubscriptions.Add(New CompareSubscription(Record_no, ProcessValue1, ProcessValue2, Type, TrueValue, FalseValue, RequestedDataType))
+            End SyncLock
         End If
     End Sub
 
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockSubscriptions
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
     Private Sub PerformSubscriptionRemoval()
@@ -233,8 +244,8 @@ Public Class CompareSubscriptionManager
                 record_no = lstPendingRemovalSubscriptions.Item(i)
                 Dim removed As Boolean = False
                 For Each listRecord_no In dictCompare_subscriptions
-                    ' Only Record_no matters for the match; the other arguments are placeholders.
-                    If listRecord_no.Value.Remove(New CompareSubscription(record_no, 1, 1, CompareType.DIFFER, Nothing, Nothing)) Then
+                    ' Only Record_no matters for the match; every copy in the list is removed.
+                    If listRecord_no.Value.RemoveAll(Function(s) s.Record_no = record_no) > 0 Then
                         removed = True
                     End If
                     ' The same key can be collected more than once; removing a key that is already
@@ -277,8 +288,10 @@ Public Class CompareSubscriptionManager
     ''' </summary>
     Private Sub bgwSubscriber_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
         Try
-            PerformSubscriptionRemoval()
-            PerformSubscription()
+            SyncLock lockSubscriptions
+                PerformSubscriptionRemoval()
+                PerformSubscription()
+            End SyncLock
             HandleProcessValuesChanged()
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CompareSubscriptionManager - bgwSubscriber_DoWork, message: " & ex.Message)
@@ -312,7 +325,7 @@ Public Class CompareSubscriptionManager
     End Sub
 
     ''' <summary>
-    ''' Finally re-arms the timer, so the next run starts one interval after this one ends.
+    ''' Finally re-arms the timer while the manager is running, so the next run starts one interval after this one ends.
     ''' </summary>
     Private Sub bgwSubscriber_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
         Try
@@ -320,7 +333,7 @@ Public Class CompareSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            tmrSubscriber.Enabled = True
+            If blnManagerRunning Then tmrSubscriber.Enabled = True
         End Try
     End Sub
 
