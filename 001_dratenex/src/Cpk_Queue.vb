@@ -128,8 +128,8 @@ Public Class Cpk_Queue
         Dim NowDt As DateTime = Now
         Dim delta As TimeSpan = NowDt.Subtract(previousDt)
         LastCalculated = Now
-        ' Keeps only the milliseconds component, so a 1.2 s run records 200.
-        CalculationDurations = delta.Milliseconds
+        ' Records the whole elapsed time in milliseconds, so a 1.2 s run records 1200.
+        CalculationDurations = CInt(delta.TotalMilliseconds)
     End Sub
 
     Private Sub CalculateStandardDeviation(ByVal values() As Double)
