@@ -121,6 +121,7 @@ Public Class DivisionConnector
         Catch ex As Exception
             logg("Exception in DivisionConnector - SendMessage, message: " & ex.Message)
             Answear = Nothing
+            disconnect()
         End Try
 
     End Sub
@@ -147,7 +148,7 @@ Public Class DivisionConnector
                 Stream.Dispose()
                 Stream = Nothing
             End If
-            If Client IsNot Nothing AndAlso Client.Connected Then
+            If Client IsNot Nothing Then
                 Client.Close()
                 Client = Nothing
             End If
