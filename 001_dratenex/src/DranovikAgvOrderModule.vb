@@ -432,8 +432,11 @@ Public Class DranovikAgvOrderModule
 
                 ' The error code is written before the done flag, so the code is already in place
                 ' when done goes true. Code 0 means the order fields were written.
-                WriteOpcValue(Me.dictProcess_parameters.Item(Me.write_error_id_record_link), errorId)
-                WriteOpcValue(Me.dictProcess_parameters.Item(Me.write_done_record_link), True)
+                If WriteOpcValue(Me.dictProcess_parameters.Item(Me.write_error_id_record_link), errorId) Then
+                    WriteOpcValue(Me.dictProcess_parameters.Item(Me.write_done_record_link), True)
+                Else
+                    OnLoggValue("Unable to write error code " & errorId & " to PLC, done flag not set.")
+                End If
 
                 ' After answering, the worker stays in this call for 5 seconds before it returns.
                 Thread.Sleep(5000)
