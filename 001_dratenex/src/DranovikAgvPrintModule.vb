@@ -243,11 +243,14 @@ Public Class DranovikAgvPrintModule
             contentStream.Write(content, 0, content.Length)
             contentStream.Close()
 
-            Dim responseStream As IO.Stream = CType(webRequest.GetResponse(), HttpWebResponse).GetResponseStream()
-            Dim responseReader As IO.StreamReader = New IO.StreamReader(responseStream)
+            Using httpResponse As HttpWebResponse = CType(webRequest.GetResponse(), HttpWebResponse)
+                Dim responseStream As IO.Stream = httpResponse.GetResponseStream()
+                Using responseReader As IO.StreamReader = New IO.StreamReader(responseStream)
 
-            Dim response = responseReader.ReadToEnd()
-            OnLoggValue("SendOrderToBiztalk - Response: " & response)
+                    Dim response = responseReader.ReadToEnd()
+                    OnLoggValue("SendOrderToBiztalk - Response: " & response)
+                End Using
+            End Using
         Catch ex As Exception
             Return ex.Message
         End Try
