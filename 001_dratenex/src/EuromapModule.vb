@@ -175,10 +175,9 @@ Public Class EuromapModule
                             'Not found
                             'Return of no file found when letting server search for address with feature upload_mold_data
 
-                            Me.UpdateIntegrationLog("error", "Program " & program_id & " not found in fensavo", "Response: " & return_data.ToString, -1)
+                            Me.UpdateIntegrationLog("error", "Program " & program_id & " not found in fensavo", "Response: " & return_data.ToString, integration_log_record_no)
                             ' Only server code 6 with a "No file found" message is reported as
-                            ' NO_PROGRAM_FOUND. This branch logs with record -1, so it inserts a
-                            ' new entry and does not close the one opened above.
+                            ' NO_PROGRAM_FOUND. This branch closes the entry opened above.
                             Me.SetPlcResponse(PLC_COMMAND.COMPLETED, PLC_DATA.NO_PROGRAM_FOUND)
 
                             OnLoggValue("Program " & program_id & " not found in fensavo. Response: " & return_data.ToString)
