@@ -82,7 +82,7 @@ Public Class EventFactory
                     Case "recreatecalendar"
                         Return createRecreateCalendarEvent(record_no, company_id, company_key, trans_time, event_message, BaseEvent.EventType.RecreateCalendar, event_status, event_result_message, record_link, machine_id)
                     Case "calculatehistoryperday"
-                        Return createCalculateHistoryPerDayEvent(record_no, company_id, company_key, trans_time, event_message, BaseEvent.EventType.RecreateCalendar, event_status, event_result_message, record_link, machine_id)
+                        Return createCalculateHistoryPerDayEvent(record_no, company_id, company_key, trans_time, event_message, BaseEvent.EventType.CalculateHistoryPerDay, event_status, event_result_message, record_link, machine_id)
                     Case "startmeasurement"
                         Return createStartMeasurementEvent(record_no, company_id, company_key, trans_time, event_message, BaseEvent.EventType.StartMeasurement, event_status, event_result_message, record_link, machine_id)
                     Case "measurementstarted"
