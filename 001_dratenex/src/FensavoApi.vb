@@ -54,8 +54,8 @@ Public MustInherit Class FensavoApi
             Return New ApiResponse(-1, "UNITIALIZED_MESSAGE")
         End If
 
-        ' ASCII encoding turns every non-ASCII character in the body into '?'.
-        Dim encoding As ASCIIEncoding = New ASCIIEncoding 'Use UTF8Encoding for XML functions
+        ' UTF-8 encoding keeps non-ASCII characters in the body intact.
+        Dim encoding As UTF8Encoding = New UTF8Encoding(False)
 
         Dim ResultDS As DataSet = New DataSet
         Dim WebServiceDS As DataSet = New DataSet
@@ -71,19 +71,22 @@ Public MustInherit Class FensavoApi
             If (Not String.IsNullOrEmpty(BearerToken)) Then
                 post.Headers.Add("Authorization", "Bearer " + Me.BearerToken)
             End If
-            Dim Post2 = post.GetRequestStream
-            Post2.Write(PostData, 0, PostData.Length)
-            Post2.Close()
+            Using Post2 = post.GetRequestStream
+                Post2.Write(PostData, 0, PostData.Length)
+                Post2.Close()
+            End Using
 
             ' GetResponse throws WebException for error status codes, so only successful responses
             ' reach the return below.
-            Dim objResponse As HttpWebResponse = CType(post.GetResponse(), HttpWebResponse)
-            Dim objStream As Stream = objResponse.GetResponseStream()
-            Dim objReader As New StreamReader(objStream)
+            Using objResponse As HttpWebResponse = CType(post.GetResponse(), HttpWebResponse)
+                Dim objStream As Stream = objResponse.GetResponseStream()
+                Using objReader As New StreamReader(objStream)
 
-            Dim data = objReader.ReadToEnd
+                    Dim data = objReader.ReadToEnd
 
-            Return New ApiResponse(objResponse.StatusCode, data)
+                    Return New ApiResponse(objResponse.StatusCode, data)
+                End Using
+            End Using
 
         Catch ex As WebException
             errorMessage = "<Error> - " + ex.Message
