@@ -35,6 +35,7 @@ Public MustInherit Class FensavoStepperItem
     Protected dictValues As New Dictionary(Of String, Object) ' contains all past values
     'DataDownload
     Friend WithEvents bgwDataDownloader As New System.ComponentModel.BackgroundWorker
+    Private exDownloadError As Exception
 
     ''' <summary>
     ''' Heading in step screen which will be shown as soon as boxer enters the step.
@@ -248,10 +249,15 @@ Public MustInherit Class FensavoStepperItem
 
     ''' <summary>
     ''' Runs on a thread-pool thread, so the control's DownloadData must not touch UI controls. If
-    ''' it throws, the worker completes and DataDownloaded is still called.
+    ''' it throws, the error is kept for DataDownloaded, which logs it and skips the control.
     ''' </summary>
     Private Sub DownloadData() Handles bgwDataDownloader.DoWork
-        ucStepperItem.DownloadData()
+        exDownloadError = Nothing
+        Try
+            ucStepperItem.DownloadData()
+        Catch ex As Exception
+            exDownloadError = ex
+        End Try
     End Sub
 
     ''' <summary>
@@ -259,6 +265,10 @@ Public MustInherit Class FensavoStepperItem
     ''' where the control can update its display.
     ''' </summary>
     Private Sub DataDownloaded() Handles bgwDataDownloader.RunWorkerCompleted
+        If exDownloadError IsNot Nothing Then
+            logg("Exception occured in FensavoStepperItem - DownloadData, message: " & exDownloadError.Message)
+            Return
+        End If
         ucStepperItem.DataDownloaded()
     End Sub
 End Class
