@@ -105,20 +105,20 @@ Public Class FensavoStepperReportQuantity
             If bolSF192Active Then
                 ' The SF192 form is shown without waiting, so ExecuteWork returns False while the
                 ' message is still on screen.
-                If verify_SF192_reporting(scrap_card, strQuantity.Replace(".", ",")) = False Then
+                If verify_SF192_reporting(scrap_card, strQuantity) = False Then
                     'message was shared in function
                     Return False
                 End If
             End If
 
-            Dim strWarehouseLocation As String
+            Dim strWarehouseLocation As String = ""
             ' The location dialog opens here, at execute time, and only when the work order
             ' operation is not the last one.
             If bolSF240Active AndAlso workOrder.last_op = False Then
                 strWarehouseLocation = get_SF240_warehouselocation(StrCompany_id, strMachine_id)
             End If
 
-            bolReturn = send_good_qty_WS(scrap_card, strQuantity.Replace(".", ","), trans_time, "", "", False, workOrder.Work_order_no, workOrder.Op_number, workOrder.Manufact_order_line_no, strWarehouseLocation)
+            bolReturn = send_good_qty_WS(scrap_card, strQuantity, trans_time, "", "", False, workOrder.Work_order_no, workOrder.Op_number, workOrder.Manufact_order_line_no, strWarehouseLocation)
 
             ' A rejected report and an exception show the same text but with different titles.
             If bolReturn = False Then MsgBox(tlFensavo.Tl(1172) & ". " & tlFensavo.Tl(1173), MsgBoxStyle.Exclamation, tlFensavo.Tl(581))
@@ -161,11 +161,11 @@ Public Class FensavoStepperReportQuantity
                 jsonSend.AddValue("scrap_reason", "003")
                 jsonSend.AddValue("card_no", card_no)
                 jsonSend.AddValue("employee", strEmployee)
-                jsonSend.AddValue("scrap_text", "testtext")
+                jsonSend.AddValue("scrap_text", good_note)
                 jsonSend.AddValue("manufact_order_no", ManufactOrderNo)
                 jsonSend.AddValue("manufact_order_row", ManufactRowNo)
-                jsonSend.AddValue("manufact_order_line_no", "test")
-                jsonSend.AddValue("warehouse_location", "test lager")
+                jsonSend.AddValue("manufact_order_line_no", ManufactOrderLineNo)
+                jsonSend.AddValue("warehouse_location", strWarehouse_location)
 
                 Dim objResult As FensavoReturnData = jsonSend.Execute()
 
