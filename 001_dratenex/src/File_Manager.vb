@@ -76,7 +76,7 @@ Public Class File_Manager
     Public Function save_file_to_database(strFile_name As String, Optional strFile_path As String = Nothing) As Int32
         Try
             If My.Computer.FileSystem.FileExists(strFile_name) Then
-                Dim file As Byte() = load_file_from_disk(strFile_name, strFile_path)
+                Dim file As Byte() = load_generic_file_from_disk(strFile_name)
                 Return save_file_to_database(strFile_name, file, IIf(strFile_path = Nothing, strMain_folder, strFile_path))
             End If
         Catch ex As Exception
