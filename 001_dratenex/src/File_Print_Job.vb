@@ -390,6 +390,7 @@ Public Class File_Print_Job
                 logg("Exception in File_Print_Job - printNiceLabel. Unable to create folder " & nice_label_backup_folder & ". Message: " & ex.Message)
             End Try
 
+            Dim bolJobWritten As Boolean = False
             Try
                 ' Check if there is a trigger_file for this record.
                 Dim strIniFileName As String = "fensavo_label" & Me.record_no
@@ -410,6 +411,7 @@ Public Class File_Print_Job
                 ' fensavo_label42_ini.job and fensavo_label42_trigger.txt.
                 My.Computer.FileSystem.WriteAllText(nice_label_folder & strIniFileName & "_ini.job", nlf.ToString, False)
                 My.Computer.FileSystem.WriteAllText(nice_label_folder & strIniFileName & "_trigger.txt", "trigger" & vbCrLf, False)
+                bolJobWritten = True
                 ' Backup names add a 14-digit yyyyMMddHHmmss stamp, so each print keeps its own
                 ' copy. Now is read separately for each file, so the two stamps can differ by a
                 ' second.
@@ -417,6 +419,9 @@ Public Class File_Print_Job
                 My.Computer.FileSystem.WriteAllText(nice_label_backup_folder & strIniFileName & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
             Catch ex As Exception
                 logg("Exception in File_Print_Job - printNiceLabel, Error when creating file and backup. Message: " & ex.Message)
+                If (Not bolJobWritten) Then
+                    Return False
+                End If
             End Try
 
             Return True
@@ -433,7 +438,7 @@ Public Class File_Print_Job
                 Return False
             End If
 
-            Dim docServer As RichEditDocumentServer = New RichEditDocumentServer()
+            Using docServer As RichEditDocumentServer = New RichEditDocumentServer()
 
             Select Case (getFileType)
                 Case FileType.DOC
@@ -444,13 +449,15 @@ Public Class File_Print_Job
 
             ' When printing is not available nothing is sent, but the method still returns True.
             If (docServer.IsPrintingAvailable) Then
-                Dim printable As PrintableComponentLink = New PrintableComponentLink(New PrintingSystem())
+                Using ps As PrintingSystem = New PrintingSystem(), printable As PrintableComponentLink = New PrintableComponentLink(ps)
                 printable.Component = docServer
                 printable.PrintingSystem.ShowMarginsWarning = False
                 printable.PrintingSystem.ShowPrintStatusDialog = False
                 printable.CreateDocument()
                 printable.Print(printer_name)
+                End Using
             End If
+            End Using
 
             Return True
         Catch ex As Exception
