@@ -20,6 +20,7 @@ Public Class FronAutomationPrintPallet
     Private pallet_trace_no_active_order_link_module_settings As String = "pallet_trace_no_active_order_link"
     Private machine_id As String
     Private connection_string As String
+    Private printed_unreported_pallet_key As String = Nothing
 
     ''' <summary>
     ''' record_no is the link of the pallet-done signal. The other links come from the module
@@ -136,11 +137,21 @@ Public Class FronAutomationPrintPallet
                     bjsd.AddValue("number_of_copies", number_of_copies)
                     bjsd.AddValue("pallet_other_info_1", sb_other.ToString())
 
-                    OnLoggValue("DoWork - Send: " & bjsd.ToString)
-                    Dim rd As FensavoReturnData = bjsd.Execute
-                    OnLoggValue("DoWork - Return: " & rd.ToString)
-                    If rd.ValidReturnData Then
-                        OnLoggValue("Pallet flag printed.")
+                    Dim pallet_key As String = swedish_card & "|" & pallet_no
+                    Dim already_printed As Boolean = (pallet_key = Me.printed_unreported_pallet_key)
+                    Dim rd As FensavoReturnData = Nothing
+                    If Not already_printed Then
+                        OnLoggValue("DoWork - Send: " & bjsd.ToString)
+                        rd = bjsd.Execute
+                        OnLoggValue("DoWork - Return: " & rd.ToString)
+                    End If
+                    If already_printed OrElse rd.ValidReturnData Then
+                        If already_printed Then
+                            OnLoggValue("Pallet flag already printed, retrying report.")
+                        Else
+                            OnLoggValue("Pallet flag printed.")
+                        End If
+                        Me.printed_unreported_pallet_key = pallet_key
                         ' The ERP gets the tube count times the unit factor, while the label gets
                         ' the raw count as good_qty. For example, 120 tubes with a factor of 0.5
                         ' are reported as 60.
@@ -148,9 +159,10 @@ Public Class FronAutomationPrintPallet
                             OnLoggValue("Pallet reported to jeeves")
                             ' The confirmation is written only when both the print and the ERP
                             ' report succeed. Otherwise the done flag is left as it is, so a later
-                            ' pass that still sees it set prints and reports the same pallet
-                            ' again.
+                            ' pass that still sees it set reports the same pallet again without
+                            ' printing it again.
                             Me.WriteOpcValue(Me.dictProcess_parameters.Item(Me.pallet_done_response_record_link), True)
+                            Me.printed_unreported_pallet_key = Nothing
                         Else
                             OnLoggValue("Failed to report pallet to jeeves")
                         End If
