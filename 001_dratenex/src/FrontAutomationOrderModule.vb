@@ -603,7 +603,7 @@ Public Class FrontAutomationOrderModule
                 ' not checked. With no valid material data, both keep their empty values, False
                 ' and 0.
                 For Each row As DataRow In material.Tables(0).Rows
-                    If row("mat_rapp_nr") = Me.CardNumber.Value Then
+                    If Not IsDBNull(row("mat_rapp_nr")) AndAlso row("mat_rapp_nr") = Me.CardNumber.Value Then
                         If Not FindGreaseproofPaper Then
                             FindGreaseproofPaper = GreaseproofPaper.ContainsValue(row("material_no"))
                         End If
