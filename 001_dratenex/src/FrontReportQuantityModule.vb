@@ -187,11 +187,11 @@ Public Class FrontReportQuantityModule
             myReq.KeepAlive = True
 
             OnLoggValue("Creating request ....")
-            Dim myResp As HttpWebResponse = myReq.GetResponse()
+            Using myResp As HttpWebResponse = myReq.GetResponse()
             OnLoggValue("Response fetched ....")
             Dim receiveStream As Stream = myResp.GetResponseStream()
             OnLoggValue("Response stream created ....")
-            Dim readStream As New StreamReader(receiveStream)
+            Using readStream As New StreamReader(receiveStream)
             OnLoggValue("Responsereader created ....")
             Dim reply As String = readStream.ReadToEnd
 
@@ -204,6 +204,8 @@ Public Class FrontReportQuantityModule
             If myResp.StatusCode = HttpStatusCode.OK AndAlso deserialized_response.nrOfSuccessfullTransactions Then
                 Return True
             End If
+            End Using
+            End Using
         Catch ex As Exception
             logg("Exception in SendReportingToM3, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
@@ -226,8 +228,8 @@ Public Class FrontReportQuantityModule
                 Return oldToken
             End If
             Dim req As HttpWebRequest = CType(WebRequest.Create(authenticationURL), HttpWebRequest)
-            request_str = "grant_type=" & grant_type & "&client_id=" & client_id & "&client_secret=" & client_secret &
-            "&username=" & username & "&password=" & password
+            request_str = "grant_type=" & WebUtility.UrlEncode(grant_type) & "&client_id=" & WebUtility.UrlEncode(client_id) & "&client_secret=" & WebUtility.UrlEncode(client_secret) &
+            "&username=" & WebUtility.UrlEncode(username) & "&password=" & WebUtility.UrlEncode(password)
             Dim data As Byte() = encoding.GetBytes(request_str)
             req.Method = "POST"
             req.ContentType = "application/x-www-form-urlencoded"
@@ -243,9 +245,10 @@ Public Class FrontReportQuantityModule
                 stream.Write(data, 0, data.Length)
             End Using
             OnLoggValue("creating token 1.5")
-            Dim response As Stream = DirectCast(req.GetResponse(), HttpWebResponse).GetResponseStream()
+            Using tokenResp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
+            Dim response As Stream = tokenResp.GetResponseStream()
             OnLoggValue("creating token 1.6")
-            Dim reader As New StreamReader(response)
+            Using reader As New StreamReader(response)
             OnLoggValue("creating token 2")
             Dim responseFromServer As String = reader.ReadToEnd
             OnLoggValue("creating token 3")
@@ -281,6 +284,8 @@ Public Class FrontReportQuantityModule
                 tokenExpiration = newExpiration
                 Return return_value
             End If
+            End Using
+            End Using
 
         Catch ex As WebException
             OnLoggValue("##" & company_id & " Errors (webex) occurred in get_dynamics_token, message : " & ex.Message)
