@@ -194,6 +194,7 @@ Public Class GalrodexPalletPlasticWrapper
             ' Scanner slots 1 to 10 are read from paired keys such as scanner_id3 and
             ' scanner_program_id3. A slot needs both keys, and gaps are allowed. A blank value
             ' makes ZebraScanner throw, so that slot is skipped.
+            scanners.Clear()
             For i = 1 To 10
                 Dim scanName As String = zebra_scanner_id_module_setting & i
                 Dim programName As String = zebra_scanner_program_id_module_setting & i
