@@ -28,6 +28,7 @@ Public Class HeartbeatManager
     Private intSubscription_rate As Integer = 200 'keeping a constant quick poll time to avoid losing records
     Private dtGrace_period As DateTime 'Time period allowed before evaluating quality
     Private bolHeartbeatStopped As Boolean = False
+    Private bolManagerStopped As Boolean = False 'Set by StopManager so a finishing run does not restart polling
 #End Region
 
 #Region "Properties"
@@ -84,11 +85,13 @@ Public Class HeartbeatManager
     End Sub
 
     Public Sub StartManager()
+        bolManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        bolManagerStopped = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then bgwSubscriber.CancelAsync()
     End Sub
@@ -199,7 +202,7 @@ Public Class HeartbeatManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            tmrSubscriber.Enabled = True
+            If Not bolManagerStopped Then tmrSubscriber.Enabled = True
         End Try
     End Sub
     Private Sub tmrSubscription_Tick(myObject As Object, myEventArgs As EventArgs)
