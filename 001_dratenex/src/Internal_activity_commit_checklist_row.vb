@@ -50,7 +50,7 @@ Public Class Internal_activity_commit_checklist_row
                 ' uppdaterar internal_activity_action_list
                 ' Locka checklist
                 If lock_row Then
-                    If objws.fensavo_internal_activity_lock_checklist_row(StrCompany_id, StrCompany_key, Record_no) Then
+                    If objws.fensavo_internal_activity_lock_checklist_row(company_id, company_key, Record_no) Then
                         Success = True
                     End If
                 Else
@@ -60,7 +60,7 @@ Public Class Internal_activity_commit_checklist_row
                 ' succeeded.
                 If finish_activity And Success Then
                     'avsluta aktivitet
-                    Success = Success And objws.fensavo_finish_activity(StrCompany_id, StrCompany_key, Record_no)
+                    Success = Success And objws.fensavo_finish_activity(company_id, company_key, Record_no)
                 End If
             End If
             ' ReturnValue carries the finish flag even when the writes failed.
