@@ -5,6 +5,7 @@ Public Class IntervalSubscriptionManager
 
     Private lstNewSubscriptions As New List(Of IntervalSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
+    Private ReadOnly lockSubscriptions As New Object
 
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
 
@@ -21,6 +22,7 @@ Public Class IntervalSubscriptionManager
     Private dtLatest_run As Date
     Private intSubscription_rate As Integer = 200
     Private intSubscription_count As Integer = 0
+    Private bolManagerStopped As Boolean = False
 
     Public ReadOnly Property Latest_run() As Date
         Get
@@ -84,11 +86,13 @@ Public Class IntervalSubscriptionManager
 #Region "SubscriptionManager Thread"
 
     Public Sub StartManager()
+        bolManagerStopped = False
         StartSubscriber()
         Me.tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        bolManagerStopped = True
         Me.tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy = True Then
             bgwSubscriber.CancelAsync()
@@ -130,11 +134,16 @@ Public Class IntervalSubscriptionManager
             SubscriptionRate = 10
         End If
 
-        lstNewSubscriptions.Add(New IntervalSubscription(process_value_change_link, Record_no, SubscriptionRate, AdjustWithDeltaTime))
+        SyncLock lockSubscriptions
+            lstNewSubscriptions.Add(New IntervalSubscription(process_value_change_link, Record_no, SubscriptionRate, AdjustWithDeltaTime))
+        End SyncLock
     End Sub
 
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockSubscriptions
+            lstNewSubscriptions.RemoveAll(Function(s) s.Record_no = Record_no)
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
     Private Sub PerformSubscriptionRemoval()
@@ -201,9 +210,11 @@ Public Class IntervalSubscriptionManager
     Private Sub bgwSubscriber_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
 
-            PerformSubscriptionRemoval()
+            SyncLock lockSubscriptions
+                PerformSubscriptionRemoval()
 
-            PerformSubscription()
+                PerformSubscription()
+            End SyncLock
 
             'Save all process value changes to internal queue
             HandleProcessValuesChanged()
@@ -289,8 +300,10 @@ Public Class IntervalSubscriptionManager
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
             ' The timer restarts only after a run completes, so runs never overlap and the 200 ms
-            ' interval is the gap between them.
-            Me.tmrSubscriber.Enabled = True
+            ' interval is the gap between them. It stays off when the manager was stopped.
+            If Not bolManagerStopped Then
+                Me.tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
 
