@@ -177,6 +177,15 @@ Public Class FirstLastBoxEvent
                     ' A null to_machine means "source".
                     minTimeBetweenCreation = CInt(IIf(IsDBNull(row("min_time_between_creation")), 0, row("min_time_between_creation")))
                     toMachine = CStr(IIf(IsDBNull(row("to_machine")), "source", row("to_machine")))
+                    ' The last start of this activity on this machine, as StandardEvent reads it. An
+                    ' unreadable answer counts as never started.
+                    If minTimeBetweenCreation > 0 Then
+                        Try
+                            lastCreated = Date.ParseExact(modShared.objws.fensavo_get_latest_started_activity(company_id, company_key, CInt(row("internal_activity_id")), machine_id), "yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+                        Catch ex As Exception
+                            lastCreated = Date.MinValue
+                        End Try
+                    End If
 
                     ' With a spacing of 10 minutes and lastCreated at 09:55, the row is
                     ' processed only after 10:05.
@@ -244,6 +253,7 @@ Public Class FirstLastBoxEvent
                                 End Try
                             End If
 
+                            startedRecordNo = -1
                             If canStart Then
                                 ' The inherited timestamp is used only when it was read. After
                                 ' the start it is also written to the new record's "timestamp"
