@@ -69,7 +69,7 @@ Public MustInherit Class JsonSendData
 
     Public Sub AddValue(name As String, value As Date)
         ' Drops fractional seconds and any time-zone information.
-        Me.AddValue(name, value.ToString(JsonSendData.SWEDISH_DATEFORMAT_STRING))
+        Me.AddValue(name, value.ToString(JsonSendData.SWEDISH_DATEFORMAT_STRING, CultureInfo.InvariantCulture))
     End Sub
 
     ''' <summary>
