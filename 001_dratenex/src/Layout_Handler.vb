@@ -431,7 +431,13 @@ skip_menu_item:
                 logg("downloding again to file", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 If validate_return_data(myDataSet) Then
 
-                    write_datatable_to_file(myDataSet.Tables(0), strStandard_file)
+                    If Not String.IsNullOrWhiteSpace(strStandard_file) Then
+                        write_datatable_to_file(myDataSet.Tables(0), strStandard_file)
+                    ElseIf Not String.IsNullOrWhiteSpace(Functionspecific_settings_file) Then
+                        write_datatable_to_file(myDataSet.Tables(0), Functionspecific_settings_file)
+                    ElseIf Not String.IsNullOrWhiteSpace(alternative_standard_settings_file) Then
+                        write_datatable_to_file(myDataSet.Tables(0), alternative_standard_settings_file)
+                    End If
                 End If
             End If
             Try
@@ -817,6 +823,7 @@ skip_menu_item:
                     ' directory; otherwise the error is logged and the default icon stays.
                     Dim ico As Icon = New Icon(System.IO.Directory.GetCurrentDirectory & System.IO.Path.DirectorySeparatorChar & "fensavo.ico")
                     frmFont_controller.Icon = My.Forms.frmClient.Icon
+                    ico.Dispose()
                 Catch ex As Exception
                     logg("Exception occured in layout_handler - edit_column_format_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End Try
@@ -850,6 +857,7 @@ skip_menu_item:
                 Try
                     Dim ico As Icon = New Icon(System.IO.Directory.GetCurrentDirectory & System.IO.Path.DirectorySeparatorChar & "fensavo.ico")
                     frmColumn_settings.Icon = My.Forms.frmClient.Icon
+                    ico.Dispose()
                 Catch ex As Exception
                     logg("Exception occured in layout_handler - edit_column_format_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End Try
@@ -1059,6 +1067,8 @@ skip_menu_item:
                     ps.ShowPrintStatusDialog = True
                     ps.PageSettings.Landscape = True
                     ps.ExportToPdf(filedialog_export_settings.FileName.ToString)
+                    pc.Dispose()
+                    ps.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -1090,6 +1100,8 @@ skip_menu_item:
                     ps.ShowPrintStatusDialog = True
                     ps.PageSettings.Landscape = False
                     ps.ExportToPdf(filedialog_export_settings.FileName.ToString)
+                    pc.Dispose()
+                    ps.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -1352,6 +1364,8 @@ skip_menu_item:
             myDataSet.Tables.Add(myDataTabel)
         Catch ex As Exception
             If suppress_eTouch_warning_logs = False Then logg("Errors occurred in Layout_Handler.vb, write_file_to_dataset, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            myStreamReaderPOC.Close()
         End Try
         Return myDataSet
     End Function
