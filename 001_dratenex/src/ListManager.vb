@@ -24,7 +24,7 @@ Public Class ListManager
         ' gets an empty DataSet.
         Dim ds_tags As New DataSet
         If Not Tags Is Nothing Then
-            ds_tags.Tables.Add(Tags)
+            ds_tags.Tables.Add(Tags.Copy())
         End If
         If Not ds Is Nothing AndAlso ds.Tables.Count > 0 Then
             For Each row As DataRow In ds.Tables(0).Rows
@@ -216,7 +216,7 @@ Public Class ListValue
     End Function
 
     Public Function ToInt64(provider As IFormatProvider) As Long Implements IConvertible.ToInt64
-        Return CInt(StringToDouble(Value))
+        Return CLng(StringToDouble(Value))
     End Function
 
     Public Function ToSByte(provider As IFormatProvider) As SByte Implements IConvertible.ToSByte
@@ -232,7 +232,7 @@ Public Class ListValue
     End Function
 
     Public Function ToType(conversionType As Type, provider As IFormatProvider) As Object Implements IConvertible.ToType
-        Return GetType(String)
+        Return Convert.ChangeType(Value, conversionType, provider)
     End Function
 
     Public Function ToUInt16(provider As IFormatProvider) As UShort Implements IConvertible.ToUInt16
@@ -244,6 +244,6 @@ Public Class ListValue
     End Function
 
     Public Function ToUInt64(provider As IFormatProvider) As ULong Implements IConvertible.ToUInt64
-        Return CUInt(StringToDouble(Value))
+        Return CULng(StringToDouble(Value))
     End Function
 End Class
