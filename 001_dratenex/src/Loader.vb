@@ -6,6 +6,7 @@ Public Module Loader
     Public StrLocalZipFile As String
     Public StrLocalExeFile As String
     Dim ev As New System.Threading.AutoResetEvent(False)
+    Dim asyncError As Exception
 
     Public Sub update_exe()
         bolUpdate = True
@@ -39,6 +40,7 @@ Public Module Loader
                 p1.Start()
                 bolUpdate = False
             Catch ex As Exception
+                logg("Error launching the loader " & ex.Message)
             End Try
         End If
 
@@ -66,6 +68,7 @@ Public Module Loader
                 p1.Start()
                 bolUpdate = False
             Catch ex As Exception
+                logg("Error launching the loader " & ex.Message)
             End Try
         End If
 
@@ -146,7 +149,7 @@ Public Module Loader
                         Using z As System.IO.Compression.ZipArchive = System.IO.Compression.ZipFile.OpenRead(zipFilename)
                             For Each entry As System.IO.Compression.ZipArchiveEntry In z.Entries
                                 Dim destinationPath As String = System.IO.Path.Combine(pth, entry.FullName)
-                                If System.IO.File.Exists(destinationPath) Then
+                                If System.IO.File.Exists(destinationPath) AndAlso System.IO.Path.GetFullPath(destinationPath).StartsWith(System.IO.Path.GetFullPath(pth & System.IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then
                                     filesToBeOverwritten.Add(destinationPath)
                                 End If
                             Next
@@ -261,7 +264,7 @@ Public Module Loader
 
                 Do While zipEnumerator.MoveNext()
                     Dim zi As ICSharpCode.SharpZipLib.Zip.ZipEntry = CType(zipEnumerator.Current, ICSharpCode.SharpZipLib.Zip.ZipEntry)
-                    If zi.IsDirectory Then
+                    If zi.IsDirectory AndAlso IsInsideExeDir(StrLocalExeDir & "\" & zi.Name) Then
                         System.IO.Directory.CreateDirectory(StrLocalExeDir & "\" & zi.Name)
                     End If
                 Loop
@@ -270,7 +273,7 @@ Public Module Loader
 
                 Do While zipEnumerator.MoveNext()
                     Dim zi As ICSharpCode.SharpZipLib.Zip.ZipEntry = CType(zipEnumerator.Current, ICSharpCode.SharpZipLib.Zip.ZipEntry)
-                    If Not zi.IsDirectory Then
+                    If Not zi.IsDirectory AndAlso IsInsideExeDir(StrLocalExeDir & "\" & zi.Name) Then
                         ExtractFileFromZip(zipin.GetInputStream(zi), StrLocalExeDir & "\" & zi.Name)
                         logg("Extracting file " & StrLocalExeDir & "\" & zi.Name)
                     End If
@@ -368,8 +371,8 @@ Public Module Loader
     End Sub
 
     Private Sub Download(ByVal Url As String, ByVal FileName As String)
+        Dim state As New State
         Try
-            Dim state As New State
             state.OutputStream = New System.IO.FileStream(FileName, System.IO.FileMode.Create)
 
             ' Connect to the remote file and start downloading it.
@@ -379,9 +382,19 @@ Public Module Loader
             state.InputStream = state.Response.GetResponseStream()
             ' Asynchronously read the first chunk. GotData will be called back when
             ' the first chunk of data is available
+            asyncError = Nothing
             state.InputStream.BeginRead(state.Data, 0, state.Data.Length, AddressOf GotData, state)
             ev.WaitOne()
+            If asyncError IsNot Nothing Then
+                Throw asyncError
+            End If
         Catch ex As Exception
+            If state.OutputStream IsNot Nothing Then
+                state.OutputStream.Close()
+            End If
+            If state.Response IsNot Nothing Then
+                state.Response.Close()
+            End If
             Throw ex
         End Try
     End Sub
@@ -405,13 +418,17 @@ Public Module Loader
 
     Private Sub GotData(ByVal ar As IAsyncResult)
         Dim state As State = DirectCast(ar.AsyncState, State)
-        Dim read As Integer = state.InputStream.EndRead(ar)
+        Try
+            Dim read As Integer = state.InputStream.EndRead(ar)
 
-        If (read > 0) Then
-            state.OutputStream.Write(state.Data, 0, read)
-            state.InputStream.BeginRead(state.Data, 0, state.Data.Length, AddressOf GotData, state)
-            Exit Sub
-        End If
+            If (read > 0) Then
+                state.OutputStream.Write(state.Data, 0, read)
+                state.InputStream.BeginRead(state.Data, 0, state.Data.Length, AddressOf GotData, state)
+                Exit Sub
+            End If
+        Catch ex As Exception
+            asyncError = ex
+        End Try
 
         state.OutputStream.Close()
         If Not state.DontCloseInputStream AndAlso state.InputStream IsNot Nothing Then
@@ -432,15 +449,24 @@ Public Module Loader
             state.OutputStream = New System.IO.FileStream(FileName, System.IO.FileMode.Create)
             state.InputStream = Input
 
+            asyncError = Nothing
             state.InputStream.BeginRead(state.Data, 0, state.Data.Length, AddressOf GotData, state)
 
             ev.WaitOne()
+            If asyncError IsNot Nothing Then
+                Throw asyncError
+            End If
 
         Catch ex As Exception
             logg("Error ExtractFileFromZip, " & ex.Message)
         End Try
 
     End Sub
+
+    Private Function IsInsideExeDir(ByVal path As String) As Boolean
+        Dim root As String = System.IO.Path.GetFullPath(StrLocalExeDir.TrimEnd("\"c) & "\")
+        Return System.IO.Path.GetFullPath(path).StartsWith(root, StringComparison.OrdinalIgnoreCase)
+    End Function
 
     Private Sub logg(logg_data As String)
         Dim fs As FileStream
