@@ -128,6 +128,7 @@ Public Class MeasurementStartedEvent
                                         End If
                                     Next
 
+                                    If values.Length > 0 Then
                                     values = values.Remove(values.Length - 2)
 
                                     Dim sqlChecklists = "Select * From object_internal_activity_action_list_checklists " & vbCrLf
@@ -173,6 +174,7 @@ Public Class MeasurementStartedEvent
 
                                         Next
 
+                                    End If
                                     End If
 
                                 Else
