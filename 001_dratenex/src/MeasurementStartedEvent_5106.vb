@@ -113,8 +113,8 @@ Public Class MeasurementStartedEvent_5106
                             event_result_message = "Could not find file in folder."
                         End If
                         ' This runs after the file check in the same pass, so a timed-out event
-                        ' ends as F even if the file was just read.
-                        If Me.timeoutDate <= Now Then
+                        ' ends as F unless the measurement was just completed.
+                        If event_status <> "C" AndAlso Me.timeoutDate <= Now Then
                             modShared.logg("StartMeasurementEvent, Timeout reached, aborting measurments, record_no: " & record_no & ", record_link: " & record_link & ", timeout date: " & timeoutDate.ToString("yyyy-MM-dd HH:mm:ss"))
                             modShared.objws.fensavo_create_event_21_5_0(modShared.StrCompany_id, modShared.StrCompany_key, Now, "Measurement timeout reached.", "N", record_link, "", "measurementAborted")
                             event_status = "F"
