@@ -47,6 +47,7 @@ Public Class MqTTSubscriptionManager
 
     Private Sub bgwSubscriber_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwSubscriber.DoWork
         Try
+            SyncLock (objSyncLock)
             If lstPendingRemovalSubscriptions.Count > 0 Then
                 ' Pending removals are handled before new entries are added. A re-subscribed
                 ' record number therefore drops its old entry before the new one joins.
@@ -73,6 +74,7 @@ Public Class MqTTSubscriptionManager
             End If
 
             lstNewSubscriptions.Clear()
+            End SyncLock
 
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in MqTTSubscriptionManager - bgwSubscriber_DoWork, message: " & ex.Message)
@@ -135,14 +137,18 @@ Public Class MqTTSubscriptionManager
                 RaiseEvent LoggValue("Subscribing to sbuscription with broker: " & MqTTBroker.ToStringWithSubject)
             End If
 
-            lstNewSubscriptions.Add(MqTTSubscriber)
+            SyncLock (objSyncLock)
+                lstNewSubscriptions.Add(MqTTSubscriber)
+            End SyncLock
 
             AddHandler MqTTSubscriber.ValueChanged, AddressOf ValueChanged_handler
             AddHandler MqTTSubscriber.OnLogg, AddressOf Logg
 
             ' This queues removal of any entry with the same record number. The worker drops it
             ' before adding the new one, so a record number is not listed twice.
-            lstPendingRemovalSubscriptions.Add(record_no)   'to avoid duplicates
+            SyncLock (objSyncLock)
+                lstPendingRemovalSubscriptions.Add(record_no)   'to avoid duplicates
+            End SyncLock
 
         Else
             RaiseEvent LoggValue("Subscription " & vbNewLine & MqTTSubscriber.ToString & vbNewLine & " is already subscribed.")
@@ -153,11 +159,16 @@ Public Class MqTTSubscriptionManager
         Try
             If subscription Is Nothing Then Return False
 
+            SyncLock (objSyncLock)
             For Each listSubscription In lstSubscriptions
                 ' Sameness is decided by record number alone. Address, port, subject and pattern
                 ' are not compared.
                 If listSubscription.Broker.RecordNo = subscription.Broker.RecordNo Then Return True     'if record_no = equal then we know that it is a equal subscription
             Next
+            For Each listSubscription In lstNewSubscriptions
+                If listSubscription.Broker.RecordNo = subscription.Broker.RecordNo Then Return True
+            Next
+            End SyncLock
             Return False
 
         Catch ex As Exception
@@ -169,7 +180,11 @@ Public Class MqTTSubscriptionManager
     Public Event ProcessValueChanged_handler(record_no As Integer, value As String)
     Private Sub ValueChanged_handler(e As MqTTMessageReceived)       'triggered when a value changes in a subscription, given by regex
         Dim isFound As Boolean = False
-        For Each subscriber In lstSubscriptions
+        Dim snapshot As MqTTSubscriber()
+        SyncLock (objSyncLock)
+            snapshot = lstSubscriptions.ToArray()
+        End SyncLock
+        For Each subscriber In snapshot
             ' Only one subscriber per broker and subject string calls Subscribe. One incoming
             ' message is therefore fanned out to every subscription sharing that string, each with
             ' its own pattern and data type.
@@ -186,7 +201,13 @@ Public Class MqTTSubscriptionManager
                     ' Matches are joined with nothing between them. For example, the pattern \d+
                     ' on "T=21 P=3" gives "213". With no match, the previous value is kept, so no
                     ' change is raised.
-                    Dim r As New Regex(subscriber.Broker.Regex)
+                    Dim r As Regex
+                    Try
+                        r = New Regex(subscriber.Broker.Regex)
+                    Catch ex As Exception
+                        RaiseEvent LoggValue("Exception in MqTTSubscriptionManager - ValueChanged_handler, message: " & ex.Message)
+                        Continue For
+                    End Try
                     Dim matches As MatchCollection = r.Matches(fullstring)
 
                     newValue = ""
@@ -210,7 +231,12 @@ Public Class MqTTSubscriptionManager
 
                 ' The Object result goes back into a String. A bool arrives as "True" or "False",
                 ' and "3.7" asked for as int comes back as "4" because CInt rounds.
-                newValue = getCorrectDataType(newValue, subscriber.Broker.requestedDataType)
+                Try
+                    newValue = getCorrectDataType(newValue, subscriber.Broker.requestedDataType)
+                Catch ex As Exception
+                    RaiseEvent LoggValue("Exception in MqTTSubscriptionManager - ValueChanged_handler, message: " & ex.Message)
+                    Continue For
+                End Try
 
                 If modShared.LoggLevel = modOpc_logg_level.LOGG_READ_OPC Then
                     RaiseEvent LoggValue("newValue after getCorrectDataType: " & newValue)
@@ -257,7 +283,7 @@ Public Class MqTTSubscriptionManager
             Case "i4"
                 Return CInt(value)
             Case "i8"
-                Return CInt(value)
+                Return CLng(value)
             Case "uint"
                 Return CUInt(value)
             Case "ui1"
@@ -267,7 +293,7 @@ Public Class MqTTSubscriptionManager
             Case "ui4"
                 Return CUInt(value)
             Case "ui8"
-                Return CUInt(value)
+                Return CULng(value)
             Case Else
                 Return value
         End Select
