@@ -694,7 +694,7 @@ Public Class OPC_Item
             ElseIf Not sngOpc_item_logg_trigger_quality = 192 Then
                 logg("OPC_Item - within_theshold: " & strParameter_name & " logg_trigger: " & strOpc_item_logg_trigger & " is bad quality - " & sngOpc_item_logg_trigger_quality.ToString, modOpc_logg_level.LOGG_WRITE_OPC)
                 Return False
-            ElseIf strOpc_item_logg_trigger = "off" Then
+            ElseIf strOpc_item_logg_trigger.ToLower = "off" Then
                 Return True
             ElseIf dblOpc_item_logg_trigger_value > dblOpc_item_logg_trigger_lower And dblOpc_item_logg_trigger_value < dblOpc_item_logg_trigger_upper Then
                 Return True
@@ -940,8 +940,9 @@ Public Class OPC_Item
             oSQLcomm.Connection = oSqlconn
             oSQLcomm.CommandText = sql_text
             oSqlconn.Open()
-            Dim comm As New SqlClient.SqlDataAdapter(oSQLcomm)
-            comm.Fill(ds, strTableName)
+            Using comm As New SqlClient.SqlDataAdapter(oSQLcomm)
+                comm.Fill(ds, strTableName)
+            End Using
             If oSqlconn.State = ConnectionState.Open Then oSqlconn.Close()
         Catch Ex As Exception
             If caller_name <> "" Then
@@ -952,6 +953,9 @@ Public Class OPC_Item
             ' Any failure in connecting, running or filling gives Nothing. Callers test for
             ' Nothing to detect errors.
             Return Nothing
+        Finally
+            oSQLcomm.Dispose()
+            oSqlconn.Dispose()
         End Try
         If oSqlconn.State = ConnectionState.Open Then oSqlconn.Close()
         Return ds
