@@ -52,8 +52,8 @@ Public Class OPC_Limit
         Return Now >= Next_alarm_allowed_at
     End Function
     ''' <summary>
-    ''' The first alarm measures the spacing from Now. Later alarms add the spacing to the previous
-    ''' slot, so after a long quiet spell the slot can still lie in the past. A spacing of zero or
+    ''' The first alarm measures the spacing from Now. Later alarms measure it from Now as well, so
+    ''' after a long quiet spell the new slot still lies ahead. A spacing of zero or
     ''' less leaves the slot unchanged.
     ''' </summary>
     Public Sub AlarmTriggered()
@@ -65,7 +65,7 @@ Public Class OPC_Limit
 
         Else
             If intTime_between_alarm > 0 Then
-                Next_alarm_allowed_at = Next_alarm_allowed_at.AddSeconds(intTime_between_alarm)
+                Next_alarm_allowed_at = Now.AddSeconds(intTime_between_alarm)
             End If
 
         End If
