@@ -237,7 +237,7 @@ Public Class OPC_logg_table
                 New SqlClient.SqlParameter("@process_value", If(loggRow.process_value, "")),
                 New SqlClient.SqlParameter("@machine_id", If(strMachine_id, "")),
                 New SqlClient.SqlParameter("@company_id", If(strCompany_id, ""))}
-            Dim strSQLTmp As String = "BEGIN TRAN PushData" & vbCrLf
+            Dim strSQLTmp As String = "SET XACT_ABORT ON" & vbCrLf & "BEGIN TRAN PushData" & vbCrLf
             ' The destination database and schema are fixed; only the daily table name varies.
             strSQLTmp &= "INSERT INTO fensavo_logger.dbo.[" & Me.strDestination_table_name & "](process_name, numeric_id, time_stamp, process_value, quality, fensavo_trans_time, fensavo_porder, fensavo_pid) " & vbCrLf
             If bolStored_using_name = True Then
@@ -345,6 +345,7 @@ Public Class OPC_logg_table
             Else
                 logg("*** error executing query in Fensavo_ExecSql_ds, SQL : " & sql_text & " error : " & ex.Message & vbCrLf & "CommandTimeout = " & intTimeout, LOGG_EXCEPTION)
             End If
+            cnTmp.Close()
             Return Nothing
         End Try
 
