@@ -224,6 +224,7 @@ Public Class PackingCellOrderModule
             OnLoggValue("PLCWritesInBatch: " & PLCWritesInBatch.ToString)
         Catch ex As Exception
             OnLoggValue("Unable to read PLCWritesInBatch, message: " & ex.Message)
+            Return False
         End Try
 
         Dim allowWrite As Integer = 0
@@ -245,6 +246,7 @@ Public Class PackingCellOrderModule
             OnLoggValue("BizTalkWritesInBatch: " & BizTalkWritesInBatch.ToString)
         Catch ex As Exception
             OnLoggValue("Unable to read BizTalkWritesInBatch, message: " & ex.Message)
+            Throw
         End Try
         ' A BizTalk flag of 0 means no machine is currently being written. A non-zero value is the
         ' code of the machine in progress.
@@ -372,7 +374,7 @@ Public Class PackingCellOrderModule
         sqlString.AppendLine("and ISNULL(" & FRONT_MACHINE_QUANTITY_COLUMN & ", '') <> ''")
         sqlString.AppendLine("and machine_id in")
         ' Single quotes are doubled so resource names stay inside their SQL string literals.
-        sqlString.AppendLine("(" & String.Join(",", erpResources.Select(Function(t) "'" & Replace(t, "'", "''") & "'")) & ")")
+        sqlString.AppendLine("(" & If(erpResources.Length = 0, "NULL", String.Join(",", erpResources.Select(Function(t) "'" & Replace(t, "'", "''") & "'"))) & ")")
         ' This excludes cards that have a non-cancelled pallet flag dated within the last year
         ' from now.
         sqlString.AppendLine("and card_no not in")
