@@ -457,7 +457,7 @@ Public Class PalletChangeModule : Inherits CommunicationModule
                 Flag_machine = "84003A"
             End If
             Try
-                If dictProcess_parameter.ContainsKey(Flag_machine_record_no) Then
+                If dictProcess_parameter.ContainsKey(Flag_number_record_no) Then
                     Flag_number = dictProcess_parameter(Flag_number_record_no).vtqItem.Value.ToString
                 Else
                     Synchronized = False
