@@ -215,10 +215,11 @@ Public MustInherit Class Pallet_Flag_Print_Job
     ''' Returns True only after Print completes. Any exception is logged and gives False.
     ''' </summary>
     Public Overridable Function print() As Boolean
+        Dim pdfViewer As DevExpress.XtraPdfViewer.PdfViewer = Nothing
         Try
             ' DirectX page rendering is turned off globally here and again on the viewer below.
             DevExpress.Xpf.Core.CompatibilitySettings.RenderPDFPageContentWithDirectX = False ' bugsome 15
-            Dim pdfViewer As DevExpress.XtraPdfViewer.PdfViewer = New DevExpress.XtraPdfViewer.PdfViewer
+            pdfViewer = New DevExpress.XtraPdfViewer.PdfViewer
             pdfViewer.MaxPrintingDpi = 300
             logg("Trying to load file [" & strFile_name & "] in Print_job.vb, method print", Nothing, "yyyy-MM-dd HH:mm:ss", "")
             pdfViewer.LoadDocument(strFile_name)
@@ -254,6 +255,9 @@ Public MustInherit Class Pallet_Flag_Print_Job
             Return True
         Catch ex As Exception
             logg("Exception in Print_Job - print, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            If pdfViewer IsNot Nothing Then
+                pdfViewer.Dispose()
+            End If
         End Try
         Return False
     End Function
