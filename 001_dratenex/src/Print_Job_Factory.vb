@@ -43,6 +43,8 @@ Public Class Print_Job_Factory
             ' Clone copies only the schema, so each source row is added again below through its
             ' ItemArray.
             ds_pruned.Tables.Add(ds.Tables(0).Clone)
+        Else
+            Return ds_pruned
         End If
         Dim lstChecked As New List(Of String)
         For Each row As DataRow In ds.Tables(0).Rows()
