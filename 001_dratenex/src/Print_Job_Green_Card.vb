@@ -279,7 +279,7 @@ Public Class Print_Job_Green_Card
                 Return False
             End If
 
-            Dim pdfViewer As New PdfViewer()
+            Using pdfViewer As New PdfViewer()
             ' Rasterised pages are capped at 300 dpi. This limits the size of the print job sent
             ' to the printer.
             pdfViewer.MaxPrintingDpi = 300
@@ -305,7 +305,7 @@ Public Class Print_Job_Green_Card
             pdfViewer.ShowPrintStatusDialog = False
             pdfViewer.Print(pdfS)
 
-            pdfViewer.Dispose()
+            End Using
 
             Return True
 
