@@ -183,6 +183,7 @@ Public Class Print_Job_Pyramid_Next_Operation
 	End Function
 
 	Public Overrides Function print() As Boolean
+		Dim viewer As DevExpress.XtraPdfViewer.PdfViewer = Nothing
 		Try
 			' Prepare must have succeeded first, because only Create_PDF fills the stream.
 			If Me.memStream Is Nothing OrElse Me.memStream.Length = 0 Then
@@ -190,7 +191,7 @@ Public Class Print_Job_Pyramid_Next_Operation
 				Return False
 			End If
 
-			Dim viewer As New DevExpress.XtraPdfViewer.PdfViewer
+			viewer = New DevExpress.XtraPdfViewer.PdfViewer
 
 			viewer.MaxPrintingDpi = 300
 
@@ -219,6 +220,8 @@ Public Class Print_Job_Pyramid_Next_Operation
 			Return True
 		Catch ex As Exception
 			logg("Exception in Print_Job - print, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+		Finally
+			If viewer IsNot Nothing Then viewer.Dispose()
 		End Try
 
 		Return False
