@@ -261,7 +261,7 @@ Overrides Function print() As Boolean
             logg("Failed to print. Memorystream is empty.", Nothing, "yyyy-MM-dd HH:mm:ss", "")
             Return False
         End If
-        Dim oPdfViewer As DevExpress.XtraPdfViewer.PdfViewer = New PdfViewer
+        Using oPdfViewer As DevExpress.XtraPdfViewer.PdfViewer = New PdfViewer
         oPdfViewer.MaxPrintingDpi = 300
         oPdfViewer.LoadDocument(memStream)
         Dim pd As PrinterSettings = New PrinterSettings
@@ -280,6 +280,7 @@ Overrides Function print() As Boolean
         oPdfViewer.ShowPrintStatusDialog = False
         oPdfViewer.Print(ppsPrint)
         oPdfViewer.Dispose()
+        End Using
         Return True
     Catch ex As Exception
         logg("Exception in Print_Job - print, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
