@@ -185,7 +185,8 @@ Public Class Print_Job_sf425
 
     ''' <summary>
     ''' Returns the text from Scala_post, which is "Ok" on success and "" on any failure. It also
-    ''' returns "" when the history update fails or throws, so print treats "" as not registered.
+    ''' returns "" when the history update fails, so print treats "" as not registered. When the
+    ''' history update throws, the error is logged and the text from Scala_post is returned.
     ''' </summary>
     Private Function update_work_order_info() As String
         If Not IsNothing(dsWo) AndAlso dsWo.Tables.Count > 0 AndAlso dsWo.Tables(0).Rows.Count > 0 Then
@@ -261,7 +262,8 @@ Public Class Print_Job_sf425
                     End If
                 End If 'If Not IsNothing(reply) Then
             Catch ex As Exception
-
+                logg("Exception in Print_Job_sf425 - update_work_order_info, history update, message: " & ex.Message)
+                Return result
             End Try
             Return ""
 
@@ -332,9 +334,8 @@ Public Class Print_Job_sf425
     ''' types reach the caller.
     ''' </summary>
     Private Function Scala_post(ByVal address As String, functionName As String, ByVal payload As Object) As String
-        ' ASCIIEncoding writes every non-ASCII character as '?', so a part description containing
-        ' å or ö arrives with '?' in those places.
-        Dim encoding As New ASCIIEncoding() 'Use UTF8Encoding for XML and Unicode.
+        ' UTF8Encoding keeps non-ASCII characters such as å or ö in a part description intact.
+        Dim encoding As New UTF8Encoding(False)
         Dim dsReportSettings As DataSet = New DataSet
         Dim dsImportLog As DataSet = New DataSet
         Try
@@ -360,15 +361,17 @@ Public Class Print_Job_sf425
             rs.Write(byteArray, 0, byteArray.Length)
             rs.Close()
 
-            Dim response As HttpWebResponse = request.GetResponse()
+            Using response As HttpWebResponse = request.GetResponse()
             Dim dataStream As Stream = response.GetResponseStream()
-            Dim reader As New StreamReader(dataStream)
+            Using reader As New StreamReader(dataStream)
             Dim strResponseString As String = reader.ReadToEnd
             logg("Returned string: " & strResponseString.ToString)
 
             If response.StatusCode = HttpStatusCode.OK Then
                 Return "Ok"
             End If
+            End Using
+            End Using
 
         Catch ex As WebException
             Dim sJalvonor As String = "<Error> - " & ex.Message
@@ -406,13 +409,15 @@ Public Class Print_Job_sf425
             request.Method = "GET"
             request.UserAgent = "fensavo"
 
-            Dim response As HttpWebResponse = request.GetResponse()
+            Using response As HttpWebResponse = request.GetResponse()
             Dim dataStream As Stream = response.GetResponseStream()
-            Dim reader As New StreamReader(dataStream)
+            Using reader As New StreamReader(dataStream)
             Dim strResponseString As String = reader.ReadToEnd
             logg("Response: " & strResponseString)
 
             Return strResponseString
+            End Using
+            End Using
         Catch ex As WebException
             logg("WebException occured in Print_Job_sf425 - Scala_get, message: " & ex.Message)
             logg("http response: " & ex.Status)
@@ -505,7 +510,7 @@ Public Class Print_Job_sf425
 
             If report IsNot Nothing Then
                 logg("Trying to load record no [" & intRecord_no & "] in pallet_flag_sf249.vb, method print")
-                Dim pvMyViewer As DevExpress.XtraPdfViewer.PdfViewer = New DevExpress.XtraPdfViewer.PdfViewer()
+                Using pvMyViewer As DevExpress.XtraPdfViewer.PdfViewer = New DevExpress.XtraPdfViewer.PdfViewer()
                 logg("PDF viewer created")
                 pvMyViewer.MaxPrintingDpi = 300
                 pvMyViewer.LoadDocument(report.msMemory_stream)
@@ -537,8 +542,8 @@ Public Class Print_Job_sf425
                 pvMyViewer.Print(myPdfPrinterSettings)
 
                 logg("Printed [" & intRecord_no & "] successfully.")
-                pvMyViewer.Dispose()
                 Return True
+                End Using
             End If
         Catch ex As Exception
             logg("Exception in Print_Job_Pallet_Flag - print, message: " & ex.Message)
