@@ -114,7 +114,7 @@ Public Class Print_job_sf304
                 strPrint_note = message
                 Return number = 0
             End If
-            strPrint_note = "No valid DS return when executing " & sql.ToString & " on connection " & strConnection_string
+            strPrint_note = "No valid DS return when executing " & sql.ToString
             Return False
         Catch ex As Exception
             logg("Exception in Print_job_sf304 - print, message: " & ex.Message)
@@ -180,13 +180,16 @@ Public Class Print_job_sf304
             Return objDS
         Catch ex As Exception
             If Not String.IsNullOrEmpty(connection_string) Then
-                logg("Exception in CommuncationModule - ExecuteSqlQuery, connection_string: " & connection_string)
+                logg("Exception in CommuncationModule - ExecuteSqlQuery, using the supplied connection_string.")
             End If
             If caller_name <> "" Then
                 logg("Exception in CommuncationModule - ExecuteSqlQuery, Calling routine : [" & caller_name & "] *** error executing query in fensavo_execsql_no_return, SQL : " & sql_text & " error : " & ex.Message & vbCrLf & "CommandTimeout = " & intTimeout)
             Else
                 logg("Exception in CommuncationModule - ExecuteSqlQuery, *** error executing query in fensavo_execsql_no_return, SQL : " & sql_text & " error : " & ex.Message & vbCrLf & "CommandTimeout = " & intTimeout)
             End If
+        Finally
+            objCommand.Dispose()
+            objConnection.Dispose()
         End Try
         Return Nothing
     End Function
