@@ -11,6 +11,6 @@ Public Module ProcessExtensions
     End Function
 
     <DllImport("User32.dll", CharSet:=CharSet.Auto, SetLastError:=True)>
-    Public Function SetForegroundWindow(ByVal Hwnd As IntPtr) As Long
+    Public Function SetForegroundWindow(ByVal Hwnd As IntPtr) As Integer
     End Function
 End Module
