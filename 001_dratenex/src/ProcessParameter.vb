@@ -1019,7 +1019,7 @@ Public Class ProcessParameter
     End Sub
 
     Public Sub SetChanged(isChanged As Boolean)
-        bolValue_changed = True
+        bolValue_changed = isChanged
     End Sub
 
     Public Function hasLimitHandler() As Boolean
@@ -1231,7 +1231,7 @@ Public Class ProcessParameter
             End If
 
             ' If trigger value is not an numeric
-            If Not TypeOf objOpc_item_logg_trigger_value Is Double And Not TypeOf objOpc_item_logg_trigger_value Is Integer Then
+            If Not (TypeOf objOpc_item_logg_trigger_value Is Double OrElse TypeOf objOpc_item_logg_trigger_value Is Single OrElse TypeOf objOpc_item_logg_trigger_value Is Integer OrElse TypeOf objOpc_item_logg_trigger_value Is Short OrElse TypeOf objOpc_item_logg_trigger_value Is Long) Then
                 ' Always log value
 
                 Return True
@@ -1318,10 +1318,11 @@ Public Class ProcessParameter
 
                     strSql = strSql & "COMMIT TRAN"
 
-                End If
-                calculate_next_allowed_alarm()
+                    calculate_next_allowed_alarm()
 
-                Return New SQL_Write(strSql, strConnection_string, 1, SQL_Write.Priority.High)
+                    Return New SQL_Write(strSql, strConnection_string, 1, SQL_Write.Priority.High)
+
+                End If
 
             End If
         Catch ex As Exception
@@ -1509,6 +1510,7 @@ Public Class ProcessParameter
 
                             Dim strSql As String = create_logg_value_sql(strDefault_value, strDefault_quality, dtProcess_value_timestamp)
                             logg("ProcessParameter - logg_value, SQL = " & strSql, LOGG_SUBSCRIPTION)
+                            If strSql Is Nothing Then Return Nothing
                             Return New SQL_Write(strSql, strConnection_string, -1, SQL_Write.Priority.Low)
 
                         Else
@@ -1568,6 +1570,9 @@ Public Class ProcessParameter
                 logg("ProcessParameter, Calling routine : [" & caller_name & "] *** error executing query in Fensavo_ExecSql_ds, SQL : " & sql_text & " error : " & e.Message & vbCrLf & "CommandTimeout = " & intTimeout, LOGG_EXCEPTION)
             Else
                 logg("ProcessParameter, *** error executing query in Fensavo_ExecSql_ds, SQL : " & sql_text & " error : " & e.Message & vbCrLf & "CommandTimeout = " & intTimeout, LOGG_EXCEPTION)
+            End If
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             Return Nothing
         End Try
