@@ -129,7 +129,7 @@ Public Class RalvivoClearPalletPosition
             Dim dirinfo As New IO.DirectoryInfo(work_folder)
 
             ' Get file with oldest created date
-            Dim fil = dirinfo.GetFileSystemInfos().OrderBy(Function(t) t.CreationTime).FirstOrDefault
+            Dim fil = dirinfo.GetFiles().OrderBy(Function(t) t.CreationTime).FirstOrDefault
 
             If fil IsNot Nothing Then
                 ' The whole file content is the position value, passed on untrimmed.
