@@ -473,7 +473,7 @@ ByVal sslPolicyErrors As System.Net.Security.SslPolicyErrors) As Boolean
             Get
                 Dim str As String = GetParsedValues("Benämning 1+2")
                 If Not String.IsNullOrWhiteSpace(str) AndAlso str.Length > 40 Then
-                    Return str.Substring(str.Length)
+                    Return str.Substring(40)
                 End If
 
                 Return ""
