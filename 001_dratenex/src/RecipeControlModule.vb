@@ -119,8 +119,8 @@ Public Class RecipeControlModule
                 ' A null remaining time counts as 0 minutes. That places the order inside the
                 ' warning window, so the planned order is checked.
                 Dim remaining_minutes_order = CDbl(IIf(IsDBNull(ds.Tables(0).Rows(0).Item("order_rem_minutes")), 0, ds.Tables(0).Rows(0).Item("order_rem_minutes")))
-                strWork_order_no = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("work_order_no")), 0, ds.Tables(0).Rows(0).Item("work_order_no"))
-                strRecipeId = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("recipe_id")), 0, ds.Tables(0).Rows(0).Item("recipe_id"))
+                strWork_order_no = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("work_order_no")), "", ds.Tables(0).Rows(0).Item("work_order_no"))
+                strRecipeId = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("recipe_id")), "", ds.Tables(0).Rows(0).Item("recipe_id"))
 
                 ' A running order without a recipe is only logged; no activity is opened.
                 If Not String.IsNullOrEmpty(strWork_order_no) AndAlso String.IsNullOrEmpty(strRecipeId) Then
