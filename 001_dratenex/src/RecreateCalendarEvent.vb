@@ -41,10 +41,13 @@ Public Class RecreateCalendarEvent
             Else
 
                 logg("handeling recreate calendar event, failed to read event message")
+                event_result_message = "Unable to parse event_message"
+                event_status = "F"
+                Return commit()
 
             End If
 
-            ' "C" is set even when the message could not be read and no rebuild was requested.
+            ' "C" is set only after the message was read and the rebuild was requested.
             event_status = "C"
 
             Return commit()
