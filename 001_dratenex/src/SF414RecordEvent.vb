@@ -210,12 +210,12 @@ Public Class SF414RecordEvent
                                 If Not String.IsNullOrEmpty(card_no) AndAlso Not String.IsNullOrEmpty(p_order) AndAlso internal_activity_record_no <> -1 Then
                                     objws.fensavo_updated_started_internal_activity_card_no_and_p_order(company_id, company_key, internal_activity_record_no, p_order, card_no)
                                 End If
-                            End If
 
-                            If internal_activity_record_no <> -1 Then
-                                strStarted = strStarted & internal_activity_record_no.ToString & " "
-                            Else
-                                strFailed = strFailed & WIP_Activity.Record_no.ToString & " "
+                                If internal_activity_record_no <> -1 Then
+                                    strStarted = strStarted & internal_activity_record_no.ToString & " "
+                                Else
+                                    strFailed = strFailed & WIP_Activity.Record_no.ToString & " "
+                                End If
                             End If
                         End If
                     End If
