@@ -17,6 +17,7 @@ Namespace Global.SHDocVw
 		''' <summary>
 		''' Optional arguments are VARIANTs passed by reference.
 		''' </summary>
+		Sub _VtblGap1_4()
 		<DispId(104)> Sub Navigate(<[In](), MarshalAs(UnmanagedType.BStr)> ByVal URL As String, <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef Flags As Object, <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef TargetFrameName As Object, <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef PostData As Object, <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByRef Headers As Object)
 		''' <summary>
 		''' DispId 0 is the default member, which matches DefaultMember("Name") on the interface.
