@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Data.Odbc
 Imports System.Text
+Imports System.Linq
 
 Public Class SQLSubscriptionManager
 
@@ -58,6 +59,8 @@ Public Class SQLSubscriptionManager
     Private lstNewSubscriptions As New List(Of SQLSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
+    Private lockQueues As New Object
+    Private blnStopRequested As Boolean = False
 
     Private bgwSubscriber As New System.ComponentModel.BackgroundWorker
     Private tmrSubscriber As New Timer
@@ -83,10 +86,12 @@ Public Class SQLSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnStopRequested = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
     Public Sub StopManager()
+        blnStopRequested = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then
             bgwSubscriber.CancelAsync()
@@ -114,7 +119,9 @@ Public Class SQLSubscriptionManager
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with query: " & Query)
         End If
         Dim sql_sub As New SQLSubscription(Record_no, SubscriptionRate, Query, Requested_data_type, data_source, connection_string)
+        SyncLock lockQueues
         If isSubscribed(sql_sub) = False Then
+            lstNewSubscriptions.RemoveAll(Function(s) s.Record_no = Record_no)
             lstNewSubscriptions.Add(sql_sub)
             ' Queuing the same Record_no for removal turns this into a replace. Each pass removes
             ' before it adds, so the old subscription goes and the new one takes its place.
@@ -122,6 +129,7 @@ Public Class SQLSubscriptionManager
         Else
             RaiseEvent LoggValue("Subscription " & vbNewLine & sql_sub.ToString & vbNewLine & " is already subscribed.")
         End If
+        End SyncLock
     End Sub
     Private Function isSubscribed(subscription As SQLSubscription) As Boolean
         Try
@@ -143,13 +151,16 @@ Public Class SQLSubscriptionManager
     End Function
 
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockQueues
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
     Private Sub bgwSubscriber_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs)
         Try
             Try
                 ' Handle pending changes-
+                SyncLock lockQueues
                 If lstPendingRemovalSubscriptions.Count > 0 Then
                     ' Each queued number removes at most one matching subscription, because of the
                     ' Exit For below.
@@ -171,6 +182,7 @@ Public Class SQLSubscriptionManager
                     Next
                 End If
                 lstNewSubscriptions.Clear()
+                End SyncLock
 
                 If lstSubscriptions.Count > 0 Then
                     For Each subscription In lstSubscriptions
@@ -203,9 +215,12 @@ Public Class SQLSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in SQLSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' Finally runs even after the Return above, so the timer is re-armed after every pass.
+            ' Finally runs even after the Return above, so the timer is re-armed after every pass
+            ' unless StopManager was called.
             ' Together with the Tick handler turning it off, this keeps passes from overlapping.
-            tmrSubscriber.Enabled = True
+            If blnStopRequested = False Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
     Private Sub tmrSubscription_Tick(ByVal myObject As Object, ByVal myEventArgs As EventArgs)
@@ -242,7 +257,7 @@ Public Class SQLSubscriptionManager
             End If
             ' A first read is always reported, even when it is Nothing, because HasValue starts
             ' False.
-            If EvalValue <> subscription.Value Or subscription.HasValue = False Then
+            If ValueChanged(EvalValue, subscription.Value) Or subscription.HasValue = False Then
                 subscription.Value = EvalValue
                 subscription.HasValue = True
                 lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, ValueQuality))
@@ -255,6 +270,16 @@ Public Class SQLSubscriptionManager
             RaiseEvent LoggValue("Exception in SQLSubscriptionManager - GetSubscriptionValue, message: " & ex.Message)
         End Try
     End Sub
+
+    Private Function ValueChanged(newValue As Object, oldValue As Object) As Boolean
+        If TypeOf newValue Is Byte() OrElse TypeOf oldValue Is Byte() Then
+            If TypeOf newValue Is Byte() AndAlso TypeOf oldValue Is Byte() Then
+                Return Not CType(newValue, Byte()).SequenceEqual(CType(oldValue, Byte()))
+            End If
+            Return Not Object.Equals(newValue, oldValue)
+        End If
+        Return newValue <> oldValue
+    End Function
 
     ''' <summary>
     ''' Only the first column of the first row is read. DBNull becomes Nothing before conversion, so
@@ -311,6 +336,7 @@ Public Class SQLSubscriptionManager
         Dim myDataSet As New DataSet
         Dim cmd As New SqlCommand
         Dim conn As New SqlConnection
+        Dim da As SqlDataAdapter = Nothing
 
         Try
             ' The command timeout is never below 15 seconds.
@@ -324,7 +350,6 @@ Public Class SQLSubscriptionManager
             cmd.Connection = conn
             cmd.CommandText = sql_text
             conn.Open()
-            Dim da As SqlDataAdapter
             da = New SqlDataAdapter(cmd)
             da.Fill(myDataSet, strTableName)
             If conn.State = ConnectionState.Open Then
@@ -340,6 +365,12 @@ Public Class SQLSubscriptionManager
 
             ' Returns Nothing on any failure. On success, the result table is named strTableName.
             Return Nothing
+        Finally
+            If da IsNot Nothing Then
+                da.Dispose()
+            End If
+            cmd.Dispose()
+            conn.Dispose()
         End Try
 
         Return myDataSet
