@@ -47,9 +47,10 @@ Public MustInherit Class SeggerAction
 
     ''' <summary>
     ''' Sends commands in order and stops at the first reply that is not Ok, returning False without
-    ''' sending the rest. Commands is never cleared, so each call appends the actions again.
+    ''' sending the rest. Commands is cleared first, so each call runs the actions once.
     ''' </summary>
     Public Overridable Async Function Perform() As Task(Of Boolean)
+        Commands.Clear()
         AddActions()
         Try
             StartTime = Now
