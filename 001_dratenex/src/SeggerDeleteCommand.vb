@@ -7,6 +7,6 @@ Public Class SeggerDeleteCommand
         MyBase.New(ipAddress, port, "#fdelete " & filename)
     End Sub
     Protected Overrides Function ParseResponse(ByVal response As String) As SeggerResponse
-        Return New SeggerReadResponse(response)
+        Return New SeggerDeleteResponse(response)
     End Function
 End Class
