@@ -77,6 +77,8 @@ Public Class SelnerenPalletPlasticWrapper
         PALLET_TO_QUEUE = 2
         PALLET_REMOVED = 3
         IDLE = 4
+        PRINT_NEXT_IN_QUEUE = 5
+        SCRAP_NEXT_IN_QUEUE = 6
     End Enum
 
     Public Sub New(machine_id As String, connection_string As String, record_link As Integer, ByRef dictProcess_parameters As Dictionary(Of Integer, ProcessParameter))
@@ -272,6 +274,10 @@ Public Class SelnerenPalletPlasticWrapper
                     HandlePalletRemoved()
                 Case State.PALLET_TO_QUEUE
                     HandlePalletToQueue()
+                Case State.PRINT_NEXT_IN_QUEUE
+                    HandlePrintNextInQueue()
+                Case State.SCRAP_NEXT_IN_QUEUE
+                    HandleScrapNextInQueue()
                 Case State.IDLE
                     HandleIdle()
             End Select
@@ -415,6 +421,11 @@ Public Class SelnerenPalletPlasticWrapper
                 Return State.PALLET_TO_QUEUE
             ElseIf Not GetPalletAtLiftFlag() AndAlso HasPalletAtLift() Then
                 Return State.PALLET_REMOVED
+            ElseIf GetNextInQueueCounter() <> currentQueueSetting.LastPrintCounter AndAlso
+                   Now >= nextAllowedPrint AndAlso HasPalletInQueue() Then
+                Return State.PRINT_NEXT_IN_QUEUE
+            ElseIf GetScrapPalletInQueueCounter() <> currentQueueSetting.LastScrapCounter AndAlso HasPalletInQueue() Then
+                Return State.SCRAP_NEXT_IN_QUEUE
             End If
         Catch ex As Exception
             OnLoggValue("Exception in GetCurrentState, message: " & ex.Message)
