@@ -159,10 +159,12 @@ Public Class SendOrderToBiztalkModule
             contentStream.Write(content, 0, content.Length)
             contentStream.Close()
 
-            Dim responseStream As IO.Stream = CType(webRequest.GetResponse(), HttpWebResponse).GetResponseStream()
-            Dim responseReader As IO.StreamReader = New IO.StreamReader(responseStream)
-
-            Return responseReader.ReadToEnd()
+            Using response As HttpWebResponse = CType(webRequest.GetResponse(), HttpWebResponse)
+                Dim responseStream As IO.Stream = response.GetResponseStream()
+                Using responseReader As IO.StreamReader = New IO.StreamReader(responseStream)
+                    Return responseReader.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             Return ex.Message
         End Try
