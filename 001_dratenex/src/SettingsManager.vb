@@ -43,6 +43,8 @@ Public Class SettingsManager
             MsgBox("Exception in storeSettings when writing to " + strFile + ". Probably problems with your access." + vbNewLine + "Contact your Administor" + vbNewLine + ex.Message, MsgBoxStyle.Exclamation, "Acces")
             Return False
         Catch ex As Exception
+            logg("Exception in SettingsManager - storeSettings when writing " + strFile + ", message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return False
         End Try
         Return True
     End Function
@@ -72,9 +74,9 @@ Public Class SettingsManager
                         If Not String.IsNullOrEmpty(line.Trim) Then
                             ' Lines starting with # after trimming are comments.
                             If (InStr(1, line.Trim, "#", CompareMethod.Binary)) <> 1 Then
-                                Dim strTemp() As String = line.Trim.Split("=")
-                                ' Lines without exactly one = are skipped, so a value that itself
-                                ' contains = is never read.
+                                Dim strTemp() As String = line.Trim.Split(New Char() {"="c}, 2)
+                                ' Lines without an = are skipped; the value keeps any further =
+                                ' after the first one.
                                 If Not strTemp Is Nothing AndAlso strTemp.Length = 2 Then
                                     strKey = strTemp(0).Trim
                                     strValue = strTemp(1).Trim
@@ -151,8 +153,9 @@ Public Class SettingsManager
                 System.IO.File.Delete(strFile + Path.DirectorySeparatorChar + fileName)
             End If
         Catch ex As Security.SecurityException
-            MsgBox("Exception in deleteAllSettings when writing to " + strContent + ". Probably problems with your access." + vbNewLine + "Contact your Administor" + vbNewLine + ex.Message, MsgBoxStyle.Exclamation, "Acces")
+            MsgBox("Exception in deleteAllSettings when writing to " + strFile + Path.DirectorySeparatorChar + fileName + ". Probably problems with your access." + vbNewLine + "Contact your Administor" + vbNewLine + ex.Message, MsgBoxStyle.Exclamation, "Acces")
         Catch ex As Exception
+            logg("Exception in SettingsManager - deleteAllSettings when deleting " + strFile + Path.DirectorySeparatorChar + fileName + ", message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 End Class
