@@ -35,8 +35,8 @@ Public Class ShiftOverhand
     End Property
 
     Public Sub New(ByVal row As DataRow)
-        ' Any missing column or unparsable date jumps to the empty catch, leaving the remaining
-        ' fields at their defaults (0, Nothing, DateTime.MinValue).
+        ' Any missing column or unparsable date jumps to the catch, which logs it, leaving the
+        ' remaining fields at their defaults (0, Nothing, DateTime.MinValue).
         Try
 
             intRecordNo = row.Item("record_no")
@@ -54,8 +54,9 @@ Public Class ShiftOverhand
             strCategory = row.Item("category")
             strZone = row.Item("zone")
 
-            strNextRun = row.Item("next_run")
-            strLastRun = row.Item("last_run")
+            ' A database null run time is left as Nothing, which converts to DateTime.MinValue.
+            If Not IsDBNull(row.Item("next_run")) Then strNextRun = row.Item("next_run")
+            If Not IsDBNull(row.Item("last_run")) Then strLastRun = row.Item("last_run")
 
             dtNextRun = Convert.ToDateTime(strNextRun)
             dtLastRun = Convert.ToDateTime(strLastRun)
@@ -64,7 +65,7 @@ Public Class ShiftOverhand
             intReportSetting = IIf(IsDBNull(row.Item("report_setting")), -1, row.Item("report_setting"))
 
         Catch ex As Exception
-
+            logg("Exception in ShiftOverhand - New, message: " & ex.Message)
         End Try
     End Sub
 
