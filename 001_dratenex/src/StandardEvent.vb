@@ -208,11 +208,11 @@ Public Class StandardEvent
                                 If Not String.IsNullOrEmpty(card_no) AndAlso Not String.IsNullOrEmpty(p_order) AndAlso Not act_resp = -1 Then
                                     objws.fensavo_updated_started_internal_activity_card_no_and_p_order(company_id, company_key, act_resp, p_order, card_no)
                                 End If
-                            End If
-                            If Not act_resp = -1 Then
-                                str_act_started = str_act_started & act_resp.ToString() & " "
-                            Else
-                                str_act_failed = str_act_failed & objInternalActivity.Record_no.ToString & " "
+                                If Not act_resp = -1 Then
+                                    str_act_started = str_act_started & act_resp.ToString() & " "
+                                Else
+                                    str_act_failed = str_act_failed & objInternalActivity.Record_no.ToString & " "
+                                End If
                             End If
 
                         End If
