@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Linq
 Public Class StatusViewManager
     Public Event ProcessValueChange(updatedItem As ProcessValueChangeEventArgs)
     Public Event LoggValue(loggText As String)
@@ -38,6 +39,8 @@ Public Class StatusViewManager
     Private lstNewSubscriptions As New List(Of SQLSubscription)
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
+    Private ReadOnly objSubscriptionLock As New Object
+    Private blnManagerStarted As Boolean
     Private bgwSubscriber As New System.ComponentModel.BackgroundWorker
     Private tmrSubscriber As New Windows.Forms.Timer
 
@@ -68,10 +71,12 @@ Public Class StatusViewManager
     End Sub
 
     Public Sub StartManager()
+        Me.blnManagerStarted = True
         Me.StartSubscriber()
         Me.tmrSubscriber.Enabled = True
     End Sub
     Public Sub StopManager()
+        Me.blnManagerStarted = False
         Me.tmrSubscriber.Enabled = False
         If Me.bgwSubscriber.IsBusy Then Me.bgwSubscriber.CancelAsync()
     End Sub
@@ -91,14 +96,18 @@ Public Class StatusViewManager
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with machine_id: " & Machine_id & " on column: " & Column)
         End If
 
+        SyncLock Me.objSubscriptionLock
         Me.lstNewSubscriptions.Add(item:=New SQLSubscription(Record_no:=Record_no, Machine_id, Column, RequestedDataType:=Requested_data_type, ConnectionString:=connection_string))
         ' Queuing the same number for removal makes a repeated subscription replace the existing
         ' one rather than duplicate it. This works because the worker applies removals before
         ' additions.
         Me.lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
     Public Sub RemoveSubscription(ByVal Record_no As Integer)
-        Me.lstPendingRemovalSubscriptions.Add(item:=Record_no)
+        SyncLock Me.objSubscriptionLock
+            Me.lstPendingRemovalSubscriptions.Add(item:=Record_no)
+        End SyncLock
     End Sub
 
     Private SynchronizationTime As Date
@@ -106,6 +115,7 @@ Public Class StatusViewManager
     Private Sub bgwSubscriber_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
         Try
             Try
+                SyncLock Me.objSubscriptionLock
                 ' Removals must run before additions, or a re-subscribed record would have its new
                 ' entry removed along with the old one.
                 If Me.lstPendingRemovalSubscriptions.Count > 0 Then
@@ -129,6 +139,7 @@ Public Class StatusViewManager
                     Next
                 End If
                 Me.lstNewSubscriptions.Clear()
+                End SyncLock
 
                 ' The table is reloaded at most once every 10 seconds, while the worker itself
                 ' runs about every 100 ms. With the clock set at construction, a manager created
@@ -168,9 +179,9 @@ Public Class StatusViewManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in StatusViewManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' The timer is re-enabled only here, so a new run starts about 100 ms after the
-            ' previous one finishes, and runs never overlap.
-            Me.tmrSubscriber.Enabled = True
+            ' The timer is re-enabled only here, while the manager is started, so a new run starts
+            ' about 100 ms after the previous one finishes, and runs never overlap.
+            Me.tmrSubscriber.Enabled = Me.blnManagerStarted
         End Try
     End Sub
     Private Sub tmrSubscription_Tick(ByVal myObject As Object, ByVal myEventArgs As EventArgs)
@@ -199,7 +210,7 @@ Public Class StatusViewManager
             Dim New_val As Object = Me.GetData(subscription:=subscription)
             ' FirstTime makes the first read always raise a change, even when it equals the
             ' initial Nothing.
-            If subscription.FirstTime Or New_val <> subscription.Value Then
+            If subscription.FirstTime OrElse Not ValuesEqual(New_val, subscription.Value) Then
                 subscription.Value = New_val
                 subscription.FirstTime = False
 
@@ -209,6 +220,13 @@ Public Class StatusViewManager
             RaiseEvent LoggValue("Exception in SQLSubscriptionManager - GetSubscriptionValue, message: " & ex.Message)
         End Try
     End Sub
+
+    Private Shared Function ValuesEqual(ByVal a As Object, ByVal b As Object) As Boolean
+        Dim arrA As Byte() = TryCast(a, Byte())
+        Dim arrB As Byte() = TryCast(b, Byte())
+        If arrA IsNot Nothing AndAlso arrB IsNot Nothing Then Return arrA.SequenceEqual(arrB)
+        Return Object.Equals(a, b)
+    End Function
 
     Private Function GetData(ByVal subscription As SQLSubscription) As Object
         Dim datarow As DataRow = Nothing
@@ -282,7 +300,10 @@ Public Class StatusViewManager
             End If
         Catch ex As Exception
             ' Any failure returns Nothing rather than an empty data set.
+            RaiseEvent LoggValue("Exception in StatusViewManager - fensavo_execsql_ds, message: " & ex.Message)
             Return Nothing
+        Finally
+            _connection.Dispose()
         End Try
         Return ds
     End Function
