@@ -246,6 +246,7 @@ Public Class StopOrderModule
             If IsDatasetValid(ds) = True Then
                 ' Each order is stopped in its own Try; a failed call is logged and the rest still
                 ' run.
+                Dim all_stopped As Boolean = True
                 For Each odr As DataRow In ds.Tables("work_order").Rows
                     Try
                         '- Company_id
@@ -274,15 +275,19 @@ Public Class StopOrderModule
                         ' Interusption is always 0 and Operator_no, the last field, is empty.
                         str_stop_order &= "0" & ";"
                         str_stop_order &= ";"
-                        objws.fensavo_stop_work_order_16_1_55(StrCompany_id,
+                        If UCase(objws.fensavo_stop_work_order_16_1_55(StrCompany_id,
                                                  StrCompany_key,
-                                                 str_stop_order, machine_id, "StopOrderModule", "E", False)
+                                                 str_stop_order, machine_id, "StopOrderModule", "E", False)) <> "OK" Then
+                            OnLoggValue("StopOrderModule - StopOrdersInBundle, could not stop order " & odr.Item("work_order_no") & ", card_no : " & odr.Item("card_no"))
+                            all_stopped = False
+                        End If
                     Catch ex As Exception
                         OnLoggValue("Exception in StopOrderModule - StopOrdersInBundle, when looping running orders with bundle. Message: " & ex.Message)
+                        all_stopped = False
                     End Try
                 Next
                 ' Also True when the bundle has no open orders, so the bundle status is still set.
-                Return True
+                Return all_stopped
             End If
         Catch ex As Exception
             OnLoggValue("Exception in StopdOrderModule - StopOrdersInBundle, message: " & ex.Message)
