@@ -46,6 +46,7 @@ Public Class StopReasonSubscriptionManager
     Private dmDataManager As clsDataManager
     Private dtStopReasons As DataTable
     Private SynchronizationTime As Date
+    Private bManagerStarted As Boolean = False
 
 
     Public ReadOnly Property SubscriptionCount As Integer
@@ -81,11 +82,13 @@ Public Class StopReasonSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        bManagerStarted = True
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        bManagerStarted = False
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy = True Then
             ' CancelAsync only sets CancellationPending. A run in progress still completes, and
@@ -111,21 +114,26 @@ Public Class StopReasonSubscriptionManager
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with machine_id: " & Machine_id & " on StopReason: " & StopReason)
         End If
 
+        SyncLock lstPendingRemovalSubscriptions
         lstNewSubscriptions.Add(New StopReasonSubscription(Record_no, Machine_id, StopReason, Requested_data_type))
         ' The same Record_no is queued for removal as well, and DoWork runs removals before
         ' additions, so subscribing an existing Record_no again replaces the old subscription
         ' instead of adding a second one.
         lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
 
     End Sub
 
     Public Sub RemoveSubscription(Record_no As Integer)
+        SyncLock lstPendingRemovalSubscriptions
         lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
     Private Sub bgwSubscriber_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs)
         Try
             'first check if there is any pending removal of subscription. If yes remove them
+            SyncLock lstPendingRemovalSubscriptions
             If lstPendingRemovalSubscriptions.Count > 0 Then
                 For i = 0 To lstPendingRemovalSubscriptions.Count - 1
                     For j = 0 To lstSubscriptions.Count - 1
@@ -147,6 +155,7 @@ Public Class StopReasonSubscriptionManager
                 Next
             End If
             lstNewSubscriptions.Clear()
+            End SyncLock
 
             ' The stop table is reloaded at most once every 120 seconds. Runs in between reuse the
             ' last table, so listeners can see values up to about two minutes old.
@@ -184,9 +193,9 @@ Public Class StopReasonSubscriptionManager
             RaiseEvent LoggValue("Exception in StopReasonSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
             ' The tick handler turns the timer off, and it is only turned back on here, after a
-            ' run has finished. The next run therefore starts 3 seconds after the previous one
-            ' ends, and runs never overlap.
-            tmrSubscriber.Enabled = True
+            ' run has finished while the manager is started. The next run therefore starts 3
+            ' seconds after the previous one ends, and runs never overlap.
+            If bManagerStarted Then tmrSubscriber.Enabled = True
         End Try
     End Sub
 
@@ -394,7 +403,7 @@ Public Class StopReasonSubscriptionManager
             ' FirstTime has to be tested first, because Value is Nothing until the first read.
             ' Values are compared by their text, so 5 and 5.0 of different types can still count
             ' as a change.
-            If subscription.FirstTime OrElse Not varNewValue.ToString = subscription.Value.ToString Then
+            If subscription.FirstTime OrElse Not Convert.ToString(varNewValue) = Convert.ToString(subscription.Value) Then
                 subscription.Value = varNewValue
                 subscription.FirstTime = False
                 lstValuesChanged.Add(New ProcessValueChangeEventArgs(subscription.Record_no, subscription.Value, Now, 192))
