@@ -27,6 +27,7 @@ Public MustInherit Class SubscriptionManager
 
     Private dtLatest_run As DateTime
     Private intSubscription_rate As Integer = 200
+    Private bolManagerStopped As Boolean = False
 
     Protected ManagerName As String
 #End Region
@@ -47,7 +48,9 @@ Public MustInherit Class SubscriptionManager
     End Sub
 
     Protected Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lstPendingRemovalSubscriptions
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
 #End Region
@@ -74,10 +77,12 @@ Public MustInherit Class SubscriptionManager
     Protected Sub Subscribe(subscription As Subscription)
         ' Ignores Nothing, record numbers missing from the parameter dictionary, and entries
         ' already waiting here. Active subscriptions are not checked.
-        If Not subscription Is Nothing AndAlso dictProcess_parameters.ContainsKey(subscription.Record_No) AndAlso Not lstNewSubscriptions.Contains(subscription) Then
-            OnLoggValue("Subscribed: " & subscription.ToString)
-            lstNewSubscriptions.Add(subscription)
-        End If
+        SyncLock lstNewSubscriptions
+            If Not subscription Is Nothing AndAlso dictProcess_parameters.ContainsKey(subscription.Record_No) AndAlso Not lstNewSubscriptions.Contains(subscription) Then
+                OnLoggValue("Subscribed: " & subscription.ToString)
+                lstNewSubscriptions.Add(subscription)
+            End If
+        End SyncLock
     End Sub
 
     Public Sub NotifyProcessValueChanged(processValueChanged As ProcessValueChangeEventArgs)
@@ -103,6 +108,7 @@ Public MustInherit Class SubscriptionManager
     End Sub
 
     Private Sub PerformSubscriptionRemoval()
+        SyncLock lstPendingRemovalSubscriptions
         If lstPendingRemovalSubscriptions.Count > 0 Then
             For i As Integer = 0 To lstPendingRemovalSubscriptions.Count - 1
                 If lstActiveSubscriptions.Count > 0 Then
@@ -123,9 +129,11 @@ Public MustInherit Class SubscriptionManager
             Next
         End If
         lstPendingRemovalSubscriptions.Clear()
+        End SyncLock
     End Sub
 
     Private Sub PerformSubscription()
+        SyncLock lstNewSubscriptions
         If lstNewSubscriptions.Count > 0 Then
             For i As Integer = 0 To lstNewSubscriptions.Count - 1
                 'activate new subscription
@@ -136,6 +144,7 @@ Public MustInherit Class SubscriptionManager
             Next
         End If
         lstNewSubscriptions.Clear()
+        End SyncLock
     End Sub
 
     Private Sub bgwSubscriber_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
@@ -144,8 +153,10 @@ Public MustInherit Class SubscriptionManager
         Catch ex As Exception
             OnLoggValue("Exception in SubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            'restart timer for next run
-            tmrSubscriber.Enabled = True
+            'restart timer for next run unless the manager was stopped
+            If Not bolManagerStopped Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
 
@@ -157,11 +168,13 @@ Public MustInherit Class SubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        bolManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        bolManagerStopped = True
         'Stop timer
         tmrSubscriber.Enabled = False
 
