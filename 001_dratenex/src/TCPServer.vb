@@ -35,6 +35,7 @@ Module TCPServer
                 data = Nothing
 
                 ' Get a stream object for reading and writing
+                Try
                 Dim stream As NetworkStream = client.GetStream()
 
                 Dim i As Integer
@@ -63,8 +64,10 @@ Module TCPServer
                     i = stream.Read(bytes, 0, bytes.Length)
                 End While
 
+                Finally
                 ' Close connection
                 client.Close()
+                End Try
             End While
 
             Catch ex As System.Net.Sockets.SocketException
@@ -107,7 +110,7 @@ Module TCPServer
             mess = Replace(mess, "ä", "%2%")
             mess = Replace(mess, "ö", "%3%")
             mess = Replace(mess, "Å", "%4%")
-            mess = Replace(mess, "Ä", "%4%")
+            mess = Replace(mess, "Ä", "%5%")
             mess = Replace(mess, "Ö", "%6%")
 
             ' Setup timeouts
@@ -193,9 +196,9 @@ Module TCPServer
         Dim portNumber As Integer = 5175
 
         ' Setup network client
-        Dim client As New System.Net.Sockets.UdpClient
-
         Dim groupEP As New IPEndPoint(System.Net.IPAddress.Parse(server), portNumber)
+
+        Dim client As New System.Net.Sockets.UdpClient
 
         Try
 
@@ -204,7 +207,7 @@ Module TCPServer
             mess = Replace(mess, "ä", "%2%")
             mess = Replace(mess, "ö", "%3%")
             mess = Replace(mess, "Å", "%4%")
-            mess = Replace(mess, "Ä", "%4%")
+            mess = Replace(mess, "Ä", "%5%")
             mess = Replace(mess, "Ö", "%6%")
             Dim a As Integer
 
@@ -323,13 +326,14 @@ Module TCPServer
         ' Server run a server listener class
 
         Dim returnvalue As String = "none"
+        Dim client As System.Net.Sockets.TcpClient = Nothing
 
         Try
             ' Port Number for brodcasted messages
             Dim portNumber As Integer = 4001
 
             ' Setup network client
-            Dim client As New System.Net.Sockets.TcpClient(server, portNumber)
+            client = New System.Net.Sockets.TcpClient(server, portNumber)
 
             ' Setup timeouts
             client.ReceiveTimeout = 2000
@@ -402,6 +406,8 @@ Module TCPServer
         Catch ex As Exception
             Call logg("Error TCPSend(), " + ex.Message)
             returnvalue = "error"
+        Finally
+            If client IsNot Nothing Then client.Close()
         End Try
 
         ' Remove any trailing white spaces and CR/LF chars
@@ -431,11 +437,12 @@ Module TCPServer
         ' Server run a server listener class
 
         Dim returnvalue As Boolean = False
+        Dim client As System.Net.Sockets.TcpClient = Nothing
 
         Try
 
             ' Setup network client
-            Dim client As New System.Net.Sockets.TcpClient(server, tcp_port)
+            client = New System.Net.Sockets.TcpClient(server, tcp_port)
 
             ' Setup timeouts
             client.ReceiveTimeout = receive_timeout         ' If no message is received in time, rise exception
@@ -476,6 +483,8 @@ Module TCPServer
         Catch ex As Exception
             Call logg("Error TCPSend(), " + ex.Message)
             returnvalue = False
+        Finally
+            If client IsNot Nothing Then client.Close()
         End Try
 
         Return returnvalue
