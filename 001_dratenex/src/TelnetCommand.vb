@@ -32,7 +32,7 @@ Public MustInherit Class TelnetCommand
     Protected Async Function SendCommand() As Task(Of String)
         Dim timeoutMs As Integer = 5000
 
-        Using t As Object = New Client(ipAddress, port, New CancellationToken())
+        Using t As Client = New Client(ipAddress, port, New CancellationToken())
             'After a successful connection it should return PRIMARY
             If Not t.IsConnected Then
                 Throw New Exception("Unable to connect to " & ipAddress & ":" & port)
