@@ -95,6 +95,7 @@ Public Class ThreadedPalletFlagPrintJobManager
                 If Not IsProcessing(pj) Then
                     lstProcessing.Add(pj)
                     cdict(pj.strPrinter_name).AddToQueue(pj)
+                    Return True
                 End If
 
             End If
@@ -142,6 +143,7 @@ Public Class ThreadedPalletFlagPrintJobManager
     Private Class ThreadedPrinterQueue
         Private lstProcessing As New ConcurrentQueue(Of Pallet_Flag_Print_Job)
         Private threadT As Threading.Thread
+        Private syncObj As New Object
 
         Public Event FinishedPrintJob(ByVal pj As Pallet_Flag_Print_Job)
         Public Event FailedPrintJob(ByVal pj As Pallet_Flag_Print_Job)
@@ -155,10 +157,12 @@ Public Class ThreadedPalletFlagPrintJobManager
         End Function
 
         Public Sub StartPrinting()
-            If Not IsPrinting() Then
-                threadT = New System.Threading.Thread(AddressOf PrintQueue)
-                threadT.Start()
-            End If
+            SyncLock syncObj
+                If Not IsPrinting() Then
+                    threadT = New System.Threading.Thread(AddressOf PrintQueue)
+                    threadT.Start()
+                End If
+            End SyncLock
         End Sub
 
         Public Sub AddToQueue(ByVal pj As Pallet_Flag_Print_Job)
@@ -175,6 +179,7 @@ Public Class ThreadedPalletFlagPrintJobManager
                 Dim pj As Pallet_Flag_Print_Job
                 ' Drains the queue until it is empty. The Finished and Failed events are raised on
                 ' this worker thread, so their handlers run here.
+                While True
                 While lstProcessing.TryDequeue(pj) AndAlso pj IsNot Nothing
                     Dim startPrepare As Date = Now
                     Dim prepared As Boolean = pj.Prepare
@@ -204,9 +209,19 @@ Public Class ThreadedPalletFlagPrintJobManager
                     End If
 
                 End While
-                threadT = Nothing
+                SyncLock syncObj
+                    If lstProcessing.IsEmpty Then
+                        threadT = Nothing
+                        Exit While
+                    End If
+                End SyncLock
+                End While
             Catch ex As Exception
                 logg("Exception occured in ThreadedPrinterQueue - PrintQueue")
+                SyncLock syncObj
+                    threadT = Nothing
+                    If Not lstProcessing.IsEmpty Then StartPrinting()
+                End SyncLock
             End Try
         End Sub
 
