@@ -22,13 +22,17 @@ Public Class TouchInput
         date_selection.Dock = DockStyle.Fill
         form.Controls.Add(date_selection)
         date_selection.Visible = True
-        form.ShowDialog()
-        ' On cancel the result is Nothing, which for Date is Date.MinValue. Callers must treat
-        ' that value as "no date chosen".
-        If date_selection.Ok Then
-            Return date_selection.Value
-        Else
-            Return Nothing
-        End If
+        Try
+            form.ShowDialog()
+            ' On cancel the result is Nothing, which for Date is Date.MinValue. Callers must treat
+            ' that value as "no date chosen".
+            If date_selection.Ok Then
+                Return date_selection.Value
+            Else
+                Return Nothing
+            End If
+        Finally
+            form.Dispose()
+        End Try
     End Function
 End Class
