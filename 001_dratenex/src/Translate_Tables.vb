@@ -713,10 +713,9 @@ Public Class Translate_Tables
                 map("min_time_between_alarm", tlFensavo.Tl(3401))
                 map("min_time_between_creation", tlFensavo.Tl(3973))
                 map("min_wall_thickness", tlFensavo.Tl(5647))
-                ' .ToLower is called directly on the value of tlFensavo.Tl(1517). If that value is
-                ' Nothing, the call throws NullReferenceException, and the Catch below leaves out
-                ' every key from here to the end of the list, including the io loop.
-                map("minutes_back", tlFensavo.Tl(5004) & " " & tlFensavo.Tl(1517).ToLower)
+                ' The value of tlFensavo.Tl(1517) is lower-cased with LCase. If that value is
+                ' Nothing, LCase returns Nothing and the caption ends with the space.
+                map("minutes_back", tlFensavo.Tl(5004) & " " & LCase(tlFensavo.Tl(1517)))
                 map("minutes_forward", tlFensavo.Tl(6975))
                 map("max_alarm_start_time", tlFensavo.Tl(3143))
                 map("max_wall_thickness", tlFensavo.Tl(5648))
