@@ -115,7 +115,7 @@ Public Class UDPSubscriptionManager
             If Not String.IsNullOrEmpty(ParseRegEx) Then
                 Dim parser As Regex = New Regex(ParseRegEx)
                 Dim m As Match = parser.Match(strData)
-                If Not m Is Nothing Then
+                If m.Success Then
                     ' A custom regex yields the whole match, while the default regex yields
                     ' capture group 1.
                     If UseCustomRegex Then
@@ -143,6 +143,7 @@ Public Class UDPSubscriptionManager
             ElseIf ValueChanged() Then
                 Value = toBeAdded
                 TimeStamp = Now
+                LatestSubscription = Now
                 Return True
             Else
                 Return False
@@ -225,6 +226,7 @@ Public Class UDPSubscriptionManager
             ' Prevents a second thread from binding the same port while a run is active.
             If IsListening() Then Return
             threadT = New System.Threading.Thread(AddressOf UdpListen)
+            threadT.IsBackground = True
             threadT.Start()
         End Sub
 
@@ -296,6 +298,7 @@ Public Class UDPSubscriptionManager
     Private dictSubscriptions As Dictionary(Of String, List(Of UDPSubscriptionValue)) = New Dictionary(Of String, List(Of UDPSubscriptionValue))
     Private lstNewSubscriptions As List(Of UDPSubscriptionValue) = New List(Of UDPSubscriptionValue)()
     Private lstPendingRemovalSubscriptions As List(Of UDPSubscriptionRemoval) = New List(Of UDPSubscriptionRemoval)
+    Private ReadOnly objSubscriptionLock As Object = New Object
     Private bgwSubscriber As BackgroundWorker = New BackgroundWorker
     Private tmrSubscriber As Timer = New Timer
     Private bgwUdp_worker As BackgroundWorker = New BackgroundWorker
@@ -406,18 +409,22 @@ Public Class UDPSubscriptionManager
         If Record_no <= 0 OrElse chosen_port < 0 Then
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with IPAddress: " & IPAddress & " and Port: " & chosen_port)
         Else
-            lstNewSubscriptions.Add(New UDPSubscriptionValue(Record_no, IPAddress, ParseType, UDP_Trust_count, SubscriptionRate, Requested_data_type, chosen_port, regex))
-            ' RemoveSubscription scans only dictSubscriptions, so the subscription just queued in
-            ' lstNewSubscriptions is never marked for removal.
-            Me.RemoveSubscription(Record_no)
+            SyncLock objSubscriptionLock
+                lstNewSubscriptions.Add(New UDPSubscriptionValue(Record_no, IPAddress, ParseType, UDP_Trust_count, SubscriptionRate, Requested_data_type, chosen_port, regex))
+                ' RemoveSubscription scans only dictSubscriptions, so the subscription just queued in
+                ' lstNewSubscriptions is never marked for removal.
+                Me.RemoveSubscription(Record_no)
+            End SyncLock
         End If
     End Sub
     Public Sub RemoveSubscription(Record_no As Integer)
-        For Each kvp_subscription As KeyValuePair(Of String, List(Of UDPSubscriptionValue)) In dictSubscriptions
-            For Each subVal As UDPSubscriptionValue In kvp_subscription.Value
-                If subVal.record_no = Record_no Then lstPendingRemovalSubscriptions.Add(New UDPSubscriptionRemoval(kvp_subscription.Key, subVal.record_no, subVal.UDP_Port))
+        SyncLock objSubscriptionLock
+            For Each kvp_subscription As KeyValuePair(Of String, List(Of UDPSubscriptionValue)) In dictSubscriptions
+                For Each subVal As UDPSubscriptionValue In kvp_subscription.Value
+                    If subVal.record_no = Record_no Then lstPendingRemovalSubscriptions.Add(New UDPSubscriptionRemoval(subVal.IPAddress, subVal.record_no, subVal.UDP_Port))
+                Next
             Next
-        Next
+        End SyncLock
     End Sub
     Private Sub PerformSubscriptionRemoval()
         If Not lstPendingRemovalSubscriptions.Count > 0 Then Return
@@ -492,8 +499,10 @@ Public Class UDPSubscriptionManager
     Private Sub bgwSubscriber_DoWork(sender As Object, e As DoWorkEventArgs)
         Try
             While Not bgwSubscriber.CancellationPending
-                PerformSubscriptionRemoval()
-                PerformAddingOfSubscription()
+                SyncLock objSubscriptionLock
+                    PerformSubscriptionRemoval()
+                    PerformAddingOfSubscription()
+                End SyncLock
                 PerformSubscription()
                 Threading.Thread.Sleep(100)
             End While
@@ -528,7 +537,11 @@ Public Class UDPSubscriptionManager
     Private Sub bgwUdp_worker_DoWork(sender As Object, e As DoWorkEventArgs)
         Try
             While lstPorts.Count > 0
-                For Each port As Int32 In lstPorts
+                Dim arrPorts As Int32()
+                SyncLock objSubscriptionLock
+                    arrPorts = lstPorts.ToArray()
+                End SyncLock
+                For Each port As Int32 In arrPorts
                     If Not dictThreadedListeners.ContainsKey(port) Then
                         Dim newListener As PortListener = New PortListener(port)
                         ' These handlers run on the listener's own thread.
