@@ -52,7 +52,7 @@ Public Class UserSettingsBuffer
                 End If
                 If GetUserSettings Is Nothing OrElse GetUserSettings.Tables.Count = 0 Then
                 Else
-                    dictBuffer.Add(Owner + ";;" + FunctionName + ";;" + FunctionVariable, New BufferedObject(GetUserSettings))
+                    dictBuffer.Add(Owner + ";;" + FunctionName + ";;" + FunctionVariable, New BufferedObject(GetUserSettings.Copy))
                 End If
             Catch ex As Exception
                 ' A service failure returns Nothing without logging.
