@@ -5,6 +5,8 @@ Imports Newtonsoft.Json
 Public Class SF332
 
     Private strScheduler_dir As String
+    Private dictPostDevice As New Dictionary(Of ISF332Post, SF332Folder)
+    Private dictPreviousScan As New Dictionary(Of SF332Folder, DateTime)
 
     Public Sub New(strScheduler_dir As String)
         Me.strScheduler_dir = strScheduler_dir
@@ -32,8 +34,8 @@ Public Class SF332
             Try
                 My.Computer.FileSystem.CreateDirectory(strScheduler_dir)
                 ' This persists the LastScan values advanced during scanning, whether or not
-                ' the posts were sent successfully. Posts that failed to send are not picked
-                ' up again. When the file held "null", lstFolders is Nothing and "null" is
+                ' the posts were sent. A device whose post failed to send keeps its earlier
+                ' LastScan, so its posts are picked up again. When the file held "null", lstFolders is Nothing and "null" is
                 ' written back.
                 My.Computer.FileSystem.WriteAllText(folderListName, JsonConvert.SerializeObject(lstFolders), False)
             Catch ex As Exception
@@ -67,6 +69,13 @@ Public Class SF332
         Return lstFolders
     End Function
 
+    Private Sub RestoreLastScan(post As ISF332Post)
+        Dim device As SF332Folder = Nothing
+        If dictPostDevice.TryGetValue(post, device) Then
+            device.LastScan = dictPreviousScan(device)
+        End If
+    End Sub
+
     Private Sub ParseSF332Files(lstPosts As List(Of ISF332Post))
         logg("Waiting for 10 seconds before sending data.")
         ' This blocks the calling thread for 10 seconds on every run that found at least one
@@ -77,6 +86,7 @@ Public Class SF332
             Dim post As ISF332Post = lstPosts(idx)
             ' Each post has its own Try, so one failing post is logged and the rest are still
             ' sent.
+            Dim sending As Boolean = False
             Try
                 If Not IsNothing(post) Then
                     post.Parse()
@@ -98,10 +108,12 @@ Public Class SF332
                             jsonPost.company_key = "<company-key>"
                         End If
 
+                        sending = True
                         Dim retValPost As FensavoReturnData = jsonPost.Execute()
 
                         If Not retValPost.ValidReturnData() Then
                             logg("bgwSF332 - Error when sending data to webservice. Return data: " + retValPost.ToString())
+                            RestoreLastScan(post)
                         Else
                             logg("bgwSF332 - Sent " + jsonPost.ToString() + " to webservice.")
                         End If
@@ -112,6 +124,7 @@ Public Class SF332
                     logg("bgwSF332 - Somehow there is a null-post in the list.")
                 End If
             Catch ex As Exception
+                If sending Then RestoreLastScan(post)
                 logg("Exception in bgwSF332 when parsing post " + post.ToString() + " , message: " + ex.Message)
                 LeaveBreadCrumbs("Errors occurred frmScheduler - bgwSF332 3")
                 bugsnagClient.Notify(ex)
@@ -122,8 +135,11 @@ Public Class SF332
     ' Scans the devices folders for all files changed between last scan and now-5 seconds
     Private Function GetSF332Files(ByVal lstDevices As List(Of SF332Folder)) As List(Of ISF332Post)
         Dim lstPosts As New List(Of ISF332Post)
+        dictPostDevice.Clear()
+        dictPreviousScan.Clear()
 
         For Each device As SF332Folder In lstDevices
+            dictPreviousScan(device) = device.LastScan
             ' First scan the folder.
             If device.UseFolder() Then
                 logg("Found SF332Folder: " + device.ToString())
@@ -158,6 +174,7 @@ Public Class SF332
                                 Dim post As ISF332Post = New SF332FilePost(fiFilesModified(fiFileIdx))
                                 If Not lstPosts.Contains(post) Then
                                     lstPosts.Add(post)
+                                    dictPostDevice(post) = device
                                 End If
                             Catch ex As Exception
                                 logg("Exception in GetSF332Files when creating SF332Post, message: " + ex.Message)
@@ -195,6 +212,7 @@ Public Class SF332
                                 ' Add the post only if it is not present in the list already.
                                 If Not lstPosts.Contains(post) Then
                                     lstPosts.Add(post)
+                                    dictPostDevice(post) = device
                                 End If
                             Catch ex As Exception
                                 logg("Exception in bgwSF332 when parsing row to a 322 post. Message: " + ex.Message)
