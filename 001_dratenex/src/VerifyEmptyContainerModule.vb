@@ -163,8 +163,9 @@ Public Class VerifyEmptyContainerModule
                         End If
 
                     Catch ex As Exception
-                        ' A failed OPC read is only logged, and the loop moves on to the next ID.
+                        ' A failed OPC read is logged and ends the whole check as undetermined.
                         OnLoggValue("Exception when reading container id 1: " + ex.Message)
+                        Return UNABLE_TO_DETERMINE_CONTAINER
                     End Try
                 End If
             Next
@@ -287,7 +288,7 @@ Public Class VerifyEmptyContainerModule
                                     OnLoggValue("Exception when verifying container, message: " + exe.Message)
                                 End Try
 
-                                If (VerifySecondEmptyContainerDataResponse Is Nothing OrElse VerifySecondEmptyContainerDataResponse.ValidReturnData) Then
+                                If VerifySecondEmptyContainerDataResponse.ValidReturnData Then
                                     WriteOpcValue(dictProcess_parameters(process_value_record_link), CONTAINER_EMPTY)
                                     OnLoggValue("Container Id 2 " + container_id_2 + " is empty. Response: " + VerifySecondEmptyContainerDataResponse.ToString())
                                     UpdateIntegrationLog("ok", "Verifying container_1 " + container_id_1 + IIf(container_id_record_link_2 = -1, "", " and container_2 " + container_id_2), "Container is empty", integration_log_id)
@@ -401,6 +402,7 @@ Public Class VerifyEmptyContainerModule
             Try
                 OnLoggValue("------ Loading settings ---------")
 
+                container_id_record_links.Clear()
                 container_id_record_link = -1
                 If ModuleSettings.ContainsKey(container_id_record_link_module_setting) Then
                     ' Integer.Parse throws on non-numeric text, and the catch below skips every
