@@ -52,6 +52,7 @@ Public Class DataManager
 					' leaves the timestamp unchanged, so the next call retries at once.
 					dtObject_status_timestamp = Now
 				Catch ex As Exception
+					logg("Exception in DataManager - GetObjectStatus, message: " & ex.Message, "data_manager", "yyyy-MM-dd HH:mm:ss", "")
 
 				End Try
 			End If
@@ -77,6 +78,7 @@ Public Class DataManager
 					End If
 					dtObject_running_work_order_timestamp = Now
 				Catch ex As Exception
+					logg("Exception in DataManager - GetObjectRunningWorkOrder, message: " & ex.Message, "data_manager", "yyyy-MM-dd HH:mm:ss", "")
 
 				End Try
 			End If
@@ -101,6 +103,7 @@ Public Class DataManager
 					End If
 					dtObject_printer_timestamp = Now
 				Catch ex As Exception
+					logg("Exception in DataManager - GetObjectPrinter, message: " & ex.Message, "data_manager", "yyyy-MM-dd HH:mm:ss", "")
 
 				End Try
 			End If
@@ -126,6 +129,7 @@ Public Class DataManager
 					End If
 					dtObject_part_timestamp = Now
 				Catch ex As Exception
+					logg("Exception in DataManager - GetObjectParts, message: " & ex.Message, "data_manager", "yyyy-MM-dd HH:mm:ss", "")
 
 				End Try
 			End If
@@ -261,7 +265,7 @@ Public Class VideojetPrinterModule
 			OnLoggValue("Sending message to printer " & selectedPrinter.Printer_name & ":" & videoJetPrinter & " " & videoPrintMessage.GetCommandText())
 			' Printer_name is used as the host name, and every message opens a new connection on
 			' port 3100.
-			Dim client As New TcpClient(selectedPrinter.Printer_name, videoJetPrinter)
+			Using client As New TcpClient(selectedPrinter.Printer_name, videoJetPrinter)
 			OnLoggValue("Creating to socket " & selectedPrinter.Printer_name & ":" & videoJetPrinter)
 			Dim data As [Byte]() = Encoding.ASCII.GetBytes(videoPrintMessage.GetCommandText())
 			Dim dataAsAsciiString As String = "Message in ASCII: "
@@ -287,6 +291,7 @@ Public Class VideojetPrinterModule
 			OnLoggValue("Stream is closed and disposed")
 
 			Return responseMessage
+			End Using
 		Catch ex As Exception
 			Me.OnLoggValue("Exception in VideojetPrinterModule - SendMessage, message: " & ex.Message)
 		End Try
@@ -321,7 +326,7 @@ Public Class VideojetPrinterModule
 			If dt IsNot Nothing Then
 				For Each dr As DataRow In dt.Rows
 					' The first row whose machine_id matches is used.
-					If dr("machine_id") = Me.machine_id Then
+					If Not IsDBNull(dr("machine_id")) AndAlso dr("machine_id") = Me.machine_id Then
 						Return dr
 					End If
 				Next
