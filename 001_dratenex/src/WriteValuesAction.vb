@@ -45,22 +45,19 @@ Public Class WriteValuesAction
                 Return False
             End If
 
-            Dim ValuesProvided As Boolean = False
+            Dim ValuesProvided As Boolean = Not (String.IsNullOrEmpty(Id) AndAlso String.IsNullOrEmpty(ProgDate) AndAlso String.IsNullOrEmpty(TestBit))
 
             ' A field left empty is filled from the device's current data, so that value is
             ' written back unchanged.
             If String.IsNullOrEmpty(Id) Then
-                ValuesProvided = True
                 Id = response.GetData(FlasherSettings.Id.AddressBlock, FlasherSettings.Id.Offset, FlasherSettings.Id.NumberOfBytes)
             End If
 
             If String.IsNullOrEmpty(ProgDate) Then
-                ValuesProvided = True
                 ProgDate = response.GetData(FlasherSettings.ProgDate.AddressBlock, FlasherSettings.ProgDate.Offset, FlasherSettings.ProgDate.NumberOfBytes)
             End If
 
             If String.IsNullOrEmpty(TestBit) Then
-                ValuesProvided = True
                 TestBit = response.GetData(FlasherSettings.TestBit.AddressBlock, FlasherSettings.TestBit.Offset, FlasherSettings.TestBit.NumberOfBytes)
             End If
 
