@@ -310,7 +310,11 @@ Public Class ZalletroStopreasonModule
                             End If
                         End If
                     Next
+                Else
+                    Return False
                 End If
+            Else
+                Return False
             End If
             OnLoggValue("The following stopreasons was loaded.")
             For i As Integer = 0 To stopReasons.Length - 1
@@ -320,9 +324,9 @@ Public Class ZalletroStopreasonModule
                     OnLoggValue("[" & i & "] - Stopreason is nothing")
                 End If
             Next
-            ' True is returned even when the machine link is absent or the data set is invalid.
-            ' The slots then stay cleared, and WriteStopReasons overwrites every configured value
-            ' with the cleared defaults.
+            ' False is returned above when the machine link is absent or the data set is invalid,
+            ' so WriteStopReasons does not overwrite the configured values with the cleared
+            ' defaults.
             Return True
         Catch ex As Exception
             OnLoggValue("Exception in ZalletroStopreasonModule - LoadStopReasons, message: " & ex.Message)
