@@ -467,9 +467,10 @@ Public Class clsReport_machine_hours_2
     Private Function generate_report() As String
         Dim strTemp As String = "failed"
         Dim dsDSreport As DataSet
+        Dim timeout_old_value As Integer
         Try
 
-            Dim timeout_old_value As Integer = objws.Timeout
+            timeout_old_value = objws.Timeout
             ' 360000 ms is six minutes.
             objws.Timeout = 360000
 
@@ -562,6 +563,8 @@ Public Class clsReport_machine_hours_2
             LeaveBreadCrumbs("Errors occurred clsReport_log_book_list - machine_hour_report_2", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
             strTemp = tlFensavo.Tl(1663) + ", " + tlFensavo.Tl(1354)
+        Finally
+            objws.Timeout = timeout_old_value
         End Try
         Return strTemp
     End Function
