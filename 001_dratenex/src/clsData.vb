@@ -14,6 +14,10 @@ Public Class clsData
     ''' and loadSynchronusData returns Nothing.
     ''' </summary>
     Private bolIsLoading As Boolean = False
+    ''' <summary>
+    ''' Set by loadDataset when a service call threw during the most recent load.
+    ''' </summary>
+    Private bolLoadFailed As Boolean = False
     Public Event Loaded(ByRef data As clsData)
     Friend WithEvents bgwLoadData As New BackgroundWorker
     ''' <summary>
@@ -253,6 +257,7 @@ Public Class clsData
     ''' <returns>Den ifyllda datasettet</returns>
     Protected Overridable Function loadDataset() As DataSet
         Dim returnDataset As DataSet = Nothing
+        bolLoadFailed = False
         Try
             ' Types with an empty case, or with no case at all, leave the result as Nothing. Any
             ' exception thrown by a service call is logged here, and Nothing is returned, so
@@ -420,6 +425,7 @@ Public Class clsData
             End Select
         Catch ex As Exception
             logg("Exception in clsData - bgwLoadDataDoWork, message: " & ex.Message)
+            bolLoadFailed = True
         End Try
         Return returnDataset
     End Function
@@ -643,9 +649,12 @@ Public Class clsData
     Private Sub bgwLoadDataDoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadData.DoWork
         Try
 
-            ' Runs on the worker thread and replaces the cached dataset there. A failed load
-            ' stores Nothing and discards the previous dataset.
-            dsDataset = loadDataset()
+            ' Runs on the worker thread and replaces the cached dataset there. A load whose
+            ' service call threw keeps the previous dataset.
+            Dim tmpDataset As DataSet = loadDataset()
+            If Not bolLoadFailed Then
+                dsDataset = tmpDataset
+            End If
         Catch ex As Exception
             logg("Exception in clsData - bgwLoadDataDoWork, message: " & ex.Message)
         End Try
@@ -657,9 +666,10 @@ Public Class clsData
     ''' <param name="e"></param>
     Private Sub bgwLoadDataRunWorkerComplete(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadData.RunWorkerCompleted
         Try
-            ' Stamped whether or not loadDataset returned a dataset. A failed load therefore
-            ' passes the timestamp part of the freshness test until the lifetime runs out.
-            tmsLastUpdate = Now
+            ' Not stamped when a service call threw, so the next loadData tries again.
+            If Not bolLoadFailed Then
+                tmsLastUpdate = Now
+            End If
             bolIsLoading = False
             ' BackgroundWorker raises RunWorkerCompleted through the synchronization context
             ' captured by RunWorkerAsync. When loadData is called from the UI thread, Loaded
