@@ -281,7 +281,7 @@ Public Class clsDataObjectContainer
             Return bolShouldUpdateXmlSchema
         End Get
         Set(value As Boolean)
-            bolShouldUpdateXmlSchema = True
+            bolShouldUpdateXmlSchema = value
         End Set
     End Property
 
@@ -290,7 +290,7 @@ Public Class clsDataObjectContainer
             Return bolNeedUpdatedXmlSchema
         End Get
         Set(value As Boolean)
-            bolNeedUpdatedXmlSchema = True
+            bolNeedUpdatedXmlSchema = value
         End Set
     End Property
 
