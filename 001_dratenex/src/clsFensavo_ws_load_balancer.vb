@@ -227,7 +227,7 @@ Public Class clsFensavo_ws_load_balancer
                         sw.Stop()
                         If sw.ElapsedMilliseconds < ws_time And UCase(strStatus_check) = "OK" Then
                             strFastest_server = s
-                            strNew_server_key = strNew_server_key.Replace("WS[]", "WS[" & iNr_checks.ToString & "]")
+                            strNew_server_key = "WS[" & iNr_checks.ToString & "]"
                             ws_time = sw.ElapsedMilliseconds
                         End If
                     End If
@@ -245,6 +245,7 @@ Public Class clsFensavo_ws_load_balancer
                         ' objws.
                         RaiseEvent evtWs_switched(objws.Url, strFastest_server, strNew_server_key)
                         objws.Url = Trim(strFastest_server)
+                        objws.Timeout = iOriginal_timeout
                         Exit Sub
                     End If
                 End If
@@ -315,7 +316,7 @@ Public Class clsFensavo_ws_load_balancer
         Try
             For Each s As String In strServer_list
                 If s = objws.Url Then
-                    forced_change_time = strServer_list(i)
+                    forced_change_time = New DateTime() {dtDowntime, dtDowntime_1, dtDowntime_2}(i)
                 End If
                 i += 1
             Next
