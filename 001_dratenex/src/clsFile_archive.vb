@@ -137,7 +137,12 @@ Public Class clsFile_archive
                 If add_file_to_file_archive_from_DB(strSearch_phrase) Then
                     ' The entry just added is found only if its stored path or ID matches the
                     ' phrase.
-                    Return get_file_by_criteria(strCriteria, strSearch_phrase)
+                    For Each objFile As File_archive In arlFile_cabinet
+                        If Trim(objFile.strPath) = Trim(strSearch_phrase) Or CStr(objFile.intFile_ID) = strSearch_phrase Then
+                            Return objFile.objFile
+                        End If
+                    Next
+                    Return Nothing
                 Else
                     Return Nothing
                 End If
