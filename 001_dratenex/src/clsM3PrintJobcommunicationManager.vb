@@ -102,10 +102,13 @@ Public Class clsM3PrintJobcommunicationManager
             dstream.Write(convertedbody, 0, convertedbody.Length)
             dstream.Close()
 
-            Dim response As WebResponse = request.GetResponse()
-            Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
-            Dim sr As New StreamReader(stream)
-            Dim result As String = sr.ReadToEnd()
+            Dim result As String = Nothing
+            Using response As WebResponse = request.GetResponse()
+                Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
+                Using sr As New StreamReader(stream)
+                    result = sr.ReadToEnd()
+                End Using
+            End Using
             Dim settings As New JsonSerializerSettings()
             settings.NullValueHandling = NullValueHandling.Ignore ' Ignore null values
             settings.MissingMemberHandling = MissingMemberHandling.Ignore ' Ignore missing properties
@@ -277,10 +280,13 @@ Public Class clsM3PrintJobcommunicationManager
                 dstream.Write(convertedbody, 0, convertedbody.Length)
                 dstream.Close()
 
-                Dim response As WebResponse = request.GetResponse()
-                Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
-                Dim sr As New StreamReader(stream)
-                Dim result As String = sr.ReadToEnd()
+                Dim result As String = Nothing
+                Using response As WebResponse = request.GetResponse()
+                    Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
+                    Using sr As New StreamReader(stream)
+                        result = sr.ReadToEnd()
+                    End Using
+                End Using
                 logg("result: " & result, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 Dim settings As New JsonSerializerSettings()
                 settings.NullValueHandling = NullValueHandling.Ignore ' Ignore null values
