@@ -107,6 +107,7 @@ Public Class clsMonitorG5CommunicationManager
             Dim receiveStream As System.IO.Stream = resp.GetResponseStream()
             Dim readStream As StreamReader = New StreamReader(receiveStream)
             Dim json As String = readStream.ReadToEnd()
+            resp.Close()
 
             If Not String.IsNullOrEmpty(json) Then
                 Dim settings As New Newtonsoft.Json.JsonSerializerSettings
@@ -166,6 +167,7 @@ Public Class clsMonitorG5CommunicationManager
         ' The session and lock files sit in the parent of the current working directory, so every
         ' process that shares them needs the same working directory.
         Dim attachmentsFolder As String = System.IO.Directory.GetParent(System.IO.Directory.GetCurrentDirectory()).FullName
+        Dim lockCreated As Boolean = False
 
         Try
             ' A file id that differs from the one held here was written by another process after
@@ -185,7 +187,7 @@ Public Class clsMonitorG5CommunicationManager
             ' wrote.
             If File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_lock_file.txt") Then
                 Threading.Thread.Sleep(3000)
-                If File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_session_id.txt") Then
+                If File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_session_id.txt") AndAlso System.IO.File.ReadAllText(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_session_id.txt") <> SessionId Then
                     SessionId = System.IO.File.ReadAllText(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_session_id.txt")
                     SessionIdValid = True
                     Return True
@@ -197,13 +199,14 @@ Public Class clsMonitorG5CommunicationManager
             ' Created before the login so that other processes wait rather than log in at the same
             ' time.
             System.IO.File.Create(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_lock_file.txt").Close()
+            lockCreated = True
 
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
                 New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AllowAllConnections)
 
-            ' The address is used as given here. The other calls add a slash only if it is
+            ' A trailing slash is removed here. The other calls add a slash only if it is
             ' missing.
-            Dim req As HttpWebRequest = WebRequest.Create(monitorG5Settings.Address & "/login")
+            Dim req As HttpWebRequest = WebRequest.Create(monitorG5Settings.Address.TrimEnd("/"c) & "/login")
 
             ' ForceRelogin is sent as True on every login.
             Dim json As String = New GenericJsonDictionary() From {
@@ -234,6 +237,7 @@ Public Class clsMonitorG5CommunicationManager
                         SessionId = resp.Headers(i)
                     End If
                 Next
+                resp.Close()
                 ' Stored in the file so that other processes adopt it instead of logging in again.
                 SessionIdValid = True
                 If Not File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_session_id.txt") Then
@@ -252,7 +256,7 @@ Public Class clsMonitorG5CommunicationManager
         Catch ex As Exception
             logg("Exception occured in clsMonitorG5ReportCommunicationManager - CreateSessionId, message: " & ex.Message)
         Finally
-            If File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_lock_file.txt") Then
+            If lockCreated AndAlso File.Exists(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_lock_file.txt") Then
                 File.Delete(attachmentsFolder & Path.DirectorySeparatorChar & companyId & "_monitorG5_lock_file.txt")
             End If
         End Try
@@ -295,6 +299,7 @@ Public Class clsMonitorG5CommunicationManager
             Dim receiveStream As System.IO.Stream = resp.GetResponseStream()
             Dim readStream As StreamReader = New StreamReader(receiveStream)
             Dim json As String = readStream.ReadToEnd()
+            resp.Close()
 
             If Not String.IsNullOrEmpty(json) Then
                 logg("clsMonitorG5CommunicationManager - GetOperationIdFromCardNo, json: " & json)
@@ -383,8 +388,10 @@ Public Class clsMonitorG5CommunicationManager
             Dim req As HttpWebRequest = WebRequest.Create(fulladdress)
             req.Method = "POST"
             req.UserAgent = "fensavo"
-            ' This method sends the shared SessionId as it stands and does not call
-            ' CreateSessionId.
+            ' A new session is created first when the shared SessionId is empty or invalid.
+            If String.IsNullOrEmpty(SessionId) OrElse SessionIdValid = False Then
+                CreateSessionId()
+            End If
             req.Headers.Add("X-Monitor-SessionId", SessionId)
             req.ContentType = "application/json"
             req.Accept = "application/json"
@@ -405,6 +412,7 @@ Public Class clsMonitorG5CommunicationManager
             Dim receiveStream As System.IO.Stream = resp.GetResponseStream()
             Dim readStream As StreamReader = New StreamReader(receiveStream)
             Dim response As String = readStream.ReadToEnd()
+            resp.Close()
 
             logg("clsMonitorG5CommunicationManager - GetOperationIdFromCardNo, returned value: " & response)
 
