@@ -123,7 +123,11 @@ Public Class clsReportFactory
     ''' </summary>
     Public Sub showReport(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwBackgroundWorker.RunWorkerCompleted
         Try
-            If ucReportSelectionViewer IsNot Nothing AndAlso
+            If e.Error IsNot Nothing Then
+                logg("Exception in clsReportFactory - PrepareReport, message: " & e.Error.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                RaiseEvent ReportMessageUpdated("")
+                MsgBox(e.Error.Message)
+            ElseIf ucReportSelectionViewer IsNot Nothing AndAlso
                 Not ucReportSelectionViewer.IsDisposed AndAlso
             selectedReport IsNot Nothing Then
                 selectedReport.show_report()
@@ -146,15 +150,14 @@ Public Class clsReportFactory
     ''' by the report during CreateReport, are called on that thread.
     ''' </summary>
     Public Sub PrepareReport(sender As Object, e As DoWorkEventArgs) Handles bgwBackgroundWorker.DoWork
-        If ucReportSelectionViewer IsNot Nothing AndAlso
-            Not ucReportSelectionViewer.IsDisposed AndAlso
-            selectedReport IsNot Nothing Then
+        Dim args As Tuple(Of clsReports, String) = TryCast(e.Argument, Tuple(Of clsReports, String))
+        If args IsNot Nothing Then
             RaiseEvent ReportMessageUpdated(tlFensavo.Tl(5184))
 
             ' The settings XML must be written to the report before CreateReport, which builds the
-            ' report from the values currently in the selection panel.
-            selectedReport.xmlData = reportSelectionFactory.generateReportSettingsXml(ucReportSelectionViewer.xscReport_selection.Controls)
-            Dim result As String = selectedReport.CreateReport()
+            ' report from the values read from the selection panel when the button was clicked.
+            args.Item1.xmlData = args.Item2
+            Dim result As String = args.Item1.CreateReport()
 
             ' The string from CreateReport becomes e.Result and is read in showReport. When the
             ' else branch runs, e.Result stays Nothing.
@@ -455,7 +458,13 @@ Public Class clsReportFactory
         ' RunWorkerAsync throws if the worker is already running, so a second click while a report
         ' is being built shows a message instead.
         If Not bgwBackgroundWorker.IsBusy Then
-            bgwBackgroundWorker.RunWorkerAsync()
+            Dim args As Tuple(Of clsReports, String) = Nothing
+            If ucReportSelectionViewer IsNot Nothing AndAlso
+                Not ucReportSelectionViewer.IsDisposed AndAlso
+                selectedReport IsNot Nothing Then
+                args = Tuple.Create(selectedReport, reportSelectionFactory.generateReportSettingsXml(ucReportSelectionViewer.xscReport_selection.Controls))
+            End If
+            bgwBackgroundWorker.RunWorkerAsync(args)
         Else
             MsgBox(tlFensavo.Tl(4680))
         End If
