@@ -388,7 +388,7 @@ Public Class clsReportSelectionFactory
                                 ' makes CDbl throw; that is logged and the selection stays where
                                 ' it stopped.
                                 While CDbl(DirectCast(cmb.SelectedItem, TextToValue).value) <= 0
-                                    If cmb.Properties.Items.Count > cmb.SelectedIndex - 2 Then
+                                    If cmb.SelectedIndex < cmb.Properties.Items.Count - 1 Then
                                         cmb.SelectedIndex += 1
                                     Else
                                         logg("could not find clsReportSelectionFactory - loadComboBoxData, could not find a shift code above 0")
@@ -820,10 +820,11 @@ Public Class clsReportSelectionFactory
                                             If dsQuery IsNot Nothing AndAlso dsQuery.Tables.Count > 0 Then
                                                 Dim currentTable As Integer = 1
                                                 For Each dtQuery As DataTable In dsQuery.Tables
-                                                    ' Each table returned for the query is named after
-                                                    ' the component, so the schema shows the query's
-                                                    ' columns under that component's name.
-                                                    dtQuery.TableName = component.name
+                                                    ' The first table returned for the query is named after
+                                                    ' the component, and later tables add their position,
+                                                    ' so the schema shows the query's columns under that
+                                                    ' component's name.
+                                                    If currentTable = 1 Then dtQuery.TableName = component.name Else dtQuery.TableName = component.name & currentTable.ToString
                                                     ' A DataTable can belong to only one DataSet, so a
                                                     ' copy is added instead of the query result's own
                                                     ' table.
