@@ -131,7 +131,10 @@ Public Class clsReport_KPI_graph
             strReturn = "OK"
 
         Catch ex As Exception
+            modShared.logg("Could not prepare report in clsReport_KPI_graph - prepare, message = " & ex.Message)
 
+            modBugsnag.LeaveBreadCrumbs("Errors occurred clsReport_KPI_graph - prepare", Bugsnag.BreadcrumbType.Log, Nothing)
+            modBugsnag.bugsnagClient.Notify(ex)
         End Try
 
         Return strReturn
@@ -157,14 +160,14 @@ Public Class clsReport_KPI_graph
 
             objfrmKPI_associated_company = New frmKPI_associated_company
             ' The dialog is prefilled with the default number of periods. If the user enters text
-            ' that is not numeric, show_value is used instead.
+            ' that is not a positive number, show_value is used instead.
             objfrmKPI_associated_company.txtAssociated_company_value.Text = Me.show_value
             objfrmKPI_associated_company.ShowDialog()
             ' If the dialog is cancelled, bolOk leaves this False. Then no data is fetched and
             ' prepare builds no viewer.
             bolReturn = objfrmKPI_associated_company.bolOk
 
-            If IsNumeric(objfrmKPI_associated_company.txtAssociated_company_value.Text) Then
+            If IsNumeric(objfrmKPI_associated_company.txtAssociated_company_value.Text) AndAlso CInt(objfrmKPI_associated_company.txtAssociated_company_value.Text) > 0 Then
                 intAssociated_company_value = CInt(objfrmKPI_associated_company.txtAssociated_company_value.Text)
             Else
                 intAssociated_company_value = Me.show_value
@@ -479,6 +482,7 @@ Public Class clsReport_KPI_graph
                 ' The target file is built as path + "\" + name, so strFile_path should not end
                 ' with a backslash.
                 Me.frmReport_viewer.export_all(strFile_path & "\" & strFile_name)
+                bolReturn = True
 
                 Me.frmReport_viewer.Dispose()
 
