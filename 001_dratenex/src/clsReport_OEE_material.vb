@@ -150,7 +150,7 @@ Public Class clsReport_OEE_material
             End If
 
             ' Every branch here and below overwrites the midnight and 23:59:59 values set at the
-            ' top. A stop date with no time key becomes midnight at the start of the stop day.
+            ' top. A stop date with no time key becomes 23:59:59 at the end of the stop day.
             If dictXml.ContainsKey("dtpStart_time") Then
                 ' ToShortDateString and ToLongTimeString use the current culture, and CDate parses
                 ' the result back in that same culture.
@@ -166,7 +166,7 @@ Public Class clsReport_OEE_material
             ElseIf dictXml.ContainsKey("dtpStop_date_time") Then
                 dteStop_date = CDate(Left(get_tag_from_dictionary("dtpStop_date", ""), 10) & " " & get_tag_from_dictionary("dtpStop_date_time", ""))
             Else
-                dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString)
+                dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString).AddDays(1).AddSeconds(-1)
             End If
 
             ' Check if we have to use the old way to retrive the shift data
@@ -684,7 +684,7 @@ Public Class clsReport_OEE_material
                                 ' filter with no leading or trailing operator.
                                 If intNumber_of_rows <> 0 Then strHaving_expression &= " or "
                                 intNumber_of_rows += 1
-                                strHaving_expression &= "[group_id] = '" & kvp.Key & "'"
+                                strHaving_expression &= "[group_id] = '" & kvp.Key.Replace("'", "''") & "'"
                             End If
                         Next
                     Else
@@ -709,9 +709,9 @@ Public Class clsReport_OEE_material
                                     rptReport.lblSummation_label.Text = tlFensavo.Tl(332) ' Category
                                     rptReport.bolUse_part_summation = True
                                 Case "department"
-                                    ' Department passes the description column first and the id
-                                    ' column second, the reverse of category and zone.
-                                    AssignSortingTerm("department_description", "department_id", dsDataset)
+                                    ' Department passes the id column first and the description
+                                    ' column second, like category and zone.
+                                    AssignSortingTerm("department_id", "department_description", dsDataset)
                                     rptReport.ghSorting_sum.Visible = True
                                     rptReport.gfSorting_sum.Visible = True
                                     rptReport.lblSummation_label.Text = tlFensavo.Tl(2) ' Department
