@@ -123,7 +123,7 @@ Public Class clsReport_OEE_per_month
 
     ''' <summary>
     ''' The returned string goes back to prepare. Early exits return their own message text instead
-    ''' of the converted result at the end.
+    ''' of the result set at the end.
     ''' </summary>
     Function generate_report() As String
         Dim strReturn As String = "Failed to generate report"
@@ -443,6 +443,7 @@ Public Class clsReport_OEE_per_month
                 msMemory_stream.Position = 0
 
                 reportMessage = ""
+                strReturn = "ok"
             Else
                 logg("clsReport_OEE_per_month: Unable to generate report. No return data.")
                 strReturn = tlFensavo.Tl(1662)
@@ -456,7 +457,7 @@ Public Class clsReport_OEE_per_month
         Finally
             objws.Timeout = origTimeout
         End Try
-        Return CStr(strReturn.ToLower() = "ok")
+        Return strReturn
     End Function
 
     ''' <summary>
