@@ -434,7 +434,7 @@ error_handler:
                 xMainHeader.lblProportion_performed.Text = tlFensavo.Tl(3117) & ": " & FormatPercent(IIf(IsDBNull(drSummary_row("proportion_status_ok")), 0, drSummary_row("proportion_status_ok")))
                 xMainHeader.lblProportion_with_deviation.Text = tlFensavo.Tl(3118) & ": " & FormatPercent(IIf(IsDBNull(drSummary_row("proportion_status_ok_with_deviation")), 0, drSummary_row("proportion_status_ok_with_deviation")))
                 xMainHeader.lblRows.Text = tlFensavo.Tl(4887) & ": " & strRows
-                xMainHeader.lblStatus.Text = tlFensavo.Tl(32) & ": " & strType
+                xMainHeader.lblStatus.Text = tlFensavo.Tl(32) & ": " & strStatus & " - " & strTo_status
                 xMainHeader.lblWork_order.Text = tlFensavo.Tl(2832) & ": " & strFrom_wo & " - " & strTo_wo
                 ' A custom title becomes the main title and pushes the default title to the extra
                 ' line. Without one, the default title is used and the extra line is empty.
@@ -530,13 +530,13 @@ error_handler:
                                     For Each dr As DataRow In dsAll_checklist.Tables(0).Rows
                                         ' This local strStatus hides the field of the same name;
                                         ' the field keeps the selected status.
-                                        Dim strStatus As String = dr("checklist_status")
-                                        Dim strMachine As String = dr("machine_id")
+                                        Dim strStatus As String = dr("checklist_status").ToString()
+                                        Dim strMachine As String = dr("machine_id").ToString()
                                         Dim intActionid As Integer = dr("action_id")
-                                        Dim strAction As String = dr("description")
-                                        Dim strLines_record_no As String = dr("lines_record_no")
-                                        Dim strQuestion As String = dr("question")
-                                        Dim strPart_no As String = dr("part_no")
+                                        Dim strAction As String = dr("description").ToString()
+                                        Dim strLines_record_no As String = dr("lines_record_no").ToString()
+                                        Dim strQuestion As String = dr("question").ToString()
+                                        Dim strPart_no As String = dr("part_no").ToString()
                                         ' Only rows with checklist_status 4 or 5 are tallied as
                                         ' deviations. The tally runs on the unfiltered rows,
                                         ' before the multi-select status filter further down, so
