@@ -224,7 +224,7 @@ Public Class clsReport_follow_up_internal_activities
     ''' and reported to Bugsnag without being rethrown.
     ''' </summary>
     Private Function generate_report() As Boolean
-        Dim generate_Report_Renamed As Boolean = True
+        Dim generate_Report_Renamed As Boolean = False
         Try
 
                 ' The service takes its filters in a different order from the one prepare reads
