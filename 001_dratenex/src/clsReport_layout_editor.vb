@@ -231,8 +231,9 @@ Public Class clsReport_layout_editor
 
                 End If
             Catch ex As Exception
-                ' Exceptions are only logged; the user sees no message.
+                ' Exceptions are logged, and the user is told that the save failed.
                 logg("Exception in clsReport_layout_editor - save, message: " & ex.Message)
+                MsgBox("Misslyckades med att spara layout", MsgBoxStyle.Exclamation, "Layout")
             End Try
 
         End Sub
@@ -264,6 +265,7 @@ Public Class clsReport_layout_editor
                 End If
             Catch ex As Exception
                 logg("Exception in clsReport_layout_editor - SaveAs, message: " & ex.Message)
+                MsgBox("Misslyckades med att spara layout", MsgBoxStyle.Exclamation, "Layout")
             End Try
 
         End Sub
