@@ -120,7 +120,7 @@ Public Class clsReport_material_reciept
 
             ' Integer.MinValue is both the "none" value of the combo box and the fallback when the
             ' tag cannot be read, so the saved query runs only when a real one was chosen.
-            If intSqlQuery1 <> Integer.MinValue Then
+            If intSqlQuery1 <> Integer.MinValue AndAlso dsDataset IsNot Nothing Then
                 AddSQLTags()
                 Dim dsQueryDataset As DataSet = objws.fensavo_execute_sql_with_tags_16_1_54(StrCompany_id, StrCompany_key, intSqlQuery1, dsSQLTags)
                 If dsQueryDataset IsNot Nothing AndAlso dsQueryDataset.Tables.Count > 0 Then
