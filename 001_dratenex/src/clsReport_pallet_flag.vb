@@ -36,7 +36,7 @@ Public Class clsReport_pallet_flag
     ''' Shared across all instances and kept until ClearDictionaries runs, so data fetched for one
     ''' report is reused by later reports in the same process.
     ''' </summary>
-    Private Shared dictCardNoworkOrderInfo As New Dictionary(Of String, DataSet) 'Key = cardNo, Value = dataset.copy
+    Private Shared dictCardNoworkOrderInfo As New Dictionary(Of String, DataSet) 'Key = cardNo, work order no and op no, Value = dataset.copy
     Private Shared dictRecordNoLayout As New Dictionary(Of Integer, DataSet) 'Key = record_no, Value = dataset.copy
 
     Public Shared Sub ClearDictionaries()
@@ -249,15 +249,16 @@ Public Class clsReport_pallet_flag
             logg("clsReport_pallet_flag - generateReport, company_id: " & strCompany_id & ", company_key: " & strCompany_key & ", card_no: " & strCardNo & ", work_order_no: " & strWorkOrderNo & ", op: " & strOpNo, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
             '--- get work order info
-            If dictCardNoworkOrderInfo.ContainsKey(strCardNo) Then
-                dsDataset = dictCardNoworkOrderInfo(strCardNo)
+            Dim strWorkOrderInfoKey As String = strCardNo & vbTab & strWorkOrderNo & vbTab & strOpNo
+            If dictCardNoworkOrderInfo.ContainsKey(strWorkOrderInfoKey) Then
+                dsDataset = dictCardNoworkOrderInfo(strWorkOrderInfoKey)
             End If
             If dsDataset Is Nothing Then
                 dsDataset = objws.fensavo_get_object_work_order_pallet_flag_info(strCompany_id, strCompany_key, strCardNo, strWorkOrderNo, strOpNo, False)
             End If
             ' If the fetched data is invalid, this entry stays Nothing, so the next run for the
             ' card fetches again instead of hitting the cache.
-            If Not dictCardNoworkOrderInfo.ContainsKey(strCardNo) Then dictCardNoworkOrderInfo.Add(strCardNo, Nothing)
+            If Not dictCardNoworkOrderInfo.ContainsKey(strWorkOrderInfoKey) Then dictCardNoworkOrderInfo.Add(strWorkOrderInfoKey, Nothing)
             dtNow = Now
             If ds_is_valid(dsDataset) Then
 
@@ -265,7 +266,7 @@ Public Class clsReport_pallet_flag
                 ' Cached entries therefore hold only the work order tables, and a later run for
                 ' the same card can add cmbSqlQuery1..5 and pallet_flag_history again without a
                 ' duplicate table name.
-                dictCardNoworkOrderInfo(strCardNo) = dsDataset.Copy
+                dictCardNoworkOrderInfo(strWorkOrderInfoKey) = dsDataset.Copy
 
                 dtNow = Now
                 Dim rptPallet_flag As New fensavo_report_pallet_flag
