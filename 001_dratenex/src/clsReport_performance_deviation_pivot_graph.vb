@@ -251,6 +251,7 @@ Public Class clsReport_performance_deviation_pivot_graph
         If Not String.IsNullOrEmpty(strFile_name) And Not String.IsNullOrEmpty(strFile_path) Then
             Try
                 frmReport_viewer.export_all(strFile_path & "\" & strFile_name)
+                bolResult = True
                 frmReport_viewer.Dispose()
             Catch ex As Exception
                 logg("Could not create report in clsReport - toPdf, message = " & ex.Message)
