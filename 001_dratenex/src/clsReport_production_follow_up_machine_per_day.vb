@@ -173,7 +173,7 @@ Public Class clsReport_production_follow_up_machine_per_day
             ElseIf dictXml.ContainsKey("dtpStop_date_time") Then
                 dteStop_date = Left(get_tag_from_dictionary("dtpStop_date", ""), 10) & " " & get_tag_from_dictionary("dtpStop_date_time", "")
             Else
-                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
+                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).Date.AddDays(1).AddSeconds(-1)
             End If
 
             intShift_from = CInt(get_tag_from_dictionary("cmbShift_from_ttv", ""))
@@ -241,9 +241,9 @@ Public Class clsReport_production_follow_up_machine_per_day
             obj.AddValue("zone_from", strZone_from)
             obj.AddValue("zone_to", strZone_to)
             obj.AddValue("start_date", dteStart_date)
-            ' Adding one day minus one second makes the stop day inclusive. A stop date at
-            ' midnight becomes 23:59:59 of that same day.
-            obj.AddValue("stop_date", dteStop_date.AddDays(1).AddSeconds(-1))
+            ' A stop date given without a time was made inclusive in load_report, ending at
+            ' 23:59:59 of that same day.
+            obj.AddValue("stop_date", dteStop_date)
             obj.AddValue("shift_from", intShift_from)
             obj.AddValue("shift_to", intShift_to)
             obj.AddValue("username", modLogin.usFensavo.Username)
@@ -490,8 +490,9 @@ Public Class clsReport_production_follow_up_machine_per_day
                     ' File.Copy is called without overwrite, so an existing target file throws.
                     ' The exception is caught and logged, and the function returns False.
                     System.IO.File.Copy(strResultFile, strResultFile_path)
+                    bolResult = True
                 Else
-                    bolResult = tlFensavo.Tl(5166)
+                    modShared.logg("Could not copy report in clsReport_production_follow_up_machine_per_day - toPdf, message = " & tlFensavo.Tl(5166))
                 End If
 
             Catch ex As Exception
@@ -501,6 +502,11 @@ Public Class clsReport_production_follow_up_machine_per_day
             End Try
         Else
             modShared.logg("Could not create file in clsReport_production_follow_up_machine_per_day, no file name or file path missing, report name '" & strReport_name & "'")
+        End If
+
+        If frmExcel IsNot Nothing Then
+            frmExcel.Dispose()
+            frmExcel = Nothing
         End If
 
         Return bolResult
