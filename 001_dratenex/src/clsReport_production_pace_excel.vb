@@ -114,10 +114,12 @@ Public Class clsReport_production_pace_excel
                 dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
             End If
 
-            ' Makes the stop bound inclusive to the end of the day. A date-only stop at 00:00:00
-            ' becomes 23:59:59 of the same day. A stop with a time of 14:00:00 becomes 13:59:59 on
-            ' the following day.
-            dteStop_date = dteStop_date.AddDays(1).AddSeconds(-1)
+            ' Makes a date-only stop bound inclusive to the end of the day. A date-only stop at
+            ' 00:00:00 becomes 23:59:59 of the same day. A stop with an explicit time is kept as
+            ' given.
+            If Not dictXml.ContainsKey("dtpStop_time") AndAlso Not dictXml.ContainsKey("dtpStop_date_time") Then
+                dteStop_date = dteStop_date.AddDays(1).AddSeconds(-1)
+            End If
 
             Try
                 strMultiSelectPart = get_tag_from_dictionary("ccbePart", "")
@@ -133,10 +135,12 @@ Public Class clsReport_production_pace_excel
                 strSql_template = "-1"
             End Try
 
-            ' Converts the tag text to Boolean. Text that is not a Boolean, including empty,
-            ' throws, and the whole load fails through the outer Catch.
-            bolSpliOnMachine = get_tag_from_dictionary("ceSplit_on_machine", "")
-            bolIncludeRawData = get_tag_from_dictionary("ceInclude_raw_data", "")
+            ' Converts the tag text to Boolean. Empty text counts as False; other text that is not
+            ' a Boolean throws, and the whole load fails through the outer Catch.
+            Dim strSplit As String = get_tag_from_dictionary("ceSplit_on_machine", "")
+            bolSpliOnMachine = Not String.IsNullOrEmpty(strSplit) AndAlso CBool(strSplit)
+            Dim strRaw As String = get_tag_from_dictionary("ceInclude_raw_data", "")
+            bolIncludeRawData = Not String.IsNullOrEmpty(strRaw) AndAlso CBool(strRaw)
 
             strReport_title = get_tag_from_dictionary("txtReport_title", "")
             ReplaceTitlePlaceholders()
@@ -302,6 +306,7 @@ Public Class clsReport_production_pace_excel
         Dim bolResult As Boolean = False
 
         CreateExcelFile()
+        frmExcel.Dispose()
 
         If Not String.IsNullOrEmpty(Me.strFile_name) And Not String.IsNullOrEmpty(Me.strFile_path) Then
             Try
@@ -323,8 +328,9 @@ Public Class clsReport_production_pace_excel
                     ' File.Copy without the overwrite flag throws if the target exists. The Catch
                     ' below logs this.
                     System.IO.File.Copy(strResultFile, strFile_name)
+                    bolResult = True
                 Else
-                    bolResult = tlFensavo.Tl(5166)
+                    reportMessage = tlFensavo.Tl(5166)
                 End If
             Catch ex As Exception
                 logg("Could not copy report in clsReport_production_pace_excel - toPdf, message = " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
