@@ -71,7 +71,7 @@ Public Class clsReport_production_report
         MyBase.PopulatePlaceholders()
 
         dictPlaceholders.Add("<%part_from%>", strPart_from)
-        dictPlaceholders.Add("<%part_to%>", strPart_from)
+        dictPlaceholders.Add("<%part_to%>", strPart_to)
     End Sub
 
 
