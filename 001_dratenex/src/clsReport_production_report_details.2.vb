@@ -103,8 +103,8 @@ Partial Public Class clsReport_production_report_details
 
             ' The first 10 characters keep only the date part of the picker value, and the time
             ' comes from the separate _time tag. The joined string is converted to Date with the
-            ' current culture. If either conversion fails, the error is swallowed and
-            ' strStart_date and strStop_date keep their earlier values.
+            ' current culture. If either conversion fails, the error is passed on and the outer
+            ' handler ends prepare with message 5166 instead of building the report.
             Try
                 Dim dtStart1 As Date
                 Dim dtStop1 As Date
@@ -113,7 +113,7 @@ Partial Public Class clsReport_production_report_details
                 strStart_date = dtStart1.ToString("yyyy-MM-dd HH:mm:ss")
                 strStop_date = dtStop1.ToString("yyyy-MM-dd HH:mm:ss")
             Catch ex As Exception
-
+                Throw
             End Try
 
             Try
