@@ -29,6 +29,7 @@ Partial Public Class clsReport_production_report_details
             For Each row_machine As DataRow In dsDataset.Tables("machines").Rows
                 Dim machine_no As String = row_machine.Item("object_no")
                 Dim default_man_factor As String = ""
+                Dim man_factor_value As Integer
                 ' The lookup is keyed by object_no, so machines sharing a number get the same
                 ' factor.
                 default_man_factor = objws.fensavo_get_multitable_value(StrCompany_id, StrCompany_key, "default_man_factor", machine_no)
@@ -37,8 +38,8 @@ Partial Public Class clsReport_production_report_details
                     default_man_factor = 1
                 End If
                 ' Use the default_man_factor
-                If IsNumeric(default_man_factor) Then
-                    row_machine.Item("default_man_factor") = default_man_factor
+                If Integer.TryParse(default_man_factor, man_factor_value) Then
+                    row_machine.Item("default_man_factor") = man_factor_value
                 Else
                     row_machine.Item("default_man_factor") = 1
                 End If
