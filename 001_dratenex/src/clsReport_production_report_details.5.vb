@@ -388,8 +388,9 @@ Partial Public Class clsReport_production_report_details
 
                 Dim dt As DataTable = dsDataset.Tables("oee_data").Copy
                 dt.TableName = "oee_data_man"
-                dt.Columns.Add("machines_in_line", GetType(Integer))
-                dt.Columns("machines_in_line").DefaultValue = 1
+                Dim colMachinesInLine As New DataColumn("machines_in_line", GetType(Integer))
+                colMachinesInLine.DefaultValue = 1
+                dt.Columns.Add(colMachinesInLine)
                 dsDataset.Tables.Add(dt)
 
                 Try
