@@ -28,6 +28,7 @@ Partial Public Class clsReport_production_report_details
                         If Not dicMachineStopReasonList(currentMachine)(currentStopReason).Contains(LTrim(RTrim(CStr(r.Item("note"))))) Then
                             'If note is not already added
                             dicMachineStopReasonNote(currentMachine)(currentStopReason) += LTrim(RTrim(CStr(r.Item("note")))) & "; "
+                            dicMachineStopReasonList(currentMachine)(currentStopReason).Add(LTrim(RTrim(CStr(r.Item("note")))))
                         End If
                     Else
                         dicMachineStopReasonNote(currentMachine).Add(currentStopReason, LTrim(RTrim(CStr(r.Item("note")))) & "; ")
@@ -139,6 +140,7 @@ Partial Public Class clsReport_production_report_details
         excelviewer.scControl.ActiveWorksheet.Workbook.SaveDocument(strResultFile)
         ' Clears the viewer after saving; the saved file holds the result.
         excelviewer.scControl.CreateNewDocument()
+        excelviewer.Dispose()
     End Sub
 
     Public Overrides Function show_report(ByVal parent As Object) As String
