@@ -194,8 +194,8 @@ Public Class clsReport_production_report_machine
                 ' with the separate time value.
                 dteStart_date = CDate(Left(get_tag_from_dictionary("dtpStart_date", ""), 10) & " " & get_tag_from_dictionary("dtpStart_date_time", ""))
             Else
-                ' With no time key, the date parses to midnight. For the stop date, that means the
-                ' start of the chosen day.
+                ' With no time key, the date parses to midnight. For the stop date, the last second
+                ' of the chosen day is used instead.
                 dteStart_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString)
             End If
 
@@ -204,7 +204,7 @@ Public Class clsReport_production_report_machine
             ElseIf dictXml.ContainsKey("dtpStop_date_time") Then
                 dteStop_date = CDate(Left(get_tag_from_dictionary("dtpStop_date", ""), 10) & " " & get_tag_from_dictionary("dtpStop_date_time", ""))
             Else
-                dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString)
+                dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString).AddDays(1).AddSeconds(-1)
             End If
             If dictXml.ContainsKey("cmbShift_from") = True Then
                 strShift_from = get_value_in_string(get_tag_from_dictionary("cmbShift_from", ""))
@@ -684,14 +684,14 @@ finished:
                     ' efficiency sum table does not count towards bolHas_data. Only the first row
                     ' with a matching object_no is removed.
                     If bolHas_data = False Then 'remove data if there are no report data
-                        Dim drRemove As DataRow
+                        Dim drRemove As DataRow = Nothing
                         For Each drMachine2 As DataRow In dsDataset.Tables(0).Rows
-                            If drMachine2.Item("object_no") = str_machine_no Then
+                            If drMachine2.Item("object_no").ToString = str_machine_no Then
                                 drRemove = drMachine2
                                 Exit For
                             End If
                         Next
-                        dsDataset.Tables(0).Rows.Remove(drRemove)
+                        If drRemove IsNot Nothing Then dsDataset.Tables(0).Rows.Remove(drRemove)
                     End If
                     intRows_counter += 1
                 Next
