@@ -63,7 +63,7 @@ Public Class clsReport_production_report_parts_per_day
         MyBase.PopulatePlaceholders()
 
         dictPlaceholders.Add("<%part_from%>", strPart_from)
-        dictPlaceholders.Add("<%part_to%>", strPart_from)
+        dictPlaceholders.Add("<%part_to%>", strPart_to)
     End Sub
 
     Public Overrides Function prepare() As String
@@ -165,6 +165,8 @@ Public Class clsReport_production_report_parts_per_day
             ' Only an OK call code replaces dsDataset.
             If result.call_code = FensavoReturnData.Errors.NoError Then
                 dsDataset = result.GetReturnValue
+            Else
+                Return tlFensavo.Tl(1663) + ", " + tlFensavo.Tl(1354)
             End If
 
 
