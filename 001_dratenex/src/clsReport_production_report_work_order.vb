@@ -283,6 +283,8 @@ Public Class clsReport_production_report_work_order
             strMachine_to = get_tag_from_dictionary("cmbMachine_to_ttv", "")
             strMachine_description_to = get_tag_from_dictionary("cmbMachine_to_ttv_description", "")
 
+            strTitle = get_tag_from_dictionary("txtReport_title", "")
+
             'Dates, time and shifts.
             Try
                 ' The first 10 characters of the date tag are joined with the separate time tag
