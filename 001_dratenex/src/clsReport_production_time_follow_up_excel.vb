@@ -162,8 +162,11 @@ Public Class clsReport_production_time_follow_up_excel
             ' 300000 ms is 5 minutes, for this query alone. The earlier timeout is saved above and
             ' put back right after the call.
             objws.Timeout = 300000  ' 5 minuter
-            dsDataset = objws.fensavo_report_production_time_follow_up_excel(StrCompany_id, StrCompany_key, machine_from, machine_to, department_from, department_to, category_from, category_to, zone_from, zone_to, shift_from, shift_to, start_date, stop_date)
-            objws.Timeout = timeout
+            Try
+                dsDataset = objws.fensavo_report_production_time_follow_up_excel(StrCompany_id, StrCompany_key, machine_from, machine_to, department_from, department_to, category_from, category_to, zone_from, zone_to, shift_from, shift_to, start_date, stop_date)
+            Finally
+                objws.Timeout = timeout
+            End Try
             If dsDataset IsNot Nothing Then
                 strReturn = "ok"
             End If
@@ -189,8 +192,8 @@ Public Class clsReport_production_time_follow_up_excel
                         ' The downloaded template is written next to the standard one under the
                         ' "_temp" name, replacing any earlier download. If fetching fails before
                         ' this, the standard template name is kept and loaded.
+                        File.WriteAllBytes(strTemplate_name & "_temp.xlsx", dr("data")) ' Requires System.IO
                         strTemplate_name = strTemplate_name & "_temp"
-                        File.WriteAllBytes(strTemplate_name & ".xlsx", dr("data")) ' Requires System.IO
 
                     Catch ex As Exception
                     End Try
@@ -262,6 +265,7 @@ Public Class clsReport_production_time_follow_up_excel
                     ' File.Copy is called without overwrite, so an existing target file throws;
                     ' the exception is caught, logged and sent to Bugsnag.
                     File.Copy(strResultFile, strFileNameAndPath)
+                    bolReturn = True
                 Else
                     bolReturn = tlFensavo.Tl(5166)
                 End If
