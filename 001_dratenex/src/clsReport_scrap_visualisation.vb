@@ -578,7 +578,7 @@ Public Class clsReport_scrap_visualisation : Inherits clsReports
                         drow("machine_q_percent") = 0
                     End If
 
-                    If dicMachine_result.ContainsKey(strMachine) AndAlso dicMachine_result(strMachine) > 0 AndAlso dicMachine_scrap_qty.ContainsKey(strMachine) AndAlso dicMachine_scrap_qty(strMachine) > 0 Then
+                    If dicMachine_result.ContainsKey(strMachine) AndAlso dicMachine_result(strMachine) > 0 AndAlso dicMachine_scrap_qty.ContainsKey(strMachine) Then
                         ' dblGood_qty_percent holds the machine's scrap share in percent of its
                         ' output (good plus scrap). For example, 5 scrap and 95 good give 5. The
                         ' limits are taken from this row, so each row is coloured by its own
@@ -602,7 +602,7 @@ Public Class clsReport_scrap_visualisation : Inherits clsReports
 
                         drow("machine_q_color") = strColor
                     Else
-                        ' A machine with no scrap in total, or with no output, is always coloured
+                        ' A machine with no output is always coloured
                         ' red here.
                         drow("machine_q_color") = "red"
                     End If
