@@ -67,6 +67,7 @@ Public Class clsReport_shift_handover_to_excel
     Public Overrides Function prepare() As String
         MyBase.prepare()
         ' Dropped so each run builds a new viewer in CreateExcelFile.
+        If frmExcel IsNot Nothing Then frmExcel.Dispose()
         frmExcel = Nothing
         Dim strReturn As String = ""
 
@@ -140,6 +141,7 @@ Public Class clsReport_shift_handover_to_excel
     End Function
 
     Private Sub CreateExcelFile()
+        If frmExcel IsNot Nothing Then frmExcel.Dispose()
         frmExcel = New frmExcel_viewer
         ' Only "-1" means no custom template. If the file cannot be fetched or loaded, the failure
         ' is skipped and the data goes into the viewer's current document.
@@ -174,6 +176,8 @@ Public Class clsReport_shift_handover_to_excel
         ' Saving first, then replacing the workbook with a blank document, so the viewer no longer
         ' holds the report.
         frmExcel.scControl.CreateNewDocument()
+        frmExcel.Dispose()
+        frmExcel = Nothing
 
     End Sub
     Public Overrides Function show_report(parent As Object) As String
@@ -210,8 +214,9 @@ Public Class clsReport_shift_handover_to_excel
                     ' File.Copy does not overwrite; an existing target file throws, and the
                     ' exception is logged and sent to Bugsnag.
                     File.Copy(strResultFile, strFileNameAndPath)
+                    bolReturn = True
                 Else
-                    bolReturn = tlFensavo.Tl(5166)
+                    logg(tlFensavo.Tl(5166))
                 End If
             Catch ex As Exception
                 logg("Could not copy report in clsReport_shift_handover_to_excel - toPdf, message = " & ex.Message)
