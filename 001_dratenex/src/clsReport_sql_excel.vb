@@ -484,6 +484,7 @@ Public Class clsReport_sql_excel
         frmExcel.enter_datasources(dsResult1, dsResult2, dsResult3, dsResult4, dsResult5)
         frmExcel.scControl.ActiveWorksheet.Workbook.SaveDocument(strResultFile)
         frmExcel.scControl.CreateNewDocument()
+        frmExcel.Dispose()
 
     End Sub
 
@@ -544,9 +545,9 @@ Public Class clsReport_sql_excel
                     ' File.Copy without overwrite throws IOException when the target already
                     ' exists. That exception is caught and logged here.
                     IO.File.Copy(strResultFile, strOutput)
-
+                    bolResult = True
                 Else
-                    bolResult = tlFensavo.Tl(5166) 'could not show report, no report file created
+                    logg(tlFensavo.Tl(5166)) 'could not show report, no report file created
                 End If
 
             Catch ex As Exception
