@@ -488,7 +488,7 @@ Public Class clsReport_stopp_list
                     If lstStopreasons.Count > 0 AndAlso Not lstStopreasons.Contains("all") Then
                         strFilter = strFilter & "("
                         For Each strReason In lstStopreasons
-                            strFilter = strFilter & "stop_reason = '" & strReason & "' or "
+                            strFilter = strFilter & "stop_reason = '" & strReason.Replace("'", "''") & "' or "
                         Next
 
                         If strFilter.Length > 0 Then
@@ -506,7 +506,7 @@ Public Class clsReport_stopp_list
                         End If
                         strFilter = strFilter & "("
                         For Each strGroup In lstStopreason_groups
-                            strFilter = strFilter & "stop_group = '" & strGroup & "' or "
+                            strFilter = strFilter & "stop_group = '" & strGroup.Replace("'", "''") & "' or "
                         Next
 
                         If strFilter.Length > 0 Then
@@ -522,7 +522,7 @@ Public Class clsReport_stopp_list
                         End If
                         strFilter = strFilter & "("
                         For Each strpart_no In lstParts
-                            strFilter = strFilter & "part_no = '" & strpart_no & "' or "
+                            strFilter = strFilter & "part_no = '" & strpart_no.Replace("'", "''") & "' or "
                         Next
 
                         If strFilter.Length > 0 Then
@@ -622,7 +622,7 @@ Public Class clsReport_stopp_list
 
                     lstStops.Sort(
                         Function(firstPair As KeyValuePair(Of String, Integer), nextPair As KeyValuePair(Of String, Integer))
-                            Return firstPair.Value > nextPair.Value
+                            Return nextPair.Value.CompareTo(firstPair.Value)
                         End Function)
 
                     ' The filter is set only when there are more machines than x. With x = 3 and
@@ -723,7 +723,7 @@ Public Class clsReport_stopp_list
                 If bolToPdf = False Then
                     MsgBox(tlFensavo.Tl(475), MsgBoxStyle.OkOnly, tlFensavo.Tl(34))
                 End If
-                Return False
+                Return "failed to generate report"
             End If
         Catch ex As Exception
             ' The returned text is translated for the user, and the exception also goes to the log
