@@ -279,10 +279,13 @@ Public Class clsReport_time_distribution_department_graph_2
 
         Dim strResult As String = "failed"
         Dim dictData As New Dictionary(Of String, String)
+        Dim intOldTimeout As Integer
+        Dim bolTimeout_changed As Boolean = False
         Try
-            Dim intOldTimeout As Integer = objws.Timeout
+            intOldTimeout = objws.Timeout
             ' 180000 ms is three minutes, allowing for a long report query.
             objws.Timeout = 180000
+            bolTimeout_changed = True
             Dim strProduction_time As String
             ' Codes 1, 2 and 3 match the entries built by CreateProductionTimeList; 1 sends an
             ' empty string.
@@ -396,6 +399,8 @@ Public Class clsReport_time_distribution_department_graph_2
             strResult = tlFensavo.Tl(1663) & ", " & tlFensavo.Tl(1354) ' "An error occured generating the report."
             LeaveBreadCrumbs("Errors occurred time_per_stopreason_report_graph_2 - generate_report", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+        Finally
+            If bolTimeout_changed Then objws.Timeout = intOldTimeout
         End Try
 
         Return strResult
@@ -458,8 +463,7 @@ Public Class clsReport_time_distribution_department_graph_2
                 ' The file path and file name are joined with a backslash, so strFile_path should
                 ' not already end with one.
                 frmReport_viewer.export_all(strFile_path & "\" & strFile_name)
-                ' The viewer is disposed after export, so it cannot be shown afterwards.
-                frmReport_viewer.Dispose()
+                bolResult = True
 
 
             Catch ex As Exception
@@ -468,6 +472,9 @@ Public Class clsReport_time_distribution_department_graph_2
                 LeaveBreadCrumbs("Errors occurred time_per_stopreason_report_graph_2 - toPdf", Bugsnag.BreadcrumbType.Log, Nothing)
                 bugsnagClient.Notify(ex)
 
+            Finally
+                ' The viewer is disposed after export, so it cannot be shown afterwards.
+                If frmReport_viewer IsNot Nothing Then frmReport_viewer.Dispose()
             End Try
         Else
             logg("Could not create file in clsReport, no file name or file path missing, report name '" & strReport_name & "'", Nothing, "yyyy-MM-dd HH:mm:ss", "")
