@@ -78,10 +78,12 @@ Public Class WittraSubscriptionManager
             Return bgwSubscriber.IsBusy
         End Get
     End Property
-    Private lstSubscriptions As New List(Of WittraSubscription)  'No mutex needed due to single use
-    Private lstNewSubscriptions As New List(Of WittraSubscription)  'No mutex needed due to single use
-    Private lstPendingRemovalSubscriptions As New List(Of Integer) 'No mutex needed due to single use
+    Private lstSubscriptions As New List(Of WittraSubscription)
+    Private lstNewSubscriptions As New List(Of WittraSubscription)
+    Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
+    Private lockQueues As New Object
+    Private blnStopRequested As Boolean = False
 
 
     Private WithEvents bgwSubscriber As New System.ComponentModel.BackgroundWorker
@@ -92,12 +94,14 @@ Public Class WittraSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnStopRequested = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
 
     Public Sub StopManager()
+        blnStopRequested = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then bgwSubscriber.CancelAsync()
     End Sub
@@ -119,6 +123,7 @@ Public Class WittraSubscriptionManager
     Private Sub bgwSubscriber_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwSubscriber.DoWork
         Try
             'Remove subscriptions that are pending for removal
+            SyncLock lockQueues
             If lstPendingRemovalSubscriptions.Count > 0 Then
                 For counter1 = 0 To lstPendingRemovalSubscriptions.Count - 1
                     ' Only the first entry with that Record_no is removed. Exit For is required
@@ -140,6 +145,7 @@ Public Class WittraSubscriptionManager
                 Next
             End If
             lstNewSubscriptions.Clear()
+            End SyncLock
             If lstSubscriptions.Count > 0 Then
                 For Each subscription As WittraSubscription In lstSubscriptions
                     ' Cancellation is checked between subscriptions, so the rest of the pass is
@@ -175,9 +181,11 @@ Public Class WittraSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in WitraSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' The timer is re-enabled even after an exception, so the next pass starts about 10 ms
-            ' later.
-            tmrSubscriber.Enabled = True
+            ' The timer is re-enabled even after an exception, unless StopManager was called, so
+            ' the next pass starts about 10 ms later.
+            If blnStopRequested = False Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
 
 
@@ -378,12 +386,15 @@ Public Class WittraSubscriptionManager
         ' The match is against active subscriptions only and ignores RequestedDataType. A
         ' subscription that differs in any other compared field replaces the one with the same
         ' Record_no at the next pass.
+        SyncLock lockQueues
         If Not isSubscribed(NewSubscription) Then
+            lstNewSubscriptions.RemoveAll(Function(s) s.Record_no = Record_no)
             lstNewSubscriptions.Add(NewSubscription)
             lstPendingRemovalSubscriptions.Add(Record_no)
         Else
             RaiseEvent LoggValue("Subscription " & Chr(13) & Chr(10) & NewSubscription.ToString & Chr(13) & Chr(10) & " is already subscribed.")
         End If
+        End SyncLock
     End Sub
 
     Private Function isSubscribed(subscription As WittraSubscription) As Boolean
@@ -411,6 +422,8 @@ Public Class WittraSubscriptionManager
     ''' without effect.
     ''' </summary>
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockQueues
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 End Class
