@@ -18,6 +18,8 @@ Public Class HttpSubscriptionManager
     ''' </summary>
     Private lstPendingRemovalSubscriptions As New List(Of Integer)
     Private lstValuesChanged As New List(Of ProcessValueChangeEventArgs)
+    Private lockQueues As New Object
+    Private blnStopRequested As Boolean = False
 
     'bgwSubscriber work delegates
     Private WithEvents bgwSubscriber As New System.ComponentModel.BackgroundWorker()
@@ -46,13 +48,15 @@ Public Class HttpSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnStopRequested = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
-        ' A pass already running finishes its current read. Its completion handler re-enables the
-        ' timer in its Finally block.
+        ' A pass already running finishes its current read. Its completion handler then leaves
+        ' the timer off.
+        blnStopRequested = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then
             bgwSubscriber.CancelAsync()
@@ -72,6 +76,7 @@ Public Class HttpSubscriptionManager
     Private Sub bgwSubscriber_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwSubscriber.DoWork
         Try
             'check for any pending removal subscriptions
+            SyncLock lockQueues
             If lstPendingRemovalSubscriptions.Count > 0 Then
                 For i As Integer = 0 To lstPendingRemovalSubscriptions.Count - 1
                     For index As Integer = 0 To lstSubscriptions.Count - 1
@@ -96,6 +101,7 @@ Public Class HttpSubscriptionManager
                 Next
             End If
             lstNewSubscriptions.Clear()
+            End SyncLock
 
             If lstSubscriptions.Count > 0 Then
                 'check for values we must read
@@ -129,8 +135,11 @@ Public Class HttpSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in HttpSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' Restarting the timer only here keeps at most one pass running at a time.
-            tmrSubscriber.Enabled = True
+            ' Restarting the timer only here keeps at most one pass running at a time. It stays off
+            ' once StopManager was called.
+            If blnStopRequested = False Then
+                tmrSubscriber.Enabled = True
+            End If
         End Try
     End Sub
 
@@ -186,8 +195,7 @@ Public Class HttpSubscriptionManager
 
     ''' <summary>
     ''' Any conversion failure returns Nothing, which the caller reports as Bad. For "int", "12.5"
-    ''' becomes 12. "i8"/"ui8" values outside the 32-bit range overflow and return Nothing.
-    ''' "decimal" returns a Double.
+    ''' becomes 12. "i8"/"ui8" are read as 64-bit values. "decimal" returns a Double.
     ''' </summary>
     Private Shared Function GetValue(subscription As HttpSubscription) As Object
         Try
@@ -204,12 +212,16 @@ Public Class HttpSubscriptionManager
                     Return CDbl(myNewValue)
                 Case "int"
                     Return CInt(myNewValue)
-                Case "i1", "i2", "i4", "i8"
+                Case "i1", "i2", "i4"
                     Return CInt(myNewValue)
+                Case "i8"
+                    Return CLng(myNewValue)
                 Case "uint"
                     Return CUInt(myNewValue)
-                Case "ui1", "ui2", "ui4", "ui8"
+                Case "ui1", "ui2", "ui4"
                     Return CUInt(myNewValue)
+                Case "ui8"
+                    Return CULng(myNewValue)
                 Case Else
                     Return myNewValue
             End Select
@@ -231,12 +243,15 @@ Public Class HttpSubscriptionManager
         ' HttpUseAuthorization must convert to Boolean, for example "True" or "False". Any other
         ' text throws here.
         Dim subscription As New HttpSubscription(Record_no, SubscriptionRate, RequestedDataType, HttpAddress, HttpRegex, HttpUseAuthorization, HttpUsername, HttpPassword)
+        SyncLock lockQueues
         If Not isSubscribed(subscription) Then
+            lstNewSubscriptions.RemoveAll(Function(s) s.Record_no = Record_no)
             lstNewSubscriptions.Add(subscription)
             lstPendingRemovalSubscriptions.Add(Record_no) 'make sure if any old subscriptions are removed, as we could be replacing regex/rates on the subscription
         Else
             RaiseEvent LoggValue("Subscription " & vbCrLf & subscription.ToString & vbCrLf & " is already subscribed.")
         End If
+        End SyncLock
     End Sub
 
     Private Function isSubscribed(subscription As HttpSubscription) As Boolean
@@ -266,7 +281,9 @@ Public Class HttpSubscriptionManager
 
     Public Sub RemoveSubscription(Record_no As Integer)
         ' Takes effect on the next pass. An unknown Record_no is ignored.
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockQueues
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
 
 #End Region
