@@ -164,19 +164,19 @@ Public Class UDPSubscriptionManager
                     Case "date" : Return DateTime.ParseExact(strParsed, "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
                     Case "decimal" : Return StringToDouble(strParsed)
                     ' CInt rounds half to even, so 2.5 gives 2 and 3.5 gives 4. Values outside the
-                    ' Int32 range overflow and yield Nothing, and that includes i8.
+                    ' Int32 range overflow and yield Nothing; i8 is read as 64 bits.
                     Case "int" : Return CInt(StringToDouble(strParsed))
                     Case "i1" : Return CInt(StringToDouble(strParsed))
                     Case "i2" : Return CInt(StringToDouble(strParsed))
                     Case "i4" : Return CInt(StringToDouble(strParsed))
-                    Case "i8" : Return CInt(StringToDouble(strParsed))
+                    Case "i8" : Return CLng(StringToDouble(strParsed))
                     ' CUInt overflows, yielding Nothing, for values that round below zero or above
-                    ' UInt32.MaxValue.
+                    ' UInt32.MaxValue; ui8 is read as 64 bits.
                     Case "uint" : Return CUInt(StringToDouble(strParsed))
                     Case "ui1" : Return CUInt(StringToDouble(strParsed))
                     Case "ui2" : Return CUInt(StringToDouble(strParsed))
                     Case "ui4" : Return CUInt(StringToDouble(strParsed))
-                    Case "ui8" : Return CUInt(StringToDouble(strParsed))
+                    Case "ui8" : Return CULng(StringToDouble(strParsed))
                 End Select
             Catch ex As Exception
                 Return Nothing
