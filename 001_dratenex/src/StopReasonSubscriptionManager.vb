@@ -510,6 +510,9 @@ Public Class StopReasonSubscriptionManager
         Catch ex As Exception
             ' Any failure while connecting or filling returns Nothing instead of throwing, so
             ' callers must check for Nothing.
+            If DBconnection.State = ConnectionState.Open Then
+                DBconnection.Close()
+            End If
             Return Nothing
         End Try
 
