@@ -130,6 +130,9 @@ Public Class frmOpc_fensavo_local
             Else
                 logg("*** error executing query in Fensavo_ExecSql_ds, SQL : " & sql_text & " error : " & ex.Message & ControlChars.CrLf & "CommandTimeout = " & intTimeout, modOpc_logg_level.LOGG_EXCEPTION)
             End If
+            If connDB.State = ConnectionState.Open Then
+                connDB.Close()
+            End If
             Return Nothing
         End Try
         If connDB.State = ConnectionState.Open Then
