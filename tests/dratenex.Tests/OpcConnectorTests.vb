@@ -99,4 +99,40 @@ Public Class OpcConnectorTests
         Return r
     End Function
 
+    ''' <summary>
+    ''' The interval manager stopped while one of its runs is in progress, as the form's closing
+    ''' stops it: the run ends and no further run starts.
+    ''' </summary>
+    <Fact>
+    Public Sub An_interval_manager_stopped_during_a_run_stays_stopped()
+        UiThread.UseThisThread()
+        Dim manager As New IntervalSubscriptionManager()
+        Dim published As Integer = 0
+        Dim inRun As New Threading.ManualResetEventSlim(False)
+        Dim stopped As New Threading.ManualResetEventSlim(False)
+        AddHandler manager.ProcessValueChange, Sub(e)
+                                                   published += 1
+                                                   inRun.Set()
+                                                   stopped.Wait(5000)
+                                               End Sub
+        manager.SubscribeValue(1, 2, 10, False)
+        manager.StartManager()
+        Pump(Function() inRun.IsSet, 10)
+        Assert.True(inRun.IsSet, "the interval manager published nothing")
+
+        manager.StopManager()
+        stopped.Set()
+        Pump(Function() False, 1.5)
+        Assert.Equal(1, published)
+    End Sub
+
+    ' Handles the test thread's timer ticks and worker completions until done or the time is up.
+    Private Shared Sub Pump(done As Func(Of Boolean), seconds As Double)
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Do Until done() OrElse Date.Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
 End Class
