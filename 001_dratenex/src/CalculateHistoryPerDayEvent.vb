@@ -15,8 +15,8 @@ Public Class CalculateHistoryPerDayEvent
     Private dateTo As String
     Private newShiftCode As Integer
     ''' <summary>
-    ''' The event is set to "C" and committed even when the message cannot be read or nothing is
-    ''' queued. An exception returns False without committing.
+    ''' The event is set to "C" and committed even when nothing is queued; a message that cannot be
+    ''' read is committed as "F". An exception returns False without committing.
     ''' </summary>
     Public Overrides Function handleEvent() As Boolean
         Try
@@ -76,6 +76,9 @@ Public Class CalculateHistoryPerDayEvent
                 End If
             Else
                 logg("handeling calculate history per day event, failed to read event message", Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                event_result_message = "Unable to parse event_message"
+                event_status = "F"
+                Return commit()
             End If
             event_status = "C"
             Return commit()
