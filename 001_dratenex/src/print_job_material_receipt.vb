@@ -135,7 +135,7 @@ Public Class Print_Job_material_receipt
     Public Overrides Function print() As Boolean
         Try
             If report IsNot Nothing Then
-                Dim pdfView As New PdfViewer
+                Using pdfView As New PdfViewer
                 pdfView.MaxPrintingDpi = 300
 
                 logg("Trying to load record no [" & intRecord_no & "] in Print_job_material_reciept.vb, method print")
@@ -160,7 +160,7 @@ Public Class Print_Job_material_receipt
                 logg("Trying to print [" & intRecord_no & "]")
                 pdfView.Print(pdfPrinterSettings)
                 logg("Printed [" & intRecord_no & "] successfully.")
-                pdfView.Dispose()
+                End Using
                 Return True
             End If
         Catch ex As Exception
