@@ -78,7 +78,7 @@ Public Class Print_Job_Report_sf208
     Public Overrides Function print() As Boolean
         Try
             If report IsNot Nothing Then
-                Dim prv As New DevExpress.XtraPdfViewer.PdfViewer
+                Using prv As New DevExpress.XtraPdfViewer.PdfViewer
                 ' The viewer cap and the requested printing DPI are both 300, so the request is
                 ' not capped lower.
                 prv.MaxPrintingDpi = 300
@@ -107,7 +107,7 @@ Public Class Print_Job_Report_sf208
                 logg("Trying to print [" & intRecord_no & "]")
                 prv.Print(pdfPrinterSettings)
                 logg("Printed [" & intRecord_no & "] successfully.")
-                prv.Dispose()
+                End Using
                 Return True
             End If
         Catch ex As Exception
