@@ -286,7 +286,7 @@ Public Class Print_Job_sf249_Pallet_Flag
             If report IsNot Nothing Then
                 logg("Trying to load record no [" & intRecord_no & "] in pallet_flag_sf249.vb, method print")
 
-                Dim pdfView As New PdfViewer
+                Using pdfView As New PdfViewer
                 logg("PDF viewer created")
                 pdfView.MaxPrintingDpi = 300
 
@@ -311,7 +311,7 @@ Public Class Print_Job_sf249_Pallet_Flag
                 logg("Trying to print [" & intRecord_no & "]")
                 pdfView.Print(pdfPrinterSettings)
                 logg("Printed [" & intRecord_no & "] successfully.")
-                pdfView.Dispose()
+                End Using
                 ' Renames a leftover test.pdf to a millisecond timestamp name, so the next file of
                 ' that name does not collide.
                 If File.Exists("C:\Fensavo\utskrifter\test.pdf") Then
