@@ -245,10 +245,12 @@ Public Class WittraSubscriptionManager
         Dim request As HttpWebRequest = Net.WebRequest.Create("https://api.wittra.se/v1/organizations/" & subscription.wittraOrganizationID & "/projects/" & subscription.wittraProjectID & "/devices/" & subscription.wittraDeviceID)
         request.Headers.Add("Authorization", "Basic " & subscription.wittraEncodedKey)
 
-        Dim response As WebResponse = request.GetResponse()
-        Dim dataStream As Stream = response.GetResponseStream()
-        Dim reader As StreamReader = New StreamReader(dataStream)
-        Dim responseFromServer As String = reader.ReadToEnd()
+        Dim responseFromServer As String
+        Using response As WebResponse = request.GetResponse()
+            Dim dataStream As Stream = response.GetResponseStream()
+            Dim reader As StreamReader = New StreamReader(dataStream)
+            responseFromServer = reader.ReadToEnd()
+        End Using
 
         ' At log level 5 or more the whole reply is logged.
         If modShared.LoggLevel >= 5 Then
