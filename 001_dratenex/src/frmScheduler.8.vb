@@ -378,9 +378,11 @@ Partial Public Class frmScheduler
 
                 ' The response body is read but not inspected. HttpWebRequest throws WebException
                 ' for error statuses, so any request that returns normally counts as delivered.
-                Dim stream As IO.Stream = CType(request.GetResponse(), System.Net.HttpWebResponse).GetResponseStream()
-                Dim reader As New IO.StreamReader(stream)
-                Dim output As String = reader.ReadToEnd()
+                Using response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+                    Dim stream As IO.Stream = response.GetResponseStream()
+                    Dim reader As New IO.StreamReader(stream)
+                    Dim output As String = reader.ReadToEnd()
+                End Using
             Catch wex As System.Net.WebException
                 bolSuccess = False
                 logg("WebException occured in CreateAndSendPushNotices - DownloadOrdersFromMonitor, message: " & wex.Message)
