@@ -29,7 +29,7 @@ Public Class StartOrderFromWorkOrderNoModule
             Dim ds As DataSet = returnData.GetLastAddedData
             ' The first matching row wins.
             For Each dr As DataRow In ds.Tables(0).Rows
-                If dr("work_order_no") = search_value Then
+                If Not IsDBNull(dr("work_order_no")) AndAlso dr("work_order_no") = search_value Then
                     card_no = dr("card_no")
                     Exit For
                 End If
