@@ -36,7 +36,7 @@ Public Class Opc_connector_report_scrap_qty
     End Sub
 
     Private Function ScrapQuantity() As Boolean
-        Return objws.fensavo_report_scrap_on_latest_order(StrCompany_id, StrCompany_key, Machine_id, Scrap_reason, Scrap_quantity, ignore_stop_reason_on_scrap)
+        Return objws.fensavo_report_scrap_on_latest_order(Company_id, Company_key, Machine_id, Scrap_reason, Scrap_quantity, ignore_stop_reason_on_scrap)
     End Function
 
     Private Function ScrapCycle() As Boolean
