@@ -111,7 +111,7 @@ Public Class ucAdmin_shift_overhand_schedules
         btnUpdate.Text = tlFensavo.Tl(169)
 
         lblSchedule.Text = tlFensavo.Tl(1037)
-        lblMinutes_back.Text = tlFensavo.Tl(5004) & " " & tlFensavo.Tl(1517).ToLower
+        lblMinutes_back.Text = tlFensavo.Tl(5004) & " " & LCase(tlFensavo.Tl(1517))
         lblCategory.Text = tlFensavo.Tl(332)
         lblDepartment.Text = tlFensavo.Tl(2)
         lblZone.Text = tlFensavo.Tl(331)
