@@ -63,6 +63,22 @@ Public Class ClientLoadTests
         Assert.Equal(New String() {"M1 Press 1 R", "M2 Lathe 2 S"}, ShownOverview())
     End Sub
 
+    <Fact>
+    Public Sub Captions_are_translated_when_the_language_lacks_a_text()
+        ' The chosen language has no text 1517 (it is Nothing); the captions mapped after it must
+        ' still come out translated.
+        Dim language(8000) As String
+        language(1) = "Yes"
+        language(5004) = "Minutes"
+        language(2273) = "Name"
+        translation.GetType().GetField("strTl").SetValue(translation, language)
+        Dim table As New Global.dratenex.Translate_Tables()
+        table.load_translation()
+
+        Assert.Equal("Minutes ", table.translate("minutes_back"))
+        Assert.Equal("Name", table.translate("name"))
+    End Sub
+
     Private Sub ShowClientAfterLogin()
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
