@@ -60,6 +60,7 @@ Public Class CPKSubscriptionManager
     Private dtLatest_run As Date
     Private intSubscription_rate As Integer = 200
     Private intSubscription_count As Integer = 0
+    Private blnManagerStopped As Boolean = False
 
     Public ReadOnly Property Latest_run() As Date
         Get
@@ -106,10 +107,12 @@ Public Class CPKSubscriptionManager
     End Sub
 
     Public Sub StartManager()
+        blnManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
     Public Sub StopManager()
+        blnManagerStopped = True
         tmrSubscriber.Enabled = False
 
         If bgwSubscriber.IsBusy Then
@@ -284,9 +287,9 @@ Public Class CPKSubscriptionManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in CSVSubscriptionManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' In Finally, so the timer is re-enabled even if the completion handling throws. The
-            ' next run then starts one interval (200 ms) after this one ends.
-            tmrSubscriber.Enabled = True
+            ' In Finally, so the timer is re-enabled even if the completion handling throws, unless
+            ' the manager was stopped. The next run then starts one interval (200 ms) after this one ends.
+            If Not blnManagerStopped Then tmrSubscriber.Enabled = True
         End Try
     End Sub
     Private Sub tmrSubscription_Tick(ByVal myObject As Object, ByVal myEventArgs As System.EventArgs)
