@@ -61,6 +61,7 @@ Public Class CPKSubscriptionManager
     Private intSubscription_rate As Integer = 200
     Private intSubscription_count As Integer = 0
     Private blnManagerStopped As Boolean = False
+    Private ReadOnly lockSubscriptions As New Object
 
     Public ReadOnly Property Latest_run() As Date
         Get
@@ -146,12 +147,16 @@ Public Class CPKSubscriptionManager
             Throw New Exception("Invalid subscribevalue. Record_no: " & Record_no & " with record_link: " & record_link & "-")
         End If
 
-        RemoveSubscription(Record_no)
+        SyncLock lockSubscriptions
+            RemoveSubscription(Record_no)
 
-        lstNewSubscriptions.Add(New CPKSubscription(Record_no, record_link, subscriptionType))
+            lstNewSubscriptions.Add(New CPKSubscription(Record_no, record_link, subscriptionType))
+        End SyncLock
     End Sub
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockSubscriptions
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
     ''' <summary>
     ''' Dictionary keys are links, so each record_no is searched for in every link's list. The
@@ -207,8 +212,10 @@ Public Class CPKSubscriptionManager
         Try
             ' Removal must run before adding, or the removal queued by SubscribeValue would delete
             ' the subscription that was just added.
-            PerformSubscriptionRemoval()
-            PerformSubscription()
+            SyncLock lockSubscriptions
+                PerformSubscriptionRemoval()
+                PerformSubscription()
+            End SyncLock
 
             HandleProcessValuesChanged()
         Catch ex As Exception
