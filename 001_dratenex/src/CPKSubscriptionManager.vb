@@ -149,6 +149,7 @@ Public Class CPKSubscriptionManager
 
         SyncLock lockSubscriptions
             RemoveSubscription(Record_no)
+            lstNewSubscriptions.RemoveAll(Function(s) s.record_no = Record_no)
 
             lstNewSubscriptions.Add(New CPKSubscription(Record_no, record_link, subscriptionType))
         End SyncLock
