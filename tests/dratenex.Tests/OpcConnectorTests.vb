@@ -224,4 +224,68 @@ Public Class OpcConnectorTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A CSV signal whose data type the back-end leaves empty is read as its text, as "default" is:
+    ''' the good quantity 17 of such a signal reports on the order.
+    ''' </summary>
+    <Fact>
+    Public Sub A_csv_value_with_an_empty_data_type_reaches_the_back_end()
+        Dim port As Integer = StandInBackend.FreePort()
+        Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
+        Dim source As String = Path.Combine(folder, "csv_in")
+        Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
+        Directory.CreateDirectory(source)
+        CopyShippedData(data)
+        WriteProcessValues(data)
+        Dim values As New DataSet()
+        values.ReadXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlReadMode.ReadSchema)
+        values.Tables("process_values").Rows(1)("requested_data_type") = ""
+        values.WriteXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlWriteMode.WriteSchema)
+
+        Dim service As String = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
+        File.WriteAllText(Path.Combine(folder, "fensavo_alternate_webservice_ini.txt"), service & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_ini.txt"), "1%standin-key-1%" & service & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_subscription_time.txt"), "1000" & Environment.NewLine)
+        File.WriteAllText(Path.Combine(folder, "opc_connector", "csv_manager_setting.txt"), source)
+        File.WriteAllText(Path.Combine(source, "line_1.csv"), Date.Now.ToString("dd.MM.yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & ";ORD-4711;17" & Environment.NewLine)
+
+        Dim journal As String = Path.Combine(data, "journal.txt")
+        Dim calls As String = ""
+        Using backend As Process = StandInBackend.Start(port, data)
+            Dim exe As String = New Uri(GetType(Global.dratenex.frmOpc_connector).Assembly.CodeBase).LocalPath
+            Dim start As New ProcessStartInfo() With {.WorkingDirectory = folder, .UseShellExecute = False}
+            start.EnvironmentVariables("MONO_IOMAP") = "all"
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                start.FileName = "mono"
+                start.Arguments = """" & exe & """ opc_connector"
+            Else
+                start.FileName = exe
+                start.Arguments = "opc_connector"
+            End If
+            Using program As Process = Process.Start(start)
+                Try
+                    Dim deadline As Date = Date.Now.AddSeconds(240)
+                    Do Until calls.Contains("fensavo_report_on_latest_order(") OrElse program.HasExited OrElse Date.Now > deadline
+                        Threading.Thread.Sleep(1000)
+                        calls = ReadShared(journal)
+                    Loop
+                Finally
+                    If Not program.HasExited Then program.Kill()
+                    program.WaitForExit()
+                    backend.Kill()
+                    backend.WaitForExit()
+                End Try
+            End Using
+        End Using
+
+        Assert.Contains("fensavo_get_opc_process_values(company_id=""1"", company_key=""standin-key-1""", calls)
+        Assert.Contains("fensavo_report_on_latest_order(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", order_no=""ORD-4711"", good_qty=""17""", calls)
+        Try
+            Directory.Delete(folder, True)
+            Directory.Delete(data, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
 End Class
