@@ -143,6 +143,7 @@ Public Class FileFetcherManager
     Private bgwSubscriber As Global.System.ComponentModel.BackgroundWorker = New Global.System.ComponentModel.BackgroundWorker() 'Runs search in a background thread
     Private tmrSubscriber As System.Windows.Forms.Timer = New System.Windows.Forms.Timer() 'Starts subscription runs
     Private dtLatest_run As DateTime
+    Private blnManagerStopped As Boolean = False 'Set by StopManager so a finishing run does not restart the timer
     Private intSearch_rate As Integer = 500
 #End Region
 
@@ -180,11 +181,13 @@ Public Class FileFetcherManager
     End Sub
 
     Public Sub StartManager()
+        blnManagerStopped = False
         StartSubscriber()
         tmrSubscriber.Enabled = True
     End Sub
 
     Public Sub StopManager()
+        blnManagerStopped = True
         tmrSubscriber.Enabled = False
         If bgwSubscriber.IsBusy Then bgwSubscriber.CancelAsync()
     End Sub
@@ -310,8 +313,9 @@ Public Class FileFetcherManager
         Catch ex As Exception
             RaiseEvent LoggValue("Exception in FileFetcherManager - bgwSubscriber_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' Finally re-enables the timer even if this handler fails, so polling keeps going.
-            tmrSubscriber.Enabled = True
+            ' Finally re-enables the timer even if this handler fails, so polling keeps going
+            ' until the manager is stopped.
+            If Not blnManagerStopped Then tmrSubscriber.Enabled = True
         End Try
     End Sub
     ''' <summary>
