@@ -225,6 +225,7 @@ Public Class clsReport_production_time_follow_up_excel
         ' Saving first, then replacing the loaded workbook with a blank document, so the viewer no
         ' longer holds the report.
         frmExcel.scControl.CreateNewDocument()
+        frmExcel.Dispose()
 
     End Sub
     Public Overrides Function show_report(parent As Object) As String
@@ -267,7 +268,7 @@ Public Class clsReport_production_time_follow_up_excel
                     File.Copy(strResultFile, strFileNameAndPath)
                     bolReturn = True
                 Else
-                    bolReturn = tlFensavo.Tl(5166)
+                    logg(tlFensavo.Tl(5166))
                 End If
             Catch ex As Exception
                 logg("Could not copy report in clsReport_production_follow_up_to_excel - toPdf, message = " & ex.Message)
