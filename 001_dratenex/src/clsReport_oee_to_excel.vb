@@ -293,6 +293,7 @@ Public Class clsReport_oee_to_excel
         ' order would save an empty document.
         spreadsheet.scControl.ActiveWorksheet.Workbook.SaveDocument(strResultFile)
         spreadsheet.scControl.CreateNewDocument()
+        spreadsheet.Dispose()
     End Sub
 
     ''' <summary>
@@ -341,8 +342,9 @@ Public Class clsReport_oee_to_excel
                 strPath &= strFile_name
                 If System.IO.File.Exists(strResultFile) Then
                     System.IO.File.Copy(strResultFile, strPath)
+                    bolRes = True
                 Else
-                    bolRes = tlFensavo.Tl(5166)
+                    logg(tlFensavo.Tl(5166), Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End If
 
             Catch ex As Exception
