@@ -289,13 +289,13 @@ Public Class clsReport_production_report_work_order
             Try
                 ' The first 10 characters of the date tag are joined with the separate time tag
                 ' and then written back as "yyyy-MM-dd HH:mm:ss". If either value fails to parse,
-                ' neither string is assigned and both keep their previous values.
+                ' the error is passed on and the outer handler ends prepare with message 5166.
                 Dim DateTime_temp_start As DateTime = CDate(Left(get_tag_from_dictionary("dtpStart_date", ""), 10) & " " & get_tag_from_dictionary("dtpStart_date_time", ""))
                 Dim DateTime_temp_stop As DateTime = CDate(Left(get_tag_from_dictionary("dtpStop_date", ""), 10) & " " & get_tag_from_dictionary("dtpStop_date_time", ""))
                 strStart_date = DateTime_temp_start.ToString("yyyy-MM-dd HH:mm:ss")
                 strStop_date = DateTime_temp_stop.ToString("yyyy-MM-dd HH:mm:ss")
             Catch ex As Exception
-
+                Throw
             End Try
             Try
                 ' A missing or non-numeric layout tag gives -1. generate_report treats -1 as "use
