@@ -88,6 +88,32 @@ Public Class ClientReportsTests
     End Sub
 
     <Fact>
+    Public Sub A_stop_list_for_a_part_number_with_an_apostrophe_lists_that_parts_stops()
+        Dim machines As New DataSet("NewDataSet")
+        machines.Tables.Add("machines").Columns.Add("object_no", GetType(String))
+        machines.WriteXml(Path.Combine(dataFolder, "get_machine_selection.xml"), XmlWriteMode.WriteSchema)
+        Dim stops As New DataSet("NewDataSet")
+        Dim list As DataTable = stops.Tables.Add("report_stopreason_list")
+        For Each column As String In {"machine_id", "machine_description", "stop_reason", "stop_reason_description", "part_no", "note", "employee", "tool_id", "line_no", "line_description"}
+            list.Columns.Add(column, GetType(String))
+        Next
+        list.Columns.Add("stop_time", GetType(Double))
+        list.Columns.Add("nr_of_stops", GetType(Integer))
+        list.Rows.Add("M1", "Press 1", "11", "Tool change", "P'1", "", "Anna", "T7", "L1", "Line 1", 12.5, 1)
+        list.Rows.Add("M2", "Lathe 2", "12", "Material missing", "P-200", "", "Bo", "T8", "L1", "Line 1", 30, 1)
+        stops.WriteXml(Path.Combine(dataFolder, "get_stop_reason_list_result.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+
+        ' The stop list of the reports tab with one part picked in its part selection.
+        Dim xml As String = "<Root><dtpStart_date>2026-12-01</dtpStart_date><dtpStop_date>2026-12-14</dtpStop_date><cmbShift_from_ttv>0</cmbShift_from_ttv><cmbShift_to_ttv>999</cmbShift_to_ttv><cmbMulti_select_parts>P'1</cmbMulti_select_parts></Root>"
+        Dim report As New Global.dratenex.clsReport_stopp_list("stop_list", xml, True, workFolder, "stops", False, "", False)
+
+        Assert.Equal("OK", report.CreateReport())
+        Dim rows As DataTable = DirectCast(Member(report, "dsDataset"), DataSet).Tables("report_stopreason_list")
+        Assert.Equal(New String() {"P'1"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) r("part_no").ToString()).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Employee_sign_in_through_the_toolbar_sends_the_machine_and_the_employee()
         StartClient()
         client.usClient.Chosen_machine_id = "M2"
