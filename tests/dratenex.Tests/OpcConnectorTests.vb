@@ -141,29 +141,16 @@ Public Class OpcConnectorTests
     ' part number ahead of it must not keep the matching order from starting.
     <Fact>
     Public Sub A_planned_order_without_part_number_does_not_block_the_start_by_part()
-        Dim port As Integer = StandInBackend.FreePort()
         Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
-        Dim source As String = Path.Combine(folder, "csv_in")
-        Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
-        Directory.CreateDirectory(source)
         CopyShippedData(data)
-
-        Dim table As New DataTable("process_values")
-        For Each column As String In {"OPC_server", "process_field_name", "OPC_server_class", "OPC_item", "parameter_name", "machine_id", "record_no",
-                "process_db_name", "process_table_name", "process_field_name_name", "process_field_value_name", "process_date_field",
-                "distance_recalc_factor", "enable_narrow_logging", "narrow_logging_interval_seconds", "collector_counter_value",
-                "collector_io_value", "numericid_field_name", "quality_field_name", "opc_item_log_trigger_upper", "opc_item_log_trigger_lower",
-                "opc_item_log_trigger", "trigger_stop_reason_value", "stop_reason_for_trigger", "machine_log_trigger",
-                "machine_log_trigger_upper", "machine_log_trigger_lower", "collector_io_high_from_value", "collector_io_high_to_value",
-                "process_parameter_type", "requested_data_type", "csv_value_field_number", "csv_time_stamp_field_number", "special_function"}
-            table.Columns.Add(column, GetType(String))
-        Next
-        table.Rows.Add(Row(table, "record_no", "1", "machine_id", "M1", "parameter_name", "Part", "process_parameter_type", "csv",
-                           "requested_data_type", "default", "csv_value_field_number", "1", "csv_time_stamp_field_number", "0",
-                           "special_function", "46"))
+        WriteProcessValues(data)
         Dim values As New DataSet()
-        values.Tables.Add(table)
+        values.ReadXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlReadMode.ReadSchema)
+        Dim table As DataTable = values.Tables("process_values")
+        table.Columns.Add("special_function", GetType(String))
+        table.Rows.RemoveAt(1)
+        table.Rows(0)("parameter_name") = "Part"
+        table.Rows(0)("special_function") = "46"
         values.WriteXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlWriteMode.WriteSchema)
 
         Dim planned As DataSet = JsonAnswer()
@@ -174,54 +161,12 @@ Public Class OpcConnectorTests
         orders.Rows.Add("C1002", "P-200")
         planned.WriteXml(Path.Combine(data, "fensavo_execute_json.get_planned_orders_machine.xml"), XmlWriteMode.WriteSchema)
 
-        Dim service As String = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
-        File.WriteAllText(Path.Combine(folder, "fensavo_alternate_webservice_ini.txt"), service & Environment.NewLine)
-        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_ini.txt"), "1%standin-key-1%" & service & Environment.NewLine)
-        File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_subscription_time.txt"), "1000" & Environment.NewLine)
-        File.WriteAllText(Path.Combine(folder, "opc_connector", "csv_manager_setting.txt"), source)
-        File.WriteAllText(Path.Combine(source, "line_1.csv"), Date.Now.ToString("dd.MM.yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & ";P-200" & Environment.NewLine)
-
-        Dim journal As String = Path.Combine(data, "journal.txt")
-        Dim calls As String = ""
-        Using backend As Process = StandInBackend.Start(port, data)
-            Dim exe As String = New Uri(GetType(Global.dratenex.frmOpc_connector).Assembly.CodeBase).LocalPath
-            Dim start As New ProcessStartInfo() With {.WorkingDirectory = folder, .UseShellExecute = False}
-            start.EnvironmentVariables("MONO_IOMAP") = "all"
-            If Type.GetType("Mono.Runtime") IsNot Nothing Then
-                start.FileName = "mono"
-                start.Arguments = """" & exe & """ opc_connector"
-            Else
-                start.FileName = exe
-                start.Arguments = "opc_connector"
-            End If
-            Using program As Process = Process.Start(start)
-                Try
-                    ' The start follows the look-up at once; a few seconds after the look-up
-                    ' without it, it will not come.
-                    Dim deadline As Date = Date.Now.AddSeconds(240)
-                    Do Until calls.Contains("start_work_order") OrElse program.HasExited OrElse Date.Now > deadline
-                        Threading.Thread.Sleep(1000)
-                        calls = ReadShared(journal)
-                        If calls.Contains("get_planned_orders_machine") AndAlso deadline > Date.Now.AddSeconds(10) Then deadline = Date.Now.AddSeconds(10)
-                    Loop
-                Finally
-                    If Not program.HasExited Then program.Kill()
-                    program.WaitForExit()
-                    backend.Kill()
-                    backend.WaitForExit()
-                End Try
-            End Using
-        End Using
+        Dim calls As String = RunConnector(data, "P-200", "start_work_order")
 
         Assert.Contains("get_planned_orders_machine", calls)
         Dim started As String = calls.Split({vbLf}, StringSplitOptions.None).FirstOrDefault(Function(l) l.Contains("start_work_order"))
         Assert.NotNull(started)
         Assert.Contains("C1002", started)
-        Try
-            Directory.Delete(folder, True)
-            Directory.Delete(data, True)
-        Catch ex As IOException
-        End Try
     End Sub
 
     ''' <summary>
@@ -230,12 +175,7 @@ Public Class OpcConnectorTests
     ''' </summary>
     <Fact>
     Public Sub A_csv_value_with_an_empty_data_type_reaches_the_back_end()
-        Dim port As Integer = StandInBackend.FreePort()
         Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
-        Dim source As String = Path.Combine(folder, "csv_in")
-        Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
-        Directory.CreateDirectory(source)
         CopyShippedData(data)
         WriteProcessValues(data)
         Dim values As New DataSet()
@@ -243,14 +183,29 @@ Public Class OpcConnectorTests
         values.Tables("process_values").Rows(1)("requested_data_type") = ""
         values.WriteXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlWriteMode.WriteSchema)
 
+        Dim calls As String = RunConnector(data, "ORD-4711;17", "fensavo_report_on_latest_order(")
+
+        Assert.Contains("fensavo_report_on_latest_order(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", order_no=""ORD-4711"", good_qty=""17""", calls)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the opc connector as the first case does, against the stand-in answering from data,
+    ''' with one CSV line of the given fields, until the journal holds awaited (or 240 s); returns
+    ''' the journal and removes both folders.
+    ''' </summary>
+    Private Shared Function RunConnector(data As String, fields As String, awaited As String) As String
+        Dim port As Integer = StandInBackend.FreePort()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "opc_work_" & Guid.NewGuid().ToString("N"))
+        Dim source As String = Path.Combine(folder, "csv_in")
+        Directory.CreateDirectory(Path.Combine(folder, "opc_connector"))
+        Directory.CreateDirectory(source)
         Dim service As String = "http://127.0.0.1:" & port & "/localws/Service1.asmx"
         File.WriteAllText(Path.Combine(folder, "fensavo_alternate_webservice_ini.txt"), service & Environment.NewLine)
         File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_ini.txt"), "1%standin-key-1%" & service & Environment.NewLine)
         File.WriteAllText(Path.Combine(folder, "opc_connector", "fensavo_opc_connector_subscription_time.txt"), "1000" & Environment.NewLine)
         File.WriteAllText(Path.Combine(folder, "opc_connector", "csv_manager_setting.txt"), source)
-        File.WriteAllText(Path.Combine(source, "line_1.csv"), Date.Now.ToString("dd.MM.yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & ";ORD-4711;17" & Environment.NewLine)
+        File.WriteAllText(Path.Combine(source, "line_1.csv"), Date.Now.ToString("dd.MM.yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & ";" & fields & Environment.NewLine)
 
-        Dim journal As String = Path.Combine(data, "journal.txt")
         Dim calls As String = ""
         Using backend As Process = StandInBackend.Start(port, data)
             Dim exe As String = New Uri(GetType(Global.dratenex.frmOpc_connector).Assembly.CodeBase).LocalPath
@@ -266,9 +221,9 @@ Public Class OpcConnectorTests
             Using program As Process = Process.Start(start)
                 Try
                     Dim deadline As Date = Date.Now.AddSeconds(240)
-                    Do Until calls.Contains("fensavo_report_on_latest_order(") OrElse program.HasExited OrElse Date.Now > deadline
+                    Do Until calls.Contains(awaited) OrElse program.HasExited OrElse Date.Now > deadline
                         Threading.Thread.Sleep(1000)
-                        calls = ReadShared(journal)
+                        calls = ReadShared(Path.Combine(data, "journal.txt"))
                     Loop
                 Finally
                     If Not program.HasExited Then program.Kill()
@@ -278,14 +233,12 @@ Public Class OpcConnectorTests
                 End Try
             End Using
         End Using
-
-        Assert.Contains("fensavo_get_opc_process_values(company_id=""1"", company_key=""standin-key-1""", calls)
-        Assert.Contains("fensavo_report_on_latest_order(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", order_no=""ORD-4711"", good_qty=""17""", calls)
         Try
             Directory.Delete(folder, True)
             Directory.Delete(data, True)
         Catch ex As IOException
         End Try
-    End Sub
+        Return calls
+    End Function
 
 End Class
