@@ -394,16 +394,18 @@ skip_menu_item:
         Try
             Dim strStandard_file As String
             ' Target file order: the function-specific file if it exists, then the alternative
-            ' file if it exists, then the user's overview file name, otherwise the alternative
-            ' name, which may be empty.
+            ' file if it exists, then the user's overview file name, then the alternative name,
+            ' otherwise the function-specific name, which may be empty.
             If (My.Computer.FileSystem.FileExists(Functionspecific_settings_file)) Then
                 strStandard_file = Functionspecific_settings_file
             ElseIf My.Computer.FileSystem.FileExists(alternative_standard_settings_file) Then
                 strStandard_file = alternative_standard_settings_file
             ElseIf modLogin.usFensavo.Overview_xml_filename <> "" Then
                 strStandard_file = modLogin.usFensavo.Overview_xml_filename
-            Else
+            ElseIf Not String.IsNullOrWhiteSpace(alternative_standard_settings_file) Then
                 strStandard_file = alternative_standard_settings_file
+            Else
+                strStandard_file = Functionspecific_settings_file
             End If
             Try
                 ' write_datatable_to_file appends to an existing file, so the old file is removed
@@ -419,10 +421,6 @@ skip_menu_item:
             If validate_return_data(myDataSet) Then
                 If Not String.IsNullOrWhiteSpace(strStandard_file) Then
                     write_datatable_to_file(myDataSet.Tables(0), strStandard_file)
-                ElseIf Not String.IsNullOrWhiteSpace(Functionspecific_settings_file) Then
-                    write_datatable_to_file(myDataSet.Tables(0), Functionspecific_settings_file)
-                ElseIf Not String.IsNullOrWhiteSpace(alternative_standard_settings_file) Then
-                    write_datatable_to_file(myDataSet.Tables(0), alternative_standard_settings_file)
                 End If
 
                 logg("writing to file", Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -433,10 +431,6 @@ skip_menu_item:
 
                     If Not String.IsNullOrWhiteSpace(strStandard_file) Then
                         write_datatable_to_file(myDataSet.Tables(0), strStandard_file)
-                    ElseIf Not String.IsNullOrWhiteSpace(Functionspecific_settings_file) Then
-                        write_datatable_to_file(myDataSet.Tables(0), Functionspecific_settings_file)
-                    ElseIf Not String.IsNullOrWhiteSpace(alternative_standard_settings_file) Then
-                        write_datatable_to_file(myDataSet.Tables(0), alternative_standard_settings_file)
                     End If
                 End If
             End If
