@@ -13,13 +13,7 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
-        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-                response = reader.ReadToEnd()
-                responseStream.Close()
-                reader.Close()
-            End Using
-        End Using
+        response = readResponse(httpRequest)
         If response Is Nothing Then
             Return Nothing
         Else
@@ -39,13 +33,7 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
-        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-                response = reader.ReadToEnd()
-                responseStream.Close()
-                reader.Close()
-            End Using
-        End Using
+        response = readResponse(httpRequest)
         Return response
     End Function
     Public Shared Function deleteFile(ByVal ipAddress As String, ByVal fileName As String) As String
@@ -58,13 +46,16 @@ Public Class CADASRemoteFileManager
         httpRequest.ContentType = "text/plain"
         httpRequest.Timeout = 5000
         httpRequest.Credentials = CredentialCache.DefaultCredentials
+        response = readResponse(httpRequest)
+        Return response
+    End Function
+    ' Reads the whole reply as UTF-8 text; the response and its reader are closed also when
+    ' the read fails.
+    Private Shared Function readResponse(ByVal httpRequest As HttpWebRequest) As String
         Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
             Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-                response = reader.ReadToEnd()
-                responseStream.Close()
-                reader.Close()
+                Return reader.ReadToEnd()
             End Using
         End Using
-        Return response
     End Function
 End Class
