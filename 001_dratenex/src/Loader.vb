@@ -149,7 +149,7 @@ Public Module Loader
                         Using z As System.IO.Compression.ZipArchive = System.IO.Compression.ZipFile.OpenRead(zipFilename)
                             For Each entry As System.IO.Compression.ZipArchiveEntry In z.Entries
                                 Dim destinationPath As String = System.IO.Path.Combine(pth, entry.FullName)
-                                If System.IO.File.Exists(destinationPath) AndAlso System.IO.Path.GetFullPath(destinationPath).StartsWith(System.IO.Path.GetFullPath(pth & System.IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then
+                                If System.IO.File.Exists(destinationPath) AndAlso IsInsideFolder(pth, destinationPath) Then
                                     filesToBeOverwritten.Add(destinationPath)
                                 End If
                             Next
@@ -264,7 +264,7 @@ Public Module Loader
 
                 Do While zipEnumerator.MoveNext()
                     Dim zi As ICSharpCode.SharpZipLib.Zip.ZipEntry = CType(zipEnumerator.Current, ICSharpCode.SharpZipLib.Zip.ZipEntry)
-                    If zi.IsDirectory AndAlso IsInsideExeDir(StrLocalExeDir & "\" & zi.Name) Then
+                    If zi.IsDirectory AndAlso IsInsideFolder(StrLocalExeDir, StrLocalExeDir & "\" & zi.Name) Then
                         System.IO.Directory.CreateDirectory(StrLocalExeDir & "\" & zi.Name)
                     End If
                 Loop
@@ -273,7 +273,7 @@ Public Module Loader
 
                 Do While zipEnumerator.MoveNext()
                     Dim zi As ICSharpCode.SharpZipLib.Zip.ZipEntry = CType(zipEnumerator.Current, ICSharpCode.SharpZipLib.Zip.ZipEntry)
-                    If Not zi.IsDirectory AndAlso IsInsideExeDir(StrLocalExeDir & "\" & zi.Name) Then
+                    If Not zi.IsDirectory AndAlso IsInsideFolder(StrLocalExeDir, StrLocalExeDir & "\" & zi.Name) Then
                         ExtractFileFromZip(zipin.GetInputStream(zi), StrLocalExeDir & "\" & zi.Name)
                         logg("Extracting file " & StrLocalExeDir & "\" & zi.Name)
                     End If
@@ -463,8 +463,8 @@ Public Module Loader
 
     End Sub
 
-    Private Function IsInsideExeDir(ByVal path As String) As Boolean
-        Dim root As String = System.IO.Path.GetFullPath(StrLocalExeDir.TrimEnd("\"c) & "\")
+    Private Function IsInsideFolder(ByVal folder As String, ByVal path As String) As Boolean
+        Dim root As String = System.IO.Path.GetFullPath(folder.TrimEnd("\"c) & System.IO.Path.DirectorySeparatorChar)
         Return System.IO.Path.GetFullPath(path).StartsWith(root, StringComparison.OrdinalIgnoreCase)
     End Function
 
