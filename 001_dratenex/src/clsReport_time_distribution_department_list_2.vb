@@ -362,7 +362,12 @@ Public Class clsReport_time_distribution_department_list_2
 
             ' Dates go to the service as 24-hour "yyyy-MM-dd HH:mm:ss" text, whatever the local
             ' culture.
-            Dim ds As DataSet = objws.fensavo_report_time_per_stopreason_list_24_7_0(StrCompany_id, StrCompany_key, strDepartment_from, strDepartment_to, strCategory_from, strCategory_to, strZone_from, strZone_to, strMachine_from, strMachine_to, strShift_from, strShift_to, dteStart_date.ToString("yyyy-MM-dd HH:mm:ss"), dteStop_date.ToString("yyyy-MM-dd HH:mm:ss"), strTool_id_from, strTool_id_to, strPart_no_from, strPart_no_to, strStart_card_no, strEnd_card_no, strProduction_time)
+            Dim ds As DataSet = Nothing
+            Try
+                ds = objws.fensavo_report_time_per_stopreason_list_24_7_0(StrCompany_id, StrCompany_key, strDepartment_from, strDepartment_to, strCategory_from, strCategory_to, strZone_from, strZone_to, strMachine_from, strMachine_to, strShift_from, strShift_to, dteStart_date.ToString("yyyy-MM-dd HH:mm:ss"), dteStop_date.ToString("yyyy-MM-dd HH:mm:ss"), strTool_id_from, strTool_id_to, strPart_no_from, strPart_no_to, strStart_card_no, strEnd_card_no, strProduction_time)
+            Finally
+                objws.Timeout = intOriginal_timeout
+            End Try
             Dim dblTotal_run_time As Double
             If bolRun_time Then
                 dblTotal_run_time = get_run_time_all_choices(strDepartment_from, strDepartment_to, strCategory_from, strCategory_to, strZone_from, strZone_to, strMachine_from, strMachine_to, strShift_from, strShift_to, dteStart_date, dteStop_date)
@@ -395,6 +400,7 @@ Public Class clsReport_time_distribution_department_list_2
                                     If dictNotes_per_reason_per_machine(stop_row("machine_id")).ContainsKey(stop_row("stop_reason")) Then
                                         If Not dictList_of_notes_to_ensure_no_duplicates(stop_row("machine_id"))(stop_row("stop_reason")).Contains(LTrim(RTrim(stop_row("note")))) Then
                                             dictNotes_per_reason_per_machine(stop_row("machine_id"))(stop_row("stop_reason")) += LTrim(RTrim(stop_row("note"))) & "; "
+                                            dictList_of_notes_to_ensure_no_duplicates(stop_row("machine_id"))(stop_row("stop_reason")).Add(LTrim(RTrim(stop_row("note"))))
                                         End If
                                     Else
                                         dictNotes_per_reason_per_machine(stop_row("machine_id")).Add(stop_row("stop_reason"), LTrim(RTrim(stop_row("note"))) & "; ")
