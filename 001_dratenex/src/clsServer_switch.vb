@@ -125,11 +125,8 @@ Public Class clsServer_switch
                 Return False
             End If
 
-            ' The list is cleared before any field is read. A row that fails conversion leaves it
-            ' empty and the call returns False.
-            If Not (IsNothing(arrBackup_servers)) Then
-                arrBackup_servers.Clear()
-            End If
+            ' The list is replaced only after every field is read. A row that fails conversion
+            ' leaves the previous entries in place and the call returns False.
 
             With drRow
 
@@ -149,9 +146,7 @@ Public Class clsServer_switch
 
                 ' The order added is default, 1, 2, but get_prioritized_server re-sorts by
                 ' priority before using it.
-                arrBackup_servers.Add(bsServer_default)
-                arrBackup_servers.Add(bsServer1)
-                arrBackup_servers.Add(bsServer2)
+                arrBackup_servers = New List(Of backup_servers) From {bsServer_default, bsServer1, bsServer2}
 
             End With
 
@@ -331,6 +326,7 @@ Public Class clsServer_switch
             If serverToSwitchTo.server_adress <> "" Then
                 If objws.Url <> serverToSwitchTo.server_adress.ToString Then
                     objws.Url = serverToSwitchTo.server_adress
+                    dtLast_change_occurred = Now
                 End If
             End If
 
