@@ -98,7 +98,7 @@ Public Class clsSyncFilesToApplication
                     ' rewritten. An empty server list leaves every local file here and deletes it.
                     System.IO.File.Delete(fileLocation & kvp.Key)
                 Catch ex As Exception
-                    logg("failed to remove the file " & kvp.Value & " in clsSyncFilesToApplication bgwSyncDBFilesDoWork", Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                    logg("failed to remove the file " & kvp.Key & " in clsSyncFilesToApplication bgwSyncDBFilesDoWork", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End Try
             Next
             'listFilesThatHasToBeDownloaded contains all the files that has to be downloaded
@@ -180,6 +180,7 @@ Public Class clsSyncFilesToApplication
             End If
         Catch ex As Exception
             logg("Exception in clsSyncFilesToApplication - createSynchedHaseDictionary, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Throw
         End Try
         Return dict
     End Function
