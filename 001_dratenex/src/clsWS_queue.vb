@@ -88,6 +88,7 @@ Public Class clsWS_queue
 
                         Catch ex As Exception
                             err_occured = True
+                            logg("Errors occurred in clsWS_queue, bgwProcess_queue_DoWork, Execute, message : " & ex.Message)
                         End Try
 
                         If (ws_job.Success = False Or err_occured = True) AndAlso (ws_job.TTL = Webservice_Write.NoTTL Or ws_job.TTL > 0) Then
