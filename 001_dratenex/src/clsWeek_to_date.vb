@@ -79,12 +79,12 @@ Public Class clsWeek_to_date
             End If
 
             Dim dateOfWeekStart = mCalendar.AddWeeks(dateInYear, weekNoAjustment)
-            ' With Monday first, Weekday gives Monday 1 through Sunday 7, while DayOfWeek counts
-            ' Sunday 0 through Saturday 6. Example: if dateOfWeekStart is a Thursday (4), Monday
-            ' (1) moves back 3 days and Sunday (0) moves back 4, to the Sunday before that Monday.
-            Dim currentDayOfWeek = Weekday(dateOfWeekStart, FirstDayOfWeek.Monday)
+            ' Both days are counted from the culture's first day of the week (0 through 6), so the
+            ' result stays in the same week. Example: with Monday first and dateOfWeekStart a
+            ' Thursday (3), Monday (0) moves back 3 days and Sunday (6) moves forward 3.
+            Dim currentDayOfWeek = (CInt(mCalendar.GetDayOfWeek(dateOfWeekStart)) - CInt(mFirstDayOfWeek) + 7) Mod 7
 
-            Return mCalendar.AddDays(dateOfWeekStart, (day - currentDayOfWeek))
+            Return mCalendar.AddDays(dateOfWeekStart, (((CInt(day) - CInt(mFirstDayOfWeek) + 7) Mod 7) - currentDayOfWeek))
         End Function
 
         '''<summary>
