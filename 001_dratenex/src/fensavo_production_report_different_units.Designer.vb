@@ -692,7 +692,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell14.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([report_data_machine_hours_view.run_time_hours])")})
         Me.XrTableCell14.Name = "XrTableCell14"
-        xrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell14.Summary = xrSummary2
         Me.XrTableCell14.TextFormatString = "{0:n1}"
         Me.XrTableCell14.Weight = 0.6440717555244547R
@@ -701,17 +701,17 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell15.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([run_time_hours_no_order])")})
         Me.XrTableCell15.Name = "XrTableCell15"
-        xrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = xrSummary3
         Me.XrTableCell15.TextFormatString = "{0:n1}"
         Me.XrTableCell15.Weight = 0.6640187054320862R
         '
         'XrTableCell27
         '
-        Me.XrTableCell27.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([stop_time_hours] + [stop_time_hours_no_order])")})
+        Me.XrTableCell27.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([stop_time_hours])")})
         Me.XrTableCell27.Multiline = True
         Me.XrTableCell27.Name = "XrTableCell27"
-        xrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell27.Summary = xrSummary4
         Me.XrTableCell27.Text = "XrTableCell27"
         Me.XrTableCell27.TextFormatString = "{0:n1}"
@@ -721,7 +721,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell16.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([good_qty]) < 0, 0, sumSum([good_qty])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([good_qty]))")})
         Me.XrTableCell16.Name = "XrTableCell16"
-        xrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell16.Summary = xrSummary5
         Me.XrTableCell16.TextFormatString = "{0:n0}"
         Me.XrTableCell16.Weight = 0.7674325430204352R
@@ -730,7 +730,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell18.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([good_qty_alt_unit_2]) < 0, 0,sumSum([good_qty_alt_unit_2])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([good_qty_alt_unit_2]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell18.Name = "XrTableCell18"
-        xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell18.Summary = xrSummary6
         Me.XrTableCell18.TextFormatString = "{0:n0}"
         Me.XrTableCell18.Weight = 0.7057516900806701R
@@ -739,7 +739,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell19.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_qty]) < 0, 0,sumSum([scrap_qty])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_qty]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell19.Name = "XrTableCell19"
-        xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell19.Summary = xrSummary7
         Me.XrTableCell19.TextFormatString = "{0:n0}"
         Me.XrTableCell19.Weight = 0.7057512467795519R
@@ -748,7 +748,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell21.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_qty_alt_unit_2]) < 0, 0, sumSum([scrap_qty_alt_unit_2])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_qty_alt_unit_2]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell21.Name = "XrTableCell21"
-        xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell21.Summary = xrSummary8
         Me.XrTableCell21.TextFormatString = "{0:n0}"
         Me.XrTableCell21.Weight = 0.7057519978997127R
@@ -757,7 +757,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.cellSum_calculated_sccrap_percent.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", resources.GetString("cellSum_calculated_sccrap_percent.ExpressionBindings"))})
         Me.cellSum_calculated_sccrap_percent.Name = "cellSum_calculated_sccrap_percent"
-        xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.cellSum_calculated_sccrap_percent.Summary = xrSummary9
         Me.cellSum_calculated_sccrap_percent.TextFormatString = "{0:0.0%}"
         Me.cellSum_calculated_sccrap_percent.Weight = 0.7057516494414382R
@@ -766,7 +766,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell22.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([gross_std_unit]) < 0, 0, sumSum([gross_std_unit])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([gross_std_unit]))" & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell22.Name = "XrTableCell22"
-        xrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell22.Summary = xrSummary10
         Me.XrTableCell22.TextFormatString = "{0:n0}"
         Me.XrTableCell22.Weight = 0.7057522275446054R
@@ -775,7 +775,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell24.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([gross_alt_unit_2]) < 0, 0, sumSum([gross_alt_unit_2])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([gross_alt_unit_2]))" & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell24.Name = "XrTableCell24"
-        xrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell24.Summary = xrSummary11
         Me.XrTableCell24.TextFormatString = "{0:n0}"
         Me.XrTableCell24.Weight = 0.7057520862290343R
@@ -784,7 +784,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell17.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_qty_scrap_reason]) < 0, 0, sumSum([scrap_qty_scrap_reason])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_qty_scrap_reason]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell17.Name = "XrTableCell17"
-        xrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell17.Summary = xrSummary12
         Me.XrTableCell17.TextFormatString = "{0:n0}"
         Me.XrTableCell17.Weight = 0.7057512948313758R
@@ -794,7 +794,7 @@ Partial Class fensavo_production_report_different_units
         Me.XrTableCell20.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_qty_alt_unit_2_scrap_reason]) < 0, 0, sumSum([scrap_qty_alt_unit_" & _
                     "2_scrap_reason])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_qty_alt_unit_2_scrap_reason]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell20.Name = "XrTableCell20"
-        xrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell20.Summary = xrSummary13
         Me.XrTableCell20.TextFormatString = "{0:n0}"
         Me.XrTableCell20.Weight = 0.7057519145223458R
@@ -803,7 +803,7 @@ Partial Class fensavo_production_report_different_units
         '
         Me.XrTableCell25.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_plus_gross_std_unit]) < 0, 0, sumSum([scrap_plus_gross_std_unit])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_plus_gross_std_unit]))" & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell25.Name = "XrTableCell25"
-        xrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell25.Summary = xrSummary14
         Me.XrTableCell25.TextFormatString = "{0:n0}"
         Me.XrTableCell25.Weight = 0.7057524203626171R
@@ -813,7 +813,7 @@ Partial Class fensavo_production_report_different_units
         Me.XrTableCell23.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif([suppress_negative_values], " & Global.Microsoft.VisualBasic.ChrW(10) & "iif(sumSum([scrap_plus_gross_alt_unit_2]) < 0, 0, sumSum([scrap_plus_gross_alt_unit_" & _
                     "2])), " & Global.Microsoft.VisualBasic.ChrW(10) & "sumSum([scrap_plus_gross_alt_unit_2]))" & Global.Microsoft.VisualBasic.ChrW(10))})
         Me.XrTableCell23.Name = "XrTableCell23"
-        xrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell23.Summary = xrSummary15
         Me.XrTableCell23.TextFormatString = "{0:n0}"
         Me.XrTableCell23.Weight = 0.7058282241404105R
