@@ -35,27 +35,32 @@ Partial Public Class fensavo_report_operation_card_analysis
     ''' </summary>
     Private Sub XrLabel16_SummaryRowChanged(sender As Object, e As EventArgs) Handles lblNr_of_pallets.SummaryRowChanged
         Try
+            Try
+                nrOfLanes = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info7"), ".", ","))
+
+            Catch ex As Exception
+                ' A missing lane count only switches off the per-lane division. The roll and
+                ' pallet inputs read below are kept.
+                nrOfLanes = 0
+            End Try
+            Try
+                weightLPMRolls = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info2"), ".", ","))
+            Catch ex As Exception
+                weightLPMRolls = 0
+            End Try
             ' Dots are turned into commas, so parsing expects a culture whose decimal separator is
             ' a comma.
             qty = Convert.ToDouble(Replace(GetCurrentColumnValue("planned_op_qty"), ".", ","))
             rollweight = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info3"), ".", ","))
             rollsperpallet = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info20"), ".", ","))
             pallets_per_emb = Convert.ToDouble(Replace(GetCurrentColumnValue("other_info_3"), ".", ","))
-            Try
-                nrOfLanes = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info7"), ".", ","))
-                weightLPMRolls = Convert.ToDouble(Replace(GetCurrentColumnValue("part_info2"), ".", ","))
-
-            Catch ex As Exception
-                ' A missing lane count only switches off the per-lane division. The roll and
-                ' pallet inputs read above are kept.
-                nrOfLanes = 0
-            End Try
 
         Catch ex As Exception
             ' With qty at 0, both the roll and pallet counts come out as 0.
             qty = 0
             rollweight = 1
             rollsperpallet = 1
+            pallets_per_emb = 1
         End Try
 
     End Sub
