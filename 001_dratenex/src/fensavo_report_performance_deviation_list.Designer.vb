@@ -621,7 +621,7 @@ Partial Class fensavo_report_performance_deviation_list
         Me.XrLabel13.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:0.00}"
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel13.Summary = XrSummary3
         Me.XrLabel13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
@@ -644,7 +644,7 @@ Partial Class fensavo_report_performance_deviation_list
         Me.lblStop_part_sum.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:0.00}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblStop_part_sum.Summary = XrSummary4
         Me.lblStop_part_sum.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
