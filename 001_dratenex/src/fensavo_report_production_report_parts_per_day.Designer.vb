@@ -554,7 +554,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell42.Name = "XrTableCell42"
         Me.XrTableCell42.StylePriority.UseFont = False
         Me.XrTableCell42.StylePriority.UseTextAlignment = False
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell42.Summary = XrSummary1
         Me.XrTableCell42.Text = "run time"
         Me.XrTableCell42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -568,7 +568,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell43.Name = "XrTableCell43"
         Me.XrTableCell43.StylePriority.UseFont = False
         Me.XrTableCell43.StylePriority.UseTextAlignment = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell43.Summary = XrSummary2
         Me.XrTableCell43.Text = "prod qty"
         Me.XrTableCell43.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -582,7 +582,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell44.Name = "XrTableCell44"
         Me.XrTableCell44.StylePriority.UseFont = False
         Me.XrTableCell44.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell44.Summary = XrSummary3
         Me.XrTableCell44.Text = "prod cycles"
         Me.XrTableCell44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -597,7 +597,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell45.Name = "XrTableCell45"
         Me.XrTableCell45.StylePriority.UseFont = False
         Me.XrTableCell45.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell45.Summary = XrSummary4
         Me.XrTableCell45.Text = "XrTableCell4"
         Me.XrTableCell45.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -612,7 +612,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell46.Name = "XrTableCell46"
         Me.XrTableCell46.StylePriority.UseFont = False
         Me.XrTableCell46.StylePriority.UseTextAlignment = False
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell46.Summary = XrSummary5
         Me.XrTableCell46.Text = "cellScrap_reason1"
         Me.XrTableCell46.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -627,7 +627,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell47.Name = "XrTableCell47"
         Me.XrTableCell47.StylePriority.UseFont = False
         Me.XrTableCell47.StylePriority.UseTextAlignment = False
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell47.Summary = XrSummary6
         Me.XrTableCell47.Text = "cellScrap_reason2"
         Me.XrTableCell47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -642,7 +642,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell48.Name = "XrTableCell48"
         Me.XrTableCell48.StylePriority.UseFont = False
         Me.XrTableCell48.StylePriority.UseTextAlignment = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell48.Summary = XrSummary7
         Me.XrTableCell48.Text = "cellScrap_reason3"
         Me.XrTableCell48.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -999,6 +999,7 @@ Partial Class fensavo_report_production_report_parts_per_day
         Me.XrTableCell1.Name = "XrTableCell1"
         Me.XrTableCell1.StylePriority.UseFont = False
         Me.XrTableCell1.StylePriority.UseTextAlignment = False
+        Me.XrTableCell1.Summary = New DevExpress.XtraReports.UI.XRSummary() With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group}
         Me.XrTableCell1.Text = "XrTableCell1"
         Me.XrTableCell1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell1.TextFormatString = "{0:0.00}"
