@@ -478,7 +478,7 @@ Partial Class fensavo_report_production_report_work_order
         '
         'XrLabel35
         '
-        Me.XrLabel35.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif(([stop_time_during_prod_time]+[setup_time] + [run_time]) / 3600" & ControlChars.Lf & "<>0, [prod_qty] /  (([stop_time_during_prod_time]+[setup_time] + [run_time]) / 3600" & ControlChars.Lf & "), 0)")})
+        Me.XrLabel35.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "iif(([stop_time_during_prod_time] + [run_time]) / 3600" & ControlChars.Lf & "<>0, [prod_qty] /  (([stop_time_during_prod_time] + [run_time]) / 3600" & ControlChars.Lf & "), 0)")})
         Me.XrLabel35.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrLabel35.LocationFloat = New DevExpress.Utils.PointFloat(628.0593!, 22.99999!)
         Me.XrLabel35.Multiline = True
