@@ -686,7 +686,7 @@ Partial Class fensavo_report_scrap_visualisation
         Series4.View = SideBySideBarSeriesView4
         Me.XrChart6.SeriesSerializable = New DevExpress.XtraCharts.Series() {Series4}
         Me.XrChart6.SeriesTemplate.ArgumentDataMember = "report_data_machine_hours_view_machine_scrap.scrap_description"
-        Me.XrChart6.SeriesTemplate.FilterString = "[report_data_machine_hours_view_machine_scrap.scrap_qty] <> 0.0"
+        Me.XrChart6.SeriesTemplate.FilterString = "[report_data_machine_hours_view_machine_scrap.scrap_qty_alt_unit] <> 0.0"
         SideBySideBarSeriesLabel7.TextPattern = "{V:N0}"
         Me.XrChart6.SeriesTemplate.Label = SideBySideBarSeriesLabel7
         Me.XrChart6.SeriesTemplate.QualitativeSummaryOptions.SummaryFunction = "SUM([report_data_machine_hours_view_machine_scrap.scrap_qty_alt_unit])"
