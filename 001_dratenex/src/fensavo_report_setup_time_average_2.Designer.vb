@@ -664,7 +664,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell10.Name = "XrTableCell10"
         Me.XrTableCell10.StylePriority.UseFont = False
         Me.XrTableCell10.StylePriority.UseTextAlignment = False
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell10.Summary = XrSummary1
         Me.XrTableCell10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell10.Weight = 1.492537313432836
@@ -677,7 +677,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell11.StylePriority.UseFont = False
         Me.XrTableCell11.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:0.00}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell11.Summary = XrSummary2
         Me.XrTableCell11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell11.Weight = 1.492537313432836
@@ -690,7 +690,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell12.StylePriority.UseFont = False
         Me.XrTableCell12.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:0.00}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell12.Summary = XrSummary3
         Me.XrTableCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell12.Weight = 1.492537313432836
@@ -703,7 +703,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell13.StylePriority.UseFont = False
         Me.XrTableCell13.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:0.00}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell13.Summary = XrSummary4
         Me.XrTableCell13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell13.Weight = 1.492537313432836
@@ -716,7 +716,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell14.StylePriority.UseFont = False
         Me.XrTableCell14.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:0.00}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell14.Summary = XrSummary5
         Me.XrTableCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell14.Weight = 1.492537313432836
@@ -729,7 +729,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell15.StylePriority.UseFont = False
         Me.XrTableCell15.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:0.00}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = XrSummary6
         Me.XrTableCell15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell15.Weight = 1.492537313432836
@@ -742,7 +742,7 @@ Partial Class fensavo_report_setup_time_average_2
         Me.XrTableCell16.StylePriority.UseFont = False
         Me.XrTableCell16.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:0.00}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell16.Summary = XrSummary7
         Me.XrTableCell16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell16.Weight = 1.492537313432836
