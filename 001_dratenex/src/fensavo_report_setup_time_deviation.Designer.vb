@@ -718,7 +718,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel6.SizeF = New System.Drawing.SizeF(80.69159!, 23.0!)
         Me.XrLabel6.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:0.00}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel6.Summary = XrSummary10
         Me.XrLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel7
@@ -729,7 +729,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel7.SizeF = New System.Drawing.SizeF(74.92487!, 23.0!)
         Me.XrLabel7.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:0.00}"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel7.Summary = XrSummary11
         Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel8
@@ -740,7 +740,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel8.SizeF = New System.Drawing.SizeF(62.57104!, 23.0!)
         Me.XrLabel8.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = "{0:0.00}"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel8.Summary = XrSummary12
         Me.XrLabel8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel9
@@ -751,7 +751,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel9.SizeF = New System.Drawing.SizeF(71.80872!, 23.0!)
         Me.XrLabel9.StylePriority.UseTextAlignment = False
         XrSummary13.FormatString = "{0:0.00}"
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel9.Summary = XrSummary13
         Me.XrLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLine5
@@ -790,7 +790,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel17.StylePriority.UseTextAlignment = False
         XrSummary14.FormatString = "{0:0.00}"
         XrSummary14.Func = DevExpress.XtraReports.UI.SummaryFunc.Avg
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel17.Summary = XrSummary14
         Me.XrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel18
@@ -804,7 +804,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel18.StylePriority.UseTextAlignment = False
         XrSummary15.FormatString = "{0:0.00}"
         XrSummary15.Func = DevExpress.XtraReports.UI.SummaryFunc.Avg
-        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel18.Summary = XrSummary15
         Me.XrLabel18.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel19
@@ -818,7 +818,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel19.StylePriority.UseTextAlignment = False
         XrSummary16.FormatString = "{0:0.00}"
         XrSummary16.Func = DevExpress.XtraReports.UI.SummaryFunc.Avg
-        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel19.Summary = XrSummary16
         Me.XrLabel19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'XrLabel20
@@ -832,7 +832,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel20.StylePriority.UseTextAlignment = False
         XrSummary17.FormatString = "{0:0.00}"
         XrSummary17.Func = DevExpress.XtraReports.UI.SummaryFunc.Avg
-        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary17.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel20.Summary = XrSummary17
         Me.XrLabel20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         'lblFull_count
@@ -850,7 +850,7 @@ Partial Class fensavo_report_setup_time_deviation
         Me.XrLabel22.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrLabel22.SizeF = New System.Drawing.SizeF(100.0!, 23.0!)
         XrSummary18.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
-        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel22.Summary = XrSummary18
         'XrPictureBox1
         Me.XrPictureBox1.AnchorHorizontal = DevExpress.XtraReports.UI.HorizontalAnchorStyles.Left
