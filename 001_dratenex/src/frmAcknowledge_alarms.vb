@@ -54,7 +54,12 @@ Public Class frmAcknowledge_alarms
     Private Sub download_open_alarms() Handles bgwLoad_open_alarms.DoWork
         ' Runs on the worker thread. The result is passed through the field, and the completed
         ' handler reads it on the UI thread.
-        dsAlarm_list = objws.fensavo_get_open_alarms_for_machine_by_user(StrCompany_id, StrCompany_key, usFensavo.Username)
+        Try
+            dsAlarm_list = objws.fensavo_get_open_alarms_for_machine_by_user(StrCompany_id, StrCompany_key, usFensavo.Username)
+        Catch ex As Exception
+            dsAlarm_list = Nothing
+            logg("Exception in frmAcknowledge_alarms - download_open_alarms, message: " & ex.Message)
+        End Try
     End Sub
     Private Sub fill_form_open_alarms() Handles bgwLoad_open_alarms.RunWorkerCompleted
         Try
@@ -87,7 +92,12 @@ Public Class frmAcknowledge_alarms
 #End Region
 #Region "acknowledged alarms"
     Private Sub download_acknowledged_alarms() Handles bgwLoad_closed_alarms.DoWork
-        dsAcknowledged_alarm_list = objws.fensavo_get_acknowledged_alarms_for_machine_by_user(StrCompany_id, StrCompany_key, usFensavo.Username)
+        Try
+            dsAcknowledged_alarm_list = objws.fensavo_get_acknowledged_alarms_for_machine_by_user(StrCompany_id, StrCompany_key, usFensavo.Username)
+        Catch ex As Exception
+            dsAcknowledged_alarm_list = Nothing
+            logg("Exception in frmAcknowledge_alarms - download_acknowledged_alarms, message: " & ex.Message)
+        End Try
 
 
     End Sub
