@@ -281,7 +281,7 @@ Public Class frmActivity_list_dx
       ucActivity_list.restore_xml_settings(True)
 
     Catch ex As Exception
-
+      logg("Errors occurred in frmActivity_list_dx, load_grid, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
     End Try
 
     ucActivity_list.ResumeLayout()
@@ -291,6 +291,7 @@ Public Class frmActivity_list_dx
   End Sub
 
   Private Sub btnActivity_list_close_Click(sender As Object, e As EventArgs) Handles btnActivity_list_close.Click
+    Me.Close()
     Me.Dispose()
   End Sub
 
