@@ -325,6 +325,8 @@ Public Class frmAdd_certificate_replace_value
 
             Next
 
+            Return True
+
         Catch ex As Exception
             logg("Exception in frmAdd_certificate_replace_value - addDatasource, message: " & ex.Message)
         End Try
