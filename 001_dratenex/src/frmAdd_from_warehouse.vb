@@ -185,6 +185,7 @@ Public Class frmAdd_from_warehouse
     End Sub
     Private Sub bgwLoad_work_order_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_work_order.DoWork
         Try
+            dsWork_order = Nothing
             dsWork_order = objws.fensavo_get_top_work_order_in_timestamp_on_machine(StrCompany_id, StrCompany_key, strMachine_id, strTime_stamp)
         Catch ex As Exception
             logg("Exception in frmAdd_from_warehouse - bgwLoad_work_order_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -217,6 +218,7 @@ Public Class frmAdd_from_warehouse
                 lblStart_time.Text = IIf(IsDBNull(rwOrder.Item("start_time")), "", rwOrder.Item("start_time"))
                 lblStop_time.Text = IIf(IsDBNull(rwOrder.Item("end_time")), "", rwOrder.Item("end_time"))
             Else
+                btnCreate.Enabled = False
                 MsgBox(tlFensavo.Tl(5616), vbOKOnly + vbExclamation, tlFensavo.Tl(2832))
             End If
         Catch ex As Exception
