@@ -286,7 +286,7 @@ Public Class frmAdd_new_sf0_test
         Dim drSource As DataRow
         Dim taNew_internal_test As Internal_activity
         Dim strNew_record_no, strNew_activity_record_no, strPart_no, strPart_type, strTimestamp As String
-        Dim intCard_no, intP_order As Integer
+        Dim intCard_no, intP_order, intNew_record_no As Integer
         Dim dsChild_data As DataSet
 
         Try
@@ -303,9 +303,9 @@ Public Class frmAdd_new_sf0_test
                     taNew_internal_test.Other_record_link = drSource.Item("record_no")
                     ' A missing machine_id becomes "ALL".
                     taNew_internal_test.Machine_Id = IIf(IsDBNull(drSource.Item("machine_id")), "ALL", drSource.Item("machine_id"))
-                    ' From here on, intChild_record_no holds the started test instead of the
-                    ' template, and the updates below target it.
-                    Me.intChild_record_no = taNew_internal_test.start_activity(usFensavo.Username, True, DateTime.MinValue, 1)
+                    ' The started test's record number is kept apart from the template's, and
+                    ' the updates below target it.
+                    intNew_record_no = taNew_internal_test.start_activity(usFensavo.Username, True, DateTime.MinValue, 1)
 
                     strPart_no = IIf(IsDBNull(drSource.Item("part_no")), "", drSource.Item("part_no"))
                     strPart_type = IIf(IsDBNull(drSource.Item("part_type_id")), "", drSource.Item("part_type_id"))
@@ -316,14 +316,14 @@ Public Class frmAdd_new_sf0_test
                     ' The test's checklist needs a "timestamp" entry. If the update fails, the
                     ' form stays open with StartedRecordNo at -1, and the test already started
                     ' above remains.
-                    If Not objws.fensavo_update_internal_activity_checklist_value_by_name_16_1_15(StrCompany_id, StrCompany_key, Me.intChild_record_no, strTimestamp, 1, "timestamp", "") Then
+                    If Not objws.fensavo_update_internal_activity_checklist_value_by_name_16_1_15(StrCompany_id, StrCompany_key, intNew_record_no, strTimestamp, 1, "timestamp", "") Then
                         MsgBox("Misslyckades med att skapa testet. Aktiviteten saknar en checklista med timestamp.", vbInformation, "Skapa test")
                         Me.StartedRecordNo = -1
                         Exit Sub
                     End If
 
                     'Add production details.
-                    If Not objws.fensavo_update_internal_activity_work_order_info(StrCompany_id, StrCompany_key, Me.intChild_record_no, strPart_no, strPart_type, intCard_no, intP_order) Then
+                    If Not objws.fensavo_update_internal_activity_work_order_info(StrCompany_id, StrCompany_key, intNew_record_no, strPart_no, strPart_type, intCard_no, intP_order) Then
                         MsgBox("Misslyckades med att skapa testet. Misslyckades med att uppdatera produktionsinställningar på testet.", vbInformation, "Skapa test")
                         Me.StartedRecordNo = -1
                         Exit Sub
@@ -331,7 +331,7 @@ Public Class frmAdd_new_sf0_test
 
                     ' StartedRecordNo is set only after both updates succeed, so the caller sees
                     ' -1 for every other outcome.
-                    StartedRecordNo = Me.intChild_record_no
+                    StartedRecordNo = intNew_record_no
                     Me.Close()
                 Else
                     MsgBox("Hittade ej aktiviteten som är vald som test aktivitet.", MsgBoxStyle.Exclamation, "Skapa test")
