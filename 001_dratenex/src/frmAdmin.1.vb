@@ -173,10 +173,10 @@ Partial Public Class frmAdmin
                 Dim StrDepartment As String
                 StrDepartment = Me.cmbUser_department.Text
                 Dim n As Integer = InStr(StrDepartment, ":") - 1
-                StruserDepartment = Trim(Microsoft.VisualBasic.Left(StrDepartment, n))
+                StruserDepartment = Trim(Microsoft.VisualBasic.Left(StrDepartment, Math.Max(n, 0)))
                 StrDepartment = Me.cmbUser_language.Text
                 n = InStr(StrDepartment, ":") - 1
-                StrLang_code = Trim(Microsoft.VisualBasic.Left(StrDepartment, n))
+                StrLang_code = Trim(Microsoft.VisualBasic.Left(StrDepartment, Math.Max(n, 0)))
                 StrDepartment = Me.cmbUser_category.Text
                 If StrDepartment <> "" Then
                     If cmbUser_category.Items.Count > 0 Then
@@ -316,24 +316,24 @@ Partial Public Class frmAdmin
                                 "employee_pin_code, webuser, web_only_machine_interface, web_single_machine, resource_planning, dashboard_only, only_ia, " &
                                 "widget_template, push_notice_key, deny_system_messages, ip_whitelist, valid_until )" & vbCrLf
 
-                    StrInsert = StrInsert & "values ('" & StrCompany_id & "', '" & StrUser_name_sql & "', '" & StrLast_name & " ', '" & StrFirst_name & "', '" & StrPassword & " ', '" & StrUser_type & "', " &
-                        IIf(String.IsNullOrWhiteSpace(StruserDepartment), "NULL", "'" & StruserDepartment & "'") & ", '" & StrLang_code & "', '" & StrEpost & "', '" & StrSystem_messages & " ', '" & StrDirect_phone & "', '" & StrMobile & "', " &
+                    StrInsert = StrInsert & "values ('" & StrCompany_id & "', '" & StrUser_name_sql & "', '" & StrLast_name & "', '" & StrFirst_name & "', '" & StrPassword & "', '" & StrUser_type & "', " &
+                        IIf(String.IsNullOrWhiteSpace(StruserDepartment), "NULL", "'" & StruserDepartment & "'") & ", '" & StrLang_code & "', '" & StrEpost & "', '" & StrSystem_messages & "', '" & StrDirect_phone & "', '" & StrMobile & "', " &
                         IIf(String.IsNullOrWhiteSpace(StrZone), "NULL", "'" & StrZone & "'") & ", " &
                         IIf(String.IsNullOrWhiteSpace(StrCategory), "NULL", "'" & StrCategory & "'") & ", '" & StrMy_machine_direct & "', '" & StrSite & "', " & IIf(String.IsNullOrEmpty(StrEmployee), "NULL", "'" & StrEmployee & "'") & ", '" & StrShow_machine_priority & "' , '" & StrShow_cavity_reduction & "', '" & StrShow_ee & "', '" & StrShow_quality & "', '" & StrShow_warning & "', '" & StrShow_overview & "', '" & StrShow_cavities & "', '" & StrOverview & "', '" & StrConsumption_mail & "', '" & StrShow_warning_order_ready & "', " & StrRemaining_minutes & ", '" & StrKPI_group & "', '" & StrInternal_activity_function & "', '" & Show_warning_uncoded_stops & "', '" & Str_overview_info & "', " & Str_view_order_overview & ", '" & bol_show_warning_internal_activity & "', '" & bol_show_alarm_in_client & "', '" & Trim(strDomain_user) & "', " & IIf(cbxActive_user.CheckState = System.Windows.Forms.CheckState.Checked, "1", "0") & ", " & IIf(bol_show_tool_menu_in_client, "1", "0") & ", " & IIf(String.IsNullOrEmpty(StrEmployee_pin_code), "NULL", "'" & StrEmployee_pin_code & "'") & ", " & IIf(bol_webuser, "1", "0") & ", " & IIf(bol_web_only_machine_interface, "1", "0") & ", " & IIf(StrWeb_single_machine = "NULL", "NULL", "'" & StrWeb_single_machine & "'") & ", " & IIf(bol_resource_planning, "1", "0") & ", "
-                    StrInsert = StrInsert & IIf(bol_dashboard_only, "1", "0") & ", " & IIf(bol_only_ia, "1", "0") & "," & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), IIf(cbWidget_template.Text <> tlFensavo.Tl(580), "'" & StrWidget_template_sql & "'", "NULL"), "NULL") & ", '" & StrPush_notice_key & "', " & IIf(bol_deny_system_messages, "1", "0") & ", '" & Str_ip_whitelist & "', " & IIf(DatetimeUtil <> Nothing, "'" & DatetimeUtil & "'", "NULL") & ")"
+                    StrInsert = StrInsert & IIf(bol_dashboard_only, "1", "0") & ", " & IIf(bol_only_ia, "1", "0") & "," & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), IIf(cbWidget_template.Text <> tlFensavo.Tl(580), "'" & StrWidget_template_sql & "'", "NULL"), "NULL") & ", '" & StrPush_notice_key & "', " & IIf(bol_deny_system_messages, "1", "0") & ", '" & Str_ip_whitelist & "', " & IIf(DatetimeUtil <> Nothing, "'" & DatetimeUtil.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", "NULL") & ")"
 
                 Else
 
 
-                    StrInsert = "update object_user SET company_id = '" & StrCompany_id & "', username = '" & StrUser_name_sql & "', last_name = '" & StrLast_name & "', first_name = '" & StrFirst_name & " ', signature = '" & StrPassword & "', usertype = '" & StrUser_type & "', " & _
+                    StrInsert = "update object_user SET company_id = '" & StrCompany_id & "', username = '" & StrUser_name_sql & "', last_name = '" & StrLast_name & "', first_name = '" & StrFirst_name & "', signature = '" & StrPassword & "', usertype = '" & StrUser_type & "', " & _
         "default_department = " & IIf(String.IsNullOrWhiteSpace(StruserDepartment), "NULL", "'" & StruserDepartment & "'") & ", lang_code = '" & StrLang_code & "', epost = '" & StrEpost & "', system_messages = '" & StrSystem_messages & "', " & _
-        "direct_phone = '" & StrDirect_phone & "', mobile = '" & StrMobile & " ', zone = " & IIf(String.IsNullOrWhiteSpace(StrZone), "NULL", "'" & StrZone & "'") & ", " & _
+        "direct_phone = '" & StrDirect_phone & "', mobile = '" & StrMobile & "', zone = " & IIf(String.IsNullOrWhiteSpace(StrZone), "NULL", "'" & StrZone & "'") & ", " & _
                     "machine_category = " & IIf(String.IsNullOrWhiteSpace(StrCategory), "NULL", "'" & StrCategory & "'") & ", my_machines_direct = '" & StrMy_machine_direct & "', site = '" & StrSite & "', employee = " & IIf(String.IsNullOrEmpty(StrEmployee), "NULL", "'" & StrEmployee & "'") & ", show_machine_priority = '" & StrShow_machine_priority & "', show_cavity_reduction = '" & StrShow_cavity_reduction & "', " & _
                     "show_ee = '" & StrShow_ee & "', show_quality = '" & StrShow_quality & "', show_warning = '" & StrShow_warning & "', show_overview_type = '" & StrShow_overview & "', show_cavities = '" & StrShow_cavities & "', overview_type = '" & StrOverview & "', " & _
                     "consumption_mail = '" & StrConsumption_mail & "', show_warning_order_ready = '" & StrShow_warning_order_ready & "', order_remaining_time = " & StrRemaining_minutes & ", KPI_group = '" & StrKPI_group & "', internal_activity_type = '" & StrInternal_activity_function & "', " & _
                     "show_warning_uncoded_stops = '" & Show_warning_uncoded_stops & "', overview_info = '" & Str_overview_info & "', view_order_overview = " & Str_view_order_overview & ", show_warning_internal_activity = '" & bol_show_warning_internal_activity & "', show_alarm_in_client = '" & bol_show_alarm_in_client & "', domain_user = '" & Trim(strDomain_user) & "', " &
-                    "active_user = " & IIf(cbxActive_user.CheckState = System.Windows.Forms.CheckState.Checked, "1", "0") & ", show_tool_menu_in_client = " & IIf(bol_show_tool_menu_in_client, "1", "0") & ", employee_pin_code = " & IIf(String.IsNullOrEmpty(StrEmployee_pin_code), "NULL", "'" & StrEmployee_pin_code & "'") & ", webuser = " & IIf(bol_webuser, "1", "0") & ", web_only_machine_interface = " & IIf(bol_web_only_machine_interface, "1", "0") & ", web_single_machine ='" & StrWeb_single_machine & "', resource_planning = " & IIf(bol_resource_planning, "1", "0") & ", dashboard_only = " & IIf(bol_dashboard_only, "1", "0") & ", " & _
-                        "only_ia = " & IIf(bol_only_ia, "1", "0") & ", widget_template = " & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), "'" & StrWidget_template_sql & "'", "NULL") & ", push_notice_key = '" & StrPush_notice_key & "', deny_system_messages = " & IIf(bol_deny_system_messages, "1", "0") & ", ip_whitelist = '" & Str_ip_whitelist & "', valid_until = " & IIf(DatetimeUtil <> Nothing, "'" & DatetimeUtil & "'", "NULL") & " WHERE record_no = " & intRecord_no
+                    "active_user = " & IIf(cbxActive_user.CheckState = System.Windows.Forms.CheckState.Checked, "1", "0") & ", show_tool_menu_in_client = " & IIf(bol_show_tool_menu_in_client, "1", "0") & ", employee_pin_code = " & IIf(String.IsNullOrEmpty(StrEmployee_pin_code), "NULL", "'" & StrEmployee_pin_code & "'") & ", webuser = " & IIf(bol_webuser, "1", "0") & ", web_only_machine_interface = " & IIf(bol_web_only_machine_interface, "1", "0") & ", web_single_machine = " & IIf(StrWeb_single_machine = "NULL", "NULL", "'" & StrWeb_single_machine & "'") & ", resource_planning = " & IIf(bol_resource_planning, "1", "0") & ", dashboard_only = " & IIf(bol_dashboard_only, "1", "0") & ", " & _
+                        "only_ia = " & IIf(bol_only_ia, "1", "0") & ", widget_template = " & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), "'" & StrWidget_template_sql & "'", "NULL") & ", push_notice_key = '" & StrPush_notice_key & "', deny_system_messages = " & IIf(bol_deny_system_messages, "1", "0") & ", ip_whitelist = '" & Str_ip_whitelist & "', valid_until = " & IIf(DatetimeUtil <> Nothing, "'" & DatetimeUtil.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", "NULL") & " WHERE record_no = " & intRecord_no
 
                 End If
 
@@ -343,7 +343,7 @@ Partial Public Class frmAdmin
                     error_number(StrInsert_result)
                 Else
 
-                    Dim arr_user_values As String() = {"username=" & StrUser_name, "usertype=" & StrUser_type, "web_single_machine=" & bol_web_only_machine_interface.ToString, "dashboard_only=" & bol_dashboard_only.ToString, "widget_template=" & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), cbWidget_template.Text, "null")}
+                    Dim arr_user_values As String() = {"username=" & StrUser_name, "usertype=" & StrUser_type, "web_single_machine=" & get_separated_string_from_multi_combobox(ccbeVisibleMachines, "|"), "dashboard_only=" & bol_dashboard_only.ToString, "widget_template=" & IIf(cbWidget_template.Text <> tlFensavo.Tl(580), cbWidget_template.Text, "null")}
                     create_user_updated_event(array_to_json(arr_user_values))
 
                     bol_clear_user_form = True
