@@ -50,7 +50,7 @@ Partial Public Class frmAdmin
         Dim strMsg As String = ""
 
         Try
-            If IsNothing(dr) And intRecord_no <> -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(334))
                 Exit Sub
             Else
@@ -294,6 +294,8 @@ Partial Public Class frmAdmin
             Call modShared.logg("Error save_eTouch_scrap_reasons, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             modBugsnag.LeaveBreadCrumbs("Errors occurred frmAdmin - save_eTouch_scrap_reasons", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(334))
+            Throw
         End Try
     End Sub
     Private Sub btneTouch_scrap_reasons_edit_Click(sender As Object, e As EventArgs) Handles btneTouch_scrap_reasons_edit.Click
@@ -439,7 +441,7 @@ Partial Public Class frmAdmin
                 dr = gveTouch_scrap_reasons.GetDataRow(gveTouch_scrap_reasons.FocusedRowHandle)
             End If
 
-            If IsNothing(dr) And intRecord_no <> -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(334))
             Else
                 intRecord_no = dr("record_no")
