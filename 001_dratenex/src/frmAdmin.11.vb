@@ -71,6 +71,8 @@ Partial Public Class frmAdmin
             logg("Error save_eTouch_parameters, " + ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_eTouch_parameters")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) + ", " + tlFensavo.Tl(1111) + "!", , tlFensavo.Tl(334))
+            Throw
         End Try
     End Sub
 
@@ -145,10 +147,10 @@ Partial Public Class frmAdmin
         Dim DGR As DataGridViewRow = dgveTouch_printers.CurrentRow
         Dim StrQuery As String = ""
         Try
-            If IsNothing(DGR) And intRecord_no <> -1 Then
+            If IsNothing(DGR) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(334))
             Else
-                intRecord_no = DGR.Cells("record_no").Value
+                If Not IsNothing(DGR) Then intRecord_no = DGR.Cells("record_no").Value
                 If MsgBox(tlFensavo.Tl(499), MsgBoxStyle.OkCancel, tlFensavo.Tl(334)) = MsgBoxResult.Ok Then
                     StrQuery = "delete from object_printer where company_id = '" + StrCompany_id + "' and record_no = " & intRecord_no
                     If BolProxy Then
@@ -265,6 +267,8 @@ Partial Public Class frmAdmin
             logg("Error save_shifts, " + ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_shifts")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) + ", " + tlFensavo.Tl(1111) + "!", , tlFensavo.Tl(18))
+            Throw
         End Try
     End Sub
     Private Sub btnShift_cancel_Click(sender As Object, e As EventArgs) Handles btnShift_cancel.Click
@@ -289,10 +293,10 @@ Partial Public Class frmAdmin
         Dim DGR As DataGridViewRow = dgvShifts.CurrentRow
         Dim StrQuery As String = ""
         Try
-            If IsNothing(DGR) And intRecord_no <> -1 Then
+            If IsNothing(DGR) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(18))
             Else
-                intRecord_no = DGR.Cells("record_no").Value
+                If Not IsNothing(DGR) Then intRecord_no = DGR.Cells("record_no").Value
                 If MsgBox(tlFensavo.Tl(499), MsgBoxStyle.OkCancel, tlFensavo.Tl(18)) = MsgBoxResult.Ok Then
                     StrQuery = "delete from object_shifts where company_id = '" + StrCompany_id + "' and record_no = " & intRecord_no
                     If BolProxy Then
