@@ -281,7 +281,7 @@ Partial Public Class frmAdmin
             Dim strCheck_return As String = ""
             Dim strSQL As String = ""
 
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
 
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(18))
 
