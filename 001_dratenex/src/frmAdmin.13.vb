@@ -134,8 +134,8 @@ Partial Public Class frmAdmin
 
                 Dim curRow As Integer
                 Dim topRow As Integer
-                curRow = gvDaytypes.FocusedRowHandle
-                topRow = gvDaytypes.TopRowIndex
+                curRow = gvDaytype_schedules.FocusedRowHandle
+                topRow = gvDaytype_schedules.TopRowIndex
                 If answer = MsgBoxResult.Ok Then
                     stSQL = "delete from object_day_type_schedule where company_id = '" + StrCompany_id + "' and record_no = " & intDaytype_schedules_record_no
                     If BolProxy Then
@@ -149,8 +149,8 @@ Partial Public Class frmAdmin
 
                 Call empty_daytype_schedule()
                 Call load_daytype_schedule_list()
-                gvDaytypes.FocusedRowHandle = curRow
-                gvDaytypes.TopRowIndex = topRow
+                gvDaytype_schedules.FocusedRowHandle = curRow
+                gvDaytype_schedules.TopRowIndex = topRow
             End If
         Catch ex As Exception
             logg("Error btnDaytype_schedule_delete_Click, " & ex.Message)
@@ -294,7 +294,7 @@ Partial Public Class frmAdmin
         Dim strResult = ""
         Dim stSQL = ""
         Try
-            If IsNothing(temp_row) And (Not intRecord_no = -1) Then
+            If IsNothing(temp_row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(18))
 
                 Return
