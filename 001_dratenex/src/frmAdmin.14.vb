@@ -26,8 +26,8 @@ Partial Public Class frmAdmin
                         MsgBox(tlFensavo.Tl(509), MsgBoxStyle.Exclamation, tlFensavo.Tl(18))
                     End If
                 End If
-                empty_calendar_name_template()
-                load_calendar_template_name_list()
+                empty_calendar_template_schedule()
+                load_calendar_template_schedule()
             End If
         Catch ex As Exception
             logg("Error btnCalendar_template_schedule_delete_Click, " & ex.Message, vbNullString, "yyyy-MM-dd HH:mm:ss", "")
@@ -86,6 +86,8 @@ Partial Public Class frmAdmin
             logg("Error save_calendar_template_schedule, " & ex.Message, vbNullString, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_calendar_template_schedule", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(18))
+            Throw
         End Try
 
     End Sub
@@ -151,6 +153,10 @@ Partial Public Class frmAdmin
         objrow = dgvCalendar_create_list.CurrentRow
 
         Try
+            If IsNothing(objrow) Then
+                MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(18))
+                Exit Sub
+            End If
             If Not IsDBNull(objrow.Cells("calendar_id").Value) Then
                 id = objrow.Cells("calendar_id").Value
             End If
@@ -293,6 +299,8 @@ Partial Public Class frmAdmin
             logg("Error save_calendar_name, " & ex.Message, vbNullString, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_calendar_name", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(18))
+            Throw
         End Try
     End Sub
 
