@@ -18,7 +18,7 @@ Partial Public Class frmAdmin
         Dim strDay_type_description As String = ""
 
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(18))
                 Exit Sub
             End If
