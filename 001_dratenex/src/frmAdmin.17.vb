@@ -125,21 +125,22 @@ Partial Public Class frmAdmin
                 cbxActive_user.CheckState = CheckState.Checked
             End If
 
-            If IsDBNull(obj_row("direct_phone")) = False Then txtUser_direct_phone.Text = obj_row("direct_phone")
-            If IsDBNull(obj_row("epost")) = False Then txtUser_email.Text = obj_row("epost")
-            If IsDBNull(obj_row("first_name")) = False Then txtUser_first_name.Text = obj_row("first_name")
-            If IsDBNull(obj_row("last_name")) = False Then txtUser_last_name.Text = obj_row("last_name")
-            If IsDBNull(obj_row("mobile")) = False Then txtUser_mobile.Text = obj_row("mobile")
-            If IsDBNull(obj_row("usertype")) = False Then txtUser_security.Text = obj_row("usertype")
-            If IsDBNull(obj_row("signature")) = False Then txtUser_signature.Text = obj_row("signature")
-            If IsDBNull(obj_row("username")) = False Then txtUser_username.Text = obj_row("username")
+            If IsDBNull(obj_row("direct_phone")) = False Then txtUser_direct_phone.Text = obj_row("direct_phone") Else txtUser_direct_phone.Text = ""
+            If IsDBNull(obj_row("epost")) = False Then txtUser_email.Text = obj_row("epost") Else txtUser_email.Text = ""
+            If IsDBNull(obj_row("first_name")) = False Then txtUser_first_name.Text = obj_row("first_name") Else txtUser_first_name.Text = ""
+            If IsDBNull(obj_row("last_name")) = False Then txtUser_last_name.Text = obj_row("last_name") Else txtUser_last_name.Text = ""
+            If IsDBNull(obj_row("mobile")) = False Then txtUser_mobile.Text = obj_row("mobile") Else txtUser_mobile.Text = ""
+            If IsDBNull(obj_row("usertype")) = False Then txtUser_security.Text = obj_row("usertype") Else txtUser_security.Text = ""
+            If IsDBNull(obj_row("signature")) = False Then txtUser_signature.Text = obj_row("signature") Else txtUser_signature.Text = ""
+            If IsDBNull(obj_row("username")) = False Then txtUser_username.Text = obj_row("username") Else txtUser_username.Text = ""
 
-            If IsDBNull(obj_row("employee")) = False Then txtUser_employee.Text = obj_row("employee")
+            If IsDBNull(obj_row("employee")) = False Then txtUser_employee.Text = obj_row("employee") Else txtUser_employee.Text = ""
 
 
             ' Category, zone and language items are matched on the trimmed text before the first
             ' ":". Each item must contain a colon. With none, InStr gives 0 and m is -1. Left then
             ' throws, and the load stops in the outer handler.
+            cmbUser_category.SelectedIndex = -1
             If IsDBNull(obj_row("machine_category")) = False Then
                 user_cat = obj_row("machine_category")
                 '####################################################################
@@ -160,6 +161,7 @@ Partial Public Class frmAdmin
                 End If
             End If
 
+            cmbUser_zone.SelectedIndex = -1
             If IsDBNull(obj_row("zone")) = False Then
                 user_zone = obj_row("zone")
 
@@ -177,6 +179,7 @@ Partial Public Class frmAdmin
                 End If
             End If
 
+            cmbUser_department.SelectedIndex = -1
             If IsDBNull(obj_row("default_department")) = False Then
 
 
@@ -199,6 +202,7 @@ Partial Public Class frmAdmin
                 End If
             End If
 
+            cmbUser_language.SelectedIndex = -1
             If IsDBNull(obj_row("lang_code")) = False Then
                 user_lang = obj_row("lang_code")
                 '####################################################################
@@ -216,6 +220,7 @@ Partial Public Class frmAdmin
                     Next i
                 End If
             End If
+            cmbUser_site.SelectedIndex = -1
             If IsDBNull(obj_row("site")) = False Then
                 user_site = obj_row("site")
 
