@@ -98,7 +98,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(row) = True And intRecord_no <> -1 Then
+            If IsNothing(row) = True Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(14))
             Else
                 intRecord_no = row("record_no")
@@ -208,7 +208,9 @@ Partial Public Class frmAdmin
 
             Next
             ' Delete the last separator
-            get_separated_string_from_multi_combobox = get_separated_string_from_multi_combobox.Substring(0, Len(get_separated_string_from_multi_combobox) - 1)
+            If Len(get_separated_string_from_multi_combobox) > 0 Then
+                get_separated_string_from_multi_combobox = get_separated_string_from_multi_combobox.Substring(0, Len(get_separated_string_from_multi_combobox) - 1)
+            End If
         Catch ex As Exception
             Call logg("Exception in frmAdmin.get_separated_string_from_multi_combobox, message : " & ex.Message)
         End Try
