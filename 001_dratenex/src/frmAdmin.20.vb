@@ -1074,7 +1074,7 @@ Partial Public Class frmAdmin
 
                 If Not IsDBNull(row.Item("day_break_time")) Then
                     teMachine_break_time.Time = row.Item("day_break_time")
-                    teMachine_break_time.Text = String.Format("HH:mm:ss")
+                    teMachine_break_time.Text = teMachine_break_time.Time.ToString("HH:mm:ss")
                 Else
                     ' CDate("00:00:00") gives midnight.
                     teMachine_break_time.Time = CDate("00:00:00")
@@ -1284,7 +1284,7 @@ Partial Public Class frmAdmin
                         txtAdmin_machines_PD_min_run_to_calc_min.Text = "0"
                     End If
                 Catch ex As Exception
-                    txtAdmin_machines_PD_interval.Text = "0"
+                    txtAdmin_machines_PD_min_run_to_calc_min.Text = "0"
                 End Try
                 Try
                     If Not IsDBNull(row.Item("performance_loss_percent")) Then
@@ -1293,7 +1293,7 @@ Partial Public Class frmAdmin
                         txtAdmin_machines_PD_performance_loss_percent.Text = "0"
                     End If
                 Catch ex As Exception
-                    txtAdmin_machines_PD_interval.Text = "0"
+                    txtAdmin_machines_PD_performance_loss_percent.Text = "0"
                 End Try
                 Try
                     If Not IsDBNull(row.Item("performance_gain_percent")) Then
