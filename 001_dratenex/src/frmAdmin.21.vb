@@ -6,7 +6,7 @@ Partial Public Class frmAdmin
         Try
             Dim dr As DataRow = gvMachines.GetFocusedDataRow
             Dim strSQL As String = ""
-            If IsNothing(dr) And Not (intRecord_no = -1) Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(1))
                 Exit Sub
             End If
