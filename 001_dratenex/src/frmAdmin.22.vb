@@ -1588,7 +1588,7 @@ Partial Public Class frmAdmin
                     "', '" & str_scrap_reason_template &
                     "', '" & str_special_function_template &
                     "', '" & str_stop_reason_template &
-                    "', " & StringToDouble(double_autoscrap_percent) &
+                    "', " & DoubleToString(double_autoscrap_percent) &
                     ", '" & str_etouch_parameters_template &
                     "', " & remainingPalletWarning.ToString() &
                     ", " & int_weight_time_interval &
@@ -1772,7 +1772,7 @@ Partial Public Class frmAdmin
                     "', template_machine_scrap_reasons = '" & str_scrap_reason_template &
                     "', template_machine_special_functions ='" & str_special_function_template &
                     "', template_machine_stop_reasons = '" & str_stop_reason_template &
-                    "', auto_scrap_percent = " & StringToDouble(double_autoscrap_percent) &
+                    "', auto_scrap_percent = " & DoubleToString(double_autoscrap_percent) &
                     ", template_machine_etouch_parameters = '" & str_etouch_parameters_template &
                     "', remaining_pallet_warning = " & remainingPalletWarning.ToString() &
                     ", weight_time_interval = " & int_weight_time_interval &
