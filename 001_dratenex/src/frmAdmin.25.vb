@@ -215,12 +215,14 @@ Partial Public Class frmAdmin
         Dim result As String = ""
 
         Try
-            If IsNothing(cRow) And intRecord_no <> -1 Then
+            If IsNothing(cRow) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(2))
                 Exit Sub
             End If
 
-            intRecord_no = cRow.Cells("record_no").Value
+            If Not IsNothing(cRow) Then
+                intRecord_no = cRow.Cells("record_no").Value
+            End If
 
             If MsgBox(tlFensavo.Tl(499), MsgBoxStyle.OkCancel, tlFensavo.Tl(2)) = vbOK Then
                 query = "delete from object_departments where company_id = '" & StrCompany_id & "' and record_no = " & intRecord_no
@@ -333,8 +335,10 @@ Partial Public Class frmAdmin
 
         Catch ex As Exception
             logg("Error save_department, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(2))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_department")
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
