@@ -24,7 +24,7 @@ Partial Public Class frmAdmin
         Dim strSQL As String = ""
 
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(332))
                 Exit Sub
             End If
@@ -240,7 +240,7 @@ Partial Public Class frmAdmin
         Dim strSQL As String = ""
         Dim strOutput As String
         Try
-        If IsNothing(row) And intRecord_no <> -1 Then
+        If IsNothing(row) Then
             MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(331))
             Exit Sub
         End If
