@@ -369,8 +369,8 @@ Partial Public Class frmAdmin
 
         'work with the reset_code component
 
-        Me.cmbStopreason_reset_code.SelectedItem = -1
-        Me.cmbStopreason_reset_event.SelectedItem = -1
+        Me.cmbStopreason_reset_code.SelectedIndex = -1
+        Me.cmbStopreason_reset_event.SelectedIndex = -1
         ' Option Strict Off converts this string to a Date at run time. 1900-01-01 00:00 is the
         ' value a cleared form shows.
         Me.dtpStopreason_reset_time.Value = "1900-01-01 00:00:00"
