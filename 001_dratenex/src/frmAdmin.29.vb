@@ -561,8 +561,8 @@ Partial Public Class frmAdmin
                     cmbStopreason_reset_event.SelectedIndex = -1
                     cmbStopreason_reset_event.SelectedItem = dr("reset_event")
                 Catch ex As Exception
-                    ' Here the Catch assigns the item 0 instead of setting the index.
-                    cmbStopreason_reset_event.SelectedItem = 0
+                    ' Here the Catch falls back to the first entry.
+                    cmbStopreason_reset_event.SelectedIndex = 0
                 End Try
             End If
 
