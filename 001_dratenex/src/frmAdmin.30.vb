@@ -30,7 +30,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(drTmp) And Not intRecord_no = -1 Then
+            If IsNothing(drTmp) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(423))
 
                 Exit Sub
@@ -176,6 +176,8 @@ Partial Public Class frmAdmin
             logg("Error save_stopreason_group, " & ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_stopreason_group")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(199))
+            Throw
         End Try
     End Sub
     '#83
@@ -282,7 +284,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(drTmp) And Not intRecord_no = -1 Then
+            If IsNothing(drTmp) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(199))
 
                 Exit Sub
@@ -431,8 +433,10 @@ Partial Public Class frmAdmin
 
         Catch ex As Exception
             logg("Error save_security_per_site_web, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(240))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_security_per_site_web")
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
     '#114
