@@ -71,7 +71,7 @@ Partial Public Class frmAdmin
         Dim StrSQL As String = ""
 
         Try
-            If IsNothing(drTmp) And intRecord_no <> -1 Then
+            If IsNothing(drTmp) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(240))
             Else
                 intRecord_no = drTmp.Cells("record_no").Value
@@ -200,7 +200,7 @@ Partial Public Class frmAdmin
             Dim dtFrom_date As Date
             Dim dtTo_date As Date
 
-            If StrTmp <> "" Then
+            If StrTmp <> "" AndAlso InStr(StrTmp, ":") > 0 Then
                 intTmp = InStr(StrTmp, ":") - 1
                 Dim intCalendar_id As Integer = Trim(Strings.Left(StrTmp, intTmp))
 
@@ -293,8 +293,10 @@ Partial Public Class frmAdmin
 
         Catch ex As Exception
             logg("Error save_stopreason_category, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(654))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_stopreason_category", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
@@ -352,7 +354,7 @@ Partial Public Class frmAdmin
         Dim StrSQL As String = ""
 
         Try
-            If IsNothing(drTmp) And intRecord_no <> -1 Then
+            If IsNothing(drTmp) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(654))
             Else
                 intRecord_no = drTmp.Cells("record_no").Value
