@@ -33,7 +33,7 @@ Partial Public Class frmAdmin
         Dim drdgv As DataGridViewRow = dgvAttention_text.CurrentRow
         Dim s_string As String = ""
         Try
-            If IsNothing(drdgv) And intRecord_no <> -1 Then
+            If IsNothing(drdgv) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
             Else
                 intRecord_no = drdgv.Cells("record_no").Value
@@ -141,7 +141,7 @@ Partial Public Class frmAdmin
         Dim drdgv As DataGridViewRow = dgvAttention_text_content.CurrentRow
         Dim s_string As String = ""
         Try
-            If IsNothing(drdgv) And intRecord_no <> -1 Then
+            If IsNothing(drdgv) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
             Else
                 intRecord_no = drdgv.Cells("record_no").Value
@@ -299,6 +299,8 @@ Partial Public Class frmAdmin
             logg("Error save_attention_text_content, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_attention_text_content", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
+            Throw
         End Try
     End Sub
 
