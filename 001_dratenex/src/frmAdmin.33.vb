@@ -87,6 +87,8 @@ Partial Public Class frmAdmin
             logg("Error save_log_book_location, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_log_book_location", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(692))
+            Throw
         End Try
     End Sub
 
@@ -179,7 +181,7 @@ Partial Public Class frmAdmin
         load_log_book_location()
         load_log_book_location_detail()
         tabAdmin.SelectTab(tabpLog_book_location)
-        btnLog_book_category_cancel.Focus()
+        btnLog_book_location_cancel.Focus()
     End Sub
 
     Private Sub btnLog_book_category_update_Click(sender As Object, e As EventArgs) Handles btnLog_book_category_update.Click
@@ -248,10 +250,10 @@ Partial Public Class frmAdmin
         Dim myRow = dgvLog_book_category.CurrentRow
         Dim sSQL As String = ""
         Try
-            If IsNothing(myRow) = True And intRecord_no <> -1 Then
+            If IsNothing(myRow) = True And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(692)) 'No rows selected
             Else
-                intRecord_no = CInt(myRow.Cells("record_no").Value)
+                If IsNothing(myRow) = False Then intRecord_no = CInt(myRow.Cells("record_no").Value)
                 If MsgBox(tlFensavo.Tl(499), vbOKCancel, tlFensavo.Tl(692)) = vbOK Then 'Are you sure?
                     sSQL = "delete from object_log_book_category where company_id = '" & StrCompany_id & "' and record_no = " & intRecord_no
                     Dim ssResponse As String
@@ -348,7 +350,7 @@ Partial Public Class frmAdmin
         Dim myRow = dgvLog_book_location.CurrentRow
         Dim sSQL As String = ""
         Try
-            If IsNothing(myRow) = True And intRecord_no <> -1 Then
+            If IsNothing(myRow) = True Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(692)) 'No rows selected
             Else
                 intRecord_no = CInt(myRow.Cells("record_no").Value)
