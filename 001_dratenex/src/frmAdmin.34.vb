@@ -59,7 +59,7 @@ Partial Public Class frmAdmin
         ' Check for values
         Dim dgr As DataGridViewRow = dgvLog_book_location_detail.CurrentRow
         Try
-            If IsNothing(dgr) And intRecord_no <> -1 Then
+            If IsNothing(dgr) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(692))
             Else
                 intRecord_no = dgr.Cells("record_no").Value
@@ -255,6 +255,8 @@ Partial Public Class frmAdmin
             logg("Error save_target_overview, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_target_overview", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(721))
+            Throw
 
 
         End Try
@@ -339,10 +341,10 @@ Partial Public Class frmAdmin
         ' Check for values
         Dim dgr As DataGridViewRow = dgvTarget_overview.CurrentRow
         Try
-            If IsNothing(dgr) And intRecord_no <> -1 Then
+            If IsNothing(dgr) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(721))
             Else
-                intRecord_no = dgr.Cells("record_no").Value
+                If Not IsNothing(dgr) Then intRecord_no = dgr.Cells("record_no").Value
 
                 Dim intResp As Integer = MsgBox(tlFensavo.Tl(499), vbOKCancel, tlFensavo.Tl(721))
                 If intResp = MsgBoxResult.Ok Then
