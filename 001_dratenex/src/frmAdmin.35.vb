@@ -1,6 +1,7 @@
 Imports DevExpress.XtraEditors
 
 Imports Bugsnag
+Imports System.Globalization
 
 Partial Public Class frmAdmin
     Inherits DevExpress.XtraEditors.XtraForm
@@ -59,19 +60,19 @@ Partial Public Class frmAdmin
                                 "(company_id, view_id, target_date, shift_code, target_gph, target_scrap_h, shift_length) values (" & _
                                 "'" & StrCompany_id & "', " & _
                                 "'" & Replace(str_view_id, "'", "''") & "', " & _
-                                "'" & dtm_target_day & "', " & _
+                                "'" & dtm_target_day.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "', " & _
                                 int_shift_code & ", " & _
-                                dbl_target_gph & ", " & _
-                                dbl_scrap_gph & ", " & _
-                                dbl_shift_length & ")"
+                                dbl_target_gph.ToString(CultureInfo.InvariantCulture) & ", " & _
+                                dbl_scrap_gph.ToString(CultureInfo.InvariantCulture) & ", " & _
+                                dbl_shift_length.ToString(CultureInfo.InvariantCulture) & ")"
             Else
                 str_cmd = "update object_gph_targets SET " & _
                                 "view_id = '" & Replace(str_view_id, "'", "''") & "', " & _
-                                "target_date = '" & dtm_target_day & "', " & _
+                                "target_date = '" & dtm_target_day.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "', " & _
                                 "shift_code = " & int_shift_code & ", " & _
-                                "target_gph = " & dbl_target_gph & ", " & _
-                                "target_scrap_h = " & dbl_scrap_gph & ", " & _
-                                "shift_length = " & dbl_shift_length & " " & _
+                                "target_gph = " & dbl_target_gph.ToString(CultureInfo.InvariantCulture) & ", " & _
+                                "target_scrap_h = " & dbl_scrap_gph.ToString(CultureInfo.InvariantCulture) & ", " & _
+                                "shift_length = " & dbl_shift_length.ToString(CultureInfo.InvariantCulture) & " " & _
                                 "WHERE record_no = " & intRecord_no
             End If
 
@@ -84,6 +85,8 @@ Partial Public Class frmAdmin
             logg("Error save_target_detail, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_target_detail", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(723))
+            Throw
         End Try
     End Sub
 
@@ -131,7 +134,7 @@ Partial Public Class frmAdmin
                 If Not IsDBNull(p_selectedrow.Cells("shift_code").Value) Then
                     choose_value_in_combobox(cmbTarget_detail_shift_code, Trim(p_selectedrow.Cells("shift_code").Value))
                 Else
-                    cmbTarget_detail_id.SelectedIndex = -1
+                    cmbTarget_detail_shift_code.SelectedIndex = -1
                 End If
                 If Not IsDBNull(p_selectedrow.Cells("target_gph").Value) Then
                     txtTarget_detail_target_hour.Text = p_selectedrow.Cells("target_gph").Value
@@ -470,6 +473,7 @@ Partial Public Class frmAdmin
             e.Graphics.DrawImage(imgPriority(e.Index), e.Bounds.Left, e.Bounds.Top)
             ' Draw the text
             e.Graphics.DrawString(strImage(e.Index), _font, Brushes.Black, e.Bounds.X + imgPriority(e.Index).Height + 20, e.Bounds.Y)
+            _font.Dispose()
         End If
         e.DrawFocusRectangle()
     End Sub
