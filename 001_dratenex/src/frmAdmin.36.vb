@@ -69,7 +69,7 @@ Partial Public Class frmAdmin
         row = dgvMachine_priority.CurrentRow
         Dim strSQL As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(702))
                 'Please select a record to delete!
             Else
@@ -278,8 +278,10 @@ Partial Public Class frmAdmin
             If strResult <> "OK" Then error_number(strResult)
         Catch ex As Exception
             logg("Error save_attention_slides, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(363))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_attention_slides", BreadcrumbType.Error)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
