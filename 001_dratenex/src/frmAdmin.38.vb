@@ -363,7 +363,7 @@ Partial Public Class frmAdmin
                     arrAttention_slide_id(intIndex) = ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_id")
                     ' A null heading is stored as an empty string.
                     arrAttention_slide_content(intIndex) = IIf(IsDBNull(ds_1.Tables("object_attention_slides").Rows(intIndex)("heading")) = True, "", ds_1.Tables("object_attention_slides").Rows(intIndex)("heading"))
-                    arrAttention_slide_slide_type(intIndex) = IIf(IsDBNull(ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_type_id")) = True, "", ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_type_id"))
+                    arrAttention_slide_slide_type(intIndex) = IIf(IsDBNull(ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_type_id")) = True, -1, ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_type_id"))
 
                     cmbAttention_slide_show_order_slide_content.Items.Add(ds_1.Tables("object_attention_slides").Rows(intIndex)("slide_id") & " : " & ds_1.Tables("object_attention_slides").Rows(intIndex)("heading"))
                     intIndex += 1
