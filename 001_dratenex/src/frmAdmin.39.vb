@@ -40,13 +40,20 @@ Partial Public Class frmAdmin
             strAttention_slide_level = get_value_in_combobox_end(cmbAttention_slide_show_order_slide_content)
             intSlide_duration = txtAttention_slide_show_order_slide_time.Text
 
-            For intX = 0 To arrAttention_slide_slide_type.Length
+            Dim bolFound As Boolean = False
+            For intX = 0 To arrAttention_slide_slide_type.Length - 1
                 If arrAttention_slide_id(intX) = strAttention_slide_content And arrAttention_slide_content(intX) = strAttention_slide_level Then
                     intAttention_slide_type_id = arrAttention_slide_slide_type(intX)
                     intAttention_slide_id = strAttention_slide_content
+                    bolFound = True
                     Exit For
                 End If
             Next
+
+            If Not bolFound Then
+                MsgBox(tlFensavo.Tl(535), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
+                Return bolReturn
+            End If
 
             If create_new Then
                 strDB_query = "insert into object_attention_slide_sequence (company_id, slide_show_id, slide_id, " &
@@ -156,7 +163,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(currow) And intRecord_no <> -1 Then
+            If IsNothing(currow) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
                 Exit Sub
             End If
@@ -242,13 +249,13 @@ Partial Public Class frmAdmin
         strSlide_level = get_value_in_combobox_end(cmbAttention_slide_show_order_slide_content)
 
         If strSlide_content <> "" And strSlide_level <> "" Then
-            For intID = 0 To arrAttention_slide_id.Length
+            For intID = 0 To arrAttention_slide_id.Length - 1
                 If arrAttention_slide_id(intID) = strSlide_content And arrAttention_slide_content(intID) = strSlide_level Then
                     intSlide_type_id = arrAttention_slide_slide_type(intID)
                     Exit For
                 End If
             Next
-            For intID = 0 To arrAttention_slide_type.Length
+            For intID = 0 To arrAttention_slide_type.Length - 1
                 If intSlide_type_id = arrAttention_slide_type(intID) Then
                     strSlide_type_description = arrAttention_slide_type_description(intID)
                     Exit For
@@ -404,12 +411,12 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(currow) And intRecord_no <> -1 Then
+            If IsNothing(currow) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(774))
                 Exit Sub
             End If
 
-            intRecord_no = currow.Cells("record_no").Value
+            If Not IsNothing(currow) Then intRecord_no = currow.Cells("record_no").Value
 
             If MsgBox(tlFensavo.Tl(499), MsgBoxStyle.OkCancel, tlFensavo.Tl(774)) = MsgBoxResult.Ok Then
 
