@@ -98,7 +98,9 @@ Partial Public Class frmAdmin
 
         Try
 
-            If txtTool_type.Text <> "" And txtTool_type_description.Text <> "" And cmbTool_type_mode.Text <> "" Then
+            If intRecord_no = -1 Then
+                MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(775)) 'You have to select a row in a grid to be able to continue!
+            ElseIf txtTool_type.Text <> "" And txtTool_type_description.Text <> "" And cmbTool_type_mode.Text <> "" Then
                 save_tool_type(False)
                 empty_tool_type()
                 load_tool_type()
@@ -168,7 +170,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(dgvrCurrent) And intRecord_no <> -1 Then
+            If IsNothing(dgvrCurrent) Then
 
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(775)) 'You have to select a row in a grid to be able to continue!
             Else
@@ -253,7 +255,9 @@ Partial Public Class frmAdmin
         Try
             tsmiParts_parts_Click(sender, e)
         Catch ex As Exception
-
+            logg("Error open_parts_form, " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred frmAdmin - open_parts_form", Bugsnag.BreadcrumbType.Error)
+            bugsnagClient.Notify(ex)
         End Try
     End Sub
 
