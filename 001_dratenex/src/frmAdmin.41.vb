@@ -65,6 +65,9 @@ Partial Public Class frmAdmin
                     yearly_quantity = txtYearly_quantity.Text
                 End If
             Catch ex As Exception
+                show_three_second_message(tlFensavo.Tl(5290) _
+                                          + vbCrLf + tlFensavo.Tl(318), ParentForm)
+                Return False
             End Try
 
             strPart_no_main = Replace(txtParts_part_no.Text, "'", "''")
@@ -606,6 +609,7 @@ Partial Public Class frmAdmin
             logg("Error save_parts, " + ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_parts", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            Return False
         End Try
         save_parts = True
     End Function
