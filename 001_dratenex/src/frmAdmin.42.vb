@@ -116,7 +116,7 @@ Partial Public Class frmAdmin
                     ' this order is named in the message.
                     Dim what_error As String = ""
                     If my_op_no <= 0 Then what_error = tlFensavo.Tl(4897)
-                    If dblPlanned_setup_time <= 0 Then what_error = tlFensavo.Tl(207)
+                    If dblPlanned_setup_time < 0 Then what_error = tlFensavo.Tl(207)
                     If dblPlanned_speed <= 0 Then what_error = tlFensavo.Tl(967)
                     If dblPlanned_unit_time <= 0 Then what_error = tlFensavo.Tl(966)
                     If dblQuantity_per_cycle <= 0 Then what_error = tlFensavo.Tl(816)
