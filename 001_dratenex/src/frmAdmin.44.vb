@@ -11,7 +11,7 @@ Partial Public Class frmAdmin
             Dim row As DataRow = gvParts.GetDataRow(gvParts.GetSelectedRows()(0))
             Dim strStm As String = ""
 
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(473)) 'Det är inget objekt valt!  Objekt 
                 Exit Sub
             End If
@@ -131,7 +131,7 @@ Partial Public Class frmAdmin
                     If intOp_no <= 0 Then
                         strWhat = tlFensavo.Tl(4897) 'Arbetsoperationsnummer 
                     End If
-                    If dblPlanned_setup_time <= 0 Then
+                    If dblPlanned_setup_time < 0 Then
                         strWhat = tlFensavo.Tl(207) ' Inställningstid 
                     End If
                     If dblPlanned_speed <= 0 Then
@@ -210,7 +210,7 @@ Partial Public Class frmAdmin
         Dim row As DataGridViewRow = dgvOrder_types.CurrentRow
         Dim strStm As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(831)) 'Det är inget objekt valt!  'Objekttyper
                 Exit Sub
             End If
@@ -291,8 +291,10 @@ Partial Public Class frmAdmin
             End If
         Catch ex As Exception
             logg("Error save_order_types, " + ex.Message)
+            MsgBox(tlFensavo.Tl(1110) + ", " + tlFensavo.Tl(1111) + "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(831)) 'Fel!  'Kontakta din leverantör!  'Objekttyper
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_order_types", Bugsnag.BreadcrumbType.Log)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
     Private Sub tsmiLog_book_order_types_Click(sender As Object, e As EventArgs) Handles tsmiLog_book_order_types.Click
@@ -359,7 +361,7 @@ Partial Public Class frmAdmin
         Dim row As DataGridViewRow = dgvColor.CurrentRow
         Dim strStm As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(832)) 'Det är inget objekt valt!  'Färg
                 Exit Sub
             End If
