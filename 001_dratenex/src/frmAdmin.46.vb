@@ -512,7 +512,7 @@ Partial Public Class frmAdmin
                 cmbDocumentviewer_type.Items.Add("3: " & tlFensavo.Tl(875) & " - " & tlFensavo.Tl(972))
                 cmbDocumentviewer_type.Items.Add("99: " & tlFensavo.Tl(580))
                 If dsReturns.Tables("object_company").Rows.Count > 0 Then
-                    txtDocumentviewer_folder.Text = dsReturns.Tables("object_company").Rows(0)("document_base_folder")
+                    txtDocumentviewer_folder.Text = dsReturns.Tables("object_company").Rows(0)("document_base_folder").ToString()
                     If Not IsDBNull(dsReturns.Tables("object_company").Rows(0)("document_type")) Then
                         strType = dsReturns.Tables("object_company").Rows(0)("document_type")
                     Else
