@@ -3,7 +3,7 @@ Partial Public Class frmAdmin
 
     Private Sub btnInternal_activity_types_update_Click(sender As Object, e As EventArgs) Handles btnInternal_activity_types_update.Click
         Try
-            If txtInternal_activity_types_code.Text <> "" And txtInternal_activity_types_description.Text <> "" And cmbInternal_activity_types_function.Text <> "" Then
+            If txtInternal_activity_types_code.Text <> "" And txtInternal_activity_types_description.Text <> "" And cmbInternal_activity_types_function.Text <> "" And Integer.TryParse(txtInternal_activity_types_code.Text, Nothing) Then
 
                 save_internal_activity_types(False)
                 empty_internal_actity_types()
@@ -75,7 +75,7 @@ Partial Public Class frmAdmin
         Try
 
 
-            If IsNothing(dr) And Not intRecord_no = -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(896))
             Else
 
@@ -107,7 +107,7 @@ Partial Public Class frmAdmin
     Private Sub btnInternal_activity_types_save_Click(sender As Object, e As EventArgs) Handles btnInternal_activity_types_save.Click
 
         Try
-            If txtInternal_activity_types_code.Text <> "" And txtInternal_activity_types_description.Text <> "" Then
+            If txtInternal_activity_types_code.Text <> "" And txtInternal_activity_types_description.Text <> "" And Integer.TryParse(txtInternal_activity_types_code.Text, Nothing) Then
 
                 save_internal_activity_types(True)
                 empty_internal_actity_types()
@@ -490,7 +490,7 @@ Partial Public Class frmAdmin
 
                 intRecord_no = dr.Cells("record_no").Value
 
-                dgvInternal_activity_types.CurrentCell = Nothing
+                dgvInternal_activity_actions.CurrentCell = Nothing
 
             End If
 
@@ -515,7 +515,7 @@ Partial Public Class frmAdmin
         Try
 
 
-            If IsNothing(dr) And Not intRecord_no = -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(900))
             Else
 
