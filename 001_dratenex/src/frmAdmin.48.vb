@@ -133,7 +133,7 @@ Partial Public Class frmAdmin
                     "'" & strSMS & "', " & _
                     "'" & strType & "', " & _
                     "'" & strGroup & "', " & _
-                    doubleDuration & ", " & _
+                    doubleDuration.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
                     "'" & frequency & "', " & _
                     "'" & schema & "', " & _
                     "'" & department & "', " & _
@@ -155,7 +155,7 @@ Partial Public Class frmAdmin
                     "sms = '" & strSMS & "', " & _
                     "action_type = '" & strType & "', " & _
                     "action_group = '" & strGroup & "', " & _
-                    "duration = " & doubleDuration & ", " & _
+                    "duration = " & doubleDuration.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
                     "frequency = '" & frequency & "', " & _
                     "schema_id = '" & schema & "', " & _
                     "department = '" & department & "', " & _
@@ -183,6 +183,8 @@ Partial Public Class frmAdmin
             logg("Error save_internal_activity_actions, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_internal_activity_actions", 3, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(900))
+            Throw
         End Try
     End Sub
 
@@ -285,7 +287,7 @@ Partial Public Class frmAdmin
         Dim drgvInternal_activity_groupCurrentRow As System.Windows.Forms.DataGridViewRow = dgvInternal_activity_group.CurrentRow
         Dim strSql As String = ""
         Try
-            If IsNothing(drgvInternal_activity_groupCurrentRow) And intRecord_no <> -1 Then
+            If IsNothing(drgvInternal_activity_groupCurrentRow) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(904)) 'No row selected!
             Else
                 intRecord_no = drgvInternal_activity_groupCurrentRow.Cells("record_no").Value
@@ -400,6 +402,8 @@ Partial Public Class frmAdmin
             logg("Error save_internal_activity_groups, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_internal_activity_groups", 3, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(904))
+            Throw
         End Try
     End Sub
 
