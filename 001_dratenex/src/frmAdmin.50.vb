@@ -291,6 +291,7 @@ Partial Public Class frmAdmin
         If e.Index <> -1 Then
             drawFont = New Drawing.Font(FontAerial, em, FontStyle.Regular)
             e.Graphics.DrawImage(imgKPI_type(e.Index), e.Bounds.Left, e.Bounds.Top)
+            drawFont.Dispose()
         End If
         e.DrawFocusRectangle()
     End Sub
@@ -302,7 +303,7 @@ Partial Public Class frmAdmin
 
         row = dgvKPI_KPI.CurrentRow
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(761))
             Else
                 intRecord_no = CType(row.Cells("record_no").Value, Integer)
@@ -456,7 +457,7 @@ Partial Public Class frmAdmin
 
         row = dgvKPI_groups.CurrentRow
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(907))
             Else
                 intRecord_no = CType(row.Cells("record_no").Value, Integer)
