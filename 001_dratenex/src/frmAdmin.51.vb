@@ -122,6 +122,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_groups, " & ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_groups")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(907))
+            Throw
         End Try
 
     End Sub
@@ -195,10 +197,10 @@ Partial Public Class frmAdmin
         Dim strsql As String = ""
 
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(908))
             Else
-                intRecord_no = row.Cells("record_no").Value
+                If Not IsNothing(row) Then intRecord_no = row.Cells("record_no").Value
 
                 If MsgBox(tlFensavo.Tl(499), vbOKCancel, tlFensavo.Tl(908)) = vbOK Then
                     strsql = "delete from object_KPI_types " &
@@ -341,6 +343,7 @@ Partial Public Class frmAdmin
         get_KPI_types_list(cmbKPI_dates_type)
 
         empty_KPI_dates()
+        intRecord_no = -1
         tabAdmin.SelectTab(tabpKPI_dates)
     End Sub
 
@@ -408,10 +411,10 @@ Partial Public Class frmAdmin
         Dim strsql As String = ""
 
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(910))
             Else
-                intRecord_no = row.Cells("record_no").Value
+                If Not IsNothing(row) Then intRecord_no = row.Cells("record_no").Value
 
                 If MsgBox(tlFensavo.Tl(499), vbOKCancel, tlFensavo.Tl(910)) = vbOK Then
                     strsql = "delete from object_KPI_dates " &
@@ -503,6 +506,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_dates, " & ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_dates")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(910))
+            Throw
         End Try
 
     End Sub
