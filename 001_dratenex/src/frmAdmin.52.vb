@@ -79,7 +79,7 @@ Partial Public Class frmAdmin
         Dim strR As String = ""
         Try
 
-            If IsNothing(dgvR) And intRecord_no <> -1 Then
+            If IsNothing(dgvR) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(938))
             Else
                 intRecord_no = dgvR.Cells("record_no").Value
@@ -121,9 +121,10 @@ Partial Public Class frmAdmin
     Private Sub btnChecklist_save_Click(sender As Object, e As EventArgs) Handles btnChecklist_save.Click
         Try
             If txtChecklist_id.Text <> "" And txtChecklist_description.Text <> "" Then
-                save_checklist(True)
-                empty_checklist()
-                load_checklist()
+                If save_checklist(True) Then
+                    empty_checklist()
+                    load_checklist()
+                End If
             Else
                 MsgBox(tlFensavo.Tl(535), MsgBoxStyle.OkOnly, tlFensavo.Tl(938))
             End If
@@ -342,7 +343,7 @@ Partial Public Class frmAdmin
         Dim strR As String = ""
         Try
 
-            If IsNothing(dgvR) And intRecord_no <> -1 Then
+            If IsNothing(dgvR) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(871) & " " & tlFensavo.Tl(905))
             Else
                 intRecord_no = dgvR.Cells("record_no").Value
@@ -467,6 +468,8 @@ Partial Public Class frmAdmin
             logg("Error save_checklist, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_checklist", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(871) & " " & tlFensavo.Tl(905))
+            Throw
         End Try
 
     End Sub
