@@ -21,7 +21,7 @@ Partial Public Class frmAdmin
                 If Not IsDBNull(row.Cells("row_number").Value) Then
                     txtChecklist_line_rownumber.Text = row.Cells("row_number").Value
                 Else
-                    txtChecklist_line_rownumber.Text = CStr(Now)
+                    txtChecklist_line_rownumber.Text = ""
                 End If
 
                 If Not IsDBNull(row.Cells("query_id").Value) Then
