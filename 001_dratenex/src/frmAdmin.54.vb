@@ -87,7 +87,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
 
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(974))
 
@@ -197,7 +197,7 @@ Partial Public Class frmAdmin
 
             If cmbInternal_activity_schema_lines_id.Text <> "" And dtpInternal_activity_schema_lines_start_time.Text <> "" _
                 And IsNumeric(txtInternal_activity_schema_lines_cancel_time.Text) And IsNumeric(txtInternal_activity_schema_lines_create_time.Text) _
-                And IsNumeric(txtInternal_activity_schema_lines_end_time.Text) Then
+                And IsNumeric(txtInternal_activity_schema_lines_end_time.Text) And IsNumeric(txtInternal_activity_schema_lines_row_number.Text) Then
 
                 save_internal_activity_schema_lines(False)
                 empty_internal_activity_schema_lines()
@@ -280,7 +280,7 @@ Partial Public Class frmAdmin
                 End If
 
                 intRecord_no = row.Cells("record_no").Value
-                dgvInternal_activity_group.CurrentCell = Nothing
+                dgvInternal_activity_schema_lines.CurrentCell = Nothing
 
             End If
 
@@ -303,7 +303,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
 
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(974))
 
@@ -345,7 +345,7 @@ Partial Public Class frmAdmin
 
             If cmbInternal_activity_schema_lines_id.Text <> "" And dtpInternal_activity_schema_lines_start_time.Text <> "" _
                 And IsNumeric(txtInternal_activity_schema_lines_cancel_time.Text) And IsNumeric(txtInternal_activity_schema_lines_create_time.Text) _
-                And IsNumeric(txtInternal_activity_schema_lines_end_time.Text) Then
+                And IsNumeric(txtInternal_activity_schema_lines_end_time.Text) And IsNumeric(txtInternal_activity_schema_lines_row_number.Text) Then
 
                 save_internal_activity_schema_lines(True)
                 empty_internal_activity_schema_lines()
