@@ -65,6 +65,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_B_level, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_B_level", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1114))
+            Throw
         End Try
 
     End Sub
@@ -239,6 +241,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_C_level, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_C_level", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1115))
+            Throw
         End Try
 
     End Sub
@@ -412,6 +416,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_stakeholder_level, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_stakeholder_level", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1116))
+            Throw
         End Try
 
     End Sub
