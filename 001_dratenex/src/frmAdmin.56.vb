@@ -63,7 +63,7 @@ Partial Public Class frmAdmin
 
         r = dgvKPI_stakeholder_level.CurrentRow
         Try
-            If IsNothing(r) And intRecord_no <> -1 Then
+            If IsNothing(r) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(1116))
             Else
                 intRecord_no = CInt(r.Cells("record_no").Value)
@@ -187,6 +187,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_process_level, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_process_level", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(1117))
+            Throw
         End Try
     End Sub
 
@@ -256,7 +258,7 @@ Partial Public Class frmAdmin
 
         r = dgvKPI_process_level.CurrentRow
         Try
-            If IsNothing(r) And intRecord_no <> -1 Then
+            If IsNothing(r) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(1117))
             Else
                 intRecord_no = CInt(r.Cells("record_no").Value)
@@ -367,10 +369,8 @@ Partial Public Class frmAdmin
                 sql = "update object_KPI_A_level set code = '" & strCode & "', description = '" & strDescription & "', color = '" & strColor & "' where company_id = '" & StrCompany_id & "' and record_no = " & intRecord_no
             End If
 
-            MsgBox(sql)
             If BolProxy Then objws = webservicelocal_proxy()
             s = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, usAdmin.Username, sql)
-            MsgBox(s)
             If s <> "OK" Then
                 error_number(s)
             End If
@@ -378,6 +378,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_A_level, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_A_level", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(1133))
+            Throw
         End Try
     End Sub
 
@@ -447,7 +449,7 @@ Partial Public Class frmAdmin
 
         r = dgvKPI_A_level.CurrentRow
         Try
-            If IsNothing(r) And intRecord_no <> -1 Then
+            If IsNothing(r) Then
                 MsgBox(tlFensavo.Tl(441), , tlFensavo.Tl(1133))
             Else
                 intRecord_no = CInt(r.Cells("record_no").Value)
