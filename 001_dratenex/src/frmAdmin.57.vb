@@ -98,7 +98,7 @@ Partial Public Class frmAdmin
         Dim strSQL As String = ""
 
         Try
-            If IsNothing(dr) And intRecord_no <> -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(1178))
                 Exit Sub
             End If
@@ -217,6 +217,8 @@ Partial Public Class frmAdmin
 
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_eTouch_label_types", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1178))
+            Throw
         End Try
     End Sub
 
@@ -287,6 +289,8 @@ Partial Public Class frmAdmin
 
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_associated_company", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1315))
+            Throw
         End Try
     End Sub
 
@@ -350,7 +354,7 @@ Partial Public Class frmAdmin
         Dim strSQL As String = ""
 
         Try
-            If IsNothing(dr) And intRecord_no <> -1 Then
+            If IsNothing(dr) Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(1315))
                 Exit Sub
             End If
