@@ -61,9 +61,9 @@ Partial Public Class frmAdmin
             Dim bl_storage As String = Replace(txtConsumption_tool_storage.Text, "'", "''")
 
             If create_new = True Then
-                sSQL = "insert into object_consumption_tool (company_id, tool_id, tool_description, tool_group, tool_cost, tool_supplier_id, tool_supplier_name, tool_storage) values ('" & StrCompany_id & "', '" & bl_id & "', '" & bl_description & "', '" & bl_group & "', " & bl_cost & ", '" & bl_supplier_id & "', '" & bl_supplier_name & "', '" & bl_storage & "')"
+                sSQL = "insert into object_consumption_tool (company_id, tool_id, tool_description, tool_group, tool_cost, tool_supplier_id, tool_supplier_name, tool_storage) values ('" & StrCompany_id & "', '" & bl_id & "', '" & bl_description & "', '" & bl_group & "', " & bl_cost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & bl_supplier_id & "', '" & bl_supplier_name & "', '" & bl_storage & "')"
             Else
-                sSQL = "update object_consumption_tool set company_id = '" & StrCompany_id & "', tool_id = '" & bl_id & "', tool_description = '" & bl_description & "', tool_group = '" & bl_group & "', tool_cost = " & bl_cost & ", tool_supplier_id = '" & bl_supplier_id & "', tool_supplier_name = '" & bl_supplier_name & "', tool_storage = '" & bl_storage & "' where record_no = " & intRecord_no
+                sSQL = "update object_consumption_tool set company_id = '" & StrCompany_id & "', tool_id = '" & bl_id & "', tool_description = '" & bl_description & "', tool_group = '" & bl_group & "', tool_cost = " & bl_cost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", tool_supplier_id = '" & bl_supplier_id & "', tool_supplier_name = '" & bl_supplier_name & "', tool_storage = '" & bl_storage & "' where record_no = " & intRecord_no
             End If
             MsgBox(sSQL)
             If BolProxy = True Then
@@ -77,8 +77,10 @@ Partial Public Class frmAdmin
             End If
         Catch ex As Exception
             logg("Error save_consumption_tool, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_consumption_tool", Bugsnag.BreadcrumbType.Log)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
@@ -166,7 +168,7 @@ Partial Public Class frmAdmin
         Dim dgr As DataGridViewRow = dgvConsumption_tool.CurrentRow
         Dim str As String = ""
         Try
-            If IsNothing(dgr) And intRecord_no <> -1 Then
+            If IsNothing(dgr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
             Else
                 intRecord_no = dgr.Cells("record_no").Value
@@ -269,8 +271,10 @@ Partial Public Class frmAdmin
             End If
         Catch ex As Exception
             logg("Error save_consumption_tool_group, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_consumption_tool_group", Bugsnag.BreadcrumbType.Log)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
@@ -322,7 +326,7 @@ Partial Public Class frmAdmin
         Dim dgr As DataGridViewRow = dgvConsumption_tool_group.CurrentRow
         Dim str As String = ""
         Try
-            If IsNothing(dgr) And intRecord_no <> -1 Then
+            If IsNothing(dgr) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
             Else
                 intRecord_no = dgr.Cells("record_no").Value
