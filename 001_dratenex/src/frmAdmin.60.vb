@@ -98,11 +98,14 @@ Partial Public Class frmAdmin
             Else
                 MsgBox(tlFensavo.Tl(1389) & "!",
             MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
+                bol_return = False
             End If
 
         Catch ex As Exception
             logg("Error save_consumption_tool_combination, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_consumption_tool_combination", BreadcrumbType.Error, Nothing)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(841))
+            bol_return = False
             bugsnagClient.Notify(ex)
         End Try
         Return bol_return
