@@ -116,6 +116,7 @@ Partial Public Class frmAdmin
     End Function
     Private Sub tsmiConsumption_tool_combination_Click(sender As Object, e As EventArgs) Handles tsmiConsumption_tool_combination.Click
         Call empty_consumption_tool_combination_all()
+        intRecord_no = -1
         Call get_machine_list(cmbConsumption_tool_combination_machine_id, "", False, False, False)
         tabAdmin.SelectTab(tabpConsumption_tool_combination)
     End Sub

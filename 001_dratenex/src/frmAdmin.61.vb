@@ -329,12 +329,12 @@ Partial Public Class frmAdmin
         Dim row As DataGridViewRow = dgvConsumption_tool_combination.CurrentRow
         Dim strSQL As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) And intRecord_no = -1 Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(841))
                 Exit Sub
             End If
 
-            intRecord_no = row.Cells("record_no").Value
+            If Not IsNothing(row) Then intRecord_no = row.Cells("record_no").Value
 
             If MsgBox(tlFensavo.Tl(499), vbOKCancel, tlFensavo.Tl(841)) = MsgBoxResult.Ok Then
                 strSQL = "delete from object_consumption_tool_combination where company_id = '" & StrCompany_id & "' and record_no = " & intRecord_no
@@ -433,10 +433,14 @@ Partial Public Class frmAdmin
 
             If Not IsDBNull(row.Cells("group_id").Value) Then
                 txtPager_group_id.Text = row.Cells("group_id").Value
+            Else
+                txtPager_group_id.Text = ""
             End If
 
             If Not IsDBNull(row.Cells("description").Value) Then
                 txtPager_group_description.Text = row.Cells("description").Value
+            Else
+                txtPager_group_description.Text = ""
             End If
 
 
