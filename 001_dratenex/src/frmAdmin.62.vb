@@ -15,7 +15,7 @@ Partial Public Class frmAdmin
         Dim row As DataGridViewRow = dgvPager_group.CurrentRow
         Dim sqlstr As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(827))
             Else
                 intRecord_no = row.Cells("record_no").Value
@@ -149,6 +149,8 @@ Partial Public Class frmAdmin
 
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_pager", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(827))
+            Throw
         End Try
     End Sub
 
@@ -214,6 +216,8 @@ Partial Public Class frmAdmin
 
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_pager", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(827))
+            Throw
         End Try
     End Sub
 
@@ -279,7 +283,7 @@ Partial Public Class frmAdmin
         Dim row As DataGridViewRow = dgvPager.CurrentRow
         Dim sqlstr As String = ""
         Try
-            If IsNothing(row) And intRecord_no <> -1 Then
+            If IsNothing(row) Then
                 MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(827))
             Else
                 intRecord_no = row.Cells("record_no").Value
@@ -467,7 +471,9 @@ Partial Public Class frmAdmin
     End Sub
     Private Sub btnDeviations_update_Click(sender As Object, e As EventArgs) Handles btnDeviations_update.Click
         Try
-            If txtDeviations_id.Text <> "" And txtDeviations_description.Text <> "" And cmbDeviations_machine.Text <> "" Then
+            If intRecord_no = -1 Then
+                MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(1415))
+            ElseIf txtDeviations_id.Text <> "" And txtDeviations_description.Text <> "" And cmbDeviations_machine.Text <> "" Then
                 save_deviations(False)
 
                 empty_deviations()
