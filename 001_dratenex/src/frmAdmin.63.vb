@@ -151,7 +151,7 @@ Partial Public Class frmAdmin
 
         Try
 
-            If Not IsDBNull(txtSetup_type_normal_time.Text) Then
+            If IsNumeric(txtSetup_type_normal_time.Text) Then
                 setup_type_normal_time = CDbl(txtSetup_type_normal_time.Text)
             Else
                 setup_type_normal_time = 0
@@ -168,13 +168,13 @@ Partial Public Class frmAdmin
             If create_new Then
                 strInsert_sql = "insert into object_setup_type (company_id, code, description, notes, normal_time, sort_order) " & _
                                 "values ('" & StrCompany_id & "', '" & setup_type_code & "', '" & setup_type_description & "', '" & _
-                                setup_type_note & "', " & setup_type_normal_time & ", " & setup_type_sort_order & ")"
+                                setup_type_note & "', " & setup_type_normal_time.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & setup_type_sort_order & ")"
             Else
                 strInsert_sql = "update object_setup_type " & _
                                 "SET code = '" & setup_type_code & "', " & _
                                 "description = '" & setup_type_description & "', " & _
                                 "notes = '" & setup_type_note & "', " & _
-                                "normal_time = " & setup_type_normal_time & ", " & _
+                                "normal_time = " & setup_type_normal_time.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
                                 "sort_order = " & setup_type_sort_order & _
                                 " WHERE record_no = " & intRecord_no
             End If
@@ -191,6 +191,8 @@ Partial Public Class frmAdmin
             logg("Error save_setup_types, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_setup_types", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(1442))
+            Throw
         End Try
     End Sub
 
@@ -471,6 +473,8 @@ Partial Public Class frmAdmin
             logg("Error save_attention_symbols, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_attention_symbols", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
+            Throw
         End Try
     End Sub
 
