@@ -64,7 +64,7 @@ Partial Public Class frmAdmin
         Try
 
 
-            If IsNothing(CurrRow) And Not intRecord_no = -1 Then
+            If IsNothing(CurrRow) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
             Else
                 intRecord_no = CInt(CurrRow.Cells("record_no").Value)
@@ -249,8 +249,10 @@ Partial Public Class frmAdmin
             End If
         Catch ex As Exception
             logg("Error save_attention_graphics_view, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_attention_graphics_view", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
 
     End Sub
@@ -327,7 +329,7 @@ Partial Public Class frmAdmin
         Try
 
 
-            If IsNothing(CurrRow) And Not intRecord_no = -1 Then
+            If IsNothing(CurrRow) Then
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(363))
             Else
                 intRecord_no = CInt(CurrRow.Cells("record_no").Value)
