@@ -381,10 +381,10 @@ Partial Public Class frmAdmin
     ''' <summary>
     ''' Turns numeric text into an SQL number literal. An invariant-culture parse is tried first; if
     ''' it fails, CDbl parses with the current culture and throws on text that is not a number.
-    ''' Empty or whitespace-only input is returned unchanged.
+    ''' Empty or whitespace-only input gives 0.
     ''' </summary>
     Private Function sql_number_literal(strValue As String) As String
-        If Len(Trim(strValue)) = 0 Then Return strValue
+        If Len(Trim(strValue)) = 0 Then Return "0"
         Dim dblValue As Double
         If Not Double.TryParse(strValue, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, dblValue) Then
             dblValue = CDbl(strValue)
