@@ -177,6 +177,9 @@ Partial Public Class frmAdmin
             Next
 
         Catch ex As Exception
+            logg("Errors occurred in load_process_values_grid, message : " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred frmAdmin - load_process_values_grid")
+            bugsnagClient.Notify(ex)
         End Try
 
     End Sub
