@@ -11,7 +11,7 @@ Partial Public Class frmAdmin
     Private Sub LoadSearchLookUpEditProcessValue(ByVal dsData As DataSet, ByVal sleSearch_look_up_edit As DevExpress.XtraEditors.SearchLookUpEdit, Optional bolNone_row As Boolean = True)
         Try
             ' Set none row on the dataset
-            If bolNone_row AndAlso ds_is_valid(dsData) AndAlso dsData.Tables(0).Rows(0)("parameter_name") <> "<" & tlFensavo.Tl(580) & ">" Then
+            If bolNone_row AndAlso ds_is_valid(dsData) AndAlso (IsDBNull(dsData.Tables(0).Rows(0)("parameter_name")) OrElse dsData.Tables(0).Rows(0)("parameter_name") <> "<" & tlFensavo.Tl(580) & ">") Then
                 ' Create an empty row in the DataTable.
                 Dim drNew As DataRow = dsData.Tables(0).NewRow()
                 ' The -1 matches the EditValue set below, so the lookup opens on the none row.
@@ -97,9 +97,9 @@ Partial Public Class frmAdmin
                 Next
             End If
 
-            cbxProcess_value_alarm_compare_process_record_link_1.SelectedItem = -1
-            cbxProcess_value_good_qty_order_number.SelectedItem = -1
-            cmbStop_reason_stop_code_record_link.SelectedItem = -1
+            cbxProcess_value_alarm_compare_process_record_link_1.SelectedIndex = 0
+            cbxProcess_value_good_qty_order_number.SelectedIndex = 0
+            cmbStop_reason_stop_code_record_link.SelectedIndex = 0
 
         Catch ex As Exception
             'Catch the exception.
@@ -144,11 +144,11 @@ Partial Public Class frmAdmin
                 Next
             End If
 
-            cbxProcess_values_compare_process_value_1.SelectedItem = -1
-            cbxProcess_values_compare_process_value_2.SelectedItem = -1
-            cbxProcess_values_arithmetic_process_value_1.SelectedItem = -1
-            cbxProcess_values_arithmetic_process_value_2.SelectedItem = -1
-            cbxProcess_values_interval_link.SelectedItem = -1
+            cbxProcess_values_compare_process_value_1.SelectedIndex = 0
+            cbxProcess_values_compare_process_value_2.SelectedIndex = 0
+            cbxProcess_values_arithmetic_process_value_1.SelectedIndex = 0
+            cbxProcess_values_arithmetic_process_value_2.SelectedIndex = 0
+            cbxProcess_values_interval_link.SelectedIndex = 0
         Catch ex As Exception
             'Catch the exception.
             logg("Exception in frmAdmin - load_process_value_compare_process_record, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
