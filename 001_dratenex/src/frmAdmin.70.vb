@@ -209,16 +209,18 @@ Partial Public Class frmAdmin
         Dim cpk_record_link As String
         Try
             ' An empty field gives the text "NULL", which later goes into the statement as an SQL
-            ' NULL. Otherwise the text must pass IsNumeric and is written unquoted, exactly as
-            ' typed.
+            ' NULL. Otherwise the text must parse as Integer and is written unquoted as the
+            ' parsed number.
             If Not String.IsNullOrEmpty(Trim(txtProcess_value_data_collection_CPCPK_record_link.Text)) Then
 
                 cpk_record_link = txtProcess_value_data_collection_CPCPK_record_link.Text
 
-                If Not IsNumeric(cpk_record_link) Then
+                Dim cpk_record_link_number As Integer
+                If Not Integer.TryParse(cpk_record_link, cpk_record_link_number) Then
                     MsgBox(tlFensavo.Tl(7663), vbInformation, StrApp)
                     Return False
                 End If
+                cpk_record_link = cpk_record_link_number.ToString
             Else
                 cpk_record_link = "NULL"
             End If
@@ -808,7 +810,7 @@ Partial Public Class frmAdmin
                 End If
             End If
             If tbxProcess_values_min_counter_change.Enabled And tbxProcess_values_min_counter_change.Text <> "" Then
-                If min_counter_change = Double.MaxValue Then
+                If min_counter_change = Double.MinValue Then
                     MsgBox("Min counter value " & tbxProcess_values_min_counter_change.Text & " is invalid.")
                     Return False
                 End If
