@@ -170,7 +170,7 @@ Partial Public Class frmAdmin
 
             cbxAdjust_with_delta_time.Checked = False
 
-            cbxProcess_values_arithmetic_type.SelectedItem = -1
+            cbxProcess_values_arithmetic_type.SelectedIndex = -1
             cbxProcess_values_arithmetic_process_value_1.SelectedItem = -1
             cbxProcess_values_arithmetic_process_value_2.SelectedItem = -1
 
@@ -478,17 +478,16 @@ Partial Public Class frmAdmin
     End Sub
 
     ''' <summary>
-    ''' The dialog result is not checked. Cancelling writes the dialog's unchanged SelectedPath into
-    ''' the field, which clears it when no folder was chosen before.
+    ''' The field is only written when the dialog returns OK, so cancelling keeps the current path.
     ''' </summary>
     Private Sub btnChecklist_path_Click(sender As Object, e As EventArgs) Handles btnChecklist_path.Click
 
         Try
             Dim fol As New FolderBrowserDialog
             fol.Description = tlFensavo.Tl(877)
-            fol.ShowDialog()
-
-            txtChecklist_document_path.Text = fol.SelectedPath
+            If fol.ShowDialog() = DialogResult.OK Then
+                txtChecklist_document_path.Text = fol.SelectedPath
+            End If
 
         Catch ex As Exception
             logg("Errors occurred in " & NameOf(btnChecklist_path_Click) & ", message : " & ex.Message)
@@ -639,7 +638,7 @@ Partial Public Class frmAdmin
 
             Dim drToSend As DataRow = dtToSend.NewRow
             If sender.name = "btnEmployee_save_new" Then
-                drToSend.Item("record_no") = vbNull
+                drToSend.Item("record_no") = DBNull.Value
             Else
                 ' The text is converted to Int32 by the row. A non-numeric value throws here and
                 ' the send is skipped.
@@ -667,10 +666,14 @@ Partial Public Class frmAdmin
 
 
         Catch ex As Exception
+            logg("Errors occurred in frmAdmin, " & NameOf(btnEmployee_update_Click) & ", message : " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred frmAdmin - " & NameOf(btnEmployee_update_Click), Bugsnag.BreadcrumbType.Log)
+            bugsnagClient.Notify(ex)
+            set_timed_statusmessage(tlFensavo.Tl(465), 3000)
+            Exit Sub
         End Try
 
-        ' Runs whether or not the send worked. Any errors above are swallowed, so after a failed
-        ' save the typed values are cleared without a message.
+        ' Runs only when no error was raised above, so after a failed save the typed values stay.
         fill_employee_info()
         clear_employee_tab()
 
