@@ -330,7 +330,7 @@ Partial Public Class frmAdmin
 
     ''' <summary>
     ''' snd(0) is the stop code before the ':' in the chosen item. If nothing is selected, the
-    ''' exception is swallowed and no status message appears.
+    ''' exception is logged and a failure status message appears.
     ''' </summary>
     Private Sub btnStopreason_at_machines_update_Click(sender As Object, e As EventArgs) Handles btnStopreason_at_machines_update.Click
         Dim snd() As String
@@ -341,6 +341,10 @@ Partial Public Class frmAdmin
             objws.fensavo_update_machines_with_stopreason(StrCompany_id, StrCompany_key, snd(0), machine_id)
             set_timed_statusmessage(tlFensavo.Tl(819), 3000)
         Catch ex As Exception
+            logg("Errors occurred in btnStopreason_at_machines_update_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            LeaveBreadCrumbs("Errors occurred frmAdmin - btnStopreason_at_machines_update_Click", Bugsnag.BreadcrumbType.Log, Nothing)
+            bugsnagClient.Notify(ex)
+            set_timed_statusmessage(tlFensavo.Tl(465), 3000)
         End Try
     End Sub
 
@@ -430,6 +434,10 @@ Partial Public Class frmAdmin
                 set_timed_statusmessage(" * * * " & tlFensavo.Tl(2173) & " " & tlFensavo.Tl(2175) & "* * *", 6000)
             End If
         Catch ex As Exception
+            set_timed_statusmessage(" * * * " & tlFensavo.Tl(2173) & " " & tlFensavo.Tl(2175) & "* * *", 6000)
+            logg("Errors occurred in lstMachine_having_stopreasons_update_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            LeaveBreadCrumbs("Errors occurred frmAdmin - lstMachine_having_stopreasons_update_Click", Bugsnag.BreadcrumbType.Log, Nothing)
+            bugsnagClient.Notify(ex)
         End Try
     End Sub
 
@@ -485,7 +493,7 @@ Partial Public Class frmAdmin
                     Return CInt(dr.Cells(strField_name).Value)
             End Select
         Catch ex As Exception
-            MsgBox("Fältet [" & dr.Cells(strField_name).ToString & "]  kunde inte läsas in till formuläret.", MsgBoxStyle.OkOnly)
+            MsgBox("Fältet [" & strField_name & "]  kunde inte läsas in till formuläret.", MsgBoxStyle.OkOnly)
         End Try
         Return Nothing
     End Function
