@@ -256,9 +256,12 @@ Partial Public Class frmAdmin
                 bounds.Height = e.Bounds.Height - 5
                 ' Color.FromName gives an all-zero, transparent color for names it does not know,
                 ' so such items show no visible swatch.
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromName(str_this_color)), bounds)
+                Using swatch_brush As New SolidBrush(Color.FromName(str_this_color))
+                    e.Graphics.FillRectangle(swatch_brush, bounds)
+                End Using
             End If
             e.Graphics.DrawString(cmbProcess_values_livedata_color.Items(e.Index), this_font, Brushes.Black, e.Bounds.X + color_size + 20, e.Bounds.Y)
+            this_font.Dispose()
         End If
     End Sub
     ''' <summary>
@@ -421,7 +424,7 @@ Partial Public Class frmAdmin
         Dim str_this_color As String = ""
         Dim color_size As Integer = 18
         font_family = FontFamily.GenericSansSerif
-        If e.Index <> -1 And Not cmbStopreason_group_color.Properties.Items(e.Index) Is Nothing Then
+        If e.Index <> -1 AndAlso Not cmbStopreason_group_color.Properties.Items(e.Index) Is Nothing Then
             str_this_color = CType(cmbStopreason_group_color.Properties.Items(e.Index), TextToValue).value
 
             this_font = New Font(font_family, font_size, FontStyle.Regular)
@@ -431,9 +434,12 @@ Partial Public Class frmAdmin
                 bounds.Y = e.Bounds.Y + 2
                 bounds.Width = color_size
                 bounds.Height = e.Bounds.Height - 5
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromName(str_this_color)), bounds)
+                Using swatch_brush As New SolidBrush(Color.FromName(str_this_color))
+                    e.Graphics.FillRectangle(swatch_brush, bounds)
+                End Using
             End If
             e.Graphics.DrawString(CType(cmbStopreason_group_color.Properties.Items(e.Index), TextToValue).text, this_font, Brushes.Black, e.Bounds.X + color_size + 20, e.Bounds.Y)
+            this_font.Dispose()
 
         End If
         ' Handled is set on every call, including index -1, so the default item painting never
