@@ -231,7 +231,7 @@ Partial Public Class frmAdmin
                         cmbb.Items.Add(New TextToValue(r(data.codeName), r(data.codeName) & " - " & r(data.descriptionName)))
                     Next
 
-                    If ContainerObject.skipSelection = False Then
+                    If ContainerObject.skipSelection = False AndAlso cmbb.Items.Count > 0 Then
                         cmbb.SelectedIndex = 0
                     End If
 
