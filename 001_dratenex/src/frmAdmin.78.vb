@@ -304,10 +304,10 @@ Partial Public Class frmAdmin
 
     Private Sub tsmiWorkResource_Click(sender As Object, e As EventArgs) Handles tsmiWorkResource.Click
         Try
-            tabAdmin.SelectTab(tabpUnits)
+            tabAdmin.SelectTab(tabpWorkResource)
             If ucAdmin_worker_recource Is Nothing Then
                 ucAdmin_worker_recource = New ucAdmin_human_worker_resources
-                tabpUnits.Controls.Add(ucAdmin_worker_recource)
+                tabpWorkResource.Controls.Add(ucAdmin_worker_recource)
                 ucAdmin_worker_recource.Dock = DockStyle.Fill
             End If
         Catch ex As Exception
