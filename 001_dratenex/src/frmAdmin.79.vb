@@ -172,7 +172,10 @@ Partial Public Class frmAdmin
 
 
         Catch ex As Exception
-
+            logg("Exception in frmAdmin - tsmiClearAllBuffers_Click, message: " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred frmAdmin - tsmiClearAllBuffers_Click")
+            bugsnagClient.Notify(ex)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, StrApp)
         End Try
 
 
@@ -323,7 +326,7 @@ Partial Public Class frmAdmin
             ' The dialog is 668 by 460 with a fixed border, and its minimum size equals that size.
             ' The test control fills it because it is docked.
             OneForm.Size = New Point(668, 460)
-            OneForm.MaximumSize = Size
+            OneForm.MaximumSize = OneForm.Size
             OneForm.MinimumSize = OneForm.Size
             OneForm.ControlBox = True
             OneForm.Text = ""
@@ -344,6 +347,7 @@ Partial Public Class frmAdmin
             OneForm.StartPosition = FormStartPosition.CenterParent
             ' Shown modally, so this handler waits until the test window is closed.
             OneForm.ShowDialog()
+            OneForm.Dispose()
         Catch ex As Exception
             logg("Exception in frmAdmin.btnTestFormula_Click, message : " & ex.Message)
         End Try
