@@ -119,7 +119,8 @@ Partial Public Class frmAdmin
                     Return False
                 End If
             Catch exProm As Exception
-
+                logg("save_eTouch_parameters : check_template_machine failed for machine [" & machine_id & "], " & exProm.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                Return False
             End Try
             If cbxeTouch_parameters_log_enable.Checked Then
                 log_enable = True
@@ -137,21 +138,21 @@ Partial Public Class frmAdmin
             Else
                 auto_start = False
             End If
-            IP_fensavo_collector = txteTouch_parameters_IP_address.Text
+            IP_fensavo_collector = txteTouch_parameters_IP_address.Text.Replace("'", "''")
             If cbxeTouch_parameters_multi_orders.Checked Then
                 multi_orders = True
             Else
                 multi_orders = False
             End If
-            int_code_on_op_end = txteTouch_parameters_int_code_on_op_end.Text
-            ort_code = txteTouch_parameters_ort_code.Text
+            int_code_on_op_end = txteTouch_parameters_int_code_on_op_end.Text.Replace("'", "''")
+            ort_code = txteTouch_parameters_ort_code.Text.Replace("'", "''")
             If cbxeTouch_parameters_unique_stopreasons.Checked Then
                 unique_stop_reasons = True
             Else
                 unique_stop_reasons = False
             End If
             prepare_code = get_value_in_combobox(cmbeTouch_parameters_prepare_code)
-            prepare_text = txteTouch_parameters_prepare_text.Text
+            prepare_text = txteTouch_parameters_prepare_text.Text.Replace("'", "''")
             green_card_printer = cmbeTouch_parameters_green_card_printer.Text
             red_card_printer = cmbeTouch_parameters_red_card_printer.Text
             Dim op_card_printer As String = cmbeTouch_parameters_op_card_printer.Text
@@ -173,8 +174,8 @@ Partial Public Class frmAdmin
             Else
                 start_order_stop_reason = False
             End If
-            first_piece_code = txteTouch_parameters_first_piece_code.Text
-            scrap_code_setup = txteTouch_parameters_scrap_code_setup.Text
+            first_piece_code = txteTouch_parameters_first_piece_code.Text.Replace("'", "''")
+            scrap_code_setup = txteTouch_parameters_scrap_code_setup.Text.Replace("'", "''")
             strTmp = cmbeTouch_parameters_enter_good.Text
             If strTmp <> "" Then
                 lPos = InStr(strTmp, ":") - 1
@@ -313,7 +314,7 @@ Partial Public Class frmAdmin
             Else
                 warning_uncoded_stops = False
             End If
-            machine_trace_folder = txteTouch_parameters_machine_trace_folder.Text
+            machine_trace_folder = txteTouch_parameters_machine_trace_folder.Text.Replace("'", "''")
             If cbxeTouch_parameters_automatic_print_op_card.Checked Then
                 automatic_print_op_card = True
             Else
@@ -340,16 +341,16 @@ Partial Public Class frmAdmin
             Else
                 max_manual_qty = 0
             End If
-            forced_hidden_part_categories_SF53 = txtForced_hidden_part_categories_SF53.Text
-            material_restock_code = txteTouch_parameters_material_restock_code.Text
+            forced_hidden_part_categories_SF53 = txtForced_hidden_part_categories_SF53.Text.Replace("'", "''")
+            material_restock_code = txteTouch_parameters_material_restock_code.Text.Replace("'", "''")
 
             If Trim(txteTouch_parameters_scrap_report_heading.Text) <> "" Then
-                scrap_report_heading = txteTouch_parameters_scrap_report_heading.Text
+                scrap_report_heading = txteTouch_parameters_scrap_report_heading.Text.Replace("'", "''")
             Else
                 scrap_report_heading = ""
             End If
             If Trim(txteTouch_parameters_qty_report_heading.Text) <> "" Then
-                qty_report_heading = txteTouch_parameters_qty_report_heading.Text
+                qty_report_heading = txteTouch_parameters_qty_report_heading.Text.Replace("'", "''")
             Else
                 qty_report_heading = ""
             End If
@@ -377,7 +378,7 @@ Partial Public Class frmAdmin
                 mark_order_red_percent = 90
             End If
             Try
-                label_layout_name = txtLabel_layout_name.Text
+                label_layout_name = txtLabel_layout_name.Text.Replace("'", "''")
             Catch
                 label_layout_name = ""
             End Try
