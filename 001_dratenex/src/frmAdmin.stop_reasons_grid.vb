@@ -88,7 +88,10 @@ Partial Public Class frmAdmin
             End If
 
         Catch exA As Exception
-
+            logg("Error assign_set_machine_conditions, " & exA.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            LeaveBreadCrumbs("Errors occurred frmAdmin - assign_set_machine_conditions", Bugsnag.BreadcrumbType.Log, Nothing)
+            bugsnagClient.Notify(exA)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(423))
         End Try
     End Sub
     ''' <summary>
