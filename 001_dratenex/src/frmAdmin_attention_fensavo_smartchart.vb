@@ -1,5 +1,6 @@
 Public Class frmAdmin_attention_fensavo_smartchart
     Dim intRecord_no As Integer
+    Dim intEdit_record_no As Integer
     Dim strUsername As String = ""
 
     Public Property Username() As String
@@ -68,9 +69,13 @@ Public Class frmAdmin_attention_fensavo_smartchart
                 Next
 
             Catch ex As Exception
+                logg("Errors occurred in frmAdmin_attention_fensavo_smartchart, fill_drop_down_lists, fonts, message : " & ex.Message)
             End Try
 
         Catch ex As Exception
+            logg("Errors occurred in frmAdmin_attention_fensavo_smartchart, fill_drop_down_lists, message : " & ex.Message)
+        Finally
+            InstalledFonts.Dispose()
         End Try
     End Sub
     Private Sub load_grid()
@@ -89,28 +94,28 @@ Public Class frmAdmin_attention_fensavo_smartchart
             dgvAdmin_attention_smartchart.Columns("sql_query_link1").HeaderText = tlFensavo.Tl(2249) & " 1"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_text1").HeaderText = tlFensavo.Tl(2459) & " 1"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font1").HeaderText = tlFensavo.Tl(2464) & " 1"
-            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold1").HeaderText = tlFensavo.Tl(2463) & " 1"
+            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold1").HeaderText = tlFensavo.Tl(2462) & " 1"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font_size1").HeaderText = tlFensavo.Tl(2460) & " 1"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_italics1").HeaderText = tlFensavo.Tl(2463) & " 1"
 
             dgvAdmin_attention_smartchart.Columns("sql_query_link2").HeaderText = tlFensavo.Tl(2249) & " 2"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_text2").HeaderText = tlFensavo.Tl(2459) & " 2"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font2").HeaderText = tlFensavo.Tl(2464) & " 2"
-            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold2").HeaderText = tlFensavo.Tl(2463) & " 2"
+            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold2").HeaderText = tlFensavo.Tl(2462) & " 2"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font_size2").HeaderText = tlFensavo.Tl(2460) & " 2"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_italics2").HeaderText = tlFensavo.Tl(2463) & " 2"
 
             dgvAdmin_attention_smartchart.Columns("sql_query_link3").HeaderText = tlFensavo.Tl(2249) & " 3"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_text3").HeaderText = tlFensavo.Tl(2459) & " 3"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font3").HeaderText = tlFensavo.Tl(2464) & " 3"
-            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold3").HeaderText = tlFensavo.Tl(2463) & " 3"
+            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold3").HeaderText = tlFensavo.Tl(2462) & " 3"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font_size3").HeaderText = tlFensavo.Tl(2460) & " 3"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_italics3").HeaderText = tlFensavo.Tl(2463) & " 3"
 
             dgvAdmin_attention_smartchart.Columns("sql_query_link4").HeaderText = tlFensavo.Tl(2249) & " 4"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_text4").HeaderText = tlFensavo.Tl(2459) & " 4"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font4").HeaderText = tlFensavo.Tl(2464) & " 4"
-            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold4").HeaderText = tlFensavo.Tl(2463) & " 4"
+            dgvAdmin_attention_smartchart.Columns("slide_graph_heading_bold4").HeaderText = tlFensavo.Tl(2462) & " 4"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_font_size4").HeaderText = tlFensavo.Tl(2460) & " 4"
             dgvAdmin_attention_smartchart.Columns("slide_graph_heading_italics4").HeaderText = tlFensavo.Tl(2463) & " 4"
 
@@ -170,6 +175,7 @@ Public Class frmAdmin_attention_fensavo_smartchart
                 MsgBox(tlFensavo.Tl(1156), MsgBoxStyle.Critical, "Fensavo - Client")
                 Exit Sub
             End If
+            intEdit_record_no = dr.Cells("record_no").Value
             txtAdmin_smart_chart_slide_ID_value.Text = IIf(IsDBNull(dr.Cells("slide_id").Value), -1, dr.Cells("slide_id").Value)
 
             txtAdmin_smart_chart_slide_desc_value.Text = IIf(IsDBNull(dr.Cells("slide_description").Value), "", dr.Cells("slide_description").Value)
@@ -297,8 +303,6 @@ Public Class frmAdmin_attention_fensavo_smartchart
     Private Sub btnAdmin_attention_smartchart_update_Click(sender As Object, e As EventArgs) Handles btnAdmin_attention_smartchart_update.Click
         Try
             save_current_record(False)
-            load_grid()
-            clear_form()
         Catch ex As Exception
             logg("Errors occurred in btnAdmin_attention_smartchart_update_Click, message : " & ex.Message)
         End Try
@@ -320,10 +324,10 @@ Public Class frmAdmin_attention_fensavo_smartchart
                 MsgBox(tlFensavo.Tl(373) & " " & tlFensavo.Tl(1352) & vbCrLf & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo - Client") 'Slide number is missing
                 Exit Sub
             End If
-            i_sql_query_link(1) = divide(cbChart_sql_query_link_1.Text, ":")(0)
-            i_sql_query_link(2) = divide(cbChart_sql_query_link_2.Text, ":")(0)
-            i_sql_query_link(3) = divide(cbChart_sql_query_link_3.Text, ":")(0)
-            i_sql_query_link(4) = divide(cbChart_sql_query_link_4.Text, ":")(0)
+            i_sql_query_link(1) = If(cbChart_sql_query_link_1.Text = "", 0, CInt(divide(cbChart_sql_query_link_1.Text, ":")(0)))
+            i_sql_query_link(2) = If(cbChart_sql_query_link_2.Text = "", 0, CInt(divide(cbChart_sql_query_link_2.Text, ":")(0)))
+            i_sql_query_link(3) = If(cbChart_sql_query_link_3.Text = "", 0, CInt(divide(cbChart_sql_query_link_3.Text, ":")(0)))
+            i_sql_query_link(4) = If(cbChart_sql_query_link_4.Text = "", 0, CInt(divide(cbChart_sql_query_link_4.Text, ":")(0)))
 
             str_slide_graph_heading_text(1) = Replace(txtChart_heading_1.Text, "'", "''")
             str_slide_graph_heading_text(2) = Replace(txtChart_heading_2.Text, "'", "''")
@@ -426,17 +430,21 @@ Public Class frmAdmin_attention_fensavo_smartchart
                 strSQL = strSQL & "slide_graph_heading_italics2 = '" & bol_slide_graph_heading_italics(2) & "', "
                 strSQL = strSQL & "slide_graph_heading_italics3 = '" & bol_slide_graph_heading_italics(3) & "', "
                 strSQL = strSQL & "slide_graph_heading_italics4 = '" & bol_slide_graph_heading_italics(4) & "' "
-                strSQL = strSQL & " where record_no = " & intRecord_no
+                strSQL = strSQL & " where record_no = " & intEdit_record_no
             End If
             strResult = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, strUsername, strSQL)
             If strResult <> "OK" Then
+                logg("Errors occurred in save_current_record, result : " & strResult)
                 If strResult.IndexOf(":") > 0 Then
                     strResult = divide(strResult, ":")(1)
                     Select Case strResult
                         Case "3609"
                             MsgBox(tlFensavo.Tl(2466) & vbCrLf & tlFensavo.Tl(373) & " " & tlFensavo.Tl(2203) & "." & vbCrLf & "(" & tlFensavo.Tl(318) & ")", MsgBoxStyle.Exclamation, "Fensavo Client")
-
+                        Case Else
+                            MsgBox(strResult, MsgBoxStyle.Critical, "Fensavo Client")
                     End Select
+                Else
+                    MsgBox(strResult, MsgBoxStyle.Critical, "Fensavo Client")
                 End If
             Else
 
