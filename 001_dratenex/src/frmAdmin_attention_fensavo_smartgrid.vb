@@ -10,6 +10,7 @@ Public Class frmAdmin_attention_fensavo_smartgrid
     ''' </summary>
     Dim ds As New DataSet
     Private strUsername As String
+    Private strEdit_record_no As String = ""
     ''' <summary>
     ''' Passed with every write to objws.dratenex_sysadm_3_0, so the caller sets it before saves or
     ''' deletes.
@@ -220,6 +221,7 @@ Public Class frmAdmin_attention_fensavo_smartgrid
             Dim strColorCode As String
             dgvr = dgvAdmin_attention_smartgrid.CurrentRow
             txtAdmin_attention_smartgrid_record_no.Text = IIf(IsDBNull(dgvr.Cells("record_no").Value), "", dgvr.Cells("record_no").Value)
+            strEdit_record_no = txtAdmin_attention_smartgrid_record_no.Text
             txtAdmin_attention_smartgrid_slide_id.Text = IIf(IsDBNull(dgvr.Cells("slide_id").Value), "", dgvr.Cells("slide_id").Value)
             txtAdmin_attention_smartgrid_slide_description.Text = IIf(IsDBNull(dgvr.Cells("slide_description").Value), "", dgvr.Cells("slide_description").Value)
             If Not IsDBNull(dgvr.Cells("sql_query_link").Value) Then
@@ -312,6 +314,7 @@ Public Class frmAdmin_attention_fensavo_smartgrid
     Private Sub clear_smartgrid_formdata()
         Try
             txtAdmin_attention_smartgrid_record_no.Text = ""
+            strEdit_record_no = ""
             txtAdmin_attention_smartgrid_slide_id.Text = ""
             txtAdmin_attention_smartgrid_slide_description.Text = ""
             cbxAdmin_attention_smartgrid_query_link.SelectedIndex = -1
@@ -424,8 +427,8 @@ Public Class frmAdmin_attention_fensavo_smartgrid
 
             ElseIf UCase(strSave_type) = "UPDATE" Then
 
-                ' The row is located by company_id and slide_id, not record_no. Changing the slide
-                ' ID in the form therefore changes which row this statement targets.
+                ' The row is located by company_id and the record_no that Edit loaded, so neither
+                ' a new slide ID nor another selected row changes the row this statement targets.
                 strSQLquery = "update object_attention_slides_smart_grid set slide_id = '" & strSlideId & "', " &
                     "slide_description = '" & sql_escape(txtAdmin_attention_smartgrid_slide_description.Text) & "', " &
                     "sql_query_link = " & divide(strQueryLinkNumber, ":")(0) & ", " &
@@ -442,13 +445,14 @@ Public Class frmAdmin_attention_fensavo_smartgrid
                     "text_color_heading='" & get_KPI_color(cbxAdmin_attention_smartgrid_textcolor_heading) & "', " &
                     "text_color_grid = '" & get_KPI_color(cbxAdmin_attention_smartgrid_textcolor_grid) & "', " &
                     " grid_header_background_color = '" & get_KPI_color(cbxAdmin_attention_smartgrid_grid_header_backgroundcolor) &
-                    "' where company_id = '" & StrCompany_id & "' and slide_id = " & strSlideId
+                    "' where company_id = '" & StrCompany_id & "' and record_no = " & sql_number(strEdit_record_no)
             End If
 
             ' The reply is a status string. "OK" in any case means success, and the listed
             ' SQLError codes get their own messages.
             strSlideSaved = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, Username, strSQLquery)
             If Not UCase(strSlideSaved) = "OK" Then
+                intErrorPosition = -1
                 If strSlideSaved = "SQLError:2601" Then
                     MsgBox(tlFensavo.Tl(548) & vbCrLf & tlFensavo.Tl(318), MsgBoxStyle.Critical, "Fensavo - Admin")
                 ElseIf strSlideSaved = "SQLError:3609" Then
@@ -468,10 +472,13 @@ Public Class frmAdmin_attention_fensavo_smartgrid
 
         Catch ex As Exception
             logg("Errors occurred in save_smartgrid_record, message : " & ex.Message)
+            If intErrorPosition = 0 Then
+                intErrorPosition = -1
+                MsgBox(tlFensavo.Tl(1172) & ", " & tlFensavo.Tl(1354), MsgBoxStyle.Critical, "Fensavo - Admin")
+            End If
         End Try
-        ' intErrorPosition stays 0 unless a validation step set it. This branch therefore also
-        ' runs after a rejected save or a caught exception, and it clears and reloads the form in
-        ' those cases too.
+        ' intErrorPosition is set to -1 after a rejected save or a caught exception, so the form
+        ' keeps its data in those cases and is cleared and reloaded only after a successful save.
         Select Case intErrorPosition
             Case 0
                 clear_smartgrid_formdata()
@@ -499,7 +506,7 @@ Public Class frmAdmin_attention_fensavo_smartgrid
             With fdlg
                 .Title = tlFensavo.Tl(582) & " " & tlFensavo.Tl(877)
                 If txtAdmin_attention_smartgrid_backdrop.Text <> "" Then
-                    .InitialDirectory = txtAdmin_attention_smartgrid_backdrop.Text
+                    .InitialDirectory = System.IO.Path.GetDirectoryName(txtAdmin_attention_smartgrid_backdrop.Text)
                 Else
                     .InitialDirectory = System.IO.Directory.GetCurrentDirectory
                 End If
