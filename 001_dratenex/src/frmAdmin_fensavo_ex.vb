@@ -106,6 +106,8 @@ Public Class frmAdmin_fensavo_ex
 
         Catch ex As Exception
             logg("Error fensavo_ex_admin, save_palette_types, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(509), MsgBoxStyle.Exclamation, tlFensavo.Tl(1061))
+            Throw
         End Try
     End Sub
 
@@ -132,9 +134,9 @@ Public Class frmAdmin_fensavo_ex
                 'No row selected
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(1061)) 'No row selected! Palette types
             Else
-                If IsDBNull(row.Cells("type_id").Value) = False Then txtPalette_type_id.Text = row.Cells("type_id").Value
-                If IsDBNull(row.Cells("description").Value) = False Then txtPalette_type_description.Text = row.Cells("description").Value
-                If IsDBNull(row.Cells("note").Value) = False Then txtPalette_type_note.Text = row.Cells("note").Value
+                If IsDBNull(row.Cells("type_id").Value) = False Then txtPalette_type_id.Text = row.Cells("type_id").Value Else txtPalette_type_id.Text = ""
+                If IsDBNull(row.Cells("description").Value) = False Then txtPalette_type_description.Text = row.Cells("description").Value Else txtPalette_type_description.Text = ""
+                If IsDBNull(row.Cells("note").Value) = False Then txtPalette_type_note.Text = row.Cells("note").Value Else txtPalette_type_note.Text = ""
                 intRecord_no = row.Cells("record_no").Value
                 dgvPalette_type.CurrentCell = Nothing
             End If
@@ -280,6 +282,8 @@ Public Class frmAdmin_fensavo_ex
 
         Catch ex As Exception
             logg("Error fensavo_ex_admin, save_palette_store_locations, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(509), MsgBoxStyle.Exclamation, tlFensavo.Tl(1060))
+            Throw
         End Try
     End Sub
 
@@ -314,12 +318,12 @@ Public Class frmAdmin_fensavo_ex
                 'No row selected
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(1060))
             Else
-                If IsDBNull(row.Cells("location").Value) = False Then txtPalette_store_locations_location.Text = row.Cells("location").Value
-                If IsDBNull(row.Cells("status").Value) = False Then txtPalette_store_locations_status.Text = row.Cells("status").Value
-                If IsDBNull(row.Cells("p1").Value) = False Then txtPalette_store_locations_p1.Text = row.Cells("p1").Value
-                If IsDBNull(row.Cells("p2").Value) = False Then txtPalette_store_locations_p2.Text = row.Cells("p2").Value
-                If IsDBNull(row.Cells("p3").Value) = False Then txtPalette_store_locations_p3.Text = row.Cells("p3").Value
-                If IsDBNull(row.Cells("RFID").Value) = False Then txtPalette_store_locations_RFID.Text = row.Cells("RFID").Value
+                If IsDBNull(row.Cells("location").Value) = False Then txtPalette_store_locations_location.Text = row.Cells("location").Value Else txtPalette_store_locations_location.Text = ""
+                If IsDBNull(row.Cells("status").Value) = False Then txtPalette_store_locations_status.Text = row.Cells("status").Value Else txtPalette_store_locations_status.Text = ""
+                If IsDBNull(row.Cells("p1").Value) = False Then txtPalette_store_locations_p1.Text = row.Cells("p1").Value Else txtPalette_store_locations_p1.Text = ""
+                If IsDBNull(row.Cells("p2").Value) = False Then txtPalette_store_locations_p2.Text = row.Cells("p2").Value Else txtPalette_store_locations_p2.Text = ""
+                If IsDBNull(row.Cells("p3").Value) = False Then txtPalette_store_locations_p3.Text = row.Cells("p3").Value Else txtPalette_store_locations_p3.Text = ""
+                If IsDBNull(row.Cells("RFID").Value) = False Then txtPalette_store_locations_RFID.Text = row.Cells("RFID").Value Else txtPalette_store_locations_RFID.Text = ""
 
                 intRecord_no = row.Cells("record_no").Value
                 dgvPalette_store_locations.CurrentCell = Nothing
