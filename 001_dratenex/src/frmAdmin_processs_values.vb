@@ -50,11 +50,11 @@ Partial Public Class frmAdmin
 				End Try
 
 				Try
-					' The flag is compared as the text "1". The Catch is empty, so on failure the
-					' checkbox keeps the state it already had.
+					' The flag is compared as the text "1". On failure the checkbox is left
+					' unchecked.
 					cbxScrap_cycle.CheckState = IIf(dr.Item("scrap_cycle") = "1", CheckState.Checked, CheckState.Unchecked)
 				Catch ex As Exception
-
+					cbxScrap_cycle.CheckState = CheckState.Unchecked
 				End Try
 
 				Try
@@ -127,11 +127,10 @@ Partial Public Class frmAdmin
 				End Try
 
 				Try
-					' This Catch does not reset the control: if the read fails, the colour picker
-					' keeps its previous text.
+					' If the read fails, the colour picker is cleared.
 					cpLower_limit_color.Text = dr.Item("static_lower_limit_color")
 				Catch ex As Exception
-
+					cpLower_limit_color.Text = ""
 				End Try
 
 				Try
@@ -406,7 +405,7 @@ Partial Public Class frmAdmin
 				Try
 					Me.txtProcess_values_csv_quality_field.Text = IIf(IsDBNull(dr.Item("csv_quality_field_number")), "", dr.Item("csv_quality_field_number"))
 				Catch ex As Exception
-					Me.txtProcess_values_csv_value_field_no.Text = ""
+					Me.txtProcess_values_csv_quality_field.Text = ""
 				End Try
 
 
@@ -443,13 +442,13 @@ Partial Public Class frmAdmin
 					Me.cbxProcess_values_compare_type.SelectedItem = 0
 				End Try
 				Try
-					Me.cbxProcess_values_compare_process_value_1.SelectedItem = IIf(IsDBNull(dr.Item("compare_process_value_1_record_link")), CompareSubscriptionManager.CompareType.EQUALS, dr.Item("compare_process_value_1_record_link"))
+					Me.cbxProcess_values_compare_process_value_1.SelectedItem = IIf(IsDBNull(dr.Item("compare_process_value_1_record_link")), -1, dr.Item("compare_process_value_1_record_link"))
 				Catch ex As Exception
 					Me.cbxProcess_values_compare_process_value_1.SelectedItem = -1
 				End Try
 
 				Try
-					Me.cbxProcess_values_compare_process_value_2.SelectedItem = IIf(IsDBNull(dr.Item("compare_process_value_2_record_link")), CompareSubscriptionManager.CompareType.EQUALS, dr.Item("compare_process_value_2_record_link"))
+					Me.cbxProcess_values_compare_process_value_2.SelectedItem = IIf(IsDBNull(dr.Item("compare_process_value_2_record_link")), -1, dr.Item("compare_process_value_2_record_link"))
 				Catch ex As Exception
 					Me.cbxProcess_values_compare_process_value_2.SelectedItem = -1
 				End Try
