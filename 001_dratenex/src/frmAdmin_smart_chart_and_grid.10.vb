@@ -26,6 +26,10 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 MsgBox(strMessage, vbExclamation + vbOKOnly, "Fensavo - Admin")
                 Exit Sub
             End If
+            If Not is_numeric_literal(txtAdmin_attention_smartgrid_grid_id.Text) OrElse Not is_numeric_literal(txtAdmin_attention_smartgrid_grid_heading_fontsize.Text) OrElse Not is_numeric_literal(txtAdmin_attention_smartgrid_grid_fontsize.Text) OrElse Not is_numeric_literal(txtAdmin_attention_smartgrid_grid_headersize_pixels.Text) OrElse (IsNumeric(txtAdmin_attention_smartgrid_grid_padding.Text) AndAlso Not is_numeric_literal(txtAdmin_attention_smartgrid_grid_padding.Text)) Then
+                MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(318), vbExclamation + vbOKOnly, "Fensavo - Admin")
+                Exit Sub
+            End If
             Dim strSQL As String = "insert into object_attention_smart_grid "
             strSQL = strSQL & "( "
             strSQL = strSQL & "company_id, grid_id, grid_description, sql_query_link, grid_heading_text, "
@@ -53,6 +57,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             End If
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(318), vbExclamation + vbOKOnly, "Fensavo - Admin")
             Exit Sub
         End Try
 
@@ -308,7 +313,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 strSQL = strSQL & (IIf(IsNumeric(divide(cbxFour_pack_object_3.Text, ":")(0)), divide(cbxFour_pack_object_3.Text, ":")(0), "NULL")) & ", "
                 strSQL = strSQL & (IIf(IsNumeric(divide(cbxFour_pack_type_4.Text, ":")(0)), divide(cbxFour_pack_type_4.Text, ":")(0), "NULL")) & ", "
                 strSQL = strSQL & (IIf(IsNumeric(divide(cbxFour_pack_object_4.Text, ":")(0)), divide(cbxFour_pack_object_4.Text, ":")(0), "NULL")) & ", "
-                strSQL = strSQL & (IIf(IsNumeric(cbxFour_pack_config.Text), CInt(cbxFour_pack_config.Text), 0))
+                strSQL = strSQL & (If(IsNumeric(cbxFour_pack_config.Text), CInt(cbxFour_pack_config.Text), 0))
                 strMessage = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, usFensavo.Username, strSQL)
                 If UCase(strMessage) <> "OK" Then
                     If strMessage = "SQLError:2627" Or strMessage = "SQLError:2601" Then
@@ -322,6 +327,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                     clear_four_pack()
                     load_four_pack_records()
                 End If
+            Else
+                MsgBox(strMessage, vbExclamation + vbOKOnly, "Fensavo - Admin")
             End If
         Catch ex As Exception
             logg("Errors occurred in save_four_pack, message : " & ex.Message)
