@@ -21,21 +21,21 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 sql_statement = sql_statement & "header_text, header_font, header_fontsize, header_size, header_bold, header_italics, header_underline, value_from_sql_query, is_digital, number_of_decimals_shown, background_color_component "
                 sql_statement = sql_statement & ") "
                 sql_statement = sql_statement & "select '" & StrCompany_id & "', '" & Replace(txtGauge_object_id.Text, "'", "''") & "', '" & Replace(txtGauge_description.Text, "'", "''") & "', '" & Replace(txtGauge_min_value.Text.Replace(",", "."), "'", "''") & "', '" & Replace(txtGauge_max_value.Text.Replace(",", "."), "'", "''") & "', "
-                counter = IIf(Not IsNumeric(txtGauge_major_tickcount.Text), 0, CInt(txtGauge_major_tickcount.Text))
+                counter = If(Not IsNumeric(txtGauge_major_tickcount.Text), 0, CInt(txtGauge_major_tickcount.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_minor_tickcount.Text), 0, CInt(txtGauge_minor_tickcount.Text))
+                counter = If(Not IsNumeric(txtGauge_minor_tickcount.Text), 0, CInt(txtGauge_minor_tickcount.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_green_range_start.Text), 0, CInt(txtGauge_green_range_start.Text))
+                counter = If(Not IsNumeric(txtGauge_green_range_start.Text), 0, CInt(txtGauge_green_range_start.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_green_range_end.Text), 0, CInt(txtGauge_green_range_end.Text))
+                counter = If(Not IsNumeric(txtGauge_green_range_end.Text), 0, CInt(txtGauge_green_range_end.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_yellow_range_start.Text), 0, CInt(txtGauge_yellow_range_start.Text))
+                counter = If(Not IsNumeric(txtGauge_yellow_range_start.Text), 0, CInt(txtGauge_yellow_range_start.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_yellow_range_end.Text), 0, CInt(txtGauge_yellow_range_end.Text))
+                counter = If(Not IsNumeric(txtGauge_yellow_range_end.Text), 0, CInt(txtGauge_yellow_range_end.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_red_range_start.Text), 0, CInt(txtGauge_red_range_start.Text))
+                counter = If(Not IsNumeric(txtGauge_red_range_start.Text), 0, CInt(txtGauge_red_range_start.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
-                counter = IIf(Not IsNumeric(txtGauge_red_range_end.Text), 0, CInt(txtGauge_red_range_end.Text))
+                counter = If(Not IsNumeric(txtGauge_red_range_end.Text), 0, CInt(txtGauge_red_range_end.Text))
                 sql_statement = sql_statement & CStr(counter) & ", "
                 sql_statement = sql_statement & "'" & Replace(txtGauge_header_text.Text, "'", "''") & "', "
                 sql_statement = sql_statement & "'" & Replace(IIf(Trim(cbxGauge_header_font.Text) <> "", cbxGauge_header_font.Text, ""), "'", "''") & "', "
@@ -46,7 +46,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 sql_statement = sql_statement & "" & IIf(chkGauge_header_underline.CheckState = CheckState.Checked, 1, 0) & ", "
                 sql_statement = sql_statement & "" & IIf(IsNumeric(divide(cbxGauge_sql_query.Text, ":")(0)), divide(cbxGauge_sql_query.Text, ":")(0), -1) & ", "
                 sql_statement = sql_statement & "" & IIf(chkGauge_digital_value.CheckState = CheckState.Checked, 1, 0) & ", "
-                sql_statement = sql_statement & "" & IIf(IsNumeric(txtGauge_decimals_shown_value.Text), CInt(txtGauge_decimals_shown_value.Text), 0) & ", "
+                sql_statement = sql_statement & "" & If(IsNumeric(txtGauge_decimals_shown_value.Text), CInt(txtGauge_decimals_shown_value.Text), 0) & ", "
                 sql_statement = sql_statement & "'" & get_KPI_color(cbxGauge_component_background_color) & "'"
 
                 result = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, usFensavo.Username, sql_statement)
@@ -62,6 +62,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 End If
             End If
         Catch ex As Exception
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_gauge, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbNewLine & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo - Admin")
         End Try
     End Sub
 
