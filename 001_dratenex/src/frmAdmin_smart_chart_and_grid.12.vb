@@ -106,17 +106,19 @@ Partial Public Class frmAdmin_smart_chart_and_grid
     Private Sub dgvAdmin_attention_smartchart_SelectionChanged(sender As Object, e As EventArgs) Handles dgvAdmin_attention_smartchart.SelectionChanged
         Dim g As New DataGridViewRow
         Try
-            ' With no row selected, Item(0) throws and the empty catch leaves
-            ' iLast_selected_record_no at its previous value, without logging.
+            ' With no row selected, Item(0) throws and the catch sets
+            ' iLast_selected_record_no to -1 and logs the error.
             g = dgvAdmin_attention_smartchart.SelectedRows.Item(0)
             If IsNothing(g) = False Then
-                ' A record_no cell that is empty or not a number also throws here and keeps the
-                ' previous value.
+                ' A record_no cell that is empty or not a number also throws here and sets the
+                ' value to -1.
                 iLast_selected_record_no = CInt(g.Cells("record_no").Value)
             Else
                 iLast_selected_record_no = -1
             End If
         Catch ex As Exception
+            iLast_selected_record_no = -1
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, dgvAdmin_attention_smartchart_SelectionChanged, message : " & ex.Message)
         End Try
 
     End Sub
@@ -170,6 +172,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             End If
         Catch ex As Exception
             logg("Errors occurred in btnAdmin_attention_smartgrid_backdrop_Click, message : " & ex.Message)
+        Finally
+            vChart_heading_background_dia.Dispose()
         End Try
 
 
