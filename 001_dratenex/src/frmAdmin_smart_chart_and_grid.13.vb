@@ -256,9 +256,9 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim dgvr As New DataGridViewRow
 
         Try
-            ' SelectedRows(0) throws when no row is selected, so that case goes to the Catch and
-            ' the stored record number keeps its previous value.
-            dgvr = dgvMixed_slide.SelectedRows(0)
+            ' With no row selected dgvr is set to Nothing, so the stored record number is reset
+            ' to -1 below.
+            If dgvMixed_slide.SelectedRows.Count > 0 Then dgvr = dgvMixed_slide.SelectedRows(0) Else dgvr = Nothing
 
             If Not IsNothing(dgvr) Then
                 ' The grid must have a record_no column, and its value is converted to Integer on
@@ -332,10 +332,14 @@ Partial Public Class frmAdmin_smart_chart_and_grid
     Private Sub txtWeb_header_TextChanged(sender As Object, e As EventArgs) Handles txtWeb_header.TextChanged
         ' The guard needs a numeric font size and pixel height plus non-empty header text and font
         ' name. The text values are converted to Integer at the call, outside the Try in
-        ' update_header_font_preview, so a numeric value beyond Integer range raises here rather
-        ' than being logged. Decimals are rounded: "13.5" becomes 14 and "12.5" becomes 12.
+        ' update_header_font_preview, so a numeric value beyond Integer range is caught and logged
+        ' here. Decimals are rounded: "13.5" becomes 14 and "12.5" becomes 12.
         If (IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text)) Then
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtWeb_header_TextChanged, message : " + ex.Message)
+            End Try
         End If
     End Sub
 
@@ -343,7 +347,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         ' Same guard and arguments as the header text handler; the three handlers must be changed
         ' together so the preview behaves the same whichever field was edited.
         If (IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text)) Then
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in cbxWeb_header_font_SelectedIndexChanged, message : " + ex.Message)
+            End Try
         End If
     End Sub
 
@@ -351,7 +359,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         ' Same guard and arguments as the header text handler; an empty or non-numeric size leaves
         ' the preview unchanged.
         If (IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text)) Then
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtWeb_heading_fontsize_TextChanged, message : " + ex.Message)
+            End Try
         End If
     End Sub
 
