@@ -41,6 +41,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                             fill_drop_down_items(dsTemp, cbxFour_pack_object_1, "object_id", "description")
 
                         Case "5"
+                            cbxFour_pack_object_1.Items.Clear()
+                            cbxFour_pack_object_1.Items.Add("")
 
                         Case "6"
                             dsTemp = objwsAdmin.fensavo_attention_get_three_step_indicator_records(StrCompany_id, StrCompany_key)
@@ -76,6 +78,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                             fill_drop_down_items(dsTemp, cbxFour_pack_object_2, "object_id", "description")
 
                         Case "5"
+                            cbxFour_pack_object_2.Items.Clear()
+                            cbxFour_pack_object_2.Items.Add("")
 
                         Case "6"
                             dsTemp = objwsAdmin.fensavo_attention_get_three_step_indicator_records(StrCompany_id, StrCompany_key)
@@ -110,6 +114,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                             fill_drop_down_items(dsTemp, cbxFour_pack_object_3, "object_id", "description")
 
                         Case "5"
+                            cbxFour_pack_object_3.Items.Clear()
+                            cbxFour_pack_object_3.Items.Add("")
 
                         Case "6"
                             dsTemp = objwsAdmin.fensavo_attention_get_three_step_indicator_records(StrCompany_id, StrCompany_key)
@@ -143,6 +149,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                             fill_drop_down_items(dsTemp, cbxFour_pack_object_4, "object_id", "description")
 
                         Case "5"
+                            cbxFour_pack_object_4.Items.Clear()
+                            cbxFour_pack_object_4.Items.Add("")
 
                         Case "6"
                             dsTemp = objwsAdmin.fensavo_attention_get_three_step_indicator_records(StrCompany_id, StrCompany_key)
@@ -179,10 +187,13 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             ' unreadable, then leaves the box empty instead of showing the previous image.
             Select Case sender.name
                 Case "cbxThree_step_indicator_value_1"
+                    If pbThree_step_indicator_preview_1.Image IsNot Nothing Then pbThree_step_indicator_preview_1.Image.Dispose()
                     pbThree_step_indicator_preview_1.Image = Nothing
                 Case "cbxThree_step_indicator_value_2"
+                    If pbThree_step_indicator_preview_2.Image IsNot Nothing Then pbThree_step_indicator_preview_2.Image.Dispose()
                     pbThree_step_indicator_preview_2.Image = Nothing
                 Case "cbxThree_step_indicator_value_3"
+                    If pbThree_step_indicator_preview_3.Image IsNot Nothing Then pbThree_step_indicator_preview_3.Image.Dispose()
                     pbThree_step_indicator_preview_3.Image = Nothing
             End Select
 
