@@ -83,7 +83,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             lblAdmin_smartgrid_and_chart_header.Text = tlFensavo.Tl(532) & " " & LCase(tlFensavo.Tl(4789)) & ", " & LCase(tlFensavo.Tl(2957))
 
         Catch ex As Exception
-
+            logg("Errors occurred in init_three_step_indicator, message : " + ex.Message)
         End Try
     End Sub
 
@@ -160,6 +160,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxCombo.Items.Clear()
             load_KPI_color(cbxCombo)
         Catch ex As Exception
+            logg("Errors occurred in load_background_color_choices, message : " + ex.Message)
         End Try
     End Sub
 
