@@ -226,8 +226,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
     ''' <summary>
     ''' The order matters. The tab pages are narrowed before the grid and boxes load, and the header
     ''' label and window title are set to text 4781 here, replacing whatever translate_form set.
-    ''' Because the catch block is empty, a failure in one step skips every later step and nothing
-    ''' is logged.
+    ''' A failure in one step skips every later step, and the error is logged.
     ''' </summary>
     Private Sub init_mixed_slide()
         Try
@@ -241,7 +240,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             load_config_options()
             load_config_pictures()
         Catch ex As Exception
-
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, init_mixed_slide, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
