@@ -16,8 +16,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
     ''' </summary>
     Private Sub load_type_boxes()
         Try
-            ' Only the first mixed slide list is cleared here. Lists 2 to 6 are only added to, so
-            ' each further call appends another full set of entries to them.
+            ' Each mixed slide list is cleared before it is filled, so a further call does not
+            ' append another full set of entries to it.
             cbxMixed_slide_type_1.Items.Clear()
             cbxMixed_slide_type_1.Items.Add("")
             cbxMixed_slide_type_1.Items.Add("1:" & tlFensavo.Tl(4779))
@@ -27,6 +27,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxMixed_slide_type_1.Items.Add("5:" & tlFensavo.Tl(4859))
             cbxMixed_slide_type_1.Items.Add("6:" & tlFensavo.Tl(3042))
 
+            cbxMixed_slide_type_2.Items.Clear()
             cbxMixed_slide_type_2.Items.Add("")
             cbxMixed_slide_type_2.Items.Add("1:" & tlFensavo.Tl(4779))
             cbxMixed_slide_type_2.Items.Add("2:" & tlFensavo.Tl(4780))
@@ -35,6 +36,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxMixed_slide_type_2.Items.Add("5:" & tlFensavo.Tl(4859))
             cbxMixed_slide_type_2.Items.Add("6:" & tlFensavo.Tl(3042))
 
+            cbxMixed_slide_type_3.Items.Clear()
             cbxMixed_slide_type_3.Items.Add("")
             cbxMixed_slide_type_3.Items.Add("1:" & tlFensavo.Tl(4779))
             cbxMixed_slide_type_3.Items.Add("2:" & tlFensavo.Tl(4780))
@@ -43,6 +45,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxMixed_slide_type_3.Items.Add("5:" & tlFensavo.Tl(4859))
             cbxMixed_slide_type_3.Items.Add("6:" & tlFensavo.Tl(3042))
 
+            cbxMixed_slide_type_4.Items.Clear()
             cbxMixed_slide_type_4.Items.Add("")
             cbxMixed_slide_type_4.Items.Add("1:" & tlFensavo.Tl(4779))
             cbxMixed_slide_type_4.Items.Add("2:" & tlFensavo.Tl(4780))
@@ -51,6 +54,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxMixed_slide_type_4.Items.Add("5:" & tlFensavo.Tl(4859))
             cbxMixed_slide_type_4.Items.Add("6:" & tlFensavo.Tl(3042))
 
+            cbxMixed_slide_type_5.Items.Clear()
             cbxMixed_slide_type_5.Items.Add("")
             cbxMixed_slide_type_5.Items.Add("1:" & tlFensavo.Tl(4779))
             cbxMixed_slide_type_5.Items.Add("2:" & tlFensavo.Tl(4780))
@@ -59,6 +63,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxMixed_slide_type_5.Items.Add("5:" & tlFensavo.Tl(4859))
             cbxMixed_slide_type_5.Items.Add("6:" & tlFensavo.Tl(3042))
 
+            cbxMixed_slide_type_6.Items.Clear()
             cbxMixed_slide_type_6.Items.Add("")
             cbxMixed_slide_type_6.Items.Add("1:" & tlFensavo.Tl(4779))
             cbxMixed_slide_type_6.Items.Add("2:" & tlFensavo.Tl(4780))
@@ -107,7 +112,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxFour_pack_type_4.Items.Add("7:" & tlFensavo.Tl(3239))
 
         Catch ex As Exception
-
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, load_type_boxes, message : " & ex.Message)
         End Try
 
     End Sub
@@ -260,6 +265,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             cbxCombobox.SelectedIndex = 0
         Catch ex As Exception
             logg("Errors occurred in load_chart_header_font_choice, message : " & ex.Message)
+        Finally
+            collection.Dispose()
         End Try
     End Sub
 
@@ -301,7 +308,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             load_pdf_grid()
 
         Catch ex As Exception
-
+            logg("Errors occurred in init_PDF, message : " & ex.Message)
         End Try
     End Sub
 
