@@ -12,6 +12,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             logg("Errors occurred in txtAdmin_smartchart_and_grid__heading_TextChanged, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
+    Private previewFont As Font
     ''' <summary>
     ''' Redraws the heading preview only when the size is numeric and a font name is present.
     ''' Otherwise the label keeps its previous font and text. Exceptions are dropped here so a
@@ -27,6 +28,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 ' A new Font is built from the bold and italic boxes, the font name and the size
                 ' text every time any of them changes.
                 lblAdmin_smartchart_and_grid_chart_font_display.Font = newFont_family
+                If previewFont IsNot Nothing AndAlso previewFont IsNot newFont_family Then previewFont.Dispose()
+                previewFont = newFont_family
                 lblAdmin_smartchart_and_grid_chart_font_display.Text = txtAdmin_smartchart_and_grid_heading.Text
             End If
         Catch ex As Exception
@@ -214,7 +217,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             Dim strError As String
             strError = verify_four_pack_data()
             'search for the amount of values used in the config this should match with cbxFour_pack_config
-            If used_four_pack_locations().ToString <> cbxFour_pack_config.Text.Substring(0, 1) Then
+            If cbxFour_pack_config.Text <> "" AndAlso used_four_pack_locations().ToString <> cbxFour_pack_config.Text.Substring(0, 1) Then
                 MsgBox(tlFensavo.Tl(756) & " : " & tlFensavo.Tl(4817) & tlFensavo.Tl(4818), MsgBoxStyle.Exclamation, "Fensavo - Admin")
             End If
             If UCase(strError) <> "OK" Then
@@ -255,7 +258,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             clear_four_pack()
             load_four_pack_records()
         Catch ex As Exception
-
+            logg("Errors occurred in update_four_pack, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(4768) & ", " & tlFensavo.Tl(318), MsgBoxStyle.Critical, "Fensavo - Admin")
         End Try
     End Sub
     ''' <summary>
