@@ -418,8 +418,10 @@ Partial Public Class frmAdmin
 
         Catch ex As Exception
             logg("Error save_category, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(332))
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_category")
             bugsnagClient.Notify(ex)
+            Throw
         End Try
     End Sub
 
