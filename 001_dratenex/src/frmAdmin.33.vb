@@ -166,6 +166,8 @@ Partial Public Class frmAdmin
             logg("Error save_log_book_location_detail, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_log_book_location_detail", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(692))
+            Throw
         End Try
     End Sub
 
