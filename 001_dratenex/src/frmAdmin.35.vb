@@ -458,6 +458,8 @@ Partial Public Class frmAdmin
             logg("Error save_machine_priority, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_machine_priority", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(702))
+            Throw
         End Try
     End Sub
 
