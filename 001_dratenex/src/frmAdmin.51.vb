@@ -291,6 +291,8 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_types, " & ex.Message)
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_KPI_types")
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", , tlFensavo.Tl(908))
+            Throw
         End Try
 
     End Sub
