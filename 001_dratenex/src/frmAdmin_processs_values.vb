@@ -437,7 +437,7 @@ Partial Public Class frmAdmin
 
 
 				Try
-					Me.cbxProcess_values_compare_type.SelectedItem = IIf(IsDBNull(dr.Item("compare_type")), CompareSubscriptionManager.CompareType.EQUALS, dr.Item("compare_type"))
+					Me.cbxProcess_values_compare_type.SelectedItem = IIf(IsDBNull(dr.Item("compare_type")), CInt(CompareSubscriptionManager.CompareType.EQUALS), dr.Item("compare_type"))
 				Catch ex As Exception
 					Me.cbxProcess_values_compare_type.SelectedItem = 0
 				End Try
