@@ -246,6 +246,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             End If
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_PDF, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(318), vbExclamation + vbOKOnly, "Fensavo - Admin")
             Exit Sub
         End Try
 
@@ -289,6 +290,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             End If
         Catch ex As Exception
             logg("Errors occurred in save_four_pack, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(318), vbExclamation + vbOKOnly, "Fensavo - Admin")
             Exit Sub
         End Try
 
@@ -332,6 +334,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             End If
         Catch ex As Exception
             logg("Errors occurred in save_four_pack, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(318), vbExclamation + vbOKOnly, "Fensavo - Admin")
             Exit Sub
         End Try
 
