@@ -99,6 +99,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_web, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbNewLine & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo - Admin")
         End Try
     End Sub
 
@@ -137,6 +138,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_chart, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbNewLine & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo - Admin")
         End Try
     End Sub
 
@@ -217,6 +219,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_mixed_slide, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(1172) & vbNewLine & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo - Admin")
         End Try
     End Sub
 
