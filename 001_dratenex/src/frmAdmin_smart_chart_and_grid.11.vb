@@ -60,6 +60,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                     clear_gauge_form()
                     load_gauge_records()
                 End If
+            Else
+                MsgBox(result, vbExclamation, "Fensavo - Admin")
             End If
         Catch ex As Exception
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, save_gauge, message : " & ex.Message)
