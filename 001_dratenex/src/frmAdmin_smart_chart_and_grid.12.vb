@@ -136,7 +136,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim g As New DataGridViewRow
         Try
             ' As in the chart grid, an empty selection or unreadable record_no throws here. The
-            ' previous value is kept and the error is logged.
+            ' value is set to -1 and the error is logged.
             g = dgvAdmin_attention_smartgrid.SelectedRows.Item(0)
             If IsNothing(g) = False Then
                 iLast_selected_record_no = CInt(g.Cells("record_no").Value)
@@ -144,6 +144,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 iLast_selected_record_no = -1
             End If
         Catch ex As Exception
+            iLast_selected_record_no = -1
             logg("Errors occurred in frmAdmin_smart_chart_and_grid, dgvAdmin_attention_smartgrid_SelectionChanged, message : " & ex.Message)
         End Try
 
