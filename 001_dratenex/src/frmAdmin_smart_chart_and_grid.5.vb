@@ -63,6 +63,10 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 MsgBox(StrError, MsgBoxStyle.Critical, "Fensavo - Admin")
                 Exit Sub
             End If
+            If iLast_selected_record_no = -1 Then
+                MsgBox(tlFensavo.Tl(2407), MsgBoxStyle.Critical, "Fensavo - Admin")
+                Exit Sub
+            End If
             ' Every value written unquoted into the SQL below must pass is_sql_number first.
             ' Padding and header size may be blank, because blank is written as 0 further down.
             ' Query link and grid font size are required.
