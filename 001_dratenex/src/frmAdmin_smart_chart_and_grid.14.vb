@@ -12,7 +12,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
             ' Each IIf yields True only for Checked, so an Indeterminate checkbox counts as
             ' unchecked.
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtWeb_header_size_pixels_TextChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -27,7 +31,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text) Then
 
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in cbxWeb_header_bold_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -38,7 +46,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text) Then
 
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in cbxWeb_header_italics_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
     End Sub
@@ -47,7 +59,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtWeb_heading_fontsize.Text) And txtWeb_header.Text <> "" And cbxWeb_header_font.Text <> "" And IsNumeric(txtWeb_header_size_pixels.Text) Then
 
-            update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Try
+                update_header_font_preview(lblWeb_header_preview, txtWeb_heading_fontsize.Text, txtWeb_header.Text, cbxWeb_header_font.Text, IIf(cbxWeb_header_bold.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_italics.CheckState = CheckState.Checked, True, False), IIf(cbxWeb_header_underline.CheckState = CheckState.Checked, True, False), txtWeb_header_size_pixels.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in cbxWeb_header_underline_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -63,8 +79,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
             ' The last argument is txtGauge_header_size, in the position the web preview gives to
             ' the pixel size.
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtGauge_header_text_TextChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -77,8 +97,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in cbxGauge_header_font_SelectedIndexChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -88,8 +112,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtGauge_header_font_size_TextChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -100,8 +128,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in chkGauge_header_bold_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
     End Sub
@@ -110,8 +142,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in chkGauge_header_italics_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -122,8 +158,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in chkGauge_header_underline_CheckedChanged, message : " + ex.Message)
+            End Try
 
         End If
 
@@ -133,8 +173,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         If IsNumeric(txtGauge_header_font_size.Text) And Trim(txtGauge_header_text.Text) <> "" And Trim(cbxGauge_header_font.Text) <> "" And IsNumeric(txtGauge_header_font_size.Text) And IsNumeric(txtGauge_header_size.Text) Then
 
-            update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
-             IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Try
+                update_header_font_preview(lblGauge_header_preview, txtGauge_header_font_size.Text, txtGauge_header_text.Text, cbxGauge_header_font.Text,
+                 IIf(chkGauge_header_bold.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_italics.CheckState = CheckState.Checked, True, False), IIf(chkGauge_header_underline.CheckState = CheckState.Checked, True, False), txtGauge_header_size.Text)
+            Catch ex As OverflowException
+                logg("Errors occurred in txtGauge_header_size_TextChanged, message : " + ex.Message)
+            End Try
 
         End If
     End Sub
