@@ -467,6 +467,8 @@ Partial Public Class frmAdmin
 
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_deviations", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(1415))
+            Throw
         End Try
     End Sub
     Private Sub btnDeviations_update_Click(sender As Object, e As EventArgs) Handles btnDeviations_update.Click
