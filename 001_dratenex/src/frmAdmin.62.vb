@@ -231,7 +231,9 @@ Partial Public Class frmAdmin
     End Sub
     Private Sub btnPager_update_Click(sender As Object, e As EventArgs) Handles btnPager_update.Click
         Try
-            If txtPager_pager_id.Text <> "" And txtPager_description.Text <> "" Then
+            If intRecord_no = -1 Then
+                MsgBox(tlFensavo.Tl(441), vbOKOnly, tlFensavo.Tl(827))
+            ElseIf txtPager_pager_id.Text <> "" And txtPager_description.Text <> "" Then
                 save_pager(False)
 
                 empty_pager()
