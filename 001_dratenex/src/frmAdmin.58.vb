@@ -65,12 +65,10 @@ Partial Public Class frmAdmin
             Else
                 sSQL = "update object_consumption_tool set company_id = '" & StrCompany_id & "', tool_id = '" & bl_id & "', tool_description = '" & bl_description & "', tool_group = '" & bl_group & "', tool_cost = " & bl_cost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", tool_supplier_id = '" & bl_supplier_id & "', tool_supplier_name = '" & bl_supplier_name & "', tool_storage = '" & bl_storage & "' where record_no = " & intRecord_no
             End If
-            MsgBox(sSQL)
             If BolProxy = True Then
                 objws = webservicelocal_proxy()
             End If
             sReturn = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, usAdmin.Username, sSQL)
-            MsgBox(sReturn)
             If sReturn = "OK" Then
             Else
                 error_number(sReturn)
