@@ -640,7 +640,7 @@ Partial Class fensavo_production_report_different_units
         Me.lblGood_percent_sum.Name = "lblGood_percent_sum"
         Me.lblGood_percent_sum.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblGood_percent_sum.SizeF = New System.Drawing.SizeF(2.0!, 25.0!)
-        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblGood_percent_sum.Summary = xrSummary1
         Me.lblGood_percent_sum.Text = "lblGood_percent_data"
         Me.lblGood_percent_sum.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
