@@ -64,6 +64,24 @@ Public Class EtouchTests
         Assert.Contains("""good_qty"":""12""", good)
     End Sub
 
+    <Fact>
+    Public Sub A_failed_file_hash_call_leaves_the_terminals_synchronized_files()
+        ' A file synchronized on an earlier run; the back-end fails the hash list call (its data
+        ' file unreadable, so it answers with a SOAP fault).
+        Directory.CreateDirectory(Path.Combine(workFolder, "SynchronizedFiles"))
+        File.WriteAllText(Path.Combine(workFolder, "SynchronizedFiles", "instruction.pdf"), "instruction")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_file_hash_for_synched_files.xml"), "<not a data set")
+        StartEtouch()
+
+        ' The terminal's sync run has asked for the list and ended.
+        WaitFor(Function()
+                    Dim sync As Object = Member(etouch, "syncFilesToApplication")
+                    Return sync IsNot Nothing AndAlso Journal(dataFolder).Contains("fensavo_get_file_hash_for_synched_files") AndAlso
+                           Not DirectCast(Member(sync, "bgwSyncDBFiles"), ComponentModel.BackgroundWorker).IsBusy
+                End Function, 60)
+        Assert.True(File.Exists(Path.Combine(workFolder, "SynchronizedFiles", "instruction.pdf")))
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
