@@ -1,0 +1,126 @@
+' frmAdmin, the administration form, opened as the client opens it (Tools > Options after a login)
+' against the back-end stand-in stubs/SoapBackend (a free port, a copy of its shipped data folder
+' with each test's own answers; its journal shows the SQL the form sent). frmAdmin takes its user
+' from the client's default instance and its menus, fields and saves are Friend or Private, so
+' they are reached by reflection. As ClientCommandTests, each test works in a temp folder of its
+' own.
+Imports System.IO
+Imports System.Reflection
+
+<Collection("Working folder")>
+Public Class AdminTests
+    Implements IDisposable
+
+    Private Shared ReadOnly app As Assembly = GetType(Global.dratenex.frmAdmin).Assembly
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "admin_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
+    Private ReadOnly workFolder As String = Path.Combine(root, "work")
+    Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
+    Private ReadOnly oldApp As Object = app.GetType("dratenex.modStart").GetField("StrApp").GetValue(Nothing)
+    Private ReadOnly port As Integer = FreePort()
+    Private server As Process
+    Private client As Global.dratenex.frmClient
+    Private admin As Global.dratenex.frmAdmin
+    ' Under Mono, after a form was disposed inside its own ShowDialog (CavityTests), new drop-downs
+    ' on this thread throw ObjectDisposedException, which with no handler ends the application.
+    Private ReadOnly errors As New List(Of Exception)
+    Private ReadOnly handler As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+
+    Public Sub New()
+        CopyShippedData(dataFolder)
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        ' Every SQL statement the form sends succeeds.
+        File.WriteAllText(Path.Combine(dataFolder, "dratenex_sysadm_3_0.txt"), "OK")
+    End Sub
+
+    <Fact>
+    Public Sub A_saved_user_is_stored_as_entered()
+        StartAdmin()
+        Text("txtUser_username", "jdoe")
+        Text("txtUser_last_name", "Doe")
+        Text("txtUser_first_name", "John")
+        Text("txtUser_signature", "secret")
+        Text("txtUser_security", "5")
+        Text("txtUser_email", "jdoe@example.com")
+        Text("txtUser_direct_phone", "555-1")
+        Text("txtUser_mobile", "070-2")
+        Choose("cmbUser_department", "D1 : Assembly")
+        Choose("cmbUser_language", "ENG : English")
+
+        Save(True)
+        Dim insert As String = Sql()
+        Assert.StartsWith("insert into object_user ", insert)
+        Assert.Contains("values ('1', 'jdoe', 'Doe', 'John', 'secret', '5', 'D1', 'ENG', 'jdoe@example.com', 'no', '555-1', '070-2', ", insert)
+
+        ' The same user saved again, as after Edit on its row (record 7).
+        GetType(Global.dratenex.frmAdmin).GetField("intRecord_no", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(admin, 7)
+        Save(False)
+        Dim update As String = Sql()
+        Assert.StartsWith("update object_user SET ", update)
+        Assert.Contains("last_name = 'Doe', first_name = 'John', signature = 'secret', ", update)
+        Assert.Contains("direct_phone = '555-1', mobile = '070-2', ", update)
+        Assert.EndsWith(" WHERE record_no = 7", update)
+    End Sub
+
+    ''' <summary>
+    ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
+    ''' its default instance) and opens frmAdmin from its Tools > Options menu.
+    ''' </summary>
+    Private Sub StartAdmin()
+        AddHandler Application.ThreadException, handler
+        server = StandInBackend.Start(port, dataFolder)
+        client = StandInBackend.ShowClientAfterLogin(port, workFolder)
+        app.GetType("dratenex.modStart").GetField("StrApp").SetValue(Nothing, "dratenex")
+        DefaultClient(client)
+        DirectCast(Member(client, "tsmiTools_option"), ToolStripMenuItem).PerformClick()
+        admin = Application.OpenForms.OfType(Of Global.dratenex.frmAdmin)().Single()
+        Assert.True(admin.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' My.Forms.frmClient, which frmAdmin reads its user from.
+    ''' </summary>
+    Private Shared Sub DefaultClient(value As Global.dratenex.frmClient)
+        Dim forms As Object = app.GetType("dratenex.My.MyProject", True).GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        forms.GetType().GetField("m_frmClient", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(forms, value)
+    End Sub
+
+    Private Sub Text(name As String, value As String)
+        DirectCast(Member(admin, name), Control).Text = value
+    End Sub
+
+    Private Sub Choose(name As String, item As String)
+        Dim combo As ComboBox = DirectCast(Member(admin, name), ComboBox)
+        combo.SelectedIndex = combo.Items.Add(item)
+    End Sub
+
+    ''' <summary>
+    ''' The user save that frmAdmin's save (True) and update (False) buttons run.
+    ''' </summary>
+    Private Sub Save(create_new As Boolean)
+        GetType(Global.dratenex.frmAdmin).GetMethod("save_user", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(admin, New Object() {create_new})
+    End Sub
+
+    ''' <summary>
+    ''' The last SQL statement the form sent, as the stand-in got it.
+    ''' </summary>
+    Private Function Sql() As String
+        Dim call_start As String = "dratenex_sysadm_3_0(company_id=""1"", company_key=""standin-key-1"", who=""demo"", ssql="""
+        Dim calls As String = Journal(dataFolder)
+        Dim line As String = calls.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Last(Function(l) l.Contains(call_start))
+        line = line.Substring(line.IndexOf(call_start) + call_start.Length)
+        Return line.Substring(0, line.LastIndexOf(""")")).Replace("\r\n", " ")
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, handler
+        If admin IsNot Nothing Then admin.Dispose()
+        DefaultClient(Nothing)
+        app.GetType("dratenex.modStart").GetField("StrApp").SetValue(Nothing, oldApp)
+        HideClient(client)
+        EndTest(server, oldFolder, root)
+        Assert.All(errors, Sub(ex) Assert.IsType(Of ObjectDisposedException)(ex))
+    End Sub
+
+End Class
