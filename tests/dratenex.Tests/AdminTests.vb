@@ -63,6 +63,33 @@ Public Class AdminTests
         Assert.EndsWith(" WHERE record_no = 7", update)
     End Sub
 
+    <Fact>
+    Public Sub A_shift_that_could_not_be_saved_keeps_its_input_and_says_so()
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiCalendar_shift"), ToolStripMenuItem).PerformClick()
+        Text("txtShift_code", "3")
+        Text("txtShift_description", "Night")
+        ' The back-end gone: the save's call fails.
+        server.Kill()
+        server.WaitForExit(5000)
+
+        Dim messages As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        DirectCast(Member(admin, "btnShift_save"), Button).PerformClick()
+        timer.Stop()
+
+        Assert.Equal(1, messages)
+        Assert.Equal("3", DirectCast(Member(admin, "txtShift_code"), Control).Text)
+        Assert.Equal("Night", DirectCast(Member(admin, "txtShift_description"), Control).Text)
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.
