@@ -49,13 +49,4 @@ Public Class CADASRemoteFileManager
         response = readResponse(httpRequest)
         Return response
     End Function
-    ' Reads the whole reply as UTF-8 text; the response and its reader are closed also when
-    ' the read fails.
-    Private Shared Function readResponse(ByVal httpRequest As HttpWebRequest) As String
-        Using responseStream As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
-            Using reader As StreamReader = New StreamReader(responseStream.GetResponseStream, System.Text.Encoding.UTF8)
-                Return reader.ReadToEnd()
-            End Using
-        End Using
-    End Function
 End Class

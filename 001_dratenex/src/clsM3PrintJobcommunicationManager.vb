@@ -102,13 +102,7 @@ Public Class clsM3PrintJobcommunicationManager
             dstream.Write(convertedbody, 0, convertedbody.Length)
             dstream.Close()
 
-            Dim result As String = Nothing
-            Using response As WebResponse = request.GetResponse()
-                Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
-                Using sr As New StreamReader(stream)
-                    result = sr.ReadToEnd()
-                End Using
-            End Using
+            Dim result As String = readResponse(request)
             Dim settings As New JsonSerializerSettings()
             settings.NullValueHandling = NullValueHandling.Ignore ' Ignore null values
             settings.MissingMemberHandling = MissingMemberHandling.Ignore ' Ignore missing properties
@@ -280,13 +274,7 @@ Public Class clsM3PrintJobcommunicationManager
                 dstream.Write(convertedbody, 0, convertedbody.Length)
                 dstream.Close()
 
-                Dim result As String = Nothing
-                Using response As WebResponse = request.GetResponse()
-                    Dim stream As Stream = CType(response, HttpWebResponse).GetResponseStream()
-                    Using sr As New StreamReader(stream)
-                        result = sr.ReadToEnd()
-                    End Using
-                End Using
+                Dim result As String = readResponse(request)
                 logg("result: " & result, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 Dim settings As New JsonSerializerSettings()
                 settings.NullValueHandling = NullValueHandling.Ignore ' Ignore null values

@@ -630,4 +630,16 @@ Partial Module modShared
     End Function
 
 
+    ''' <summary>
+    ''' The whole reply to the request as UTF-8 text; the response and its reader are closed also
+    ''' when the read fails.
+    ''' </summary>
+    Friend Function readResponse(ByVal httpRequest As HttpWebRequest) As String
+        Using response As HttpWebResponse = DirectCast(httpRequest.GetResponse(), HttpWebResponse)
+            Using reader As New IO.StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
+                Return reader.ReadToEnd()
+            End Using
+        End Using
+    End Function
+
 End Module
