@@ -23,20 +23,20 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             strQuery = "update object_attention_smart_gauge set "
             strQuery += " object_id = '" & txtGauge_object_id.Text & "', "
             strQuery += " description = '" & Replace(txtGauge_description.Text, "'", "''") & "', "
-            strQuery += " min_value = '" & Replace(IIf(IsNumeric(txtGauge_min_value.Text), CDbl(txtGauge_min_value.Text), "0"), ",", ".") & "', "
-            strQuery += " max_value = " & Replace(IIf(IsNumeric(txtGauge_max_value.Text), CDbl(txtGauge_max_value.Text), "0"), ",", ".") & ", "
-            strQuery += " major_tickcount = " & Replace(IIf(IsNumeric(txtGauge_major_tickcount.Text), CDbl(txtGauge_major_tickcount.Text), "0"), ",", ".") & ", "
-            strQuery += " minor_tickcount = " & Replace(IIf(IsNumeric(txtGauge_minor_tickcount.Text), CDbl(txtGauge_minor_tickcount.Text), "0"), ",", ".") & ", "
-            strQuery += " green_range_start = " & Replace(IIf(IsNumeric(txtGauge_green_range_start.Text), CDbl(txtGauge_green_range_start.Text), "0"), ",", ".") & ", "
-            strQuery += " green_range_end = " & Replace(IIf(IsNumeric(txtGauge_green_range_end.Text), CDbl(txtGauge_green_range_end.Text), "0"), ",", ".") & ", "
-            strQuery += " yellow_range_start = " & Replace(IIf(IsNumeric(txtGauge_yellow_range_start.Text), CDbl(txtGauge_yellow_range_start.Text), "0"), ",", ".") & ", "
-            strQuery += " yellow_range_end = " & Replace(IIf(IsNumeric(txtGauge_yellow_range_end.Text), CDbl(txtGauge_yellow_range_end.Text), "0"), ",", ".") & ", "
-            strQuery += " red_range_start = " & Replace(IIf(IsNumeric(txtGauge_red_range_start.Text), CDbl(txtGauge_red_range_start.Text), "0"), ",", ".") & ", "
-            strQuery += " red_range_end = " & Replace(IIf(IsNumeric(txtGauge_red_range_end.Text), CDbl(txtGauge_red_range_end.Text), "0"), ",", ".") & ", "
+            strQuery += " min_value = '" & Replace(If(IsNumeric(txtGauge_min_value.Text), CDbl(txtGauge_min_value.Text), 0), ",", ".") & "', "
+            strQuery += " max_value = " & Replace(If(IsNumeric(txtGauge_max_value.Text), CDbl(txtGauge_max_value.Text), 0), ",", ".") & ", "
+            strQuery += " major_tickcount = " & Replace(If(IsNumeric(txtGauge_major_tickcount.Text), CDbl(txtGauge_major_tickcount.Text), 0), ",", ".") & ", "
+            strQuery += " minor_tickcount = " & Replace(If(IsNumeric(txtGauge_minor_tickcount.Text), CDbl(txtGauge_minor_tickcount.Text), 0), ",", ".") & ", "
+            strQuery += " green_range_start = " & Replace(If(IsNumeric(txtGauge_green_range_start.Text), CDbl(txtGauge_green_range_start.Text), 0), ",", ".") & ", "
+            strQuery += " green_range_end = " & Replace(If(IsNumeric(txtGauge_green_range_end.Text), CDbl(txtGauge_green_range_end.Text), 0), ",", ".") & ", "
+            strQuery += " yellow_range_start = " & Replace(If(IsNumeric(txtGauge_yellow_range_start.Text), CDbl(txtGauge_yellow_range_start.Text), 0), ",", ".") & ", "
+            strQuery += " yellow_range_end = " & Replace(If(IsNumeric(txtGauge_yellow_range_end.Text), CDbl(txtGauge_yellow_range_end.Text), 0), ",", ".") & ", "
+            strQuery += " red_range_start = " & Replace(If(IsNumeric(txtGauge_red_range_start.Text), CDbl(txtGauge_red_range_start.Text), 0), ",", ".") & ", "
+            strQuery += " red_range_end = " & Replace(If(IsNumeric(txtGauge_red_range_end.Text), CDbl(txtGauge_red_range_end.Text), 0), ",", ".") & ", "
             strQuery += " header_text = '" & IIf(Trim(txtGauge_header_text.Text) <> "", Replace(Trim(txtGauge_header_text.Text), "'", "''"), "") & "', "
             strQuery += " header_font = '" & IIf(Trim(cbxGauge_header_font.Text) <> "", Replace(Trim(cbxGauge_header_font.Text), "'", "''"), "") & "', "
             strQuery += " header_fontsize = " & IIf(IsNumeric(txtGauge_header_font_size.Text), CInt(txtGauge_header_font_size.Text), "0") & ", "
-            strQuery += " header_size = " & IIf(IsNumeric(txtGauge_header_size.Text), CInt(txtGauge_header_size.Text), "0") & ", "
+            strQuery += " header_size = " & If(IsNumeric(txtGauge_header_size.Text), CInt(txtGauge_header_size.Text), 0) & ", "
             strQuery += " value_from_SQL_query = " & sql_number(divide(cbxGauge_sql_query.Text, ":")(0)) & ", "
 
             strQuery += " header_bold = " & IIf(chkGauge_header_bold.CheckState = CheckState.Checked, 1, 0) & ", "
@@ -61,6 +61,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         Catch ex As Exception
             logg("Errors occurred in update_gauge, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(4768) & ", " & tlFensavo.Tl(318), vbCritical, "Fensavo - Admin")
         End Try
 
     End Sub
@@ -156,6 +157,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
 
         Catch ex As Exception
             logg("Errors occurred in verify_gauge_data, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            verify_gauge_data = tlFensavo.Tl(116) & tlFensavo.Tl(1352)
         End Try
 
     End Function
@@ -201,7 +203,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             load_smart_web_records()
 
         Catch ex As Exception
-
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, update_web, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(4768) & ", " & tlFensavo.Tl(318), vbCritical, "Fensavo - Admin")
         End Try
     End Sub
     Private Function verify_web_data() As String
