@@ -26,12 +26,12 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             ' fields keep whatever they held before.
             drEntry = dgvThree_step_indicator.SelectedRows(0)
             If Not IsNothing(drEntry) Then
-                txtThree_step_indicator_object_ID.Text = IIf(IsNothing(drEntry.Cells("object_id").Value), "", drEntry.Cells("object_id").Value)
-                txtThree_step_indicator_description.Text = IIf(IsNothing(drEntry.Cells("description").Value), "", drEntry.Cells("description").Value)
-                txtThree_step_indicator_header_text.Text = IIf(IsNothing(drEntry.Cells("header_text").Value), "", drEntry.Cells("header_text").Value)
-                cbxThree_step_indicator_header_font.Text = IIf(IsNothing(drEntry.Cells("header_font").Value), "", drEntry.Cells("header_font").Value)
-                txtThree_step_indicator_header_font_size.Text = IIf(IsNothing(drEntry.Cells("header_fontsize").Value), "", drEntry.Cells("header_fontsize").Value)
-                txtThree_step_indicator_header_size.Text = IIf(IsNothing(drEntry.Cells("header_size").Value), "", drEntry.Cells("header_size").Value)
+                txtThree_step_indicator_object_ID.Text = IIf(IsNothing(drEntry.Cells("object_id").Value) OrElse IsDBNull(drEntry.Cells("object_id").Value), "", drEntry.Cells("object_id").Value)
+                txtThree_step_indicator_description.Text = IIf(IsNothing(drEntry.Cells("description").Value) OrElse IsDBNull(drEntry.Cells("description").Value), "", drEntry.Cells("description").Value)
+                txtThree_step_indicator_header_text.Text = IIf(IsNothing(drEntry.Cells("header_text").Value) OrElse IsDBNull(drEntry.Cells("header_text").Value), "", drEntry.Cells("header_text").Value)
+                cbxThree_step_indicator_header_font.Text = IIf(IsNothing(drEntry.Cells("header_font").Value) OrElse IsDBNull(drEntry.Cells("header_font").Value), "", drEntry.Cells("header_font").Value)
+                txtThree_step_indicator_header_font_size.Text = IIf(IsNothing(drEntry.Cells("header_fontsize").Value) OrElse IsDBNull(drEntry.Cells("header_fontsize").Value), "", drEntry.Cells("header_fontsize").Value)
+                txtThree_step_indicator_header_size.Text = IIf(IsNothing(drEntry.Cells("header_size").Value) OrElse IsDBNull(drEntry.Cells("header_size").Value), "", drEntry.Cells("header_size").Value)
                 select_value_in_combobox(cbxThree_step_indicator_sql_query, drEntry.Cells("sql_query").Value)
                 ' Only a value equal to "1" checks the box. A missing value or any other value
                 ' leaves it unchecked. The italics and underline boxes below follow the same
@@ -104,11 +104,11 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 ' hdr_bold is reused for italics and underline. Each assignment replaces the
                 ' previous flag, so each checkbox must be set before the variable is
                 ' reassigned.
-                Dim hdr_bold As Boolean = IIf(IsNothing(drEntry.Cells("header_bold").Value), False, drEntry.Cells("header_bold").Value)
+                Dim hdr_bold As Boolean = IIf(IsNothing(drEntry.Cells("header_bold").Value) OrElse IsDBNull(drEntry.Cells("header_bold").Value), False, drEntry.Cells("header_bold").Value)
                 chkGauge_header_bold.CheckState = IIf(hdr_bold, CheckState.Checked, CheckState.Unchecked)
-                hdr_bold = IIf(IsNothing(drEntry.Cells("header_italics").Value), False, drEntry.Cells("header_italics").Value)
+                hdr_bold = IIf(IsNothing(drEntry.Cells("header_italics").Value) OrElse IsDBNull(drEntry.Cells("header_italics").Value), False, drEntry.Cells("header_italics").Value)
                 chkGauge_header_italics.CheckState = IIf(hdr_bold, CheckState.Checked, CheckState.Unchecked)
-                hdr_bold = IIf(IsNothing(drEntry.Cells("header_underline").Value), False, drEntry.Cells("header_underline").Value)
+                hdr_bold = IIf(IsNothing(drEntry.Cells("header_underline").Value) OrElse IsDBNull(drEntry.Cells("header_underline").Value), False, drEntry.Cells("header_underline").Value)
                 chkGauge_header_underline.CheckState = IIf(hdr_bold, CheckState.Checked, CheckState.Unchecked)
                 ' A missing range bound shows as "0" rather than blank, as do the tick counts
                 ' and scale limits below.
@@ -154,8 +154,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             txtGauge_description.Text = ""
             txtGauge_header_text.Text = ""
             cbxGauge_header_font.Text = ""
-            chkGauge_header_italics.Text = ""
-            chkGauge_header_underline.Text = ""
+            chkGauge_header_italics.CheckState = CheckState.Unchecked
+            chkGauge_header_underline.CheckState = CheckState.Unchecked
             txtGauge_green_range_start.Text = ""
             txtGauge_green_range_end.Text = ""
             txtGauge_yellow_range_start.Text = ""
