@@ -90,7 +90,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim oSelRow As New DataGridViewRow
         Try
 
-            oSelRow = dgvAdmin_attention_smartgrid.SelectedRows(0)
+            If dgvAdmin_attention_smartgrid.SelectedRows.Count > 0 Then oSelRow = dgvAdmin_attention_smartgrid.SelectedRows(0) Else oSelRow = Nothing
             If Not IsNothing(oSelRow) Then
 
                 'delete_grid; 19 apr 2022; delete function for smart grid suspense entry
@@ -153,7 +153,8 @@ Partial Public Class frmAdmin_smart_chart_and_grid
                 MsgBox(tlFensavo.Tl(4782) & " " & tlFensavo.Tl(1596), vbExclamation, "Fensavo - Admin")
             End If
         Catch ex As Exception
-
+            logg("Errors occurred in frmAdmin_smart_chart_and_grid, delete_chart, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(1497) & " " & LCase(tlFensavo.Tl(281) & tlFensavo.Tl(1669)), MsgBoxStyle.Critical, "Fensavo eTouch")
         End Try
 
     End Sub
