@@ -191,11 +191,10 @@ Public Class frmArticleQuery
                 If dsPlanningData.IsInitialized And dsPlanningData.Tables(0).Rows.Count > 0 Then
                     Dim arrPlanning As Object() = dsPlanningData.Tables(0).Rows(0).ItemArray
                     Dim arr As Object() = CType(arrPlanning.Clone(), Object())
-                    ' GetUpperBound(0) is the last index, not the length, so this clears every
-                    ' element but the last. For 5 columns it clears indexes 0 to 3, and index 4
-                    ' keeps the first row's value. The appended row becomes the totals row that
+                    ' Length covers every element, so all columns are cleared and no value of
+                    ' the first row is kept. The appended row becomes the totals row that
                     ' dgvPlanning_DataBindingComplete fills in at the end.
-                    Array.Clear(arr, 0, arr.GetUpperBound(0))
+                    Array.Clear(arr, 0, arr.Length)
                     dsPlanningData.Tables(0).Rows.Add(arr)
                     dvReturn = dsPlanningData.Tables(0).DefaultView
                 End If
