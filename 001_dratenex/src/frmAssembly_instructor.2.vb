@@ -136,6 +136,7 @@ Partial Public Class frmAssembly_instructor
                 btnContinue.Text = tlFensavo.Tl(2337)
             Else
                 btnContinue.Text = ""
+                If btnContinue.BackgroundImage IsNot Nothing Then btnContinue.BackgroundImage.Dispose()
                 btnContinue.BackgroundImage = imgButton
             End If
 
@@ -144,6 +145,7 @@ Partial Public Class frmAssembly_instructor
                 btnPause_order.Text = tlFensavo.Tl(2338)
             Else
                 btnPause_order.Text = ""
+                If btnPause_order.BackgroundImage IsNot Nothing Then btnPause_order.BackgroundImage.Dispose()
                 btnPause_order.BackgroundImage = imgButton
             End If
 
@@ -152,6 +154,7 @@ Partial Public Class frmAssembly_instructor
                 btnStop_order.Text = tlFensavo.Tl(92)
             Else
                 btnStop_order.Text = ""
+                If btnStop_order.BackgroundImage IsNot Nothing Then btnStop_order.BackgroundImage.Dispose()
                 btnStop_order.BackgroundImage = imgButton
             End If
 
@@ -160,6 +163,7 @@ Partial Public Class frmAssembly_instructor
                 btnStart.Text = tlFensavo.Tl(110)
             Else
                 btnStart.Text = ""
+                If btnStart.BackgroundImage IsNot Nothing Then btnStart.BackgroundImage.Dispose()
                 btnStart.BackgroundImage = imgButton
             End If
 
@@ -168,6 +172,7 @@ Partial Public Class frmAssembly_instructor
                 btnAdmin.Text = tlFensavo.Tl(45)
             Else
                 btnAdmin.Text = ""
+                If btnAdmin.BackgroundImage IsNot Nothing Then btnAdmin.BackgroundImage.Dispose()
                 btnAdmin.BackgroundImage = imgButton
             End If
 
@@ -176,6 +181,7 @@ Partial Public Class frmAssembly_instructor
                 btnScrap_cycle.Text = tlFensavo.Tl(65)
             Else
                 btnScrap_cycle.Text = ""
+                If btnScrap_cycle.BackgroundImage IsNot Nothing Then btnScrap_cycle.BackgroundImage.Dispose()
                 btnScrap_cycle.BackgroundImage = imgButton
             End If
 
@@ -195,6 +201,7 @@ Partial Public Class frmAssembly_instructor
                 btnLanguage.Text = tlFensavo.Tl(265)
             Else
                 btnLanguage.Text = ""
+                If btnLanguage.BackgroundImage IsNot Nothing Then btnLanguage.BackgroundImage.Dispose()
                 btnLanguage.BackgroundImage = imgButton
             End If
 
@@ -203,6 +210,7 @@ Partial Public Class frmAssembly_instructor
                 btnPdf_settings.Text = "PDF-" & tlFensavo.Tl(1384)
             Else
                 btnPdf_settings.Text = ""
+                If btnPdf_settings.BackgroundImage IsNot Nothing Then btnPdf_settings.BackgroundImage.Dispose()
                 btnPdf_settings.BackgroundImage = imgButton
             End If
 
@@ -332,6 +340,7 @@ Partial Public Class frmAssembly_instructor
                     form.Selected_tab = 3
                     form.ShowDialog()
                     Application.Exit()
+                    Return
 
                 End If
 
