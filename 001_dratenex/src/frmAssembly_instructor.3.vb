@@ -111,9 +111,11 @@ Partial Public Class frmAssembly_instructor
                             Next
                             Return started_record_no
                         Else
-                            ' Nothing is reset here. Execution falls through to return -1 after
-                            ' the order was already started.
+                            ' Execution falls through to return -1 after the order was already
+                            ' started.
                             JalvonorBoxTouch(tlFensavo.Tl(2339), frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2340), 2000, Me)
+                            btnStart.Enabled = True
+                            reset_components()
                         End If
                     Else
                         JalvonorBoxTouch(tlFensavo.Tl(2341) & vbNewLine & tlFensavo.Tl(24) & ": " & order_no & vbNewLine & tlFensavo.Tl(393) & ": " & part_no, frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2061), 3000, Me)
@@ -123,6 +125,9 @@ Partial Public Class frmAssembly_instructor
                         reset_components()
                     End If
 
+                Else
+                    btnStart.Enabled = True
+                    reset_components()
                 End If
             Else
                 btnStart.Enabled = True
@@ -205,15 +210,16 @@ Partial Public Class frmAssembly_instructor
 
                     Else
                         JalvonorBoxTouch(tlFensavo.Tl(2339), frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2340), 2000, Me)
+                        Return
                     End If
 
 
                 Else
                     JalvonorBoxTouch(tlFensavo.Tl(2341), frmJalvonorBoxTouch.Type.Warning, tlFensavo.Tl(2061), 2000, Me)
+                    Return
                 End If
 
-                ' Also reached when no actions were loaded, so run_completed commits orders that
-                ' ran no steps.
+                ' Reached only when the order loaded and had actions.
                 If (Not bolStop_pending) And (Not bolPause_pending) Then 'run completed
 
                     run_completed()
