@@ -7,7 +7,7 @@ Partial Public Class frmAssembly_instructor
     ''' </summary>
     Private Sub set_previous_actions()
         Dim intPrevious_action_index As Integer
-        For i As Integer = 0 To (tbpAction_panel.RowCount / 2) - 1
+        For i As Integer = 0 To (tbpAction_panel.RowCount / 2) - 2
             ' VB Mod keeps the sign of the dividend, so a negative result is shifted up by the
             ' action count. With 5 actions and current action 1, i = 0 gives (1 - 2) Mod 5 = -1,
             ' which becomes 4, the last action in the list.
@@ -430,6 +430,7 @@ Partial Public Class frmAssembly_instructor
                         Case 2
                             bolScrap_cycle = True
                     End Select
+                    frmChoice.Dispose()
                 End If
             Loop While Not validation And Not SkipCurrentAction
             If bolStop_pending Then
@@ -481,6 +482,7 @@ Partial Public Class frmAssembly_instructor
                         Case 2
                             bolCheck_vision = False
                     End Select
+                    frmChoice.Dispose()
                 End If
             Loop While bolCheck_vision And Not SkipCurrentAction
             If bolStop_pending Then
