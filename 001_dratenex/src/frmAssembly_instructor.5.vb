@@ -421,7 +421,7 @@ Partial Public Class frmAssembly_instructor
                 logg("frmAssembly_instructor - execute_view: Found a word", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 ' Out-of-range or missing results leave the current page unchanged, and only a log
                 ' line is written.
-                If result IsNot Nothing AndAlso result.PageNumber >= 0 AndAlso result.PageNumber < pdfViewer.PageCount Then
+                If result IsNot Nothing AndAlso result.PageNumber >= 0 AndAlso result.PageNumber <= pdfViewer.PageCount Then
                     logg("frmAssembly_instructor - execute_view: Found a word at page " & result.PageNumber.ToString, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     If result.PageNumber > 0 And result.PageNumber <= pdfViewer.PageCount Then
                         pdfViewer.CurrentPageNumber = result.PageNumber
