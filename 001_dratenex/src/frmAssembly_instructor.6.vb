@@ -116,6 +116,8 @@ Partial Public Class frmAssembly_instructor
                 usFensavo = New User
                 admin.ShowDialog(Me)
                 If String.IsNullOrEmpty(usFensavo.Username) Or String.IsNullOrEmpty(usFensavo.Usertype) Then
+                    admin.Dispose()
+                    usFensavo = temp_usfensavo
                     Exit Sub
                 Else
                     usAdmin = usFensavo
@@ -177,6 +179,7 @@ Partial Public Class frmAssembly_instructor
                     run(frm.Selected_Order.Record_no, False)
                 End If
             End If
+            frm.Dispose()
             tmrFocus_input.Enabled = True
         Catch ex As Exception
             logg("Exception in frmAssembly_instructor - btnContinue_Click, message: " & ex.Message)
@@ -371,9 +374,9 @@ Partial Public Class frmAssembly_instructor
                 ' progress is committed before closing.
                 If MessageBox.Show(tlFensavo.Tl(2362) & " " & tlFensavo.Tl(2363), tlFensavo.Tl(428), MessageBoxButtons.YesNo) = DialogResult.No Then
                     e.Cancel = True
-                    bgwWebservice_queue_handler.CancelAsync()
                 Else
                     paus_order()
+                    bgwWebservice_queue_handler.CancelAsync()
                 End If
             Else
                 bgwWebservice_queue_handler.CancelAsync()
