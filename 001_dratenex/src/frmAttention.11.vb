@@ -55,7 +55,9 @@ Partial Public Class frmAttention
                             ' directory, not the executable's folder. A missing file throws and
                             ' ends the whole load. Image.FromFile keeps the file locked while the
                             ' image is in use.
+                            Dim oldImage As Image = pbMachine_1_to_4_machine_2.Image
                             pbMachine_1_to_4_machine_2.Image = Image.FromFile(path & "machine_2.jpg")
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
                             lblMachine_1_to_4_machine_2_stat_value_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1"), 1))
                             lblMachine_1_to_4_machine_2_stat_value_2.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2"), 1))
                             lblMachine_1_to_4_machine_2_stat_value_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3"), 1))
@@ -67,7 +69,9 @@ Partial Public Class frmAttention
                             tlpMachine_1_to_4_machine_2.BackColor = choose_chart_color(IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")), "Green", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")))
                         Case "2", "110"
                             lblMachine_1_4_machine_description_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description")), "-", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description"))
+                            Dim oldImage As Image = pbMachine_1_to_4_machine_1.Image
                             pbMachine_1_to_4_machine_1.Image = Image.FromFile(path & "machine_1.jpg")
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
                             lblMachine_1_to_4_machine_1_stat_value_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1"), 1))
                             lblMachine_1_to_4_machine_1_stat_value_2.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2"), 1))
                             lblMachine_1_to_4_machine_1_stat_value_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3"), 1))
@@ -75,7 +79,9 @@ Partial Public Class frmAttention
                             tlpMachine_1_to_4_machine_1.BackColor = choose_chart_color(IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")), "Green", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")))
                         Case "3", "10"
                             lblMachine_1_4_machine_description_4.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description")), "-", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description"))
+                            Dim oldImage As Image = pbMachine_1_to_4_machine_4.Image
                             pbMachine_1_to_4_machine_4.Image = Image.FromFile(path & "machine_4.jpg")
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
                             lblMachine_1_to_4_machine_4_stat_value_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1"), 1))
                             lblMachine_1_to_4_machine_4_stat_value_2.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2"), 1))
                             lblMachine_1_to_4_machine_4_stat_value_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3"), 1))
@@ -83,7 +89,9 @@ Partial Public Class frmAttention
                             tlpMachine_1_to_4_machine_4.BackColor = choose_chart_color(IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")), "Green", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")))
                         Case "4", "20"
                             lblMachine_1_4_machine_description_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description")), "-", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description"))
+                            Dim oldImage As Image = pbMachine_1_to_4_machine_3.Image
                             pbMachine_1_to_4_machine_3.Image = Image.FromFile(path & "machine_3.jpg")
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
                             lblMachine_1_to_4_machine_3_stat_value_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1"), 1))
                             lblMachine_1_to_4_machine_3_stat_value_2.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2"), 1))
                             lblMachine_1_to_4_machine_3_stat_value_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3"), 1))
@@ -91,7 +99,9 @@ Partial Public Class frmAttention
                             tlpMachine_1_to_4_machine_3.BackColor = choose_chart_color(IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")), "Green", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("status_color")))
                         Case "11", "B200"
                             lblMachine_1_4_machine_description_0.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description")), "-", ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("object_description"))
+                            Dim oldImage As Image = pbMachine_1_to_4_machine_0.Image
                             pbMachine_1_to_4_machine_0.Image = Image.FromFile(path & "machine_11.jpg")
+                            If oldImage IsNot Nothing Then oldImage.Dispose()
                             lblMachine_1_to_4_machine_0_stat_value_1.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_1"), 1))
                             lblMachine_1_to_4_machine_0_stat_value_2.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_2"), 1))
                             lblMachine_1_to_4_machine_0_stat_value_3.Text = IIf(IsDBNull(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3")), "-", Math.Round(ds_GT_machine_1_to_4_info.Tables(0).Rows(row_counter).Item("calculated_statistical_value_3"), 1))
@@ -254,7 +264,7 @@ Partial Public Class frmAttention
             logg("Errors occurred in load_GT_machine_1_to_4, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
-        chart1.RefreshChart()
+        chartRunning24_1_to_4.RefreshChart()
 
     End Sub
 
