@@ -41,7 +41,7 @@ Partial Public Class frmAttention
             strMachine_id = arrSplit(0)
             strBreak = arrSplit(2)
             ' Only stop, run and qty select a range of 24 columns: 1 to 24, 25 to 48 or 49 to 72.
-            ' Any other word leaves all three indices at 0.
+            ' Any other word is treated as an invalid slide.
             Select Case strBreak
                 Case "stop"
                     first_index = 1
@@ -55,11 +55,13 @@ Partial Public Class frmAttention
                     first_index = 49
                     start_index = 49
                     last_index = 72
+                Case Else
+                    Throw New Exception("Invalid range in slide content.")
             End Select
         Catch ex As Exception
-            ' A bad slide is only logged here. The chart code below still runs with whatever was
-            ' parsed.
+            ' A bad slide is logged here and the charts are left as they are.
             logg("Invalid parameters, couldnt show slide [load_GT_machine_5_and_6].", Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Exit Sub
         End Try
 
         Try
@@ -87,7 +89,7 @@ Partial Public Class frmAttention
                 ele.Color = arrLight_colors(1)
                 ' Row 0 feeds this chart. CInt rounds half to even: 90/60 = 1.5 gives 2, and
                 ' 150/60 = 2.5 also gives 2.
-                ele.YValue = CInt(ds.Tables(0).Rows(0).Item(index) / 60)
+                ele.YValue = CInt(IIf(IsDBNull(ds.Tables(0).Rows(0).Item(index)), 0, ds.Tables(0).Rows(0).Item(index)) / 60)
                 ser.Elements.Add(ele)
             Next
             first_index = start_index
@@ -163,7 +165,9 @@ Partial Public Class frmAttention
                             gpbMachine_5_status.BackColor = choose_chart_color(IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("status_color")), "Green", ds_gt56.Tables(0).Rows(i).Item("status_color")))
                             ' FromFile throws if the image file is missing, which ends the
                             ' remaining setup at the outer Catch.
+                            Dim oldImage_5 As Image = pbMachine_5.Image
                             pbMachine_5.Image = Image.FromFile(strImagePath & "machine_10.jpg")
+                            If oldImage_5 IsNot Nothing Then oldImage_5.Dispose()
 
                             lblGT56_Calc_stat_value_1_machine_5.Text = IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_1")), "-", ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_1"))
                             lblGT56_Calc_stat_value_2_machine_5.Text = IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_2")), "-", ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_2"))
@@ -172,7 +176,9 @@ Partial Public Class frmAttention
                         End If
                         If ds_gt56.Tables(0).Rows(i).Item("machine_id") = "6" Or ds_gt56.Tables(0).Rows(i).Item("machine_id") = "110" Then
                             gpbMachine_6_status.BackColor = choose_chart_color(IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("status_color")), "Green", ds_gt56.Tables(0).Rows(i).Item("status_color")))
+                            Dim oldImage_6 As Image = pbMachine_6.Image
                             pbMachine_6.Image = Image.FromFile(strImagePath & "machine_6.jpg")
+                            If oldImage_6 IsNot Nothing Then oldImage_6.Dispose()
 
                             lblGT56_Calc_stat_value_1_machine_6.Text = IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_1")), "-", ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_1"))
                             lblGT56_Calc_stat_value_2_machine_6.Text = IIf(IsDBNull(ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_2")), "-", ds_gt56.Tables(0).Rows(i).Item("calculated_statistical_value_2"))
@@ -212,8 +218,8 @@ Partial Public Class frmAttention
         End Try
 
         ' These run after the Try, so series added before a failure are still drawn.
-        ch_1.RefreshChart()
-        ch_2.RefreshChart()
+        If ch_1 IsNot Nothing Then ch_1.RefreshChart()
+        If ch_2 IsNot Nothing Then ch_2.RefreshChart()
 
     End Sub
 
@@ -392,7 +398,7 @@ Partial Public Class frmAttention
                     ' "---" is the missing-card marker set above. With no next card the start is
                     ' set to 1900-01-01, which the margin logic treats as no start.
                     If aoo_overview.Next_card_no <> "---" Then
-                        aoo_overview.NextOrderStart = IIf(IsDBNull(ds.Tables(0).Rows(i).Item("next_order_planned_start_time")), "---", ds.Tables(0).Rows(i).Item("next_order_planned_start_time"))
+                        aoo_overview.NextOrderStart = IIf(IsDBNull(ds.Tables(0).Rows(i).Item("next_order_planned_start_time")), #1900-01-01#, ds.Tables(0).Rows(i).Item("next_order_planned_start_time"))
                     Else
                         aoo_overview.NextOrderStart = "#1900-01-01#"
                     End If
