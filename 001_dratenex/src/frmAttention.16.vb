@@ -96,7 +96,7 @@ Partial Public Class frmAttention
                 If Not IsDBNull(Ds_KPI.Tables("object_KPI_overview_view").Rows(index)("symbol")) Then
                     kpi_oKpi.Symbol = Ds_KPI.Tables("object_KPI_overview_view").Rows(index)("symbol")
                 Else
-                    kpi_oKpi.Symbol = 0
+                    kpi_oKpi.Symbol = ""
                 End If
 
                 If Not IsDBNull(Ds_KPI.Tables("object_KPI_overview_view").Rows(index)("trans_date")) Then
@@ -211,6 +211,8 @@ Partial Public Class frmAttention
         ' adds respective images to avaliable picboxes
         For index = lab_startKPI To lab_endKPI
 
+            Dim old_img As System.Drawing.Image = AlKPI_controls(index).Image
+
             If AlKPI(index_al).Symbol <> "" Then
 
                 ' The file name is the symbol plus "_256_256.png" in the images folder under the
@@ -221,6 +223,9 @@ Partial Public Class frmAttention
                 img = System.Drawing.Image.FromFile(path + "trafficlight_off_256_256.png")
                 AlKPI_controls(index).Image = img
 
+            End If
+            If old_img IsNot Nothing AndAlso old_img IsNot img Then
+                old_img.Dispose()
             End If
             index_al = index_al + 1
 
