@@ -88,9 +88,9 @@ Partial Public Class frmAttention
             'add next order
             iCounter = 0
             For count = 84 To 97 - icount
-                ' And binds tighter than Or, so this reads (set setup And setup after order start)
-                ' Or setup before Now; a past setup time turns the label red on its own.
-                If (AlOverview1(iCounter).nextsetup <> "#1/1/1900#") And AlOverview1(iCounter).nextsetup > AlOverview1(iCounter).nextorderstart Or AlOverview1(iCounter).nextsetup < Now Then
+                ' This reads set setup And (setup after order start Or setup before Now); a past
+                ' setup time turns the label red only when the setup time is set.
+                If (AlOverview1(iCounter).nextsetup <> "#1/1/1900#") And (AlOverview1(iCounter).nextsetup > AlOverview1(iCounter).nextorderstart Or AlOverview1(iCounter).nextsetup < Now) Then
                     AlControls(count).forecolor = Fensavo_Red
                 Else
                     AlControls(count).forecolor = Color.White
