@@ -10,8 +10,10 @@ Partial Public Class frmAttention
                 bolOverridePause = True
                 Me.change_slide()
                 bolOverridePause = False
+                e.SuppressKeyPress = True
             End If
             If e.Control = True And e.KeyCode = Keys.D Then
+                e.SuppressKeyPress = True
                 If bolDebug_info_active Then
                     bolDebug_info_active = False
                     Me.Text = " *** Debug-mode de-activated ***"
@@ -418,7 +420,7 @@ Partial Public Class frmAttention
                                     alDummy.Backdrop_path = ""
                                 End If
                             Else
-                                alDummy.Webaddress = dsData.Tables("object_attention_slide_show_view").Rows(intIndex)("heading")
+                                alDummy.Webaddress = IIf(IsDBNull(dsData.Tables("object_attention_slide_show_view").Rows(intIndex)("heading")), "", dsData.Tables("object_attention_slide_show_view").Rows(intIndex)("heading"))
                             End If
 
 
