@@ -96,6 +96,7 @@ Partial Public Class frmAttention
 
             For i = 64 To (79 - x)
                 cycle_calculate_method = AlOverview(j).Cycle_calculate_method
+                dbl = Double.NaN
 
                 ' Method 1 shows the cycle time as is. Method 2 converts to per minute (cycle 12
                 ' gives 5), and method 3 to per hour (cycle 12 gives 300).
@@ -111,7 +112,7 @@ Partial Public Class frmAttention
                     'pulse-count
                 End If
 
-                str = Replace(dbl.ToString, ",", ".")
+                str = IIf(Double.IsNaN(dbl), "", Replace(dbl.ToString, ",", "."))
                 AlControls(i).Text = str
                 j = j + 1
             Next
