@@ -643,8 +643,8 @@ Partial Public Class frmAttention
     End Sub
 
     Private Sub read_ini()
-        Dim fss As FileStream
-        Dim streamR As StreamReader
+        Dim fss As FileStream = Nothing
+        Dim streamR As StreamReader = Nothing
         ' The path is built from the process working directory, not from the folder of the
         ' executable. Starting the program from another directory makes the file look missing, and
         ' the setup dialog opens instead of the settings being read.
@@ -691,6 +691,9 @@ Partial Public Class frmAttention
             ' Any other failure is only logged, so the caller gets no signal that the settings
             ' were not loaded.
             logg(ex.Message)
+        Finally
+            If streamR IsNot Nothing Then streamR.Close()
+            If fss IsNot Nothing Then fss.Dispose()
         End Try
     End Sub
 
