@@ -23,7 +23,7 @@ Partial Public Class frmAttention
             End If
             last_screen_update.Refresh()
         Catch ex As Exception
-            logg("Errors occurred in tmrScreen_update_60_sec_Tick, message : " & ex.Message & IIf(IsNothing(ex.InnerException), "", vbCrLf & "Inner Exception:" & ex.InnerException.ToString))
+            logg("Errors occurred in tmrScreen_update_60_sec_Tick, message : " & ex.Message & If(IsNothing(ex.InnerException), "", vbCrLf & "Inner Exception:" & ex.InnerException.ToString))
         End Try
         tmrScreen_update_60_sec.Enabled = True
 
@@ -46,8 +46,8 @@ Partial Public Class frmAttention
 
     Private Sub tmrUpdate_slide_Tick(sender As System.Object, e As System.EventArgs) Handles tmrUpdate_slide.Tick
         Try
-            ' Both timers are off while the show reloads; they are switched back on only if every
-            ' step succeeds, so an exception leaves both stopped.
+            ' Both timers are off while the show reloads; they are switched back on when it
+            ' finishes, also after an exception.
             tmrUpdate_slide.Enabled = False
             tmrScreen_update_60_sec.Enabled = False
             empty_text_arrays()
@@ -64,7 +64,9 @@ Partial Public Class frmAttention
             tmrScreen_update_60_sec.Enabled = True
             tmrUpdate_slide.Enabled = True
         Catch ex As Exception
-            logg("Errors occurred in tmrUpdate_slide_Tick, message : " & ex.Message & IIf(IsNothing(ex.InnerException), "", vbCrLf & ex.InnerException.Message))
+            logg("Errors occurred in tmrUpdate_slide_Tick, message : " & ex.Message & If(IsNothing(ex.InnerException), "", vbCrLf & ex.InnerException.Message))
+            tmrScreen_update_60_sec.Enabled = True
+            tmrUpdate_slide.Enabled = True
         End Try
     End Sub
 
@@ -231,6 +233,9 @@ Partial Public Class frmAttention
                 Try
                     ' Cleared first so a failed FromFile leaves Nothing, which sends the load to
                     ' the archive fallback below.
+                    Dim imgOld_1 As Image = pbDynamic1.Image
+                    pbDynamic1.Image = Nothing
+                    If imgOld_1 IsNot Nothing Then imgOld_1.Dispose()
                     imgBackground_1 = Nothing
                     imgBackground_1 = Image.FromFile(item.Backdrop_path)
                     pbDynamic1.Image = imgBackground_1
@@ -264,6 +269,9 @@ Partial Public Class frmAttention
             Else
                 draw_dynamic_controls(ds, tabpDynamic2)
                 Try
+                    Dim imgOld_2 As Image = pbDynamic2.Image
+                    pbDynamic2.Image = Nothing
+                    If imgOld_2 IsNot Nothing Then imgOld_2.Dispose()
                     imgBackground_2 = Nothing
                     imgBackground_2 = Image.FromFile(item.Backdrop_path)
                     pbDynamic2.Image = imgBackground_2
