@@ -94,7 +94,7 @@ Partial Public Class frmAttention
 
                     .Width = dRowGauge_top("x_size") * AlAttention.Item(intSlide).Recalc_factor_width
                     .Height = dRowGauge_top("y_size") * AlAttention.Item(intSlide).Recalc_factor_height
-                    .Size = New Point(IIf(IsDBNull(dRowGauge_top("x_size")), 0, dRowGauge_top("x_size")), IIf(IsDBNull(dRowGauge_top("y_size")), 0, dRowGauge_top("y_size")))
+                    .Size = New Point(IIf(IsDBNull(dRowGauge_top("x_size")), 0, dRowGauge_top("x_size")) * AlAttention.Item(intSlide).Recalc_factor_width, IIf(IsDBNull(dRowGauge_top("y_size")), 0, dRowGauge_top("y_size")) * AlAttention.Item(intSlide).Recalc_factor_height)
                     ' Scales x_pos and y_pos by the slide's recalc factors, with DBNull as 0. For
                     ' example, x_pos 200 with Recalc_factor_width 1.5 gives a left edge of 300.
                     .Location = New Point((IIf(IsDBNull(dRowGauge_top("x_pos")), 0, dRowGauge_top("x_pos")) * AlAttention.Item(intSlide).Recalc_factor_width), IIf(IsDBNull(dRowGauge_top("y_pos")), 0, dRowGauge_top("y_pos")) * AlAttention.Item(intSlide).Recalc_factor_height)
