@@ -37,7 +37,7 @@ Partial Public Class frmAttention
             Dim strGrid_header_text As String = IIf(IsDBNull(dtMy_current_data("grid_heading_text")), "", dtMy_current_data("grid_heading_text"))
             ' The <%machine_id%> placeholder in the heading is replaced with the slide's machine
             ' id.
-            strGrid_header_text = Replace(strGrid_header_text, "<%machine_id%>", dtMy_current_slide_info("machine_id"))
+            strGrid_header_text = Replace(strGrid_header_text, "<%machine_id%>", IIf(IsDBNull(dtMy_current_slide_info("machine_id")), "", dtMy_current_slide_info("machine_id")))
             ucSelected_control.grid_header_text = strGrid_header_text
 
             ' Stored slide positions are in backdrop pixels. Example: x_pos 200 with
@@ -94,6 +94,7 @@ Partial Public Class frmAttention
         Try
             Dim ucMy_new_textbox As ucAttention_textbox = New ucAttention_textbox()
             AddHandler ucMy_new_textbox.Click, AddressOf ShowDynamic_tooltip
+            ucMy_new_textbox.Name = txtControl.Name
 
             ' Setting Parent already places the new control in the textbox's container, with the
             ' same size and location.
