@@ -382,19 +382,19 @@ Partial Public Class frmAttention
                 If tabPage_no = 1 Then
                     ' The panel is emptied before the layout for this config is set up, so cells
                     ' from the last slide on this page are not kept.
-                    tlpMixed_smart_mode_1.Controls.Clear()
+                    Call clear_and_dispose_controls(tlpMixed_smart_mode_1)
                     Call setup_table_layout_panel(tlpMixed_smart_mode_1, intConfig_no)
                 Else
-                    tlpMixed_smart_mode_2.Controls.Clear()
+                    Call clear_and_dispose_controls(tlpMixed_smart_mode_2)
                     Call setup_table_layout_panel(tlpMixed_smart_mode_2, intConfig_no)
                 End If
             Else
                 ' With no data the panel is still emptied, so the page shows blank rather than the
                 ' content of an older slide.
                 If tabPage_no = 1 Then
-                    tlpMixed_smart_mode_1.Controls.Clear()
+                    Call clear_and_dispose_controls(tlpMixed_smart_mode_1)
                 Else
-                    tlpMixed_smart_mode_2.Controls.Clear()
+                    Call clear_and_dispose_controls(tlpMixed_smart_mode_2)
                 End If
                 logg("No data when trying to fetch mixed_mode_slide-data, exiting ....")
                 Exit Sub
@@ -465,6 +465,21 @@ Partial Public Class frmAttention
             logg("Errors occurred in load_mixed_smart_slide, message : " & ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub clear_and_dispose_controls(tlp As TableLayoutPanel)
+        Dim arrControls(tlp.Controls.Count - 1) As Control
+        tlp.Controls.CopyTo(arrControls, 0)
+        tlp.Controls.Clear()
+        For Each c As Control In arrControls
+            ' A nested panel's labels are the form's own header labels, used again by the next slide.
+            If TypeOf c Is TableLayoutPanel Then
+                For i As Integer = c.Controls.Count - 1 To 0 Step -1
+                    If TypeOf c.Controls(i) Is Label Then c.Controls.RemoveAt(i)
+                Next
+            End If
+            c.Dispose()
+        Next
     End Sub
     '=======================================================================================================================================
 End Class
