@@ -25,7 +25,7 @@ Partial Public Class frmAttention
         ' The first matching column decides the kind. If grid_id is empty and graph_id is null,
         ' data_type stays 0: no branch below runs and only the header label is chosen.
         If row.Table.Columns.Contains("grid_id") Then
-            If IsDBNull(row("grid_id")) Or row("grid_id") = "" Then
+            If IsDBNull(row("grid_id")) OrElse row("grid_id") = "" Then
                 If Not IsDBNull(row("graph_id")) Then
                     data_type = 2
                 End If
