@@ -16,21 +16,36 @@ Partial Public Class frmAttention
         Dim fontArr(5) As Font
 
         Try
-            ' The page-1 charts drop their old data and take the current slide and slide show ids
+            ' The charts of the requested page drop their old data and take the current slide and slide show ids
             ' before the new data is fetched. This way every one of them carries the current ids
             ' even if this slide uses fewer than four.
-            ucSmart_graph_1_1.ds_source_graph = Nothing
-            ucSmart_graph_1_1.AttentionSlideID = slide.Slide_id
-            ucSmart_graph_1_1.AttentionSlideShowID = IntSlide_show_id
-            ucSmart_graph_2_1.ds_source_graph = Nothing
-            ucSmart_graph_2_1.AttentionSlideID = slide.Slide_id
-            ucSmart_graph_2_1.AttentionSlideShowID = IntSlide_show_id
-            ucSmart_graph_3_1.ds_source_graph = Nothing
-            ucSmart_graph_3_1.AttentionSlideID = slide.Slide_id
-            ucSmart_graph_3_1.AttentionSlideShowID = IntSlide_show_id
-            ucSmart_graph_4_1.ds_source_graph = Nothing
-            ucSmart_graph_4_1.AttentionSlideID = slide.Slide_id
-            ucSmart_graph_4_1.AttentionSlideShowID = IntSlide_show_id
+            If tabPage_no = 1 Then
+                ucSmart_graph_1_1.ds_source_graph = Nothing
+                ucSmart_graph_1_1.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_1_1.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_2_1.ds_source_graph = Nothing
+                ucSmart_graph_2_1.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_2_1.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_3_1.ds_source_graph = Nothing
+                ucSmart_graph_3_1.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_3_1.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_4_1.ds_source_graph = Nothing
+                ucSmart_graph_4_1.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_4_1.AttentionSlideShowID = IntSlide_show_id
+            Else
+                ucSmart_graph_1_2.ds_source_graph = Nothing
+                ucSmart_graph_1_2.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_1_2.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_2_2.ds_source_graph = Nothing
+                ucSmart_graph_2_2.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_2_2.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_3_2.ds_source_graph = Nothing
+                ucSmart_graph_3_2.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_3_2.AttentionSlideShowID = IntSlide_show_id
+                ucSmart_graph_4_2.ds_source_graph = Nothing
+                ucSmart_graph_4_2.AttentionSlideID = slide.Slide_id
+                ucSmart_graph_4_2.AttentionSlideShowID = IntSlide_show_id
+            End If
             ' Only the grid of the requested page is cleared, and the other page keeps its charts.
             ' The cleared chart controls are the same objects that are added back below.
             If tabPage_no = 1 Then
@@ -96,6 +111,7 @@ Partial Public Class frmAttention
                         .Controls.Add(ucSmart_graph_1_1, 0, 0)
                         .Controls.Add(ucSmart_graph_2_1, 1, 0)
                         With ucSmart_graph_1_1
+                            .ChartTitle = dstemp.Tables(0).Rows(0)("slide_graph_heading_text1").ToString()
                             .ds_source_graph = dstemp.Tables(1)
                             .Location = New System.Drawing.Point(0, 0)
                             .Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom Or AnchorStyles.Top
@@ -104,6 +120,7 @@ Partial Public Class frmAttention
                             assign_graph_heading_font_settings(dstemp, 1, ucSmart_graph_1_1)
                         End With
                         With ucSmart_graph_2_1
+                            .ChartTitle = dstemp.Tables(0).Rows(0)("slide_graph_heading_text2").ToString()
                             .ds_source_graph = dstemp.Tables(2)
                             .Location = New System.Drawing.Point(0, 0)
                             .Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom Or AnchorStyles.Top
@@ -118,6 +135,7 @@ Partial Public Class frmAttention
                         .Controls.Add(ucSmart_graph_1_2, 0, 0)
                         .Controls.Add(ucSmart_graph_2_2, 1, 0)
                         With ucSmart_graph_1_2
+                            .ChartTitle = dstemp.Tables(0).Rows(0)("slide_graph_heading_text1").ToString()
                             .ds_source_graph = dstemp.Tables(1)
                             .Location = New System.Drawing.Point(0, 0)
                             .Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom Or AnchorStyles.Top
@@ -125,6 +143,7 @@ Partial Public Class frmAttention
                             assign_graph_heading_font_settings(dstemp, 1, ucSmart_graph_1_2)
                         End With
                         With ucSmart_graph_2_2
+                            .ChartTitle = dstemp.Tables(0).Rows(0)("slide_graph_heading_text2").ToString()
                             .ds_source_graph = dstemp.Tables(2)
                             .Location = New System.Drawing.Point(0, 0)
                             .Anchor = AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom Or AnchorStyles.Top
@@ -334,7 +353,7 @@ Partial Public Class frmAttention
 
         Try
             ' The font is only set when a font name is present and the size is above 10. A null
-            ' size counts as 20 for this test. A size of 10 or less, or an empty name, leaves the
+            ' size counts as 20. A size of 10 or less, or an empty name, leaves the
             ' chart's current title font as it is.
             If IIf(IsDBNull(ds.Tables(0).Rows(0)("slide_graph_heading_font" & chart_no)), "", ds.Tables(0).Rows(0)("slide_graph_heading_font" & chart_no)) <> "" AndAlso
                  IIf(IsDBNull(ds.Tables(0).Rows(0)("slide_graph_heading_font_size" & chart_no)), 20, ds.Tables(0).Rows(0)("slide_graph_heading_font_size" & chart_no)) > 10 Then
@@ -361,7 +380,7 @@ Partial Public Class frmAttention
                 ' The size column is converted to Single because the Font constructor takes the em
                 ' size as a Single.
                 f = New Font(ds.Tables(0).Rows(0)("slide_graph_heading_font" & chart_no).ToString,
-                             CSng(ds.Tables(0).Rows(0)("slide_graph_heading_font_size" & chart_no)), fstyle)
+                             CSng(IIf(IsDBNull(ds.Tables(0).Rows(0)("slide_graph_heading_font_size" & chart_no)), 20, ds.Tables(0).Rows(0)("slide_graph_heading_font_size" & chart_no))), fstyle)
                 chart.ChartTitleFont = f
             End If
         Catch ex As Exception
