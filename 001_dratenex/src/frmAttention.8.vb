@@ -45,8 +45,10 @@ Partial Public Class frmAttention
         Try
 
             If intSmart_grid = 1 Then
+                dsSmart_grid_1 = Nothing
                 dsSmart_grid_1 = objws.fensavo_get_userdefined_attention_sql_result(strcompany_id, strCompany_key, slide.Slide_id)
             Else
+                dsSmart_grid_2 = Nothing
                 dsSmart_grid_2 = objws.fensavo_get_userdefined_attention_sql_result(strcompany_id, strCompany_key, slide.Slide_id)
             End If
 
@@ -102,26 +104,34 @@ Partial Public Class frmAttention
 
                 If My.Computer.FileSystem.FileExists(slide.Backdrop_path) Then
                     If intSmart_grid = 1 Then
+                        Dim imgOld_1 As Image = tlpAttention_smart_grid_1.BackgroundImage
                         tlpAttention_smart_grid_1.BackgroundImage = Image.FromFile(slide.Backdrop_path)
+                        If imgOld_1 IsNot Nothing Then imgOld_1.Dispose()
                         tlpAttention_smart_grid_1.BackgroundImageLayout = ImageLayout.Stretch
                         tlpAttention_smart_grid_1.Refresh()
                         tlpAttention_smart_grid_1.BackColor = Color.Transparent
                     Else
+                        Dim imgOld_2 As Image = tlpAttention_smart_grid_2.BackgroundImage
                         tlpAttention_smart_grid_2.BackgroundImage = Image.FromFile(slide.Backdrop_path)
+                        If imgOld_2 IsNot Nothing Then imgOld_2.Dispose()
                         tlpAttention_smart_grid_2.BackgroundImageLayout = ImageLayout.Stretch
                         tlpAttention_smart_grid_2.Refresh()
                         tlpAttention_smart_grid_2.BackColor = Color.Transparent
                     End If
                 End If
             Catch ex As Exception
-                tlpAttention_smart_grid_1.BackgroundImage = Nothing
+                If intSmart_grid = 1 Then
+                    tlpAttention_smart_grid_1.BackgroundImage = Nothing
+                Else
+                    tlpAttention_smart_grid_2.BackgroundImage = Nothing
+                End If
             End Try
         End If
 
         If intSmart_grid = 1 Then
             ucSmart_grid_1.view = "Attention_" & strcompany_id & "_" & intSlide_show_id & "_" & slide.Slide_id
             ucSmart_grid_1.data_source = Nothing
-            ucSmart_grid_1.data_source = dsSmart_grid_1.Tables(0)
+            ucSmart_grid_1.data_source = If(dsSmart_grid_1 IsNot Nothing AndAlso dsSmart_grid_1.Tables.Count > 0, dsSmart_grid_1.Tables(0), Nothing)
             ' Restored after binding, with colours and padding applied afterwards so the slide's
             ' values are the last ones set.
             ucSmart_grid_1.restore_xml_settings(True)
@@ -137,7 +147,7 @@ Partial Public Class frmAttention
         Else
             ucSmart_grid_2.view = "Attention_" & strcompany_id & "_" & intSlide_show_id & "_" & slide.Slide_id
             ucSmart_grid_2.data_source = Nothing
-            ucSmart_grid_2.data_source = dsSmart_grid_2.Tables(0)
+            ucSmart_grid_2.data_source = If(dsSmart_grid_2 IsNot Nothing AndAlso dsSmart_grid_2.Tables.Count > 0, dsSmart_grid_2.Tables(0), Nothing)
             ucSmart_grid_2.restore_xml_settings(True)
 
             ucSmart_grid_2.BackColor = choose_chart_color(slide.grid_background_color)
@@ -233,7 +243,9 @@ Partial Public Class frmAttention
 
             ' The small overview chart never takes the backdrop image.
             If Trim(slide.Backdrop_path) <> "" And chart.Name <> "ccRolling_24_hours_small" Then
+                Dim imgOld As Image = chart.BackImage.Image
                 chart.BackImage.Image = Image.FromFile(slide.Backdrop_path)
+                If imgOld IsNot Nothing Then imgOld.Dispose()
             End If
 
             ds = objws.fensavo_get_rolling_24_hours_prod_qty(StrCompany_id, StrCompany_key)
@@ -278,7 +290,9 @@ Partial Public Class frmAttention
             Try
                 ' Has its own Try so a missing or empty backdrop path is logged without stopping
                 ' the data load.
+                Dim imgOld As Image = Me.lcNPOverview.BackgroundImage
                 Me.lcNPOverview.BackgroundImage = Image.FromFile(slide.Backdrop_path)
+                If imgOld IsNot Nothing Then imgOld.Dispose()
                 lcNPOverview.BackgroundImageLayout = ImageLayout.Stretch
             Catch ex As Exception
                 logg("Errors occurred in load_NPOverview, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -309,7 +323,7 @@ Partial Public Class frmAttention
 
             Me.btnNPOverview_qty_yesterday.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("yesterday_cycles")), 0, ds.Tables(0).Rows(0).Item("yesterday_cycles"))
 
-            Me.btnNPOverview_runtime_yesterday.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("yesterday_cycles")), 0, ds.Tables(0).Rows(0).Item("yesterday_cycles"))
+            Me.btnNPOverview_runtime_yesterday.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("yesterday_runtime")), 0, ds.Tables(0).Rows(0).Item("yesterday_runtime"))
 
 
             Me.ccRolling_24_hours_small.BackColor = Color.Orange
