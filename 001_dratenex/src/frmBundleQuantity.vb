@@ -62,6 +62,7 @@ Public Class frmBundleQuantity
             End If
         Catch ex As Exception
             logg("Exception occured in frmBundleQuantity - btnCreate_Click, message: " & ex.Message)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
