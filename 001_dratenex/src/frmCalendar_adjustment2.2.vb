@@ -41,7 +41,7 @@ Partial Public Class frmCalendar_adjustment2
         ' false.
         Me.admin = admin
         If Not admin Then
-            tabpAdmin.Hide()
+            tabCalendar.TabPages.Remove(tabpAdmin)
         End If
 
         ttTranslate = New Translate_Tables()
