@@ -124,7 +124,7 @@ Partial Public Class frmCalendar_adjustment2
                         strText &= tlFensavo.Tl(939) & ":" & strData 'Line
                         strCall_type = "LINE"
                 End Select
-                strText = tlFensavo.Tl(6781) & vbCrLf 'This will restore the values from the parent.
+                strText &= vbCrLf & tlFensavo.Tl(6781) & vbCrLf 'This will restore the values from the parent.
                 strText &= vbCrLf
                 strText &= tlFensavo.Tl(197) & ":" & strShift & vbCrLf
                 strText &= tlFensavo.Tl(51) & ":" & strStart_date & vbCrLf  'DATE : 
