@@ -346,6 +346,10 @@ Partial Public Class frmCalendar_adjustment2
 
             pbApply_adjustment.Visible = False
 
+            If e.Error IsNot Nothing OrElse (TypeOf e.Result Is Boolean AndAlso Not CBool(e.Result)) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(Me, "The calendar adjustments could not be applied.", "", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            End If
+
         Catch ex As Exception
 
         End Try
