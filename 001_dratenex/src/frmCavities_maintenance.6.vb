@@ -230,6 +230,7 @@ Partial Public Class frmCavities_maintenance
             gpbCavity_history.Location = gpbfrmCavities_maintenance_cavity_reduction.Location
             gpbCavity_history.Anchor = gpbfrmCavities_maintenance_cavity_reduction.Anchor
             tsbtnCavity_back.Visible = True
+            tsbtnCavity_history.Visible = False
         Catch ex As Exception
             logg("Error tsbtnCavity_history_Click(), " & ex.Message)
         End Try
