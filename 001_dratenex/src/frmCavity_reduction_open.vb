@@ -203,8 +203,11 @@ Public Class frmCavity_reduction_open
                 strInsert_id = strOld_insert_id
 
             Else
-                ' With nothing selected, SelectedItem is Nothing and this access throws. The catch
-                ' below only logs it, and the form stays open with no message.
+                ' With nothing selected, a message asks for the insert and the form stays open.
+                If cmbInsert_id.SelectedItem Is Nothing Then
+                    MsgBox(TlFensavo.Tl(68) & " " & TlFensavo.Tl(1350), MsgBoxStyle.Exclamation, TlFensavo.Tl(388))
+                    Exit Sub
+                End If
                 strInsert_id = CType(cmbInsert_id.SelectedItem, TextToValue).value
                 strDescription = CType(cmbInsert_id.SelectedItem, TextToValue).ToString
 
