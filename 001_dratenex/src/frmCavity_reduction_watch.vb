@@ -38,10 +38,10 @@ Public Class frmCavity_reduction_watch
             Dim bolSample As Boolean
             If cbxSample.Checked Then bolSample = True Else bolSample = False
 
-            If 1 <> 0 Then
+            If StrEmployee <> "" Then
 
-                ' Only the sample box and a non-empty reason are checked before the record is
-                ' sent.
+                ' The sample box and a non-empty reason are checked here, after the employee,
+                ' before the record is sent.
                 If bolSample And StrReason <> "" Then
                     If BolProxy Then objws = webservicelocal_proxy()
 
