@@ -124,6 +124,7 @@ Public Class frmChange_and_restart_order
                 End If
             Catch ex As Exception
                 logg("Exception in frmChange_and_restart_order - validate, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                MsgBox(tlFensavo.Tl(4324))
             End Try
         End If
     End Sub
