@@ -140,7 +140,7 @@ Partial Public Class frmClient
         ' instead of the dialog. The pallet and box menus check the same key.
         If usFensavo.Usertype < check_security("5054_company_specific_card_change") Then
             show_three_second_message(
-                tlFensavo.Tl(6192).Replace("[X]", "[" & usFensavo.User_level.ToString() & "<" & check_security("5054_company_specific_card_change").ToString()) & "]" _
+                tlFensavo.Tl(6192).Replace("[X]", "[" & usFensavo.Usertype.ToString() & "<" & check_security("5054_company_specific_card_change").ToString()) & "]" _
                     , ParentForm, New Point(300, 150), 6)
         Else
             Dim formtest As New frmEmpty_user_control_form
@@ -159,6 +159,11 @@ Partial Public Class frmClient
                 editor.Visible = True
                 formtest.ShowDialog()
             Catch ex As Exception
+                logg("Exception in frmClient - tsmiAdmin_customerspecific_menu_5054_SF90_change_card_no_Click, message: " & ex.Message)
+                LeaveBreadCrumbs("Errors occurred in frmClient - tsmiAdmin_customerspecific_menu_5054_SF90_change_card_no_Click")
+                bugsnagClient.Notify(ex)
+            Finally
+                formtest.Dispose()
             End Try
 
         End If
@@ -463,7 +468,11 @@ Partial Public Class frmClient
             newHeader.SendToBack()
             tabClient.SendToBack()
         Catch ex As Exception
-
+            picLogga.Visible = True
+            picBackground.Visible = True
+            logg("Exception in frmClient - setup_new_header, message: " & ex.Message)
+            LeaveBreadCrumbs("Errors occurred in frmClient - setup_new_header")
+            bugsnagClient.Notify(ex)
         End Try
     End Sub
 
@@ -507,6 +516,11 @@ Partial Public Class frmClient
                 editor.Visible = True
                 formtest.ShowDialog()
             Catch ex As Exception
+                logg("Exception in frmClient - tsmiAdmin_customerspecific_menu_5054_SF90_modify_pallet_flag_Click, message: " & ex.Message)
+                LeaveBreadCrumbs("Errors occurred in frmClient - tsmiAdmin_customerspecific_menu_5054_SF90_modify_pallet_flag_Click")
+                bugsnagClient.Notify(ex)
+            Finally
+                formtest.Dispose()
             End Try
 
         End If
@@ -632,13 +646,15 @@ Partial Public Class frmClient
                 formtest.ShowDialog()
             Catch ex As Exception
                 logg("Exception in frmClient.tsmiAdmin_customerspecific_menu_5054_SF90_Box_modify_Click, message : " & ex.Message)
+            Finally
+                formtest.Dispose()
             End Try
         End If
     End Sub
 
     Private Sub SetOwnPasswordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles tsmiSetOwnPassword.Click
         Try
-            Dim frmPassword As New frmPassword_input
+            Using frmPassword As New frmPassword_input
             frmPassword.init_form(True)
             frmPassword.ShowDialog(Me)
             ' Nothing is sent unless the dialog was confirmed with Ok.
@@ -667,6 +683,7 @@ Partial Public Class frmClient
 
 
             End If
+            End Using
         Catch ex As Exception
             logg("Exception in SetOwnPasswordToolStripMenuItem_Click, message : " & ex.Message)
         End Try
