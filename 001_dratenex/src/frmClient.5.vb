@@ -534,7 +534,7 @@ Partial Class frmClient
             gpbParts_average_setup.Text = tlFensavo.Tl(1384) 'Set up
             lblParts_average_average_planned_setup_head.Text = tlFensavo.Tl(1653) ' average planned setup
             lblParts_average_average_real_setup_head.Text = tlFensavo.Tl(1654) ' average real setup
-            lblParts_average_total_scrap_percent_head.Text = tlFensavo.Tl(1320) & LCase(tlFensavo.Tl(65)) & "%" ' total scrap %
+            lblParts_average_total_scrap_percent_head.Text = tlFensavo.Tl(1320) & " " & LCase(tlFensavo.Tl(65)) & "%" ' total scrap %
             lblParts_detail_planned_cycle_time_head.Text = tlFensavo.Tl(207) ' planned cycle time
             ' If text 1 is "Machine" and text 80 is "Cycles", this gives "Machine cycles".
             lblParts_detail_machine_cycles_head.Text = tlFensavo.Tl(1) & " " & LCase(tlFensavo.Tl(80)) 'machine cycles
@@ -542,7 +542,7 @@ Partial Class frmClient
             lblParts_detail_cavities_head.Text = tlFensavo.Tl(106) 'cavities 
             lblParts_average_average_planned_cycle_time_head.Text = tlFensavo.Tl(1695) 'pclt
             lblParts_average_average_real_cycle_time.Text = tlFensavo.Tl(1696) 'rclt
-            lblParts_average_total_produced_qty_head.Text = tlFensavo.Tl(1) & LCase(tlFensavo.Tl(574)) 'qty
+            lblParts_average_total_produced_qty_head.Text = tlFensavo.Tl(1) & " " & LCase(tlFensavo.Tl(574)) 'qty
             gpbParts_detail_quantity.Text = tlFensavo.Tl(574)
             gpbParts_detail_time.Text = tlFensavo.Tl(27)
             gpbParts_detail_scrap.Text = tlFensavo.Tl(65)
