@@ -50,10 +50,10 @@ Partial Public Class frmClient
                     ' The end is one day before this_week_start_date(0), so the running week is
                     ' left out and only complete weeks are charted.
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    ' Left(..., 10) assumes the current culture's date text is exactly 10
-                    ' characters long. The time is then replaced, and CDate parses the result back
-                    ' with the same culture.
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    ' ToShortDateString gives the date part in the current culture's short format.
+                    ' The time is then replaced, and CDate parses the result back with the same
+                    ' culture.
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' The window covers 70 whole days counting the end day, which makes 10 weeks:
@@ -61,7 +61,7 @@ Partial Public Class frmClient
                     ' 23:59:59 on the last. If the week count changes, this offset and the 10
                     ' passed to OEE_week_department must change together.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -69, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     ' Both bounds go to the web service as culture-independent yyyy-MM-dd HH:mm:ss
                     ' text. The title and the OEE_week_department arguments use culture-dependent
@@ -95,7 +95,7 @@ Partial Public Class frmClient
                 MsgBox(tlFensavo.Tl(441), MsgBoxStyle.OkOnly, tlFensavo.Tl(440))
             End If
             ' This block also runs after both refusal messages, but not after an exception; in
-            ' that case the label keeps the loading text set above. StrMessage takes precedence,
+            ' that case the Catch block clears the label. StrMessage takes precedence,
             ' and text 469 appears only when BolNetwork is False and StrMessage is empty.
             If BolNetwork = True And StrMessage = "" Then
                 lblMessage.Text = ""
@@ -105,10 +105,12 @@ Partial Public Class frmClient
                 lblMessage.Text = tlFensavo.Tl(469)
             End If
         Catch ex As Exception
-            ' Failures are logged and reported to Bugsnag only; the user sees no dialog.
+            ' Failures are logged, reported to Bugsnag and shown to the user in a dialog.
             logg("Error tsbtnOEE_10w_Click(), " & ex.Message)
             LeaveBreadCrumbs("Errors occurred in frmClient - tsbtnOEE_10w_Click")
             bugsnagClient.Notify(ex)
+            lblMessage.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
