@@ -223,22 +223,22 @@ Partial Public Class frmClient
             If Not IsNothing(lblExclude_stopreason1) Then
                 lblExclude_stopreason1.Dispose()
             End If
-            If Not IsNothing(cmbExclude_stopreason1) Then
+            If Not IsNothing(cmbExclude_stopreason2) Then
                 cmbExclude_stopreason2.Dispose()
             End If
-            If Not IsNothing(lblExclude_stopreason1) Then
+            If Not IsNothing(lblExclude_stopreason2) Then
                 lblExclude_stopreason2.Dispose()
             End If
-            If Not IsNothing(cmbExclude_stopreason1) Then
+            If Not IsNothing(cmbExclude_stopreason3) Then
                 cmbExclude_stopreason3.Dispose()
             End If
-            If Not IsNothing(lblExclude_stopreason1) Then
+            If Not IsNothing(lblExclude_stopreason3) Then
                 lblExclude_stopreason3.Dispose()
             End If
-            If Not IsNothing(cmbExclude_stopreason1) Then
+            If Not IsNothing(cmbExclude_stopreason4) Then
                 cmbExclude_stopreason4.Dispose()
             End If
-            If Not IsNothing(lblExclude_stopreason1) Then
+            If Not IsNothing(lblExclude_stopreason4) Then
                 lblExclude_stopreason4.Dispose()
             End If
 
@@ -838,11 +838,11 @@ Partial Public Class frmClient
             If Not IsNothing(cmbScrap_reason_to) Then
                 cmbScrap_reason_to.Dispose()
             End If
-            If Not IsNothing(cmbScrap_reason_from) Then
+            If Not IsNothing(lblScrap_reason_from) Then
                 lblScrap_reason_from.Dispose()
             End If
 
-            If Not IsNothing(cmbScrap_reason_to) Then
+            If Not IsNothing(lblScrap_reason_to) Then
                 lblScrap_reason_to.Dispose()
             End If
 
