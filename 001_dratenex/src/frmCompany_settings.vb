@@ -91,7 +91,7 @@ Public Class frmCompany_settings
                 json.company_id = txtCompany_id.Text
                 json.company_key = txtCompany_key.Text
             End If
-            retval = json.Execute
+            retval = New FensavoReturnData(objws2.fensavo_execute_json(json.company_id, json.company_key, usFensavo.SessionID, FensavoJsonFunctions.Functions.get_compiled_version.ToString, json.ToJson))
             ' Success needs call_code 0 and a non-empty first cell in the first returned table.
             ' Any exception raised here goes to the Catch and is reported as a failed connection.
             If Not String.IsNullOrEmpty(IIf(retval.call_code = 0, retval.GetReturnValue.Tables(0).Rows(0).Item(0).ToString, tlFensavo.Tl(6960))) Then
