@@ -87,8 +87,8 @@ Public Class frmContinue_cycle
 
                     For Each row As DataRow In dv.ToTable.Rows
                         ' Only stop_time, username and part_description are checked for DBNull. A
-                        ' DBNull in any other column throws, the catch only logs it, and the list
-                        ' box keeps its previous items.
+                        ' DBNull in any other column throws, the catch logs it, empties the list
+                        ' box and tells the user.
                         Me.lstAssigned_parts.Add(New Started_Order(CType(row("record_no"), Integer),
                                                             CType(row("machine_id"), String),
                                                             CType(row("part_no"), String),
@@ -113,6 +113,9 @@ Public Class frmContinue_cycle
             End If
         Catch ex As Exception
             Call logg("Exception in frmContinue_cycle - load_started_orders, message: " & ex.Message)
+            Me.lstAssigned_parts.Clear()
+            Me.lbxStarted_orders.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(2337))
         End Try
     End Sub
 
@@ -144,8 +147,13 @@ Public Class frmContinue_cycle
                 If YesNoPromptTouch(tlFensavo.Tl(4161) & " " & Me.Selected_Order.ToString() & "?", tlFensavo.Tl(4160), tlFensavo.Tl(4907), tlFensavo.Tl(4908)) Then
                     ' Stop time is set before commit so the stored order carries it. The list is
                     ' then reloaded from the service.
+                    Dim datPrevious_stop As Date = Me.Selected_Order.Stop_time
                     Me.Selected_Order.Stop_time = Now
-                    Me.Selected_Order.commit()
+                    ' commit logs a failure and returns False; it does not throw.
+                    If Not Me.Selected_Order.commit() Then
+                        Me.Selected_Order.Stop_time = datPrevious_stop
+                        Throw New Exception("The order could not be closed.")
+                    End If
                     Call load_started_orders()
                 End If
             Else
@@ -153,6 +161,7 @@ Public Class frmContinue_cycle
             End If
         Catch ex As Exception
             Call logg("Exception in frmContinue_cycle - btnClose_order_Click, message: " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(4160))
         End Try
 
     End Sub
