@@ -113,7 +113,7 @@ Partial Public Class frmCounters
         End If
         ' If the worker is still busy, this polls every 1.5 seconds on the UI thread until it is
         ' free. Every click, whether saved or cancelled, therefore ends with exactly one
-        ' statistics upload, and the form stays unresponsive while it waits.
+        ' statistics upload, and the form handles pending messages only between polls while it waits.
         If Not bgwUpdate_Belleren_statistics.IsBusy Then
             bgwUpdate_Belleren_statistics.RunWorkerAsync()
         Else
@@ -124,6 +124,7 @@ Partial Public Class frmCounters
                     bolWait = True
                 Else
                     Sleep(1500)
+                    Application.DoEvents()
                 End If
             Loop
         End If
@@ -191,11 +192,11 @@ Partial Public Class frmCounters
         Dim i_wo_counts(5) As Integer
 
         Try
-            str_wo_text(1) = txtCoil_wo_text_1.Text
-            str_wo_text(2) = txtCoil_wo_text_2.Text
-            str_wo_text(3) = txtCoil_wo_text_3.Text
-            str_wo_text(4) = txtCoil_wo_text_4.Text
-            str_wo_text(5) = txtCoil_wo_text_5.Text
+            str_wo_text(1) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_1.Text)))
+            str_wo_text(2) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_2.Text)))
+            str_wo_text(3) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_3.Text)))
+            str_wo_text(4) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_4.Text)))
+            str_wo_text(5) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_5.Text)))
 
             str_wo_no(1) = work_order_no(1)
             str_wo_no(2) = work_order_no(2)
