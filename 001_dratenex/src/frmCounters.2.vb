@@ -124,7 +124,7 @@ Partial Public Class frmCounters
 
             strtSQL = "if not exists(select 1 from sysobjects so, syscolumns sc where so.id = sc.id and so.name = 'object_coils' and sc.name = 'machine_id')" & vbNewLine
             strtSQL &= "begin " & vbNewLine
-            strtSQL &= " alter table object_coils add machine_id varchar(20)" & vbNewLine
+            strtSQL &= " alter table object_coils add machine_id varchar(50)" & vbNewLine
             strtSQL &= "End"
             If UCase$((Fensavo_ExecSql_NoReturn(strtSQL, connection_string, "", 15))) <> "OK" Then
                 Throw New Exception("Could not add column machine_id to table object_coils.")
