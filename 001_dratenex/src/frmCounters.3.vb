@@ -101,10 +101,11 @@ Partial Public Class frmCounters
   ''' </summary>
   Private Sub read_belleren_test_data()
     '-- Read values with 1 extra zeroe which can be 1 appart at skip to next wo
+    Dim fs As FileStream = Nothing
     Try
       Dim f As String = Directory.GetCurrentDirectory & "\belleren_test.txt"
       File.Exists(f)
-      Dim fs As FileStream = New FileStream(f, FileMode.Open, FileAccess.Read)
+      fs = New FileStream(f, FileMode.Open, FileAccess.Read)
       Dim sr As StreamReader = New StreamReader(fs)
       Dim l As Long
       l = sr.ReadLine
@@ -123,6 +124,8 @@ Partial Public Class frmCounters
       fs.Close()
       fs.Dispose()
     Catch ex As System.Exception
+    Finally
+      If fs IsNot Nothing Then fs.Close()
     End Try
   End Sub
 
