@@ -19,7 +19,7 @@ Partial Public Class frmCounters
             ' Doubling single quotes keeps the company id inside its string literal; every row
             ' with this company_id gets the same values.
             mySql = mySql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
-            Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15)
+            If Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15) <> "ok" Then Return False
 
             ' A failure here leaves the counters already saved by the first update in place, since
             ' each statement runs on its own.
@@ -29,7 +29,7 @@ Partial Public Class frmCounters
             mySql = mySql & " last_known_counter_4 = " & Replace(Str(arlCoils(4).LastKnownCoilCounter), ",", ".") & ", "
             mySql = mySql & " last_known_counter_5 = " & Replace(Str(arlCoils(5).LastKnownCoilCounter), ",", ".") & " "
             mySql = mySql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
-            Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15)
+            If Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15) <> "ok" Then Return False
 
             mySql = "update object_coils set wo_counter_value_1 = " & Replace(Str(arlCoils(1).CoilWorkOrderCounter), ",", ".") & ", "
             mySql = mySql & " wo_counter_value_2 = " & Replace(Str(arlCoils(2).CoilWorkOrderCounter), ",", ".") & ", "
@@ -37,7 +37,7 @@ Partial Public Class frmCounters
             mySql = mySql & " wo_counter_value_4 = " & Replace(Str(arlCoils(4).CoilWorkOrderCounter), ",", ".") & ", "
             mySql = mySql & " wo_counter_value_5 = " & Replace(Str(arlCoils(5).CoilWorkOrderCounter), ",", ".") & " "
             mySql = mySql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
-            Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15)
+            If Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15) <> "ok" Then Return False
 
             ' The SQL gets 1 or 0 rather than True or False.
             mySql = "update object_coils set coil_state_1 = " & IIf(arlCoils(1).CoilState = True, 1, 0) & ", "
@@ -46,7 +46,7 @@ Partial Public Class frmCounters
             mySql = mySql & " coil_state_4 = " & IIf(arlCoils(4).CoilState = True, 1, 0) & ", "
             mySql = mySql & " coil_state_5 = " & IIf(arlCoils(5).CoilState = True, 1, 0) & " "
             mySql = mySql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
-            Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15)
+            If Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15) <> "ok" Then Return False
 
             mySql = "update object_coils set coil_wo_1 = " & arlCoils(1).coilworkorder & ", "
             mySql = mySql & " coil_wo_2 = " & arlCoils(2).coilworkorder & ", "
@@ -54,13 +54,14 @@ Partial Public Class frmCounters
             mySql = mySql & " coil_wo_4 = " & arlCoils(4).coilworkorder & ", "
             mySql = mySql & " coil_wo_5 = " & arlCoils(5).coilworkorder & " "
             mySql = mySql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
-            Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15)
+            If Fensavo_ExecSql_NoReturn(mySql, connection_string, "save_coil_counter_values", 15) <> "ok" Then Return False
 
         Catch ex As Exception
             logg("Errors occurred in save_coil_counter_values, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return False
         End Try
 
-        ' Returns True even after a logged error, so callers cannot tell whether the save worked.
+        ' Returns True only when all five updates succeeded.
         Return True
     End Function
 
