@@ -70,8 +70,8 @@ Partial Public Class frmCounters
                 read_coil_ini = False
                 Exit Function
             End If
-            Dim fsReadStream As New FileStream(path, FileMode.Open, FileAccess.Read)
-            Dim sr As New StreamReader(fsReadStream)
+            Using fsReadStream As New FileStream(path, FileMode.Open, FileAccess.Read)
+            Using sr As New StreamReader(fsReadStream)
 
             connection_string = sr.ReadLine()
             dblRecalc_factor(1) = sr.ReadLine()
@@ -88,11 +88,13 @@ Partial Public Class frmCounters
             ' ReadLine gives Nothing past the end of the file and Len of Nothing is 0, so an empty
             ' file also returns False.
             If Len(connection_string) > 0 Then read_coil_ini = True Else read_coil_ini = False
+            End Using
+            End Using
             Exit Function
         Catch ex As Exception
             logg("Errors occurred in read_coil_ini, message : " & ex.Message)
         End Try
-        read_coil_ini = True
+        read_coil_ini = False
     End Function
     Private Sub tmrSave_values_Tick(sender As Object, e As EventArgs) Handles tmrSave_values.Tick
         ' Once closing has started no new save is queued. The timer is left running but each tick
