@@ -247,7 +247,7 @@ Partial Public Class frmCounters
                         arlCoils(1).CoilState = False
                     End If
 
-                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
+                    arlCoils(1).CoilChangedStateAt = arlCoils(1).CoilCounter
 
 
                 Case "btnCoil_2_2"
@@ -309,7 +309,7 @@ Partial Public Class frmCounters
                         arlCoils(3).CoilState = False
                     End If
 
-                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
+                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
 
 
                 Case "btnCoil_2_4"
@@ -340,7 +340,7 @@ Partial Public Class frmCounters
                         arlCoils(4).CoilState = False
                     End If
 
-                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
+                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
 
 
                 Case "btnCoil_2_5"
@@ -372,7 +372,7 @@ Partial Public Class frmCounters
                         arlCoils(5).CoilState = False
                     End If
 
-                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
+                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
 
 
                 ' Third row: order 3 for coils 1 to 5.
@@ -404,7 +404,7 @@ Partial Public Class frmCounters
                         arlCoils(1).CoilState = False
                     End If
 
-                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
+                    arlCoils(1).CoilChangedStateAt = arlCoils(1).CoilCounter
 
 
                 Case "btnCoil_3_2"
@@ -435,7 +435,7 @@ Partial Public Class frmCounters
                         arlCoils(2).CoilState = False
                     End If
 
-                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
+                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
 
 
                 Case "btnCoil_3_3"
@@ -497,7 +497,7 @@ Partial Public Class frmCounters
                         arlCoils(4).CoilState = False
                     End If
 
-                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
+                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
 
 
                 Case "btnCoil_3_5"
@@ -529,7 +529,7 @@ Partial Public Class frmCounters
                         arlCoils(5).CoilState = False
                     End If
 
-                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
+                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
 
 
                 ' Fourth row: order 4 for coils 1 to 5.
@@ -561,7 +561,7 @@ Partial Public Class frmCounters
                         arlCoils(1).CoilState = False
                     End If
 
-                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
+                    arlCoils(1).CoilChangedStateAt = arlCoils(1).CoilCounter
 
 
                 Case "btnCoil_4_2"
@@ -592,7 +592,7 @@ Partial Public Class frmCounters
                         arlCoils(2).CoilState = False
                     End If
 
-                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
+                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
 
 
                 Case "btnCoil_4_3"
@@ -623,7 +623,7 @@ Partial Public Class frmCounters
                         arlCoils(3).CoilState = False
                     End If
 
-                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
+                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
 
 
                 Case "btnCoil_4_4"
@@ -685,7 +685,7 @@ Partial Public Class frmCounters
                         arlCoils(5).CoilState = False
                     End If
 
-                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
+                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
 
 
                 ' Fifth row: order 5 for coils 1 to 5, the last block of cases.
@@ -717,7 +717,7 @@ Partial Public Class frmCounters
                         arlCoils(1).CoilState = False
                     End If
 
-                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
+                    arlCoils(1).CoilChangedStateAt = arlCoils(1).CoilCounter
 
 
                 Case "btnCoil_5_2"
@@ -748,7 +748,7 @@ Partial Public Class frmCounters
                         arlCoils(2).CoilState = False
                     End If
 
-                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
+                    arlCoils(2).CoilChangedStateAt = arlCoils(2).CoilCounter
 
 
                 Case "btnCoil_5_3"
@@ -779,7 +779,7 @@ Partial Public Class frmCounters
                         arlCoils(3).CoilState = False
                     End If
 
-                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
+                    arlCoils(3).CoilChangedStateAt = arlCoils(3).CoilCounter
 
 
                 Case "btnCoil_5_4"
@@ -811,7 +811,7 @@ Partial Public Class frmCounters
                         arlCoils(4).CoilState = False
                     End If
 
-                    arlCoils(5).CoilChangedStateAt = arlCoils(5).CoilCounter
+                    arlCoils(4).CoilChangedStateAt = arlCoils(4).CoilCounter
 
 
                 Case "btnCoil_5_5"
