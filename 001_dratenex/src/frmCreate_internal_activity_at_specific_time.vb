@@ -121,7 +121,9 @@ Public Class frmCreate_internal_activity_at_specific_time
             End If
 
         Catch ex As Exception
-
+            logg("Exception in frmCreate_internal_activity_at_specific_time - btnCreate_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Misslyckades med att skapa aktivitet.")
+            FinishActivty = False
         End Try
     End Sub
 End Class
