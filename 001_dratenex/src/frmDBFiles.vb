@@ -4,6 +4,7 @@ Public Class frmDBFiles
     Private strStartup_mode As String
     Private dsGrid As New DataSet
     Private fh As New File_Manager("")
+    Private dtrEdited_file As DataRow
 
 
     Public Property startup_mode As String
@@ -206,6 +207,7 @@ Public Class frmDBFiles
             cbxDBFiles_category.SelectedIndex = -1
             txtDBFiles_ID.Text = ""
             cbxSynch_files_to_application.Checked = False
+            dtrEdited_file = Nothing
         Catch ex As Exception
             logg("Errors occured in clear_dbfiles_files_form, message : " + ex.Message)
         End Try
@@ -426,6 +428,7 @@ Public Class frmDBFiles
             dtr = gvDBFiles_files.GetFocusedDataRow()
 
             If Not IsNothing(dtr) Then
+                dtrEdited_file = dtr
                 txtDBFiles_name.Text = dtr("name")
                 txtDBFiles_full_path.Text = dtr("path")
                 select_value_in_combobox(cbxDBFiles_category, dtr("category"))
@@ -470,7 +473,9 @@ Public Class frmDBFiles
             txtDBFile_category_id.Enabled = True
 
         Catch ex As Exception
-
+            logg("Errors occurred in update_categories, message : " + ex.Message)
+            MsgBox(tlFensavo.Tl(1172) + vbCrLf + tlFensavo.Tl(3005), vbExclamation, "Fensavo - Admin")
+            txtDBFile_category_id.Enabled = True
         End Try
     End Sub
 
@@ -492,7 +497,8 @@ Public Class frmDBFiles
                                     "Fensavo - Admin")
                 Else
                     Dim dtr As DataRow
-                    dtr = gvDBFiles_files.GetFocusedDataRow()
+                    dtr = dtrEdited_file
+                    If IsNothing(dtr) Then dtr = gvDBFiles_files.GetFocusedDataRow()
                     If IsNothing(dtr) Then
                         MsgBox(tlFensavo.Tl(3027),
                                vbExclamation,
@@ -553,6 +559,8 @@ Public Class frmDBFiles
 
         Catch ex As Exception
             logg("Errors occurred in btnDBFiles_file_dialogue_Click, message : " + ex.Message)
+        Finally
+            dlg.Dispose()
         End Try
     End Sub
 
