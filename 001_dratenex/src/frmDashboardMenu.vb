@@ -498,10 +498,10 @@ Public Class frmDashboardMenu
             'Fill the square next to the text
             Dim color_field As ComboBoxEdit = sender
             ' An index of -1 means there is no item to draw.
-            If (e.Index <> -1) And (color_field.Properties.Items(e.Index) IsNot Nothing) Then
+            If (e.Index <> -1) AndAlso (color_field.Properties.Items(e.Index) IsNot Nothing) Then
 
                 value = CType(e.Item, TextToValue).value 'key value in back
-                Dim font As Font = New Font(fontFamily, fontSize, FontStyle.Regular)
+                Using font As Font = New Font(fontFamily, fontSize, FontStyle.Regular)
 
                 ' "Automatic" has no fixed colour, so it gets no swatch.
                 If (value <> "Automatic") Then
@@ -513,11 +513,14 @@ Public Class frmDashboardMenu
                     rectVericalBar.Height = e.Bounds.Height - 5
 
                     ' Draw vertical bar to represent the selected color.
-                    e.Graphics.FillRectangle(New SolidBrush(Color.FromName(value)), rectVericalBar)
+                    Using brush As New SolidBrush(Color.FromName(value))
+                        e.Graphics.FillRectangle(brush, rectVericalBar)
+                    End Using
                 End If
 
                 Dim text As String = CType(color_field.Properties.Items(e.Index), TextToValue).text 'visible value
                 e.Graphics.DrawString(text, font, Brushes.Black, e.Bounds.X + vertical_bar_width + 2, e.Bounds.Y)
+                End Using
 
             End If
 
