@@ -79,6 +79,10 @@ Public Class frmDashboard_edit
         End If
     End Sub
     Private Sub load_form() Handles MyBase.Load
+        If Not open_window Then
+            Me.Close()
+            Exit Sub
+        End If
 
         Me.CenterToParent()
         translate_form()
@@ -471,9 +475,11 @@ Public Class frmDashboard_edit
                 'Reads the text in the file
                 fs = New FileStream(strCompany_file, FileMode.Open, FileAccess.Read)
                 sr = New StreamReader(fs)
+                Dim strLine As String = sr.ReadLine
+                sr.Close()
                 Dim arrSplit() As String
                 'Array is zero-based, not one-based.
-                arrSplit = sr.ReadLine.Split(strSplit_constant)
+                arrSplit = If(strLine, "").Split(strSplit_constant)
                 ' The start file is one line of fields separated by "%": company id, company key,
                 ' service URL, machine, dashboard id. The first two are required, and a missing
                 ' one raises into the catch, which shows the settings dialog again. The last three
@@ -550,7 +556,7 @@ Public Class frmDashboard_edit
             Else
                 ' Cancelling the settings dialog closes the editor, since standalone mode has no
                 ' company to connect to.
-                Me.Close()
+                open_window = False
             End If
 
         Catch ex As Exception
@@ -650,11 +656,14 @@ Public Class frmDashboard_edit
                 r.Height = e.Bounds.Height - 5
 
                 'Draw item background based on selection state
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromName(strColor)), r)
+                Using brBackground As New SolidBrush(Color.FromName(strColor))
+                    e.Graphics.FillRectangle(brBackground, r)
+                End Using
 
             End If
 
             e.Graphics.DrawString(DirectCast(c.Properties.Items(e.Index), TextToValue).text, f, Brushes.Black, e.Bounds.X + intRect_width + 20, e.Bounds.Y)
+            f.Dispose()
         End If
 
 
@@ -675,6 +684,7 @@ Public Class frmDashboard_edit
                 'Select the dashboard to clone in the list above.
             End If
         Catch ex As Exception
+            logg("Error in frmDashboard_edit - btnClone_Click, message: " & ex.Message)
         End Try
     End Sub
 End Class
