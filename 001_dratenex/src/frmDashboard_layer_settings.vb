@@ -15,6 +15,7 @@ Public Class frmDashboard_layer_settings
     Dim layerSettings3 As DashboardLayerSettings
     Dim layerSettings4 As DashboardLayerSettings
     Dim layersettings5 As DashboardLayerSettings
+    Dim valuesLoaded As Boolean = False
 
     Sub New(address As String,
             layerSettings1 As DashboardLayerSettings,
@@ -227,6 +228,7 @@ Public Class frmDashboard_layer_settings
 
     Private Sub DataManagerDataLoaded(data As clsData) Handles dataManager.dataLoaded
         Try
+            Dim containerLoaded As Boolean = False
             For Each dataObject As KeyValuePair(Of String, clsDataObjectContainer) In dictDataManagerObjects
                 ' Containers already stamped with this update time are skipped, and only
                 ' containers of the loaded data type are filled.
@@ -235,14 +237,17 @@ Public Class frmDashboard_layer_settings
                         Select Case dataObject.Value.getContainerType
                             Case clsDataObjectContainer.enmContainerType.SearchLookUpEdit
                                 LoadSearchLookUpEdit(data, dataObject.Value)
+                                containerLoaded = True
                         End Select
                     End If
                 End If
             Next
-            ' This runs on every dataLoaded event, including ones for other data types, and each
-            ' run puts the settings passed to the constructor back into the controls, replacing
-            ' whatever the user has changed since.
-            loadValuesIntoContainers()
+            ' The settings passed to the constructor are put into the controls once, after the
+            ' first load that fills a lookup, so later loads keep the user's changes.
+            If containerLoaded AndAlso Not valuesLoaded Then
+                loadValuesIntoContainers()
+                valuesLoaded = True
+            End If
         Catch ex As Exception
             logg("Exception in frmDashboard_layer_settings - DataManagerDataLoaded, message: " & ex.Message)
         End Try
@@ -295,8 +300,8 @@ Public Class frmDashboard_layer_settings
             colSql.Caption = tlFensavo.Tl(2485)
 
             ' -1 is the NoneValue given in Load, so each lookup starts on the None row until
-            ' loadValuesIntoContainers applies the stored query.
-            _sleSearchLookUpEdit.EditValue = -1
+            ' loadValuesIntoContainers applies the stored query. Later reloads keep the chosen query.
+            If Not valuesLoaded Then _sleSearchLookUpEdit.EditValue = -1
 
         Catch ex As Exception
             logg("Exception in frmDashboard_layer_settings - LoadSearchLookUpEdit, message: " & ex.Message)
