@@ -42,9 +42,9 @@ Partial Class frmDashboard_object_settings
         ' Min and max texts are assigned for every kind before the branch. They are visible only
         ' for gauge, opc_gauge, counter, opc_counter and multiobject.
         lblGauge_max_value.Text = tlFensavo.Tl(4846)
-        ' The decimals label gets this text only for these three kinds. own_value sets its own
+        ' The decimals label gets this text only for these four kinds. own_value sets its own
         ' text later. Any other kind that shows the row keeps whatever text the label already had.
-        If strType = "gauge" Or strType = "multiobject" Or strType = "counter" Then
+        If strType = "gauge" Or strType = "multiobject" Or strType = "counter" Or strType = "opc_counter" Then
             lblGauge_decimals_shown.Text = tlFensavo.Tl(2160)
 
         End If
