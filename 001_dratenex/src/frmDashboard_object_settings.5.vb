@@ -326,11 +326,14 @@ Partial Public Class frmDashboard_object_settings
                 rect.Y = e.Bounds.Y + 2
                 rect.Width = offset
                 rect.Height = e.Bounds.Height - 5
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromName(strColor)), rect)
+                Using swatchBrush As New SolidBrush(Color.FromName(strColor))
+                    e.Graphics.FillRectangle(swatchBrush, rect)
+                End Using
             End If
 
             e.Graphics.DrawString(DirectCast(oCombo.Properties.Items.Item(e.Index), TextToValue).text, myFont1, Brushes.Black,
                                   CSng(e.Bounds.X + offset + 20), CSng(e.Bounds.Y))
+            myFont1.Dispose()
         End If
         ' Handled is set for every row, including index -1, so the editor's default painting is
         ' skipped.
