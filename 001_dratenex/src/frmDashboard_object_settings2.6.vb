@@ -329,9 +329,12 @@ Partial Public Class frmDashboard_object_settings2
                 ' For a 20-pixel row the swatch is 18 wide and 15 high, inset by 2.
                 rectColorBox.Height = e.Bounds.Height - 5
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromName(stritem)), rectColorBox)
+                Using brColorBox As New SolidBrush(Color.FromName(stritem))
+                    e.Graphics.FillRectangle(brColorBox, rectColorBox)
+                End Using
             End If
             e.Graphics.DrawString(CType(cmb.Properties.Items(e.Index), TextToValue).text, fBox, Brushes.Black, CType(e.Bounds.X + colorboxSize + 20, Single), CType(e.Bounds.Y, Single))
+            fBox.Dispose()
         End If
 
         ' Handled is set even for index -1, so the default drawing never runs for these combos.
@@ -396,6 +399,7 @@ Partial Public Class frmDashboard_object_settings2
                     ' Lower-case letters give the same column as upper-case ones.
                     text = text.ToUpper()
                     For i = 1 To j
+                        If Asc(Mid(text, i, 1)) < Asc("A") OrElse Asc(Mid(text, i, 1)) > Asc("Z") Then Return False
                         ' Reads the letters as a bijective base-26 column number, A = 1 to Z = 26
                         ' and AA = 27. For "AB" that is 1 * 26 + 2 = 28. The sum is added to
                         ' whatever result held on entry, so result must be zero when the function
