@@ -195,16 +195,16 @@ Partial Public Class frmDashboard_object_settings2
     End Sub
 
     ''' <summary>
-    ''' This raises only after bolStarted is True. Any exception is swallowed without being logged.
+    ''' This raises only after bolStarted is True. Any exception is logged, not thrown to the caller.
     ''' </summary>
-    Private Sub cmbColor_when_no_production_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbColor_when_no_production_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbColor_when_no_production.SelectedIndexChanged
         Try
             If bolStarted Then
                 Dim strColor As String = CType(cmbColor_when_no_production.SelectedItem, TextToValue).value
                 RaiseEvent color_when_no_production_changed(strColor)
             End If
         Catch ex As Exception
-
+            logg("exception in frmDashboard_object_settings2 - cmbColor_when_no_production_SelectedIndexChanged, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
