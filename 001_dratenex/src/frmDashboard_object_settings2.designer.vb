@@ -2429,7 +2429,7 @@ Partial Class frmDashboard_object_settings2
         Me.lblImage_from_sql5.Name = "lblImage_from_sql5"
         Me.lblImage_from_sql5.Size = New System.Drawing.Size(25, 13)
         Me.lblImage_from_sql5.TabIndex = 16
-        Me.lblImage_from_sql5.Text = "Bild 1"
+        Me.lblImage_from_sql5.Text = "Bild 5"
         '
         'txtImage_from_sql5
         '
@@ -2452,7 +2452,7 @@ Partial Class frmDashboard_object_settings2
         Me.lblImage_from_sql4.Name = "lblImage_from_sql4"
         Me.lblImage_from_sql4.Size = New System.Drawing.Size(25, 13)
         Me.lblImage_from_sql4.TabIndex = 13
-        Me.lblImage_from_sql4.Text = "Bild 1"
+        Me.lblImage_from_sql4.Text = "Bild 4"
         '
         'txtImage_from_sql4
         '
@@ -2475,7 +2475,7 @@ Partial Class frmDashboard_object_settings2
         Me.lblImage_from_sql3.Name = "lblImage_from_sql3"
         Me.lblImage_from_sql3.Size = New System.Drawing.Size(25, 13)
         Me.lblImage_from_sql3.TabIndex = 10
-        Me.lblImage_from_sql3.Text = "Bild 1"
+        Me.lblImage_from_sql3.Text = "Bild 3"
         '
         'txtImage_from_sql3
         '
@@ -2498,7 +2498,7 @@ Partial Class frmDashboard_object_settings2
         Me.lblImage_from_sql2.Name = "lblImage_from_sql2"
         Me.lblImage_from_sql2.Size = New System.Drawing.Size(25, 13)
         Me.lblImage_from_sql2.TabIndex = 7
-        Me.lblImage_from_sql2.Text = "Bild 1"
+        Me.lblImage_from_sql2.Text = "Bild 2"
         '
         'txtImage_from_sql2
         '
