@@ -344,6 +344,7 @@ Partial Public Class frmDashboard_object_viewer
                 Dim color_column As String = colorfield
                 For Each seriesPoint As SeriesPoint In ccPivotChart.Series(0).Points
                     Dim argument As String = seriesPoint.Argument
+                    point_color = Nothing
                     ' Rows are matched on the argument field's value. The first match supplies the
                     ' colour, and a DBNull colour counts as "automatic".
                     For Each row As DataRow In dsDatasource.Tables(0).Rows
