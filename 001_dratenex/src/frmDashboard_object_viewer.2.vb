@@ -95,15 +95,16 @@ Partial Public Class frmDashboard_object_viewer
         Dim font_exists As Boolean = False
         Try
             logg("Checking if current font exists, font: " & font, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            Dim installed_font_collection As New InstalledFontCollection
-            For Each font_family As FontFamily In installed_font_collection.Families
-                ' Only an exact match with a family name counts.
-                If font = font_family.Name Then
-                    logg("Checking if current font exists, current font exists in the installed_font_collection: " & font, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-                    font_exists = True
-                    Exit For
-                End If
-            Next
+            Using installed_font_collection As New InstalledFontCollection
+                For Each font_family As FontFamily In installed_font_collection.Families
+                    ' Only an exact match with a family name counts.
+                    If font = font_family.Name Then
+                        logg("Checking if current font exists, current font exists in the installed_font_collection: " & font, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                        font_exists = True
+                        Exit For
+                    End If
+                Next
+            End Using
             If Not font_exists Then
                 logg("Checking if current font exists, font was not found, font: " & font, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End If
