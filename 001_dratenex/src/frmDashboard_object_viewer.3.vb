@@ -31,10 +31,10 @@ Partial Public Class frmDashboard_object_viewer
     Dim bolUserspecific_settings As Boolean = False
     Dim strText_color As String = "Automatic"
 
+    Private number_of_visible_letters As Integer = 10
     Private active_message As String = Space(number_of_visible_letters) & "---"
     Private loaded_message As String = Space(number_of_visible_letters) & "---"
     Private letter_counter As Integer = 0
-    Private number_of_visible_letters As Integer = 10
     Private original_sql_query As String = ""
     Private dblPdf_vScroll As Double = 0.0
     Private dblPdf_hScroll As Double = 0.0
