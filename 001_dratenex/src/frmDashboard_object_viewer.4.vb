@@ -22,7 +22,7 @@ Partial Public Class frmDashboard_object_viewer
                 strName = IIf(IsDBNull(row.Item("name")), "", row.Item("name"))
                 strDescription = IIf(IsDBNull(row.Item("description")), "", row.Item("description"))
                 strType = IIf(IsDBNull(row.Item("object_type")), "", row.Item("object_type"))
-                intSql_id = IIf(IsDBNull(row.Item("sql_id")), "", row.Item("sql_id"))
+                If Not IsDBNull(row.Item("sql_id")) Then intSql_id = row.Item("sql_id")
                 ' -1 marks a missing refresh rate and is passed on unchanged to
                 ' RealUpdateFrequency.
                 new_dashboard_object_refresh_rate = IIf(IsDBNull(row.Item("update_frequency")), -1, row.Item("update_frequency"))
