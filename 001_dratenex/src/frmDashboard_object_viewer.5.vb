@@ -361,8 +361,6 @@ Partial Public Class frmDashboard_object_viewer
     Public Sub UpdateObject() Implements IDashboardObject.UpdateObject
         Try
 
-            convertFromLocalToDBTime(dsDatasource)
-
             If bolUpdate_paused = False Then
                 ' UpdateObject is called from the worker's completion and from UpdateData.
                 ' Controls may only be touched on the UI thread, so off that thread the call
@@ -372,6 +370,8 @@ Partial Public Class frmDashboard_object_viewer
                     Dim d As New UpdateObjectDelegate(AddressOf UpdateObject)
                     Me.Invoke(d)
                 Else
+                    convertFromLocalToDBTime(dsDatasource)
+
                     If strType = "graph" Then
                         UpdateGraph()
                     ElseIf strType = "grid" Or strType = "grid_multiline" Then
@@ -453,12 +453,12 @@ Partial Public Class frmDashboard_object_viewer
                         pgGrid.DataSource = dt
                     End If
 
+                    pgGrid.RetrieveFields()
+
                     For Each tempPivotField As PivotGridField In pgGrid.Fields
                         'display "value" translated caption for each column
                         tempPivotField.Caption = ttTranslate_table.translate(tempPivotField.FieldName)
                     Next
-
-                    pgGrid.RetrieveFields()
 
                     'Assign the settings from the current window to every new chart
                     If strXmlLayout1 IsNot Nothing And strXmlLayout1 <> "" Then
