@@ -94,14 +94,14 @@ Partial Public Class frmDashboard_object_viewer
                     first_time_error = False
                 End If
             Catch ex As Exception
-                ' The failure is logged and the sheet emptied only while first_time_error is set.
-                ' Clearing it keeps the same failure on every tick out of the log.
-                If first_time_error Then
+                ' The failure is logged and the sheet emptied only while first_time_error is not set.
+                ' Setting it keeps the same failure on every tick out of the log.
+                If Not first_time_error Then
                     logg("Exception in frmDashboard_object_viewer - UpdateExcel (excel), error opening file" & vbNewLine &
                          "Exception: " & ex.Message & vbNewLine &
                          "Address: " & strAddress)
                     sshExcel.CreateNewDocument()
-                    first_time_error = False
+                    first_time_error = True
                 End If
                 address_loaded = False
                 Text = strName & ":   " & tlFensavo.Tl(929)
