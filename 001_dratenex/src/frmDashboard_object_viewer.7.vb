@@ -276,7 +276,7 @@ Partial Public Class frmDashboard_object_viewer
 
             If bolEdit_mode And bolCreator Then
                 ' Two fields: visible letter count, then text colour.
-                strXmlLayout2 = nr_of_characters & settings_separator & strText_color
+                strXmlLayout2 = nr_of_characters & path_separator & strText_color
 
                 store_layout_in_xml()
 
