@@ -44,7 +44,7 @@ Partial Public Class frmDashboard_object_viewer
                         End If
 
                     Catch ex As Exception
-
+                        Call modShared.logg("Exception in frmDashboard_object_viewer - apply_layout, Exception: " & ex.Message)
                     End Try
 
                     ' Captions are translated after the restore so the current language replaces
