@@ -422,7 +422,7 @@ Public Class frmDetail_planning
             ' rather than coming from the table translation.
             gvDetail_planning.Columns.Add(tmp_column)
 
-            gvPlanned_orders.BestFitColumns()
+            gvDetail_planning.BestFitColumns()
         Catch ex As Exception
             logg("Exception in frmDetail_planning - AdjustDetailPlanningGrid, message: " & ex.Message)
         End Try
@@ -455,8 +455,8 @@ Public Class frmDetail_planning
 
     ''' <summary>
     ''' UpdatePlannedOrdersData also runs on the worker thread, so rows are converted before the
-    ''' grid ever sees them. On failure the catch does not reset either dataset field, and the
-    ''' completion handler uses whatever they hold.
+    ''' grid ever sees them. On failure the catch resets dsPlanned_orders, so the completion
+    ''' handler clears the grid instead of rebinding the previous load.
     ''' </summary>
     Private Sub bgwGet_planned_orders_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGet_planned_orders.DoWork
         Try
@@ -465,6 +465,7 @@ Public Class frmDetail_planning
             UpdatePlannedOrdersData()
         Catch ex As Exception
             logg("Exception in frmDetail_planning - bgwGet_planned_orders_DoWork, message: " & ex.Message)
+            dsPlanned_orders = Nothing
         End Try
 
     End Sub
