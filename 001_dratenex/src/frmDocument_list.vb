@@ -88,6 +88,7 @@ Public Class frmDocument_list
       ' Owner drawing replaces the default text, so each item takes its name and colour from the
       ' arrays filled by load_document_list.
       e.Graphics.DrawString(arrDocument_text(e.Index), drawFont, brDocument(e.Index), e.Bounds.X, e.Bounds.Y)
+      drawFont.Dispose()
     End If
     e.DrawFocusRectangle()
   End Sub
