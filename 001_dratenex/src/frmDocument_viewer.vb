@@ -117,11 +117,11 @@ Public Class frmDocument_viewer
                 ' Keeps the path before CloseDocument, which releases the viewer's hold on the
                 ' file so it can be opened for reading below.
                 Dim strDocument_path As String = devPDFDocument_viewer.DocumentFilePath
+                Dim objDocument_stream As IO.FileStream = Nothing
                 Try
 
                     devPDFDocument_viewer.CloseDocument()
 
-                    Dim objDocument_stream As IO.FileStream
                     objDocument_stream = IO.File.Open(strDocument_path, FileMode.Open, FileAccess.Read)
                     ' The upper bound is Length - 1, so a 5000-byte file gives a 5000-element
                     ' array. A zero-length file gives an empty array, and the check below then
@@ -144,8 +144,10 @@ Public Class frmDocument_viewer
                     End If
 
                 Catch ex As Exception
+                    Throw
                 Finally
 
+                    If objDocument_stream IsNot Nothing Then objDocument_stream.Close()
                     ' Reloads the document whether the upload succeeded or failed, so the viewer
                     ' never stays empty after printing.
                     devPDFDocument_viewer.LoadDocument(strDocument_path)
@@ -246,7 +248,8 @@ Public Class frmDocument_viewer
             End Try
         ElseIf UCase(shown_document_type) = "XLS" Then
 
-            SendKeys.Send("{CTRL+END}")
+            sscExcelviewer.Focus()
+            SendKeys.Send("^{END}")
             Application.DoEvents()
 
         End If
@@ -270,7 +273,8 @@ Public Class frmDocument_viewer
             End Try
         ElseIf UCase(shown_document_type) = "XLS" Then
 
-            SendKeys.Send("{CTRL+HOME}")
+            sscExcelviewer.Focus()
+            SendKeys.Send("^{HOME}")
             Application.DoEvents()
 
         End If
@@ -325,6 +329,7 @@ Public Class frmDocument_viewer
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
 
+        Me.Close()
         Me.Dispose()
 
     End Sub
