@@ -85,6 +85,9 @@ Public Class frmEdit_work_order_planned_amount
 
             logg("Exception in frmEdit_work_order_planned_amount - frmEdit_work_order_planned_amount_Shown, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
+            MsgBox(ex.Message, vbExclamation, tlFensavo.Tl(2830))
+            Me.Close()
+
         End Try
 
     End Sub
@@ -126,8 +129,9 @@ Public Class frmEdit_work_order_planned_amount
             End If
 
         Catch ex As Exception
-            ' Exceptions are only logged and the window stays open.
+            ' Exceptions are logged and shown, and the window stays open.
             logg("Exception in frmEdit_work_order_planned_mount - btnUpdate_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(3358) & "." & vbCrLf & ex.Message, vbExclamation, tlFensavo.Tl(169))
         End Try
 
     End Sub
