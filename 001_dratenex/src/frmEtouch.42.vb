@@ -420,14 +420,14 @@ Partial Public Class frmetouch
 
     Private Sub btnProxy_settings_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProxy_settings_save.Click
 
-        ' IsNumeric also accepts decimals and values beyond Integer range. CInt rounds the former
-        ' and throws on the latter.
-        If IsNumeric(txtProxy_settings_port.Text) = True Then
+        ' IsNumeric also accepts decimals and values beyond Integer range. CInt rounds the former,
+        ' and the latter are treated as not a valid number.
+        If IsNumeric(txtProxy_settings_port.Text) = True AndAlso CDbl(txtProxy_settings_port.Text) >= Integer.MinValue AndAlso CDbl(txtProxy_settings_port.Text) <= Integer.MaxValue Then
             StrProxy_user = txtProxy_settings_user.Text
             StrProxy_password = txtProxy_settings_password.Text
             StrProxy_domain = txtProxy_settings_domain.Text
             StrProxy_IP_address = txtProxy_settings_IP_address.Text
-            IntProxy_port = CInt(txtProxy_settings_port.Text)
+            IntProxy_port = CInt(CDbl(txtProxy_settings_port.Text))
             If cbxProxy_settings_expect100continue.Checked = True Then
                 BolExpect100Continue = True
             Else
