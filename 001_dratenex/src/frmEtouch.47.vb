@@ -59,8 +59,8 @@ Partial Public Class frmetouch
 
         Try
 
-            ' In single-order mode the first running order is always the target, and registration
-            ' is allowed without any further selection.
+            ' In single-order mode the first running order is the target unless a planned order is
+            ' selected (see below), and registration is allowed without any further selection.
             If bolMulti_orders = False Then selected_running = 1 : bolAllow_reg = True
             If selected_running = 1 Then
                 strSel_cardno = r_cardno(1)
@@ -82,9 +82,9 @@ Partial Public Class frmetouch
                 intSel_location = r_locations(intChoose_running_orders)
                 bolAllow_reg = True
             End If
-            ' A planned order is used only when no running order was picked. Its entry is matched
+            ' A selected planned order replaces any running order picked above. Its entry is matched
             ' by 1-based position, and location 0 marks it as not placed.
-            If selected_planned <> 0 And bolAllow_reg = False Then
+            If selected_planned <> 0 Then
                 If Not IsNothing(p_porder) Then
                     Dim t As Integer
                     For t = 1 To (p_porder.Length)
@@ -306,7 +306,8 @@ Partial Public Class frmetouch
             End If
 
         Catch ex As Exception
-
+            logg("Error btnStart_order_location_ok_Click, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(1376) & "btnStart_order_location_ok_Click" & tlFensavo.Tl(1377) & ex.Message)
         Finally
             btnStart_order_location_ok.Enabled = True
             back_to_main_tab.Enabled = True
