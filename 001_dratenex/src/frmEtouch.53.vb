@@ -236,8 +236,8 @@ Partial Public Class frmetouch
         End Try
     End Sub
     ''' <summary>
-    ''' Fills the material grid for the current selection. Errors are only logged, and the grid then
-    ''' keeps its previous data source.
+    ''' Fills the material grid for the current selection. Errors are only logged, and the grid is then
+    ''' cleared.
     ''' </summary>
     Private Sub load_materials()
         Dim strProgress As String
@@ -261,12 +261,8 @@ Partial Public Class frmetouch
                 Else
                     intLast_p_order_sel_tmp = 0
                 End If
-            Else
-                intLast_p_order_sel_tmp = 0
-            End If
-
             'Om flera körorder är valda
-            If selected_running = 1 Then
+            ElseIf selected_running = 1 Then
                 intLast_p_order_sel_tmp = intLast_p_order_selected
             Else
                 intLast_p_order_sel_tmp = 0
@@ -305,6 +301,7 @@ Partial Public Class frmetouch
                                 ' 3 * 60 * 1000 = 180000 ms, so the reload call may take up to
                                 ' three minutes. The previous timeout is put back after the call.
                                 objws.Timeout = 3 * 60 * 1000
+                                Try
                                 sw.Reset()
                                 sw.Start()
                                 ' The ERP reload always uses the first running order (index 1),
@@ -318,7 +315,9 @@ Partial Public Class frmetouch
                                             r_cardno(1),
                                             p_order_no, True)
                                 sw.Stop()
+                                Finally
                                 objws.Timeout = old_timeout
+                                End Try
                                 ' Only minutes, seconds and milliseconds are logged. For 1 min 5 s
                                 ' 20 ms the text reads "1 minutes, 5 seconds  and 20
                                 ' milliseconds."
@@ -397,6 +396,7 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
 
+            ucMaterials.data_source = Nothing
             logg("Error load_materials, " & ex.Message & vbCrLf &
                  "strcompany_id : " & StrCompany_id &
                  ", strMaterial_card_no : " & strMaterial_card_no &
@@ -525,7 +525,7 @@ Partial Public Class frmetouch
 
                 ' The card is taken from the running orders only when SF245 is empty.
                 If special_function245_status = "" Then
-                    If scrap_card = "0" Then
+                    If scrap_card = "0" AndAlso Not IsNothing(r_cardno) Then
 
                         If bolMulti_orders = False Then
                             selected_running = 1
