@@ -205,7 +205,11 @@ Partial Public Class frmetouch
             ' Numeric card numbers are normalised through CInt, so "000123" is sent as "123". CInt
             ' also rounds fractional input to a whole number.
             If IsNumeric(strIn_Param_card_no) Then
-                strIn_Param_card_no = CStr(CInt(strIn_Param_card_no))
+                Try
+                    strIn_Param_card_no = CStr(CInt(strIn_Param_card_no))
+                Catch ex As OverflowException
+                    logg("error txtSF7_KeyDown(), " & ex.Message)
+                End Try
             End If
             cCard_no = strIn_Param_card_no
             Try
@@ -565,12 +569,15 @@ Partial Public Class frmetouch
                     strNowTime = now_time.ToString
 
 
-                    Dim bRunStopWebservice As Boolean
+                    Dim bRunStopWebservice As Boolean = True
                     If BolProxy Then
                         objws = webservicelocal_proxy()
                     End If
                     If special_function47_status = "active" Then
                         bRunStopWebservice = IIf(MsgBox(tlFensavo.Tl(6065), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes, True, False)
+                        If Not bRunStopWebservice Then
+                            Exit Try
+                        End If
                     End If
                     Dim fensavoRequest As New FensavoJsonSendData(FensavoJsonFunctions.Functions.stop_work_order)
                     Dim fensavoServiceReturnData As New FensavoReturnData
@@ -608,6 +615,8 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             strErrors = "error " & ex.Message
+            logg("Errors occurred in stop_all_running_orders, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(929) & ". " & tlFensavo.Tl(1025) & ". " & tlFensavo.Tl(1022) & vbCrLf & strErrors, MsgBoxStyle.Exclamation, tlFensavo.Tl(495) & " " & tlFensavo.Tl(24))
         End Try
         Try
             ' The ERP transfer flag is set only after a successful stop. A failure here is only
