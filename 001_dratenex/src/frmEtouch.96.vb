@@ -472,6 +472,7 @@ Partial Public Class frmetouch
             frmSF90.pallet_flag_printer = strPallet_flag_printer
 
             frmSF90.ShowDialog()
+            frmSF90.Dispose()
 
         Catch ex As Exception
         End Try
@@ -504,6 +505,9 @@ Partial Public Class frmetouch
             ' was done inside it.
             clear_running_order_buffer()
         Catch ex As Exception
+        Finally
+            ucSF244.Dispose()
+            objdlgKeyboard.Dispose()
         End Try
     End Sub
 End Class
