@@ -28,7 +28,7 @@ Partial Public Class frmExcel_viewer
             Dim worksheet_main As Worksheet = worksheets(0)
             Dim worksheet_phase2_groups As Worksheet = worksheets(1)
             ' Indexes are zero-based, so the template needs at least three sheets. With fewer,
-            ' this throws and the method only logs the error.
+            ' this throws, and the method logs the error and passes it on.
             Dim worksheet_stops As Worksheet = worksheets(2)
 
             ' Row index 1 is the header row, so these header labels are written even when no data
@@ -91,6 +91,7 @@ Partial Public Class frmExcel_viewer
 
         Catch ex As Exception
             logg("Errors occurred in frmExcel_viewer - sql_excel, message : " & ex.Message)
+            Throw
         End Try
     End Sub
 
