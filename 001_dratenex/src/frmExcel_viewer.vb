@@ -221,7 +221,7 @@ Partial Public Class frmExcel_viewer
 
 
                                 If cCellTest2 Is Nothing = True Then
-                                    Dim strSolving As String = "no startpoint exist for departmentLocationCounter: " & intDepartmentLocationCounter
+                                    Dim strSolving As String = "no startpoint exist for departmentLocationCounter: " & (intLocationCounter - 1)
                                     logg(strSolving, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                                     If lstErrors.Contains(strSolving) = False Then
                                         lstErrors.Add(strSolving)
