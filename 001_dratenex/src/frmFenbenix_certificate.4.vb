@@ -133,6 +133,7 @@ Partial Public Class frmFenbenix_certificate
 
         Catch ex As Exception
             logg("Exception in frmFenbenix_certificate - bgwLoad_insepct_certificate_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -140,6 +141,10 @@ Partial Public Class frmFenbenix_certificate
         Try
             ' Re-enabled first so the button comes back even if filling the form below throws.
             btnInspect_certificate_get_certificate_number.Enabled = True
+            If e.Error IsNot Nothing Then
+                MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(5242))
+                Exit Sub
+            End If
 
             Dim has_cross_link_degree As Boolean = False
             If ds_is_valid(dsInspected_certificate_head) Then
@@ -157,6 +162,7 @@ Partial Public Class frmFenbenix_certificate
                 lblInspect_certificate_part_no.Text = IIf(IsDBNull(drHead("part_no")), "", drHead("part_no"))
                 lblInspect_certificate_product.Text = IIf(IsDBNull(drHead("product")), "", drHead("product"))
                 lblInspect_certificate_quantity.Text = IIf(IsDBNull(drHead("quantity")), "", drHead("quantity"))
+                lbxInspect_certificate_work_order.Items.Clear()
 
                 If ds_is_valid(dsInspected_certificate_lines) Then
                     For Each drLine As DataRow In dsInspected_certificate_lines.Tables(0).Rows
@@ -177,6 +183,9 @@ Partial Public Class frmFenbenix_certificate
 
                 ' A new replacement-value form is built on each load and replaces the previous
                 ' one; it only gets data when some line has a cross-link degree text.
+                If frmInspected_certificate_replace_value IsNot Nothing Then
+                    frmInspected_certificate_replace_value.Dispose()
+                End If
                 frmInspected_certificate_replace_value = New frmAdd_certificate_replace_value(False)
                 If has_cross_link_degree Then
                     frmInspected_certificate_replace_value.addDatasource(dsInspected_certificate_lines.Tables(0))
@@ -325,6 +334,7 @@ Partial Public Class frmFenbenix_certificate
     Private Sub btnInspect_certificate_Click(sender As Object, e As EventArgs) Handles btnInspect_certificate.Click
         Try
             If gvCertificates.SelectedRowsCount > 0 Then
+                If bgwLoad_inspect_certificate.IsBusy Then Exit Sub
                 ' The cell value is converted to Integer on assignment; an empty cell here would
                 ' throw and be logged.
                 intInspected_certificate_number = gvCertificates.GetRowCellValue(gvCertificates.GetSelectedRows()(0), "record_no")
