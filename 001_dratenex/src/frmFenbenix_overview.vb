@@ -497,7 +497,30 @@ Public Class frmFenbenix_overview
             ' A column's position in this array becomes its VisibleIndex, so the array sets the
             ' left-to-right order. Any column not listed keeps the Visible = False set above, and
             ' names missing from the result are skipped by the empty Catch.
-            strVisible_columns = strL1_visible_columns
+            Select Case strSearched_machine_id
+                Case "2"
+                    strVisible_columns = strL2_visible_columns
+                Case "3"
+                    strVisible_columns = strL3_visible_columns
+                Case "4"
+                    strVisible_columns = strL4_visible_columns
+                Case "5"
+                    strVisible_columns = strL5_visible_columns
+                Case "6"
+                    strVisible_columns = strL6_visible_columns
+                Case "7"
+                    strVisible_columns = strL7_visible_columns
+                Case "8"
+                    strVisible_columns = strL8_visible_columns
+                Case "9"
+                    strVisible_columns = strL9_visible_columns
+                Case "10"
+                    strVisible_columns = strL10_visible_columns
+                Case "12"
+                    strVisible_columns = strL12_visible_columns
+                Case Else
+                    strVisible_columns = strL1_visible_columns
+            End Select
             For intVisible_index As Integer = 0 To strVisible_columns.Length - 1
                 Try
                     gvResult.Columns(strVisible_columns(intVisible_index)).VisibleIndex = intVisible_index
@@ -710,8 +733,8 @@ Public Class frmFenbenix_overview
                 ' nothing and shows no message.
                 If sfdSave_As.FileName.EndsWith(".pdf") Then
 
-                    Dim ps As New DevExpress.XtraPrinting.PrintingSystem()
-                    Dim link As New DevExpress.XtraPrinting.PrintableComponentLink()
+                    Using ps As New DevExpress.XtraPrinting.PrintingSystem()
+                    Using link As New DevExpress.XtraPrinting.PrintableComponentLink()
                     Dim options As New DevExpress.XtraPrinting.PdfExportOptions
 
                     ' Turning AutoWidth off keeps the screen column widths instead of squeezing
@@ -724,6 +747,8 @@ Public Class frmFenbenix_overview
                     ps.ShowPrintStatusDialog = True
                     ps.PageSettings.Landscape = True
                     ps.ExportToPdf(sfdSave_As.FileName.ToString)
+                    End Using
+                    End Using
                 End If
             End If
 
