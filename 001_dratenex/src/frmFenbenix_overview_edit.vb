@@ -13,6 +13,7 @@ Public Class frmFenbenix_overview_edit
 
     Dim dsActivities As DataSet
     Dim dsOverview As DataSet
+    Dim bolOverview_load_failed As Boolean = False
 #End Region
 
     ''' <summary>
@@ -79,9 +80,10 @@ Public Class frmFenbenix_overview_edit
     Private Sub bgwLoad_overview_row_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_overview_row.DoWork
         Try
             ' If this call fails, dsOverview stays Nothing and the text boxes stay empty. A save
-            ' after that would send empty strings for every field.
+            ' after that is refused, so empty strings are not sent for every field.
             dsOverview = objws.fensavo_get_fenbenix_overview_row(StrCompany_id, StrCompany_key, strMachine_id, strTime_stamp)
         Catch ex As Exception
+            bolOverview_load_failed = True
             logg("Exception in frmFenbenix_overview_edit - bgwLoad_overview_row_DoWork, message: " & ex.Message)
         End Try
     End Sub
@@ -179,6 +181,11 @@ Public Class frmFenbenix_overview_edit
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim bolSaveSuccess As Boolean = False
+
+        If bolOverview_load_failed Then
+            MsgBox(tlFensavo.Tl(5651), MsgBoxStyle.Exclamation, tlFensavo.Tl(43))
+            Exit Sub
+        End If
 
         Try
             ' Arguments are positional and must keep the service's order. The locked flag is sent
