@@ -364,7 +364,7 @@ Public Class frmFensavo_Process_data_live_MDI
     End Sub
 
     Private Sub tsmiArchive_exit_Click(sender As Object, e As EventArgs) Handles tsmiArchive_exit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 
