@@ -77,7 +77,7 @@ Partial Public Class frmFensavo_ex
 
             ' Missing credentials send the operator to login. A missing job falls back to the
             ' input kuts view, and the polling timer still starts below.
-            If strCompany_id = "" And strCompany_key = "" Then
+            If strCompany_id = "" Or strCompany_key = "" Then
 
                 MsgBox("company_id och company_key måste fyllas i!", MsgBoxStyle.Exclamation, "Inställningar")
 
@@ -153,7 +153,7 @@ Partial Public Class frmFensavo_ex
 
             End If
 
-            If strCompany_id = "" And strCompany_key = "" Then
+            If strCompany_id = "" Or strCompany_key = "" Then
                 bol = False
             ElseIf strFunction = "" Then
                 bol = False
@@ -636,7 +636,7 @@ Partial Public Class frmFensavo_ex
 
                     ' The load and save happen once per arrival. The flag is cleared afterwards,
                     ' so a pallet that stays at the reader is not saved again on every 2 s poll.
-                    If bolNew_eject_palette = True Then
+                    If bolNew_eject_palette = True And strRFID <> "read error" And strRFID <> "error" Then
 
                         plEject.RFID = strRFID
                         load_eject_palette()
@@ -687,7 +687,7 @@ Partial Public Class frmFensavo_ex
                 End If
 
 
-            Case "tabpInput_kuts_list"
+            Case "tabpInput_kuts_ongoing"
 
                 load_input_kuts_list()
 
