@@ -77,8 +77,8 @@ Partial Public Class frmFensavo_ex
                         If BolProxy Then objws = webservicelocal_proxy()
                         Dim strRes As String = objws.fensavo_ex_palettes_melt_batch(StrCompany_id, StrCompany_key, plEject.Part_no)
 
-                        ' A reply of "error" skips the comparison, so the palette keeps bolOk =
-                        ' True and is shown as approved.
+                        ' A reply of "error" skips the comparison, and the palette is not
+                        ' approved.
                         If strRes <> "error" Then
                             ' The melt batch stored on the palette must equal the server's current
                             ' batch for this part exactly. A palette whose melt batch was null is
@@ -88,6 +88,9 @@ Partial Public Class frmFensavo_ex
                                 plEject.Message = "Ny smältbatch" & vbCrLf & "Denna palett måste placeras på en ny pall"
                                 bolOk = False
                             End If
+                        Else
+                            plEject.Message = "Kommunikationsfel med server, status kunde inte verifieras."
+                            bolOk = False
                         End If
 
                     End If
@@ -158,9 +161,9 @@ Partial Public Class frmFensavo_ex
 
             End If
         Catch ex As Exception
-            ' A failed save is only logged and the label is not updated, so the operator sees no
-            ' error.
+            ' A failed save is logged, and its message is shown in red by fill_eject_palette.
             logg("Error, btnRegister_palette_register_Click" & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            plEject.Message = "Kommunikationsfel med server, palett är inte sparad"
         End Try
 
     End Sub
