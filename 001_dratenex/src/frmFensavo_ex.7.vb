@@ -81,7 +81,7 @@ Partial Public Class frmFensavo_ex
 
                         txtInput_kuts_new_material_all_prod_batch.Text = Mid(txtInput_kuts_new_material_all_scanned_text.Text, 2, Len(txtInput_kuts_new_material_all_scanned_text.Text) - 1)
                         Threading.Thread.Sleep(2000)
-                        txtInput_kuts_new_material_all_ScannedText.Text = ""
+                        txtInput_kuts_new_material_all_scanned_text.Text = ""
 
 
                         'Qty färdigprodukt
