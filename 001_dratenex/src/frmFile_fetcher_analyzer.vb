@@ -93,9 +93,10 @@ Public Class frmFile_fetcher_analyzer
 		If fileFetcherManager IsNot Nothing Then
 			Try
 				' If the record number is not a whole number, Integer.Parse throws and the click
-				' silently does nothing.
+				' shows an error message.
 				fileFetcherManager.RemoveSubscription(Integer.Parse(tbxRemove_subscription_record_no.Text))
 			Catch ex As Exception
+				MessageBox.Show(ex.Message, "Remove subscription", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 			End Try
 		End If
@@ -104,10 +105,11 @@ Public Class frmFile_fetcher_analyzer
 	Private Sub btnAdd_subscription_Click(sender As Object, e As EventArgs) Handles btnAdd_subscription.Click
 		If fileFetcherManager IsNot Nothing Then
 			Try
-				' If the record number or port does not parse, nothing is subscribed and no
-				' message is shown.
+				' If the record number or port does not parse, nothing is subscribed and an
+				' error message is shown.
 				fileFetcherManager.SubscribeValue(Integer.Parse(tbxAdd_subscription_record_no.Text), tbxAdd_subscription_ip_address.Text, Integer.Parse(tbxAdd_subscription_port.Text), tbxDestination_folder.Text, tbxBackup_folder.Text, "", 5000, FileFetcherManager.EncodingType.ASCII)
 			Catch ex As Exception
+				MessageBox.Show(ex.Message, "Add subscription", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 			End Try
 		End If
