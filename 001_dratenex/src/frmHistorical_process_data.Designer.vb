@@ -160,7 +160,7 @@ Partial Class frmHistorical_process_data
         '
         Me.btnProcess_details_grid_cancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnProcess_details_grid_cancel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnProcess_details_grid_cancel.Location = New System.Drawing.Point(1047, 866)
+        Me.btnProcess_details_grid_cancel.Location = New System.Drawing.Point(1047, 533)
         Me.btnProcess_details_grid_cancel.Name = "btnProcess_details_grid_cancel"
         Me.btnProcess_details_grid_cancel.Size = New System.Drawing.Size(94, 23)
         Me.btnProcess_details_grid_cancel.TabIndex = 203
@@ -170,7 +170,7 @@ Partial Class frmHistorical_process_data
         'btnExport_grid
         '
         Me.btnExport_grid.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnExport_grid.Location = New System.Drawing.Point(951, 866)
+        Me.btnExport_grid.Location = New System.Drawing.Point(951, 533)
         Me.btnExport_grid.Name = "btnExport_grid"
         Me.btnExport_grid.Size = New System.Drawing.Size(90, 23)
         Me.btnExport_grid.TabIndex = 1
