@@ -196,9 +196,9 @@ Public Class frmHistorical_process_data
     ''' </summary>
     Private Sub draw_grid_in_chart()
         Try
-            ' The layout list is reloaded here on every redraw, and the selection is reset to
-            ' intLayoutID.
-            load_layouts(intLayoutID)
+            ' The layout list is reloaded here on every redraw, and the selection stays on the
+            ' chosen layout.
+            load_layouts(If(cbxLayouts.SelectedItem Is Nothing, intLayoutID, CType(cbxLayouts.SelectedItem, ReportViewerLayout).ID))
 
             If Not dgvHistorical_process_data_view.Columns("process_name") Is Nothing And Not dgvHistorical_process_data_view.Columns("fensavo_trans_time") Is Nothing And Not dgvHistorical_process_data_view.Columns("process_value") Is Nothing Then
                 'https://www.devexpress.com/Support/Center/Question/Details/T461404
@@ -211,6 +211,9 @@ Public Class frmHistorical_process_data
                 End If
 
                 grfHistorical_process_data_graph.Series.Clear()
+                For Each oldDisplay As ucMinMaxDisplay In dictMin_max_current_controls.Values
+                    oldDisplay.Dispose()
+                Next
                 dictMin_max_current_controls.Clear()
 
                 Dim dataRow As DataRowView
@@ -428,8 +431,8 @@ Public Class frmHistorical_process_data
                 Dim xyDiagramMax_min_time As DevExpress.XtraCharts.SwiftPlotDiagram = grfHistorical_process_data_graph.Diagram
                 If Not xyDiagramMax_min_time Is Nothing Then
                     ' The captured times drive the tooltip mapping in rcRange_control_mouse_over.
-                    datMax_time = xyDiagramMax_min_time.AxisX.VisualRange.MaxValue
-                    datMin_time = xyDiagramMax_min_time.AxisX.VisualRange.MinValue
+                    datMax_time = xyDiagramMax_min_time.AxisX.WholeRange.MaxValue
+                    datMin_time = xyDiagramMax_min_time.AxisX.WholeRange.MinValue
 
                 End If
 
@@ -504,10 +507,9 @@ Public Class frmHistorical_process_data
 
             Dim dateMax As DateTime = e.Range.Maximum
             Dim datemin As DateTime = e.Range.Minimum
-            ' Milliseconds are appended without zero padding. 5 ms therefore shows as ".5", not
-            ' ".005".
-            lblStart_time_date.Text = datemin.ToString & "." & datemin.Millisecond.ToString
-            lblStop_time_date.Text = dateMax.ToString & "." & dateMax.Millisecond.ToString
+            ' Milliseconds are appended as three digits. 5 ms therefore shows as ".005".
+            lblStart_time_date.Text = datemin.ToString & "." & datemin.Millisecond.ToString("000")
+            lblStop_time_date.Text = dateMax.ToString & "." & dateMax.Millisecond.ToString("000")
             bolRange_updated = True
         Catch ex As Exception
             logg("Error in rcRange_Control_Changed, Message: " & ex.Message)
@@ -1030,7 +1032,7 @@ Public Class frmHistorical_process_data
             If colFormat IsNot Nothing Then
                 With colFormat
                     .DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                    .DisplayFormat.FormatString = "yyyy-MM-dd hh:mm:ss.fff"
+                    .DisplayFormat.FormatString = "yyyy-MM-dd HH:mm:ss.fff"
                 End With
             End If
 
@@ -1232,8 +1234,8 @@ Public Class frmHistorical_process_data
             If Not xyDiagram Is Nothing Then
                 Dim dateMax As DateTime = xyDiagram.AxisX.VisualRange.MaxValue
                 Dim datemin As DateTime = xyDiagram.AxisX.VisualRange.MinValue
-                lblStart_time_date.Text = datemin.ToString & "." & datemin.Millisecond.ToString
-                lblStop_time_date.Text = dateMax.ToString & "." & dateMax.Millisecond.ToString
+                lblStart_time_date.Text = datemin.ToString & "." & datemin.Millisecond.ToString("000")
+                lblStop_time_date.Text = dateMax.ToString & "." & dateMax.Millisecond.ToString("000")
             End If
         Catch ex As Exception
             logg("Exception in frmHistorical_process_data - update_max_min_time, message: " & ex.Message)
@@ -1256,7 +1258,7 @@ Public Class frmHistorical_process_data
                     Dim doubMax_ticks As Double = datMax_time.Ticks
                     Dim doubMin_ticks As Double = datMin_time.Ticks
                     Dim mouseValue As DateTime = New DateTime(CLng(doubMin_ticks + (doubMax_ticks - doubMin_ticks) * tickPerPixel))
-                    ToolTip1.Show(mouseValue.ToString & "." & mouseValue.Millisecond.ToString, rcRange_control, e.X + 10, e.Y + 10)
+                    ToolTip1.Show(mouseValue.ToString & "." & mouseValue.Millisecond.ToString("000"), rcRange_control, e.X + 10, e.Y + 10)
                     datLast_time_tooltip_displayed = Date.Now
                 End If
             End If
