@@ -14,6 +14,8 @@ Public Class frmHistory
     Private Sub frmHistory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         picTop.BringToFront()
 
+        translate_form()
+
         If alternate_header <> "" Then
             lblHistory_head.Text = alternate_header
         End If
@@ -27,7 +29,6 @@ Public Class frmHistory
             load_report_history()
         End If
 
-        translate_form()
     End Sub
 
     Private Sub translate_form()
