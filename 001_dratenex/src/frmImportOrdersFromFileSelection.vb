@@ -67,6 +67,7 @@ Public Class frmImportOrdersFromFileSelection
                     Else
                         recordNo = i
 
+                        If waitForm.IsDisposed Then waitForm = New WaitForm1()
                         CenterForm(waitForm, Me)
                         waitForm.ShowInTaskbar = True
                         waitForm.SetCaption(tlFensavo.Tl(432))
@@ -122,6 +123,7 @@ Public Class frmImportOrdersFromFileSelection
                                 CenterForm(showForm, Me)
                                 ' ShowDialog blocks this handler until the result window closes.
                                 showForm.ShowDialog()
+                                showForm.Dispose()
                             End If
                         End If
 
@@ -129,7 +131,8 @@ Public Class frmImportOrdersFromFileSelection
                 End If
             End If
         Catch ex As Exception
-
+            logg("Exception occured in frmImportOrdersFromFileSelection - DataManagerDataLoaded, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            waitForm.Close()
         End Try
 
     End Sub
