@@ -523,19 +523,19 @@ Public Class frmImprovements
                 memFinished_comment.EditValue = IIf(IsDBNull(gvImprovements.GetRowCellValue(int_row_handle, "finished_comment")), "", gvImprovements.GetRowCellValue(int_row_handle, "finished_comment"))
 
                 ' -1 is the marker that save_improvement stores for an empty number.
-                If (txtPlanned_time.Text = -1) Then
+                If (txtPlanned_time.Text <> "" AndAlso txtPlanned_time.Text = -1) Then
                     txtPlanned_time.Text = ""
                 End If
 
-                If (txtPlanned_cost.Text = -1) Then
+                If (txtPlanned_cost.Text <> "" AndAlso txtPlanned_cost.Text = -1) Then
                     txtPlanned_cost.Text = ""
                 End If
 
-                If (txtReal_time.Text = -1) Then
+                If (txtReal_time.Text <> "" AndAlso txtReal_time.Text = -1) Then
                     txtReal_time.Text = ""
                 End If
 
-                If (txtReal_cost.Text = -1) Then
+                If (txtReal_cost.Text <> "" AndAlso txtReal_cost.Text = -1) Then
                     txtReal_cost.Text = ""
                 End If
 
@@ -708,14 +708,14 @@ Public Class frmImprovements
     ''' <summary>
     ''' This handler and tbcStatus_EditValueChanged set each other's control, so a change in one
     ''' re-enters the other. Checking keeps the current slider position in status before moving the
-    ''' slider to 100, and unchecking moves it back to that kept position.
+    ''' slider to 100, and unchecking while the slider is at 100 moves it back to that kept position.
     ''' </summary>
     Private Sub cbxFinished_CheckedChanged(sender As Object, e As EventArgs) Handles cbxFinished.CheckedChanged
         Try
             If cbxFinished.Checked = True Then
                 status = tbcStatus.Value
                 tbcStatus.Value = 100
-            Else
+            ElseIf tbcStatus.Value = 100 Then
                 tbcStatus.Value = status
             End If
         Catch ex As Exception
