@@ -18,11 +18,12 @@ Public Class frmIni
 
         Try
 
-            Dim writer As New StreamWriter(StrFile_path)
+            Dim writer As StreamWriter
 
             StrCompany_id = txtCompany_id.Text
             StrCompany_key = txtPassword.Text
             frmAttention.IntSlide_show_id = CInt(txtSlide_show.Text)
+            writer = New StreamWriter(StrFile_path)
 
 
             ' These three lines must stay in this order, because frmIni_Load reads them back as
@@ -141,8 +142,13 @@ Public Class frmIni
         StrProxy_password = txtProxy_settings_password.Text
         StrProxy_domain = txtProxy_settings_domain.Text
         StrProxy_IP_address = txtProxy_settings_IP_address.Text
-        ' An empty or non-numeric port makes CInt throw, so save_proxy and Close are not reached.
-        IntProxy_port = CInt(txtProxy_settings_port.Text)
+        ' An empty or non-numeric port is reported, and save_proxy and Close are not reached.
+        Dim IntPort As Integer
+        If Not Integer.TryParse(txtProxy_settings_port.Text, IntPort) Then
+            MsgBox("The proxy port must be a whole number.", MsgBoxStyle.Exclamation, "Fensavo - Attention")
+            Exit Sub
+        End If
+        IntProxy_port = IntPort
 
 
         save_proxy()
@@ -193,6 +199,10 @@ Public Class frmIni
             'fetch files from user_files dir
             StrFiles = IO.Directory.GetFiles((System.IO.Directory.GetCurrentDirectory() + "\user_files\"), StrCompany_id + "_SHOW_ID_" + txtSlide_show.Text + "*.xml")
 
+            'keep only files where the id is not followed by another digit
+            Dim IntPrefix_length As Integer = (StrCompany_id + "_SHOW_ID_" + txtSlide_show.Text).Length
+            StrFiles = Array.FindAll(StrFiles, Function(StrName) Path.GetFileName(StrName).Length > IntPrefix_length AndAlso Not Char.IsDigit(Path.GetFileName(StrName)(IntPrefix_length)))
+
             'ask if ok to delete files
             Dim result As MsgBoxResult
 
@@ -214,7 +224,7 @@ Public Class frmIni
 
                 For Each StrFile As String In StrFiles
 
-                    ' A failed delete skips the remaining files, and the Catch below hides it.
+                    ' A failed delete skips the remaining files and reaches the caller's handler.
                     IO.File.Delete(StrFile)
 
                 Next
@@ -222,7 +232,7 @@ Public Class frmIni
             End If
 
 
-        Catch ex As Exception
+        Catch ex As DirectoryNotFoundException
 
             'Directory is removed by some other process
             'do nothing
