@@ -368,7 +368,7 @@ Public Class frmInternal_activities_chooser
 
                 If record_no <> -1 Then
 
-                    Me.gvActivities.SelectRow(1)
+                    Me.gvActivities.SelectRow(0)
 
                 End If
 
@@ -962,30 +962,35 @@ Public Class frmInternal_activities_chooser
                                     frmSf0_perform.Text = strActivity_description
                                     frmSf0_perform.WindowState = FormWindowState.Maximized
                                     frmSf0_perform.ShowDialog(Me)
+                                    frmSf0_perform.Dispose()
                                 Case Is = 1
                                     Dim frmSf1_perform As New frmInternal_activities_sf1_perform(intActivity_record_no, strUser_number)
                                     frmSf1_perform.Editable = bolEditable
                                     frmSf1_perform.Text = strActivity_description
                                     frmSf1_perform.WindowState = FormWindowState.Maximized
                                     frmSf1_perform.ShowDialog(Me)
+                                    frmSf1_perform.Dispose()
                                 Case Is = 2
                                     Dim frmSf2_perform As New frmInternal_activities_sf2_perform(intActivity_record_no, strUser_number)
                                     frmSf2_perform.Editable = bolEditable
                                     frmSf2_perform.Text = strActivity_description
                                     frmSf2_perform.WindowState = FormWindowState.Maximized
                                     frmSf2_perform.ShowDialog(Me)
+                                    frmSf2_perform.Dispose()
                                 Case Is = 3
                                     Dim frmSf3_perform As New frmInternal_activities_sf3_perform(intActivity_record_no, strUser_number)
                                     frmSf3_perform.Editable = bolEditable
                                     frmSf3_perform.Text = strActivity_description
                                     frmSf3_perform.WindowState = FormWindowState.Maximized
                                     frmSf3_perform.ShowDialog(Me)
+                                    frmSf3_perform.Dispose()
                                 Case Is = 4
                                     Dim frmSf4_perform As New frmInternal_activities_sf4_perform(intActivity_record_no, strUser_number)
                                     frmSf4_perform.Editable = bolEditable
                                     frmSf4_perform.Text = strActivity_description
                                     frmSf4_perform.WindowState = FormWindowState.Maximized
                                     frmSf4_perform.ShowDialog(Me)
+                                    frmSf4_perform.Dispose()
                             End Select
                             ' Single-record mode closes the form after any perform that got past
                             ' the ownership step.
@@ -995,6 +1000,10 @@ Public Class frmInternal_activities_chooser
                             End If
                         Else
                             MsgBox(tlFensavo.Tl(2526) + " " + tlFensavo.Tl(2527) + ".", MsgBoxStyle.Exclamation)
+                            If Not intRecord_no = -1 Then
+                                intRecord_no = -1
+                                Me.Close()
+                            End If
 
                         End If
                     Else
@@ -1415,6 +1424,7 @@ Public Class frmInternal_activities_chooser
                     logg("frmInternal_activities_chooser - btnCreate_internal_activity_Click, Unable to take ownership of activity. It failed to start.", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End If
             End If
+            frmNew_activty.Dispose()
 
             load_activities()
         Catch ex As Exception
@@ -1823,6 +1833,7 @@ Public Class frmInternal_activities_chooser
                     load_activities()
 
                 End If
+                frmMove_activity.Dispose()
 
             End If
         Catch ex As Exception
