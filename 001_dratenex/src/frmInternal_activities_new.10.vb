@@ -39,7 +39,7 @@ Partial Public Class frmInternal_activities_new
                     ' Rows with a null record_no or part_no are skipped. Keys are stored trimmed.
                     If Not IsDBNull(row("record_no")) AndAlso
                             Not IsDBNull(row("part_no")) AndAlso
-                            Not dictPart_no.ContainsKey(row("part_no")) Then dictPart_no.Add(row("part_no").ToString.Trim, row("record_no"))
+                            Not dictPart_no.ContainsKey(row("part_no").ToString.Trim) Then dictPart_no.Add(row("part_no").ToString.Trim, row("record_no"))
                 Next
             End If
 
@@ -144,7 +144,7 @@ Partial Public Class frmInternal_activities_new
 
                                             ' A standard value of zero, e.g. "0.00", never locks
                                             ' the row, whatever lock_after_standard_value says.
-                                            If gvLines.GetRowCellValue(i, "entered_value") = 0 Then
+                                            If IsNumeric(gvLines.GetRowCellValue(i, "entered_value")) AndAlso gvLines.GetRowCellValue(i, "entered_value") = 0 Then
                                                 checklist_row_locked = False
                                             End If
 
