@@ -1,6 +1,9 @@
 Partial Public Class frmInternal_activities_new
     Inherits System.Windows.Forms.Form
 
+    ' Guards dictFiles, which is used from both the file loader thread and the UI thread.
+    Private ReadOnly dictFilesLock As New Object
+
     ''' <summary>
     ''' Loads the standard PDF first, then each row's attached PDF, into dictFiles. Ids already
     ''' cached are skipped and cancellation is checked before each file. If the standard file fails,
@@ -15,6 +18,7 @@ Partial Public Class frmInternal_activities_new
             ' A negative id or an empty name means there is no standard PDF.
             If intStandard_pdf >= 0 And Not String.IsNullOrEmpty(strStandard_pdf) Then
                 If Not bgwLoad_files.CancellationPending Then
+                    SyncLock dictFilesLock
                     If Not dictFiles.ContainsKey(intStandard_pdf) Then
                         Try
 
@@ -27,6 +31,7 @@ Partial Public Class frmInternal_activities_new
                             logg("Exception in frmInternal_activities_new - bgwLoad_files_DoWork when loading standard file, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                         End Try
                     End If
+                    End SyncLock
                 End If
             End If
 
@@ -38,10 +43,12 @@ Partial Public Class frmInternal_activities_new
                             ' A document_link of -1 or an empty pdf_name means the row has no
                             ' attachment.
                             If row("document_link") <> -1 And Not String.IsNullOrEmpty(row("pdf_name")) Then
+                                SyncLock dictFilesLock
                                 If Not dictFiles.ContainsKey(row("document_link")) Then
                                     dictFiles.Add(row("document_link"), fileManager.load_file_from_database(row("document_link")))
                                     bgwLoad_files.ReportProgress(row("document_link"))
                                 End If
+                                End SyncLock
                             End If
                         End If
                     End If
@@ -188,9 +195,11 @@ Partial Public Class frmInternal_activities_new
                             gvLines.SetRowCellValue(gvLines.GetSelectedRows()(0), "pdf_name", IO.Path.GetFileName(fileName))
                             ' The scanned bytes are cached directly, so this file is not reloaded
                             ' from the database. The guard avoids a duplicate key in Add.
+                            SyncLock dictFilesLock
                             If Not dictFiles.ContainsKey(document_record_no) Then
                                 dictFiles.Add(document_record_no, file)
                             End If
+                            End SyncLock
                             set_pdf_new(getPdfForCurrentRow())
                         Else
                             JalvonorBoxTouch("Misslyckades med att binda PDF-filen. Vänligen försök igen!", frmJalvonorBoxTouch.Type.Warning, "Skanna", -1, Me)
