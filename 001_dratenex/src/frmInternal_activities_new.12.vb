@@ -216,6 +216,7 @@ Partial Public Class frmInternal_activities_new
 
     Private Sub bgwReload_entered_values_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwReload_entered_values.DoWork
         Try
+            dsReloaded_entered_values = Nothing
             Dim json As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_internal_activity_action_list_checklist)
             Dim returned As New FensavoReturnData
 
