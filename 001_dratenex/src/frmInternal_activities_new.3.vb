@@ -30,7 +30,7 @@ Partial Public Class frmInternal_activities_new
         Try
             gvLines.Focus()
 
-            If gvLines.SelectedRowsCount > 0 Then
+            If gvLines.SelectedRowsCount > 0 AndAlso Not IsRowLocked(gvLines.FocusedRowHandle) Then
                 gvLines.GetFocusedDataRow.BeginEdit()
 
                 Dim strValue As String = IIf(IsDBNull(gvLines.GetRowCellValue(gvLines.GetSelectedRows()(0), gvLines.Columns("entered_value"))), "", gvLines.GetRowCellValue(gvLines.GetSelectedRows()(0), gvLines.Columns("entered_value")))
@@ -439,6 +439,8 @@ Partial Public Class frmInternal_activities_new
                 End If
             Catch ex As Exception
                 logg("Exception in frmInternal_activities_new - set_pdf_new, message: " & ex.Message)
+                currentPDFSetting = Nothing
+                Throw
             End Try
         Catch ex As Exception
             If bolLoaded Then
