@@ -158,7 +158,7 @@ Partial Public Class frmInternal_activities_new
                     Dim dblEntered As Double
 
                     'Als het geen double is geloof ik nog niet dat er grenzen onderschreden kunnen worden?
-                    If Double.TryParse(strEntered_value.Replace(",", "."), dblEntered) Then
+                    If Double.TryParse(strEntered_value.Replace(",", "."), System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, System.Globalization.CultureInfo.InvariantCulture, dblEntered) Then
 
                         ' Locking needs both the allow and lock flags, and the comparison is
                         ' strict. With an upper limit of 10, a value of 10 stays unlocked and 10.1
