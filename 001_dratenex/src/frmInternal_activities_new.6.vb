@@ -217,9 +217,11 @@ Partial Public Class frmInternal_activities_new
 
             ElseIf input_type = Activities.en_InputTypes.Hyvaksytty Then
 
-                ' CDbl throws on an empty or non-numeric value. The Catch below logs it, and the
-                ' function then returns -1 rather than a line status.
-                If CDbl(entered_value_str) = 1 Then
+                ' An empty value counts as not done. A non-numeric value needs attention.
+                Dim approval_value As Double
+                If String.IsNullOrEmpty(entered_value_str) Then
+                    row_status = Activities.en_LineStataus.ei_suoritettu
+                ElseIf Double.TryParse(entered_value_str, approval_value) AndAlso approval_value = 1 Then
                     row_status = Activities.en_LineStataus.Kaikki_ok
                 Else
                     row_status = Activities.en_LineStataus.In_teoksessa
