@@ -177,12 +177,12 @@ Partial Public Class frmInternal_activities_new
                 ' never be breached.
                 dblHigh = IIf(IsDBNull(gvLines.GetRowCellValue(r, "upper_reasonable_limit")), Double.MaxValue, gvLines.GetRowCellValue(r, "upper_reasonable_limit"))
                 dblLow = IIf(IsDBNull(gvLines.GetRowCellValue(r, "lower_reasonable_limit")), Double.MinValue, gvLines.GetRowCellValue(r, "lower_reasonable_limit"))
-                Dim intInput_type As Integer = IIf(IsDBNull(gvLines.GetRowCellValue(r, "input_type")), Double.MinValue, gvLines.GetRowCellValue(r, "input_type"))
+                Dim intInput_type As Integer = IIf(IsDBNull(gvLines.GetRowCellValue(r, "input_type")), Integer.MinValue, gvLines.GetRowCellValue(r, "input_type"))
                 bolAllow_outside_lim = IIf(IsDBNull(gvLines.GetRowCellValue(r, "allow_outside_reasonable_limit")), False, gvLines.GetRowCellValue(r, "allow_outside_reasonable_limit"))
 
                 ' Only input type 0 rows with a numeric entry are checked. Empty or non-numeric
                 ' entries never block closing.
-                If intInput_type = 0 AndAlso Not String.IsNullOrEmpty(strEntry_value) AndAlso Double.TryParse(strEntry_value.Replace(",", "."), dblDummy) Then
+                If intInput_type = 0 AndAlso Not String.IsNullOrEmpty(strEntry_value) AndAlso Double.TryParse(strEntry_value.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, dblDummy) Then
                     ' Rows that allow values outside the limits never block here;
                     ' missing_comments_at_unreasonable_value covers them.
                     If dblDummy > dblHigh AndAlso Not bolAllow_outside_lim Then
@@ -218,26 +218,26 @@ Partial Public Class frmInternal_activities_new
 
                 ' The comment requirement is read for every row, whether or not that row's own
                 ' value is outside its limits.
+                bolMissing_exception_comment = False
                 If IIf(IsDBNull(gvLines.GetRowCellValue(r, "force_comment_at_unreasonable_value")), False, gvLines.GetRowCellValue(r, "force_comment_at_unreasonable_value")) AndAlso String.IsNullOrEmpty(strException_note) Then
                     bolMissing_exception_comment = True
                 End If
 
-                If intInput_type = 0 AndAlso Not String.IsNullOrEmpty(strEntry_value) AndAlso Double.TryParse(strEntry_value.Replace(",", "."), dblDummy) Then
+                If intInput_type = 0 AndAlso Not String.IsNullOrEmpty(strEntry_value) AndAlso Double.TryParse(strEntry_value.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, dblDummy) Then
                     If dblDummy > dblHigh Then
-                        If bolAllow_outside_lim Then
+                        If bolAllow_outside_lim AndAlso bolMissing_exception_comment Then
                             bolValues_outside_limits = True
                         End If
                     End If
                     If dblDummy < dblLow Then
-                        If bolAllow_outside_lim Then
+                        If bolAllow_outside_lim AndAlso bolMissing_exception_comment Then
                             bolValues_outside_limits = True
                         End If
                     End If
                 End If
             Next
-            ' Both conditions are collected across the whole grid, so they may come from different
-            ' rows.
-            Return bolMissing_exception_comment And bolValues_outside_limits
+            ' Both conditions are checked per row, so they always come from the same row.
+            Return bolValues_outside_limits
         Catch ex As Exception
             logg("Exception frminternal_activities_new - missing_comments_at_unreasonable_value, message: " & ex.Message)
         End Try
