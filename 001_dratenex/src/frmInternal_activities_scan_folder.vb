@@ -11,6 +11,7 @@ Public Class frmInternal_activities_scan_folder
 
     Private strFound_file_path As String
     Private byteFound_file As Byte()
+    Private blnScan_accepted As Boolean = False
 
     Public ReadOnly Property FoundFilePath As String
         Get
@@ -148,6 +149,7 @@ Public Class frmInternal_activities_scan_folder
 
             Dim blnCorrect_file As Boolean = YesNoPromptTouch("Är den skannade filen okej?", tlFensavo.Tl(4302), "", "")
             If blnCorrect_file Then
+                blnScan_accepted = True
                 Me.Close()
                 Exit Sub
             Else
@@ -169,6 +171,10 @@ Public Class frmInternal_activities_scan_folder
     End Sub
 
     Private Sub frmInternal_activities_scan_folder_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If blnScan_accepted = False Then
+            byteFound_file = Nothing
+        End If
+
         Try
             ' Errors here are only logged, so the form still closes.
             pdfViewer.CloseDocument()
