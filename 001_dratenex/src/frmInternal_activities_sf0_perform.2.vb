@@ -137,13 +137,15 @@ Partial Public Class frmInternal_activities_sf0_perform
 
     Private Sub bgwLoad_data_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwLoad_data.DoWork
         Try
-            ' A failed call is only logged, and the datasets keep their earlier values (Nothing on
-            ' the first load). map_activities checks its dataset with ds_is_valid first.
+            ' A failed call is logged and passed on to RunWorkerCompleted in e.Error, and the
+            ' datasets keep their earlier values (Nothing on the first load). map_activities checks
+            ' its dataset with ds_is_valid first.
             ' map_checklists does not check its dataset, and its own catch logs the failure.
             dsActivities = modShared.objws.fensavo_get_internal_activities_in_batch(modShared.StrCompany_id, modShared.StrCompany_key, intMother_record_no)
             dsChecklists = modShared.objws.fensavo_get_internal_activity_checklists_in_batch(modShared.StrCompany_id, modShared.StrCompany_key, intMother_record_no)
         Catch ex As Exception
             modShared.logg("Exception in frmInternal_activities_sf0_perform - bgwLoad_data_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub validate_worksheet()
@@ -187,7 +189,7 @@ Partial Public Class frmInternal_activities_sf0_perform
                         'Below is hardcoded which is not that preferable, but for the sake of keeping down complexity the checklist properties will allways be identical (their users can change the texts but not the properties as such)
                         'Therefore the constructed scheme below will probably work for many years to come
                         'I have chosen to hardcode the valid properties, mostly for the ability to easily change names later should that be of need. Renaming of properties will make this queer anyway, so careful considerations have to be made anyway
-                        Dim strCell_name As String
+                        Dim strCell_name As String = Nothing
                         Dim strCell_property_type As String
                         Select Case strQuestion_note
                             Case "timestamp"
@@ -243,7 +245,7 @@ Partial Public Class frmInternal_activities_sf0_perform
                         ' The first checklist that resolves to a cell claims it, and later ones
                         ' for the same cell are skipped. test_date has no column suffix, so only
                         ' one checklist in the whole batch maps to it.
-                        If dictCell_map.ContainsKey(strCell_name) = False Then
+                        If strCell_name IsNot Nothing AndAlso dictCell_map.ContainsKey(strCell_name) = False Then
                             Dim objCell As DevExpress.Spreadsheet.Cell = get_cell_by_name(strCell_name, objWorksheet.Workbook)
                             If objCell Is Nothing = False Then
                                 'found the cell asociated with the checklist
@@ -408,6 +410,10 @@ Partial Public Class frmInternal_activities_sf0_perform
     End Sub
     Private Sub bgwLoad_data_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwLoad_data.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox("Error occurred while loading data. See logg for more information.", MsgBoxStyle.Exclamation, "Load")
+                Return
+            End If
             ' The order matters. map_activities fills dictColumn_map and
             ' dictOther_record_link_map, and map_checklists reads both to find each checklist's
             ' column.
@@ -479,8 +485,7 @@ Partial Public Class frmInternal_activities_sf0_perform
 
             Dim objStatus_cell As DevExpress.Spreadsheet.Cell = get_cell_by_name("status_" & kvp.Value, scSpread_sheet.ActiveWorksheet.Workbook)
             If objStatus_cell Is Nothing = False Then
-                ' An empty status cell is accepted here. It is later saved with whatever status
-                ' the previous activity carried.
+                ' An empty status cell is accepted here. It is later saved with status 0.
                 If String.IsNullOrEmpty(objStatus_cell.DisplayText) = False Then
                     Dim intStatus As Integer
                     ' DisplayText is the formatted text, so a status shown as "1.0" fails TryParse
@@ -523,12 +528,13 @@ Partial Public Class frmInternal_activities_sf0_perform
         End Select
     End Function
     Private Function save_test_status() As Boolean
+        Dim bolSaved As Boolean = True
         Try
             Dim objWorksheet As Worksheet = scSpread_sheet.ActiveWorksheet
 
             Dim objStatus_cell As DevExpress.Spreadsheet.Cell
-            ' intStatus is not reset for each activity. An activity whose status cell is missing
-            ' or empty is sent with the previous activity's status, or 0 if it is the first one.
+            ' intStatus is reset for each activity. An activity whose status cell is missing
+            ' or empty is sent with status 0.
             Dim intStatus As Integer = 0
             Dim bolCreated As Boolean = False
             Dim bolCompleted As Boolean = False
@@ -536,6 +542,7 @@ Partial Public Class frmInternal_activities_sf0_perform
             ' if every activity is cancelled.
             Dim bolCancelled As Boolean = True
             For Each kvp As KeyValuePair(Of Integer, Integer) In dictColumn_map
+                intStatus = 0
                 '1. save status to activities
                 objStatus_cell = get_cell_by_name("status_" & kvp.Value, objWorksheet.Workbook)
                 If objStatus_cell Is Nothing = False Then
@@ -574,6 +581,7 @@ Partial Public Class frmInternal_activities_sf0_perform
 
                 If objResult.call_code <> 0 Then
                     modShared.logg("frmInternal_activities_sf0_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objResult.call_message)
+                    bolSaved = False
                 End If
             Next kvp
 
@@ -612,15 +620,20 @@ Partial Public Class frmInternal_activities_sf0_perform
 
             If objResult2.call_code <> 0 Then
                 modShared.logg("frmInternal_activities_sf0_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objResult2.call_message)
+                bolSaved = False
             End If
 
         Catch ex As Exception
             modShared.logg("Exception in frminternal_activities_sf0_perform - save_test_status, message: " & ex.Message)
+            bolSaved = False
         End Try
 
-        ' This is True on every path except the No answer. Failed call codes and exceptions are
-        ' only logged, so btnOk_Click goes on to save the checklists.
-        Return True
+        ' This is False after the No answer, a failed call code or an exception, so btnOk_Click
+        ' saves the checklists only when every status was saved.
+        If bolSaved = False Then
+            MsgBox("Error occurred while saving status. See logg for more information.", MsgBoxStyle.Exclamation, "Status")
+        End If
+        Return bolSaved
     End Function
 
 
