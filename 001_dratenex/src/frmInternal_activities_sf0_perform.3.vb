@@ -32,6 +32,7 @@ Partial Public Class frmInternal_activities_sf0_perform
     Private Function save_checklists() As Boolean
         Try
             Dim objWorksheet As Worksheet = scSpread_sheet.ActiveWorksheet
+            Dim blnAll_saved As Boolean = True
             For Each objDefined_name As DefinedName In objWorksheet.Workbook.DefinedNames
                 If dictCell_map.ContainsKey(objDefined_name.Name) Then
                     ' test_date is skipped here because save_test_date writes it by name.
@@ -58,10 +59,11 @@ Partial Public Class frmInternal_activities_sf0_perform
                     send_data.AddValue("finished_date", Now.ToString("yyyy-MM-dd HH:mm:ss"))
                     send_data.AddValue("status", intStatus)
                     return_data = send_data.Execute()
-                    ' A failed call is only logged. The loop goes on, and the function still
-                    ' returns True.
+                    ' A failed call is logged. The loop goes on, and the function then
+                    ' returns False.
                     If return_data.call_code <> 0 Then
                         logg("frmInternal_activities_sf0_perform.save_checklists : Error(s) occurred trying to call fensavo_update_internal_activity_action_list_checklist, message : " & return_data.call_message)
+                        blnAll_saved = False
                     End If
                 End If
             Next
@@ -78,8 +80,9 @@ Partial Public Class frmInternal_activities_sf0_perform
                                                                                             strEmployee)
             Next
 
-            ' True means no exception was thrown, not that every backend call succeeded.
-            Return True
+            ' True means no exception was thrown and every action list update succeeded; the
+            ' by-name writes are not checked.
+            Return blnAll_saved
         Catch ex As Exception
             logg("Exception in frmInternal_activities_sf0_perform - save_checklists, message: " & ex.Message)
         End Try
