@@ -150,6 +150,7 @@ Partial Public Class frmInternal_activities_sf0_perform
             MsgBox("Unable to load the template " & strTemplate_file & ".", MsgBoxStyle.Critical, "Load")
             modShared.logg("Exception in frmInternal_activities_sf0_perform - Shown, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             Me.Close()
+            Exit Sub
         End Try
         ' The order matters here. The template is loaded first, then the required fields are
         ' listed, then the worksheet is validated.
