@@ -6,11 +6,11 @@ Partial Public Class frmInternal_activities_sf1_perform
 
     Private Function get_comment_data(record_no As Integer) As String
         Dim ret As String = ""
-        Dim i As String
-        Dim m As String
-        Dim n As String
-        Dim o As String
-        Dim s As String
+        Dim i As String = "-"
+        Dim m As String = "-"
+        Dim n As String = "-"
+        Dim o As String = "-"
+        Dim s As String = "-"
         'Get data from original record (link to other record)
         Try
             Dim orig_activity As Integer
@@ -53,7 +53,7 @@ Partial Public Class frmInternal_activities_sf1_perform
                     End If
                 Next
                 ' Order is speed/A/B/C/D, for example "120/3/-/4/5". A reading with no row at all
-                ' stays Nothing and joins as an empty segment, not "-", giving "120//-/4/5".
+                ' keeps its "-" default, giving "120/-/-/4/5".
                 ret = s & "/" & i & "/" & m & "/" & n & "/" & o
             End If
 
