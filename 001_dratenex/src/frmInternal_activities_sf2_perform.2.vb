@@ -24,6 +24,7 @@ Partial Public Class frmInternal_activities_sf2_perform
             MsgBox("Unable to load the template " & strTemplate_file & ".", MsgBoxStyle.Critical, "Load")
             logg("Exception in frmInternal_activities_sf2_perform - Shown, message: " & ex.Message)
             Me.Close()
+            Return
         End Try
         ' Rights must be set before load_data, because both mapping and saving look them up in
         ' dictCell_rights.
@@ -107,12 +108,13 @@ Partial Public Class frmInternal_activities_sf2_perform
             obj_send_data.AddValue("record_no", intActivity_record_no)
             obj_return_data = obj_send_data.Execute()
 
-            ' Runs on the worker thread and touches no controls. If the call fails, dsChecklists
-            ' stays as it was, and the mapping in RunWorkerCompleted then fails inside its own
-            ' Catch.
+            ' Runs on the worker thread and touches no controls. If the call fails, the exception
+            ' is passed on to RunWorkerCompleted, which informs the user and keeps saving
+            ' disabled.
             dsChecklists = obj_return_data.GetReturnValue()
         Catch ex As Exception
             logg("Exception in frmInternal_activities_sf2_perform - bgwLoad_data_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -284,6 +286,10 @@ Partial Public Class frmInternal_activities_sf2_perform
 
     Private Sub bgwLoad_data_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_data.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox("Error occurred while loading data. See logg for more information.", MsgBoxStyle.Exclamation, "Load")
+                Return
+            End If
             ' Runs after DoWork, on the thread that started the worker. Checklists are mapped
             ' before the fixed fields, so map_other can overwrite cells such as status or
             ' part_type that share a name.
@@ -424,6 +430,7 @@ Partial Public Class frmInternal_activities_sf2_perform
             ' handle return value if any
             If obj_return_data.call_code <> 0 Then
                 logg("frmInternal_activities_sf2_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & obj_return_data.call_message)
+                Return False
             End If
 
             Return True
@@ -466,6 +473,7 @@ Partial Public Class frmInternal_activities_sf2_perform
                         'handle return value if any
                         If obj_return_data.call_code <> 0 Then
                             logg("frmInternal_activities_sf2_perform.save_checklists : Error(s) occurred trying to call fensavo_update_internal_activity_action_list_checklist, message : " & obj_return_data.call_message)
+                            Return False
                         End If
 
                     End If
