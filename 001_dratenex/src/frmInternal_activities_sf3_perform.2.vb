@@ -4,6 +4,7 @@ Partial Public Class frmInternal_activities_sf3_perform
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private dsChecklists As DataSet
+    Private bolTemplate_invalid As Boolean = False
 
     Friend WithEvents scSpread_sheet As DevExpress.XtraSpreadsheet.SpreadsheetControl
 
@@ -18,6 +19,7 @@ Partial Public Class frmInternal_activities_sf3_perform
             MsgBox("Unable to load the template " & strTemplate_file & ".", vbOKOnly + vbCritical, "Load")
             logg("Exception in frmInternal_activities_sf3_perform - Shown, message: " & ex.Message)
             Me.Close()
+            Exit Sub
         End Try
 
         ' The rights must be set before load_data, because map_checklists and save_checklists
@@ -26,6 +28,9 @@ Partial Public Class frmInternal_activities_sf3_perform
         ' The list must be filled before validate_worksheet walks it.
         add_required_template_fields()
         validate_worksheet()
+        If bolTemplate_invalid Then
+            Exit Sub
+        End If
 
         ' OK stays disabled until RunWorkerCompleted has mapped the data, and it is re-enabled
         ' there only when bolEditable is set.
@@ -99,12 +104,16 @@ Partial Public Class frmInternal_activities_sf3_perform
 
             fensavo_return_data = ojb.Execute()
 
+            If fensavo_return_data.call_code <> 0 Then
+                Throw New Exception(fensavo_return_data.call_message)
+            End If
+
             dsChecklists = fensavo_return_data.GetReturnValue
 
         Catch ex As Exception
-            ' The exception is swallowed, so RunWorkerCompleted still runs and the mapping steps
-            ' see whatever dsChecklists held before.
+            ' The exception is logged and passed on, so RunWorkerCompleted sees it in e.Error.
             logg("Exception in frmInternal_activities_sf3_perform - bgwLoad_data_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -116,6 +125,7 @@ Partial Public Class frmInternal_activities_sf3_perform
             For Each strName In lstTemplate_required_fields
                 If get_cell_by_name(strName, scSpread_sheet.ActiveWorksheet.Workbook) Is Nothing Then
                     MsgBox("Mallen " & strTemplate_file & " är ogiltlig. Mallen saknar en cell med namnet: " & strName, vbOKOnly + vbCritical, "Fel i mallen")
+                    bolTemplate_invalid = True
                     Me.Close()
                 End If
             Next
@@ -313,6 +323,10 @@ Partial Public Class frmInternal_activities_sf3_perform
             ' map_other runs after map_checklists, so for the header cells it fills (username,
             ' part_type, status, dimension, tag, customer) its values overwrite any value a
             ' checklist row put there.
+            If e.Error IsNot Nothing Then
+                MsgBox("Error occurred while loading data. See logg for more information.", vbOKOnly + vbExclamation, "Load")
+                Exit Sub
+            End If
             map_checklists()
             map_other()
 
@@ -431,10 +445,12 @@ Partial Public Class frmInternal_activities_sf3_perform
 
             fensavo_return_data = ojb.Execute()
 
-            ' Server error codes are only logged. The function still returns True, so btnOk_Click
-            ' goes on to save the checklists.
+            ' Server error codes are logged and shown, and the function returns False, so
+            ' btnOk_Click does not save the checklists.
             If fensavo_return_data.call_code <> 0 Then
                 logg("frmInternal_activities_sf3_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & fensavo_return_data.call_message)
+                MsgBox("Error occurred while saving the status. See logg for more information.", vbOKOnly + vbExclamation, "Save")
+                Return False
             End If
             Return True
         Catch ex As Exception
@@ -448,6 +464,7 @@ Partial Public Class frmInternal_activities_sf3_perform
             Dim worksheet As Worksheet = scSpread_sheet.ActiveWorksheet
             Dim checklist_value As String
             Dim intStatus, intRecord_no As Integer
+            Dim bolSave_failed As Boolean = False
 
             ' Only defined names that were mapped from a checklist row and have Write or ReadWrite
             ' rights are sent back.
@@ -482,6 +499,7 @@ Partial Public Class frmInternal_activities_sf3_perform
                         ' instead stops the loop, and items already sent stay saved.
                         If fensavo_return_data.call_code <> 0 Then
                             logg("frmInternal_activities_sf3_perform.save_checklists : Error(s) occurred trying to call fensavo_update_internal_activity_action_list_checklist, message : " & fensavo_return_data.call_message)
+                            bolSave_failed = True
                         End If
                     End If
                 End If
@@ -492,6 +510,11 @@ Partial Public Class frmInternal_activities_sf3_perform
             For Each map As ChecklistMapItem In lstChecklistMapItem
                 objws.fensavo_update_internal_activity_checklist_value_by_name_16_1_15(StrCompany_id, StrCompany_key, map.Record_no, map.Entered_Value, 1, map.Question_note, strEmployee)
             Next
+
+            If bolSave_failed Then
+                MsgBox("Error occurred while saving the checklists. See logg for more information.", vbOKOnly + vbExclamation, "Save")
+                Return False
+            End If
 
             Return True
         Catch ex As Exception
