@@ -143,8 +143,8 @@ Partial Public Class frmInternal_activities_sf4_perform
     End Sub
 
     ''' <summary>
-    ''' Runs on a background thread and must not touch controls. A failure is only logged, and the
-    ''' datasets can then be Nothing or hold earlier data when the completion handler maps them.
+    ''' Runs on a background thread and must not touch controls. A failure is logged and rethrown,
+    ''' so the completion handler receives it in e.Error and does not map the datasets.
     ''' </summary>
     Private Sub bgwLoad_data_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bgwLoad_data.DoWork
         Try
@@ -152,6 +152,7 @@ Partial Public Class frmInternal_activities_sf4_perform
             dsChecklists = objws.fensavo_get_internal_activity_checklists_in_batch(StrCompany_id, StrCompany_key, intMother_record_no)
         Catch ex As Exception
             logg("Exception in frmInternal_activities_sf4_perform - bgwLoad_data_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Throw
         End Try
     End Sub
 
@@ -238,6 +239,9 @@ Partial Public Class frmInternal_activities_sf4_perform
                         Case "test_date"
                             strCell_name = strTest_date_cell_name
                             strType = "datetime"
+                        Case Else
+                            ' Other question notes have no cell in the template.
+                            Continue For
                     End Select
 
                     ' The first checklist row for a cell name wins, and later rows with the same
@@ -386,6 +390,10 @@ Partial Public Class frmInternal_activities_sf4_perform
     ''' </summary>
     Private Sub bgwLoad_data_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles bgwLoad_data.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox("Error occurred while loading data. See logg for more information.", MsgBoxStyle.Exclamation, "Load")
+                Return
+            End If
             ' map_activities must run before map_checklists, because it fills dictColumn_map and
             ' dictOther_record_link_map. Checklist rows are placed using those maps.
             map_activities()
@@ -485,6 +493,7 @@ Partial Public Class frmInternal_activities_sf4_perform
     End Function
 
     Private Function save_test_status() As Boolean
+        Dim bolSaved As Boolean = True
         Try
             Dim wsSheet As Worksheet = scSpread_sheet.ActiveWorksheet
             Dim objCell As Cell
@@ -493,8 +502,11 @@ Partial Public Class frmInternal_activities_sf4_perform
             Dim bolHas_status_3_or_4 As Boolean = False
             Dim bolAll_status_3 As Boolean = True
             Dim objTest_return As FensavoReturnData
+            Dim dictActivity_status As New Dictionary(Of Integer, Integer)
 
             For Each kvp As KeyValuePair(Of Integer, Integer) In dictColumn_map
+                ' An empty status cell is sent as status 0.
+                intStatus = 0
                 objCell = get_cell_by_name("status_" & CStr(kvp.Value), wsSheet.Workbook)
                 ' Text that does not parse as an integer is sent as status 0. validate_status
                 ' normally rejects such text before this point.
@@ -514,22 +526,7 @@ Partial Public Class frmInternal_activities_sf4_perform
                     bolHas_status_3_or_4 = True
                 End If
 
-                ' Each activity's status is sent on its own, before the overall status is known.
-                ' Activities are therefore updated even if the user later declines the
-                ' confirmation.
-                Dim objSend As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
-                Dim objReturn As New FensavoReturnData
-
-                objSend.AddValue("record_no", kvp.Key)
-                objSend.AddValue("who", strEmployee)
-                ' finished_date is sent as local time in "yyyy-MM-dd HH:mm:ss" format.
-                objSend.AddValue("finished_date", Now.ToString("yyyy-MM-dd HH:mm:ss"))
-                objSend.AddValue("status", intStatus)
-
-                objReturn = objSend.Execute()
-                If objReturn.call_code <> 0 Then
-                    logg("frmInternal_activities_sf4_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objReturn.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-                End If
+                dictActivity_status.Add(kvp.Key, intStatus)
             Next
 
             ' The overall test status is derived from the activity statuses in this order: any 0
@@ -547,10 +544,28 @@ Partial Public Class frmInternal_activities_sf4_perform
 
             ' The confirmation is asked only when the test will be closed, which means a non-zero
             ' overall status. Answering No returns False, so the checklists are not saved and the
-            ' form stays open. The per-activity statuses above have already been sent by then.
+            ' form stays open. The per-activity statuses are sent only after this point.
             If (intStatus = 1 Or intStatus = 3 Or intStatus = 4) AndAlso MessageBox.Show("Alla aktiviteter i testet är avslutad och testet kommer att stängas." & vbCrLf & "Är all angiven data korrekt?", "Test avslutas", MessageBoxButtons.YesNo) = DialogResult.No Then
                 Return False
             End If
+
+            ' Each activity's status is sent on its own, after the overall status is known.
+            For Each kvpActivity As KeyValuePair(Of Integer, Integer) In dictActivity_status
+                Dim objSend As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
+                Dim objReturn As New FensavoReturnData
+
+                objSend.AddValue("record_no", kvpActivity.Key)
+                objSend.AddValue("who", strEmployee)
+                ' finished_date is sent as local time in "yyyy-MM-dd HH:mm:ss" format.
+                objSend.AddValue("finished_date", Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                objSend.AddValue("status", kvpActivity.Value)
+
+                objReturn = objSend.Execute()
+                If objReturn.call_code <> 0 Then
+                    logg("frmInternal_activities_sf4_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objReturn.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                    bolSaved = False
+                End If
+            Next
 
             Dim objTest_send As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
             objTest_return = New FensavoReturnData
@@ -565,14 +580,16 @@ Partial Public Class frmInternal_activities_sf4_perform
             objTest_return = objTest_send.Execute()
             If objTest_return.call_code <> 0 Then
                 logg("frmInternal_activities_sf4_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objTest_return.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                bolSaved = False
             End If
         Catch ex As Exception
             logg("Exception in frminternal_activities_sf4_perform - save_test_status, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return False
         End Try
 
-        ' Service errors and exceptions are only logged. The function returns False only when the
-        ' user answers No, so btnOk_Click continues with save_checklists after a failed update.
-        Return True
+        ' Service errors and exceptions are logged and make the function return False, so
+        ' btnOk_Click does not continue with save_checklists after a failed update.
+        Return bolSaved
     End Function
 
 End Class
