@@ -58,6 +58,7 @@ Partial Public Class frmInternal_activities_sf4_perform
 
         Try
             Dim ws As Worksheet = Me.scSpread_sheet.ActiveWorksheet
+            Dim blnAll_saved As Boolean = True
             For Each def_name As DevExpress.Spreadsheet.DefinedName In ws.Workbook.DefinedNames
                 'check if cell contains checklist-value and update if it is differnt
                 If dictCell_map.ContainsKey(def_name.Name) AndAlso synchronize_cell_to_checklist(def_name.Name) Then
@@ -82,10 +83,11 @@ Partial Public Class frmInternal_activities_sf4_perform
                     obj_send.AddValue("status", intStatus)
                     obj_return = obj_send.Execute
 
-                    ' A failed call is only logged. The loop goes on with the next name, and the
-                    ' function still returns True.
+                    ' A failed call is logged. The loop goes on with the next name, and the
+                    ' function returns False at the end.
                     If obj_return.call_code <> 0 Then
                         logg("frmInternal_activities_sf4_perform.save_checklists : Error(s) occurred trying to call fensavo_update_internal_activity_action_list_checklist, message : " & obj_return.call_message)
+                        blnAll_saved = False
                     End If
 
                 End If
@@ -98,14 +100,14 @@ Partial Public Class frmInternal_activities_sf4_perform
                     item.Entered_Value, 1, item.Question_note, strEmployee)
             Next
 
-            Return True
+            Return blnAll_saved
 
         Catch ex As Exception
             logg("Exception in frmInternal_activities_sf4_perform - save_checklists, message: " & ex.Message)
 
         End Try
 
-        ' This is only reached after an exception. Anything saved before the failure stays saved.
+        ' This is reached after an exception. Anything saved before the failure stays saved.
         Return False
 
     End Function
