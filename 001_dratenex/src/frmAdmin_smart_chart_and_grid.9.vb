@@ -128,7 +128,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim oSelRow As New DataGridViewRow
         Try
 
-            oSelRow = dgvAdmin_attention_smartchart.SelectedRows(0)
+            If dgvAdmin_attention_smartchart.SelectedRows.Count > 0 Then oSelRow = dgvAdmin_attention_smartchart.SelectedRows(0) Else oSelRow = Nothing
             If Not IsNothing(oSelRow) Then
 
                 Dim sShc_query As String
@@ -267,7 +267,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim oSelRow As New DataGridViewRow
         Try
 
-            oSelRow = dgvGauge.SelectedRows(0)
+            If dgvGauge.SelectedRows.Count > 0 Then oSelRow = dgvGauge.SelectedRows(0) Else oSelRow = Nothing
             If Not IsNothing(oSelRow) Then
 
                 Dim sGauge_query As String
@@ -296,7 +296,7 @@ Partial Public Class frmAdmin_smart_chart_and_grid
         Dim oSelRow As New DataGridViewRow
         Try
 
-            oSelRow = dgvWeb.SelectedRows(0)
+            If dgvWeb.SelectedRows.Count > 0 Then oSelRow = dgvWeb.SelectedRows(0) Else oSelRow = Nothing
             If Not IsNothing(oSelRow) Then
 
                 Dim sWeb_query As String
