@@ -51,6 +51,23 @@ Public Class AssemblyInstructorTests
         Assert.EndsWith("orders_record_link=""7001"")", sent.Substring(0, sent.IndexOf(")"c) + 1))
     End Sub
 
+    <Fact>
+    Public Sub The_start_button_is_usable_again_when_the_back_end_starts_no_order()
+        server = Start(port, dataFolder)
+        PointClientAtServer(port)
+        instructor = New Global.dratenex.frmAssembly_instructor()
+        DirectCast(Member(instructor, "settings"), Dictionary(Of String, String))("username") = "demo"
+        ' As the start does before start_new; the stand-in has no row for the started order.
+        Dim btnStart As Button = DirectCast(Member(instructor, "btnStart"), Button)
+        btnStart.Enabled = False
+
+        Dim started As Object = GetType(Global.dratenex.frmAssembly_instructor).GetMethod("start_new", Members).Invoke(instructor, New Object() {1, 5, "WO-4711"})
+
+        Assert.Equal(-1, started)
+        Assert.Contains("Service1.fensavo_start_assembly_parts_3_0_S(", Journal(dataFolder))
+        Assert.True(btnStart.Enabled)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If instructor IsNot Nothing Then instructor.Dispose()
         EndTest(server, oldFolder, root)
