@@ -68,7 +68,7 @@ Partial Public Class frmAttention
 
                     objAttention.Next_card_no = IIf(IsDBNull(objds.Tables(0).Rows(i).Item("next_card_no")), "---", objds.Tables(0).Rows(i).Item("next_card_no"))
                     If objAttention.Next_card_no <> "---" Then
-                        objAttention.NextOrderStart = IIf(IsDBNull(objds.Tables(0).Rows(i).Item("next_order_planned_start_time")), "---", objds.Tables(0).Rows(i).Item("next_order_planned_start_time"))
+                        objAttention.NextOrderStart = IIf(IsDBNull(objds.Tables(0).Rows(i).Item("next_order_planned_start_time")), "1900-01-01", objds.Tables(0).Rows(i).Item("next_order_planned_start_time"))
                     Else
                         objAttention.NextOrderStart = "#1900-01-01#"
                     End If
