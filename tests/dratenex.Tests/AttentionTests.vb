@@ -87,6 +87,56 @@ Public Class AttentionTests
         Assert.Contains("Service1.fensavo_get_attention_text(company_id=""1"", company_key=""standin-key-1"", slide=""501"")", Journal(dataFolder))
     End Sub
 
+    <Fact>
+    Public Sub A_setup_report_marks_a_next_order_without_a_planned_start_with_dashes()
+        ' Show 8: one setup report slide (type 12). Its one machine has a next card whose planned
+        ' start is not known yet.
+        File.WriteAllText(Path.Combine(workFolder, "fensavo_attention_ini.txt"), "1" & vbCrLf & "standin-key-1" & vbCrLf & "8" & vbCrLf)
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_attention_verify_company_slide.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_attention_valid_start_date_3_0_S.txt"), "true")
+        Dim show As New DataSet("NewDataSet")
+        Dim slides As DataTable = show.Tables.Add("object_attention_slide_show_view")
+        For Each c As String In {"slide_id", "backdropsize_width", "backdropsize_height", "slide_type_id", "slide_duration", "header_percent"}
+            slides.Columns.Add(c, GetType(Integer))
+        Next
+        For Each c As String In {"slide_content", "heading", "backdrop", "grid_color1", "grid_color2", "text_color_heading", "text_color_grid", "grid_header_background_color", "grid_background_color"}
+            slides.Columns.Add(c, GetType(String))
+        Next
+        slides.Rows.Add(601, 0, 0, 12, 60, 0, "10", "Setups")
+        show.WriteXml(Path.Combine(dataFolder, "fensavo_get_slide_show_3_0_R.xml"), XmlWriteMode.WriteSchema)
+        Dim setups As New DataSet("NewDataSet")
+        Dim setup As DataTable = setups.Tables.Add("setup_data")
+        For Each c As String In {"machine_id", "next_part_no", "card_no", "part_no", "next_card_no"}
+            setup.Columns.Add(c, GetType(String))
+        Next
+        For Each c As String In {"insatser", "order_rem_hours", "cavity_reduction", "card_good_qty", "work_order_qty"}
+            setup.Columns.Add(c, GetType(Double))
+        Next
+        setup.Columns.Add("order_finished", GetType(Date))
+        setup.Columns.Add("next_order_planned_start_time", GetType(Date))
+        setup.Rows.Add("M1", "P-200", "C1001", "P-100", "C1002", 2, 5, 0, 40, 100, Date.Now.AddHours(5), DBNull.Value)
+        setups.WriteXml(Path.Combine(dataFolder, "fensavo_attention_get_setup_data_v2_3_0.xml"), XmlWriteMode.WriteSchema)
+        server = Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+
+        Dim splash As New Global.dratenex.SplashScreen1()
+        GetType(Global.dratenex.frmAttention).Assembly.GetType("dratenex.modStart", True).GetField("frmSplash").SetValue(Nothing, splash)
+        splash.Show()
+        attention = New Global.dratenex.frmAttention()
+        attention.Show()
+
+        Dim tabs As TabControl = DirectCast(Member(attention, "tabAttention"), TabControl)
+        Dim reportPage As TabPage = DirectCast(Member(attention, "tabpSetup_report"), TabPage)
+        WaitFor(Function() tabs.SelectedTab Is reportPage, 90)
+        ' Row 1 of the report: machine, part, then the next order's start, unknown here.
+        Dim cells As ArrayList = DirectCast(Member(attention, "alSetup_controls"), ArrayList)
+        Assert.Equal("M1", DirectCast(cells(14), Control).Text)
+        Assert.Equal("P-100", DirectCast(cells(28), Control).Text)
+        Assert.Equal("---", DirectCast(cells(42), Control).Text)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Disposing the form ends the program (its Disposed handler calls Application.Exit, which
         ' under Mono disposes the open forms again, without end): its timers are stopped and it is
