@@ -144,13 +144,13 @@ Partial Public Class frmClient
                     Dim strReport_date_end As String
                     Dim dtReport_date_end As Date = this_week_start_date(0)
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' 70 days including the end day make 10 weeks; keep this in step with the 10
                     ' passed below.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -69, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     Dim ds1 As DataSet = objws.fensavo_report_oee_department_per_week(StrCompany_id, StrCompany_key, StrApp, usClient.Chosen_department, usClient.Chosen_machine_id, usClient.Chosen_machine_id, dtReport_date_start.ToString("yyyy-MM-dd HH:mm:ss"), dtReport_date_end.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Username)
                     ' The department title uses Tl(2) and the department description instead of
@@ -216,13 +216,13 @@ Partial Public Class frmClient
                     Dim strReport_date_end As String
                     Dim dtReport_date_end As Date = this_week_start_date(0)
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' 140 days including the end day make 20 weeks; keep this in step with the 20
                     ' passed below.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -139, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     Dim ds1 As DataSet = objws.fensavo_report_oee_per_week_2_6_K(StrCompany_id, StrCompany_key, StrApp, usClient.Chosen_department, usClient.Chosen_machine_id, usClient.Chosen_machine_id, dtReport_date_start.ToString("yyyy-MM-dd HH:mm:ss"), dtReport_date_end.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Username)
 
@@ -288,13 +288,13 @@ Partial Public Class frmClient
                     Dim strReport_date_end As String
                     Dim dtReport_date_end As Date = this_week_start_date(0)
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' 140 days including the end day make 20 weeks; keep this in step with the 20
                     ' passed below.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -139, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     Dim ds1 As DataSet = objws.fensavo_report_oee_department_per_week(StrCompany_id, StrCompany_key, StrApp, usClient.Chosen_department, usClient.Chosen_machine_id, usClient.Chosen_machine_id, dtReport_date_start.ToString("yyyy-MM-dd HH:mm:ss"), dtReport_date_end.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Username)
                     convertFromLocalToDBTime(ds1)
@@ -356,13 +356,13 @@ Partial Public Class frmClient
                     Dim strReport_date_end As String
                     Dim dtReport_date_end As Date = this_week_start_date(0)
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' 210 days including the end day make 30 weeks; keep this in step with the 30
                     ' passed below.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -209, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     Dim ds1 As DataSet = objws.fensavo_report_oee_per_week_2_6_K(StrCompany_id, StrCompany_key, StrApp, usClient.Chosen_department, usClient.Chosen_machine_id, usClient.Chosen_machine_id, dtReport_date_start.ToString("yyyy-MM-dd HH:mm:ss"), dtReport_date_end.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Username)
 
@@ -428,13 +428,13 @@ Partial Public Class frmClient
                     Dim strReport_date_end As String
                     Dim dtReport_date_end As Date = this_week_start_date(0)
                     dtReport_date_end = DateAdd(DateInterval.Day, -1, dtReport_date_end)
-                    strReport_date_end = Strings.Left(dtReport_date_end.ToString, 10) & " 23:59:59"
+                    strReport_date_end = dtReport_date_end.ToShortDateString & " 23:59:59"
                     dtReport_date_end = CDate(strReport_date_end)
 
                     ' 210 days including the end day make 30 weeks; keep this in step with the 30
                     ' passed below.
                     Dim dtReport_date_start As Date = DateAdd(DateInterval.Day, -209, dtReport_date_end)
-                    Dim strReport_date_start As String = Strings.Left(dtReport_date_start.ToString, 10) & " 00:00:00"
+                    Dim strReport_date_start As String = dtReport_date_start.ToShortDateString & " 00:00:00"
                     dtReport_date_start = CDate(strReport_date_start)
                     Dim ds1 As DataSet = objws.fensavo_report_oee_department_per_week(StrCompany_id, StrCompany_key, StrApp, usClient.Chosen_department, usClient.Chosen_machine_id, usClient.Chosen_machine_id, dtReport_date_start.ToString("yyyy-MM-dd HH:mm:ss"), dtReport_date_end.ToString("yyyy-MM-dd HH:mm:ss"), usClient.Username)
                     convertFromLocalToDBTime(ds1)
