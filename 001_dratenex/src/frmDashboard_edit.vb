@@ -639,7 +639,7 @@ Public Class frmDashboard_edit
         Dim c As ComboBoxEdit = DirectCast(sender, ComboBoxEdit)
 
         ' Index -1 and empty items are not painted, but Handled is still set below.
-        If Not e.Index = -1 And Not c.Properties.Items(e.Index) Is Nothing Then
+        If Not e.Index = -1 AndAlso Not c.Properties.Items(e.Index) Is Nothing Then
 
             strColor = DirectCast(c.Properties.Items(e.Index), TextToValue).value
             f = New System.Drawing.Font(myFamily, intFontsize, System.Drawing.FontStyle.Regular)
