@@ -415,7 +415,7 @@ Public Class frmProcess_data_live_settings
 
         ' e.Handled is set for every item, so the default drawing never runs, even when nothing is
         ' drawn.
-        If e.Index <> -1 And cmbBackground_color.Properties.Items(e.Index) IsNot Nothing Then
+        If e.Index <> -1 AndAlso cmbBackground_color.Properties.Items(e.Index) IsNot Nothing Then
 
             stringColor = get_KPI_color(cmbBackground_color.Properties.Items(e.Index))
 
@@ -446,7 +446,7 @@ Public Class frmProcess_data_live_settings
         Dim iSquareDimension As Int32 = 18
 
         fontfamily = FontFamily.GenericSansSerif
-        If e.Index <> -1 And cmbStrip_color.Properties.Items(e.Index) IsNot Nothing Then
+        If e.Index <> -1 AndAlso cmbStrip_color.Properties.Items(e.Index) IsNot Nothing Then
             stringColor = get_KPI_color(cmbStrip_color.Properties.Items(e.Index))
 
             font = New Font(fontfamily, fontSize, FontStyle.Regular)
