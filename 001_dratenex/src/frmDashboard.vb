@@ -1272,6 +1272,7 @@ Public Class frmDashboard
             ' in the Catch, which closes the form.
             If user_settings_exists Or company_settings_exists Then 'we have a settings file to read!
                 Dim settings As String = sr.ReadLine
+                sr.Close()
                 Dim company_settings As String() = settings.Split(strSplit_constant)
                 Try
                     company_id = company_settings(tmp_index)
