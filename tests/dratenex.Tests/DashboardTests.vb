@@ -124,6 +124,36 @@ Public Class DashboardTests
         Assert.Contains(":-:counter-:-16-:-" & added.Location.X & "-:-" & added.Location.Y & "-:-", calls)
     End Sub
 
+    <Fact>
+    Public Sub The_layer_settings_keep_the_users_changes_when_the_query_list_loads_again()
+        WriteTable(dataFolder, "fensavo_get_sql_query_link_list", "NewDataTable", {"record_no", "description", "sql_query"}, {5, "OEE", "select value, machine from oee"}, {7, "Scrap", "select 1"})
+        Directory.CreateDirectory(Path.Combine(workFolder, "Dashboard"))
+        File.WriteAllText(Path.Combine(workFolder, "Dashboard", "fensavo_dashboard_ini.txt"), "1%standin-key-1%http://127.0.0.1:" & port & "/localws/Service1.asmx%M1%1" & Environment.NewLine)
+        server = StandInBackend.Start(port, dataFolder)
+        UiThread.UseThisThread()
+        Dim dashboard As New Global.dratenex.frmDashboard("", 0, False, -1, True)
+        shown.Add(dashboard)
+        dashboard.Show()
+        WaitFor(Function() dashboard.MdiChildren.Length = 3, 60)
+
+        ' The menu's Layer item: the settings open with the dashboard's layers 1 and 2 active.
+        GetType(Global.dratenex.frmDashboard).GetMethod("showLayerSettings", Members).Invoke(dashboard, Nothing)
+        Dim settings As Form = DirectCast(Member(dashboard, "frmLayer_settings"), Form)
+        shown.Add(settings)
+        Dim layer2 As DevExpress.XtraEditors.CheckEdit = DirectCast(Member(settings, "ceLayer2"), DevExpress.XtraEditors.CheckEdit)
+        Dim query1 As DevExpress.XtraEditors.SearchLookUpEdit = DirectCast(Member(settings, "sleLayer1_sql"), DevExpress.XtraEditors.SearchLookUpEdit)
+        WaitFor(Function() layer2.Checked AndAlso query1.Properties.DataSource IsNot Nothing, 30)
+
+        ' The user turns layer 2 off and picks query 7 for layer 1; then another window asks for
+        ' the query list, which is still fresh and is handed out again at once.
+        layer2.Checked = False
+        query1.EditValue = 7
+        DirectCast(Member(settings, "dataManager"), Global.dratenex.clsDataManager).loadData(Global.dratenex.clsData.enmDataType.SqlQueries)
+        Pump(1)
+        Assert.False(layer2.Checked)
+        Assert.Equal(7, CInt(query1.EditValue))
+    End Sub
+
     Private Shared Function Viewer(dashboard As Form, type As String) As Global.dratenex.frmDashboard_object_viewer
         Return dashboard.MdiChildren.OfType(Of Global.dratenex.frmDashboard_object_viewer)().FirstOrDefault(Function(v) v.strType = type)
     End Function
