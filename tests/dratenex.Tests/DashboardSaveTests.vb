@@ -56,6 +56,41 @@ Public Class DashboardSaveTests
         Assert.Contains(":-:sql_text-:-21-:-", calls.Substring(calls.IndexOf("Service1.fensavo_save_dashboard_settings(")))
     End Sub
 
+    <Fact>
+    Public Sub An_object_without_sql_id_keeps_its_header_text_on_save()
+        CopyShippedData(dataFolder)
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        WriteTable(dataFolder, "fensavo_get_available_dashboard_list", "t", {"dashboard_name", "record_no", "username"}, {"Hall C", 3, "demo"})
+        WriteTable(dataFolder, "fensavo_load_selected_dashboard_objects_16_1_35", "t", {"record_no", "name", "object_type", "description", "machine_id", "username", "sql_id", "update_frequency", "dashboard_panel", "layout_1", "layout_2", "quick_report", "header_text_active", "header_text_font", "header_text_size", "header_text"},
+                   {21, "Good parts", "sql_text", "good parts today", "M1", "demo", DBNull.Value, 10, 1, "", "", -1, True, "Arial", 12, "Parts of shift C"})
+        WriteTable(dataFolder, "fensavo_get_user_defined_sql", "t", {"sql_query", "query_type"}, {"select value from good_parts", "local"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_dashboard_objects_20_0_24.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_save_dashboard_settings.txt"), "true")
+        server = StandInBackend.Start(port, dataFolder)
+        Dim client As Global.dratenex.frmClient = StandInBackend.ShowClientAfterLogin(port, workFolder)
+        shown.Add(client)
+
+        DirectCast(Member(client, "tsmiDashboard"), ToolStripItem).PerformClick()
+        Dim editor As Global.dratenex.frmDashboard_edit = DirectCast(Member(client, "frmDashboard_editor"), Global.dratenex.frmDashboard_edit)
+        shown.Add(editor)
+        Dim list As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(editor, "gvDashboards"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() list.RowCount = 1, 60)
+        list.FocusedRowHandle = 0
+        DirectCast(Member(editor, "btnShow_dashboard"), Button).PerformClick()
+        Dim dashboard As Global.dratenex.frmDashboard = Application.OpenForms.OfType(Of Global.dratenex.frmDashboard)().Single(Function(d) d.Visible)
+        shown.Add(dashboard)
+        WaitFor(Function() dashboard.MdiChildren.Length = 1, 60)
+
+        GetType(Global.dratenex.frmDashboard).GetMethod("frmCustomerDetails_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dashboard, {dashboard, New KeyEventArgs(Keys.Control Or Keys.M)})
+        Dim menu As Object = Member(dashboard, "frmDashboardMenu")
+        shown.Add(DirectCast(menu, Form))
+        DirectCast(Member(menu, "bbiSaveSettings"), DevExpress.XtraBars.BarItem).PerformClick()
+
+        Dim saved As String = Journal(dataFolder).Split(ControlChars.Lf).Single(Function(l) l.Contains("Service1.fensavo_update_dashboard_objects_20_0_24("))
+        Assert.Contains("=""Parts of shift C""", saved)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In shown
             If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Hide()
