@@ -38,7 +38,7 @@ Partial Public Class frmInternal_activities_new
                         ' The comma is swapped for a dot so "12,5" parses as 12.5; with an upper
                         ' limit of 12 that row fails unless allow_outside_reasonable_limit is set.
                         ' A non-empty value that does not parse skips the limit checks entirely.
-                        If Double.TryParse(strEntered_value.Replace(",", "."), dblValue) Then
+                        If Double.TryParse(strEntered_value.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, dblValue) Then
                             If dblValue > dblUpper_limit Then
                                 If Not bolAllow_outside_limit Then
                                     bolCompleted = False
