@@ -156,7 +156,7 @@ Partial Public Class frmInternal_activities_new
             Dim dblValue As Double
             Dim allow_outside_reasonable_limit As Boolean = IIf(IsDBNull(gvLines.GetRowCellValue(i, "allow_outside_reasonable_limit")), False, gvLines.GetRowCellValue(i, "allow_outside_reasonable_limit"))
             Dim lock_row As Boolean = IIf(IsDBNull(gvLines.GetRowCellValue(i, "lock_if_outside_reasonable_value")), False, gvLines.GetRowCellValue(i, "lock_if_outside_reasonable_value"))
-            If (input_type = 0 AndAlso Not String.IsNullOrEmpty(value) AndAlso Double.TryParse(value.Replace(",", "."), dblValue)) Then
+            If (input_type = 0 AndAlso Not String.IsNullOrEmpty(value) AndAlso Double.TryParse(value.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, dblValue)) Then
                 'number
                 If dblValue > dblUpperMax And allow_outside_reasonable_limit And lock_row Then
                     Return True
