@@ -213,7 +213,7 @@ Partial Public Class frmInternal_activities_new
                 Dim strException_note As String = IIf(IsDBNull(gvLines.GetRowCellValue(r, "exception_note")), "", gvLines.GetRowCellValue(r, "exception_note"))
                 dblHigh = IIf(IsDBNull(gvLines.GetRowCellValue(r, "upper_reasonable_limit")), Double.MaxValue, gvLines.GetRowCellValue(r, "upper_reasonable_limit"))
                 dblLow = IIf(IsDBNull(gvLines.GetRowCellValue(r, "lower_reasonable_limit")), Double.MinValue, gvLines.GetRowCellValue(r, "lower_reasonable_limit"))
-                Dim intInput_type As Integer = IIf(IsDBNull(gvLines.GetRowCellValue(r, "input_type")), Double.MinValue, gvLines.GetRowCellValue(r, "input_type"))
+                Dim intInput_type As Integer = IIf(IsDBNull(gvLines.GetRowCellValue(r, "input_type")), Integer.MinValue, gvLines.GetRowCellValue(r, "input_type"))
                 bolAllow_outside_lim = IIf(IsDBNull(gvLines.GetRowCellValue(r, "allow_outside_reasonable_limit")), False, gvLines.GetRowCellValue(r, "allow_outside_reasonable_limit"))
 
                 ' The comment requirement is read for every row, whether or not that row's own
