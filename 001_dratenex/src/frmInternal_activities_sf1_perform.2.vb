@@ -25,6 +25,7 @@ Partial Public Class frmInternal_activities_sf1_perform
             MsgBox("Unable to load the template " & strTemplate_file & ".", MsgBoxStyle.Critical, "Load")
             logg("Exception in frmInternal_activities_sf1_perform - Shown, message: " & ex.Message)
             Me.Close()
+            Exit Sub
         End Try
 
         ' Rights are set before any data arrives, because load_checklist_to_cell and
