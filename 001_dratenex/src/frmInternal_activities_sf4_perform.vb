@@ -132,9 +132,8 @@ Partial Public Class frmInternal_activities_sf4_perform
         Catch ex As System.Exception
             MsgBox("Unable to load the template " & strTemplate_file & ".", MsgBoxStyle.Critical, "Load")
             logg("Exception in frmInternal_activities_sf4_perform - Shown, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            ' Close does not leave this method, so the steps after the Try still run after a
-            ' failed load.
             Me.Close()
+            Exit Sub
         End Try
 
         ' Required fields are collected before validation, since validate_worksheet runs straight
