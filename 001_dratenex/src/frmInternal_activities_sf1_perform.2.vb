@@ -117,7 +117,7 @@ Partial Public Class frmInternal_activities_sf1_perform
 
     ''' <summary>
     ''' Runs off the UI thread, so it only assigns dsChecklists and touches no controls. If it
-    ''' fails, the error is only logged and dsChecklists is not assigned by this run.
+    ''' fails, the error is logged and passed on to RunWorkerCompleted in e.Error.
     ''' </summary>
     Private Sub bgwLoad_data_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_data.DoWork
         Try
@@ -132,6 +132,7 @@ Partial Public Class frmInternal_activities_sf1_perform
 
         Catch ex As Exception
             logg("Exception in frmInternal_activities_sf1_perform - bgwLoad_data_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -351,6 +352,10 @@ Partial Public Class frmInternal_activities_sf1_perform
     ''' </summary>
     Private Sub bgwLoad_data_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_data.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox("Error occurred while loading data. See logg for more information.", MsgBoxStyle.Exclamation, "Load")
+                Return
+            End If
             map_checklists()
             map_other()
             scSpread_sheet.Enabled = True
@@ -470,10 +475,10 @@ Partial Public Class frmInternal_activities_sf1_perform
 
             brd = bsd.execute
 
-            ' A nonzero call_code is only logged. The method still returns True, so the checklists
-            ' are saved anyway.
+            ' A nonzero call_code is logged and returns False, so the checklists are not saved.
             If brd.call_code <> 0 Then
                 logg("frmInternal_activities_sf1_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & brd.call_message)
+                Return False
             End If
 
             Return True
@@ -519,6 +524,7 @@ Partial Public Class frmInternal_activities_sf1_perform
 
                         If brd.call_code <> 0 Then
                             logg("frmInternal_activities_sf1_perform.save_checklists : Error(s) occurred trying to call fensavo_update_internal_activity_action_list_checklist, message : " & brd.call_message)
+                            Return False
                         End If
                     End If
                 End If
