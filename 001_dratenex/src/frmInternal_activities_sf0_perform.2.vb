@@ -541,6 +541,7 @@ Partial Public Class frmInternal_activities_sf0_perform
             ' This starts as True and is cleared by any status other than 3, so it stays True only
             ' if every activity is cancelled.
             Dim bolCancelled As Boolean = True
+            Dim dictActivity_status As New Dictionary(Of Integer, Integer)
             For Each kvp As KeyValuePair(Of Integer, Integer) In dictColumn_map
                 intStatus = 0
                 '1. save status to activities
@@ -568,21 +569,7 @@ Partial Public Class frmInternal_activities_sf0_perform
                     bolCompleted = True
                 End If
 
-                Dim objData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
-                Dim objResult As New FensavoReturnData
-                objData.AddValue("record_no", kvp.Key)
-                objData.AddValue("who", strEmployee)
-                ' The local time is sent in this format for every status, including 0.
-                objData.AddValue("finished_date", Now.ToString("yyyy-MM-dd HH:mm:ss"))
-                ' This sends the value as read from the cell. The checks in validate_status run
-                ' only before this call.
-                objData.AddValue("status", intStatus)
-                objResult = objData.Execute
-
-                If objResult.call_code <> 0 Then
-                    modShared.logg("frmInternal_activities_sf0_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objResult.call_message)
-                    bolSaved = False
-                End If
+                dictActivity_status.Add(kvp.Key, intStatus)
             Next kvp
 
 
@@ -603,13 +590,30 @@ Partial Public Class frmInternal_activities_sf0_perform
             'save status to mother activity, implicit message if inplicit status does not equal status provided via excel
             'if this is implicit any children not marked as cancelled or completed will be nulled. If last implicit action is marked with postphone then test is postponed etc.
             If intStatus = 1 Or intStatus = 3 Or intStatus = 4 Then
-                ' Every activity status has already been sent by this point. Answering No only
-                ' skips the test record update and keeps the form open.
+                ' No activity status is sent before this point. Answering No sends nothing and
+                ' keeps the form open.
                 Dim result As DialogResult = MessageBox.Show("Alla aktiviteter i testet är avslutad och testet kommer att stängas." & vbCrLf & "Är all angiven data korrekt?", "Test avslutas", MessageBoxButtons.YesNo)
                 If result = DialogResult.No Then
                     Return False
                 End If
             End If
+            For Each kvp As KeyValuePair(Of Integer, Integer) In dictActivity_status
+                Dim objData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
+                Dim objResult As New FensavoReturnData
+                objData.AddValue("record_no", kvp.Key)
+                objData.AddValue("who", strEmployee)
+                ' The local time is sent in this format for every status, including 0.
+                objData.AddValue("finished_date", Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                ' This sends the value as read from the cell. The checks in validate_status run
+                ' only before this call.
+                objData.AddValue("status", kvp.Value)
+                objResult = objData.Execute
+
+                If objResult.call_code <> 0 Then
+                    modShared.logg("frmInternal_activities_sf0_perform.save_test_status : Error returned from fensavo_update_internal_activity_action_list_status, message : " & objResult.call_message)
+                    bolSaved = False
+                End If
+            Next kvp
             Dim objData2 As New FensavoJsonSendData(FensavoJsonFunctions.Functions.fensavo_update_internal_activity_action_list_status)
             Dim objResult2 As New FensavoReturnData
             objData2.AddValue("record_no", intMother_record_no)
