@@ -12,6 +12,7 @@ Partial Public Class frmInternal_activities_sf0_perform
     'key is record_no value is index in excel
 
     Private dsChecklists As DataSet
+    Private bolTemplate_invalid As Boolean = False
     Private dsActivities As DataSet
 
     Private Sub add_required_template_fields()
@@ -156,6 +157,7 @@ Partial Public Class frmInternal_activities_sf0_perform
 
                 If objCell Is Nothing Then
                     MsgBox("Mallen " & strTemplate_file & " är ogiltlig. Mallen saknar en cell med namnet: " & strRequired, MsgBoxStyle.Critical, "Fel i mallen")
+                    bolTemplate_invalid = True
                     Me.Close()
                 End If
             Next

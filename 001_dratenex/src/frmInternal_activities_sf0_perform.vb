@@ -156,6 +156,9 @@ Partial Public Class frmInternal_activities_sf0_perform
         ' listed, then the worksheet is validated.
         add_required_template_fields()
         validate_worksheet()
+        If bolTemplate_invalid Then
+            Exit Sub
+        End If
 
         ' Both buttons stay disabled while the data is loaded, so neither can be clicked against a
         ' half-filled sheet.
