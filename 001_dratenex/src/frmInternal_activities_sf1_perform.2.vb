@@ -9,6 +9,7 @@ Partial Public Class frmInternal_activities_sf1_perform
     Friend WithEvents bgwLoad_data As System.ComponentModel.BackgroundWorker
 
     Private dsChecklists As DataSet
+    Private bolTemplate_invalid As Boolean = False
 
     ''' <summary>
     ''' Order matters here: the template must load before cell rights, the required-name list and
@@ -33,6 +34,9 @@ Partial Public Class frmInternal_activities_sf1_perform
         set_read_write_rights_on_cells()
         add_required_template_fields()
         validate_worksheet()
+        If bolTemplate_invalid Then
+            Exit Sub
+        End If
         ' OK stays disabled until RunWorkerCompleted has filled the sheet, and it is enabled there
         ' only when bolEditable is set.
         btnOk.Enabled = False
@@ -145,6 +149,7 @@ Partial Public Class frmInternal_activities_sf1_perform
             For Each strCell_name As String In lstTemplate_required_fields
                 If get_cell_by_name(strCell_name, scSpread_sheet.ActiveWorksheet.Workbook) Is Nothing Then
                     MsgBox("Mallen " & strTemplate_file & " är ogiltlig. Mallen saknar en cell med namnet: " & strCell_name, MsgBoxStyle.Critical, "Fel i mallen")
+                    bolTemplate_invalid = True
                     Me.Close()
                 End If
             Next
