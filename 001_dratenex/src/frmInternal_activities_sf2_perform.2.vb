@@ -8,6 +8,7 @@ Partial Public Class frmInternal_activities_sf2_perform
 
     Private intActivity_record_no As Integer
     Private dsChecklists As DataSet
+    Private bolTemplate_invalid As Boolean = False
     Private strEmployee As String
 
     ' global list of template required fields
@@ -32,6 +33,9 @@ Partial Public Class frmInternal_activities_sf2_perform
         ' The list must exist before validate_worksheet iterates it.
         add_required_template_fields()
         validate_worksheet()
+        If bolTemplate_invalid Then
+            Exit Sub
+        End If
 
         ' disable buttons until work sheet has been populated
         btnOk.Enabled = False
@@ -125,6 +129,7 @@ Partial Public Class frmInternal_activities_sf2_perform
             For Each strCell In lstTemplate_required_fields
                 If get_cell_by_name(strCell, scSpread_sheet.ActiveWorksheet.Workbook) Is Nothing Then
                     MsgBox("Mallen " & strTemplate_file & " är ogiltlig. Mallen saknar en cell med namnet: " & strCell, MsgBoxStyle.Critical, "Fel i mallen")
+                    bolTemplate_invalid = True
                     Me.Close()
                 End If
             Next
