@@ -12,6 +12,7 @@ Partial Public Class frmInternal_activities_sf4_perform
     Friend WithEvents scSpread_sheet As DevExpress.XtraSpreadsheet.SpreadsheetControl
 
     Dim dsChecklists As DataSet
+    Private bolTemplate_invalid As Boolean = False
     Dim dsActivities As DataSet
 
     '-----------------------------------------------------------------------------------------------------------------------
@@ -164,6 +165,7 @@ Partial Public Class frmInternal_activities_sf4_perform
             For Each strField As String In lstTemplate_required_fields
                 If get_cell_by_name(strField, scSpread_sheet.ActiveWorksheet.Workbook) Is Nothing Then
                     MsgBox("Mallen " & strTemplate_file & " är ogiltlig. Mallen saknar en cell med namnet: " & strField, MsgBoxStyle.Critical, "Fel i mallen")
+                    bolTemplate_invalid = True
                     Close()
                 End If
             Next

@@ -140,6 +140,9 @@ Partial Public Class frmInternal_activities_sf4_perform
         ' after on the newly loaded template.
         add_required_template_fields()
         validate_worksheet()
+        If bolTemplate_invalid Then
+            Exit Sub
+        End If
 
         ' Both action buttons are disabled before load_data runs, so neither keeps an enabled
         ' state from before loading.
