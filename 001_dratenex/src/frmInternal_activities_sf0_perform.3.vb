@@ -145,11 +145,11 @@ Partial Public Class frmInternal_activities_sf0_perform
     ''' "12.3/1,235/...".
     ''' </summary>
     Private Function get_comment_data(record_no As Integer) As String
-        Dim value As String = Nothing
-        Dim za As String = Nothing
-        Dim zb As String = Nothing
-        Dim zc As String = Nothing
-        Dim zd As String = Nothing
+        Dim value As String = "-"
+        Dim za As String = "-"
+        Dim zb As String = "-"
+        Dim zc As String = "-"
+        Dim zd As String = "-"
         Dim strComment As String = ""
         Try
             Dim a_ds As DataSet = objws.fensavo_get_internal_activity_performed_checklist(StrCompany_id, StrCompany_key, record_no)
@@ -207,8 +207,8 @@ Partial Public Class frmInternal_activities_sf0_perform
                         End Select
                     End If
                 Next
-                ' A field with no matching row stays Nothing and shows as an empty segment, as in
-                ' "12.3//-//". If several rows share a note, the last one wins.
+                ' A field with no matching row keeps its "-" default, as in "12.3/-/-/-/-". If
+                ' several rows share a note, the last one wins.
                 strComment = value & "/" & za & "/" & zb & "/" & zc & "/" & zd
             End If
         Catch ex As Exception
