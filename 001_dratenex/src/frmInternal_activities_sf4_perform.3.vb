@@ -180,11 +180,11 @@ Partial Public Class frmInternal_activities_sf4_perform
 
     Private Function get_comment_data(ByVal record_no As Integer) As String
 
-        Dim speed As String
-        Dim zon_a As String
-        Dim zon_b As String
-        Dim zon_c As String
-        Dim zon_d As String
+        Dim speed As String = "-"
+        Dim zon_a As String = "-"
+        Dim zon_b As String = "-"
+        Dim zon_c As String = "-"
+        Dim zon_d As String = "-"
 
 
         Dim strComment As String = ""
@@ -237,9 +237,8 @@ Partial Public Class frmInternal_activities_sf4_perform
                         End Select
                     End If
                 Next dr_data
-                ' A reading with no matching row stays Nothing and adds nothing between its
-                ' slashes. For example, a speed of 12.34 with only zon_a at 215.6 gives
-                ' "12.3/216///".
+                ' A reading with no matching row keeps its "-" default. For example, a speed of
+                ' 12.34 with only zon_a at 215.6 gives "12.3/216/-/-/-".
                 strComment = speed & "/" & zon_a & "/" & zon_b & "/" & zon_c & "/" & zon_d
             End If
         Catch ex As Exception
