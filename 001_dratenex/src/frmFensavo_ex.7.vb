@@ -92,7 +92,7 @@ Partial Public Class frmFensavo_ex
 
                         'LOTNO råmat
                     Case "S"
-                        txtInput_kuts_new_material_melt_batch_melt_batch.Text = Mid(txtInput_kuts_new_material_all_scanned_text.Text, 2, (Len(txtInput_kuts_new_material_all_scanned_text.Text) - 1))
+                        txtInput_kuts_new_material_all_melt_batch.Text = Mid(txtInput_kuts_new_material_all_scanned_text.Text, 2, (Len(txtInput_kuts_new_material_all_scanned_text.Text) - 1))
                         Threading.Thread.Sleep(2000)
                         txtInput_kuts_new_material_all_scanned_text.Text = ""
                 End Select
