@@ -15,6 +15,7 @@ Public Class ExTests
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
     Private server As Process
     Private ex As Global.dratenex.frmFensavo_ex
+    Private ReadOnly reader As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 4001)
 
     <Fact>
     Public Sub Ex_from_its_start_file_stays_up_past_its_timers_and_saves_a_picking()
@@ -58,6 +59,49 @@ Public Class ExTests
         Assert.Contains("Service1.fensavo_ex_save_picking_material(company_id=""1"", company_key=""standin-key-1"", pick_location=""1"", type_id=""12"", prod_order=""T100"", material_no=""MAT1"", material_description=""Kuts 50"", melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", Journal(dataFolder))
     End Sub
 
+    <Fact>
+    Public Sub Ex_eject_saves_the_arriving_pallet_under_its_tag_not_under_a_read_error()
+        Directory.CreateDirectory(dataFolder)
+        WriteTable(dataFolder, "fensavo_ex_palettes", "fensavo_ex_palettes_view",
+                   {"type_id", "type_description", "part_no", "melt_batch", "prod_machine", "card_no", "next_op", "next_op_description", "order_no", "qty", "op_no"},
+                   New Object() {"12", "Euro", "P-100", "MB1", "M1", "C1001", "M2", "Lathe", "WO1001", 40, 10})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_ex_palettes_melt_batch.txt"), "MB1")
+        Directory.CreateDirectory(workFolder)
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_ex_ini.txt"), {"1", "standin-key-1", "tabpEject_palette", "127.0.0.1", "127.0.0.1"})
+        CopyShippedPictures(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+
+        ' The out reader: no pallet, then the pallet's tag once without its CR (a read error), then
+        ' the tag as it should come.
+        reader.Start()
+        Dim answer As New Threading.Thread(
+            Sub()
+                Try
+                    For Each line As String In {"N" & vbCrLf, "E0047" & vbLf}.Concat(Enumerable.Repeat("E0047" & vbCrLf, 100))
+                        Using tcp As Net.Sockets.TcpClient = reader.AcceptTcpClient()
+                            tcp.GetStream().Read(New Byte(15) {}, 0, 16)
+                            tcp.GetStream().Write(Text.Encoding.ASCII.GetBytes(line), 0, line.Length)
+                        End Using
+                    Next
+                Catch stopped As Net.Sockets.SocketException
+                End Try
+            End Sub)
+        answer.IsBackground = True
+        answer.Start()
+
+        Dim modStart As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True)
+        modStart.GetField("frmSplash").SetValue(Nothing, New Global.dratenex.SplashScreen1())
+        UiThread.UseThisThread()
+        ex = New Global.dratenex.frmFensavo_ex()
+        ex.Show()
+
+        WaitFor(Function() Journal(dataFolder).Contains("fensavo_ex_save_palette_history"), 120)
+        Assert.Contains("fensavo_ex_save_palette_history(company_id=""1"", company_key=""standin-key-1"", type_id=""12"", RFID=""E0047""", Journal(dataFolder))
+    End Sub
+
     Private Function Ctl(name As String) As Control
         Return DirectCast(Member(ex, name), Control)
     End Function
@@ -77,6 +121,7 @@ Public Class ExTests
                 timer.Stop()
             Next
         End If
+        reader.Stop()
         EndTest(server, oldFolder, root)
     End Sub
 
