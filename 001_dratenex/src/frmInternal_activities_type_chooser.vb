@@ -149,6 +149,8 @@ Public Class frmInternal_activities_type_chooser
         Try
 
             Dim item As TextToValue
+            Dim typeAdded As Boolean = False
+            Dim machineAdded As Boolean = False
 
             TypeResult = ""
             MachineResult = ""
@@ -164,10 +166,11 @@ Public Class frmInternal_activities_type_chooser
                     item = lbxType.SelectedItems.Item(i)
                     If item IsNot Nothing Then
                         objws.fensavo_create_internal_activity_selection(StrCompany_id, StrCompany_key, strOwner, strType_type, item.Record_No)
+                        If typeAdded Then
+                            TypeResult &= Separator
+                        End If
                         TypeResult &= item.Record_No
-                    End If
-                    If i < lbxType.SelectedItems.Count - 1 Then
-                        TypeResult &= Separator
+                        typeAdded = True
                     End If
                 Catch ex As Exception
 
@@ -179,10 +182,11 @@ Public Class frmInternal_activities_type_chooser
                     item = lbxMachine.SelectedItems.Item(i)
                     If item IsNot Nothing Then
                         objws.fensavo_create_internal_activity_selection(StrCompany_id, StrCompany_key, strOwner, strMachine_type, item.Record_No)
+                        If machineAdded Then
+                            MachineResult &= Separator
+                        End If
                         MachineResult &= item.Record_No
-                    End If
-                    If i < lbxMachine.SelectedItems.Count - 1 Then
-                        MachineResult &= Separator
+                        machineAdded = True
                     End If
                 Catch ex As Exception
 
