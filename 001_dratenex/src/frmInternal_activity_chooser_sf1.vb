@@ -258,6 +258,8 @@ Public Class frmInternal_activity_chooser_sf1
     End Sub
 
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
+        Dim iCreated_record_no As Integer = -1
+        Dim oOriginal_machine_id As Object = Nothing
         Try
             ' Without iaMother there is no machine to search and no activity to start, so creation
             ' stops here.
@@ -274,12 +276,13 @@ Public Class frmInternal_activity_chooser_sf1
                 If Not rvCurrent Is Nothing Then
                     ' These are set on iaMother before start_activity is called, so they are in
                     ' place when the record is created. A null machine_id becomes "ALL".
+                    oOriginal_machine_id = iaMother.Machine_Id
                     iaMother.Machine_Id = IIf(IsDBNull(rvCurrent.Item("machine_id")), "ALL", rvCurrent.Item("machine_id"))
                     iaMother.Other_record_link = CInt(rvCurrent.Item("record_no"))
 
                     Dim strPart_no, strPart_type_id As String
                     Dim iCard_no, iP_order As Integer
-                    Dim iCreated_record_no As Integer = iaMother.start_activity(StrEmployee, True, Date.MinValue, 1)
+                    iCreated_record_no = iaMother.start_activity(StrEmployee, True, Date.MinValue, 1)
                     Dim timestamp As Object = rvCurrent.Item("timestamp")
                     ' Null part fields become "". Null card and order numbers become -1.
                     strPart_no = IIf(IsDBNull(rvCurrent.Item("part_no")), "", rvCurrent.Item("part_no"))
@@ -297,6 +300,7 @@ Public Class frmInternal_activity_chooser_sf1
                                                                                                     "timestamp",
                                                                                                     "") Then
                         objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, iCreated_record_no)
+                        iaMother.Machine_Id = oOriginal_machine_id
                         MsgBox("Misslyckades med att skapa testet. Aktiviteten saknar en checklista med timestamp.", vbInformation, "Skapa test")
                         StartedRecordNo = -1
                         Return
@@ -310,6 +314,7 @@ Public Class frmInternal_activity_chooser_sf1
                                                                                    iCard_no,
                                                                                    iP_order) Then
                         objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, iCreated_record_no)
+                        iaMother.Machine_Id = oOriginal_machine_id
                         MsgBox("Misslyckades med att skapa testet. Misslyckades med att uppdatera produktionsinställningar på testet.", vbInformation, "Skapa test")
                         StartedRecordNo = -1
                         Return
@@ -321,6 +326,16 @@ Public Class frmInternal_activity_chooser_sf1
             End If
         Catch ex As Exception
             modShared.logg("Exception in frmInternal_activity_chooser_sf1 - btnCreate_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            If iCreated_record_no <> -1 Then
+                iaMother.Machine_Id = oOriginal_machine_id
+                StartedRecordNo = -1
+                Try
+                    objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, iCreated_record_no)
+                Catch exDelete As Exception
+                    modShared.logg("Exception in frmInternal_activity_chooser_sf1 - btnCreate_Click delete, message: " & exDelete.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                End Try
+                MsgBox("Misslyckades med att skapa testet. Se logg för mer information.", vbExclamation, "Skapa test")
+            End If
         End Try
     End Sub
 End Class
