@@ -261,6 +261,11 @@ Public Class frmInternal_activity_chooser_sf2
     End Sub
 
     Private Sub btnCreate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCreate.Click
+        Dim ai As Integer = -1
+        Dim blnStarted As Boolean = False
+        Dim blnParams_set As Boolean = False
+        Dim objOld_machine_id As Object = Nothing
+        Dim objOld_record_link As Object = Nothing
         Try
             ''Mother
             If iaMother Is Nothing Then
@@ -274,6 +279,9 @@ Public Class frmInternal_activity_chooser_sf2
                 ' Only the first selected row is used. Any further selected rows are ignored.
                 Dim drv As DataRowView = gvAvailable.GetRow(gvAvailable.GetSelectedRows()(0))
                 If Not drv Is Nothing Then
+                    objOld_machine_id = iaMother.Machine_Id
+                    objOld_record_link = iaMother.Other_record_link
+                    blnParams_set = True
                     ''Set some params at once
                     iaMother.Machine_Id = IIf(IsDBNull(drv("machine_id")), "ALL", drv("machine_id"))
                     ' record_no links the new test to the chosen event. It is set together with
@@ -281,7 +289,8 @@ Public Class frmInternal_activity_chooser_sf2
                     iaMother.Other_record_link = drv("record_no")
 
                     ''Start activity so that we have an id for the create_standard_data_form
-                    Dim ai As Integer = iaMother.start_activity(StrEmployee, True, DateTime.MinValue, 1)
+                    ai = iaMother.start_activity(StrEmployee, True, DateTime.MinValue, 1)
+                    blnStarted = True
 
                     ''More data          
                     Dim timestamp As Object = drv("timestamp")
@@ -297,6 +306,8 @@ Public Class frmInternal_activity_chooser_sf2
                         ' Roll back the activity started above so a failed update leaves no
                         ' half-filled test behind.
                         objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, ai)
+                        iaMother.Machine_Id = objOld_machine_id
+                        iaMother.Other_record_link = objOld_record_link
                         MsgBox("Misslyckades med att skapa testet. Aktiviteten saknar en checklista med timestamp.", MsgBoxStyle.Information, "Skapa test")
                         ' -1 tells the caller that no activity was created.
                         Me.StartedRecordNo = -1
@@ -306,6 +317,8 @@ Public Class frmInternal_activity_chooser_sf2
                     ''Set work order info
                     If Not objws.fensavo_update_internal_activity_work_order_info(StrCompany_id, StrCompany_key, ai, part_no, part_type_id, card_no, p_order) Then
                         objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, ai)
+                        iaMother.Machine_Id = objOld_machine_id
+                        iaMother.Other_record_link = objOld_record_link
                         MsgBox("Misslyckades med att skapa testet. Misslyckades med att uppdatera produktionsinställningar på testet.", MsgBoxStyle.Information, "Skapa test")
                         Me.StartedRecordNo = -1
                         Return
@@ -318,6 +331,19 @@ Public Class frmInternal_activity_chooser_sf2
             End If
         Catch ex As Exception
             logg("Exception in frmInternal_activity_chooser_sf2 - btnCreate_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            If blnStarted Then
+                Try
+                    objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, ai)
+                Catch exDelete As Exception
+                    logg("Exception in frmInternal_activity_chooser_sf2 - btnCreate_Click delete, message: " & exDelete.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                End Try
+                MsgBox("Misslyckades med att skapa testet. Se logg för mer information.", MsgBoxStyle.Exclamation, "Skapa test")
+                Me.StartedRecordNo = -1
+            End If
+            If blnParams_set Then
+                iaMother.Machine_Id = objOld_machine_id
+                iaMother.Other_record_link = objOld_record_link
+            End If
         End Try
     End Sub
 
