@@ -46,6 +46,10 @@ Public Class frmInternal_activity_chooser_sf3
 
                 Return False
 
+            ElseIf TypeOf obj Is Internal_Activity_Type Then
+
+                Return String.Equals(DirectCast(obj, Internal_Activity_Type).Code, Me.Code)
+
             Else
 
                 ' Compares the other object's text with Code, not Description, so assigning a
@@ -267,7 +271,7 @@ Public Class frmInternal_activity_chooser_sf3
             ' standard columns are always used.
             If lhAvailable_layout_handler IsNot Nothing Then lhAvailable_layout_handler.load_settings()
 
-            If My.Computer.FileSystem.FileExists(usFensavo.Overview_xml_filename) Then
+            If usFensavo IsNot Nothing AndAlso My.Computer.FileSystem.FileExists(usFensavo.Overview_xml_filename) Then
                 'then load available grid layout
                 gcAvailable.MainView.RestoreLayoutFromXml(usFensavo.Overview_xml_filename)
             Else
@@ -398,6 +402,8 @@ Public Class frmInternal_activity_chooser_sf3
 
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
 
+        Dim intRecord_no As Integer = -1
+
         Try
 
             If iaMother Is Nothing Then
@@ -423,7 +429,7 @@ Public Class frmInternal_activity_chooser_sf3
                         iaMother.Other_record_link = drow.Item("record_no")
 
                         'start new activity and return record number, don't duplicate child activities and set Last activity from last created activity on same resource checklist is checked if exist (argument 1 = True)
-                        Dim intRecord_no As Integer = iaMother.start_activity(StrEmployee, True, System.DateTime.MinValue, 1)
+                        intRecord_no = iaMother.start_activity(StrEmployee, True, System.DateTime.MinValue, 1)
 
                         'each internal activity has time stamp that we need to link to the created record
                         Dim TimeStamp = drow.Item("timestamp")
@@ -481,6 +487,13 @@ Public Class frmInternal_activity_chooser_sf3
         Catch ex As Exception
 
             logg("Exception in frmInternal_activity_chooser_sf3 - btnCreate_Click, message: " & ex.Message)
+
+            If intRecord_no <> -1 AndAlso StartedRecordNo <> intRecord_no Then
+                Try
+                    objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, intRecord_no)
+                Catch
+                End Try
+            End If
 
         End Try
 
