@@ -300,6 +300,7 @@ Partial Public Class frmKPI
         e.DrawBackground()
         If e.Index <> -1 Then
             Dim std_font As New Font(font_name, font_size, FontStyle.Regular)
+            std_font.Dispose()
 
             'draw image
             e.Graphics.DrawImage(imgKPI(e.Index), e.Bounds.Left, e.Bounds.Top)
@@ -460,10 +461,12 @@ Partial Public Class frmKPI
                 If AlKPI(c).Target_type = "0" Then  'no judgement
                     If AlKPI(c).Symbol_type = "trafficlight" Then
                         imgSymbol = Image.FromFile(fileEntries + "trafficlight_off_32_32.png")
+                        If AlKPI_controls(a).Image IsNot Nothing Then AlKPI_controls(a).Image.Dispose()
                         AlKPI_controls(a).Image = imgSymbol
                         AlKPI_controls(a).visible = True
                     ElseIf AlKPI(c).Symbol_type = "shape" Then
                         imgSymbol = Image.FromFile(fileEntries + "shape_circle_32_32.png")
+                        If AlKPI_controls(a).Image IsNot Nothing Then AlKPI_controls(a).Image.Dispose()
                         AlKPI_controls(a).Image = imgSymbol
                         AlKPI_controls(a).visible = True
                     End If
@@ -473,10 +476,12 @@ Partial Public Class frmKPI
                     ' Image.FromFile, and the Catch below then skips the remaining rows and the
                     ' scroll button state.
                     imgSymbol = Image.FromFile(fileEntries & AlKPI(c).Symbol & "_32_32.png")
+                    If AlKPI_controls(a).Image IsNot Nothing Then AlKPI_controls(a).Image.Dispose()
                     AlKPI_controls(a).Image = imgSymbol
                     AlKPI_controls(a).visible = True
                 Else
                     imgSymbol = Image.FromFile(fileEntries + "no_element_32_32.png")
+                    If AlKPI_controls(a).Image IsNot Nothing Then AlKPI_controls(a).Image.Dispose()
                     AlKPI_controls(a).Image = imgSymbol
                     AlKPI_controls(a).visible = True
                 End If
