@@ -345,7 +345,7 @@ Partial Public Class frmKPI
                 ' When Value_should_be is False, a negative trend is red and a zero or positive
                 ' trend is green.
                 If AlKPI(i).Value_should_be = False Then
-                    If AlKPI(i).Trend < 0 Then
+                    If AlKPI(i).Trend < 0 AndAlso AlKPI(i).Trend <> -999999 Then
                         ' A Symbol_type other than trafficlight or shape leaves the slot's image
                         ' and visibility unchanged.
                         If AlKPI(i).Symbol_type = "trafficlight" Then
