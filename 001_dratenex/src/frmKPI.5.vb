@@ -50,12 +50,10 @@ Partial Public Class frmKPI
 
             If Not IsDBNull(row.Cells("KPI_date").Value) Then
                 newdate = CStr(row.Cells("KPI_date").Value)
-                ' Only the first 10 characters of the cell text are kept, and a midnight time is
-                ' added. This drops the time of day. The date part must fill exactly those 10
-                ' characters in the current culture's format, or CDate throws and the Catch logs
-                ' it.
-                newdate = Strings.Left(newdate, 10) & " " & "00:00:00"
-                NewKPI.KPI_date = CDate(newdate)
+                ' The whole cell text is read, and only its date part is kept at midnight. This
+                ' drops the time of day. The text must be in the current culture's format, or
+                ' CDate throws and the Catch logs it.
+                NewKPI.KPI_date = CDate(newdate).Date
             End If
 
             If Not IsDBNull(row.Cells("target").Value) Then
