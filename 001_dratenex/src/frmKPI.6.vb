@@ -101,7 +101,7 @@ Partial Public Class frmKPI
                         NewKPI.Value_z = 0
                         NewValueTt = calculate_formula(Replace(Replace(Replace(Replace(NewKPI.Formula, "w", NewKPI.Value_w.ToString()), "x", NewKPI.Value_x.ToString()), "y", NewKPI.Value_y.ToString()), ",", "."), tlFensavo)
 
-                        If NewValueTt <> 0 Then
+                        If Not IsNothing(NewValueTt) Then
                             NewKPI.Value = Math.Round(NewValueTt, NewKPI.Decimals_in_formula)
                             mandatory_fields_are_done = True
                         Else
@@ -118,7 +118,7 @@ Partial Public Class frmKPI
                         NewKPI.Value_y = get_double(txtKPI_edit_value_y.Text)
                         NewKPI.Value_z = get_double(txtKPI_edit_value_z.Text)
                         NewValueTt = calculate_formula(Replace(Replace(Replace(Replace(Replace(NewKPI.Formula, "w", NewKPI.Value_w.ToString()), "x", NewKPI.Value_x.ToString()), "y", NewKPI.Value_y.ToString()), "z", NewKPI.Value_z.ToString()), ",", "."), tlFensavo)
-                        If NewValueTt <> 0 Then
+                        If Not IsNothing(NewValueTt) Then
                             NewKPI.Value = Math.Round(NewValueTt, NewKPI.Decimals_in_formula)
                             mandatory_fields_are_done = True
                         Else
@@ -201,6 +201,7 @@ Partial Public Class frmKPI
 
                 If msg <> "OK" Then
                     error_number(msg)
+                    mandatory_fields_are_done = False
                 End If
 
                 btnKPI_edit_document.Enabled = False
@@ -211,6 +212,7 @@ Partial Public Class frmKPI
 
         Catch ex As Exception
             logg("Error save_KPI, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            mandatory_fields_are_done = False
         End Try
         Return mandatory_fields_are_done
     End Function
