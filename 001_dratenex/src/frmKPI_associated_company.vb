@@ -187,10 +187,9 @@ Public Class frmKPI_associated_company
     Private Sub cbxChoose_all_CheckedChanged(sender As Object, e As EventArgs) Handles cbxChoose_all.CheckedChanged
         Dim intD As Integer = 20
         For intD = 20 To 39
-            ' Each visible box is flipped on its own, so a mixed selection gets inverted. The
-            ' label ends up matching the last visible box.
+            ' Each visible box is set to match the choose-all box, and so is the label.
             If AlCompany_controls.Item(intD).Visible Then
-                If AlCompany_controls.Item(intD).Checked = False Then
+                If cbxChoose_all.Checked Then
                     AlCompany_controls.Item(intD).Checked = True
                     lblChoose_all.Text = tlFensavo.Tl(1446) & "" 'Descheck all
                 Else
