@@ -70,6 +70,7 @@ Partial Public Class frmKeyboard
             Me.txtInput_text.MaxLength = text_max_lenght
             Me.tab_header = strTab_header
             MaxValue = dblMaxValue
+            Me.MinValue = minValue
             max_lenght = text_max_lenght
             Me.bolOk_on_enter_press = bolOk_on_enter_press
 
@@ -283,7 +284,7 @@ Partial Public Class frmKeyboard
         Try
             lstAvailable_items.Items.Clear()
             For Each dr As DataRow In ds.Tables(0).Rows
-                If ds_is_valid(ds) Then
+                If ds_is_valid(ds_saved_choices) Then
                     For Each dr_selected_items As DataRow In ds_saved_choices.Tables(0).Rows
                         If dr_selected_items("saved_item") = dr("available_item") Then
                             bolAdd = False
