@@ -85,7 +85,7 @@ Partial Public Class frmKeyboard
             bsSearch_datasource.DataSource = search_ds.Tables(0)
             ' Single quotes are doubled because the filter is a DataColumn expression where a
             ' quote ends the string literal; typing O'Brien gives the pattern '%O''Brien%'.
-            bsSearch_datasource.Filter = "search_field like '%" & txtKeyboard_search_text.Text.Replace("'", "''") & "%'"
+            bsSearch_datasource.Filter = "search_field like '%" & System.Text.RegularExpressions.Regex.Replace(txtKeyboard_search_text.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
             dgvSearch_results.DataSource = bsSearch_datasource.DataSource
 
             'add columns to datagridview, for easy understanding show first valid value for column names
@@ -122,7 +122,7 @@ Partial Public Class frmKeyboard
 
             i = 0
         Catch ex As Exception
-
+            logg("Errors occurred" + " in search_ds_for_matches, message : " + ex.Message, , "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
     Private Sub add_specific_match(ByRef index As Integer)
@@ -218,6 +218,8 @@ Partial Public Class frmKeyboard
 
         Catch ex As Exception
             logg("errors occurred in update_search_results, message : " + ex.Message, , "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            dgvSearch_results.ResumeLayout()
         End Try
         dgvSearch_results.ClearSelection()
         'update search tab header into form header after filter is done
