@@ -19,8 +19,8 @@ Partial Public Class frmKeyboard
         Dim indx As Integer = 0
 
         Try
-            ' The result is rebuilt from scratch on every call. An exception stops the scan and
-            ' leaves strResult holding whatever was built so far.
+            ' The result is rebuilt from scratch on every call. An exception stops the scan, is
+            ' logged and leaves strResult empty.
             strResult = ""
 
             ' The row counter indexes both dgvDatagrid and dsSearch.Tables(0), so grid rows must
@@ -65,7 +65,8 @@ Partial Public Class frmKeyboard
             Next
 
         Catch exc As Exception
-
+            strResult = ""
+            logg("Errors occurred in get_multiple_return_data_from_grid, message : " & exc.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
@@ -149,7 +150,7 @@ Partial Public Class frmKeyboard
         Dim strSelected_object As New ArrayList
 
         Dim cnt As Integer = 0
-        Dim strObject(lstSelected_items.Items.Count) As String
+        Dim strObject(lstSelected_items.Items.Count - 1) As String
 
         Try
             Do While cnt < lstSelected_items.Items.Count
@@ -160,7 +161,8 @@ Partial Public Class frmKeyboard
             objws.fensavo_save_push_over_items(StrCompany_id, StrCompany_key, strObject, username, "test")
 
         Catch exc As Exception
-
+            logg("Errors occurred in btnSave_selection_Click, message : " & exc.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(exc.Message, MsgBoxStyle.Exclamation, "Fensavo - eTouch")
         End Try
 
     End Sub
@@ -247,11 +249,13 @@ Partial Public Class frmKeyboard
 
         Try
 
-            'MAKE A BINDING SOURCE FROM THE DATASOURCE
-            bnd.DataSource = dgvSearch_results.DataSource
+            Me.Invoke(New MethodInvoker(Sub()
+                                            'MAKE A BINDING SOURCE FROM THE DATASOURCE
+                                            bnd.DataSource = dgvSearch_results.DataSource
 
-            'DEACTIVATE ANY FILTER CONDITIONS
-            bnd.Filter = ""
+                                            'DEACTIVATE ANY FILTER CONDITIONS
+                                            bnd.Filter = ""
+                                        End Sub))
 
         Catch exc As Exception
             logg("Errors occurred in bgwFrmKeyboard_assign_searchresults_DoWork, message : " & exc.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -433,6 +437,7 @@ Partial Public Class frmKeyboard
                     dictTranslate_v1.Add("t", "t")
                     dictTranslate_v1.Add("u", "u")
                     dictTranslate_v1.Add("v", "v")
+                    dictTranslate_v1.Add("w", "w")
                     dictTranslate_v1.Add("x", "x")
                     dictTranslate_v1.Add("y", "z")
                     dictTranslate_v1.Add("z", "y")
@@ -468,6 +473,7 @@ Partial Public Class frmKeyboard
                     dictTranslate_v1.Add("t", "T")
                     dictTranslate_v1.Add("u", "U")
                     dictTranslate_v1.Add("v", "V")
+                    dictTranslate_v1.Add("w", "W")
                     dictTranslate_v1.Add("x", "X")
                     dictTranslate_v1.Add("y", "Z")
                     dictTranslate_v1.Add("z", "Y")
