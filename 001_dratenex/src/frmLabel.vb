@@ -35,6 +35,9 @@ Public Class frmLabel
     End Sub
 
     Private Sub btnLabel_types_next_Click(sender As System.Object, e As System.EventArgs) Handles btnLabel_types_next.Click
+        If lstLabel_types.SelectedIndex = -1 Then
+            Exit Sub
+        End If
         intLabel = lstLabel_types.SelectedIndex
         strLabel_code = get_value_in_list_box(lstLabel_types)
         strLabel_description = get_value_in_list_box_end(lstLabel_types)
@@ -86,10 +89,10 @@ Public Class frmLabel
                 ' Nothing the array stays unset.
                 ReDim arrLabel_path(No_of_Rows - 1)
                 For Each row As DataRow In ds.Tables("object_label_type").Rows
-                    ' Row i's path always sits at arrLabel_path(i), even when that row is left out
-                    ' of the list below.
-                    arrLabel_path(i) = ds.Tables("object_label_type").Rows(i).Item("path")
+                    ' A listed row's path sits at arrLabel_path at the row's position in the list
+                    ' below.
                     If Not IsDBNull(ds.Tables("object_label_type").Rows(i).Item("code")) Then
+                        arrLabel_path(lstLabel_types.Items.Count) = ds.Tables("object_label_type").Rows(i).Item("path")
                         lstLabel_types.Items.Add(ds.Tables("object_label_type").Rows(i).Item("code") & " : " & ds.Tables("object_label_type").Rows(i).Item("description"))
                     End If
                     i = i + 1
