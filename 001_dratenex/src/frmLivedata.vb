@@ -356,7 +356,7 @@ Public Class frmLivedata
                 End If
 
                 ' A value that cannot be parsed adds no point. The panel is told about the error
-                ' instead, but only when it is keyed by the process address.
+                ' instead, under the same key that its series is drawn under.
                 If Double.TryParse(strLast_process_value, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, dblLast_process_value) Then
                     ' A known process is drawn under its process name. An unknown one is drawn
                     ' under its address, and that name is also used for its pane and panel.
@@ -384,9 +384,10 @@ Public Class frmLivedata
                         End If
                     End If
                 Else
-                    If dictMin_max_current_controls.ContainsKey(strProcess_address) Then
-                        If dictMin_max_current_controls(strProcess_address) IsNot Nothing Then
-                            dictMin_max_current_controls(strProcess_address).notify_error()
+                    Dim strPanel_key As String = If(dictLivedata_items.ContainsKey(strProcess_name), dictLivedata_items(strProcess_name).strProcess_name, strProcess_address)
+                    If dictMin_max_current_controls.ContainsKey(strPanel_key) Then
+                        If dictMin_max_current_controls(strPanel_key) IsNot Nothing Then
+                            dictMin_max_current_controls(strPanel_key).notify_error()
                         End If
                     End If
 
@@ -1338,15 +1339,13 @@ Public Class frmLivedata
                             Dim strKeyValuePair As String = arrKVPManual(index)
                             If strKeyValuePair <> "" Then
                                 Dim arrKVPPair As String() = Strings.Split(strKeyValuePair, separator_kvp2)
-                                ' Unlike the file branch, keys already in the dictionary are not
+                                ' As in the file branch, keys already in the dictionary are
                                 ' overwritten here.
-                                If Not dictAccepted_manual_values.ContainsKey(arrKVPPair(0)) Then
-                                    ' Values are stored as PointF text, for example "{X=80,
-                                    ' Y=20}". Braces, letters and '=' are stripped, and the rest
-                                    ' is split on the comma into "80" and " 20".
-                                    Dim strValues As String() = Strings.Split(Regex.Replace(arrKVPPair(1), "[\{\}a-zA-Z=]", ""), ",")
-                                    dictAccepted_manual_values.Add(arrKVPPair(0), New PointF(Convert.ToDouble(strValues(0)), Convert.ToDouble(strValues(1))))
-                                End If
+                                ' Values are stored as PointF text, for example "{X=80,
+                                ' Y=20}". Braces, letters and '=' are stripped, and the rest
+                                ' is split on the comma into "80" and " 20".
+                                Dim strValues As String() = Strings.Split(Regex.Replace(arrKVPPair(1), "[\{\}a-zA-Z=]", ""), ",")
+                                dictAccepted_manual_values(arrKVPPair(0)) = New PointF(Convert.ToDouble(strValues(0), Globalization.CultureInfo.InvariantCulture), Convert.ToDouble(strValues(1), Globalization.CultureInfo.InvariantCulture))
                             End If
                         Next
 
@@ -1482,14 +1481,15 @@ Public Class frmLivedata
     End Sub
 
     ''' <summary>
-    ''' Only a user close stops the timers. If a fetch is still running, the close is cancelled and
+    ''' Only a user close that is not turned into a minimize stops the timers. If a fetch is still
+    ''' running, the close is cancelled and
     ''' repeated from RunWorkerCompleted.
     ''' </summary>
     Private Sub frmProcess_data_live_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             modShared.logg("Closing down application.")
-            If e.CloseReason = CloseReason.UserClosing Then
+            If e.CloseReason = CloseReason.UserClosing AndAlso Not (Not bolEdit_mode And bolDashboard) Then
                 modShared.logg("frmLivedata - FormClosing disable all timers.")
                 'Disable all timers otherwise they will try and start another backgroundworker and possible erase data from the file.
                 timAdd_series.Enabled = False
@@ -1675,9 +1675,9 @@ Public Class frmLivedata
                 processes += bolHorizontal.ToString & separator_settings
                 processes += bolShow_legend.ToString & separator_settings
                 For Each kvp As KeyValuePair(Of String, PointF) In dictAccepted_manual_values
-                    ' PointF.ToString gives the "{X=.., Y=..}" form that load_settings strips with
+                    ' The "{X=.., Y=..}" form, in invariant culture, is what load_settings strips with
                     ' its regex.
-                    processes += kvp.Key & separator_kvp2 & kvp.Value.ToString & separator_kvp
+                    processes += kvp.Key & separator_kvp2 & "{X=" & kvp.Value.X.ToString(Globalization.CultureInfo.InvariantCulture) & ", Y=" & kvp.Value.Y.ToString(Globalization.CultureInfo.InvariantCulture) & "}" & separator_kvp
                 Next
                 processes += separator_settings
                 processes += strBackground_color & separator_settings
