@@ -113,7 +113,7 @@ Public Class frmLivedata2
                 Dim strProcess_name As String
                 Dim intRecord_no As Integer
                 For Each row As DataRow In dtProcess_data_table.Rows
-                    strProcess = row("process_address")
+                    strProcess = IIf(IsDBNull(row("process_address")), "", row("process_address"))
                     If Not IsDBNull(strProcess) AndAlso Not String.IsNullOrEmpty(strProcess) Then
                         strProcess_name = IIf(IsDBNull(row("process_name")), "", row("process_name"))
                         intRecord_no = IIf(IsDBNull(row("record_no")), -1, row("record_no"))
@@ -176,7 +176,7 @@ Public Class frmLivedata2
             For Each row2 As DataRow In dsTemporary_subscription_data.Tables(0).Rows
                 strProcess_address = row2("process_address")
                 strSerie_name = row2("process_name")
-                Dim datStamp As Date = Date.Parse(row2("last_process_value_date"))
+                Dim datStamp As Date = If(IsDBNull(row2("last_process_value_date")), Date.MinValue, Date.Parse(row2("last_process_value_date")))
                 Dim str_value As String = ""
                 If Not IsDBNull(row2("last_process_value")) Then
                     ' Values are normalised for the invariant parse below. A comma decimal becomes
@@ -224,10 +224,11 @@ Public Class frmLivedata2
                     End If
                 Else
                     ' A value that does not parse as a number plots nothing. It marks the panel
-                    ' keyed by the process address as in error.
-                    If dictMin_max_current_controls.ContainsKey(strProcess_address) Then
-                        If Not dictMin_max_current_controls(strProcess_address) Is Nothing Then
-                            dictMin_max_current_controls(strProcess_address).notify_error()
+                    ' of that series as in error.
+                    Dim strPanel_key As String = If(dictLivedata_items.ContainsKey(strSerie_name), dictLivedata_items(strSerie_name).strProcess_name, strProcess_address)
+                    If dictMin_max_current_controls.ContainsKey(strPanel_key) Then
+                        If Not dictMin_max_current_controls(strPanel_key) Is Nothing Then
+                            dictMin_max_current_controls(strPanel_key).notify_error()
                         End If
                     End If
                 End If
@@ -1136,7 +1137,7 @@ Public Class frmLivedata2
                                     ' becomes "25, 5", giving upper 25 and lower 5. Keys already
                                     ' in the dictionary are not overwritten.
                                     strMid = Regex.Replace(strSubItems(1), "[\{\}a-zA-Z=]", "")
-                                    Dim strSubItems2() = Split(strMid, ",")
+                                    Dim strSubItems2() = Split(strMid, ", ")
                                     dictAccepted_manual_values.Add(strSubItems(0), New PointF(Convert.ToDouble(strSubItems2(0)), Convert.ToDouble(strSubItems2(1))))
 
                                 End If
@@ -1242,6 +1243,7 @@ Public Class frmLivedata2
                 dsTemporary_subscription_data = Nothing
             End If
         Catch ex As Exception
+            dsTemporary_subscription_data = Nothing
             logg("Exception in frmLivedata - bwData_loader_DoWork, message: " & ex.Message)
         End Try
 
@@ -1272,7 +1274,7 @@ Public Class frmLivedata2
     Private Sub frmProcess_data_live_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             logg("Closing down application.")
-            If e.CloseReason = CloseReason.UserClosing Then
+            If e.CloseReason = CloseReason.UserClosing And Not (bolEdit_mode = False And bolDashboard) Then
                 logg("frmLivedata - FormClosing disable all timers.")
                 timAdd_series.Enabled = False
                 timAdjust_y_axis.Interval = 5
