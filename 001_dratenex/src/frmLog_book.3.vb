@@ -504,6 +504,10 @@ Partial Public Class frmLog_book
         Dim intLog_book_view As Integer = -1
 
         Try
+            StrSite = "View Log book"
+            If bolCheck_security = True Then
+                intLog_book_view = check_security(StrSite)
+            End If
 
             If frmClient.usClient.Usertype >= intLog_book_view Then
 
