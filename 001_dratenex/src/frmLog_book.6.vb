@@ -247,11 +247,9 @@ Partial Public Class frmLog_book
                                     If IsDBNull(dsLog_book.Tables("object_log_book").Rows(0).Item("planned_start_time")) = False Then
                                         dtmLog_book_start_time = CDate(Trim(CStr(dsLog_book.Tables("object_log_book").Rows(0).Item("planned_start_time"))))
                                     Else
-                                        ' CDate of an empty string raises an exception here, so a
-                                        ' saved row with a null planned_start_time goes to the
-                                        ' Catch, and the function returns False even though the
-                                        ' service already returned the record.
-                                        dtmLog_book_start_time = CDate("")
+                                        ' A saved row with a null planned_start_time falls back to
+                                        ' the planned date and time entered for this save.
+                                        dtmLog_book_start_time = dtmLog_book_date
                                     End If
                                     If IsDBNull(dsLog_book.Tables("object_log_book").Rows(0).Item("create_record_emp")) = False Then
                                         strcreated_by = CStr(dsLog_book.Tables("object_log_book").Rows(0).Item("create_record_emp"))
@@ -308,7 +306,7 @@ Partial Public Class frmLog_book
                 objws = webservicelocal_proxy()
             End If
             Dim dataset_Log_book_time As DataSet = objws.fensavo_get_log_book_time(StrCompany_id, StrCompany_key, intChoosen_log_book)
-            If dataset_Log_book_time.Tables("object_log_book_time").Rows.Count = 0 Then
+            If IsNothing(dataset_Log_book_time) OrElse dataset_Log_book_time.Tables("object_log_book_time").Rows.Count = 0 Then
                 bolTime = False
             Else
                 bolTime = True
@@ -453,7 +451,7 @@ Partial Public Class frmLog_book
     Private Sub load_employee(ByVal chosen_combobox As ComboBox)
         Dim inti As Integer = 0
         Try
-            Dim intNum As Integer = AlUser.Count
+            Dim intNum As Integer = If(IsNothing(AlUser), 0, AlUser.Count)
             If IsNothing(AlUser) = False Then
                 chosen_combobox.Items.Clear()
                 For inti = 0 To intNum - 1
