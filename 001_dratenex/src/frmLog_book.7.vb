@@ -103,7 +103,7 @@ Partial Public Class frmLog_book
                     If Not IsDBNull(ds_log_book.Tables("object_log_book").Rows(0).Item("planned_start_time")) Then
                         dt_planned_start_time = ds_log_book.Tables("object_log_book").Rows(0).Item("planned_start_time")
                     Else
-                        dt_planned_start_time = ""
+                        dt_planned_start_time = Nothing
                     End If
                     strClose_record_emp = "-"
                     If Not IsDBNull(ds_log_book.Tables("object_log_book").Rows(0).Item("create_record_emp")) Then
@@ -112,7 +112,7 @@ Partial Public Class frmLog_book
                         strCreate_record_emp = ""
                     End If
                     load_new_log_book(strEmployee, strOther_equipment, intPriority, strProb_desc, strRes_des, strTool, strStatus, strCategory, strDepartment,
-                                       strLocation, strLocationDetail, strMachine_id, strEmployee_name, dt_planned_start_time.ToString, strCreate_record_emp, strClose_record_emp, "")
+                                       strLocation, strLocationDetail, strMachine_id, strEmployee_name, If(dt_planned_start_time = Nothing, "", dt_planned_start_time.ToString), strCreate_record_emp, strClose_record_emp, "")
                     intCategory = cmbNew_category.SelectedIndex
                     set_location_label(intCategory)
                     tabLog_book.SelectTab(tabpNew)
@@ -248,7 +248,7 @@ Partial Public Class frmLog_book
                 Case 3
                     strFilter1 = get_value_in_combobox(cmbLog_book_filter1)
                     strFilter4 = get_value_in_combobox(cmbLog_book_filter4)
-                    If IsNumeric(txtLog_book_filter1.Text) Then strFilter2 = txtLog_book_filter1.Text
+                    If IsNumeric(txtLog_book_filter1.Text) Then strFilter2 = txtLog_book_filter1.Text Else strFilter2 = ""
                     Select Case cmbLog_book_filter3.Text
                         Case tlFensavo.Tl(580)
                             strFilter3 = "-"
@@ -427,7 +427,7 @@ Partial Public Class frmLog_book
             Dim myProcess As New Process()
             With myProcess.StartInfo
                 .FileName = strLog_book_new_file_path
-                .WorkingDirectory = strLog_book_new_file_path
+                .WorkingDirectory = System.IO.Path.GetDirectoryName(strLog_book_new_file_path)
                 .WindowStyle = ProcessWindowStyle.Normal
             End With
             myProcess.Start()
@@ -489,6 +489,7 @@ Partial Public Class frmLog_book
                 If intCnt > 0 Then
                     For i = 0 To intCnt - 1
                         intPos = InStr(strLocation, ":") - 1
+                        If intPos < 0 Then intPos = strLocation.Length
                         strLocationCode = Trim(Strings.Left(strLocation, intPos))
                         If arrLocation_detail_location(i) = strLocationCode Then
                             cmbNew_location_detail.Items.Add(arrLocation_detail_code(i) & " : " & arrLocation_detail_description(i))
