@@ -32,7 +32,7 @@ Partial Public Class frmLog_book
             Next
         End If
         get_department_list(1, cmbReport_location_department)
-        choose_value_in_combobox(cmbReport_list_department, strLog_book_department)
+        choose_value_in_combobox(cmbReport_location_department, strLog_book_department)
         get_zone_category_list(2, cmbReport_location_zone_from, cmbReport_location_zone_to)
         get_zone_category_list(3, cmbReport_location_category_from, cmbReport_location_category_to)
         load_category(cmbReport_location_log_book_category_from)
@@ -85,8 +85,10 @@ Partial Public Class frmLog_book
         strDepartment = get_value_in_combobox(cmbReport_location_department)
         get_machine_list_dep(cmbReport_location_machine_from, cmbReport_location_machine_to, strDepartment)
         ' The machine range is reset to the full span whenever the department changes. An empty
-        ' machine list makes this assignment throw.
-        cmbReport_location_machine_from.SelectedIndex = 0
+        ' machine list is left without a selection.
+        If cmbReport_location_machine_from.Items.Count() > 0 Then
+            cmbReport_location_machine_from.SelectedIndex = 0
+        End If
         intNumberOfRows = cmbReport_location_machine_from.Items.Count() - 1
         cmbReport_location_machine_to.SelectedIndex = intNumberOfRows
     End Sub
@@ -239,7 +241,9 @@ Partial Public Class frmLog_book
     Private Sub picLog_book_paus_Click(sender As Object, e As EventArgs) Handles picLog_book_paus.Click
         ' Pausing banks the seconds since the last start into timer_total, so resuming continues
         ' the count. Example: run 90 s, pause, play again, and 30 s later the display shows 120.
-        timer_total = timer_total + DateDiff(DateInterval.Second, timer_start, Now)
+        If timer_on Then
+            timer_total = timer_total + DateDiff(DateInterval.Second, timer_start, Now)
+        End If
         timer_on = False
         lblLog_book_clock_status.Text = tlFensavo.Tl(759)
     End Sub
@@ -407,7 +411,9 @@ Partial Public Class frmLog_book
 
         strDepartment = get_value_in_combobox(cmbReport_list_department)
         get_machine_list_dep(cmbReport_list_log_bok_machine_from, cmbReport_list_log_bok_machine_to, strDepartment)
-        cmbReport_list_log_bok_machine_from.SelectedIndex = 0
+        If cmbReport_list_log_bok_machine_from.Items.Count() > 0 Then
+            cmbReport_list_log_bok_machine_from.SelectedIndex = 0
+        End If
         intNumberOfRows = cmbReport_list_log_bok_machine_from.Items.Count() - 1
         cmbReport_list_log_bok_machine_to.SelectedIndex = intNumberOfRows
     End Sub
