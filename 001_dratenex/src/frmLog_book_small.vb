@@ -442,12 +442,17 @@ Public Class frmLog_book_small
                         Else
                         End If
 
-                        ' The service result is not read; the list reloads and the form resets
-                        ' after any call that does not throw.
-                        objws.fensavo_save_log_book_2_4_B(StrCompany_id, StrCompany_key, True, strMachine_id, strDepartment, strStatus, strAssign_maint_department, _
+                        ' A Nothing dataset (the save failed) is reported and the form is kept;
+                        ' otherwise the list reloads and the form resets.
+                        Dim dsResult As DataSet
+                        dsResult = objws.fensavo_save_log_book_2_4_B(StrCompany_id, StrCompany_key, True, strMachine_id, strDepartment, strStatus, strAssign_maint_department, _
                                                            strCategory, strActivity_code, strTechnician, strLocation, strLocation_detail, strProblem_description, _
                                                            strSolving_description, 0, frmClient.usClient.Username, idNumber, dtMSQL_date_time, _
                                                            strRecord_serial_no, intChoosen_log_book, strEmployee, strRemarks, strOperation)
+                        If dsResult Is Nothing Then
+                            MsgBox(tlFensavo.Tl(318), vbExclamation)
+                            Exit Function
+                        End If
                         load_log_books_list()
                         txtEmployee.Text = ""
                         cmbLocation_detail.Items.Clear()
