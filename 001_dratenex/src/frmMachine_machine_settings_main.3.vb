@@ -485,6 +485,8 @@ Partial Public Class frmMachine_machine_settings_main
             End If
 
         Catch ex As Exception
+            dsMachine_machine_property_available = Nothing
+            dsMachine_machine_property_selected = Nothing
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message)
         End Try
     End Sub
