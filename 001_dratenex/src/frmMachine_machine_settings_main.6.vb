@@ -79,8 +79,8 @@ Partial Public Class frmMachine_machine_settings_main
     Private Sub bgwLoad_property_parts_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_property_machines.DoWork
         Try
             ' This runs off the UI thread; the results go into fields that RunWorkerCompleted
-            ' reads on the UI thread. If a service call throws, the fields keep their earlier
-            ' values and those are shown again.
+            ' reads on the UI thread. If a service call throws, both fields are cleared so the
+            ' grids are emptied.
             If intSearched_property_record_no <> -1 Then
                 dsAvailable_property_parts = objwsAdmin.fensavo_get_available_property_machine_machines(StrCompany_id, StrCompany_key, intSearched_property_record_no)
                 dsSelected_property_parts = objwsAdmin.fensavo_get_selected_property_machine_machines(StrCompany_id, StrCompany_key, intSearched_property_record_no)
@@ -92,6 +92,8 @@ Partial Public Class frmMachine_machine_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message)
+            dsAvailable_property_parts = Nothing
+            dsSelected_property_parts = Nothing
         End Try
     End Sub
 
@@ -440,14 +442,16 @@ Partial Public Class frmMachine_machine_settings_main
 
         ''' <summary>
         ''' An Integer, or any object whose ToString parses as an integer, is compared with Id, e.g.
-        ''' 7 or "7" equals the item with Id 7. A TextToId whose Text parses as a number is
-        ''' therefore compared by that Text, not by its Id.
+        ''' 7 or "7" equals the item with Id 7. A TextToId is always compared by its Id, even
+        ''' when its Text parses as a number.
         ''' </summary>
         Public Overrides Function Equals(obj As Object) As Boolean
             Dim intCompare As Integer
 
             If obj Is Nothing Then
                 Equals = False
+            ElseIf TypeOf obj Is TextToId Then
+                Equals = (CType(obj, TextToId).Id = Id)
             Else
                 If Int32.TryParse(obj.ToString, intCompare) Then
                     Equals = (intCompare = Id)
