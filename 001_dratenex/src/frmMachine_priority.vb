@@ -68,6 +68,7 @@ Public Class frmMachine_priority
             ' Text starts after the icon's height plus 20 pixels: a 25-pixel icon puts the text 45
             ' pixels from the item's left edge.
             e.Graphics.DrawString(strPriority_description(e.Index), listFont, Brushes.Black, e.Bounds.X + imgPriority_company(e.Index).Height + 20, e.Bounds.Y)
+            listFont.Dispose()
 
         End If
 
