@@ -578,14 +578,14 @@ Public Class frmMachine_setting
     Private Sub load_opc_values()
         ' A request made while a read is running is dropped. The running read re-enables the timer
         ' when it ends.
-        If Not bgwLoad_opc_values.IsBusy Then bgwLoad_opc_values.RunWorkerAsync()
+        If Not bgwLoad_opc_values.IsBusy Then bgwLoad_opc_values.RunWorkerAsync(If(dtProperty_settings Is Nothing, Nothing, dtProperty_settings.Copy()))
     End Sub
 
     Private Sub gvMachine_setting_part_type_property_RowCellStyle(sender As Object, e As RowCellStyleEventArgs) Handles gvMachine_setting.RowCellStyle
         Try
             Dim g As GridView = sender
             Select Case e.Column.FieldName
-                Case "machine_id"
+                Case If(lstMachines IsNot Nothing AndAlso lstMachines.Contains(e.Column.FieldName) AndAlso e.Column.FieldName <> strSearch_machine_id, e.Column.FieldName, "machine_id")
                     If Not lstMachines Is Nothing AndAlso lstMachines.Contains(e.Column.FieldName) AndAlso IsDBNull(e.CellValue) Then
                         e.Appearance.BackColor = Color.Gray
                     End If
@@ -623,7 +623,7 @@ Public Class frmMachine_setting
     Private Sub bgwLoad_opc_values_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_opc_values.DoWork
         Try
             dictOpc_values.Clear()
-            For Each DataRow As DataRow In dtProperty_settings.Rows
+            For Each DataRow As DataRow In CType(e.Argument, DataTable).Rows
                 If Not IsDBNull(DataRow("property_opc_record_link")) AndAlso Not IsDBNull("property_record_link") Then
                     Dim intProperty_opc_record_link As Integer = DataRow("property_opc_record_link")
                     Dim intProperty_record_link As Integer = DataRow("property_record_link")
