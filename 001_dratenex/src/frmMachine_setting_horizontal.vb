@@ -2,7 +2,7 @@ Public Class frmMachine_setting_horizontal
     Private strSelected_machine As String
     ''' <summary>
     ''' -1 means no part type. It is set once, from strSelected_part_type_id, when the selection
-    ''' lists load. Add and copy send this value, not the part type picked in the combo.
+    ''' lists load. Add sends this value, not the part type picked in the combo.
     ''' </summary>
     Private intSelected_part_type_record_link As Integer = -1
     Private strSelected_part_type_id As String
@@ -359,7 +359,7 @@ Public Class frmMachine_setting_horizontal
                 For Each updated_value As ValueChange In lstUpdated_values
                     Dim dtNewRow As DataRow = dtSend_data.NewRow
                     dtNewRow("property_set_value") = updated_value.value
-                    dtNewRow("machine_id") = strSearch_machine_id
+                    dtNewRow("machine_id") = updated_value.machine_id
                     dtNewRow("part_no") = updated_value.part_no
                     dtNewRow("part_type_record_link") = updated_value.part_type_record_link
                     dtNewRow("value_priority") = updated_value.value_priority
@@ -420,6 +420,7 @@ Public Class frmMachine_setting_horizontal
         End If
 
         Dim strSource_part_no As String = ""
+        Dim intSource_part_type_record_link As Integer = -1
         If gvMachine_setting.SelectedRowsCount > 0 Then
             Try
                 ' A DBNull part_no fails the String conversion and is caught, so such a row counts
@@ -429,6 +430,12 @@ Public Class frmMachine_setting_horizontal
                 strSource_part_no = ""
                 logg("Exception in frmMachine_setting_horizontal - btnCopy_row_Click, message: " & ex.Message)
             End Try
+            Try
+                ' A missing part type fails the Integer conversion and is sent as -1.
+                intSource_part_type_record_link = gvMachine_setting.GetRowCellValue(gvMachine_setting.GetSelectedRows(0), "part_type_record_link")
+            Catch ex As Exception
+                intSource_part_type_record_link = -1
+            End Try
         End If
 
         If Not String.IsNullOrEmpty(strSource_part_no) Then
@@ -436,7 +443,7 @@ Public Class frmMachine_setting_horizontal
             If Not String.IsNullOrEmpty(strNew_part_no) Then
                 ' The copy keeps the part type: the same record link is passed for the source part
                 ' and the new part.
-                If objws.fensavo_machine_setting_copy_settings(StrCompany_id, StrCompany_key, strSearch_machine_id, strSource_part_no, intSelected_part_type_record_link, strNew_part_no, intSelected_part_type_record_link) Then
+                If objws.fensavo_machine_setting_copy_settings(StrCompany_id, StrCompany_key, strSearch_machine_id, strSource_part_no, intSource_part_type_record_link, strNew_part_no, intSource_part_type_record_link) Then
                     Call load_machine_setting_data()
                     Call restore_xml_settings(gcMachine_setting, lhLayout_handler)
                 Else
