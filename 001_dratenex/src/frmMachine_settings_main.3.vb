@@ -36,8 +36,8 @@ Partial Public Class frmMachine_settings_main
                 intField_length = 0
             End Try
 
-            ' The service reports failure through its return value. An exception is only logged,
-            ' and the user sees nothing.
+            ' The service reports failure through its return value. An exception is logged,
+            ' and the user is told the property was not created.
             Dim blnRet As Boolean = objwsAdmin.fensavo_create_property_16_1_64(StrCompany_id, StrCompany_key, strDescription, intProperty_group_link, intView_order, strUnit, intField_length, strNote)
             If blnRet = False Then
                 MsgBox("Misslyckades med att skapa egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
@@ -50,6 +50,7 @@ Partial Public Class frmMachine_settings_main
             load_property_and_property_group()
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnProperty_save_as_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Misslyckades med att skapa egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
         End Try
     End Sub
 
@@ -409,7 +410,7 @@ Partial Public Class frmMachine_settings_main
 
             ' A false Selected after the dialog means nothing was chosen, and no service call is
             ' made.
-            Dim f = New frmOpc_item_selection(strMachine_properties_machine_id)
+            Using f = New frmOpc_item_selection(strMachine_properties_machine_id)
             f.ShowDialog(Me)
             If f.Selected Then
                 Dim intTalvorix_machine_property_record_no As Integer
@@ -430,6 +431,7 @@ Partial Public Class frmMachine_settings_main
                 End If
                 load_available_and_selected_machine_properties()
             End If
+            End Using
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnSet_selected_machine_group_opc_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
