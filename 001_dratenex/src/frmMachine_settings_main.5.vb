@@ -212,8 +212,9 @@ Partial Public Class frmMachine_settings_main
             ' Company "5011" gets the horizontal view as a modal dialog. All others get a
             ' non-modal view owned by this form, which keeps it above this form.
             If StrCompany_id = "5011" Then
-                Dim frmMachine_setting_horizontal As New frmMachine_setting_horizontal()
-                frmMachine_setting_horizontal.ShowDialog(Me)
+                Using frmMachine_setting_horizontal As New frmMachine_setting_horizontal()
+                    frmMachine_setting_horizontal.ShowDialog(Me)
+                End Using
                 Exit Sub
             End If
             Dim frmMachine_setting As New frmMachine_setting(Nothing, Nothing, Nothing, False)
