@@ -110,6 +110,7 @@ Public Class frmMail_server
             End If
         Catch ex As Exception
             logg("Exception in frmMail_server - btnSave_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("An error occurred while saving settings. See logg for more info.", MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 
