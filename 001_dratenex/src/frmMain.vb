@@ -14,8 +14,8 @@ Public Class frmMain
             etouchForm.Anchor = shpMain_program_area.Anchor
             etouchForm.Form1_Load(Me, e)
 
-            tlstrip.Parent = Me
             tlstrip = etouchForm.ToolStrip1
+            tlstrip.Parent = Me
             tlstrip.Items.Add(etouchForm.ToolStrip1.Items(0))
             tlstrip.LayoutStyle = etouchForm.ToolStrip1.LayoutStyle
             tlstrip.Location = shpMain_menu.Location
