@@ -95,6 +95,8 @@ Public Class frmManual_scrap
 
                         Dim cbMyCombobox As DevExpress.XtraEditors.ComboBoxEdit = DirectCast(objComboBox, DevExpress.XtraEditors.ComboBoxEdit)
 
+                        cbMyCombobox.Properties.Items.Clear()
+
                         For Each row As DataRow In dtMain.Rows
 
                             cbMyCombobox.Properties.Items.Add(New TextToValue(row(data.codeName), row(data.codeName) & " - " & row(data.descriptionName)))
@@ -258,6 +260,10 @@ Public Class frmManual_scrap
 
     Private Sub frmManual_report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CenterToParent()
+    End Sub
+
+    Private Sub frmManual_report_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.DataManager = Nothing
     End Sub
 
 End Class
