@@ -223,7 +223,7 @@ Public Class frmMaterial_delivery_and_withdrawal
         Dim drRow As DataRow
         Dim strPlannedMaterial_no As String
         Dim strErrorList As String
-        Dim drError_rows As New ArrayList
+        drError_rows = New ArrayList
         Dim lSuccess_saved As Boolean = True
         Dim strProgress As String = ""
         Dim strComponentLineNo As String
@@ -338,8 +338,8 @@ Public Class frmMaterial_delivery_and_withdrawal
                 strProgress = "47"
                 For Each drError_row As DataRow In drError_rows
                     strProgress = "48"
-                    strErrorList &= IIf(drError_row.Table.Columns.Contains("material_no"), drError_row("material_no"), "-").ToString + vbCrLf
-                    strMaterial_nos_with_error = strMaterial_nos_with_error + drError_row("material_no").ToString + ";"
+                    strErrorList &= If(drError_row.Table.Columns.Contains("material_no"), drError_row("material_no").ToString, "-") + vbCrLf
+                    strMaterial_nos_with_error = strMaterial_nos_with_error + If(drError_row.Table.Columns.Contains("material_no"), drError_row("material_no").ToString, "-") + ";"
                 Next
                 strProgress = "49"
                 RaiseEvent saved_material_delivery_and_withdrawal(strMaterial_nos_with_error)
