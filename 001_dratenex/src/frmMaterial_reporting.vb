@@ -27,12 +27,12 @@ Public Class frmMaterial_reporting
             pDr_row = dr
 
             assign_data_row_values()
-            ' prepare_form reads bolTraceable, which load_material_card_info sets afterwards, so
-            ' the batch fields follow its initial value.
+            load_material_card_info(card_no, strPart_no)
+
+            ' prepare_form reads bolTraceable, which load_material_card_info has set, so
+            ' the batch fields follow the material card.
             prepare_form()
             translate_form()
-
-            load_material_card_info(card_no, strPart_no)
 
             ' ShowDialog blocks until the form is closed. Exceptions are logged and not passed to
             ' the caller.
@@ -192,6 +192,7 @@ Public Class frmMaterial_reporting
             al_column_headers.Add("code")
             al_column_headers.Add("description")
 
+            al_select_fields.Add("code")
             al_select_fields.Add("description")
 
             frmKey.show_input_form(str_scrap_reason, "tabpInput_choose_by_grid", tlFensavo, Nothing, Nothing, 200, "Fensavo - eTouch", "Välj kassationsorsak", 0, 0, ds_scrap_reasons, "", al_column_headers, al_select_fields, "", False, False, Nothing, Nothing, False, False, False, 0, "", False)
