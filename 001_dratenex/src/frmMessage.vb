@@ -473,6 +473,7 @@ Public Class frmMessage
                 dtTypes = ds.Tables(0)
             End If
         Catch ex As Exception
+            logg("Exception in frmMessage - download_message_types, message: " & ex.Message)
         End Try
     End Sub
     Private Sub fill_gc_message_types()
