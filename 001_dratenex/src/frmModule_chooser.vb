@@ -40,6 +40,7 @@ Public Class frmModule_chooser
         For Each pvm In lstModule
           cbxModules.Items.Add(New ModuleListEntry(pvm.Name, pvm))
         Next
+        cbxModules.SelectedIndex = 0
       End If
     Catch ex As Exception
 
