@@ -125,7 +125,7 @@ Partial Public Class frmMy_day
                 If first = True Then
                     first_row = 0
                     intShow_first = first_row
-                    intShow_last = 54
+                    intShow_last = 53
                 Else
                     first_row = intShow_first - 6
                     intShow_first = intShow_first - 6
@@ -269,7 +269,7 @@ Partial Public Class frmMy_day
                 If Not IsDBNull(dataset.Tables("object_tmp_my_day_view").Rows(i)("trans_date")) Then
                     objMy_day.Trans_date = dataset.Tables("object_tmp_my_day_view").Rows(i)("trans_date")
                 Else
-                    objMy_day.Trans_date = CDate("")
+                    objMy_day.Trans_date = Nothing
                 End If
                 If Not IsDBNull(dataset.Tables("object_tmp_my_day_view").Rows(i)("hour")) Then
                     objMy_day.Trans_hour = dataset.Tables("object_tmp_my_day_view").Rows(i)("hour")
@@ -289,7 +289,7 @@ Partial Public Class frmMy_day
                 If Not IsDBNull(dataset.Tables("object_tmp_my_day_view").Rows(i)("shift")) Then
                     objMy_day.Shift_code = dataset.Tables("object_tmp_my_day_view").Rows(i)("shift")
                 Else
-                    objMy_day.Shift_code = CInt("")
+                    objMy_day.Shift_code = 0
                 End If
                 If Not IsDBNull(dataset.Tables("object_tmp_my_day_view").Rows(i)("stop_reason")) Then
                     objMy_day.Stop_reason = dataset.Tables("object_tmp_my_day_view").Rows(i)("stop_reason")
