@@ -40,7 +40,7 @@ Partial Public Class frmMy_day
 
                     strstatus = "R" 'status = run
                     ' One call is sent per chosen slot. If a call throws, the slots before it are
-                    ' already sent, the rest are not, and the reload below is skipped.
+                    ' already sent, the rest are not, and the grid is reloaded in the error handler.
                     objws.fensavo_update_transaction_status_3_0_S(StrCompany_id, StrCompany_key, 1, strMachine_id, strdatetime_run, strdatetime_stop, "", strstatus, strMachine_id)
                 End If
 
@@ -54,6 +54,13 @@ Partial Public Class frmMy_day
 
         Catch ex As Exception
             logg("Error btnChange_to_run_time_Click, " & ex.Message)
+            MsgBox("Alla valda tider kunde inte ändras!", MsgBoxStyle.Exclamation, "Min dag")
+            Try
+                empty_my_day()
+                load_my_day()
+            Catch ex2 As Exception
+                logg("Error btnChange_to_run_time_Click, " & ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -114,6 +121,9 @@ Partial Public Class frmMy_day
             tabMy_day.SelectTab(tabpMy_day)
         Catch ex As Exception
             logg("Error btnStop_reasonsave_Click, " & ex.Message)
+            MsgBox("Alla valda tider kunde inte ändras!", MsgBoxStyle.Exclamation, "Min dag")
+            empty_my_day()
+            load_my_day()
         End Try
     End Sub
     Private Sub lblMy_day_time_Click(sender As Object, e As EventArgs) Handles lblMy_day_time1.Click, lblMy_day_time8.Click, lblMy_day_time7.Click, lblMy_day_time6.Click, lblMy_day_time5.Click, lblMy_day_time4.Click, lblMy_day_time3.Click, lblMy_day_time2.Click, lblMy_day_time9.Click
@@ -367,6 +377,9 @@ Partial Public Class frmMy_day
 
         Catch ex As Exception
             logg("Error btnCreate_overtime_Click, " & ex.Message)
+            MsgBox("Alla valda tider kunde inte ändras!", MsgBoxStyle.Exclamation, "Min dag")
+            empty_my_day()
+            load_my_day()
         End Try
     End Sub
 
@@ -402,6 +415,9 @@ Partial Public Class frmMy_day
 
         Catch ex As Exception
             logg("Error btnDelete_overtime_Click, " & ex.Message)
+            MsgBox("Alla valda tider kunde inte ändras!", MsgBoxStyle.Exclamation, "Min dag")
+            empty_my_day()
+            load_my_day()
         End Try
     End Sub
 
