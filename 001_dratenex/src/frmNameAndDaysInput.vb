@@ -109,7 +109,7 @@ Public Class frmNameAndDaysInput
                     gvOverview.Columns("available_for_all").Caption = tlFensavo.Tl(3870)
 
                     gvOverview.Columns("string_value").VisibleIndex = 0
-                    gvOverview.Columns("days").VisibleIndex = 1
+                    If gvOverview.Columns("days").Visible Then gvOverview.Columns("days").VisibleIndex = 1
                     gvOverview.Columns("username").VisibleIndex = 2
                     gvOverview.Columns("available_for_all").VisibleIndex = 3
 
