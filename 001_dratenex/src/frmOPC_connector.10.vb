@@ -194,7 +194,7 @@ Partial Public Class frmOpc_connector
                     Else
                         add_to_logg_queue("frmOpc_connector - log_collector_io_value, Collector_io_value " + processParameter.Parameter_name + " is not a boolean or integer or double. Value: " + processParameter.Item.Value.ToString + ".", modOpc_logg_level.LOGG_SUBSCRIPTION, processParameter.Machine_id)
 
-                        If processParameter.Collector_io_value.ToString >= processParameter.Collector_io_high_from_value And processParameter.Collector_io_value <= processParameter.Collector_io_high_to_value Then
+                        If processParameter.vtqItem.Value.ToString >= processParameter.Collector_io_high_from_value And processParameter.vtqItem.Value.ToString <= processParameter.Collector_io_high_to_value Then
                             add_to_logg_queue("frmOpc_connector - log_collector_io_value, Collector_io_value " + processParameter.Parameter_name + " is between: " + processParameter.Collector_io_high_from_value.ToString + " and " + processParameter.Collector_io_high_to_value.ToString + ". I/O value is 1.", modOpc_logg_level.LOGG_READ_OPC, processParameter.Machine_id)
 
                             dictMachines(processParameter.Machine_id).setIOValue(processParameter.Collector_io_value, 1, processParameter.vtqItem.Quality = 192)
@@ -296,7 +296,7 @@ Partial Public Class frmOpc_connector
                     If String.IsNullOrEmpty(changeValue.Value) OrElse changeValue.Value = processParameter.vtqItem.Value Then
                         If dictProcess_parameters.ContainsKey(changeValue.Record_no) Then
                             If dictMachines.ContainsKey(dictProcess_parameters(changeValue.Record_no).Machine_id) Then
-                                If Not dictMachines(processParameter.Machine_id).LoggingEnabled Then
+                                If Not dictMachines(dictProcess_parameters(changeValue.Record_no).Machine_id).LoggingEnabled Then
                                     add_to_logg_queue("frmOpc_connector - log_on_other_value_change, logging is currently not on for machine " + dictProcess_parameters(changeValue.Record_no).Machine_id + ". Item " + dictProcess_parameters(changeValue.Record_no).Parameter_name + " will not be logged.", modOpc_logg_level.LOGG_SUBSCRIPTION, processParameter.Machine_id)
 
                                     ' This leaves the whole method, so the remaining entries in
@@ -309,7 +309,7 @@ Partial Public Class frmOpc_connector
 
                             Dim sql As SQL_Write
 
-                            If Not processParameter.vtqItem Is Nothing Then
+                            If Not dictProcess_parameters(changeValue.Record_no).vtqItem Is Nothing Then
                                 ' The row holds the linked parameter's own last value and quality
                                 ' but takes the changed parameter's time, so all rows from one
                                 ' change share a timestamp.
