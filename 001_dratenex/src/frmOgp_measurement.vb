@@ -57,7 +57,7 @@ Public Class frmOgp_measurement
         Try
             ' A result with no tables or no columns shows the "no data" message instead of binding
             ' the grid.
-            If dsData.Tables.Count > 0 AndAlso dsData.Tables(0).Columns.Count > 0 Then
+            If dsData IsNot Nothing AndAlso dsData.Tables.Count > 0 AndAlso dsData.Tables(0).Columns.Count > 0 Then
                 gcMain.DataSource = dsData.Tables(0)
                 ' The default layout is built only when no saved layout loads. All columns are
                 ' hidden, three fixed columns take positions 0 to 2, and each *_actual_value
