@@ -167,6 +167,7 @@ Partial Public Class frmOpc_connector
                                             End If
                                         Catch ex As Exception
                                             add_to_logg_queue("check_scrap on processParameter " & processParameter.Record_no & ", exception: " & ex.Message, modOpc_logg_level.LOGG_EXCEPTION, Nothing, "")
+                                            scrap_number = "none"
                                         End Try
                                     Else
                                         scrap_number = CStr(dictProcess_parameters(processParameter.Scrap_code_from_other_process_value_record_link).vtqItem.Value)
