@@ -233,10 +233,10 @@ Partial Public Class frmOpc_connector
                         If opcMachine.PreviousMachineTransactionTimestamp = Nothing Then
                             opcMachine.PreviousMachineTransactionTimestamp = Now
                         Else
-                            ' Once a Previous timestamp catches up with the last written one, it
-                            ' is pinned to that value and nothing is queued, so a Previous write
+                            ' While the current time has not moved past the last written one, the
+                            ' Previous timestamp is pinned to that value and nothing is queued, so a Previous write
                             ' never duplicates or precedes an existing trans_time.
-                            If opcMachine.PreviousMachineTransactionTimestamp.ToString("yyyy-MM-dd HH:mm:ss") <= opcMachine.LastMachineTransactionTimestamp.ToString("yyyy-MM-dd HH:mm:ss") Then
+                            If Now.ToString("yyyy-MM-dd HH:mm:ss") <= opcMachine.LastMachineTransactionTimestamp.ToString("yyyy-MM-dd HH:mm:ss") Then
                                 'As soon as we reach the first timestamp already inserterd into the local fensavo db - get out or clear the timestamp (if we have moved at least 1 second)
                                 opcMachine.PreviousMachineTransactionTimestamp = opcMachine.LastMachineTransactionTimestamp
                                 Exit Sub
@@ -262,7 +262,7 @@ Partial Public Class frmOpc_connector
                 strSQL &= " VALUES('" & Replace(CStr(opcMachine.CounterValues(0).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(1).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(2).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(3).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(4).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(5).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(6).Value), "'", "''") & "', '" & Replace(CStr(opcMachine.CounterValues(7).Value), "'", "''") & "', '" & Replace(opcMachine.MachineId, "'", "''") & "', '" & opcMachine.LastMachineTransactionTimestamp.ToString("yyyy-MM-dd HH:mm:ss") & "')"
                 add_to_sql_write_queue(New SQL_Write(strSQL, objConnection, 1, SQL_Write.Priority.Low))
             Else
-                add_to_logg_queue("OPC_Machine - writeToFensavoLocal, machine: " & opcMachine.MachineId & " is not initialized.", modOpc_logg_level.LOGG_COPY_TO_FENSAVO, Nothing, "")
+                add_to_logg_queue("OPC_Machine - writeToFensavoLocal, machine: " & If(opcMachine Is Nothing, "", opcMachine.MachineId) & " is not initialized.", modOpc_logg_level.LOGG_COPY_TO_FENSAVO, Nothing, "")
             End If
         Catch ex As Exception
             add_to_logg_queue("Exception in OPC_Machine - writeToFensavoLocal, message: " & ex.Message, modOpc_logg_level.LOGG_EXCEPTION, Nothing, "")
