@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 Imports dratenex.OPCSubscriptionManager
 Imports dratenex.modShared
 Imports Newtonsoft.Json
@@ -397,14 +398,15 @@ Partial Public Class frmOpc_connector
                         If IsDBNull(dtProcess_data_table.Rows(i)("collector_io_high_from_value")) Then
                             strCollector_io_high_from_value = Double.MinValue
                         Else
-                            ' The text is first parsed with the current culture's number format.
-                            ' If that fails, every comma is replaced with a dot and the text is
-                            ' parsed again. If both attempts fail, Double.MinValue is stored,
+                            ' The text is first parsed with the current culture's number format,
+                            ' without thousands separators. If that fails, every comma is replaced
+                            ' with a dot and the text is parsed again with the invariant culture.
+                            ' If both attempts fail, Double.MinValue is stored,
                             ' which is also the value used for NULL.
                             Dim temp_collector_io_high_from_value As String = dtProcess_data_table.Rows(i)("collector_io_high_from_value")
-                            If Not Double.TryParse(temp_collector_io_high_from_value, strCollector_io_high_from_value) Then
+                            If Not Double.TryParse(temp_collector_io_high_from_value, NumberStyles.Float, CultureInfo.CurrentCulture, strCollector_io_high_from_value) Then
                                 ' Lyckades inte med punkt, prova med kommatecken
-                                If Not Double.TryParse(temp_collector_io_high_from_value.Replace(",", "."), strCollector_io_high_from_value) Then
+                                If Not Double.TryParse(temp_collector_io_high_from_value.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, strCollector_io_high_from_value) Then
                                     strCollector_io_high_from_value = Double.MinValue
                                 End If
                             End If
@@ -417,9 +419,9 @@ Partial Public Class frmOpc_connector
                             ' Same two-step parse as the from-value above. Text that parses
                             ' neither way, and a NULL, both give Double.MinValue.
                             Dim temp_collector_io_high_to_value As String = dtProcess_data_table.Rows(i)("collector_io_high_to_value")
-                            If Not Double.TryParse(temp_collector_io_high_to_value, strCollector_io_high_to_value) Then
+                            If Not Double.TryParse(temp_collector_io_high_to_value, NumberStyles.Float, CultureInfo.CurrentCulture, strCollector_io_high_to_value) Then
                                 ' Lyckades inte med punkt, prova med kommatecken
-                                If Not Double.TryParse(temp_collector_io_high_to_value.Replace(",", "."), strCollector_io_high_to_value) Then
+                                If Not Double.TryParse(temp_collector_io_high_to_value.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, strCollector_io_high_to_value) Then
                                     strCollector_io_high_to_value = Double.MinValue
                                 End If
                             End If
@@ -436,9 +438,9 @@ Partial Public Class frmOpc_connector
                                 ' unparseable text and NULL give 0, and this block's Try also maps
                                 ' any conversion error to 0.
                                 Dim temp_divide_value_by As String = dtProcess_data_table.Rows(i)("divide_value_by")
-                                If Not Double.TryParse(temp_divide_value_by, dblDivide_value_by) Then
+                                If Not Double.TryParse(temp_divide_value_by, NumberStyles.Float, CultureInfo.CurrentCulture, dblDivide_value_by) Then
                                     ' Lyckades inte med punkt, prova med komma
-                                    If Not Double.TryParse(temp_divide_value_by.Replace(",", "."), dblDivide_value_by) Then
+                                    If Not Double.TryParse(temp_divide_value_by.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, dblDivide_value_by) Then
                                         dblDivide_value_by = 0
                                     End If
                                 End If
@@ -1645,10 +1647,10 @@ Partial Public Class frmOpc_connector
                             If Not IsDBNull(dtProcess_data_table.Rows(i)("subscription_expression")) Then
                                 strSubscriptionExpression = dtProcess_data_table.Rows(i)("subscription_expression")
                             Else
-                                strSubscriptionExpression = False
+                                strSubscriptionExpression = ""
                             End If
                         Catch ex As Exception
-                            strSubscriptionExpression = False
+                            strSubscriptionExpression = ""
                         End Try
 
                         Try
