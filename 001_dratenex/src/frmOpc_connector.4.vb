@@ -125,9 +125,9 @@ Partial Public Class frmOpc_connector
     End Sub
     Private Sub load_csv_settings()
         Try
-            ' ReadAllText keeps the whole file, including any trailing newline. If the file is
+            ' ReadAllText reads the whole file; any trailing line break is removed. If the file is
             ' missing, the error is logged and the folder keeps its previous value.
-            strCSV_source_folder = My.Computer.FileSystem.ReadAllText(strOpc_connector_dir & IO.Path.DirectorySeparatorChar & "csv_manager_setting.txt")
+            strCSV_source_folder = My.Computer.FileSystem.ReadAllText(strOpc_connector_dir & IO.Path.DirectorySeparatorChar & "csv_manager_setting.txt").TrimEnd(ControlChars.Cr, ControlChars.Lf)
         Catch ex As Exception
             logg("Exception in opc_connector - load_csv_settings, message: " & ex.Message, modOpc_logg_level.LOGG_EXCEPTION, Nothing)
         End Try
