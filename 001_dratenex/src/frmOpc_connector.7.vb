@@ -319,7 +319,7 @@ Partial Public Class frmOpc_connector
                 End If
             End If
         Catch ex As Exception
-
+            add_to_logg_queue("Exception in frmOpc_connector - frmOpc_connector_KeyDown, message: " & ex.Message)
         End Try
     End Sub
 
