@@ -165,7 +165,7 @@ Partial Public Class frmOpc_connector
             ' found in this poll.
             zumbach.bolZumbach_changed = False
 
-            Dim tcpClient As New System.Net.Sockets.TcpClient(zumbach.strZumbach_server, zumbach.intZumbach_port)
+            Using tcpClient As New System.Net.Sockets.TcpClient(zumbach.strZumbach_server, zumbach.intZumbach_port)
             ' ASCII class to send message.
             Dim sendBytes As [Byte]() = System.Text.Encoding.ASCII.GetBytes(zumbach.strZumbach_message)
             Dim tcpStream As System.Net.Sockets.NetworkStream = tcpClient.GetStream()            ' Send to server
@@ -206,6 +206,7 @@ Partial Public Class frmOpc_connector
             ' Cleanup.            
             tcpStream.Close()
             tcpClient.Close()
+            End Using
         Catch ex As Exception
             zumbach.strZumbach_status = "Exception, " & ex.Message
             logg("Exception in frmOpc_connector - bgwZumbach_test_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
