@@ -250,7 +250,7 @@ Public Class frmOpc_connector_analyzer
                 lblLower_limit_code.Text = "-"
             End If
         Catch ex As Exception
-
+            logg("Exception in frmOpc_connector_analyzer - refreshOpc_limits, message: " & ex.Message)
         End Try
 
     End Sub
@@ -283,7 +283,7 @@ Public Class frmOpc_connector_analyzer
             ' This needs processParam, Limit_Handler and cpkQueue to be set. If any is Nothing,
             ' the exception message goes to the cpk_export log instead of the export.
             Dim sbPrint As New StringBuilder
-            sbPrint.Append("CPK-Export")
+            sbPrint.AppendLine("CPK-Export")
             sbPrint.AppendLine("               CPK: " & processParam.Limit_Handler.cpkQueue.CpkValue)
             sbPrint.AppendLine("                CP: " & processParam.Limit_Handler.cpkQueue.CpValue)
             sbPrint.AppendLine("           Average: " & processParam.Limit_Handler.cpkQueue.Average)
