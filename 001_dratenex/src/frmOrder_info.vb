@@ -190,7 +190,7 @@ Public Class frmOrder_info
             ' This reuses dblParam_value, which still holds the stop time in hours from the line
             ' above, so the two lines must stay in this order. The total is stop time plus machine
             ' run time: stop 1800 s and run 9000 s give 0.5 + 2.5 = 3.
-            lblOrder_info_tot_time.Text = Math.Round((dblParam_value + IIf(IsDBNull(dsInfo.Tables(0).Rows(0)("machine_run_time")) = True, 0, dsInfo.Tables(0).Rows(0)("machine_run_time") / 3600)), 2)
+            lblOrder_info_tot_time.Text = Math.Round((dblParam_value + If(IsDBNull(dsInfo.Tables(0).Rows(0)("machine_run_time")) = True, 0, dsInfo.Tables(0).Rows(0)("machine_run_time") / 3600)), 2)
 
             'Scrap
             If IsDBNull(dsInfo.Tables(0).Rows(0)("scrap_qty")) Then dblParam_value = 0.0 Else dblParam_value = dsInfo.Tables(0).Rows(0)("scrap_qty")
@@ -212,10 +212,10 @@ Public Class frmOrder_info
             lblOrder_info_setup_type.Text = IIf(IsDBNull(dsInfo.Tables(0).Rows(0)("setup_type")) = True, "-", dsInfo.Tables(0).Rows(0)("setup_type"))
             lblOrder_info_setup_note.Text = IIf(IsDBNull(dsInfo.Tables(0).Rows(0)("setup_note")) = True, "-", dsInfo.Tables(0).Rows(0)("setup_note"))
             'New params 20220526
-            txtOrder_info_runtime_machine.Text = Math.Round(IIf(IsDBNull(dsInfo.Tables(0).Rows(0)("machine_run_time")) = True, "0", dsInfo.Tables(0).Rows(0)("machine_run_time") / 3600), 2)
+            txtOrder_info_runtime_machine.Text = Math.Round(If(IsDBNull(dsInfo.Tables(0).Rows(0)("machine_run_time")) = True, "0", dsInfo.Tables(0).Rows(0)("machine_run_time") / 3600), 2)
             ' Both new figures are converted from seconds to hours. The "0" used for DBNull is
             ' converted to a number by Math.Round.
-            txtOrder_info_stoptime_during_prod_time.Text = Math.Round(IIf(IsDBNull(dsInfo.Tables(0).Rows(0)("stop_time_during_prod_time")) = True, "0", dsInfo.Tables(0).Rows(0)("stop_time_during_prod_time") / 3600), 2)
+            txtOrder_info_stoptime_during_prod_time.Text = Math.Round(If(IsDBNull(dsInfo.Tables(0).Rows(0)("stop_time_during_prod_time")) = True, "0", dsInfo.Tables(0).Rows(0)("stop_time_during_prod_time") / 3600), 2)
 
         Catch ex As Exception
             logg("Errors occurred in frmOrder_info, load_info, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
