@@ -23,9 +23,10 @@ Public Class frmOverview_settings
         Try
             ' CSng parses with the current culture and throws on non-numeric text; the Catch shows
             ' the same warning.
-            sngFont_size = CSng(tbxFont_size.Text)
+            Dim sngNew_size As Single = CSng(tbxFont_size.Text)
             ' Accepts 5 to 30 inclusive; any other value keeps the dialog open.
-            If sngFont_size >= 5 And sngFont_size <= 30 Then
+            If sngNew_size >= 5 And sngNew_size <= 30 Then
+                sngFont_size = sngNew_size
                 Me.Close()
             Else
                 MsgBox(tlFensavo.Tl(2167) + "." + tlFensavo.Tl(2168) + ".", MsgBoxStyle.Information, tlFensavo.Tl(2167))
