@@ -160,7 +160,7 @@ Public Class frmPallet_flag_history
 
             If print_ok = False Then
                 show_three_second_message(tlFensavo.Tl(5113), Me, New Point(300, 400), 3)
-            Else
+            ElseIf all_rows.Count <> 1 Then
                 show_three_second_message(tlFensavo.Tl(1829), Me, Nothing, 2)
             End If
         Catch ex As Exception
@@ -325,7 +325,7 @@ Public Class frmPallet_flag_history
         ' These are view row handles, so GetRow follows the grid's current sort and filter.
         Dim rows_to_Cancel() As Integer = ucPrinting_history.gvGrid_view.GetSelectedRows
         Dim cancel_result, cancel_message As String
-        cancel_result = ""
+        cancel_result = "OK"
         cancel_message = ""
 
         Try
@@ -336,10 +336,13 @@ Public Class frmPallet_flag_history
             End If
 
             For Each current_row As Integer In rows_to_Cancel
-                ' The message after the loop depends only on the last row's result. cancel_message
+                ' The message after the loop reports the last row that failed, if any. cancel_message
                 ' holds the record_no of the last row that failed.
-                cancel_result = objws.fensavo_cancel_pallet_flag_erp_reportings_status_21_3_0(StrCompany_id, StrCompany_key, ucPrinting_history.gvGrid_view.GetRow(current_row).Item("record_no"))
-                If cancel_result <> "OK" Then cancel_message = ucPrinting_history.gvGrid_view.GetRow(current_row).Item("record_no").ToString
+                Dim row_result As String = objws.fensavo_cancel_pallet_flag_erp_reportings_status_21_3_0(StrCompany_id, StrCompany_key, ucPrinting_history.gvGrid_view.GetRow(current_row).Item("record_no"))
+                If row_result <> "OK" Then
+                    cancel_result = row_result
+                    cancel_message = ucPrinting_history.gvGrid_view.GetRow(current_row).Item("record_no").ToString
+                End If
             Next
 
             If UCase(cancel_result) <> "OK" Then
@@ -513,7 +516,7 @@ Public Class frmPallet_flag_history
 
             If print_ok = False Then
                 show_three_second_message(tlFensavo.Tl(5113), Me, New Point(300, 400), 3)
-            Else
+            ElseIf all_rows.Count <> 1 Then
                 show_three_second_message(tlFensavo.Tl(1829), Me, Nothing, 2)
             End If
         Catch ex As Exception
@@ -530,6 +533,10 @@ Public Class frmPallet_flag_history
         Dim iFrmKeyboard As New frmKeyboard
 
         Try
+            If IsNothing(all_rows) OrElse all_rows.Count = 0 Then
+                show_three_second_message(tlFensavo.Tl(4716), Me.ParentForm, Nothing, 3)
+                Exit Sub
+            End If
             If Not IsNothing(all_rows) Then
                 Dim objSend = New FensavoJsonSendData(FensavoJsonFunctions.Functions.sf367)
                 ' The suggested copy count is asked for the first selected row only. The number
