@@ -294,10 +294,11 @@ Public Class frmPart_setting
                                 drNew("property_opc_record_link") = IIf(intProperty_opc_record_link = -1, DBNull.Value, intProperty_opc_record_link)
                                 drNew("part_property_record_link") = intPart_property_record_link
                                 drNew("unit") = strUnit
-                                ' Grouping key "order: description", e.g. 3 and "Temperatur" give
-                                ' "3: Temperatur"; CustomDrawGroupRow shows only the part after
-                                ' the colon.
-                                drNew("group") = intGroup_order & ": " & strGroup_description
+                                ' Grouping key "order: description", with the order padded to
+                                ' 10 digits so the keys sort as text in numeric order, e.g. 3 and
+                                ' "Temperatur" give "0000000003: Temperatur"; CustomDrawGroupRow
+                                ' shows only the part after the colon.
+                                drNew("group") = IntegerToString(intGroup_order, 10) & ": " & strGroup_description
                                 dtSettings.Rows.Add(drNew)
 
                             End If
@@ -562,9 +563,9 @@ Public Class frmPart_setting
                 Dim strGroup_value As String = objGroup_value.ToString
 
                 Try
-                    ' Shows the text after the colon of the grouping key, e.g. "3: Temperatur"
-                    ' shows "Temperatur" and "0: " shows "<Ingen grupp>". A key without a colon is
-                    ' shown as it is.
+                    ' Shows the text after the colon of the grouping key, e.g. "...: Temperatur"
+                    ' shows "Temperatur" and an empty description shows "<Ingen grupp>". A key
+                    ' without a colon is shown as it is.
                     If String.IsNullOrEmpty(strGroup_value.Split(":")(1).Trim) Then
                         info.GroupText = "<Ingen grupp>"
                     Else
