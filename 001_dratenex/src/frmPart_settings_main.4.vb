@@ -93,8 +93,8 @@ Partial Public Class frmPart_settings_main
     Private Sub bgwLoad_available_and_selected_part_properties_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_available_and_selected_part_properties.DoWork
         Try
             If Not String.IsNullOrEmpty(strPart_properties_part_no) Then
-                ' If this call throws, the next one is skipped and dsPart_property_selected keeps
-                ' whatever it held before. The exception is only logged.
+                ' If this call throws, the next one is skipped and both datasets are set to
+                ' Nothing in the catch. The exception is only logged.
                 dsPart_property_available = objwsAdmin.fensavo_get_available_part_properties(StrCompany_id, StrCompany_key, strPart_properties_part_no, intPart_properties_group_record_link)
                 dsPart_property_selected = objwsAdmin.fensavo_get_selected_part_properties(StrCompany_id, StrCompany_key, strPart_properties_part_no)
             Else
@@ -102,6 +102,8 @@ Partial Public Class frmPart_settings_main
                 dsPart_property_selected = Nothing
             End If
         Catch ex As Exception
+            dsPart_property_available = Nothing
+            dsPart_property_selected = Nothing
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
@@ -308,28 +310,29 @@ Partial Public Class frmPart_settings_main
                 MsgBox("Var god välj en maskin.", MsgBoxStyle.Information, "OPC")
                 Exit Sub
             End If
-            Dim frmDialog As New frmOpc_item_selection(strPart_properties_part_no)
-            frmDialog.ShowDialog(Me)
+            Using frmDialog As New frmOpc_item_selection(strPart_properties_part_no)
+                frmDialog.ShowDialog(Me)
 
-            ' If the dialog closes without a selection, nothing is sent and the lists are not
-            ' reloaded.
-            If frmDialog.Selected Then
-                Dim intProperty_no As Integer
-                ' The selected grid is checked first, so if both grids have one row each, the
-                ' update path wins and the available row is ignored.
-                If gvSelected_part_property.SelectedRowsCount = 1 Then
-                    intProperty_no = gvSelected_part_property.GetRow(gvSelected_part_property.GetSelectedRows()(0))("record_no")
-                    If Not objwsAdmin.fensavo_update_machine_setting_machine_property(StrCompany_id, StrCompany_key, intProperty_no, frmDialog.Selected_Id) Then
-                        MsgBox("Misslyckades med att uppdatera egenskapen på maskinen med det valda OPC värdet.", MsgBoxStyle.Exclamation, "OPC")
+                ' If the dialog closes without a selection, nothing is sent and the lists are not
+                ' reloaded.
+                If frmDialog.Selected Then
+                    Dim intProperty_no As Integer
+                    ' The selected grid is checked first, so if both grids have one row each, the
+                    ' update path wins and the available row is ignored.
+                    If gvSelected_part_property.SelectedRowsCount = 1 Then
+                        intProperty_no = gvSelected_part_property.GetRow(gvSelected_part_property.GetSelectedRows()(0))("record_no")
+                        If Not objwsAdmin.fensavo_update_machine_setting_machine_property(StrCompany_id, StrCompany_key, intProperty_no, frmDialog.Selected_Id) Then
+                            MsgBox("Misslyckades med att uppdatera egenskapen på maskinen med det valda OPC värdet.", MsgBoxStyle.Exclamation, "OPC")
+                        End If
+                    ElseIf gvAvailable_machine_property.SelectedRowsCount = 1 Then
+                        intProperty_no = gvAvailable_machine_property.GetRow(gvAvailable_machine_property.GetSelectedRows()(0))("record_no")
+                        If Not objwsAdmin.fensavo_create_machine_setting_machine_property(StrCompany_id, StrCompany_key, strPart_properties_part_no, intProperty_no, frmDialog.Selected_Id) Then
+                            MsgBox("Misslyckades med att lägga egenskapen på maskinen med det valda OPC värdet.", MsgBoxStyle.Exclamation, "OPC")
+                        End If
                     End If
-                ElseIf gvAvailable_machine_property.SelectedRowsCount = 1 Then
-                    intProperty_no = gvAvailable_machine_property.GetRow(gvAvailable_machine_property.GetSelectedRows()(0))("record_no")
-                    If Not objwsAdmin.fensavo_create_machine_setting_machine_property(StrCompany_id, StrCompany_key, strPart_properties_part_no, intProperty_no, frmDialog.Selected_Id) Then
-                        MsgBox("Misslyckades med att lägga egenskapen på maskinen med det valda OPC värdet.", MsgBoxStyle.Exclamation, "OPC")
-                    End If
+                    load_available_and_selected_part_properties()
                 End If
-                load_available_and_selected_part_properties()
-            End If
+            End Using
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnSet_selected_machine_group_opc_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
