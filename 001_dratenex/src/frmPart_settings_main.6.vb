@@ -102,6 +102,8 @@ Partial Public Class frmPart_settings_main
                 dsSelected_property_parts = Nothing
             End If
         Catch ex As Exception
+            dsAvailable_property_parts = Nothing
+            dsSelected_property_parts = Nothing
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
