@@ -170,7 +170,7 @@ Partial Public Class frmPart_settings_main
         Try
             If gvAvailable_default_part_settings.SelectedRowsCount() > 0 Then
                 For Each ir As Integer In gvAvailable_default_part_settings.GetSelectedRows()
-                    ' CInt throws on an empty record_no. The Catch then skips the reload, and rows
+                    ' CInt throws on an empty record_no. The Catch then reloads the grid, and rows
                     ' sent before that stay added on the server.
                     Dim record_no As Integer = CInt(gvAvailable_default_part_settings.GetRowCellValue(ir, "record_no"))
 
@@ -186,6 +186,8 @@ Partial Public Class frmPart_settings_main
 
         Catch ex As Exception
             logg("Exception in btnAdd_selected_default_part_settings_Click, message: " & ex.Message)
+            MsgBox(ex.Message, vbExclamation)
+            load_default_part_settings()
 
         End Try
 
@@ -197,7 +199,7 @@ Partial Public Class frmPart_settings_main
             If gvSelected_default_part_settings.SelectedRowsCount() > 0 Then
                 For Each ir As Integer In gvSelected_default_part_settings.GetSelectedRows()
                     ' each row is its own service call. If one fails, the rows before it stay
-                    ' removed and the grid is not reloaded.
+                    ' removed and the Catch reloads the grid.
                     Dim record_no As Integer = CInt(gvSelected_default_part_settings.GetRowCellValue(ir, "record_no"))
 
                     ' Remove the setting from default settings
@@ -212,6 +214,8 @@ Partial Public Class frmPart_settings_main
 
         Catch ex As Exception
             logg("Exception in btnRemove_selected_default_part_settings_Click, message: " & ex.Message)
+            MsgBox(ex.Message, vbExclamation)
+            load_default_part_settings()
 
         End Try
 
