@@ -61,6 +61,17 @@ Public Class frmPdf_controller
         End Try
     End Sub
 
+    Private Sub frmPdf_controller_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler pdfViewer.ZoomChanged, AddressOf pdfViewer_ZoomChanged
+    End Sub
+
+    Private Sub frmPdf_controller_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Visible Then
+            RemoveHandler pdfViewer.ZoomChanged, AddressOf pdfViewer_ZoomChanged
+            AddHandler pdfViewer.ZoomChanged, AddressOf pdfViewer_ZoomChanged
+        End If
+    End Sub
+
     Private Sub btnSave_pdf_settings_Click(sender As Object, e As EventArgs) Handles btnSave_pdf_settings.Click
         'encadenamiento de eventos del tipo evClick_formA -> evClick_FormB
         RaiseEvent SaveSettingsClicked()
