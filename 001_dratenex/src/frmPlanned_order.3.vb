@@ -19,6 +19,7 @@ Partial Public Class frmPlanned_order
     End Sub
 
     Private Sub btnPlanned_order_create_operation_Click(sender As Object, e As EventArgs) Handles btnPlanned_order_create_operation.Click
+        Try
         'Work order exists?
         If objws.fensavo_check_existing_order_3_0_R(StrCompany_id, StrCompany_key, Trim(txtPlanned_order_work_order_no.Text), strMachine_id) Then
             MsgBox(tlFensavo.Tl(1799), MsgBoxStyle.Exclamation, "Fensavo - Client")
@@ -37,6 +38,9 @@ Partial Public Class frmPlanned_order
                 Exit Sub
             End If
         End If
+        Catch ex As Exception
+            logg("Exception in frmPlanned_order - btnPlanned_order_create_operation_Click, message: " + ex.Message)
+        End Try
 
 
     End Sub
