@@ -33,13 +33,13 @@ Partial Public Class frmPlanned_order
         Dim planned_qty As Double
         Dim st_time As DateTime
         ' This is reset before the Try so that a failed service call or a Nothing result leaves it
-        ' at 0. It is set to the row count before the quantity text is parsed. A bad quantity
-        ' therefore leaves intShow_total at the row count while AlPlanned_order is empty.
+        ' at 0. It is set to the row count before the quantity text is parsed. Any exception sets
+        ' it back to 0 in the Catch.
         intShow_total = 0
 
         ' The list is cleared before the Try, so it never holds orders of two different parts. If
-        ' an exception is thrown part-way through the loop, the orders built for earlier rows stay
-        ' in the list. In that case empty_planned_order and fill_planned_order are both skipped.
+        ' an exception is thrown part-way through the loop, the Catch clears the list again and
+        ' empties the planned orders, so no partial or stale orders remain.
         AlPlanned_order.Clear()
         Try
             ' When BolProxy is True, objws is replaced with the result of webservicelocal_proxy()
@@ -1324,9 +1324,12 @@ Partial Public Class frmPlanned_order
         Catch ex As Exception
             ' Every exception in the load ends here, including a failed service call, a missing
             ' column, a bad cast, a missing table and a bad quantity text. It is logged and not
-            ' rethrown. empty_planned_order and fill_planned_order are skipped on this path, so
-            ' whatever they would update is left as it was before the call.
+            ' rethrown. The list and the total are reset and empty_planned_order runs, so nothing
+            ' from an earlier part or a partial load is left shown.
             logg("error load_planned order(), " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            AlPlanned_order.Clear()
+            intShow_total = 0
+            empty_planned_order()
         End Try
 
     End Sub
