@@ -31,7 +31,7 @@ Partial Public Class frmPlanned_order
                 ' copied below has already passed through it.
                 convertFromLocalToDBTime(dsEdit_details)
                 ' If the result has no table named object_planned_work_order, Tables returns
-                ' Nothing and this line throws. The catch logs it, and the rows are not reset.
+                ' Nothing and this line throws. The catch logs it and resets the rows.
                 intEdit_details_total = dsEdit_details.Tables("object_planned_work_order").Rows.Count
                 intShow_total = intEdit_details_total
                 ' Rows are read by index i rather than through dr. i advances once per pass, so it
@@ -146,8 +146,9 @@ Partial Public Class frmPlanned_order
             End If
         Catch ex As Exception
             ' An exception part way leaves AlPlanned_order holding the rows read so far and skips
-            ' both the reset and the fill.
+            ' the fill. The rows are reset here.
             logg("error edit_planned order(), " + ex.Message)
+            empty_planned_order()
         End Try
     End Sub
 
