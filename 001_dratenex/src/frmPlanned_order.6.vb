@@ -9,8 +9,8 @@ Partial Public Class frmPlanned_order
             rcount = 0
             ' Control indices come in blocks of ten, one block per field, and row r of a block is
             ' at block start + r. Here the upper bound is 29 - (10 - Count), so each loop visits
-            ' exactly AlPlanned_order.Count rows, which must not exceed ten.
-            number_of_posts = 10 - AlPlanned_order.Count
+            ' AlPlanned_order.Count rows, at most ten, as in fill_planned_order.
+            number_of_posts = 10 - Math.Min(AlPlanned_order.Count, 10)
             For ccount = 20 To 29 - number_of_posts
                 strMachine = AlPlanned_order_controls.Item(ccount).selectedItem
                 ' An empty machine makes the result False but does not stop the loop. No message
@@ -169,9 +169,9 @@ Partial Public Class frmPlanned_order
                 Next
             End If
         Catch ex As Exception
-            ' An unexpected exception is only logged. The function then returns whatever OK held
-            ' at that point.
+            ' An unexpected exception is logged and the function then returns False.
             logg("Error read_planned_order(), " & ex.Message)
+            OK = False
         End Try
         read_planned_order = OK
     End Function
