@@ -191,8 +191,8 @@ Partial Public Class frmPlanned_order
 
                     tfm.BringToFront()
                     tfm.WindowState = FormWindowState.Normal
-                    ' Any exception here, such as from the cast, ends the handler silently because
-                    ' the Catch below is empty. The wait form is still closed after the Try.
+                    ' Any exception here, such as from the cast, ends the handler and is logged by
+                    ' the Catch below. The wait form is still closed after the Try.
                     CType(tfm, frmAdmin).open_parts_form(sender, e)
                 End If
             Next
@@ -216,7 +216,7 @@ Partial Public Class frmPlanned_order
                     security_level = check_security(StrSite)
                 End If
 
-                ' CDbl throws if Usertype is not numeric; the empty Catch swallows this and no
+                ' CDbl throws if Usertype is not numeric; the Catch logs this and no
                 ' form opens.
                 If CDbl(usFensavo.Usertype) >= security_level Then
                     Dim afrmAdmin As New frmAdmin
@@ -227,6 +227,7 @@ Partial Public Class frmPlanned_order
                 End If
             End If
         Catch ex As Exception
+            logg("Exception in frmPlanned_order - btnAdmin_parts_Click, message: " & ex.Message)
         End Try
 
         ' This sits outside the Try so the wait form is closed even when an exception ended the
