@@ -248,7 +248,7 @@ Public Class frmPrint_dialogue
             If bolShow_file_list Then
                 strRes(1) = ""
             End If
-            ' The copy count is returned as text. It has only been checked with IsNumeric.
+            ' The copy count is returned as text. It has been checked to be a number above zero.
             strRes(2) = txtPrint_dialogue_copies.Text
 
         Catch ex As Exception
@@ -295,7 +295,7 @@ Public Class frmPrint_dialogue
                 strRes = tlFensavo.Tl(1351) + " " + tlFensavo.Tl(2719)
                 Return strRes
             Else
-                If Not IsNumeric(txtPrint_dialogue_copies.Text) Then
+                If Not IsNumeric(txtPrint_dialogue_copies.Text) OrElse CDbl(txtPrint_dialogue_copies.Text) <= 0 Then
                     strRes = tlFensavo.Tl(1351) + " " + tlFensavo.Tl(2720)
                     Return strRes
                 End If
