@@ -223,7 +223,7 @@ Public Class frmProcess_data_live
                 dtProcess_data_table.DefaultView.Sort = "process_address ASC"
                 Dim tmp_decimals As Integer
                 For Each row As DataRow In dtProcess_data_table.Rows
-                    tmp_process_name = row("process_address")
+                    tmp_process_name = row("process_address").ToString()
                     If Not IsDBNull(tmp_process_name) AndAlso String.IsNullOrEmpty(tmp_process_name) = False Then
                         If Not dictShow_parameter.ContainsKey(tmp_process_name) Then
                             dictShow_parameter.Add(tmp_process_name, True)
@@ -893,7 +893,7 @@ Public Class frmProcess_data_live
                                     End If
                                     ' The axis is rebuilt hidden or shown on every call, so
                                     ' bolShow_y_axis takes effect on the next rebuild.
-                                    right_axisY.Visibility = bolShow_y_axis
+                                    right_axisY.Visibility = If(bolShow_y_axis, DevExpress.Utils.DefaultBoolean.True, DevExpress.Utils.DefaultBoolean.False)
                                     minOverall = minOverall + 1
 
                                 End If
@@ -1089,8 +1089,8 @@ Public Class frmProcess_data_live
                                 If Not dictAccepted_manual_values.ContainsKey(arrkvp(0)) Then
                                     ' A value is stored as PointF.ToString, for example "{X=1.5,
                                     ' Y=2}". Removing braces, letters and "=" leaves "1.5, 2",
-                                    ' which is split at the comma into upper 1.5 and lower 2.
-                                    Dim arrValue() As String = Split(System.Text.RegularExpressions.Regex.Replace(arrkvp(1), "[\{\}a-zA-Z=]", ""), ",")
+                                    ' which is split at the comma and space into upper 1.5 and lower 2.
+                                    Dim arrValue() As String = Split(System.Text.RegularExpressions.Regex.Replace(arrkvp(1), "[\{\}a-zA-Z=]", ""), ", ")
                                     dictAccepted_manual_values.Add(arrkvp(0), New PointF(Convert.ToDouble(arrValue(0)), Convert.ToDouble(arrValue(1))))
                                 End If
                             End If
@@ -1204,6 +1204,7 @@ Public Class frmProcess_data_live
                 dsTemporary_subscription_data = Nothing
             End If
         Catch ex As Exception
+            dsTemporary_subscription_data = Nothing
             logg("Exception in frmProcess_data_live - bwData_loader_DoWork, message: " + ex.Message)
         End Try
     End Sub
@@ -1234,7 +1235,7 @@ Public Class frmProcess_data_live
     Private Sub frmProcess_data_live_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             logg("Closing down application.")
-            If e.CloseReason = CloseReason.UserClosing Then
+            If e.CloseReason = CloseReason.UserClosing AndAlso (bolEdit_mode OrElse Not bolDashboard) Then
                 logg("frmProcess_data_live - FormClosing disable all timers.")
                 timAdd_series.Enabled = False
                 timAdjust_y_axis.Interval = 5
