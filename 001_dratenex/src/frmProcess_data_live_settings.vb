@@ -430,11 +430,14 @@ Public Class frmProcess_data_live_settings
                 c_r.Y = e.Bounds.Y + 2
                 c_r.Width = iSquareDimension
                 c_r.Height = e.Bounds.Height - 5
-                e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.FromName(stringColor)), c_r)
+                Using swatchBrush As New SolidBrush(Drawing.Color.FromName(stringColor))
+                    e.Graphics.FillRectangle(swatchBrush, c_r)
+                End Using
             End If
 
             ' The text starts 38 px from the item's left edge: the 18 px swatch plus a 20 px gap.
             e.Graphics.DrawString(cmbBackground_color.Properties.Items(e.Index), font, Brushes.Black, (e.Bounds.X + iSquareDimension + 20), e.Bounds.Y)
+            font.Dispose()
         End If
         e.Handled = True
     End Sub
@@ -457,9 +460,12 @@ Public Class frmProcess_data_live_settings
                 c_r.Y = e.Bounds.Y + 2
                 c_r.Width = iSquareDimension
                 c_r.Height = e.Bounds.Height - 5
-                e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.FromName(stringColor)), c_r)
+                Using swatchBrush As New SolidBrush(Drawing.Color.FromName(stringColor))
+                    e.Graphics.FillRectangle(swatchBrush, c_r)
+                End Using
             End If
             e.Graphics.DrawString(cmbStrip_color.Properties.Items(e.Index), font, Brushes.Black, (e.Bounds.X + iSquareDimension + 20), e.Bounds.Y)
+            font.Dispose()
         End If
         e.Handled = True
     End Sub
