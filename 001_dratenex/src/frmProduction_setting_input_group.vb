@@ -6,6 +6,7 @@ Public Class frmProduction_setting_input_group
     Dim dsMachine_coupling_left_grid As DataSet
     Dim dsMachine_coupling_right_grid As DataSet
     Dim intInput_groups_id As Integer
+    Dim boolReload_machine_coupling As Boolean
     Dim topRowIndex As Integer
     Dim focusedRowHandle As Integer
     Dim topRowIndex2 As Integer
@@ -396,14 +397,14 @@ Public Class frmProduction_setting_input_group
         End If
 
         frmPssi.ShowDialog(Me)
+        frmPssi.Dispose()
     End Sub
 
     Private Sub load_machine_coupling()
         Try
 
-            ' A request made while a load is running is dropped, not queued. intInput_groups_id is
-            ' written only when no load runs, so DoWork reads a stable id. The grids may then show
-            ' a different group than the combo box selects.
+            ' A request made while a load is running is queued and run when that load completes.
+            ' intInput_groups_id is written only when no load runs, so DoWork reads a stable id.
             If Not bgwLoad_machine_coupling.IsBusy Then
 
                 If cmbMachine_coupling_input_groups.SelectedItem IsNot Nothing Then
@@ -411,6 +412,8 @@ Public Class frmProduction_setting_input_group
                     bgwLoad_machine_coupling.RunWorkerAsync()
                 End If
 
+            Else
+                boolReload_machine_coupling = True
             End If
 
         Catch ex As Exception
@@ -420,8 +423,10 @@ Public Class frmProduction_setting_input_group
 
     Private Sub bgwLoad_machine_coupling_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_machine_coupling.DoWork
         Try
-            ' If either call throws, the dataset fields keep the previous load's data, and the
-            ' completed handler shows that data again.
+            ' If either call throws, its dataset field stays Nothing, and the completed handler
+            ' clears that grid.
+            dsMachine_coupling_left_grid = Nothing
+            dsMachine_coupling_right_grid = Nothing
             dsMachine_coupling_left_grid = objwsAdmin.fensavo_get_available_machine_coupling(StrCompany_id, StrCompany_key, intInput_groups_id)
             dsMachine_coupling_right_grid = objwsAdmin.fensavo_get_selected_machine_coupling(StrCompany_id, StrCompany_key, intInput_groups_id)
         Catch ex As Exception
@@ -495,6 +500,11 @@ Public Class frmProduction_setting_input_group
         Catch ex As Exception
             logg("Exception in frmProduction_setting_input_group - bgwLoad_machine_coupling_RunWorkerCompleted, message: " & ex.Message)
         End Try
+
+        If boolReload_machine_coupling Then
+            boolReload_machine_coupling = False
+            load_machine_coupling()
+        End If
     End Sub
 
     Private Sub cmbMachine_coupling_input_groups_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMachine_coupling_input_groups.SelectedIndexChanged
