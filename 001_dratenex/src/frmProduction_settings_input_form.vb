@@ -66,7 +66,11 @@ Public Class frmProduction_settings_input_form
             ' translate_form sets this caption again on Shown using the same Close_on_update rule,
             ' so both places must stay in agreement.
             If btnUpdate IsNot Nothing Then
-                btnUpdate.Text = tlFensavo.Tl(3272) ' "Stäng och spara"
+                If bolClose_on_update Then
+                    btnUpdate.Text = tlFensavo.Tl(3272) ' "Stäng och spara"
+                Else
+                    btnUpdate.Text = tlFensavo.Tl(43) '"Uppdatera"
+                End If
             End If
         End Set
     End Property
@@ -304,6 +308,7 @@ Public Class frmProduction_settings_input_form
             ' In touch mode the search starts at once, using the preset fields rather than the
             ' combos. The combos may still be loading at this point.
             If Touch Then
+                load_locked_tool_settings()
                 search_production_settings()
                 ' 75 is split evenly over the two bottom rows that hold btnRow_up and btnRow_down.
                 ' Each row gets 37.5 instead of the designer's 15, which makes the arrows large
