@@ -444,7 +444,7 @@ Public Class frmProduction_settings_saved_points
     Private Sub clear_production_settings_saved_points()
         Me.teNote.Text = ""
         Me.cbeMachine_id.SelectedIndex = 0
-        Me.cbeParts.SelectedIndex = 0
+        Me.cbeParts.EditValue = ""
         Me.deTimestamp.DateTime = Now
         Me.cbeProduction_settings_save_point_type.SelectedIndex = 0
         Me.intSelected_point_record_no = -1
