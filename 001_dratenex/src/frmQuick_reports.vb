@@ -207,6 +207,10 @@ Public Class frmQuick_reports
         End Try
     End Sub
 
+    Private Sub bgwLoadReportNames_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadReportNames.RunWorkerCompleted
+        gvSchedules.RefreshData()
+    End Sub
+
     Private Sub btnShow_report_Click(sender As Object, e As EventArgs) Handles btnShow_report.Click
         ShowSelectedReport()
     End Sub
@@ -436,9 +440,12 @@ Public Class frmQuick_reports
                         objData.AddValue("command", "create_once")
                         objData.AddValue("email", strEmail)
                         objData.AddValue("record_no", intRecord_no)
-                        objData.Execute()
 
-                        MsgBox(tlFensavo.Tl(3860) & vbCrLf & strEmail, MsgBoxStyle.Information, tlFensavo.Tl(3830))
+                        If objData.Execute().ValidReturnData Then
+                            MsgBox(tlFensavo.Tl(3860) & vbCrLf & strEmail, MsgBoxStyle.Information, tlFensavo.Tl(3830))
+                        Else
+                            MsgBox(tlFensavo.Tl(2059), MsgBoxStyle.Exclamation, tlFensavo.Tl(3830))
+                        End If
                     Else
 
                         MsgBox(tlFensavo.Tl(3843), MsgBoxStyle.Exclamation, tlFensavo.Tl(3830))
