@@ -116,7 +116,7 @@ Partial Public Class frmQuick_touch
                     ' chosen above and adds the stop duration.
                     Dim strOption As String = divide(strStop_text_configuration, ":")(0)
 
-                    Select Case strOption
+                    Select Case If(IsNumeric(strOption), CDbl(strOption), 0)
                         Case 1
                             strSelected_machine = m.machine_id & vbCrLf & m.current_stop_reason_description
                         Case 2
@@ -167,6 +167,7 @@ Partial Public Class frmQuick_touch
                 Case 5
             End Select
         Catch ex As Exception
+            logg("Errors occurred in frmQuick_touch, draw_machine_status, message : " & ex.Message, FENSAVO_QUICKTOUCH_LOGGFILE_NAME, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
@@ -179,8 +180,7 @@ Partial Public Class frmQuick_touch
     Private Sub load_machines()
         Try
             dsMachines = objws.fensavo_quick_touch_get_machines(strCompany_id, StrCompany_key, "1")
-            fill_machine_array(dsMachines)
-            dtLast_good_data_retrieval = Now()
+            If fill_machine_array(dsMachines) = "OK" Then dtLast_good_data_retrieval = Now()
         Catch ex As Exception
             logg("Errors occurred in frmQuick_touch, load_machines, message : " & ex.Message, FENSAVO_QUICKTOUCH_LOGGFILE_NAME, "yyyy-MM-dd HH:mm:ss", "")
             dtLast_failed_data_retrieval = Now()
@@ -225,7 +225,7 @@ Partial Public Class frmQuick_touch
                 dtLast_failed_data_retrieval = Now()
             End If
 
-            strResult = "OK"
+            If strResult = "" Then strResult = "OK"
         Catch ex As Exception
             logg("Errors occurred in frmQuick_touch, fill_machine_array, message : " & ex.Message, FENSAVO_QUICKTOUCH_LOGGFILE_NAME, "yyyy-MM-dd HH:mm:ss", "")
             dtLast_failed_data_retrieval = Now()
