@@ -86,7 +86,7 @@ Partial Public Class frmQuick_touch
     ''' The prefix decides which slot is updated, so the last machine page and the last stop-reason
     ''' page are remembered separately.
     ''' </summary>
-    Private Sub tabpMachines_and_stop_reasons_TabIndexChanged(sender As Object, e As EventArgs) Handles tabpMachines_and_stop_reasons.TabIndexChanged
+    Private Sub tabpMachines_and_stop_reasons_TabIndexChanged(sender As Object, e As EventArgs) Handles tabpMachines_and_stop_reasons.SelectedIndexChanged
         Try
             If tabpMachines_and_stop_reasons.SelectedTab.Name.Substring(0, 12) = "tabpMachines" Then
                 strCurrently_selected_machine_tab = tabpMachines_and_stop_reasons.SelectedTab.Name
@@ -290,7 +290,7 @@ Partial Public Class frmQuick_touch
 
     ''' <summary>
     ''' The result and the page count are only set here. Any exception is logged and the function
-    ''' still returns ALL_OK.
+    ''' returns NO_STOPREASONS_FOUND.
     ''' </summary>
     Private Function show_stop_reasons(strMachine_name As String) As stop_reason_loaded
         Dim i As Integer = 1
@@ -319,7 +319,7 @@ Partial Public Class frmQuick_touch
             lblQuick_touch_stopreason_machine_header.Text = strLast_selected_machine
             lblQuick_touch_stopreason_machine_header.Visible = True
             ' Relies on bgwLoad_stopreasons having loaded this machine's table. An unknown table
-            ' name throws instead of reporting no reasons.
+            ' name throws, and the Catch then reports no reasons.
             If dsMachine_stop_reasons.Tables(alMachines(intMachine_index - 1).machine_id).Rows.count = 0 Then
                 show_stop_reasons = stop_reason_loaded.NO_STOPREASONS_FOUND
                 Exit Function
@@ -373,6 +373,7 @@ Partial Public Class frmQuick_touch
             tabpMachines_and_stop_reasons.SelectTab(tabpStop_reason_1)
         Catch ex As Exception
             logg("Errors occurred in show_stop_reasons, message : " & ex.Message, FENSAVO_QUICKTOUCH_LOGGFILE_NAME, "yyyy-MM-dd HH:mm:ss", "")
+            Return stop_reason_loaded.NO_STOPREASONS_FOUND
         End Try
         Return stop_reason_loaded.ALL_OK
     End Function
@@ -468,6 +469,8 @@ Partial Public Class frmQuick_touch
             frmSettings.ShowDialog()
         Catch ex As Exception
             logg("Errors occurred in btnQuick_touch_settings_Click, message : " & ex.Message, FENSAVO_QUICKTOUCH_LOGGFILE_NAME, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            frmSettings.Dispose()
         End Try
     End Sub
 
