@@ -265,9 +265,20 @@ Public Class frmQuicktouch_ini
                 Return
             End If
         Catch ex As FileNotFoundException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fensavo - eTouch")
+            Return
         Catch ex As Exception
-            ' A write error is only logged; the main form is still reloaded and the dialog closed.
+            ' A write error is logged and shown; the dialog stays open.
             logg("Error Save ini in attention(btnSave_Click), " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            If Not IsNothing(sw) Then
+                Try
+                    sw.Close()
+                Catch
+                End Try
+                sw = Nothing
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fensavo - eTouch")
+            Return
         End Try
         My.Forms.frmQuick_touch.reload_ini_settings()
         Me.Close()
