@@ -137,15 +137,18 @@ Public Class frmRecreate_calendar
             strFrom_datetime = cbxFrom_date.Text & " " & Format(dtpFrom_time.Value, "yyyy-MM-dd HH:mm:ss").Substring(11, 8)
             strTo_datetime = cbxTo_date.Text & " " & Format(dtpTo_time.Value, "yyyy-MM-dd HH:mm:ss").Substring(11, 8)
             ' The calendar items are built as "id : description", so element 0 is taken as the id;
-            ' a non-numeric prefix makes CInt throw, and that only reaches the log below.
+            ' a non-numeric prefix makes CInt throw, and that is logged and reported below.
             intCalendar_from = CInt(divide(cbxFrom_calendar.Text, ":")(0))
             intCalendar_to = CInt(divide(cbxTo_calendar.Text, ":")(0))
 
             ' Timeout is in milliseconds, so this call gets 10 seconds; the previous value read
-            ' above is put back after the call returns.
+            ' above is put back after the call returns or fails.
             objws.Timeout = 10000
-            strResult = objws.fensavo_recreate_calendar(StrCompany_id, StrCompany_key, strMachine_from, strMachine_to, intCalendar_from, intCalendar_to, strFrom_datetime, strTo_datetime, usFensavo.Username, True)
-            objws.Timeout = timeout_backup
+            Try
+                strResult = objws.fensavo_recreate_calendar(StrCompany_id, StrCompany_key, strMachine_from, strMachine_to, intCalendar_from, intCalendar_to, strFrom_datetime, strTo_datetime, usFensavo.Username, True)
+            Finally
+                objws.Timeout = timeout_backup
+            End Try
 
             ' The comparison ignores case; any other reply, including an empty one, shows the
             ' failure message and leaves the form open.
@@ -159,6 +162,7 @@ Public Class frmRecreate_calendar
 
         Catch ex As Exception
             logg("Errors occurred in btnSave_Click in frmRecreate_calendar, message : " & ex.Message)
+            MsgBox(tlFensavo.Tl(4050), MsgBoxStyle.Critical, StrApp)
         Finally
             btnSave.Enabled = True
         End Try
