@@ -570,6 +570,7 @@ Public Class frmReport_settings
             End If
         Catch ex As Exception
             logg("Client, save_report_settings_to_xml, message: " & ex.Message,,)
+            MsgBox(tlFensavo.Tl(2059)) 'Unable to save the report settings
         End Try
     End Sub
 
@@ -821,9 +822,8 @@ Public Class frmReport_settings
                     Dim d As New FensavoJsonSendData(FensavoJsonFunctions.Functions.delete_report_settings)
                     Dim bal_return_data As New FensavoReturnData
                     Dim ds As New DataSet
-                    ' Deletes the record number remembered from the last selection, not one read
-                    ' from the list item itself.
-                    d.AddValue("record_no", intSelceted_report_record_no)
+                    ' Deletes the record number read from the selected list item itself.
+                    d.AddValue("record_no", CType(lbxStored_settings.SelectedItem, Stored_setting).record_no)
                     bal_return_data = d.Execute()
 
                     ' A non-zero call code aborts before the list is reloaded. A translation id of
@@ -1093,7 +1093,7 @@ Public Class frmReport_settings
             If My.Computer.FileSystem.DirectoryExists(txtFolder.Text) = False Then
                 Dim result = MsgBox(tlFensavo.Tl(3879), vbYesNo, tlFensavo.Tl(45)) 'Cannot find any folder with the specified path, Would you like to use the specified path?, eTouch Settings
 
-                If result = vbYes Then
+                If result = vbNo Then
                     Return False
                 End If
             End If
@@ -1109,7 +1109,7 @@ Public Class frmReport_settings
                 End If
             End If
         ElseIf txtFolder.Text.Length > 0 And txtFile_name.Text.Length = 0 Or txtFolder.Text.Length = 0 And txtFile_name.Text.Length > 0 Then
-            If MsgBox(tlFensavo.Tl(3881), vbYesNo, tlFensavo.Tl(45)) = vbYes Then 'File name or folder path is missing,  Do you want to proceed anyway?, eTouch settings
+            If MsgBox(tlFensavo.Tl(3881), vbYesNo, tlFensavo.Tl(45)) = vbNo Then 'File name or folder path is missing,  Do you want to proceed anyway?, eTouch settings
                 Return False
             End If
         End If
