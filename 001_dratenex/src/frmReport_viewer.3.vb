@@ -92,11 +92,11 @@ Partial Public Class frmReport_viewer
             Next
 
         End If
-        For Each ctrl In Me.tbpGrid.Controls
-            ctrl.dispose()
+        For i As Integer = Me.tbpGrid.Controls.Count - 1 To 0 Step -1
+            Me.tbpGrid.Controls(i).Dispose()
         Next
-        For Each ctrl In Me.tbpPivotChart.Controls
-            ctrl.dispose()
+        For i As Integer = Me.tbpPivotChart.Controls.Count - 1 To 0 Step -1
+            Me.tbpPivotChart.Controls(i).Dispose()
         Next
         ' In pivot mode only the pivot grid tab stays. Otherwise only the chart tab stays. The
         ' pivot chart tab is removed in both cases.
