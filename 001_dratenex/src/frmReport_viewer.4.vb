@@ -113,13 +113,11 @@ Partial Public Class frmReport_viewer
                                         filter_field = "stop_group_code"
                                         color_field = "stop_group_color"
                                     End If
-                                    ' Declared without an initializer inside the loop, so VB keeps
-                                    ' the value from the previous point when no row matches. Only
-                                    ' the first point starts as Nothing and falls through to
-                                    ' "automatic".
-                                    Dim color_command As String
+                                    ' Reset to Nothing for each point, so a point with no matching
+                                    ' row falls through to "automatic".
+                                    Dim color_command As String = Nothing
                                     For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                        If row(filter_field) = chart_argument Then
+                                        If Not IsDBNull(row(filter_field)) AndAlso row(filter_field) = chart_argument Then
                                             color_command = IIf(IsDBNull(row(color_field)), "automatic", row(color_field))
                                             Exit For
                                         End If
@@ -210,7 +208,7 @@ Partial Public Class frmReport_viewer
                             For Each row As DataRow In dsDatasource.Tables(0).Rows
                                 ' arrcolor_serie is new for each series here, so only the first
                                 ' matching row sets this series' colour.
-                                If strArgumentValue = row(strFilterField) And Not arrcolor_serie.Contains(strArgumentValue) Then
+                                If Not IsDBNull(row(strFilterField)) AndAlso strArgumentValue = row(strFilterField) And Not arrcolor_serie.Contains(strArgumentValue) Then
                                     arrcolor_serie.Add(strArgumentValue)
                                     Dim color_command As String = IIf(IsDBNull(row(strColorField)), "automatic", row(strColorField))
                                     If String.IsNullOrEmpty(color_command) Then color_command = "automatic"
@@ -229,6 +227,7 @@ Partial Public Class frmReport_viewer
                                     ' still draws.
                                     Dim acolor As Color = Color.FromName(row(strColorField))
                                     While acolor.A = 0
+                                        If c = 20 Then c = 0
                                         acolor = arrColor(c)
                                         c += 1
                                     End While
@@ -286,9 +285,9 @@ Partial Public Class frmReport_viewer
                                         filter_field = "scrap_description"
                                         color_field = "scrap_reason_color"
                                     End If
-                                    Dim color_command As String
+                                    Dim color_command As String = Nothing
                                     For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                        If row(filter_field) = chart_argument Then
+                                        If Not IsDBNull(row(filter_field)) AndAlso row(filter_field) = chart_argument Then
                                             color_command = IIf(IsDBNull(row(color_field)), "automatic", row(color_field))
                                             Exit For
                                         End If
@@ -335,6 +334,7 @@ Partial Public Class frmReport_viewer
                                         End If
                                         Dim acolor As Color = Color.FromName(row(strColorField))
                                         While acolor.A = 0
+                                            If c = 20 Then c = 0
                                             acolor = arrColor(c)
                                             c += 1
                                         End While
@@ -376,12 +376,14 @@ Partial Public Class frmReport_viewer
                                     Next
                                 End If
                                 For Each point In series.Points
-                                    Dim color_command As String
+                                    Dim point_argument As String = point.Argument
+                                    If coverted AndAlso InStr(point_argument, " | ") > 0 Then point_argument = Split(point_argument, " | ", 2)(1)
+                                    Dim color_command As String = Nothing
                                     For Each row As DataRow In dsDatasource.Tables(0).Rows
                                         ' A point whose argument equals the text from
                                         ' tlFensavo.Tl(3953) is never matched against a row.
                                         If tlFensavo.Tl(3953) <> point.Argument Then
-                                            If row("stop_description") = point.Argument Then
+                                            If Not IsDBNull(row("stop_description")) AndAlso row("stop_description") = point_argument Then
                                                 color_command = IIf(IsDBNull(row("stop_reason_color")), "automatic", row("stop_reason_color"))
                                                 Exit For
                                             End If
@@ -403,18 +405,19 @@ Partial Public Class frmReport_viewer
                             ' before matching. The limit of 2 in Split keeps the rest whole, e.g.
                             ' "3 | Jam | X" gives "Jam | X".
                             coverted = itm.pgGrid.Fields("view_order_statistics").Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea And itm.pgGrid.Fields("stop_description").Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea And pgGrid.Fields("view_order_statistics").AreaIndex = 0
+                            Dim series_full_name As String = series.Name
                             For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                Dim serie_name As String = series.Name
+                                Dim serie_name As String = series_full_name
                                 If coverted Then
                                     Try
-                                        serie_name = Split(series.Name, " | ", 2)(1)
+                                        serie_name = Split(series_full_name, " | ", 2)(1)
                                     Catch ex As Exception
                                         coverted = False
-                                        serie_name = series.Name
+                                        serie_name = series_full_name
                                     End Try
                                 End If
                                 series.Name = serie_name
-                                If serie_name = row("stop_description") And Not arrcolor_serie.Contains(serie_name) Then
+                                If Not IsDBNull(row("stop_description")) AndAlso serie_name = row("stop_description") And Not arrcolor_serie.Contains(serie_name) Then
                                     arrcolor_serie.Add(serie_name)
                                     Dim color_command As String = IIf(IsDBNull(row("stop_reason_color")), "automatic", row("stop_reason_color"))
                                     If String.IsNullOrEmpty(color_command) Then color_command = "automatic"
@@ -429,6 +432,7 @@ Partial Public Class frmReport_viewer
                                     End If
                                     Dim acolor As Color = Color.FromName(row("stop_reason_color"))
                                     While acolor.A = 0
+                                        If c = 20 Then c = 0
                                         acolor = arrColor(c)
                                         c += 1
                                         If c = 4 Then c += 1
@@ -495,9 +499,9 @@ Partial Public Class frmReport_viewer
                                         filter_field = "stop_description"
                                         color_field = "stop_color"
                                     End If
-                                    Dim color_command As String
+                                    Dim color_command As String = Nothing
                                     For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                        If row(filter_field) = chart_argument Then
+                                        If Not IsDBNull(row(filter_field)) AndAlso row(filter_field) = chart_argument Then
                                             color_command = IIf(IsDBNull(row(color_field)), "automatic", row(color_field))
                                             Exit For
                                         End If
@@ -540,6 +544,7 @@ Partial Public Class frmReport_viewer
                                         End If
                                         Dim acolor As Color = Color.FromName(row(strColorField))
                                         While acolor.A = 0
+                                            If c = 20 Then c = 0
                                             acolor = arrColor(c)
                                             c += 1
                                         End While
@@ -618,17 +623,17 @@ Partial Public Class frmReport_viewer
                                     ElseIf pgGrid.Fields("group_id").Area = DevExpress.XtraPivotGrid.PivotArea.RowArea Then
                                         filter_field = "group_id"
                                         color_field = "performance_deviation_group_color"
-                                    ElseIf pgGrid.Fields("stop_group_code").Area = DevExpress.XtraPivotGrid.PivotArea.RowArea Then
+                                    ElseIf pgGrid.Fields("group_description").Area = DevExpress.XtraPivotGrid.PivotArea.RowArea Then
                                         filter_field = "group_description"
                                         color_field = "performance_deviation_group_color"
                                     End If
                                     ' The split runs after the field is chosen, using that field's
                                     ' AreaIndex. When none of the fields is in the row area, the
-                                    ' index of performance_deviation_code is used.
-                                    chart_argument = Split(chart_argument, " | ")(pgGrid.Fields(filter_field).AreaIndex)
-                                    Dim color_command As String
+                                    ' argument is kept whole.
+                                    If pgGrid.Fields(filter_field).Area = DevExpress.XtraPivotGrid.PivotArea.RowArea Then chart_argument = Split(chart_argument, " | ")(pgGrid.Fields(filter_field).AreaIndex)
+                                    Dim color_command As String = Nothing
                                     For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                        If row(filter_field) = chart_argument Then
+                                        If Not IsDBNull(row(filter_field)) AndAlso row(filter_field) = chart_argument Then
                                             color_command = IIf(IsDBNull(row(color_field)), "automatic", row(color_field))
                                             Exit For
                                         End If
@@ -685,7 +690,7 @@ Partial Public Class frmReport_viewer
                                 series.LegendText = legend_name
                             End If
                             For Each row As DataRow In dsDatasource.Tables(0).Rows
-                                If serie_name = row(strFilterField) And Not arrcolor_serie.Contains(serie_name) Then
+                                If Not IsDBNull(row(strFilterField)) AndAlso serie_name = row(strFilterField) And Not arrcolor_serie.Contains(serie_name) Then
                                     arrcolor_serie.Add(serie_name)
                                     Dim color_command As String = IIf(IsDBNull(row(strColorField)), "automatic", row(strColorField))
                                     If String.IsNullOrEmpty(color_command) Then color_command = "automatic"
@@ -696,6 +701,7 @@ Partial Public Class frmReport_viewer
                                     End If
                                     Dim acolor As Color = Color.FromName(row(strColorField))
                                     While acolor.A = 0
+                                        If c = 20 Then c = 0
                                         acolor = arrColor(c)
                                         c += 1
                                     End While
@@ -725,9 +731,9 @@ Partial Public Class frmReport_viewer
 
                         Dim chtitle As ChartTitle = New ChartTitle
 
-                        ' A new title is built from DataTitle. It wraps onto at most two lines,
+                        ' A new title is built from strForced_title. It wraps onto at most two lines,
                         ' centred at the top.
-                        chtitle.Text = DataTitle
+                        chtitle.Text = strForced_title
                         chtitle.WordWrap = True
                         chtitle.MaxLineCount = 2
                         chtitle.Alignment = StringAlignment.Center
