@@ -102,6 +102,7 @@ Partial Public Class frmReport_viewer
                             sortfield = "stop_group_code"
                             colorfield = "stop_group_color"
                         End If
+                        specificColor = ""
                         ' Rows with a null key are skipped. The first row whose key equals the
                         ' argument decides the colour.
                         For Each rwSource In dsDatasource.Tables(0).Rows
@@ -134,6 +135,7 @@ Partial Public Class frmReport_viewer
                         ' a colour, or Transparent, is replaced by the next arrColor entries until
                         ' one has a non-zero alpha.
                         While c.A = 0
+                            If x_2 = 20 Then x_2 = 0
                             c = arrColor(x_2)
                             x_2 = x_2 + 1
                         End While
@@ -191,12 +193,14 @@ Partial Public Class frmReport_viewer
                                 ' dsDatasource. Later calls then find a stored colour for this
                                 ' value instead of "automatic".
                                 rwSource.Item(colorfield) = arrColor(x_2).Name
+                                strArgValue = arrColor(x_2).Name
                                 x_2 = x_2 + 1
                             End If
-                            ' "automatic" is not a colour name, so it gives alpha 0 and the loop
-                            ' below takes the colour from arrColor.
+                            ' A name that is not a known colour gives alpha 0, and the loop
+                            ' below then takes the colour from arrColor.
                             Dim c As Color = Color.FromName(strArgValue)
                             While c.A = 0
+                                If x_2 = 20 Then x_2 = 0
                                 c = arrColor(x_2)
                                 x_2 = x_2 + 1
                             End While
@@ -273,8 +277,9 @@ Partial Public Class frmReport_viewer
                         ' The caller's sort_field is used whatever its area. Its AreaIndex must
                         ' point at a part that exists in the argument.
                         strArg_serie = Split(strArg_serie, " | ")(pgGrid.Fields(sort_field).AreaIndex)
+                        specificColor = ""
                         For Each rwSource In dsDatasource.Tables(0).Rows
-                            If rwSource.Item(sort_field) = strArg_serie Then
+                            If Not IsDBNull(rwSource.Item(sort_field)) AndAlso rwSource.Item(sort_field) = strArg_serie Then
                                 specificColor = IIf(IsDBNull(rwSource.Item(color_field)), "automatic", rwSource.Item(color_field))
                                 Exit For
                             End If
@@ -318,6 +323,7 @@ Partial Public Class frmReport_viewer
                                 ' uses the name that was just written.
                                 Dim c As Color = Color.FromName(rwSource.Item(color_field))
                                 While c.A = 0
+                                    If x_2 = 20 Then x_2 = 0
                                     c = arrColor(x_2)
                                     x_2 = x_2 + 1
                                 End While
