@@ -301,6 +301,7 @@ Partial Public Class frmReport_viewer
 
     Private Sub btnSave_layout_Click(sender As Object, e As EventArgs) Handles btnSave_layout.Click
         Try
+            If Me.bolPivot_graph = True AndAlso Me.intSelected_graph = -1 Then Exit Sub
             Dim frmLayout As New frmReportViewerLayoutCreator
             frmLayout.ShowDialog()
 
@@ -425,6 +426,7 @@ Partial Public Class frmReport_viewer
 
     Private Sub btnUpdate_layout_Click(sender As Object, e As EventArgs) Handles btnUpdate_layout.Click
         Try
+            If Me.bolPivot_graph = True AndAlso Me.intSelected_graph = -1 Then Exit Sub
             If Me.cbxLayouts.SelectedItem IsNot Nothing Then
                 Dim rvlLayout As ReportViewerLayout = CType(Me.cbxLayouts.SelectedItem, ReportViewerLayout)
 
