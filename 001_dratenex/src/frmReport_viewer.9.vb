@@ -15,7 +15,7 @@ Partial Public Class frmReport_viewer
 #Region "public part"
   Public Function export_pivot_chart(ByVal strFile_name As String) As Boolean
     Try
-      Dim png As New PrintableComponentLink(New PrintingSystem)
+      Using ps As New PrintingSystem, png As New PrintableComponentLink(ps)
       png.Component = Me.lstPivots(intSelected_graph).ccChart
       Me.lstPivots(intSelected_graph).ccChart.OptionsPrint.SizeMode = PrintSizeMode.Stretch
       png.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -29,6 +29,7 @@ Partial Public Class frmReport_viewer
       ' The caller passes the name without extension. The result reflects whether the PDF exists
       ' on disk, not only that no exception was thrown.
       Return My.Computer.FileSystem.FileExists(strFile_name & ".pdf")
+      End Using
     Catch ex As Exception
       logg("Exception in frmReport_viewer - export_pivot_chart, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
     End Try
@@ -67,7 +68,7 @@ Partial Public Class frmReport_viewer
         End If
         ' pivot chart
         Try
-          Dim png As New PrintableComponentLink(New PrintingSystem)
+          Using ps As New PrintingSystem, png As New PrintableComponentLink(ps)
           png.Component = pg.ccChart
           pg.ccChart.OptionsPrint.SizeMode = PrintSizeMode.Stretch
           png.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -81,6 +82,7 @@ Partial Public Class frmReport_viewer
           ' Success means the expected file exists. Any missing file makes the whole result False,
           ' but the loop still exports the remaining pivots.
           bolSuccess = bolSuccess And My.Computer.FileSystem.FileExists(strFile_name & ".pdf")
+          End Using
         Catch ex As Exception
           logg("Exception in frmReport_viewer - export_pivot_chart, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
           ' A chart failure is logged and marks the result failed without stopping the other
@@ -237,6 +239,8 @@ Partial Public Class frmReport_viewer
             End If
           Next
         End If
+      Else
+        frm.Dispose()
       End If
     Catch ex As Exception
       logg("Exception in frmReport_viewer - btnPrint_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -246,7 +250,7 @@ Partial Public Class frmReport_viewer
   Private Function print_pdf(ByVal strFile_name As String, pdPrinter_settings As System.Drawing.Printing.PrinterSettings) As Boolean
     Try
       ' start printing the document
-      Dim pvDoc As New DevExpress.XtraPdfViewer.PdfViewer()
+      Using pvDoc As New DevExpress.XtraPdfViewer.PdfViewer()
       pvDoc.LoadDocument(strFile_name)
       Dim defaultPrinterSettings As System.Drawing.Printing.PrinterSettings = pdPrinter_settings
       Dim pdfPrinterSettings_Renamed As New PdfPrinterSettings(defaultPrinterSettings)
@@ -257,7 +261,7 @@ Partial Public Class frmReport_viewer
       ' dialog.
       pvDoc.ShowPrintStatusDialog = False
       pvDoc.Print(pdfPrinterSettings_Renamed)
-      pvDoc.Dispose()
+      End Using
       ' ok
       Return True
     Catch ex As Exception
