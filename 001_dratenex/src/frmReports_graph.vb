@@ -30,7 +30,7 @@ Public Class frmReports_graph
         Dim strDate As String
 
         lblMessage.Text = tlFensavo.Tl(551) '"vänta..."
-        strDate = Now.ToString()
+        strDate = Now.ToString("yyyyMMddHHmmss")
         strDate = Replace(strDate, ":", "")
         modChart.print_chart_to_pdf(chReports, "fensavo_pdf" & strDate, True, Nothing)
         lblMessage.Text = ""
@@ -52,9 +52,9 @@ Public Class frmReports_graph
                 g.CopyFromScreen(Me.gpbReports_graph.PointToScreen(Point.Empty), Point.Empty, bm.Size)
             End Using
 
-            bm.Save(file_name)
+            bm.Save(file_name & ".png")
         End Using
-        System.Diagnostics.Process.Start(file_name)
+        System.Diagnostics.Process.Start(file_name & ".png")
     End Sub
 
     Private Sub chReports_Click(sender As Object, e As System.EventArgs) Handles chReports.Click
@@ -381,7 +381,7 @@ Public Class frmReports_graph
         Try
             Activate()
             lblMessage.Text = tlFensavo.Tl(551) '"vänta..."
-            strDate = Now.ToString()
+            strDate = Now.ToString("yyyyMMddHHmmss")
             ' remove time separation sign 
             strDate = Replace(strDate, ":", "")
             my_print_chart_to_pdf(chReports, "fensavo_bmp" & strDate)
