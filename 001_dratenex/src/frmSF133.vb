@@ -89,6 +89,7 @@ Public Class frmSF133
 
         Catch ex As Exception
             logg("Errors occurred in init_grid, message : " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fensavo - eTouch")
         End Try
 
         initGridWaitDialog.Close()
@@ -154,9 +155,9 @@ Public Class frmSF133
                 For Each dr As DataRow In ds.Tables(0).Rows
                     dr.Item("selected") = ""
                 Next
+            Else
+                strResult = "OK"
             End If
-
-            strResult = "OK"
 
         Catch ex As Exception
             logg("Errors occurred in verify_sf133_ds, message : " & ex.Message)
