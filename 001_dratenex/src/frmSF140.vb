@@ -151,6 +151,9 @@ Public Class frmSF140
     Private Function validate_dates() As Boolean
         Dim valid As Boolean = False
         Try
+            For idx As Integer = 1 To Math.Min(8, UBound(dtDates))
+                dtDates(idx) = Nothing
+            Next
             If IsDate(txtSF140_date_1.Text) = True Then
                 If IsNothing(txtSF140_date_8.Text) = False Then
                     dtDates(1) = CDate(txtSF140_date_1.Text)
