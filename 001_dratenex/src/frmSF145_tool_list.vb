@@ -146,7 +146,7 @@ Public Class frmSF145_tool_list
         End Get
         Set(value As String)
             strFunctionspecific_settings_file = value
-            ucDatatable.alternative_standard_settings_file = value
+            ucDatatable.functionspecific_settings_file = value
         End Set
     End Property
     Property alternative_standard_settings_file() As String
