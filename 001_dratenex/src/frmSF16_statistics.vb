@@ -66,8 +66,9 @@ Public Class frmSF16_statistics
         End If
 
         Try
-            ' The labels are cleared first so a failed call leaves them blank rather than showing
-            ' the previous period's figures.
+            ' The labels and grid rows are cleared first so a failed call leaves them blank rather
+            ' than showing the previous period's figures.
+            dgvSF16_statistics.Rows.Clear()
             lblSF16_statistics_OPE.Text = ""
             lblSF16_statistics_hours_in_cell.Text = ""
             lblSubtracted_time.Text = ""
@@ -121,9 +122,7 @@ Public Class frmSF16_statistics
                             lblSF16_statistics_hours_in_cell.Text = ""
                         End If
                     Case "produced_time_hours"
-                        If Not IsDBNull(ds.Tables(0).Rows(0)("produced_time_hours")) Then
-                            dgvSF16_statistics.Columns.Add("Intjänade timmar", "Intjänade timmar")
-                        End If
+                        dgvSF16_statistics.Columns.Add("Intjänade timmar", "Intjänade timmar")
                     Case "subtracted_time"
                         If Not IsDBNull(ds.Tables(0).Rows(0)("subtracted_time")) Then
                             ' The subtracted time is shown unrounded, and a DBNull value shows as
@@ -307,17 +306,17 @@ Public Class frmSF16_statistics
 
             Select Case sender.name
                 Case "btnSF16_statistics_today"
-                    SF16_get_day(Today)
+                    dtCurrent_start_date = SF16_get_day(Today)
                     dtCurrent_end_date = Now()
 
                 Case "btnSF16_statistics_yesterday"
-                    SF16_get_day_minus_1(Today)
+                    dtCurrent_start_date = SF16_get_day_minus_1(Today)
                     dtCurrent_end_date = SF16_get_day(Today)
                 Case "btnSF16_statistics_this_week"
-                    SF16_get_week(Today)
+                    dtCurrent_start_date = SF16_get_week(Today)
                     dtCurrent_end_date = Now()
                 Case "btnSF16_statistics_last_week"
-                    SF16_get_week_minus_1_start(Today)
+                    dtCurrent_start_date = SF16_get_week_minus_1_start(Today)
                     dtCurrent_end_date = SF16_get_week_minus_1_end(Today)
 
                 Case "btnSF16_statistics_add_day"
