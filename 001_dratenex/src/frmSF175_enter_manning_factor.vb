@@ -60,11 +60,10 @@ Public Class frmSF175_enter_manning_factor
                             MsgBox(tlFensavo.Tl(4026), MsgBoxStyle.Exclamation, StrApp)
                             strNumber = "1"
                         End If
-                        ' The box shows "." as the decimal mark, and the stored value swaps it
-                        ' back to "," before CDbl, e.g. "1,5" is shown as "1.5" and read from
-                        ' "1,5".
+                        ' The box shows "." as the decimal mark, and the stored value is read
+                        ' from it with the invariant culture, e.g. "1,5" is shown and read as "1.5".
                         txtManning_setup.Text = strNumber.Replace(",", ".")
-                        suggested_man_factor_setup = CDbl(txtManning_setup.Text.Replace(".", ","))
+                        suggested_man_factor_setup = Double.Parse(txtManning_setup.Text, Globalization.CultureInfo.InvariantCulture)
                     Else
                         ' A blank keypad result leaves the box and stored value unchanged without
                         ' a message.
@@ -80,7 +79,7 @@ Public Class frmSF175_enter_manning_factor
                             strNumber = "1"
                         End If
                         txtManning_runtime.Text = strNumber.Replace(",", ".")
-                        suggested_man_factor_run = CDbl(txtManning_runtime.Text.Replace(".", ","))
+                        suggested_man_factor_run = Double.Parse(txtManning_runtime.Text, Globalization.CultureInfo.InvariantCulture)
                         ' With SF277_active the setup box is hidden, so it must track runtime or
                         ' Save would read a stale setup value.
                         If SF277_active Then
@@ -142,8 +141,8 @@ Public Class frmSF175_enter_manning_factor
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If verify_data() = True Then
-            dblSuggested_man_factor_run = CDbl(txtManning_runtime.Text.Replace(".", ","))
-            dblSuggested_man_factor_setup = CDbl(txtManning_setup.Text.Replace(".", ","))
+            dblSuggested_man_factor_run = Double.Parse(txtManning_runtime.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+            dblSuggested_man_factor_setup = Double.Parse(txtManning_setup.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
             ' Applied after both parses so the hidden setup box can never override runtime.
             If bolSF278_active Then dblSuggested_man_factor_setup = dblSuggested_man_factor_run
             Me.Close()
