@@ -90,12 +90,14 @@ Public Class frmSF197
 
 
     ''' <summary>
-    ''' Every close request is cancelled and the form is only hidden, whatever the close reason, so
+    ''' A close request by the user is cancelled and the form is only hidden, so
     ''' the same instance keeps its timer, worker and order data for the next "on" state.
     ''' </summary>
     Private Sub frmSF197_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Visible = False
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then
+            Me.Visible = False
+            e.Cancel = True
+        End If
     End Sub
 
     '############################################################################################################
