@@ -110,7 +110,7 @@ Public Class frmSF202
                 tsDiff = Now.Subtract(dtStart_time)
 
                 strDiff = tlFensavo.Tl(4526) & " " &
-                    "" & IIf(tsDiff.Hours > 0, tsDiff.Hours.ToString & ", " & LCase(tlFensavo.Tl(633)), "") &
+                    "" & IIf(tsDiff.Hours > 0, tsDiff.Hours.ToString & " " & LCase(tlFensavo.Tl(633)) & ", ", "") &
                     "" & IIf(tsDiff.Minutes > 0, tsDiff.Minutes.ToString & " " & LCase(tlFensavo.Tl(1623)) & " " & tlFensavo.Tl(969) & " ", " ") &
                     "" & IIf(tsDiff.Seconds > 0, tsDiff.Seconds.ToString & " " & LCase(tlFensavo.Tl(927)), "")
 
