@@ -45,7 +45,7 @@ Public Class frmSF203
                 lblPartnumber_value.Text = drV.Item("part_no")
                 lblGood_qty_value.Text = drV.Item("card_good_qty")
                 lblPlan_qty_value.Text = drV.Item("work_order_qty")
-                lblScrap_qty_value.Text = Math.Round(drV.Item("scrap_qty"), 2)
+                If IsNumeric(drV.Item("scrap_qty")) Then lblScrap_qty_value.Text = Math.Round(drV.Item("scrap_qty"), 2)
                 If IsNumeric(drV.Item("work_order_qty")) _
                     AndAlso IsNumeric(drV.Item("card_good_qty")) _
                     AndAlso IsNumeric(drV.Item("scrap_qty")) Then
