@@ -87,6 +87,7 @@ Public Class frmSF34
             stTask_string = "meter per rulle."
         End If
         Call objKeyboard.show_input_form(strReturn, "tabpInput_numeric_only", objTranslation, Nothing, Nothing, 200, "Fensavo - eTouch", "Ange " + stTask_string, 0, 0, Nothing, "")
+        objKeyboard.Dispose()
 
         If Me.strLast_textbox_with_focus = "txtSF34_speed" Then
             txtSF34_speed.Text = strReturn
@@ -176,6 +177,9 @@ Public Class frmSF34
         Catch ex As Exception
             Call modShared.logg("Errors occurred in btnSF34_edit, message : " + ex.Message)
             MsgBox("Problem med webservice, posten sparades ej.", MsgBoxStyle.Critical, "Fensavo - eTouch")
+        Finally
+            objTempkeyboard.Dispose()
+            objKeyboard.Dispose()
         End Try
 
     End Sub
@@ -207,7 +211,7 @@ Public Class frmSF34
             arrInfo_text = divide(strInfo_text, Chr(10))
             strInfo_text = ""
             i = 0
-            Do While i < UBound(arrInfo_text)
+            Do While i <= UBound(arrInfo_text)
                 If Trim(arrInfo_text(i)) <> "" Then
                     strInfo_text = strInfo_text & arrInfo_text(i) & Chr(13) & Chr(10)
                 End If
