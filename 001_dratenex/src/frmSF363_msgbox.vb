@@ -23,6 +23,8 @@ Public Class frmSF363_msgbox
 
         ' This call is required by the designer.
         InitializeComponent()
+        Me.strText = strText
+        txtInfo.Text = strText
 
     End Sub
     Private Sub button_click(sender As Object, e As EventArgs) Handles _
