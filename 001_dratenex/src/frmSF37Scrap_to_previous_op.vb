@@ -13,6 +13,7 @@ Public Class frmSF37Scrap_to_previous_op
     Private strPrevious_machine_id As String = ""
     Private bolClose_with_no_question_asked As Boolean = False
     Private strScrap_reason_category As String = ""
+    Private fntGrid_bold As Font = Nothing
     Public Property scrap_reason_category As String
         Get
             Return strScrap_reason_category
@@ -141,10 +142,9 @@ Public Class frmSF37Scrap_to_previous_op
                 txtSF37Scrap_to_previous_part_no.Text = IIf(IsNothing(str_SF37_order_info(0)), "", str_SF37_order_info(0))
                 txtSF37Scrap_to_previous_part_description.Text = IIf(IsNothing(str_SF37_order_info(1)), "", str_SF37_order_info(1))
                 txtSF37Scrap_to_previous_planned_qty.Text = IIf(IsNothing(str_SF37_order_info(2)), "", str_SF37_order_info(2))
-                ' IIf evaluates both branches, so CInt runs even on non-numeric text and throws
-                ' into the Catch. When it succeeds, this line replaces the text set on the line
-                ' above.
-                txtSF37Scrap_to_previous_planned_qty.Text = IIf(IsNumeric(str_SF37_order_info(2)), CInt(str_SF37_order_info(2)), "")
+                ' If evaluates only the chosen branch, so CInt runs only on numeric text. This
+                ' line replaces the text set on the line above.
+                txtSF37Scrap_to_previous_planned_qty.Text = If(IsNumeric(str_SF37_order_info(2)), CStr(CInt(str_SF37_order_info(2))), "")
                 txtSF37Scrap_to_previous_operation.Text = IIf(IsNothing(str_SF37_order_info(3)), "", str_SF37_order_info(3))
                 txtSF37Scrap_to_previous_meter_per_roll.Text = IIf(IsNothing(str_SF37_order_info(4)), "0", str_SF37_order_info(4))
                 txtSF37Scrap_to_previous_prima_qty.Text = IIf(IsNothing(str_SF37_order_info(5)), "", str_SF37_order_info(5))
@@ -183,7 +183,8 @@ Public Class frmSF37Scrap_to_previous_op
         Dim integ_counter As Integer = 0
 
         ' The grid font copies the header label font in bold.
-        Font_obj = New Font(lblHeader_scrap_reporting_prev_op.Font, FontStyle.Bold)
+        If fntGrid_bold Is Nothing Then fntGrid_bold = New Font(lblHeader_scrap_reporting_prev_op.Font, FontStyle.Bold)
+        Font_obj = fntGrid_bold
         dgvSF37Scrap_to_previous_previous_op.Font = Font_obj
         Try
             ' Rows and columns are cleared because this runs again after every add or delete.
@@ -318,12 +319,12 @@ Public Class frmSF37Scrap_to_previous_op
         Dim str_scrap_code As String = ""
         Dim str_qty As String = ""
 
-        If IsNothing(dgvSF37Scrap_to_previous_previous_op.SelectedRows) Then
+        If dgvSF37Scrap_to_previous_previous_op.SelectedRows.Count = 0 Then
             MsgBox("Rad måste väljas att ta bort.",MsgBoxStyle.Information, "Fensavo - eTouch")
             Exit Sub
         End If
         Try
-            ' With no row selected, SelectedRows(0) throws and the error is only logged.
+            ' The first selected row is the one removed.
             If IsNumeric(dgvSF37Scrap_to_previous_previous_op.SelectedRows(0).Cells(2).Value) = False Then
                 MsgBox("Fann inget antal att ta bort.", MsgBoxStyle.Information, "Felaktigt antal att ta bort.")
                 Exit Sub
@@ -334,7 +335,8 @@ Public Class frmSF37Scrap_to_previous_op
             str_qty = CInt(dgvSF37Scrap_to_previous_previous_op.SelectedRows(0).Cells(2).Value) * -1
             ' Removal is booked under machine_id, while adding uses previous_machine_id.
             If objws.fensavo_receive_scrap_2_3_H(strCompany_id, strCompany_key, machine_id, Date.Now.ToString, previous_card_no, str_scrap_code, CDbl(str_qty), "--- Scrap removal reported by special_function 37.", strMachine_id) <> "OK" Then
-                ' A failed removal is only logged, and the operator sees no message.
+                ' A failed removal is shown to the operator and logged.
+                MsgBox("Misslyckades ta bort kassation.", MsgBoxStyle.Critical, "Fensavo - eTouch")
                 Throw New Exception("Could not report scrap negating previous reporting, webservice reported errors.")
             End If
             load_data()
