@@ -326,6 +326,10 @@ Public Class frmSF90
         Dim strCard_no As String = ""
         Dim iRecord_no As Integer = -1
 
+        If Not cbxSF90_printer_choice.SelectedItem Is Nothing Then
+            strPallet_flag_printer = cbxSF90_printer_choice.SelectedItem.ToString
+        End If
+
         btnSF90_test_blasting.Enabled = False
         Try
 
@@ -733,6 +737,8 @@ Public Class frmSF90
 
         Catch ex As Exception
             logg("Errors occurred in btnRe_print_pallet_flag_Click, message : " & ex.Message)
+        Finally
+            frmFried.Dispose()
         End Try
 
     End Sub
