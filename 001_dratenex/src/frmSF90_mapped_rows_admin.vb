@@ -57,7 +57,7 @@ Public Class frmSF90_mapped_rows_admin
             e.Result = dsData.Tables(0)
 
         Catch ex As Exception
-
+            logg("Errors occurred in frmSF90_mapped_rows_admin - bgwLoadRecords_DoWork message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
@@ -119,13 +119,15 @@ Public Class frmSF90_mapped_rows_admin
             objSendData.AddValue("jsonds", Me.SerializeDataSetToJson(newDS))
 
             objReturnData = objSendData.Execute()
-            ' Cleared only after Execute returns without an exception. If the send fails, the
-            ' edits stay queued for the next click. The reload then replaces the table these rows
-            ' belonged to.
+            ' Execute never throws; a failed send comes back as a non-zero call_code.
+            If objReturnData.call_code <> 0 Then Throw New Exception(objReturnData.call_message)
+            ' Cleared only after the server accepted the send. If the send fails, the edits stay
+            ' queued for the next click. The reload then replaces the table these rows belonged to.
             lstChanged_rows.Clear()
             load_grid()
         Catch ex As Exception
-
+            logg("Errors occurred in frmSF90_mapped_rows_admin - update_db_records message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MessageBox.Show("Uppdateringen misslyckades: " & ex.Message)
         End Try
     End Sub
     Private Function SerializeDataSetToJson(dataset As DataSet) As String
