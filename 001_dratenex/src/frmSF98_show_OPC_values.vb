@@ -171,23 +171,25 @@ Public Class frmSF98_show_OPC_values
         Dim dtsUpdated_values As New DataSet
         Dim dtrUpdated As DataRow()
         Dim OPC_data_update_from_dlg As String = ""
+        Dim blnCall_failed As Boolean = False
         Try
             ' Only rows flagged edited = 1 are sent to the service.
             dtrUpdated = OPC_list_editable.data_source.select("edited = 1")
             ' Clone copies the columns but no rows, giving ImportRow a table with a matching
             ' schema.
-            If Not IsNothing(dtrUpdated) Then dtsUpdated_values.Tables.Add(dtrUpdated(0).Table.Clone())
+            If Not IsNothing(dtrUpdated) AndAlso dtrUpdated.Length > 0 Then dtsUpdated_values.Tables.Add(dtrUpdated(0).Table.Clone())
             For Each dtrRow As DataRow In dtrUpdated
                 dtsUpdated_values.Tables(0).ImportRow(dtrRow)
             Next
-            OPC_data_update_from_dlg = objws.fensavo_update_OPC_data(strCompany_id, strCompany_key, dtsUpdated_values)
+            If dtsUpdated_values.Tables.Count > 0 Then OPC_data_update_from_dlg = objws.fensavo_update_OPC_data(strCompany_id, strCompany_key, dtsUpdated_values)
         Catch ex As Exception
+            blnCall_failed = True
             logg("Errors occurred in btnSF98_edit_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
-        ' An empty reply counts the same as "OK". The reply is also still empty when the call
-        ' above threw and was logged. Either way both grids are reloaded from the service, which
-        ' clears the edited flags.
-        If UCase(OPC_data_update_from_dlg) = "OK" Or OPC_data_update_from_dlg = "" Then
+        ' An empty reply counts the same as "OK". When the code above threw, the message is shown
+        ' instead. Otherwise both grids are reloaded from the service, which clears the edited
+        ' flags.
+        If Not blnCall_failed AndAlso (UCase(OPC_data_update_from_dlg) = "OK" Or OPC_data_update_from_dlg = "") Then
             load_grids()
         Else
             MsgBox(tlFensavo.Tl(1172) & vbNewLine & tlFensavo.Tl(318), MsgBoxStyle.Exclamation, "Fensavo")
