@@ -33,18 +33,17 @@ Partial Public Class frmScheduler
                     ' The review window runs from the next run time for the deviation minutes,
                     ' e.g. 08:00 with 30 minutes gives 08:00 to 08:30. The end time is also the
                     ' timestamp of every transaction posted for this machine.
-                    datEnd_time = datEvent_performance_next_run_time.AddMinutes(dblEvent_performance_deviation_minutes)
+                    If datEvent_performance_next_run_time <> Date.MinValue AndAlso dblEvent_performance_deviation_minutes > 0 Then datEnd_time = datEvent_performance_next_run_time.AddMinutes(dblEvent_performance_deviation_minutes)
                     Try
-                        ' A company id not in the dictionary, including the empty id from a null
-                        ' column, leaves the key empty, and the calls below still go ahead with
-                        ' it.
+                        ' A company id not in the dictionary leaves the key empty, and the calls
+                        ' below still go ahead with it.
                         strCompany_key = dictEvent_company_id_key.Item(strEvent_company_id)
                     Catch ex As Exception
                         strCompany_key = ""
                         'Ignore error
                     End Try
                     If Not String.IsNullOrEmpty(strEvent_object_no) AndAlso
-                                    Not String.IsNullOrEmpty(strEvent_object_no) AndAlso
+                                    Not String.IsNullOrEmpty(strEvent_company_id) AndAlso
                                     datEvent_performance_next_run_time <> Date.MinValue And
                                     dblEvent_performance_deviation_minutes > 0 Then
                         Dim dsPerformance As DataSet
