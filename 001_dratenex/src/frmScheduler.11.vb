@@ -169,6 +169,7 @@ Partial Public Class frmScheduler
                 Dim i As Integer = 0
 
                 For Each soh In lstShift_overhand
+                    i += 1
                     ' Each schedule has its own Try, so one failing schedule does not stop the
                     ' rest from being checked.
                     Try
@@ -211,7 +212,7 @@ Partial Public Class frmScheduler
 
     Private Sub tmrSF274_tool_check_Tick(sender As Object, e As EventArgs) Handles tmrSF274_tool_check.Tick
         Try
-            If bgwSF274_tool_check.IsBusy = False Then bgwSF274_tool_check.RunWorkerAsync()
+            If bgwSF274_tool_check.IsBusy = False Then bgwSF274_tool_check.RunWorkerAsync(company_args())
 
         Catch ex As Exception
             logg("Exception in frmScheduler - tmrSF274_tool_check_Tick, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -227,7 +228,8 @@ Partial Public Class frmScheduler
 
     Private Sub bgwSF274_tool_check_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwSF274_tool_check.DoWork
         Try
-            objws.fensavo_SF274_check_tools_in_planning(StrCompany_id, StrCompany_key)
+            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            objws.fensavo_SF274_check_tools_in_planning(args(0), args(1))
         Catch ex As Exception
             logg("Exception in frmScheduler - bgwSF274_tool_check_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmScheduler - bgwSF274_tool_check_DoWork", Bugsnag.BreadcrumbType.Log, Nothing)
@@ -260,7 +262,7 @@ Partial Public Class frmScheduler
                     ' The file is overwritten, not appended. It receives the due time that was
                     ' just passed, not the current time.
                     My.Computer.FileSystem.WriteAllText(strLatest_and_planned_production_file, dt_next_recalculation.ToString("yyyy-MM-dd HH:mm:ss"), False)
-                    bgwCalculate_planned_and_possible_production_today.RunWorkerAsync()
+                    bgwCalculate_planned_and_possible_production_today.RunWorkerAsync(company_args())
                 End If
             End If
         Catch ex As Exception
@@ -273,7 +275,8 @@ Partial Public Class frmScheduler
     Private Sub bgwCalculate_planned_and_possible_production_today_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwCalculate_planned_and_possible_production_today.DoWork
         Try
             ' The worker starts for every company, but only company 5101 does any work.
-            If StrCompany_id = "5101" Then objws.fensavo_calculate_planned_and_possible_production_today(StrCompany_id, StrCompany_key)
+            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            If args(0) = "5101" Then objws.fensavo_calculate_planned_and_possible_production_today(args(0), args(1))
         Catch ex As Exception
             logg("Exception in frmScheduler - bgwCalculate_planned_and_possible_production_today_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmScheduler - bgwCalculate_planned_and_possible_production_today_DoWork", Bugsnag.BreadcrumbType.Log, Nothing)
@@ -283,7 +286,7 @@ Partial Public Class frmScheduler
 
     Private Sub tmrEscalation_Tick(sender As Object, e As EventArgs) Handles tmrEscalation.Tick
         Try
-            If bgwEscalation.IsBusy = False Then bgwEscalation.RunWorkerAsync()
+            If bgwEscalation.IsBusy = False Then bgwEscalation.RunWorkerAsync(company_args())
         Catch ex As Exception
             logg("Exception in frmScheduler - tmrEscalation_Tick, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmScheduler - tmrEscalation_Tick", Bugsnag.BreadcrumbType.Log, Nothing)
@@ -295,7 +298,8 @@ Partial Public Class frmScheduler
         Try
             ' The list is fetched with the scheduler's own company, and the escalation check then
             ' runs once for each listed company. Rows with a null id or key are skipped.
-            Dim ds = objws.fensavo_get_company_list_16_1_38(StrCompany_id, StrCompany_key)
+            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim ds = objws.fensavo_get_company_list_16_1_38(args(0), args(1))
             If ds_is_valid(ds) Then
                 For Each srow As DataRow In ds.Tables(0).Rows
                     If IsDBNull(srow("company_id")) = False And IsDBNull(srow("company_key")) = False Then
@@ -314,7 +318,7 @@ Partial Public Class frmScheduler
 
     Private Sub tmrApply_default_production_settings_on_parts_Tick(sender As Object, e As EventArgs) Handles tmrApply_default_production_settings_on_parts.Tick
         Try
-            If bgwApply_default_production_settings_on_parts.IsBusy = False Then bgwApply_default_production_settings_on_parts.RunWorkerAsync()
+            If bgwApply_default_production_settings_on_parts.IsBusy = False Then bgwApply_default_production_settings_on_parts.RunWorkerAsync(company_args())
         Catch ex As Exception
             logg("Exception in frmScheduler - tmrApply_default_production_settings_on_parts_Tick, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmScheduler - tmrApply_default_production_settings_on_parts_Tick", Bugsnag.BreadcrumbType.Log, Nothing)
@@ -326,15 +330,19 @@ Partial Public Class frmScheduler
     End Sub
 
     Private Sub bgwApply_default_production_settings_on_parts_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwApply_default_production_settings_on_parts.DoWork
+        Dim iOld_timeout As Integer = objws.Timeout
         Try
-            ' 10 * 60 * 1000 = 600,000 ms, which is 10 minutes. Nothing here restores the old
-            ' timeout, so it stays on objws for every later call made through it.
+            ' 10 * 60 * 1000 = 600,000 ms, which is 10 minutes. The old timeout is put back in
+            ' Finally once this call is done.
+            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
             objws.Timeout = 10 * 60 * 1000
-            objws.fensavo_apply_default_part_settings_to_all_parts(StrCompany_id, StrCompany_key)
+            objws.fensavo_apply_default_part_settings_to_all_parts(args(0), args(1))
         Catch ex As Exception
             logg("Exception in frmScheduler - bgwApply_default_production_settings_on_parts_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred frmScheduler - bgwApply_default_production_settings_on_parts_DoWork", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+        Finally
+            objws.Timeout = iOld_timeout
         End Try
     End Sub
 
@@ -342,7 +350,7 @@ Partial Public Class frmScheduler
     Private Sub tmrFensavo_complementary_create_card_history_record_Tick(sender As Object, e As EventArgs) Handles tmrFensavo_complementary_create_card_history_record.Tick
         Try
             If bgwFensavo_complementary_create_card_history_record.IsBusy = False Then
-                bgwFensavo_complementary_create_card_history_record.RunWorkerAsync()
+                bgwFensavo_complementary_create_card_history_record.RunWorkerAsync(company_args())
             End If
         Catch ex As Exception
             logg("Exception in frmScheduler - tmrFensavo_complementary_create_card_history_record_Tick, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -355,7 +363,8 @@ Partial Public Class frmScheduler
     Private Sub bgwFensavo_complementary_create_card_history_record_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwFensavo_complementary_create_card_history_record.DoWork
         Try
             ' This uses the same company list and the same skip rules as bgwEscalation_DoWork.
-            Dim ds = objws.fensavo_get_company_list_16_1_38(StrCompany_id, StrCompany_key)
+            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim ds = objws.fensavo_get_company_list_16_1_38(args(0), args(1))
             If ds_is_valid(ds) Then
                 For Each srow As DataRow In ds.Tables(0).Rows
                     If IsDBNull(srow("company_id")) = False And IsDBNull(srow("company_key")) = False Then
@@ -433,6 +442,10 @@ Partial Public Class frmScheduler
         MiniDumpWriteDump(currentProc.Handle, currentProc.Id, myFile.SafeFileHandle.DangerousGetHandle(), MINIDUMP_TYPE.MiniDumpNormal, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero)
         myFile.Close()
     End Sub
+
+    Private Function company_args() As String()
+        Return New String() {StrCompany_id, StrCompany_key}
+    End Function
 
     Private Sub DeleteFilesFromFileArchive()
         Try
