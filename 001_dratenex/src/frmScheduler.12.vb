@@ -344,11 +344,15 @@ Partial Public Class frmScheduler
                 If modShared.StrCompany_id = "5054" Then
                     ' this is a special timeout value for DorlaVia, we will create files in the outndir directory, for printing of pallet labels
                     logg("frmScheduler - bgwPrinter_DoWork, calling 5054 DorlaVia, objws-timeout [" & objws.Timeout.ToString & "] originally, temporarily changed to 120 seconds.", "dorlavia")
-                    ' objws is shared, so this timeout also applies to other calls made through
-                    ' objws.
+                    ' objws is shared, so the original timeout is put back after this call.
+                    Dim intOrigTimeout As Integer = objws.Timeout
                     objws.Timeout = 120000
-                    Dim b_return = objws.create_SF90_pallet_flag_file_DorlaVia(company_id, company_key)
-                    logg("frmScheduler - bgwPrinter_DoWork, SF90 return: " & b_return.ToString, "dorlavia")
+                    Try
+                        Dim b_return = objws.create_SF90_pallet_flag_file_DorlaVia(company_id, company_key)
+                        logg("frmScheduler - bgwPrinter_DoWork, SF90 return: " & b_return.ToString, "dorlavia")
+                    Finally
+                        objws.Timeout = intOrigTimeout
+                    End Try
                 End If
                 ' Cancellation is checked only after the sleep, so stopping can take up to 5
                 ' seconds plus the time of a call in progress.
