@@ -222,7 +222,7 @@ Partial Public Class frmScheduler
 
                     get_internal_activity_table()
                     ' A company with no offset entry gets 0.
-                    fill_internal_activity_list(IIf(dictCompany_time_difference_from_server.ContainsKey(company_id), dictCompany_time_difference_from_server.Item(company_id), 0))
+                    fill_internal_activity_list(IIf(dictCompany_time_difference_from_server.ContainsKey(StrCompany_id), dictCompany_time_difference_from_server.Item(StrCompany_id), 0))
                     DebugLog("frmScheduler - Internal Activities found: " & lstInternal_activities.Count.ToString, "internal_activity")
 
                     If lstInternal_activities IsNot Nothing Then
