@@ -143,10 +143,12 @@ Partial Public Class frmScheduler
                     Else
                         Call logg("frmScheduler run_report, no language has been loaded, restarting the application", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                         Application.Exit()
+                        Exit Sub
                     End If
                 Else
                     Call logg("frmScheduler run_report, no language has been loaded for specified company, restarting the application", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     Application.Exit()
+                    Exit Sub
                 End If
                 'check so we do not end up multiple generating
 
@@ -367,13 +369,13 @@ Partial Public Class frmScheduler
                         Call logg("Failed to insert file: " + strFile_name + "_selection.pdf into the file archive", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     End If
                 End If
-                ' From here on, strFile_type holds the whole suffix, such as "_2.pdf", and that
-                ' string is passed as the type argument.
+                ' From here on, strFile_type holds the whole suffix, such as "_2.pdf", and the
+                ' ending without the dot is passed as the type argument.
                 strFile_type = "_2.pdf"
                 If My.Computer.FileSystem.FileExists(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type) Then
                     file = My.Computer.FileSystem.ReadAllBytes(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type)
                     strArchive_file_name = strFile_name + strFile_type
-                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, strFile_type, strReport, setting_name, number_of_days)
+                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, Path.GetExtension(strFile_type).TrimStart("."c), strReport, setting_name, number_of_days)
                     If retval = -1 Then
                         Call logg("Failed to insert file: " + strFile_name + strFile_type + " into the file archive", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     End If
@@ -382,7 +384,7 @@ Partial Public Class frmScheduler
                 If My.Computer.FileSystem.FileExists(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type) Then
                     file = My.Computer.FileSystem.ReadAllBytes(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type)
                     strArchive_file_name = strFile_name + strFile_type
-                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, strFile_type, strReport, setting_name, number_of_days)
+                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, Path.GetExtension(strFile_type).TrimStart("."c), strReport, setting_name, number_of_days)
                     If retval = -1 Then
                         Call logg("Failed to insert file: " + strFile_name + strFile_type + " into the file archive", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     End If
@@ -391,7 +393,7 @@ Partial Public Class frmScheduler
                 If My.Computer.FileSystem.FileExists(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type) Then
                     file = My.Computer.FileSystem.ReadAllBytes(strFile_path + Path.DirectorySeparatorChar + strFile_name + strFile_type)
                     strArchive_file_name = strFile_name + strFile_type
-                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, strFile_type, strReport, setting_name, number_of_days)
+                    retval = objws.fensavo_save_file_to_archive(company_id, company_key, strLogin, strArchive_file_name, file, Path.GetExtension(strFile_type).TrimStart("."c), strReport, setting_name, number_of_days)
                     If retval = -1 Then
                         Call logg("Failed to insert file: " + strFile_name + strFile_type + " into the file archive", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                     End If
