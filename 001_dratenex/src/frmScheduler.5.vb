@@ -301,14 +301,16 @@ Partial Public Class frmScheduler
                                         bolEmail_use_tls, Jalvonor)
 
                             ' Moving the next run one day back makes shall_run treat the report as
-                            ' due at once after the restart, so it is tried again.
-                            objws.fensavo_update_next_report_run_20_0_23(company_id, company_key, int_row_no,
+                            ' due at once after the restart, so it is tried again. Like
+                            ' generate_next_due_time, it uses the scheduler's own company.
+                            objws.fensavo_update_next_report_run_20_0_23(Me.company_id, company_key, int_row_no,
                                                                           (Now.AddDays(-1)).ToString("yyyy-MM-dd HH:mm:ss"))
                             Application.Exit()
                         Catch ex As Exception
                             logg("failed to send report error mail, message: " + ex.Message)
                             Application.Exit()
                         End Try
+                        Return False
                     End If
 
                     clsRpt.CreateReport()
