@@ -62,8 +62,8 @@ Partial Public Class frmScheduler
                         If dr.file IsNot Nothing Then
                             If Not String.IsNullOrEmpty(file_name) Then
                                 attach_file = New Attachment(New MemoryStream(dr.file), dr.file_name)
+                                emsg.Attachments.Add(attach_file)
                             End If
-                            emsg.Attachments.Add(attach_file)
                         End If
                     Next
 
