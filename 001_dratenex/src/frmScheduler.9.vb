@@ -6,8 +6,9 @@ Partial Public Class frmScheduler
     Private Sub btnConfigure_mail_Click(sender As Object, e As EventArgs) Handles btnConfigure_mail.Click
         Try
             ' The dialog gets the same file path and separator that load_mail_settings reads.
-            Dim frmMail_server As New frmMail_server(strMail_file, strSplit_constant)
-            frmMail_server.ShowDialog(Me)
+            Using frmMail_server As New frmMail_server(strMail_file, strSplit_constant)
+                frmMail_server.ShowDialog(Me)
+            End Using
         Catch ex As Exception
             logg("Exception in frmScheduler - btnConfigure_mail_Click, message: " & ex.Message)
             LeaveBreadCrumbs("Errors occurred frmScheduler - btnConfigure_mail_Click", Bugsnag.BreadcrumbType.Log, Nothing)
@@ -160,6 +161,8 @@ Partial Public Class frmScheduler
                         Case "r2"
                             strNew_status = "r3"
                         Case "r3"
+                            strNew_status = "Error"
+                        Case Else
                             strNew_status = "Error"
                     End Select
 
@@ -365,6 +368,11 @@ Partial Public Class frmScheduler
                                     strError_code = "No call status. Unable to determine cause of error."
                                 End If
                             Catch ex As Exception
+                                intRetry -= 1
+                                If intRetry < 1 Then
+                                    intRetry = -1
+                                End If
+                                strError_code = ex.Message
                                 logg("Exception in frmScheduler - bgwExecute_sql_queue, when executing sql query message: " & ex.Message)
                                 LeaveBreadCrumbs("Errors occurred frmScheduler - bgwExecute_sql_queue_DoWork 2", Bugsnag.BreadcrumbType.Log, Nothing)
                                 bugsnagClient.Notify(ex)
