@@ -115,7 +115,7 @@ Public Class frmScrap
 
                     Dim dtTRANS_TIME As Date = CDate(dr("trans_time"))
                     Dim strUsername As String = tlFensavo.Tl(4538) & " " & usFensavo.Username
-                    Dim strMSG As String = objws.fensavo_receive_scrap_16_1_76(StrCompany_id, StrCompany_key, Me.strMachine, dtTRANS_TIME.ToString("yyyy-MM-dd HH:mm:ss"), strCard_no, strScrap_reason, CDbl(dbleSCRAP_qty.ToString.Replace(".", ",")), strUsername, StrEmployee, Nothing, False, 1)
+                    Dim strMSG As String = objws.fensavo_receive_scrap_16_1_76(StrCompany_id, StrCompany_key, Me.strMachine, dtTRANS_TIME.ToString("yyyy-MM-dd HH:mm:ss"), strCard_no, strScrap_reason, dbleSCRAP_qty, strUsername, StrEmployee, Nothing, False, 1)
                     If strMSG <> "OK" Then
                         MsgBox(tlFensavo.Tl(4539))
                     Else
