@@ -47,8 +47,8 @@ Partial Public Class frmScheduler
                     ' The per-row Try keeps one bad event from stopping the remaining rows.
                     Try
                         currentEvent = objEventFactory.CreateEvent(theEventRow)
-                        DebugLog("Handling event " & currentEvent.record_no.ToString, "events")
                         If currentEvent IsNot Nothing Then
+                            DebugLog("Handling event " & currentEvent.record_no.ToString, "events")
                             currentEvent.handleEvent()
                         End If
                     Catch ex As Exception
@@ -342,7 +342,8 @@ Partial Public Class frmScheduler
     ''' is never set here, so push failures are stored without exception text.
     ''' </summary>
     Private Function CreateAndSendPushNotices(company_id As String, sender As String, receiver As String, title As String, body As String, ByRef exception_message As String, message_type As String, strReceiver_array As String()) As Object
-        Dim bolSuccess As Boolean = True
+        ' Blank receivers are skipped; with none left, as in the mail path, nothing counts as sent.
+        Dim bolSuccess As Boolean = Array.Exists(strReceiver_array, Function(r) Not String.IsNullOrWhiteSpace(r))
         logg("CreateAndSendPushNotices inparameters : sender [" & sender & "], receiver [" & receiver & "], title [" & title & "], message_type [" & message_type & "] ")
         Dim API_key As String = "YOUR_PUSHOVER_API_TOKEN"
         ' A non-empty per-company push_notice_api_key replaces the default token.
@@ -350,6 +351,7 @@ Partial Public Class frmScheduler
             API_key = dictCompanySettings(company_id).push_notice_api_key
         End If
         For Each rec As String In strReceiver_array
+            If String.IsNullOrWhiteSpace(rec) Then Continue For
             Dim strURL As String = "https://api.pushover.net/1/messages.json"
             logg("CreateAndSendPushNotices inparameters : sender [" & sender & "]" & vbCrLf &
                                                 " receiver in loop [" & rec & "]" & vbCrLf &
@@ -374,14 +376,16 @@ Partial Public Class frmScheduler
 
                 Dim bytes() As Byte = System.Text.Encoding.UTF8.GetBytes(payload)
                 request.ContentLength = bytes.Length
-                request.GetRequestStream.Write(bytes, 0, bytes.Length)
+                Using requestStream As IO.Stream = request.GetRequestStream()
+                    requestStream.Write(bytes, 0, bytes.Length)
+                End Using
 
                 ' The response body is read but not inspected. HttpWebRequest throws WebException
                 ' for error statuses, so any request that returns normally counts as delivered.
                 Using response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
-                    Dim stream As IO.Stream = response.GetResponseStream()
-                    Dim reader As New IO.StreamReader(stream)
-                    Dim output As String = reader.ReadToEnd()
+                    Using reader As New IO.StreamReader(response.GetResponseStream())
+                        Dim output As String = reader.ReadToEnd()
+                    End Using
                 End Using
             Catch wex As System.Net.WebException
                 bolSuccess = False
@@ -411,10 +415,12 @@ Partial Public Class frmScheduler
     ''' tried.
     ''' </summary>
     Private Shared Function CreateAndSendSms(sender As String, receiver As String, title As String, body As String, ByRef exception_message As String, message_type As String, strReceiver_array As String()) As Boolean
-        Dim bolSuccess As Boolean = True
+        ' Blank receivers are skipped; with none left, as in the mail path, nothing counts as sent.
+        Dim bolSuccess As Boolean = Array.Exists(strReceiver_array, Function(r) Not String.IsNullOrWhiteSpace(r))
         logg("CreateAndSendSms inparameters : sender [" & sender & "], receiver [" & receiver & "], title [" & title & "], message_type [" & message_type & "] ")
 
         For Each rec As String In strReceiver_array
+            If String.IsNullOrWhiteSpace(rec) Then Continue For
 
             Dim strURL As String = "https://pixie.se/sendsms?account=YOUR_SMS_ACCOUNT&pwd=YOUR_SMS_PASSWORD&receivers=<receiver>&sender=Fensavo&message=<JALVONOR>"
             ' Receiver and body are URL-escaped, with Nothing treated as empty.
