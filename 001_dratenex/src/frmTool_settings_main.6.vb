@@ -121,9 +121,10 @@ Partial Public Class frmTool_settings_main
                 drLocal("group_description") = strGroup_description
                 drLocal("group_order") = intGroup_order
                 drLocal("unit") = strUnit
-                ' This is the grid's grouping key, e.g. group_order 3 and "Cutting" give "3:
-                ' Cutting".
-                drLocal("group") = CStr(intGroup_order) + ": " + strGroup_description
+                ' This is the grid's grouping key, e.g. group_order 3 and "Cutting" give
+                ' "0000000003: Cutting"; the order is padded so the groups sort as text in numeric
+                ' order.
+                drLocal("group") = IntegerToString(intGroup_order, 10) + ": " + strGroup_description
                 drLocal("data_source") = intData_source
                 drLocal("checklist_record_no") = intChecklist_record_no
                 dtLocal.Rows.Add(drLocal)
