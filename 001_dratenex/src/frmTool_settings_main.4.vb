@@ -482,6 +482,8 @@ Partial Public Class frmTool_settings_main
                 dsTool_property_selected = Nothing
             End If
         Catch ex As Exception
+            dsTool_property_available = Nothing
+            dsTool_property_selected = Nothing
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
