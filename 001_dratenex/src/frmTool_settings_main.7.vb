@@ -87,6 +87,8 @@ Partial Public Class frmTool_settings_main
                 dsSelected_property_tools = Nothing
             End If
         Catch ex As Exception
+            dsAvailable_property_tools = Nothing
+            dsSelected_property_tools = Nothing
             logg("Exception in frmTool_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
