@@ -93,7 +93,7 @@ Partial Public Class frmTool_settings_main
 
     ''' <summary>
     ''' Sends one service call per selected row, then reloads both lists once. If a call throws, the
-    ''' loop stops, the reload is skipped and the exception is only logged.
+    ''' loop stops, the exception is logged and shown, and the lists are reloaded.
     ''' </summary>
     Private Sub btnAdd_selected_default_tool_settings_Click(sender As Object, e As EventArgs) Handles btnAdd_selected_default_tool_settings.Click
         Try
@@ -109,6 +109,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in btnAdd_selected_default_tool_settings_Click, message: " & ex.Message)
+            MsgBox(ex.Message, vbExclamation)
+            load_default_tool_settings()
         End Try
     End Sub
 
@@ -127,6 +129,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in btnRemove_selected_default_tool_settings_Click, message: " & ex.Message)
+            MsgBox(ex.Message, vbExclamation)
+            load_default_tool_settings()
         End Try
     End Sub
 
