@@ -69,4 +69,38 @@ Public Class ClientWorkOrderTests
         EndTest(server, oldFolder, root)
     End Sub
 
+    <Fact>
+    Public Sub A_new_order_of_a_part_with_eleven_operations_saves_the_quantity_edited_on_its_first_row()
+        WriteTable(dataFolder, "fensavo_get_machine_list_3_0", "object_machines", {"object_no"}, {"M2"})
+        WriteTable(dataFolder, "fensavo_get_parts_info_part_no_3_0_R", "object_parts",
+                   {"part_description", "op_no", "machine_id", "op_name", "planned_setup_time", "planned_unit_time", "capacity_factor", "quantity_per_cycle"},
+                   Enumerable.Range(1, 11).Select(Function(n) New Object() {"Bracket", n * 10, "M2", "Op " & n, 1.0, 2.0, 1.0, 1.0}).ToArray())
+        StartClient()
+        client.usClient.Chosen_machine_id = "M2"
+        Click(client, "tsbtnWork_order")
+        Click(client, "tsbtnCreate_work_order")
+        Dim planned As Global.dratenex.frmPlanned_order = DirectCast(Member(client, "frmPlanned_wo"), Global.dratenex.frmPlanned_order)
+        DirectCast(Member(planned, "txtPlanned_order_work_order_no"), Control).Text = "WO-7001"
+        DirectCast(Member(planned, "txtPlanned_order_part_no"), Control).Text = "P-100"
+        DirectCast(Member(planned, "txtPlanned_order_part_quantity"), Control).Text = "5"
+        DirectCast(Member(planned, "btnPlanned_order_create_operation"), Button).PerformClick()
+        ' The operator plans 7 on the first operation instead of the order's 5.
+        DirectCast(Member(planned, "txtPlanned_order_operation_planned_qty1"), Control).Text = "7"
+
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        DirectCast(Member(planned, "btnPlanned_order_create"), Button).PerformClick()
+        timer.Stop()
+        planned.Close()
+
+        Dim save As String = Journal(dataFolder).Split(ChrW(10)).Single(Function(l) l.Contains("fensavo_save_planned_workorder_16_1_44"))
+        Assert.Contains("<op_number>10</op_number>", save)
+        Assert.Contains("<planned_op_qty>7</planned_op_qty>", save)
+    End Sub
+
 End Class
