@@ -461,6 +461,7 @@ Partial Public Class frmetouch
                 ' Text is taken from arrDocument_text at the listbox index. A missing brush falls
                 ' back to black.
                 e.Graphics.DrawString(arrDocument_text(e.Index), font, IIf(IsNothing(brDocument(e.Index)), Brushes.Black, brDocument(e.Index)), e.Bounds.X, e.Bounds.Y)
+                font.Dispose()
             End If
 
             e.DrawFocusRectangle()
