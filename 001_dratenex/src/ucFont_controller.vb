@@ -127,6 +127,7 @@ Public Class ucFont_controller
             End If
 
             e.Graphics.DrawString(fontName, elFont, br, e.Bounds)
+            elFont.Dispose()
         Finally
             If br IsNot Nothing Then
                 br.Dispose()
