@@ -112,6 +112,7 @@ Public Class frmSelect_input_group
                         .PromptForDate = False
                     }
                     form.ShowDialog(Me)
+                    form.Dispose()
                 End If
             End If
         Catch ex As Exception
