@@ -886,6 +886,7 @@ Public Class frmInternal_activities_chooser
 
 
                                             End If
+                                            frmInput_for_efficiency_calc.Dispose()
                                         Else
                                             ' Asks for confirmation when the tool service counter
                                             ' is 1 or more. A DBNull counter counts as -1, so no
