@@ -1,7 +1,8 @@
 ' frmClient's process value items on the overview's side toolbar, against the back-end stand-in
 ' stubs/SoapBackend (a copy of its shipped data folder plus the answers the test writes; its journal
 ' shows the calls the client made): a machine is chosen by focusing its row in the overview grid, as
-' a user's click does, and the items open frmShow_process_values for it.
+' a user's click does, and the items open frmShow_process_values for it. Also frmProcess_data_live's
+' list of a machine's processes.
 Imports System.Data
 Imports System.IO
 
@@ -16,6 +17,7 @@ Public Class ClientProcessValuesTests
     Private ReadOnly port As Integer = FreePort()
     Private server As Process
     Private client As Global.dratenex.frmClient
+    Private ReadOnly modShared As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True)
 
     Public Sub New()
         CopyShippedData(dataFolder)
@@ -102,6 +104,26 @@ Public Class ClientProcessValuesTests
     Public Sub Dispose() Implements IDisposable.Dispose
         HideClient(client)
         EndTest(server, oldFolder, root)
+    End Sub
+
+    <Fact>
+    Public Sub The_live_process_list_keeps_the_processes_after_one_without_an_address()
+        ' The machine's process addresses, the first of them without one.
+        WriteTable(dataFolder, "fensavo_get_process_values_address", "process_values_address", {"process_address", "no_of_decimals"},
+                   New Object() {DBNull.Value, 1}, New Object() {"PLC1.Temperature", 1}, New Object() {"PLC1.Pressure", 2})
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+
+        ' The live process values of M2 (its own proxy, at the stand-in), as its worker loads their
+        ' names.
+        Dim live As New Global.dratenex.frmProcess_data_live("1", "standin-key-1", "M2")
+        DirectCast(StandInBackend.Member(live, "objws"), Global.Service1).Url = DirectCast(modShared.GetField("objws").GetValue(Nothing), Global.Service1).Url
+        GetType(Global.dratenex.frmProcess_data_live).GetMethod("get_process_names", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(live, Nothing)
+
+        ' The row without an address is left out; the processes after it are listed.
+        Assert.Contains("Service1.fensavo_get_process_values_address(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"")", Journal())
+        Assert.Equal(New String() {"PLC1.Temperature", "PLC1.Pressure"}, live.lstProcess_list.Select(Function(p) p.strName).ToArray())
+        live.Dispose()
     End Sub
 
 End Class
