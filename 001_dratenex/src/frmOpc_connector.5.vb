@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports OpcLabs.EasyOpc
 Imports OpcLabs.EasyOpc.DataAccess
 Imports OpcLabs.EasyOpc.DataAccess.OperationModel
@@ -266,10 +267,11 @@ Partial Public Class frmOpc_connector
 
                         ' Double.TryParse writes 0 into its target when it fails. The explicit
                         ' reset to Double.MinValue is therefore needed to keep the unset marker.
-                        ' Parsing is tried first with the current culture, then again with every
-                        ' comma turned into a dot.
-                        If Not Double.TryParse(io_value_from_string, collector_io_activation_value) Then
-                            If Not Double.TryParse(io_value_from_string.Replace(",", "."), collector_io_activation_value) Then
+                        ' Parsing is tried first with the current culture, without thousands
+                        ' separators, then again with every comma turned into a dot and the
+                        ' invariant culture.
+                        If Not Double.TryParse(io_value_from_string, NumberStyles.Float, CultureInfo.CurrentCulture, collector_io_activation_value) Then
+                            If Not Double.TryParse(io_value_from_string.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, collector_io_activation_value) Then
                                 collector_io_activation_value = Double.MinValue
                             End If
                         End If
@@ -282,8 +284,8 @@ Partial Public Class frmOpc_connector
 
                         ' This bound is parsed the same way as the activation value above. If both
                         ' attempts fail, the 0 left by TryParse is replaced with Double.MinValue.
-                        If Not Double.TryParse(io_value_from_string, collector_io_activation_bound_value) Then
-                            If Not Double.TryParse(io_value_from_string.Replace(",", "."), collector_io_activation_bound_value) Then
+                        If Not Double.TryParse(io_value_from_string, NumberStyles.Float, CultureInfo.CurrentCulture, collector_io_activation_bound_value) Then
+                            If Not Double.TryParse(io_value_from_string.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, collector_io_activation_bound_value) Then
                                 collector_io_activation_bound_value = Double.MinValue
                             End If
                         End If
@@ -299,9 +301,9 @@ Partial Public Class frmOpc_connector
                             Dim divide_value_by_String As String = row("divide_value_by")
                             ' A null, unparsable or unreadable value gives 0. Parsing uses the
                             ' same two steps as the collector IO values, first the current
-                            ' culture, then commas replaced by dots.
-                            If Not Double.TryParse(divide_value_by_String, divide_value_by) Then
-                                If Not Double.TryParse(divide_value_by_String.Replace(",", "."), divide_value_by) Then
+                            ' culture, then commas replaced by dots with the invariant culture.
+                            If Not Double.TryParse(divide_value_by_String, NumberStyles.Float, CultureInfo.CurrentCulture, divide_value_by) Then
+                                If Not Double.TryParse(divide_value_by_String.Replace(",", "."), NumberStyles.Float, CultureInfo.InvariantCulture, divide_value_by) Then
                                     divide_value_by = 0
                                 End If
                             End If
