@@ -241,4 +241,24 @@ Public Class OpcConnectorTests
         Return calls
     End Function
 
+    ''' <summary>
+    ''' A divide_value_by stored with a decimal comma, "0,5", divides by one half on any culture:
+    ''' the good quantity 17 reports 34 on the order.
+    ''' </summary>
+    <Fact>
+    Public Sub A_divisor_with_a_decimal_comma_divides_by_its_fraction()
+        Dim data As String = Path.Combine(Path.GetTempPath(), "opc_data_" & Guid.NewGuid().ToString("N"))
+        CopyShippedData(data)
+        WriteProcessValues(data)
+        Dim values As New DataSet()
+        values.ReadXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlReadMode.ReadSchema)
+        values.Tables("process_values").Columns.Add("divide_value_by", GetType(String))
+        values.Tables("process_values").Rows(1)("divide_value_by") = "0,5"
+        values.WriteXml(Path.Combine(data, "fensavo_get_opc_process_values.xml"), XmlWriteMode.WriteSchema)
+
+        Dim calls As String = RunConnector(data, "ORD-4711;17", "fensavo_report_on_latest_order(")
+
+        Assert.Contains("fensavo_report_on_latest_order(company_id=""1"", company_key=""standin-key-1"", machine_id=""M1"", order_no=""ORD-4711"", good_qty=""34""", calls)
+    End Sub
+
 End Class
