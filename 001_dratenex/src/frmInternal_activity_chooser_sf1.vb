@@ -37,6 +37,7 @@ Public Class frmInternal_activity_chooser_sf1
         ''' </summary>
         Public Overloads Overrides Function Equals(obj As Object) As Boolean
             If obj Is Nothing Then Return False
+            If TypeOf obj Is Internal_Activity_Type Then Return String.Equals(DirectCast(obj, Internal_Activity_Type).Code, Me.Code)
             Return obj.ToString.Equals(Me.Code)
         End Function
     End Class
