@@ -363,6 +363,8 @@ Public Class frmInternal_activity_chooser_sf2
         Public Overrides Function Equals(ByVal obj As Object) As Boolean
             If obj Is Nothing Then
                 Return False
+            ElseIf TypeOf obj Is Internal_Activity_Type Then
+                Return String.Equals(DirectCast(obj, Internal_Activity_Type).Code, Me.Code)
             Else
                 ' Any object whose ToString equals Code counts as equal, so a bare code string
                 ' matches its type while the combo shows Description.
