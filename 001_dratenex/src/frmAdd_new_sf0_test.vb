@@ -146,6 +146,8 @@ Public Class frmAdd_new_sf0_test
         Public Overrides Function Equals(obj As Object) As Boolean
             If obj Is Nothing Then
                 Return False
+            ElseIf TypeOf obj Is Internal_Activity_Type Then
+                Return String.Equals(DirectCast(obj, Internal_Activity_Type).Code, Code)
             Else
                 Return obj.ToString.Equals(Code)
             End If
