@@ -403,6 +403,7 @@ Public Class frmInternal_activity_chooser_sf3
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
 
         Dim intRecord_no As Integer = -1
+        Dim strOld_machine_id As String = Nothing
 
         Try
 
@@ -423,6 +424,7 @@ Public Class frmInternal_activity_chooser_sf3
                     If drow IsNot Nothing Then
 
                         'Create a new internal activity with the values set in this row and initiate a time stamp, return record no of created activity
+                        strOld_machine_id = iaMother.Machine_Id
                         iaMother.Machine_Id = IIf(IsDBNull(drow.Item("machine_id")), "ALL", drow.Item("machine_id"))
 
                         'duplicate saved link
@@ -459,6 +461,7 @@ Public Class frmInternal_activity_chooser_sf3
                                 ' Removes the activity created by start_activity, because its
                                 ' work-order info could not be set.
                                 objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, intRecord_no)
+                                iaMother.Machine_Id = strOld_machine_id
 
                                 MsgBox("Misslyckades med att skapa testet. Misslyckades med att uppdatera produktionsinställningar på testet.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Skapa test")
 
@@ -471,6 +474,7 @@ Public Class frmInternal_activity_chooser_sf3
                             ' Removes the activity created by start_activity, because the
                             ' timestamp could not be linked.
                             objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, intRecord_no)
+                            iaMother.Machine_Id = strOld_machine_id
 
                             MsgBox("Misslyckades med att skapa testet. Aktiviteten saknar en checklista med timestamp.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Skapa test")
 
@@ -489,6 +493,7 @@ Public Class frmInternal_activity_chooser_sf3
             logg("Exception in frmInternal_activity_chooser_sf3 - btnCreate_Click, message: " & ex.Message)
 
             If intRecord_no <> -1 AndAlso StartedRecordNo <> intRecord_no Then
+                iaMother.Machine_Id = strOld_machine_id
                 Try
                     objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, intRecord_no)
                 Catch
