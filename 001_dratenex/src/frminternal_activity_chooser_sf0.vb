@@ -433,6 +433,7 @@ Public Class frmInternal_activity_chooser_sf0
     ''' timestamp update or the work-order update fails, the whole batch is deleted.
     ''' </summary>
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
+        Dim intBatch_no As Integer = -1
         Try
             If gvSelected.RowCount = 0 Then
                 MsgBox("Var god vilka märvärden som ska vara med i testet.", MsgBoxStyle.Information, "Skapa test")
@@ -457,7 +458,7 @@ Public Class frmInternal_activity_chooser_sf0
                 ' The mother's checklist is removed before it is started as the batch.
                 iaMother.remove_checklist()
 
-                Dim intBatch_no As Integer = iaMother.start_activity(usFensavo.Username, True, DateTime.MinValue, 1)
+                intBatch_no = iaMother.start_activity(usFensavo.Username, True, DateTime.MinValue, 1)
 
                 For Each dr As DataRow In dtSelected.Rows
                     ' Every child is built from the same template row, the activity found by
@@ -503,6 +504,13 @@ Public Class frmInternal_activity_chooser_sf0
             End If
         Catch ex As Exception
             logg("Exception in frmInternal_activity_chooser_sf0 - btnCreate_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            If intBatch_no <> -1 AndAlso StartedRecordNo <> intBatch_no Then
+                Try
+                    objws.fensavo_delete_internal_activity_batch(StrCompany_id, StrCompany_key, intBatch_no)
+                Catch
+                End Try
+                MsgBox("Misslyckades med att skapa testet. Se logg för mer information.", MsgBoxStyle.Exclamation, "Skapa test")
+            End If
         End Try
     End Sub
 #End Region
