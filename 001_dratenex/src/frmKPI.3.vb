@@ -342,6 +342,7 @@ Partial Public Class frmKPI
             ' exception goes to the Catch, and the later slots are left untouched.
             For k = 80 To 99 - empty_posts_number
                 Dim img As Image
+                Dim imgOld As Image = AlKPI_controls(k).Image
                 ' When Value_should_be is False, a negative trend is red and a zero or positive
                 ' trend is green.
                 If AlKPI(i).Value_should_be = False Then
@@ -421,6 +422,7 @@ Partial Public Class frmKPI
                     i = i + 1
 
                 End If
+                If imgOld IsNot Nothing AndAlso imgOld IsNot AlKPI_controls(k).Image Then imgOld.Dispose()
             Next
         Catch ex As Exception
             logg("Error fill_KPI_trend(), " + ex.Message)
