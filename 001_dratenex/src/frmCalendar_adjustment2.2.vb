@@ -298,4 +298,8 @@ Partial Public Class frmCalendar_adjustment2
     End Sub
 
 #End Region
+    Private Sub frmCalendar_adjustment2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.dataManager = Nothing
+    End Sub
+
 End Class
