@@ -340,4 +340,8 @@ Public Class frmDashboard_layer_settings
         ceSave_image_5.Checked = layersettings5.saveImage
         sleLayer5_sql.EditValue = layersettings5.sqlQuery
     End Sub
+    Private Sub frmDashboard_layer_settings_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.dataManager = Nothing
+    End Sub
+
 End Class
