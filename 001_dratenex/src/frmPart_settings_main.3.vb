@@ -463,6 +463,7 @@ Partial Public Class frmPart_settings_main
 
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnProperty_save_as_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Misslyckades med att skapa egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
         End Try
     End Sub
 
