@@ -247,6 +247,7 @@ Partial Public Class frmTool_machine_settings_main
             Call load_property_and_property_group()
         Catch ex As Exception
             logg("Exception in frmTool_machine_settings_main - btnProperty_save_as_Click, message: " & ex.Message)
+            MsgBox("Misslyckades med att skapa egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
         End Try
     End Sub
 
