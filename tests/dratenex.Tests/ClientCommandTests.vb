@@ -176,6 +176,31 @@ Public Class ClientCommandTests
         Assert.Equal("1", DirectCast(Member(client, "txtUpdate_transactions_shift"), Control).Text)
     End Sub
 
+    <Fact>
+    Public Sub The_scrap_reason_form_lists_each_reason_once_after_the_reasons_are_loaded_again()
+        ' Two scrap reasons.
+        Dim reasons As New DataSet("NewDataSet")
+        Dim r As DataTable = reasons.Tables.Add("object_scrap_reason")
+        r.Columns.Add("code", GetType(String))
+        r.Columns.Add("description", GetType(String))
+        r.Rows.Add("S1", "Crack")
+        r.Rows.Add("S2", "Burr")
+        reasons.WriteXml(Path.Combine(dataFolder, "fensavo_get_object_scrap_reason_2_2.xml"), XmlWriteMode.WriteSchema)
+        StartClient()
+
+        ' The form the scrap reason command opens fills its list when the reasons arrive.
+        Dim scrap As New Global.dratenex.frmManual_scrap("M2")
+        Dim list As DevExpress.XtraEditors.ComboBoxEdit = DirectCast(Member(scrap, "cbeScrap_reason"), DevExpress.XtraEditors.ComboBoxEdit)
+        WaitFor(Function() list.Properties.Items.Count > 0)
+        ' The shared data manager loads the reasons again, later, while the form is open.
+        Threading.Thread.Sleep(50)
+        Dim user As Global.dratenex.User = DirectCast(GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True).GetField("usFensavo").GetValue(Nothing), Global.dratenex.User)
+        user.dataManager.loadSynchronusDataClass(New Global.dratenex.clsDataDescriptor(Global.dratenex.clsData.enmDataType.ScrapReason, True))
+
+        Assert.Equal(New String() {"S1 - Crack", "S2 - Burr"}, list.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+        scrap.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
