@@ -266,7 +266,7 @@ Public Class frmLivedata
                 Dim strProcess_name As String
                 Dim intRecord_no As Integer
                 For Each row As DataRow In dtProcess_data_table.Rows
-                    strProcess_address = row("process_address") 'Primary key
+                    strProcess_address = IIf(IsDBNull(row("process_address")), "", row("process_address")) 'Primary key
                     If Not IsDBNull(strProcess_address) AndAlso Not String.IsNullOrEmpty(strProcess_address) Then
                         strProcess_name = IIf(IsDBNull(row("process_name")), "", row("process_name"))
                         intRecord_no = IIf(IsDBNull(row("record_no")), -1, row("record_no"))
@@ -328,7 +328,7 @@ Public Class frmLivedata
             For Each row As DataRow In dsTemporary_subscription_data.Tables(0).Rows
                 strProcess_address = row("process_address")
                 strProcess_name = row("process_name")
-                datTime_stamp = DateTime.Parse(row("last_process_value_date"))
+                datTime_stamp = If(IsDBNull(row("last_process_value_date")), DateTime.MinValue, DateTime.Parse(row("last_process_value_date")))
 
                 Dim strLast_process_value As String = ""
                 If Not IsDBNull(row("last_process_value")) Then
@@ -1456,6 +1456,7 @@ Public Class frmLivedata
                 dsTemporary_subscription_data = Nothing
             End If
         Catch ex As Exception
+            dsTemporary_subscription_data = Nothing
             modShared.logg("Exception in frmLivedata - bwData_loader_DoWork, message: " & ex.Message)
         End Try
     End Sub
