@@ -1130,17 +1130,15 @@ Public Class frmLivedata2
                             ' including the last one.
                             If strItem <> "" Then
                                 Dim strSubItems As String() = Split(strItem, separator_kvp2)
-                                If Not dictAccepted_manual_values.ContainsKey(strSubItems(0)) Then
 
-                                    ' Each value is PointF.ToString output. Stripping braces,
-                                    ' letters and "=" leaves the two numbers: "{X=25, Y=5}"
-                                    ' becomes "25, 5", giving upper 25 and lower 5. Keys already
-                                    ' in the dictionary are not overwritten.
-                                    strMid = Regex.Replace(strSubItems(1), "[\{\}a-zA-Z=]", "")
-                                    Dim strSubItems2() = Split(strMid, ", ")
-                                    dictAccepted_manual_values.Add(strSubItems(0), New PointF(Convert.ToDouble(strSubItems2(0)), Convert.ToDouble(strSubItems2(1))))
+                                ' Each value is PointF.ToString output. Stripping braces,
+                                ' letters and "=" leaves the two numbers: "{X=25, Y=5}"
+                                ' becomes "25, 5", giving upper 25 and lower 5. Keys already
+                                ' in the dictionary are overwritten.
+                                strMid = Regex.Replace(strSubItems(1), "[\{\}a-zA-Z=]", "")
+                                Dim strSubItems2() = Split(strMid, ", ")
+                                dictAccepted_manual_values(strSubItems(0)) = New PointF(Convert.ToDouble(strSubItems2(0)), Convert.ToDouble(strSubItems2(1)))
 
-                                End If
                             End If
 
                         Next
