@@ -30,13 +30,14 @@ Partial Public Class frmTool_machine_settings_main
             ToString = Text
         End Function
         ''' <summary>
-        ''' Anything whose ToString parses as an integer is compared to Id by that number, so a
-        ''' TextToId with numeric Text is matched on its Text. Otherwise obj must be a TextToId, and
-        ''' any other type gives False.
+        ''' A TextToId is compared by its Id. Anything else whose ToString parses as an integer is
+        ''' compared to Id by that number; any other type gives False.
         ''' </summary>
         Public Overrides Function Equals(obj As Object) As Boolean
             If obj Is Nothing Then
                 Return False
+            ElseIf TypeOf obj Is TextToId Then
+                Return DirectCast(obj, TextToId).Id = Id
             Else
                 Dim intParsedId As Integer
                 If Integer.TryParse(obj.ToString, intParsedId) Then
