@@ -42,8 +42,9 @@ Partial Public Class frmTool_settings_main
 
     Public Overrides Function Equals(obj As Object) As Boolean
       If obj Is Nothing Then Return False
+      If TypeOf obj Is TextToId Then Return CType(obj, TextToId).Id = Id
       Dim AsInt As Integer
-      ' Any object whose text parses as an integer matches by number, so "007" equals Id 7.
+      ' Any other object whose text parses as an integer matches by number, so "007" equals Id 7.
       If Integer.TryParse(obj.ToString, AsInt) Then
         Return AsInt = Id
       End If
