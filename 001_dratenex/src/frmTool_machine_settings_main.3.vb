@@ -401,6 +401,8 @@ Partial Public Class frmTool_machine_settings_main
                 dsTool_machine_property_selected = Nothing
             End If
         Catch ex As Exception
+            dsTool_machine_property_available = Nothing
+            dsTool_machine_property_selected = Nothing
             logg("Exception in frmTool_machine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message)
         End Try
     End Sub
