@@ -413,8 +413,7 @@ Partial Public Class frmTool_machine_settings_main
     Private Sub bgwLoad_property_machines_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwLoad_property_machines.DoWork
         Try
             ' Re-checks -1 because the worker reads the shared field. With no property, both lists
-            ' are cleared. A failed call is only logged, and the completed handler binds whatever
-            ' the fields hold.
+            ' are cleared. A failed call is logged and clears both lists too.
             If intSearched_property_record_no <> -1 Then
                 dsAvailable_property_machines = objwsAdmin.fensavo_get_available_property_tool_machines(StrCompany_id, StrCompany_key, intSearched_property_record_no)
                 dsSelected_property_machines = objwsAdmin.fensavo_get_selected_property_tool_machines(StrCompany_id, StrCompany_key, intSearched_property_record_no)
@@ -423,6 +422,8 @@ Partial Public Class frmTool_machine_settings_main
                 dsSelected_property_machines = Nothing
             End If
         Catch ex As Exception
+            dsAvailable_property_machines = Nothing
+            dsSelected_property_machines = Nothing
             logg("Exception in frmTool_machine_settings_main - bgwLoad_property_machines_DoWork, message: " & ex.Message)
         End Try
     End Sub
