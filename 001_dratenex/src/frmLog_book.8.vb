@@ -541,7 +541,9 @@ Partial Public Class frmLog_book
                 fill_tool_combobox(cmbLog_book_filter2, False, strDepartment)
                 ' Both tool lists are refilled for the same department: filter2 starts at its
                 ' first item and filter5 at its last, giving a full range.
-                cmbLog_book_filter2.SelectedIndex = 0
+                If cmbLog_book_filter2.Items.Count() > 0 Then
+                    cmbLog_book_filter2.SelectedIndex = 0
+                End If
 
                 fill_tool_combobox(cmbLog_book_filter5, False, strDepartment)
                 intRow_count = cmbLog_book_filter5.Items.Count - 1
