@@ -106,6 +106,40 @@ Public Class ClientMachineSettingsTests
                       "escalation_active=""False"", escalation_mail_on_de_escalation=""False"", escalation_level1_minutes=""0"", escalation_level2_minutes=""0"", escalation_level3_minutes=""0"", escalation_level1_message_group="""", escalation_level2_message_group="""", escalation_level3_message_group="""")"}, sent)
     End Sub
 
+    <Fact>
+    Public Sub Save_as_sends_the_picked_checklist_when_its_description_is_a_number()
+        ' Checklist 7 is called "2", and checklist 2 comes before it in the list.
+        WriteTable(dataFolder, "fensavo_get_list_header", "object_list_header", {"record_no", "description"}, New Object() {2, "Daily check"}, New Object() {7, "2"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_create_machine_machine_property_16_1_107.txt"), "true")
+        server = StandInBackend.Start(port, dataFolder)
+        LoginAsDemo(port)
+        UiThread.UseThisThread()
+        ' The list's first entry shows text 4996; the inner ComboBox (Mono) can't take an entry without text.
+        Dim translation As Object = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True).GetField("tlFensavo").GetValue(Nothing)
+        Dim texts As Object = translation.GetType().GetField("strTl").GetValue(translation)
+        Dim language(8000) As String
+        language(4996) = "None"
+        translation.GetType().GetField("strTl").SetValue(translation, language)
+        Dim settings As New Global.dratenex.frmMachine_machine_settings_main()
+        Try
+            settings.Show()
+            Dim tabs As DevExpress.XtraTab.XtraTabControl = DirectCast(Member(settings, "xtcMain"), DevExpress.XtraTab.XtraTabControl)
+            tabs.SelectedTabPage = DirectCast(Member(settings, "xtpProperty_group"), DevExpress.XtraTab.XtraTabPage)
+            Dim checklist As DevExpress.XtraEditors.ComboBoxEdit = DirectCast(Member(settings, "cbeChecklist"), DevExpress.XtraEditors.ComboBoxEdit)
+            WaitFor(Function() checklist.Properties.Items.Count = 3)
+
+            DirectCast(Member(settings, "teProperty_description"), Control).Text = "Oil level"
+            checklist.SelectedIndex = 2
+            DirectCast(Member(settings, "btnProperty_save_as"), Button).PerformClick()
+
+            Dim sent As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains(".fensavo_create_machine_machine_property_16_1_107("))
+            Assert.Contains("checklist_record_no=""7""", sent)
+        Finally
+            settings.Dispose()
+            translation.GetType().GetField("strTl").SetValue(translation, texts)
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         HideClient(client)
         EndTest(server, oldFolder, root)
