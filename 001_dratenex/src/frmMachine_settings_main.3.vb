@@ -207,6 +207,8 @@ Partial Public Class frmMachine_settings_main
                 dsMachine_property_selected = Nothing
             End If
         Catch ex As Exception
+            dsMachine_property_available = Nothing
+            dsMachine_property_selected = Nothing
             logg("Exception in frmMachine_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
