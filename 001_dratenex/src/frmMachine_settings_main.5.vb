@@ -20,13 +20,15 @@ Partial Public Class frmMachine_settings_main
         End Function
 
         ''' <summary>
-        ''' Anything whose ToString parses as an integer is compared with Id, so the Integer 12 or
-        ''' the string "12" equals an item with Id 12. Any other object must cast to TextToId,
-        ''' otherwise the result is False.
+        ''' A TextToId is compared by its Id. Anything else whose ToString parses as an integer is
+        ''' compared with Id, so the Integer 12 or the string "12" equals an item with Id 12. Any
+        ''' other object must cast to TextToId, otherwise the result is False.
         ''' </summary>
         Public Overrides Function Equals(obj As Object) As Boolean
             If obj Is Nothing Then
                 Return False
+            ElseIf TypeOf obj Is TextToId Then
+                Return CType(obj, TextToId).Id = Id
             Else
                 Dim intValue As Integer
                 If Integer.TryParse(obj.ToString, intValue) Then
