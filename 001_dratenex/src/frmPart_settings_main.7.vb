@@ -33,6 +33,8 @@ Partial Public Class frmPart_settings_main
             ' this is needed so we can compare id and this class (store text and id) !
             If obj Is Nothing Then
                 Return False
+            ElseIf TypeOf obj Is TextToId Then
+                Return DirectCast(obj, TextToId).Id = Me.Id
             Else
                 Dim i As Integer
 
