@@ -85,7 +85,7 @@ Partial Public Class frmKeyboard
             bsSearch_datasource.DataSource = search_ds.Tables(0)
             ' Single quotes are doubled because the filter is a DataColumn expression where a
             ' quote ends the string literal; typing O'Brien gives the pattern '%O''Brien%'.
-            bsSearch_datasource.Filter = "search_field like '%" & System.Text.RegularExpressions.Regex.Replace(txtKeyboard_search_text.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
+            bsSearch_datasource.Filter = "search_field like '%" & like_literal(txtKeyboard_search_text.Text) & "%'"
             dgvSearch_results.DataSource = bsSearch_datasource.DataSource
 
             'add columns to datagridview, for easy understanding show first valid value for column names

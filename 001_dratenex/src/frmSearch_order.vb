@@ -100,7 +100,7 @@ Public Class frmSearch_order
             bs.DataSource = search_ds.Tables(0)
             ' Single quotes are doubled so the typed text stays inside the DataView filter string
             ' literal.
-            bs.Filter = "search_field like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch_order_search_text.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
+            bs.Filter = "search_field like '%" & like_literal(txtSearch_order_search_text.Text) & "%'"
             dgvSearch_results.DataSource = bs.DataSource
             dgvSearch_results.Columns("search_field").Visible = False
             dgvSearch_results.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
@@ -309,7 +309,7 @@ Public Class frmSearch_order
             dgvSearch_results.Refresh()
         Else
             Dim bs As New BindingSource(dgvSearch_results.DataSource)
-            bs.Filter = "search_field like '%" & System.Text.RegularExpressions.Regex.Replace(txtSearch_order_search_text.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
+            bs.Filter = "search_field like '%" & like_literal(txtSearch_order_search_text.Text) & "%'"
             dgvSearch_results.DataSource = bs.DataSource
 
             For intColumns = 0 To search_ds.Tables(0).Columns.Count - 1

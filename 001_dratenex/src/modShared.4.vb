@@ -293,6 +293,14 @@ Partial Module modShared
 
     End Sub
 
+    ''' <summary>
+    ''' The text for a LIKE pattern in a DataColumn expression that matches it as written:
+    ''' brackets, * and % are put in brackets and single quotes are doubled.
+    ''' </summary>
+    Public Function like_literal(text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]").Replace("'", "''")
+    End Function
+
     Public Function divide(content As String, divide_sign As String) As String()
 
         Dim strTempParts() As String
