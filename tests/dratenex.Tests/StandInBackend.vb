@@ -154,12 +154,16 @@ Public Module StandInBackend
     End Function
 
     ''' <summary>
-    ''' Logs in as demo to the stand-in on the port (modLogin.login, with no domain user).
+    ''' Logs in as demo to the stand-in on the port (modLogin.login, with no domain user), as a
+    ''' fresh start does: with a new usFensavo, so that no list that an earlier test's data
+    ''' manager loaded from its own stand-in (and keeps for an hour) is taken for this one's.
     ''' </summary>
     Public Sub LoginAsDemo(port As Integer)
         Dim company_id As String = PointClientAtServer(port)
         modShared.GetField("StrLogin_result").SetValue(Nothing, "")
-        GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True).GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
+        Dim modLogin As Type = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modLogin", True)
+        modLogin.GetField("usFensavo").SetValue(Nothing, New Global.dratenex.User())
+        modLogin.GetMethod("login").Invoke(Nothing, New Object() {"demo", "demo", company_id, "", ""})
         Assert.Equal("OK", modShared.GetField("StrLogin_result").GetValue(Nothing))
     End Sub
 
