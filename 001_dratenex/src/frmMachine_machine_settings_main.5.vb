@@ -118,10 +118,10 @@ Partial Public Class frmMachine_machine_settings_main
                             drNewRow("group_description") = strGroup_description
                             drNewRow("group_order") = intGroup_order
                             drNewRow("unit") = strUnit
-                            ' For example, group_order 3 and description "Motor" give "3: Motor".
-                            ' The grid groups on this text and orders the groups by group_order,
-                            ' so "2: …" comes before "10: …".
-                            drNewRow("group") = CStr(intGroup_order) + ": " + strGroup_description
+                            ' For example, group_order 3 and description "Motor" give
+                            ' "0000000003: Motor". The grid groups on this text; the order is padded
+                            ' so the groups sort as text in numeric order.
+                            drNewRow("group") = IntegerToString(intGroup_order, 10) + ": " + strGroup_description
                             drNewRow("data_source") = intData_source
                             drNewRow("checklist_record_no") = intChecklist_record_no
 
@@ -207,28 +207,11 @@ Partial Public Class frmMachine_machine_settings_main
             gvMachine_machine_setting_machine_type_property.Columns("property_description").SortIndex = 1
             ' Grouping on "group" puts rows under their "order: description" heading. Within a
             ' group, rows are sorted by view_order and then by description.
-            gvMachine_machine_setting_machine_type_property.Columns("group").SortMode = ColumnSortMode.Custom
             gvMachine_machine_setting_machine_type_property.Columns("group").GroupIndex = 0
             gvMachine_machine_setting_machine_type_property.EndSort()
             gvMachine_machine_setting_machine_type_property.ExpandAllGroups()
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - adjust_grid, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-        End Try
-    End Sub
-    Private Sub gvMachine_setting_part_type_property_CustomColumnSort(sender As Object, e As CustomColumnSortEventArgs) Handles gvMachine_machine_setting_machine_type_property.CustomColumnSort
-        Try
-            If e.Column.FieldName = "group" Then
-                Dim sendinggv As GridView = CType(sender, GridView)
-                Dim intOrder1 As Integer = CInt(sendinggv.GetListSourceRowCellValue(e.ListSourceRowIndex1, "group_order"))
-                Dim intOrder2 As Integer = CInt(sendinggv.GetListSourceRowCellValue(e.ListSourceRowIndex2, "group_order"))
-                e.Result = intOrder1.CompareTo(intOrder2)
-                If e.Result = 0 Then
-                    e.Result = String.Compare(Convert.ToString(e.Value1), Convert.ToString(e.Value2))
-                End If
-                e.Handled = True
-            End If
-        Catch ex As Exception
-            logg("Exception in frmMachine_settings_main - gvMachine_setting_part_type_property_CustomColumnSort, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
     Private Function get_selected_machines() As String()

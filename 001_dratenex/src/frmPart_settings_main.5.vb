@@ -189,8 +189,9 @@ Partial Public Class frmPart_settings_main
                         drNew("group_order") = iGroup_order
                         drNew("unit") = strUnit
                         ' The grid groups on this text. For example, group_order 2 and "Mått" give
-                        ' "2: Mått".
-                        drNew("group") = CType(iGroup_order, String) & ": " & strGroup_description
+                        ' "0000000002: Mått"; the order is padded so the groups sort as text in
+                        ' numeric order.
+                        drNew("group") = IntegerToString(iGroup_order, 10) & ": " & strGroup_description
                         drNew("data_source") = iData_source
                         drNew("checklist_record_no") = iChecklist_record_no
 
@@ -282,7 +283,6 @@ Partial Public Class frmPart_settings_main
 
             ' Grouping on "group" removes it from the visible columns and shows it as the group
             ' row caption.
-            gvPart_setting_part_type_property.Columns("group").SortMode = DevExpress.XtraGrid.ColumnSortMode.Custom
             gvPart_setting_part_type_property.Columns("group").GroupIndex = 0
             gvPart_setting_part_type_property.EndSort()
             gvPart_setting_part_type_property.ExpandAllGroups()
@@ -291,20 +291,6 @@ Partial Public Class frmPart_settings_main
         End Try
     End Sub
 
-
-    Private Sub gvPart_setting_part_type_property_CustomColumnSort(sender As Object, e As CustomColumnSortEventArgs) Handles gvPart_setting_part_type_property.CustomColumnSort
-        Try
-            If e.Column Is Nothing OrElse e.Column.FieldName <> "group" Then Exit Sub
-            Dim view As GridView = CType(sender, GridView)
-            Dim intOrder1 As Integer = CInt(view.GetListSourceRowCellValue(e.ListSourceRowIndex1, "group_order"))
-            Dim intOrder2 As Integer = CInt(view.GetListSourceRowCellValue(e.ListSourceRowIndex2, "group_order"))
-            e.Result = intOrder1.CompareTo(intOrder2)
-            If e.Result = 0 Then e.Result = String.Compare(CStr(e.Value1), CStr(e.Value2))
-            e.Handled = True
-        Catch ex As Exception
-            logg("Exception in frmPart_settings_main - gvPart_setting_part_type_property_CustomColumnSort, message: " & ex.Message)
-        End Try
-    End Sub
 
     Private Function get_selected_parts() As String()
         Try

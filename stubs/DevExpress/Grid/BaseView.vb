@@ -240,8 +240,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event EndSorting As EventHandler
         Public Event TopRowChanged As EventHandler
         Public Event CustomDrawCell As RowCellCustomDrawEventHandler
-        ' Kept, not raised: the stand-in keeps a column's group index without ordering groups.
-        Public Event CustomColumnSort As CustomColumnSortEventHandler
 
         Public Sub New()
             m_columns = CreateColumnCollection()
@@ -1262,19 +1260,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property IsForGroupRow As Boolean
     End Class
     Public Delegate Sub CustomColumnDisplayTextEventHandler(sender As Object, e As CustomColumnDisplayTextEventArgs)
-
-    Public Class CustomColumnSortEventArgs
-        Inherits EventArgs
-
-        Public Property Column As GridColumn
-        Public Property Value1 As Object
-        Public Property Value2 As Object
-        Public Property ListSourceRowIndex1 As Integer
-        Public Property ListSourceRowIndex2 As Integer
-        Public Property Result As Integer
-        Public Property Handled As Boolean
-    End Class
-    Public Delegate Sub CustomColumnSortEventHandler(sender As Object, e As CustomColumnSortEventArgs)
 
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
