@@ -55,12 +55,8 @@ Partial Public Class frmMy_day
         Catch ex As Exception
             logg("Error btnChange_to_run_time_Click, " & ex.Message)
             MsgBox("Alla valda tider kunde inte ändras!", MsgBoxStyle.Exclamation, "Min dag")
-            Try
-                empty_my_day()
-                load_my_day()
-            Catch ex2 As Exception
-                logg("Error btnChange_to_run_time_Click, " & ex2.Message)
-            End Try
+            empty_my_day()
+            load_my_day()
         End Try
     End Sub
 
