@@ -228,7 +228,7 @@ Partial Public Class frmScheduler
 
     Private Sub bgwSF274_tool_check_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwSF274_tool_check.DoWork
         Try
-            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim args As String() = DirectCast(e.Argument, String())
             objws.fensavo_SF274_check_tools_in_planning(args(0), args(1))
         Catch ex As Exception
             logg("Exception in frmScheduler - bgwSF274_tool_check_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -275,7 +275,7 @@ Partial Public Class frmScheduler
     Private Sub bgwCalculate_planned_and_possible_production_today_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwCalculate_planned_and_possible_production_today.DoWork
         Try
             ' The worker starts for every company, but only company 5101 does any work.
-            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim args As String() = DirectCast(e.Argument, String())
             If args(0) = "5101" Then objws.fensavo_calculate_planned_and_possible_production_today(args(0), args(1))
         Catch ex As Exception
             logg("Exception in frmScheduler - bgwCalculate_planned_and_possible_production_today_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -298,7 +298,7 @@ Partial Public Class frmScheduler
         Try
             ' The list is fetched with the scheduler's own company, and the escalation check then
             ' runs once for each listed company. Rows with a null id or key are skipped.
-            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim args As String() = DirectCast(e.Argument, String())
             Dim ds = objws.fensavo_get_company_list_16_1_38(args(0), args(1))
             If ds_is_valid(ds) Then
                 For Each srow As DataRow In ds.Tables(0).Rows
@@ -334,7 +334,7 @@ Partial Public Class frmScheduler
         Try
             ' 10 * 60 * 1000 = 600,000 ms, which is 10 minutes. The old timeout is put back in
             ' Finally once this call is done.
-            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim args As String() = DirectCast(e.Argument, String())
             objws.Timeout = 10 * 60 * 1000
             objws.fensavo_apply_default_part_settings_to_all_parts(args(0), args(1))
         Catch ex As Exception
@@ -363,7 +363,7 @@ Partial Public Class frmScheduler
     Private Sub bgwFensavo_complementary_create_card_history_record_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwFensavo_complementary_create_card_history_record.DoWork
         Try
             ' This uses the same company list and the same skip rules as bgwEscalation_DoWork.
-            Dim args As String() = If(TryCast(e.Argument, String()), company_args())
+            Dim args As String() = DirectCast(e.Argument, String())
             Dim ds = objws.fensavo_get_company_list_16_1_38(args(0), args(1))
             If ds_is_valid(ds) Then
                 For Each srow As DataRow In ds.Tables(0).Rows
