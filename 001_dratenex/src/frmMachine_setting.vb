@@ -585,10 +585,6 @@ Public Class frmMachine_setting
         Try
             Dim g As GridView = sender
             Select Case e.Column.FieldName
-                Case If(lstMachines IsNot Nothing AndAlso lstMachines.Contains(e.Column.FieldName) AndAlso e.Column.FieldName <> strSearch_machine_id, e.Column.FieldName, "machine_id")
-                    If Not lstMachines Is Nothing AndAlso lstMachines.Contains(e.Column.FieldName) AndAlso IsDBNull(e.CellValue) Then
-                        e.Appearance.BackColor = Color.Gray
-                    End If
                 ' Yellow marks a stored value that differs from the live one, compared as text
                 ' ignoring case. "On" and "ON" match, but "12" and "12.0" do not. Empty or DBNull
                 ' on either side is never marked.
@@ -609,6 +605,11 @@ Public Class frmMachine_setting
                         e.Appearance.BackColor = Color.Yellow
                     End If
 
+                ' The other machines' columns are grey where they hold no value.
+                Case Else
+                    If Not lstMachines Is Nothing AndAlso lstMachines.Contains(e.Column.FieldName) AndAlso IsDBNull(e.CellValue) Then
+                        e.Appearance.BackColor = Color.Gray
+                    End If
             End Select
 
         Catch ex As Exception
