@@ -192,11 +192,13 @@ Partial Public Class frmCounters
         Dim i_wo_counts(5) As Integer
 
         Try
-            str_wo_text(1) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_1.Text)))
-            str_wo_text(2) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_2.Text)))
-            str_wo_text(3) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_3.Text)))
-            str_wo_text(4) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_4.Text)))
-            str_wo_text(5) = CStr(Me.Invoke(New Func(Of String)(Function() txtCoil_wo_text_5.Text)))
+            Me.Invoke(New MethodInvoker(Sub()
+                                            str_wo_text(1) = txtCoil_wo_text_1.Text
+                                            str_wo_text(2) = txtCoil_wo_text_2.Text
+                                            str_wo_text(3) = txtCoil_wo_text_3.Text
+                                            str_wo_text(4) = txtCoil_wo_text_4.Text
+                                            str_wo_text(5) = txtCoil_wo_text_5.Text
+                                        End Sub))
 
             str_wo_no(1) = work_order_no(1)
             str_wo_no(2) = work_order_no(2)
