@@ -31,7 +31,6 @@ Public Class frmReports_graph
 
         lblMessage.Text = tlFensavo.Tl(551) '"vänta..."
         strDate = Now.ToString("yyyyMMddHHmmss")
-        strDate = Replace(strDate, ":", "")
         modChart.print_chart_to_pdf(chReports, "fensavo_pdf" & strDate, True, Nothing)
         lblMessage.Text = ""
     End Sub
@@ -382,8 +381,6 @@ Public Class frmReports_graph
             Activate()
             lblMessage.Text = tlFensavo.Tl(551) '"vänta..."
             strDate = Now.ToString("yyyyMMddHHmmss")
-            ' remove time separation sign 
-            strDate = Replace(strDate, ":", "")
             my_print_chart_to_pdf(chReports, "fensavo_bmp" & strDate)
             lblMessage.Text = ""
         Catch ex As Exception
