@@ -112,6 +112,9 @@ Public Class ModeSlipTests
             Assert.Equal("---", CStr(dead("version")))
             Assert.Equal(1, CInt(live("good_calls_total")))
             Assert.Equal(0, CInt(live("bad_calls_total")))
+            ' Its server switch polls the back-end every 10 s on a timer of its own, which the
+            ' control's Dispose leaves running into the later tests.
+            DirectCast(Member(Member(status, "ssServer_status"), "tmrServer_checkup"), Timer).Enabled = False
             status.Dispose()
         End Using
         Assert.Contains("/backup/Service1.asmx", Journal(dataFolder))

@@ -118,9 +118,12 @@ Public Module StandInBackend
 
     ''' <summary>
     ''' Sets the proxies' addresses as ucLogin does from a line of fensavo_server_addresses.txt
-    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id.
+    ''' (address&amp;description&amp;selected&amp;company id); returns the line's company id. The
+    ''' texts are those of a fresh start (none yet): a download that failed in an earlier test
+    ''' leaves tlFensavo without a table (translate_texts), which would stay for all later tests.
     ''' </summary>
     Public Function PointClientAtServer(port As Integer) As String
+        modShared.GetField("tlFensavo").SetValue(Nothing, New Global.dratenex.Translate())
         Dim line As String = "http://127.0.0.1:" & port & "&Stand-in back-end&True&1"
         Dim outputs() As String = line.Split(New Char() {Global.dratenex.Server_Item.Separator})
         Dim item As New Global.dratenex.Server_Item(outputs(0), outputs(1), outputs(2), outputs(3))
