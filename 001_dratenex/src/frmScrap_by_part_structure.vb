@@ -62,6 +62,7 @@ Public Class frmScrap_by_part_structure
         If bolProxy = True Then
             objws = webservicelocal_proxy()
         End If
+        Try
         ' hämtar en första DS med information om
         If strConnection_type = "1" Then
             dsMaterials = objws.fensavo_get_work_order_materials_3_0_N_2(StrCompany_id, StrCompany_key, strCard_no, Machine_id)
@@ -70,7 +71,6 @@ Public Class frmScrap_by_part_structure
         Else
             dsMaterials = objws.fensavo_get_work_order_materials_3_0(StrCompany_id, StrCompany_key, strCard_no)
         End If
-        Try
             If dsMaterials IsNot Nothing Then
                 dgvScrap_by_structure.RowsDefaultCellStyle.BackColor = Color.White
                 dgvScrap_by_structure.RowsDefaultCellStyle.ForeColor = Color.Black
@@ -123,6 +123,7 @@ Public Class frmScrap_by_part_structure
 
                 dgvScrap_by_structure.Refresh()
                 dgvScrap_by_structure.SuspendLayout()
+                Try
                 ' Tables(1) must have at least one row. Its first field is the comma-separated
                 ' list of excluded categories. If it is missing, the exception is logged and the
                 ' grid stays partly built.
@@ -153,7 +154,9 @@ Public Class frmScrap_by_part_structure
                     End If
                     iLoop += 1
                 End While
+                Finally
                 dgvScrap_by_structure.ResumeLayout()
+                End Try
                 dgvScrap_by_structure.Refresh()
             End If
         Catch ex As Exception
@@ -226,6 +229,7 @@ Public Class frmScrap_by_part_structure
         Dim iLoop As Integer = 0
         Dim strText As String = ""
         Dim result As MsgBoxResult
+        Dim bolMarked As Boolean = False
         Try
             'kollar om det finns några rader som inte har markerats så de kan returneras till materialarean
             While iLoop < Me.dgvScrap_by_structure.Rows.Count
@@ -235,9 +239,11 @@ Public Class frmScrap_by_part_structure
                     ' Values are rounded to 2 decimals here only; the report sends the unrounded
                     ' value.
                     strText += tlFensavo.Tl(1704) & ":" & dsMaterials.Tables(0).Rows(iLoop).Item("material_no") & vbCrLf & " " & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(iLoop).Item("struct_qty"), 2) & vbCrLf
+                    bolMarked = True
                 Else
                     If dgvScrap_by_structure.Rows(iLoop).Cells("selected").Value = "X" Then
                         strText += dsMaterials.Tables(0).Rows(iLoop).Item("material_no") & " " & dsMaterials.Tables(0).Rows(iLoop).Item("material_desc") & vbCrLf
+                        bolMarked = True
                         strText += tlFensavo.Tl(1675) & ":" & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(iLoop).Item("struct_qty"), 2) & vbCrLf
                         strText += "----------------------" & vbCrLf
                     End If
@@ -248,10 +254,10 @@ Public Class frmScrap_by_part_structure
         Catch ex As Exception
 
         End Try
-        ' strText always ends with the closing sentence. This branch is therefore taken unless an
-        ' exception stopped the loop before anything was appended.
-        If Len(strText) > 0 Then
-            result = MsgBoxResult.Ok
+        ' The summary is shown for confirmation only when at least one row is marked. Hidden rows
+        ' are always marked.
+        If bolMarked Then
+            result = MsgBox(strText, MsgBoxStyle.OkCancel, "Fensavo eTouch")
         Else
             MsgBox("Tryck Avbryt för att återgå till kassationsfunktionen, eller markera kassationer som ska göras.", MsgBoxStyle.OkOnly, "Fensavo eTouch")
             Exit Sub
@@ -292,10 +298,11 @@ Public Class frmScrap_by_part_structure
             End While
 
             Dim strResult_scrap As String = objws.fensavo_create_multiple_scrap_reports_3_0_S(StrCompany_id, StrCompany_key, Me.Machine_id, dsOutbound_helper)
-            ' Any reply other than OK only shows the error, and the function still returns True.
-            ' The form therefore closes either way; only an exception keeps it open.
+            ' Any reply other than OK shows the error and returns False.
+            ' The form therefore stays open unless the reply is OK.
             If UCase(strResult_scrap) <> "OK" Then
                 MsgBox(tlFensavo.Tl(1172) & vbCrLf & tlFensavo.Tl(1173), MsgBoxStyle.Critical, "Fensavo eTouch")  'det uppstod ett fel i hanterandet av avvikelsen
+                Return False
             End If
         Catch ex As Exception
             logg("Errors occurred in create_scrap_reports, message : " & ex.Message)
