@@ -55,6 +55,7 @@ Public Class frmScrap_difference_batch
                 While index < ds.Tables(0).Rows.Count
 
                     dgvScrap_difference.Rows.Add()
+                    dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Tag = index
 
                     dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Cells("card_no").Value = ds.Tables(0).Rows(index).Item("card_no")
                     dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Cells("batch_no").Value = ds.Tables(0).Rows(index).Item("batch_no")
@@ -66,7 +67,7 @@ Public Class frmScrap_difference_batch
 
                     ' A difference is only computed when both cells hold numbers; otherwise the
                     ' correction is 0.
-                    If (IsNumeric(dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Cells("batch_original_qty").Value) And
+                    If (IsNumeric(dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Cells("batch_original_scrap_qty").Value) And
                        IsNumeric(dgvScrap_difference.Rows(dgvScrap_difference.Rows.Count - 1).Cells("batch_real_scrap_qty").Value)) Then
 
                         If ds.Tables(0).Rows(index).Item("batch_real_scrap_qty") > 0 Then
@@ -170,14 +171,15 @@ Public Class frmScrap_difference_batch
 
         Try
             While index < ws_ds.Tables(0).Rows.Count
-                ' A row counts as marked only when its back color is MARK_COLOR. Grid row i is
-                ' taken to be table row i, which holds because load_scrap_from_ds adds exactly one
-                ' grid row per table row, in table order.
-                If dgvScrap_difference.Rows(index).DefaultCellStyle.BackColor.Name <> MARK_COLOR.Name Then
+                ' A row counts as marked only when its back color is MARK_COLOR. The grid row for
+                ' table row i is the one whose Tag is i, which load_scrap_from_ds sets when it adds
+                ' exactly one grid row per table row, so sorting the grid keeps the match.
+                Dim grid_row As DataGridViewRow = grid_row_for_table_index(index)
+                If grid_row.DefaultCellStyle.BackColor.Name <> MARK_COLOR.Name Then
                     ws_ds.Tables(0).Rows(index)("marked_for_deletion") = "1"
                 Else
                     ws_ds.Tables(0).Rows(index)("marked_for_deletion") = "0"
-                    ws_ds.Tables(0).Rows(index)("qty") = dgvScrap_difference.Rows(index).Cells("corrected_qty").Value
+                    ws_ds.Tables(0).Rows(index)("qty") = grid_row.Cells("corrected_qty").Value
                 End If
 
                 index += 1
@@ -197,9 +199,19 @@ Public Class frmScrap_difference_batch
 
         Catch ex As Exception
             logg("Errors occurred in get_marked_rows_batch_scrap, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            ws_ds.Tables(0).Rows.Clear()
         End Try
 
         Return ws_ds
+    End Function
+
+    Private Function grid_row_for_table_index(table_index As Integer) As DataGridViewRow
+        For Each row As DataGridViewRow In dgvScrap_difference.Rows
+            If row.Tag IsNot Nothing AndAlso CInt(row.Tag) = table_index Then
+                Return row
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>
