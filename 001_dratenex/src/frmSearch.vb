@@ -13,6 +13,7 @@ Public Class frmSearch
     Public StrTable As String, StrSearch As String, StrSearch_type As String, StrChoosen As String
 
     Dim dvSearch As New DataView
+    Dim StrHead As String
 
     Private Sub frmSearch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Not String.IsNullOrEmpty(usFensavo.skin) Then DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(usFensavo.skin)
@@ -27,7 +28,8 @@ Public Class frmSearch
                 StrTable = "object_work_order"
                 StrSearch = "search_text like '%"
 
-                dgvSearch.DataSource = DsSearch.Tables(StrTable)
+                dvSearch.Table = DsSearch.Tables(StrTable)
+                dgvSearch.DataSource = dvSearch
 
                 ' search_text is used only for filtering, so it is hidden from the operator.
                 dgvSearch.Columns.Item("search_text").Visible = False
@@ -41,7 +43,8 @@ Public Class frmSearch
                 StrTable = "object_work_order"
                 StrSearch = "tool_id like '%"
 
-                dgvSearch.DataSource = DsSearch.Tables(StrTable)
+                dvSearch.Table = DsSearch.Tables(StrTable)
+                dgvSearch.DataSource = dvSearch
 
                 dgvSearch.Columns.Item("tool_id").HeaderText = tlFensavo.Tl(777)      'tool_id
 
@@ -52,7 +55,8 @@ Public Class frmSearch
 
                 StrTable = "fensavo_search_card"
 
-                dgvSearch.DataSource = DsSearch.Tables(StrTable)
+                dvSearch.Table = DsSearch.Tables(StrTable)
+                dgvSearch.DataSource = dvSearch
 
                 dgvSearch.Columns.Item("search_field").Visible = False
                 dgvSearch.Columns.Item("card_no").HeaderText = tlFensavo.Tl(848) 'card_no
@@ -61,11 +65,12 @@ Public Class frmSearch
                 dgvSearch.Columns.Item("op_number").HeaderText = tlFensavo.Tl(1666) 'operation_seq_no
                 dgvSearch.Columns.Item("machine_id").HeaderText = tlFensavo.Tl(179) 'machine_id
 
-                dgvSearch.DataSource = DsSearch.Tables(StrTable)
+                dgvSearch.DataSource = dvSearch
 
 
         End Select
 
+        StrHead = lblHead.Text
         txtSearch.Select()
     End Sub
 
@@ -89,7 +94,7 @@ Public Class frmSearch
             search_ds_for_matches()
         ElseIf Len(Trim(txtSearch.Text)) <= 2 Then
             clear_ds()
-            lblHead.Text = tlFensavo.Tl(1543)
+            lblHead.Text = StrHead
 
         End If
     End Sub
@@ -99,11 +104,10 @@ Public Class frmSearch
             ' search_text like '%O''Brien%'.
             Dim search_str As String = txtSearch.Text.Replace("'", "''")
             dvSearch.Table = DsSearch.Tables(StrTable)
-            dvSearch.RowFilter = String.Format(StrSearch & search_str & "%'")
-            ' ToTable copies the matching rows into a new table, so the table in DsSearch itself
+            dvSearch.RowFilter = StrSearch & search_str & "%'"
+            ' The grid shows dvSearch, so the table in DsSearch itself
             ' is never filtered.
-            Dim dt = dvSearch.ToTable
-            dgvSearch.DataSource = dt
+            dgvSearch.DataSource = dvSearch
 
         Catch ex As Exception
             logg("errors occurred in search_ds_for_matches, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -112,11 +116,10 @@ Public Class frmSearch
     End Sub
 
     Private Sub clear_ds()
-        ' The filter is cleared before the view is copied, so every row comes back.
+        ' The filter is cleared, so every row comes back.
         dvSearch.RowFilter = String.Empty
         dvSearch.Table = DsSearch.Tables(StrTable)
-        Dim dt = dvSearch.ToTable
-        dgvSearch.DataSource = dt
+        dgvSearch.DataSource = dvSearch
 
     End Sub
 
