@@ -129,7 +129,8 @@ Public Class frmSearch_order
             End If
 
         Catch ex As Exception
-
+            logg("Errors occurred in search_ds_for_matches, message : " & ex.Message.ToString)
+            Exit Sub
         End Try
 
         ' With SF255_active, a search that leaves exactly one row adds it at once. Clearing the
@@ -176,7 +177,7 @@ Public Class frmSearch_order
             ' them, so one LIKE filter searches all of them at once. Work order "W1", part "P2",
             ' description "Axle", op "10" and card "C5" give "W1£P2£Axle£10£C5". The separator
             ' keeps typed text from matching across two fields unless it contains "£".
-            search_ds.Tables(0).Columns.Add(New DataColumn("search_field", GetType(String), "work_order_no + '" & "£" & "' + part_no + '" & "£" & "' + part_description + '" & "£" & "' + op_number + '" & "£" & "' + card_no"))
+            search_ds.Tables(0).Columns.Add(New DataColumn("search_field", GetType(String), "ISNULL(work_order_no, '') + '" & "£" & "' + ISNULL(part_no, '') + '" & "£" & "' + ISNULL(part_description, '') + '" & "£" & "' + ISNULL(op_number, '') + '" & "£" & "' + ISNULL(card_no, '')"))
 
             ' The selected-orders table takes the same schema, including the computed
             ' search_field, with no rows, so ImportRow and the search_field lookups work on it.
