@@ -325,9 +325,9 @@ Public Class frmSelect_batch_to_use
             product_form = Trim(product_form)
             If Not IsNumeric(product_form) Then product_form = "0"
             ' IsNumeric turns cancelled or non-numeric input into 0. The dot is then swapped for a
-            ' comma before CDbl, which parses with the current culture.
+            ' comma, and StringToDouble parses either separator the same on every culture.
             product_form = product_form.Replace(".", ",")
-            dgvBatch.update_SF149_quantity(intCurrent_row, CDbl(product_form))
+            dgvBatch.update_SF149_quantity(intCurrent_row, StringToDouble(product_form))
         Catch ex As Exception
             logg("Errors occurred in ucSF132_stop_reason_grid_quantity_clicked, message : " & ex.Message)
         End Try
@@ -369,7 +369,7 @@ Public Class frmSelect_batch_to_use
             product_form = Trim(product_form)
             If Not IsNumeric(product_form) Then product_form = "0"
             product_form = product_form.Replace(".", ",")
-            dgvBatch.update_SF166_quantity(intCurrent_row, CDbl(product_form))
+            dgvBatch.update_SF166_quantity(intCurrent_row, StringToDouble(product_form))
         Catch ex As Exception
             logg("Errors occurred in SF166_quantity_clicked, message : " & ex.Message)
         End Try
@@ -531,7 +531,7 @@ Public Class frmSelect_batch_to_use
                     ' reported so the location is emptied. Example: lp_saldo 5.05 and quantity 5
                     ' leave 0.05, so 5.05 is reported. A quantity above lp_saldo is likewise
                     ' reduced to lp_saldo. This comparison runs after the unit factor is applied.
-                    If bolSF264 Then
+                    If bolSF264 AndAlso dblQty <> 0 Then
                         If IsNumeric(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "lp_saldo")) Then
                             If dgvBatch.gvGrid_view.GetRowCellValue(iRow, "lp_saldo") - dblQty < 0.1 Then
                                 logg("frmSelect_batch_to_user : SF264 situation detected : [dgvBatch.gvGrid_view.GetRowCellValue(i, alt_enhet_saldo) - dblQty  < 0.1] scenario found : alt_enhet_saldo [" & dgvBatch.gvGrid_view.GetRowCellValue(iRow, "alt_enhet_saldo").ToString & "], dblQty [" & dblQty.ToString & "] ")
@@ -557,6 +557,7 @@ Public Class frmSelect_batch_to_use
                         strProgress = "12"
                         If ds_is_valid(curr_ds) Then
                             strProgress = "13"
+                            CType(dgvBatch.gvGrid_view, ColumnView).GetDataRow(iRow).Item("SF166_quantity") = 0
                             logg("btnFinished_Click : fensavo_perform_SF166_material_reporting was called, and returned correctly using these parameters : StrCompany_id [" & StrCompany_id & "], StrCompany_key [***], intSF166_p_order [" & intSF166_p_order.ToString & "], dblQty [" & dblQty.ToString & "], strCard_no [" & strCard_no.ToString & "], strBatch_no [" & strBatch_no.ToString & "], strMachine_id [" & strMachine_id.ToString & "], strErp_reporting_resource [" & strErp_reporting_resource.ToString & "], strMaterial_no_to_report [" & strMaterial_no_to_report.ToString & "], work_order [" & work_order.ToString & "], iRow_no [" & iRow_no.ToString & "])")
 
                         Else
@@ -573,24 +574,28 @@ Public Class frmSelect_batch_to_use
             End If
         Catch ex As Exception
             logg("Errors occurred in btnFinished_click, message : " & ex.Message & vbNewLine & strProgress)
+            If bolRecords_created Then
+                MsgBox(tlFensavo.Tl(3907), MsgBoxStyle.Exclamation, StrApp)
+                Exit Sub
+            End If
             bolRecords_created = False
         End Try
-        ' Reached when SF166 is off, or when the SF166 block above threw.
+        ' Reached when SF166 is off, or when the SF166 block above threw before any row was reported.
         Try
             For iRow As Integer = 0 To dgvBatch.gvGrid_view.DataRowCount - 1
                 If IsNumeric(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "SF149_quantity")) Then
                     If Trim(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "SF149_quantity")) <> "0" Then
-                        strLocation = Trim(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22610_Lagerplats"))
-                        strBatch_no = Trim(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22613_Batchkod"))
-                        strCard_no = Trim(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "card_no"))
-                        strMaterial_no_to_report = Trim(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22601_Artikelkod"))
+                        strLocation = Trim(Convert.ToString(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22610_Lagerplats")))
+                        strBatch_no = Trim(Convert.ToString(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22613_Batchkod")))
+                        strCard_no = Trim(Convert.ToString(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "card_no")))
+                        strMaterial_no_to_report = Trim(Convert.ToString(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "D22601_Artikelkod")))
                         ' Card number fallback order: the row's card_no, then the form's card_no,
                         ' then a value built from strWo and the row's op_number.
                         If strCard_no = "" Then
                             If card_no <> "" Then
                                 strCard_no = card_no
                             ElseIf dgvBatch.data_source.Columns.Contains("op_number") Then
-                                strCard_no = strWo + dgvBatch.gvGrid_view.GetRowCellValue(iRow, "op_number")
+                                strCard_no = strWo & Convert.ToString(dgvBatch.gvGrid_view.GetRowCellValue(iRow, "op_number"))
                             End If
                         End If
 
@@ -627,6 +632,7 @@ Public Class frmSelect_batch_to_use
                 objFive_second_message.ShowDialog()
                 objFive_second_message.Refresh()
                 Application.DoEvents()
+                objFive_second_message.Dispose()
             End If
 
             Me.Dispose()
@@ -716,6 +722,7 @@ Public Class frmSelect_batch_to_use
             ' count to 0. Example: "L01", "L01", "5" puts 5 into SF166_quantity of the row whose
             ' location or batch is L01.
             intScan_order += 1
+            strCommand = strCommand.Replace(vbCr, "").Replace(vbLf, "")
 
             If intScan_order = 1 Then
                 'Verify first that the scan corresponds to a location or batch number 
