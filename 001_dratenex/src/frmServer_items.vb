@@ -40,14 +40,17 @@ Public Class frmServer_items
                             Dim arrLine_parts = strLine.Split(Server_Item.Separator)
 
                             If arrLine_parts IsNot Nothing Then
-                                If arrLine_parts.Length = 3 Then
-                                    ' A third field that CBool cannot parse throws. The catch then
-                                    ' ends the load with no rows added, since rows are only added
-                                    ' after every line is read.
-                                    lstServerItems.Add(New Server_Item(arrLine_parts(0), arrLine_parts(1), CBool(arrLine_parts(2)), ""))
-                                ElseIf arrLine_parts.Length = 4 Then
-                                    lstServerItems.Add(New Server_Item(arrLine_parts(0), arrLine_parts(1), CBool(arrLine_parts(2)), arrLine_parts(3)))
-                                End If
+                                Try
+                                    If arrLine_parts.Length = 3 Then
+                                        ' A third field that CBool cannot parse throws. That line is
+                                        ' logged and skipped, and the other lines still load.
+                                        lstServerItems.Add(New Server_Item(arrLine_parts(0), arrLine_parts(1), CBool(arrLine_parts(2)), ""))
+                                    ElseIf arrLine_parts.Length = 4 Then
+                                        lstServerItems.Add(New Server_Item(arrLine_parts(0), arrLine_parts(1), CBool(arrLine_parts(2)), arrLine_parts(3)))
+                                    End If
+                                Catch exLine As InvalidCastException
+                                    modShared.logg("Exception in frmServer_items - load_servers, line skipped, message: " & exLine.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                                End Try
 
                             End If
                         Next
@@ -177,6 +180,8 @@ Public Class frmServer_items
 
         Catch ex As Exception
             modShared.logg("Exception in frmServer_items - save_table_to_file, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("The server list could not be saved." & vbCrLf & "Error: " & ex.Message, MsgBoxStyle.Exclamation, "Save")
+            Throw
         End Try
     End Sub
 
