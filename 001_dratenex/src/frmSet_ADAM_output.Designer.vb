@@ -96,7 +96,7 @@ Partial Class frmSet_ADAM_output
         Me.txtPort.Name = "txtPort"
         Me.txtPort.Size = New System.Drawing.Size(84, 20)
         Me.txtPort.TabIndex = 6
-        Me.txtPort.Text = "51"
+        Me.txtPort.Text = "502"
         Me.txtPort.Visible = False
         '
         'lblPort

@@ -51,7 +51,14 @@ Public Class frmSet_ADAM_output
             ' The button caption doubles as the connection state, so this text must match the
             ' designer caption and the one set on disconnect.
             If btnConnect.Text = "Anslut" Then
-                If adamModbus.Connect(Advantech.Adam.AdamType.Adam6000, txtIP_adress.Text, Net.Sockets.ProtocolType.Tcp) = True Then
+                Dim iPort As Integer
+                Dim bolConnected As Boolean
+                If Integer.TryParse(txtPort.Text, iPort) Then
+                    bolConnected = adamModbus.Connect(txtIP_adress.Text, Net.Sockets.ProtocolType.Tcp, iPort)
+                Else
+                    bolConnected = adamModbus.Connect(Advantech.Adam.AdamType.Adam6000, txtIP_adress.Text, Net.Sockets.ProtocolType.Tcp)
+                End If
+                If bolConnected = True Then
                     ' The timer keeps running after disconnect; each tick does nothing while
                     ' bolIs_connected is False.
                     tmrState_check.Enabled = True
@@ -70,6 +77,7 @@ Public Class frmSet_ADAM_output
             End If
         Catch ex As Exception
             modShared.logg("Errors occurred in btnConnect_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Ett fel uppstod: " & ex.Message)
         End Try
     End Sub
 
