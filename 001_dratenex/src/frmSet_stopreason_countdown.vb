@@ -154,6 +154,7 @@ Public Class frmSet_stopreason_countdown
 
         Catch ex As Exception
             logg("Errors occurred in btnSet_stopreason_countdown_set_time_Click, message : " & ex.Message)
+            intRes_minutes = 0
 
         End Try
 
