@@ -97,6 +97,7 @@ Public Class frmShow_order
         frmRH.alternate_header = tlFensavo.Tl(1734)
 
         frmRH.ShowDialog()
+        frmRH.Dispose()
       End If
 
     Catch ex As Exception
@@ -144,6 +145,7 @@ Public Class frmShow_order
           frmRS.card_no = dgvShow_order.SelectedRows(0).Cells("card_no").Value
 
           frmRS.ShowDialog()
+          frmRS.Dispose()
 
           ' Reload so the grid shows the scrap just reported.
           load_latest_order()
@@ -201,6 +203,8 @@ Public Class frmShow_order
           If UCase(strNew_good_qty) <> "OK" Then
             Throw New Exception("Errors occurred in fensavo_receive_good_qty_2_6, check ws-log for further details.")
           End If
+        Else
+          Exit Sub
         End If
       End If
 
@@ -213,6 +217,7 @@ Public Class frmShow_order
       Else
         MsgBox("Fel inträffade vid rapportering av antal, kontrollera webservice loggen för ytterligare information.", 48, Nothing)
         logg(ex.Message)
+        Exit Sub
       End If
     End Try
 
@@ -252,6 +257,8 @@ Public Class frmShow_order
           logg("Failed updating workorder statistics for card_no " & strCard_no.ToString)
         Finally
           objws.Timeout = timeout
+          frm3s.close_me = True
+          frm3s.Dispose()
         End Try
 
       End If
@@ -293,6 +300,8 @@ Public Class frmShow_order
       logg("Failed updating workorder statistics for card_no " & strCard_no.ToString)
     Finally
       objws.Timeout = timeout
+      frm3s.close_me = True
+      frm3s.Dispose()
     End Try
     ' Return focus to this form after the message form has been shown.
     Me.BringToFront()
