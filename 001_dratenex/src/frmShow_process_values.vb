@@ -12,6 +12,7 @@ Public Class frmShow_process_values
     Dim strMachine_id As String
     Dim bolMouseDownScrollup As Boolean = False
     Dim bolMouseDownScrolldown As Boolean = False
+    Dim intScroll_start_interval As Integer
 
     Public Property machine_id As String
         Get
@@ -44,6 +45,8 @@ Public Class frmShow_process_values
             ' The form stays hidden until load_data has a valid dataset. On an empty or invalid
             ' result the form closes without ever being shown.
             Me.Visible = False
+
+            intScroll_start_interval = tmrScroll_process_values.Interval
 
             translate_form()
 
@@ -87,8 +90,10 @@ Public Class frmShow_process_values
             If Not ds_is_valid(ds) Then
                 MsgBox(tlFensavo.Tl(555), MsgBoxStyle.Information, "Fensavo Client")
 
-                Me.Close()
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(Sub()
+                                                     Me.Close()
+                                                     Me.Dispose()
+                                                 End Sub))
 
                 Exit Sub
             End If
@@ -220,6 +225,7 @@ Public Class frmShow_process_values
 
     Private Sub btnProcess_value_scroll_down_MouseUp(sender As Object, e As MouseEventArgs) Handles btnProcess_value_scroll_down.MouseUp
         bolMouseDownScrolldown = False
+        tmrScroll_process_values.Interval = intScroll_start_interval
     End Sub
 
     Private Sub btnProcess_value_scroll_up_MouseDown(sender As Object, e As MouseEventArgs) Handles btnProcess_value_scroll_up.MouseDown
@@ -228,6 +234,7 @@ Public Class frmShow_process_values
 
     Private Sub btnProcess_value_scroll_up_MouseUp(sender As Object, e As MouseEventArgs) Handles btnProcess_value_scroll_up.MouseUp
         bolMouseDownScrollup = False
+        tmrScroll_process_values.Interval = intScroll_start_interval
     End Sub
 
     ''' <summary>
