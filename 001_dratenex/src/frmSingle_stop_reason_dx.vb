@@ -88,6 +88,9 @@ Public Class frmSingle_stop_reason_dx
             End If
 
         Catch ex As Exception
+            logg("Errors occurred in frmSingle_stop_reason_dx, frmSingle_stop_reason_dx_Load, message : " + ex.Message)
+            MsgBox(tlFensavo.tl(3296), MsgBoxStyle.Exclamation, StrApp)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
         End Try
 
     End Sub
@@ -173,8 +176,10 @@ Public Class frmSingle_stop_reason_dx
 
             Else
                 strsql = "begin transaction" & vbCrLf
-                strsql = strsql & "update object_transaction set stop_reason = '" & divide(cbxSingle_stop_stopreasons.Text, ":")(0) & "' where " & vbCrLf
+                strsql = strsql & "update object_transaction set stop_reason = '" & Replace(divide(cbxSingle_stop_stopreasons.Text, ":")(0), "'", "''") & "' where " & vbCrLf
                 strsql = strsql & " company_id = '" & StrCompany_id & "' and stop = " & lblSingle_stop_stop_number_value.Text & " and machine_id = '" & strMachine_id & "'" & vbCrLf
+
+                strsql = strsql & "delete from object_stop_notes where company_id = '" & StrCompany_id & "' and machine_id = '" & strMachine_id & "' and stop = " & lblSingle_stop_stop_number_value.Text & vbCrLf
 
                 If Trim(txtSingle_stop_text_value.Text) = "" Then
 
@@ -182,10 +187,8 @@ Public Class frmSingle_stop_reason_dx
 
                 Else
 
-                    strsql = strsql & "delete from object_stop_notes where company_id = '" & StrCompany_id & "' and machine_id = '" & strMachine_id & "' and stop = " & lblSingle_stop_stop_number_value.Text & vbCrLf
-
                     strsql = strsql + "insert into object_stop_notes (company_id, machine_id, trans_time, stop, note, stop_code )" & vbCrLf
-                    strsql = strsql & "select '" & StrCompany_id & "', '" & strMachine_id & "', getdate(), " & lblSingle_stop_stop_number_value.Text & ", '" & Replace(txtSingle_stop_text_value.Text, "'", "''") & "', " & divide(cbxSingle_stop_stopreasons.Text, ":")(0) & vbCrLf
+                    strsql = strsql & "select '" & StrCompany_id & "', '" & strMachine_id & "', getdate(), " & lblSingle_stop_stop_number_value.Text & ", '" & Replace(txtSingle_stop_text_value.Text, "'", "''") & "', '" & Replace(divide(cbxSingle_stop_stopreasons.Text, ":")(0), "'", "''") & "'" & vbCrLf
 
                 End If
 
