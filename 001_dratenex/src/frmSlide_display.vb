@@ -81,6 +81,13 @@ Public Class frmSlide_display
 
     End Sub
 
+    Private Sub frmSlide_display_release_images(sender As Object, e As EventArgs) Handles MyBase.FormClosed, MyBase.Disposed
+        If Not IsNothing(picLocked_pic) Then picLocked_pic.Dispose()
+        If Not IsNothing(picOpen_pic) Then picOpen_pic.Dispose()
+        picLocked_pic = Nothing
+        picOpen_pic = Nothing
+    End Sub
+
     Private Sub init_form()
         Try
 
@@ -100,7 +107,7 @@ Public Class frmSlide_display
 
             ' The button becomes a 50x50 icon only when both lock images exist.
             If Not IsNothing(picLocked_pic) And Not IsNothing(picOpen_pic) Then
-                Me.btnConfig.BackgroundImage = picLocked_pic
+                Me.btnConfig.BackgroundImage = If(bolConfig_available, picOpen_pic, picLocked_pic)
                 Me.btnConfig.BackColor = Me.btnUpdate.BackColor
                 Me.btnConfig.Size = New Size(50, 50)
                 Me.btnConfig.Text = ""
@@ -133,6 +140,9 @@ Public Class frmSlide_display
                 ' btnConfig_Click uses for the locked state.
                 config_available = False
                 Me.btnConfig.BackColor = Color.Red
+                If Not IsNothing(picLocked_pic) Then
+                    Me.btnConfig.BackgroundImage = picLocked_pic
+                End If
 
             Case "CLIENT"
                 btnCancel.Size = New Size(90, 25)
@@ -186,6 +196,9 @@ Public Class frmSlide_display
                 dds = objws.fensavo_attention_get_mixed_mode_slide(StrCompany_id, StrCompany_key, slide_id)
 
                 If ds_is_valid(dds) = True Then
+                    For i As Integer = Me.tlpSlide_display.Controls.Count - 1 To 0 Step -1
+                        Me.tlpSlide_display.Controls(i).Dispose()
+                    Next
                     Me.tlpSlide_display.Controls.Clear()
                     frmAttentiono.attention_user = user
                     ' A null config_no in the first table's first row falls back to layout 1; only
@@ -199,6 +212,9 @@ Public Class frmSlide_display
 
                 Else
                     logg("No data when trying to fetch mixed_mode_slide-data, exiting ....")
+                    Me.lblLoading_message.Visible = False
+                    Me.tlpSlide_display.Visible = True
+                    Me.ResumeLayout()
                     Exit Sub
                 End If
 
