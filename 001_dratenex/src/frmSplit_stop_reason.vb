@@ -614,9 +614,9 @@ Public Class frmSplit_stop_reason
       Me.lblStop_reason_divide_total_time2.Text = tlFensavo.Tl(1567) & LCase(tlFensavo.Tl(168)) & " 2 : " & Math.Round((Me.lblStop_reason_divide_stop2_percentage.Text / 100 * dblTotal_stop_time / 3600), 2) & " timmar."
 
       Me.lblDivide_stop_reason_start_time1_date.Text = Me.lblChosen_stop_reason_stop_code_start.Text
-      ' Part 1 ends at start + percent / 100 × total seconds. Substring(0, 16) keeps "yyyy-MM-dd
-      ' HH:mm", so seconds are dropped. Example: 25% of 7200 s from 13:19:00 shows 13:49.
-      Me.lblDivide_stop_reason_end_time1_date.Text = Format(DateAdd(DateInterval.Second, Math.Round(Me.lblStop_reason_divide_stop1_percentage.Text / 100 * dblTotal_stop_time, 2), CDate(Me.lblChosen_stop_reason_stop_code_start.Text)), "yyyy-MM-dd HH:mm:ss").Substring(0, 16)
+      ' Part 1 ends at start + percent / 100 × total seconds, shown as "yyyy-MM-dd HH:mm:ss".
+      ' Example: 25% of 7200 s from 13:19:00 shows 13:49:00.
+      Me.lblDivide_stop_reason_end_time1_date.Text = Format(DateAdd(DateInterval.Second, Math.Round(Me.lblStop_reason_divide_stop1_percentage.Text / 100 * dblTotal_stop_time, 2), CDate(Me.lblChosen_stop_reason_stop_code_start.Text)), "yyyy-MM-dd HH:mm:ss")
 
       ' Part 2 starts where part 1 ends, so the two parts leave no gap.
       Me.lblDivide_stop_reason_start_time2_date.Text = Me.lblDivide_stop_reason_end_time1_date.Text
@@ -717,9 +717,9 @@ Public Class frmSplit_stop_reason
 
       new_val = Me.lblStop_reason_divide_stop1_percentage.Text
 
-      ' Only the exact value "fensavo_etouch" takes the text-box path below. Every other value,
-      ' including an empty one, reads the combo boxes.
-      If strSelection_method <> "fensavo_etouch" Then
+      ' "fensavo_etouch" or an empty value takes the text-box path below. Every other value reads
+      ' the combo boxes.
+      If strSelection_method <> "fensavo_etouch" And strSelection_method <> "" Then
         If Me.cmbStop_reason_divide_stopreason1.SelectedIndex() = -1 Then
           MsgBox(tlFensavo.Tl(164) & " 1 " & tlFensavo.Tl(1350), MsgBoxStyle.Critical, "Fensavo - eTouch")
           Throw New Exception("No stopreason selected as stopreason 1.")
@@ -734,8 +734,7 @@ Public Class frmSplit_stop_reason
         Dim strStop_reason_code_1 As String = arlStop_reasons_1(Me.cmbStop_reason_divide_stopreason1.SelectedIndex())(0)
         Dim strStop_reason_code_2 As String = arlStop_reasons_2(Me.cmbStop_reason_divide_stopreason2.SelectedIndex())(0)
 
-        ' The label texts are sent as they are: part 1's start carries seconds, while part 1's end
-        ' and part 2's start are minute-precision.
+        ' The label texts are sent as they are, all carrying seconds.
         strStatus = objws.fensavo_split_stop_reason_by_dates_15_2_37(strCompany_id, StrCompany_key, Me.strMachine_id, strStop_reason_code_1, strStop_reason_code_2, Me.stop_no_splitted, Me.lblDivide_stop_reason_start_time1_date.Text, Me.lblDivide_stop_reason_end_time1_date.Text, Me.lblDivide_stop_reason_start_time2_date.Text, Me.lblDivide_stop_reason_end_time2_date.Text)
 
       Else
