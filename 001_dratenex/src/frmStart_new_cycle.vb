@@ -516,7 +516,7 @@ Public Class frmStart_new_cycle
         Quantity = Not Quantity
     End Sub
 
-    Private Sub tbxAmount_Entered(sender As Object, e As EventArgs)
+    Private Sub tbxAmount_Entered(sender As Object, e As EventArgs) Handles nudAmount.Enter
         bolQuantity = True
     End Sub
 
