@@ -42,9 +42,9 @@ Public Class frmStop_reason_2
 
         Try
             Dim image_path As String = "\images\document_error_16_16.png"
-            imgStopreason = Image.FromFile(current_dir + image_path)
+            imgStopreason = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(current_dir + image_path)))
             image_path = "\images\document_stop_16_16.png"
-            imgAdjust = Image.FromFile(current_dir + image_path)
+            imgAdjust = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(current_dir + image_path)))
         Catch ex As Exception
             logg("Error frmStop_reason, create_images, " + ex.Message)
         End Try
@@ -297,5 +297,10 @@ Public Class frmStop_reason_2
 
     Private Sub frmStop_reason_2_Load(sender As Object, e As EventArgs) Handles Me.Load
 
+    End Sub
+
+    Private Sub frmStop_reason_2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If imgStopreason IsNot Nothing Then imgStopreason.Dispose()
+        If imgAdjust IsNot Nothing Then imgAdjust.Dispose()
     End Sub
 End Class
