@@ -73,10 +73,10 @@ Public Class frmStop_report
 
     Private Sub frmStop_report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' A load failure is ignored; an empty list then makes Save show only StrMess.
+            ' A load failure is only logged; an empty list then makes Save show only StrMess.
             fill_stop_reason_combobox(cmbReport_stop_reason, StrStop_report_machine_id, bolAdd_no_stopreason)
         Catch ex As Exception
-
+            logg("error frmStop_report_Load(), " & ex.Message)
         End Try
     End Sub
 End Class
