@@ -3,7 +3,8 @@ Public Class frmSuggestedScrap_SF17
 
     Private Sub frmSuggestedScrap_SF17_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-
+        ' A dialog closed by its window button is shown again, so its next report updates the batch.
+        bolBatch_updated = False
 
     End Sub
     ''' <summary>
@@ -11,6 +12,7 @@ Public Class frmSuggestedScrap_SF17
     ''' is changed by clicking a textbox, or by giving focus to the re-wrapped rolls box.
     ''' </summary>
     Public strEntered_text As String = "txtSuggested_scrap_qty"
+    Private bolBatch_updated As Boolean = False
     Private Sub frmSuggestedScrap_SF17_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Dim running_card_no, running_p_order_no As String
         ' The service result replaces this array, so its length comes from the service. Elements
@@ -135,6 +137,7 @@ Public Class frmSuggestedScrap_SF17
             ' The batch is updated only when batch, card and order are all known. Otherwise the
             ' warnings are shown and scrap reporting still goes on, possibly with a blank batch.
             If running_batch <> "" And running_card_no <> "" And running_p_order_no <> "" Then
+                If Not bolBatch_updated Then
                 ' Yes marks the batch empty, and a failure there is only shown, not aborted. No
                 ' subtracts the order's consumed quantity, and a failure there throws before any
                 ' scrap is reported.
@@ -147,6 +150,8 @@ Public Class frmSuggestedScrap_SF17
                     If UCase(objws.fensavo_subtract_from_batch_3_0_S(StrCompany_id, StrCompany_key, running_batch, running_qty)) <> "OK" Then
                         Throw New Exception("Couldn't subtract from batch.")
                     End If
+                End If
+                bolBatch_updated = True
                 End If
             Else
                 If running_batch = "" Then
@@ -210,6 +215,10 @@ Public Class frmSuggestedScrap_SF17
                 fSuccessful_report.flash = True
 
             End If
+
+            fSuccessful_report.ShowDialog()
+            fSuccessful_report.Font.Dispose()
+            fSuccessful_report.Dispose()
 
             ' A failed report goes through the Catch, which shows the generic error with this
             ' message.
@@ -315,6 +324,8 @@ Public Class frmSuggestedScrap_SF17
             End If
 
             fSuccessful_report.ShowDialog()
+            fSuccessful_report.Font.Dispose()
+            fSuccessful_report.Dispose()
 
             ' The company key is masked in the log. The logged time is taken again, so it can
             ' differ from the time that was sent.
@@ -331,6 +342,7 @@ Public Class frmSuggestedScrap_SF17
 
         Catch ex As Exception
             logg("Errors occurred in frmSuggestedScrap_SF17, btnScrap_qty_after_oven, message : " & ex.Message)
+            MsgBox("Fel inträffade vid rapportering av kassation efter ugn." & vbNewLine & "Kontrollera webservice-loggen för ytterligare information." & vbNewLine & vbNewLine & "Meddelande : " & ex.Message, MsgBoxStyle.Critical, StrApp)
         End Try
     End Sub
 
@@ -377,6 +389,8 @@ Public Class frmSuggestedScrap_SF17
             End If
 
             fSuccessful_report.ShowDialog()
+            fSuccessful_report.Font.Dispose()
+            fSuccessful_report.Dispose()
 
             logg("[SF17] : fensavo_receive_good_qty_15_2_161 called via button btnRe_plasted_rolls_Click, using these parameters : StrCompany_id : [" & StrCompany_id.ToString() & "]" & _
                                         ", StrCompany_key : [***]" & _
