@@ -237,9 +237,11 @@ Public Class frmThree_second_message
             Do Until i_counter >= CInt(intDelay / 50) Or Me.Disposing
                 Me.BackColor = Color.Yellow
                 Application.DoEvents()
+                Threading.Thread.Sleep(25)
 
                 Me.BackColor = Color.Red
                 Application.DoEvents()
+                Threading.Thread.Sleep(25)
 
                 i_counter += 1
             Loop
