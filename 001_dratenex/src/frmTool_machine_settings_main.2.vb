@@ -138,8 +138,10 @@ Partial Public Class frmTool_machine_settings_main
             load_property_and_property_group()
 
         Catch ex As Exception
-            ' Errors here are only logged; the user gets no message.
+            ' Errors here are logged, the user is told, and the lists are reloaded.
             logg("Exception in frmTool_machine_settings_main - btnProperty_save_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Misslyckades med att uppdatera egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
+            load_property_and_property_group()
         End Try
     End Sub
 
