@@ -196,6 +196,7 @@ Partial Public Class frmTool_machine_settings_main
             If StrCompany_id = "5011" Then
                 Dim frmMachine_settings As frmMachine_setting_horizontal = New frmMachine_setting_horizontal()
                 frmMachine_settings.ShowDialog(Me)
+                frmMachine_settings.Dispose()
             Else
                 Dim frmMachine_setting As frmMachine_setting = New frmMachine_setting(Nothing, Nothing, Nothing, False)
                 frmMachine_setting.Owner = Me
@@ -258,6 +259,8 @@ Partial Public Class frmTool_machine_settings_main
                 Finally
                     unitItems.EndUpdate()
                 End Try
+            Else
+                unitItems.EndUpdate()
             End If
 
         Catch ex As Exception
