@@ -131,6 +131,8 @@ Partial Public Class frmTool_machine_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmtool_settings_main - btnAdd_selected_tools_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Load_available_and_selected_property_machines()
+            MsgBox("Lyckades in lägga till alla valda maskiner på egenskapen.", MsgBoxStyle.Exclamation, "Lägga till")
         End Try
     End Sub
     Private Sub btnRemove_selected_tool_Click(sender As Object, e As EventArgs) Handles btnRemove_selected_tool.Click
@@ -162,6 +164,8 @@ Partial Public Class frmTool_machine_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnRemove_selected_machine_property_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Load_available_and_selected_property_machines()
+            MsgBox("Lyckades in ta bort alla valda maskiner. Vissa kanske används.", MsgBoxStyle.Exclamation, "Ta bort")
         End Try
     End Sub
 #End Region
