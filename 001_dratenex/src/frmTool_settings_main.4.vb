@@ -376,9 +376,9 @@ Partial Public Class frmTool_settings_main
     ''' </summary>
     Private Sub bgwLoad_machine_property_machine_and_group_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwLoad_machine_property_machine_and_group.RunWorkerCompleted
         Try
-            add_tools_to_grid_look_up(cbeTool_property_tool, dsMachine_properties_tool_id)
-            add_tools_to_grid_look_up(cbeTool_setting_tool_id, dsMachine_properties_tool_id)
-            add_tools_to_grid_look_up(cmbLocked_properties_tool_id, dsMachine_properties_tool_id)
+            add_tools_to_grid_look_up(cbeTool_property_tool, dsTool_property_tools)
+            add_tools_to_grid_look_up(cbeTool_setting_tool_id, dsTool_property_tools)
+            add_tools_to_grid_look_up(cmbLocked_properties_tool_id, dsTool_property_tools)
 
             ' This list is also rebuilt by load_property_group_link_combobox, which adds the
             ' "<...>" placeholder. This version does not, so whichever handler finishes last
@@ -426,11 +426,12 @@ Partial Public Class frmTool_settings_main
 
         ' Visa värde och beskrivning
         sleSearch_look_up_edit.Properties.DataSource = Nothing
+        If Not ds_is_valid(dsTools) Then Exit Sub
         ' Auto-population is turned off so the popup shows only the two columns added below, not
         ' every column of the tools table, including the display column.
         sleSearch_look_up_edit.Properties.PopupView.OptionsBehavior.AutoPopulateColumns = False
-        ' The data source and the default value below read table 0 and row 0 directly. Callers
-        ' must pass a dataset with a table that has at least one row.
+        ' The data source and the default value below read table 0 and row 0 directly; the check
+        ' above leaves when the dataset has no table or no row.
         sleSearch_look_up_edit.Properties.DataSource = New DataView(dsTools.Tables(0))
         sleSearch_look_up_edit.Properties.DisplayMember = "tool_display_member" ' Visa båda kolumnerna
 
