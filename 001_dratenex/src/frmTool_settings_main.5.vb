@@ -226,6 +226,7 @@ Partial Public Class frmTool_settings_main
                             End If
                             load_available_and_selected_tool_properties()
                         End If
+                        frmOpc_selection.Dispose()
                     End If
                 End If
             End If
@@ -239,6 +240,7 @@ Partial Public Class frmTool_settings_main
             dsMachine_properties_tool_id = objwsAdmin.fensavo_get_active_tools(StrCompany_id, StrCompany_key)
         Catch ex As Exception
             logg("Exception in frmTool_settings_main - bgwLoad_tool_type_and_tool_id_DoWork, message: " & ex.Message)
+            dsMachine_properties_tool_id = Nothing
         End Try
     End Sub
 
