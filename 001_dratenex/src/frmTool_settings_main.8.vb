@@ -177,6 +177,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmTool_settings_main - bgwLoad_available_and_selected_machine_properties_DoWork, message: " & ex.Message)
+            dsTool_property_available_locked = Nothing
+            dsTool_property_selected_locked = Nothing
         End Try
     End Sub
 
@@ -347,6 +349,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmTool_settings_main - bgwLoad_locked_available_and_selected_tools_DoWork, message: " & ex.Message)
+            dsProperty_tools_available_locked = Nothing
+            dsProperty_tools_selected_locked = Nothing
         End Try
     End Sub
 
