@@ -44,13 +44,14 @@ Public Class frmTraceability
 
     Private Sub load_work_order()
         Try
+            ' Emptied first, so a failed search shows none of the previous search's rows.
+            dgvWork_order.DataSource = Nothing
             ' The proxy client is rebuilt before every call, so each search uses it too.
             If BolProxy = True Then
                 objws = webservicelocal_proxy()
             End If
 
-            ' CInt throws when StrCard_no is empty or not numeric; the Catch only logs it, so the
-            ' grid keeps whatever it showed before.
+            ' CInt throws when StrCard_no is empty or not numeric; the Catch only logs it.
             Dim ds As DataSet = objws.fensavo_get_traceability_work_order_2_6_B(StrCompany_id, StrCompany_key, intChoice, StrTraceability_machine_id, CInt(StrCard_no), strPart_no, strWork_order_no)
 
             If ds IsNot Nothing Then
