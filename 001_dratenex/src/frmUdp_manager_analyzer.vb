@@ -136,20 +136,20 @@ Public Class frmUdp_manager_analyzer
             Dim parse_type As String = tbxAdd_subscription_parse_type.Text
             Dim subscription_rate As Integer = Integer.Parse(tbxSubscription_rate.Text)
             Dim udp_trust_count As Integer = Integer.Parse(tbxUdp_trust_count.Text)
+            ' The trust count is passed before the rate, the reverse of the order the text boxes
+            ' are read in.
+            udpManager.SubscribeValue(record_no, ip_address, parse_type, udp_trust_count, subscription_rate, "default", 5180, "")
             ' Inputs are cleared only after all three parses succeed, so bad input leaves the
-            ' fields as typed and subscribes nothing. They are cleared before SubscribeValue runs,
-            ' so an exception from it still empties them.
+            ' fields as typed and subscribes nothing. They are cleared only after SubscribeValue
+            ' returns, so an exception from it keeps them.
             tbxAdd_subscription_record_no.Text = ""
             tbxAdd_subscription_ip_address.Text = ""
             tbxAdd_subscription_parse_type.Text = "ascii"
             tbxSubscription_rate.Text = ""
             tbxUdp_trust_count.Text = ""
-            ' The trust count is passed before the rate, the reverse of the order the text boxes
-            ' are read in.
-            udpManager.SubscribeValue(record_no, ip_address, parse_type, udp_trust_count, subscription_rate, "default", 5180, "")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Add subscription")
         End Try
     End Sub
 
@@ -158,7 +158,7 @@ Public Class frmUdp_manager_analyzer
             Dim record_no_remove As Integer = Integer.Parse(tbxRemove_subscription_record_no.Text)
             udpManager.RemoveSubscription(record_no_remove)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Remove subscription")
         End Try
     End Sub
 
