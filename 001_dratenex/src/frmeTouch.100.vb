@@ -58,7 +58,7 @@ Partial Public Class frmetouch
                 clScheduledstate_from_server.AddValue("machine_id", strMachine_id)
                 stReturn_value = clScheduledstate_from_server.Execute
                 ' A failed call or an empty result counts as verified, and no dialog is shown.
-                ' Only a first cell equal to False opens it. Exceptions are swallowed silently.
+                ' Only a first cell equal to False opens it. Exceptions are only logged.
                 If stReturn_value.call_code = 0 Then
                     dsResult = stReturn_value.GetReturnValue
                     If ds_is_valid(dsResult) Then
@@ -75,6 +75,7 @@ Partial Public Class frmetouch
                     logg("tmrSF429_Tick : Could not verify status of SF429, assuming it was verified.", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 End If
             Catch ex As Exception
+                logg("Exception in frmeTouch.tmrSF429_Tick, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
             End Try
         End If
@@ -142,6 +143,7 @@ Partial Public Class frmetouch
             Finally
                 'Set form status to closed when closing
                 bolSF429_form_is_loaded = False
+                If Not IsNothing(frm) Then frm.Dispose()
             End Try
         End If
     End Sub
@@ -277,16 +279,12 @@ Partial Public Class frmetouch
                     uc_sf374.Dock = DockStyle.Fill
                     uc_sf374.Visible = True
                     frm.Size = New Point(600, 300)
-                    frm.Visible = True
                     frm.Controls.Add(uc_sf374)
                     frm.Owner = Me
                     frm.keep_owner = True
                     frm.Text = tlFensavo.Tl(2971)
-                    frm.ShowDialog()
-                    ' ShowDialog blocks, so these two lines run only after the SF374 dialog has
-                    ' closed.
-                    frm.Owner = Me
                     CenterForm(frm, Me)
+                    frm.ShowDialog()
                 Else
                     show_three_second_message(tlFensavo.Tl(6925), ParentForm, Nothing, 3)
                 End If
@@ -294,6 +292,7 @@ Partial Public Class frmetouch
                 show_three_second_message(tlFensavo.Tl(6923), ParentForm, Nothing, 3)
             End If
         Catch ex As Exception
+            logg("Exception in frmeTouch.tsmiSF374_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
         End Try
     End Sub
@@ -457,8 +456,8 @@ Partial Public Class frmetouch
             json_sf367.AddValue("record_no", 0)
             returned_value = json_sf367.Execute
             If returned_value.call_code <> 0 Then
-                ' The logged card_no is always r_cardno(1), whichever running order was printed.
-                logg("Returning from call to ExecuteJson-method SF367 using these parameters : card_no [" & r_cardno(1).ToString & "], machine_id [" & machine_id.ToString & "], copies [" & i_copies.ToString & "], feature [print], record_no [0] (record_no is always 0 when called from eTouch).Returned with call_code = [" & returned_value.call_code.ToString & "] " & vbNewLine & "Callmessage : " & returned_value.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                ' The logged card_no is the running order that was printed.
+                logg("Returning from call to ExecuteJson-method SF367 using these parameters : card_no [" & r_cardno(selected_running).ToString & "], machine_id [" & machine_id.ToString & "], copies [" & i_copies.ToString & "], feature [print], record_no [0] (record_no is always 0 when called from eTouch).Returned with call_code = [" & returned_value.call_code.ToString & "] " & vbNewLine & "Callmessage : " & returned_value.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 show_three_second_message(tlFensavo.Tl(7353), ParentForm, Nothing, 3)
                 Exit Sub
             Else
