@@ -80,7 +80,7 @@ Partial Public Class frmetouch
             ' This check runs before any button is disabled, so a refusal leaves the screen
             ' unchanged.
             If special_function363_status = "active" Then
-                If Not check_sf363(selected_planned) Then
+                If Not check_sf363(first_planned_order + selected_planned - 1) Then
                     Exit Sub
                 End If
             End If
@@ -267,7 +267,7 @@ Partial Public Class frmetouch
                         If bolProxy Then
                             objws = webservicelocal_proxy()
                         End If
-                        dblSF6_meter = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno(selected_planned))
+                        dblSF6_meter = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno(first_planned_order + selected_planned - 1))
                         If dblSF6_meter = 0 Then
                             txtSF6_meter.Text = ""
                             tabeTouch.SelectTab(tabpSF6)
@@ -275,7 +275,7 @@ Partial Public Class frmetouch
                             Exit Sub
                         Else
                             If special_function194_status = "active" Then
-                                check_SF194_warning(selected_planned)
+                                check_SF194_warning(first_planned_order + selected_planned - 1)
                             End If
                             start_work_order(strstatus, 0, True, dblSF6_meter)
                             ' "CANCELLED" leaves the order unstarted and returns to the main tab.
@@ -315,7 +315,7 @@ Partial Public Class frmetouch
                             ' With SF10 active, the melt batch dialog decides bolGo and overrides
                             ' the True set by the checks above. Only bolMeltbatch True lets the
                             ' start go ahead.
-                            Dim meltF As New frmMelt_batch With {.StrPalett_type_raw = p_palett_type_raw(z)}
+                            Dim meltF As New frmMelt_batch With {.StrPalett_type_raw = p_palett_type_raw(first_planned_order + z - 1)}
                             meltF.ShowDialog()
                             meltF.Dispose()
                             If meltF.bolMeltbatch Then
@@ -331,7 +331,7 @@ Partial Public Class frmetouch
                         '« Start Order, Start Order, Start Order »
 
                         If special_function194_status = "active" Then
-                            check_SF194_warning(z)
+                            check_SF194_warning(first_planned_order + z - 1)
                         End If
                         ' The last argument here is 1. The SF6 path above passes the planned meter
                         ' quantity instead.
@@ -415,12 +415,15 @@ Partial Public Class frmetouch
             strProgress = "1"
             If special_function145_status = "active" Then 'Öppna listan med verktyg & annan maskin utrustning "Toolbox"
                 verify_machine_status_Tick(Nothing, Nothing) 'Uppdaterar p O No  (kometiken).
-                ' The tool list is shown only after verify_machine_status_Tick has filled
-                ' p_order_no. The UI thread sleeps in 100 ms steps until then.
-                While p_order_no = "" 'Väntar tills ordernumret är uppdaterat.
+                ' The tool list is shown only when the status refresh started above has filled
+                ' p_order_no. Messages are pumped while it runs, so that it can complete.
+                While p_order_no = "" AndAlso bgwVerify_machine_status.IsBusy 'Väntar tills ordernumret är uppdaterat.
+                    Application.DoEvents()
                     Thread.Sleep(100)
                 End While
-                show_tool_list(True)
+                If p_order_no <> "" Then
+                    show_tool_list(True)
+                End If
             End If
 
             strProgress = "2"
