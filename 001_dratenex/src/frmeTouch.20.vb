@@ -232,8 +232,8 @@ Partial Public Class frmetouch
         Dim intClicked_order_no As Integer
 
         Try
-            ' The timer is re-enabled only at the end of the Try, so an early exit or an exception
-            ' leaves clear_selectio disabled.
+            ' The timer is re-enabled at the end of the Try and on the row bounds exit, so an
+            ' earlier exit or an exception leaves clear_selectio disabled.
             Me.clear_selectio.Enabled = False
 
             ' The row number comes from the last character of the control name, so every handled
@@ -248,7 +248,10 @@ Partial Public Class frmetouch
             If IsNothing(r_cardno) Then Exit Sub
             ' Only r_cardno is bounds-checked. The other r_ arrays are read with the same index,
             ' so they must be filled to the same length.
-            If intClicked_order_no > UBound(r_cardno) Then Exit Sub
+            If intClicked_order_no > UBound(r_cardno) Then
+                Me.clear_selectio.Enabled = True
+                Exit Sub
+            End If
 
             If sender.name <> "" Then
                 clear_selection()
