@@ -139,6 +139,7 @@ Partial Public Class frmetouch
             ' Turns the screen row into a 1-based history number, e.g. row 3 with
             ' intShow_first_stop_history = 10 gives 13, read from array index 12.
             intEdited_stop_history_no = k + intShow_first_stop_history
+            strMachine_stop_note_selected = stop_reason_hst_machine(intEdited_stop_history_no - 1)
             ' Holds the stop number from stop_reason_stop turned into text, not a stop code.
             strLast_selected_stop_stop_code = stop_reason_stop(intEdited_stop_history_no - 1)
 
@@ -148,7 +149,7 @@ Partial Public Class frmetouch
             If stop_reason_stop(intEdited_stop_history_no - 1) = objws.fensavo_get_current_stop_no(StrCompany_id, StrCompany_key, strMachine_id) And stop_reason_stop_code(intEdited_stop_history_no - 1) <> "-" And Not bolMachine_running = True Then
                 MsgBox(tlFensavo.Tl(1686), MsgBoxStyle.Information, StrApp)
             Else
-                change_stop_reason(stop_reason_change, intEdited_stop_history_no)
+                change_stop_reason(stop_reason_change, intEdited_stop_history_no - 1)
                 back_to_main_tab.Enabled = True
             End If
 
@@ -162,8 +163,8 @@ Partial Public Class frmetouch
     End Sub
 
     ''' <summary>
-    ''' stop_reason_number is the 1-based history number from the click handler; intStop_number
-    ''' keeps it zero-based.
+    ''' stop_reason_number is the zero-based row of the stop reason history arrays;
+    ''' intStop_number keeps it.
     ''' </summary>
     Private Sub change_stop_reason(ByVal stop_reason_change As String, ByVal stop_reason_number As Integer)
         Dim iStep As Integer = 0
@@ -184,7 +185,7 @@ Partial Public Class frmetouch
                 End If
 
                 bolStop_send = True
-                intStop_number = stop_reason_number - 1
+                intStop_number = stop_reason_number
                 lblStop_reason_desc_start.Text = tlFensavo.Tl(1015) & ": " & stop_reason_hst_start(stop_reason_number)
                 lblStop_reason_desc_stopp.Text = tlFensavo.Tl(1072) & ": " & stop_reason_hst_stopp(stop_reason_number)
                 lblStop_reason_desc_time.Text = tlFensavo.Tl(27) & ": " & stop_reason_hst_time(stop_reason_number)
@@ -348,9 +349,10 @@ Partial Public Class frmetouch
             End If
 
         Catch ex As Exception
-
+            logg("Errors occurred in last_stop_reason_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(ex.Message, vbExclamation, StrApp)
         Finally
-            ' Runs even after an error, which is dropped without a log.
+            ' Runs even after an error, which is logged and shown first.
             back_to_main_tab.Enabled = True
         End Try
     End Sub
