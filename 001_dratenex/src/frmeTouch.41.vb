@@ -72,6 +72,7 @@ Partial Public Class frmetouch
             special_function53_status = "" 'tillater uppstart av feltyper
             special_function54_status = ""
             special_function55_status = ""
+            special_function56_status = ""
             special_function57_status = ""
             special_function58_status = ""
             special_function59_status = ""
@@ -173,6 +174,7 @@ Partial Public Class frmetouch
             special_function156_status = "" ' Skap (fr operator att se en lista p skp och att det r helt klart)
             special_function157_status = ""
             special_function158_status = ""
+            tmrSF158.Enabled = False
             special_function159_status = "" ' hmtnig order via relin avreg och annat
             special_function160_status = "" ' saknar sst underhllsarbete som pgr
             special_function161_status = ""
@@ -299,6 +301,7 @@ Partial Public Class frmetouch
             special_function300_status = ""
             special_function301_status = "" ' manads insickning overview forklaring till ecken
             special_function302_status = "" ' interaktiva phases per order per deparment
+            special_function303_status = ""
             special_function304_status = "" ' dubbla tider outsource vpd
             special_function305_status = "" ' Prognos planeringsverktyget pa plan tid per operation
             special_function306_status = "" ' Planprestations (ursprungliga tiden correction)
