@@ -246,7 +246,7 @@ Partial Public Class frmetouch
                                 frmInput.show_input_form(cardNo, "tabpInput_long_text", tlFensavo, , , 50, "Fensavo - eTouch", "Ange anställningsID", , , Nothing, , , , , , , , , , , IIf(special_function209_status = "active", True, False))
                                 If strErp_connection_type = "1" Or strErp_connection_type = "3" Then
                                     dsEmp = objws.fensavo_get_employee_signed_in_15_2_164(StrCompany_id, StrCompany_key, Trim(cardNo), strErp_connection_type)
-                                    If Not IsNothing(dsEmp) And dsEmp.Tables(0).Rows.Count > 0 Then
+                                    If Not IsNothing(dsEmp) AndAlso dsEmp.Tables(0).Rows.Count > 0 Then
                                         bolAnd_set_running_order = True
                                         Exit While
                                     Else ' User does not excists in Masterdata (ERP)
@@ -380,6 +380,7 @@ Partial Public Class frmetouch
         logg(cur_date)
 
         Dim strResult As String
+        Dim bolTimeout_saved As Boolean = False
         ' In single-order mode, any text longer than one character in r_porder_1 counts as a
         ' running order. The start is refused before the service is called.
         If bolMulti_orders = False And Len(r_porder_1.Text) > 1 Then
@@ -410,6 +411,7 @@ Partial Public Class frmetouch
             ' The previous timeout is saved here and restored after the call. The value is in
             ' milliseconds, so 120000 is two minutes.
             iObj_ws_timeout = objws.Timeout
+            bolTimeout_saved = True
             objws.Timeout = 120000 '2 minutes, started orders might take some time
 
             strResult = objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, cur_date, strMachine_id, "fensavo_eTouch", True, "", False, False, False)
@@ -432,6 +434,7 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             logg("error start_work_order 2), " + ex.Message)
+            If bolTimeout_saved Then objws.Timeout = iObj_ws_timeout
             strResult = "error access ws"
         End Try
         If strResult <> "OK" Then
@@ -498,8 +501,8 @@ Partial Public Class frmetouch
         If strPrepare_status = "on" Then
 
             Try
-                ' Blocks the UI thread in 300 ms steps until the worker is free, then clears the
-                ' labels and starts it exactly once.
+                ' When the worker is free, clears the labels and starts it exactly once. When it is
+                ' busy, waits 300 ms and leaves so the next tick tries again.
                 While bolExit = False
                     If Not bgwFirst_piece_information.IsBusy Then
                         lblEnter_first_p_plan_setup.Text = "---"
@@ -511,6 +514,7 @@ Partial Public Class frmetouch
                     Else
                         logg("Failed running tmr_first_piece_info_Tick, thread was busy, awaiting timer invoke.")
                         System.Threading.Thread.Sleep(300)
+                        bolExit = True
                     End If
                 End While
 
