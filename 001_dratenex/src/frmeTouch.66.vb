@@ -242,6 +242,7 @@ Partial Public Class frmetouch
         Dim bolquit As Boolean = False
         Dim intPrevious_machine_id As String = ""
         Dim end_reason_nr As Integer
+        Dim bolScrap_text_pending As Boolean = False
         Try
             back_to_main_tab.Enabled = False
             bolGarronex_special = False
@@ -361,6 +362,7 @@ Partial Public Class frmetouch
                 If scrap_text_flag(lstScrap_reason.SelectedIndex + 1) = True Then                 ' LC98
                     ' Prepare for text
                     back_to_main_tab.Enabled = False
+                    bolScrap_text_pending = True
                     bolText = False
                     lblStop_text.Text = tlFensavo.Tl(739)
                     gpbStop_text.Text = tlFensavo.Tl(366) & " " & tlFensavo.Tl(65)
@@ -416,7 +418,7 @@ Partial Public Class frmetouch
             logg("Errors occurred in btnScrap_save_prev_op_card_no (section 2), message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             MsgBox(tlFensavo.Tl(1172) & ". " & tlFensavo.Tl(1173), MsgBoxStyle.Exclamation, tlFensavo.Tl(65))   '1172 = Scrap report failed due to, 1173 = connection failure, 65 = Error
         Finally
-            back_to_main_tab.Enabled = True
+            If Not bolScrap_text_pending Then back_to_main_tab.Enabled = True
         End Try
 
         ' Disabling and re-enabling restarts the Windows Forms timer's interval from now.
@@ -475,6 +477,7 @@ Partial Public Class frmetouch
         End If
         frmArticleQuery = New frmArticleQuery(strMachine_id, StrCompany_id, StrCompany_key, strPart_no, strLanguage, "eTouch", "")
         frmArticleQuery.ShowDialog()
+        frmArticleQuery.Dispose()
     End Sub
     Private Sub btnInfo_Click(sender As Object, e As EventArgs) Handles btnInfo.Click
         Dim ds_Comments As New DataSet
@@ -484,8 +487,8 @@ Partial Public Class frmetouch
         End If
         Try
             back_to_main_tab.Enabled = False
-            ' The Catch returns without showing anything, so this message and any service error
-            ' end the handler silently.
+            ' The Catch shows this message, or any service error, to the operator before
+            ' returning.
             If lstSelect_stop_reason.SelectedIndex = -1 Then
                 Throw New Exception(tlFensavo.Tl(1367)) 'no stop reason selected
             End If
@@ -501,6 +504,7 @@ Partial Public Class frmetouch
             End If
             Return
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(65))
             Return
         Finally
             back_to_main_tab.Enabled = True
@@ -545,6 +549,7 @@ Partial Public Class frmetouch
         End If
         frmArticleQuery = New frmArticleQuery(strMachine_id, StrCompany_id, StrCompany_key, strPart_no, strLanguage, "eTouch", "")
         frmArticleQuery.ShowDialog()
+        frmArticleQuery.Dispose()
 
     End Sub
 #End Region
