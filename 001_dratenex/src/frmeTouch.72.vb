@@ -144,6 +144,7 @@ Partial Public Class frmetouch
                 objreport.CreateReport()
                 objreport.show_report(Me)
             Catch ex As Exception
+                logg("errrors occurred in print_menu_show_operation_click, message : " & ex.Message)
             End Try
         Catch ex As Exception
             logg("errrors occurred in print_menu_show_operation_click, message : " & ex.Message)
@@ -257,7 +258,7 @@ Partial Public Class frmetouch
 
                 i += 1
             Next
-            inserted_items = i - 1
+            inserted_items = etList.Count - 1
             ' Series reach the chart only after every row is read, so an error while reading
             ' leaves none of them on the chart.
             For i = 0 To inserted_items
