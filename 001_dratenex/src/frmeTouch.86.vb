@@ -166,7 +166,7 @@ Partial Public Class frmetouch
                 If selected_running Then
                     strtmp = strtmp & vbCrLf & tlFensavo.Tl(4093) & " : " & r_SF407(selected_running).ToString
                 ElseIf selected_planned Then
-                    strtmp = strtmp & vbCrLf & tlFensavo.Tl(4093) & " : " & p_SF407(selected_planned).ToString
+                    strtmp = strtmp & vbCrLf & tlFensavo.Tl(4093) & " : " & p_SF407(selected_planned + first_planned_order - 1).ToString
                 End If
             End If
 
