@@ -22,8 +22,8 @@ Partial Public Class frmetouch
 
             If card_no = "" Then ' Indikerar att operatören valt "Start valt jobb" i SF301 och att nästa order från listan skall väljas.
 
-                Dim drfound = dsP_order.Tables(0).Select("card_no='" & card_no & "'")
-                If IsNothing(drfound(0)) Then
+                Dim drfound = dsP_order.Tables(0).Select()
+                If drfound.Length = 0 OrElse IsNothing(drfound(0)) Then
                     Return False
                 Else
                     Dim dr = drfound(0)
@@ -231,6 +231,7 @@ Partial Public Class frmetouch
                 fill_planned_order_screen()
                 after_start_work_order()
             End If
+            frmStartBundle.Dispose()
 
         Catch ex As Exception
             logg("Exception occured in frmetouc - tsmi307_click, message: " & ex.Message)
@@ -329,6 +330,7 @@ Partial Public Class frmetouch
             If strMachine_id <> ucOverview.selected_machine_id AndAlso ucOverview.selected_machine_id <> "" Then
                 switch_machine(ucOverview.selected_machine_id)
             End If
+            frmOverview.Dispose()
         Catch ex As Exception
             logg("Errors occurred in frmeTouch, show_new_overview, message : " & ex.Message)
         End Try
@@ -413,7 +415,7 @@ Partial Public Class frmetouch
             frmFirst_piece_approval.Dispose()
 
         Catch exb As Exception
-
+            logg("Exception occurred in frmeTouch, btnIA_blocking_first_piece_approval_Click, message : " & exb.Message)
         End Try
 
     End Sub
@@ -670,8 +672,9 @@ Partial Public Class frmetouch
             run_external_program_as_process(strFilename)
 
         Catch ex As System.Security.SecurityException
+            logg("Security exception occurred in frmeTouch, export_sf_settings_to_file, message : " & ex.Message)
         Catch ex As Exception
-
+            logg("Exception occurred in frmeTouch, export_sf_settings_to_file, message : " & ex.Message)
         Finally
             If Not IsNothing(filW) Then
                 filW.Dispose()
