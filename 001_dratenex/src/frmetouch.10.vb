@@ -78,9 +78,9 @@ Partial Public Class frmetouch
                     logg(" ini from database reading completed", Nothing, "yyyy-MM-dd HH:mm:ss", "") ''log all touch ini parameters from both db and ini file
                 End If
             End If
-            ' Login is shown only when both id and key are empty; bolIni is reset here even if a
+            ' Login is shown when the id, key or machine id is empty; bolIni is reset here even if a
             ' file was read.
-            If StrCompany_id = "" And StrCompany_key = "" Then
+            If StrCompany_id = "" Or StrCompany_key = "" Or strMachine_id = "" Then
                 '' we MUST have company id and company key
                 bolIni = False
                 addLoginUC()
