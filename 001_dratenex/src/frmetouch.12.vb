@@ -288,7 +288,7 @@ Partial Public Class frmetouch
             AddHandler Historical_orders_reload_needed, AddressOf create_card_history_record
             AddHandler planned_orders_reloaded_with_status, AddressOf planned_orders_reloaded
             ' ucRunning_orders and objSF238 must exist before Load. If either is Nothing,
-            ' AddHandler throws, the empty Catch below swallows it, and all further setup is
+            ' AddHandler throws, the Catch below logs it, and all further setup is
             ' skipped.
             AddHandler ucRunning_orders.BandedRowClicked, AddressOf banded_running_order_row_clicked
             AddHandler eTouch_running_orders_refreshed, AddressOf reload_running_orders
@@ -413,7 +413,7 @@ Partial Public Class frmetouch
                 notes_menu.Text = ""
             End If
 
-            If strStatus_method = "TCP" Then
+            If strStatus_method = "TCP" AndAlso intStatus_intervall > 0 Then
                 ' Seconds to milliseconds, for example 5 gives 5000.
                 tmrStatus_TCP.Interval = intStatus_intervall * 1000
                 tmrStatus_TCP.Enabled = True
@@ -495,7 +495,7 @@ Partial Public Class frmetouch
 
             InitializeMiddleWare()
         Catch ex As Exception
-
+            logg("Errors occurred in Form1_Load, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         Finally
             ' Whatever happened above, including the early Exit Sub, the splash screen is closed
             ' and the form is shown.
