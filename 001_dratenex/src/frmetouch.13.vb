@@ -246,7 +246,6 @@ Partial Public Class frmetouch
         Else
             other_menu_show_order.Visible = False
         End If
-        other_menu_show_order.Visible = True
 
         If eTm_menu.Article_question_menu Then
             article_question_menu.Visible = True
@@ -367,10 +366,10 @@ Partial Public Class frmetouch
                     ' difference ÷ (insatser − cavity reduction), using index 1 and rounded before
                     ' CInt. Example: 30 × −20 ÷ (4 − 0) = −150, which shows as "-" plus 150
                     ' seconds formatted.
-                    diff = CInt(Math.Round(r_planned_ctime(1) * CType(lblDashboard_difference_qty_value.Text, Integer) / (r_insatser(1) - r_cavity_reduction(1)), 2))
                     ' The time difference is only shown when the cycle time array has more than
-                    ' one element.
-                    If UBound(r_planned_ctime) > 0 Then
+                    ' one element and insatser differs from the cavity reduction.
+                    If UBound(r_planned_ctime) > 0 AndAlso (r_insatser(1) - r_cavity_reduction(1)) <> 0 Then
+                        diff = CInt(Math.Round(r_planned_ctime(1) * CType(lblDashboard_difference_qty_value.Text, Integer) / (r_insatser(1) - r_cavity_reduction(1)), 2))
                         lblDashboard_difference_time_value.Text = IIf(diff < 0, "-", "") & time_format_stop_reason(Math.Abs(diff), True)
                     Else
                         lblDashboard_difference_time_value.Text = ""
@@ -393,7 +392,9 @@ Partial Public Class frmetouch
                 ' The image file is reloaded only when the Tag shows a different colour, so
                 ' repeated refreshes with the same sign do not read the file again.
                 If Not IsNothing(pbDashboard_trafficlight) AndAlso pbDashboard_trafficlight.Image.Tag <> "red_light" Then
+                    Dim imgOld As Image = pbDashboard_trafficlight.Image
                     pbDashboard_trafficlight.Image = Image.FromFile(Directory.GetCurrentDirectory & "/images/trafficlight_red_256_256.png")
+                    imgOld.Dispose()
                     pbDashboard_trafficlight.Image.Tag = "red_light"
                     lblDashboard_difference_qty_value.ForeColor = Color.Red
                 End If
@@ -404,7 +405,9 @@ Partial Public Class frmetouch
                     lblDashboard_difference_qty_value.ForeColor = Color.Green
                 End If
                 If Not IsNothing(pbDashboard_trafficlight) AndAlso pbDashboard_trafficlight.Image.Tag <> "green_light" Then
+                    Dim imgOld As Image = pbDashboard_trafficlight.Image
                     pbDashboard_trafficlight.Image = Image.FromFile(Directory.GetCurrentDirectory & "/images/trafficlight_green_256_256.png")
+                    imgOld.Dispose()
                     pbDashboard_trafficlight.Image.Tag = "green_light"
                     lblDashboard_difference_qty_value.ForeColor = Color.Green
                 End If
@@ -413,6 +416,7 @@ Partial Public Class frmetouch
             gpbDashboard.Refresh()
 
         Catch ex As Exception
+            logg("Errors occurred in update_sf88_values, message : " & ex.Message)
         Finally
             ' The back button is always re-enabled, even when the update fails.
             back_to_main_tab.Enabled = True
@@ -424,12 +428,16 @@ Partial Public Class frmetouch
         Try
             tmpInterval = verify_machine_status.Interval
             verify_machine_status.Enabled = False
-            ' An interval of 1 ms makes the status tick fire almost at once. DoEvents and the 1.2
-            ' s sleep give it time to run before the saved interval is put back.
+            ' An interval of 1 ms makes the status tick fire almost at once. Messages are pumped
+            ' for up to 1.2 s to give it time to run before the saved interval is put back.
             verify_machine_status.Interval = 1
             verify_machine_status.Enabled = True
             Application.DoEvents()
-            Thread.Sleep(1200)
+            Dim dtWait_end As DateTime = Now.AddMilliseconds(1200)
+            Do While Now < dtWait_end AndAlso verify_machine_status.Interval = 1
+                Application.DoEvents()
+                Thread.Sleep(10)
+            Loop
         Catch ex As Exception
             logg("Errors occurred in force_status_validation, message : " & ex.Message)
         End Try
