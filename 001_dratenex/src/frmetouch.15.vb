@@ -161,7 +161,7 @@ Partial Public Class frmetouch
                 ' The scrap is the produced quantity minus the entered good quantity, so 10 and 8
                 ' give 2. Non-numeric text counts as 0, and any negative result is not sent.
                 scrap_qty = Val(lblprod_qty.Text) - Val(txtScrap_qty.Text)
-                If scrap_qty > -1 And Len(strScrap_code_setup) > 0 Then
+                If scrap_qty >= 0 And Len(strScrap_code_setup) > 0 Then
                     Dim rsq_message As String = "RSQ;" & StrCompany_id & ";" & strMachine_id & ";" & scrap_card & ";" & strScrap_code_setup & ";" & scrap_qty & ";"
                     Dim datea As DateTime = Now()
 
