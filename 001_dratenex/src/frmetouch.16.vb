@@ -170,6 +170,7 @@ Partial Public Class frmetouch
                     If objws.fensavo_tool_has_structure(StrCompany_id, StrCompany_key, p_tool_id(first_planned_order + selected_planned - 1)) = True Then
                         Dim frmSF183 As New frmSF183_tool_structure(p_tool_id(first_planned_order + selected_planned - 1))
                         frmSF183.ShowDialog()
+                        frmSF183.Dispose()
                         If frmSF183.Success = True AndAlso Not String.IsNullOrEmpty(frmSF183.Tool_id) Then
                             p_tool_id(first_planned_order + selected_planned - 1) = frmSF183.Tool_id
                         Else
@@ -213,6 +214,7 @@ Partial Public Class frmetouch
             If special_function89_status = "active" Then
                 Dim frmSF89 As New frmSF89
                 frmSF89.ShowDialog()
+                frmSF89.Dispose()
             Else
                 ' With SF89 off the setup sub-type is sent as "0". With it on, strSF89_choice
                 ' keeps whatever value it holds after frmSF89 closes.
@@ -287,6 +289,7 @@ Partial Public Class frmetouch
                 ' still sent.
                 strSelectedMeltBatch = ""
                 frmSelectMeltBatch.ShowDialog()
+                frmSelectMeltBatch.Dispose()
                 If (strSelectedMeltBatch <> "") Then
                     strMelt_batch_no = strSelectedMeltBatch
                 End If
@@ -343,8 +346,7 @@ Partial Public Class frmetouch
                         End If
                         ' The five selected_planned blocks build the same field list for offsets 0
                         ' to 4 from first_planned_order, so a change to the field list has to be
-                        ' made in all five. Slot 1 alone writes the capacity factor with ','
-                        ' replaced by '.' and logs the cycle-time inputs.
+                        ' made in all five. Slot 1 alone logs the cycle-time inputs.
                         If selected_planned = 1 Then
                             If special_function105_status = "active" AndAlso strErp_connection_type = "1" Then
                                 ' The factor converts between units: the plan quantity is divided
@@ -550,8 +552,7 @@ Partial Public Class frmetouch
                                 intErrorCheck = 1
                             End If
                         End If
-                        ' Same field list as slot 1, at offset 1. The capacity factor is written
-                        ' as stored, without the ',' to '.' replacement.
+                        ' Same field list as slot 1, at offset 1.
                         If selected_planned = 2 Then
                             intRemzz = 0
                             If special_function105_status = "active" AndAlso strErp_connection_type = "1" Then
@@ -594,7 +595,7 @@ Partial Public Class frmetouch
                                 strtemp = strtemp & p_insatser(first_planned_order + 1) & ";"
                             End If
                             strtemp = strtemp & p_planned_setup_time(first_planned_order + 1) & ";"
-                            strtemp = strtemp & p_capacity_factor(first_planned_order + 1) & ";"
+                            strtemp = strtemp & Replace(CStr(p_capacity_factor(first_planned_order + 1)), ",", ".") & ";"
                             strtemp = strtemp & p_op_number(first_planned_order + 1) & ";"
                             If special_function288_status = "active" Then
                                 strtemp = strtemp & intCavity_reduction.ToString & ";"      'SF_288 cavities
@@ -759,7 +760,7 @@ Partial Public Class frmetouch
                                 strtemp = strtemp & p_insatser(first_planned_order + 2) & ";"
                             End If
                             strtemp = strtemp & p_planned_setup_time(first_planned_order + 2) & ";"
-                            strtemp = strtemp & p_capacity_factor(first_planned_order + 2) & ";"
+                            strtemp = strtemp & Replace(CStr(p_capacity_factor(first_planned_order + 2)), ",", ".") & ";"
                             strtemp = strtemp & p_op_number(first_planned_order + 2) & ";"
                             If special_function288_status = "active" Then
                                 strtemp = strtemp & intCavity_reduction.ToString & ";"      'SF_288 cavities
@@ -922,7 +923,7 @@ Partial Public Class frmetouch
                                 strtemp = strtemp & p_insatser(first_planned_order + 3) & ";"
                             End If
                             strtemp = strtemp & p_planned_setup_time(first_planned_order + 3) & ";"
-                            strtemp = strtemp & p_capacity_factor(first_planned_order + 3) & ";"
+                            strtemp = strtemp & Replace(CStr(p_capacity_factor(first_planned_order + 3)), ",", ".") & ";"
                             strtemp = strtemp & p_op_number(first_planned_order + 3) & ";"
                             If special_function288_status = "active" Then
                                 strtemp = strtemp & intCavity_reduction.ToString & ";"      'SF_288 cavities
@@ -1087,7 +1088,7 @@ Partial Public Class frmetouch
                             End If
 
                             strtemp = strtemp & p_planned_setup_time(first_planned_order + 4) & ";"
-                            strtemp = strtemp & p_capacity_factor(first_planned_order + 4) & ";"
+                            strtemp = strtemp & Replace(CStr(p_capacity_factor(first_planned_order + 4)), ",", ".") & ";"
                             strtemp = strtemp & p_op_number(first_planned_order + 4) & ";"
                             If special_function288_status = "active" Then
                                 strtemp = strtemp & intCavity_reduction.ToString & ";"      'SF_288 cavities
@@ -1247,7 +1248,7 @@ Partial Public Class frmetouch
                                 ' held when the record was built.
                                 If bolCavity_control = False Then
                                     If special_function288_status <> "active" Then
-                                        intCavity = p_insatser(selected_planned - 1)
+                                        intCavity = p_insatser(first_planned_order + selected_planned - 1)
                                     End If
                                 End If
 
