@@ -237,7 +237,7 @@ Partial Public Class frmetouch
                 frm.show_input_form(strEmployee_stopping_order, "tabpInput_long_text", tlFensavo, Nothing, Nothing, 10, "Fensavo - eTouch", tlFensavo.Tl(1495) + ":", 0, 0, Nothing, "", Nothing, Nothing, "", False, False, Nothing, Nothing, False, False, CBool(IIf(special_function209_status = "active", True, False)), 0, "", False) 'get employee
                 If strErp_connection_type = "1" Then
                     ds_good_qty = objws.fensavo_get_employee_signed_in_Monitor(StrCompany_id, StrCompany_key, strEmployee_stopping_order)
-                    If Not IsNothing(ds_good_qty) And ds_good_qty.Tables(0).Rows.Count > 0 Then
+                    If Not IsNothing(ds_good_qty) AndAlso ds_good_qty.Tables(0).Rows.Count > 0 Then
                         bolGo = True
                     Else
                         MsgBox(tlFensavo.Tl(1492) + " [" + strEmployee_stopping_order + "] " + tlFensavo.Tl(1499) + ".", CType(vbExclamation + vbOKOnly, MsgBoxStyle), tlFensavo.Tl(1494))
@@ -340,10 +340,6 @@ Partial Public Class frmetouch
                 ' A choice of 0 falls back to the selected pane. If the chosen card is blank, the
                 ' selected pane's card is tried. The stop fails only when both are blank.
                 If intChoose_running_orders = 0 Then intChoose_running_orders = selected_running
-                strCardNoInUse = strCardNoInUse + r_cardno(intChoose_running_orders) + ";"
-                strCardNoInUse = strCardNoInUse + r_porder(intChoose_running_orders) + ";"
-                strCardNoInUse = strCardNoInUse + CStr(r_locations(intChoose_running_orders)) + ";"
-                logg(strCardNoInUse)
                 If Len(r_cardno(intChoose_running_orders)) < 2 Then
                     If Len(r_cardno(selected_running)) < 2 Then
                         r_intStop_fail_ok_current_pane = 1
@@ -351,6 +347,10 @@ Partial Public Class frmetouch
                         intChoose_running_orders = selected_running
                     End If
                 End If
+                strCardNoInUse = strCardNoInUse + r_cardno(intChoose_running_orders) + ";"
+                strCardNoInUse = strCardNoInUse + r_porder(intChoose_running_orders) + ";"
+                strCardNoInUse = strCardNoInUse + CStr(r_locations(intChoose_running_orders)) + ";"
+                logg(strCardNoInUse)
 
             Else
                 intSelected_nr = 1
@@ -377,6 +377,7 @@ Partial Public Class frmetouch
             selected_running = 0
             'do work_order_stop job
             Dim mess_back As String = ""
+            Dim bolTimeout_overridden As Boolean = False
             Try
                 'in case proxy should be used
                 If BolProxy = True Then
@@ -388,6 +389,7 @@ Partial Public Class frmetouch
 
                 'set a new time out that is longer then normal, intil the ws is handled in separate worker thread async';
                 CType(objws, Web.Services.Protocols.WebClientProtocol).Timeout = 2 * 60 * 1000
+                bolTimeout_overridden = True
 
                 ' run webservice
                 mess_back = objws.fensavo_stop_work_order_16_1_123(modShared.StrCompany_id, modShared.StrCompany_key, strCardNoInUse, modShared.strMachine_id, "fensavo_eTouch", "E", False)
@@ -396,6 +398,7 @@ Partial Public Class frmetouch
             Catch ex As Exception
                 mess_back = "error " + ex.Message
                 bolWorkOrderStoppedCorrect = False
+                If bolTimeout_overridden Then CType(objws, Web.Services.Protocols.WebClientProtocol).Timeout = iObj_ws_timeout
             End Try
             If mess_back <> "OK" Then
                 ' An "SF431" reply in any letter case is shown as translated text instead of the
