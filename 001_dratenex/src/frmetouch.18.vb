@@ -319,6 +319,18 @@ Partial Public Class frmetouch
 
             logg("Error read_stop_reason_from_file(), " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
+            If IsNothing(fr) = False Then
+                fr.Close()
+            End If
+
+            If IsNothing(fs) = False Then
+                fs.Close()
+            End If
+
+            fr = Nothing
+
+            fs = Nothing
+
         End Try
 
         If bolLog_enable = True Then
@@ -369,6 +381,10 @@ Partial Public Class frmetouch
         Catch ex As Exception
 
             logg("Error save_stop_reason_to_file(), " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+
+            If IsNothing(fr) = False Then
+                fr.Close()
+            End If
 
         End Try
 
