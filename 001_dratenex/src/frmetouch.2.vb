@@ -130,6 +130,7 @@ Partial Public Class frmetouch
                                 blnCancel_all = True
                                 blnAcknowledge_scrap_diff = False
                             End If
+                            scrap_frm.Dispose()
                         End While
                         selected_running = current_selected_running
                     End If
@@ -231,6 +232,8 @@ Partial Public Class frmetouch
                     objws.Timeout = wsConnectionTimeout
                 End If
             Catch ex5 As Exception
+                objws.Timeout = wsConnectionTimeout
+                logg("Errors occurred in after_stop_work_order, deleting planned order, message : " + ex5.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End Try
 
             Try
