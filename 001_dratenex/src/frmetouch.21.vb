@@ -153,6 +153,7 @@ Partial Public Class frmetouch
                 ' An empty result means the unit dialog was closed without a choice, so reporting
                 ' is abandoned.
                 If frm.result = "" Then
+                    frm.Dispose()
                     Exit Sub
                 Else
                     ' Option 1 is the base unit and is sent unchanged. Any other answer is the
@@ -175,6 +176,7 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             logg("Errors occurred in scrap_menu, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Exit Sub
         Finally
             back_to_main_tab.Enabled = True
         End Try
@@ -446,6 +448,9 @@ Partial Public Class frmetouch
                 Return False
             End If
         Catch ex As Exception
+            If card_no = "0" Then
+                Return False
+            End If
         End Try
         Dim result As String = ""
         Dim scrap_ok As Boolean
@@ -472,13 +477,13 @@ Partial Public Class frmetouch
             End If
             '#75841
             If special_function115_status = "active" And bolSF115_use_alternate_recalc_factor = True Then
-                ' The keypad enters "." as the decimal point, and it is replaced with "," before
-                ' CDbl, which reads the string with the current culture. With the alternate unit
+                ' The keypad enters "." as the decimal point, which StringToDouble reads on any
+                ' culture. With the alternate unit
                 ' chosen, the entered amount is multiplied by the recalculation factor. For
                 ' example, 4 entered with a factor of 2.5 sends 10.
-                result = objws.fensavo_receive_scrap_16_1_112(StrCompany_id, StrCompany_key, scrap_machine_id, trans_time, card_no, scrap_reason, CDbl(scrap_quantity.ToString.Replace(".", ",")) * dblAlternate_unit_recalc_factor_MONITOR, scrap_note, IIf(IsNothing(StrEmployee), "", StrEmployee), dsSF134, bolAssign_porder, 0, ManufactOrderNo, ManufactRowNo, ManufactOrderLineNo, strWarehouse_location)
+                result = objws.fensavo_receive_scrap_16_1_112(StrCompany_id, StrCompany_key, scrap_machine_id, trans_time, card_no, scrap_reason, StringToDouble(scrap_quantity.ToString) * dblAlternate_unit_recalc_factor_MONITOR, scrap_note, IIf(IsNothing(StrEmployee), "", StrEmployee), dsSF134, bolAssign_porder, 0, ManufactOrderNo, ManufactRowNo, ManufactOrderLineNo, strWarehouse_location)
             Else
-                result = objws.fensavo_receive_scrap_16_1_112(StrCompany_id, StrCompany_key, scrap_machine_id, trans_time, card_no, scrap_reason, CDbl(scrap_quantity.ToString.Replace(".", ",")), scrap_note, IIf(IsNothing(StrEmployee), "", StrEmployee), dsSF134, bolAssign_porder, 0, ManufactOrderNo, ManufactRowNo, ManufactOrderLineNo, strWarehouse_location)
+                result = objws.fensavo_receive_scrap_16_1_112(StrCompany_id, StrCompany_key, scrap_machine_id, trans_time, card_no, scrap_reason, StringToDouble(scrap_quantity.ToString), scrap_note, IIf(IsNothing(StrEmployee), "", StrEmployee), dsSF134, bolAssign_porder, 0, ManufactOrderNo, ManufactRowNo, ManufactOrderLineNo, strWarehouse_location)
             End If
             ' Only "OK", in any letter case, counts as success. A numeric reply is a text number
             ' translated for the log. scrap_ok stays False on any exception.
