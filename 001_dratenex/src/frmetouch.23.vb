@@ -44,7 +44,9 @@ Partial Public Class frmetouch
         update_time_timer.Enabled = False
         ' Pages for picking a stop reason open only when no reason is set ("-") and the machine is
         ' not running.
+        Dim bolStop_reason_pages As Boolean = False
         If strCurrent_stop_reason = "-" And bolMachine_running = False Then
+            bolStop_reason_pages = True
             verify_machine_status.Enabled = False
             verify_machine_status.Interval = 120000
             verify_machine_status.Enabled = True
@@ -70,6 +72,8 @@ Partial Public Class frmetouch
         ' Turning the timer off and on restarts its interval from now.
         tmrControl.Enabled = False
         tmrControl.Enabled = True
+        ' The two-minute interval set above is kept while a stop reason page is open.
+        If bolStop_reason_pages = False Then
         verify_machine_status.Enabled = False
 
         ' Intervals below 3 seconds, including zero or negative values, are raised to 3000 ms; 10
@@ -81,6 +85,7 @@ Partial Public Class frmetouch
         End If
 
         verify_machine_status.Enabled = True
+        End If
         ' If a stop reason page was opened above, the selected tab is no longer the stopped page,
         ' so it stays open.
         If tabeTouch.SelectedTab.Name = "tabpMachine_stopped" Then
