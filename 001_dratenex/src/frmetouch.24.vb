@@ -27,6 +27,7 @@ Partial Public Class frmetouch
                     ' are shown.
                     m = UBound(scrap_hst_work_order_no) - 14
                     intShow_first_scrap_history = m
+                    If intShow_first_scrap_history < 0 Then intShow_first_scrap_history = 0
                     intShow_last_scrap_history = UBound(scrap_hst_work_order_no)
                 Else
                     m = intShow_first_scrap_history + 1
@@ -122,6 +123,7 @@ Partial Public Class frmetouch
                     End If
                     AL_positions = AL_positions + 1
                 Next
+                i = UBound(scrap_hst_work_order_no)
                 i = 14 - i
                 If i < 14 Then
                     AL_positions = 83 - i
@@ -150,6 +152,7 @@ Partial Public Class frmetouch
                 If last Then
                     m = AlGood_qty.Count - 14
                     intShow_first_good_qty_history = m
+                    If intShow_first_good_qty_history < 0 Then intShow_first_good_qty_history = 0
                     intShow_last_good_qty_history = AlGood_qty.Count
                 Else
                     m = intShow_first_good_qty_history + 1
@@ -228,13 +231,13 @@ Partial Public Class frmetouch
                     AL_positions = AL_positions + 1
                 Next
                 ' This branch is reached only when Count is at least 14, so i becomes 0 or
-                ' negative. The cap then always resolves the loop to panels 70 to 82.
+                ' negative. The cap then always resolves the loop to panels 70 to 83.
                 i = AlGood_qty.Count
                 i = 14 - i
                 If i < 14 Then
                     AL_positions = 83 - i
                     If AL_positions > 83 Then AL_positions = 83
-                    For i_ = 70 To AL_positions - 1
+                    For i_ = 70 To AL_positions
                         AlScrap_history_control(i_).Visible = True
                     Next
                 End If
