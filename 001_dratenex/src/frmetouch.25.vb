@@ -339,13 +339,17 @@ Partial Public Class frmetouch
                 AlStop_reason_history_control(i).text = ""
             Next
 
-            ' Hides the reason panels and the note-present pictures. Fill shows them again only
+            ' Hides the reason panels and the note pictures. Fill shows them again only
             ' for rows that have data.
             For i = 70 To 83
                 AlStop_reason_history_control(i).Visible = False
             Next
 
             For i = 84 To 97
+                AlStop_reason_history_control(i).Visible = False
+            Next
+
+            For i = 98 To 111
                 AlStop_reason_history_control(i).Visible = False
             Next
 
@@ -509,6 +513,8 @@ Partial Public Class frmetouch
             'Reset till default printer
             strNew_green_printer = strDefault_green_printer
             strNew_red_printer = strDefault_red_printer
+            btnGreen_card_print.Text = tlFensavo.Tl(629) & " - " & strNew_green_printer
+            btnRed_card_print.Text = tlFensavo.Tl(630) & " - " & strNew_red_printer
         End If
         tabeTouch.SelectTab(tabpPrint)
     End Sub
