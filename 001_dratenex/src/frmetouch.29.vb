@@ -50,7 +50,7 @@ Partial Public Class frmetouch
                 If last = True Then
                     k = intShow_total - 12
                     intShow_first = k
-                    intShow_last = intShow_total
+                    intShow_last = intShow_total - 1
                 Else
                     ' A single step moves the window by one post; k is capped at intShow_total.
                     k = intShow_first + 1
@@ -135,7 +135,7 @@ Partial Public Class frmetouch
                     Case "3"
                         dblNumber = Math.Round(3600 / (AlOverview.Item(n).Cycle_time))
                     Case Else
-
+                        dblNumber = 0
                 End Select
 
                 AlOverview_control.Item(m).text = dblNumber
