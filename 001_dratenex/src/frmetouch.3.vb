@@ -469,7 +469,7 @@ Partial Public Class frmetouch
                             End If
                             If Not IsDBNull(dsOrders.Tables(0).Rows(row_count1).Item("card_good_qty")) Then
                                 If special_function179_status = "active" Then
-                                    r_card_good_qty(row_count1 + 1) = dsOrders.Tables(0).Rows(row_count1).Item("card_good_qty_SF179")
+                                    r_card_good_qty(row_count1 + 1) = IIf(IsDBNull(dsOrders.Tables(0).Rows(row_count1).Item("card_good_qty_SF179")), 0, dsOrders.Tables(0).Rows(row_count1).Item("card_good_qty_SF179"))
                                 Else
                                     r_card_good_qty(row_count1 + 1) = dsOrders.Tables(0).Rows(row_count1).Item("card_good_qty")
                                 End If
@@ -508,9 +508,9 @@ Partial Public Class frmetouch
                             ' A missing column or a value that cannot be compared with False
                             ' leaves "off" instead of failing the row.
                             Try
-                                r_wait_for_machine(row_count1) = IIf(dsOrders.Tables(0).Rows(row_count1).Item("wait_for_machine") = False, "off", "on")
+                                r_wait_for_machine(row_count1 + 1) = IIf(dsOrders.Tables(0).Rows(row_count1).Item("wait_for_machine") = False, "off", "on")
                             Catch ex As Exception
-                                r_wait_for_machine(row_count1) = "off"
+                                r_wait_for_machine(row_count1 + 1) = "off"
                             End Try
 
                             ' From here on row_count1 is the one-based slot of the order just
