@@ -200,7 +200,7 @@ Partial Public Class frmetouch
                     Else
                         trans.Machine_id = ds1.Tables(strTable).Rows(i)("machine_id")
                     End If
-                    trans.Machine_description = ds1.Tables(strTable).Rows(i)("object_description")
+                    trans.Machine_description = IIf(IsDBNull(ds1.Tables(strTable).Rows(i)("object_description")), "", ds1.Tables(strTable).Rows(i)("object_description"))
                     strProgress = "6"
                     If choice = 2 Then
                         If Not IsDBNull(ds1.Tables(strTable).Rows(i)("zone")) Then
@@ -348,7 +348,7 @@ Partial Public Class frmetouch
                             trans.Cycle_time = 0.0
                         End If
                     Else
-                        If trans.Cycle_order > 0.0 Then
+                        If trans.Cycle_order > 0.0 And trans.Concurrent_orders > 0 Then
                             ' With a divide factor the same figure is divided once more, e.g. 30 /
                             ' 3 = 10, and the planned cycle time below is divided by the same
                             ' factor so both stay on one scale.
