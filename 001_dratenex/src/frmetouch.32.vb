@@ -138,7 +138,7 @@ Partial Public Class frmetouch
                             End If
 
                             i1 = 0
-                            If intNoOfScrapGoodTransactions > 0 Then
+                            If Not IsNothing(dsScrapGoodsummary) AndAlso intNoOfScrapGoodTransactions > 0 Then
                                 If Not IsDBNull(dsScrapGoodsummary.Tables("object_scrap_transaction").Rows(i1)("tot_scrap_qty")) Then
                                     intScrapTransactionQTY = CInt(dsScrapGoodsummary.Tables("object_scrap_transaction").Rows(i1)("tot_scrap_qty"))
                                 Else
@@ -174,7 +174,7 @@ Partial Public Class frmetouch
                             End If
 
                             i1 = 0
-                            If intNoOfScrapGoodTransactions > 0 Then
+                            If Not IsNothing(dsScrapGoodsummary) AndAlso intNoOfScrapGoodTransactions > 0 Then
                                 If Not IsDBNull(dsScrapGoodsummary.Tables("object_scrap_transaction").Rows(i1)("tot_good_qty")) Then
                                     intGoodTransactionQTY = CInt(dsScrapGoodsummary.Tables("object_scrap_transaction").Rows(i1)("tot_good_qty"))
                                 Else
@@ -211,7 +211,7 @@ Partial Public Class frmetouch
                     lngDiff = DateDiff(DateInterval.Hour, Now, dtcalc)
                     If lngDiff > 24 Then
                         objOrder.Colors = "black"
-                    ElseIf lngDiff <= 23 And lngDiff > 7 Then
+                    ElseIf lngDiff <= 24 And lngDiff > 7 Then
                         objOrder.Colors = "yellow"
                     ElseIf lngDiff <= 7 Then
                         objOrder.Colors = "red"
@@ -267,12 +267,12 @@ Partial Public Class frmetouch
     End Sub
 
     Private Sub btnAct_zone_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAct_zone.Click
-        load_activities(1, strZone)
+        load_activities(2, strZone)
 
     End Sub
 
     Private Sub btnAct_cat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAct_cat.Click
-        load_activities(1, strCategory)
+        load_activities(3, strCategory)
 
     End Sub
 
