@@ -304,7 +304,8 @@ Partial Public Class frmetouch
                 MsgBox(tlFensavo.Tl(3025), MsgBoxStyle.Exclamation, "Fensavo - eTouch")
             End If
         Catch ex As Exception
-
+            logg("Errors occurred in send_unblock_message, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(3025), MsgBoxStyle.Exclamation, "Fensavo - eTouch")
         End Try
     End Sub
 
@@ -335,10 +336,12 @@ Partial Public Class frmetouch
             Dim return_data As FensavoReturnData = send_data.Execute()
             If return_data.call_code <> 0 Then
                 logg("save_stop_text : Failed saving stopreason-text, returncode was [" + CStr(return_data.call_code) + "], message : " + return_data.call_message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                blnStatus = False
             End If
 
+            objws.Timeout = intTimeout_temp
             bolEdit_ongoing_stop = False
-            save_stop_text = True
+            save_stop_text = blnStatus
         Else
             If stop_selected(dsStop_reason_text) = 0 Then
                 dsStop_reason_text = dsStop_reason
@@ -523,6 +526,7 @@ Partial Public Class frmetouch
             dblRunning_time = stat_order_run_time(0)
             strCurrent_p_order = lblStat_order_orderno.Text
             strCurrent_card_no = r_cardno(1)
+            strCurrent_machine_id = strMachine_id
         End If
 
         Try
@@ -680,6 +684,9 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             strNote = ""
+            logg("Error notes_menu_Click(), " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fensavo - eTouch")
+            Exit Sub
         End Try
 
         ' Set the note in the textbox
