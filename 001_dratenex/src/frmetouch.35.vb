@@ -218,12 +218,12 @@ Partial Public Class frmetouch
             dgvStatistics_historical_orders.Columns("setup_type").HeaderText = tlFensavo.Tl(1442) '"setup_type"
 
             ' Several columns get a header more than once, and the last assignment wins.
-            ' planned_total_time ends with Tl(1634), total_time with Tl(1751), and
-            ' emp_first_piece_wo with Tl(1754).
+            ' planned_total_time ends with Tl(1634), total_time with Tl(1749), and
+            ' emp_first_piece_wo with Tl(1542).
             dgvStatistics_historical_orders.Columns("planned_total_time").HeaderText = tlFensavo.Tl(1634) '"planned_total_time"
             dgvStatistics_historical_orders.Columns("total_time").HeaderText = tlFensavo.Tl(1749) '"total_time"
             dgvStatistics_historical_orders.Columns("planned_total_time").HeaderText = tlFensavo.Tl(1750) '"planned_total_time"
-            dgvStatistics_historical_orders.Columns("total_time").HeaderText = tlFensavo.Tl(1751) '"total_time"
+            dgvStatistics_historical_orders.Columns("total_time").HeaderText = tlFensavo.Tl(1749) '"total_time"
             dgvStatistics_historical_orders.Columns("part_no").HeaderText = tlFensavo.Tl(107) '"part_no"
             dgvStatistics_historical_orders.Columns("planned_setup_time").HeaderText = tlFensavo.Tl(954) '"planned_setup_time"
             dgvStatistics_historical_orders.Columns("setup_time").HeaderText = tlFensavo.Tl(661) '"setup_time"
@@ -248,7 +248,7 @@ Partial Public Class frmetouch
             dgvStatistics_historical_orders.Columns("scrap_percent").HeaderText = tlFensavo.Tl(126) '"scrap_percent"
             dgvStatistics_historical_orders.Columns("first_piece_time").HeaderText = tlFensavo.Tl(1754) '"first_piece_time"
             dgvStatistics_historical_orders.Columns("emp_first_piece_wo").HeaderText = tlFensavo.Tl(1542) '"Emp_First_pc_wo"
-            dgvStatistics_historical_orders.Columns("emp_first_piece_wo").HeaderText = tlFensavo.Tl(1754) '"Emp_First_pc_wo"
+            dgvStatistics_historical_orders.Columns("emp_first_piece_wo").HeaderText = tlFensavo.Tl(1542) '"Emp_First_pc_wo"
             dgvStatistics_historical_orders.Columns("setup_note").HeaderText = tlFensavo.Tl(1324) '"setup_note"
 
             dgvStatistics_historical_orders.Columns("stop_time").HeaderText = tlFensavo.Tl(463) ' "stop_time"
