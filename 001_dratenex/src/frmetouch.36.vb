@@ -139,15 +139,14 @@ Partial Public Class frmetouch
             End If
 
             If special_function192_status = "active" Then
-                ' Replacing "." with "," assumes a culture whose decimal separator is a comma,
-                ' e.g. "12.5" becomes "12,5" and is read as 12.5.
-                If Not verify_SF192_reporting(scrap_card, CDbl(sGood_Qty.Replace(".", ","))) Then
+                ' StringToDouble reads "12.5" and "12,5" as 12.5 on any culture.
+                If Not verify_SF192_reporting(scrap_card, StringToDouble(sGood_Qty)) Then
                     Exit Sub
                 End If
             End If
 
             If special_function349_status = "active" Then
-                If Not verify_SF349_reporting(scrap_card, CDbl(sGood_Qty.Replace(".", ","))) Then
+                If Not verify_SF349_reporting(scrap_card, StringToDouble(sGood_Qty)) Then
                     Exit Sub
                 End If
             End If
@@ -161,12 +160,12 @@ Partial Public Class frmetouch
             ' quantity is divided by the factor, e.g. 120 with factor 12 sends 10. This path sends
             ' no order, operation, line or warehouse location.
             If bolSF116_use_alternate_recalc_factor = True Then
-                detail_success = send_good_qty_WS(scrap_card, CDbl(sGood_Qty.Replace(".", ",")) / dblAlternate_unit_recalc_factor_MONITOR, report_date, "")
+                detail_success = send_good_qty_WS(scrap_card, StringToDouble(sGood_Qty) / dblAlternate_unit_recalc_factor_MONITOR, report_date, "")
                 bolSF116_use_alternate_recalc_factor = False
             Else
                 Dim dblSF123_factored_good_qty As Double
 
-                dblSF123_factored_good_qty = CDbl(sGood_Qty.Replace(".", ","))
+                dblSF123_factored_good_qty = StringToDouble(sGood_Qty)
 
                 If special_function123_status = "active" Then
                     ' SF123 reports in the recalculated unit, e.g. 50 with factor 2.5 sends 20.
@@ -365,6 +364,7 @@ Partial Public Class frmetouch
         Dim sendgood_Qty_success As Boolean
         Dim sTransaction_type As String
         Dim strTemp_employee As String
+        Dim intStored_timeout As Integer = objws.Timeout
 
         Try
             If BolProxy = True Then
@@ -395,7 +395,8 @@ Partial Public Class frmetouch
         Catch ex As Exception
             MsgBox("Ett fel uppstod när data skulle sparas.." & ex.Message)
             logg("Error in send_good_qty_next_pg_WS sending good qty " & ex.Message)
-
+        Finally
+            objws.Timeout = intStored_timeout
         End Try
 
         Return sendgood_Qty_success
