@@ -78,7 +78,7 @@ Partial Public Class frmetouch
                             tlpRunning_order_header.ColumnStyles(2).Width = 32
                         End If
                         If Not IsNothing(tlpRunning_orders_row_2.GetControlFromPosition(2, 0)) AndAlso tlpRunning_orders_row_2.GetControlFromPosition(2, 0).Name = "lblSF322_ro_consumed_setup_time_row_2" Then
-                            tlpRunning_orders_row_2.Controls.Remove(tlpRunning_orders_row_2.GetControlFromPosition(2, 1))
+                            tlpRunning_orders_row_2.Controls.Remove(tlpRunning_orders_row_2.GetControlFromPosition(2, 0))
                             tlpRunning_orders_row_2.Controls.Add(lblSF322_ro_consumed_setup_time_row_2, WM_SETREDRAW, 1)
                             pbZTHD_ro_2.SizeMode = PictureBoxSizeMode.StretchImage
                             pbZTHD_ro_2.Dock = DockStyle.Fill
