@@ -88,8 +88,8 @@ Partial Public Class frmetouch
                     ucRunning_orders.gvGrid_view.Columns("part_description").VisibleIndex = 3
                 End If
 
-                If ucRunning_orders.gvGrid_view.Columns.Contains(ucRunning_orders.gvGrid_view.Columns.ColumnByName("part")) Then
-                    ucRunning_orders.gvGrid_view.Columns("part").VisibleIndex = 2
+                If ucRunning_orders.gvGrid_view.Columns.Contains(ucRunning_orders.gvGrid_view.Columns.ColumnByName("part_no")) Then
+                    ucRunning_orders.gvGrid_view.Columns("part_no").VisibleIndex = 2
                 End If
 
                 If ucRunning_orders.gvGrid_view.Columns.Contains(ucRunning_orders.gvGrid_view.Columns.ColumnByName("op_number")) Then
