@@ -48,7 +48,7 @@ Partial Public Class frmetouch
                     If intShow_first = 0 Then
                         intChoose = a
                     Else
-                        intChoose = intShow_first + a
+                        intChoose = a
                     End If
                     bolChoose = True
                 Else
@@ -370,7 +370,7 @@ Partial Public Class frmetouch
                             ' With bolProxy, the service object is swapped for the proxy before
                             ' this call.
                             If bolProxy Then objws = webservicelocal_proxy()
-                            dblAmount_to_start = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno(selected_planned))
+                            dblAmount_to_start = objws.fensavo_get_unit_qty_planned_order(StrCompany_id, StrCompany_key, p_cardno(first_planned_order + selected_planned - 1))
 
                             ' A planned quantity of 0 means the operator must enter a meter value
                             ' on the SF6 tab first.
@@ -384,7 +384,7 @@ Partial Public Class frmetouch
                             End If
 
                             'start the work order just like the orginal code, start last in order to set right start-date and time
-                            If special_function194_status = "active" Then check_SF194_warning(selected_planned)
+                            If special_function194_status = "active" Then check_SF194_warning(first_planned_order + selected_planned - 1)
                             start_work_order(startstring, 0, True, dblAmount_to_start)
                             ' The first argument of start_work_order is checked afterwards, and
                             ' "CANCELLED" leaves without the follow-up steps.
@@ -410,7 +410,7 @@ Partial Public Class frmetouch
                         ElseIf bolSaved Then
 
                             'start the work order just like the orginal code, start last in order to set right start-date and time
-                            If special_function194_status = "active" Then check_SF194_warning(selected_planned)
+                            If special_function194_status = "active" Then check_SF194_warning(first_planned_order + selected_planned - 1)
                             ' Outside SF6 the start quantity is always 1.
                             start_work_order(stop_reason_prev_op, 0, True, 1)
                             If stop_reason_prev_op = "CANCELLED" Then
@@ -505,7 +505,8 @@ Partial Public Class frmetouch
         Dim answer As Integer
         Dim strSend_date As String
 
-        ' back_to_main_tab stays off during the save, and the Finally block turns it back on.
+        ' back_to_main_tab stays off during the save, and the Finally block turns it back on
+        ' unless the stop-text tab is shown.
         back_to_main_tab.Enabled = False
 
         Try
@@ -661,6 +662,7 @@ Partial Public Class frmetouch
                     frmScrap_structure.Scrap_multiplier = dblEdit_qty_scrap
                     frmScrap_structure.Machine_id = strMachine_id
                     frmScrap_structure.ShowDialog()
+                    frmScrap_structure.Dispose()
                 Else
                     MsgBox(tlFensavo.Tl(1641) & "53 " & tlFensavo.Tl(1642) & tlFensavo.Tl(1643) & ".", vbExclamation, "eTouch")
                 End If
@@ -690,7 +692,7 @@ Partial Public Class frmetouch
             logg("Errors occurred in btnScrap_save, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             MsgBox(tlFensavo.Tl(1172) & ". " & tlFensavo.Tl(1173), vbExclamation + vbOKOnly, tlFensavo.Tl(65))
         Finally
-            back_to_main_tab.Enabled = True
+            If tabeTouch.SelectedTab IsNot tabpStop_text Then back_to_main_tab.Enabled = True
         End Try
 
         ' The lines from here on run only when the Try block ends without Exit Sub, so the
