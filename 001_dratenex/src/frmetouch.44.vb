@@ -29,7 +29,7 @@ Partial Public Class frmetouch
                 If Not IsNothing(r_cardno(i)) Then
                     q_time = CDate(Now.ToString)
                     q_cardno = r_cardno(i)
-                    q_scrap_reason = strScrap_code_setup
+                    q_scrap_reason = scrap_reason
                     q_note = CStr(IIf(Len(strNote) = 0, "Scrap reported by SF97, scrap by cycle qty.", strNote))
                     ' Per-cycle quantity times active cavities, e.g. 2 per cycle with 4 inserts
                     ' and 1 reduced gives 2 * (4 - 1) = 6.
@@ -51,8 +51,8 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             logg("Errors occurred in make_sf97_scrap, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            ' Any exception drops the whole summary, including rows for cards already reported.
-            str_rows = ""
+            ' Any exception keeps the rows for cards already reported and adds an error line.
+            str_rows = str_rows & "*** " & ex.Message & vbCrLf
         End Try
 
         Return str_rows
