@@ -209,8 +209,7 @@ Partial Public Class frmetouch
                     ' The padding of 90 spaces keeps the setup code off the visible part of the
                     ' row while it stays in the item text. setup_code_active and setup_description
                     ' are indexed alongside setup_code, so they must be at least as long.
-                    If setup_code_active(i) Then lstSelect_stop_reason.Items.Add(setup_description(i) & Space(90) & setup_code(i))
-                    counter += 1
+                    If setup_code_active(i) Then lstSelect_stop_reason.Items.Add(setup_description(i) & Space(90) & setup_code(i)) : counter += 1
                 Next
             End If
 
