@@ -28,14 +28,13 @@ Partial Public Class frmetouch
             Dim dtmDo As New DateTime
             dtmDo = this_week_start_date(0)
             dtmDo = DateAdd(DateInterval.Day, -1, dtmDo) ' - 1 nap az ELŐZŐ hét napja
-            ' The first ten characters of the date's ToString must be the whole date part under
-            ' the current culture, because the joined string is converted back to a DateTime
-            ' implicitly.
-            dtmDo = Strings.Left(dtmDo.ToString, 10) & " 23:59:59"
+            ' The time of day is set on the date value itself, so the current culture's date
+            ' format does not matter.
+            dtmDo = dtmDo.Date.Add(New TimeSpan(23, 59, 59))
             ' The end is the day before the date from this_week_start_date(0), and the start is
             ' six days earlier, giving seven full days. If that date is the 10th, the range runs
             ' from the 3rd 00:00:00 to the 9th 23:59:59.
-            dtmOD = Strings.Left(DateAdd(DateInterval.Day, -6, dtmDo).ToString, 10) & " 00:00:00"
+            dtmOD = DateAdd(DateInterval.Day, -6, dtmDo).Date
 
             Dim strCím As String = tlFensavo.Tl(4) & " " & tlFensavo.Tl(1209) & " " & strMachine_description & " " & dtmOD.ToString & " - " & dtmDo.ToString
             chart_default(chFollow_up, strCím, tlFensavo.Tl(782), tlFensavo.Tl(633), 836, 437)
@@ -233,6 +232,7 @@ Partial Public Class frmetouch
         End Try
 
 
+        Dim f_keyboard As frmKeyboard = Nothing
         Try
             ' The searchable list is offered only when special function 28 or 5 is active.
             ' Otherwise the button does nothing after a failed exact lookup.
@@ -279,7 +279,7 @@ Partial Public Class frmetouch
                 list_of_headers.Add("object_description")
                 '20191008 #
                 While Not bolExit
-                    Dim f_keyboard = New frmKeyboard
+                    f_keyboard = New frmKeyboard
 
                     'def 20200103 #
 
@@ -362,6 +362,8 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             logg("Exceptoin occured in frmEtouch - btnStart_order_by_parts_get_part, message: " & ex.Message)
+        Finally
+            If f_keyboard IsNot Nothing Then f_keyboard.Dispose()
         End Try
     End Sub
 
