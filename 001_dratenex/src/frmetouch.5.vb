@@ -3,9 +3,9 @@ Partial Public Class frmetouch
 
     ''' <summary>
     ''' This method loads the planned orders for this machine in two phases. First it calls the web
-    ''' service and decides success from the call_status table, then it tells listeners the outcome.
-    ''' Only after that, and only on success, does it rebuild every p_ array from the first result
-    ''' table, one slot per row starting at index 1. When bolEmpty_planned_orders is True, the old
+    ''' service and decides success from the call_status table. Then, only on success, it rebuilds
+    ''' every p_ array from the first result table, one slot per row starting at index 1, and
+    ''' finally tells listeners the outcome. When bolEmpty_planned_orders is True, the old
     ''' dataset and arrays are cleared before the call.
     ''' </summary>
     Public Sub read_planned_orders(Optional ByVal bolStart_from_beginning As Boolean = True, Optional ByVal bolEmpty_planned_orders As Boolean = False)
@@ -100,11 +100,6 @@ Partial Public Class frmetouch
             logg("error read_planned_orders_new(), " & ex.Message)
             read_planned_orders_success = False
         End Try
-
-        ' The event fires once per call with the outcome of the load, before the arrays below are
-        ' rebuilt. A handler that reads the p_ arrays at this point sees the previous contents, or
-        ' the emptied arrays when bolEmpty_planned_orders was True.
-        RaiseEvent planned_orders_reloaded_with_status(read_planned_orders_success)
 
         Try
 
@@ -1143,11 +1138,15 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             ' Any exception in the fill phase stops the loop at the current row. Rows after it
-            ' keep their ReDim defaults. read_planned_orders_success stays True, and listeners
-            ' have already been told the load succeeded. The progress marker in i shows which
-            ' stage of the row was reached.
+            ' keep their ReDim defaults, and read_planned_orders_success is set to False. The
+            ' progress marker in i shows which stage of the row was reached.
             modShared.logg("error read_planned_orders(), " & ex.Message & vbNewLine & "Progress : " & i)
+            read_planned_orders_success = False
         End Try
+
+        ' The event fires once per call with the outcome of the load, after the arrays above are
+        ' rebuilt.
+        RaiseEvent planned_orders_reloaded_with_status(read_planned_orders_success)
 
     End Sub
 
