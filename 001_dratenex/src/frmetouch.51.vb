@@ -315,6 +315,7 @@ Partial Public Class frmetouch
                     bolSF78_form_is_showing = True
                     Dim frm_forced_stop_in_progress As New frmSF78_forced_stop_in_progress
                     frm_forced_stop_in_progress.ShowDialog()
+                    frm_forced_stop_in_progress.Dispose()
                 End If
 
                 Try
@@ -433,6 +434,7 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             logg("Error occurred in routine save_consumption_tool_new_Manual_tool, message : " & ex.Message)
+            Return False
         End Try
         Return True
     End Function
