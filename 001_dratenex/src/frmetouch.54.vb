@@ -114,7 +114,7 @@ Partial Public Class frmetouch
             bolSF120_qty_from_menu = True
 
             If special_function116_status = "active" Then
-                Dim sf116 As New frmSF116
+                Using sf116 As New frmSF116
 
                 ' The option texts below are read from strSF116_unit and strAlternate_unit after
                 ' check_sf116 has run.
@@ -146,7 +146,7 @@ Partial Public Class frmetouch
                     bolSF116_use_alternate_recalc_factor = True
                 End If
 
-                sf116.Dispose()
+                End Using
             End If
 
             ' SF214 takes precedence over SF99. Both branches return right after show_good_qty, so
@@ -284,10 +284,9 @@ Partial Public Class frmetouch
             chOEE.Visible = False
             Dim today_end_date = this_week_start_date(0)
             today_end_date = DateAdd(DateInterval.Day, -1, today_end_date)
-            ' This takes the first 10 characters of the culture-formatted date as the date part,
-            ' so it relies on the current culture's short date being exactly 10 characters. CDate
-            ' then parses the result with the same culture.
-            today_end = Strings.Left(today_end_date.ToString, 10) + " 23:59:59"
+            ' This takes the culture-formatted short date as the date part. CDate then parses the
+            ' result with the same culture.
+            today_end = today_end_date.ToShortDateString + " 23:59:59"
             today_end_date = CDate(today_end)
 
             ' The start is 34 days before the end day, which gives 35 days counted inclusively, so
@@ -295,7 +294,7 @@ Partial Public Class frmetouch
             ' -139 gives 140, -209 gives 210 and -349 gives 350.
             Dim weeks_ago_start_date = DateAdd(DateInterval.Day, -34, today_end_date)
 
-            weeks_ago_start = Strings.Left(weeks_ago_start_date.ToString, 10) + " 00:00:00"
+            weeks_ago_start = weeks_ago_start_date.ToShortDateString + " 00:00:00"
             weeks_ago_start_date = CDate(weeks_ago_start)
 
             If BolProxy Then
@@ -336,12 +335,12 @@ Partial Public Class frmetouch
             chOEE.Visible = False
             Dim today_end_date = this_week_start_date(0)
             today_end_date = DateAdd(DateInterval.Day, -1, today_end_date)
-            today_end = Strings.Left(today_end_date.ToString, 10) + " 23:59:59"
+            today_end = today_end_date.ToShortDateString + " 23:59:59"
             today_end_date = CDate(today_end)
 
             Dim weeks_ago_start_date = DateAdd(DateInterval.Day, -69, today_end_date)
 
-            weeks_ago_start = Strings.Left(weeks_ago_start_date.ToString, 10) + " 00:00:00"
+            weeks_ago_start = weeks_ago_start_date.ToShortDateString + " 00:00:00"
             weeks_ago_start_date = CDate(weeks_ago_start)
 
             If BolProxy Then
@@ -378,12 +377,12 @@ Partial Public Class frmetouch
             chOEE.Visible = False
             Dim today_end_date = this_week_start_date(0)
             today_end_date = DateAdd(DateInterval.Day, -1, today_end_date)
-            today_end = Strings.Left(today_end_date.ToString, 10) + " 23:59:59"
+            today_end = today_end_date.ToShortDateString + " 23:59:59"
             today_end_date = CDate(today_end)
 
             Dim weeks_ago_start_date = DateAdd(DateInterval.Day, -139, today_end_date)
 
-            weeks_ago_start = Strings.Left(weeks_ago_start_date.ToString, 10) + " 00:00:00"
+            weeks_ago_start = weeks_ago_start_date.ToShortDateString + " 00:00:00"
             weeks_ago_start_date = CDate(weeks_ago_start)
 
             If BolProxy Then
@@ -418,12 +417,12 @@ Partial Public Class frmetouch
             chOEE.Visible = False
             Dim today_end_date = this_week_start_date(0)
             today_end_date = DateAdd(DateInterval.Day, -1, today_end_date)
-            today_end = Strings.Left(today_end_date.ToString, 10) + " 23:59:59"
+            today_end = today_end_date.ToShortDateString + " 23:59:59"
             today_end_date = CDate(today_end)
 
             Dim weeks_ago_start_date = DateAdd(DateInterval.Day, -209, today_end_date)
 
-            weeks_ago_start = Strings.Left(weeks_ago_start_date.ToString, 10) + " 00:00:00"
+            weeks_ago_start = weeks_ago_start_date.ToShortDateString + " 00:00:00"
             weeks_ago_start_date = CDate(weeks_ago_start)
 
             If BolProxy Then
@@ -459,12 +458,12 @@ Partial Public Class frmetouch
             chOEE.Visible = False
             Dim today_end_date = this_week_start_date(0)
             today_end_date = DateAdd(DateInterval.Day, -1, today_end_date)
-            today_end = Strings.Left(today_end_date.ToString, 10) + " 23:59:59"
+            today_end = today_end_date.ToShortDateString + " 23:59:59"
             today_end_date = CDate(today_end)
 
             Dim weeks_ago_start_date = DateAdd(DateInterval.Day, -349, today_end_date)
 
-            weeks_ago_start = Strings.Left(weeks_ago_start_date.ToString, 10) + " 00:00:00"
+            weeks_ago_start = weeks_ago_start_date.ToShortDateString + " 00:00:00"
             weeks_ago_start_date = CDate(weeks_ago_start)
 
             If BolProxy Then
