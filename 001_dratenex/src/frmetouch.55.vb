@@ -205,7 +205,7 @@ Partial Public Class frmetouch
         strLink_target = ""
 
         strPdf = Me.lstDocument.Text
-        i_doc_index = Me.lstDocument.SelectedIndex
+        i_doc_index = Array.IndexOf(arrDocument, strPdf)
         logg("btnDocument_viewer_click entered, strPdf = " & strPdf)
 
         Try
@@ -362,6 +362,7 @@ Partial Public Class frmetouch
             Dim fileData As Byte() = DownloadDocument(strPath)
             fileStream = New MemoryStream()
             fileStream.Write(fileData, 0, fileData.Length)
+            fileStream.Position = 0
 
             If fileStream Is Nothing Then
                 Return False
@@ -458,9 +459,10 @@ Partial Public Class frmetouch
             e.DrawBackground()
             If e.Index <> -1 Then
                 font = New Font(font_Family, font_size, FontStyle.Regular)
-                ' Text is taken from arrDocument_text at the listbox index. A missing brush falls
+                ' Text is taken from arrDocument_text at the array index of the listed path. A missing brush falls
                 ' back to black.
-                e.Graphics.DrawString(arrDocument_text(e.Index), font, IIf(IsNothing(brDocument(e.Index)), Brushes.Black, brDocument(e.Index)), e.Bounds.X, e.Bounds.Y)
+                Dim i_doc_index As Integer = Array.IndexOf(arrDocument, lstDocument.Items(e.Index).ToString)
+                e.Graphics.DrawString(arrDocument_text(i_doc_index), font, IIf(IsNothing(brDocument(i_doc_index)), Brushes.Black, brDocument(i_doc_index)), e.Bounds.X, e.Bounds.Y)
                 font.Dispose()
             End If
 
