@@ -77,8 +77,8 @@ Partial Public Class frmetouch
                     objws = webservicelocal_proxy()
                 End If
 
-                ' Lookup errors are only logged. They leave bol_restarted_from_db False, so no
-                ' stop or start is attempted.
+                ' Lookup errors are logged and returned as error text. They leave
+                ' bol_restarted_from_db False, so no stop or start is attempted.
                 dsCard_info = objws.fensavo_get_running_orders_machine_card_no_2_5(StrCompany_id, StrCompany_key, strMachine_id, r_cardno(running_order_no))
                 If (dsCard_info.Tables("object_running_work_order_view").Rows.Count > 0) Then
                     strcard_no = dsCard_info.Tables("object_running_work_order_view").Rows(0).Item("card_no")
@@ -120,6 +120,7 @@ Partial Public Class frmetouch
                 End If
             Catch ex As Exception
                 logg(ex.Message)
+                strWsrespons = "error " & ex.Message
             End Try
 
 
@@ -140,7 +141,8 @@ Partial Public Class frmetouch
         End If
         Try
             ' Nothing is sent unless the card lookup returned a row. A failed or empty lookup
-            ' leaves bol_restarted_from_db False, and the function returns the initial "OK".
+            ' leaves bol_restarted_from_db False; an empty lookup returns the initial "OK" and a
+            ' failed lookup returns its error text.
             If bol_restarted_from_db Then
                 If BolProxy Then
                     objws = webservicelocal_proxy()
@@ -149,8 +151,11 @@ Partial Public Class frmetouch
                 ' is kept in iObj_ws_timeout and put back after the call returns.
                 iObj_ws_timeout = objws.Timeout
                 objws.Timeout = 120000
-                strWsrespons = objws.fensavo_stop_work_order_16_1_70(StrCompany_id, StrCompany_key, strEmpty_cards_return, strMachine_id, "fensavo_eTouch", "A", True)
-                objws.Timeout = iObj_ws_timeout
+                Try
+                    strWsrespons = objws.fensavo_stop_work_order_16_1_70(StrCompany_id, StrCompany_key, strEmpty_cards_return, strMachine_id, "fensavo_eTouch", "A", True)
+                Finally
+                    objws.Timeout = iObj_ws_timeout
+                End Try
                 ' Only an exact, case-sensitive "OK" lets the restart continue, unlike the start
                 ' reply below, which is compared through UCase.
                 If strWsrespons <> "OK" Then
@@ -180,9 +185,9 @@ Partial Public Class frmetouch
             strStart_new_order = strStart_new_order & strPart_desc & ";"
 
             strStart_new_order = strStart_new_order & intOp_qty & ";"
-            strStart_new_order = strStart_new_order & dblCycle_time & ";"
+            strStart_new_order = strStart_new_order & Replace(CStr(dblCycle_time), ",", ".") & ";"
             strStart_new_order = strStart_new_order & intNo_people & ";"
-            strStart_new_order = strStart_new_order & dblSetup_time & ";"
+            strStart_new_order = strStart_new_order & Replace(CStr(dblSetup_time), ",", ".") & ";"
             ' The recalc factor is turned into text and any decimal comma is replaced, so 1,25 is
             ' sent as "1.25".
             sr_c = dblRecalc_factor
@@ -191,12 +196,12 @@ Partial Public Class frmetouch
             strStart_new_order = strStart_new_order & intOp_number & ";"
             strStart_new_order = strStart_new_order & "0;" 'action_qty
             strStart_new_order = strStart_new_order & strRevision & ";"
-            strStart_new_order = strStart_new_order & dblScrap_qty & ";"
+            strStart_new_order = strStart_new_order & Replace(CStr(dblScrap_qty), ",", ".") & ";"
             strStart_new_order = strStart_new_order & intNoof_cavities & ";"
             strStart_new_order = strStart_new_order & "0;" 'Store_in_location
             strStart_new_order = strStart_new_order & ";"
             strStart_new_order = strStart_new_order & batch_no & ";"
-            strStart_new_order = strStart_new_order & batch_qty & ";"
+            strStart_new_order = strStart_new_order & Replace(CStr(batch_qty), ",", ".") & ";"
             strStart_new_order = strStart_new_order & batch_supplier & ";"
             strStart_new_order = strStart_new_order & ";" 'Varunummer
             strStart_new_order = strStart_new_order & ";" 'Produktkod
@@ -224,6 +229,7 @@ Partial Public Class frmetouch
                 objws.Timeout = 120000
                 ' The eighth argument is True only when special function 25 is active and
                 ' r_prod_order has been filled. The call is otherwise identical.
+                Try
                 If special_function25_status = "active" And Not IsNothing(r_prod_order) Then
                     strWsrespons = objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, strStart_new_order, strMachine_id, "fensavo_eTouch", False, "S", True, True, True)
                 Else
@@ -232,7 +238,9 @@ Partial Public Class frmetouch
                 ' The raw reply goes through handle_ws_start_order_result first. Its result is
                 ' what gets checked and returned.
                 strWsrespons = handle_ws_start_order_result(strWsrespons, Me)
-                objws.Timeout = iObj_ws_timeout
+                Finally
+                    objws.Timeout = iObj_ws_timeout
+                End Try
             Catch ex As Exception
                 logg("error start_work_order 3), " & ex.Message)
                 strWsrespons = "error access ws"
@@ -334,6 +342,7 @@ Partial Public Class frmetouch
                     i_ucPerformanceCoder.initialize()
                     i_ucPerformanceCoder.Dock = DockStyle.Fill
                     i_frm.ShowDialog(Me)
+                    i_frm.Dispose()
                 Case "SF232"
                     open_machine_notes(frmMachine_notes_eTouch.MachineNoteEnum.MachineNote1)
                 Case "SF233"
