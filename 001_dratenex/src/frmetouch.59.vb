@@ -162,7 +162,7 @@ Partial Public Class frmetouch
                     strSF99_selected_card = row("card_no")
                     If special_function162_status = "active" Then
                         ' Kontrollerar om ordern någon gång varit suspenderad/cancelled
-                        Dim strSF162_errmsg As String = check_cancellationstatus_of_card(strLast_card_no_selected)
+                        Dim strSF162_errmsg As String = check_cancellationstatus_of_card(strSF99_selected_card)
                         If strSF162_errmsg <> "" Then
                             MsgBox(strSF162_errmsg, MsgBoxStyle.Information, StrApp)
                             Exit Sub
@@ -215,7 +215,7 @@ Partial Public Class frmetouch
                         frmsf90.work_order_no = r_porder(1)
                         If special_function162_status = "active" Then
                             ' Kontrollerar om ordern någon gång varit suspenderad/cancelled
-                            Dim strSF162_errmsg As String = check_cancellationstatus_of_card(strLast_card_no_selected)
+                            Dim strSF162_errmsg As String = check_cancellationstatus_of_card(r_cardno(selected_running))
                             If strSF162_errmsg <> "" Then
                                 MsgBox(strSF162_errmsg, MsgBoxStyle.Information, StrApp)
                                 Exit Sub
