@@ -80,10 +80,10 @@ Partial Public Class frmetouch
                     ReDim p_op_number(intNo_of_records)
                     ReDim p_max_op_qty(intNo_of_records)
                     'dimensionate the arrays.
-                    intNo_of_records = CInt((intNo_of_records / (15 + 2)) - 1)
+                    intNo_of_records = CInt((intNo_of_records / (15 + 3)) - 1)
                     For intLoop_i1 = 0 To intNo_of_records
                         ' The arrays are 1-based, so slot 0 is never filled. Every field of order
-                        ' k is read at 17 * k plus its own offset.
+                        ' k is read at 18 * k plus its own offset.
                         p_porder(intLoop_i1 + 1) = array_reply(0 + intTemp1) 'p_porder
                         p_cardno(intLoop_i1 + 1) = array_reply(1 + intTemp1) 'user-card-no
                         p_part_no(intLoop_i1 + 1) = array_reply(2 + intTemp1)
@@ -159,7 +159,7 @@ Partial Public Class frmetouch
                             p_max_op_qty(intLoop_i1 + 1) = 0
                         End If
 
-                        intTemp1 = intTemp1 + 17
+                        intTemp1 = intTemp1 + 18
                     Next intLoop_i1
 
                 End If
