@@ -1046,8 +1046,6 @@ Partial Public Class frmetouch
                     strScrap_qty = txtPallet_flag_scrap_qty.Text
                     strPallet_flag_good_machine_resp = txtPallet_flag_good_machine_responsible.Text
 
-                    bolEmp = True
-
                     strDocumentType = "33"
 
                     strDocumentType = "38"
@@ -1152,12 +1150,12 @@ Partial Public Class frmetouch
                     Else
                         strDocumentType = "46"
 
-                        ' Here Val gets the text unchanged, without the comma-to-dot step of the
-                        ' first branch. Val stops at the comma, so "12,5" becomes 12.
-                        dblOrder_qty_prev = Val(strProd_qty)
+                        ' As in the first branch, the comma is replaced by a dot before Val, so
+                        ' "12,5" becomes 12.5.
+                        dblOrder_qty_prev = Val(strProd_qty.Replace(",", "."))
                         ' A good quantity that parses to 0 falls back to the production quantity.
-                        dblGood_qty_calc = IIf(Val(strGood_qty) = 0, Val(strProd_qty), Val(strGood_qty))
-                        dblScrap_qty = Val(strScrap_qty)
+                        dblGood_qty_calc = IIf(Val(strGood_qty.Replace(",", ".")) = 0, Val(strProd_qty.Replace(",", ".")), Val(strGood_qty.Replace(",", ".")))
+                        dblScrap_qty = Val(strScrap_qty.Replace(",", "."))
 
                         Try
                             'Check if supplied values is bigger than intMax_manual_qty
@@ -1390,6 +1388,9 @@ Partial Public Class frmetouch
                                         If special_function249_status = "active" Then
                                             strTemp = get_sf249_pallet_flag_string(strCard_no, strWO, strLast_op_selected, strMachine_id, strProd_qty, strPallet_flag_printer, strSF249_layout, strScrap_qty)
                                         End If
+                                        If pallflag_num_of_copies_counter = 1 Or special_function210_status <> "active" Then
+                                            strReturnstring = ""
+                                        End If
                                         intTry_counter = 0
                                         bolContinueTrying = True
                                         ' Until intTry_counter > 3 allows four tries (counter 0 to
@@ -1487,11 +1488,12 @@ Partial Public Class frmetouch
 
                                 Catch ex As Exception
                                     logg("Error save_pallet_flag, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                                    bolProceed = False
 
                                 End Try
 
                                 strDocumentType = "54"
-                                intPallet_flag = intPallet_flag + 1
+                                If bolProceed Then intPallet_flag = intPallet_flag + 1
 
                                 ' In this branch the pallet number is stored on the server only
                                 ' for company 1001. The ini file is written on every pass.
@@ -1602,7 +1604,7 @@ Partial Public Class frmetouch
             ' labels to print. The handler then calls itself until SF313_counter reaches that
             ' number. For example, "3" gives the first print plus two nested ones, and the counter
             ' goes back to 0 at the end. Any Exit Sub in the main Try leaves the method before
-            ' this block runs, so the counter keeps its value. A non-numeric box makes CInt throw,
+            ' this block runs, so the calling run sets the counter back to 0. A non-numeric box makes CInt throw,
             ' and the Catch below only logs it.
             If special_function313_status = "active" Then
                 SF313_counter += 1
@@ -1615,6 +1617,7 @@ Partial Public Class frmetouch
                     txtPallet_flag_good_machine_responsible.Text = sf313_signature
 
                     btnPallet_flag_print_Click(sender, e)
+                    SF313_counter = 0
 
                 Else
                     SF313_counter = 0
