@@ -136,12 +136,14 @@ Partial Public Class frmetouch
                 pallet_flag_reprint.pallet_flag_printer = strPallet_flag_printer
                 pallet_flag_reprint.StartPosition = FormStartPosition.CenterScreen
                 pallet_flag_reprint.ShowDialog()
+                pallet_flag_reprint.Dispose()
             End If
             ' Turning the timer off and on in Finally restarts its interval. The return to the
             ' main tab then counts from when the dialog closed.
             back_to_main_tab.Enabled = False
         Catch ex As Exception
             logg("Errors occurred in btnPallet_flag_reprint_Click, message : " & ex.Message & "", Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            pallet_flag_reprint.Dispose()
         Finally
             back_to_main_tab.Enabled = True
         End Try
@@ -245,22 +247,16 @@ Partial Public Class frmetouch
     End Sub
     Private Sub txtPallet_flag_prod_qty_TextChanged(sender As Object, e As EventArgs) Handles txtPallet_flag_prod_qty.TextChanged
         Try
-            ' This copy only survives when scrap is not numeric, because the recalculation further
-            ' down overwrites it.
+            ' The recalculation further down skips SF285, so this copy stays.
             If special_function285_status = "active" Then
                 txtPallet_flag_good_qty.Text = txtPallet_flag_prod_qty.Text
             End If
 
-            If special_function13_status <> "active" Then
-                If IsNumeric(txtPallet_flag_prod_qty.Text) AndAlso IsNumeric(txtPallet_flag_scrap_qty.Text) Then
-                    txtPallet_flag_good_qty.Text = txtPallet_flag_prod_qty.Text - txtPallet_flag_scrap_qty.Text
-                End If
-            End If
             txtPallet_flag_prod_qty_2.Text = txtPallet_flag_prod_qty.Text
-            ' This runs whatever SF13 or SF285 did above, so a numeric prod and scrap always leave
-            ' good = prod - scrap. CInt rounds half to even: "7.5" becomes 8 and "6.5" becomes 6.
-            If IsNumeric(txtPallet_flag_prod_qty.Text) And IsNumeric(txtPallet_flag_scrap_qty.Text) Then
-                txtPallet_flag_good_qty.Text = CInt(txtPallet_flag_prod_qty.Text) - CInt(txtPallet_flag_scrap_qty.Text)
+            ' This runs only when neither SF13 nor SF285 is active, so a numeric prod and scrap
+            ' leave good = prod - scrap, keeping any fractional part.
+            If special_function13_status <> "active" AndAlso special_function285_status <> "active" AndAlso IsNumeric(txtPallet_flag_prod_qty.Text) AndAlso IsNumeric(txtPallet_flag_scrap_qty.Text) Then
+                txtPallet_flag_good_qty.Text = CDbl(txtPallet_flag_prod_qty.Text) - CDbl(txtPallet_flag_scrap_qty.Text)
             End If
 
         Catch ex As Exception
