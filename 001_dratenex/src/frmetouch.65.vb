@@ -269,6 +269,7 @@ Partial Public Class frmetouch
                     logg("hämtar nytt batchnr")
                 Catch
                     logg("failed getting batch no")
+                    Return
 
                 End Try
 
@@ -432,7 +433,6 @@ Partial Public Class frmetouch
             tabActivated = True
 
         Else
-            MsgBox("Välj order!", MsgBoxStyle.Exclamation, "fensavo_eTouch")
             MsgBox(tlFensavo.Tl(1234) + "!", MsgBoxStyle.Exclamation, "fensavo_eTouch")
 
         End If
@@ -574,7 +574,7 @@ Partial Public Class frmetouch
             my_frmThree_second_message.header = ""
             my_frmThree_second_message.StartPosition = FormStartPosition.CenterScreen
             my_frmThree_second_message.delay = 5000
-            my_frmThree_second_message.flash = True
+            my_frmThree_second_message.flash = bolFlash
             my_frmThree_second_message.Show()
         Catch ex As Exception
             logg("Errors occurred in frmeTouch, big_warning, message : " + ex.Message)
@@ -685,6 +685,7 @@ Partial Public Class frmetouch
         Catch ex As Exception
 
         Finally
+            tmrControl.Enabled = True
             back_to_main_tab.Enabled = True
         End Try
 
