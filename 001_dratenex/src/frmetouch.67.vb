@@ -35,12 +35,14 @@ Partial Public Class frmetouch
                     file_data = (New frmPrint_dialogue With {.file_list = get_document_ds()}).show_form()
 
                     If IsNothing(file_data) Then
+                        fs.Close()
                         Return False
                     Else
                         If file_data(0) <> "" Then
                             strActive_printer = file_data(0)
-                            copies = IIf(IsNumeric(file_data(2)), CInt(file_data(2)), 1)
+                            copies = If(IsNumeric(file_data(2)), CInt(file_data(2)), 1)
                         Else
+                            fs.Close()
                             Return False
                         End If
                     End If
@@ -55,6 +57,8 @@ Partial Public Class frmetouch
                     If UCase(objws.fensavo_save_generic_print_job(StrCompany_id, StrCompany_key, strActive_printer, filebyte, strPath, copies)) <> "OK" Then
                         Throw New Exception(tlFensavo.Tl(3928)) 'Print jobb ej utfört!
                     End If
+                Else
+                    fs.Close()
                 End If
             Else
                 ' The operator sees the message without the path. The exception adds the path so
@@ -236,7 +240,8 @@ Partial Public Class frmetouch
                             Dim path = CType(WshShell.CreateShortcut(strSelectedDocument), IWshRuntimeLibrary.IWshShortcut)
                             strTarget = path.TargetPath
                             Dim newPath As String = Microsoft.VisualBasic.Right(strTarget, 3) ' Extraherar filtyp
-                            Process.Start(newPath) ' Startar processen
+                            Process.Start(strTarget) ' Startar processen
+                            bolDocumentIsOpen = True
                             If Not bolDocumentIsOpen Then
                                 Throw New Exception(tlFensavo.Tl(4323)) 'Kan ej öppna dokument !
                             End If
@@ -504,6 +509,7 @@ Partial Public Class frmetouch
                                 frmEAN.SF108 = special_function108_status
                                 bolfrmEANisLoaded = True
                                 frmEAN.ShowDialog()
+                                bolfrmEANisLoaded = False
 
                                 ' Only a verified result is sent back to the service. Otherwise
                                 ' the status is read again on the next tick and the form
@@ -513,7 +519,6 @@ Partial Public Class frmetouch
                                     objws.fensavo_set_EAN_Code_Verified_Status(StrCompany_id, StrCompany_key, strMachine_id, True)
 
                                 End If
-                                bolfrmEANisLoaded = False
 
                             End If
                         End If
