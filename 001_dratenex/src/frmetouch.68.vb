@@ -384,7 +384,7 @@ Partial Public Class frmetouch
 
     Private Sub btnOp_card_print_all_Click(sender As Object, e As EventArgs) Handles btnOp_card_print_all.Click
         'Print all operator cards in database for current WO
-        Dim strCommand As String
+        Dim strCommand As String = ""
 
         Try
             ' Index 0 means nothing is selected. A planned order is checked last, so it takes
@@ -393,11 +393,12 @@ Partial Public Class frmetouch
                 strCommand = "print_op_card_all;" & strMachine_id & ";" & r_porder(selected_running) & ";" & strPallet_flag_printer & ";"
             End If
             If selected_planned <> 0 Then
-                strCommand = "print_op_card_all;" & strMachine_id & ";" & p_porder(selected_planned) & ";" & strPallet_flag_printer & ";"
+                strCommand = "print_op_card_all;" & strMachine_id & ";" & p_porder(first_planned_order + selected_planned - 1) & ";" & strPallet_flag_printer & ";"
             End If
 
             ' The command is queued through the web service rather than sent directly. A false
             ' return means it was not stored.
+            If strCommand = "" Then Exit Sub
             If Not objws.fensavo_save_print_command(StrCompany_id, StrCompany_key, strCommand, Now, "-", "OP_CARD_ALL") Then
                 MsgBox(tlFensavo.Tl(1071) & "!", MsgBoxStyle.Exclamation, tlFensavo.Tl(629))
             Else
@@ -438,9 +439,10 @@ Partial Public Class frmetouch
                 strCommand = "print_op_card_all;" & strMachine_id & ";" & r_porder(selected_running) & ";" & strPallet_flag_printer & ";"
             End If
             If selected_planned <> 0 Then
-                strCommand = "print_op_card_all;" & strMachine_id & ";" & p_porder(selected_planned) & ";" & strPallet_flag_printer & ";"
+                strCommand = "print_op_card_all;" & strMachine_id & ";" & p_porder(first_planned_order + selected_planned - 1) & ";" & strPallet_flag_printer & ";"
             End If
 
+            If strCommand = "" Then Exit Sub
             If Not TCPServer.TCPSend(strIP_fensavo_collector, strCommand, 40000, 40000) Then
                 MsgBox(tlFensavo.Tl(1071) & "!", MsgBoxStyle.Exclamation, tlFensavo.Tl(628))
                 Exit Sub
@@ -551,6 +553,7 @@ Partial Public Class frmetouch
                 ' Visa fomuläret modalt
                 scanCodeForm.ShowDialog()
                 Dim scanned_code As String = scanCodeForm.ScannedCode
+                scanCodeForm.Dispose()
 
                 Dim next_data As New FensavoJsonSendData(Functions.nice_label_5036)
                 Dim last_data As New FensavoReturnData
