@@ -196,10 +196,13 @@ Partial Public Class frmetouch
             If bolSF281_sign_in_in_progress = False Then
 
                 ' A failure with a translation id above zero shows that text and exits before the
-                ' list refresh and before the id is cleared. A failure without one falls through
-                ' and refreshes the list as if it had succeeded.
+                ' list refresh and before the id is cleared. A failure without one shows the
+                ' returned message and exits the same way.
                 If jsWsCr.call_message_translation > 0 Then
                     show_three_second_message(tlFensavo.Tl(jsWsCr.call_message_translation), ParentForm)
+                    Exit Sub
+                Else
+                    show_three_second_message(jsWsCr.call_message, ParentForm)
                     Exit Sub
                 End If
             End If
@@ -385,7 +388,7 @@ Partial Public Class frmetouch
                     strResult = jsWsCr.call_message
                 End If
 
-                Call logg("btnManAtMachine_sign_out_Click : Employee " & lstManAtMachine_signed_in.SelectedItem & " was selected for signing out (entered employee-number) via objWs.fensavo_sign_out_employee_at_machine_by_name. Result was : [" & strResult & "]")
+                Call logg("btnManAtMachine_sign_out_Click : Employee " & txtMan_at_machine_id.Text & " was selected for signing out (entered employee-number) via objWs.fensavo_sign_out_employee_at_machine_by_name. Result was : [" & strResult & "]")
 
                 ' Matched against the server's message text exactly, so this branch depends on
                 ' that wording.
@@ -825,7 +828,8 @@ Partial Public Class frmetouch
             Do Until i = ds.Tables(0).Columns.Count
 
                 ' Each column's name is used for both the grid column name and its header.
-                dgvManage_pickinglist_pickinglist.Columns.Add(ds.Tables(0).Columns(i).ColumnName, ds.Tables(0).Columns(i).ColumnName)
+                dgvManage_pickinglist_pickinglist.Columns(i).Name = ds.Tables(0).Columns(i).ColumnName
+                dgvManage_pickinglist_pickinglist.Columns(i).HeaderText = ds.Tables(0).Columns(i).ColumnName
                 i += 1
 
             Loop
@@ -835,8 +839,7 @@ Partial Public Class frmetouch
 
             Do Until i = ds.Tables(0).Rows.Count
 
-                Call dgvManage_pickinglist_pickinglist.Rows.Add()
-                Call dgvManage_pickinglist_pickinglist.Rows.Add(row)
+                Call dgvManage_pickinglist_pickinglist.Rows.Add(ds.Tables(0).Rows(i).ItemArray)
 
                 i += 1
 
