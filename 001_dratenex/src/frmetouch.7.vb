@@ -98,7 +98,7 @@ Partial Public Class frmetouch
                 dblCALVAVO_header_value_planned_speed = dblPlanned_speed
 
                 ' The last hour's cycle time as a percent of planned, e.g. 30 / 25 * 100 = 120.
-                dblCALVAVO_value_time_compared_to_planned = (dblCALVAVO_header_value_real_speed / dblPlanned_speed) * 100
+                dblCALVAVO_value_time_compared_to_planned = If(dblPlanned_speed = 0, 0, (dblCALVAVO_header_value_real_speed / dblPlanned_speed) * 100)
 
                 dblCALVAVO_time_on_order_vs_planned = IIf(IsDBNull(dsMachine.Tables("object_status").Rows(iMachine_status_row)("calvavo_value")), 0, dsMachine.Tables("object_status").Rows(iMachine_status_row)("calvavo_value"))
 
@@ -451,9 +451,9 @@ Partial Public Class frmetouch
                 arrDep(0) = 0
                 arrDep(1) = 0
                 arrDep(2) = 0
-                arrDep(0) = CInt(IIf(IsNothing(dsMachine.Tables("running_machines").Rows(0)(0)), 0, dsMachine.Tables("running_machines").Rows(0)(0)))
-                arrDep(1) = CInt(IIf(IsNothing(dsMachine.Tables("running_machines").Rows(0)(1)), 0, dsMachine.Tables("running_machines").Rows(0)(1)))
-                arrDep(2) = CInt(IIf(IsNothing(dsMachine.Tables("running_machines").Rows(0)(2)), 0, dsMachine.Tables("running_machines").Rows(0)(2)))
+                arrDep(0) = CInt(IIf(IsDBNull(dsMachine.Tables("running_machines").Rows(0)(0)), 0, dsMachine.Tables("running_machines").Rows(0)(0)))
+                arrDep(1) = CInt(IIf(IsDBNull(dsMachine.Tables("running_machines").Rows(0)(1)), 0, dsMachine.Tables("running_machines").Rows(0)(1)))
+                arrDep(2) = CInt(IIf(IsDBNull(dsMachine.Tables("running_machines").Rows(0)(2)), 0, dsMachine.Tables("running_machines").Rows(0)(2)))
             End If
 
             Dim StartGrids As Date = Now()
