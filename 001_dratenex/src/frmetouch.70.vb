@@ -81,7 +81,11 @@ Partial Public Class frmetouch
     Private Sub dgvManage_pickinglist_pickinglist_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgvManage_pickinglist_pickinglist.CellFormatting
         ' The grid font is the header label's font in bold, set whenever a cell is formatted.
         Dim myFont As New Font(Me.lblManage_pickinglist_header.Font, FontStyle.Bold)
-        Me.dgvManage_pickinglist_pickinglist.Font = myFont
+        If myFont.Equals(Me.dgvManage_pickinglist_pickinglist.Font) Then
+            myFont.Dispose()
+        Else
+            Me.dgvManage_pickinglist_pickinglist.Font = myFont
+        End If
     End Sub
 
     Private Sub dgvManage_pickinglist_pickinglist_SelectionChanged(sender As Object, e As EventArgs) Handles dgvManage_pickinglist_pickinglist.SelectionChanged
@@ -235,6 +239,7 @@ Partial Public Class frmetouch
                 MsgBox("Kan inte radera från plocklistan då ingen rad valts.", MsgBoxStyle.Exclamation, "Fensavo eTouch")
             End If
         Catch ex As Exception
+            logg("Errors occurred in btnManage_picking_list_delete_error_Click, message : " & ex.Message)
         Finally
             back_to_main_tab.Enabled = True
         End Try
