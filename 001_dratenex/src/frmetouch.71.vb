@@ -20,6 +20,7 @@ Partial Public Class frmetouch
                 If last Then
                     ' This jumps to the end window. With UBound 20, the first shown row is 6.
                     y = UBound(stop_reason_hst_machine) - 14
+                    If y < 0 Then y = 0
                     intShow_first_stop_history = y
                     intShow_last_stop_history = UBound(stop_reason_hst_machine)
                 Else
@@ -132,6 +133,9 @@ Partial Public Class frmetouch
 
                     AlStop_reason_history_control(i).Visible = True
                     AlStop_reason_history_control(i).bringtofront
+                Else
+                    AlStop_reason_history_control(i).Visible = False
+                    AlStop_reason_history_control(i).sendtoback
                 End If
 
                 X += 1
