@@ -73,22 +73,21 @@ Partial Public Class frmetouch
                     axistick_temp.Label.Text = axistick_temp.Value.ToString
                     the_chart.XAxis.ExtraTicks.Add(axistick_temp)
                 End If
-                ' The cycle number counts every row of the table in order, across both production
-                ' orders and past the point cap. It is not the position inside one series.
-                temp_element.ToolTip = "Y:" & temp_element.YValue & vbNewLine & "X:" & temp_element.XDateTime.ToString & vbNewLine & "Cykel " & date_pos + 1 & " i serien."
+                ' The cycle number is the position of the point inside its own series.
+                temp_element.ToolTip = "Y:" & temp_element.YValue & vbNewLine & "X:" & temp_element.XDateTime.ToString & vbNewLine & "Cykel " & If(last_date = CStr(Report.Tables(0).Rows(j).Item("p_order")), new_series1_count, new_series2_count) + 1 & " i serien."
                 date_pos = date_pos + 1
                 ' Rows whose order equals the first row's order go to the first series. Every
                 ' other order, even a third one, goes to the second series.
                 If last_date = Report.Tables(0).Rows(j).Item("p_order") Then
-                    ' The check runs before the increment, so counts 0 through 100 pass and a
-                    ' series holds at most 101 points. Later rows are dropped but still advance
+                    ' The check runs before the increment, so counts 0 through 99 pass and a
+                    ' series holds at most 100 points. Later rows are dropped but still advance
                     ' date_pos.
-                    If new_series1_count <= 100 Then
+                    If new_series1_count < 100 Then
                         new_series1.AddElements(temp_element)
                         new_series1_count = new_series1_count + 1
                     End If
                 Else
-                    If new_series2_count <= 100 Then
+                    If new_series2_count < 100 Then
                         new_series2.AddElements(temp_element)
                         new_series2_count = new_series2_count + 1
                     End If
@@ -136,15 +135,15 @@ Partial Public Class frmetouch
                             axistick_temp.Value = Report.Tables(0).Rows(j).Item("trans_time")
                             axistick_temp.Label.Text = axistick_temp.Value.ToString
                         End If
-                        new_element.ToolTip = "Y:" & new_element.YValue & vbNewLine & "X:" & new_element.XDateTime.ToString & vbNewLine & "Cykel " & date_pos + 1 & " i serien."
+                        new_element.ToolTip = "Y:" & new_element.YValue & vbNewLine & "X:" & new_element.XDateTime.ToString & vbNewLine & "Cykel " & If(last_date = CStr(Report.Tables(0).Rows(j).Item("p_order")), odd_even, odd_even2) + 1 & " i serien."
                         date_pos = date_pos + 1
                         If last_date = Report.Tables(0).Rows(j).Item("p_order") Then
-                            If odd_even <= 100 Then
+                            If odd_even < 100 Then
                                 new_series1b.AddElements(new_element)
                                 odd_even = odd_even + 1
                             End If
                         Else
-                            If odd_even2 <= 100 Then
+                            If odd_even2 < 100 Then
                                 new_series2b.AddElements(new_element)
                                 odd_even2 = odd_even2 + 1
                             End If
@@ -201,8 +200,8 @@ Partial Public Class frmetouch
         ' start_date.
         While extraticks <= hours
             ' Each boundary adds its own multiple of days to start_date rather than to the
-            ' previous label, and resets the hour to 00. Only offsets 24 through 168 are checked,
-            ' which covers seven days.
+            ' previous label, and resets the hour to 00. Offsets 24 through 168 are checked one
+            ' by one, and later whole days by a general check.
             If extraticks = 24 Then
                 temp_date2 = DateAdd(DateInterval.Day, 1, temp_date3)
                 temp_date = CType(temp_date2.ToString, Date)
@@ -245,6 +244,12 @@ Partial Public Class frmetouch
                 temp_date = CType(temp_date2.ToString, Date)
                 date_quarter = 0
             End If
+
+            If extraticks > 24 * 7 And extraticks Mod 24 = 0 Then
+                temp_date2 = DateAdd(DateInterval.Day, extraticks \ 24, temp_date3)
+                temp_date = CType(temp_date2.ToString, Date)
+                date_quarter = 0
+            End If
             ' Pads to two digits, so 4 becomes "04:00" and 20 stays "20:00". Labels start at 00:00
             ' whatever time start_date holds.
             If date_quarter < 10 Then
@@ -263,7 +268,7 @@ Partial Public Class frmetouch
     End Sub
 
     Private Sub tabeTouch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabeTouch.SelectedIndexChanged
-        ' Any exception ends the handler silently, which also skips the pallet layout step below.
+        ' Any exception ends the handler and is logged, which also skips the pallet layout step below.
         Try
             strTab_selected = ""
             strTab_selected = tabeTouch.SelectedTab.Name
@@ -491,6 +496,7 @@ Partial Public Class frmetouch
             End If
 
         Catch ex As Exception
+            logg("Errors occurred in tabeTouch_SelectedIndexChanged, message : " & ex.Message)
         End Try
 
     End Sub
