@@ -338,14 +338,25 @@ Partial Public Class frmetouch
 
     End Sub
 
+    Private fntProd_header_base As Font
+    Private fntProd_header_bold As Font
+    Private fntProd_header_regular As Font
+
     ''' <summary>
     ''' Column headers are hidden, so row 0 is drawn bold and acts as the header row.
     ''' </summary>
     Private Sub dgv_prod_header_1_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles dgv_prod_header_1.CellPainting
+        If fntProd_header_base Is Nothing OrElse Not e.CellStyle.Font.Equals(fntProd_header_base) Then
+            If Not fntProd_header_bold Is Nothing Then fntProd_header_bold.Dispose()
+            If Not fntProd_header_regular Is Nothing Then fntProd_header_regular.Dispose()
+            fntProd_header_base = e.CellStyle.Font
+            fntProd_header_bold = New Font(e.CellStyle.Font, FontStyle.Bold)
+            fntProd_header_regular = New Font(e.CellStyle.Font, FontStyle.Regular)
+        End If
         If e.RowIndex = 0 Then
-            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Bold)
+            e.CellStyle.Font = fntProd_header_bold
         Else
-            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Regular)
+            e.CellStyle.Font = fntProd_header_regular
         End If
     End Sub
 
