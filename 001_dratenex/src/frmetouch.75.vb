@@ -48,7 +48,7 @@ Partial Public Class frmetouch
                 ' Only 14 panels exist, hence row < 15. Fewer rows than that leave the extra
                 ' panels untouched. Example: with intShow_first_stop_history = 5, panel 3 shows
                 ' row index 7.
-                Do While row < 15 And row <= dsStop_reason.Tables(0).Rows.Count
+                Do While row < 15 And intShow_first_stop_history + row <= dsStop_reason.Tables(0).Rows.Count
 
                     Select Case row
                         Case 1
@@ -277,9 +277,8 @@ Partial Public Class frmetouch
             ' The back-to-main timer stays off from here until the Finally block below.
             back_to_main_tab.Enabled = False
             intSelected_stop_reason_history = -1
-            ' get_selected_stop_to_split returns -1 when no row is marked, but 0 when the dataset
-            ' is not valid or the lookup throws. Those two cases reach the checks below as the
-            ' first row.
+            ' get_selected_stop_to_split returns -1 when no row is marked, when the dataset
+            ' is not valid or when the lookup throws.
             intSelected_stop_reason_history = get_selected_stop_to_split()
 
             If intSelected_stop_reason_history = -1 Then
@@ -344,8 +343,8 @@ Partial Public Class frmetouch
 
             Else
 
-                ' An invalid dataset gives 0, not -1.
-                Return 0
+                ' An invalid dataset gives -1.
+                Return -1
             End If
             ' This is reached only when no row matched. An empty table also ends here with both
             ' counts at 0, so it returns -1 too.
@@ -356,8 +355,8 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             logg("Errors occurred in get_selected_stop_to_split, message : " & ex.Message)
-            ' A failure also gives 0, not -1.
-            rowcount = 0
+            ' A failure also gives -1.
+            rowcount = -1
         End Try
 
         Return rowcount
