@@ -68,12 +68,12 @@ Partial Public Class frmetouch
                 ' companies to one decimal, so 12.46 becomes 12 or 12.5. Without sf179 the raw
                 ' value is kept.
                 If StrCompany_id = "5092" Then
-                    filler(4) = IIf(IsDBNull(ds.Tables(0).Rows(index).Item("good_qty")), "",
-                                    IIf(special_function179_status = "active", Math.Round(ds.Tables(0).Rows(index)("good_qty"), 0), ds.Tables(0).Rows(index).Item("good_qty"))
+                    filler(4) = If(IsDBNull(ds.Tables(0).Rows(index).Item("good_qty")), "",
+                                    If(special_function179_status = "active", Math.Round(ds.Tables(0).Rows(index)("good_qty"), 0), ds.Tables(0).Rows(index).Item("good_qty"))
                                     )
                 Else
-                    filler(4) = IIf(IsDBNull(ds.Tables(0).Rows(index).Item("good_qty")), "",
-                                    IIf(special_function179_status = "active", Math.Round(ds.Tables(0).Rows(index)("good_qty"), 1), ds.Tables(0).Rows(index).Item("good_qty"))
+                    filler(4) = If(IsDBNull(ds.Tables(0).Rows(index).Item("good_qty")), "",
+                                    If(special_function179_status = "active", Math.Round(ds.Tables(0).Rows(index)("good_qty"), 1), ds.Tables(0).Rows(index).Item("good_qty"))
                                     )
 
                 End If
@@ -247,7 +247,7 @@ Partial Public Class frmetouch
             ' order and returns 0. An index outside p_insatser, or an unset array, is caught,
             ' logged and returns 0. The Double is rounded to Integer on return.
             If Not IsNothing(selected_planned) And selected_planned <> 0 Then
-                Return p_insatser(selected_planned)
+                Return p_insatser(first_planned_order + selected_planned - 1)
             Else
                 Return 0
             End If
@@ -353,6 +353,7 @@ Partial Public Class frmetouch
                 logg("frmSelect_batch.mat_card_no = " & str_mat_rapp_nr.ToString)
 
                 frmSelect_batch_to_use.ShowDialog()
+                frmSelect_batch_to_use.Dispose()
                 Exit Sub   'Lätt lösning för att klara sf166. Nackdelen är dubbla funktioner parallelt.
 
             ElseIf special_function149_status = "active" Then
@@ -370,7 +371,7 @@ Partial Public Class frmetouch
                 End If
 
                 If dr.Row.Table.Columns.Contains("card_no") Then
-                    frmSelect_batch_to_use_per_wo_and_op.card_no = IIf(IsNothing(dr("card_no")), "", Trim(dr("card_no")))
+                    frmSelect_batch_to_use_per_wo_and_op.card_no = If(IsDBNull(dr("card_no")), "", Trim(dr("card_no")))
                 End If
 
                 frmSelect_batch_to_use_per_wo_and_op.Sf252_active = IIf(special_function252_status = "active", True, False)
@@ -382,6 +383,7 @@ Partial Public Class frmetouch
                 frmSelect_batch_to_use_per_wo_and_op.show_form()
 
                 frmSelect_batch_to_use_per_wo_and_op.ShowDialog()
+                frmSelect_batch_to_use_per_wo_and_op.Dispose()
                 Exit Sub
             End If
 
@@ -401,6 +403,7 @@ Partial Public Class frmetouch
                 If frmMaterial_delivery_and_withdrawal.row_count > 1 Then
                     If Not verify_unit_types(Me.ucMaterials.get_selected_rows) Then
                         MsgBox(tlFensavo.Tl(4485), MsgBoxStyle.Information, StrApp)
+                        frmMaterial_delivery_and_withdrawal.Dispose()
                         Exit Sub
                     End If
                 End If
@@ -415,6 +418,7 @@ Partial Public Class frmetouch
                 AddHandler frmMaterial_delivery_and_withdrawal.saved_material_delivery_and_withdrawal, AddressOf onMaterial_delivery_and_withdrawal_save
                 frmMaterial_delivery_and_withdrawal.ShowDialog()
                 RemoveHandler frmMaterial_delivery_and_withdrawal.saved_material_delivery_and_withdrawal, AddressOf onMaterial_delivery_and_withdrawal_save
+                frmMaterial_delivery_and_withdrawal.Dispose()
 
             Else
                 ' An empty material number keeps the previously selected part number.
@@ -438,6 +442,9 @@ Partial Public Class frmetouch
         Catch ex As Exception
             logg("Errors occurred in btnStock_balance_change_Click, message : " & ex.Message & vbNewLine & ex.StackTrace)
         Finally
+            If Not frmMaterial_reporting.Visible Then
+                frmMaterial_reporting.Dispose()
+            End If
             back_to_main_tab.Enabled = True
         End Try
 
@@ -458,7 +465,7 @@ Partial Public Class frmetouch
 
             material_array = divide(strData, ";")
 
-            For data_grid_rows = 0 To ucMaterials.gvGrid_view.DataRowCount
+            For data_grid_rows = 0 To ucMaterials.gvGrid_view.DataRowCount - 1
                 For rows_saved = 0 To material_array.Length - 1
                     If ucMaterials.gvGrid_view.GetRowCellValue(data_grid_rows, "material_no") = material_array(rows_saved) Then
                         ucMaterials.gvGrid_view.SelectRow(data_grid_rows)
