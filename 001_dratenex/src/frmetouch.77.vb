@@ -58,14 +58,14 @@ Partial Public Class frmetouch
             ' Reads only the first row of the first table. If there is no row, the exception is
             ' logged, and fields set before the failure keep their new values while the rest keep
             ' their old ones.
-            txtStart_order_by_parts_part_no.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("part_no")), "", ds.Tables(0).Rows(0).Item("part_no"))
-            txtStart_order_by_parts_quantity_per_cycle.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("quantity_per_cycle")), "", ds.Tables(0).Rows(0).Item("quantity_per_cycle"))
-            lblStart_order_by_parts_op_no_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("op_no")), "", ds.Tables(0).Rows(0).Item("op_no"))
-            lblStart_order_by_parts_planned_setup_time_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("planned_setup_time")), "", ds.Tables(0).Rows(0).Item("planned_setup_time"))
-            lblStart_order_by_parts_planned_unit_time_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("planned_unit_time")), "", ds.Tables(0).Rows(0).Item("planned_unit_time"))
-            lblStart_order_by_parts_planned_speed_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("planned_speed")), "", ds.Tables(0).Rows(0).Item("planned_speed"))
-            lblStart_order_by_parts_capacity_factor_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("capacity_factor")), "", ds.Tables(0).Rows(0).Item("capacity_factor"))
-            lblStart_order_by_parts_part_description_text.Text = IIf(IsNothing(ds.Tables(0).Rows(0).Item("part_description")), "", ds.Tables(0).Rows(0).Item("part_description"))
+            txtStart_order_by_parts_part_no.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("part_no")), "", ds.Tables(0).Rows(0).Item("part_no"))
+            txtStart_order_by_parts_quantity_per_cycle.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("quantity_per_cycle")), "", ds.Tables(0).Rows(0).Item("quantity_per_cycle"))
+            lblStart_order_by_parts_op_no_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("op_no")), "", ds.Tables(0).Rows(0).Item("op_no"))
+            lblStart_order_by_parts_planned_setup_time_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("planned_setup_time")), "", ds.Tables(0).Rows(0).Item("planned_setup_time"))
+            lblStart_order_by_parts_planned_unit_time_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("planned_unit_time")), "", ds.Tables(0).Rows(0).Item("planned_unit_time"))
+            lblStart_order_by_parts_planned_speed_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("planned_speed")), "", ds.Tables(0).Rows(0).Item("planned_speed"))
+            lblStart_order_by_parts_capacity_factor_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("capacity_factor")), "", ds.Tables(0).Rows(0).Item("capacity_factor"))
+            lblStart_order_by_parts_part_description_text.Text = IIf(IsDBNull(ds.Tables(0).Rows(0).Item("part_description")), "", ds.Tables(0).Rows(0).Item("part_description"))
         Catch exe As Exception
             logg("Errors occurred in fill_start_order_by_part_info, message : " + exe.Message)
         Finally
@@ -293,7 +293,7 @@ Partial Public Class frmetouch
         Catch exe As Exception
             logg("Errors occurred in btnScrap_by_batch_Click, message : " + exe.Message)
         Finally
-
+            frmScrap_difference_batch_.Dispose()
         End Try
 
     End Sub
@@ -380,7 +380,7 @@ Partial Public Class frmetouch
         Dim obj_frmReports_graph_forms_ = New frmReports_graph
 
         ' A chart is built only when the user selected at least one field, so an empty selection
-        ' silently does nothing. Exceptions while charting are swallowed without logging.
+        ' silently does nothing. Exceptions while charting are logged.
         If strFields(0) <> "" Then
             If BolProxy Then objws = webservicelocal_proxy()
             Try
@@ -391,6 +391,7 @@ Partial Public Class frmetouch
                 obj_frmReports_graph_forms_.lblReports_graph.Text = strChart_title
                 obj_frmReports_graph_forms_.ShowDialog()
             Catch exe As Exception
+                logg("Errors occurred in eTouch_running_order_cadas_analysis_chart, message : " + exe.Message)
             Finally
 
             End Try
