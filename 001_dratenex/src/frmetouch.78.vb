@@ -20,8 +20,8 @@ Partial Public Class frmetouch
         Dim series_collection As New dotnetCHARTING.WinForms.SeriesCollection
 
 
-        ' Any exception, such as a null or non-numeric cell, ends the drawing silently and leaves
-        ' the chart as built so far. Nothing is logged.
+        ' Any exception, such as a null or non-numeric cell, ends the drawing and leaves
+        ' the chart as built so far. The error is logged.
         Try
 
             'default chart settings, bro!
@@ -153,7 +153,7 @@ Partial Public Class frmetouch
 
 
         Catch ex As Exception
-
+            logg("Errors occurred in update_process_values_running_order_cadas, message : " & ex.Message)
         End Try
 
 
@@ -242,51 +242,51 @@ Partial Public Class frmetouch
             ' limits at 0.
             Select Case the_chart.name
                 Case "chProcess_values_chart_1"
-                    ' The label only decides whether the axis range is set. The range itself comes
-                    ' from the Tables(1) limits.
-                    If IsNumeric(lblProcess_values_chart_1_info_max_value.Text) Then
+                    ' The label decides whether the axis range is set, and the max is set only
+                    ' above the min. The range itself comes from the Tables(1) limits.
+                    If IsNumeric(lblProcess_values_chart_1_info_max_value.Text) AndAlso dblmax1 > dblmin1 Then
                         ' The axis runs from 80% of the min to 120% of the max, so limits 50 and
-                        ' 100 give an axis from 40 to 120. For a negative min the factor moves
-                        ' toward zero instead: -10 gives -8.
-                        the_chart.YAxis.Maximum = dblmax1 * 1.2
+                        ' 100 give an axis from 40 to 120. For a negative min the margin still
+                        ' widens the axis: -10 gives -12.
+                        the_chart.YAxis.Maximum = dblmax1 + Math.Abs(dblmax1) * 0.2
                     End If
 
                     If IsNumeric(lblProcess_values_chart_1_info_min_value.Text) Then
-                        the_chart.YAxis.Minimum = dblmin1 * 0.8
+                        the_chart.YAxis.Minimum = dblmin1 - Math.Abs(dblmin1) * 0.2
                     End If
                     dblval1_min = dblmin1
                     dblval1_max = dblmax1
 
                 Case "chProcess_values_chart_2"
-                    If IsNumeric(lblProcess_values_chart_2_info_max_value.Text) Then
-                        the_chart.YAxis.Maximum = dblmax2 * 1.2
+                    If IsNumeric(lblProcess_values_chart_2_info_max_value.Text) AndAlso dblmax2 > dblmin2 Then
+                        the_chart.YAxis.Maximum = dblmax2 + Math.Abs(dblmax2) * 0.2
                     End If
 
                     If IsNumeric(lblProcess_values_chart_2_info_min_value.Text) Then
-                        the_chart.YAxis.Minimum = dblmin2 * 0.8
+                        the_chart.YAxis.Minimum = dblmin2 - Math.Abs(dblmin2) * 0.2
                     End If
                     dblval1_min = dblmin2
                     dblval1_max = dblmax2
 
                 Case "chProcess_values_chart_3"
-                    If IsNumeric(lblProcess_values_chart_3_info_max_value.Text) Then
-                        the_chart.YAxis.Maximum = dblmax3 * 1.2
+                    If IsNumeric(lblProcess_values_chart_3_info_max_value.Text) AndAlso dblmax3 > dblmin3 Then
+                        the_chart.YAxis.Maximum = dblmax3 + Math.Abs(dblmax3) * 0.2
                     End If
 
                     If IsNumeric(lblProcess_values_chart_3_info_min_value.Text) Then
-                        the_chart.YAxis.Minimum = dblmin3 * 0.8
+                        the_chart.YAxis.Minimum = dblmin3 - Math.Abs(dblmin3) * 0.2
                     End If
                     dblval1_min = dblmin3
                     dblval1_max = dblmax3
 
 
                 Case "chProcess_values_chart_4"
-                    If IsNumeric(lblProcess_values_chart_4_info_max_value.Text) Then
-                        the_chart.YAxis.Maximum = dblmax4 * 1.2
+                    If IsNumeric(lblProcess_values_chart_4_info_max_value.Text) AndAlso dblmax4 > dblmin4 Then
+                        the_chart.YAxis.Maximum = dblmax4 + Math.Abs(dblmax4) * 0.2
                     End If
 
                     If IsNumeric(lblProcess_values_chart_4_info_min_value.Text) Then
-                        the_chart.YAxis.Minimum = dblmin4 * 0.8
+                        the_chart.YAxis.Minimum = dblmin4 - Math.Abs(dblmin4) * 0.2
                     End If
                     dblval1_min = dblmin4
                     dblval1_max = dblmax4
@@ -453,7 +453,7 @@ Partial Public Class frmetouch
             the_chart.RefreshChart()
 
         Catch ex As Exception
-
+            logg("Errors occurred in eTouch_update_process_values_running_order_cadas, message : " & ex.Message)
         End Try
 
 
