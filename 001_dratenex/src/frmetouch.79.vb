@@ -221,7 +221,7 @@ Partial Public Class frmetouch
                 End If
                 intR_value += 1
             Next
-            If gen_countdown_time_seconds(intR_value) > 0 Then
+            If gen_countdown_time_seconds(intR_value) <> 0 Then
                 intStop_countdown_time = IIf(IsDBNull(gen_countdown_time_seconds(intR_value)), 0, gen_countdown_time_seconds(intR_value))
             Else
                 intStop_countdown_time = 0
@@ -438,13 +438,15 @@ Partial Public Class frmetouch
 
         ' The chart stays hidden until new data has been loaded into it.
         chStop_reason.Visible = False
-        If Not IsNothing(dgvStatistics_historical_orders.SelectedRows(0)) Then
+        If dgvStatistics_historical_orders.SelectedRows.Count > 0 Then
             dgvRW = dgvStatistics_historical_orders.SelectedRows(0)
         Else
             MsgBox(tlFensavo.Tl(1230), MsgBoxStyle.Information, "Fensavo eTouch")
             Exit Sub
         End If
-        dblMachine_run_time = dgvRW.Cells("machine_run_time").Value
+        If Not IsDBNull(dgvRW.Cells("machine_run_time").Value) Then
+            dblMachine_run_time = dgvRW.Cells("machine_run_time").Value
+        End If
         strProduct = dgvRW.Cells("work_order_no").Value
         strCard_no = dgvRW.Cells("card_no").Value
         Try
@@ -453,7 +455,7 @@ Partial Public Class frmetouch
             End If
             dsStat = objws.fensavo_get_stat_order_stop_reason_3_0_N(StrCompany_id, StrCompany_key, strMachine_id, strCard_no, 0)
             If Not IsNothing(dsStat) Then
-                chart_default(chStop_reason, tlFensavo.Tl(1) & " " & strArticle_no & ", " & tlFensavo.Tl(456) & " " & tlFensavo.Tl(24) & strProduct)
+                chart_default(chStop_reason, tlFensavo.Tl(1) & " " & strMachine_id & ", " & tlFensavo.Tl(456) & " " & tlFensavo.Tl(24) & strProduct)
                 update_statistics_stop_reason(chStop_reason, dsStat, False, "object_stop_reason_history2", dblMachine_run_time)
                 tabeTouch.SelectTab(tabpStatistics_stop_reason)
                 chStop_reason.Visible = True
