@@ -363,6 +363,7 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             logg("Error get_stop_text(), " & ex.ToString, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            str_stop_text = "error"
         End Try
         If Not Mid(str_stop_text, 1, 5) = "error" Then
             txtStop_reason_text.Text = str_stop_text
