@@ -50,7 +50,7 @@ Partial Public Class frmetouch
             ' Finally re-enables it, including after Exit Sub.
             back_to_main_tab.Enabled = False
 
-            If Not IsNothing(dgvStatistics_historical_orders.SelectedRows(0)) Then
+            If dgvStatistics_historical_orders.SelectedRows.Count > 0 Then
                 p_order_no = dgvStatistics_historical_orders.SelectedRows(0).Cells("work_order_no").Value
             Else
                 MsgBox(tlFensavo.Tl(1230), MsgBoxStyle.Information, "Fensavo eTouch")
@@ -123,7 +123,7 @@ Partial Public Class frmetouch
                 Exit Sub
             End If
 
-            If Not IsNothing(dgvStatistics_historical_orders.SelectedRows(0)) Then
+            If dgvStatistics_historical_orders.SelectedRows.Count > 0 Then
                 Dim row = dgvStatistics_historical_orders.SelectedRows(0)
             Else
                 Dim row = dgvStatistics_historical_orders.Rows(0)
