@@ -62,13 +62,12 @@ Partial Public Class frmetouch
                             '   --- here the process values info can be cleared since no active order.
                             If CDbl(lblProcess_values_good_qty_value.Text) = 0 And r_porder(1) = "" Then
                                 ' This branch handles a count of 0 with an empty r_porder(1),
-                                ' meaning no active order. It calls the same update and recalc
-                                ' pair as the positive branch, not clear_process_values_info.
+                                ' meaning no active order. It blanks the panel through
+                                ' clear_process_values_info instead of fetching new values.
                                 ' Because "And" does not short-circuit, r_porder(1) is read even
                                 ' when the count is nonzero, so a short r_porder array throws into
                                 ' the Catch below.
-                                update_process_values_tab()
-                                recalc_process_info_values()
+                                clear_process_values_info()
                             End If
                         End If
                     End If
