@@ -15,8 +15,9 @@ Partial Public Class frmetouch
 
 
     Private Sub chProcess_values_chart_Click(sender As Object, e As EventArgs) Handles chProcess_values_chart_1.Click, chProcess_values_chart_2.Click, chProcess_values_chart_3.Click, chProcess_values_chart_4.Click
+        Dim frmReports As frmReports_graph = Nothing
         Try
-            Dim frmReports As New frmReports_graph
+            frmReports = New frmReports_graph
             Dim ds_temp As New DataSet
             Dim legend(1), legend1(1), legend2(1), legend3(1) As String
             Dim detected_values(5) As Integer
@@ -97,6 +98,10 @@ Partial Public Class frmetouch
             frmReports.Dispose()
         Catch ex As Exception
             logg("Errors occurred in chProcess_values_chart_Click, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            If frmReports IsNot Nothing Then
+                frmReports.Dispose()
+            End If
         End Try
     End Sub
     Private Sub chProcess_values_chart_1_Load(sender As Object, e As EventArgs) Handles chProcess_values_chart_1.Load
