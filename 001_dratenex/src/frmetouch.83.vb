@@ -17,7 +17,7 @@ Partial Public Class frmetouch
 
     Private Function evaluate_input_expression(strCommand As String) As String
 
-        Dim frmThree_second_message_form As New frmThree_second_message()
+        Dim frmThree_second_message_form As frmThree_second_message
 
 
         Dim ds_employee As New DataSet
@@ -36,6 +36,8 @@ Partial Public Class frmetouch
         Dim strMessage_header As String = ""
 
         Dim bolDisplay_replies_to_user As Boolean = False
+
+        Dim bolSF214_flag_set As Boolean = False
 
         Try
 
@@ -94,8 +96,8 @@ Partial Public Class frmetouch
 
             Try
 
-                ' SF246 consumes the input when active. An exception is only logged, and handling
-                ' then falls through to the later branches.
+                ' SF246 consumes the input when active. An exception is only logged, and the input
+                ' is not passed on to the later branches.
                 If special_function246_status = "active" Then
 
                     run_SF246_routine(strCommand)
@@ -108,17 +110,20 @@ Partial Public Class frmetouch
 
                 logg("Errorrs occurred in eavluate_input_expression, message : " + ex.Message)
 
+                Return ""
+
             End Try
 
 
             Try
 
                 ' SF214 reports quantities only on the planned-orders tab and only when no
-                ' evaluation is in progress. The flag is cleared in Finally on every path out of
+                ' evaluation is in progress. The flag it sets is cleared in Finally on every path out of
                 ' this block.
                 If special_function214_status = "active" AndAlso tabeTouch.SelectedTab.Name = "tabpSF99_planned_orders" AndAlso Not bolEvaluation_in_progress Then
 
                     bolEvaluation_in_progress = True
+                    bolSF214_flag_set = True
 
                     run_sf214_report_qty(strCommand, strMachine_id)
 
@@ -130,9 +135,13 @@ Partial Public Class frmetouch
 
             Catch ex As Exception
 
+                logg("Errors occurred in evaluate_input_expression (SF214), message : " + ex.Message)
+
+                Return ""
+
             Finally
 
-            bolEvaluation_in_progress = False
+            If bolSF214_flag_set Then bolEvaluation_in_progress = False
 
             End Try
 
@@ -177,13 +186,13 @@ Partial Public Class frmetouch
                     ' Skilt om employee-Signed in at another machine ..
                     If Len(strhelp) > 0 And strhelp <> strMachine_id Then
 
-                        logg("evaluate_input_expression : Employee was found to be signed in at machine : " + strMachine_id + ", and needed to be signed out ...")
+                        logg("evaluate_input_expression : Employee was found to be signed in at machine : " + strhelp + ", and needed to be signed out ...")
 
                         Dim FensavoReturnData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.sign_out_employee_at_machine)
 
                         Dim ReturnValue As New FensavoReturnData
 
-                        FensavoReturnData.AddValue("machine_id", strMachine_id)
+                        FensavoReturnData.AddValue("machine_id", strhelp)
                         FensavoReturnData.AddValue("employee_id", employee_no)
                         FensavoReturnData.AddValue("logg_message", "Signed out in eTouch at machine" + strMachine_id)
                         ' dbg is True only when StrCompany_id is "1001".
@@ -226,7 +235,6 @@ Partial Public Class frmetouch
                     ' strhelp then holds "OK" or the call message, which keeps the sign-in below
                     ' from running when it is not empty.
                     If strhelp = strMachine_id Then
-                        strhelp = objws.fensavo_sign_out_employee_at_machine_3_0(StrCompany_id, StrCompany_key, employee_no, strMachine_id, "Caller : eTouch, already signed in, signing out...")
 
                     Dim FensavoReturnData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.sign_out_employee_at_machine)
 
@@ -327,7 +335,6 @@ Partial Public Class frmetouch
 
                     ' Otherwise the employee is signed out at this machine (strMachine_id),
                     ' whatever machine the lookup returned.
-                    strhelp = objws.fensavo_sign_out_employee_at_machine_3_0(StrCompany_id, StrCompany_key, strCommand, strMachine_id, "Caller : eTouch")
 
                     Dim FensavoReturnData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.sign_out_employee_at_machine)
 
@@ -366,6 +373,7 @@ Partial Public Class frmetouch
 
                 txtMan_at_machine_id.Text = ""
 
+                frmThree_second_message_form = New frmThree_second_message()
                 frmThree_second_message_form.header = strMessage_header
                 frmThree_second_message_form.message = strMessage
 
@@ -373,6 +381,7 @@ Partial Public Class frmetouch
 
                 ' ShowDialog blocks until the message form is closed.
                 frmThree_second_message_form.ShowDialog()
+                frmThree_second_message_form.Dispose()
 
             End If
 
