@@ -41,7 +41,7 @@ Partial Public Class frmetouch
                 Select Case Column.Name
                     Case "work_order_no"
                         dgvAll_running_orders.Columns(Column.Name).Visible = True
-                    Case "op_no"
+                    Case "op_number"
                         dgvAll_running_orders.Columns(Column.Name).Visible = True
                     Case "part_no"
                         dgvAll_running_orders.Columns(Column.Name).Visible = True
@@ -293,7 +293,7 @@ Partial Public Class frmetouch
     ''' <summary>
     ''' Returns the zero-based index of the first row whose "selected" is "1", or -1 if the dataset
     ''' is invalid, the table is empty or no row is selected. For example, rows with "0", "1", "1"
-    ''' return 1. An error during the scan returns the index reached so far instead of -1.
+    ''' return 1. An error during the scan returns -1.
     ''' </summary>
     Private Function get_first_selected_stop_reason_in_ds(ByVal ds As DataSet) As Integer
         Dim intStop_reason As Integer
@@ -304,7 +304,7 @@ Partial Public Class frmetouch
                 Exit Function
             End If
             For Each dr As DataRow In ds.Tables(0).Rows
-                If dr.Item("selected") = "1" Then
+                If Not IsDBNull(dr.Item("selected")) AndAlso dr.Item("selected") = "1" Then
                     Return intStop_reason
                 End If
                 intStop_reason += 1
@@ -316,6 +316,7 @@ Partial Public Class frmetouch
             End If
         Catch ex As Exception
             logg("Errors occurred in get_first_selected_stop_reason_in_ds, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return -1
         End Try
         Return intStop_reason
     End Function
@@ -341,6 +342,7 @@ Partial Public Class frmetouch
             change_stop_reason(CStr(dsStop_reason.Tables(0).Rows(intSelected_stop_reason_history).Item("stop")), intSelected_stop_reason_history)
             Exit Sub
         Catch ex As Exception
+            logg("Errors occurred in btnStop_reason_edit_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         Finally
             back_to_main_tab.Enabled = True
         End Try
@@ -419,7 +421,7 @@ Partial Public Class frmetouch
             If special_function155_status = "active" Then
                 formInternal.Others_on_machine_button = True
             End If
-            formInternal.Others_on_machine_button = True
+            formInternal.Others_on_machine_button = (special_function155_status = "active")
             formInternal.Machine_Name = strMachine_id
             ' The grid layout file is resolved against the current working directory, not the
             ' executable folder. For example, company "C1" and machine "M7" give
@@ -462,10 +464,13 @@ Partial Public Class frmetouch
                 formSlide_display.eTouch_machine_id = strMachine_id
                 formSlide_display.user = strMachine_id
                 formSlide_display.ShowDialog()
+                formSlide_display.Dispose()
             End If
             Exit Sub
         Catch ex As Exception
             logg("Errors occurred in tsbtnSlidedisplay_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            form_scrollkeyboard.Dispose()
         End Try
     End Sub
 
@@ -478,8 +483,11 @@ Partial Public Class frmetouch
                     ' The timer is stopped while show_slide runs so that another tick cannot start
                     ' a second slide update on top of it.
                     tmrSmart_slide.Enabled = False
-                    show_slide()
-                    tmrSmart_slide.Enabled = True
+                    Try
+                        show_slide()
+                    Finally
+                        tmrSmart_slide.Enabled = True
+                    End Try
                 End If
             End If
 
