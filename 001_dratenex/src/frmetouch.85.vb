@@ -380,6 +380,8 @@ Partial Public Class frmetouch : Inherits DevExpress.XtraEditors.XtraForm
             End With
         Catch ex As Exception
             logg("Errors occurred in " & "tsbtnSF98_Click, message : " & ex.Message)
+        Finally
+            frmSF98_show_OPC_values.Dispose()
         End Try
     End Sub
 
