@@ -75,7 +75,7 @@ Partial Public Class frmetouch
                     Dim last_part As Boolean = IIf(IsDBNull(drRow("last_op")), False, drRow("last_op"))
                     strParams &= IIf(last_part, 1, 0) & ";"
                     Dim strResultEx As String = objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, strParams, strReporting_machine_id, "eTouch", False, "", False, False, True)
-                    strResultSQL = modShared.handle_ws_start_order_result(strResultSQL, Me)
+                    strResultSQL = modShared.handle_ws_start_order_result(strResultEx, Me)
                     ' The order is stopped right after it starts, so the machine gets a record for
                     ' the card without a running order on it.
                     If strResultEx = "OK" Then
@@ -145,7 +145,7 @@ Partial Public Class frmetouch
                     selected_rows = dsP_order.Tables(0).Select("card_no='" & card_no & "'")
                     If selected_rows.Length > 0 Then
                         'return true if it was successfully started
-                        Return IIf(UCase(create_wo_record_if_needed(selected_rows(0), strMachine_id)) = "OK", True, False)
+                        Return IIf(UCase(create_wo_record_if_needed(selected_rows(0), strReporting_machine_id)) = "OK", True, False)
                     End If
                     modShared.show_three_second_message(tlFensavo.Tl(5444).Replace("[x]", vbNewLine), Me.ParentForm, Nothing, 5)
                     Return False
@@ -399,9 +399,14 @@ Partial Public Class frmetouch
 
             frmSF120.prev_machine_id = objws.fensavo_get_machine_id_from_card_no(StrCompany_id, StrCompany_key, frmSF120.prev_card_no, strErp_connection_type)
             logg("frmeTouch, calling frmSF120, prev_machine_id : " & frmSF120.prev_machine_id.ToString, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            ' With no SF99 work order, the work order number comes from the selected running row.
+            ' With no SF99 work order, the work order number comes from the selected running row,
+            ' or from the selected planned order when no running row is selected.
             If strSF99_selected_wo = "" Then
-                frmSF120.wo_no = r_porder(selected_running)
+                If special_function99_status <> "active" And selected_running = 0 Then
+                    frmSF120.wo_no = p_porder(selected_planned + first_planned_order - 1)
+                Else
+                    frmSF120.wo_no = r_porder(selected_running)
+                End If
             Else
                 frmSF120.wo_no = strSF99_selected_wo
             End If
@@ -426,6 +431,8 @@ Partial Public Class frmetouch
 
         Catch ex As Exception
             logg("Errors occurred in tsbtnSF120_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            frmSF120.Dispose()
         End Try
     End Sub
 
