@@ -167,6 +167,8 @@ Partial Public Class frmetouch
             objProcess.Start()
         Catch ex As Exception
             logg("Errors occurred in run_external_program_as_process, message : " + ex.Message)
+        Finally
+            objProcess.Dispose()
         End Try
 
     End Sub
@@ -437,9 +439,9 @@ Partial Public Class frmetouch
         Dim iSF129 As Integer = 0
         Dim strStop_reason_id As String
         Dim iSelected_index As Integer
-        iSelected_index = lstStopreason_group.SelectedIndex
-        strStop_reason_id = stopreason_group_id(iSelected_index)
         Try
+            iSelected_index = lstStopreason_group.SelectedIndex
+            strStop_reason_id = stopreason_group_id(iSelected_index)
             Dim iNo_of_stop_codes As Integer = UBound(gen_stop_code)
             lstSelect_stop_reason.Items.Clear()
             While i <= iNo_of_stop_codes
@@ -464,6 +466,7 @@ Partial Public Class frmetouch
                 i += 1
             End While
         Catch ex As Exception
+            logg("Errors occurred in btnStopreason_group_helptext_Click, message : " + ex.Message)
         End Try
     End Sub
     Private Function check_manual_countdown_of_stopreason(ByVal strStop_code As String) As Boolean
@@ -482,7 +485,7 @@ Partial Public Class frmetouch
             If Not IsNothing(gen_countdown_time_seconds) Then
                 ' A code that is not found leaves sIndex equal to the array length, which fails
                 ' this test and returns False.
-                If sIndex < UBound(gen_countdown_time_seconds) Then
+                If sIndex <= UBound(gen_countdown_time_seconds) Then
                     ' Only a negative countdown means manual countdown. For example, codes {A,B,C}
                     ' with seconds {30,-1,0} give True for "B" at index 1.
                     If gen_countdown_time_seconds(sIndex) >= 0 Then
