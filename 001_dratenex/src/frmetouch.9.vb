@@ -219,7 +219,7 @@ Partial Public Class frmetouch
                     If intToday_order_cycles > 0 Then
 
                         If special_function84_status = "active" Then
-                            dblReal_cycle = IIf(IsDBNull(dt_running_order.Rows(intLoop1).Item("OPC_cycle_time")), 0, dt_running_order.Rows(intLoop1).Item("OPC_cycle_time"))
+                            dblReal_order_cycle = IIf(IsDBNull(dt_running_order.Rows(intLoop1).Item("OPC_cycle_time")), 0, dt_running_order.Rows(intLoop1).Item("OPC_cycle_time"))
                         Else
                             dblReal_order_cycle = intToday_order_run_time / intToday_order_cycles
                         End If
@@ -296,11 +296,11 @@ Partial Public Class frmetouch
                     lbl_prod_qty_order.Text = IIf(special_function179_status = "active", Math.Round(dblGood_quantity, 0), Math.Round(alternative_unit_recalc_factor_adjusted_qty(dblGood_quantity, False), 0))
                     ' This reads back the text written on the line above, so the two lines must
                     ' keep their order.
-                    lblprod_qty.Text = IIf(special_function179_status = "active", Math.Round(CDbl(lbl_prod_qty_order.Text), 0), Math.Round(alternative_unit_recalc_factor_adjusted_qty(lbl_prod_qty_order.Text, False), 0))
+                    lblprod_qty.Text = Math.Round(CDbl(lbl_prod_qty_order.Text), 0)
                     Lbl_order_scrap.Text = IIf(special_function179_status = "active", Math.Round(dblTotal_scrap_qty, 0), Math.Round(alternative_unit_recalc_factor_adjusted_qty(dblTotal_scrap_qty, False), 0))
                 Else
                     lbl_prod_qty_order.Text = IIf(special_function179_status = "active", Math.Round(dblGood_quantity, 1), Math.Round(alternative_unit_recalc_factor_adjusted_qty(dblGood_quantity, False), 0))
-                    lblprod_qty.Text = IIf(special_function179_status = "active", Math.Round(CDbl(lbl_prod_qty_order.Text), 1), Math.Round(alternative_unit_recalc_factor_adjusted_qty(lbl_prod_qty_order.Text, False), 0))
+                    lblprod_qty.Text = IIf(special_function179_status = "active", Math.Round(CDbl(lbl_prod_qty_order.Text), 1), Math.Round(CDbl(lbl_prod_qty_order.Text), 0))
                     Lbl_order_scrap.Text = IIf(special_function179_status = "active", Math.Round(dblTotal_scrap_qty, 1), Math.Round(alternative_unit_recalc_factor_adjusted_qty(dblTotal_scrap_qty, False), 0))
 
                 End If
