@@ -165,8 +165,7 @@ Partial Public Class frmetouch
     Private Sub btnSF129_config_Click(sender As Object, e As EventArgs) Handles btnSF129_config.Click
         Dim fntSF129 As New System.Windows.Forms.FontDialog
         Try
-            fntSF129.ShowDialog()
-            If Not IsNothing(fntSF129) Then
+            If fntSF129.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso Not IsNothing(fntSF129) Then
                 objws.fensavo_set_multitable_value(StrCompany_id, StrCompany_key, "SF129_font_" & strMachine_id, "font_name", fntSF129.Font.Name, "")
                 objws.fensavo_set_multitable_value(StrCompany_id, StrCompany_key, "SF129_font_" & strMachine_id, "font_size", fntSF129.Font.Size, "")
                 objws.fensavo_set_multitable_value(StrCompany_id, StrCompany_key, "SF129_font_" & strMachine_id, "font_bold", fntSF129.Font.Bold, "")
@@ -188,6 +187,7 @@ Partial Public Class frmetouch
                 ' A status counts as on only when it equals "active" exactly, in lower case.
                 Dim fSF132 As New frmSF132(IIf(special_function329_status = "active", True, False), IIf(special_function334_status = "active", True, False), IIf(special_function335_status = "active", True, False), IIf(special_function338_status = "active", True, False))
                 fSF132.ShowDialog()
+                fSF132.Dispose()
             Else
                 ' Shown instead of the dialog when r_porder is Nothing or empty.
                 show_three_second_message(tlFensavo.Tl(6444), Me.ParentForm, Nothing, 6)
@@ -273,6 +273,7 @@ Partial Public Class frmetouch
             fSF133.machine_id = strMachine_id
             fSF133.company_id = StrCompany_id
             fSF133.ShowDialog()
+            fSF133.Dispose()
         Catch ex As Exception
             logg("Errors occurred in tsbtn133_Click, message : " & ex.Message)
         End Try
@@ -373,12 +374,12 @@ Partial Public Class frmetouch
                 dblOriginal_planned_qty = IIf(IsDBNull(dsSF113.Tables(0).Rows(0).Item("fore_too_antal_av")), 0, dsSF113.Tables(0).Rows(0).Item("fore_too_antal_av"))
                 dblReported_qty = IIf(IsDBNull(dsSF113.Tables(0).Rows(0).Item("produced_op_qty")), 0, dsSF113.Tables(0).Rows(0).Item("produced_op_qty"))
                 If bolReport_good_qty Then
-                    ' CDbl reads with the current culture. Replacing "." by "," lets "12.5" parse
-                    ' as 12.5 where the decimal separator is a comma. Text that is not numeric
+                    ' CDbl reads with the current culture. Replacing "." by the culture's decimal
+                    ' separator lets "12.5" parse as 12.5 in any culture. Text that is not numeric
                     ' counts as 0.
-                    dblCurrent_planned_qty = IIf(IsNumeric(txtGood_qty_number.Text), CDbl(txtGood_qty_number.Text.Replace(".", ",")), 0)
+                    dblCurrent_planned_qty = IIf(IsNumeric(txtGood_qty_number.Text), CDbl(txtGood_qty_number.Text.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)), 0)
                 Else
-                    dblCurrent_planned_qty = IIf(IsNumeric(txtPallet_flag_good_qty.Text), CDbl(txtPallet_flag_good_qty.Text.Replace(".", ",")), 0)
+                    dblCurrent_planned_qty = IIf(IsNumeric(txtPallet_flag_good_qty.Text), CDbl(txtPallet_flag_good_qty.Text.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)), 0)
                 End If
                 ' With nothing reported yet, the overrun check is skipped entirely, even when this
                 ' entry alone exceeds the plan.
