@@ -28,8 +28,10 @@ Partial Public Class frmetouch
         ' Reset to 72 on every pass because several branches shrink the font, one of them relative
         ' to the current size. Without the reset, repeated passes would go 72, 52, 32, 12 and then
         ' to a size that Font rejects.
+        Dim fOld As Font = btnWarning.Font
         Dim f72 As New Font(btnWarning.Font.FontFamily, 72)
         btnWarning.Font = f72
+        If btnWarning.Parent IsNot Nothing AndAlso fOld IsNot btnWarning.Parent.Font Then fOld.Dispose()
 
         ' After a machine switch, whole passes are skipped until the countdown reaches zero. It
         ' drops by one per completed poll and is clamped so it never stays negative. The font
@@ -270,7 +272,7 @@ Partial Public Class frmetouch
 
         '160210
         Try
-            strWarning = ""
+            If strWarning <> "SF119" Then strWarning = ""
             If special_function173_status = "active" AndAlso bolSF173 Then
                 btnWarning.BackColor = Color.Yellow
                 btnWarning.ForeColor = Color.Black
