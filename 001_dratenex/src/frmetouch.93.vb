@@ -73,9 +73,10 @@ Partial Public Class frmetouch
             ' file.
             usFensavo.Overview_xml_filename = Directory.GetCurrentDirectory() & Path.DirectorySeparatorChar & "user_files" & Path.DirectorySeparatorChar & StrCompany_id & "_" & strMachine_id & "_internal_activity_etouch_grid.xml"
             frmInternal_activities_chooser_form.ShowDialog()
-            frmInternal_activities_chooser_form.Dispose()
         Catch ex As Exception
-
+            logg("Errors occurred in ActivityList_InternalActivitySelected_event, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            If frmInternal_activities_chooser_form IsNot Nothing Then frmInternal_activities_chooser_form.Dispose()
         End Try
         ' Raised after the dialog closes, and also when anything in the Try failed.
         RaiseEvent Activitylist_reload_needed()
@@ -122,7 +123,8 @@ Partial Public Class frmetouch
             ' line.
             strLast_card_no_selected = ""
         Catch ex As Exception
-
+            logg("Errors occurred in tsbtnSF144_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(2374))
         End Try
 
     End Sub
@@ -302,9 +304,9 @@ Partial Public Class frmetouch
             If IsNothing(drv) = False Then
                 strLast_wo_selected = drv("work_order_no")
                 strLast_op_selected = drv("op_number")
-                strLast_part_desc_selected = drv("part_description")
+                strLast_part_desc_selected = IIf(IsDBNull(drv("part_description")), "", drv("part_description"))
                 strLast_part_no_selected = drv("part_no")
-                strLast_card_no_selected = drv("card_no")
+                strLast_card_no_selected = IIf(IsDBNull(drv("card_no")), "", drv("card_no"))
                 intLast_p_order_selected = drv("p_order")
 
                 ' The scrap card and the material card follow the card of the selected historical
