@@ -130,6 +130,7 @@ Public Class frmScrap_by_part_structure
                 Dim strExcluded_parts As String() = divide(dsMaterials.Tables(1).Rows(0).Item(0), ",")
                 While iLoop < dsMaterials.Tables(0).Rows.Count
                     dgvScrap_by_structure.Rows.Add()
+                    dgvScrap_by_structure.Rows(dgvScrap_by_structure.Rows.Count - 1).Tag = iLoop
                     dgvScrap_by_structure.Rows(dgvScrap_by_structure.Rows.Count - 1).Cells("material_no").Value = dsMaterials.Tables(0).Rows(iLoop).Item("material_no")
                     dgvScrap_by_structure.Rows(dgvScrap_by_structure.Rows.Count - 1).Cells("material_desc").Value = dsMaterials.Tables(0).Rows(iLoop).Item("material_desc")
                     dgvScrap_by_structure.Rows(dgvScrap_by_structure.Rows.Count - 1).Cells("material_unit").Value = dsMaterials.Tables(0).Rows(iLoop).Item("material_unit")
@@ -238,13 +239,13 @@ Public Class frmScrap_by_part_structure
                     ' Hidden rows are listed with their quantity whether or not they are marked.
                     ' Values are rounded to 2 decimals here only; the report sends the unrounded
                     ' value.
-                    strText += tlFensavo.Tl(1704) & ":" & dsMaterials.Tables(0).Rows(iLoop).Item("material_no") & vbCrLf & " " & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(iLoop).Item("struct_qty"), 2) & vbCrLf
+                    strText += tlFensavo.Tl(1704) & ":" & dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_no") & vbCrLf & " " & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("struct_qty"), 2) & vbCrLf
                     bolMarked = True
                 Else
                     If dgvScrap_by_structure.Rows(iLoop).Cells("selected").Value = "X" Then
-                        strText += dsMaterials.Tables(0).Rows(iLoop).Item("material_no") & " " & dsMaterials.Tables(0).Rows(iLoop).Item("material_desc") & vbCrLf
+                        strText += dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_no") & " " & dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_desc") & vbCrLf
                         bolMarked = True
-                        strText += tlFensavo.Tl(1675) & ":" & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(iLoop).Item("struct_qty"), 2) & vbCrLf
+                        strText += tlFensavo.Tl(1675) & ":" & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("struct_qty"), 2) & vbCrLf
                         strText += "----------------------" & vbCrLf
                     End If
                 End If
@@ -280,9 +281,9 @@ Public Class frmScrap_by_part_structure
                 objws = webservicelocal_proxy()
             End If
             dsOutbound_helper.Tables(0).Columns.Add("scrap_qty")
-            ' Grid rows and Tables(0) rows are matched by index alone. The grid must keep the same
-            ' count and order as the data, with no sorting, no removed rows and no new-row
-            ' placeholder.
+            ' Each grid row's Tag holds the index of its Tables(0) row, so sorting the grid keeps
+            ' the match. The grid must keep the same count as the data, with no removed rows and
+            ' no new-row placeholder.
             While iLoop < dsOutbound_helper.Tables(0).Rows.Count
                 ' Quantity is the multiplier times struct_qty, unrounded, with any decimal comma
                 ' turned into a dot for the service. Multiplier 3 and struct_qty 0,25 give "0.75".
@@ -290,9 +291,9 @@ Public Class frmScrap_by_part_structure
                 dsOutbound_helper.Tables(0).Rows(iLoop).Item("scrap_qty") = Replace(Me.Scrap_multiplier * dsMaterials.Tables(0).Rows(iLoop).Item("struct_qty").ToString, ",", ".")
                 'definierar raderna för att veta vilka som ska tas bort ifrån structuren
                 If dgvScrap_by_structure.Rows(iLoop).Cells("selected").Value <> "X" Then
-                    dsOutbound_helper.Tables(0).Rows(iLoop).Item("marked_for_deletion") = "1"
+                    dsOutbound_helper.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("marked_for_deletion") = "1"
                 Else
-                    dsOutbound_helper.Tables(0).Rows(iLoop).Item("marked_for_deletion") = "0"
+                    dsOutbound_helper.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("marked_for_deletion") = "0"
                 End If
                 iLoop += 1
             End While
