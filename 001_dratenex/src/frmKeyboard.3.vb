@@ -643,7 +643,7 @@ Partial Public Class frmKeyboard
             End If
 
             Try
-                dblNumeric_value = CDbl(txtNumeric_only_text.Text.Replace(".", ","))
+                dblNumeric_value = StringToDouble(txtNumeric_only_text.Text)
             Catch ex As Exception
                 MsgBox(translation.Tl(1456), MsgBoxStyle.Exclamation)
                 Exit Sub
