@@ -194,6 +194,7 @@ Public Class ucLogin
 
                                 'Add chosen address as active
                                 If outputs(1) <> "<Default>" Then
+                                    Try
                                     If outputs.Length = 3 Then
                                         'Backwards compatibility, for files created prior to the addition of serveradmin
                                         listFensavoServer.Add(New Server_Item(outputs(0), outputs(1), outputs(2), ""))
@@ -201,6 +202,9 @@ Public Class ucLogin
                                         'serveradmin added
                                         listFensavoServer.Add(New Server_Item(outputs(0), outputs(1), outputs(2), outputs(3)))
                                     End If
+                                    Catch exLine As InvalidCastException
+                                        logg($"Exception in frmLogin - load_servers, line skipped, message: {exLine.Message}")
+                                    End Try
                                 Else
                                     'Update default serverItem with companyid
                                     If outputs.Length >= 4 Then serverItem.Company_id = outputs(3)
