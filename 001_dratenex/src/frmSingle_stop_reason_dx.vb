@@ -84,7 +84,7 @@ Public Class frmSingle_stop_reason_dx
                 End With
             Else
                 MsgBox(tlFensavo.tl(3296), MsgBoxStyle.Exclamation, StrApp)
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
             End If
 
         Catch ex As Exception
