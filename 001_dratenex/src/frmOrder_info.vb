@@ -49,8 +49,10 @@ Public Class frmOrder_info
                 Call load_info(dsAllInfo)
             Else
                 MsgBox(tlFensavo.Tl(555))
-                Me.Dispose()
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(Sub()
+                                                     Me.Dispose()
+                                                     Me.Close()
+                                                 End Sub))
             End If
 
         Catch ex As Exception
