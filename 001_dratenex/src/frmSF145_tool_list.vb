@@ -262,10 +262,9 @@ Public Class frmSF145_tool_list
                 tlm.lblMessage.Font = New System.Drawing.Font(tlm.lblMessage.Font.FontFamily, 20)
                 tlm.header = ""
                 tlm.Show()
-                ' Close, Dispose and Exit Sub stop the rest of the setup from running on a form
-                ' that has been disposed.
-                Me.Close()
-                Me.Dispose()
+                ' Close runs once Load has returned, and show_tool_list disposes the form; Exit Sub
+                ' stops the rest of the setup.
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 Exit Sub
 
 

@@ -158,6 +158,7 @@ Partial Public Class frmetouch
 
                 frmSF145_tool_list_form.show_approve_function = bolShow_approve_sign
                 frmSF145_tool_list_form.ShowDialog()
+                frmSF145_tool_list_form.Dispose()
             Else
                 ' The hint is suppressed whenever special_function5_status holds any text, not
                 ' only "active".
