@@ -225,6 +225,7 @@ Partial Public Class frmCavities_maintenance
             ' Blocks until the form closes. Load runs inside this call, so the properties above
             ' must be set first.
             Me.ShowDialog()
+            Me.Dispose()
         Catch ex As Exception
             logg("Errors occurred in show_frmCavities_maintenance, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
@@ -253,8 +254,7 @@ Partial Public Class frmCavities_maintenance
             ' catches, leaves the function value at its default False, so those cases also close
             ' the form.
             If load_cavity_reduction() = False Then
-                Me.Close()
-                Me.Dispose()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 Return
             End If
             Me.Text = tlFensavo.Tl(1518)
