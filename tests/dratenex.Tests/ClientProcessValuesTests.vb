@@ -70,6 +70,39 @@ Public Class ClientProcessValuesTests
         Assert.IsType(Of Global.dratenex.frmShow_process_values)(shown.Single())
     End Sub
 
+    <Fact>
+    Public Sub A_machine_without_values_is_refused_with_a_message_and_its_values_open_once_it_has_some()
+        StartClient()
+
+        ' Machine M2 chosen in the overview grid.
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(StandInBackend.Member(Member("ttOverview_table"), "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() view.RowCount = 2)
+        view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(h) CStr(view.GetRowCellValue(h, "machine_id")) = "M2")
+
+        ' No values of M2 today (the stand-in's empty answer): the refusal's message box, and the
+        ' form closes.
+        Dim shown As List(Of Form) = CloseNextDialog()
+        DirectCast(Member("tsmiOverview_dep_process_details_machine_today"), ToolStripItem).PerformClick()
+        Assert.IsNotType(Of Global.dratenex.frmShow_process_values)(shown.Single())
+        Assert.Empty(Application.OpenForms.OfType(Of Global.dratenex.frmShow_process_values)())
+
+        ' Then M2 has values: the same item shows them.
+        Dim values As New DataSet("NewDataSet")
+        values.Tables.Add("process_values").Columns.Add("value", GetType(Double))
+        values.Tables(0).Rows.Add(71.5)
+        values.Tables.Add("process_values_display").Columns.Add("temperature", GetType(Double))
+        values.Tables(1).Rows.Add(71.5)
+        Dim header As DataTable = values.Tables.Add("header_info")
+        header.Columns.Add("work_order_no", GetType(String))
+        header.Columns.Add("part_no", GetType(String))
+        header.Columns.Add("part_description", GetType(String))
+        header.Rows.Add("WO2001", "P-210", "Cover")
+        values.WriteXml(Path.Combine(dataFolder, "fensavo_get_process_values_for_display_3_0_T.xml"), XmlWriteMode.WriteSchema)
+        shown = CloseNextDialog()
+        DirectCast(Member("tsmiOverview_dep_process_details_machine_today"), ToolStripItem).PerformClick()
+        Assert.IsType(Of Global.dratenex.frmShow_process_values)(shown.Single())
+    End Sub
+
     ''' <summary>
     ''' Closes the next modal dialog shown (the items' process values, or a refusal's message box),
     ''' which the list then holds.
