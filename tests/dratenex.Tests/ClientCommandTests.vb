@@ -201,6 +201,46 @@ Public Class ClientCommandTests
         scrap.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub A_quantity_the_backend_refuses_on_a_finished_order_makes_no_card_history_record()
+        ' M2's finished order, and the back-end refusing the quantity reported on it.
+        WriteTable(dataFolder, "fensavo_get_prod_qty_finished_orders_16_1_38", "finished_orders",
+                   {"stop_date", "card_no", "work_order_no", "op_number", "part_no", "part_description", "planned_qty", "good_prod_qty", "scrap_qty"},
+                   New Object() {"2024-05-02 10:00", "C2001", "WO2001", "10", "P-210", "Cover", 100, 90, 2})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_receive_good_qty_15_2_161.txt"), "Quantity refused")
+        StartClient()
+        client.usClient.Chosen_machine_id = "M2"
+
+        ' The machine's finished orders on the work order tab, the order chosen in the list.
+        Click(client, "tsbtnWork_order")
+        Click(client, "tsbtnProd_order_list")
+        Dim orders As Global.dratenex.frmShow_order = Application.OpenForms.OfType(Of Global.dratenex.frmShow_order)().Single()
+        Dim grid As DataGridView = DirectCast(Member(orders, "dgvShow_order"), DataGridView)
+        grid.Rows(0).Selected = True
+
+        ' Report quantity: 95 typed on the keypad, the message boxes closed.
+        Dim user As New Timer With {.Interval = 200}
+        AddHandler user.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Visible AndAlso o.Modal).ToList()
+                                      Dim keyboard As Global.dratenex.frmKeyboard = TryCast(f, Global.dratenex.frmKeyboard)
+                                      If keyboard Is Nothing Then
+                                          f.Close()
+                                      Else
+                                          DirectCast(Member(keyboard, "txtNumeric_only_text"), TextBox).Text = "95"
+                                          DirectCast(Member(keyboard, "btnNumeric_only_save"), Button).PerformClick()
+                                      End If
+                                  Next
+                              End Sub
+        user.Start()
+        Raise(DirectCast(Member(orders, "btnShow_order_report_qty"), Control), "Click")
+        user.Stop()
+
+        Dim calls As String = Journal(dataFolder)
+        Assert.Contains("Service1.fensavo_receive_good_qty_15_2_161(company_id=""1"", company_key=""standin-key-1"", machine_id=""M2"", ", calls)
+        Assert.DoesNotContain("fensavo_create_card_history_record", calls)
+        orders.Close()
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
