@@ -231,6 +231,8 @@ Partial Public Class frmTool_settings_main
             load_property_and_property_group()
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnProperty_save_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(5712), MsgBoxStyle.Exclamation, tlFensavo.Tl(4583)) 'Failed to save tool property.
+            load_property_and_property_group()
         End Try
     End Sub
     'Load property and group.
