@@ -170,6 +170,8 @@ Partial Public Class frmMachine_machine_settings_main
             load_property_and_property_group()
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnProperty_save_Click, message: " & ex.Message)
+            MsgBox("Misslyckades med att uppdatera egenskapen.", MsgBoxStyle.Exclamation, "Egenskap")
+            load_property_and_property_group()
         End Try
     End Sub
 
