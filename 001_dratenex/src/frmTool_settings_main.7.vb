@@ -36,6 +36,8 @@ Partial Public Class frmTool_settings_main
                     ' update mode.
                     mItems.EndUpdate()
                 End Try
+            Else
+                mItems.EndUpdate()
             End If
         Catch ex As Exception
             logg("Exception in frmTool_settings_main - bgwLoad_property_units_RunWorkerCompleted, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
