@@ -53,6 +53,8 @@ Partial Public Class frmPart_settings_main
                 Finally
                     itmsUnits.EndUpdate()
                 End Try
+            Else
+                itmsUnits.EndUpdate()
             End If
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - bgwLoad_property_units_RunWorkerCompleted, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
