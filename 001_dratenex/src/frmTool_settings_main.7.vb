@@ -178,6 +178,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmtool_settings_main - btnAdd_selected_tools_Click, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            load_available_and_selected_property_tools()
+            MsgBox(tlFensavo.Tl(5696), MsgBoxStyle.Exclamation, tlFensavo.Tl(401))
         End Try
     End Sub
 
@@ -240,6 +242,8 @@ Partial Public Class frmTool_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnRemove_selected_machine_property_Click, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            load_available_and_selected_property_tools()
+            MsgBox(tlFensavo.Tl(5693), MsgBoxStyle.Exclamation, tlFensavo.Tl(1981))
         End Try
     End Sub
 
