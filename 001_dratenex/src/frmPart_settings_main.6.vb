@@ -182,6 +182,8 @@ Partial Public Class frmPart_settings_main
             If Not blnSuccess Then MsgBox("Lyckades in lägga till alla valda artiklar på egenskapen.", vbExclamation, "Lägga till")
         Catch ex As Exception
             logg("Exception in frmPart_settings_main - btnAdd_selected_parts_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            load_available_and_selected_property_parts()
+            MsgBox("Lyckades in lägga till alla valda artiklar på egenskapen.", vbExclamation, "Lägga till")
         End Try
     End Sub
 
@@ -231,6 +233,8 @@ Partial Public Class frmPart_settings_main
             If Not blnSuccess Then MsgBox("Lyckades in ta bort alla valda artiklar. Vissa kanske används.", vbExclamation, "Ta bort")
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnRemove_selected_machine_property_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            load_available_and_selected_property_parts()
+            MsgBox("Lyckades in ta bort alla valda artiklar. Vissa kanske används.", vbExclamation, "Ta bort")
         End Try
     End Sub
 
