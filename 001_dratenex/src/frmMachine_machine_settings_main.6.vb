@@ -187,6 +187,8 @@ Partial Public Class frmMachine_machine_settings_main
             End If
         Catch ex As Exception
             logg("Exception in frmPart_settings_main - btnAdd_selected_parts_Click, message: " & ex.Message)
+            load_available_and_selected_property_machines()
+            MsgBox("Lyckades in lägga till alla valda artiklar på egenskapen.", MsgBoxStyle.Exclamation, "Lägga till")
         End Try
     End Sub
 
@@ -253,6 +255,8 @@ Partial Public Class frmMachine_machine_settings_main
 
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnRemove_selected_machine_property_Click, message: " & ex.Message)
+            load_available_and_selected_property_machines()
+            MsgBox("Lyckades in ta bort alla valda artiklar. Vissa kanske används.", MsgBoxStyle.Exclamation, "Ta bort")
         End Try
     End Sub
 
