@@ -212,6 +212,7 @@ Partial Public Class frmMachine_machine_settings_main
 
                 load_available_and_selected_machine_machine_properties()
             End If
+            frmOpc_item_main.Dispose()
 
         Catch ex As Exception
             logg("Exception in frmMachine_settings_main - btnSet_selected_machine_group_opc_Click, message: " + ex.Message)
