@@ -241,6 +241,32 @@ Public Class ClientCommandTests
         orders.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_batch_search_that_fails_shows_none_of_the_earlier_work_orders()
+        WriteTable(dataFolder, "fensavo_get_traceability_work_order_2_6_B", "work_orders",
+                   {"start_time", "end_time", "work_order_no", "machine_id", "part_no", "part_description", "batch_no"},
+                   New Object() {"2026-12-14 06:00", "2026-12-14 14:00", "WO1", "M1", "P1", "Bracket", "B1"})
+        StartClient()
+        client.usClient.Chosen_machine_id = "M1"
+        client.usClient.Chosen_card_no = "7"
+        Click(client, "tsbtnWork_order")
+        Click(client, "tsbtnBatch")
+
+        ' The chosen machine's work orders, as the form opens.
+        Dim trace As Global.dratenex.frmTraceability = Application.OpenForms.OfType(Of Global.dratenex.frmTraceability)().Single()
+        Dim grid As DataGridView = DirectCast(Member(trace, "dgvWork_order"), DataGridView)
+        Assert.Equal("WO1", grid.Rows(0).Cells("work_order_no").Value)
+
+        ' The back-end gone: the search for part P2 fails.
+        server.Kill()
+        server.WaitForExit(5000)
+        DirectCast(Member(trace, "txtSearch_part_no"), Control).Text = "P2"
+        DirectCast(Member(trace, "btnSearch_part_no"), Button).PerformClick()
+
+        Assert.Equal(0, grid.Rows.Count)
+        trace.Close()
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
