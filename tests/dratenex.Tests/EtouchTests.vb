@@ -82,6 +82,36 @@ Public Class EtouchTests
         Assert.True(File.Exists(Path.Combine(workFolder, "SynchronizedFiles", "instruction.pdf")))
     End Sub
 
+    <Fact>
+    Public Sub The_edit_icon_of_an_uncoded_stop_shows_that_stop()
+        ' Two uncoded stops of M1, the first from 08:00, the second from 09:00.
+        Dim answer As DataSet = JsonAnswer()
+        Dim stops As DataTable = answer.Tables.Add("stops")
+        stops.Columns.Add("stop", GetType(Integer))
+        For Each c As String In {"machine_id", "object_description", "stop_description", "stop_reason", "selected", "tot_stop_time_formatted"}
+            stops.Columns.Add(c, GetType(String))
+        Next
+        For Each c As String In {"mintime", "maxtime"}
+            stops.Columns.Add(c, GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        Next
+        stops.Columns.Add("start_stop_time", GetType(Double))
+        stops.Columns.Add("tot_stop_time", GetType(Double))
+        stops.Rows.Add(11, "M1", "Machine 1", "-", "-", "0", "0:30", #2026-01-05 08:00:00#, #2026-01-05 08:30:00#, 0, 1800)
+        stops.Rows.Add(12, "M1", "Machine 1", "-", "-", "0", "0:45", #2026-01-05 09:00:00#, #2026-01-05 09:45:00#, 0, 2700)
+        answer.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_stop_without_stop_reason.xml"), XmlWriteMode.WriteSchema)
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        ' The uncoded stops listed, the first one chosen, then its edit icon.
+        Raise(DirectCast(Member(etouch, "lblSuo"), Control), "Click")
+        Assert.Equal("M1", Text("lblStop_reason_hst_machine2"))
+        Raise(DirectCast(Member(etouch, "lblStop_reason_hst_start1"), Control), "Click")
+        Raise(DirectCast(Member(etouch, "picStop_reason_hst_edit1"), Control), "Click")
+
+        Dim starts As Date() = DirectCast(Member(etouch, "stop_reason_hst_start"), Date())
+        Assert.EndsWith(": " & CStr(starts(0)), Text("lblStop_reason_desc_start"))
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
