@@ -565,17 +565,19 @@ Public Class ucSF255_start_order_by_barcode
                 End If
 
                 ' The lookup uses a 10 s timeout. The start call gets 120 s, and the previous
-                ' timeout is saved so it can be put back after a success.
+                ' timeout is saved so it can be put back after the call.
                 iObj_ws_timeout = objws.Timeout
                 objws.Timeout = 120000
-                ' Any reply that contains "OK" anywhere counts as success.
-                If objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, out, strMachine_id, "fensavo_eTouch", False, "", False, False, False).Contains("OK") Then
-                    bolRes = True
-                Else
-                    Return False
-                End If
-
-                objws.Timeout = iObj_ws_timeout
+                Try
+                    ' Any reply that contains "OK" anywhere counts as success.
+                    If objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, out, strMachine_id, "fensavo_eTouch", False, "", False, False, False).Contains("OK") Then
+                        bolRes = True
+                    Else
+                        Return False
+                    End If
+                Finally
+                    objws.Timeout = iObj_ws_timeout
+                End Try
 
             End If
 
