@@ -574,7 +574,11 @@ Public Class ucSF302
             iObj_ws_timeout = objws.Timeout
             objws.Timeout = 120000
 
-            strCallStatus = objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, strIn, strMachine_id, "fensavo_eTouch", False, "", False, False, False)
+            Try
+                strCallStatus = objws.fensavo_start_work_order_21_4_0(StrCompany_id, StrCompany_key, strIn, strMachine_id, "fensavo_eTouch", False, "", False, False, False)
+            Finally
+                objws.Timeout = iObj_ws_timeout
+            End Try
 
             ' Any reply containing "OK" counts as a started order.
             If strCallStatus.Contains("OK") Then
