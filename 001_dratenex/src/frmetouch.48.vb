@@ -338,10 +338,9 @@ Partial Public Class frmetouch
 
             Dim dtmStart As Date = this_week_start_date(0)
 
-            ' Cuts the start back to midnight by keeping the first 10 characters of the culture's
-            ' date text. This relies on ToString starting with a 10-character date, as in
-            ' yyyy-MM-dd.
-            dtmStart = CDate(Strings.Left(dtmStart.ToString, 10) & " 00:00:00")
+            ' Cuts the start back to midnight on the date value itself, so the current culture's
+            ' date format does not matter.
+            dtmStart = dtmStart.Date
 
             ' The period runs from midnight on the start day up to the present moment.
             Dim dtmEnd As Date = Now
