@@ -321,12 +321,11 @@ Partial Public Class frmMy_day
         Dim strTemp As Date
         ' bolToday switches on each press, so the button alternates between yesterday and today.
         If bolToday Then
-            ' The first ten characters of Now.ToString are taken as the date part, which relies on
-            ' a ten-character short date. Yesterday then spans 00:00:00 to 23:59:59 the day
-            ' before.
-            strTemp = CDate(Strings.Left(Now.ToString, 10) & " " & "00:00:00") '-24 hours
+            ' The date part is taken from Today, so the current culture's date format does not
+            ' matter. Yesterday then spans 00:00:00 to 23:59:59 the day before.
+            strTemp = Today '-24 hours
             dteStart_date = DateAdd(DateInterval.Day, -1, strTemp)
-            strTemp = CDate(Strings.Left(Now.ToString, 10) & " " & "23:59:59") '-24 hours
+            strTemp = Today.Add(New TimeSpan(23, 59, 59)) '-24 hours
             dteStop_date = DateAdd(DateInterval.Day, -1, strTemp)
             lblMy_day_head.Text = "Min dag, " & strMachine_description & " igår"
             btnChange_day.Text = "Byt till idag"
