@@ -93,6 +93,40 @@ Public Class EtouchScrapTests
         Assert.Contains("card_no=""C1001"", scrap_reason=""SS"", scrap_qty=""15""", scrap)
     End Sub
 
+    <Fact>
+    Public Sub A_scrap_saved_with_special_function_97_reaches_the_backend_under_the_chosen_reason()
+        ' Special function 97 (scrap by cycle quantity) reports the scrap on each running card.
+        Dim functions As DataSet = JsonAnswer()
+        functions.Tables.Add("special_functions").Columns.Add("sf", GetType(String))
+        functions.Tables("special_functions").Rows.Add("97")
+        functions.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_machine_special_functions.xml"), XmlWriteMode.WriteSchema)
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_receive_scrap_2_3_H.txt"), "OK")
+        ' A calendar without end, so the terminal starts on its order page, not on a calendar warning.
+        WriteTable(dataFolder, "fensavo_get_valid_calendars", "object_calendar_schedule_machine_view", {"object_no", "stop_date"}, {"M1", DBNull.Value})
+
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+        ' The running order chosen, its scrap page: reason K2 (Dent), 3 pieces, then save.
+        Raise(DirectCast(Member("r_porder_1"), Control), "Click")
+        DirectCast(Member("scrap_menu"), ToolStripButton).PerformClick()
+        Assert.Same(Member("tabpReport_scrap"), DirectCast(Member("tabeTouch"), TabControl).SelectedTab)
+        DirectCast(Member("lstScrap_reason"), ListBox).SelectedIndex = 1
+        DirectCast(Member("scrap_qty"), Control).Text = "3"
+        ' The summary of the reported cards comes as a message box.
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        DirectCast(Member("btnScrap_save"), Button).PerformClick()
+        timer.Stop()
+
+        Dim scrap As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("fensavo_receive_scrap_2_3_H("))
+        Assert.Contains("card_no=""C1001"", scrap_reason=""K2""", scrap)
+    End Sub
+
     Private Sub StartEtouch()
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)
