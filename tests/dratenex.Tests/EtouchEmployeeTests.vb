@@ -78,6 +78,25 @@ Public Class EtouchEmployeeTests
         Assert.Contains("Anna Berg", DirectCast(Member("lstManAtMachine_signed_in"), ListBox).Items.Cast(Of Object)().Select(Function(i) i.ToString()))
     End Sub
 
+    <Fact>
+    Public Sub A_sign_in_the_backend_refuses_without_a_translation_shows_its_message_and_keeps_the_number()
+        ' The back-end refuses the sign-in with a message but no translation id.
+        JsonAnswer(1, "Not allowed").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.sign_in_at_machine.xml"), XmlWriteMode.WriteSchema)
+        StartEtouch()
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
+
+        DirectCast(Member("man_at_machine"), ToolStripButton).PerformClick()
+        For Each key As String In {"btnMan_at_machine_key_4", "btnMan_at_machine_key_7", "btnMan_at_machine_key_1", "btnMan_at_machine_key_1"}
+            DirectCast(Member(key), Button).PerformClick()
+        Next
+        DirectCast(Member("btnManAtMachine_sign_in"), Button).PerformClick()
+
+        WaitFor(Function() Journal().Contains("function_name=""sign_in_at_machine"""), 60)
+        ' The operator is told, and the number stays for another try.
+        Assert.Contains("Not allowed", Application.OpenForms.OfType(Of Global.dratenex.frmThree_second_message)().Select(Function(f) f.message))
+        Assert.Equal("4711", Text("txtMan_at_machine_id"))
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
