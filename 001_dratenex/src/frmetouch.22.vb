@@ -212,7 +212,7 @@ Partial Public Class frmetouch
                         frmSign_in.show_input_form(strCurrent_employee_no, "tabpInput_long_text", tlFensavo, Nothing, Nothing, 10, tlFensavo.Tl(582) & " " & LCase(tlFensavo.Tl(763)), tlFensavo.Tl(582) & " " & LCase(tlFensavo.Tl(763)) & ":", 0, 0, Nothing, "", Nothing, Nothing, "", False, False, Nothing, Nothing, False, False, IIf(special_function209_Status = "active", True, False), 0, "", False)
                         If strErp_connection_type = "1" Then
                             dsUSer = objws.fensavo_get_employee_signed_in_Monitor(StrCompany_id, StrCompany_key, strCurrent_employee_no)
-                            If Not IsNothing(dsUSer) And dsUSer.Tables(0).Rows.Count > 0 Then
+                            If Not IsNothing(dsUSer) AndAlso dsUSer.Tables(0).Rows.Count > 0 Then
                                 bolTMP = True
                             Else
                                 MsgBox(tlFensavo.Tl(3563).Replace("[-]", "[" & strCurrent_employee_no & "]"), MsgBoxStyle.Exclamation, tlFensavo.Tl(3564))
