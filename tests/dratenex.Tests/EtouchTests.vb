@@ -43,7 +43,8 @@ Public Class EtouchTests
         Raise(DirectCast(Member(etouch, "p_porder_1"), Control), "Click")
         DirectCast(Member(etouch, "start_torder"), Button).PerformClick()
         WaitFor(Function() Journal(dataFolder).Contains("function_name=""start_work_order"""), 60)
-        Assert.Contains("json_data=""{""machine_id"":""M1"",""card_no"":""C1002""", Journal(dataFolder))
+        ' The planned order's cavity count (insatser 1 in the stand-in's data) goes with it.
+        Assert.Contains("json_data=""{""insatser"":""1"",""machine_id"":""M1"",""card_no"":""C1002""", Journal(dataFolder))
 
         ' The running order chosen, its good quantity page: 1, 2 on its keypad, then save.
         Raise(DirectCast(Member(etouch, "r_porder_1"), Control), "Click")
