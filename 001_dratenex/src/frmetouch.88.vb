@@ -369,7 +369,7 @@ Partial Public Class frmetouch
                 Else
                     If selected_planned <> 0 Then
                         ' The planned index is counted from first_planned_order.
-                        strCard_no = p_cardno(selected_planned + first_planned_order)
+                        strCard_no = p_cardno(selected_planned + first_planned_order - 1)
                         frmSF120.order_is_running = False
                     Else
                         MsgBox(tlFensavo.Tl(2688), MsgBoxStyle.Exclamation, "Fensavo - eTouch")
