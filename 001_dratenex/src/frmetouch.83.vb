@@ -318,7 +318,8 @@ Partial Public Class frmetouch
 
 
                     ' Mha Fensavo sign in ..
-                    If objws.fensavo_get_employee_signed_in_Fensavo(StrCompany_id, StrCompany_key, strCommand) = "" Then
+                    strhelp = objws.fensavo_get_employee_signed_in_Fensavo(StrCompany_id, StrCompany_key, strCommand)
+                    If strhelp = "" Then
                         ' An employee signed in nowhere is signed in through the manual sign-in
                         ' button handler, which reads txtMan_at_machine_id.
                         logg("evaluate_input_expression : Call was made to fensavo_get_employee_signed_in_Fensavo, with strCommand : " + strCommand + ", resulting in call to btnManAtMachine_sign_in_Click (signing IN employee)...")
@@ -333,14 +334,13 @@ Partial Public Class frmetouch
 
                 Else
 
-                    ' Otherwise the employee is signed out at this machine (strMachine_id),
-                    ' whatever machine the lookup returned.
+                    ' Otherwise the employee is signed out at the machine the lookup returned.
 
                     Dim FensavoReturnData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.sign_out_employee_at_machine)
 
                     Dim ReturnValue As New FensavoReturnData
 
-                    FensavoReturnData.AddValue("machine_id", strMachine_id)
+                    FensavoReturnData.AddValue("machine_id", strhelp)
                     FensavoReturnData.AddValue("employee_id", strCommand)
                     FensavoReturnData.AddValue("logg_message", "Signed out in eTouch at machine" + strMachine_id)
                     FensavoReturnData.AddValue("dbg", IIf(StrCompany_id = "1001", True, False))
