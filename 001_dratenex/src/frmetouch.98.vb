@@ -395,7 +395,7 @@ Partial Public Class frmetouch
                 ' Nothing through the empty Catch.
                 Return dsOrders.Tables(0).Select("card_no='" & r_cardno(selected_running).ToString & "'")(0)
             ElseIf selected_planned <> 0 Then
-                Return dsP_order.Tables(0).Select("card_no='" & p_cardno(selected_planned).ToString & "'")(0)
+                Return dsP_order.Tables(0).Select("card_no='" & p_cardno(selected_planned + first_planned_order - 1).ToString & "'")(0)
             ElseIf special_function99_status = "active" Then
                 Return sf99_selected_row
             ElseIf special_function214_status = "active" Then
