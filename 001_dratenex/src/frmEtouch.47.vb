@@ -199,7 +199,7 @@ Partial Public Class frmetouch
             If bolChoose_running_orders = True Then scrap_card = r_cardno(intChoose_running_orders)
             ' This assignment comes last, so a planned selection replaces any running card chosen
             ' above.
-            If selected_planned <> 0 Then scrap_card = p_cardno(selected_planned)
+            If selected_planned <> 0 Then scrap_card = p_cardno(selected_planned + first_planned_order - 1)
             If Not scrap_card = "0" Then
 
                 ' When intEnter_scrap is 2 the operator has to identify on the employee tab first.
