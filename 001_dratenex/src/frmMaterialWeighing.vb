@@ -115,10 +115,10 @@ Public Class frmMaterialWeighing
 
         If IsNumeric(Trim(txtMaterialWeighing_scrap_weight.Text)) And dblMaterialWeight > 0 And dblMaterialWidth > 0 Then
             ' Scrap metres = (grams / 1000) / (width / 100 * weight / 1000). Example: 500 g at
-            ' width 57 and weight 80 gives 0.5 / 0.0456 = 10.96, shown as 11. A dot from the
-            ' keypad is turned into a comma before CDbl, so parsing expects a comma-decimal
-            ' culture. CInt rounds halves to the nearest even number.
-            lblMaterialWeighing_scrap_amount.Text = CInt(CDbl(txtMaterialWeighing_scrap_weight.Text.Replace(".", ",")) / 1000 / (dblMaterialWidth / 100 * dblMaterialWeight / 1000))
+            ' width 57 and weight 80 gives 0.5 / 0.0456 = 10.96, shown as 11. StringToDouble reads
+            ' a dot or a comma from the keypad on any culture. CInt rounds halves to the nearest
+            ' even number.
+            lblMaterialWeighing_scrap_amount.Text = CInt(StringToDouble(txtMaterialWeighing_scrap_weight.Text) / 1000 / (dblMaterialWidth / 100 * dblMaterialWeight / 1000))
 
         Else
             lblMaterialWeighing_scrap_amount.Text = "0"
@@ -363,7 +363,7 @@ Public Class frmMaterialWeighing
 
                 dblMaterial_weight = get_material_weight()
                 dblMaterial_width = get_material_width()
-                dblMaterial_weight_to_scrap = If(IsNumeric(txtMaterialWeighing_scrap_weight.Text), CDbl(txtMaterialWeighing_scrap_weight.Text.Replace(".", ",")), 0)
+                dblMaterial_weight_to_scrap = If(IsNumeric(txtMaterialWeighing_scrap_weight.Text), StringToDouble(txtMaterialWeighing_scrap_weight.Text), 0)
                 ' The value sent is the rounded metre count from the label, not a fresh
                 ' calculation. Weight and width come from the button colours, so an unselected
                 ' group sends -1. Any reply other than "OK" (in any case) is treated as a failure.
