@@ -234,18 +234,19 @@ Public Class frmScrap_by_part_structure
         Try
             'kollar om det finns några rader som inte har markerats så de kan returneras till materialarean
             While iLoop < Me.dgvScrap_by_structure.Rows.Count
+                Dim drMaterial As DataRow = dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag)
                 'kontrollerar att aktuell rad är synlig, dvs inte har filtrerats bort av något av filtrena
                 If Not dgvScrap_by_structure.Rows(iLoop).Visible Then
                     ' Hidden rows are listed with their quantity whether or not they are marked.
                     ' Values are rounded to 2 decimals here only; the report sends the unrounded
                     ' value.
-                    strText += tlFensavo.Tl(1704) & ":" & dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_no") & vbCrLf & " " & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("struct_qty"), 2) & vbCrLf
+                    strText += tlFensavo.Tl(1704) & ":" & drMaterial.Item("material_no") & vbCrLf & " " & Math.Round(intScrap_multiplier * drMaterial.Item("struct_qty"), 2) & vbCrLf
                     bolMarked = True
                 Else
                     If dgvScrap_by_structure.Rows(iLoop).Cells("selected").Value = "X" Then
-                        strText += dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_no") & " " & dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("material_desc") & vbCrLf
+                        strText += drMaterial.Item("material_no") & " " & drMaterial.Item("material_desc") & vbCrLf
                         bolMarked = True
-                        strText += tlFensavo.Tl(1675) & ":" & Math.Round(intScrap_multiplier * dsMaterials.Tables(0).Rows(dgvScrap_by_structure.Rows(iLoop).Tag).Item("struct_qty"), 2) & vbCrLf
+                        strText += tlFensavo.Tl(1675) & ":" & Math.Round(intScrap_multiplier * drMaterial.Item("struct_qty"), 2) & vbCrLf
                         strText += "----------------------" & vbCrLf
                     End If
                 End If
