@@ -26,22 +26,33 @@ Public Class CavityTests
         server = StandInBackend.Start(port, Path.Combine(root, "backend"))
         PointClientAtServer(port)
 
-        ' No running order (the stand-in's empty answer): Load closes and disposes the form. The
-        ' program sends UI thread exceptions to frmDashboard.UIThread_exception (modStart), which ends it.
+        ' No running order (the stand-in's empty answer): once Load has returned, the form closes,
+        ' and show_frmCavities_maintenance disposes it. One still open after 5 s is closed, and the
+        ' test fails. The program sends UI thread exceptions to frmDashboard.UIThread_exception
+        ' (modStart), which ends it.
         Dim errors As New List(Of Exception)
         Dim handler As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
         AddHandler Application.ThreadException, handler
         Dim frmCavities As New Global.dratenex.frmCavities_maintenance
+        Dim stillOpen As New System.Windows.Forms.Timer With {.Interval = 5000}
+        Dim bolStill_open As Boolean = False
         Try
             frmCavities.prpMachine_id = "M1"
             frmCavities.prpCard_no = "C1"
-            AddHandler frmCavities.Shown, Sub() frmCavities.Close()
+            AddHandler stillOpen.Tick, Sub()
+                                           stillOpen.Stop()
+                                           bolStill_open = True
+                                           frmCavities.Close()
+                                       End Sub
+            AddHandler frmCavities.Shown, Sub() stillOpen.Start()
             frmCavities.show_frmCavities_maintenance("demo", "dratenex", "M1", "C1")
         Finally
+            stillOpen.Dispose()
             RemoveHandler Application.ThreadException, handler
         End Try
 
         Assert.Empty(errors)
+        Assert.False(bolStill_open)
         Assert.True(frmCavities.IsDisposed)
         Assert.Contains("Service1.fensavo_get_running_order_by_card_no(company_id=", Journal(Path.Combine(root, "backend")))
     End Sub
