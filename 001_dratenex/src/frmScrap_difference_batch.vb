@@ -171,15 +171,15 @@ Public Class frmScrap_difference_batch
 
         Try
             While index < ws_ds.Tables(0).Rows.Count
-                ' A row counts as marked only when its back color is MARK_COLOR. The grid row for
-                ' table row i is the one whose Tag is i, which load_scrap_from_ds sets when it adds
+                ' A row counts as marked only when its back color is MARK_COLOR. Each grid row's
+                ' Tag holds the index of its table row, which load_scrap_from_ds sets when it adds
                 ' exactly one grid row per table row, so sorting the grid keeps the match.
-                Dim grid_row As DataGridViewRow = grid_row_for_table_index(index)
-                If grid_row.DefaultCellStyle.BackColor.Name <> MARK_COLOR.Name Then
-                    ws_ds.Tables(0).Rows(index)("marked_for_deletion") = "1"
+                Dim table_row As DataRow = ws_ds.Tables(0).Rows(dgvScrap_difference.Rows(index).Tag)
+                If dgvScrap_difference.Rows(index).DefaultCellStyle.BackColor.Name <> MARK_COLOR.Name Then
+                    table_row("marked_for_deletion") = "1"
                 Else
-                    ws_ds.Tables(0).Rows(index)("marked_for_deletion") = "0"
-                    ws_ds.Tables(0).Rows(index)("qty") = grid_row.Cells("corrected_qty").Value
+                    table_row("marked_for_deletion") = "0"
+                    table_row("qty") = dgvScrap_difference.Rows(index).Cells("corrected_qty").Value
                 End If
 
                 index += 1
@@ -203,15 +203,6 @@ Public Class frmScrap_difference_batch
         End Try
 
         Return ws_ds
-    End Function
-
-    Private Function grid_row_for_table_index(table_index As Integer) As DataGridViewRow
-        For Each row As DataGridViewRow In dgvScrap_difference.Rows
-            If row.Tag IsNot Nothing AndAlso CInt(row.Tag) = table_index Then
-                Return row
-            End If
-        Next
-        Return Nothing
     End Function
 
     ''' <summary>
