@@ -909,6 +909,7 @@ Partial Public Class frmClient
             frmProcess_values.card_no = strCard_no
             frmProcess_values.app_starting_me = StrApp
             frmProcess_values.ShowDialog(Me)
+            frmProcess_values.Dispose()
         Catch ex As Exception
             logg("Error occured in frmClient - tsbtnParts_details2_process_details_Click, message: " & ex.Message)
         End Try

@@ -90,10 +90,7 @@ Public Class frmShow_process_values
             If Not ds_is_valid(ds) Then
                 MsgBox(tlFensavo.Tl(555), MsgBoxStyle.Information, "Fensavo Client")
 
-                Me.BeginInvoke(New MethodInvoker(Sub()
-                                                     Me.Close()
-                                                     Me.Dispose()
-                                                 End Sub))
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
 
                 Exit Sub
             End If

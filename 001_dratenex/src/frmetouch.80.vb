@@ -188,6 +188,7 @@ Partial Public Class frmetouch
             ' The process-value dialog is opened at the same size as this form.
             frm_process_value.Size = Me.Size
             frm_process_value.ShowDialog()
+            frm_process_value.Dispose()
 
         Catch ex As Exception
         End Try
