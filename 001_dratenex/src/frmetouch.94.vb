@@ -51,6 +51,8 @@ Partial Public Class frmetouch
             frm_machine_settings.ShowDialog(Me)
         Catch ex As Exception
             logg("Errors occurred in other_menu_SF153_machine_Click, message : " & ex.Message)
+        Finally
+            frm_machine_settings.Dispose()
         End Try
 
     End Sub
@@ -61,6 +63,8 @@ Partial Public Class frmetouch
             frm_part_settings.ShowDialog(Me)
         Catch ex As Exception
             logg("Errors occurred in other_menu_SF153_part_Click, message : " & ex.Message)
+        Finally
+            frm_part_settings.Dispose()
         End Try
 
     End Sub
@@ -277,12 +281,15 @@ Partial Public Class frmetouch
                                         End If
                                         i += 1
                                     End While
+                                    proc.Dispose()
                                 Case ".pdf"
                                     pdfPrinterSettings.PageOrientation = DevExpress.Pdf.PdfPrintPageOrientation.Auto
                                     pdfPrinterSettings.PrintingDpi = 600
-                                    dxpPDF_viewer.LoadDocument(drDocument("document_path"))
-                                    dxpPDF_viewer.Print(pdfPrinterSettings)
-                                    dxpPDF_viewer.CloseDocument()
+                                    Me.Invoke(New MethodInvoker(Sub()
+                                                                    dxpPDF_viewer.LoadDocument(drDocument("document_path"))
+                                                                    dxpPDF_viewer.Print(pdfPrinterSettings)
+                                                                    dxpPDF_viewer.CloseDocument()
+                                                                End Sub))
                             End Select
                         End If
                     Catch ex As Exception
@@ -367,8 +374,10 @@ Partial Public Class frmetouch
             logg("Errors occurred in bgwSF166_get_materials_DoWork, message : " & ex.Message)
             ' Switching the timer off and on restarts its interval, so the fetch is tried again
             ' one full interval later.
-            tmrSF166.Enabled = False
-            tmrSF166.Enabled = True
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 tmrSF166.Enabled = False
+                                                 tmrSF166.Enabled = True
+                                             End Sub))
         Finally
             objws.Timeout = orgTimeOut
 
@@ -449,6 +458,7 @@ Partial Public Class frmetouch
                                 End If
                                 i += 1
                             End While
+                            proc.Dispose()
 
 
                         End If
@@ -516,7 +526,7 @@ Partial Public Class frmetouch
                 MsgBox("Ingen order körs, EB rapportering kan ej visas.", MsgBoxStyle.Exclamation, StrApp)
             End If
         Catch ex As Exception
-
+            logg("Errors occurred in show_SF17_form, message : " & ex.Message)
         End Try
 
     End Sub
@@ -525,7 +535,9 @@ Partial Public Class frmetouch
         Try
             frm.ShowDialog()
         Catch ex As Exception
-
+            logg("Errors occurred in other_menu_SF176_exceptions_calendar_Click, message : " & ex.Message)
+        Finally
+            frm.Dispose()
         End Try
     End Sub
 End Class
