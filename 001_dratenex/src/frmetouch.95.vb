@@ -539,7 +539,7 @@ Partial Public Class frmetouch
             ufrmImport_material_usage.ShowDialog()
 
         Catch ex As Exception
-
+            logg("Errors occurred in btnSF220_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         Finally
 
         End Try
