@@ -50,7 +50,7 @@ Partial Public Class frmetouch
             get_extended_stop_reason_history(True, stop_reason_history_alternative_interval.none)
             paint_panel_background_from_ds()
         Catch ex As Exception
-
+            logg("Errors occurred in btnHide_short_stops_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         Finally
             ' This runs even when an exception was swallowed, so the touch screen always repaints
             ' the button.
@@ -127,7 +127,8 @@ Partial Public Class frmetouch
                 show_three_second_message(tlFensavo.Tl(5369), ParentForm, Nothing, 5)
             End If
         Catch ex As Exception
-
+            logg("Errors occurred in run_SF246_routine, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            show_three_second_message(tlFensavo.Tl(5369), ParentForm, Nothing, 5)
         End Try
     End Sub
     Private Sub txtStart_order_by_parts_quantity_MouseDown(sender As Object, e As MouseEventArgs) Handles txtStart_order_by_parts_quantity.MouseDown
@@ -180,8 +181,8 @@ Partial Public Class frmetouch
                 show_three_second_message(tlFensavo.Tl(2570), ParentForm)
                 Exit Sub
             Else
-                card_no = selected_row.Item("card_no")
-                wo = selected_row.Item("work_order_no")
+                card_no = selected_row.Item("card_no").ToString
+                wo = selected_row.Item("work_order_no").ToString
                 ' Both a card number and a work order are needed before the flag form opens.
                 If wo = "" Or card_no = "" Then
                     show_three_second_message(tlFensavo.Tl(3808), ParentForm)
@@ -194,7 +195,7 @@ Partial Public Class frmetouch
             End If
 
         Catch ex As Exception
-
+            logg("Errors occurred in btnSF247_pallet_flag_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
@@ -214,8 +215,9 @@ Partial Public Class frmetouch
             ' Work orders whose first character is "P" run the container in single flag mode. The
             ' caller has already rejected an empty work order.
             bolSingle_flag = IIf(wo.Substring(0, 1) = "P", True, False)
-            ucMain.gcTitle.Text = tlFensavo.Tl(5437)
+            If ucMain IsNot Nothing Then ucMain.Dispose()
             ucMain = New ucSF247_container(IIf(mode = "PRINT", ucSF247_container.SF247_run_mode.PRINT, ucSF247_container.SF247_run_mode.TRACE), bolSingle_flag, True)
+            ucMain.gcTitle.Text = tlFensavo.Tl(5437)
             Dim last_pallet_flag As Integer = objws.fensavo_get_last_pallet_flag_ID_by_card_no(StrCompany_id, StrCompany_key, card_no)
             ' TRACE always starts from flag 0, so only PRINT needs a previous pallet flag for the
             ' card.
@@ -246,6 +248,7 @@ Partial Public Class frmetouch
             back_to_main_tab.Enabled = True
             tmrControl.Enabled = True
             verify_machine_status.Enabled = True
+            tmp.Dispose()
         End Try
     End Sub
 
@@ -353,8 +356,11 @@ Partial Public Class frmetouch
 
                 Dim strPrint_command As String
                 strPrint_command = get_sf259_material_receipt_string(strLast_card_no_selected, strMachine_id, bolSelected_planned, strSelected_p_order)
-                ' The confirmation below is shown without checking what this call returns.
-                objws.fensavo_save_print_command(StrCompany_id, StrCompany_key, strPrint_command, Now.ToString("yyyy-MM-dd HH:mm:ss"), strLast_wo_selected, "material_receipt_SF259")
+                ' The confirmation below is shown only when this call returns True.
+                If objws.fensavo_save_print_command(StrCompany_id, StrCompany_key, strPrint_command, Now.ToString("yyyy-MM-dd HH:mm:ss"), strLast_wo_selected, "material_receipt_SF259").ToString <> "True" Then
+                    logg("Failed saving print command in frmetouch - tsbtnSF259_material_receipt_click", Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                    Exit Sub
+                End If
                 Dim frmThree_second_message2 As New frmThree_second_message With {
                     .StartPosition = FormStartPosition.CenterScreen,
                     .text_align = "middlecenter",
@@ -463,7 +469,7 @@ Partial Public Class frmetouch
                     While e.MoveNext
                         Dim row As DataRow = e.Current
                         If row.Table.Columns.Contains("next_op_card_no") Then
-                            If Trim(row.Item("next_op_card_no").ToString) = Trim(card_no) Then
+                            If Trim(row.Item("card_no").ToString) = Trim(card_no) Then
                                 next_card_no = IIf(IsDBNull(row.Item("next_op_card_no")), "", Trim(row.Item("next_op_card_no").ToString))
                             End If
                         End If
