@@ -179,6 +179,7 @@ Partial Public Class frmetouch
 
                 sf278_ucSF278.show_form()
                 sf278_display_form.ShowDialog()
+                sf278_display_form.Dispose()
             End If
         Catch ex As Exception
         Finally
@@ -448,6 +449,7 @@ Partial Public Class frmetouch
 
             frmGood_qty_report.ShowDialog()
             update_form_size_by_name("eTouch_good_qty_report", frmGood_qty_report, strMachine_id, "write")
+            frmGood_qty_report.Dispose()
         Catch ex As Exception
             logg("Errors occurred in show_new_machinelist, message : " & ex.Message)
         End Try
@@ -534,6 +536,7 @@ Partial Public Class frmetouch
                 ' the control.
                 arrData(0) = ucFensavo.available_cavities
                 arrData(1) = ucFensavo.used_cavities
+                frmSylabex.Dispose()
                 Return arrData
 
             End With
@@ -580,6 +583,7 @@ Partial Public Class frmetouch
             End With
 
             frmSF06_personnel_scan.ShowDialog()
+            frmSF06_personnel_scan.Dispose()
 
         Catch ex As Exception
 
