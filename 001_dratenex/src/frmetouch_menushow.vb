@@ -20,6 +20,7 @@ Partial Public Class frmetouch
     Private special_function192_status As String
     Private special_function223_status As String
     Private special_function349_status As String
+    Private bolSF180_cycle_factor_updating As Boolean
 
     Private Sub other_menu_SF175_Click(sender As Object, e As EventArgs) Handles other_menu_SF175.Click, tsmiChange_manning.Click
         Dim suggestion As New frmSF175_enter_manning_factor
@@ -27,6 +28,7 @@ Partial Public Class frmetouch
         Dim intSF175_selected_rownum As Integer = selected_running
         Dim strSelected_card_no As String = strLast_card_no_selected
         Dim strReturn_message As String = ""
+        Dim bolRestart_sent As Boolean = False
         ' Saved so the 60000 set below applies only to the restart call; Finally restores it, also
         ' on the Exit Sub paths inside this Try.
         Dim intSaved_ws_time_out As Integer = objws.Timeout
@@ -56,6 +58,7 @@ Partial Public Class frmetouch
                     arr(0) = "man_factor_run" & ";" & suggestion.suggested_man_factor_run.ToString.Replace(",", ".")
                     arr(1) = "man_factor_setup" & ";" & suggestion.suggested_man_factor_setup.ToString.Replace(",", ".")
                     objws.Timeout = 60000
+                    bolRestart_sent = True
                     strReturn_message = objws.fensavo_restart_order_with_new_data(modShared.StrCompany_id, modShared.StrCompany_key, strMachine_id, strSelected_card_no, arr)
                     ' objSF270 is reloaded only when SF270 is "active" and the control exists and
                     ' is not disposed.
@@ -75,9 +78,9 @@ Partial Public Class frmetouch
         Try
 
 
-            ' strReturn_message stays "" unless the restart call ran, and the comparison ignores
-            ' case, so any other path that reaches here also shows message 5978.
-            If UCase(strReturn_message) <> "OK" Then
+            ' Message 5978 is shown only when the restart call was sent and did not answer "OK";
+            ' the comparison ignores case.
+            If bolRestart_sent AndAlso UCase(strReturn_message) <> "OK" Then
                 MsgBox(tlFensavo.Tl(5978), 0 + 16, StrApp)
             End If
         Catch ex As Exception
@@ -164,10 +167,16 @@ Partial Public Class frmetouch
     Private Sub txtStart_orders_by_parts_SF6_unit_qty_TextChanged(sender As Object, e As EventArgs) Handles txtStart_orders_by_parts_SF180_cycle_factor.TextChanged
 
 
+        If bolSF180_cycle_factor_updating Then Exit Sub
         If tabeTouch.SelectedTab.Name = "tabpStart_order_by_parts" Then
             ' The text is replaced through the numeric input only while the start-by-parts tab is
             ' shown; changes on other tabs are kept as they are.
-            txtStart_orders_by_parts_SF180_cycle_factor.Text = get_user_input_numerical(txtStart_orders_by_parts_SF180_cycle_factor, tlFensavo.Tl(4110))
+            bolSF180_cycle_factor_updating = True
+            Try
+                txtStart_orders_by_parts_SF180_cycle_factor.Text = get_user_input_numerical(txtStart_orders_by_parts_SF180_cycle_factor, tlFensavo.Tl(4110))
+            Finally
+                bolSF180_cycle_factor_updating = False
+            End Try
         End If
     End Sub
 
@@ -361,10 +370,10 @@ Partial Public Class frmetouch
         Dim ret As String = "Error"
 
         Try
-            ' Printer number 0 becomes 2, so the IIf in the call below always passes
-            ' intPrinter_no. Returns "Error" when the call throws.
+            ' Printer number 0 becomes 2, and a copy count of 0 is sent as 1. Returns "Error"
+            ' when the call throws.
             intPrinter_no = IIf(intPrinter_no = 0, 2, intPrinter_no)
-            ret = objws.fensavo_print_pyramid_pallet_flag_via_ws(StrCompany_id, StrCompany_key, "", strWo, strOp, intPrinter_no, dblPallet_prod_qty, strSign, IIf(intPrinter_no = 0, 1, intPrinter_no))
+            ret = objws.fensavo_print_pyramid_pallet_flag_via_ws(StrCompany_id, StrCompany_key, "", strWo, strOp, intPrinter_no, dblPallet_prod_qty, strSign, IIf(intCopies = 0, 1, intCopies))
         Catch ex As Exception
             logg("Errors occurred in fensavo_print_pyramid_pallet_flag_via_ws, message : " + ex.Message.ToString)
         End Try
@@ -414,7 +423,7 @@ Partial Public Class frmetouch
                 Dim d As New delegate_refresh_etouch_running_order_externally(AddressOf refresh_etouch_running_order_externally)
                 ' BeginInvoke queues the call on the UI thread and returns at once, so a caller on
                 ' another thread does not wait for the refresh.
-                Me.BeginInvoke(d, New Object() {New Object})
+                Me.BeginInvoke(d, New Object() {True})
             Else
                 picRefresh_all_running_orders_Click_1(Nothing, Nothing)
             End If
