@@ -200,12 +200,21 @@ Partial Public Class frmetouch
             logg("Error get_scrap_history(), " & ex.Message)
         End Try
 
-        ' The arrays are not resized here. They keep the size set by the last get_scrap_history
-        ' call, so they must hold at least Rows.Count + 1 elements for this loop and for
-        ' fill_scrap_history.
+        ' The arrays are resized as in get_scrap_history, to Rows.Count + 1 elements, so no
+        ' record from an earlier load is left at index Rows.Count for fill_scrap_history.
         Try
             If Not IsNothing(ds1) Then
                 number_of_posts = ds1.Tables("object_scrap_history_view").Rows.Count
+                ReDim scrap_hst_record_no(number_of_posts)
+                ReDim scrap_hst_description(number_of_posts)
+                ReDim scrap_hst_part_no(number_of_posts)
+                ReDim scrap_hst_work_order_no(number_of_posts)
+                ReDim scrap_hst_scrap_qty(number_of_posts)
+                ReDim scrap_hst_card_no(number_of_posts)
+                ReDim scrap_hst_trans_time(number_of_posts)
+                ReDim scrap_hst_good_qty(number_of_posts)
+                ReDim scrap_hst_employee(number_of_posts)
+                ReDim scrap_hst_note(number_of_posts)
                 For Each dr As DataRow In ds1.Tables("object_scrap_history_view").Rows
                     scrap_hst_record_no(i) = ds1.Tables("object_scrap_history_view").Rows(i).Item("record_no")
                     If Not IsDBNull(ds1.Tables("object_scrap_history_view").Rows(i).Item("description")) Then
@@ -218,8 +227,8 @@ Partial Public Class frmetouch
                     Else
                         scrap_hst_part_no(i) = "-"
                     End If
-                    If Not IsDBNull(ds1.Tables("object_scrap_history_view").Rows(i).Item("part_no")) Then
-                        scrap_hst_work_order_no(i) = ds1.Tables("object_scrap_history_view").Rows(i).Item("part_no")
+                    If Not IsDBNull(ds1.Tables("object_scrap_history_view").Rows(i).Item("work_order_no")) Then
+                        scrap_hst_work_order_no(i) = ds1.Tables("object_scrap_history_view").Rows(i).Item("work_order_no")
                     Else
                         scrap_hst_work_order_no(i) = "-"
                     End If
