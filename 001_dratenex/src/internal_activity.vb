@@ -1427,10 +1427,10 @@ Public Class Internal_activity
                         Select Case schema.Time_frequency_unit
                             Case "RUN_HOUR"
                                 iavValues.amount_last_scheduled = dblTemp_Current_amount
-                                iavValues.amount_last_scheduled -= iavValues.amount_last_scheduled Mod schema.Amount_amount
+                                iavValues.amount_last_scheduled -= iavValues.amount_last_scheduled Mod schema.Time_frequency_amount
                             Case "CALENDAR_HOUR"
                                 iavValues.amount_last_scheduled = dblTemp_Current_amount
-                                iavValues.amount_last_scheduled -= iavValues.amount_last_scheduled Mod schema.Amount_amount
+                                iavValues.amount_last_scheduled -= iavValues.amount_last_scheduled Mod schema.Time_frequency_amount
                             Case "EACH_HOUR"
                                 iavValues.last_scheduled = iavValues.next_run_scheduled
                         End Select
