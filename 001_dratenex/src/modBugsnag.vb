@@ -13,7 +13,7 @@ Module modBugsnag
         If metadata IsNot Nothing Then
             bugsnagClient.Breadcrumbs.Leave(message, type, metadata)
         Else
-            bugsnagClient.Breadcrumbs.Leave(message)
+            bugsnagClient.Breadcrumbs.Leave(message, type, Nothing)
         End If
     End Sub
 
