@@ -314,7 +314,7 @@ Module modChart
                         strChart = strChart & vbNewLine & tlFensavo.Tl(777) & ": " & tool_id_from & " - " & tool_id_to
                     End If
                 Else
-                    strChart = strCard_no.ToString
+                    strChart = String.Join(", ", strCard_no)
                 End If
                 ' chart_default sets the range scale, so the stacked scale must be set after
                 ' it. A width of 0 keeps the size from the form.
@@ -338,6 +338,7 @@ Module modChart
                 frmReports_graph.chReports.RefreshChart()
                 ' Blocks until the form is closed.
                 frmReports_graph.ShowDialog()
+                frmReports_graph.Dispose()
                 strResult = "ok"
 
             Else
@@ -1227,7 +1228,7 @@ Module modChart
 
             sc.Add(series1)
 
-            If v > number_of_weeks Then Exit For
+            If v >= dsFollow_up_setup.Tables("report_follow_up_setup_per_week").Rows.Count Then Exit For
         Next
         the_chart.SeriesCollection.Add(sc)
         sc(planned_index).Type = SeriesType.Line
@@ -1279,6 +1280,8 @@ Module modChart
                     v = v + 1
                 Next
                 sc.Add(series1)
+            Else
+                v = v + number_of_weeks
             End If
 
             If v > last_week Then Exit For
@@ -1316,17 +1319,17 @@ Module modChart
                 If dsConsumption_tool.Tables("report_consumption_tool_analysis").Rows(load_data_per_time).Item("activity") = "rotate" Then
                     element_run.YValue = dsConsumption_tool.Tables("report_consumption_tool_analysis").Rows(load_data_per_time).Item("prod_qty")
                     rotate.Elements.Add(element_run)
-                    sc.Add(rotate)
                 ElseIf dsConsumption_tool.Tables("report_consumption_tool_analysis").Rows(load_data_per_time).Item("activity") = "change" Then
                     element_run.YValue = dsConsumption_tool.Tables("report_consumption_tool_analysis").Rows(load_data_per_time).Item("prod_qty")
                     change.Elements.Add(element_run)
-                    sc.Add(change)
                 End If
 
                 load_data_per_time += 1
 
             Next
-            Dim n As Integer = load_data_per_time - 1
+            If rotate.Elements.Count > 0 Then sc.Add(rotate)
+            If change.Elements.Count > 0 Then sc.Add(change)
+            Dim n As Integer = sc.Count - 1
             For load_data_per_time = 0 To n
                 the_chart.SeriesCollection.Add(sc(load_data_per_time))
             Next
@@ -1369,8 +1372,6 @@ Module modChart
                     If prod_qty_value > max_prod_qty Then
                         max_prod_qty = prod_qty_value
                     End If
-
-                    max_prod_qty = dsConsumption_tool.Tables("report_consumption_tool_analysis").Rows(load_data_per_time).Item("prod_qty")
 
                     element_run.Marker.Color = Drawing.Color.Black
                     element_run.Marker.Type = ElementMarkerType.GoldSquare
@@ -2142,7 +2143,7 @@ Module modChart
     ''' </summary>
     Sub update_statistics_stop_reason_analys(ByVal username As String, ByRef the_chart As Chart, ByVal type_of_date As Integer, ByVal stop_reason_ds As DataSet, ByVal start_date As Date, ByVal stop_date As Date)
         Dim stop_reason_code As String
-        Dim first_string As Boolean
+        Dim first_string As Boolean = True
         Dim I As Integer = 0
         logg("stopporsaksanalys: 2")
         Dim value_counter As Integer = 0
@@ -2222,8 +2223,8 @@ Module modChart
 
                 series1.Elements.Add(element)
                 I = I + 1
-                sc.Add(series1)
             Next
+            sc.Add(series1)
             first_string = True
             If I >= number_of_weeks Then Exit For
 
@@ -2269,7 +2270,7 @@ Module modChart
     ''' reasons in stop_reasons, and no reason codes are collected.
     ''' </summary>
     Sub update_statistics_stop_reason_analys_selection(ByVal username As String, ByRef the_chart As Chart, ByVal type_of_date As Integer, ByVal stop_reason_ds As DataSet, ByVal stop_reasons As String, ByVal start_date As Date, ByVal stop_date As Date)
-        Dim first_string As Boolean
+        Dim first_string As Boolean = True
         Dim I As Integer = 0
 
         Dim value_counter As Integer = 0
@@ -2335,8 +2336,8 @@ Module modChart
 
                 series1.Elements.Add(element)
                 I = I + 1
-                sc.Add(series1)
             Next
+            sc.Add(series1)
             first_string = True
             If I >= number_of_weeks Then Exit For
 
