@@ -134,7 +134,7 @@ Partial Module modReport
                 strReport_title = ""
             End Try
             ' CInt throws on a non-numeric shift code. The outer Catch then handles it like any
-            ' other failure, and "ok" is returned.
+            ' other failure, and "FAILED" is returned.
             strRes = setup_time_average_report_2(strDepartment_from, strDepartment_description_from, strDepartment_to, strDepartment_description_to, strCategory_from,
                                                   strCategory_description_from, strCategory_to, strCategory_description_to, strZone_from, strZone_description_from, strZone_to, strZone_description_to, strMachine_from,
                                                   strMachine_description_from, strMachine_to, strMachine_description_to, strStart_date, strStop_date, CInt(strShift_from), strShift_description_from, CInt(strShift_to),
@@ -145,9 +145,8 @@ Partial Module modReport
             LeaveBreadCrumbs("Errors occurred modReport - generate_downtime_average_report")
             bugsnagClient.Notify(ex)
         End Try
-        ' Execution reaches this line only after an exception has been logged and sent to Bugsnag.
-        ' A failed build therefore still returns "ok" to the caller.
-        Return "ok"
+        ' Reached only after an exception has been logged and sent to Bugsnag.
+        Return "FAILED"
     End Function
     ''' <summary>
     ''' This builds the stop-reason analysis report. It has no Try, so parse and conversion errors
@@ -188,7 +187,7 @@ Partial Module modReport
             dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " &
                            Date.Parse(get_tag_from_dictionary("dtpStop_time")).ToLongTimeString()
         Else
-            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString()
+            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " & "23:59:59"
         End If
         Dim i As Integer
         Dim strType_of_date As String
@@ -279,7 +278,7 @@ Partial Module modReport
             dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " &
                            Date.Parse(get_tag_from_dictionary("dtpStop_time")).ToLongTimeString()
         Else
-            ' Here a missing stop time gives 23:59:59, so the whole stop day is covered. The other
+            ' Here a missing stop time gives 23:59:59, so the whole stop day is covered. Some other
             ' builders use midnight instead.
             dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " & "23:59:59"
         End If
