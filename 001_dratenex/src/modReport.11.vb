@@ -113,6 +113,7 @@ Partial Module modReport
         strStart_time = Right(get_tag_from_dictionary("dtpStart_time", ""), 9)
         strStart_date = Left(get_tag_from_dictionary("dtpStart_date", ""), 10)
         strStop_time = Right(get_tag_from_dictionary("dtpStop_time", ""), 9)
+        If Not dictXml.ContainsKey("dtpStop_time") Then strStop_time = " 23:59:59"
         strStop_date = Left(get_tag_from_dictionary("dtpStop_date", ""), 10)
         'end parameters
 
@@ -120,7 +121,7 @@ Partial Module modReport
         strStart_date = CDate(strStart_date & " " & strStart_time).ToString("yyyy-MM-dd HH:mm:ss")
         ' Like the start line above, this rebuilds date plus time and formats it as yyyy-MM-dd
         ' HH:mm:ss. That gives both the title and the report a text form that does not depend on
-        ' the culture. A time key that is missing or cannot be parsed makes CDate throw here.
+        ' the culture. A time that cannot be parsed makes CDate throw here.
         strStop_date = CDate(strStop_date & " " & strStop_time).ToString("yyyy-MM-dd HH:mm:ss")
         Dim strTitle As String
         ' Any failure while filling the title placeholders is swallowed, and the report is then
