@@ -62,11 +62,12 @@ Partial Module modReport
         Dim title_standard_text As String = ""
         Dim sort_appendix As String = ""
         Dim run_time_seconds As Double
+        Dim intTimeout As Integer
 
         Try
 
             Dim dsData As DataSet
-            Dim intTimeout As Integer = objws.Timeout
+            intTimeout = objws.Timeout
             objws.Timeout = 180000
             dsData = objws.fensavo_report_time_per_stopreason_list_16_1_106(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_from, machine_to, shift_from, shift_to, start_date.ToString("yyyy-MM-dd HH:mm:ss"), stop_date.ToString("yyyy-MM-dd HH:mm:ss"), tool_id_from, tool_id_to, part_no_from, part_no_to, strFrom_card_no, strTo_card_no)
 
@@ -314,6 +315,8 @@ Partial Module modReport
             report = tlFensavo.Tl(1663) & ", " & tlFensavo.Tl(1354) 'Kontroller finns i versionen
             modBugsnag.LeaveBreadCrumbs("Errors occurred modReport - " & "time_per_stopreason_report_list", Bugsnag.BreadcrumbType.Log, Nothing)
             modBugsnag.bugsnagClient.Notify(ex)
+        Finally
+            objws.Timeout = intTimeout
         End Try
 
 
@@ -352,10 +355,11 @@ Partial Module modReport
         Dim title_text As String = ""
         Dim report As String = "failed"
         Dim compact_chart As Boolean = False
+        Dim intTimeout As Integer
 
         Try
 
-            Dim intTimeout As Integer = objws.Timeout
+            intTimeout = objws.Timeout
             objws.Timeout = 180000
             dsData = objws.fensavo_report_time_per_stopreason_graph_15_2_15(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_from, machine_to, shift_from, shift_to, start_date.ToString("yyyy-MM-dd HH:mm:ss"), stop_date.ToString("yyyy-MM-dd HH:mm:ss"))
 
@@ -405,6 +409,8 @@ Partial Module modReport
             report = tlFensavo.Tl(1663) & ", " & tlFensavo.Tl(1354) 'Kontroller finns i versionen
             modBugsnag.LeaveBreadCrumbs("Errors occurred modReport - " & "time_per_stopreason_report_graph", Bugsnag.BreadcrumbType.Log, Nothing)
             modBugsnag.bugsnagClient.Notify(ex)
+        Finally
+            objws.Timeout = intTimeout
         End Try
 
         Return report
@@ -542,6 +548,9 @@ Partial Module modReport
             ' dsDataSecondary stays Nothing and is passed to the viewer as such.
             If compare_dates = True Then
                 dsDataSecondary = objws.fensavo_report_machine_eff_week_16_1_27(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_from, machine_to, shift_from, shift_to, secondary_start_date, secondary_stop_date, group_by_time, group_by_object, production_time, from_availability_level, to_availability_level)
+                If DS_is_valid(dsDataSecondary) = True Then
+                    convertFromLocalToDBTime(dsDataSecondary)
+                End If
             End If
 
             If DS_is_valid(dsData) = True Then
