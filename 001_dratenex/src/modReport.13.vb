@@ -193,9 +193,9 @@ Partial Module modReport
 
             If strSql_custom_1 IsNot Nothing Then
 
-                ' A first table with no rows, or a result without a "call_status" table, ends in
-                ' the Tl(1663) message below, not the Tl(1662) "no data" message.
-                If strSql_custom_1.Tables(0).Rows.Count > 0 AndAlso strSql_custom_1.Tables.Contains("call_status") Then
+                ' A result without a "call_status" table ends in the Tl(1663) message below; a
+                ' first table with no rows gives the Tl(1662) "no data" message.
+                If strSql_custom_1.Tables.Contains("call_status") Then
 
                     If strSql_custom_1.Tables(0).Rows.Count = 0 Then
                         strExec_status = tlFensavo.Tl(1662)
@@ -369,6 +369,8 @@ Partial Module modReport
                     End If
                     ' Saves the viewer's whole workbook, template sheets included.
                     frmExcel_viewer.scControl.ActiveWorksheet.Workbook.SaveDocument(strExcel_path)
+                    frmExcel_viewer.Dispose()
+                    strExec_status = "ok"
                 Else
                     frmExcel_viewer.Show()
                     strExec_status = "ok"
