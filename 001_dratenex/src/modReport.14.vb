@@ -373,7 +373,7 @@ Partial Module modReport
                         bolData_exist = True
                     End If
                     ' Update serie only if we have data to show
-                    If bolData_exist Then
+                    If bolData_exist AndAlso ds_is_valid(ds_list) Then
                         update_time_axis_analysis(grh_qty_list.chReports, ds_list, IIf(bolShow_description, machine_description_list(i), machine_list(i)))
                     End If
                 Next
@@ -410,6 +410,9 @@ Partial Module modReport
             bugsnagClient.Notify(ex)
         Finally
             objws.Timeout = intOrigTimeout
+            If time_axis_analysis_report <> "ok" Then
+                grh_qty_list.Dispose()
+            End If
         End Try
     End Function
     ''' <summary>
