@@ -77,7 +77,7 @@ Partial Module modReport
                 End If
                 cnt += 1
             Next
-            For cnt = 0 To (cnt - 1)
+            For cnt = 0 To (series_collection.Count - 1)
                 the_chart.SeriesCollection.Add(series_collection.Item(cnt))
             Next
             the_chart.RefreshChart()
@@ -329,8 +329,11 @@ Partial Module modReport
                     ' For PDF the form is only a host for the chart and is disposed after
                     ' printing. On screen the form stays open and owns the chart.
                     If bolToPdf Then
-                        print_chart_to_pdf(new_frmReports_graph.chReports, strFile_name, False, strFile_path)
-                        new_frmReports_graph.Dispose()
+                        Try
+                            print_chart_to_pdf(new_frmReports_graph.chReports, strFile_name, False, strFile_path)
+                        Finally
+                            new_frmReports_graph.Dispose()
+                        End Try
                     Else
                         new_frmReports_graph.Show()
                     End If
