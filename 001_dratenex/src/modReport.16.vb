@@ -88,6 +88,7 @@ Public Sub machine_analysis(ByVal the_chart As dotnetCHARTING.WinForms.Chart, de
             ds_get_run = Nothing
         End If
 
+        If Not ds_get_run Is Nothing Then
             convertFromLocalToDBTime(ds_get_run)
             For Each row_run In ds_get_run.Tables("report_machine_analysis_all_machine").Rows
                 element = New dotnetCHARTING.WinForms.Element
@@ -98,6 +99,7 @@ Public Sub machine_analysis(ByVal the_chart As dotnetCHARTING.WinForms.Chart, de
             run_series.Elements.Add(element)
                 c += 1
             Next
+        End If
 
             qsort.Add(run_series)
         q = 1
@@ -286,6 +288,7 @@ Public Sub machine_analysis(ByVal the_chart As dotnetCHARTING.WinForms.Chart, de
                 ds_get_stop = Nothing
             End If
 
+            If Not ds_get_stop Is Nothing Then
                 convertFromLocalToDBTime(ds_get_stop)
                 c = 0
                 For Each row_stop In ds_get_stop.Tables("report_machine_analysis").Rows
@@ -302,6 +305,7 @@ Public Sub machine_analysis(ByVal the_chart As dotnetCHARTING.WinForms.Chart, de
                 stop_series.Elements.Add(element)
                     c += 1
                 Next
+            End If
 
                 qsort.Add(stop_series)
                 q += 1
@@ -347,7 +351,7 @@ Public Sub machine_analysis(ByVal the_chart As dotnetCHARTING.WinForms.Chart, de
             ' right-hand axis with a normal scale that ends at 100.
             qsort(q - 1).YAxis = New dotnetCHARTING.WinForms.Axis("")
             qsort(q - 1).YAxis.Orientation = dotnetCHARTING.WinForms.Orientation.Right
-            qsort(q - 1).YAxis.Maximum = 0
+            qsort(q - 1).YAxis.Minimum = 0
             qsort(q - 1).YAxis.Maximum = 100
             qsort(q - 1).YAxis.Scale = dotnetCHARTING.WinForms.Scale.Normal
             Dim box As New dotnetCHARTING.WinForms.LegendBox
@@ -383,9 +387,9 @@ Public Function follow_up_report_machine(the_chart As dotnetCHARTING.WinForms.Ch
     Dim x_str As String
     Dim ds_report As DataSet
 
+    Dim saved_timeout As Integer
+    saved_timeout = objws.Timeout()
     Try
-        Dim saved_timeout As Integer
-        saved_timeout = objws.Timeout()
         Dim bol_no_prod As Boolean
         Dim output As String
         bol_no_prod = no_prod
@@ -414,6 +418,8 @@ Public Function follow_up_report_machine(the_chart As dotnetCHARTING.WinForms.Ch
         logg("Errors occurred in modReport, follow_up_report_machine, message : " & ex.Message)
         LeaveBreadCrumbs("Errors occurred modReport - follow_up_report_machine")
         bugsnagClient.Notify(ex)
+    Finally
+        objws.Timeout = saved_timeout
     End Try
     Return x
 End Function
@@ -444,8 +450,12 @@ Public Function follow_up_report(the_chart As dotnetCHARTING.WinForms.Chart, dep
     stop_date.ToString()
 
     objws.Timeout = 180000
-    ds_report = objws.fensavo_report_follow_up_stop_time_3_0_C(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_id_from, machine_id_to, start_date, stop_date, stop_reason_group)
-    x_str = objws.fensavo_report_follow_up_prod_no_prod_scrap_run_3_0_C(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_id_from, machine_id_to, start_date, stop_date, no_prod, run_time)
+    Try
+        ds_report = objws.fensavo_report_follow_up_stop_time_3_0_C(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_id_from, machine_id_to, start_date, stop_date, stop_reason_group)
+        x_str = objws.fensavo_report_follow_up_prod_no_prod_scrap_run_3_0_C(StrCompany_id, StrCompany_key, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_id_from, machine_id_to, start_date, stop_date, no_prod, run_time)
+    Finally
+        objws.Timeout = saved_timeout
+    End Try
 
     convertFromLocalToDBTime(ds_report)
     x = update_follow_up_report(the_chart, x_str, ds_report, bol_no_prod, data_stop_desc, prod_name, no_prod_name, scrap_name, variation_name, run_time, run_time_name, prod_time)
@@ -488,6 +498,8 @@ Public Function follow_up_report_3_0_N(the_chart As dotnetCHARTING.WinForms.Char
         logg("Errors occurred in follow_up_report_3_0_N, message : " & ex.Message)
         LeaveBreadCrumbs("Errors occurred modReport - follow_up_report_3_0_N")
         bugsnagClient.Notify(ex)
+    Finally
+        objws.Timeout = saved_timeout
     End Try
     ' This runs even after a logged failure above, with whatever ds_report and x_str were loaded
     ' before the exception.
