@@ -159,6 +159,8 @@ Partial Module modReport
                             dbl = IIf(IsDBNull(dr("performance_loss_stop_time")), 0, dr("performance_loss_stop_time"))
                             ht_dr(strGroup_id)("performance_loss_stop_time") += dbl
                         Next
+                        ds.Tables.RemoveAt(0)
+                        ds.Tables.Add(dt_new)
                     End If
 
                     ' The column is added whether or not the cap is on, with default 0, so the
@@ -264,6 +266,7 @@ Partial Module modReport
                         ' immediately.
                         If bolShowModal = True Then
                             frmViewer.ShowDialog()
+                            frmViewer.Dispose()
 
                         Else
                             frmViewer.Show()
