@@ -44,8 +44,8 @@ Partial Module modReport
         Dim bolShow_scrap_reason_285 As Boolean = False
         Dim bolShow_scrap_percent As Boolean = True
         Dim bolShow_good_percent As Boolean = False
+        Dim old_timeout As Integer = objws.Timeout
         Try
-            Dim old_timeout As Integer = objws.Timeout
 
             Dim start_date_string As String = start_date.ToString
             Dim stop_date_string As String = stop_date.ToString
@@ -187,6 +187,8 @@ Partial Module modReport
             LeaveBreadCrumbs("Errors occurred modReport - production_report_different_unit", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
 
+        Finally
+            objws.Timeout = old_timeout
         End Try
 
         Return str_return
@@ -398,6 +400,7 @@ Partial Module modReport
         ' This starts True, so only KPI_chart_mother can turn the result into the no-data message.
         ' The single-KPI path always counts as created.
         Dim bolChartCreated As Boolean = True
+        Dim KPI_frm As frmReports_graph = Nothing
         Try
             old_timeout = objws.Timeout
             objws.Timeout = 180000
@@ -407,7 +410,7 @@ Partial Module modReport
 
             ' The form and default chart are built before the branch because both paths draw into
             ' the same chart.
-            Dim KPI_frm As New frmReports_graph
+            KPI_frm = New frmReports_graph
             chart_default(KPI_frm.chReports, report_heading, x_axis, y_axis, 0, 0)
 
             If mother Then
@@ -452,6 +455,9 @@ Partial Module modReport
             bugsnagClient.Notify(ex)
         Finally
             objws.Timeout = old_timeout
+            If KPI_frm IsNot Nothing Then
+                KPI_frm.Dispose()
+            End If
         End Try
 
         Return str_return
