@@ -8,6 +8,7 @@ Partial Module modReport
         ' Stays "failed" unless the end of the Try is reached. An empty or invalid result returns
         ' the translated message from the Else branch instead.
         process_value_analysis_excel = "failed"
+        Dim strExcel_caption As String = Nothing
         Try
             Dim new_style As String = "\excel_templates\Fensavo_process_logg.xltx"
             Dim path As String = IO.Directory.GetCurrentDirectory
@@ -36,6 +37,7 @@ Partial Module modReport
                 ' The unique caption is what EnsureProcessKilled is given later to find this Excel
                 ' instance.
                 appxls.Caption = Guid.NewGuid().ToString().ToUpper()
+                strExcel_caption = appxls.Caption
                 ' The template opens read-only, so the result must go out through SaveAs to a new
                 ' path and the template is left unchanged.
                 workbook = appxls.Workbooks.Open(strPath, UpdateLinks:=1, ReadOnly:=True)
@@ -92,17 +94,21 @@ Partial Module modReport
             ' Parts are not zero-padded and the third part is the weekday. For example, month 3,
             ' weekday 5 and 9:07:04 append "35974" after the year.
             Dim strTime As String = DatePart(DateInterval.Year, Now()).ToString + DatePart(DateInterval.Month, Now()).ToString + DatePart(DateInterval.Weekday, Now()).ToString + DatePart(DateInterval.Hour, Now()).ToString + DatePart(DateInterval.Minute, Now()).ToString + DatePart(DateInterval.Second, Now()).ToString
-            strPath_full = path + "\user_files\Process_analysis_" + strUser_name + strTime + ".xls"
+            strPath_full = path + "\user_files\Process_analysis_" + strUser_name + strTime + ".xlsx"
             workbook.SaveAs(strPath_full)
             ' Runs after SaveAs and before Process.Start, so the saved file is opened by a fresh
             ' handler, not by this instance.
             EnsureProcessKilled(Nothing, appxls.Caption)
+            strExcel_caption = Nothing
             Process.Start(strPath_full)
             process_value_analysis_excel = "ok"
         Catch ex As Exception
             logg("Errors occurred in process_value_analysis_excel, message : " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred modReport - process_value_analysis_excel", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            If strExcel_caption IsNot Nothing Then
+                EnsureProcessKilled(Nothing, strExcel_caption)
+            End If
         End Try
         ' Placed after the Try so that an exception still clears a pending cancel before the next
         ' export.
