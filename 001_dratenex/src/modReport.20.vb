@@ -116,8 +116,8 @@ Partial Module modReport
         Dim ds_oee, ds_stop_time As DataSet
         Dim oldTimeout As Integer
         Dim currentDir, templateDirAndFilename, reportname As String
-        Dim xlApp As Microsoft.Office.Interop.Excel.Application
-        Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Dim xlWorkSheet_OEE, xlWorkSheet_STOP_TIME As Microsoft.Office.Interop.Excel.Worksheet
         Dim random, returnvalue As String
         returnvalue = "failed"
@@ -186,7 +186,9 @@ Partial Module modReport
                 xlWorkBook.SaveAs(currentDir & "\user_files\oee1_" & username & random)
                 ' False skips the save prompt, because the workbook was already saved above.
                 xlWorkBook.Close(False)
+                xlWorkBook = Nothing
                 xlApp.Quit()
+                xlApp = Nothing
                 System.Diagnostics.Process.Start(currentDir & "\user_files\oee1_" & username & random & ".xls")
                 returnvalue = "ok"
             Else
@@ -195,6 +197,14 @@ Partial Module modReport
         Catch ex As Exception
             logg("Errors occurred in OEE_to_Excel, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             returnvalue = tlFensavo.Tl(1663) & ", " & tlFensavo.Tl(1354)
+            Try
+                If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+            Catch
+            End Try
+            Try
+                If xlApp IsNot Nothing Then xlApp.Quit()
+            Catch
+            End Try
             modBugsnag.LeaveBreadCrumbs("Errors occurred modReport - OEE_to_Excel", Bugsnag.BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
         Finally
