@@ -21,6 +21,8 @@ Partial Module modReport
         Dim return_value As String = "failed"
         Dim timeOutValue As Integer
         Dim rowindex As Integer
+        Dim myexcel As Excel.Application = Nothing
+        Dim myworkbook As Excel.Workbook = Nothing
 
 
         Try
@@ -43,7 +45,6 @@ Partial Module modReport
 
 
 
-                Dim myexcel As Excel.Application
                 Try
                     myexcel = New Excel.ApplicationClass
                 Catch ex1 As Exception
@@ -62,7 +63,7 @@ Partial Module modReport
 
                 ' The template is opened read-only, so the filled workbook has to be written with
                 ' SaveAs and the template stays unchanged.
-                Dim myworkbook As Excel.Workbook = myexcel.Workbooks.Open(excel_file, UpdateLinks:=1,
+                myworkbook = myexcel.Workbooks.Open(excel_file, UpdateLinks:=1,
                                                       ReadOnly:=True)
 
                 Dim sheet_oee1 As Excel.Worksheet = myworkbook.Worksheets("maskindata")
@@ -124,8 +125,10 @@ Partial Module modReport
                 ' Close(False) closes without a save prompt, because the copy was already written
                 ' by SaveAs.
                 myworkbook.Close(False)
+                myworkbook = Nothing
 
                 myexcel.Quit()
+                myexcel = Nothing
 
 
                 ' SaveAs was given no extension, so this path adds ".xls". It must match the name
@@ -143,6 +146,15 @@ Partial Module modReport
             logg("Errors occurred in OEE_to_Excel, message : " & ex.Message)
             LeaveBreadCrumbs("Errors occurred modReport - OEE_to_Excel", Bugsnag.BreadcrumbType.Log)
             bugsnagClient.Notify(ex)
+
+            Try
+                If myworkbook IsNot Nothing Then myworkbook.Close(False)
+            Catch
+            End Try
+            Try
+                If myexcel IsNot Nothing Then myexcel.Quit()
+            Catch
+            End Try
 
 
             Return tlFensavo.Tl(1663) & ", " & tlFensavo.Tl(1354)
