@@ -235,6 +235,7 @@ Partial Module modReport
                         rwOfModule.Dispose()
                     ElseIf bolShowModal Then
                         rwOfModule.ShowDialog()
+                        rwOfModule.Dispose()
                     Else
                         rwOfModule.Show()
                     End If
