@@ -91,13 +91,14 @@ Partial Module modReport
         Dim objReturn_data As DataSet
         Dim objData As DataSet
         Dim originalTimeout As Integer = objws.Timeout
+        Dim Workbook As Workbook = Nothing
         Try
             Dim parts_start_row As Integer = 1
             Dim kilo_per_hour_col As Integer = 3
             ' The timeout is raised for the many long report calls. Finally puts back the earlier
             ' value even when the report fails.
             objws.Timeout = 300000
-            Dim Workbook As New Workbook()
+            Workbook = New Workbook()
             ' The named sheets are added before Sheet1 is removed, so the workbook never holds
             ' zero sheets.
             Workbook.Worksheets.Add().Name = "Selection"
@@ -364,6 +365,9 @@ Partial Module modReport
             bugsnagClient.Notify(ex)
         Finally
             objws.Timeout = originalTimeout
+            If Workbook IsNot Nothing Then
+                Workbook.Dispose()
+            End If
         End Try
         Return StrMessage
     End Function
