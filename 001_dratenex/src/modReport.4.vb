@@ -134,6 +134,11 @@ Partial Module modReport
                     ' checks only need IsNullOrEmpty.
                     strMachine_id = IIf(IsDBNull(rowTemp("object_no")), "", rowTemp("object_no")).ToString
                     strMachine_description = IIf(IsDBNull(rowTemp("object_description")), "", rowTemp("object_description")).ToString
+                    dsN_top_deviations = Nothing
+                    dsParts_production = Nothing
+                    dsEfficiency_production = Nothing
+                    dsEfficiency_sum_production = Nothing
+                    dsMtbf_production = Nothing
 
                     ' Progress text as current/total rows, for example 3/12 while the third of
                     ' twelve machines is processed.
