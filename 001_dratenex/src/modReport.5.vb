@@ -131,14 +131,14 @@ Partial Module modReport
         Dim intCom_layout_id As Integer
         Dim strAvailability_data_type As String
         Dim strTemp_title As String
-        ' A time is appended only when the lookup returns something. Otherwise the start is
+        ' A time is appended only when the lookup returns non-empty text. Otherwise the start is
         ' midnight of the chosen date.
-        If Not IsNothing(get_tag_from_dictionary("dtpStart_time", "")) Then
+        If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpStart_time", "")) Then
             dteStart_date = DateTime.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpStart_time", "")).ToLongTimeString
         Else
             dteStart_date = DateTime.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString
         End If
-        If Not IsNothing(get_tag_from_dictionary("dtpStop_time", "")) Then
+        If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpStop_time", "")) Then
             dteStop_date = DateTime.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString
         Else
             dteStop_date = DateTime.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
@@ -282,12 +282,12 @@ Partial Module modReport
         Dim strShift_from As String = ""
         Dim strShift_to As String = ""
 
-        If Not IsNothing(get_tag_from_dictionary("dtpStart_time", "")) Then
+        If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpStart_time", "")) Then
             dteStart_date = DateTime.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpStart_time", "")).ToLongTimeString
         Else
             dteStart_date = DateTime.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString
         End If
-        If Not IsNothing(get_tag_from_dictionary("dtpStop_time", "")) Then
+        If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpStop_time", "")) Then
             dteStop_date = DateTime.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString
         Else
             dteStop_date = DateTime.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
