@@ -41,8 +41,8 @@ Partial Module modReport
         Dim strRvlcLayout As Integer = -1
         Dim intPivot_graph As Boolean = True
 
-        ' This outer Try swallows every error without logging. The Return below still runs, using
-        ' whatever the fields hold from this call up to the failure point or from an earlier call.
+        ' This outer Try passes every error on to the caller without logging. The Return below
+        ' runs only when all settings were read.
         Try
 
             ' The time part is used only when it is present and not an empty string. Otherwise the
@@ -139,6 +139,7 @@ Partial Module modReport
             If Not IsNumeric(strShift_to) Then strShift_to = "999" Else strShift_to = CInt(strShift_to)
 
         Catch ex As Exception
+            Throw
         End Try
 
 
@@ -167,8 +168,8 @@ Partial Module modReport
         Dim strSql_query_5 As String = ""
         Dim strExcel_template As String = ""
 
-        ' Unlike the pivot builder, failures here are logged and reported to Bugsnag. Even then,
-        ' sql_excel is still called with the values gathered so far.
+        ' Unlike the pivot builder, failures here are logged and reported to Bugsnag. The error is
+        ' then passed on to the caller, so sql_excel is not called.
         Try
 
             If Not IsNothing(get_tag_from_dictionary("dtpStart_date", "")) AndAlso
@@ -276,6 +277,7 @@ Partial Module modReport
             logg("Exception in modReport - generate_sql_excel, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs("Errors occurred modReport - generate_sql_excel", BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            Throw
         End Try
 
 
@@ -292,8 +294,7 @@ Partial Module modReport
     ''' <summary>
     ''' Reads the saved settings for the scrap report, including tool, scrap reason and part ranges,
     ''' and passes them to scrap_pivot_graph_report. Nothing here is wrapped in a Try except the
-    ''' layout, the flag and the title. A missing or unparsable date, or a shift that CInt cannot
-    ''' convert, throws to the caller.
+    ''' layout, the flag and the title. A missing or unparsable date throws to the caller.
     ''' </summary>
     Private Function generate_scrap_pivot_graph_report() As String
         ' These locals hide the module fields of the same name. The title and the builder
@@ -315,13 +316,13 @@ Partial Module modReport
         Dim intRLayout As Integer = -1
         Dim ceShow_produced_quantity As Boolean = False
 
-        ' Only a missing time entry falls back to midnight of the stored date.
-        If Not IsNothing(get_tag_from_dictionary("dtpStart_time", "")) Then
+        ' A missing or empty time entry falls back to midnight of the stored date.
+        If Not IsNothing(get_tag_from_dictionary("dtpStart_time", "")) AndAlso get_tag_from_dictionary("dtpStart_time", "").ToString() <> "" Then
             dteStart_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStart_time", "")).ToLongTimeString)
         Else
             dteStart_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString)
         End If
-        If Not IsNothing(get_tag_from_dictionary("dtpStop_time", "")) Then
+        If Not IsNothing(get_tag_from_dictionary("dtpStop_time", "")) AndAlso get_tag_from_dictionary("dtpStop_time", "").ToString() <> "" Then
             dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString)
         Else
             dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString)
@@ -419,6 +420,8 @@ Partial Module modReport
         End Try
         strReport_title = strTitle
 
+        If Not IsNumeric(strShift_from) Then strShift_from = "0" Else strShift_from = CInt(strShift_from)
+        If Not IsNumeric(strShift_to) Then strShift_to = "999" Else strShift_to = CInt(strShift_to)
 
         Return scrap_pivot_graph_report(strDepartment_from, strDepartment_description_from, strDepartment_to, strDepartment_description_to,
                                         strCategory_from, strCategory_description_from, strCategory_to, strCategory_description_to,
