@@ -299,6 +299,12 @@ Partial Module modReport
         strStart_date = CDate(strStart_date & " " & strStart_time).ToString("yyyy-MM-dd HH:mm:ss")
         strStop_date = CDate(strStop_date & " " & strStop_time).ToString("yyyy-MM-dd HH:mm:ss")
 
+        Try
+            intLayout_id = get_tag_from_dictionary("rvlcLayout_chooser", "")
+        Catch ex As Exception
+            intLayout_id = -1
+        End Try
+
         Dim strReport_title As String
         Try
             strReport_title = get_tag_from_dictionary("txtReport_title", "")
@@ -447,8 +453,9 @@ Partial Module modReport
                     frmReport_viewer.forced_title = strReport_title
                 End If
 
-                ' For PDF the form is never shown, so it is disposed right after export. A shown
-                ' form is left open for the user. ShowDialog blocks until the viewer closes.
+                ' For PDF the form is never shown, so it is disposed right after export. A
+                ' modeless form is left open for the user. ShowDialog blocks until the viewer closes,
+                ' and the form is then disposed.
                 If bolToPdf Then
                     ' The file path is built as folder, backslash, file name, with no check that
                     ' the folder exists.
@@ -457,6 +464,7 @@ Partial Module modReport
                 Else
                     If bolShowModal Then
                         frmReport_viewer.ShowDialog()
+                        frmReport_viewer.Dispose()
                     Else
                         frmReport_viewer.Show()
                     End If
@@ -567,9 +575,9 @@ Partial Module modReport
             intDays = 0
         End If
 
-        ' Assigning a Date to a String uses the current culture's format. The next line takes the
-        ' first 10 characters as the date part.
-        strStart_date = DateAdd(DateInterval.Day, -intDays, Date.Parse(get_tag_from_dictionary("dtpStop_date", "")))
+        ' The date is formatted as yyyy-MM-dd. The next line takes the first 10 characters as the
+        ' date part.
+        strStart_date = DateAdd(DateInterval.Day, -intDays, Date.Parse(get_tag_from_dictionary("dtpStop_date", ""))).ToString("yyyy-MM-dd")
         strStart_date = Strings.Left(strStart_date, 10) & " 00:00:00"
 
         If dictXml.ContainsKey("cmbSort_order") Then
@@ -589,7 +597,7 @@ Partial Module modReport
 
         ' Boolean.Parse accepts only "True" or "False" (case and surrounding spaces ignored). Any
         ' other value throws here, since this call is not inside a Try.
-        bolShow_description = Boolean.Parse(get_tag_from_dictionary("chkShow_description", ""))
+        bolShow_description = Boolean.Parse(get_tag_from_dictionary("chkShow_description", "False"))
 
         strRes = time_axis_analysis_report(strDepartment_from, strDepartment_description_from, strDepartment_to, strDepartment_description_to,
                            strCategory_from, strCategory_description_from, strCategory_to, strCategory_description_to,
