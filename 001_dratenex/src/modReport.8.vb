@@ -236,6 +236,7 @@ Partial Module modReport
             If Not bolToPdf Then
                 MsgBox(tlFensavo.Tl(475), MsgBoxStyle.OkOnly, tlFensavo.Tl(34))
             End If
+            frmGraph.Dispose()
         End If
         ' Returns bolOk as "True" or "False". The other generate_ functions return the result of
         ' their report function instead.
@@ -447,7 +448,7 @@ Partial Module modReport
         If dictXml.ContainsKey("dtpStop_time") Then
             dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString)
         Else
-            dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString)
+            dteStop_date = CDate(Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " 23:59:59")
         End If
 
         strShift_from = get_value_in_string(get_tag_from_dictionary("cmbShift_from", ""))
