@@ -67,10 +67,9 @@ Partial Module modReport
         If dictXml.ContainsKey("dtpStop_time") Then
             dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString
         Else
-            ' Without a saved stop time, the stop becomes midnight at the start of the stop day.
-            ' This replaces the 23:59:59 end set above, so that day's own hours fall outside the
-            ' graph's range.
-            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
+            ' Without a saved stop time, the stop is 23:59:59 on the stop day, the same end as
+            ' set above, so that day's own hours stay inside the graph's range.
+            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).Date.Add(New TimeSpan(23, 59, 59))
         End If
 
 		strShift_from = get_value_in_string(get_tag_from_dictionary("cmbShift_from", ""))
