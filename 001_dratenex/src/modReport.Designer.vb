@@ -110,7 +110,7 @@ Partial Module modReport
                 header_rpt.lblProportion_performed.Text = tlFensavo.Tl(3117) & ": " & FormatPercent(IIf(IsDBNull(dr_summary("proportion_status_ok")), 0, dr_summary("proportion_status_ok")))
                 header_rpt.lblProportion_with_deviation.Text = tlFensavo.Tl(3118) & ": " & FormatPercent(IIf(IsDBNull(dr_summary("proportion_status_ok_with_deviation")), 0, dr_summary("proportion_status_ok_with_deviation")))
                 header_rpt.lblRows.Text = tlFensavo.Tl(4887) & ": " & rows
-                header_rpt.lblStatus.Text = tlFensavo.Tl(32) & ": " & from_internal_activity_type
+                header_rpt.lblStatus.Text = tlFensavo.Tl(32) & ": " & from_internal_activity_status & " - " & to_internal_activity_status
                 header_rpt.lblWork_order.Text = tlFensavo.Tl(2832) & ": " & from_wo & " - " & to_wo
                 If strReport_title = "" Then
                     header_rpt.lblTitle.Text = tlFensavo.Tl(3182)
@@ -190,16 +190,16 @@ Partial Module modReport
                             Dim rptUsedGroupFooter As DevExpress.XtraReports.UI.GroupFooterBand
 
 
-                            If show_deviation_summation Then
-                                Try
-                                    For Each dr As DataRow In dsAll_checklist.Tables(0).Rows
-                                        Dim checklistStatus As String = dr.Item("checklist_status")
-                                        Dim machineID As String = dr.Item("machine_id")
+                            If show_deviation_summation AndAlso ds_is_valid(dsAll_checklist) Then
+                                For Each dr As DataRow In dsAll_checklist.Tables(0).Rows
+                                    Try
+                                        Dim checklistStatus As String = dr.Item("checklist_status").ToString
+                                        Dim machineID As String = dr.Item("machine_id").ToString
                                         Dim activity As Integer = dr.Item("action_id")
-                                        Dim description As String = dr.Item("description")
-                                        Dim lines_record_no As String = dr.Item("lines_record_no")
-                                        Dim question As String = dr.Item("question")
-                                        Dim part_no As String = dr.Item("part_no")
+                                        Dim description As String = dr.Item("description").ToString
+                                        Dim lines_record_no As String = dr.Item("lines_record_no").ToString
+                                        Dim question As String = dr.Item("question").ToString
+                                        Dim part_no As String = dr.Item("part_no").ToString
 
                                         If checklistStatus = "4" Or checklistStatus = "5" Then
 
@@ -242,9 +242,10 @@ Partial Module modReport
                                             End If
                                         End If
 
-                                    Next
-                                Catch ex As Exception
-                                End Try
+                                    Catch ex As Exception
+                                        logg("exception occured in modReport - checklist_action_list_report, deviation summation row, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                                    End Try
+                                Next
                             End If
 
 
