@@ -171,7 +171,8 @@ Partial Module modReport
                 StrMessage = strRes
             End If
         Catch exception As Exception
-
+            logg("Exception in modReport - generate_process_value_analysis_report, message: " & exception.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Return "error"
         End Try
 
         Return StrMessage
@@ -286,7 +287,7 @@ Partial Module modReport
                         strChart_title = strChart_title & vbCrLf & CStr(tlFensavo.Tl(777)) & ": " & tool_id_from & " - " & tool_id_to
                     End If
                 Else
-                    strChart_title = strCard_no.ToString()
+                    strChart_title = String.Join(", ", strCard_no)
                 End If
 
                 chart_default(frmReports_Graph.chReports, strChart_title, "", "", 0, 0)
@@ -316,8 +317,11 @@ Partial Module modReport
                 ' is non-modal, so in interactive mode this method returns while the form stays
                 ' open.
                 If bolToPdf Then
-                    print_chart_to_pdf(frmReports_Graph.chReports, strFile_name, False, strFile_path)
-                    frmReports_Graph.Dispose()
+                    Try
+                        print_chart_to_pdf(frmReports_Graph.chReports, strFile_name, False, strFile_path)
+                    Finally
+                        frmReports_Graph.Dispose()
+                    End Try
                 Else
                     frmReports_Graph.Show()
                 End If
@@ -375,7 +379,7 @@ Partial Module modReport
         If Not String.IsNullOrEmpty(strUserControlRadioButtons) Then
             ' Adds a ":" between the two parts only when one is missing, e.g. "A:B" + "C" gives
             ' "A:B:C".
-            If Not strMulti_select_process_values.EndsWith(":") Then
+            If strMulti_select_process_values.Length > 0 AndAlso Not strMulti_select_process_values.EndsWith(":") Then
                 strMulti_select_process_values += ":"
             End If
             strMulti_select_process_values += strUserControlRadioButtons
@@ -559,6 +563,9 @@ Partial Module modReport
             If dictXml.ContainsKey("cmbTool_id_from") And dictXml.ContainsKey("cmbTool_id_to") Then
                 strTool_id_from = get_value_in_string(get_tag_from_dictionary("cmbTool_id_from", ""))
                 strTool_id_to = get_value_in_string(get_tag_from_dictionary("cmbTool_id_to", ""))
+            Else
+                strTool_id_from = ""
+                strTool_id_to = ""
             End If
 
 
@@ -567,8 +574,8 @@ Partial Module modReport
             bolRun_time = Boolean.Parse(get_tag_from_dictionary("cbxRun_time_choice", ""))
 
 
-            strTool_id_from = get_tag_from_dictionary("txtTool_id_from", "")
-            strTool_id_to = get_tag_from_dictionary("txtTool_id_to", "")
+            strTool_id_from = get_tag_from_dictionary("txtTool_id_from", strTool_id_from)
+            strTool_id_to = get_tag_from_dictionary("txtTool_id_to", strTool_id_to)
 
             strPart_no_from = get_tag_from_dictionary("cmbPart_from", "")
             strPart_no_to = get_tag_from_dictionary("cmbPart_to", "")
