@@ -29,8 +29,8 @@ Partial Module modShared
                     i += 1
                 Next
             End If
-            ' "ok" is returned even when call_code is not 0; the array is then left all zeros.
-            sSpecial_function = "ok"
+            ' "ok" is returned only when call_code is 0; otherwise the array is left all zeros and "error" is returned.
+            If bReturn.call_code = 0 Then sSpecial_function = "ok"
         Catch ex As Exception
             logg("Errors occurred in modShared, read_special_function_settings, message : " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
         End Try
@@ -72,9 +72,10 @@ Partial Module modShared
         frmJalvonor.ShowDialog(frmOwner)
     End Sub
     Public Function YesNoPromptTouch(ByVal strMessage As String, strTitle As String, Optional ByVal strYes_prompt As String = "", Optional ByVal strNo_prompt As String = "") As Boolean
-        Dim frmJalvonor As frmJalvonorBoxTouchYesNo = New frmJalvonorBoxTouchYesNo(strMessage, strTitle, strYes_prompt, strNo_prompt)
-        frmJalvonor.ShowDialog()
-        Return frmJalvonor.Result
+        Using frmJalvonor As frmJalvonorBoxTouchYesNo = New frmJalvonorBoxTouchYesNo(strMessage, strTitle, strYes_prompt, strNo_prompt)
+            frmJalvonor.ShowDialog()
+            Return frmJalvonor.Result
+        End Using
     End Function
     Public Sub Mem_logg(ByVal logg_data As String)
         Try
@@ -282,7 +283,12 @@ Partial Module modShared
             If String.IsNullOrEmpty(strFrom_version) Then
                 Return False
             Else
-                ' This is a string comparison, not a numeric one: "10.0" sorts before "9.0".
+                ' Dotted numeric versions are compared by number; other strings fall back to a string comparison.
+                Dim verCurrent As System.Version = Nothing
+                Dim verFrom As System.Version = Nothing
+                If System.Version.TryParse(StrVersion, verCurrent) AndAlso System.Version.TryParse(strFrom_version, verFrom) Then
+                    Return verCurrent >= verFrom
+                End If
                 Return (StrVersion >= strFrom_version)
             End If
 
