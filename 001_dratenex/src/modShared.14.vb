@@ -130,6 +130,7 @@ Partial Module modShared
 
             frmMessage.ShowDialog()
         Catch ex As Exception
+            objws.Timeout = intTimeout
             logg("Errors occurred in modShared, run_sf214_report_qty, message : " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
         End Try
 
@@ -165,9 +166,9 @@ Partial Module modShared
                 strSql = "update objecT_work_order set sf217_qty = " & objValue.Replace(",", ".") & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "' and machine_id = '" & Replace(machine_id, "'", "''") & "' and end_time is null"
                 strResult = objws.dratenex_sysadm_3_0(StrCompany_id, StrCompany_key, machine_id, strSql)
                 If UCase(strResult) = "OK" Then
+                    dblSF217_qty = CDbl(objValue)
                     My.Forms.frmetouch.btnSF217_add_qty.Text = "+" & CStr(CInt(dblSF217_qty))
                     My.Forms.frmetouch.btnSF217_subtract_qty.Text = "-" & CStr(CInt(dblSF217_qty))
-                    dblSF217_qty = CDbl(objValue)
                 Else
                     strResult = "error"
                     My.Forms.frmetouch.btnSF217_add_qty.Text = "+?"
