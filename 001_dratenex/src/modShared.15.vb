@@ -318,11 +318,11 @@ Partial Module modShared
                 Return StringToDouble(dblValue.ToString)
             End If
 
-            If Not IsNumeric(dblValue.Replace(".", ",")) Then
+            If Not IsNumeric(dblValue) Then
                 Return 0
             End If
 
-            Return CDbl(dblValue.Replace(".", ","))
+            Return CDbl(dblValue)
 
         Catch ex As Exception
             Return 0
@@ -477,9 +477,9 @@ Partial Module modShared
         Dim strArray() As String = Nothing
         Try
             If ds_is_valid(ds) Then
-                ' ReDim takes an upper bound, so the array holds Rows.Count + 2 entries. For
-                ' example, 3 rows give 5 entries, and indices 3 and 4 stay Nothing.
-                ReDim strArray(ds.Tables(0).Rows.Count + 1)
+                ' ReDim takes an upper bound, so the array holds one entry per row. For
+                ' example, 3 rows give 3 entries.
+                ReDim strArray(ds.Tables(0).Rows.Count - 1)
                 Dim iCount As Integer = 0
 
                 For Each dr As DataRow In ds.Tables(0).Rows
@@ -504,7 +504,7 @@ Partial Module modShared
             ' This ORs one more flag into the process-wide protocol setting and keeps the ones
             ' already enabled. The change also applies to every later connection in the process.
             System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or CType(3072, System.Net.SecurityProtocolType)
-            Dim objMailSender As New System.Net.Mail.SmtpClient
+            Using objMailSender As New System.Net.Mail.SmtpClient
             objMailSender.UseDefaultCredentials = False 'Use alternative credentials
             objMailSender.DeliveryMethod = System.Net.Mail.SmtpDeliveryMethod.Network
             objMailSender.EnableSsl = True
@@ -518,14 +518,16 @@ Partial Module modShared
 
             ' Send failures are not caught and reach the caller.
             objMailSender.Send(oMsg)
+            End Using
         Else
-            Dim objMailSender As New System.Net.Mail.SmtpClient With {
+            Using objMailSender As New System.Net.Mail.SmtpClient With {
                 .Credentials = New System.Net.NetworkCredential(strLogin, strPassword),
                 .Port = port,
                 .Host = strHost,
                 .EnableSsl = useTls
             }
-            objMailSender.Send(oMsg)
+                objMailSender.Send(oMsg)
+            End Using
         End If
     End Sub
 
