@@ -252,7 +252,7 @@ Partial Module modShared
                 currentChar = ctrlTextBox.Text.Substring(i, 1)
                 If allow.Contains(currentChar) = False Then
                     validatedText = validatedText.Replace(currentChar, String.Empty)
-                    cntNonNumericChars = 1
+                    cntNonNumericChars += 1
                 End If
             Next
             ' A minus sign anywhere but the first non-space position clears the whole box instead
@@ -399,7 +399,7 @@ Partial Module modShared
 
         ' Check if the resulting string can be converted to a numeric value
         Dim tempValue As Double
-        If Double.TryParse(result, tempValue) Then
+        If Double.TryParse(result, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, tempValue) Then
             ' If it can be converted to a numeric value, return the result
             Return result
         Else
