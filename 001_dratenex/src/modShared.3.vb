@@ -161,19 +161,19 @@ Partial Module modShared
 
         Try
             If arrStop_description IsNot Nothing Then
-                Array.Clear(arrStop_description, 0, UBound(arrStop_description))
+                Array.Clear(arrStop_description, 0, arrStop_description.Length)
             End If
             If arrStop_reason IsNot Nothing Then
-                Array.Clear(arrStop_reason, 0, UBound(arrStop_reason))
+                Array.Clear(arrStop_reason, 0, arrStop_reason.Length)
             End If
             If arrStop_description_translated IsNot Nothing Then
-                Array.Clear(arrStop_description_translated, 0, UBound(arrStop_description_translated))
+                Array.Clear(arrStop_description_translated, 0, arrStop_description_translated.Length)
             End If
             If arrStop_category IsNot Nothing Then
-                Array.Clear(arrStop_category, 0, UBound(arrStop_category))
+                Array.Clear(arrStop_category, 0, arrStop_category.Length)
             End If
             If arrStop_color IsNot Nothing Then
-                Array.Clear(arrStop_color, 0, UBound(arrStop_color))
+                Array.Clear(arrStop_color, 0, arrStop_color.Length)
             End If
 
             If BolProxy Then
@@ -192,7 +192,7 @@ Partial Module modShared
                 table_name = "object_stop_reasons"
             End If
 
-            Dim x As Integer = ds_stop_reasons.Tables(table_name).Rows.Count
+            Dim x As Integer = If(ds_stop_reasons Is Nothing, 0, ds_stop_reasons.Tables(table_name).Rows.Count)
 
             ' With x rows each array gets indexes 0 to x - 1, e.g. 4 rows give 0..3. With 0 rows
             ' ReDim (-1) leaves empty arrays, so the loop in load_stop_reason_translated runs no
