@@ -63,6 +63,9 @@ Partial Module modShared
             End If
         Catch ex As Exception
             logg("Error read_proxy_settings(), " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
+        Finally
+            If SR IsNot Nothing Then SR.Dispose()
+            If FS IsNot Nothing Then FS.Dispose()
         End Try
     End Sub
 
@@ -77,7 +80,7 @@ Partial Module modShared
 
         ' The stream opens outside the Try, so an open failure reaches the caller instead of being
         ' logged.
-        FS = New FileStream(FILE_NAME, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+        FS = New FileStream(FILE_NAME, FileMode.Create, FileAccess.ReadWrite)
         SR = New StreamWriter(FS)
 
         Try
