@@ -133,6 +133,7 @@ Partial Module modShared
 
         Catch ex As Exception
             logg("Error load_scrap_from_object_transaction(), " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
+            StrMessage = ex.Message
         End Try
     End Sub
 
@@ -459,7 +460,7 @@ Partial Module modShared
             End If
             ' This check decides the result, so whatever the comma check set is always replaced. A
             ' whole number 5 gives "5.0".
-            If InStr(number.ToString(), ".") = 0 Then
+            If InStr(number.ToString(), ".") = 0 And InStr(number.ToString(), ",") = 0 Then
                 strZero = number.ToString() & ".0"
             Else
                 strZero = number.ToString() & ""
