@@ -100,6 +100,13 @@ Partial Module modShared
                 ' -- get setup types
                 I = dsMother.Tables("object_company").Rows.Count
 
+                If I = 0 Then
+                    StrMother_company_id = ""
+                    strMother_company_description = ""
+                    StrMother_company_key = ""
+                    Exit Try
+                End If
+
                 ' Only the first row is read. DBNull becomes "".
                 If Not IsDBNull(dsMother.Tables("object_company").Rows(0).Item("company_id")) Then
                     StrMother_company_id = dsMother.Tables("object_company").Rows(0).Item("company_id")
