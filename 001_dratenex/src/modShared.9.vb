@@ -121,7 +121,7 @@ Partial Module modShared
     End Sub
     Public Function replaceInput_tags(ByVal query As String, Optional ByVal title As String = Nothing) As String
         Try
-            Dim f As New frmTag_input
+            Using f As New frmTag_input
 
             f.Tag_input.Input = query
 
@@ -143,6 +143,7 @@ Partial Module modShared
                 ' was closed.
                 Return f.Tag_input.Output()
             End If
+            End Using
         Catch ex As Exception
             logg("Exception in modShared - repalceInput_tags, message: " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
         End Try
@@ -270,6 +271,8 @@ Partial Module modShared
         Catch ex As Exception
             logg("Errors occurred in modShared, print_PDF_document, message : " & ex.Message, Nothing, SWEDISH_DATEFORMAT_STRING, "")
             strResults = "Failed"
+        Finally
+            objPDF.Dispose()
         End Try
 
         Return strResults
