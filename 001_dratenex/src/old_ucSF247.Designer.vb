@@ -261,7 +261,7 @@ Partial Class old_ucSF247
         Me.teApproved_date.Properties.EditFormat.FormatString = "yyyy-MM-DD hh:mi"
         Me.teApproved_date.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.teApproved_date.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.teApproved_date.Properties.Mask.EditMask = "yyyy/MM/dd HH:MI"
+        Me.teApproved_date.Properties.Mask.EditMask = "yyyy/MM/dd HH:mm"
         Me.teApproved_date.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.teApproved_date.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.teApproved_date.Properties.TimeEditStyle = DevExpress.XtraEditors.Repository.TimeEditStyle.TouchUI
