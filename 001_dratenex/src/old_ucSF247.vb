@@ -87,6 +87,7 @@ Public Class old_ucSF247
             Next
 
         Catch ex As Exception
+            logg("Errors occurred in ucSF247, load_grid, message : " & ex.Message)
         End Try
     End Sub
 
@@ -108,7 +109,7 @@ Public Class old_ucSF247
                     With dsTemp.Tables(0).Rows(0)
                         teEmployee.Text = .Item("employee")
                         teQuantity.Text = .Item("produced_qty")
-                        teApproved_date.Text = .Item("print_date") & .Item("print_time")
+                        teApproved_date.Text = .Item("print_date") & " " & .Item("print_time")
                         ' The signature always starts empty after a lookup.
                         teApproved_signature.Text = ""
                     End With
