@@ -180,18 +180,20 @@ Public Class Print_Job_Bartender
 
             ' Paths below are built by concatenation, so the folders must end with a separator.
             If Not strLabel_folder.Trim.EndsWith(System.IO.Path.DirectorySeparatorChar) Then strLabel_folder = strLabel_folder.Trim & System.IO.Path.DirectorySeparatorChar
-            If Not strLabel_backup_folder.Trim.EndsWith(System.IO.Path.DirectorySeparatorChar) Then strLabel_backup_folder = strLabel_backup_folder.Trim & System.IO.Path.DirectorySeparatorChar
+            If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) AndAlso Not strLabel_backup_folder.Trim.EndsWith(System.IO.Path.DirectorySeparatorChar) Then strLabel_backup_folder = strLabel_backup_folder.Trim & System.IO.Path.DirectorySeparatorChar
 
             Try
                 My.Computer.FileSystem.CreateDirectory(strLabel_folder)
             Catch ex As Exception
                 logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_folder & ". Message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End Try
-            Try
-                My.Computer.FileSystem.CreateDirectory(strLabel_backup_folder)
-            Catch ex As Exception
-                logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_backup_folder & ". Message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            End Try
+            If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) Then
+                Try
+                    My.Computer.FileSystem.CreateDirectory(strLabel_backup_folder)
+                Catch ex As Exception
+                    logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_backup_folder & ". Message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+                End Try
+            End If
 
             Try
                 ' For machine id 7 this gives fensavo_label7_ini.job and
@@ -219,8 +221,10 @@ Public Class Print_Job_Bartender
                 ' Backups are named by the second, so two jobs in the same second overwrite each
                 ' other's backup. Each line calls Now separately, so the job and trigger names can
                 ' differ by one second.
-                My.Computer.FileSystem.WriteAllText(strLabel_backup_folder & strFile_name & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", NiceLabel.ToString, False)
-                My.Computer.FileSystem.WriteAllText(strLabel_backup_folder & strFile_name & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) Then
+                    My.Computer.FileSystem.WriteAllText(strLabel_backup_folder & strFile_name & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", NiceLabel.ToString, False)
+                    My.Computer.FileSystem.WriteAllText(strLabel_backup_folder & strFile_name & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                End If
             Catch ex As Exception
                 logg("Exception in Print_job_nice_label - print, Error when creating file and backup. Message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End Try
