@@ -154,7 +154,7 @@ Public Class Print_Job_sf402
             ' Each lookup has its own Try so the later lookups still run after an earlier one
             ' fails. Any failure makes Prepare return False.
             Try
-                ParsePrintText()
+                If Not ParsePrintText() Then result = False
             Catch ex As Exception
                 result = False
                 logg("Exception in Print_job_sf304 - Prepare, when parseing PrintText, message: " + ex.Message)
