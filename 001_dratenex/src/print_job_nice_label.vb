@@ -192,12 +192,12 @@ Public Class Print_job_nice_label
             End If
 
 
-            ' Both folders get a trailing separator so file names can be appended directly.
+            ' Both folders, when set, get a trailing separator so file names can be appended directly.
             If Not strLabel_folder.Trim.EndsWith(Path.DirectorySeparatorChar) Then
                 strLabel_folder = strLabel_folder.Trim & Path.DirectorySeparatorChar
             End If
 
-            If Not strLabel_backup_folder.Trim.EndsWith(Path.DirectorySeparatorChar) Then
+            If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) AndAlso Not strLabel_backup_folder.Trim.EndsWith(Path.DirectorySeparatorChar) Then
                 strLabel_backup_folder = strLabel_backup_folder.Trim & Path.DirectorySeparatorChar
             End If
 
@@ -207,11 +207,13 @@ Public Class Print_job_nice_label
             Catch ex As Exception
                 logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_folder & ". Message: " & ex.Message)
             End Try
-            Try
-                My.Computer.FileSystem.CreateDirectory(strLabel_backup_folder)
-            Catch ex As Exception
-                logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_backup_folder & ". Message: " & ex.Message)
-            End Try
+            If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) Then
+                Try
+                    My.Computer.FileSystem.CreateDirectory(strLabel_backup_folder)
+                Catch ex As Exception
+                    logg("Exception in Print_job_nice_label. Unable to create folder " & strLabel_backup_folder & ". Message: " & ex.Message)
+                End Try
+            End If
 
             Try
 
@@ -238,10 +240,12 @@ Public Class Print_job_nice_label
                 ' True.
                 returnValue = True
                 'make the backup
-                My.Computer.FileSystem.WriteAllText(Me.strLabel_backup_folder & strFile_basename & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", NiceLabel.ToString, False)
-                ' Now is read again for this name, so the two backup files can carry different
-                ' seconds.
-                My.Computer.FileSystem.WriteAllText(Me.strLabel_backup_folder & strFile_basename & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                If Not String.IsNullOrWhiteSpace(strLabel_backup_folder) Then
+                    My.Computer.FileSystem.WriteAllText(Me.strLabel_backup_folder & strFile_basename & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", NiceLabel.ToString, False)
+                    ' Now is read again for this name, so the two backup files can carry different
+                    ' seconds.
+                    My.Computer.FileSystem.WriteAllText(Me.strLabel_backup_folder & strFile_basename & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                End If
             Catch ex As Exception
                 logg("Exception in Print_job_nice_label - print, Error when creating file and backup. Message: " & ex.Message)
             End Try
