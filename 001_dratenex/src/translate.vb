@@ -194,6 +194,13 @@ Public Class Translate
 
             logg("Error , save_translation" & ex.Message)
 
+        Finally
+
+            Try
+                oWrite.Dispose()
+            Catch
+            End Try
+
         End Try
 
     End Sub
