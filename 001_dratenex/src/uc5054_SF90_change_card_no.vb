@@ -46,6 +46,8 @@ Public Class uc5054_SF90_change_card_no
 				show_three_second_message(jalvonor_str, Me.ParentForm, Nothing, 3)
 			End If
 		Catch ex As Exception
+			btnChange_card_no.Enabled = False
+			logg("Exception occurred in uc5054_SF90_change_card_no, btnFetch_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
 
 		End Try
 	End Sub
