@@ -166,6 +166,7 @@ Public Class uc5054_SF90_edit_pallet_flag
                 sign_dc.ColumnName = "sign"
                 dsData.Tables(0).Columns.Add(sign_dc)
                 dsData.Tables(0).Rows(0)("sign") = usFensavo.Username
+                bckFetched_row = dsData.Tables(0).Rows(0)
                 gcData.DataSource = dsData.Tables(0)
                 gcData.Refresh()
             Else
@@ -185,7 +186,7 @@ Public Class uc5054_SF90_edit_pallet_flag
             Else
                 ' AndAlso means the confirmation only appears when the status is not PRINTED; a
                 ' PRINTED flag is switched without asking.
-                If dr("print_status") <> "PRINTED" AndAlso MsgBox("Status på denna pallflagga är [" & dr("print_status").ToString & "] är du säker på att du vill ändra till 'TOPRINT'?",
+                If dr("print_status").ToString <> "PRINTED" AndAlso MsgBox("Status på denna pallflagga är [" & dr("print_status").ToString & "] är du säker på att du vill ändra till 'TOPRINT'?",
                                                 vbYesNo + vbQuestion, "Är du säker?") <> vbYes Then
                     Exit Sub
                 End If
@@ -196,7 +197,7 @@ Public Class uc5054_SF90_edit_pallet_flag
 
             update_row()
         Catch ex As Exception
-
+            logg("Exception in btnReprint_Click, message : " & ex.Message)
         End Try
     End Sub
 
@@ -214,10 +215,10 @@ Public Class uc5054_SF90_edit_pallet_flag
             Dim dr = gvData.GetDataRow(0)
             ' Restores blasting before machining, the reverse of the order btnUndo_Click clears
             ' them.
-            If IsDBNull(dr("time_in_blasting")) Then
+            If IsDBNull(dr("time_in_blasting")) AndAlso strBck_time_in_blasting <> Nothing Then
                 dr("time_in_blasting") = strBck_time_in_blasting
                 update_row()
-            ElseIf IsDBNull(dr("time_in_machining")) Then
+            ElseIf IsDBNull(dr("time_in_machining")) AndAlso strBck_time_in_machining <> Nothing Then
                 dr("time_in_machining") = strBck_time_in_machining
                 update_row()
             End If
@@ -294,12 +295,13 @@ Public Class uc5054_SF90_edit_pallet_flag
             new_frm.Controls.Add(New uc5054_edit_sf90_data(bckFetched_row, ""))
             new_frm.Dock = DockStyle.Fill
             new_frm.ShowDialog()
+            new_frm.Dispose()
             ' Reloads by record number after the dialog closes, whether or not anything was
             ' changed.
             load_flag(bckFetched_row("record_no"))
 
         Catch ex As Exception
-
+            logg("Exception in btnEdit_col_Click, message : " & ex.Message)
         End Try
     End Sub
 
