@@ -85,7 +85,7 @@ Public Class uc5054_edit_SF90_box
 
 
         Catch ex As Exception
-
+            logg("Exception occurred in load_data, message : " & ex.Message)
         End Try
 
     End Sub
@@ -123,11 +123,12 @@ Public Class uc5054_edit_SF90_box
              New uc5054_edit_sf90_data(dsData.Tables(0).Rows(0), "BOX"))
             fmEmpty_user_control_form.Dock = DockStyle.Fill
             fmEmpty_user_control_form.ShowDialog()
+            fmEmpty_user_control_form.Dispose()
             ' Reloading after the dialog closes makes the grid show the values as stored.
             load_data()
 
         Catch ex As Exception
-
+            logg("Exception occurred in btnEdit_col_Click, message : " & ex.Message)
         End Try
     End Sub
     Private Sub btnUpdate_flag_Click(sender As Object, e As EventArgs)
