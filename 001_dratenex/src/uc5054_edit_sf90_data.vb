@@ -65,7 +65,7 @@ Public Class uc5054_edit_sf90_data
                 show_three_second_message(tlFensavo.Tl(ret_val.call_message_translation), Me.ParentForm)
 
             Else
-                show_three_second_message(tlFensavo.Tl(4490), Me.Parent)
+                show_three_second_message(tlFensavo.Tl(4490), Me.ParentForm)
             End If
 
         Catch ex As Exception
