@@ -4,11 +4,13 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 Public Class ucAdmin_BELVOZA_date_codes
     ''' <summary>
-    ''' Shared by both tabs. Edit or Delete on either tab overwrites it, and both Update handlers
-    ''' send whatever value it last held. It stays -1 until a row is picked, and clear_data_codes
-    ''' never resets it.
+    ''' Shared by both tabs; Edit or Delete on either tab overwrites it. Each Update handler sends
+    ''' its own tab's record number instead. They stay -1 until a row is picked, and
+    ''' clear_data_codes never resets them.
     ''' </summary>
     Private intSelected_record_no As Integer = -1
+    Private intSelected_year_record_no As Integer = -1
+    Private intSelected_month_record_no As Integer = -1
     Private intYear As Integer = -1
     Private intMonth As Integer = -1
     Private strCode As String = ""
@@ -33,7 +35,7 @@ Public Class ucAdmin_BELVOZA_date_codes
 
     Private Sub ucAdmin_BELVOZA_date_codes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Any failure here is swallowed without logging, and the steps after it are skipped.
+        ' Any failure here is logged, and the steps after it are skipped.
         Try
 
             ' The key check keeps Dictionary.Add from throwing if Load runs again for the same
@@ -66,7 +68,7 @@ Public Class ucAdmin_BELVOZA_date_codes
             lhModule_settings_layout_handler.custom_overview_menu_name = "table"
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-
+            logg("Exception in ucAdmin_BELVOZA_date_codes - Load, message: " & ex.Message)
         End Try
 
     End Sub
@@ -284,6 +286,7 @@ Public Class ucAdmin_BELVOZA_date_codes
                 ' Assigning the cells to Integer variables throws on DBNull or non-numeric values.
                 ' Fields assigned before the failing one keep their new values.
                 intSelected_record_no = dr("record_no")
+                intSelected_year_record_no = intSelected_record_no
                 intYear = dr("year")
                 strCode = dr("code")
 
@@ -310,10 +313,12 @@ Public Class ucAdmin_BELVOZA_date_codes
                 intYear = CInt(txtYear.Text.Trim)
 
                 strCode = txtCode.Text.Trim
-                If Not (txtYear.Text = "" Or strCode = "") Then
+                If intSelected_year_record_no = -1 Then
+                    MsgBox(tlFensavo.Tl(4494), MsgBoxStyle.Exclamation, StrApp)
+                ElseIf Not (txtYear.Text = "" Or strCode = "") Then
                     ' Month -1 with the final True selects the per-year codes. The per-month tab
                     ' calls the same service method with a real month and False.
-                    Dim blnSuccess = objwsAdmin.fensavo_update_BELVOZA_date_codes(StrCompany_id, StrCompany_key, intYear, -1, strCode, intSelected_record_no, True)
+                    Dim blnSuccess = objwsAdmin.fensavo_update_BELVOZA_date_codes(StrCompany_id, StrCompany_key, intYear, -1, strCode, intSelected_year_record_no, True)
                     If blnSuccess Then
 
                         DataManager.loadData(clsData.enmDataType.BELVOZA_data_codes, True)
@@ -325,7 +330,7 @@ Public Class ucAdmin_BELVOZA_date_codes
                     MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
                 End If
 
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 MsgBox("År måste anges i sifferform")
             End Try
         Catch ex As Exception
@@ -406,9 +411,10 @@ Public Class ucAdmin_BELVOZA_date_codes
             Dim dr As DataRow
             dr = gvBELVOZA_date_codes_bosch.GetDataRow(gvBELVOZA_date_codes_bosch.GetSelectedRows()(0))
             If Not dr Is Nothing Then
-                ' intSelected_record_no is shared with the per-year tab, so a later Update there
-                ' would use this record number.
+                ' intSelected_record_no is shared with the per-year tab, whose Update uses its own
+                ' record number.
                 intSelected_record_no = dr("record_no")
+                intSelected_month_record_no = intSelected_record_no
                 intYear = dr("year")
                 strCode = dr("code")
                 intMonth = dr("month")
@@ -439,8 +445,10 @@ Public Class ucAdmin_BELVOZA_date_codes
                 strCode = txtCode_bosch.Text.Trim
                 ' The check tests untrimmed text, so spaces-only input has already failed in CInt
                 ' above.
-                If Not (txtYear_bosch.Text = "" Or strCode = "" Or txtMonth_bosch.Text = "") Then
-                    Dim blnSuccess = objwsAdmin.fensavo_update_BELVOZA_date_codes(StrCompany_id, StrCompany_key, intYear, intMonth, strCode, intSelected_record_no, False)
+                If intSelected_month_record_no = -1 Then
+                    MsgBox(tlFensavo.Tl(4494), MsgBoxStyle.Exclamation, StrApp)
+                ElseIf Not (txtYear_bosch.Text = "" Or strCode = "" Or txtMonth_bosch.Text = "") Then
+                    Dim blnSuccess = objwsAdmin.fensavo_update_BELVOZA_date_codes(StrCompany_id, StrCompany_key, intYear, intMonth, strCode, intSelected_month_record_no, False)
                     If blnSuccess Then
 
                         DataManager.loadData(clsData.enmDataType.BELVOZA_data_codes_bosch, True)
