@@ -64,9 +64,9 @@ Public Class ucAdmin_Change_tool_ID
             strNew_tool_id = Trim(txtTool_ID.Text)
             strNew_tool_description = Trim(txtTool_description.Text)
 
-            ' The call is not awaited, so the confirmation below is shown and the form closed
-            ' whatever the service later returns.
-            objws.fensavo_change_tool_idAsync(StrCompany_id, StrCompany_key, strtool_ID, strNew_tool_id, strNew_tool_description, usFensavo.Username, usFensavo.Lang_code)
+            ' The call is synchronous, so the confirmation below is shown and the form closed
+            ' only after the service call has completed without error.
+            objws.fensavo_change_tool_id(StrCompany_id, StrCompany_key, strtool_ID, strNew_tool_id, strNew_tool_description, usFensavo.Username, usFensavo.Lang_code)
 
             frm = New frmThree_second_message
             With frm
