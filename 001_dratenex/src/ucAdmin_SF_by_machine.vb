@@ -62,6 +62,7 @@ Public Class ucAdmin_SF_by_machine
         Try
             update_lists()
         Catch ex As Exception
+            logg("Errors occurred in ucAdmin_SF_by_machine - download_form_data_complete : " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -274,6 +275,8 @@ Public Class ucAdmin_SF_by_machine
             three_sec_msg.ShowDialog()
         Catch ex As Exception
             logg("Errors occurred in show_three_second_message : " & ex.Message)
+        Finally
+            three_sec_msg.Dispose()
         End Try
     End Sub
     '    backgroundworker, that downloads all data not required on the forms
@@ -296,7 +299,7 @@ Public Class ucAdmin_SF_by_machine
                     Dim sf_no As String = row.Item("sf_code")
                     ' DBNull text becomes an empty string, and the code is always shown first. For
                     ' example, code "12" with text " Abc " gives "12 Abc".
-                    Dim sf_text As String = row.Item("sf_code") & " " & IIf(IsDBNull(row.Item("text")), "", LTrim(RTrim(row.Item("text"))))
+                    Dim sf_text As String = row.Item("sf_code") & " " & If(IsDBNull(row.Item("text")), "", LTrim(RTrim(row.Item("text"))))
                     ' Rows with an empty sf_code are never offered.
                     If sf_no <> "" Then
                         cmbSF.Properties.Items.Add(New TextToValue(sf_no, sf_text))
@@ -357,6 +360,7 @@ Public Class ucAdmin_SF_by_machine
             my_empty_form.Controls.Add(ucHistory)
             ucHistory.Visible = True
             my_empty_form.ShowDialog()
+            my_empty_form.Dispose()
         Catch ex As Exception
         End Try
     End Sub
