@@ -423,7 +423,7 @@ Public Class ucAdmin_auto_stopreasons
     ''' otherwise the form is cleared and the grid reloaded whether or not a row was deleted.
     ''' </summary>
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        Dim row_select As DataRow = Me.gvAuto_stopreasons.GetDataRow(gvAuto_stopreasons.GetSelectedRows(0))
+        Dim row_select As DataRow = If(gvAuto_stopreasons.GetSelectedRows().Length > 0, Me.gvAuto_stopreasons.GetDataRow(gvAuto_stopreasons.GetSelectedRows(0)), Nothing)
         Try
 
             If MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, StrApp) = MsgBoxResult.No Then
@@ -463,17 +463,17 @@ Public Class ucAdmin_auto_stopreasons
     ''' per condition row; any other row falls back to matching its single-value columns.
     ''' </summary>
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
-        Dim row_select As DataRow = Me.gvAuto_stopreasons.GetDataRow(gvAuto_stopreasons.GetSelectedRows(0))
+        Dim row_select As DataRow = If(gvAuto_stopreasons.GetSelectedRows().Length > 0, Me.gvAuto_stopreasons.GetDataRow(gvAuto_stopreasons.GetSelectedRows(0)), Nothing)
 
         Dim ds As DataSet
 
         Try
             If Not row_select Is Nothing Then
-                cmbSet_stopreason.SelectedItem = IIf(IsDBNull(row_select("set_stop_reason")), "", row_select("set_stop_reason"))
+                cmbSet_stopreason.SelectedItem = find_item_by_value(cmbSet_stopreason.Properties.Items, IIf(IsDBNull(row_select("set_stop_reason")), "", row_select("set_stop_reason")))
                 teVerify_from_time.Time = IIf(IsDBNull(row_select("verify_from_time")), "", row_select("verify_from_time"))
                 teVerify_to_time.Time = IIf(IsDBNull(row_select("verify_to_time")), "", row_select("verify_to_time"))
 
-                cmbApply_rule.SelectedItem = IIf(IsDBNull(row_select("rule_applied")), "", row_select("rule_applied"))
+                cmbApply_rule.SelectedItem = find_item_by_value(cmbApply_rule.Properties.Items, IIf(IsDBNull(row_select("rule_applied")), "", row_select("rule_applied")))
 
                 ' These two values are what btnUpdate_Click sends to the service, so the row
                 ' loaded last by Edit is the one updated.
@@ -608,6 +608,17 @@ Public Class ucAdmin_auto_stopreasons
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Returns the TextToValue item whose value equals key, or key itself when no item matches.
+    ''' </summary>
+    Private Function find_item_by_value(items As System.Collections.IEnumerable, key As Object) As Object
+        For Each item As Object In items
+            Dim ttv As TextToValue = TryCast(item, TextToValue)
+            If ttv IsNot Nothing AndAlso ttv.value = key Then Return ttv
+        Next
+        Return key
+    End Function
 
     ''' <summary>
     ''' Creates a new rule from the form; selected_record_no is not used. The form is cleared and
