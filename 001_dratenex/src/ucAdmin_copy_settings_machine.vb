@@ -73,8 +73,8 @@ Public Class ucAdmin_copy_settings_machine
             Dim strMachines_to As String
             Dim strSettings_machine As String
 
-            ' If no source machine is selected, this throws. The catch below only logs it, and the
-            ' user sees no message.
+            ' If no source machine is selected, this throws. The catch below logs it and shows the
+            ' failure message.
             strMachine_from = DirectCast(cmbMachines_from.SelectedItem, TextToValue).value
             Dim itmName2 As DevExpress.XtraEditors.Controls.CheckedListBoxItem = cmbMachines_to.Properties.Items(0)
             Dim itmName3 As DevExpress.XtraEditors.Controls.CheckedListBoxItem = cmbeSettings_machine.Properties.Items(0)
@@ -107,6 +107,7 @@ Public Class ucAdmin_copy_settings_machine
 
         Catch ex As Exception
             logg("Exception occurred in ucAdmin_copy_settings_machine, btnSave_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(5510), MsgBoxStyle.Critical, tlFensavo.Tl(5731))
         End Try
     End Sub
 End Class
