@@ -114,7 +114,11 @@ Public Class ucAdmin_human_worker_resources
         new_grid_containerobject.setContainer(gcUnits)
         dictDataManagerObjects.Add(gcUnits.Name,
                                    new_grid_containerobject)
-        DataManager.loadData(clsData.enmDataType.Units)
+        DataManager.loadData(clsData.enmDataType.WorkResource)
+    End Sub
+
+    Private Sub ucAdmin_human_worker_resources_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        DataManager = Nothing
     End Sub
 
     Private Sub DataManagerDataLoaded(data As clsData) Handles DataManager.dataLoaded
