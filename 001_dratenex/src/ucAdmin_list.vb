@@ -80,7 +80,10 @@ Public Class ucAdmin_list
     End Sub
     Public Sub LoadListLines()
         Try
-            If bgwLoad_list_lines.IsBusy = False Then bgwLoad_list_lines.RunWorkerAsync()
+            If bgwLoad_list_lines.IsBusy = False Then
+                gcList_header.Enabled = False
+                bgwLoad_list_lines.RunWorkerAsync()
+            End If
         Catch ex As Exception
             logg("Exception in ucAdmin_list - LoadListLines, message: " & ex.Message)
         End Try
@@ -281,14 +284,21 @@ Public Class ucAdmin_list
                 teList_lines_value.Text = strList_lines_value
                 intEdited_list_lines_record_no = intList_lines_record_no
                 ceUse_sql_query.Checked = bolUse_sql_query
-                cmbSql_query.SelectedItem = intSql_query_record_no
-                cbeStatus.SelectedItem = intStatus
+                cmbSql_query.SelectedItem = FindItemByID(cmbSql_query.Properties.Items, intSql_query_record_no)
+                cbeStatus.SelectedItem = FindItemByID(cbeStatus.Properties.Items, intStatus)
             End If
         Catch ex As Exception
             logg("ucAdmin_list - btnList_lines_edit_Click, message: " & ex.Message)
 
         End Try
     End Sub
+
+    Private Function FindItemByID(items As System.Collections.IEnumerable, intID As Integer) As Object
+        For Each item As Object In items
+            If TypeOf item Is TextToID AndAlso CType(item, TextToID).ID = intID Then Return item
+        Next
+        Return Nothing
+    End Function
 
     Private Sub btnList_lines_update_Click(sender As Object, e As EventArgs) Handles btnList_lines_update.Click
         Try
@@ -344,8 +354,8 @@ Public Class ucAdmin_list
         Catch ex As Exception
             logg("Exception in ucAdmin_list - bgwLoad_list_lines_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            ' This runs even after an exception, so the header grid disabled in
-            ' gvList_header_FocusedRowChanged never stays locked.
+            ' This runs even after an exception, so the header grid disabled while the lines
+            ' load runs never stays locked.
             gcList_header.Enabled = True
         End Try
     End Sub
