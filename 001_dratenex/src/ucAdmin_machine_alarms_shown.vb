@@ -83,7 +83,7 @@ Public Class ucAdmin_machine_alarms_shown
             Call update_lists()
 
         Catch ex As Exception
-
+            logg("Error in ucAdmin_machine_alarms_shown - load_users_complete, message = " & ex.Message)
         End Try
     End Sub
 
