@@ -92,9 +92,9 @@ Public Class ucAdmin_machine_by_SF
                 cmbMachine.Properties.Items.Clear()
 
                 For Each r As DataRow In dsMachines.Tables(0).Rows
-                    strValue = r!object_no
-                    strText = IIf(IsDBNull(r!object_no) = True, "", LTrim(RTrim(r!object_no))) & " " _
-                            & IIf(IsDBNull(r!object_description) = True, "", LTrim(RTrim(r!object_description)))
+                    strValue = If(IsDBNull(r!object_no), "", CStr(r!object_no))
+                    strText = If(IsDBNull(r!object_no) = True, "", LTrim(RTrim(r!object_no))) & " " _
+                            & If(IsDBNull(r!object_description) = True, "", LTrim(RTrim(r!object_description)))
                     ' Machines without a number are left out, because the number is the value that
                     ' is saved.
                     If strValue <> "" Then
@@ -280,11 +280,11 @@ Public Class ucAdmin_machine_by_SF
 
             ' A single selected row never counts as all, even when the grid holds one row, so
             ' removing the last code is not confirmed.
-            If gvGrid_view.SelectedRowsCount = 1 Then
+            If gvGrid_view.SelectedRowsCount <= 1 Then
                 Return False
             End If
 
-            ' With no rows and no selection, both counts are zero and this returns True.
+            ' With no selection this has already returned False, so zero counts never match.
             If gvGrid_view.SelectedRowsCount = gvGrid_view.RowCount Then
                 Return True
             Else
@@ -403,6 +403,8 @@ Public Class ucAdmin_machine_by_SF
             f.ShowDialog()
         Catch ex As Exception
             logg("Errors occurred in show_three_second_message : " & ex.Message)
+        Finally
+            f.Dispose()
         End Try
     End Sub
 
@@ -474,6 +476,10 @@ Public Class ucAdmin_machine_by_SF
 
         Catch ex As Exception
 
+        Finally
+            If f IsNot Nothing Then
+                f.Dispose()
+            End If
         End Try
 
     End Sub
