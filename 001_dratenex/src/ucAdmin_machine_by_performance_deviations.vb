@@ -46,8 +46,8 @@ Public Class ucAdmin_machine_by_performance_deviations
             If ds_is_valid(dsMachines) Then
                 cmbMachine.Properties.Items.Clear()
                 For Each drRow As DataRow In dsMachines.Tables(0).Rows
-                    Dim strObject_no As String = drRow("object_no")
-                    Dim strText As String = IIf(IsDBNull(drRow("object_no")), "", LTrim(RTrim(drRow("object_no")))) & " " & IIf(IsDBNull(drRow("object_description")), "", LTrim(RTrim(drRow("object_description"))))
+                    Dim strObject_no As String = IIf(IsDBNull(drRow("object_no")), "", drRow("object_no"))
+                    Dim strText As String = If(IsDBNull(drRow("object_no")), "", LTrim(RTrim(drRow("object_no")))) & " " & If(IsDBNull(drRow("object_description")), "", LTrim(RTrim(drRow("object_description"))))
                     ' Machines with an empty object_no are not offered, because the value would be
                     ' sent as the machine id.
                     If strObject_no <> "" Then
@@ -56,7 +56,12 @@ Public Class ucAdmin_machine_by_performance_deviations
                 Next
                 If cmbMachine.Properties.Items.Count > 0 Then
                     If Not IsNothing(selected_code) Then
-                        cmbMachine.SelectedItem = selected_code
+                        For Each tvItem As TextToValue In cmbMachine.Properties.Items
+                            If tvItem.Value = selected_code Then
+                                cmbMachine.SelectedItem = tvItem
+                                Exit For
+                            End If
+                        Next
                     Else
                         cmbMachine.SelectedIndex = 0
                     End If
@@ -64,7 +69,7 @@ Public Class ucAdmin_machine_by_performance_deviations
             End If
             update_lists()
         Catch ex As Exception
-
+            logg("Errors occurred in ucAdmin_machine_by_performance_deviation - load_machines_complete message : " & ex.Message)
         End Try
     End Sub
     Private Sub update_lists() Handles bgwLoad_machine_settings.RunWorkerCompleted
