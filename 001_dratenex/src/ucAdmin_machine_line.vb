@@ -202,6 +202,7 @@ Public Class ucAdmin_machine_line
 
 #Region " Clear "
     Private Sub clear_form()
+        intSelected_record_no = -1
         txtLine_no.Text = ""
         txtLine_description.Text = ""
     End Sub
