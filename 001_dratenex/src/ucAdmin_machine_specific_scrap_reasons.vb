@@ -6,6 +6,7 @@ Public Class ucAdmin_machine_specific_scrap_reasons
     Dim strMachine_id_from_cmb As String
     Dim ds_available_scrap_reasons As DataSet
     Dim ds_selected_scrap_reasons As DataSet
+    Dim blnReload_pending As Boolean
 
     Dim selRow As String
     Dim topRow As String
@@ -123,24 +124,27 @@ Public Class ucAdmin_machine_specific_scrap_reasons
     Private Sub load_machine_specific_scrap_reasons()
 
         ' RunWorkerAsync cannot start while the worker is busy, so a reload requested during a
-        ' running load is dropped rather than queued. The lists then show whatever machine id was
-        ' current when that load began.
+        ' running load is queued and started when that load completes.
         If Not bgwLoad_machine_specific_scrap_reasons.IsBusy Then
             bgwLoad_machine_specific_scrap_reasons.RunWorkerAsync()
+        Else
+            blnReload_pending = True
         End If
 
     End Sub
 
     ''' <summary>
     ''' This runs on a worker thread and only fills the two datasets. The grids are bound later, on
-    ''' the UI thread, in RunWorkerCompleted. A service error is only logged here, so the completed
-    ''' handler still runs and rebinds the previous datasets.
+    ''' the UI thread, in RunWorkerCompleted. A service error is logged here and both datasets are
+    ''' cleared, so the completed handler does not rebind the previous datasets.
     ''' </summary>
     Private Sub bgwLoad_machine_specific_stopreasons_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_machine_specific_scrap_reasons.DoWork
         Try
             ds_available_scrap_reasons = objwsAdmin.fensavo_get_available_machine_scrap_reasons(StrCompany_id, StrCompany_key, strMachine_id_from_cmb)
             ds_selected_scrap_reasons = objwsAdmin.fensavo_get_selected_machine_scrap_reasons(StrCompany_id, StrCompany_key, strMachine_id_from_cmb)
         Catch ex As Exception
+            ds_available_scrap_reasons = Nothing
+            ds_selected_scrap_reasons = Nothing
             logg("Exception in ucAdmin_machine_specific_scrap_reasons - bgwLoad_machine_specific_stopreasons_DoWork, message: " & ex.Message)
         End Try
 
@@ -151,6 +155,20 @@ Public Class ucAdmin_machine_specific_scrap_reasons
         ' Each loader disables all four buttons and re-enables them at the end. The buttons are
         ' therefore usable only after both grids have been rebound.
         Try
+            If blnReload_pending Then
+                blnReload_pending = False
+                bgwLoad_machine_specific_scrap_reasons.RunWorkerAsync()
+                Exit Sub
+            End If
+            If ds_available_scrap_reasons Is Nothing OrElse ds_selected_scrap_reasons Is Nothing Then
+                gcAvailable_specific_scrap_reasons.DataSource = Nothing
+                gcSelected_specific_scrap_reasons.DataSource = Nothing
+                btnAdd_all.Enabled = False
+                btnAdd.Enabled = False
+                btnRemove.Enabled = False
+                btnRemove_all.Enabled = False
+                Exit Sub
+            End If
             load_available_scrap_reasons()
             load_selected_scrap_reasons()
         Catch ex As Exception
@@ -323,6 +341,11 @@ Public Class ucAdmin_machine_specific_scrap_reasons
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_scrap_reasons - btnRemove_Click, message: " & ex.Message)
+            btnAdd_all.Enabled = True
+            btnAdd.Enabled = True
+            btnRemove.Enabled = True
+            btnRemove_all.Enabled = True
+            load_machine_specific_scrap_reasons()
         End Try
     End Sub
 
