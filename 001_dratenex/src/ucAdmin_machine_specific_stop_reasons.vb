@@ -9,6 +9,7 @@ Public Class ucAdmin_machine_specific_stop_reasons
     Private dictDataManagerObjects As New Dictionary(Of String, clsDataObjectContainer)
 
     Private strMachine_id_from_cmb As String
+    Private blnReload_pending As Boolean
 
     Dim ds_available_stop_reasons As DataSet
     Dim ds_selected_stop_reasons As DataSet
@@ -112,6 +113,7 @@ Public Class ucAdmin_machine_specific_stop_reasons
                 If TypeOf item Is DevExpress.XtraEditors.ComboBoxEdit Then
                     Dim cmb As DevExpress.XtraEditors.ComboBoxEdit
                     cmb = item
+                    cmb.Properties.Items.Clear()
                     For Each row As DataRow In dataTable.Rows
                         ' Each item shows "code - description" but carries only the code as its
                         ' value.
@@ -125,6 +127,7 @@ Public Class ucAdmin_machine_specific_stop_reasons
                 ElseIf TypeOf item Is ComboBox Then
                     Dim cmb As ComboBox
                     cmb = item
+                    cmb.Items.Clear()
                     ' The none and all entries are added only in this WinForms ComboBox branch.
                     If ContainerObject.AddNone Then
                         cmb.Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
@@ -149,21 +152,26 @@ Public Class ucAdmin_machine_specific_stop_reasons
     End Sub
 
     Private Sub load_machine_specific_stop_reasons()
-        ' A request made while a load is already running is dropped, not queued.
+        ' A request made while a load is already running is queued and run when that load ends.
         If Me.bgwLoad_machine_specific_stop_reasons.IsBusy <> True Then
-            Me.bgwLoad_machine_specific_stop_reasons.RunWorkerAsync()
+            Me.bgwLoad_machine_specific_stop_reasons.RunWorkerAsync(Me.strMachine_id_from_cmb)
+        Else
+            Me.blnReload_pending = True
         End If
     End Sub
 
     Private Sub bgwLoad_machine_specific_stopreasons_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_machine_specific_stop_reasons.DoWork
         Try
             ' This runs off the UI thread. Results go into fields that RunWorkerCompleted reads.
-            ' On an exception the fields keep their earlier values.
-            ds_available_stop_reasons = objwsAdmin.fensavo_admin_get_available_stopreasons(StrCompany_id, StrCompany_key, Me.strMachine_id_from_cmb)
+            ' On an exception both fields are cleared.
+            Dim strMachine_id As String = CStr(e.Argument)
+            ds_available_stop_reasons = objwsAdmin.fensavo_admin_get_available_stopreasons(StrCompany_id, StrCompany_key, strMachine_id)
 
-            ds_selected_stop_reasons = objws.fensavo_get_machine_stop_reason_list_selected_items(StrCompany_id, StrCompany_key, Me.strMachine_id_from_cmb)
+            ds_selected_stop_reasons = objws.fensavo_get_machine_stop_reason_list_selected_items(StrCompany_id, StrCompany_key, strMachine_id)
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_stop_reasons - bgwLoad_machine_specific_stopreasons_DoWork, message: " & ex.Message)
+            ds_available_stop_reasons = Nothing
+            ds_selected_stop_reasons = Nothing
         End Try
     End Sub
 
@@ -175,6 +183,10 @@ Public Class ucAdmin_machine_specific_stop_reasons
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_stop_reasons - bgwLoad_machine_specific_stopreasons_RunWorkerCompleted, message: " & ex.Message)
         End Try
+        If Me.blnReload_pending Then
+            Me.blnReload_pending = False
+            load_machine_specific_stop_reasons()
+        End If
     End Sub
     Private Sub load_available_stop_reasons()
 
@@ -192,9 +204,8 @@ Public Class ucAdmin_machine_specific_stop_reasons
             btnRemove_all.Enabled = False
 
             If Not (gcAvailable_specific_stop_reasons Is Nothing) Then
-                ' If no load has succeeded yet, the data set is Nothing. This line then throws,
-                ' the exception is logged, and the buttons stay disabled.
-                gcAvailable_specific_stop_reasons.DataSource = ds_available_stop_reasons.Tables(0)
+                ' If the last load failed, the data set is Nothing and the grid is emptied.
+                gcAvailable_specific_stop_reasons.DataSource = If(ds_available_stop_reasons Is Nothing, Nothing, ds_available_stop_reasons.Tables(0))
                 Call restore_xml_settings(gcAvailable_specific_stop_reasons, lhMachine_specific_stop_reasons_available)
             Else
                 gcAvailable_specific_stop_reasons = Nothing
@@ -226,7 +237,7 @@ Public Class ucAdmin_machine_specific_stop_reasons
             btnRemove_all.Enabled = False
 
             If Not (gcSelected_specific_stop_reasons Is Nothing) Then
-                gcSelected_specific_stop_reasons.DataSource = ds_selected_stop_reasons.Tables(0)
+                gcSelected_specific_stop_reasons.DataSource = If(ds_selected_stop_reasons Is Nothing, Nothing, ds_selected_stop_reasons.Tables(0))
                 Call restore_xml_settings(gcSelected_specific_stop_reasons, lhMachine_specific_stop_reasons_selected)
             Else
                 gcSelected_specific_stop_reasons = Nothing
