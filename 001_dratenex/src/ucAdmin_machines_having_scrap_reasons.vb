@@ -11,6 +11,7 @@ Public Class ucAdmin_machines_having_scrap_reasons
 
 
     Private strScrap_reason_from_cmb As String
+    Private blnReload_pending As Boolean
 
     Private ds_available_machines As DataSet
     Private ds_selected_machines As DataSet
@@ -157,9 +158,11 @@ Public Class ucAdmin_machines_having_scrap_reasons
 
     Private Sub load_grids()
         Try
-            ' A reload asked for while one is running is dropped, not queued.
+            ' A reload asked for while one is running is queued and started when that one completes.
             If bgwMachines_having_scrap_reasons.IsBusy = False Then
                 bgwMachines_having_scrap_reasons.RunWorkerAsync()
+            Else
+                blnReload_pending = True
             End If
 
         Catch ex As Exception
@@ -169,13 +172,15 @@ Public Class ucAdmin_machines_having_scrap_reasons
 
     Private Sub bgwMachines_having_scrap_reasons_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwMachines_having_scrap_reasons.DoWork
         Try
-            ' Runs on the worker thread. If either call throws, the fields keep their earlier
-            ' values and the grids are rebound to those.
+            ' Runs on the worker thread. If either call throws, both fields are cleared and the
+            ' grids are bound empty.
             ds_available_machines = objwsAdmin.fensavo_get_available_machines_having_scrap_reason(StrCompany_id, StrCompany_key, strScrap_reason_from_cmb)
             ds_selected_machines = objwsAdmin.fensavo_get_selected_machines_having_scrap_reason(StrCompany_id, StrCompany_key, strScrap_reason_from_cmb)
 
         Catch ex As Exception
             logg("Exception in ucAdmin_machines_having_scrap_reasons - bgwMachines_having_scrap_reasons_DoWork, message: " & ex.Message)
+            ds_available_machines = Nothing
+            ds_selected_machines = Nothing
         End Try
     End Sub
 
@@ -184,6 +189,10 @@ Public Class ucAdmin_machines_having_scrap_reasons
         ' not in DoWork.
         load_available_machines()
         load_selected_machines()
+        If blnReload_pending Then
+            blnReload_pending = False
+            load_grids()
+        End If
     End Sub
 
     Private Sub cmbMachine_specific_scrap_reasons_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMachine_specific_scrap_reasons.SelectedIndexChanged
@@ -375,6 +384,11 @@ Public Class ucAdmin_machines_having_scrap_reasons
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_scrap_reasons - btnAdd_all_Click, message: " & ex.Message)
+            btnAdd_all.Enabled = True
+            btnAdd.Enabled = True
+            btnRemove.Enabled = True
+            btnRemove_all.Enabled = True
+            load_grids()
         End Try
     End Sub
 
