@@ -16,6 +16,7 @@ Public Class ucAdmin_machines_having_stop_reasons
     Dim strStop_reason_from_cmb As String
     Dim ds_available_machines As DataSet
     Dim ds_selected_machines As DataSet
+    Dim blnReload_pending As Boolean
     ''' <summary>
     ''' Focused row handle and top row index are kept between reloads so each grid reopens at the
     ''' same position.
@@ -134,9 +135,12 @@ Public Class ucAdmin_machines_having_stop_reasons
 
     Private Sub load_grids()
         Try
-            ' A request made while the worker is busy is dropped, not queued.
+            ' A request made while the worker is busy is remembered and run once the worker
+            ' completes.
             If bgwMachines_having_stop_reasons.IsBusy <> True Then
                 bgwMachines_having_stop_reasons.RunWorkerAsync()
+            Else
+                blnReload_pending = True
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machines_having_stop_reasons - load_grids, message: " & ex.Message)
@@ -146,12 +150,14 @@ Public Class ucAdmin_machines_having_stop_reasons
     Private Sub bgwMachines_having_scrap_reasons_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwMachines_having_stop_reasons.DoWork
         Try
             ' This runs on the worker thread and must not touch controls. Results pass through
-            ' fields to RunWorkerCompleted. If a call throws, the fields keep their previous
-            ' values and the grids show the old data again.
+            ' fields to RunWorkerCompleted. If a call throws, both fields are cleared and the
+            ' grids are emptied.
             ds_available_machines = objwsAdmin.fensavo_get_available_machines_having_stop_reason_20_0_19(StrCompany_id, StrCompany_key, strStop_reason_from_cmb)
             ds_selected_machines = objwsAdmin.fensavo_get_selected_machines_having_stop_reason(StrCompany_id, StrCompany_key, strStop_reason_from_cmb)
 
         Catch ex As Exception
+            ds_available_machines = Nothing
+            ds_selected_machines = Nothing
             logg("Exception in ucAdmin_machines_having_stop_reasons - bgwMachines_having_stop_reasons_DoWork, message: " & ex.Message)
         End Try
     End Sub
@@ -161,6 +167,10 @@ Public Class ucAdmin_machines_having_stop_reasons
         ' there.
         load_available_machines()
         load_selected_machines()
+        If blnReload_pending Then
+            blnReload_pending = False
+            load_grids()
+        End If
     End Sub
 
     Private Sub cmbMachine_specific_stop_reasons_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMachine_specific_stop_reasons.SelectedIndexChanged
@@ -187,7 +197,7 @@ Public Class ucAdmin_machines_having_stop_reasons
             btnRemove.Enabled = False
             btnRemove_all.Enabled = False
 
-            If gcAvailable_machines_stop_reasons IsNot Nothing Then
+            If ds_available_machines IsNot Nothing Then
                 gcAvailable_machines_stop_reasons.DataSource = ds_available_machines.Tables(0)
             Else
                 gcAvailable_machines_stop_reasons.DataSource = Nothing
@@ -230,7 +240,7 @@ Public Class ucAdmin_machines_having_stop_reasons
             btnRemove.Enabled = False
             btnRemove_all.Enabled = False
 
-            If gcSelected_machines_stop_reasons IsNot Nothing Then
+            If ds_selected_machines IsNot Nothing Then
                 gcSelected_machines_stop_reasons.DataSource = ds_selected_machines.Tables(0)
             Else
                 gcSelected_machines_stop_reasons.DataSource = Nothing
@@ -293,14 +303,12 @@ Public Class ucAdmin_machines_having_stop_reasons
                     ' The argument order differs from the add call: stop reason comes before
                     ' machine number.
                     objwsAdmin.fensavo_delete_machines_having_stop_reason(StrCompany_id, StrCompany_key, strStop_reason_from_cmb, strMachine_no)
+                    ' Each removed machine gets its own update event.
+                    If Not objwsAdmin.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now(), "", "N", -1, strMachine_no, "UpdateMachineStopReasons ") Then
+                        logg("fensavo_add_machine_stop_reason : Failed creating event [UpdateMachineStopReasons] for update of machine_stop_reasons.")
+                    End If
                 Next
                 load_grids()
-                ' A single event is raised after the loop, carrying the machine number of the last
-                ' selected row. load_grids starts the worker and does not wait, so this runs
-                ' before the grids refresh.
-                If Not objwsAdmin.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now(), "", "N", -1, strMachine_no, "UpdateMachineStopReasons ") Then
-                    logg("fensavo_add_machine_stop_reason : Failed creating event [UpdateMachineStopReasons] for update of machine_stop_reasons.")
-                End If
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machines_having_stop_reasons - btnRemove_Click, message: " & ex.Message)
@@ -316,7 +324,7 @@ Public Class ucAdmin_machines_having_stop_reasons
                 btnAdd.Enabled = False
                 btnRemove.Enabled = False
                 btnRemove_all.Enabled = False
-                For row = 0 To gvAvailable_machines_stop_reasons.RowCount
+                For row = 0 To gvAvailable_machines_stop_reasons.RowCount - 1
                     strMachine_no = gvAvailable_machines_stop_reasons.GetRowCellValue(row, "object_no")
                     objwsAdmin.fensavo_add_machines_having_stop_reason(StrCompany_id, StrCompany_key, strMachine_no, strStop_reason_from_cmb)
                 Next
