@@ -87,7 +87,7 @@ Public Class ucAdmin_message_group
                 intSelected_record_no = dr.Item("record_no")
                 Dim strGroup_id As String = dr.Item("group_id")
                 Dim ANSWER As MsgBoxResult
-                ANSWER = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, "caption")
+                ANSWER = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, StrApp)
                 If ANSWER = MsgBoxResult.Yes Then
                     success = objwsAdmin.fensavo_delete_message_group_20_0_19(StrCompany_id, StrCompany_key, intSelected_record_no, strGroup_id)
                     ' The list is reloaded and the boxes cleared even when the delete fails, and
@@ -168,6 +168,8 @@ Public Class ucAdmin_message_group
             ' An empty id after trimming is rejected before any service call.
             If Not strSelected_group_id = "" Then
                 If objwsAdmin.fensavo_save_message_group(StrCompany_id, StrCompany_key, strSelected_group_id, strSelected_group_description) Then
+                    intSelected_record_no = -1
+                    strSelected_group_id = ""
                     DataManager.loadData(clsData.enmDataType.MessageGroup, True)
                     empty_message_groups()
                 Else
@@ -216,9 +218,6 @@ Public Class ucAdmin_message_group
                         ' Shows the find panel on gvGroup. gcGroup is the only container
                         ' registered.
                         gvGroup.ShowFindPanel()
-                        If ContainerObject.name = gcGroup.Name Then
-                            restore_xml_settings(gcGroup, lhMessage_group_layout_handler, "message_group")
-                        End If
 
                         ContainerObject.DataTimeStamp = data.tmsLastUpdate
                         If Not ds Is Nothing And ds.Tables.Count > 0 Then
@@ -235,6 +234,9 @@ Public Class ucAdmin_message_group
                             ' those widths hold and the grid scrolls sideways.
                             view.BestFitColumns()
                             view.OptionsView.ColumnAutoWidth = False
+                            If ContainerObject.name = gcGroup.Name Then
+                                restore_xml_settings(gcGroup, lhMessage_group_layout_handler, "message_group")
+                            End If
                         Else
                             grid.DataSource = Nothing
                         End If
