@@ -158,6 +158,7 @@ Public Class ucAdmin_nice_label_layout_map
                 If Not objwsAdmin.fensavo_delete_code_layout(StrCompany_id, StrCompany_key, intSelected_record_no) Then
                     MsgBox(tlFensavo.Tl(6084) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(281))
                 Else
+                    If intSelected_record_no = Me.intSelected_record_no Then Clear()
                     LoadData(True)
                 End If
             End If
