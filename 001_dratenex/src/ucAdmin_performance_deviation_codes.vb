@@ -122,8 +122,8 @@ Public Class ucAdmin_performance_deviation_codes
             If ds_is_valid(ds) Then
 
                 For Each dr As Data.DataRow In ds.Tables(0).Rows
-                    Dim valcode As String = dr("code")
-                    Dim valdescription As String = dr("description")
+                    Dim valcode As String = dr("code").ToString()
+                    Dim valdescription As String = dr("description").ToString()
                     ' A row is skipped only when both code and description are empty. A row with
                     ' just one of them empty is still added.
                     If String.IsNullOrEmpty(valcode) And String.IsNullOrEmpty(valdescription) Then
@@ -132,7 +132,7 @@ Public Class ucAdmin_performance_deviation_codes
                         ' Each item's text is "code:description", for example "12:Maintenance".
                         ' Save and update take the part before the first ":" as the group id,
                         ' which here gives 12.
-                        cbxGroup_id.Properties.Items.Add(New TextToValue(dr("code"), dr("code") & ":" & dr("description")))
+                        cbxGroup_id.Properties.Items.Add(New TextToValue(valcode, valcode & ":" & valdescription))
                     End If
                 Next
 
@@ -194,7 +194,7 @@ Public Class ucAdmin_performance_deviation_codes
                 group_id = IIf(string_is_integer(divide(cbxGroup_id.Text, ":")(0)), divide(cbxGroup_id.Text, ":")(0), -1)
 
                 color_code = get_KPI_color(cbxColor)
-                ' Only this create path turns an empty colour, or the translated automatic entry,
+                ' Both create and update turn an empty colour, or the translated automatic entry,
                 ' into the literal "Automatic".
                 If color_code = "" Or color_code = tlFensavo.Tl(1167) Then color_code = "Automatic"
                 ' Record number 0 and the final True create a new code, while update passes
@@ -261,6 +261,7 @@ Public Class ucAdmin_performance_deviation_codes
             If UCase(ret) = "OK" Then
 
                 color_code = get_KPI_color(cbxColor)
+                If color_code = "" Or color_code = tlFensavo.Tl(1167) Then color_code = "Automatic"
                 st = divide(cbxGroup_id.Text, ":")(0)
                 ' As in save-new, a group id that is not an integer becomes -1, and a code order
                 ' that is not an integer becomes 0.
