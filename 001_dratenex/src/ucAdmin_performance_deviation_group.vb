@@ -163,6 +163,9 @@ Public Class ucAdmin_performance_deviation_group
             Else
                 MsgBox(tlFensavo.Tl(535), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
             End If
+        Catch ex As OverflowException
+            logg("Exception in ucProcess_value_group - btnSave_new_Click, Message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(5068) & " " & tlFensavo.Tl(3500), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
         Catch ex As Exception
             logg("Exception in ucProcess_value_group - btnSave_new_Click, Message: " & ex.Message)
         End Try
@@ -224,6 +227,9 @@ Public Class ucAdmin_performance_deviation_group
             Else
                 MsgBox(tlFensavo.Tl(535), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
             End If
+        Catch ex As OverflowException
+            logg("Exception in ucProcess_value_group - btnUpdate_Click, Message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(5068) & " " & tlFensavo.Tl(3500), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
         Catch ex As Exception
             logg("Exception in ucProcess_value_group - btnUpdate_Click, Message: " & ex.Message)
         End Try
