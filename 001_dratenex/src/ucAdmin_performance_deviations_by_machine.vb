@@ -73,7 +73,14 @@ Public Class ucAdmin_performance_deviations_by_machine
                 If cmbDeviation_codes.Properties.Items.Count > 0 Then
 
                         If Not IsNothing(selected_code) Then
-                            cmbDeviation_codes.SelectedItem = selected_code
+                            Dim saved_index As Integer = 0
+                            For idx As Integer = 0 To cmbDeviation_codes.Properties.Items.Count - 1
+                                If CType(cmbDeviation_codes.Properties.Items(idx), TextToValue).value = selected_code Then
+                                    saved_index = idx
+                                    Exit For
+                                End If
+                            Next
+                            cmbDeviation_codes.SelectedIndex = saved_index
                         Else
                             ' On the first load selected_code is still Nothing, so the first code
                             ' is selected.
@@ -87,7 +94,7 @@ Public Class ucAdmin_performance_deviations_by_machine
 
             update_lists()
         Catch ex As Exception
-
+            logg("Errors occurred in ucAdmin_performance_deviations_by_machine - download_form_data_complete message : " & ex.Message)
         End Try
     End Sub
 
