@@ -103,7 +103,7 @@ Public Class ucAdmin_process_group_values
                 Next
 
                 ' Only code and description are shown by default. Both columns must exist in the
-                ' result, or the lookup throws and the remaining defaults are silently skipped.
+                ' result, or the lookup throws and the remaining defaults are skipped.
                 gvGroups.Columns("description").Visible = True
                 gvGroups.Columns("description").VisibleIndex = 0
                 ' Code gets index 0 after description does, which moves description to 1, so code
@@ -114,7 +114,10 @@ Public Class ucAdmin_process_group_values
             End If
 
         Catch ex As Exception
-
+            logg("Exception in ucProcess_value_group - restore_xml_settings, Message: " & ex.Message)
+            For Each col As DevExpress.XtraGrid.Columns.GridColumn In gvGroups.Columns
+                col.Visible = True
+            Next
         End Try
     End Sub
 
@@ -169,6 +172,8 @@ Public Class ucAdmin_process_group_values
                         MsgBox(tlFensavo.Tl(3497) & " " & tlFensavo.Tl(3500), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
                     Else
                         clear_fields()
+                        record_no = -1
+                        btnUpdate.Enabled = False
                         load_groups()
                     End If
                 Else
