@@ -245,7 +245,7 @@ Public Class ucAdmin_report_settings
                 Else
                     teNext_report_will_run.Text = ""
                 End If
-                cmbSchedule_type.SelectedItem = IIf(IsDBNull(dr.Item("schedule_type")), "", dr.Item("schedule_type"))
+                select_by_value(cmbSchedule_type, IIf(IsDBNull(dr.Item("schedule_type")), "", dr.Item("schedule_type")))
                 ceQuick_report.Checked = IIf(IsDBNull(dr.Item("quick_report")), False, dr.Item("quick_report"))
                 ceSave_to_archive.Checked = IIf(IsDBNull(dr.Item("save_to_archive")), False, dr.Item("save_to_archive"))
                 ' A null value falls back to 1, the spin editor's MinValue.
@@ -259,9 +259,9 @@ Public Class ucAdmin_report_settings
                 ceIn_etouch.Checked = IIf(IsDBNull(dr.Item("available_in_etouch")), False, dr.Item("available_in_etouch"))
                 ceOwn_data.Checked = IIf(IsDBNull(dr.Item("use_custom_xml")), False, dr.Item("use_custom_xml"))
                 Dim use_group As String = IIf(IsDBNull(dr.Item("message_group")), "", dr.Item("message_group"))
-                cmbMessage_group.SelectedItem = use_group
+                select_by_value(cmbMessage_group, use_group)
                 Dim use_printer As String = IIf(IsDBNull(dr.Item("printer")), "", dr.Item("printer"))
-                cmbPrinter.SelectedItem = use_printer
+                select_by_value(cmbPrinter, use_printer)
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_report_settings - edit_report_settings, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -346,13 +346,24 @@ Public Class ucAdmin_report_settings
                 Dim dr As DataRow = gvReport_settings.GetDataRow(gvReport_settings.GetSelectedRows(0))
                 If Not dr Is Nothing Then
                     intRecord_no = dr.Item("record_no")
+                    objwsAdmin.fensavo_delete_report_settings(StrCompany_id, StrCompany_key, intRecord_no)
+                    LoadGridControl()
                 End If
-                objwsAdmin.fensavo_delete_report_settings(StrCompany_id, StrCompany_key, intRecord_no)
-                LoadGridControl()
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_report_settings - delete_report_settings, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
+    End Sub
+
+    Private Sub select_by_value(cmb As DevExpress.XtraEditors.ComboBoxEdit, strValue As String)
+        For Each item As Object In cmb.Properties.Items
+            Dim ttv As TextToValue = TryCast(item, TextToValue)
+            If Not ttv Is Nothing AndAlso Convert.ToString(ttv.value) = strValue Then
+                cmb.SelectedItem = item
+                Exit Sub
+            End If
+        Next
+        If cmb.Properties.Items.Count > 0 Then cmb.SelectedIndex = 0
     End Sub
 
     ''' <summary>
@@ -466,8 +477,9 @@ Public Class ucAdmin_report_settings
             If Directory.Exists(txtFolder.Text) Then
                 XtraFolderBrowserDialog1.SelectedPath = txtFolder.Text
             End If
-            XtraFolderBrowserDialog1.ShowDialog(Me)
-            txtFolder.Text = XtraFolderBrowserDialog1.SelectedPath
+            If XtraFolderBrowserDialog1.ShowDialog(Me) = DialogResult.OK Then
+                txtFolder.Text = XtraFolderBrowserDialog1.SelectedPath
+            End If
         Catch ex As Exception
             logg("Exception occured in frmImportOrdersFromFileSelection - btnSelectFile_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
