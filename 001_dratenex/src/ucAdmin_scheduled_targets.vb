@@ -554,7 +554,7 @@ Public Class ucAdmin_scheduled_targets
             If Not row Is Nothing Then
                 Dim delete_entry As String = False
 
-                intSelectedRecordNo = row.Item("record_no")
+                Dim delete_record_no As Integer = row.Item("record_no")
 
                 Dim result As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, tlFensavo.Tl(1981))
 
@@ -562,7 +562,7 @@ Public Class ucAdmin_scheduled_targets
 
                     ' The list is reloaded whether or not the delete succeeded. The failure
                     ' message is shown after the reload.
-                    Dim result_s As Boolean = objwsAdmin.fensavo_delete_target_schedules(StrCompany_id, StrCompany_key, intSelectedRecordNo)
+                    Dim result_s As Boolean = objwsAdmin.fensavo_delete_target_schedules(StrCompany_id, StrCompany_key, delete_record_no)
 
                     dmDatamanager.loadData(clsData.enmDataType.TargetSchedule, True)
 
@@ -618,14 +618,15 @@ Public Class ucAdmin_scheduled_targets
                 Exit Sub
             End If
 
-            Dim schedule_record_no As Integer = slueSchedules.EditValue
+            Dim schedule_record_no As Integer = 0
+            Integer.TryParse(Convert.ToString(slueSchedules.EditValue), schedule_record_no)
             ' The full date and time are sent, including the date part of the editor value. The
             ' grid shows this column as time only.
             Dim target_starttime As String = CDate(teStartTime.EditValue).ToString("yyyy-MM-dd HH:mm:ss")
             ' The spin edit holds whole numbers only (IsFloatValue False, mask N00).
             Dim minutes_forward As Integer = Convert.ToInt32(seMinutesForward.Value)
-            Dim target_type As String = (CType(cmbTargetType.SelectedItem, TextToValue)).value
-            Dim production_type As String = (CType(cmbProductionType.SelectedItem, TextToValue)).value
+            Dim target_type As String = If(cmbTargetType.SelectedItem Is Nothing, "", (CType(cmbTargetType.SelectedItem, TextToValue)).value)
+            Dim production_type As String = If(cmbProductionType.SelectedItem Is Nothing, "", (CType(cmbProductionType.SelectedItem, TextToValue)).value)
             Dim machine As String = ""
             Dim department As String = ""
             Dim category As String = ""
@@ -712,7 +713,7 @@ Public Class ucAdmin_scheduled_targets
 
             ' seMinutesForward starts at 0 and must be above 0, so at least one minute has to be
             ' entered. The schedule must be a record number above 0.
-            If schedule_record_no > 0 AndAlso minutes_forward > 0 AndAlso Not String.IsNullOrEmpty(target_type) Then
+            If schedule_record_no > 0 AndAlso minutes_forward > 0 AndAlso Not String.IsNullOrEmpty(target_type) AndAlso Not String.IsNullOrEmpty(production_type) Then
 
                 If saveNew Then
                     ' A record number of -1 asks the service to create a new schedule.
@@ -783,36 +784,36 @@ Public Class ucAdmin_scheduled_targets
                 Me.slueSchedules.EditValue = row.Item("schedule_record_link")
                 Me.teStartTime.EditValue = row.Item("target_start_time")
                 Me.seMinutesForward.EditValue = row.Item("minutes_forward")
-                Me.cmbTargetType.SelectedItem = row.Item("target_type")
-                Me.cmbProductionType.SelectedItem = row.Item("production_type")
+                Me.cmbTargetType.SelectedItem = FindItemByValue(Me.cmbTargetType, row.Item("target_type"))
+                Me.cmbProductionType.SelectedItem = FindItemByValue(Me.cmbProductionType, row.Item("production_type"))
 
                 ' The first non-empty field wins, in the order machine, category, department,
                 ' zone. This is not the order of the target group list, so a row with several
                 ' fields set opens under the earlier group in this chain.
                 If Not String.IsNullOrEmpty(intMachine) Then
-                    Me.cmbTargetGroup.SelectedItem = "machine"
+                    Me.cmbTargetGroup.SelectedItem = FindItemByValue(Me.cmbTargetGroup, "machine")
                     Me.slueMachine.EditValue = intMachine
                     Me.cmbDepartment.SelectedIndex = -1
                     Me.cmbCategory.SelectedIndex = -1
                     Me.cmbZone.SelectedIndex = -1
                 ElseIf Not String.IsNullOrEmpty(intCategory) Then
-                    Me.cmbTargetGroup.SelectedItem = "category"
+                    Me.cmbTargetGroup.SelectedItem = FindItemByValue(Me.cmbTargetGroup, "category")
                     Me.slueMachine.EditValue = ""
                     Me.cmbDepartment.SelectedIndex = -1
-                    Me.cmbCategory.SelectedItem = intCategory
+                    Me.cmbCategory.SelectedItem = FindItemByValue(Me.cmbCategory, intCategory)
                     Me.cmbZone.SelectedIndex = -1
                 ElseIf Not String.IsNullOrEmpty(intDepartment) Then
-                    Me.cmbTargetGroup.SelectedItem = "department"
+                    Me.cmbTargetGroup.SelectedItem = FindItemByValue(Me.cmbTargetGroup, "department")
                     Me.slueMachine.EditValue = ""
-                    Me.cmbDepartment.SelectedItem = intDepartment
+                    Me.cmbDepartment.SelectedItem = FindItemByValue(Me.cmbDepartment, intDepartment)
                     Me.cmbCategory.SelectedIndex = -1
                     Me.cmbZone.SelectedIndex = -1
                 ElseIf Not String.IsNullOrEmpty(intZone) Then
-                    Me.cmbTargetGroup.SelectedItem = "zone"
+                    Me.cmbTargetGroup.SelectedItem = FindItemByValue(Me.cmbTargetGroup, "zone")
                     Me.slueMachine.EditValue = ""
                     Me.cmbDepartment.SelectedIndex = -1
                     Me.cmbCategory.SelectedIndex = -1
-                    Me.cmbZone.SelectedItem = intZone
+                    Me.cmbZone.SelectedItem = FindItemByValue(Me.cmbZone, intZone)
                 End If
 
                 ' This reads cmbTargetType after it was set from the row. The quantity is filled
@@ -864,4 +865,24 @@ Public Class ucAdmin_scheduled_targets
             seTargetQuantity.Enabled = False
         End If
     End Sub
+
+    ''' <summary>
+    ''' Returns the TextToValue item of the combo whose value matches, or Nothing.
+    ''' </summary>
+    Private Function FindItemByValue(ByVal combo As Object, ByVal value As Object) As Object
+        Dim items As System.Collections.IList = Nothing
+        If TypeOf combo Is DevExpress.XtraEditors.ComboBoxEdit Then
+            items = DirectCast(combo, DevExpress.XtraEditors.ComboBoxEdit).Properties.Items
+        ElseIf TypeOf combo Is System.Windows.Forms.ComboBox Then
+            items = DirectCast(combo, System.Windows.Forms.ComboBox).Items
+        End If
+        If items IsNot Nothing Then
+            For Each item As Object In items
+                If TypeOf item Is TextToValue AndAlso Convert.ToString(DirectCast(item, TextToValue).value) = Convert.ToString(value) Then
+                    Return item
+                End If
+            Next
+        End If
+        Return Nothing
+    End Function
 End Class
