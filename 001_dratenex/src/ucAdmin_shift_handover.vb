@@ -123,10 +123,10 @@ Public Class ucAdmin_shift_handover
 
 
                 Next
-                ' Best fit is applied first. Turning off auto width afterwards keeps the fitted
+                ' Auto width is turned off first. Best fit applied afterwards keeps the fitted
                 ' widths instead of stretching the columns to the grid width.
-                gvShift_handover.BestFitColumns()
                 gvShift_handover.OptionsView.ColumnAutoWidth = False
+                gvShift_handover.BestFitColumns()
             End If
 
             'Set formating and translation of grid.
@@ -222,13 +222,14 @@ Public Class ucAdmin_shift_handover
             Dim intThis_report_number As Integer = drCurrent.Item("report_number")
 
             ' Each edited comment is sent to the web service at once, on the UI thread. Rows with
-            ' a negative record_no are not saved. Errors are only logged, and the edited text
-            ' stays in the grid.
+            ' a negative record_no are not saved. Errors are logged and shown to the user, and the
+            ' edited text stays in the grid.
             If intRecord_no >= 0 Then
                 objws.fensavo_update_shift_overhand_comment(StrCompany_id, StrCompany_key, intRecord_no, intThis_report_number, strComment)
             End If
         Catch ex As Exception
             logg("Errors occurred in ucAdmin_shift_handover - gvShift_handover_CellValueChanged, message : " & ex.Message, Nothing)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(5832))
         End Try
     End Sub
 
@@ -341,6 +342,7 @@ Public Class ucAdmin_shift_handover
                     ucSign_shift_handover.Visible = True
 
                     frmEmpty_form.ShowDialog()
+                    frmEmpty_form.Dispose()
 
                     ' The report is reloaded after the dialog closes, whatever happened inside it.
                     loadShiftHandoverData()
