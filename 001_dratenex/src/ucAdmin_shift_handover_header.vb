@@ -267,12 +267,12 @@ Public Class ucAdmin_shift_handover_header
         Try
             Dim drCurrentDataRow As DataRow
 
-            drCurrentDataRow = gvShift_handover_header.GetDataRow(gvShift_handover_header.GetSelectedRows()(0))
+            If gvShift_handover_header.GetSelectedRows().Length > 0 Then drCurrentDataRow = gvShift_handover_header.GetDataRow(gvShift_handover_header.GetSelectedRows()(0))
 
             If Not drCurrentDataRow Is Nothing Then
 
                 report_number = drCurrentDataRow("report_number")
-                Dim signature As String = drCurrentDataRow("signature")
+                Dim signature As String = IIf(IsDBNull(drCurrentDataRow("signature")), "", drCurrentDataRow("signature"))
                 Dim shift_date As Date = drCurrentDataRow("create_date")
                 Dim shift_details As String = IIf(IsDBNull(drCurrentDataRow("other_info2")), "", drCurrentDataRow("other_info2"))
 
@@ -307,6 +307,7 @@ Public Class ucAdmin_shift_handover_header
                 nsh.Visible = True
                 ' This blocks until the dialog is closed.
                 newHandover.ShowDialog()
+                newHandover.Dispose()
 
             Else
                 MsgBox(tlFensavo.Tl(5584), MsgBoxStyle.Exclamation, tlFensavo.Tl(5832))
