@@ -237,8 +237,11 @@ Public Class ucAdmin_shift_overhand_schedules
 
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
         Try
-            ' With no item selected the cast gives Nothing and reading value throws. The catch
-            ' logs it and nothing is saved.
+            ' With no schedule selected a message is shown and nothing is saved.
+            If cmbSchedule.SelectedItem Is Nothing Then
+                MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
+                Exit Sub
+            End If
             Dim schedule_record_no As Integer = CType(cmbSchedule.SelectedItem, TextToValue).value
             ' If "<all>" is chosen, AllValue "" is sent as the department.
             Dim department As String = CType(cmbDepartment.SelectedItem, TextToValue).value
