@@ -166,6 +166,11 @@ Public Class ucAdmin_stop_statistic_group
             strCode = txtCode.Text.Trim
             strDescription = txtDescription.Text
 
+            If intSelected_record_no = -1 Then
+                MsgBox(tlFensavo.Tl(4927), MsgBoxStyle.Exclamation, StrApp)
+                Exit Sub
+            End If
+
             If strCode <> "" Then
 
                 ' intSelected_record_no holds the row picked by Edit or Delete, or -1 after
@@ -321,10 +326,10 @@ Public Class ucAdmin_stop_statistic_group
                     If column.FieldName = "companyId" Then column.Visible = False
                     column.Caption = ttTranslate.translate(column.FieldName)
                 Next
-                ' The columns are best fitted first. Turning ColumnAutoWidth off afterwards keeps
-                ' those widths instead of stretching the columns to the grid width.
-                gvStop_statistic_group.BestFitColumns()
+                ' ColumnAutoWidth is turned off first, so the best fitted widths are kept
+                ' instead of stretching the columns to the grid width.
                 gvStop_statistic_group.OptionsView.ColumnAutoWidth = False
+                gvStop_statistic_group.BestFitColumns()
 
             Else
                 ' Null or table-less data leaves the grid empty.
