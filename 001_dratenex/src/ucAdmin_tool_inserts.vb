@@ -100,6 +100,8 @@ Public Class ucAdmin_tool_inserts
         Dim ds As DataSet
         Dim i As Integer = 0
         Try
+            AlTools.Clear()
+            intOld_chosen = -1
             'first get the free tools
             ds = objws.fensavo_get_tool_free_taken_insert(StrCompany_id, StrCompany_key, strTool_id)
             If IsNothing(ds) = False Then
@@ -240,9 +242,11 @@ Public Class ucAdmin_tool_inserts
                 If strNew_tool_id = "" Then
                     strNew_tool_id = "0"
                 End If
+                intNew_chosen = -1
+                Call check_tool_inserts_id(strNew_tool_id)
                 Call update_tool_inserts()
-                If intOld_chosen <> -1 Then AlTools.Item(intOld_chosen).Free = False
-                If intNew_chosen <> -1 Then AlTools.Item(intNew_chosen).Free = True
+                If intOld_chosen <> -1 Then AlTools.Item(intOld_chosen).Free = True
+                If intNew_chosen <> -1 Then AlTools.Item(intNew_chosen).Free = False
                 Call empty_tool_inserts()
                 Call load_tool_inserts_list(strTool_id)
 
@@ -258,6 +262,7 @@ Public Class ucAdmin_tool_inserts
             End If
         Catch ex As Exception
             logg("Error btnTool_inserts_update_Click, " & ex.Message)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", vbOKOnly, tlFensavo.Tl(783))
         End Try
     End Sub
     Private Sub add_tools_to_grid_look_up(ByRef sleSearch_look_up_edit As DevExpress.XtraEditors.SearchLookUpEdit, ByRef dsTools As DataSet)
@@ -438,6 +443,7 @@ Public Class ucAdmin_tool_inserts
 
         Catch ex As Exception
             logg("Error update_tool_inserts, " & ex.Message)
+            Throw
         End Try
     End Sub
 
