@@ -146,6 +146,11 @@ Public Class ucAdmin_unit_types
         DataManager.loadData(clsData.enmDataType.Units)
     End Sub
 
+    Private Sub ucAdmin_unit_types_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        ' Setting the WithEvents field to Nothing detaches the dataLoaded handler from the shared manager.
+        DataManager = Nothing
+    End Sub
+
 
     Private Sub DataManagerDataLoaded(ByVal data As clsData) Handles DataManager.dataLoaded
         Try
