@@ -12,6 +12,7 @@ Public Class ucAdmin_user_specific_stopreasons
     Dim topRow As String
     Dim selRow2 As String
     Dim topRow2 As String
+    Dim blnReload_pending As Boolean
     Dim ttTranslate As New Translate_Tables
     Private WithEvents lhUser_specific_stop_reasons_available As Layout_Handler
     Private WithEvents lhUser_specific_stop_reasons_selected As Layout_Handler
@@ -137,10 +138,12 @@ Public Class ucAdmin_user_specific_stopreasons
     End Sub
     Private Sub load_user_specific_stop_reasons()
         Try
-            ' A request made while a load is running is not queued; only the message is shown.
+            ' A request made while a load is running is remembered and run when that load
+            ' completes; the message is shown as well.
             If Not bgwLoad_user_specific_stop_reasons.IsBusy = True Then
                 bgwLoad_user_specific_stop_reasons.RunWorkerAsync()
             Else
+                blnReload_pending = True
                 show_three_second_message(tlFensavo.Tl(7190), Me.ParentForm)
             End If
         Catch ex As Exception
@@ -150,8 +153,8 @@ Public Class ucAdmin_user_specific_stopreasons
 
     ''' <summary>
     ''' Runs on a worker thread and only fills the two fields; the grids are bound in
-    ''' RunWorkerCompleted on the UI thread. If a call throws, it is logged here and
-    ''' RunWorkerCompleted still runs with whatever the fields already held.
+    ''' RunWorkerCompleted on the UI thread. If a call throws, it is logged here, both fields are
+    ''' cleared and RunWorkerCompleted empties the grids.
     ''' </summary>
     Private Sub bgwLoad_user_specific_stopreasons_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_user_specific_stop_reasons.DoWork
         Try
@@ -159,13 +162,23 @@ Public Class ucAdmin_user_specific_stopreasons
             ds_selected_stop_reasons = objwsAdmin.fensavo_get_user_stop_reason_list_selected_items(StrCompany_id, StrCompany_key, strUsername_from_cmb)
         Catch ex As Exception
             logg("Exception in ucAdmin_user_specific_stop_reasons.bgwLoad_user_specific_stopreasons_DoWork, message: " & ex.Message)
+            ds_available_stop_reasons = Nothing
+            ds_selected_stop_reasons = Nothing
         End Try
     End Sub
 
     Private Sub bgwLoad_user_specific_stopreasons_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_user_specific_stop_reasons.RunWorkerCompleted
         Try
-            load_available_stop_reasons()
-            load_selected_stop_reasons()
+            If blnReload_pending Then
+                blnReload_pending = False
+                load_user_specific_stop_reasons()
+            ElseIf ds_available_stop_reasons Is Nothing OrElse ds_selected_stop_reasons Is Nothing Then
+                gcAvailable_user_specific_stop_reasons.DataSource = Nothing
+                gcSelected_user_specific_stop_reasons.DataSource = Nothing
+            Else
+                load_available_stop_reasons()
+                load_selected_stop_reasons()
+            End If
         Catch ex As Exception
             logg("Exception in ucAdmin_user_specific_stop_reasons.bgwLoad_user_specific_stopreasons_RunWorkerCompleted, message: " & ex.Message)
         End Try
@@ -206,9 +219,9 @@ Public Class ucAdmin_user_specific_stopreasons
             gvAvailable_specific_stop_reasons.FocusInvalidRow()
             gvAvailable_specific_stop_reasons.FocusedRowHandle = selRow
             If IsNumeric(selRow) Then
-                ' The row after the saved focus is selected. With focus saved at handle 3, focus
-                ' goes back to 3 and row 4 is selected.
-                gvAvailable_specific_stop_reasons.SelectRow(CInt(selRow) + 1)
+                ' The row at the saved focus is selected. With focus saved at handle 3, focus
+                ' goes back to 3 and row 3 is selected.
+                gvAvailable_specific_stop_reasons.SelectRow(CInt(selRow))
             End If
             gvAvailable_specific_stop_reasons.TopRowIndex = topRow
 
@@ -375,6 +388,9 @@ Public Class ucAdmin_user_specific_stopreasons
                     End If
                     rowno += 1
                 Next
+                If Not objwsAdmin.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now, "", "N", -1, strUsername_from_cmb, "UpdateUserStopReasons ") Then
+                    logg("ucAdmin_user_specific_stop_reasons.btnAdd_Click : Failed creating event [UpdateUserStopReasons] for update of user_stop_reasons.")
+                End If
                 load_user_specific_stop_reasons()
             End If
         Catch ex As Exception
