@@ -208,12 +208,12 @@ Public Class ucAssembly_admin_instructions
     Private Sub btnSave_instructions_Click(sender As Object, e As EventArgs) Handles btnSave_instructions.Click
         Try
             If validate_instructions() Then
-                Call saveInstructions()
+                If saveInstructions() Then
+                    logg("Assembly Admin: Instructions saved.", Nothing, "yyyy-MM-dd HH:mm:ss")
 
-                logg("Assembly Admin: Instructions saved.", Nothing, "yyyy-MM-dd HH:mm:ss")
-
-                ' Show info and reload data
-                MsgBox(tlFensavo.Tl(2383) & "!", MsgBoxStyle.Information, tlFensavo.Tl(2058))
+                    ' Show info and reload data
+                    MsgBox(tlFensavo.Tl(2383) & "!", MsgBoxStyle.Information, tlFensavo.Tl(2058))
+                End If
 
                 ' Reloading rebuilds the combobox columns and clears instructionsEdited.
                 If selectedAssignedPart IsNot Nothing Then loadInstructions(selectedAssignedPart.Id)
@@ -245,6 +245,8 @@ Public Class ucAssembly_admin_instructions
 
     Private Sub dgvInstructions_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvInstructions.ColumnHeaderMouseClick
         Try
+            ' Only bound columns can be sorted.
+            If Not dgvInstructions.Columns(e.ColumnIndex).IsDataBound Then Exit Sub
 
             If instructionsEdited Then
                 ' Sorting drops the values of the unbound combobox columns. Saving first runs
@@ -490,9 +492,9 @@ Public Class ucAssembly_admin_instructions
                     dgvInstructions.DataSource = ds.Tables(0).Copy
 
                     dgvInstructions.ClearSelection()
-                End If
 
-                logg("Loaded " & ds.Tables(0).Rows.Count.ToString & " instructions.", Nothing, "yyyy-MM-dd HH:mm:ss") ' no translation needed
+                    logg("Loaded " & ds.Tables(0).Rows.Count.ToString & " instructions.", Nothing, "yyyy-MM-dd HH:mm:ss") ' no translation needed
+                End If
                 ' Get OPC items for selected assigned part (machine_id)
                 ' Later, in Cell_Enter event method (or combobox selection), checking if 'value' needs OPC items to choose from
                 Call load_instructions_opc()
@@ -949,6 +951,7 @@ Public Class ucAssembly_admin_instructions
                     objwsAdmin.fensavo_update_assembly_instructions_2(StrCompany_id, StrCompany_key, selectedAssignedPart.Id, ds)
 
                     instructionsEdited = False
+                    result = True
                 Else
                     MsgBox(tlFensavo.Tl(2393) & " " & tlFensavo.Tl(2394) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2340))
 
@@ -957,9 +960,9 @@ Public Class ucAssembly_admin_instructions
                 ds.Dispose()
             End If
 
-            ' Stays True when no part is selected or the dataset is rejected. Only an exception
-            ' returns False.
-            result = True
+            ' Stays True when no part is selected. A rejected dataset or an exception returns
+            ' False.
+            If selectedAssignedPart Is Nothing Then result = True
         Catch ex As Exception
             logg("Exception in frmAssembly_admin - saveInstructions, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss") ' no translation needed
 
@@ -1242,6 +1245,7 @@ Public Class ucAssembly_admin_instructions
                 dgvInstructions.DataSource = orderedData.ToTable
 
                 Call add_dropdown_columns()
+                Call add_button_columns()
                 Call adjust_columns()
             End If
 
@@ -1339,6 +1343,7 @@ Public Class ucAssembly_admin_instructions
                     ' and the next save leaves it out.
                     dgvInstructions.Rows.Remove(dgvInstructions.SelectedRows.Item(0))
                     dgvInstructions.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                    instructionsEdited = True
                 End If
             End If
 
