@@ -76,6 +76,7 @@ Public Class ucAssembly_admin_vision
                 End Try
             End If
         Catch ex As Exception
+            logg("Exception in ucAssembly_admin_division - load, could not read settings. Showing standard values. Message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             Me.tbxAddress.Text = strStandard_address
             Me.tbxPort.Text = intStandard_port.ToString
             Me.tbxTimeout.Text = intStandard_timeout.ToString
