@@ -36,7 +36,11 @@ Public Class ucAssembly_instructor_OPC_items
                 'save first
                 Select Case MessageBox.Show(dratenex.tlFensavo.Tl(2396) & " " & dratenex.tlFensavo.Tl(2397) & "?", tlFensavo.Tl(707), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                     Case Windows.Forms.DialogResult.Yes
-                        saveOpc_items()
+                        Try
+                            saveOpc_items()
+                        Catch ex As Exception
+                            Exit Sub
+                        End Try
                         opcItemsEdited = False
                     Case DialogResult.No
                         opcItemsEdited = False
@@ -124,6 +128,7 @@ Public Class ucAssembly_instructor_OPC_items
             End If
         Catch ex As Exception
             logg("Exception in frmAssemlby_admin - saveOpc_items, message: " & ex.Message)
+            Throw
         Finally
             ' Turns the new-row placeholder back on, also after an exception.
             dgvOpc_items.AllowUserToAddRows = True
