@@ -84,6 +84,7 @@ Public Class ucAssembly_instructor_parts
             End If
         Catch ex As Exception
             Call logg("Exception occured in frmAssembly_instructor_parts - btnDelete_article_Click, message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(2401) & ". " & tlFensavo.Tl(2381) & ".", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, tlFensavo.Tl(281))
         End Try
     End Sub
 
