@@ -222,7 +222,8 @@ Public Class ucAttention_grid
 
     End Sub
     ''' <summary>
-    ''' Any exception stops loading silently at that step, leaving the parts already built.
+    ''' A failed query is logged and leaves the grid empty; any other exception stops loading
+    ''' silently at that step, leaving the parts already built.
     ''' </summary>
     Private Sub ucAttention_grid_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -237,7 +238,11 @@ Public Class ucAttention_grid
             ' The machine id is added to the shared tag set before the query, which uses it by the
             ' tag name machine_id.
             add_or_update_sql_tag("machine_id", strComponent_machine_id)
-            dsComponent_data = objws.fensavo_execute_sql_with_tags_15_2_145(StrCompany_id, StrCompany_key, intSql_query, dsSQL_tags)
+            Try
+                dsComponent_data = objws.fensavo_execute_sql_with_tags_15_2_145(StrCompany_id, StrCompany_key, intSql_query, dsSQL_tags)
+            Catch ex As Exception
+                logg("Errors occurred in ucAttention_grid, ucAttention_grid_Load, message : " & ex.Message)
+            End Try
             ' An invalid or empty result clears the grid instead of keeping earlier rows.
             If ds_is_valid(dsComponent_data) Then
                 grid_data = dsComponent_data.Tables(0)
