@@ -39,10 +39,11 @@ Public Class ucAttention_textbox
         MyBase.OnPaintBackground(e)
         Try
             ' Painted after the base background, over the whole client rectangle.
-            Dim brushx As LinearGradientBrush = New LinearGradientBrush(Me.ClientRectangle, Color.Green, Color.Transparent, 45.0F)
+            Using brushx As LinearGradientBrush = New LinearGradientBrush(Me.ClientRectangle, gradient_fill_color1, gradient_fill_color2, 45.0F)
             Using path As GraphicsPath = New GraphicsPath()
                 RoundRect(path, Me.ClientRectangle, 45)
                 e.Graphics.FillPath(brushx, path)
+            End Using
             End Using
         Catch ex As Exception
             logg("Errors occurred in OnPaintBackground, message : " & ex.Message)
