@@ -10,12 +10,15 @@ Public Class ucBoolean_tag_input
             Me.lblLabel.Text = Value
         End Set
     End Property
+    Private valueAssigned As Boolean = False
+
     Public Property Value As Boolean
         Get
             Return Me.cbxCheckbox.Checked
         End Get
         Set(Value As Boolean)
             Me.cbxCheckbox.Checked = Value
+            valueAssigned = True
         End Set
     End Property
 
@@ -23,8 +26,10 @@ Public Class ucBoolean_tag_input
         Try
 
 
-            ' Load resets to unchecked, overwriting any Value set before the control loads.
-            Me.cbxCheckbox.Checked = False
+            ' Load resets to unchecked, unless a Value was set before the control loads.
+            If Not valueAssigned Then
+                Me.cbxCheckbox.Checked = False
+            End If
             Me.cbxCheckbox.Text = ""
 
 
