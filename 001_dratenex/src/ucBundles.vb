@@ -232,7 +232,8 @@ Public Class ucBundles
             ' CInt(Nothing) is 0, so clearing the editor counts as picking bundle 0.
             Dim currentSelectedBundleID As Integer = CInt(edit.EditValue)
 
-            ' While bgwLoadBundle is busy the new ID is stored, but no load starts for it here.
+            ' While bgwLoadBundle is busy the new ID is only stored; the completion handler then
+            ' starts a load for it.
             If currentSelectedBundleID <> Me.selectedBundleID Then
                 Me.selectedBundleID = currentSelectedBundleID
                 If Not Me.bgwLoadBundle.IsBusy Then
@@ -245,17 +246,27 @@ Public Class ucBundles
     End Sub
 
     Private Sub bgwLoadBundle_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadBundle.DoWork
+        ' The loaded ID is passed on, so the completion handler can see a newer selection.
+        Dim bundleID As Integer = Me.selectedBundleID
+        e.Result = bundleID
         Try
-            ' Reads selectedBundleID from the worker thread at the moment the call is made.
-            Me.dsBundle = objws.fensavo_get_bundle_lines(StrCompany_id, StrCompany_key, Me.selectedBundleID)
+            Me.dsBundle = objws.fensavo_get_bundle_lines(StrCompany_id, StrCompany_key, bundleID)
 
         Catch ex As Exception
+            Me.dsBundle = Nothing
             logg("Exception occured in ucBundle - bgwLoadBundle_DoWork, message: " & ex.Message)
         End Try
     End Sub
 
     Private Sub bgwLoadBundle_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadBundle.RunWorkerCompleted
         Try
+            If CInt(e.Result) <> Me.selectedBundleID Then
+                Me.bgwLoadBundle.RunWorkerAsync()
+                Return
+            End If
+            If Me.dsBundle Is Nothing Then
+                Me.gcOrdersInBundle.DataSource = Nothing
+            End If
             Me.SetOrderList()
         Catch ex As Exception
             logg("Exception occured in ucBundle - bgwLoadBundle_RunWorkerCompleted, message: " & ex.Message)
@@ -597,7 +608,7 @@ Public Class ucBundles
                     Dim row = Me.gvOrdersInBundle.GetDataRow(index)
                     Dim workOrder As String = IIf(IsDBNull(row("work_order_no")), "", row("work_order_no"))
                     Dim opNumber As String = IIf(IsDBNull(row("op_number")), "", row("op_number"))
-                    Dim plannedQty As Double = IIf(IsDBNull(row("planned_qty")), "", row("planned_qty"))
+                    Dim plannedQty As Double = IIf(IsDBNull(row("planned_qty")), 0, row("planned_qty"))
 
                     ' Rows without a work order or operation, or with quantity 0, are counted as
                     ' not updated and no call is made for them.
