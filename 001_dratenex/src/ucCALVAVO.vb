@@ -94,7 +94,7 @@ Public Class ucCALVAVO
 
             End If
 
-            If ds.Tables.Contains("CALVAVO_speed") Then
+            If ds IsNot Nothing AndAlso ds.Tables.Contains("CALVAVO_speed") AndAlso ds.Tables("CALVAVO_speed").Rows.Count > 0 Then
 
                 ' Only the first row of CALVAVO_speed is read, and a null flag counts as False.
                 bolSpeed_over_100_is_green = IIf(IsDBNull(ds.Tables("CALVAVO_speed").Rows(0).Item("speed_over_100")), False, ds.Tables("CALVAVO_speed").Rows(0).Item("speed_over_100"))
@@ -120,7 +120,7 @@ Public Class ucCALVAVO
 
 
         Catch ex As Exception
-
+            logg("Exception occurred in ucCALVAVO, setup_gauges, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
