@@ -44,11 +44,10 @@ Public Class ucCardNoPicker
 
             '' SE ARRIVIAMO QUI, LE DATE INSERITE SONO CORRETTE:
 
-            Criteria = "start_time>='" & StartDateSelected.ToString("yyyy-MM-dd") & "'"
-            ' Only the date parts reach the filter, so the chosen times only matter for the order
-            ' check above. A card with no end_time is compared as 1900-01-01, so open cards always
-            ' pass the upper bound.
-            Criteria &= " and isnull(end_time, '1900-01-01') <= '" & StopDateSelected.ToString("yyyy-MM-dd") & "'"
+            Criteria = "start_time>='" & StartDateSelected.ToString("yyyy-MM-dd HH:mm:ss") & "'"
+            ' Both the chosen dates and times reach the filter. A card with no end_time is compared
+            ' as 1900-01-01, so open cards always pass the upper bound.
+            Criteria &= " and isnull(end_time, '1900-01-01') <= '" & StopDateSelected.ToString("yyyy-MM-dd HH:mm:ss") & "'"
 
             tmp_ds = objws.fensavo_search_card(StrCompany_id, StrCompany_key, Criteria)
 
@@ -69,9 +68,12 @@ Public Class ucCardNoPicker
             Call frmSearchJob.Dispose()
 
         Catch ex As Exception
-            ' Any failure here, including editors the host never assigned, is only logged and the
-            ' user sees no message.
+            ' Any failure here, including editors the host never assigned, is logged and shown to
+            ' the user.
             logg("Errors occurred in ucCardNoPicker - btnCardNoSelector_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            frmSearchJob.Dispose()
         End Try
     End Sub
 
