@@ -146,7 +146,7 @@ Public Class ucClient_report_viewer
                 If dteStart_date > Now Then
                     dteStart_date = dteStart_date.AddDays(-1)
                 End If
-                Dim dayofweek As Integer = Weekday(Now, FirstDayOfWeek.Sunday)
+                Dim dayofweek As Integer = Weekday(dteStart_date, FirstDayOfWeek.Sunday)
                 Dim adddays As Integer = 0
                 ' The base value is the number of days back to Monday, with Sunday being -6.
                 ' week_start_day moves the start forward from Monday.
@@ -179,7 +179,7 @@ Public Class ucClient_report_viewer
                 If dteStart_date > Now Then
                     dteStart_date = dteStart_date.AddDays(-1)
                 End If
-                Dim dayofweek As Integer = Weekday(Now, FirstDayOfWeek.Sunday)
+                Dim dayofweek As Integer = Weekday(dteStart_date, FirstDayOfWeek.Sunday)
                 Dim adddays As Integer = 0
                 Select Case dayofweek
                     Case 1 '  sunday
