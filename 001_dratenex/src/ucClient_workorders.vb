@@ -218,37 +218,34 @@ Public Class ucClient_workorders
             Select Case workorder_type
                 Case WO_type.planned_workorder
                     sw.Start()
-                    dsOrders = objws.fensavo_get_planned_orders_machine_16_1_62(StrCompany_id, StrCompany_key, usFensavo.Chosen_machine_id, erp_resource, "", "", "asc", erp_connection, True)
+                    dsOrders = objws.fensavo_get_planned_orders_machine_16_1_62(StrCompany_id, StrCompany_key, machine_id, erp_resource, "", "", "asc", erp_connection, True)
                     sw.Stop()
 
                 Case WO_type.running_work_order
                     sw.Start()
-                    dsOrders = objws.fensavo_get_running_orders_on_machine_buffered(StrCompany_id, StrCompany_key, usFensavo.Chosen_machine_id, False)
+                    dsOrders = objws.fensavo_get_running_orders_on_machine_buffered(StrCompany_id, StrCompany_key, machine_id, False)
                     sw.Stop()
 
                 Case WO_type.finished_workorder
                     sw.Start()
-                    dsOrders = objws.fensavo_get_finished_orders_machine_24_1_0(StrCompany_id, StrCompany_key, usFensavo.Chosen_machine_id, 1)
+                    dsOrders = objws.fensavo_get_finished_orders_machine_24_1_0(StrCompany_id, StrCompany_key, machine_id, 1)
                     sw.Stop()
 
             End Select
 
-            ' The measured time covers only the service call, not the time conversion or caption
-            ' update.
+            ' The measured time covers only the service call, not the time conversion.
             logg("ucClient_workorders : Loading [" & workorder_type.ToString() & "] took : " & sw.Elapsed.ToString(), Nothing, "yyyy-MM-dd HH:mm:ss", "")
             convertFromLocalToDBTime(dsOrders)
 
-            For Each gc As DevExpress.XtraGrid.Columns.GridColumn In gvOrders.Columns
-                gc.Caption = ttTranslate.translate(gc.FieldName)
-            Next
         Catch ex As Exception
-
+            logg("Errors occurred in ucClient_workorders - bgwLoad_orders_DoWork, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            dsOrders = New DataSet
         End Try
     End Sub
 
     ''' <summary>
-    ''' Runs on the UI thread after DoWork. If DoWork failed, dsOrders still holds the previous
-    ''' result. A data set without tables makes Tables(0) throw, which leaves the grid unbound.
+    ''' Runs on the UI thread after DoWork. If DoWork failed, dsOrders is an empty data set.
+    ''' A data set without tables makes Tables(0) throw, which leaves the grid unbound.
     ''' </summary>
     Private Sub bgwLoad_orders_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_orders.RunWorkerCompleted
 
