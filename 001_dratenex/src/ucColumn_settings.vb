@@ -116,7 +116,7 @@ Public Class ucColumn_settings
                 Return CType(obj, DevExpress.XtraPivotGrid.PivotGridField).Equals(Field)
             Catch
                 Try
-                    Return CType(obj, ColumnEntry).Column.Equals(Field)
+                    Return CType(obj, FieldEntry).Field.Equals(Field)
                 Catch
                     Return MyBase.Equals(obj)
                 End Try
