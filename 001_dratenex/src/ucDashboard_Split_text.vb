@@ -256,7 +256,7 @@ Public Class ucDashboard_Split_text
             Try
                 Dim bolFont_found As Boolean = False
                 ' Font names must match an installed family exactly. Otherwise Arial is used.
-                Dim installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
+                Using installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
 
                 For Each f In installedFontCollection.Families
                     If font = f.Name Then
@@ -264,6 +264,7 @@ Public Class ucDashboard_Split_text
                         Exit For
                     End If
                 Next
+                End Using
                 'fonten är inte installerad tvinga Arial
                 If Not bolFont_found Then
                     font = "Arial"
@@ -862,8 +863,8 @@ Public Class ucDashboard_Split_text
                         EndPoint = New Point(0, 0)
                 End Select
 
-                Dim gradB As New LinearGradientBrush(startPoint, EndPoint, col, Color.FromArgb(alpha, red, green, blue))
-                Dim pn As New Pen(gradB)
+                Using gradB As New LinearGradientBrush(startPoint, EndPoint, col, Color.FromArgb(alpha, red, green, blue))
+                Using pn As New Pen(gradB)
 
                 Dim pt_x As Int32 = 0
                 Dim width_x As Int32 = grpControl.Width
@@ -884,6 +885,8 @@ Public Class ucDashboard_Split_text
 
                 End Select
                 e.Graphics.FillRectangle(gradB, New Rectangle(New Point(pt_x, pt_y), New Point(width_x, height_y)))
+                End Using
+                End Using
 
             End If
         Catch ex As Exception
