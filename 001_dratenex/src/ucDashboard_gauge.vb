@@ -234,7 +234,7 @@ Public Class ucDashboard_gauge
                     Dim value As Double = drData(0)
                     show_gauge_dashboard(value)
                     ' The label is cleared when the column is missing or show_machine_id is off.
-                    If drData.Table.Columns.Contains("machine_id") AndAlso Not drData.Item("machine_id") Is Nothing And show_machine_id Then
+                    If drData.Table.Columns.Contains("machine_id") AndAlso Not drData.Item("machine_id") Is Nothing AndAlso Not IsDBNull(drData.Item("machine_id")) And show_machine_id Then
                         ArcScaleComponent1.Labels.Item(0).Text = drData.Item("machine_id")
                     Else
                         ArcScaleComponent1.Labels.Item(0).Text = ""
