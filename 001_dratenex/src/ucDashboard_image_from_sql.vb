@@ -312,7 +312,9 @@ Public Class ucDashboard_image_from_sql
 
                             Dim strImageFile As String = dictImageRecordNoToFileName(intImage1)
                             ' Image.FromFile keeps the file locked while the Image is alive.
+                            Dim imgPrevious As Image = Me.peImage.Image
                             Me.peImage.Image = Image.FromFile(strImageFile)
+                            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                         End If
                     Catch ex As Exception
 
@@ -331,7 +333,9 @@ Public Class ucDashboard_image_from_sql
                             lastRecordNo = intImage2
 
                             Dim strImageFile As String = dictImageRecordNoToFileName(intImage2)
+                            Dim imgPrevious As Image = Me.peImage.Image
                             Me.peImage.Image = Image.FromFile(strImageFile)
+                            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                         End If
                     Catch ex As Exception
 
@@ -348,7 +352,9 @@ Public Class ucDashboard_image_from_sql
                             lastRecordNo = intImage3
 
                             Dim strImageFile As String = dictImageRecordNoToFileName(intImage3)
+                            Dim imgPrevious As Image = Me.peImage.Image
                             Me.peImage.Image = Image.FromFile(strImageFile)
+                            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                         End If
                     Catch ex As Exception
 
@@ -366,7 +372,9 @@ Public Class ucDashboard_image_from_sql
                             lastRecordNo = intImage4
 
                             Dim strImageFile As String = dictImageRecordNoToFileName(intImage4)
+                            Dim imgPrevious As Image = Me.peImage.Image
                             Me.peImage.Image = Image.FromFile(strImageFile)
+                            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                         End If
                     Catch ex As Exception
 
@@ -385,7 +393,9 @@ Public Class ucDashboard_image_from_sql
                             lastRecordNo = intImage5
 
                             Dim strImageFile As String = dictImageRecordNoToFileName(intImage5)
+                            Dim imgPrevious As Image = Me.peImage.Image
                             Me.peImage.Image = Image.FromFile(strImageFile)
+                            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                         End If
                     Catch ex As Exception
 
@@ -400,7 +410,9 @@ Public Class ucDashboard_image_from_sql
                     If Not Me.bolEdit_mode Then
                         Me.showObject = Not Me.bolHide_if_no_image
                     Else
+                        Dim imgPrevious As Image = Me.peImage.Image
                         Me.peImage.Image = Nothing
+                        If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                     End If
                 End If
             Else
@@ -411,7 +423,9 @@ Public Class ucDashboard_image_from_sql
                         Me.showObject = Not Me.bolHide_if_no_image
                     End If
                 Else
+                    Dim imgPrevious As Image = Me.peImage.Image
                     Me.peImage.Image = Nothing
+                    If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
                 End If
             End If
 
