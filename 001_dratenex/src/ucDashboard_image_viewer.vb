@@ -8,6 +8,7 @@ Public Class ucDashboard_image_viewer
     Private imgImage As Image
     Private intImage_link As Integer 'record no of image
     Private byteImage() As Byte
+    Private msImage As MemoryStream
     Private ds As DataSet
 
     Public Event open_settings()
@@ -132,12 +133,16 @@ Public Class ucDashboard_image_viewer
                 ' A non-zero length counts as True; an empty file keeps the picture already shown.
                 If byteImage.Length Then
                     Dim ms As New MemoryStream(byteImage)
+                    Dim newImage As Image = Image.FromStream(ms)
                     ' The previous picture is disposed before the new one replaces it.
                     If imgImage IsNot Nothing Then
                         imgImage.Dispose()
                     End If
-                    imgImage = Image.FromStream(ms)
-                    ms.Dispose()
+                    If msImage IsNot Nothing Then
+                        msImage.Dispose()
+                    End If
+                    imgImage = newImage
+                    msImage = ms
 
                     If Not imgImage Is Nothing Then
                         peImage.Image = imgImage
