@@ -53,9 +53,8 @@ Partial Module modReport
                 dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " &
                                Date.Parse(get_tag_from_dictionary("dtpStop_time")).ToLongTimeString()
             Else
-                ' Without a saved stop time, the stop falls at midnight at the start of the stop
-                ' date, not at 23:59:59 as in the second stop-reason builder.
-                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString()
+                ' Without a saved stop time, the stop falls at 23:59:59 on the stop date.
+                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " & "23:59:59"
             End If
 
 
@@ -80,6 +79,7 @@ Partial Module modReport
             strStart_time = Right(get_tag_from_dictionary("dtpStart_time"), 9)
             strStart_date = Left(get_tag_from_dictionary("dtpStart_date"), 10)
             strStop_time = Right(get_tag_from_dictionary("dtpStop_time"), 9)
+            If Not dictXml.ContainsKey("dtpStop_time") Then strStop_time = " 23:59:59"
             strStop_date = Left(get_tag_from_dictionary("dtpStop_date"), 10)
             ' This reformats the value as yyyy-MM-dd HH:mm:ss with a 24-hour clock. It must run
             ' before the title placeholders and the report call, which both take these strings.
@@ -408,7 +408,7 @@ Partial Module modReport
             dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " &
                            Date.Parse(get_tag_from_dictionary("dtpStop_time")).ToLongTimeString()
         Else
-            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString()
+            dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date")).ToShortDateString() & " " & "23:59:59"
         End If
 
 
@@ -444,6 +444,7 @@ Partial Module modReport
         strStart_time = Right(get_tag_from_dictionary("dtpStart_time"), 9)
         strStart_date = Left(get_tag_from_dictionary("dtpStart_date"), 10)
         strStop_time = Right(get_tag_from_dictionary("dtpStop_time"), 9)
+        If Not dictXml.ContainsKey("dtpStop_time") Then strStop_time = " 23:59:59"
         strStop_date = Left(get_tag_from_dictionary("dtpStop_date"), 10)
         strStart_date = CDate(strStart_date & " " & strStart_time).ToString("yyyy-MM-dd HH:mm:ss")
         strStop_date = CDate(strStop_date & " " & strStop_time).ToString("yyyy-MM-dd HH:mm:ss")
