@@ -225,6 +225,7 @@ Partial Module modReport
         strStart_time = Right(get_tag_from_dictionary("dtpStart_time", ""), 9)
         strStart_date = Left(get_tag_from_dictionary("dtpStart_date", ""), 10)
         strStop_time = Right(get_tag_from_dictionary("dtpStop_time", ""), 9)
+        If Not dictXml.ContainsKey("dtpStop_time") Then strStop_time = " 23:59:59"
         strStop_date = Left(get_tag_from_dictionary("dtpStop_date", ""), 10)
         'end parameters
 
