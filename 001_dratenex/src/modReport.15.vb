@@ -380,8 +380,11 @@ Partial Module modReport
             machine_analysis(new_frmReports_graph.chReports, department_from, department_to, category_from, category_to, zone_from, zone_to, machine_id_from, machine_id_to, shift_from, shift_to, start_date, stop_date, bolShow_description, bolOrder_by_description)
             new_frmReports_graph.lblReports_graph.Text = tlFensavo.Tl(489) '"Maskinutnyttjande"
             If bolToPdf Then
-                print_chart_to_pdf(new_frmReports_graph.chReports, strFile_name, False, strFile_path)
-                new_frmReports_graph.Dispose()
+                Try
+                    print_chart_to_pdf(new_frmReports_graph.chReports, strFile_name, False, strFile_path)
+                Finally
+                    new_frmReports_graph.Dispose()
+                End Try
             Else
                 new_frmReports_graph.Show()
             End If
