@@ -224,8 +224,11 @@ Partial Module modReport
             ' hold whatever was set before the call. The form is disposed right after printing. A
             ' form opened with Show disposes itself when the user closes it.
             If bolToPdf Then
-                print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
-                frmGraph.Dispose()
+                Try
+                    print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
+                Finally
+                    frmGraph.Dispose()
+                End Try
             Else
                 ' Display the chart
                 frmGraph.Show()
