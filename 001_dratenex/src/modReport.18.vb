@@ -233,8 +233,11 @@ Partial Module modReport
                 ' On the PDF path the form is only a carrier for the chart and is disposed after
                 ' printing. Otherwise it is shown non-modal and stays open after this returns.
                 If bolToPdf Then
-                    print_chart_to_pdf(followup_frm.chReports, strFile_name, False, strFile_path)
-                    followup_frm.Dispose()
+                    Try
+                        print_chart_to_pdf(followup_frm.chReports, strFile_name, False, strFile_path)
+                    Finally
+                        followup_frm.Dispose()
+                    End Try
                 Else
                     followup_frm.Show()
                 End If
@@ -297,8 +300,11 @@ Partial Module modReport
                     frmGraph.lblReports_graph.Text = tlFensavo.Tl(489)
 
                     If bolToPdf Then
-                        print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
-                        frmGraph.Dispose()
+                        Try
+                            print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
+                        Finally
+                            frmGraph.Dispose()
+                        End Try
                     Else
                         frmGraph.Show()
                     End If
@@ -357,8 +363,11 @@ Partial Module modReport
                 frmGraph.lblReports_graph.Text = tlFensavo.Tl(489)
 
                 If bolToPdf Then
-                    print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
-                    frmGraph.Dispose()
+                    Try
+                        print_chart_to_pdf(frmGraph.chReports, strFile_name, False, strFile_path)
+                    Finally
+                        frmGraph.Dispose()
+                    End Try
                 Else
                     frmGraph.Show()
                 End If
