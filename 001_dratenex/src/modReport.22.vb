@@ -65,10 +65,13 @@ Partial Module modReport
                     update_statistics_stop_reason_analys(username, frm_report.chReports, type_of_date, rapport_ds, start_date, stop_date)
                     frm_report.lblReports_graph.Text = tlFensavo.Tl(489)
                     If bolToPdf Then
-                        print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
                         ' In PDF mode the form is never shown, so it is disposed right after
                         ' export.
-                        frm_report.Dispose()
+                        Try
+                            print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
+                        Finally
+                            frm_report.Dispose()
+                        End Try
                     Else
                         frm_report.Show()
                     End If
@@ -345,8 +348,11 @@ Partial Module modReport
                 ' the error text.
                 response = "ok"
                 If bolToPdf Then
-                    print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
-                    frm_report.Dispose()
+                    Try
+                        print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
+                    Finally
+                        frm_report.Dispose()
+                    End Try
                 Else
                     frm_report.Show()
                 End If
@@ -390,8 +396,11 @@ Partial Module modReport
                     frm_report.lblReports_graph.Text = tlFensavo.Tl(489)
 
                     If bolToPdf Then
-                        print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
-                        frm_report.Dispose()
+                        Try
+                            print_chart_to_pdf(frm_report.chReports, strFile_name, False, strFile_path)
+                        Finally
+                            frm_report.Dispose()
+                        End Try
                     Else
                         frm_report.Show()
                     End If
