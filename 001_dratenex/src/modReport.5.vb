@@ -208,7 +208,7 @@ Partial Module modReport
             bolCom_timespan = False
         End Try
         Try
-            If Not IsNothing(get_tag_from_dictionary("dtpSecond_start_time", "")) Then
+            If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpSecond_start_time", "")) Then
                 dteCom_start_date = DateTime.Parse(get_tag_from_dictionary("dtpSecond_start_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpSecond_start_time", "")).ToLongTimeString
             Else
                 dteCom_start_date = DateTime.Parse(get_tag_from_dictionary("dtpSecond_start_date", "")).ToShortDateString
@@ -219,7 +219,7 @@ Partial Module modReport
             dteCom_start_date = Now
         End Try
         Try
-            If Not IsNothing(get_tag_from_dictionary("dtpSecond_stop_time", "")) Then
+            If Not String.IsNullOrEmpty(get_tag_from_dictionary("dtpSecond_stop_time", "")) Then
                 dteCom_stop_date = DateTime.Parse(get_tag_from_dictionary("dtpSecond_stop_date", "")).ToShortDateString + " " + DateTime.Parse(get_tag_from_dictionary("dtpSecond_stop_time", "")).ToLongTimeString
             Else
                 dteCom_stop_date = DateTime.Parse(get_tag_from_dictionary("dtpSecond_stop_date", "")).ToShortDateString
