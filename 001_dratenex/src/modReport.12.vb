@@ -608,6 +608,7 @@ Partial Module modReport
                         ' ShowDialog blocks until the viewer is closed. Show returns at once.
                         If bolShowModal = True Then
                             graph.ShowDialog()
+                            graph.Dispose()
                         Else
                             graph.Show()
                         End If
