@@ -252,6 +252,7 @@ Partial Module modReport
                         Else
                             If bolShowModal = True Then
                                 frmReport_viewer.ShowDialog()
+                                frmReport_viewer.Dispose()
                             Else
                                 frmReport_viewer.Show()
                             End If
