@@ -120,6 +120,7 @@ Partial Module modReport
                     ' returned while the form is still open.
                     If bolShowModal = True Then
                         objFrmReport_viewer.ShowDialog()
+                        objFrmReport_viewer.Dispose()
                     Else
                         objFrmReport_viewer.Show()
                     End If
@@ -178,6 +179,7 @@ Partial Module modReport
                 Else
                     If bolShowModal = True Then
                         objFrmReport_viewer.ShowDialog()
+                        objFrmReport_viewer.Dispose()
                     Else
                         objFrmReport_viewer.Show()
                     End If
@@ -234,6 +236,7 @@ Partial Module modReport
                 Else
                     If bolShowModal = True Then
                         objFrmReport_viewer.ShowDialog()
+                        objFrmReport_viewer.Dispose()
                     Else
                         objFrmReport_viewer.Show()
                     End If
@@ -295,6 +298,7 @@ Partial Module modReport
                 Else
                     If bolShowModal = True Then
                         objFrmReport_viewer.ShowDialog()
+                        objFrmReport_viewer.Dispose()
                     Else
                         objFrmReport_viewer.Show()
                     End If
