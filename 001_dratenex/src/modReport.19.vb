@@ -9,6 +9,7 @@ Partial Module modReport
         ' the translated message from the Else branch instead.
         process_value_analysis_excel = "failed"
         Dim strExcel_caption As String = Nothing
+        Dim old_timeout As Integer = objws.Timeout
         Try
             Dim new_style As String = "\excel_templates\Fensavo_process_logg.xltx"
             Dim path As String = IO.Directory.GetCurrentDirectory
@@ -84,7 +85,7 @@ Partial Module modReport
                 i = i + 1
             Next
             i = 0
-            ' 180000 ms is three minutes. The value stays set on objws for later calls.
+            ' 180000 ms is three minutes. Finally puts back the value saved above.
             objws.Timeout = 180000
             ds = objws.fensavo_get_master_data_for_excel_export_3_0_N(StrCompany_id, StrCompany_key, strTool_id, fromDate, toDate, fromPart, toPart, fromMachine, toMachine)
             ' update_master_data_excel logs its own errors and does not rethrow, so a failure
@@ -109,6 +110,8 @@ Partial Module modReport
             If strExcel_caption IsNot Nothing Then
                 EnsureProcessKilled(Nothing, strExcel_caption)
             End If
+        Finally
+            objws.Timeout = old_timeout
         End Try
         ' Placed after the Try so that an exception still clears a pending cancel before the next
         ' export.
