@@ -371,7 +371,7 @@ Public Class File_Print_Job
                 nice_label_folder = nice_label_folder.Trim & IO.Path.DirectorySeparatorChar
             End If
 
-            If (Not (nice_label_backup_folder.Trim.EndsWith(IO.Path.DirectorySeparatorChar))) Then
+            If Not String.IsNullOrWhiteSpace(nice_label_backup_folder) AndAlso (Not (nice_label_backup_folder.Trim.EndsWith(IO.Path.DirectorySeparatorChar))) Then
                 nice_label_backup_folder = nice_label_backup_folder.Trim & IO.Path.DirectorySeparatorChar
             End If
 
@@ -384,11 +384,13 @@ Public Class File_Print_Job
                 logg("Exception in File_Print_Job - printNiceLabel. Unable to create folder " & nice_label_folder & ". Message: " & ex.Message)
             End Try
 
-            Try
-                My.Computer.FileSystem.CreateDirectory(nice_label_backup_folder)
-            Catch ex As Exception
-                logg("Exception in File_Print_Job - printNiceLabel. Unable to create folder " & nice_label_backup_folder & ". Message: " & ex.Message)
-            End Try
+            If Not String.IsNullOrWhiteSpace(nice_label_backup_folder) Then
+                Try
+                    My.Computer.FileSystem.CreateDirectory(nice_label_backup_folder)
+                Catch ex As Exception
+                    logg("Exception in File_Print_Job - printNiceLabel. Unable to create folder " & nice_label_backup_folder & ". Message: " & ex.Message)
+                End Try
+            End If
 
             Dim bolJobWritten As Boolean = False
             Try
@@ -415,8 +417,10 @@ Public Class File_Print_Job
                 ' Backup names add a 14-digit yyyyMMddHHmmss stamp, so each print keeps its own
                 ' copy. Now is read separately for each file, so the two stamps can differ by a
                 ' second.
-                My.Computer.FileSystem.WriteAllText(nice_label_backup_folder & strIniFileName & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", nlf.ToString, False)
-                My.Computer.FileSystem.WriteAllText(nice_label_backup_folder & strIniFileName & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                If Not String.IsNullOrWhiteSpace(nice_label_backup_folder) Then
+                    My.Computer.FileSystem.WriteAllText(nice_label_backup_folder & strIniFileName & "_" & Now.ToString("yyyyMMddHHmmss") & "_ini.job", nlf.ToString, False)
+                    My.Computer.FileSystem.WriteAllText(nice_label_backup_folder & strIniFileName & "_" & Now.ToString("yyyyMMddHHmmss") & "_trigger.txt", "trigger" & vbCrLf, False)
+                End If
             Catch ex As Exception
                 logg("Exception in File_Print_Job - printNiceLabel, Error when creating file and backup. Message: " & ex.Message)
                 If (Not bolJobWritten) Then
