@@ -178,7 +178,7 @@ Partial Public Class frmScheduler
                     End Try
                     Try
                         pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder = IIf(IsDBNull(ds_company_settings.Tables(0).Rows(0).Item("nice_label_backup_folder")), "", ds_company_settings.Tables(0).Rows(0).Item("nice_label_backup_folder"))
-                        If Not pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder.EndsWith(Path.DirectorySeparatorChar) Then pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder &= Path.DirectorySeparatorChar
+                        If pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder <> "" AndAlso Not pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder.EndsWith(Path.DirectorySeparatorChar) Then pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder &= Path.DirectorySeparatorChar
                     Catch ex As Exception
                         pjFactory.NiceLabelPrintSettings.Nice_label_backup_folder = ""
                     End Try
