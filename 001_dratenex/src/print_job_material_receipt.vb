@@ -56,7 +56,9 @@ Public Class Print_Job_material_receipt
 
     Public Overrides Function Prepare() As Boolean
         Try
-            ParsePrintText()
+            If Not ParsePrintText() Then
+                Return False
+            End If
             Try
                 ' The machine-specific table "SF259_<machine>" is tried first, then the shared
                 ' "SF259". With no printer the job stops here, since print would have no target.
