@@ -32,11 +32,11 @@ Public Class Print_Job_Report_sf208
     Public Overrides Function Prepare() As Boolean
         Dim returnValue As Boolean = False
         Try
-            ' The result is ignored. After a failed parse the fields stay Nothing, which compares
-            ' equal to "", so no report is built and Prepare returns False.
-            ParsePrintText()
+            ' After a failed parse no report is built and Prepare returns False. Fields left
+            ' Nothing compare equal to "", so they also stop the report from being built.
+            Dim parsed As Boolean = ParsePrintText()
 
-            If work_order <> "" And op_no <> "" Then
+            If parsed And work_order <> "" And op_no <> "" Then
                 report = New clsReport_operation_card("op_card_analysis", generate_report_op_card_analysis_xml(work_order, op_no), True, "", "", False, "", False)
                 report.CreateReport()
                 ' Success here effectively means CreateReport returned without throwing.
