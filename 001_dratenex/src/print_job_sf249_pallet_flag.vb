@@ -9,7 +9,7 @@ Imports DevExpress.XtraPdfViewer
 Public Class Print_Job_sf249_Pallet_Flag
     Inherits Pallet_Flag_Print_Job
     Dim strPorder As String
-    Dim strScrap_qty As String
+    Dim strScrap_qty As String = "0"
     Dim intPallet_flag_layout As Integer = Integer.MinValue
     Dim intLabel_layout As Integer = Integer.MinValue
     Dim report As clsReports
@@ -56,6 +56,16 @@ Public Class Print_Job_sf249_Pallet_Flag
     ''' </summary>
     Public Overrides Function ParsePrintText() As Boolean
         Try
+            ' The zero flag comes from the row, so it is set before the text is read and a short
+            ' print text does not skip it.
+            If PalletFlagRow IsNot Nothing Then
+                If PalletFlagRow.Table.Columns.Contains("pallet_no") Then
+                    ' A DBNull pallet_no is read as -1, so only an explicit 0 marks a zero flag.
+                    If CInt(IIf(IsDBNull(PalletFlagRow.Item("pallet_no")), -1, PalletFlagRow.Item("pallet_no"))) = 0 Then
+                        is_zero_flag = True
+                    End If
+                End If
+            End If
             Dim arrPrint_text_components() As String = strPrint_text.Split(";")
             strPrint_type = arrPrint_text_components(0)
             If String.IsNullOrEmpty(strCard_no) Then
@@ -84,15 +94,6 @@ Public Class Print_Job_sf249_Pallet_Flag
             Catch edd As Exception
                 strScrap_qty = 0
             End Try
-
-            If PalletFlagRow IsNot Nothing Then
-                If PalletFlagRow.Table.Columns.Contains("pallet_no") Then
-                    ' A DBNull pallet_no is read as -1, so only an explicit 0 marks a zero flag.
-                    If CInt(IIf(IsDBNull(PalletFlagRow.Item("pallet_no")), -1, PalletFlagRow.Item("pallet_no"))) = 0 Then
-                        is_zero_flag = True
-                    End If
-                End If
-            End If
 
 
             Return True
