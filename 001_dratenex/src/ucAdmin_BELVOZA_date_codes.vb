@@ -364,7 +364,7 @@ Public Class ucAdmin_BELVOZA_date_codes
                     MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
                 End If
 
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 MsgBox("År måste anges i sifferform")
             End Try
 
@@ -460,7 +460,7 @@ Public Class ucAdmin_BELVOZA_date_codes
                     MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
                 End If
 
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 MsgBox("År måste anges i sifferform")
             End Try
         Catch ex As Exception
@@ -493,7 +493,7 @@ Public Class ucAdmin_BELVOZA_date_codes
                     MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
                 End If
 
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 MsgBox("År måste och månad måste anges i sifferform")
             End Try
 
