@@ -67,7 +67,7 @@ Public Class ucAdmin_machine_alarms_shown
 
                 For Each entity As DataRow In dsUsers.Tables(0).Rows
                     Dim id As String = IIf(IsDBNull(entity("username")), "", entity("username"))
-                    Dim full_name As String = IIf(IsDBNull(entity("first_name")), "", LTrim(RTrim(entity("first_name")))) & " " & IIf(IsDBNull(entity("last_name")), "", LTrim(RTrim(entity("last_name"))))
+                    Dim full_name As String = If(IsDBNull(entity("first_name")), "", LTrim(RTrim(entity("first_name")))) & " " & If(IsDBNull(entity("last_name")), "", LTrim(RTrim(entity("last_name"))))
 
                     ' Users without a username are left out of the list.
                     If id <> "" Then
