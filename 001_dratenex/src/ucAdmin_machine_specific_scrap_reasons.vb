@@ -55,7 +55,7 @@ Public Class ucAdmin_machine_specific_scrap_reasons
         Try
             For Each ContainerObject As KeyValuePair(Of String, clsDataObjectContainer) In dictDataManagerObjects
 
-                ' Items are appended, never cleared. The timestamp check stops a repeated
+                ' Items are cleared before each fill. The timestamp check stops a repeated
                 ' dataLoaded for the same data from filling the combo twice.
                 If ContainerObject.Value.DataTimeStamp <> data.tmsLastUpdate Then
                     If ContainerObject.Value.dataType = data.getDataType Then
@@ -88,6 +88,7 @@ Public Class ucAdmin_machine_specific_scrap_reasons
             Dim object_type As Object = ContainerObject.getContainer
             If TypeOf (object_type) Is DevExpress.XtraEditors.ComboBoxEdit Then
                 Dim cmbxContainer As DevExpress.XtraEditors.ComboBoxEdit = DirectCast(object_type, DevExpress.XtraEditors.ComboBoxEdit)
+                cmbxContainer.Properties.Items.Clear()
                 For Each my_row As DataRow In Dt_temp.Rows
                     ' Each item displays "code - description" and carries the machine code as its
                     ' value, which SelectedIndexChanged reads.
@@ -99,6 +100,7 @@ Public Class ucAdmin_machine_specific_scrap_reasons
 
             ElseIf TypeOf (object_type) Is System.Windows.Forms.ComboBox Then
                 Dim cmbxContainer As System.Windows.Forms.ComboBox = DirectCast(object_type, System.Windows.Forms.ComboBox)
+                cmbxContainer.Items.Clear()
                 If ContainerObject.AddNone Then
                     cmbxContainer.Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
                 End If
