@@ -76,9 +76,8 @@ Public Class ucAdmin_machines_having_scrap_reasons
         Try
             For Each obj In dictDataManagerObjects
 
-                ' Skips a container already filled from this same data timestamp. LoadComboBox
-                ' only appends items and never clears them, so this check is what stops a repeated
-                ' dataLoaded from listing every reason twice.
+                ' Skips a container already filled from this same data timestamp, so a repeated
+                ' dataLoaded does not refill it. LoadComboBox clears the items before each fill.
                 If CDate(obj.Value.DataTimeStamp) = CDate(data.tmsLastUpdate) Then
                     Continue For
                 End If
@@ -114,6 +113,7 @@ Public Class ucAdmin_machines_having_scrap_reasons
                     Dim an_object = ContainerObject.getContainer
                     If TypeOf an_object Is DevExpress.XtraEditors.ComboBoxEdit Then
                         Dim cMB As DevExpress.XtraEditors.ComboBoxEdit = an_object
+                        cMB.Properties.Items.Clear()
 
                         For Each row As DataRow In dTable.Rows
                             ' The value is the code, and the shown text is code and description.
@@ -129,6 +129,7 @@ Public Class ucAdmin_machines_having_scrap_reasons
 
                     ElseIf TypeOf an_object Is ComboBox Then
                         Dim cMB As ComboBox = an_object
+                        cMB.Items.Clear()
 
                         If ContainerObject.AddNone Then
                             cMB.Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
