@@ -68,8 +68,8 @@ Public Class ucAdmin_machines_having_stop_reasons
     Private Sub DataManagerDataLoaded(ByVal data As clsData) Handles DataManager.dataLoaded
         Try
             For Each kvp As KeyValuePair(Of String, clsDataObjectContainer) In dictDataManagerObjects
-                ' LoadComboBox appends items without clearing them. Skipping containers already
-                ' stamped with this load is what keeps entries from being doubled.
+                ' Containers already stamped with this load are skipped, so a repeated event does
+                ' not refill them. LoadComboBox clears the items before each fill.
                 If (kvp.Value.DataTimeStamp <> data.tmsLastUpdate) Then
                     If (kvp.Value.dataType = data.getDataType()) Then
                         Select Case kvp.Value.getContainerType()
@@ -95,6 +95,7 @@ Public Class ucAdmin_machines_having_stop_reasons
 
                 If TypeOf (newContainer) Is DevExpress.XtraEditors.ComboBoxEdit Then
                     Dim cmb_new As DevExpress.XtraEditors.ComboBoxEdit = newContainer
+                    cmb_new.Properties.Items.Clear()
 
                     For Each row As DataRow In dt.Rows
                         ' The value is the code and the text is code and description. For example,
@@ -110,6 +111,7 @@ Public Class ucAdmin_machines_having_stop_reasons
 
                 ElseIf TypeOf (newContainer) Is ComboBox Then
                     Dim cmb_new As ComboBox = newContainer
+                    cmb_new.Items.Clear()
 
                     If ContainerObject.AddNone Then cmb_new.Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
                     If ContainerObject.AddAll Then cmb_new.Items.Add(New TextToValue(ContainerObject.AllValue, "<" & tlFensavo.Tl(570) & ">"))
