@@ -329,15 +329,15 @@ Public Class ucAdmin_machines_having_stop_reasons
                 For row = 0 To gvAvailable_machines_stop_reasons.RowCount - 1
                     strMachine_no = gvAvailable_machines_stop_reasons.GetRowCellValue(row, "object_no")
                     objwsAdmin.fensavo_add_machines_having_stop_reason(StrCompany_id, StrCompany_key, strMachine_no, strStop_reason_from_cmb)
+                    If Not objwsAdmin.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now(), "", "N", -1, strMachine_no, "UpdateMachineStopReasons ") Then
+                        logg("fensavo_add_machine_stop_reason : Failed creating event [UpdateMachineStopReasons] for update of machine_stop_reasons.")
+                    End If
                 Next
                 btnAdd_all.Enabled = True
                 btnAdd.Enabled = True
                 btnRemove.Enabled = True
                 btnRemove_all.Enabled = True
                 load_grids()
-                If Not objwsAdmin.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now(), "", "N", -1, strMachine_no, "UpdateMachineStopReasons ") Then
-                    logg("fensavo_add_machine_stop_reason : Failed creating event [UpdateMachineStopReasons] for update of machine_stop_reasons.")
-                End If
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_stop_reasons - btnRemove_Click, message: " & ex.Message)
