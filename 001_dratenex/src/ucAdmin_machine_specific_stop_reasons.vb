@@ -314,6 +314,11 @@ Public Class ucAdmin_machine_specific_stop_reasons
             End If
         Catch ex As Exception
             logg("Exception in ucAdmin_machine_specific_stop_reasons - btnRemove_Click, message: " & ex.Message)
+            btnAdd_all.Enabled = True
+            btnAdd.Enabled = True
+            btnRemove.Enabled = True
+            btnRemove_all.Enabled = True
+            load_machine_specific_stop_reasons()
         End Try
     End Sub
 
