@@ -402,6 +402,8 @@ Public Class ucAdmin_report_settings
             If Not dr Is Nothing Then
                 intRecord_no = dr.Item("record_no")
                 schedule_type = dr.Item("schedule_type")
+            Else
+                Exit Sub
             End If
             ' "none" is the value stored by the placeholder entry that load_schedule_options adds
             ' first.
