@@ -270,6 +270,10 @@ Public Class ucAdmin_shift_overhand_schedules
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
         Try
+            If cmbSchedule.SelectedItem Is Nothing Then
+                MsgBox(tlFensavo.Tl(5307), MsgBoxStyle.Exclamation, StrApp)
+                Exit Sub
+            End If
             Dim schedule_record_no As Integer = CType(cmbSchedule.SelectedItem, TextToValue).value
             Dim department As String = CType(cmbDepartment.SelectedItem, TextToValue).value
             Dim category As String = CType(cmbCategory.SelectedItem, TextToValue).value
