@@ -282,7 +282,7 @@ Public Class ucAdmin_shift_overhand_schedules
             Dim minutes_back As Integer = seMinutes_back.Value
 
             If Not IsDBNull(schedule_record_no) Then
-                ' intRecord_no comes from the last Edit or Delete click and holds 0 before either.
+                ' intRecord_no comes from the last Edit click and holds 0 before it.
                 If objwsAdmin.fensavo_update_shift_handover_schedule_20_0_21(StrCompany_id, StrCompany_key, schedule_record_no, minutes_back, department, category, zone, intRecord_no, report_setting) Then
                     DataManager.loadData(clsData.enmDataType.ShiftOverhandSchedules, True)
                     clear_form()
@@ -303,10 +303,10 @@ Public Class ucAdmin_shift_overhand_schedules
             Dim oDr As DataRow = Me.gvSchedules.GetFocusedDataRow
             If Not oDr Is Nothing Then
                 Dim strMsg As String = False
-                intRecord_no = oDr("record_no")
+                Dim intDelete_record_no As Integer = oDr("record_no")
                 Dim bytResp As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, tlFensavo.Tl(1981))
                 If bytResp = MsgBoxResult.Yes Then
-                    Dim blnOk As Boolean = objwsAdmin.fensavo_delete_shift_handover_schedule(StrCompany_id, StrCompany_key, intRecord_no)
+                    Dim blnOk As Boolean = objwsAdmin.fensavo_delete_shift_handover_schedule(StrCompany_id, StrCompany_key, intDelete_record_no)
                     ' The grid is reloaded and the form cleared whatever the delete returned. Only
                     ' a failure shows a message.
                     DataManager.loadData(clsData.enmDataType.ShiftOverhandSchedules, True)
