@@ -9,7 +9,7 @@ Public Class ucAdmin_report_settings
     Private dictDataManagerObjects As New Dictionary(Of String, clsDataObjectContainer)
     Private WithEvents lhReport_settings_layout_handler As Layout_Handler
     ''' <summary>
-    ''' Record number of the row last picked by Edit, Delete or Send. btnUpdate saves to this
+    ''' Record number of the row last picked by Edit or Delete. btnUpdate saves to this
     ''' record.
     ''' </summary>
     Private intRecord_no As Integer
@@ -398,9 +398,10 @@ Public Class ucAdmin_report_settings
         Try
             Dim current_time As DateTime = Now()
             Dim schedule_type As String
+            Dim intSend_record_no As Integer
             Dim dr As DataRow = gvReport_settings.GetDataRow(gvReport_settings.GetSelectedRows(0))
             If Not dr Is Nothing Then
-                intRecord_no = dr.Item("record_no")
+                intSend_record_no = dr.Item("record_no")
                 schedule_type = dr.Item("schedule_type")
             Else
                 Exit Sub
@@ -410,7 +411,7 @@ Public Class ucAdmin_report_settings
             If schedule_type = "none" Then
                 MsgBox(tlFensavo.Tl(5716), vbCritical, tlFensavo.Tl(5714))
             Else
-                objwsAdmin.fensavo_update_next_report_run(StrCompany_id, StrCompany_key, current_time, intRecord_no)
+                objwsAdmin.fensavo_update_next_report_run(StrCompany_id, StrCompany_key, current_time, intSend_record_no)
                 LoadGridControl()
                 MsgBox(tlFensavo.Tl(5715), vbInformation, tlFensavo.Tl(5714))
             End If
