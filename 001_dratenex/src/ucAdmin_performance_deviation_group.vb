@@ -222,6 +222,8 @@ Public Class ucAdmin_performance_deviation_group
                     MsgBox(tlFensavo.Tl(5068) & " " & tlFensavo.Tl(3500), MsgBoxStyle.Exclamation, tlFensavo.Tl(3497))
                 Else
                     clear_fields()
+                    record_no = -1
+                    btnUpdate.Enabled = False
                     load_groups()
                 End If
             Else
