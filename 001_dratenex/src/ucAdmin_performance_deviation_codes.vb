@@ -284,6 +284,8 @@ Public Class ucAdmin_performance_deviation_codes
                     MsgBox(tlFensavo.Tl(4958), MsgBoxStyle.Exclamation, tlFensavo.Tl(4959))
                 Else
                     clear_fields()
+                    record_no = -1
+                    btnUpdate.Enabled = False
                     Call load_codes()
                 End If
 
