@@ -91,7 +91,7 @@ Public Class ucAdmin_stop_statistic_group
             If row IsNot Nothing Then
                 intSelected_record_no = row("record_no")
 
-                Dim MsgBoxResult As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, "caption") 		  ' Är du säker?'
+                Dim MsgBoxResult As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, StrApp) 		  ' Är du säker?'
                 If MsgBoxResult = MsgBoxResult.Yes Then
                     ' The data is reloaded and the inputs are cleared whether or not the delete
                     ' succeeded. The failure message comes afterwards.
