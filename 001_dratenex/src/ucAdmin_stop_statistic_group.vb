@@ -89,13 +89,13 @@ Public Class ucAdmin_stop_statistic_group
             Dim row As DataRow = gvStop_statistic_group.GetFocusedDataRow
 
             If row IsNot Nothing Then
-                intSelected_record_no = row("record_no")
+                Dim intDelete_record_no As Integer = row("record_no")
 
                 Dim MsgBoxResult As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, StrApp) 		  ' Är du säker?'
                 If MsgBoxResult = MsgBoxResult.Yes Then
                     ' The data is reloaded and the inputs are cleared whether or not the delete
                     ' succeeded. The failure message comes afterwards.
-                    result = objwsAdmin.fensavo_delete_statistic_group(StrCompany_id, StrCompany_key, intSelected_record_no)
+                    result = objwsAdmin.fensavo_delete_statistic_group(StrCompany_id, StrCompany_key, intDelete_record_no)
                     Call DataManager.loadData(clsData.enmDataType.StopStatisticGroup, True)
                     Call empty_stop_statistic_group()
 
@@ -173,7 +173,7 @@ Public Class ucAdmin_stop_statistic_group
 
             If strCode <> "" Then
 
-                ' intSelected_record_no holds the row picked by Edit or Delete, or -1 after
+                ' intSelected_record_no holds the row picked by Edit, or -1 after
                 ' empty_stop_statistic_group has run.
                 result = objwsAdmin.fensavo_update_statistic_group(StrCompany_id, StrCompany_key, strCode, strDescription, intSelected_record_no)
 
