@@ -2,8 +2,8 @@ Imports DevExpress.XtraGrid.Columns
 Public Class ucAdmin_unit_types
 
     ''' <summary>
-    ''' -1 means no record has been loaded for editing. Only btnEdit_Click sets it, and save_unit
-    ''' leaves it as is, so after a save Update still targets the last edited record.
+    ''' -1 means no record has been loaded for editing. btnEdit_Click sets it, and save_unit
+    ''' resets it to -1 after a save, so Update needs another Edit first.
     ''' </summary>
     Private intRecord_no As Integer = -1
     Private WithEvents DataManager As clsDataManager = usFensavo.dataManager
@@ -127,6 +127,7 @@ Public Class ucAdmin_unit_types
                 txtUnit_code.Text = ""
                 txtUnit_description.Text = ""
                 ceIs_integer.Checked = False
+                intRecord_no = -1
 
                 DataManager.loadData(clsData.enmDataType.Units, True)
             End If
