@@ -643,8 +643,13 @@ Partial Module modShared
     Public Function this_week_start_date(Optional week_start_day As Integer = 0) As Date
         Dim weekday As Integer
         Dim check_difference As Integer
-        ' 1 is Sunday through 7 Saturday.
-        weekday = DateAndTime.Weekday(Now, FirstDayOfWeek.Sunday)
+        ' 1 is Sunday through 7 Saturday. Up to the shift-change time the production day is
+        ' yesterday, so its weekday is used.
+        If Format(Now, "HH:mm:ss") > Format(dtDaybreak_time, "HH:mm:ss") Then
+            weekday = DateAndTime.Weekday(Now, FirstDayOfWeek.Sunday)
+        Else
+            weekday = DateAndTime.Weekday(Now.AddDays(-1), FirstDayOfWeek.Sunday)
+        End If
 
         Select Case weekday
             Case 1 'Sunday
