@@ -261,7 +261,7 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
             Try
 
                 Dim fontFound As Boolean = False
-                Dim installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
+                Using installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
                 ' Get the array of FontFamily objects.
                 Dim fontFamilies = installedFontCollection.Families
 
@@ -273,6 +273,7 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
                         Exit For
                     End If
                 Next
+                End Using
                 If Not fontFound Then
                     header_text_font = "Arial"
                 End If
@@ -455,7 +456,7 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
             Try
 
                 Dim fontFound As Boolean = False
-                Dim installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
+                Using installedFontCollection = New System.Drawing.Text.InstalledFontCollection()
                 ' Get the array of FontFamily objects.
                 Dim fontFamilies = installedFontCollection.Families
 
@@ -467,6 +468,7 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
                         Exit For
                     End If
                 Next
+                End Using
                 If Not fontFound Then
                     header_text_font = "Arial"
                 End If
@@ -1250,8 +1252,8 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
                 ' The end color is the tile color shifted by the signed rate and clamped. For
                 ' example, (100, 50, 0) with +200 gives (255, 250, 200), and with -200 gives (0,
                 ' 0, 0). Alpha is kept from the tile color.
-                Dim brush As New LinearGradientBrush(g1, g2, col, Color.FromArgb(a, r, g, b))
-                Dim pen As New Pen(brush)
+                Using brush As New LinearGradientBrush(g1, g2, col, Color.FromArgb(a, r, g, b))
+                Using pen As New Pen(brush)
 
                 Dim x As Integer = 0
                 Dim y As Integer = Me.Width
@@ -1261,6 +1263,8 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
                 ' Fills the control's full width and height in the painted surface's own
                 ' coordinates, with the gradient running along the same span.
                 e.Graphics.FillRectangle(brush, New Rectangle(New Point(x, z), New Point(y, w)))
+                End Using
+                End Using
 
             End If
 
