@@ -129,13 +129,14 @@ Public Class ucDashboard_sql_text
                 Dim bolFound As Boolean = False
                 ' The configured font must match an installed family name exactly. Otherwise, or
                 ' if enumeration fails, Arial is used.
-                Dim fonts As New System.Drawing.Text.InstalledFontCollection()
+                Using fonts As New System.Drawing.Text.InstalledFontCollection()
                 For Each ff As FontFamily In fonts.Families
                     If text_font = ff.Name Then
                         bolFound = True
                         Exit For
                     End If
                 Next
+                End Using
                 If bolFound = False Then
                     text_font = "Arial"
                 End If
