@@ -90,6 +90,33 @@ Public Class AdminTests
         Assert.Equal("Night", DirectCast(Member(admin, "txtShift_description"), Control).Text)
     End Sub
 
+    <Fact>
+    Public Sub Add_all_adds_each_available_machine_once_with_its_own_event()
+        ' Stop reason S10, which machines M1 and M2 do not have yet.
+        WriteTable(dataFolder, "fensavo_get_stop_reason_list", "object_stop_reasons", {"stop_code", "stop_description"}, New Object() {"S10", "Tool change"})
+        WriteTable(dataFolder, "fensavo_get_available_machines_having_stop_reason_20_0_19", "object_machines", {"object_no", "object_description"}, New Object() {"M1", "Press 1"}, New Object() {"M2", "Lathe 2"})
+        WriteTable(dataFolder, "fensavo_get_selected_machines_having_stop_reason", "object_machines", {"object_no", "object_description"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_add_machines_having_stop_reason.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_create_event_21_5_0.txt"), "true")
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiMachinespecific_stopreason_SMI_machines_having_stopreason"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucAdmin_machines_having_stop_reasons")
+        Dim available As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(panel, "gvAvailable_machines_stop_reasons"), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim add_all As Button = DirectCast(Member(panel, "btnAdd_all"), Button)
+        WaitFor(Function() available.RowCount = 2 AndAlso add_all.Enabled)
+
+        ' Add all: each machine in the grid is added to S10 once and gets its own update event.
+        Dim before As Integer = Journal(dataFolder).Length
+        add_all.PerformClick()
+        Dim calls As String() = Journal(dataFolder).Substring(before).Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+
+        Dim adds As String() = calls.Where(Function(l) l.Contains("WebServiceAdmin.fensavo_add_machines_having_stop_reason(")).Select(Function(l) l.Substring(l.IndexOf("machine_id="), l.IndexOf(")" & vbTab) - l.IndexOf("machine_id="))).ToArray()
+        Assert.Equal({"machine_id=""M1"", code=""S10""", "machine_id=""M2"", code=""S10"""}, adds)
+        Dim events As String() = calls.Where(Function(l) l.Contains(".fensavo_create_event_21_5_0(")).ToArray()
+        Assert.Equal({"machine_id=""M1""", "machine_id=""M2"""}, events.Select(Function(l) System.Text.RegularExpressions.Regex.Match(l, "machine_id=(""[^""]*""|Nothing)").Value).ToArray())
+        Assert.All(events, Sub(l) Assert.Contains("event_type=""UpdateMachineStopReasons """, l))
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.
