@@ -113,6 +113,31 @@ Public Class EtouchTests
         Assert.EndsWith(": " & CStr(starts(0)), Text("lblStop_reason_desc_start"))
     End Sub
 
+    <Fact>
+    Public Sub The_pallet_flag_reporting_history_shows_its_rows_work_order_under_work_order()
+        ' A Monitor connection (erp_connection_type 1, erp_system null): the terminal asks for the
+        ' running order's next card, C2001, whose history has one row, work order WO1, part P1.
+        Dim parameters As String = Path.Combine(dataFolder, "fensavo_execute_json.get_object_touch_parameters.xml")
+        File.WriteAllText(parameters, File.ReadAllText(parameters).Replace("</object_touch_parameters_view>", "<erp_connection_type>1</erp_connection_type></object_touch_parameters_view>"))
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_check_monitor.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_next_card_no.txt"), "C2001")
+        WriteTable(dataFolder, "fensavo_get_running_orders_Monitor_info", "running_orders", {"planned_op_qty"})
+        WriteTable(dataFolder, "fensavo_get_scrap_history_2_3_O", "object_scrap_history_view",
+                   {"record_no", "description", "part_no", "work_order_no", "scrap_qty", "card_no", "trans_time", "good_qty", "employee", "note"},
+                   New Object() {1, "Crack", "P1", "WO1", 2.0, "C2001", "2026-12-14 10:00:00", 10.0, "E1", ""})
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        ' The running order chosen, then the pallet flag reporting button.
+        Raise(DirectCast(Member(etouch, "r_porder_1"), Control), "Click")
+        Raise(DirectCast(Member(etouch, "btnShow_pallet_flag_reporting"), Control), "Click")
+
+        Dim history As String = Journal(dataFolder).Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("fensavo_get_scrap_history_2_3_O("))
+        Assert.Contains("card_no=""C2001""", history)
+        Assert.Same(Member(etouch, "tabpScrap_history"), DirectCast(Member(etouch, "tabeTouch"), TabControl).SelectedTab)
+        Assert.Equal({"WO1", "P1", "Crack", "E1"}, {Text("lblScrap_history_work_order_no1"), Text("lblScrap_history_part_no1"), Text("lblScrap_history_reason1"), Text("lblScrap_history_employee1")})
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
