@@ -445,11 +445,10 @@ Partial Module modReport
                 If bolToPdf Then
                     print_chart_to_pdf(KPI_frm.chReports, strFile_name, False, strFile_path)
                 Else
-                    ' ShowDialog blocks until the form closes, so the Dispose below runs after the
-                    ' user is done. The other reports use Show and do not dispose the form.
+                    ' ShowDialog blocks until the form closes, so the Dispose in Finally runs after
+                    ' the user is done. The other reports use Show and do not dispose the form.
                     KPI_frm.ShowDialog()
                 End If
-                KPI_frm.Dispose()
 
                 str_return = "ok"
 

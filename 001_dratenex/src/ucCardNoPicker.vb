@@ -54,10 +54,9 @@ Public Class ucCardNoPicker
             'Converto i datetime a locale
             convertFromLocalToDBTime(tmp_ds)
 
-            ' No matching cards means the search dialog is disposed without being shown.
+            ' No matching cards means the search dialog is not shown; Finally disposes it.
             If ds_is_valid(tmp_ds) = False Then
                 MsgBox(tlFensavo.Tl(1662) & vbCrLf & "(" & tlFensavo.Tl(50) & ">" & StartDateSelected.ToShortDateString & ")", vbInformation)
-                Call frmSearchJob.Dispose()
                 Exit Sub
             End If
 
@@ -65,7 +64,6 @@ Public Class ucCardNoPicker
             frmSearchJob.DsSearch = tmp_ds
             frmSearchJob.ShowDialog()
             txtCardNo.Text = frmSearchJob.StrChoosen
-            Call frmSearchJob.Dispose()
 
         Catch ex As Exception
             ' Any failure here, including editors the host never assigned, is logged and shown to
