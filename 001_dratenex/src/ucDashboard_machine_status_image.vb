@@ -201,14 +201,15 @@ Public Class ucDashboard_machine_status_image
 
     Public Sub load_data(Optional ByVal obj As Object = Nothing)
         Try
-            ' Only a call with no argument queries the service; a passed data set leaves ds as it
-            ' was.
+            ' Only a call with no argument queries the service; a passed data set becomes ds.
             If obj Is Nothing Then
                 ' The service is asked only for image numbers 1 or 2, the only values
                 ' settings_updated produces.
                 If intStop_image >= 1 And intStop_image <= 2 And intRun_image >= 1 And intRun_image <= 2 Then
                     ds = objws.fensavo_get_stop_image_link_16_1_118(StrCompany_id, StrCompany_key, strMachine_id, intStop_image, intRun_image)
                 End If
+            Else
+                ds = TryCast(obj, DataSet)
             End If
         Catch ex As Exception
             logg("Exceprtion in ucDashboard_machine_status_image - load_data, message: " & ex.Message)
@@ -232,12 +233,14 @@ Public Class ucDashboard_machine_status_image
                         ' The file is read only when the record changes, so repeated updates with
                         ' the same record do not reload it.
                         If record_no <> lastRecordNo Then
+                            Dim imgOld As Image = imgImage
+                            imgImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(dictImageRecordNoToFileName.Item(record_no))))
                             lastRecordNo = record_no
-                            imgImage = Image.FromFile(dictImageRecordNoToFileName.Item(record_no))
                             If imgImage IsNot Nothing Then
 
                                 peImage.Image = imgImage
                             End If
+                            If imgOld IsNot Nothing Then imgOld.Dispose()
                         End If
                     Else
                         ' Resetting to -1 makes the next matching record load its file again even
