@@ -330,7 +330,7 @@ Public Class ucDashboard_multi_control_viewer
             If ds_is_valid(dsDatasource) Then
                 For Each gauge In DirectCast(lstObject_list, List(Of ucDashboard_gauge))
                     Dim rows = dsDatasource.Tables(0).Rows
-                    If item_counter >= rows.Count Then
+                    If item_counter >= rows.Count OrElse item_counter >= intMax_cell_count Then
                         gauge.Visible = False
                     Else
                         gauge.load_data(rows(item_counter))
@@ -582,6 +582,9 @@ Public Class ucDashboard_multi_control_viewer
                                 new_gauge.initialize(xmlLayout1, xmlLayout2, background_color, bolUse_circle_color)
                                 new_gauge.apply_layout()
                                 AddHandler new_gauge.open_settings, AddressOf open_settings_window
+                                AddHandler new_gauge.object_mouse_down, AddressOf lblValue_MouseDown
+                                AddHandler new_gauge.object_mouse_move, AddressOf lblValue_MouseMove
+                                AddHandler new_gauge.object_mouse_up, AddressOf lblValue_MouseUp
                                 Me.Controls.Add(new_gauge)
                                 DirectCast(lstObject_list, List(Of ucDashboard_gauge)).Add(new_gauge)
                             Loop
