@@ -237,7 +237,7 @@ Public Class ucDashboard_overview
 
         Try
             ' A supplied object must be a DataSet. If the cast or the web call throws, the
-            ' exception is swallowed and dsDataset keeps its previous value.
+            ' exception is logged and dsDataset keeps its previous value.
             If Not obj Is Nothing Then
                 dsDataset = CType(obj, DataSet)
             Else
@@ -246,7 +246,7 @@ Public Class ucDashboard_overview
             End If
 
         Catch ex1 As Exception
-
+            logg("exception in ucDashboard_overview - load_data, message: " & ex1.Message)
         End Try
 
     End Sub
@@ -297,8 +297,12 @@ Public Class ucDashboard_overview
 
     Private Sub move_control_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         Try
-            ' The sender is expected to be the grid control, and its first view is used for the
-            ' hit test.
+            ' A press that mouse_down leaves to the grid arrives here from MyBase.OnMouseDown with
+            ' this control as sender; it starts no drag. For a grid control sender, its first view
+            ' is used for the hit test.
+            If Not TypeOf sender Is DevExpress.XtraGrid.GridControl Then
+                Return
+            End If
             Dim info As GridHitInfo = DirectCast(DirectCast(sender, DevExpress.XtraGrid.GridControl).Views(0), DevExpress.XtraGrid.Views.Grid.GridView).CalcHitInfo(New Point(e.X, e.Y))
             If info.InColumn Then
 
