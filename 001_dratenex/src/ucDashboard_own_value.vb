@@ -1114,9 +1114,9 @@ Public Class ucDashboard_own_value : Implements IDashboardObject, IDashboardObje
         Try
             intSplitter_position = sp
 
-            ' A zero position collapses the header only while the header is shown. Any other case
-            ' expands Panel1 and applies the distance.
-            If intSplitter_position = 0 And bolShow_header Then
+            ' A zero position or a hidden header collapses Panel1. Any other case expands Panel1
+            ' and applies the distance.
+            If intSplitter_position = 0 Or Not bolShow_header Then
                 scSplit_container.Panel1Collapsed = True
             Else
                 scSplit_container.Panel1Collapsed = False
