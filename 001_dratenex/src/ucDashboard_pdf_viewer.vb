@@ -169,8 +169,8 @@ Public Class ucDashboard_pdf_viewer
         Dim fileStream As System.IO.FileStream = Nothing
         Try
             If strFilePath <> "" Then
-                ' The check is case-sensitive, so a name ending in ".PDF" also gets ".pdf" added.
-                If strFilePath.EndsWith(".pdf") = False Then
+                ' The check ignores case, so a name ending in ".PDF" is kept as it is.
+                If strFilePath.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase) = False Then
                     strFilePath += ".pdf"
                 End If
 
@@ -198,6 +198,7 @@ Public Class ucDashboard_pdf_viewer
                             dblPdf_hScroll = PdfViewer.HorizontalScrollPosition
                             PdfViewer.CloseDocument()
                         End If
+                        fileStream.Position = 0
                         PdfViewer.LoadDocument(fileStream)
                         PdfViewer.VerticalScrollPosition = CSng(dblPdf_vScroll)
                         PdfViewer.HorizontalScrollPosition = CSng(dblPdf_hScroll)
@@ -212,6 +213,7 @@ Public Class ucDashboard_pdf_viewer
             End If
         Catch ex As Exception
             logg("Exception in ucDashboard_pdf_viewer - update_control, Exception: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            currentHash = Nothing
             ' After any failure the viewer is left with no document rather than a half-loaded one.
             If PdfViewer.IsDocumentOpened Then
 
