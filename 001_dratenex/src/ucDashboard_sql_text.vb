@@ -294,7 +294,7 @@ Public Class ucDashboard_sql_text
                                 If colStandard_background_color <> Nothing Then
                                     col_text_color = colStandardTextColor
                                 Else
-                                    col_text_color = Me.BackColor
+                                    col_text_color = Color.Black
                                 End If
                             End If
                         Catch ex As Exception
