@@ -80,13 +80,13 @@ Public Class ucERP_delete_planned_order
 
             Dim blrReturn As FensavoReturnData = jshData.Execute
 
-            ' If anything here throws, the exception is swallowed and dsRecords keeps the previous
-            ' result, which the completion handler binds again.
+            ' If anything here throws, the exception is passed to the completion handler, which
+            ' clears the grid instead of binding the previous result again.
             dsRecords = blrReturn.GetReturnValue
 
             filterDuplicateRecordNo(dsRecords)
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -111,7 +111,10 @@ Public Class ucERP_delete_planned_order
 
     Private Sub bgwLoad_records_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_records.RunWorkerCompleted
         Try
-            If ds_is_valid(dsRecords) Then
+            If e.Error IsNot Nothing Then
+                Me.gcERP_delete_planned_orders.DataSource = Nothing
+                logg("Exception occurred in bgwLoad_records_DoWork, message : " & e.Error.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            ElseIf ds_is_valid(dsRecords) Then
 
                 ' The check avoids adding the "selected" column twice when the returned table
                 ' already has it.
