@@ -38,10 +38,10 @@ Public Class ucErp_reporting_SAP_idoc
     ''' </summary>
     Private Sub bgwLoad_files_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_files.DoWork
         Try
-            ' If this call throws, dsFile_names keeps the last loaded set and the grid is rebound
-            ' to that older list.
+            ' If this call throws, dsFile_names is cleared so the grid does not show an older list.
             dsFile_names = objws.fensavo_get_sap_idoc_bad_reportings(StrCompany_id, StrCompany_key)
         Catch ex As Exception
+            dsFile_names = Nothing
             logg("Exception in ucErp_reporting_SAP_idoc - bgwLoad_files_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
@@ -55,6 +55,8 @@ Public Class ucErp_reporting_SAP_idoc
                 ' this throws and is logged, and the Finally block still re-enables the controls.
                 gvFiles.Columns("file_name").Caption = "Filnamn"
                 gvFiles.Columns("last_changed").Caption = "Senast ändrad"
+            Else
+                gcFiles.DataSource = Nothing
             End If
         Catch ex As Exception
             logg("Exception in ucErp_reporting_SAP_idoc - bgwLoad_files_RunWorkerCompleted, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
