@@ -63,19 +63,25 @@ Public Class ucErp_reporting_material
     Private Sub bgwLoad_material_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_material.DoWork
         Try
 
-            ' Runs on the worker thread and touches no controls. On an exception dsMaterial keeps
-            ' its previous value, which is Nothing before the first successful load.
+            ' Runs on the worker thread and touches no controls. On an exception dsMaterial is
+            ' set to Nothing so no earlier result is shown as current.
             dsMaterial = objws.fensavo_get_failed_material_erp_transfer(StrCompany_id, StrCompany_key)
 
         Catch ex As Exception
+            dsMaterial = Nothing
             logg("Exception in ucErp_reporting_material - bgwLoad_material_DoWork, message: " + ex.Message)
         End Try
     End Sub
     Private Sub bgwGet_pallet_flags_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_material.RunWorkerCompleted
         Try
 
-            ' With dsMaterial still Nothing this throws. The error is logged, and Finally
+            ' With dsMaterial Nothing the grid is cleared and the user told, and Finally
             ' re-enables the controls anyway.
+            If dsMaterial Is Nothing Then
+                gcMaterials.DataSource = Nothing
+                MsgBox("Failed to load materials.", MsgBoxStyle.Exclamation, "Refresh")
+                Exit Sub
+            End If
             gcMaterials.DataSource = dsMaterial.Tables(0)
 
             'BO #1917: Change layout to custom layout
