@@ -46,16 +46,22 @@ Public Class ucErp_reporting_pallet_flag
 
     Private Sub bgwGet_pallet_flags_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGet_pallet_flags.DoWork
         Try
-            ' If this call throws, dsPallet_flags keeps the previous result, so the grid is
-            ' rebound to the last loaded rows.
+            ' If this call throws, the exception is logged and passed on to RunWorkerCompleted
+            ' through e.Error.
             Me.dsPallet_flags = objws.fensavo_get_failed_pallet_flag_erp_transfer(StrCompany_id, StrCompany_key)
         Catch ex As Exception
             logg("Exception in ucErp_reporting_pallet_flag - bgwGet_pallet_flags_DoWork, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGet_pallet_flags_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGet_pallet_flags.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                Me.gcPallet_flags.DataSource = Nothing
+                MsgBox("Failed to load pallet flags.", vbOKOnly + vbExclamation, "Refresh")
+                Exit Sub
+            End If
 
             ' The grid is bound here, not in DoWork, because RunWorkerCompleted runs on the UI
             ' thread when the worker was started from it.
