@@ -321,7 +321,12 @@ Public Class ucEtouchOverview
         ' and close buttons.
         selected_machine_id = ""
         Try
-            If GridView1.GetSelectedRows()(0) = -1 Then
+            If GridView1.GetSelectedRows().Length = 0 Then
+                If tag = FensavoButton.Select Then
+                    MsgBox(tlFensavo.Tl(6261), vbInformation, StrApp) 'no row is selected
+                    Exit Sub
+                End If
+            ElseIf GridView1.GetSelectedRows()(0) = -1 Then
                 MsgBox(tlFensavo.Tl(6261), vbInformation, StrApp) 'no row is selected
                 Exit Sub
             Else
