@@ -59,7 +59,7 @@ Public Class ucFactory_user_control
         End If
         ' The default bottom buttons are rebuilt so the offered Maximize or Minimize matches the
         ' new state. Content that supplies its own bottom buttons keeps them.
-        If FensavoUserControl IsNot Nothing AndAlso FensavoUserControl.BottomButtons IsNot Nothing AndAlso FensavoUserControl.BottomButtons.Type = FensavoButtonCollection.ButtonType.DefaultButtons Then
+        If FensavoUserControl IsNot Nothing AndAlso (FensavoUserControl.BottomButtons Is Nothing OrElse FensavoUserControl.BottomButtons.Type <> FensavoButtonCollection.ButtonType.CustomButtons) Then
             SetDefaultBottomButtons()
         End If
     End Sub
@@ -173,12 +173,14 @@ Public Class ucFactory_user_control
                 mouse_y_pos = Cursor.Position.Y - ParentForm.Top
             ElseIf e.Button = MouseButtons.Right Then
                 drag = False
-                ' Unlike ToggleMaximizeNormal, right-click does not rebuild the default bottom
-                ' buttons.
+                ' As in ToggleMaximizeNormal, right-click rebuilds the default bottom buttons.
                 If ParentForm.WindowState = FormWindowState.Normal Then
                     ParentForm.WindowState = FormWindowState.Maximized
                 Else
                     ParentForm.WindowState = FormWindowState.Normal
+                End If
+                If FensavoUserControl IsNot Nothing AndAlso (FensavoUserControl.BottomButtons Is Nothing OrElse FensavoUserControl.BottomButtons.Type <> FensavoButtonCollection.ButtonType.CustomButtons) Then
+                    SetDefaultBottomButtons()
                 End If
             End If
 
@@ -328,6 +330,9 @@ Public Class ucFactory_user_control
     Private Sub HandleDefaultButtonPresses(ByVal tag As String)
         ' Matching against FensavoButton.Maximize, Minimize and Exit only succeeds where those
         ' values are lower case.
+        If tag Is Nothing Then
+            Return
+        End If
         Dim t As String = tag.ToLower()
         If t = FensavoButton.Maximize Then
             ToggleMaximizeNormal()
