@@ -172,6 +172,10 @@ Public Class ucFensavoStepper
                     ' The form closes only when validation passes and ExecuteWork returns True.
                     ' Otherwise it stays open on this step.
                     If validateValue Then
+                        If activeStep IsNot Nothing Then
+                            activeStep.UpdateValue()
+                            fensavoStepper.UpdateStepperItemValues(activeStep.Tag, activeStep.GetValue())
+                        End If
                         If fensavoStepper.ExecuteWork() Then
                             Me.ParentForm.Close()
                         End If
@@ -310,13 +314,15 @@ Public Class ucFensavoStepper
                 End If
             Else
 
-                ' Leaving the last step turns LastStep off first, so the buttons go back to Next
-                ' and Previous.
-                If LastStep Then
-                    LastStep = False
-                End If
+                If spbStepper.SelectedItemIndex > 0 Then
+                    ' Leaving the last step turns LastStep off first, so the buttons go back to Next
+                    ' and Previous.
+                    If LastStep Then
+                        LastStep = False
+                    End If
 
-                spbStepper.SelectedItemIndex -= 1
+                    spbStepper.SelectedItemIndex -= 1
+                End If
             End If
 
         Catch ex As Exception
@@ -338,17 +344,20 @@ Public Class ucFensavoStepper
                 ' Images go by position: earlier steps get the valid image, the current one the
                 ' active image, later ones the inactive image. The steps list must be in the same
                 ' order as the bar items.
+                Dim barIndex As Integer = 0
                 For index As Integer = 0 To steps.Count - 1
-                    If index < spbSender.SelectedItemIndex Then
+                    If steps(index) Is Nothing Then Continue For
+                    If barIndex < spbSender.SelectedItemIndex Then
                         steps(index).GetStepProgressBarItem.Options.Indicator.ActiveStateImageOptions.Image = steps(index).ValidImage
 
-                    ElseIf index = spbSender.SelectedItemIndex Then
+                    ElseIf barIndex = spbSender.SelectedItemIndex Then
                         steps(index).GetStepProgressBarItem.Options.Indicator.ActiveStateImageOptions.Image = steps(index).ActiveImage
 
                     Else
                         steps(index).GetStepProgressBarItem.Options.Indicator.ActiveStateImageOptions.Image = steps(index).InactiveImage
 
                     End If
+                    barIndex += 1
                 Next
 
 
