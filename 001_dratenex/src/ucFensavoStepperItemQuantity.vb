@@ -37,7 +37,7 @@ Public Class ucFensavoStepperItemQuantity
         Try
             ' A one-character value such as 7 erases to 0. Otherwise the last character is
             ' dropped, so 123 becomes 12.
-            If seQuantity.Value.ToString.Length = 1 Then
+            If Math.Abs(seQuantity.Value).ToString.Length = 1 Then
                 seQuantity.Value = 0
             Else
                 seQuantity.Value = seQuantity.Value.ToString.Remove(seQuantity.Value.ToString.Length - 1)
