@@ -79,10 +79,11 @@ Public Class ucFensavoStepperItemWarehouseLocation
 #Region "Data download"
     Sub DownloadData() Implements IFensavoStepperItem.DownloadData
         Try
-            ' On failure the exception is only logged and dsWarehousLocation keeps its previous
-            ' value, which DataDownloaded then binds.
-            dsWarehousLocation = objws.fensavo_get_SF240_alternatives(StrCompany_id, StrCompany_key, strMachine_id)
+            ' On failure the exception is logged and dsWarehousLocation is cleared, so
+            ' DataDownloaded binds nothing from an earlier download.
+            dsWarehousLocation = objws.fensavo_get_SF240_alternatives(StrCompany_id, StrCompany_key, strMachineID)
         Catch ex As Exception
+            dsWarehousLocation = Nothing
             logg("Exception occured in ucFensavoStepperItemWarehouseLocation - DownloadData, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
@@ -109,6 +110,8 @@ Public Class ucFensavoStepperItemWarehouseLocation
                         column.Caption = ttTranslateTable.translate(column.FieldName)
                     Next
                 End If
+            Else
+                gcWarehouseLocation.DataSource = Nothing
             End If
         Catch ex As Exception
             logg("Exception occured in ucFensavoStepperItemWarehouseLocation - DataDownloaded, message: " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
