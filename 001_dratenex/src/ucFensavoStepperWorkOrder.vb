@@ -59,7 +59,7 @@ Public Class ucFensavoStepperWorkOrder
             If selectedCardNo <> "" Then
                 If Not dsWorkOrders Is Nothing Then
                     For intX As Integer = 0 To gvWorkOrder.RowCount - 1
-                        If gvWorkOrder.GetDataRow(intX)("card_no") = selectedCardNo Then
+                        If gvWorkOrder.GetDataRow(intX)("card_no").ToString() = selectedCardNo Then
                             gvWorkOrder.FocusedRowHandle = intX
                             allowSkipStep = True
                             Exit For
@@ -69,7 +69,7 @@ Public Class ucFensavoStepperWorkOrder
             ElseIf selectedWorkOrder <> "" Then
                 If Not dsWorkOrders Is Nothing Then
                     For intX As Integer = 0 To gvWorkOrder.RowCount - 1
-                        If gvWorkOrder.GetDataRow(intX)("work_order_no") = selectedWorkOrder Then
+                        If gvWorkOrder.GetDataRow(intX)("work_order_no").ToString() = selectedWorkOrder Then
                             gvWorkOrder.FocusedRowHandle = intX
                             allowSkipStep = True
                             Exit For
@@ -215,6 +215,8 @@ Public Class ucFensavoStepperWorkOrder
                     End If
                     workOrder = oOrder
                 End If
+            Else
+                workOrder = Nothing
             End If
         Catch ex As Exception
             logg("Exception occured in ucFensavoStepperWorkOrder - gvWorkOrder_SelectionChanged, message: " + ex.Message)
