@@ -20,10 +20,11 @@ Public Class ucFensavo_Translations
     Private strLanguage_from As String = ""
     Private strLanguage_to As String = ""
     Private intFocused_row As Integer = -1
+    Private blnReload_pending As Boolean = False
     Private strFocused_text As String = ""
 
     ''' <summary>
-    ''' Grid row handles of rows whose to_lang changed since they gained focus. Duplicates are never
+    ''' Data source row indexes of rows whose to_lang changed since they gained focus. Duplicates are never
     ''' added. The list is cleared on a language change and after a successful save.
     ''' </summary>
     Private list As New List(Of Integer)
@@ -118,14 +119,17 @@ Public Class ucFensavo_Translations
     Private Sub bgwLoad_grid_do_work() Handles bgwLoad_grid.DoWork
 
         Try
-            ' Both codes are needed. The fields are cleared afterwards, so a later run without a
-            ' new selection keeps the previous dsOriginal.
-            If strLanguage_from <> "" And strLanguage_to <> "" Then
-                dsOriginal = objwsAdmin.fensavo_load_languages_for_translations(StrCompany_id, StrCompany_key, strLanguage_from, strLanguage_to)
-            End If
+            ' Both codes are needed. The fields are copied and cleared first, so a later run without
+            ' a new selection keeps the previous dsOriginal.
+            Dim from_lang As String = strLanguage_from
+            Dim to_lang As String = strLanguage_to
 
             strLanguage_from = ""
             strLanguage_to = ""
+
+            If from_lang <> "" And to_lang <> "" Then
+                dsOriginal = objwsAdmin.fensavo_load_languages_for_translations(StrCompany_id, StrCompany_key, from_lang, to_lang)
+            End If
         Catch ex As Exception
             logg("Exception in ucFensavo_translations - bgwLoad_grid_do_work, message: " & ex.Message)
         End Try
@@ -134,12 +138,18 @@ Public Class ucFensavo_Translations
 
     Private Sub bgwLoad_grid_complete() Handles bgwLoad_grid.RunWorkerCompleted
 
+        If blnReload_pending Then
+            ' A newer selection arrived during the run, so load it instead of showing this result.
+            blnReload_pending = False
+            bgwLoad_grid.RunWorkerAsync()
+            Return
+        End If
+
         If ds_is_valid(dsOriginal) Then
 
             gcTranslations.DataSource = dsOriginal.Tables(0)
 
             update_grid()
-            load_grid_settings()
 
             Dim comboBox As New RepositoryItemComboBox()
             comboBox.ReadOnly = False
@@ -199,6 +209,8 @@ Public Class ucFensavo_Translations
 
             If Not bgwLoad_grid.IsBusy Then
                 bgwLoad_grid.RunWorkerAsync()
+            Else
+                blnReload_pending = True
             End If
         End If
     End Sub
@@ -219,7 +231,7 @@ Public Class ucFensavo_Translations
             If list.Count > 0 Then
 
                 For Each i As Integer In list
-                    updated_table.ImportRow(gvTranslations.GetDataRow(i))
+                    updated_table.ImportRow(dsOriginal.Tables(0).DefaultView(i).Row)
                 Next
 
                 If updated_table.Rows.Count > 0 Then
@@ -268,13 +280,13 @@ Public Class ucFensavo_Translations
     End Sub
 
     Private Sub update_grid()
+        load_grid_settings()
         If cbxFilter_translated.Checked Then
             ' Shows only rows whose target text is null or empty.
             gvTranslations.ActiveFilterString = "[to_lang] is null or [to_lang] = ''"
         Else
             gvTranslations.ActiveFilterString = ""
         End If
-        load_grid_settings()
     End Sub
 
     Private Function translate_word(text As String, from_lang As String, to_lang As String) As String
@@ -286,14 +298,15 @@ Public Class ucFensavo_Translations
             init.ApiKey = "YOUR_GOOGLE_API_KEY"
             init.ApplicationName = "Tranlsate API test"
 
-            Dim translationService = New TranslateService(init)
-            ' Only one text is sent, so the reply holds one translation at index 0.
-            Dim request = translationService.Translations.List({text}, to_lang)
-            request.Source = from_lang
+            Using translationService = New TranslateService(init)
+                ' Only one text is sent, so the reply holds one translation at index 0.
+                Dim request = translationService.Translations.List({text}, to_lang)
+                request.Source = from_lang
 
-            Dim response = request.Execute()
+                Dim response = request.Execute()
 
-            Return response.Translations(0).TranslatedText
+                Return response.Translations(0).TranslatedText
+            End Using
         Catch ex As Exception
             logg("Errors occurred in ucFensavo_translations - Translate_word message : " & ex.Message & ", translated text: " & text)
         End Try
@@ -333,7 +346,7 @@ Public Class ucFensavo_Translations
             Case "NOR"
                 Return "no"
             Case "LAV"
-                Return "lt"
+                Return "lv"
             Case "DAN"
                 Return "da"
             Case "FIN"
@@ -410,8 +423,9 @@ Public Class ucFensavo_Translations
                 ' Null and "" count as equal, so focusing a null cell and leaving it untouched
                 ' does not mark the row.
                 If IIf(IsDBNull(dr("to_lang")), "", dr("to_lang")) <> strFocused_text Then
-                    If Not list.Contains(intFocused_row) Then
-                        list.Add(intFocused_row)
+                    Dim source_index As Integer = gvTranslations.GetDataSourceRowIndex(intFocused_row)
+                    If Not list.Contains(source_index) Then
+                        list.Add(source_index)
                     End If
                 End If
             End If
@@ -505,7 +519,8 @@ Public Class ucFensavo_Translations
     End Sub
 
     ''' <summary>
-    ''' Both branches advance the counter by one, so the next tick starts after this row. Rows with
+    ''' The counter moves past this row, or stays when the row has left the filtered view, so the
+    ''' next tick starts after this row. Rows with
     ''' an empty source are passed over untranslated.
     ''' </summary>
     Private Sub get_translation(from_text As String, to_text As String, from_lang As String, to_lang As String, row As DataRow)
@@ -521,7 +536,9 @@ Public Class ucFensavo_Translations
             ' translate_word returns "" on failure, so a failed row stays empty and still matches
             ' the untranslated filter.
             row("to_lang") = to_text
-            translate_all_iteration_counter += 1
+            If gvTranslations.GetDataRow(translate_all_iteration_counter) Is row Then
+                translate_all_iteration_counter += 1
+            End If
             tmrUpdate_translation.Interval = 500
 
         Else
