@@ -167,8 +167,8 @@ Public Class ucFensavo_reportings
             ' search.
             cbeMachines.Properties.Items.Add(New TextToValue("", tlFensavo.Tl(4998)))
             For Each row As DataRow In ds.Tables(0).Rows
-                Dim machine_no As String = IIf(IsDBNull(row("object_no")), True, row("object_no"))
-                Dim machine_name As String = IIf(IsDBNull(row("object_description")), True, row("object_description"))
+                Dim machine_no As String = IIf(IsDBNull(row("object_no")), "", row("object_no"))
+                Dim machine_name As String = IIf(IsDBNull(row("object_description")), "", row("object_description"))
                 ' A null machine_active counts as active.
                 Dim machine_active As Boolean = IIf(IsDBNull(row("machine_active")), True, row("machine_active"))
                 ' A null erp_connected counts as "no"; only active machines whose value is "yes",
