@@ -77,19 +77,20 @@ Public Class ucFensavo_reportings_cancellation
             End If
 
             ' If an exception is thrown before this assignment, rdCancellations keeps the previous
-            ' result, and RunWorkerCompleted works with that.
+            ' result, and RunWorkerCompleted treats the load as failed.
             rdCancellations = sd.Execute()
 
 
         Catch ex As Exception
             logg("Exception in ucFensavo_reportings_cancellation, message - bgwLoad_transactions_DoWork: " & ex.Message)
+            e.Cancel = True
         End Try
     End Sub
 
     Private Sub bgwLoad_transactions_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_cancellations.RunWorkerCompleted
         Try
 
-            If rdCancellations.ValidReturnData Then
+            If Not e.Cancelled AndAlso rdCancellations.ValidReturnData Then
                 Dim dtTable As DataTable = rdCancellations.GetLastAddedData.Tables(0)
 
                 Call AdjustTableBeforeDisplay(dtTable)
@@ -202,20 +203,24 @@ Public Class ucFensavo_reportings_cancellation
                         Dim sdData As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_erp_scrap_transactions)
                         sdData.AddValue("card_no", card_no)
                         Dim rdScrap As FensavoReturnData = sdData.Execute()
-                        ' A failed scrap lookup is only logged. If no data set comes back,
-                        ' scrapSum stays 0 and counts as nothing pending.
+                        ' A failed scrap lookup is logged, and the user is asked before sending. If
+                        ' no data set comes back, scrapSum stays 0 and counts as nothing pending.
+                        Dim bolCheck_failed As Boolean = False
                         If rdScrap.call_code <> 0 Then
                             logg("ucFensavo_reportings_cancellation - btnSend_transaction_Click, failed to download scraps")
+                            bolCheck_failed = True
                         End If
 
                         ' test for real transactions
                         Dim sd As New FensavoJsonSendData(FensavoJsonFunctions.Functions.get_erp_transactions)
                         sd.AddValue("card_no", card_no)
                         Dim rdTrans As FensavoReturnData = sd.Execute()
-                        ' A failed transaction lookup is only logged. If no data set comes back,
-                        ' transSpoilSum stays 0 and counts as nothing pending.
+                        ' A failed transaction lookup is logged, and the user is asked before
+                        ' sending. If no data set comes back, transSpoilSum stays 0 and counts as
+                        ' nothing pending.
                         If rdTrans.call_code <> 0 Then
                             logg("ucFensavo_reportings_cancellation - btnSend_transaction_Click, failed to download transactions")
+                            bolCheck_failed = True
                         End If
 
                         Dim ds As DataSet = rdScrap.GetReturnValue
@@ -264,9 +269,14 @@ Public Class ucFensavo_reportings_cancellation
 
                         Dim sendCancel As Boolean = False
 
-                        ' The user is asked only when something is still pending. With both counts
-                        ' at 0, the cancellation is sent without a prompt.
-                        If scrapSum = 0 And transSpoilSum = 0 Then
+                        ' The user is asked only when something is still pending or could not be
+                        ' checked. With both counts at 0, the cancellation is sent without a prompt.
+                        If bolCheck_failed Then
+                            If MsgBox("Failed to check untransfered data on selected order. " + vbNewLine + "Do you still want to transfer cancellation? ",
+                                      MsgBoxStyle.YesNo, tlFensavo.Tl(6573)) = MsgBoxResult.Yes Then
+                                sendCancel = True
+                            End If
+                        ElseIf scrapSum = 0 And transSpoilSum = 0 Then
                             sendCancel = True
                         Else
                             ' continue question
