@@ -82,16 +82,17 @@ Public Class ucFensavo_reportings_material
             Else
                 objsd.AddValue("department", department)
             End If
-            ' If an exception is thrown, rdTransactions keeps the result of the previous load.
+            ' If an exception is thrown, it is passed on to RunWorkerCompleted through e.Error.
             rdTransactions = objsd.Execute()
         Catch ex As Exception
             logg("Exception in ucFensavo_reportings_material, message - bgwLoad_transactions_DoWork: " & ex.Message)
+            Throw
         End Try
     End Sub
 
     Private Sub bgwLoad_transactions_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_transactions.RunWorkerCompleted
         Try
-            If rdTransactions.ValidReturnData() Then
+            If e.Error Is Nothing AndAlso rdTransactions.ValidReturnData() Then
 
                 'from database to datatable to gridcontrol
                 Dim table As DataTable = rdTransactions.GetLastAddedData().Tables(0)
@@ -252,11 +253,12 @@ Public Class ucFensavo_reportings_material
             objsd.AddValue("from_datetime", fromDate)
             objsd.AddValue("to_datetime", toDate)
             ' Unlike the load, this sends no department and ignores any machines after the first.
-            If machines IsNot Nothing Then objsd.AddValue("machine_id", machines(0))
+            If machines IsNot Nothing AndAlso machines.Count > 0 Then objsd.AddValue("machine_id", machines(0))
             objsd.Timeout = 500000
             rdCompress = objsd.Execute
         Catch ex As Exception
             logg("Exception in ucFensavo_reportings_material - bgwCompress_transactions_DoWork, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -265,14 +267,19 @@ Public Class ucFensavo_reportings_material
         Try
             ' BackgroundWorker clears IsBusy before RunWorkerCompleted is raised, so this reload
             ' is not blocked by the compress guard.
+            If e.Error IsNot Nothing OrElse Not rdCompress.ValidReturnData() Then
+                MsgBox("Failed to compress data.", MsgBoxStyle.Exclamation, "Compress")
+            End If
             load_transactions()
             NotifyDataChanged()
 
         Catch ex As Exception
             logg("Exception in ucFensavo_reportings_material - bgwCompress_transactions_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            gvTransactions.HideLoadingPanel()
-            btnCompress_transactions.Enabled = True
+            If Not bgwLoad_transactions.IsBusy Then
+                gvTransactions.HideLoadingPanel()
+                btnCompress_transactions.Enabled = True
+            End If
         End Try
     End Sub
 
