@@ -75,6 +75,7 @@ Public Class ucFensavo_scrap_transaction
             rdTransactions = bjTransactions.Execute()
         Catch ex As Exception
             logg("Exception in ucFensavo_transaction, message - bgwLoad_transactions_DoWork: " + ex.Message)
+            rdTransactions = New FensavoReturnData
         End Try
     End Sub
 
@@ -279,8 +280,10 @@ Public Class ucFensavo_scrap_transaction
         Catch ex As Exception
             logg("Exception in ucFensavo_scrap_transaction - bgwCompress_transactions_RunWorkerCompleted, message: " + ex.Message)
         Finally
-            gvTransactions.HideLoadingPanel()
-            btnCompress_transactions.Enabled = True
+            If Not bgwLoad_transactions.IsBusy Then
+                gvTransactions.HideLoadingPanel()
+                btnCompress_transactions.Enabled = True
+            End If
         End Try
     End Sub
 
