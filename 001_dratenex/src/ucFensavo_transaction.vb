@@ -74,10 +74,11 @@ Public Class ucFensavo_transaction
             Else
                 data.AddValue("department", department)
             End If
-            ' If Execute throws, rdTransactions keeps its previous value, and RunWorkerCompleted
-            ' checks that value instead.
+            ' If Execute throws, rdTransactions is replaced by an empty result, so
+            ' RunWorkerCompleted reports the failed load.
             rdTransactions = data.Execute
         Catch ex As Exception
+            rdTransactions = New FensavoReturnData
             logg("Exception in ucFensavo_transaction, message - bgwLoad_transactions_DoWork: " & ex.Message)
         End Try
     End Sub
@@ -195,7 +196,7 @@ Public Class ucFensavo_transaction
             data.AddValue("from_datetime", fromDate)
             data.AddValue("to_datetime", toDate)
             ' Same filter as the load, except that the department is not sent.
-            If machines IsNot Nothing Then
+            If machines IsNot Nothing AndAlso machines.Count > 0 Then
                 data.AddValue("machine_id", machines(0))
             End If
             ' This is the only request here that sets Timeout; every other call keeps the default
@@ -203,6 +204,7 @@ Public Class ucFensavo_transaction
             data.Timeout = 500000
             rdCompress = data.Execute
         Catch ex As Exception
+            rdCompress = New FensavoReturnData
             logg("Exception in ucFensavo_transaction - bgwCompress_transactions_DoWork, message: " & ex.Message)
         End Try
     End Sub
@@ -214,12 +216,16 @@ Public Class ucFensavo_transaction
                 ' load_transactions does start a reload here.
                 load_transactions()
                 NotifyDataChanged()
+            Else
+                MsgBox("Failed to compress data. Try again.")
             End If
         Catch ex As Exception
             logg("Exception in ucFensavo_transaction - bgwCompress_transactions_RunWorkerCompleted, message: " & ex.Message)
         Finally
-            gvTransactions.HideLoadingPanel()
-            btnCompress_transactions.Enabled = True
+            If Not bgwLoad_transactions.IsBusy Then
+                gvTransactions.HideLoadingPanel()
+                btnCompress_transactions.Enabled = True
+            End If
         End Try
     End Sub
 
@@ -231,10 +237,15 @@ Public Class ucFensavo_transaction
                 ' One request per selected row, made in turn on the UI thread. Failures are
                 ' counted, and the reload and DataChanged still happen when some rows fail.
                 For Each sRow As Integer In selectedRows
-                    Dim rd As FensavoReturnData = SendRowHandle(sRow)
-                    If Not rd.ValidReturnData Then
+                    Try
+                        Dim rd As FensavoReturnData = SendRowHandle(sRow)
+                        If Not rd.ValidReturnData Then
+                            errors += 1
+                        End If
+                    Catch ex As Exception
+                        logg("Exception in ucFensavo_transaction - btnSend_transaction_Click, message: " & ex.Message)
                         errors += 1
-                    End If
+                    End Try
                 Next
                 load_transactions()
                 NotifyDataChanged()
