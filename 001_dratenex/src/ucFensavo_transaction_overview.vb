@@ -78,11 +78,12 @@ Public Class ucFensavo_transaction_overview
                 json_Send.AddValue("department", department)
             End If
 
-            ' If Execute throws, rdTransactions keeps its previous result, and RunWorkerCompleted
-            ' shows that result again.
+            ' If Execute throws, rdTransactions is cleared, and RunWorkerCompleted reports the
+            ' failure.
             rdTransactions = json_Send.Execute
 
         Catch ex As Exception
+            rdTransactions = Nothing
             logg("Exception in ucFensavo_transaction_overview, message - bgwLoad_transactions_DoWork: " & ex.Message, )
         End Try
     End Sub
@@ -153,7 +154,7 @@ Public Class ucFensavo_transaction_overview
     Private Sub bgwLoad_transactions_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_transactions.RunWorkerCompleted
         Try
 
-            If rdTransactions.ValidReturnData() Then
+            If rdTransactions IsNot Nothing AndAlso rdTransactions.ValidReturnData() Then
                 Dim tblData As DataTable = rdTransactions.GetLastAddedData.Tables(0)
 
                 AdjustTableBeforeDisplay(tblData)
@@ -286,10 +287,12 @@ Public Class ucFensavo_transaction_overview
 
     Private Sub bgwCompress_transactions_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwCompress_transactions.DoWork
         Try
+            rdCompress_transactions = Nothing
+            rdCompress_scrap_transactions = Nothing
             Dim json_Send As New FensavoJsonSendData(FensavoJsonFunctions.Functions.compress_erp_transactions)
             json_Send.AddValue("from_datetime", fromDate)
             json_Send.AddValue("to_datetime", toDate)
-            If machines IsNot Nothing Then
+            If machines IsNot Nothing AndAlso machines.Count > 0 Then
                 json_Send.AddValue("machine_id", machines(0))
             End If
             json_Send.Timeout = 500000
@@ -302,7 +305,7 @@ Public Class ucFensavo_transaction_overview
             json_Send = New FensavoJsonSendData(FensavoJsonFunctions.Functions.compress_erp_scrap_transactions)
             json_Send.AddValue("from_datetime", fromDate)
             json_Send.AddValue("to_datetime", toDate)
-            If machines IsNot Nothing Then
+            If machines IsNot Nothing AndAlso machines.Count > 0 Then
                 json_Send.AddValue("machine_id", machines(0))
             End If
             json_Send.Timeout = 500000
@@ -320,11 +323,16 @@ Public Class ucFensavo_transaction_overview
             ' does not block it.
             load_transactions()
             NotifyDataChanged()
+            If rdCompress_transactions Is Nothing OrElse Not rdCompress_transactions.ValidReturnData() OrElse rdCompress_scrap_transactions Is Nothing OrElse Not rdCompress_scrap_transactions.ValidReturnData() Then
+                MsgBox("Failed to compress transactions.")
+            End If
         Catch ex As Exception
             logg("Exception in ucFensavo_transaction_overview - bgwCompress_transactions_RunWorkerCompleted, message: " & ex.Message, )
         Finally
-            gvTransactions.HideLoadingPanel()
-            btnCompress_transactions.Enabled = True
+            If Not bgwLoad_transactions.IsBusy Then
+                gvTransactions.HideLoadingPanel()
+                btnCompress_transactions.Enabled = True
+            End If
         End Try
     End Sub
 
@@ -454,7 +462,7 @@ Public Class ucFensavo_transaction_overview
 
         Dim dr As DataRow = gvTransactions.GetDataRow(rowHandle)
 
-        Dim materialCreated As Boolean = CBool(dr.Item("material_created"))
+        Dim materialCreated As Boolean = IIf(IsDBNull(dr.Item("material_created")), False, dr.Item("material_created"))
 
         Dim erp_scrap_qty As Double = IIf(IsDBNull(dr.Item("erp_scrap_qty")), 0, dr.Item("erp_scrap_qty"))
         Dim erp_qty As Double = IIf(IsDBNull(dr.Item("erp_qty")), 0, dr.Item("erp_qty"))
@@ -476,7 +484,7 @@ Public Class ucFensavo_transaction_overview
 
         Dim result As Boolean = False
 
-        Dim status As String = gvTransactions.GetDataRow(rowHandle).Item("erp_status")
+        Dim status As String = IIf(IsDBNull(gvTransactions.GetDataRow(rowHandle).Item("erp_status")), "", gvTransactions.GetDataRow(rowHandle).Item("erp_status"))
 
         If status.ToLower <> "f" AndAlso status.ToLower <> "n" AndAlso status.ToLower <> "no" Then
             Return True
@@ -648,6 +656,7 @@ Public Class ucFensavo_transaction_overview
         Try
             Dim dt As DataTable = gcTransactions.DataSource
             If dt Is Nothing Then Exit Sub
+            Dim failedUpdateCounter As Integer = 0
 
             ' This loop walks the DataTable, not the grid, so edits on rows hidden by a grid
             ' filter are also sent. Rows left empty in new_value are skipped.
@@ -695,6 +704,7 @@ Public Class ucFensavo_transaction_overview
                         json_Send.AddValue("change_note", "Changed " & display_source & " from " & original_value & " to " & new_value & " by " & usFensavo.Username & " " & Now.ToString("yyyy-MM-dd HH:mm:ss"))
                     End If
                     Dim result As FensavoReturnData = json_Send.Execute
+                    If result Is Nothing OrElse Not result.ValidReturnData Then failedUpdateCounter += 1
 
                 End If
 
@@ -702,6 +712,10 @@ Public Class ucFensavo_transaction_overview
 
             load_transactions()
             NotifyDataChanged()
+
+            If failedUpdateCounter > 0 Then
+                MsgBox("Failed to update " & failedUpdateCounter & " of the changed values")
+            End If
 
         Catch ex As Exception
             logg("Exception in ucFensavo_transaction - btnUpdate_Click, message: " & ex.Message)
@@ -775,6 +789,7 @@ Public Class ucFensavo_transaction_overview
     End Sub
 
     Private Sub btnMaterialAll_Click(sender As Object, e As EventArgs) Handles btnMaterialAll.Click
+        Dim frm As New System.Windows.Forms.Form
         Try
             Dim error_counter As Integer = 0
 
@@ -784,7 +799,6 @@ Public Class ucFensavo_transaction_overview
             pbc_1.Properties.Step = 1
             pbc_1.Properties.PercentView = False
             pbc_1.Dock = System.Windows.Forms.DockStyle.Fill
-            Dim frm As New System.Windows.Forms.Form
             frm.Size = New Point(200, 25)
             frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
             frm.Controls.Add(pbc_1)
@@ -813,6 +827,8 @@ Public Class ucFensavo_transaction_overview
 
         Catch ex As Exception
             logg("Exception in ucFensavo_transaction - btnMaterialAll_Click, message: " & ex.Message)
+        Finally
+            frm.Dispose()
         End Try
     End Sub
 
