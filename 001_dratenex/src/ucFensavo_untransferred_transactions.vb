@@ -102,6 +102,7 @@ no_data:
     End Sub
 
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+        row_selected = Nothing
         load_records()
     End Sub
 End Class
