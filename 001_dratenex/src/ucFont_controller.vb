@@ -93,6 +93,7 @@ Public Class ucFont_controller
             End If
         Catch ex As Exception
             logg("Exception in ucFont_controller - SetFont, message: " & ex.Message)
+            MsgBox("The selected font does not support this style.", MsgBoxStyle.Information, "Font")
         End Try
     End Sub
 
@@ -107,28 +108,35 @@ Public Class ucFont_controller
         End If
 
         Dim br As Brush = Nothing
+        Dim ff As FontFamily = Nothing
+        Dim elFont As Font = Nothing
 
         Try
             br = New SolidBrush(e.ForeColor)
 
             Dim fontName As String = CStr(cbxFont.Items(e.Index))
-            Dim ff As FontFamily = New FontFamily(fontName)
-
-            Dim elFont As Font
+            ff = New FontFamily(fontName)
 
             ' Some families lack a Regular face, and creating a Font in a missing style throws, so
-            ' the first available of Regular, Bold and Italic is used.
+            ' the first available of Regular, Bold and Italic is used, or else the list's own font.
             If ff.IsStyleAvailable(FontStyle.Regular) Then
                 elFont = New Font(ff, 8.25F, FontStyle.Regular)
             ElseIf ff.IsStyleAvailable(FontStyle.Bold) Then
                 elFont = New Font(ff, 8.25F, FontStyle.Bold)
             ElseIf ff.IsStyleAvailable(FontStyle.Italic) Then
                 elFont = New Font(ff, 8.25F, FontStyle.Italic)
+            Else
+                elFont = New Font(e.Font, e.Font.Style)
             End If
 
             e.Graphics.DrawString(fontName, elFont, br, e.Bounds)
-            elFont.Dispose()
         Finally
+            If elFont IsNot Nothing Then
+                elFont.Dispose()
+            End If
+            If ff IsNot Nothing Then
+                ff.Dispose()
+            End If
             If br IsNot Nothing Then
                 br.Dispose()
             End If
@@ -180,8 +188,8 @@ Public Class ucFont_controller
             Dim sngSize As Single
             If Single.TryParse(lblSize_touch.Text.ToString, sngSize) Then
                 logg("Parse succeded")
-                sngSize = sngSize + 1
-                If sngSize >= 50 Then sngSize = 50
+                ' The size only steps while it stays below 50, which SetFont still accepts.
+                If sngSize + 1 < 50 Then sngSize = sngSize + 1
                 lblSize_touch.Text = sngSize.ToString
                 ' The event is raised even when SetFont rejects the size, and it then carries the
                 ' previous font.
@@ -199,8 +207,8 @@ Public Class ucFont_controller
             Dim sngSize As Single
             If Single.TryParse(lblSize_touch.Text.ToString, sngSize) Then
                 logg("Parse succeded")
-                sngSize = sngSize - 1
-                If sngSize <= 5 Then sngSize = 5
+                ' The size only steps while it stays above 5, which SetFont still accepts.
+                If sngSize - 1 > 5 Then sngSize = sngSize - 1
                 lblSize_touch.Text = sngSize.ToString
                 SetFont()
                 RaiseEvent ActiveFontChanged(Me, ActiveFont)
