@@ -341,7 +341,7 @@ Public Class ucFormula_test
         Catch ex As Exception
             logg("Exception in ucFormula_test.gvFormula_values.KeyDown, message : " & ex.Message)
         Finally
-            e.Handled = True
+            If e.KeyCode = Keys.Tab Then e.Handled = True
 
         End Try
 
