@@ -135,10 +135,8 @@ Public Class ucFour_pack
                             If IsNumeric(dRow("header_percent")) Then
                                 If dRow("header_percent") >= 0 Then
                                     tblpMiniLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, CSng(dRow("header_percent"))))
-                                    ' The grid row height is taken from the mini panel's height
-                                    ' before the panel is docked into its cell, so it reflects the
-                                    ' panel's initial size rather than the section's.
-                                    tblpMiniLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, (tblpMiniLayout.Size.Height - dRow("header_percent"))))
+                                    ' The grid row takes the rest of the section's height.
+                                    tblpMiniLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0F))
                                 Else
                                     tblpMiniLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 0)) 'use this event to make a heading very small
                                 End If
@@ -280,6 +278,7 @@ Public Class ucFour_pack
                             Dim iheaderFontSize As Integer = dRow("header_fontsize")
                             Dim iheaderFontSize_cut As Integer = Convert.ToInt32(dRow("header_size"))
                             Dim foHeaderFont As New Font(sHeaderFont, iheaderFontSize)
+                            foHeaderFont.Dispose()
                             Dim a_gauge As New ucGauge
                             ' A non-empty eTouch_user runs the gauge in etouch mode with the
                             ' eTouch slide id. Otherwise it runs as "Attention" with the slide and
@@ -348,9 +347,9 @@ Public Class ucFour_pack
                             oSmart_three_step.header_text = IIf(IsDBNull(dRow("header_text")), "", dRow("header_text"))
                             oSmart_three_step.font_size = IIf(IsDBNull(dRow("header_fontsize")), "", dRow("header_fontsize"))
                             oSmart_three_step.header_size = IIf(IsDBNull(dRow("header_size")), "", dRow("header_size"))
-                            oSmart_three_step.header_style_bold = IIf(IsDBNull(dRow("header_bold")), False, IIf(dRow("header_bold") = False, False, True))
-                            oSmart_three_step.header_style_italics = IIf(IsDBNull(dRow("header_italics")), False, IIf(dRow("header_italics") = False, False, True))
-                            oSmart_three_step.header_style_underline = IIf(IsDBNull(dRow("header_underline")), False, IIf(dRow("header_underline") = False, False, True))
+                            oSmart_three_step.header_style_bold = If(IsDBNull(dRow("header_bold")), False, IIf(dRow("header_bold") = False, False, True))
+                            oSmart_three_step.header_style_italics = If(IsDBNull(dRow("header_italics")), False, IIf(dRow("header_italics") = False, False, True))
+                            oSmart_three_step.header_style_underline = If(IsDBNull(dRow("header_underline")), False, IIf(dRow("header_underline") = False, False, True))
                             oSmart_three_step.font_name = IIf(IsDBNull(dRow("header_font")), "", dRow("header_font"))
                             oSmart_three_step.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
                             ' Only the first cell of the first row of the query result is used. An
@@ -377,9 +376,9 @@ Public Class ucFour_pack
                             ' control name.
                             oPDF.Name = "ucPDF_" & i.ToString
                             oPDF.header = IIf(IsDBNull(dRow("header_text")), "", dRow("header_text"))
-                            oPDF.header_bold = IIf(dRow("header_bold") = True, True, False)
-                            oPDF.header_italics = IIf(dRow("header_italics") = True, True, False)
-                            oPDF.header_underline = IIf(dRow("header_underline") = True, True, False)
+                            oPDF.header_bold = If(IsDBNull(dRow("header_bold")), False, IIf(dRow("header_bold") = True, True, False))
+                            oPDF.header_italics = If(IsDBNull(dRow("header_italics")), False, IIf(dRow("header_italics") = True, True, False))
+                            oPDF.header_underline = If(IsDBNull(dRow("header_underline")), False, IIf(dRow("header_underline") = True, True, False))
                             ' A null font size becomes 15, a null file id is passed as -1, and a
                             ' null header size as 0.
                             oPDF.header_fontsize = IIf(IsDBNull(dRow("header_fontsize")), 15, dRow("header_fontsize"))
