@@ -344,7 +344,6 @@ Public Class ucGraphical_history_by_hour
                         Loop
                     Else
                         spLote.Color = choose_chart_color(dr.Item("stop_reason_color"))
-                        spLote.Annotations.AddTextAnnotation("test", "test-text")
                     End If
                 End If
 
@@ -506,10 +505,10 @@ Public Class ucGraphical_history_by_hour
                     Dim dblCycles As Double = IIf(IsDBNull(dr.Item("cycles")), 0, dr.Item("cycles"))
                     Dim dblTarget_qty As Double = IIf(IsDBNull(dr.Item("target_qty_oee_green_limit")), 0, dr.Item("target_qty_oee_green_limit"))
 
-                    ' The key is the unpadded day and a two-digit hour, e.g. "7_09". Rows with the
-                    ' same day and hour are summed. Label rows follow the string order of these
-                    ' keys in sortListDates.
-                    Dim strDate_hour As String = strTrans_time.Day.ToString & "_" & IIf(strTrans_time.Hour < 10, "0" & strTrans_time.Hour.ToString, strTrans_time.Hour.ToString)
+                    ' The key is the date and a two-digit hour, e.g. "20240107_09". Rows with the
+                    ' same date and hour are summed. Label rows follow the string order of these
+                    ' keys in sortListDates, which is their time order.
+                    Dim strDate_hour As String = strTrans_time.ToString("yyyyMMdd") & "_" & IIf(strTrans_time.Hour < 10, "0" & strTrans_time.Hour.ToString, strTrans_time.Hour.ToString)
                     Dim strTime As String = IIf(strTrans_time.Hour < 10, "0" & strTrans_time.Hour.ToString, strTrans_time.Hour.ToString)
 
                     If dictCycles.ContainsKey(strDate_hour) Then
@@ -941,6 +940,7 @@ Get_series_number_by_code:
                             frmEmpty_user_control_form.Controls.Add(ucc)
 
                             frmEmpty_user_control_form.ShowDialog()
+                            frmEmpty_user_control_form.Dispose()
                         ElseIf StrApp = "fensavo_etouch" Then
                             RaiseEvent codeStop(machine_id, iStop_id)
                         End If
@@ -1186,13 +1186,13 @@ Get_series_number_by_code:
                 .WholeRange.AutoSideMargins = False
                 .WholeRange.SideMarginsValue = 1000
                 .WholeRange.MinValue = New TimeSpan(0, 0, 0)
-                .WholeRange.MinValue = New TimeSpan(1, 0, 0)
+                .WholeRange.MaxValue = New TimeSpan(1, 0, 0)
                 .VisualRange.MinValue = New TimeSpan(0, 0, 0)
-                .VisualRange.MinValue = New TimeSpan(1, 0, 0)
+                .VisualRange.MaxValue = New TimeSpan(1, 0, 0)
 
             End With
         Catch ex As Exception
-
+            modShared.logg("Errors occurred in ucGraphical_history_by_hour - Button1_Click, message : " & ex.Message)
         End Try
 
     End Sub
