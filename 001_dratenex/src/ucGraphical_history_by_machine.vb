@@ -19,8 +19,8 @@ Public Class ucGraphical_history_by_machine
     Private intFontSizeMedium As Integer
     Private intFontSizeLarge As Integer
     Private strMachine_list As String
-    Private dtStart_time As String
-    Private dtEnd_time As String
+    Private dtStart_time As DateTime
+    Private dtEnd_time As DateTime
     Private drSelected_stopreason As DataRow
     Private bolSupertips As Boolean = False
     Private WithEvents objGraphical_history_by_machines As ucGraphical_history_by_machine_detail
@@ -166,6 +166,9 @@ Public Class ucGraphical_history_by_machine
             imgBz_logo = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\images\bz_32_32.png")
             If StrCompany_id = "1001" AndAlso Not IsNothing(imgBz_logo) Then
                 gcTitle.CaptionImageOptions.Image = imgBz_logo
+            ElseIf imgBz_logo IsNot Nothing Then
+                imgBz_logo.Dispose()
+                imgBz_logo = Nothing
             End If
         Catch ex As Exception
 
@@ -389,6 +392,15 @@ Public Class ucGraphical_history_by_machine
     Private Sub gcTitle_MouseUp(sender As Object, e As MouseEventArgs) Handles gcTitle.MouseUp
         ' Ends any drag started by MouseDown.
         drag = False
+    End Sub
+
+    Private Sub ucGraphical_history_by_machine_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        RemoveHandler ucGraphical_history_by_machine_detail.evtNew_interval_set, AddressOf new_interval_set
+        RemoveHandler ucGraphical_history_by_machine_detail.evtNew_header_set, AddressOf new_header_set
+        If imgBz_logo IsNot Nothing Then
+            imgBz_logo.Dispose()
+            imgBz_logo = Nothing
+        End If
     End Sub
 
     Private Sub wubpButtonPanel_Click(sender As Object, e As EventArgs) Handles wubpButtonPanel.Click
