@@ -70,6 +70,8 @@ Public Class ucGraphical_history_by_machine_detail
 
     Private intInterval_minutes As Integer = 0
     Dim bolDS_loading As Boolean = False
+    Dim bolDS_converted As Boolean = False
+    Dim bolReload_pending As Boolean = False
 #End Region
 
 #Region "Class properties"
@@ -103,6 +105,7 @@ Public Class ucGraphical_history_by_machine_detail
         End Get
         Set(value As DataSet)
             dsData_source = value
+            bolDS_converted = False
         End Set
     End Property
 
@@ -153,11 +156,15 @@ Public Class ucGraphical_history_by_machine_detail
             End While
             chChart.Series.Clear()
 
-            Call convertFromLocalToDBTime(dsData_source)
+            If Not bolDS_converted Then
+                Call convertFromLocalToDBTime(dsData_source)
+                bolDS_converted = True
+            End If
 
             ' One series per table in dsData_source; the slot is count_series - 1, so series order
             ' follows table order.
             Dim arrseries(dsData_source.Tables.Count - 1) As Series
+            Call create_reference_table()
             Call clear_reference_table() 'Setup table used to fetch tooltip data
 
             count_series = 0
@@ -339,11 +346,24 @@ Public Class ucGraphical_history_by_machine_detail
         If Not bgwData_loader.IsBusy Then bgwData_loader.RunWorkerAsync()
     End Sub
 
+    Private Sub ucGraphical_history_by_machine_detail_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        RemoveHandler ucGraphical_history_by_machine.evtReset_zoom, AddressOf reset_zoom
+        RemoveHandler ucGraphical_history_by_machine.evtRefresh_data, AddressOf queue_chart_update
+        RemoveHandler ucGraphical_history_by_machine.evtForward, AddressOf navigate_forward
+        RemoveHandler ucGraphical_history_by_machine.evtBack, AddressOf navigate_back
+        RemoveHandler ucGraphical_history_by_machine.evtNew_interval, AddressOf new_interval
+    End Sub
+
     Private Sub queue_chart_update()
         Try
 
-            If bgwData_loader.IsBusy Then bgwData_loader.CancelAsync()
-            bgwData_loader.RunWorkerAsync()
+            If bgwData_loader.IsBusy Then
+                bolReload_pending = True
+                bgwData_loader.CancelAsync()
+            Else
+                bolDS_loading = True
+                bgwData_loader.RunWorkerAsync()
+            End If
 
         Catch ex As Exception
 
@@ -441,8 +461,8 @@ Public Class ucGraphical_history_by_machine_detail
 
     Private Sub create_reference_table()
         Try
-            ' Rebuilt at the start of every load on the worker thread; rows are cleared separately
-            ' by clear_reference_table in load_chart.
+            ' Rebuilt by load_chart on the UI thread, which reads it for tooltips and clicks; rows
+            ' are cleared separately by clear_reference_table.
             tblPoint_reference.Columns.Clear()
 
             Dim ai As New DataColumn("id", System.Type.GetType("System.Int32"))
@@ -658,7 +678,6 @@ Public Class ucGraphical_history_by_machine_detail
             ' Set here and cleared only in RunWorkerCompleted; load_chart waits on it.
             bolDS_loading = True
 
-            Call create_reference_table()
             Call populate_tooltip_dictionary()
 
             ' Raised for this call only and put back to the previous value after it.
@@ -674,6 +693,7 @@ Public Class ucGraphical_history_by_machine_detail
             rv = jsData.Execute()
             ' Replaced even when call_code is non-zero; the failure is only logged.
             dsData_source = rv.GetReturnValue
+            bolDS_converted = False
 
             If rv.call_code <> 0 Then
                 logg("ucGraphical_history_machine_detail bgwData_loader.DoWork : Failed to fetch graph-data, message : " & rv.call_message)
@@ -688,6 +708,8 @@ Public Class ucGraphical_history_by_machine_detail
             objws.Timeout = iTimeout
         Catch ex As Exception
             logg("Errors occurred in bgwData_loader_DoWork, message : " & ex.Message)
+        Finally
+            objws.Timeout = iTimeout
         End Try
     End Sub
 
@@ -708,6 +730,11 @@ Public Class ucGraphical_history_by_machine_detail
         Catch ex As Exception
             logg("Exception occurred in bgwData_loader_RunWorkerCompleted, message : " & ex.Message & vbCrLf & "Progress : [" & strProgress & "]")
         End Try
+
+        If bolReload_pending Then
+            bolReload_pending = False
+            queue_chart_update()
+        End If
 
     End Sub
 
