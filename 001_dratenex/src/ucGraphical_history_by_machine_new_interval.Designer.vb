@@ -90,7 +90,7 @@ Partial Class ucGraphical_history_by_machine_new_interval
         Me.dtTo.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
         Me.dtTo.Properties.Mask.EditMask = "yyyy-MM-dd HH:mm"
         Me.dtTo.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.dtTo.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor
+        Me.dtTo.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
         Me.dtTo.Size = New System.Drawing.Size(187, 20)
         Me.dtTo.TabIndex = 1
         '
