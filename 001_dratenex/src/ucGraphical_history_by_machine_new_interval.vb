@@ -3,8 +3,8 @@ Public Class ucGraphical_history_by_machine_new_interval
     Public pdtTo_time As Date
     Public Sub New(Optional ByVal dtFrom_time As Date = Nothing, Optional ByVal dtTo_time As Date = Nothing)
         InitializeComponent()
-        dtFrom.Time = IIf(IsDate(dtFrom_time), dtFrom_time, Now)
-        dtTo.Time = IIf(IsDate(dtTo_time), dtTo_time, Now)
+        dtFrom.Time = IIf(dtFrom_time <> Nothing, dtFrom_time, Now)
+        dtTo.Time = IIf(dtTo_time <> Nothing, dtTo_time, Now)
 
         translate_form()
     End Sub
