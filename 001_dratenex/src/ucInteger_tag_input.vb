@@ -26,8 +26,8 @@ Public Class ucInteger_tag_input
         Try
             ' Numeric mask restricts typing to numbers.
             Me.teTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-            ' Load resets to "0", overwriting any Value set before the control loads.
-            Me.teTextEdit.Text = "0"
+            ' Load sets "0" only when no Value was set before the control loads.
+            If String.IsNullOrEmpty(Me.teTextEdit.Text) Then Me.teTextEdit.Text = "0"
 
         Catch ex As Exception
             logg("Exception in ucInteger_tag_input - Load, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
