@@ -269,7 +269,7 @@ Public Class ucInternal_activities_certificate
                 strPart_type = ""
             End If
 
-            If Not IsDBNull(strCertificate_id) Then
+            If strCertificate_id <> "" Then
                 If objwsAdmin.fensavo_save_certificate_20_0_19(StrCompany_id, StrCompany_key, strCertificate_id, strDescription, strPart_no, strPart_type, strDatafield1, strDatafield2, strDatafield3, strDatafield4, strDatafield5) Then
                     Call Me.DataManager.loadData(clsData.enmDataType.Certificate, True)
                     Call clear_form()
@@ -307,7 +307,7 @@ Public Class ucInternal_activities_certificate
                 strPart_type = cmbPart_type.Text
             End If
 
-            If Not IsDBNull(strCertificate_id) Then
+            If strCertificate_id <> "" Then
                 If objwsAdmin.fensavo_update_certificate_20_0_19(StrCompany_id, StrCompany_key, strCertificate_id, strDescription, strPart_no, strPart_type, intRecord_no, strDatafield1, strDatafield2, strDatafield3, strDatafield4, strDatafield5) Then
                     Call Me.DataManager.loadData(clsData.enmDataType.Certificate, True)
                     Call clear_form()
@@ -390,10 +390,9 @@ Public Class ucInternal_activities_certificate
             Dim dr As DataRow = gvCertificate.GetFocusedDataRow()
 
             If dr IsNot Nothing Then
-                intRecord_no = dr("record_no")
-
                 Dim svar As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, tlFensavo.Tl(1981))
                 If svar = MsgBoxResult.Yes Then
+                    intRecord_no = dr("record_no")
                     Dim b As Boolean = objwsAdmin.fensavo_delete_certificate(StrCompany_id, StrCompany_key, intRecord_no)
                     ' The list is reloaded and the form cleared whatever the service returned. The
                     ' failure message is shown afterwards.
