@@ -75,6 +75,8 @@ Public Class ucInternal_activities_file_scan_input
 
         If frmTemp.FoundFile IsNot Nothing Then
 
+            RaiseEvent ClearPressed()
+
             'Load
             RaiseEvent FileLoaded(frmTemp.FoundFile, frmTemp.FoundFilePath)
 
