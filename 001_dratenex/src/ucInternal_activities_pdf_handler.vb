@@ -18,17 +18,23 @@ Public Class ucInternal_activities_pdf_handler
 
     Private Sub bgwGet_files_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGet_files.DoWork
         Try
-            ' Runs on a background thread. On failure dsFiles keeps its previous value, and that
-            ' old data is bound again.
+            ' Runs on a background thread. On failure the error is passed on to
+            ' RunWorkerCompleted, which tells the user.
             dsFiles = objws.fensavo_get_internal_activity_files_for_admin_16_1_111(StrCompany_id, StrCompany_key)
         Catch ex As Exception
             logg("Exception in ucInternal_activities_pdf_handler - bgwGet_files_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            Throw
         End Try
 
     End Sub
 
     Private Sub bgwGet_files_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGet_files.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MsgBox("Kunde inte hämta filerna. Visad data kan vara inaktuell.", MsgBoxStyle.Exclamation, "Fil")
+                Exit Sub
+            End If
+
             ' Cleared so the columns are rebuilt from the new table and the status column is not
             ' added twice.
             gvFiles.Columns.Clear()
