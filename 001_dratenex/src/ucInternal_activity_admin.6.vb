@@ -9,6 +9,11 @@ Partial Public Class ucInternal_activity_admin
 
     Private Sub btnSave_new_Click(sender As Object, e As EventArgs) Handles btnSave_new.Click
 
+        ' Grid focus and scroll position are captured before saving and restored afterwards,
+        ' on both success and failure. This keeps the user's view in place after
+        ' load_activities refills the list.
+        Dim focused_row_handle As Integer = gvActivities.FocusedRowHandle
+        Dim top_row_index As Integer = gvActivities.TopRowIndex
         Try
 
 
@@ -277,12 +282,6 @@ Partial Public Class ucInternal_activity_admin
                 delay_after_create = 0
             End If
 
-            ' Grid focus and scroll position are captured before saving and restored afterwards,
-            ' on both success and failure. This keeps the user's view in place after
-            ' load_activities refills the list.
-            Dim focused_row_handle As Integer = gvActivities.FocusedRowHandle
-            Dim top_row_index As Integer = gvActivities.TopRowIndex
-
             Dim first_piece As Boolean = ceBlock_first_piece.Checked
             Dim order_bound As Boolean = ceOrder_bound.Checked
             Dim block_pallet_flag As Boolean = ceBlock_pallet_flag.Checked
@@ -420,8 +419,11 @@ Partial Public Class ucInternal_activity_admin
             gvActivities.FocusedRowHandle = focused_row_handle
             gvActivities.TopRowIndex = top_row_index
         Catch ex As Exception
-            ' Unexpected errors are only logged, and the user gets no message.
+            ' Unexpected errors are logged, the user is told the save failed and the grid view is restored.
             Logg("Exception in ucInternal_activity_admin - btnSave_new_Click, message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(3432) & " " & tlFensavo.Tl(898) & vbNewLine & tlFensavo.Tl(3437), MsgBoxStyle.Exclamation, tlFensavo.Tl(898))
+            gvActivities.FocusedRowHandle = focused_row_handle
+            gvActivities.TopRowIndex = top_row_index
         End Try
     End Sub
 
