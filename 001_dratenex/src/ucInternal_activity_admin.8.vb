@@ -150,16 +150,20 @@ Partial Public Class ucInternal_activity_admin
 
     Private Sub bgwload_input_groups_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwload_input_groups.DoWork
         Try
-            ' If the call throws, e.Result stays Nothing and the completed handler gets no data
-            ' set.
+            ' If the call throws, the error is passed on in e.Error to the completed handler.
             e.Result = objwsAdmin.fensavo_get_setting_input_groups(StrCompany_id, StrCompany_key)
         Catch ex As Exception
             logg("Exception in bgwload_input_groups_RunWorkerCompleted - load_input_groups, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
     Private Sub bgwload_input_groups_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwload_input_groups.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MessageBox.Show(e.Error.Message)
+                Exit Sub
+            End If
             cbxInput_group.Items.Clear()
             cbxInput_group.Items.Add(New IDToText(-1, "<" & tlFensavo.Tl(580) & ">"))
             Dim ds As DataSet = CType(e.Result, DataSet)
@@ -283,11 +287,16 @@ Partial Public Class ucInternal_activity_admin
             e.Result = objwsAdmin.fensavo_get_internal_activities_3_0_S(StrCompany_id, StrCompany_key, True)
         Catch ex As Exception
             logg("Exception in bgwload_activities_DoWork - load_activities, message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
     Private Sub bgwload_activities_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwload_activities.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MessageBox.Show(e.Error.Message)
+                Exit Sub
+            End If
             Dim ds As DataSet = CType(e.Result, DataSet)
             If ds_is_valid(ds) Then
                 gcActivities.DataSource = ds.Tables(0)
@@ -329,6 +338,7 @@ Partial Public Class ucInternal_activity_admin
             'StandardFÖRKLARING, 20180205, 0/1 i input-argumentet betyder inget. Den avgör om du ska ladda alla eller bara de du kan editera. Admin ska ladda alla.
             cmbOutput_on_deviation_create_activity.SelectedItem = -1
             cmbOutput_on_ok_create_activity.SelectedItem = -1
+            cmbOutput_on_create_create_activity.SelectedItem = -1
 
             For Each c As DevExpress.XtraGrid.Columns.GridColumn In gvActivities.Columns
                 If Not IsColumnVisible(c.FieldName) Then c.Visible = False
