@@ -44,7 +44,9 @@ Public Class ucInternal_activity_checklist
         lblDescription.Text = tlFensavo.Tl(19)
         lblPdf.Text = "PDF"
         btnCancel.Text = tlFensavo.Tl(484)
-        If intEdit_id = -1 Then
+        If intCopy_id <> -1 Then
+            btnCreate.Text = "Copy"
+        ElseIf intEdit_id = -1 Then
             btnCreate.Text = tlFensavo.Tl(4895)
         Else
             btnCreate.Text = tlFensavo.Tl(169)
