@@ -10,7 +10,7 @@ Partial Public Class ucInternal_activity_checklist_admin
     Private Sub load_checklist_lines_to_grid() Handles bgwLoadChecklistLines.RunWorkerCompleted
         Try
             If intChecklist_id <> -1 Then
-                If dsChecklistLines IsNot Nothing AndAlso dsChecklist.Tables.Count > 0 Then
+                If dsChecklistLines IsNot Nothing AndAlso dsChecklistLines.Tables.Count > 0 Then
                     ' The focused row and scroll position are read before rebinding and written
                     ' back afterwards, so a reload leaves the user on the same row with the same
                     ' top row visible.
@@ -72,6 +72,7 @@ Partial Public Class ucInternal_activity_checklist_admin
             ucTemp.ShowDialog()
 
             If ucTemp.CreatedNew Then CreatedChecklistRecord_no = ucTemp.CreatedId
+            ucTemp.Dispose()
 
             Call load_checklist()
 
