@@ -61,8 +61,8 @@ Partial Public Class ucInternal_activity_checklist_admin
                 Dim at = vbYesNo + vbCritical + vbDefaultButton2
 
                 If MsgBox(str, at, yy) = MsgBoxResult.Yes Then
-                    ' If this call throws, the success message and the reload are skipped and only
-                    ' the log entry remains.
+                    ' If this call throws, the success message and the reload are skipped and the
+                    ' error is logged and shown to the user.
                     objwsAdmin.fensavo_delete_checklist(StrCompany_id, StrCompany_key, il_id)
                     MsgBox(checklist_name & " " & tlFensavo.Tl(4931) & ".", MsgBoxStyle.OkOnly, tlFensavo.Tl(281))
                     load_checklist()
@@ -71,6 +71,7 @@ Partial Public Class ucInternal_activity_checklist_admin
             End If
         Catch ex As Exception
             logg("Exception in ucInternal_activity_checklist_admin - btnDelete_checklist_Click, message: " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(506))
         End Try
     End Sub
 
@@ -227,11 +228,11 @@ Partial Public Class ucInternal_activity_checklist_admin
 
     Private Sub beOutput_on_no_output_folder_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles beOutput_on_no_output_folder.ButtonClick
         Try
-            Dim [of] As New System.Windows.Forms.OpenFileDialog
+            Dim [of] As New System.Windows.Forms.FolderBrowserDialog
             [of].ShowDialog()
             ' A cancelled dialog leaves the current folder text unchanged.
-            If Len(Trim([of].FileName)) > 0 Then
-                beOutput_on_no_output_folder.Text = [of].FileName
+            If Len(Trim([of].SelectedPath)) > 0 Then
+                beOutput_on_no_output_folder.Text = [of].SelectedPath
             End If
         Catch ex As Exception
             logg("Errors occurred in tbxScan_directory_ButtonClick, message : " & ex.Message)
@@ -267,6 +268,8 @@ Partial Public Class ucInternal_activity_checklist_admin
             load_sql_queries()
         Catch ex As Exception
             logg("Exceptions occurred in frmAdmin, tsmiCopy_settings_machine_Click, message : " & ex.Message)
+        Finally
+            f.Dispose()
         End Try
     End Sub
 
