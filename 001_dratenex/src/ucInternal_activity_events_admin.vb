@@ -76,6 +76,10 @@ Public Class ucInternal_activity_events_admin
                 cbxInternal_activity.SelectedIndex = 0
             End If
 
+            If cbxEvent_internal_activity.Items.Count > 0 Then
+                cbxEvent_internal_activity.SelectedIndex = 0
+            End If
+
             If cbxMachine.Items.Count > 0 Then
                 cbxMachine.SelectedIndex = 0
             End If
@@ -778,9 +782,9 @@ Public Class ucInternal_activity_events_admin
             If gvGrid.GetSelectedRows().Length > 0 Then
                 Dim rData_row As DataRowView = CType(Me.gvGrid.GetRow(Me.gvGrid.GetSelectedRows(0)), DataRowView)
 
-                intSelected_record_no = rData_row("record_no")
+                Dim intDelete_record_no As Integer = rData_row("record_no")
 
-                If objwsAdmin.fensavo_delete_internal_activity_events(StrCompany_id, StrCompany_key, intSelected_record_no) = True Then
+                If objwsAdmin.fensavo_delete_internal_activity_events(StrCompany_id, StrCompany_key, intDelete_record_no) = True Then
                     'Clear the fields
                     clear_fields()
 
