@@ -152,6 +152,9 @@ Public Class ucInternal_activity_machine
             Dim machine_list As DataSet = objws.fensavo_get_machine_list_3_0(StrCompany_id, StrCompany_key)
             If ds_is_valid(machine_list) Then
                 For Each dr As DataRow In machine_list.Tables(0).Rows
+                    If IsDBNull(dr("object_no")) Or IsDBNull(dr("object_description")) Then
+                        Continue For
+                    End If
                     Dim object_no As String = CStr(dr("object_no"))
                     Dim object_description As String = CStr(dr("object_description"))
                     Me.cbxMachine.Properties.Items.Add(New TextToValue(object_no, object_no & " - " & object_description))
@@ -163,7 +166,7 @@ Public Class ucInternal_activity_machine
                 End If
             End If
         Catch ex As Exception
-
+            logg("Exception in frmInternal_activities_type_chooser - load_cbx_machines, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
         End Try
 
     End Sub
@@ -194,6 +197,7 @@ Public Class ucInternal_activity_machine
 
                 Catch ex As Exception
                     ' A failing item skips only its own write and separator, and the loop goes on.
+                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click type_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
                     Continue For
                 End Try
             Next
@@ -208,6 +212,7 @@ Public Class ucInternal_activity_machine
                         machine_id &= ";"
                     End If
                 Catch ex As Exception
+                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click machine_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
                     Continue For
                 End Try
             Next
