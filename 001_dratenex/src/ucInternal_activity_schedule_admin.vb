@@ -341,6 +341,7 @@ Public Class ucInternal_activity_schedule_admin
                             MsgBox(tbxAmount_frequency.Text & " " + tlFensavo.Tl(4923) + ".", vbExclamation, tlFensavo.Tl(515))
                             Exit Sub
                         End If
+                        If txt_to_val_frequency.Value = "EACH_HOUR" Then times.Add(dtpFrequency_start_time.Value.ToString("yyyy-MM-dd HH:mm:ss"))
                 End Select
             End If
 
@@ -475,6 +476,7 @@ Public Class ucInternal_activity_schedule_admin
                                 MsgBox(tbxAmount_frequency.Text & " " + tlFensavo.Tl(4923) + ".", vbExclamation, tlFensavo.Tl(169))
                                 Exit Sub
                             End If
+                            If txt_to_val_frequency.Value = "EACH_HOUR" Then times.Add(dtpFrequency_start_time.Value.ToString("yyyy-MM-dd HH:mm:ss"))
                     End Select
                 End If
 
@@ -519,6 +521,7 @@ Public Class ucInternal_activity_schedule_admin
             Else : Exit Sub
             End If
             clear_input()
+            Record_no = -1
             get_schedules()
         Catch ex As Exception
             logg("Exception in ucInternal_activity_schedule_admin - btnDelete_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
