@@ -22,6 +22,10 @@ Public Class ucInternal_activity_start_measurement
     ''' -1 means no event has been read yet, so the next poll sends no record_no.
     ''' </summary>
     Dim last_received_event As Integer = -1
+    ''' <summary>
+    ''' Guards CurrentState and last_received_event between the worker thread and the UI thread.
+    ''' </summary>
+    Private ReadOnly state_lock As New Object()
 
     Dim CurrentState As State = state.Idle
     Public Current_checklist As DataSet
@@ -139,6 +143,9 @@ Public Class ucInternal_activity_start_measurement
 
             If check_ret.ValidReturnData Then
                 Dim ds As DataSet = check_ret.GetReturnValue
+                SyncLock state_lock
+                ' An abort while the request ran has already reset the state; its rows are dropped.
+                If CurrentState <> State.Idle Then
                 For Each dr As DataRow In ds.Tables(0).Rows
                     ' A null event_type becomes "" and matches none of the types below; a null
                     ' link becomes -1.
@@ -175,6 +182,8 @@ Public Class ucInternal_activity_start_measurement
                         End If
                     End If
                 Next
+                End If
+                End SyncLock
             End If
         Catch ex As Exception
             ' Errors are only logged; the state is unchanged, so the next tick polls again.
@@ -258,6 +267,7 @@ Public Class ucInternal_activity_start_measurement
             End Try
 
             ' The state returns to Idle whether or not the abort event was stored.
+            SyncLock state_lock
             If succeeded = True Then
                 last_received_event = -1
                 tmrCheckMeasurementCompleted.Enabled = False
@@ -268,6 +278,7 @@ Public Class ucInternal_activity_start_measurement
                 btnAbortMeasurement.Enabled = False
                 CurrentState = state.Idle
             End If
+            End SyncLock
 
         End If
 
@@ -318,7 +329,7 @@ Public Class ucInternal_activity_start_measurement
                     End If
                 Next
                 RaiseEvent ClearPressed()
-                RaiseEvent InputPressed("0")
+                RaiseEvent InputPressed("1")
                 RaiseEvent MeasurementCompleted()
             End If
 
