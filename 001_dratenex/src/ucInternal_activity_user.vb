@@ -176,7 +176,7 @@ Public Class ucInternal_activity_user
                 End If
             End If
         Catch ex As Exception
-
+            logg("Exception in ucInternal_activity_user - load_cbx_Users, message: " & ex.Message)
         End Try
     End Sub
 
@@ -210,6 +210,7 @@ Public Class ucInternal_activity_user
                         strSelTypes = strSelTypes & ";"
                     End If
                 Catch ex As Exception
+                    logg("Exception in ucInternal_activity_user - btnUpdate_Click type_id, message: " & ex.Message)
                 End Try
             Next
 
@@ -224,6 +225,7 @@ Public Class ucInternal_activity_user
                         strSelMachines = strSelMachines & ";"
                     End If
                 Catch ex As Exception
+                    logg("Exception in ucInternal_activity_user - btnUpdate_Click machine_id, message: " & ex.Message)
                 End Try
             Next
 
