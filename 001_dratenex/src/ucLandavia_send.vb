@@ -97,7 +97,17 @@ Public Class ucLandavia_send
 
                     ' The service is only called when at least one pallet was scanned in add mode;
                     ' removals never reach it.
-                    dsSf90_searched_pallets = objws.fensavo_get_unsent_sf90_pallets(StrCompany_id, StrCompany_key, dsInput)
+                    Try
+                        dsSf90_searched_pallets = objws.fensavo_get_unsent_sf90_pallets(StrCompany_id, StrCompany_key, dsInput)
+                    Catch
+                        For Each intRecord_no As Integer In lstString
+                            Dim SIRetry As New ScannedItem
+                            SIRetry.ScannerValue = CStr(intRecord_no)
+                            SIRetry.Add = True
+                            Me.scanQueue.addValue(SIRetry)
+                        Next
+                        Throw
+                    End Try
                 End If
 
             End If
@@ -116,14 +126,13 @@ Public Class ucLandavia_send
 
     Private Sub bgwLoad_pallet_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_pallet.RunWorkerCompleted
         Try
-            ' The searched dataset is kept after merging, so from the first response on this merge
-            ' runs on every completed run; the record_no check keeps it from adding duplicates.
-            If ds_is_valid(dsSf90_searched_pallets) Then
+            ' The searched dataset is merged once and then released; the record_no check keeps the
+            ' merge from adding duplicates.
+            If ds_is_valid(dsSf90_searched_pallets) OrElse dsSf90_pallets IsNot Nothing Then
                 If dsSf90_pallets Is Nothing Then
-                    ' Copy keeps later removals from changing the searched dataset that is merged
-                    ' again.
+                    ' Copy keeps the list independent of the searched dataset.
                     dsSf90_pallets = dsSf90_searched_pallets.Copy()
-                Else
+                ElseIf ds_is_valid(dsSf90_searched_pallets) Then
                     For Each drNewRow As DataRow In dsSf90_searched_pallets.Tables(0).Rows
                         Dim bolFound As Boolean = False
                         For Each drOldRow As DataRow In dsSf90_pallets.Tables(0).Rows
@@ -136,6 +145,7 @@ Public Class ucLandavia_send
                         End If
                     Next
                 End If
+                dsSf90_searched_pallets = Nothing
 
                 ' Walk backwards so RemoveAt does not shift rows that have not been checked yet.
                 For i As Integer = dsSf90_pallets.Tables(0).Rows.Count - 1 To 0 Step -1
