@@ -1,6 +1,6 @@
 Public Class ucLarm_codes_admin
     Private ttTranslate As Translate_Tables
-    Dim intRecord_no As Integer
+    Dim intRecord_no As Integer = -1
     Dim no_selection As String = "-1"
     Private dsLarm_codes As DataSet
 
@@ -215,6 +215,7 @@ Public Class ucLarm_codes_admin
     End Sub
 
     Public Sub clear()
+        intRecord_no = -1
         If cbxMachines.Items.Count > 0 Then
             cbxMachines.SelectedIndex = 0
         End If
@@ -337,13 +338,14 @@ Public Class ucLarm_codes_admin
             End If
         Catch ex As Exception
             logg("Exception in ucLarm_codes_admin - btnSave_new_click, message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(3432) & " " & tlFensavo.Tl(2598), MsgBoxStyle.Information, tlFensavo.Tl(2598))
         End Try
     End Sub
 
     Private Function update_larm_codes(ByVal create_new As Boolean) As String
         Dim return_value As String = "failed"
 
-        If validate_fields() = True Then
+        If (create_new OrElse intRecord_no >= 0) AndAlso validate_fields() = True Then
             Dim machine_id As String = sql_text(TryCast(cbxMachines.SelectedItem, TextToValue).value)
             Dim larm_code As String = sql_text(tbxCode.Text)
             Dim larm_description As String = sql_text(tbxDescription.Text)
@@ -412,10 +414,10 @@ Public Class ucLarm_codes_admin
             MsgBox(tlFensavo.Tl(3434) & " " & tlFensavo.Tl(1) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Du maste........maskin
             Return False
         ElseIf String.IsNullOrEmpty(tbxCode.Text) Then                                         'alarmkod   
-            MsgBox(tlFensavo.Tl(3433) & " " & tlFensavo.Tl(2598) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Du maste ange ..larmkod
+            MsgBox(tlFensavo.Tl(3433) & " " & tlFensavo.Tl(2956) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Du maste ange ..larmkod
             Return False
         ElseIf tbxCode.Text.Length > 50 Then
-            MsgBox(tlFensavo.Tl(3435) & " " & tlFensavo.Tl(2598) & ": 50 " & tlFensavo.Tl(1764) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Max langd
+            MsgBox(tlFensavo.Tl(3435) & " " & tlFensavo.Tl(2956) & ": 50 " & tlFensavo.Tl(1764) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Max langd
             Return False
         ElseIf String.IsNullOrEmpty(tbxDescription.Text) Then                                  'beskrivning             
             MsgBox(tlFensavo.Tl(3433) & " " & tlFensavo.Tl(19) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(2598)) 'Du maste ange ..beskrivning   
