@@ -27,7 +27,13 @@ Public Class ucMachine_first_tag_input
             End Try
         End Get
         Set(value As String)
-            cbxCombobox.SelectedItem = value
+            For Each o As Object In cbxCombobox.Items
+                Dim i As TextToID = TryCast(o, TextToID)
+                If i IsNot Nothing AndAlso i.ID = value Then
+                    cbxCombobox.SelectedItem = i
+                    Exit For
+                End If
+            Next
         End Set
     End Property
 
