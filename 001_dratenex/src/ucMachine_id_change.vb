@@ -87,7 +87,7 @@ Public Class ucMachine_id_change
             For Each item As TextToValue In cbxOld_machine_id.Properties.Items
                 ' Both sides are trimmed, so leading or trailing spaces never make an existing
                 ' identifier pass as new.
-                If Trim(item.ToString) = Trim(Me.txtNew_machine_id.Text) Then blnExists = True
+                If Trim(item.value) = Trim(Me.txtNew_machine_id.Text) Then blnExists = True
             Next
             If Not blnExists Then
                 If MsgBox(tlFensavo.Tl(5132).Replace("[old]", TryCast(cbxOld_machine_id.SelectedItem, TextToValue).value).Replace("[new]", Me.txtNew_machine_id.Text), MsgBoxStyle.Question + MsgBoxStyle.YesNo, tlFensavo.Tl(2927)) = MsgBoxResult.Yes Then
