@@ -28,7 +28,12 @@ Public Class ucMachine_last_tag_input
             End Try
         End Get
         Set(value As String)
-            cbxCombobox.SelectedItem = value
+            For Each i As TextToID In cbxCombobox.Items
+                If i.ID = value Then
+                    cbxCombobox.SelectedItem = i
+                    Exit For
+                End If
+            Next
         End Set
     End Property
 
