@@ -1,7 +1,7 @@
 Public Class ucManually_linked_documents
     Dim ttTranslate As Translate_Tables
     Dim lhLayout_handler As Layout_Handler
-    Private strUserName As String
+    Private strUserName As String = usFensavo.Username
     Dim selected_record As Integer = -1
     Dim dsLinked_docs As New DataSet
     Private WithEvents bgwMachines As New System.ComponentModel.BackgroundWorker
@@ -28,6 +28,7 @@ Public Class ucManually_linked_documents
         End Get
         Set(value As String)
             strUserName = value
+            If lhLayout_handler IsNot Nothing Then lhLayout_handler.Owner = value
         End Set
     End Property
 
@@ -435,7 +436,7 @@ Public Class ucManually_linked_documents
                 clear_all_conditions()
                 meDocument_description.Text = IIf(IsDBNull(drSelected("document_description")), "", drSelected("document_description"))
                 meDocument_link.Text = IIf(IsDBNull(drSelected("document_link")), "", drSelected("document_link"))
-                gleTool_id.Text = IIf(IsDBNull(drSelected("tool_id")), "", drSelected("tool_id"))
+                gleTool_id.EditValue = IIf(IsDBNull(drSelected("tool_id")), "", drSelected("tool_id"))
                 selected_record = IIf(IsDBNull(drSelected("record_no")), -1, drSelected("record_no"))
                 multi_condition_record_link = IIf(IsDBNull(drSelected("multi_condition_record_link")), 0, drSelected("multi_condition_record_link"))
                 ceNotify_on_change.Checked = IIf(IsDBNull(drSelected("notify_on_change")), False, drSelected("notify_on_change"))
@@ -577,6 +578,7 @@ Public Class ucManually_linked_documents
             Try
                 strTool = CStr(IIf(IsNothing(gleTool_id.GetSelectedDataRow.Item("tool_id")), "", gleTool_id.GetSelectedDataRow.Item("tool_id"))).Replace("'", "''")
             Catch ex As Exception
+                strTool = Trim(gleTool_id.Text).Replace("'", "''")
             End Try
             bolNotify_on_change = ceNotify_on_change.Checked
             strFrom_date = Format(dtFrom_date.DateTime, "yyyy-MM-dd")
@@ -960,7 +962,7 @@ Public Class ucManually_linked_documents
     Private Sub bgwTools_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwTools.RunWorkerCompleted
         Try
 
-            gleTool_id.DataBindings.Add("EditValue", New DataView(dsTools.Tables(0)), "tool_id")
+            gleTool_id.DataBindings.Add("EditValue", New DataView(dsTools.Tables(0)), "tool_id", False, DataSourceUpdateMode.Never)
             gleTool_id.Properties.PopupView.OptionsBehavior.AutoPopulateColumns = False
             gleTool_id.Properties.DataSource = New DataView(dsTools.Tables(0))
             gleTool_id.Properties.DisplayMember = "tool_description"
