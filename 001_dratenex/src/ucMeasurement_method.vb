@@ -104,7 +104,7 @@ Public Class ucMeasurement_method
             If Not m_datarow Is Nothing Then
                 intSelected_record_no = CInt(m_datarow("record_no"))
                 txtName.Text = CStr(m_datarow("name"))
-                txtDescription.Text = CStr(m_datarow("description"))
+                txtDescription.Text = m_datarow("description").ToString()
             End If
         Catch ex As Exception
             logg("Exception in ucMeasurement_method - btnEdit_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
