@@ -311,7 +311,7 @@ Public Class ucMinMaxDisplay
                 End If
             Else
                 lblProcess_name.BackColor = SystemColors.Control
-                lblProcess_name.ForeColor = SystemColors.WindowText
+                lblProcess_name.ForeColor = clrText_color
             End If
 
             ' Raised on both select and deselect, with the process name as the argument.
