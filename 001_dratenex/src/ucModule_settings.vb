@@ -3,8 +3,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class ucModule_settings
 #Region "Variables, Objects and Properties"
     ''' <summary>
-    ''' This is set by Edit and by Delete. Update sends whatever value it holds, which is -1 if
-    ''' neither has run since the control was created.
+    ''' This is set by Edit and by a confirmed Delete, and EmptyModuleSettings sets it back to -1.
+    ''' Update sends nothing while it holds -1.
     ''' </summary>
     Dim intSelected_record_no As Integer = -1
     Dim strSelected_parameter_name As String = ""
@@ -133,6 +133,7 @@ Public Class ucModule_settings
         End Try
     End Sub
     Public Sub EmptyModuleSettings()
+        intSelected_record_no = -1
         If cmbMachines.Properties.Items.Count > 0 Then
             cmbMachines.SelectedIndex = 0
         Else
@@ -157,8 +158,7 @@ Public Class ucModule_settings
 
             For Each item In dictDataManagerObjects
                 ' Only containers not yet filled from this load's timestamp are refilled.
-                ' LoadComboBox adds items without clearing, so refilling the same data would list
-                ' every machine twice.
+                ' LoadComboBox clears the items before it adds them again.
                 If item.Value.DataTimeStamp <> data.tmsLastUpdate Then
                     ' Each container is refilled only from data of its own type, so a Machine load
                     ' touches only cmbMachines and a ModuleSettings load only the grid.
@@ -187,6 +187,7 @@ Public Class ucModule_settings
                     Dim obj = ContainerObject.getContainer
                     If TypeOf obj Is DevExpress.XtraEditors.ComboBoxEdit Then
                         With CType(obj, DevExpress.XtraEditors.ComboBoxEdit)
+                            .Properties.Items.Clear()
                             If ContainerObject.AddNone = True Then
                                 .Properties.Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
                             End If
@@ -204,6 +205,7 @@ Public Class ucModule_settings
                         End With
                     ElseIf TypeOf obj Is System.Windows.Forms.ComboBox Then
                         With CType(obj, System.Windows.Forms.ComboBox)
+                            .Items.Clear()
                             If ContainerObject.AddNone = True Then
                                 .Items.Add(New TextToValue(ContainerObject.NoneValue, "<" & tlFensavo.Tl(580) & ">"))
                             End If
@@ -236,10 +238,6 @@ Public Class ucModule_settings
                     If TypeOf ContainerObject.getContainer Is DevExpress.XtraGrid.GridControl Then
                         With CType(ContainerObject.getContainer, DevExpress.XtraGrid.GridControl)
                             CType(ContainerObject.getContainer, DevExpress.XtraGrid.GridControl).DataSource = dt
-
-                            If ContainerObject.name = gcModule_settings.Name Then
-                                restore_xml_settings(gcModule_settings, lhModule_settings_layout_handler, "module_settings")
-                            End If
                         End With
                         ContainerObject.DataTimeStamp = data.tmsLastUpdate
                     End If
@@ -266,6 +264,10 @@ Public Class ucModule_settings
                     ' Auto width is switched off after BestFitColumns, so the fitted widths are
                     ' kept instead of being stretched to the view width.
                     gvModule_settings.OptionsView.ColumnAutoWidth = False
+
+                    If ContainerObject.name = gcModule_settings.Name Then
+                        restore_xml_settings(gcModule_settings, lhModule_settings_layout_handler, "module_settings")
+                    End If
                 End With
             Else
                 gcModule_settings.DataSource = Nothing
@@ -312,7 +314,7 @@ Public Class ucModule_settings
 
             ' Name and value are both required after trimming. Create trims only the name, so a
             ' value of blanks is accepted there but rejected here.
-            If Not (strParameter_name = "" Or strParameter_value = "") Then
+            If Not (strParameter_name = "" Or strParameter_value = "" Or intSelected_record_no = -1) Then
                 If objwsAdmin.fensavo_update_process_value_module_settings(StrCompany_id, StrCompany_key, strSelected_machine, intSelected_special_function, strParameter_name, strParameter_value, intSelected_record_no) Then
                     ' The grid is reloaded after a successful save before the inputs are reset to
                     ' their first items.
@@ -356,10 +358,9 @@ Public Class ucModule_settings
             Dim rowview As DataRow = gvModule_settings.GetFocusedDataRow()
             Dim answer As MsgBoxResult
             If rowview IsNot Nothing Then
-                intSelected_record_no = rowview("record_no")
-
                 answer = MsgBox(tlFensavo.Tl(4563), vbYesNo, tlFensavo.Tl(1981)) 'Vill du radera?
                 If answer = vbYes Then
+                    intSelected_record_no = rowview("record_no")
                     ' The reload and reset run whether or not the delete succeeded. The failure
                     ' message comes after them.
                     Dim boolDeleted_from_table As Boolean = objwsAdmin.fensavo_delete_module_settings(StrCompany_id, StrCompany_key, intSelected_record_no)
