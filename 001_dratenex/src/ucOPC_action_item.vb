@@ -301,7 +301,7 @@ Public Class ucOPC_action_item
                 Dim s_opc_item_record_link As Integer = IIf(IsDBNull(row.Item("opc_item_record_link")), -1, row.Item("opc_item_record_link"))
                 Dim s_set_value As String = IIf(IsDBNull(row.Item("set_value")), "", row.Item("set_value"))
                 Dim s_execution_order As Integer = IIf(IsDBNull(row.Item("execution_order")), -1, row.Item("execution_order"))
-                Dim s_delay_ms As Integer = IIf(IsDBNull(row.Item("delay_ms")), "", row.Item("delay_ms"))
+                Dim s_delay_ms As Integer = IIf(IsDBNull(row.Item("delay_ms")), 0, row.Item("delay_ms"))
 
                 'Fordel informationerne
                 cmbOpc_actions.SelectedItem = s_action_record_link
