@@ -24,6 +24,7 @@ Public Class ucOPC_actions
     ''' cleared and the grid reloaded from the service.
     ''' </summary>
     Public Sub reset_form() Handles MyBase.Load
+        selected_record_no = -1
         clear_form()
         load_action_list()
     End Sub
