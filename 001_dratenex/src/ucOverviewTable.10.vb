@@ -90,7 +90,8 @@ Partial Public Class ucOverviewTable
                     End Select
                 End If
                 ' The marker file is read from the images folder under the current working
-                ' directory, not the executable's folder. A new Image is created each time the
+                ' directory, not the executable's folder. For Overview "2" one Image per file is
+                ' loaded once and reused; otherwise a new Image is created each time the
                 ' grid asks for this cell. If the file cannot be found there, FromFile throws, the
                 ' catch below logs it, and the cell gets no image.
                 If e.Column.FieldName = "unbound_a_percent_without_cavity_reduction_image" Then
@@ -112,11 +113,11 @@ Partial Public Class ucOverviewTable
                         Case "2"
                             If dr.Row.Table.Columns.Contains("p_shift_wocr") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_yellow_limit") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_green_limit") Then
                                 If dr.Row("p_shift_wocr") <= dr.Row("speed_deviation_yellow_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
                                 ElseIf dr.Row("p_shift_wocr") >= dr.Row("speed_deviation_yellow_limit") AndAlso dr.Row("p_shift_wocr") <= dr.Row("speed_deviation_green_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
                                 Else
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
                                 End If
                             End If
                         Case "3"
@@ -147,6 +148,17 @@ Partial Public Class ucOverviewTable
             logg(("Error in ucStop_reason - load_unbound_column_data, message: " & ex.Message), Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
+
+    Private ReadOnly _marker_images As New System.Collections.Generic.Dictionary(Of String, Image)
+
+    Private Function get_marker_image(ByVal strPath As String) As Image
+        Dim img As Image = Nothing
+        If Not _marker_images.TryGetValue(strPath, img) Then
+            img = Image.FromFile(strPath)
+            _marker_images(strPath) = img
+        End If
+        Return img
+    End Function
     ''' <summary>
     ''' Adds an editable string column for the employee sign. The unbound data handler in this file
     ''' sets no value for SF145_sign. Exceptions here are dropped without a log entry.
