@@ -111,7 +111,7 @@ Partial Public Class ucOverviewTable
             assign_bands_in_view(band_category, bolSkip_banded_header)
             create_unbound_columns_banded_view(band_category)
         Catch ex As Exception
-
+            modShared.logg("Errors occurred in ucOverview, switch_to_banded_view, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
@@ -280,7 +280,7 @@ Partial Public Class ucOverviewTable
             End Select
 
         Catch ex As Exception
-
+            modShared.logg("Errors occurred in ucOverview, assign_column_to_bandedGridView, column: " & strColumn & ", message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class ucOverviewTable
                     add_unbound_picture_column("unbound_status_material_withdrawal_running_orders_etouch")
             End Select
         Catch ex As Exception
-
+            modShared.logg("Errors occurred in ucOverview, create_unbound_columns_banded_view, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class ucOverviewTable
             End If
 
         Catch ex As Exception
-
+            modShared.logg("Errors occurred in ucOverview, gvAdvBandedGridView_RowClick, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
