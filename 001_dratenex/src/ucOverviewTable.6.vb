@@ -67,7 +67,7 @@ Partial Public Class ucOverviewTable
                         End Try
                     End If
 
-                    If String.Compare(e.Column.FieldName, "unbound_TAK_percent") >= 0 Then
+                    If String.Compare(e.Column.FieldName, "unbound_TAK_percent") = 0 Then
                         Try
                             ' Zero, negative and DBNull values all end as 0.0. A DBNull comparison
                             ' throws, and the Catch sets the same value.
