@@ -129,10 +129,10 @@ Partial Public Class ucOverviewTable
         Try
 
             Dim tmp_transaction As DataRow = get_selected_row()
-            machine_id = IIf(tmp_transaction.Table.Columns.Contains("machine_id"), tmp_transaction("machine_id"), "")
+            machine_id = If(tmp_transaction.Table.Columns.Contains("machine_id"), tmp_transaction("machine_id"), "")
             Dim current_machine_note As Integer = machine_note
-            strNote = IIf(tmp_transaction.Table.Columns.Contains("machine_note" & current_machine_note.ToString), IIf(IsDBNull(tmp_transaction("machine_note" & current_machine_note.ToString)), "", tmp_transaction("machine_note" & current_machine_note.ToString)), "")
-            Dim note_reset_period As String = IIf(tmp_transaction.Table.Columns.Contains("machine_note" & current_machine_note.ToString & "_reset"), IIf(IsDBNull(tmp_transaction("machine_note" & current_machine_note.ToString & "_reset")), "", tmp_transaction("machine_note" & current_machine_note.ToString & "_reset")), "")
+            strNote = If(tmp_transaction.Table.Columns.Contains("machine_note" & current_machine_note.ToString), If(IsDBNull(tmp_transaction("machine_note" & current_machine_note.ToString)), "", tmp_transaction("machine_note" & current_machine_note.ToString)), "")
+            Dim note_reset_period As String = If(tmp_transaction.Table.Columns.Contains("machine_note" & current_machine_note.ToString & "_reset"), If(IsDBNull(tmp_transaction("machine_note" & current_machine_note.ToString & "_reset")), "", tmp_transaction("machine_note" & current_machine_note.ToString & "_reset")), "")
             ' An empty or DBNull reset period defaults to "5". A value CInt cannot convert throws,
             ' and the dialog is not shown.
             note_reset_period = IIf(note_reset_period = "", "5", note_reset_period)
@@ -169,11 +169,8 @@ Partial Public Class ucOverviewTable
         Dim strMachine_id As String = ""
         Try
             Dim tmp_transaction As DataRow = get_selected_row()
-            strMachine_id = IIf(tmp_transaction.Table.Columns.Contains("machine_id"), tmp_transaction("machine_id"), "")
-            ' IIf is an ordinary function and evaluates every argument, so the row indexer runs
-            ' even when the column is missing. It then throws, the Catch logs it and the dialog
-            ' never opens. The same holds for the IIf lookups in open_machine_note.
-            intPlanned_man_qty = IIf(tmp_transaction.Table.Columns.Contains("planned_man_qty"), IIf(IsDBNull(tmp_transaction("planned_man_qty")), 0, tmp_transaction("planned_man_qty")), 0)
+            strMachine_id = If(tmp_transaction.Table.Columns.Contains("machine_id"), tmp_transaction("machine_id"), "")
+            intPlanned_man_qty = If(tmp_transaction.Table.Columns.Contains("planned_man_qty"), If(IsDBNull(tmp_transaction("planned_man_qty")), 0, tmp_transaction("planned_man_qty")), 0)
             Dim update_man_qty As New frmUpdate_planned_man_qty(strMachine_id, intPlanned_man_qty)
             update_man_qty.ShowDialog(Me)
             Dim new_man_qty As Integer = update_man_qty.planned_man_qty
@@ -221,11 +218,9 @@ Partial Public Class ucOverviewTable
                 get_selected_transaction.Erp_resource = get_safe_value(drSelected_row, "erp_resource")
                 get_selected_transaction.Part_no = get_safe_value(drSelected_row, "part_no")
 
-                ' get_safe_value returns "" for a missing or DBNull limit, and CInt("") throws.
-                ' The outer Catch then returns the Transaction with this and every later field
-                ' left unset.
-                get_selected_transaction.Green_limit = CInt(get_safe_value(drSelected_row, "bar_green_limit"))
-                get_selected_transaction.Yellow_limit = CInt(get_safe_value(drSelected_row, "bar_yellow_limit"))
+                ' get_safe_value returns "" for a missing or DBNull limit, which is read as 0.
+                get_selected_transaction.Green_limit = CInt(If(get_safe_value(drSelected_row, "bar_green_limit") = "", "0", get_safe_value(drSelected_row, "bar_green_limit")))
+                get_selected_transaction.Yellow_limit = CInt(If(get_safe_value(drSelected_row, "bar_yellow_limit") = "", "0", get_safe_value(drSelected_row, "bar_yellow_limit")))
 
                 get_selected_transaction.Machine_priority = get_safe_value(drSelected_row, "machine_priority")
                 Try
