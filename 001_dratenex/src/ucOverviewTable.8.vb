@@ -5,8 +5,11 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Base
 Imports System.Windows.Forms
+Imports System.Collections.Generic
 Partial Public Class ucOverviewTable
     Inherits System.Windows.Forms.UserControl
+
+    Private Shared desiredColorCache As New Dictionary(Of String, Brush)
 
     Private Sub paint_translated_transaction_type(currentView As GridView, e As RowCellCustomDrawEventArgs, strField_name As String)
         'scrive il tipo di movimento tradotto nella lingua selezionata.
@@ -225,7 +228,7 @@ Partial Public Class ucOverviewTable
                     ' This runs after the limit checks, so any value above 100 turns green when
                     ' speed_over_100 is set, whatever the deviation limits say.
                     If Not IsDBNull(currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_over_100"))) Then
-                        If currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_over_100")) >= True Then
+                        If currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_over_100")) = True Then
                             If currentItemValue > 100 Then
                                 currentColor = Brushes.Green
                             End If
@@ -302,7 +305,10 @@ Partial Public Class ucOverviewTable
             Else
                 ' Color.FromName does not throw on an unknown name, so a misspelt colour is not
                 ' caught here and does not fall back to red.
-                desiredColor = New SolidBrush(Color.FromName(strStop_reason_color))
+                If Not desiredColorCache.TryGetValue(strStop_reason_color, desiredColor) Then
+                    desiredColor = New SolidBrush(Color.FromName(strStop_reason_color))
+                    desiredColorCache(strStop_reason_color) = desiredColor
+                End If
             End If
         Catch ex As Exception
             'colore ragionevole in caso di errore
