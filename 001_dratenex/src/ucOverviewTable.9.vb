@@ -63,11 +63,11 @@ Partial Public Class ucOverviewTable
                 ' Methods 2 and 3 show 60 / seconds and 3600 / seconds. Example: 15 s per piece
                 ' gives 4 for method 2 and 240 for method 3.
                 Case "2"  'minutes
-                    sTooltip_runtime_string = tlFensavo.Tl(636) & " " & Math.Round(60 / sec_per_piece_actual, 2)
-                    sTooltip_plannedtime_string = tlFensavo.Tl(1533) & " " & Math.Round(60 / dblPlanRunTime, 2)
+                    sTooltip_runtime_string = tlFensavo.Tl(636) & " " & Math.Round(If(sec_per_piece_actual > 0, 60 / sec_per_piece_actual, 0), 2)
+                    sTooltip_plannedtime_string = tlFensavo.Tl(1533) & " " & Math.Round(If(dblPlanRunTime > 0, 60 / dblPlanRunTime, 0), 2)
                 Case "3"  'hours
-                    sTooltip_runtime_string = tlFensavo.Tl(636) & " " & Math.Round(3600 / sec_per_piece_actual, 2)
-                    sTooltip_plannedtime_string = tlFensavo.Tl(1533) & " " & Math.Round(3600 / dblPlanRunTime, 2)
+                    sTooltip_runtime_string = tlFensavo.Tl(636) & " " & Math.Round(If(sec_per_piece_actual > 0, 3600 / sec_per_piece_actual, 0), 2)
+                    sTooltip_plannedtime_string = tlFensavo.Tl(1533) & " " & Math.Round(If(dblPlanRunTime > 0, 3600 / dblPlanRunTime, 0), 2)
             End Select
             strTooltip_result = sTooltip_runtime_string & vbNewLine & sTooltip_plannedtime_string
             Return strTooltip_result
