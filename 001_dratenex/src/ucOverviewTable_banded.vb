@@ -20,14 +20,15 @@ Public Class ucOverviewTable_banded
 
     End Sub
     ''' <summary>
-    ''' Each call appends another set of columns without clearing earlier ones. Exceptions are
-    ''' discarded.
+    ''' Each call replaces the earlier set of columns. Exceptions are logged.
     ''' </summary>
     Public Sub set_datasource(dtTable As DataTable)
         Try
+            advBanded_grid_view.Columns.Clear()
             advBanded_grid_view.Columns.AddRange(get_banded_columns(dtTable))
             gcGrid_control.DataSource = dtTable
         Catch ex As Exception
+            logg("Exception in ucOverviewTable_banded - set_datasource, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
