@@ -57,6 +57,7 @@ Public Class ucOwnOverview
                     Me.Controls.Add(ucOverview)
 
                     sqlQueryReplacedTags = replaceInput_tags(sqlQueryString, ucOverview.selected_custom_overview)
+                    success = True
 
                 End If
             Else
