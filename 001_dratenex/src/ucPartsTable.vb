@@ -26,6 +26,7 @@ Public Class ucPartsTable
     Dim imageComboBox As RepositoryItemImageComboBox = New RepositoryItemImageComboBox()
 
     Dim dictUnbound_cache As Dictionary(Of DataRow, Object) = New Dictionary(Of DataRow, Object)
+    Dim dictBrush_cache As Dictionary(Of String, Brush) = New Dictionary(Of String, Brush)
 
     Dim intType As Integer
     Dim intOverview_info As Integer
@@ -208,9 +209,8 @@ Public Class ucPartsTable
                 End If
                 gcGrid_control.BeginUpdate()
 
-                lhLayout_handler.load_settings()
-
                 Try
+                    lhLayout_handler.load_settings()
                     If bolInitiated = False Then
                         ' Columns are cleared only before the first build. Later loads keep the
                         ' user's column layout.
@@ -887,6 +887,7 @@ Public Class ucPartsTable
     End Sub
 
     Public Sub gvGrid_view_Selection_Changed(sender As Object, e As Views.Base.FocusedRowChangedEventArgs) Handles gvGrid_view.FocusedRowChanged
+        intSelected_row = e.FocusedRowHandle
         RaiseEvent RowSelected(sender, e)
 
     End Sub
@@ -1185,7 +1186,7 @@ Public Class ucPartsTable
                 Dim ival3 As Integer = Math.Abs(100 - intValue)
                 If intValue2 <= currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_deviation_yellow_limit")) Then bgBrush = Brushes.Yellow
                 If ival3 <= currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_deviation_yellow_limit")) Then bgBrush = Brushes.Green
-                If currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_over_100")) >= True AndAlso intValue > 100 Then bgBrush = Brushes.Green
+                If currentView.GetRowCellValue(e.RowHandle, currentView.Columns("speed_over_100")) = True AndAlso intValue > 100 Then bgBrush = Brushes.Green
             End If
         Catch ex As Exception
             bgBrush = Brushes.Gray
@@ -1226,8 +1227,8 @@ Public Class ucPartsTable
         If intYellow_limit = 0 Then intYellow_limit = 50
 
         Dim bgBrush As Brush = Brushes.Red
-        If e.CellValue >= intYellow_limit Then bgBrush = Brushes.Yellow
-        If e.CellValue >= intGreen_limit Then bgBrush = Brushes.Green
+        If Not IsDBNull(e.CellValue) AndAlso e.CellValue >= intYellow_limit Then bgBrush = Brushes.Yellow
+        If Not IsDBNull(e.CellValue) AndAlso e.CellValue >= intGreen_limit Then bgBrush = Brushes.Green
         e.Appearance.DrawString(e.Cache, e.DisplayText, rec)
 
         rec.Width = rec.Height
@@ -1250,7 +1251,8 @@ Public Class ucPartsTable
                 Return Brushes.Red
             Else
 
-                Return New System.Drawing.SolidBrush(System.Drawing.Color.FromName(strStop_reason_color))
+                If Not dictBrush_cache.ContainsKey(strStop_reason_color) Then dictBrush_cache(strStop_reason_color) = New System.Drawing.SolidBrush(System.Drawing.Color.FromName(strStop_reason_color))
+                Return dictBrush_cache(strStop_reason_color)
             End If
         Catch ex As Exception
 
