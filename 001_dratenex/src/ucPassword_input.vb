@@ -31,7 +31,7 @@ Public Class ucPassword_input
             End If
 
         Catch ex As Exception
-
+            logg("Exception in ucPassword_input.fetch_min_length_of_password, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
 
     End Sub
