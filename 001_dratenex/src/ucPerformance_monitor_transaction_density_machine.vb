@@ -69,6 +69,11 @@ Public Class ucPerformance_monitor_transaction_density_machine
         tmrAuto_refresh.Enabled = chkAuto_update.Checked
     End Sub
 
+    Private Sub ucPerformance_monitor_transaction_density_machine_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        tmrAuto_refresh.Stop()
+        tmrAuto_refresh.Dispose()
+    End Sub
+
     Private Sub bgwLoad_data_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_data.DoWork
         load_data()
     End Sub
