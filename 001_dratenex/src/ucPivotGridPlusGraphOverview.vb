@@ -133,6 +133,7 @@ Public Class ucPivotGridPlusGraphOverview
                 If intGraphLayoutId = -1 Then
                     intGraphLayoutId = intSavedGraphLayoutId
                 End If
+                GraphLayoutIndex = intGraphLayoutId
 
                 'get custom UC for this table
                 ucPivotOverview = New ucPivotOverview()
@@ -170,6 +171,7 @@ Public Class ucPivotGridPlusGraphOverview
                 Else
                     Me.TableLayoutPanel1.RowCount = 1
                 End If
+                Initialize = True
 
             Else
                 logg("Sql is not valid.")
@@ -207,8 +209,8 @@ Public Class ucPivotGridPlusGraphOverview
     End Sub
 
     Private Sub SavePivotSettings(Layout As String) Handles ucPivotOverview.evtSaveSettings
-        ' A grid save also writes the graph row, using the last GraphLayoutIndex. Only the graph's
-        ' save events set it, so before one of those it stays 0.
+        ' A grid save also writes the graph row, using the last GraphLayoutIndex. Initialize sets it
+        ' to the loaded graph layout id, and the graph's save events update it.
         PivotGridLayout = Layout
         SaveSettings(usFensavo.Username)
     End Sub
