@@ -140,7 +140,7 @@ Partial Class ucPivotOverview
         Me.fieldExtendedPrice.CellFormat.FormatString = "c0"
         Me.fieldExtendedPrice.CellFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         DataSourceColumnBinding1.ColumnName = "ModelPrice"
-        Me.fieldExtendedPrice.DataBinding = DataSourceColumnBinding1
+        Me.fieldExtendedPrice.DataBinding = New DevExpress.XtraPivotGrid.ExpressionDataBinding("[ModelPrice] * (1 - [Discount])")
         Me.fieldExtendedPrice.Name = "fieldExtendedPrice"
         Me.fieldExtendedPrice.Options.AllowFilterBySummary = DevExpress.Utils.DefaultBoolean.[False]
         Me.fieldExtendedPrice.UnboundFieldName = "fieldExtendedPrice"
