@@ -429,6 +429,8 @@ Public Class ucPivotOverview
                     ps.ShowPrintStatusDialog = True
                     ps.PageSettings.Landscape = True
                     ps.ExportToPdf(sfd.FileName.ToString)
+                    pl.Dispose()
+                    ps.Dispose()
                 End If
             End If
 
@@ -458,6 +460,8 @@ Public Class ucPivotOverview
                     ps.ShowPrintStatusDialog = True
                     ps.PageSettings.Landscape = False
                     ps.ExportToPdf(sfd.FileName.ToString)
+                    pl.Dispose()
+                    ps.Dispose()
                 End If
             End If
 
