@@ -83,9 +83,10 @@ Public Class ucPlanned_order_text
 
         Try
             text = txtText.Text
-            priority = CType(cmbPriority.SelectedItem, TextToID).ID
             card_no = lblCard_no_value.Text
+            priority = CType(cmbPriority.SelectedItem, TextToID).ID
         Catch ex As Exception
+            logg("could not read priority in ucPlanned_order_text - btnSave_Click, message: " & ex.Message)
             ' On failure the priority becomes -1, the same ID as the first combo entry.
             priority = -1
         End Try
