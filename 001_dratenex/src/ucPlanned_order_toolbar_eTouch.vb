@@ -111,9 +111,9 @@ Public Class ucPlanned_order_toolbar_eTouch
                 Case 88
                     ' 20250506 Added trigger on planned order if planned orders is clicked
 
-                    pbSF_planned_orders.Image = imgColl.Images("signal_flag_checkered.png")
-                    pbDefault_planned_order_sorting.Image = imgColl.Images("tool_status_green.jpg")
-                    pbRefresh_running_orders.Image = imgColl.Images("refresh.png")
+                    set_pb_image(pbSF_planned_orders, "signal_flag_checkered.png")
+                    set_pb_image(pbDefault_planned_order_sorting, "tool_status_green.jpg")
+                    set_pb_image(pbRefresh_running_orders, "refresh.png")
 
                 Case Else
                     ' Only the flag icon is cleared. The default-sort and refresh icons keep
@@ -132,11 +132,10 @@ Public Class ucPlanned_order_toolbar_eTouch
     ' ------------------------------------------------------------------------------------------------------------
     Public Sub eTouch_running_order_refreshed()
         Try
-            ' Image.Equals compares references, so this matches only if imgColl hands back the
-            ' same instance for a key on every call. If the icon is Nothing, the call throws, the
-            ' error is swallowed and the icon is left as it is.
-            If (pbRefresh_running_orders.Image.Equals(imgColl.Images("selection_replace.png"))) Then
-                pbRefresh_running_orders.Image = imgColl.Images("refresh.png")
+            ' The Tag holds the key of the icon shown. If the busy icon is not shown, the icon is
+            ' left as it is.
+            If ("selection_replace.png".Equals(pbRefresh_running_orders.Tag)) Then
+                set_pb_image(pbRefresh_running_orders, "refresh.png")
             End If
         Catch ex As Exception
         End Try
@@ -177,7 +176,7 @@ Public Class ucPlanned_order_toolbar_eTouch
         Finally
 
             ' Runs even if the font change fails: any header tap marks the sorting as non-default.
-            pbDefault_planned_order_sorting.Image = imgColl.Images("tool_status_red.jpg")
+            set_pb_image(pbDefault_planned_order_sorting, "tool_status_red.jpg")
 
         End Try
 
@@ -232,8 +231,8 @@ Public Class ucPlanned_order_toolbar_eTouch
         RaiseEvent evtSort_order_changed("default", strSort_order)
 
         ' change background color on pb
-        If (pbDefault_planned_order_sorting.Image.Equals(imgColl.Images("tool_status_red.jpg"))) Then
-            pbDefault_planned_order_sorting.Image = imgColl.Images("tool_status_green.jpg")
+        If ("tool_status_red.jpg".Equals(pbDefault_planned_order_sorting.Tag)) Then
+            set_pb_image(pbDefault_planned_order_sorting, "tool_status_green.jpg")
         End If
         ' reset all lables
         lblOrder_coming_part.Font = New Font(lblOrder_coming_part.Font, FontStyle.Underline)
@@ -259,6 +258,10 @@ Public Class ucPlanned_order_toolbar_eTouch
     Private Sub load_images()
         ' start 250118 enh. flytate eTouch från aktiv till planerad (kommande) data
 
+    End Sub
+    Private Sub set_pb_image(pb As PictureBox, strKey As String)
+        pb.Image = imgColl.Images(strKey)
+        pb.Tag = strKey
     End Sub
     Private Sub translate_control()
         Try
@@ -319,18 +322,18 @@ Public Class ucPlanned_order_toolbar_eTouch
                 ' dashboard. Any other icon means the dashboard is showing, so a tap shows the
                 ' planned orders. The event is raised before the icon swaps, so a failing handler
                 ' leaves the icon unchanged.
-                If (pbSF_planned_orders.Image.Equals(imgColl.Images("document.png"))) Then
+                If ("document.png".Equals(pbSF_planned_orders.Tag)) Then
                     ' tillbaka til dashboard
 
                     RaiseEvent evtSF88_show_dashboard_pressed()
 
-                    pbSF_planned_orders.Image = imgColl.Images("signal_flag_checkered.png")
+                    set_pb_image(pbSF_planned_orders, "signal_flag_checkered.png")
 
                 Else
                     ' Visar planerade orders
                     RaiseEvent evtSF88_planned_order_pressed()
 
-                    pbSF_planned_orders.Image = imgColl.Images("document.png")
+                    set_pb_image(pbSF_planned_orders, "document.png")
                 End If
             End If
 
@@ -363,12 +366,11 @@ Public Class ucPlanned_order_toolbar_eTouch
         Try
             ' The refresh.png check is the busy guard: while selection_replace.png is shown,
             ' further taps do nothing. Only eTouch_running_order_refreshed puts refresh.png back.
-            ' Until sf_active is set to 88 the icon is Nothing, so Equals throws, the error is
-            ' logged and no refresh event is raised.
-            If (pbRefresh_running_orders.Image.Equals(imgColl.Images("refresh.png"))) Then
+            ' Until sf_active is set to 88 the icon is Nothing, so no refresh event is raised.
+            If ("refresh.png".Equals(pbRefresh_running_orders.Tag)) Then
                 ' initiate the refresh === > 
                 ' change the icon image to the working  icon (wait) 
-                pbRefresh_running_orders.Image = imgColl.Images("selection_replace.png")
+                set_pb_image(pbRefresh_running_orders, "selection_replace.png")
                 ' RaiseEvent runs the handlers synchronously on the UI thread, so the busy icon is
                 ' painted now, before a long refresh can hold up the thread.
                 pbRefresh_running_orders.Refresh()
