@@ -473,14 +473,14 @@ Public Class ucPlanned_running_orders
 
 
     ''' <summary>
-    ''' Needs the banded view: with any other view TryCast gives Nothing, the access throws and the
-    ''' Catch makes the click do nothing.
+    ''' Works with the plain or the banded view: with any other view TryCast gives Nothing, the
+    ''' access throws and the Catch makes the click do nothing.
     ''' </summary>
     Private Sub btnPlanned_order_down_Click(sender As Object, e As EventArgs) Handles btnPlanned_order_down.Click
 
         Try
 
-            Dim gvPlanned_orders As AdvBandedGridView = TryCast(ucPlanned_orders.gcGrid_control.DefaultView, AdvBandedGridView)
+            Dim gvPlanned_orders As GridView = TryCast(ucPlanned_orders.gcGrid_control.DefaultView, GridView)
             gvPlanned_orders.FocusedRowHandle = gvPlanned_orders.FocusedRowHandle + 1
 
         Catch ex As Exception
@@ -493,7 +493,7 @@ Public Class ucPlanned_running_orders
 
         Try
 
-            Dim gvPlanned_orders As AdvBandedGridView = TryCast(ucPlanned_orders.gcGrid_control.DefaultView, AdvBandedGridView)
+            Dim gvPlanned_orders As GridView = TryCast(ucPlanned_orders.gcGrid_control.DefaultView, GridView)
             gvPlanned_orders.FocusedRowHandle = gvPlanned_orders.FocusedRowHandle - 1
 
         Catch ex As Exception
