@@ -62,10 +62,10 @@ Public Class ucPopupContainerEdit
         If Not localDs Is Nothing AndAlso localDs.Tables.Count > 0 Then
             ' The tick column is rebuilt on every load so that each row starts False, whatever the
             ' source table held.
-            If localDs.Tables(0).Columns.Contains("selection") Then localDs.Tables(0).Columns.Remove("selection")
+            If localDs.Tables.Item(dataObject.dataTableName).Columns.Contains("selection") Then localDs.Tables.Item(dataObject.dataTableName).Columns.Remove("selection")
             Dim newCol As New DataColumn("selection", GetType(Boolean))
             newCol.DefaultValue = False
-            localDs.Tables(0).Columns.Add(newCol)
+            localDs.Tables.Item(dataObject.dataTableName).Columns.Add(newCol)
 
             popupgc.DataSource = localDs.Tables.Item(dataObject.dataTableName)
             ' Every column is hidden and locked first; then only the tick, code and description
