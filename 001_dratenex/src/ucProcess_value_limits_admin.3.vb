@@ -118,6 +118,8 @@ Partial Public Class ucProcess_value_limits_admin
         tbxUpper_alarm_limit.Text = ""
         tbxUpper_alarm_opc_set_value.Text = ""
         tbxUpper_alarm_opc_set_value1.Text = ""
+        tbxUpper_limit_opc_set_value.Text = ""
+        tbxUpper_limit_opc_set_value1.Text = ""
         tbxUpper_reasonable_limit.Text = ""
         tbxDescription.Text = ""
 
