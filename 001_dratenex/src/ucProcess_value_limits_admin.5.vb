@@ -20,8 +20,8 @@ Partial Public Class ucProcess_value_limits_admin
                 ' through the view.
                 Dim intRowHandle As Integer = gvLimits.GetSelectedRows(0)
                 ' intRecord_no is a class field, not a local, and it is set before anything else
-                ' is read. If a later line throws, the field still points at the newly selected
-                ' record while the edit fields keep a mix of old and new values.
+                ' is read. If a later line throws, the outer Catch resets the field to -1 so the
+                ' mix of old and new values in the edit fields is not tied to any record.
                 intRecord_no = IIf(IsDBNull(gvLimits.GetRowCellValue(intRowHandle, "record_no")) = True, -1, gvLimits.GetRowCellValue(intRowHandle, "record_no"))
                 Dim strDescription As String = IIf(IsDBNull(gvLimits.GetRowCellValue(intRowHandle, "description")) = True, "", gvLimits.GetRowCellValue(intRowHandle, "description"))
                 Dim intPart_type_id As Integer = IIf(IsDBNull(gvLimits.GetRowCellValue(intRowHandle, "part_type_record_link")) = True, -1, gvLimits.GetRowCellValue(intRowHandle, "part_type_record_link"))
@@ -225,9 +225,11 @@ Partial Public Class ucProcess_value_limits_admin
                 MsgBox(tlFensavo.Tl(4927) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(506))
             End If
         Catch ex As Exception
-            ' Only the exception message is logged, so the stack trace is lost. The user gets no
-            ' notice, and the form may be left partly loaded.
+            ' Only the exception message is logged, so the stack trace is lost. The user is shown
+            ' the message, and the form may be left partly loaded, so intRecord_no is cleared.
+            intRecord_no = -1
             logg("Exception in ucProcess_value_limits_admin - btnEdit_Click, message: " & ex.Message)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     
