@@ -17,6 +17,8 @@ Public Class ucProperty_settings_group
     ''' in step with this field.
     ''' </summary>
     Private intProperty_group_record_no As Integer
+    ' Set when a reload is requested while the worker is busy.
+    Private blnReload_pending As Boolean
 
     ' Class used to store the scroll position for the gird.
     Private Class GridScrollPosition
@@ -147,6 +149,12 @@ Public Class ucProperty_settings_group
 
         End Try
 
+        ' Run the reload that was requested while the worker was busy.
+        If blnReload_pending Then
+            blnReload_pending = False
+            bgwLoad_property_group.RunWorkerAsync()
+        End If
+
     End Sub
 
     ' Load the property group to the grid.
@@ -263,7 +271,7 @@ Public Class ucProperty_settings_group
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
 
         ' The grid reloads after both success and failure, so it reflects what the service stored.
-        ' If the worker is still busy, that reload is skipped.
+        ' If the worker is still busy, that reload runs once the worker completes.
         Try
 
             ' Validate the property group fields.
@@ -337,8 +345,12 @@ Public Class ucProperty_settings_group
     ' Loading of the data async.
     Private Sub start_load_property_group()
 
-        ' Start the worker if it is not busy.
-        If Not bgwLoad_property_group.IsBusy Then bgwLoad_property_group.RunWorkerAsync()
+        ' Start the worker if it is not busy, else reload when it completes.
+        If Not bgwLoad_property_group.IsBusy Then
+            bgwLoad_property_group.RunWorkerAsync()
+        Else
+            blnReload_pending = True
+        End If
 
     End Sub
 
