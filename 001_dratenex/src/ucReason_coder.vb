@@ -197,14 +197,15 @@ Public Class ucReason_coder
             End Select
             Select Case enmMode
                 Case ModeEnum.Performance
-                    ' If the call throws, dsReasons keeps its previous value, and the completion
-                    ' handler rebinds that.
+                    ' If the call throws, dsReasons is cleared, and the completion handler clears
+                    ' the grid.
                     dsReasons = objws.fensavo_get_performance_deveiations(StrCompany_id, StrCompany_key, strMachine_id, strFrom_time, strTo_time, strCoded, intShift)
                 Case ModeEnum.StopReason
 
             End Select
 
         Catch ex As Exception
+            dsReasons = Nothing
             logg("Exception in ucReason_coder - bgwLoad_reasons_DoWork, message: " + ex.Message)
         End Try
     End Sub
@@ -301,21 +302,30 @@ Public Class ucReason_coder
 
             Select Case enmMode
                 Case ModeEnum.Performance
-                    For Each dr As DataRow In dsReasons.Tables(0).Rows
-                        ' The rows can belong to several machines, and each machine has its own
-                        ' code set.
-                        Dim strMachine_id As String = dr.Item("machine_id")
-                        If dictReason_codes.ContainsKey(strMachine_id) = False Then
-                            dictReason_codes.Add(strMachine_id, Nothing)
-                        End If
-                    Next
+                    SyncLock dictReason_codes
+                        For Each dr As DataRow In dsReasons.Tables(0).Rows
+                            ' The rows can belong to several machines, and each machine has its own
+                            ' code set.
+                            Dim strMachine_id As String = dr.Item("machine_id")
+                            If dictReason_codes.ContainsKey(strMachine_id) = False Then
+                                dictReason_codes.Add(strMachine_id, Nothing)
+                            End If
+                        Next
+                    End SyncLock
 
                     ' dictReason_codes persists across reloads. A Nothing value marks a machine
                     ' not fetched yet, so each machine is requested from the service only once.
                     ' ToList lets entries be replaced while looping.
-                    For Each kvp As KeyValuePair(Of String, DataSet) In dictReason_codes.ToList()
+                    Dim lisPending As List(Of KeyValuePair(Of String, DataSet))
+                    SyncLock dictReason_codes
+                        lisPending = dictReason_codes.ToList()
+                    End SyncLock
+                    For Each kvp As KeyValuePair(Of String, DataSet) In lisPending
                         If kvp.Value Is Nothing Then
-                            dictReason_codes(kvp.Key) = objws.fensavo_get_machine_specific_performance_codes(StrCompany_id, StrCompany_key, kvp.Key)
+                            Dim dsFetched As DataSet = objws.fensavo_get_machine_specific_performance_codes(StrCompany_id, StrCompany_key, kvp.Key)
+                            SyncLock dictReason_codes
+                                dictReason_codes(kvp.Key) = dsFetched
+                            End SyncLock
                         End If
                     Next
                 Case ModeEnum.StopReason
@@ -366,7 +376,10 @@ Public Class ucReason_coder
                     ' selected row on the same machine, so the first one stands for all. If that
                     ' machine's codes have not been fetched yet, the lookup throws and is logged,
                     ' and only the header group remains.
-                    Dim dsCodes As DataSet = dictReason_codes(machine_ids(0))
+                    Dim dsCodes As DataSet
+                    SyncLock dictReason_codes
+                        dsCodes = dictReason_codes(machine_ids(0))
+                    End SyncLock
 
                     If ds_is_valid(dsCodes) <> False Then
                         'the idea is to build a lits of codes including the group_name, sort them alphabetically and then add them into the dropdown
