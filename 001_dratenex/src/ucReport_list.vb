@@ -72,6 +72,18 @@ Public Class ucReport_list
     End Sub
 
 
+    Private Sub gvGrid_view_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles gvGrid_view.FocusedRowChanged
+
+        ' Focus can move by keyboard or from code as well as by a click, so the selection is
+        ' reread here and RowSelected is raised when the new focused row is a data row.
+        update_selected_info()
+        If gvGrid_view.IsDataRow(e.FocusedRowHandle) Then
+            RaiseEvent RowSelected(sender, e)
+        End If
+
+    End Sub
+
+
     Private Sub init_grid()
 
 
