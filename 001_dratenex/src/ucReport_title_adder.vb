@@ -103,6 +103,11 @@ Public Class ucReport_title_adder
                     ' Avmarkera texten
                     txtReport_title.SelectionLength = 0
                 End If
+
+                ' Return to the empty first item so the same tag can be picked again.
+                If Me.cmbReport_add_tag.SelectedIndex > 0 Then
+                    Me.cmbReport_add_tag.SelectedIndex = 0
+                End If
             End If
 
 
