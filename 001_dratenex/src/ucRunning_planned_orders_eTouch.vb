@@ -287,8 +287,8 @@ Public Class ucRunning_planned_orders_eTouch
             End Select
 
 
-            ' Runs after every case, including 88, 129 and all others.
-            If bolDeactivate Then
+            ' Runs after 129 and all other cases. Case 88 restores row 1 itself.
+            If bolDeactivate AndAlso intSF_to_activate <> 88 Then
                 Me.tlpMain.RowStyles(1).Height = IIf(Me.tlpMain.RowStyles(2).Height > 0, Me.tlpMain.RowStyles(2).Height, 45)
                 Me.tlpMain.RowStyles(2).Height = 0
 
