@@ -52,26 +52,27 @@ Public Class ucSF220
 
     Private Sub bgwLoad_data_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_data.DoWork
         Try
-            ' Runs on the worker thread; errors are swallowed, so dsData keeps its previous
-            ' content.
+            ' Runs on the worker thread; on error dsData is emptied and the error is passed
+            ' to RunWorkerCompleted.
             dsData = objws.fensavo_get_sf220_data(StrCompany_id, StrCompany_key, strMaterial)
         Catch ex As Exception
-
+            dsData = New DataSet
+            Throw
         End Try
     End Sub
 
     Private Sub bgwLoad_data_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoad_data.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                logg("Errors occurred in ucSF220 - bgwLoad_data_DoWork message : " & e.Error.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            End If
+
             If ds_is_valid(dsData) Then
                 gcWarehouses.DataSource = dsData.Tables(0)
             Else
-                ' Invalid data restarts the load until valid data arrives; the layout restore
+                ' Invalid data leaves the grid without data; the layout restore
                 ' below still runs in that case.
-                If Not bgwLoad_data.IsBusy Then
-                    bgwLoad_data.RunWorkerAsync()
-                Else
-                    Exit Sub
-                End If
+                logg("ucSF220 - no valid data returned for material : " & strMaterial, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End If
 
             ' Captions are set after the layout restore so a restored layout cannot leave
