@@ -90,9 +90,8 @@ Public Class ucSF240
     Private Sub GridView1_RowClick(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles gvGridview.RowClick
         Try
             If e.RowHandle <> -1 Then
-                ' A DBNull cell makes CStr throw; the exception is swallowed and the text stays
-                ' unchanged.
-                txtWarehouse.Text = CStr(gvGridview.GetRowCellValue(e.RowHandle, "storage_area"))
+                ' A DBNull or missing cell gives an empty text.
+                txtWarehouse.Text = Convert.ToString(gvGridview.GetRowCellValue(e.RowHandle, "storage_area"))
             End If
         Catch ex As Exception
 
