@@ -476,7 +476,7 @@ Public Class ucSF247
                 End If
             End If
         Catch ex As Exception
-
+            logg("Errors occurred in ucSF247, load_pallet_flag_ID_data, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
         ' Refresh and DoEvents repaint right away, also after a failed lookup, so the new rows
         ' show before the touch handler returns.
@@ -575,6 +575,7 @@ Public Class ucSF247
             ' logged as the new pallet flag ID.
             If UCase(divide(strResp, ";")(0)) <> "OK" Then
                 show_three_second_message(tlFensavo.Tl(5447), ParentForm, Nothing, 3)
+                Exit Sub
             Else
                 logg("btnPrint_OP_flag_Click : New palletflagID : [" & divide(strResp, ";")(1) & "]", Nothing, "yyyy-MM-dd HH:mm:ss", "")
                 If pRun_mode = "TRACE" Then
@@ -592,10 +593,10 @@ Public Class ucSF247
                     Exit Sub
                 End If
 
-                op_signature_next_5 = strTrace_start_stop_data(999)
-                op_finished_date_current = strTrace_start_stop_data(999)
-                op_signature_current = strTrace_start_stop_data(999)
-                op_finished_date_next_5 = strTrace_start_stop_data(999)
+                op_signature_next_5 = divide(strTrace_start_stop_data, ";")(12)
+                op_finished_date_current = divide(strTrace_start_stop_data, ";")(2)
+                op_signature_current = divide(strTrace_start_stop_data, ";")(15)
+                op_finished_date_next_5 = divide(strTrace_start_stop_data, ";")(7)
                 pallet_flag_command_string = "PRINT_PALLET_FLAG2;" & strMachine_id & ";" & strCard_no & ";" & op_finished_date_next_5 & ";" & _
                     "0;0;0;" & intPallet_flag_no.ToString & ";" & op_signature_next_5 & ";" & op_finished_date_current & ";" & _
                     op_signature_current & ";" & StrCompany_id & ";" & "*0/0*" & ";" & "" & ";" & _
@@ -604,10 +605,14 @@ Public Class ucSF247
 
                 If CStr(objws.create_SF90_pallet_flag_file_16_1_116(StrCompany_id, StrCompany_key, divide(strResp, ";")(1), strPallet_flag_printer, False, bolStop)) Then
                     bolSuccess = True
+                Else
+                    bolSuccess = False
                 End If
             End If
 
         Catch ex As Exception
+            bolSuccess = False
+            logg("Exception occurred in ucSF247, save_trace_info, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         Finally
             ' Finally runs on every exit from the Try, including the early Exit Sub calls, so the
             ' running-order buffer is cleared after each save attempt.
@@ -797,6 +802,8 @@ Public Class ucSF247
             frmPallet_flag_history.ShowDialog()
         Catch ex As Exception
             logg("Errors occurred in btnRe_print_pallet_flag_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+        Finally
+            frmPallet_flag_history.Dispose()
         End Try
     End Sub
 
