@@ -38,7 +38,7 @@ Public Class ucSF255_start_order_by_barcode
 #End Region
 
 #Region " private members "
-    Private Declare Function GetActiveWindow Lib "user32" () As Long
+    Private Declare Function GetActiveWindow Lib "user32" () As IntPtr
     Private strScanned_code As String = ""
     Private bolStart_in_progress As Boolean = False
     Private dtTable As New DataTable
@@ -92,8 +92,6 @@ Public Class ucSF255_start_order_by_barcode
     Private Sub ucSF255_start_order_by_barcode_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
 
-            strScanned_code &= e.KeyValue
-
             If e.KeyCode = Keys.Enter Then
 
                 If verify_card_no(strScanned_code) Then
@@ -106,6 +104,8 @@ Public Class ucSF255_start_order_by_barcode
 
                 End If
 
+                strScanned_code = ""
+
 
             End If
 
@@ -114,6 +114,14 @@ Public Class ucSF255_start_order_by_barcode
 
             logg("Errors occurred in ucSF255_start_order_by_barcode, ucSF255_start_order_by_barcode_KeyDown, message : " & ex.Message)
         End Try
+    End Sub
+#End Region
+
+#Region " ucSF255_start_order_by_barcode_KeyPress "
+    Private Sub ucSF255_start_order_by_barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+        If Not Char.IsControl(e.KeyChar) Then
+            strScanned_code &= e.KeyChar
+        End If
     End Sub
 #End Region
 
@@ -144,7 +152,7 @@ Public Class ucSF255_start_order_by_barcode
     Private Sub add_card_to_queue(card_no As String)
         Try
 
-            Dim dr_rows() As DataRow = dsPlanned_orders.Tables(0).Select("card_no=" + card_no)
+            Dim dr_rows() As DataRow = dsPlanned_orders.Tables(0).Select(card_no_filter(card_no))
 
             If dr_rows.Length > 0 Then
 
@@ -220,13 +228,13 @@ Public Class ucSF255_start_order_by_barcode
             End If
 
             logg("ucsf255_start_order_by_barcode : verify_card_no got card_no [" + strCard_no + "], checking if it exists among [" + dsPlanned_orders.Tables(0).Rows.Count.ToString + "] rows.", , "yyyy-MM-dd HH:mm:ss")
-            Dim dr_rows() As DataRow = dsPlanned_orders.Tables(0).Select("card_no=" + strCard_no)
+            Dim dr_rows() As DataRow = dsPlanned_orders.Tables(0).Select(card_no_filter(strCard_no))
             logg("ucsf255_start_order_by_barcode : verify_card_no got [" + dr_rows.Length.ToString + "] rows as matches in PLANNED dataset, returning [" & IIf(dr_rows.Length = 0, "FALSE", "TRUE") & "] ")
 
             If dr_rows.Length > 0 Then
 
                 ' A card is accepted only if it is in the planned set and not yet in the queue.
-                dr_rows = Me.dtTable.Select("card_no=" + strCard_no)
+                dr_rows = Me.dtTable.Select(card_no_filter(strCard_no))
                 logg("ucsf255_start_order_by_barcode : verify_card_no got [" + dr_rows.Length.ToString + "] rows as matches in queued up dataset, returning [" & IIf(dr_rows.Length = 0, "TRUE", "FALSE") & "] ")
 
                 If dr_rows.Length = 0 Then
@@ -254,6 +262,10 @@ Public Class ucSF255_start_order_by_barcode
         ' Any exception counts as rejection.
         Return False
     End Function
+
+    Private Function card_no_filter(strCard_no As String) As String
+        Return "card_no='" + strCard_no.Replace("'", "''") + "'"
+    End Function
 #End Region
 
 #Region " clear_datasource() "
@@ -274,7 +286,7 @@ Public Class ucSF255_start_order_by_barcode
     Private Sub tmrCheck_status_Tick(sender As Object, e As EventArgs) Handles tmrCheck_status.Tick
         Try
 
-            objActiveWindow = GetActiveWindow()
+            objActiveWindow = GetActiveWindow().ToInt64()
 
             ' The indicator turns green only when the parent form is the active window and the
             ' input box has focus.
@@ -332,6 +344,7 @@ Public Class ucSF255_start_order_by_barcode
 #Region " turnOfTimer() "
     Private Sub turnOfTimer() Handles Me.Disposed
         tmrCheck_status.Enabled = False
+        tmrOk_button_enabled.Enabled = False
     End Sub
 #End Region
 
@@ -709,11 +722,13 @@ Public Class ucSF255_start_order_by_barcode
                 ' OK is enabled only when every row shows started. An empty queue leaves it
                 ' enabled.
                 bolOk_button_enabled = True
-                For Each dr As DataRow In dtTable.Rows
-                    If dr("wo_status") <> tlFensavo.Tl(3272) Then
-                        bolOk_button_enabled = False
-                    End If
-                Next
+                Me.Invoke(New Action(Sub()
+                                         For Each dr As DataRow In dtTable.Rows
+                                             If dr("wo_status") <> tlFensavo.Tl(3272) Then
+                                                 bolOk_button_enabled = False
+                                             End If
+                                         Next
+                                     End Sub))
 
             Catch ex As Exception
 
