@@ -156,6 +156,8 @@ Public Class ucSF278
                 End If
             Next
         Catch ex As Exception
+            logg("Exception occurred in ucSF278, load_grid, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(6929), MsgBoxStyle.Critical, StrApp)
         End Try
 
     End Sub
@@ -164,7 +166,7 @@ Public Class ucSF278
         Try
             For Each gc As DevExpress.XtraGrid.Columns.GridColumn In gvGrid_view.Columns
                 Select Case gc.FieldName
-                    Case "work_order_no", "tos_pos_nr", "material_no", "material_desc", "trace_id", "card_no"
+                    Case "work_order_no", "tos_pos_nr", "material_no", "material_desc", "trace_number", "card_no"
                         gc.Visible = True
                     Case Else
                         gc.Visible = False
