@@ -74,7 +74,9 @@ Public Class ucSF288
             strText = tlFensavo.Tl(6042).Replace("[X]", iAvailable_cavities.ToString).Replace("[Y]", vbNewLine) ' Se inserirà fino a n cavità:
             lblInfo.Text = strText
         Catch ex As Exception
-
+            logg("Errors occurred in ucSF288, load_info_text, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(tlFensavo.Tl(6043), MsgBoxStyle.Critical, tlFensavo.Tl(756))
+            lblInfo.Text = tlFensavo.Tl(6042).Replace("[X]", iAvailable_cavities.ToString).Replace("[Y]", vbNewLine)
         End Try
     End Sub
 
