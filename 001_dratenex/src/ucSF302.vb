@@ -404,11 +404,11 @@ Public Class ucSF302
                             intSelected_orders_count += 1
                             If rs.bolRes Then intStarted_orders_count += 1
                         Next
+                        arlWo_start_res.Clear()
 
                         ' Shows the failure summary if any order failed or nothing started. For
                         ' example, 3 results with 2 OK fill [Y]=2 and [Z]=3. arlWo_start_res is
-                        ' never cleared here, so the counts cover every start since this control
-                        ' was created.
+                        ' cleared once counted, so the counts cover only the run just finished.
                         If intSelected_orders_count <> intStarted_orders_count OrElse intSelected_orders_count <= 0 OrElse intStarted_orders_count <= 0 Then
                             MsgBox(tlFensavo.Tl(6570).Replace("[X]", vbNewLine).Replace("[Y]", intStarted_orders_count.ToString).Replace("[Z]", intSelected_orders_count.ToString), MsgBoxStyle.Critical, StrApp)
                             Exit Sub
@@ -417,7 +417,7 @@ Public Class ucSF302
                             intSelected_orders_count = 0
                             lblStatus.Text = tlFensavo.Tl(6175)
                             ' The control only closes when the CloseWhenDone button is checked and
-                            ' every result so far succeeded.
+                            ' every result of this run succeeded.
                             If bolClose_when_done Then close_me()
                         End If
 
@@ -564,7 +564,7 @@ Public Class ucSF302
                 strIn &= IIf(IsDBNull(inRow("bundle_id")), 0, inRow("bundle_id")) & ";"
             End If
 
-            logg(strIn)
+            logg(strIn.Remove((StrCompany_id & ";").Length, (StrCompany_key & "").Length))
             If BolProxy Then
                 objws = modShared.webservicelocal_proxy()
             End If
@@ -640,12 +640,22 @@ Public Class ucSF302
         Try
 
             objRes = TryCast(e.Result, bgwRes)
+            If IsNothing(objRes) Then
+                objRes = New bgwRes With {.bolRes = False, .strRes = tlFensavo.Tl(6304)}
+                arlWo_start_res.Add(objRes)
+                Dim dtrFailed As DataRow = CType(arlWO_to_start(0), DataRow)
+                dtrFailed("start_status") = "[" & objRes.strRes & "]"
+                For Each i As Integer In gvStart_wo.GetSelectedRows()
+                    If gvStart_wo.GetDataRow(i) Is dtrFailed Then gvStart_wo.UnselectRow(i)
+                Next
+                Exit Try
+            End If
             arlWo_start_res.Add(objRes)
 
             For Each dtrRow As DataRow In dsPlanned_orders.Tables(0).Rows
                 ' Rows are matched by card_no, so every row with that card_no gets the same status
                 ' and is deselected.
-                If Not IsNothing(dtrRow("card_no")) AndAlso dtrRow("card_no") = objRes.strCard_no AndAlso IIf(IsDBNull(dtrRow("start_status")), "", dtrRow("start_status")) <> tlFensavo.Tl(760) Then
+                If Not IsNothing(dtrRow("card_no")) AndAlso dtrRow("card_no") = objRes.strCard_no AndAlso IIf(IsDBNull(dtrRow("start_status")), "", dtrRow("start_status")) <> "[" & tlFensavo.Tl(760) & "]" Then
                     dtrRow("start_status") = IIf(objRes.bolRes, "[" & tlFensavo.Tl(760) & "]", "[" & objRes.strRes & "]")
 
                     focus_started_row(dtrRow)
@@ -655,7 +665,7 @@ Public Class ucSF302
             Next
 
         Catch ex As Exception
-
+            logg("Errors occurred in ucSF302, bgwStart_orders_RunWorkerCompleted, message : " & ex.Message)
         Finally
             bolStartup_in_progress = False
         End Try
