@@ -11,10 +11,11 @@ Public Class ucSF_history
     Dim ttTranslate_tables As New Translate_Tables
     Dim memoEdit As New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
     Dim splashHandle As IOverlaySplashScreenHandle
+    Dim bolReload_pending As Boolean = False
 
     ''' <summary>
     ''' Runs on the worker thread, so it only fills dsRecords and never touches controls. On an
-    ''' exception it only logs, and dsRecords keeps whatever it held before.
+    ''' exception it logs and leaves dsRecords empty, so the grid is cleared.
     ''' </summary>
     Private Sub bgwLoad_records_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_records.DoWork
         Try
@@ -29,6 +30,7 @@ Public Class ucSF_history
             End If
         Catch ex As Exception
             logg("Exception in bgwLoad_records_DoWork, message : " & ex.Message)
+            dsRecords = New DataSet
         End Try
     End Sub
 
@@ -68,6 +70,10 @@ Public Class ucSF_history
         Catch ex As Exception
 
         End Try
+        If bgwLoad_records.IsBusy Then
+            bolReload_pending = True
+            Exit Sub
+        End If
         bgwLoad_records.RunWorkerAsync()
     End Sub
 
@@ -148,6 +154,10 @@ Public Class ucSF_history
             ' Closing happens in Finally, so the overlay goes away even when binding or restoring
             ' the layout throws.
             CloseProgressPanel(splashHandle)
+            If bolReload_pending Then
+                bolReload_pending = False
+                load_records()
+            End If
         End Try
     End Sub
 
