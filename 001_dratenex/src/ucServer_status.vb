@@ -318,7 +318,7 @@ Public Class ucServer_status
             Dim objWriter As New IO.StreamWriter(inistream)
             objWriter.WriteLine(company_id)
             objWriter.WriteLine(company_key)
-            objWriter.WriteLine(objws.Url)
+            objWriter.WriteLine(ws_adress)
             objWriter.Close()
             inistream = Nothing
         Catch ex As Exception
