@@ -112,9 +112,9 @@ Public Class ucSingle_value_vertical_chart
         End Set
     End Property
     ''' <summary>
-    ''' Writes min_value and max_value to the first scale of LinearGauge1, the only scale the
-    ''' designer adds. Both fields start at 0, so calling this before setting them gives a 0 to 0
-    ''' scale.
+    ''' Writes min_value, max_value, the green, yellow and red ranges and the value to the first
+    ''' scale of LinearGauge1, the only scale the designer adds. All fields start at 0, so calling
+    ''' this before setting them gives a 0 to 0 scale.
     ''' </summary>
     Public Sub show_me()
         Try
@@ -127,6 +127,20 @@ Public Class ucSingle_value_vertical_chart
             Dim sb3 As SolidBrushObject = New SolidBrushObject(Color.Red)
             scale.MinValue = iMin_value
             scale.MaxValue = iMax_value
+            ls1.StartValue = iGreen_range_start
+            ls1.EndValue = iGreen_range_end
+            ls1.AppearanceRange.ContentBrush = sb1
+            ls2.StartValue = iYellow_range_start
+            ls2.EndValue = iYellow_range_end
+            ls2.AppearanceRange.ContentBrush = sb2
+            ls3.StartValue = iRed_range_start
+            ls3.EndValue = iRed_range_end
+            ls3.AppearanceRange.ContentBrush = sb3
+            scale.Ranges.Clear()
+            scale.Ranges.Add(ls1)
+            scale.Ranges.Add(ls2)
+            scale.Ranges.Add(ls3)
+            scale.Value = iValue
 
         Catch ex As Exception
             ' Errors are logged and not rethrown, so callers get no signal. If setting MaxValue
