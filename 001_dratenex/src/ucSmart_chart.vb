@@ -240,7 +240,7 @@ Public Class ucSmart_chart
                 For Each dr As DataRow In tblTable.Rows
                     ' The palette index moves only for "Automatic" rows and wraps at 30, so the
                     ' 31st automatic row gets the same colour as the first.
-                    If dr("color") = "Automatic" Or dr("color") = "automatic" Then
+                    If Not IsDBNull(dr("color")) AndAlso (dr("color") = "Automatic" Or dr("color") = "automatic") Then
                         Dim colou As Color = arrColor(i)
                         dr("color") = colou.Name
                         i += 1
@@ -500,6 +500,7 @@ Public Class ucSmart_chart
             Case Else
                 MsgBox(tlFensavo.Tl(3660), MsgBoxStyle.Exclamation, "Fensavo")
         End Select
+        old_chart.Dispose()
 
     End Sub
     ''' <summary>
@@ -540,11 +541,15 @@ Public Class ucSmart_chart
                 strFile_name = Directory.GetCurrentDirectory & "\user_files\eTouch_XML\" & StrCompany_id & "_SINGLE_SLIDE_ID_" & eTouch_slide_id & "_" & chart_position & ".xml"
                 strDatabase_name = StrCompany_id & "_SINGLE_SLIDE_ID_" & eTouch_slide_id & "_" & chart_position & ".xml"
                 If Not File.Exists(strFile_name) Then
-                    ' Unlike the Attention branch, the returned dataset is not checked before its
+                    ' As in the Attention branch, the returned dataset is checked before its
                     ' first table is written and loaded.
                     dsData = fensavo_get_user_settings(StrCompany_id, StrCompany_key, eTouch_user, "EAttention", strDatabase_name)
-                    write_datatable_to_file(dsData.Tables(0), strFile_name)
-                    objSmart_chart.ccSmart_graph.LoadFromFile(strFile_name)
+                    If ds_is_valid(dsData) Then
+                        write_datatable_to_file(dsData.Tables(0), strFile_name)
+                    End If
+                    If File.Exists(strFile_name) Then
+                        objSmart_chart.ccSmart_graph.LoadFromFile(strFile_name)
+                    End If
                 Else
                     strProgress = "4"
                     logg("load_attention_slide_settings : Filename : " & strFile_name.ToString)
