@@ -68,7 +68,6 @@ Public Class ucSpecial_characters
             Dim message As String = tlFensavo.Tl(469) & vbNewLine & tlFensavo.Tl(5664)
             ctrl = ParentForm
             show_three_second_message(message, ctrl, Nothing, 3)
-            Me.Dispose()
         End Try
     End Sub
 
@@ -91,6 +90,7 @@ Public Class ucSpecial_characters
                     btn.Name = "ctrlSpecial_" & itr.ToString
                     AddHandler btn.Click, AddressOf ctrlSpecial_button_clicked
                     flpLayout_panel.Controls.Add(btn)
+                    itr += 1
                 End If
             Next
             Me.BringToFront()
