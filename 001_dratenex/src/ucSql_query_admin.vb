@@ -184,9 +184,17 @@ Public Class ucSql_query_admin
                     ' failed, and setting SelectedIndex on an empty list would throw.
                     If cbxType.Items.Count > 0 Then
                         Try
-                            ' This matches through DataSource.Equals on the description text. A
+                            ' This matches the stored type against each source name first, and
+                            ' otherwise through DataSource.Equals on the description text. A
                             ' stored type with no matching entry leaves the selection as it was.
-                            cbxType.SelectedItem = strQuery_type
+                            Dim objSelected As Object = strQuery_type
+                            For Each dsItem As DataSource In cbxType.Items
+                                If dsItem.Source = strQuery_type Then
+                                    objSelected = dsItem
+                                    Exit For
+                                End If
+                            Next
+                            cbxType.SelectedItem = objSelected
                         Catch ex As Exception
                             cbxType.SelectedIndex = 0
                         End Try
@@ -685,7 +693,11 @@ Public Class ucSql_query_admin
                 ' 02b Check that the data source has been selected
                 If Not String.IsNullOrEmpty(strData_source) Then
                     ' 02a Validate the name
-                    If validate_name() Then
+                    Dim strLoaded_name As String = strName
+                    strName = Nothing
+                    Dim bolName_ok As Boolean = validate_name()
+                    strName = strLoaded_name
+                    If bolName_ok Then
                         ' 03 Save the query
                         If String.IsNullOrEmpty(strResult) Then
                             ' 03a Validate the presence of a company tag
@@ -951,6 +963,8 @@ Public Class ucSql_query_admin
         cbxTags.Items.Add(tlFensavo.Tl(3607))
         cbxTags.Items.Add(tlFensavo.Tl(3608))
         cbxTags.Items.Add(tlFensavo.Tl(3609))
+        cbxTags.Items.Add(tlFensavo.Tl(3610))
+        cbxTags.Items.Add(tlFensavo.Tl(3611))
         cbxTags.Items.Add(tlFensavo.Tl(117))
         cbxTags.Items.Add(tlFensavo.Tl(41) & " - " & tlFensavo.Tl(3612))
         cbxTags.Items.Add(tlFensavo.Tl(27) & " - " & tlFensavo.Tl(3612))
@@ -994,42 +1008,42 @@ Public Class ucSql_query_admin
             Case tlFensavo.Tl(117)
                 strTag_to_add = "<%username%>"
             Case tlFensavo.Tl(41) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?d? " & strTag_to_add & " ?d?>"
                 End If
             Case tlFensavo.Tl(27) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?t? " & strTag_to_add & " ?t?>"
                 End If
             Case tlFensavo.Tl(366) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?s? " & strTag_to_add & " ?s?>"
                 End If
             Case tlFensavo.Tl(3613) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?i? " & strTag_to_add & " ?i?>"
                 End If
             Case tlFensavo.Tl(3614) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?f? " & strTag_to_add & " ?f?>"
                 End If
             Case tlFensavo.Tl(3615) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?b? " & strTag_to_add & " ?b?>"
                 End If
             Case tlFensavo.Tl(3616) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?m? " & strTag_to_add & " ?m?>"
                 End If
             Case tlFensavo.Tl(3617) & " - " & tlFensavo.Tl(3612)
-                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Width / 2))
+                strTag_to_add = InputBox(tlFensavo.Tl(3619), tlFensavo.Tl(3618) & tlFensavo.Tl(41), "", Me.Location.X + (Me.Width / 2), Me.Location.Y + (Me.Height / 2))
                 If strTag_to_add <> vbNullString Then
                     strTag_to_add = "<?n? " & strTag_to_add & " ?n?>"
                 End If
@@ -1037,6 +1051,7 @@ Public Class ucSql_query_admin
         ' Replacing Text drops existing colours. TextChanged sets bolEdited, so the timer
         ' recolours the text. Insert requires the saved position to be no greater than the current
         ' text length.
+        intQuerry_position = Math.Min(intQuerry_position, tbxQuery_box.Text.Length)
         tbxQuery_box.Text = tbxQuery_box.Text.Insert(intQuerry_position, strTag_to_add)
         ' The saved position moves past the tag, so repeated adds insert in order.
         intQuerry_position += strTag_to_add.Length
