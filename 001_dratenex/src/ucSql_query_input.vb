@@ -646,7 +646,7 @@ Public Class ucSql_query_input
                 clear_selection()
             End If
         Catch ex As Exception
-
+            logg("Exception in ucSql_query_input - btnCopy_Click, message: " & ex.Message)
         End Try
     End Sub
 
