@@ -142,7 +142,7 @@ Public Class ucStartBundle : Implements IFensavoUserControl
                 End If
                 ' Clone copies the table structure without rows. Only the rows imported below
                 ' reach the start dialog.
-                Dim dsForStartBundle As DataSet = dsBundleLines.Clone
+                Dim dsForStartBundle As DataSet = If(dsBundleLines IsNot Nothing, dsBundleLines.Clone, Nothing)
                 If dsBundleLines IsNot Nothing AndAlso dsBundleLines.Tables.Count > 0 Then
                     Dim bundle_lines_without_machine As Integer = 0
                     For Each drBundleRow As DataRow In dsBundleLines.Tables(0).Rows
@@ -180,6 +180,7 @@ Public Class ucStartBundle : Implements IFensavoUserControl
                         bolStartOrder = True
                         Me.ParentForm.Close()
                     End If
+                    fmpStartBundle.Dispose()
                 Else
                     MsgBox(tlFensavo.Tl(6222))
                 End If
