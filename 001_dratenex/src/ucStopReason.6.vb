@@ -252,8 +252,7 @@ Partial Public Class ucStopReason
                 returnjData = getStatusJsondata.Execute()
 
 
-                ' If the status call fails, nothing is logged and dsUncodedStops keeps what it
-                ' held before.
+                ' If the status call fails, it is logged and dsUncodedStops is cleared.
                 If returnjData.call_code = 0 Then
 
                     ' The shift code comes from the first row of the first table. An empty table
@@ -309,6 +308,9 @@ Partial Public Class ucStopReason
                         logg("ucStopReason - bgwDownloadUncodedStops_DoWork, call_code: " & returnData.call_code & ", call_message: " & returnData.call_message)
                         dsUncodedStops = Nothing
                     End If
+                Else
+                    logg("ucStopReason - downloadUncodedStops, status call_code: " & returnjData.call_code & ", call_message: " & returnjData.call_message)
+                    dsUncodedStops = Nothing
                 End If
             Else
 
