@@ -94,11 +94,14 @@ Public Class ucStop_reason
         load_cbx_machines()
         ' The pre-selected machine is used only on the first load and only when no machine is
         ' passed. It is cleared afterwards, so later loads take strMachine.
-        If (cbxStop_reason_machine.Properties.Items.Contains(ttvPre_selected) And strMachine = "") Then
+        If (Me.ttvPre_selected IsNot Nothing AndAlso strMachine = "" AndAlso cbxStop_reason_machine.Properties.Items.Contains(ttvPre_selected)) Then
             cbxStop_reason_machine.SelectedItem = Me.ttvPre_selected
             Me.ttvPre_selected = Nothing
-        Else
+        ElseIf strMachine <> "" Then
             cbxStop_reason_machine.SelectedItem = strMachine
+        End If
+        If cbxStop_reason_machine.SelectedItem Is Nothing AndAlso cbxStop_reason_machine.Properties.Items.Count > 0 Then
+            cbxStop_reason_machine.SelectedIndex = 0
         End If
         load_cbx_stop_reason(cbxStop_reason, CType(cbxStop_reason_machine.SelectedItem, TextToValue).value)
         If strReason <> "" Then
