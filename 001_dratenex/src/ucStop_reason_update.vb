@@ -185,8 +185,8 @@ Public Class ucStop_reason_update
                 Return bolResult
             Else
                 Call update_one_stop()
-                ' update_one_stop reports its own failures in message boxes, so this path always
-                ' returns True.
+                ' update_one_stop reports server refusals in message boxes. An exception there is
+                ' passed on, and the catch below returns False.
                 Return True
             End If
         Catch ex As Exception
@@ -268,6 +268,7 @@ Public Class ucStop_reason_update
             End If
         Catch ex As Exception
             logg("Exception in ucStop_reason_update - update_one_stop(), message: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -405,10 +406,13 @@ Public Class ucStop_reason_update
 
         ''' <summary>
         ''' Matches when the other object's text equals this stop code, so a plain stop code string
-        ''' compares equal to its entry. Another TextToValue matches only if its display text equals
+        ''' compares equal to its entry. Another TextToValue matches when its stop code equals
         ''' this code.
         ''' </summary>
         Public Overrides Function Equals(obj As Object) As Boolean
+            If TypeOf obj Is TextToValue Then
+                Return CType(obj, TextToValue).value.Equals(Me.value)
+            End If
             Return obj.ToString().Equals(Me.value)
         End Function
 
