@@ -93,7 +93,7 @@ Public Class ucTool_inserts_possible
 
             gvTool_inserts_possible.BestFitColumns(True)
         Catch ex As Exception
-
+            logg("Errors occurred in ucTool_inserts_possible, load_grid, message : " & ex.Message)
         End Try
 
     End Sub
