@@ -5,6 +5,7 @@ Public Class ucTool_structures
     Private WithEvents lhLayout_handler As Layout_Handler
     Private dsTool_structures As DataSet
     Private dsTools As DataSet
+    Private exLoad_error As Exception
     Sub New()
         MyBase.New()
         InitializeComponent()
@@ -37,8 +38,13 @@ Public Class ucTool_structures
     ''' RunWorkerCompleted.
     ''' </summary>
     Private Sub bgwLoader_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoader.DoWork
-        dsTool_structures = objwsAdmin.fensavo_get_tool_structures(StrCompany_id, StrCompany_key)
-        dsTools = objws.fensavo_get_tools_3_0_C(StrCompany_id, StrCompany_key)
+        exLoad_error = Nothing
+        Try
+            dsTool_structures = objwsAdmin.fensavo_get_tool_structures(StrCompany_id, StrCompany_key)
+            dsTools = objws.fensavo_get_tools_3_0_C(StrCompany_id, StrCompany_key)
+        Catch ex As Exception
+            exLoad_error = ex
+        End Try
     End Sub
 
     ''' <summary>
@@ -47,6 +53,11 @@ Public Class ucTool_structures
     ''' </summary>
     Private Sub bgwLoader_RunWorkerCompleted() Handles bgwLoader.RunWorkerCompleted
         Try
+            If exLoad_error IsNot Nothing Then
+                logg("Exception in ucTool_structures - bgwLoader_DoWork, message: " & exLoad_error.Message)
+                MsgBox(exLoad_error.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(3977))
+                Exit Sub
+            End If
             update_view()
             restore_xml_settings()
             For Each col As DevExpress.XtraGrid.Columns.GridColumn In gvTool_structures.Columns
