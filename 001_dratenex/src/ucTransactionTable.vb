@@ -20,6 +20,15 @@ Public Class ucTransactionTable
     ''' </summary>
     Private strSettings_path As String = System.IO.Directory.GetCurrentDirectory() + Path.DirectorySeparatorChar + "user_files" + Path.DirectorySeparatorChar
     Private imageRepository As New RepositoryItemPictureEdit
+    Private dicImages As New Dictionary(Of String, Image)
+    Private Function get_image(ByVal strPath As String) As Image
+        Dim img As Image = Nothing
+        If Not dicImages.TryGetValue(strPath, img) Then
+            img = Image.FromFile(strPath)
+            dicImages(strPath) = img
+        End If
+        Return img
+    End Function
     Dim intType As Integer
     ''' <summary>
     ''' These values are compared with intType throughout the class. They are Shared and writable,
@@ -354,7 +363,7 @@ Public Class ucTransactionTable
                 ElseIf gvGrid_view.Columns(icol).FieldName = "ort" Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = "shift" Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = "record_type" Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(32) Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_s" Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = "stop_description" Then
 
                 Else
@@ -367,8 +376,7 @@ Public Class ucTransactionTable
     End Sub
 
     ''' <summary>
-    ''' No "unbound_" field name appears in this list. The computed columns therefore stay visible
-    ''' only where a tlFensavo.Tl value equals their field name.
+    ''' The computed columns are listed by their "unbound_" field names, so they stay visible.
     ''' </summary>
     Private Sub standard_columns_historical_transactions_day_and_week()
         Dim icol As Integer
@@ -382,15 +390,15 @@ Public Class ucTransactionTable
 
             Else
                 If gvGrid_view.Columns(icol).FieldName = "total_stops" Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(64) Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(80) Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(59) Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(60) Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_c2" Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_cycles" Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_c_tid" Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_t_percent" Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(61) Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(62) Then
                 ElseIf gvGrid_view.Columns(icol).FieldName = "trans_week" Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(57) Then
-                ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(58) Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_k_tid" Then
+                ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_s_tid" Then
 
                 Else
                     gvGrid_view.Columns(icol).Visible = False
@@ -405,12 +413,12 @@ Public Class ucTransactionTable
             'We want to show all listed transactions in transactiontable (because they are all closed)
             If gvGrid_view.Columns(icol).FieldName.Equals("trans_hour") Then
             ElseIf gvGrid_view.Columns(icol).FieldName = "total_stops" Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(64) Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(80) Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(59) Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(60) Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(57) Then
-            ElseIf gvGrid_view.Columns(icol).FieldName = tlFensavo.Tl(58) Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_c2" Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_cycles" Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_c_tid" Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_t_percent" Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_k_tid" Then
+            ElseIf gvGrid_view.Columns(icol).FieldName = "unbound_s_tid" Then
             Else
                 gvGrid_view.Columns(icol).Visible = False
             End If
@@ -453,19 +461,19 @@ Public Class ucTransactionTable
                         ' and red for any other reason. Status "R" gets green, and every other
                         ' status leaves the cell empty.
                         If view("record_type").ToString().Contains("B") Then
-                            ' Image.FromFile reads the file from the images folder under the
-                            ' current directory on every cell request. If the file is missing, the
-                            ' exception is logged and the cell stays empty.
-                            e.Value = Image.FromFile(System.IO.Directory.GetCurrentDirectory + "\images\signal_flag_white.png")
+                            ' The image is read from the images folder under the current
+                            ' directory the first time it is needed and then reused. If the file
+                            ' is missing, the exception is logged and the cell stays empty.
+                            e.Value = get_image(System.IO.Directory.GetCurrentDirectory + "\images\signal_flag_white.png")
                         Else
                             If view("status").Equals("S") Then
                                 If view("stop_reason").ToString().Equals(" ") Or view("stop_reason").ToString().Equals("") Or view("stop_reason").ToString().Equals("-") Then
-                                    e.Value = Image.FromFile(System.IO.Directory.GetCurrentDirectory + "\images\priority_yellow.jpg")
+                                    e.Value = get_image(System.IO.Directory.GetCurrentDirectory + "\images\priority_yellow.jpg")
                                 Else
-                                    e.Value = Image.FromFile(System.IO.Directory.GetCurrentDirectory + "\images\priority_red.jpg")
+                                    e.Value = get_image(System.IO.Directory.GetCurrentDirectory + "\images\priority_red.jpg")
                                 End If
                             ElseIf view("status").Equals("R") Then
-                                e.Value = Image.FromFile(System.IO.Directory.GetCurrentDirectory + "\images\priority_green.jpg")
+                                e.Value = get_image(System.IO.Directory.GetCurrentDirectory + "\images\priority_green.jpg")
                             End If
                         End If
                     Catch ex As Exception
@@ -514,9 +522,9 @@ Public Class ucTransactionTable
                             e.Value = 0
                         Else
                             If view("divide_cycle_factor") = 0 Then
-                                e.Value = view("run_time_seconds") / (view("tot_cycles") * view("cycle_recalc_factor"))
+                                e.Value = view("run_time_seconds") / (view("tot_cycles") * IIf(view("cycle_recalc_factor") = 0, 1, view("cycle_recalc_factor")))
                             Else
-                                e.Value = view("run_time_seconds") / (view("tot_cycles") * view("cycle_recalc_factor")) / view("divide_cycle_factor")
+                                e.Value = view("run_time_seconds") / (view("tot_cycles") * IIf(view("cycle_recalc_factor") = 0, 1, view("cycle_recalc_factor"))) / view("divide_cycle_factor")
                             End If
                         End If
 
@@ -599,9 +607,9 @@ Public Class ucTransactionTable
                             e.Value = 0
                         Else
                             If view("divide_cycle_factor") = 0 Then
-                                e.Value = view("tot_run_time") / (view("tot_cycles") * view("cycle_recalc_factor"))
+                                e.Value = view("tot_run_time") / (view("tot_cycles") * IIf(view("cycle_recalc_factor") = 0, 1, view("cycle_recalc_factor")))
                             Else
-                                e.Value = view("tot_run_time") / (view("tot_cycles") * view("cycle_recalc_factor")) / view("divide_cycle_factor")
+                                e.Value = view("tot_run_time") / (view("tot_cycles") * IIf(view("cycle_recalc_factor") = 0, 1, view("cycle_recalc_factor"))) / view("divide_cycle_factor")
                             End If
                         End If
 
