@@ -53,7 +53,10 @@ Public Class ucUp_down_eTouch
                 End If
             End If
         Catch ex As Exception
-
+            bolUp_pressed = False
+            bolDown_pressed = False
+            tmrScroll.Interval = intScroll_interval
+            logg("Exception in ucUp_down_eTouch - tmrScroll_Tick, message: " & ex.Message)
         End Try
     End Sub
 End Class
