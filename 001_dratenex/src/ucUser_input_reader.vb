@@ -59,7 +59,7 @@ Public Class ucUser_input_reader
             Else
                 strInput_message = value
             End If
-            lblMessage.Text = value
+            lblMessage.Text = strInput_message
         End Set
     End Property
 
