@@ -81,11 +81,12 @@ Public Class ucUserlevelValidation
             Else
                 strRes = "Failed"
             End If
-            RaiseEvent user_validation_done()
 
         Catch ex As Exception
+            strRes = "Failed"
             logg("Errors occurred in ucUserLevelValidation, validate_user, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
+        RaiseEvent user_validation_done()
 
 
     End Sub
