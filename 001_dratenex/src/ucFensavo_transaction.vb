@@ -285,10 +285,15 @@ Public Class ucFensavo_transaction
                 Dim errors As Integer = 0
                 Dim selectedRows() As Integer = gvTransactions.GetSelectedRows
                 For Each sRow As Integer In selectedRows
-                    Dim rd As FensavoReturnData = DeleteRowHandle(sRow)
-                    If Not rd.ValidReturnData Then
+                    Try
+                        Dim rd As FensavoReturnData = DeleteRowHandle(sRow)
+                        If Not rd.ValidReturnData Then
+                            errors += 1
+                        End If
+                    Catch ex As Exception
+                        logg("Exception in ucFensavo_transaction - btnDelete_Click, message: " & ex.Message)
                         errors += 1
-                    End If
+                    End Try
                 Next
                 load_transactions()
                 NotifyDataChanged()
