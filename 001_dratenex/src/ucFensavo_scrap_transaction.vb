@@ -265,6 +265,7 @@ Public Class ucFensavo_scrap_transaction
             rdCompress = bjTransactions.Execute()
         Catch ex As Exception
             logg("Exception in ucFensavo_scrap_transaction - bgwCompress_transactions_DoWork, message: " + ex.Message)
+            rdCompress = New FensavoReturnData
         End Try
     End Sub
 
