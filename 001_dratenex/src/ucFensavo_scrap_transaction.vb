@@ -193,17 +193,19 @@ Public Class ucFensavo_scrap_transaction
                 ' is reloaded only after the loop, because a reload would invalidate the remaining
                 ' row handles.
                 For Each row As Integer In selectedrows
-                    Dim rdRet = SendRowHandle(row)
-                    If Not rdRet.ValidReturnData Then
+                    Try
+                        Dim rdRet = SendRowHandle(row)
+                        If Not rdRet.ValidReturnData Then
+                            failCount += 1
+                        End If
+                    Catch ex As Exception
+                        logg("Exception in ucFensavo_scrap_transaction - btnSend_transaction_Click, message: " + ex.Message)
                         failCount += 1
-                    End If
+                    End Try
                 Next
                 load_transactions()
                 NotifyDataChanged()
                 If failCount > 0 Then
-                    ' If a row throws instead of failing, for example when record_no is null and
-                    ' CInt fails, the loop ends in the catch. Later rows are skipped, and there is
-                    ' no reload and no message.
                     MsgBox("Failed to update " & failCount & " of the selected transaction to status N")
                 End If
             End If
@@ -218,10 +220,15 @@ Public Class ucFensavo_scrap_transaction
                 Dim failCount = 0
                 Dim selectedrows As Integer() = gvTransactions.GetSelectedRows 'Selected rows index
                 For Each row As Integer In selectedrows
-                    Dim rdRet = DeleteRowHandle(row)
-                    If Not rdRet.ValidReturnData Then
+                    Try
+                        Dim rdRet = DeleteRowHandle(row)
+                        If Not rdRet.ValidReturnData Then
+                            failCount += 1
+                        End If
+                    Catch ex As Exception
+                        logg("Exception in ucFensavo_scrap_transaction - btnDelete_Click, message: " + ex.Message)
                         failCount += 1
-                    End If
+                    End Try
                 Next
                 load_transactions()
                 NotifyDataChanged()
