@@ -316,9 +316,9 @@ Public Class ucFour_pack
                             a_gauge.CircularGauge1.Scales(0).MajorTickmark.ShapeType = CType(9, DevExpress.XtraGauges.Core.Model.TickmarkShapeType)
                             a_gauge.CircularGauge1.Scales(0).MinorTickmark.ShapeType = CType(12, DevExpress.XtraGauges.Core.Model.TickmarkShapeType)
 
-                            Dim bold As Boolean = IIf(dRow("header_bold") = True, True, False)
-                            Dim underline As Boolean = IIf(dRow("header_underline") = True, True, False)
-                            Dim italics As Boolean = IIf(dRow("header_italics") = True, True, False)
+                            Dim bold As Boolean = If(IsDBNull(dRow("header_bold")), False, IIf(dRow("header_bold") = True, True, False))
+                            Dim underline As Boolean = If(IsDBNull(dRow("header_underline")), False, IIf(dRow("header_underline") = True, True, False))
+                            Dim italics As Boolean = If(IsDBNull(dRow("header_italics")), False, IIf(dRow("header_italics") = True, True, False))
 
                             a_gauge.header_font = test_font(underline, bold, italics, sHeaderFont, iheaderFontSize)
                             a_gauge.header_text = dRow("header_text")
