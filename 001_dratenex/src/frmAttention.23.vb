@@ -211,9 +211,9 @@ Partial Public Class frmAttention
                 .location_control = New Point(dRowPDF_top("x_pos"), dRowPDF_top("y_pos"))
                 .header_font = IIf(IsDBNull(dRowPDF("header_font")), "", dRowPDF("header_font"))
                 .header = IIf(IsDBNull(dRowPDF("header_text")), "", dRowPDF("header_text"))
-                .header_bold = IIf(dRowPDF("header_bold") = True, True, False)
-                .header_italics = IIf(dRowPDF("header_italics") = True, True, False)
-                .header_underline = IIf(dRowPDF("header_underline") = True, True, False)
+                .header_bold = If(IsDBNull(dRowPDF("header_bold")), False, IIf(dRowPDF("header_bold") = True, True, False))
+                .header_italics = If(IsDBNull(dRowPDF("header_italics")), False, IIf(dRowPDF("header_italics") = True, True, False))
+                .header_underline = If(IsDBNull(dRowPDF("header_underline")), False, IIf(dRowPDF("header_underline") = True, True, False))
                 .header_fontsize = IIf(IsDBNull(dRowPDF("header_fontsize")), 15, dRowPDF("header_fontsize"))
                 ' -1 marks a PDF with no stored file.
                 .DB_file_ID = IIf(IsDBNull(dRowPDF("db_file_ID")), -1, dRowPDF("db_file_ID"))

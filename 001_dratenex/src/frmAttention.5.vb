@@ -116,13 +116,13 @@ Partial Public Class frmAttention
                     'formatting_the_table_layout_panel
                     table_layout_panel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
                     ' Despite its name, header_percent is used as a height in pixels. For example,
-                    ' 40 gives a 40 px header row, and the second row gets the new panel's current
-                    ' height minus 40. A negative value adds a single zero-percent row. A
+                    ' 40 gives a 40 px header row, and the second row takes the rest of the
+                    ' section's height. A negative value adds a single zero-percent row. A
                     ' non-numeric or null value gives a 20/80 percent split.
                     If IsNumeric(row("header_percent")) Then
                         If row("header_percent") >= 0 Then
                             table_layout_panel.RowStyles.Add(New RowStyle(SizeType.Absolute, CSng(row("header_percent"))))
-                            table_layout_panel.RowStyles.Add(New RowStyle(SizeType.Absolute, table_layout_panel.Size.Height - row("header_percent")))
+                            table_layout_panel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0F))
                         Else
                             table_layout_panel.RowStyles.Add(New RowStyle(SizeType.Percent, 0))
                         End If
@@ -286,11 +286,10 @@ Partial Public Class frmAttention
                         logg("Failed loading layout for gauges, message : " & ex.Message)
                     End Try
 
-                    ' Comparing a null header_bold, header_underline or header_italics with True
-                    ' throws, so these columns must hold values for gauges.
-                    Dim bolBold As Boolean = IIf(row("header_bold") = True, True, False)
-                    Dim bolUnderline As Boolean = IIf(row("header_underline") = True, True, False)
-                    Dim bolItalics As Boolean = IIf(row("header_italics") = True, True, False)
+                    ' A null header_bold, header_underline or header_italics counts as False.
+                    Dim bolBold As Boolean = If(IsDBNull(row("header_bold")), False, IIf(row("header_bold") = True, True, False))
+                    Dim bolUnderline As Boolean = If(IsDBNull(row("header_underline")), False, IIf(row("header_underline") = True, True, False))
+                    Dim bolItalics As Boolean = If(IsDBNull(row("header_italics")), False, IIf(row("header_italics") = True, True, False))
                     eGuage.header_font = test_font(bolUnderline, bolBold, bolItalics, stHtmlfontname, ihtmlfontsize)
                     eGuage.header_text = row("header_text")
                     eGuage.sql_query_number = row("value_from_SQL_query")
@@ -336,9 +335,9 @@ Partial Public Class frmAttention
                     ' A null font size or header size becomes an empty string here.
                     eThree_step_indicator.font_size = IIf(IsDBNull(row("header_fontsize")), "", row("header_fontsize"))
                     eThree_step_indicator.header_size = IIf(IsDBNull(row("header_size")), "", row("header_size"))
-                    eThree_step_indicator.header_style_bold = IIf(IsDBNull(row("header_bold")), False, IIf(row("header_bold") = False, False, True))
-                    eThree_step_indicator.header_style_italics = IIf(IsDBNull(row("header_italics")), False, IIf(row("header_italics") = False, False, True))
-                    eThree_step_indicator.header_style_underline = IIf(IsDBNull(row("header_underline")), False, IIf(row("header_underline") = False, False, True))
+                    eThree_step_indicator.header_style_bold = If(IsDBNull(row("header_bold")), False, IIf(row("header_bold") = False, False, True))
+                    eThree_step_indicator.header_style_italics = If(IsDBNull(row("header_italics")), False, IIf(row("header_italics") = False, False, True))
+                    eThree_step_indicator.header_style_underline = If(IsDBNull(row("header_underline")), False, IIf(row("header_underline") = False, False, True))
 
                     eThree_step_indicator.font_name = IIf(IsDBNull(row("header_font")), "", row("header_font"))
                     eThree_step_indicator.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Top
