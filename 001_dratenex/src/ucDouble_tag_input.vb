@@ -25,8 +25,8 @@ Public Class ucDouble_tag_input
 
     Private Sub ucDate_tag_input_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' Load resets to "0", overwriting any Value set before the control loads.
-            Me.teTextEdit.Text = "0"
+            ' Load sets "0" only when no Value was set before the control loads.
+            If String.IsNullOrEmpty(Me.teTextEdit.Text) Then Me.teTextEdit.Text = "0"
 
         Catch ex As Exception
             logg("Exception in ucDouble_tag_input - Load, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
