@@ -91,6 +91,29 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub A_certificate_without_id_is_not_saved_and_says_so()
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiInternal_activities_certificate"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucInternal_activities_certificate")
+        DirectCast(Member(panel, "txtDescription"), Control).Text = "Welding"
+
+        Dim messages As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        DirectCast(Member(panel, "btnCreate"), Button).PerformClick()
+        timer.Stop()
+
+        Assert.Equal(1, messages)
+        Assert.DoesNotContain(".fensavo_save_certificate_20_0_19(", Journal(dataFolder))
+    End Sub
+
+    <Fact>
     Public Sub Add_all_adds_each_available_machine_once_with_its_own_event()
         ' Stop reason S10, which machines M1 and M2 do not have yet.
         WriteTable(dataFolder, "fensavo_get_stop_reason_list", "object_stop_reasons", {"stop_code", "stop_description"}, New Object() {"S10", "Tool change"})
