@@ -413,7 +413,7 @@ Public Class ucGraphical_history_by_machine_detail
             frmGraphical_history_by_machine_new_interval.Dispose()
 
             'Load graphics
-            If Not bgwData_loader.IsBusy AndAlso Not IsDisposed Then bgwData_loader.RunWorkerAsync()
+            If Not IsDisposed Then queue_chart_update()
         Catch ex As Exception
 
         End Try
