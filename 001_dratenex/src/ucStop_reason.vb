@@ -58,10 +58,14 @@ Public Class ucStop_reason
         End Function
 
         ''' <summary>
-        ''' This matches any object whose ToString equals this value. A plain code string, or
-        ''' another TextToValue whose text is the code, matches the list item holding that code.
+        ''' This matches any object whose ToString equals this value, so a plain code string matches
+        ''' the list item holding that code. Another TextToValue matches when its code equals this
+        ''' code.
         ''' </summary>
         Public Overrides Function Equals(obj As Object) As Boolean
+            If TypeOf obj Is TextToValue Then
+                Return CType(obj, TextToValue).value.Equals(Me.value)
+            End If
             Return obj.ToString.Equals(Me.value)
         End Function
     End Class
