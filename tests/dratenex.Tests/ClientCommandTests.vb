@@ -267,6 +267,20 @@ Public Class ClientCommandTests
         trace.Close()
     End Sub
 
+    <Fact>
+    Public Sub The_stop_reason_window_opens_on_the_first_machine_when_no_machine_is_chosen()
+        StartClient()
+        client.usClient.Chosen_machine_id = ""
+
+        ' As tsbtnStop_reason2_update makes it before showing it.
+        Dim stops As New Global.dratenex.frmStop_reason_2(client.usClient.Chosen_machine_id, client.usClient.Username)
+
+        Dim list As Object = Member(stops, "ucStop_reason")
+        Dim machine As Object = DirectCast(Member(list, "cbxStop_reason_machine"), DevExpress.XtraEditors.ComboBoxEdit).SelectedItem
+        Assert.Equal("M1", CType(machine, Global.dratenex.ucStop_reason.TextToValue).value)
+        stops.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
