@@ -307,9 +307,9 @@ Public Class ucFensavoStepper
                 ' the shown control.
                 spbStepper.SelectedItemIndex += 1
 
-                ' This assumes the bar holds one item per step, so GetStepCount() - 1 is its last
-                ' index. With 4 steps, LastStep turns on at index 3.
-                If (Me.spbStepper.SelectedItemIndex = (fensavoStepper.GetStepCount() - 1)) Then
+                ' Empty entries in the step list get no bar item, so the bar's own count gives its
+                ' last index. With 4 bar items, LastStep turns on at index 3.
+                If (Me.spbStepper.SelectedItemIndex = (Me.spbStepper.Items.Count - 1)) Then
                     Me.LastStep = True
                 End If
             Else
@@ -380,7 +380,7 @@ Public Class ucFensavoStepper
 
                     ' Skipping never applies to the last step, so it is always shown and offers
                     ' Select.
-                    If spbSender.SelectedItemIndex <> fensavoStepper.GetStepCount() - 1 Then
+                    If spbSender.SelectedItemIndex <> spbSender.Items.Count - 1 Then
 
                         ' SkipStep to TRUE means we need to immediatly select the next step
                         ' usually happens when we select the desired value already in the previous step
