@@ -115,7 +115,7 @@ Public Class FensavoStepperReportQuantity
             ' The location dialog opens here, at execute time, and only when the work order
             ' operation is not the last one.
             If bolSF240Active AndAlso workOrder.last_op = False Then
-                strWarehouseLocation = get_SF240_warehouselocation(StrCompany_id, strMachine_id)
+                strWarehouseLocation = get_SF240_warehouselocation(StrCompany_id, strMachineID)
             End If
 
             bolReturn = send_good_qty_WS(scrap_card, strQuantity, trans_time, "", "", False, workOrder.Work_order_no, workOrder.Op_number, workOrder.Manufact_order_line_no, strWarehouseLocation)
@@ -264,7 +264,7 @@ Public Class FensavoStepperReportQuantity
 
     Private Function get_SF240_warehouselocation(company_id As String, machine_id As String) As String
         Dim form As New frmEmpty_user_control_form
-        Dim usercontrol As New ucSF240(strMachine_id)
+        Dim usercontrol As New ucSF240(machine_id)
 
         Try
             form.Text = tlFensavo.Tl(2581)
