@@ -154,6 +154,30 @@ Public Class DashboardTests
         Assert.Equal(7, CInt(query1.EditValue))
     End Sub
 
+    <Fact>
+    Public Sub A_pdf_tile_shows_the_document_its_query_names()
+        ' One pdf tile whose query answers with the path of a small document.
+        Dim pdf As String = Path.Combine(workFolder, "report.pdf")
+        File.WriteAllText(pdf, "%PDF-1.4 1 0 obj << /Type /Page >> endobj %%EOF")
+        WriteTable(dataFolder, "fensavo_load_selected_dashboard_objects_16_1_35", "t", {"record_no", "name", "object_type", "description", "machine_id", "username", "sql_id", "update_frequency", "dashboard_panel", "dashboard_layer_1", "dashboard_layer_2", "dashboard_layer_3", "dashboard_layer_4", "dashboard_layer_5"},
+                   {21, "Report", "pdf_viewer", "report", "M1", "demo", 5, 10, DBNull.Value, True, False, False, False, False})
+        WriteTable(dataFolder, "fensavo_execute_sql_overview_text", "t", {"path"}, {pdf})
+        Directory.CreateDirectory(Path.Combine(workFolder, "Dashboard"))
+        File.WriteAllText(Path.Combine(workFolder, "Dashboard", "fensavo_dashboard_ini.txt"), "1%standin-key-1%http://127.0.0.1:" & port & "/localws/Service1.asmx%M1%1" & Environment.NewLine)
+        server = StandInBackend.Start(port, dataFolder)
+        UiThread.UseThisThread()
+        Dim dashboard As New Global.dratenex.frmDashboard("", 0, False, -1, True)
+        shown.Add(dashboard)
+        dashboard.Show()
+
+        Dim document As DevExpress.XtraPdfViewer.PdfViewer = Nothing
+        WaitFor(Function()
+                    If Viewer(dashboard, "pdf_viewer") IsNot Nothing AndAlso Member(Viewer(dashboard, "pdf_viewer"), "ucObject") IsNot Nothing Then document = DirectCast(Member(Member(Viewer(dashboard, "pdf_viewer"), "ucObject"), "PdfViewer"), DevExpress.XtraPdfViewer.PdfViewer)
+                    Return document IsNot Nothing AndAlso document.IsDocumentOpened
+                End Function, 60)
+        Assert.Equal(File.ReadAllBytes(pdf), document.DocumentBytes)
+    End Sub
+
     Private Shared Function Viewer(dashboard As Form, type As String) As Global.dratenex.frmDashboard_object_viewer
         Return dashboard.MdiChildren.OfType(Of Global.dratenex.frmDashboard_object_viewer)().FirstOrDefault(Function(v) v.strType = type)
     End Function
