@@ -69,9 +69,10 @@ Public Class ucERP_transfer_retry
 
     Private Sub bgwLoad_records_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoad_records.DoWork
         Try
-            ' If the call throws, the previously cached records stay in place.
+            ' If the call throws, the cached records are cleared so the grid shows no older list.
             retry_records = objws.fensavo_get_object_import_json_files(StrCompany_id, StrCompany_key, "", "", "", "")
         Catch ex As Exception
+            retry_records = Nothing
             logg("exception occured in ucERP_transfer_retry - bgwLoad_records_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
         End Try
     End Sub
@@ -82,6 +83,10 @@ Public Class ucERP_transfer_retry
 
     Private Sub LoadDataToGrid()
         Try
+            If dsRetry_records Is Nothing Then
+                gcRetry_grid.DataSource = Nothing
+                Exit Sub
+            End If
             gcRetry_grid.DataSource = retry_records.Tables(0)
             ' The default column set applies only when no saved layout was loaded. Captions are
             ' translated either way.
