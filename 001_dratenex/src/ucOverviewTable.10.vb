@@ -90,9 +90,8 @@ Partial Public Class ucOverviewTable
                     End Select
                 End If
                 ' The marker file is read from the images folder under the current working
-                ' directory, not the executable's folder. For Overview "2" one Image per file is
-                ' loaded once and reused; otherwise a new Image is created each time the
-                ' grid asks for this cell. If the file cannot be found there, FromFile throws, the
+                ' directory, not the executable's folder. One Image per file is loaded once and
+                ' reused. If the file cannot be found there, FromFile throws, the
                 ' catch below logs it, and the cell gets no image.
                 If e.Column.FieldName = "unbound_a_percent_without_cavity_reduction_image" Then
                     Select Case usFensavo.Overview
@@ -103,11 +102,11 @@ Partial Public Class ucOverviewTable
                                 ' shows yellow. With yellow 60 and green 85, a value of 60 is red,
                                 ' 70 and 85 are yellow, and 86 is green.
                                 If dr.Row("p_today_wocr") <= dr.Row("speed_deviation_yellow_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
                                 ElseIf dr.Row("p_today_wocr") >= dr.Row("speed_deviation_yellow_limit") AndAlso dr.Row("p_today_wocr") <= dr.Row("speed_deviation_green_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
                                 Else
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
                                 End If
                             End If
                         Case "2"
@@ -123,21 +122,21 @@ Partial Public Class ucOverviewTable
                         Case "3"
                             If dr.Row.Table.Columns.Contains("p_24h_wocr") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_yellow_limit") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_green_limit") Then
                                 If dr.Row("p_24h_wocr") <= dr.Row("speed_deviation_yellow_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
                                 ElseIf dr.Row("p_24h_wocr") >= dr.Row("speed_deviation_yellow_limit") AndAlso dr.Row("p_24h_wocr") <= dr.Row("speed_deviation_green_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
                                 Else
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
                                 End If
                             End If
                         Case "4"
                             If dr.Row.Table.Columns.Contains("p_today_calendar_wocr") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_yellow_limit") AndAlso dr.Row.Table.Columns.Contains("speed_deviation_green_limit") Then
                                 If dr.Row("p_today_calendar_wocr") <= dr.Row("speed_deviation_yellow_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_red.jpg")
                                 ElseIf dr.Item("p_today_calendar_wocr") >= dr.Row("speed_deviation_yellow_limit") AndAlso dr.Item("p_today_calendar_wocr") <= dr("speed_deviation_green_limit") Then
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_yellow.jpg")
                                 Else
-                                    e.Value = Image.FromFile(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
+                                    e.Value = get_marker_image(IO.Directory.GetCurrentDirectory() & "\images\" & "priority_green.jpg")
                                 End If
                             End If
                     End Select
