@@ -17,7 +17,7 @@ Public Class ucRunningOrdersOverview
             ucOverview = New ucOverviewTable(ucOverviewTable.OVERVIEW_STANDARD, "running_orders_overview_" & recordNo.ToString)
             ucOverview.Dock = DockStyle.Fill
             Controls.Add(ucOverview)
-
+            success = True
         Catch ex As Exception
             logg("Exception occured in ucOverview - Initialize, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             success = False
