@@ -140,6 +140,29 @@ Public Class AdminTests
         Assert.All(events, Sub(l) Assert.Contains("event_type=""UpdateMachineStopReasons """, l))
     End Sub
 
+    <Fact>
+    Public Sub An_edited_document_link_keeps_its_tool_when_updated()
+        WriteTable(dataFolder, "fensavo_get_tools_3_0_D", "object_tools", {"tool_id", "tool_description"}, New Object() {"T1", "Mould one"})
+        WriteTable(dataFolder, "fensavo_get_manually_linked_docs", "object_document_links", {"record_no", "company_id", "document_description", "document_link", "tool_id", "multi_condition_record_link", "notify_on_change", "web_address", "from_date", "to_date", "wildcard", "view_order"}, New Object() {4, "1", "Drawing", "drawing.pdf", "T1", 9, False, "", DBNull.Value, DBNull.Value, False, 0})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_conditions.txt"), "true")
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiManually_linked_documents2"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucManual_doc_links")
+        Dim tool As DevExpress.XtraEditors.GridLookUpEdit = DirectCast(Member(panel, "gleTool_id"), DevExpress.XtraEditors.GridLookUpEdit)
+        Dim links As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(panel, "gvMan_linked_documents"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() tool.Properties.DataSource IsNot Nothing AndAlso links.RowCount = 1)
+        Pump(1)
+
+        ' Edit on the link to tool T1, then Update with nothing changed.
+        links.FocusedRowHandle = 0
+        links.SelectRow(0)
+        DirectCast(Member(panel, "btnEdit"), Button).PerformClick()
+        DirectCast(Member(panel, "btnUpdate"), Button).PerformClick()
+        Dim update As String = Sql()
+        Assert.StartsWith("update object_document_links ", update)
+        Assert.Contains(", tool_id = 'T1', ", update)
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.
