@@ -750,6 +750,7 @@ Partial Public Class ucInternal_activity_checklist_admin
                 ' ShowDialog blocks until the dialog closes, so the checklist reload below sees
                 ' any rename made in it.
                 FormChecklist.ShowDialog()
+                FormChecklist.Dispose()
 
                 load_checklist()
 
@@ -790,6 +791,7 @@ Partial Public Class ucInternal_activity_checklist_admin
                 ' from the source.
                 FormChecklist.copy(checklist_id, Name & " - " & tlFensavo.Tl(4930))
                 FormChecklist.ShowDialog()
+                FormChecklist.Dispose()
 
                 ' The checklist combo is reloaded after the copy dialog closes so that the new
                 ' checklist is listed.
