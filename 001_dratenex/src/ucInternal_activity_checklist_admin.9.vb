@@ -215,11 +215,11 @@ Partial Public Class ucInternal_activity_checklist_admin
 
     Private Sub tbxScan_directory_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles tbxScan_directory.ButtonClick
         Try
-            Dim [of] As New System.Windows.Forms.OpenFileDialog
+            Dim [of] As New System.Windows.Forms.FolderBrowserDialog
             [of].ShowDialog()
-            ' A cancelled dialog leaves FileName empty, so the existing path is kept.
-            If Len(Trim([of].FileName)) > 0 Then
-                tbxScan_directory.Text = [of].FileName
+            ' A cancelled dialog leaves SelectedPath empty, so the existing path is kept.
+            If Len(Trim([of].SelectedPath)) > 0 Then
+                tbxScan_directory.Text = [of].SelectedPath
             End If
         Catch ex As Exception
             logg("Errors occurred in tbxScan_directory_ButtonClick, message : " & ex.Message)
