@@ -45,6 +45,7 @@ Partial Public Class ucInternal_activity_checklist_admin
 
         Catch ex As Exception
             logg("Exception in ucInternal_activity_checklist_admin - btnDelete_Click, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(281))
         End Try
     End Sub
 
