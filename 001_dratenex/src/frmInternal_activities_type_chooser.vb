@@ -173,7 +173,7 @@ Public Class frmInternal_activities_type_chooser
                         typeAdded = True
                     End If
                 Catch ex As Exception
-
+                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click type_id, message: " & ex.Message)
                 End Try
             Next
 
@@ -189,7 +189,7 @@ Public Class frmInternal_activities_type_chooser
                         machineAdded = True
                     End If
                 Catch ex As Exception
-
+                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click machine_id, message: " & ex.Message)
                 End Try
             Next
 
