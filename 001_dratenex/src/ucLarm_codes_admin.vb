@@ -476,9 +476,9 @@ Public Class ucLarm_codes_admin
         Try
             If gvLarm_codes.SelectedRowsCount = 1 Then 'Only one row can be selected
                 Dim row_handle As Integer = gvLarm_codes.GetSelectedRows()(0)
-                intRecord_no = IIf(IsDBNull(gvLarm_codes.GetRowCellValue(row_handle, "record_no")) = True, -1, gvLarm_codes.GetRowCellValue(row_handle, "record_no"))
+                Dim intDelete_record_no As Integer = IIf(IsDBNull(gvLarm_codes.GetRowCellValue(row_handle, "record_no")) = True, -1, gvLarm_codes.GetRowCellValue(row_handle, "record_no"))
                 If MsgBox(tlFensavo.Tl(2403), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, tlFensavo.Tl(2598)) = MsgBoxResult.Yes Then 'Vill du verkligen radera?..Administration
-                    If objwsAdmin.fensavo_remove_larm_code(StrCompany_id, StrCompany_key, intRecord_no) Then
+                    If objwsAdmin.fensavo_remove_larm_code(StrCompany_id, StrCompany_key, intDelete_record_no) Then
                         clear()
                         load_alarm_codes()
                     Else
