@@ -469,6 +469,7 @@ Public Class ucLarm_codes_admin
             End If
         Catch ex As Exception
             logg("Exception in ucLarm_codes_admin - btnUpdate_click, message: " & ex.Message)
+            MsgBox(tlFensavo.Tl(3431) & " " & tlFensavo.Tl(2598) & ".", MsgBoxStyle.Information, tlFensavo.Tl(2598))
         End Try
     End Sub
 
