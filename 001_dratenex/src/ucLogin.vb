@@ -54,8 +54,8 @@ Public Class ucLogin
         End Get
         Set(value As String)
             strApp_logging_in = value
-            ' Only the lowercase value "etouch" hides Cancel.
-            If strApp_logging_in = "etouch" Then
+            ' The eTouch form passes "eTouch"; its login tab shows no Cancel.
+            If strApp_logging_in = "eTouch" Then
                 btnLogin_cancel.Visible = False
             End If
         End Set
