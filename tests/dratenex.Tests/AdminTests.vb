@@ -163,6 +163,25 @@ Public Class AdminTests
         Assert.Contains(", tool_id = 'T1', ", update)
     End Sub
 
+    <Fact>
+    Public Sub An_each_hour_schedule_is_sent_with_its_start_time()
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiInternal_activities_schema"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucInternal_activity_schedule")
+        DirectCast(Member(panel, "tbxDescription"), Control).Text = "Hourly oil check"
+        DirectCast(Member(panel, "cbxType"), ComboBox).SelectedIndex = 2
+        DirectCast(Member(panel, "cbxFrequency"), ComboBox).SelectedIndex = 2
+        DirectCast(Member(panel, "tbxAmount_frequency"), Control).Text = "2"
+        DirectCast(Member(panel, "dtpFrequency_start_time"), DateTimePicker).Value = New Date(2026, 3, 2, 6, 30, 0)
+
+        ' Save new: the time-frequency schedule, each hour from 06:30, every 2 hours.
+        DirectCast(Member(panel, "btnSave_new"), Button).PerformClick()
+        Dim create As String = Journal(dataFolder).Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Last(Function(l) l.Contains(".fensavo_create_internal_activity_schema_15_2_85("))
+        Assert.Contains("description=""Hourly oil check"", type=""TIME_FREQUENCY"", ", create)
+        Assert.Contains("""EACH_HOUR"", ", create)
+        Assert.Contains("[""2026-03-02 06:30:00""]", create)
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.
