@@ -126,7 +126,7 @@ Partial Public Class frmAttention
                     .header_size = IIf(IsDBNull(dRowGauge("header_size")), 12, dRowGauge("header_size"))
                     ' Defaults are Tahoma at size 20 when font name or size is DBNull. header_size
                     ' has its own default of 12.
-                    .header_font = test_font(IIf(dRowGauge("header_underline") = True, True, False), IIf(dRowGauge("header_bold") = True, True, False), IIf(dRowGauge("header_italics") = True, True, False), IIf(IsDBNull(dRowGauge("header_font")), "Tahoma", dRowGauge("header_font")), IIf(IsDBNull(dRowGauge("header_fontsize")), 20, dRowGauge("header_fontsize")))
+                    .header_font = test_font(If(IsDBNull(dRowGauge("header_underline")), False, IIf(dRowGauge("header_underline") = True, True, False)), If(IsDBNull(dRowGauge("header_bold")), False, IIf(dRowGauge("header_bold") = True, True, False)), If(IsDBNull(dRowGauge("header_italics")), False, IIf(dRowGauge("header_italics") = True, True, False)), IIf(IsDBNull(dRowGauge("header_font")), "Tahoma", dRowGauge("header_font")), IIf(IsDBNull(dRowGauge("header_fontsize")), 20, dRowGauge("header_fontsize")))
 
                     .number_of_decimals_shown = IIf(IsDBNull(dRowGauge("number_of_decimals_shown")), 0, dRowGauge("number_of_decimals_shown"))
 
