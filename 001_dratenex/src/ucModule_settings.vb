@@ -3,7 +3,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class ucModule_settings
 #Region "Variables, Objects and Properties"
     ''' <summary>
-    ''' This is set by Edit and by a confirmed Delete, and EmptyModuleSettings sets it back to -1.
+    ''' This is set by Edit, and EmptyModuleSettings sets it back to -1.
     ''' Update sends nothing while it holds -1.
     ''' </summary>
     Dim intSelected_record_no As Integer = -1
@@ -360,10 +360,9 @@ Public Class ucModule_settings
             If rowview IsNot Nothing Then
                 answer = MsgBox(tlFensavo.Tl(4563), vbYesNo, tlFensavo.Tl(1981)) 'Vill du radera?
                 If answer = vbYes Then
-                    intSelected_record_no = rowview("record_no")
                     ' The reload and reset run whether or not the delete succeeded. The failure
                     ' message comes after them.
-                    Dim boolDeleted_from_table As Boolean = objwsAdmin.fensavo_delete_module_settings(StrCompany_id, StrCompany_key, intSelected_record_no)
+                    Dim boolDeleted_from_table As Boolean = objwsAdmin.fensavo_delete_module_settings(StrCompany_id, StrCompany_key, CInt(rowview("record_no")))
                     DataManager.loadData(clsData.enmDataType.ModuleSettings, True)
                     EmptyModuleSettings()
                     If boolDeleted_from_table = False Then
