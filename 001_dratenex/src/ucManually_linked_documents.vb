@@ -578,7 +578,7 @@ Public Class ucManually_linked_documents
             Try
                 strTool = CStr(IIf(IsNothing(gleTool_id.GetSelectedDataRow.Item("tool_id")), "", gleTool_id.GetSelectedDataRow.Item("tool_id"))).Replace("'", "''")
             Catch ex As Exception
-                strTool = Trim(gleTool_id.Text).Replace("'", "''")
+                strTool = Trim(Convert.ToString(gleTool_id.EditValue)).Replace("'", "''")
             End Try
             bolNotify_on_change = ceNotify_on_change.Checked
             strFrom_date = Format(dtFrom_date.DateTime, "yyyy-MM-dd")
