@@ -166,7 +166,7 @@ Public Class ucInternal_activity_machine
                 End If
             End If
         Catch ex As Exception
-            logg("Exception in frmInternal_activities_type_chooser - load_cbx_machines, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
+            logg("Exception in ucInternal_activity_machine - load_cbx_machines, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
         End Try
 
     End Sub
@@ -197,7 +197,7 @@ Public Class ucInternal_activity_machine
 
                 Catch ex As Exception
                     ' A failing item skips only its own write and separator, and the loop goes on.
-                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click type_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
+                    logg("Exception in ucInternal_activity_machine - btnUpdate_Click type_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
                     Continue For
                 End Try
             Next
@@ -212,7 +212,7 @@ Public Class ucInternal_activity_machine
                         machine_id &= ";"
                     End If
                 Catch ex As Exception
-                    logg("Exception in frmInternal_activities_type_chooser - btnOk_Click machine_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
+                    logg("Exception in ucInternal_activity_machine - btnUpdate_Click machine_id, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
                     Continue For
                 End Try
             Next

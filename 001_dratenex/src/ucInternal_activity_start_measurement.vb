@@ -23,7 +23,7 @@ Public Class ucInternal_activity_start_measurement
     ''' </summary>
     Dim last_received_event As Integer = -1
     ''' <summary>
-    ''' Guards CurrentState and last_received_event between the worker thread and the UI thread.
+    ''' Guards the poll's check-and-set of CurrentState and last_received_event against an abort.
     ''' </summary>
     Private ReadOnly state_lock As New Object()
 

@@ -7,8 +7,8 @@ Partial Public Class ucProcess_value_limits_admin
     
     ''' <summary>
     ''' Copies every column of the single selected limit row into the edit controls and sets
-    ''' intRecord_no. NULL columns get fixed fallbacks. Any failure is logged and is not shown to
-    ''' the user.
+    ''' intRecord_no. NULL columns get fixed fallbacks. Any failure is logged and shown to the
+    ''' user, and intRecord_no is set back to -1.
     ''' </summary>
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
         Try
