@@ -173,15 +173,7 @@ Public Class ucFactory_user_control
                 mouse_y_pos = Cursor.Position.Y - ParentForm.Top
             ElseIf e.Button = MouseButtons.Right Then
                 drag = False
-                ' As in ToggleMaximizeNormal, right-click rebuilds the default bottom buttons.
-                If ParentForm.WindowState = FormWindowState.Normal Then
-                    ParentForm.WindowState = FormWindowState.Maximized
-                Else
-                    ParentForm.WindowState = FormWindowState.Normal
-                End If
-                If FensavoUserControl IsNot Nothing AndAlso (FensavoUserControl.BottomButtons Is Nothing OrElse FensavoUserControl.BottomButtons.Type <> FensavoButtonCollection.ButtonType.CustomButtons) Then
-                    SetDefaultBottomButtons()
-                End If
+                ToggleMaximizeNormal()
             End If
 
         Catch ex As Exception

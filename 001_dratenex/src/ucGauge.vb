@@ -818,14 +818,6 @@ Public Class ucGauge
                         show_style_chooser()
                     Case "FAILED"
                         MsgBox(tlFensavo.Tl(3660), MsgBoxStyle.Exclamation, "Fensavo")
-                        bolUpdate_smart_slide = True
-                        Exit Sub
-                    Case "CANCELLED"
-                        bolUpdate_smart_slide = True
-                        Exit Sub
-                    Case Else
-                        bolUpdate_smart_slide = True
-                        Exit Sub
                 End Select
             Catch ex As Exception
                 logg("Errors occurred in gcDigital_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")

@@ -508,7 +508,7 @@ Public Class ucGraphical_history_by_hour
                     ' The key is the date and a two-digit hour, e.g. "20240107_09". Rows with the
                     ' same date and hour are summed. Label rows follow the string order of these
                     ' keys in sortListDates, which is their time order.
-                    Dim strDate_hour As String = strTrans_time.ToString("yyyyMMdd") & "_" & IIf(strTrans_time.Hour < 10, "0" & strTrans_time.Hour.ToString, strTrans_time.Hour.ToString)
+                    Dim strDate_hour As String = strTrans_time.ToString("yyyyMMdd_HH")
                     Dim strTime As String = IIf(strTrans_time.Hour < 10, "0" & strTrans_time.Hour.ToString, strTrans_time.Hour.ToString)
 
                     If dictCycles.ContainsKey(strDate_hour) Then

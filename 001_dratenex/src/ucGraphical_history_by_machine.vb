@@ -163,12 +163,9 @@ Public Class ucGraphical_history_by_machine
         Try
             ' The logo replaces the designer caption image only when StrCompany_id matches. A
             ' missing or unreadable file throws, which is swallowed, leaving the designer image.
-            imgBz_logo = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\images\bz_32_32.png")
-            If StrCompany_id = "1001" AndAlso Not IsNothing(imgBz_logo) Then
+            If StrCompany_id = "1001" Then
+                imgBz_logo = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory & "\images\bz_32_32.png")
                 gcTitle.CaptionImageOptions.Image = imgBz_logo
-            ElseIf imgBz_logo IsNot Nothing Then
-                imgBz_logo.Dispose()
-                imgBz_logo = Nothing
             End If
         Catch ex As Exception
 

@@ -692,8 +692,7 @@ Public Class ucGraphical_history_by_machine_detail
             jsData.AddValue("end_time", Format(IIf(dtEnd_time > Now, Now, dtEnd_time), "yyyy-MM-dd HH:mm:ss"))
             rv = jsData.Execute()
             ' Replaced even when call_code is non-zero; the failure is only logged.
-            dsData_source = rv.GetReturnValue
-            bolDS_converted = False
+            data_source = rv.GetReturnValue
 
             If rv.call_code <> 0 Then
                 logg("ucGraphical_history_machine_detail bgwData_loader.DoWork : Failed to fetch graph-data, message : " & rv.call_message)
@@ -705,7 +704,6 @@ Public Class ucGraphical_history_by_machine_detail
                 Call export_ds(dsData_source, 10)
             End If
 
-            objws.Timeout = iTimeout
         Catch ex As Exception
             logg("Errors occurred in bgwData_loader_DoWork, message : " & ex.Message)
         Finally

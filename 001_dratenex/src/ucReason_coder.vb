@@ -302,6 +302,7 @@ Public Class ucReason_coder
 
             Select Case enmMode
                 Case ModeEnum.Performance
+                    Dim lisPending As List(Of KeyValuePair(Of String, DataSet))
                     SyncLock dictReason_codes
                         For Each dr As DataRow In dsReasons.Tables(0).Rows
                             ' The rows can belong to several machines, and each machine has its own
@@ -311,15 +312,12 @@ Public Class ucReason_coder
                                 dictReason_codes.Add(strMachine_id, Nothing)
                             End If
                         Next
+                        lisPending = dictReason_codes.ToList()
                     End SyncLock
 
                     ' dictReason_codes persists across reloads. A Nothing value marks a machine
                     ' not fetched yet, so each machine is requested from the service only once.
                     ' ToList lets entries be replaced while looping.
-                    Dim lisPending As List(Of KeyValuePair(Of String, DataSet))
-                    SyncLock dictReason_codes
-                        lisPending = dictReason_codes.ToList()
-                    End SyncLock
                     For Each kvp As KeyValuePair(Of String, DataSet) In lisPending
                         If kvp.Value Is Nothing Then
                             Dim dsFetched As DataSet = objws.fensavo_get_machine_specific_performance_codes(StrCompany_id, StrCompany_key, kvp.Key)

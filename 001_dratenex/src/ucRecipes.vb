@@ -19,7 +19,6 @@ Public Class ucRecipes
     ''' A value of -1 means no record is chosen, and Update then does nothing.
     ''' </summary>
     Private selected_record_no As Integer = -1
-    Private load_error As Exception = Nothing
 
     Public Sub New()
         ' This call is required by the designer.
@@ -50,21 +49,16 @@ Public Class ucRecipes
     ''' load_completed.
     ''' </summary>
     Private Sub load_data() Handles bgwDataloader.DoWork
-        load_error = Nothing
-        Try
-            dsRecipes = objwsAdmin.fensavo_get_recipes(StrCompany_id, StrCompany_key)
-            dsPart_type = objwsAdmin.fensavo_get_part_type(StrCompany_id, StrCompany_key)
-            dsParts = objwsAdmin.fensavo_get_part_list_3_0_K(StrCompany_id, StrCompany_key)
-            dsMachines = objws.fensavo_get_available_machines_15_2_18(StrCompany_id, StrCompany_key)
-        Catch ex As Exception
-            load_error = ex
-        End Try
+        dsRecipes = objwsAdmin.fensavo_get_recipes(StrCompany_id, StrCompany_key)
+        dsPart_type = objwsAdmin.fensavo_get_part_type(StrCompany_id, StrCompany_key)
+        dsParts = objwsAdmin.fensavo_get_part_list_3_0_K(StrCompany_id, StrCompany_key)
+        dsMachines = objws.fensavo_get_available_machines_15_2_18(StrCompany_id, StrCompany_key)
     End Sub
 
-    Private Sub load_completed() Handles bgwDataloader.RunWorkerCompleted
+    Private Sub load_completed(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwDataloader.RunWorkerCompleted
         Try
-            If Not load_error Is Nothing Then
-                logg("error in ucRecipes - load_data, message: " & load_error.Message)
+            If Not e.Error Is Nothing Then
+                logg("error in ucRecipes - load_data, message: " & e.Error.Message)
             End If
             If (ds_is_valid(dsRecipes)) Then
                 gcRecipes.DataSource = dsRecipes.Tables(0)

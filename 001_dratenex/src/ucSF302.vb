@@ -645,9 +645,7 @@ Public Class ucSF302
                 arlWo_start_res.Add(objRes)
                 Dim dtrFailed As DataRow = CType(arlWO_to_start(0), DataRow)
                 dtrFailed("start_status") = "[" & objRes.strRes & "]"
-                For Each i As Integer In gvStart_wo.GetSelectedRows()
-                    If gvStart_wo.GetDataRow(i) Is dtrFailed Then gvStart_wo.UnselectRow(i)
-                Next
+                deselect_row(dtrFailed)
                 Exit Try
             End If
             arlWo_start_res.Add(objRes)

@@ -5,7 +5,6 @@ Public Class ucTool_structures
     Private WithEvents lhLayout_handler As Layout_Handler
     Private dsTool_structures As DataSet
     Private dsTools As DataSet
-    Private exLoad_error As Exception
     Sub New()
         MyBase.New()
         InitializeComponent()
@@ -38,24 +37,19 @@ Public Class ucTool_structures
     ''' RunWorkerCompleted.
     ''' </summary>
     Private Sub bgwLoader_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoader.DoWork
-        exLoad_error = Nothing
-        Try
-            dsTool_structures = objwsAdmin.fensavo_get_tool_structures(StrCompany_id, StrCompany_key)
-            dsTools = objws.fensavo_get_tools_3_0_C(StrCompany_id, StrCompany_key)
-        Catch ex As Exception
-            exLoad_error = ex
-        End Try
+        dsTool_structures = objwsAdmin.fensavo_get_tool_structures(StrCompany_id, StrCompany_key)
+        dsTools = objws.fensavo_get_tools_3_0_C(StrCompany_id, StrCompany_key)
     End Sub
 
     ''' <summary>
     ''' Runs on the UI thread. The grid is bound before the layout is restored so its columns exist,
     ''' and the combos are refilled only after that.
     ''' </summary>
-    Private Sub bgwLoader_RunWorkerCompleted() Handles bgwLoader.RunWorkerCompleted
+    Private Sub bgwLoader_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoader.RunWorkerCompleted
         Try
-            If exLoad_error IsNot Nothing Then
-                logg("Exception in ucTool_structures - bgwLoader_DoWork, message: " & exLoad_error.Message)
-                MsgBox(exLoad_error.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(3977))
+            If e.Error IsNot Nothing Then
+                logg("Exception in ucTool_structures - bgwLoader_DoWork, message: " & e.Error.Message)
+                MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, tlFensavo.Tl(3977))
                 Exit Sub
             End If
             update_view()
