@@ -65,19 +65,17 @@ Public Class ucSF288
                 ' Only the first row of tblRes is read.
                 iAvailable_cavities = ds.Tables("tblRes").Rows(0).Item("tool_cavities")
             End If
-            ' Zero also covers an invalid or empty reply, since the field keeps its starting
-            ' value; the operator is warned but the panel still opens.
-            If iAvailable_cavities = 0 Then
-                MsgBox(tlFensavo.Tl(6043), MsgBoxStyle.Critical, tlFensavo.Tl(756))
-            End If
-            ' [X] becomes the available count and [Y] a line break.
-            strText = tlFensavo.Tl(6042).Replace("[X]", iAvailable_cavities.ToString).Replace("[Y]", vbNewLine) ' Se inserirà fino a n cavità:
-            lblInfo.Text = strText
         Catch ex As Exception
             logg("Errors occurred in ucSF288, load_info_text, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
-            MsgBox(tlFensavo.Tl(6043), MsgBoxStyle.Critical, tlFensavo.Tl(756))
-            lblInfo.Text = tlFensavo.Tl(6042).Replace("[X]", iAvailable_cavities.ToString).Replace("[Y]", vbNewLine)
         End Try
+        ' Zero also covers an invalid or empty reply and a failed call, since the field keeps its
+        ' starting value; the operator is warned but the panel still opens.
+        If iAvailable_cavities = 0 Then
+            MsgBox(tlFensavo.Tl(6043), MsgBoxStyle.Critical, tlFensavo.Tl(756))
+        End If
+        ' [X] becomes the available count and [Y] a line break.
+        strText = tlFensavo.Tl(6042).Replace("[X]", iAvailable_cavities.ToString).Replace("[Y]", vbNewLine) ' Se inserirà fino a n cavità:
+        lblInfo.Text = strText
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click

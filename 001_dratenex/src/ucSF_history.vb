@@ -63,17 +63,17 @@ Public Class ucSF_history
     End Sub
 
     Private Sub load_records()
-        Try
-
-            ' The overlay is shown only when no load is running, so one handle is kept per load.
-            If Not bgwLoad_records.IsBusy Then splashHandle = ShowProgressPanel()
-        Catch ex As Exception
-
-        End Try
         If bgwLoad_records.IsBusy Then
             bolReload_pending = True
             Exit Sub
         End If
+        Try
+
+            ' The overlay is shown only when no load is running, so one handle is kept per load.
+            splashHandle = ShowProgressPanel()
+        Catch ex As Exception
+
+        End Try
         bgwLoad_records.RunWorkerAsync()
     End Sub
 
