@@ -89,10 +89,10 @@ Public Class ucWeb_eTouch
             While check_new_file = True
                 ' A counter is appended after extention, e.g. <timestamp>_temp_download0, then
                 ' download1, until a name with no existing file is found.
-                directory_name = IO.Directory.GetCurrentDirectory & "\user_files\" & Format(Now, "yyyy-MM-dd HH:mm:ss").Replace(":", "").Replace(" ", "") & "_temp_" & extention & i.ToString
-                ' Spaces and dashes are stripped from the whole path, directory part included, and
+                directory_name = IO.Directory.GetCurrentDirectory & "\user_files\" & (Format(Now, "yyyy-MM-dd HH:mm:ss").Replace(":", "").Replace(" ", "") & "_temp_" & extention & i.ToString).Replace(" ", "").Replace("-", "")
+                ' Spaces and dashes are stripped from the file name part only, and
                 ' the name always ends in .pdf whatever extention is.
-                directory_name = directory_name.Replace(" ", "").Replace("-", "") & ".pdf"
+                directory_name = directory_name & ".pdf"
                 If IO.File.Exists(directory_name) = False Then
                     check_new_file = False
                 End If
@@ -121,9 +121,9 @@ Public Class ucWeb_eTouch
         Try
             ' SendKeys delivers keys to whichever control has focus, so the browser must hold
             ' focus first or the key would go to the button just tapped.
-            While browser.Focused = False
+            If browser.ContainsFocus = False Then
                 browser.Focus()
-            End While
+            End If
 
             SendKeys.Send("{PGUP}")
         Catch
@@ -153,9 +153,9 @@ Public Class ucWeb_eTouch
 
     Private Sub btnZoom_out_Click(sender As Object, e As EventArgs) Handles btnZoom_out.Click
         Try
-            While browser.Focused = False
+            If browser.ContainsFocus = False Then
                 browser.Focus()
-            End While
+            End If
             ' Ctrl plus keypad minus asks the browser to zoom out. Ctrl plus keypad plus zooms in.
             SendKeys.Send("^{SUBTRACT}")
         Catch
@@ -164,9 +164,9 @@ Public Class ucWeb_eTouch
 
     Private Sub btnZoom_in_Click(sender As Object, e As EventArgs) Handles btnZoom_in.Click
         Try
-            While browser.Focused = False
+            If browser.ContainsFocus = False Then
                 browser.Focus()
-            End While
+            End If
             SendKeys.Send("^{ADD}")
         Catch
         End Try
@@ -174,9 +174,9 @@ Public Class ucWeb_eTouch
 
     Private Sub btnScroll_down_Click(sender As Object, e As EventArgs) Handles btnScroll_down.Click
         Try
-            While browser.Focused = False
+            If browser.ContainsFocus = False Then
                 browser.Focus()
-            End While
+            End If
             SendKeys.Send("{PGDN}")
         Catch
         End Try
