@@ -48,8 +48,8 @@ Public Class uceTouch_Documentviewer
         machine_id = pmachine_id
 
         ' Add any initialization after the InitializeComponent() call.
-        set_data_source()
         set_sf_status()
+        set_data_source()
 
         lhLayout_handler = New Layout_Handler(gcDocuments)
         ' The layout owner combines company and machine id, so each machine keeps its own stored
@@ -348,7 +348,11 @@ Public Class uceTouch_Documentviewer
                             'Interrogate shortcut for targetlocation
                             strShortcut_target = IWmyLink.TargetPath
 
-                            System.Diagnostics.Process.Start(Microsoft.VisualBasic.Right(strShortcut_target, 3))
+                            bolShortcut_has_target = (strShortcut_target <> "")
+
+                            If bolShortcut_has_target Then
+                                System.Diagnostics.Process.Start(strShortcut_target)
+                            End If
 
                             If bolShortcut_has_target = False Then
 
@@ -758,40 +762,42 @@ Public Class uceTouch_Documentviewer
             End If
 
             'Validate wildcards and add the matches to the grid
-            For Each dr As DataRow In dsManually_linked_documents.Tables(0).Rows
+            If dsManually_linked_documents.Tables.Count > 0 Then
+                For Each dr As DataRow In dsManually_linked_documents.Tables(0).Rows
 
-                ' A DBNull wildcard flag counts as False.
-                If IIf(IsDBNull(dr("wildcard")) = True, False, dr("wildcard")) Then
+                    ' A DBNull wildcard flag counts as False.
+                    If IIf(IsDBNull(dr("wildcard")) = True, False, dr("wildcard")) Then
 
-                    Dim fi_files As New List(Of System.IO.FileInfo)
+                        Dim fi_files As New List(Of System.IO.FileInfo)
 
-                    ' The flag is reset for each link, so one failed pattern does not mark the
-                    ' next one invalid.
-                    bolError_checking_wildccards = False
-                    Try
-                        'If the link contains more than one wildcard, "get_files" will throw an exception
-                        fi_files = FindFiles(dr("document_link").ToString)
-                    Catch ex As Exception
-                        bolError_checking_wildccards = True
-                    End Try
+                        ' The flag is reset for each link, so one failed pattern does not mark the
+                        ' next one invalid.
+                        bolError_checking_wildccards = False
+                        Try
+                            'If the link contains more than one wildcard, "get_files" will throw an exception
+                            fi_files = FindFiles(dr("document_link").ToString)
+                        Catch ex As Exception
+                            bolError_checking_wildccards = True
+                        End Try
 
-                    'If zero matches are found, the link is invalid
-                    For Each fi In fi_files
-                        ' An invalid row is added only when the search throws. A search that
-                        ' returns no files adds no row.
-                        If bolError_checking_wildccards = False Then
-                            add_wildcard_filematch(fi)
+                        'If zero matches are found, the link is invalid
+                        For Each fi In fi_files
+                            ' An invalid row is added only when the search throws. A search that
+                            ' returns no files adds no row.
+                            If bolError_checking_wildccards = False Then
+                                add_wildcard_filematch(fi)
+                            End If
+
+                        Next
+
+                        If bolError_checking_wildccards = True Then
+                            add_invalid_file(dr)
                         End If
 
-                    Next
-
-                    If bolError_checking_wildccards = True Then
-                        add_invalid_file(dr)
                     End If
 
-                End If
-
-            Next
+                Next
+            End If
 
             ' Binding happens once, after every source has been added.
             gcDocuments.DataSource = dtData_source
