@@ -56,7 +56,7 @@ Public Class Form1
         Dim strWS_inparameter As String = ""
         logg("Starting Program. ")
         strSource_file = Directory.GetCurrentDirectory() & "\dratenex.zip"
-        If Trim(company_id) = "xe""" Then
+        If Trim(company_id) = "" Then
             company_id = "1001"
         End If
         Try
