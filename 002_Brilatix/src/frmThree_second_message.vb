@@ -144,8 +144,8 @@ Public Class frmThree_second_message
                 lblMessage.BringToFront()
 
             Else
-                tlpThree_second_message.RowStyles.Add(New ColumnStyle(SizeType.Percent, 15))
-                tlpThree_second_message.RowStyles.Add(New ColumnStyle(SizeType.Percent, 85))
+                tlpThree_second_message.RowStyles.Add(New RowStyle(SizeType.Percent, 15))
+                tlpThree_second_message.RowStyles.Add(New RowStyle(SizeType.Percent, 85))
                 tlpThree_second_message.RowStyles(0).Height = 15
                 tlpThree_second_message.RowStyles(1).Height = 85
                 lblMessage.Size = New Size(New Point(511, 158))
@@ -157,7 +157,7 @@ Public Class frmThree_second_message
             End If
             Me.Focus()
             ' The first tick comes after this interval, so delay is the time the form stays open.
-            tmrCount_three_seconds.Interval = intDelay ' set timer
+            tmrCount_three_seconds.Interval = If(intDelay > 0, intDelay, 3000) ' set timer
             tmrCount_three_seconds.Enabled = True 'start timer
 
             If bolFlash_warning Then  'start flashing form
@@ -208,12 +208,14 @@ Public Class frmThree_second_message
         Try
             ' The whole flash runs inside one tick, switching colour intDelay/50 times, e.g. 3000
             ' / 50 = 60 cycles. DoEvents lets the close timer tick and dispose the form mid-loop,
-            ' which the Disposing check watches for.
-            While i < CInt(intDelay / 50) And Me.Disposing = False
+            ' which the Disposing and IsDisposed checks watch for.
+            While i < CInt(intDelay / 50) And Me.Disposing = False And Me.IsDisposed = False
                 Me.BackColor = Drawing.Color.Yellow
                 Application.DoEvents()
+                Threading.Thread.Sleep(25)
                 Me.BackColor = Drawing.Color.Red
                 Application.DoEvents()
+                Threading.Thread.Sleep(25)
                 i += 1
             End While
         Catch ex As Exception
