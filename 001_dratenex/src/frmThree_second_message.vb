@@ -169,8 +169,8 @@ Public Class frmThree_second_message
                 Me.lblThree_second_message_header.SendToBack()
                 Me.lblMessage.BringToFront()
             Else
-                Me.tlpThree_second_message.RowStyles.Add(New ColumnStyle(SizeType.Percent, 15.0F))
-                Me.tlpThree_second_message.RowStyles.Add(New ColumnStyle(SizeType.Percent, 85.0F))
+                Me.tlpThree_second_message.RowStyles.Add(New RowStyle(SizeType.Percent, 15.0F))
+                Me.tlpThree_second_message.RowStyles.Add(New RowStyle(SizeType.Percent, 85.0F))
                 Me.tlpThree_second_message.RowStyles.Item(0).Height = 15
                 Me.tlpThree_second_message.RowStyles.Item(1).Height = 85
 
@@ -233,8 +233,8 @@ Public Class frmThree_second_message
         Try
             ' Runs intDelay / 50 yellow/red cycles inside a single tick, e.g. the default 3000 ms
             ' gives 60 cycles. DoEvents lets the close timer fire meanwhile, and the loop ends
-            ' early once the form starts disposing.
-            Do Until i_counter >= CInt(intDelay / 50) Or Me.Disposing
+            ' early once the form is disposing or disposed.
+            Do Until i_counter >= CInt(intDelay / 50) Or Me.Disposing Or Me.IsDisposed
                 Me.BackColor = Color.Yellow
                 Application.DoEvents()
                 Threading.Thread.Sleep(25)
