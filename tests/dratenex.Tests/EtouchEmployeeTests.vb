@@ -2,7 +2,8 @@
 ' keyword starts the terminal (see EtouchTests): the back-end stand-in answers from a temp copy of
 ' its shipped data folder, into which the test writes the rows the page reads: special function 18
 ' (which shows the page's toolbar item), verify_employee (the employee is signed in nowhere),
-' sign_in_at_machine (accepted) and get_signed_in_at_machine (the employees at the machine). The
+' sign_in_at_machine (accepted) and get_signed_in_at_machine (the employees at the machine). An
+' employee number can also come from a scanner, typed into the terminal's external input. The
 ' journal shows what the terminal sent.
 Imports System.IO
 
@@ -95,6 +96,55 @@ Public Class EtouchEmployeeTests
         ' The operator is told, and the number stays for another try.
         Assert.Contains("Not allowed", Application.OpenForms.OfType(Of Global.dratenex.frmThree_second_message)().Select(Function(f) f.message))
         Assert.Equal("4711", Text("txtMan_at_machine_id"))
+    End Sub
+
+    <Fact>
+    Public Sub A_scanned_employee_number_signs_the_employee_out_and_the_reply_with_its_header_closes_by_itself()
+        ' No card has the code; the number is a valid employee, signed in at this machine.
+        WriteTable(dataFolder, "fensavo_get_employee_info_Monitor", "employee", {"fornamn", "efternamn"}, New Object() {"Anna", "Berg"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_employee_signed_in_Fensavo.txt"), "M1")
+        JsonAnswer(0, "OK").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.sign_out_employee_at_machine.xml"), XmlWriteMode.WriteSchema)
+        StartEtouch()
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
+
+        ' The reply is a modal dialog that closes itself after its delay (3 s). 15 s after the scan
+        ' a reply still open is closed, else the modal loop that Mono leaves running after the
+        ' reply disposed itself is ended (UiThread.EndModalLoop), so the scan returns either way.
+        ' Exceptions on the UI thread, which the program's handler would end it with, are noted.
+        Dim reply As Global.dratenex.frmThree_second_message = Nothing
+        Dim left_open As Boolean = False
+        Dim errors As New List(Of Exception)
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+        Dim scanned As Date = Date.Now
+        Dim watch As New Timer() With {.Interval = 200}
+        AddHandler watch.Tick, Sub()
+                                   If reply Is Nothing Then reply = Application.OpenForms.OfType(Of Global.dratenex.frmThree_second_message)().FirstOrDefault(Function(f) f.message.Contains("[4711]"))
+                                   If Date.Now < scanned.AddSeconds(15) Then Return
+                                   watch.Stop()
+                                   If reply IsNot Nothing AndAlso Not reply.IsDisposed Then
+                                       left_open = True
+                                       reply.Close()
+                                   Else
+                                       UiThread.EndModalLoop(etouch)
+                                   End If
+                               End Sub
+        AddHandler Application.ThreadException, handler
+        watch.Start()
+        Try
+            ' A scanner types the number and ends the line with CR.
+            DirectCast(Member("txtExternal_input"), TextBox).Text = "4711" & vbCr
+        Finally
+            watch.Stop()
+            RemoveHandler Application.ThreadException, handler
+        End Try
+
+        Assert.Empty(errors)
+        Assert.NotNull(reply)
+        Assert.NotEqual("", reply.header)
+        Assert.False(left_open, "the reply was still open 15 s after the scan")
+        Dim lines As String() = Journal().Split(New String() {vbLf}, StringSplitOptions.None)
+        Assert.Contains("employee_id=""4711""", lines.Single(Function(l) l.Contains("fensavo_get_employee_info_Monitor(")))
+        Assert.Contains("json_data=""{""machine_id"":""M1"",""employee_id"":""4711""", lines.Single(Function(l) l.Contains("function_name=""sign_out_employee_at_machine""")))
     End Sub
 
     Private Sub StartEtouch()

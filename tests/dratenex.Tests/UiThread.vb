@@ -18,4 +18,17 @@ Public Module UiThread
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
     End Sub
 
+    ''' <summary>
+    ''' Under Mono, a form disposed inside its own ShowDialog (its window gone before the loop saw
+    ''' it close) can leave that loop waiting for WM_QUIT, where .NET's ends: the quit message,
+    ''' posted to a form of this thread, ends it.
+    ''' </summary>
+    Public Sub EndModalLoop(owner As Control)
+        Dim forms As Assembly = GetType(Form).Assembly
+        Dim msg As Type = forms.GetType("System.Windows.Forms.Msg", True)
+        Dim post As MethodInfo = forms.GetType("System.Windows.Forms.XplatUI", True).GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        Const WM_QUIT As Integer = &H12
+        post.Invoke(Nothing, New Object() {owner.Handle, [Enum].ToObject(msg, WM_QUIT), IntPtr.Zero, IntPtr.Zero})
+    End Sub
+
 End Module
