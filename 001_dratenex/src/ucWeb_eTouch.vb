@@ -89,7 +89,7 @@ Public Class ucWeb_eTouch
             While check_new_file = True
                 ' A counter is appended after extention, e.g. <timestamp>_temp_download0, then
                 ' download1, until a name with no existing file is found.
-                directory_name = IO.Directory.GetCurrentDirectory & "\user_files\" & (Format(Now, "yyyy-MM-dd HH:mm:ss").Replace(":", "").Replace(" ", "") & "_temp_" & extention & i.ToString).Replace(" ", "").Replace("-", "")
+                directory_name = IO.Directory.GetCurrentDirectory & "\user_files\" & (Format(Now, "yyyy-MM-dd HH:mm:ss").Replace(":", "") & "_temp_" & extention & i.ToString).Replace(" ", "").Replace("-", "")
                 ' Spaces and dashes are stripped from the file name part only, and
                 ' the name always ends in .pdf whatever extention is.
                 directory_name = directory_name & ".pdf"

@@ -762,7 +762,7 @@ Public Class uceTouch_Documentviewer
             End If
 
             'Validate wildcards and add the matches to the grid
-            If dsManually_linked_documents.Tables.Count > 0 Then
+            If ds_is_valid(dsManually_linked_documents) Then
                 For Each dr As DataRow In dsManually_linked_documents.Tables(0).Rows
 
                     ' A DBNull wildcard flag counts as False.
