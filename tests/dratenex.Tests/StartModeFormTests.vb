@@ -1,4 +1,4 @@
-' One test a start mode of issue 29, each through its own form against the back-end stand-in
+' One test a start mode, each through its own form against the back-end stand-in
 ' (stubs/SoapBackend, on a free port with a copy of its shipped data folder plus the rows a test
 ' writes; its journal shows what the form sent): KPI's edit tab, server watch's probes, the
 ' scheduler's timer file, SF90_printout's reprint. The forms' controls and fields are Friend or
@@ -9,12 +9,12 @@ Imports System.IO
 Imports System.Reflection
 
 <Collection("Working folder")>
-Public Class ModeSlipTests
+Public Class StartModeFormTests
     Implements IDisposable
 
     Private Const Members As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Private Shared ReadOnly app As Assembly = GetType(Global.dratenex.frmStart).Assembly
-    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "modeslips_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "startmodeforms_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly dataFolder As String = Path.Combine(root, "backend")
     Private ReadOnly workFolder As String = Path.Combine(root, "work")
     Private ReadOnly oldFolder As String = Directory.GetCurrentDirectory()
