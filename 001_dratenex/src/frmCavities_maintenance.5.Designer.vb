@@ -1,4 +1,0 @@
-Partial Class frmCavities_maintenance
-    Inherits System.Windows.Forms.Form
-
-End Class

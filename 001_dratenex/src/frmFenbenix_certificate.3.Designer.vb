@@ -1,4 +1,0 @@
-Partial Class frmFenbenix_certificate
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,6 +1,0 @@
-Option Strict Off
-Option Explicit On
-
-Namespace Global
-
-End Namespace
