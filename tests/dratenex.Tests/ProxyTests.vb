@@ -7,10 +7,9 @@ Imports System.Threading.Tasks
 Imports System.Xml
 
 ''' <summary>
-''' One call through each joined client proxy (Service1 of dorvario, WebServiceAdmin of eltevik),
+''' One call through each client proxy (Service1 of dorvario, WebServiceAdmin of eltevik),
 ''' answered by a local HTTP listener on 127.0.0.1 that checks what the proxy sent and replies with
-''' a SOAP 1.1 envelope. Both operations are ones the client calls, taken from pieces that lived in
-''' another namespace before the join.
+''' a SOAP 1.1 envelope. Both operations are ones the client calls.
 ''' </summary>
 Public Class ProxyTests
 
