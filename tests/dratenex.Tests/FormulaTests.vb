@@ -10,7 +10,7 @@ Public Class FormulaTests
     Public Sub FormulaEvaluatesOnceItsBracketedRecordsHaveValues()
         Dim formula As New ExpressionSubscriptions(100, "[12]*[15]+[12]", "default")
         Assert.Equal({"12", "15", "12"}, formula.Parameters.ToArray())
-        Assert.Equal(209S, formula.Quality)
+        Assert.Equal(ValueTimestampQuality.FAILED_TO_EVALUTE_EXPRESSION, formula.Quality)
         Assert.Null(formula.Value)
         Assert.NotEqual("", formula.ErrorMessage)
 
@@ -20,7 +20,7 @@ Public Class FormulaTests
         formula.SetParameter("15", 3)
         formula.SetParameter("99", 1000)
         formula.CalculateValue()
-        Assert.Equal(192S, formula.Quality)
+        Assert.Equal(ValueTimestampQuality.GOOD_QUALITY, formula.Quality)
         Assert.Equal(8, CInt(formula.Value))
         Assert.Equal("", formula.ErrorMessage)
         Assert.Equal(1, notified)
@@ -38,14 +38,14 @@ Public Class FormulaTests
     Public Sub FormulaWithoutRecordsHasItsValueAtOnce()
         Dim formula As New ExpressionSubscriptions(101, "if(3 > 2, 10 / 4, 0)", "default")
         Assert.Null(formula.Parameters)
-        Assert.Equal(192S, formula.Quality)
+        Assert.Equal(ValueTimestampQuality.GOOD_QUALITY, formula.Quality)
         Assert.Equal(2.5, CDbl(formula.Value))
     End Sub
 
     <Fact>
     Public Sub BadFormulaGivesQuality209()
         Dim formula As New ExpressionSubscriptions(102, "2 +* 3", "default")
-        Assert.Equal(209S, formula.Quality)
+        Assert.Equal(ValueTimestampQuality.FAILED_TO_EVALUTE_EXPRESSION, formula.Quality)
         Assert.Null(formula.Value)
         Assert.NotEqual("", formula.ErrorMessage)
     End Sub
@@ -72,11 +72,11 @@ Public Class FormulaTests
         Assert.True(changes.TryTake(change, 5000), "no value change came out of the manager")
         Assert.Equal(200, change.Record_no)
         Assert.Null(change.VTQ.Value)
-        Assert.Equal(209S, change.VTQ.Quality)
+        Assert.Equal(ValueTimestampQuality.FAILED_TO_EVALUTE_EXPRESSION, change.VTQ.Quality)
         Assert.True(changes.TryTake(change, 5000), "no second value change came out of the manager")
         Assert.Equal(200, change.Record_no)
         Assert.Equal(34, CInt(change.VTQ.Value))
-        Assert.Equal(192S, change.VTQ.Quality)
+        Assert.Equal(ValueTimestampQuality.GOOD_QUALITY, change.VTQ.Quality)
         Assert.False(changes.TryTake(change, 200), "a process value not in the formula gave a change")
         manager.StopManager()
     End Sub
