@@ -4,6 +4,7 @@
 ' writes and subscriptions are accepted and do nothing, so ItemChanged never fires.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
+Imports OpcLabs.BaseLib.OpcCom
 Imports OpcLabs.BaseLib.OperationModel
 Imports OpcLabs.EasyOpc.DataAccess.OperationModel
 
@@ -54,7 +55,7 @@ Namespace OpcLabs.EasyOpc.DataAccess
     End Class
 
     Public Class DAQuality
-        Public Shared ReadOnly Good As New DAQuality(192)
+        Public Shared ReadOnly Good As New DAQuality(OpcQuality.Good)
 
         Public Property InternalValue As Integer
 
