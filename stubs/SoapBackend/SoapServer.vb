@@ -77,14 +77,14 @@ Public Class SoapServer
         Try
             If context.Request.HttpMethod <> "POST" Then
                 Journal(path & vbTab & context.Request.HttpMethod & " (not answered)")
-                Reply(context, 405, "text/plain; charset=utf-8", Encoding.UTF8.GetBytes("SOAP 1.1 POST only"))
+                Reply(context, HttpStatusCode.MethodNotAllowed, "text/plain; charset=utf-8", Encoding.UTF8.GetBytes("SOAP 1.1 POST only"))
                 Return
             End If
 
             Dim op As Operation = FindOperation(action, path)
             If op Is Nothing Then
                 Journal(path & vbTab & "unknown SOAPAction """ & action & """")
-                Reply(context, 500, "text/xml; charset=utf-8", Fault("soap:Client", "No operation has SOAPAction " & action))
+                Reply(context, HttpStatusCode.InternalServerError, "text/xml; charset=utf-8", Fault("soap:Client", "No operation has SOAPAction " & action))
                 Return
             End If
             BuildSerializers(op)
@@ -106,11 +106,11 @@ Public Class SoapServer
                 Dim i As Integer = Array.IndexOf(op.RequestParameters, p)
                 answer.Add(If(i < 0, Nothing, values(i)))
             Next
-            Reply(context, 200, "text/xml; charset=utf-8", Envelope(Sub(w) op.ResponseSerializer.Serialize(w, answer.ToArray())))
+            Reply(context, HttpStatusCode.OK, "text/xml; charset=utf-8", Envelope(Sub(w) op.ResponseSerializer.Serialize(w, answer.ToArray())))
         Catch ex As Exception
             Journal(path & vbTab & "ERROR for SOAPAction """ & action & """: " & ex.ToString().Replace(vbCr, "").Replace(vbLf, " | "))
             Try
-                Reply(context, 500, "text/xml; charset=utf-8", Fault("soap:Server", ex.Message))
+                Reply(context, HttpStatusCode.InternalServerError, "text/xml; charset=utf-8", Fault("soap:Server", ex.Message))
             Catch
             End Try
         End Try
