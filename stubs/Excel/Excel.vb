@@ -13,7 +13,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public Property Caption As String = "Microsoft Excel"
 
         Public Sub Quit()
-            For Each book As Workbook In Workbooks.Open_.ToArray()
+            For Each book As Workbook In Workbooks.openBooks.ToArray()
                 book.Close(False)
             Next
         End Sub
@@ -24,7 +24,7 @@ Namespace Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Workbooks
-        Friend ReadOnly Open_ As New List(Of Workbook)
+        Friend ReadOnly openBooks As New List(Of Workbook)
 
         Public Function Open(Filename As String, Optional UpdateLinks As Object = Nothing, Optional [ReadOnly] As Object = Nothing) As Workbook
             If Not File.Exists(Filename) Then Throw New FileNotFoundException("'" & Filename & "' could not be found.", Filename)
@@ -33,7 +33,7 @@ Namespace Microsoft.Office.Interop.Excel
                 package = New ExcelPackage(source)
             End Using
             Dim book As New Workbook(Me, package)
-            Open_.Add(book)
+            openBooks.Add(book)
             Return book
         End Function
     End Class
@@ -59,7 +59,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public Sub Close(Optional SaveChanges As Object = Nothing)
             If package IsNot Nothing Then package.Dispose()
             package = Nothing
-            owner.Open_.Remove(Me)
+            owner.openBooks.Remove(Me)
         End Sub
     End Class
 
