@@ -105,9 +105,9 @@ Namespace dotnetCHARTING.WinForms
                         sx += i : sy += y : sxy += i * y : sxx += i * i
                     Next
                     Dim slope As Double = If(n > 1 AndAlso (n * sxx - sx * sx) <> 0, (n * sxy - sx * sy) / (n * sxx - sx * sx), 0)
-                    Dim icpt As Double = If(n > 0, (sy - slope * sx) / n, 0)
+                    Dim intercept As Double = If(n > 0, (sy - slope * sx) / n, 0)
                     For i As Integer = 0 To n - 1
-                        result.Elements.Add(New Element With {.Name = src(i).Name, .XDateTime = src(i).XDateTime, .XValue = src(i).XValue, .YValue = icpt + slope * i})
+                        result.Elements.Add(New Element With {.Name = src(i).Name, .XDateTime = src(i).XDateTime, .XValue = src(i).XValue, .YValue = intercept + slope * i})
                     Next
                 Case Else
                     Dim byKey As New Dictionary(Of String, Element)
