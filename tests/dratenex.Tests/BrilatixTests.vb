@@ -1,5 +1,6 @@
 Imports System.Diagnostics
 Imports System.IO
+Imports System.IO.Compression
 Imports System.Net
 Imports System.Reflection
 Imports System.Reflection.Emit
@@ -75,12 +76,9 @@ Public Class BrilatixTests
         Return bytes
     End Function
 
-    ' The test project has no reference to System.IO.Compression, so its ZipArchive is reached late-bound.
     Private Shared Function MakeZip(files As Dictionary(Of String, Byte())) As Byte()
-        Dim compression = Assembly.Load("System.IO.Compression, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089")
-        Dim createMode = [Enum].Parse(compression.GetType("System.IO.Compression.ZipArchiveMode"), "Create")
         Using ms As New MemoryStream()
-            Dim zip As Object = Activator.CreateInstance(compression.GetType("System.IO.Compression.ZipArchive"), ms, createMode, True)
+            Dim zip As New ZipArchive(ms, ZipArchiveMode.Create, True)
             For Each f In files
                 Using s As Stream = zip.CreateEntry(f.Key).Open()
                     s.Write(f.Value, 0, f.Value.Length)
