@@ -893,7 +893,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
 
                     ' ASCII-hex parameters get the value converted to a fixed field of
                     ' work_order_number_field_length (8). Other parameters get the plain string.
-                    If dictProcess_parameters(work_order_number_link).Subscription_type = 4 Then
+                    If dictProcess_parameters(work_order_number_link).Subscription_type = ProcessParameter.SUBSCRIPTION_TYPE_HEX_STRING Then
                         bolWrite = WriteOpcValue(dictProcess_parameters(work_order_number_link), StringToASCIIHex(work_order_no, work_order_number_field_length), 10, e1)
                     Else
                         bolWrite = WriteOpcValue(dictProcess_parameters(work_order_number_link), work_order_no, 10, e1)
@@ -918,7 +918,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
             If bolReturn Then bolReturn = bolWrite
             If bo <> -1 Then
                 If dictProcess_parameters.ContainsKey(bo) Then
-                    If dictProcess_parameters(bo).Subscription_type = 4 Then
+                    If dictProcess_parameters(bo).Subscription_type = ProcessParameter.SUBSCRIPTION_TYPE_HEX_STRING Then
                         bolWrite = WriteOpcValue(dictProcess_parameters(bo), StringToASCIIHex(part_no, part_no_field_length), 10, e1)
                     Else
                         bolWrite = WriteOpcValue(dictProcess_parameters(bo), part_no, 10, e1)
@@ -1025,7 +1025,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
                     If Not String.IsNullOrEmpty(strMarkStrang) Then
                         markstrang_1_number_of_characters = strMarkStrang.Length
 
-                        If dictProcess_parameters(markstrang_1_record_link).Subscription_type = 4 Then
+                        If dictProcess_parameters(markstrang_1_record_link).Subscription_type = ProcessParameter.SUBSCRIPTION_TYPE_HEX_STRING Then
                             ' The configured max size is passed as the ASCII-hex field length for
                             ' this value.
                             bolWrite = WriteOpcValue(dictProcess_parameters(markstrang_1_record_link), StringToASCIIHex(strMarkStrang, markstrang_1_max_size), 10, e1)
@@ -1059,7 +1059,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
 
                     If Not String.IsNullOrEmpty(strMarkStrang) Then
                         markstrang_2_number_of_characters = strMarkStrang.Length
-                        If dictProcess_parameters(markstrang_2_record_link).Subscription_type = 4 Then
+                        If dictProcess_parameters(markstrang_2_record_link).Subscription_type = ProcessParameter.SUBSCRIPTION_TYPE_HEX_STRING Then
                             bolWrite = WriteOpcValue(dictProcess_parameters(markstrang_2_record_link), StringToASCIIHex(strMarkStrang, markstrang_2_max_size), 10, e1)
                         Else
                             bolWrite = WriteOpcValue(dictProcess_parameters(markstrang_2_record_link), strMarkStrang, 10, e1)
@@ -1233,7 +1233,7 @@ Public Class BELVOZARecipeModule : Inherits CommunicationModule
                         End If
                         If opc_process_value_record_link <> -1 Then
                             If dictProcess_parameters.ContainsKey(opc_process_value_record_link) Then
-                                If dictProcess_parameters(opc_process_value_record_link).Subscription_type = 4 Then
+                                If dictProcess_parameters(opc_process_value_record_link).Subscription_type = ProcessParameter.SUBSCRIPTION_TYPE_HEX_STRING Then
                                     If moduleName = "BELVOZARecipeOPCModule" Then
                                         OnLoggValue(recipe_property_record_link.ToString & " - Value before " & value)
                                     End If
