@@ -1317,8 +1317,8 @@ Partial Public Class frmClient
     ''' </summary>
     Private Sub tsmiOwn_add_Click(sender As Object, e As EventArgs) Handles tsmiAdd_own_overview.Click, tsmiOwn_pivot_graph_add.Click
         Try
-            Dim x As New ucSql_query_input(-1, IIf(sender Is tsmiAdd_own_overview, "custom_overview", "pivot_graph"))
-            x.ShowDialog()
+            Dim frmQuery_input As New ucSql_query_input(-1, IIf(sender Is tsmiAdd_own_overview, "custom_overview", "pivot_graph"))
+            frmQuery_input.ShowDialog()
             PopulateOverviews()
         Catch ex As Exception
             logg("Error occured in frmClient - tsmiOwn_add_Click, message: " & ex.Message)
