@@ -3,8 +3,8 @@ Option Explicit On
 
 ''' <summary>
 ''' Event arguments of the Completed events whose operations have no args class in any piece of
-''' Service1. Each one is written like its neighbours: Result (and any ByRef value) is read from
-''' the results array that InvokeAsync hands to the OnXxxOperationCompleted callback.
+''' Service1. Result (and any ByRef value) is read from the results array that InvokeAsync hands
+''' to the OnXxxOperationCompleted callback.
 ''' </summary>
 Public Class export_monitor_valraro_infoCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
