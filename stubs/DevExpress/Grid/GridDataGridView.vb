@@ -152,8 +152,7 @@ Namespace DevExpress.XtraGrid
             If v IsNot Nothing AndAlso e.RowIndex >= 0 Then
                 Dim col As Columns.GridColumn = Nothing
                 If e.ColumnIndex >= 0 Then col = TryCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn)
-                Dim loc = PointToClient(Control.MousePosition)
-                v.RaiseRowClick(e.RowIndex, col, e.Button, e.Clicks, loc)
+                v.RaiseRowClick(e.RowIndex, col, e.Button, e.Clicks, PointToClient(Control.MousePosition))
             End If
         End Sub
 

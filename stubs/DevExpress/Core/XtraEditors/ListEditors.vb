@@ -440,8 +440,7 @@ Namespace DevExpress.XtraEditors
                 Return GetDisplayText(EditValue)
             End Get
             Set(value As String)
-                Dim key = Properties.GetKeyValueByDisplayText(value)
-                EditValue = key
+                EditValue = Properties.GetKeyValueByDisplayText(value)
             End Set
         End Property
 
