@@ -84,8 +84,8 @@ Namespace DevExpress.XtraGrid
             Dim v = View
             If v IsNot Nothing Then
                 Dim p = PointToClient(Control.MousePosition)
-                Dim me2 = TryCast(e, MouseEventArgs)
-                If me2 IsNot Nothing Then p = me2.Location
+                Dim mouseArgs = TryCast(e, MouseEventArgs)
+                If mouseArgs IsNot Nothing Then p = mouseArgs.Location
                 v.RaiseDoubleClick(New DevExpress.Utils.DXMouseEventArgs(MouseButtons.Left, 2, p.X, p.Y, 0))
             End If
         End Sub

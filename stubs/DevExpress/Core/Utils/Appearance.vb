@@ -52,28 +52,28 @@ Namespace DevExpress.Utils
     End Enum
 
     Public Class TextOptions
-        Private _h As HorzAlignment = HorzAlignment.Default
-        Private _v As VertAlignment = VertAlignment.Default
+        Private _hAlignment As HorzAlignment = HorzAlignment.Default
+        Private _vAlignment As VertAlignment = VertAlignment.Default
 
         ' Raised when the alignment changes, so that a control that shows it can follow.
         Public Event Changed As EventHandler
 
         Public Property HAlignment As HorzAlignment
             Get
-                Return _h
+                Return _hAlignment
             End Get
             Set(value As HorzAlignment)
-                _h = value
+                _hAlignment = value
                 RaiseEvent Changed(Me, EventArgs.Empty)
             End Set
         End Property
 
         Public Property VAlignment As VertAlignment
             Get
-                Return _v
+                Return _vAlignment
             End Get
             Set(value As VertAlignment)
-                _v = value
+                _vAlignment = value
                 RaiseEvent Changed(Me, EventArgs.Empty)
             End Set
         End Property
@@ -92,12 +92,12 @@ Namespace DevExpress.Utils
                 Case ContentAlignment.BottomCenter : col = 1 : row = 2
                 Case Else : col = 2 : row = 2
             End Select
-            Select Case _h
+            Select Case _hAlignment
                 Case HorzAlignment.Near : col = 0
                 Case HorzAlignment.Center : col = 1
                 Case HorzAlignment.Far : col = 2
             End Select
-            Select Case _v
+            Select Case _vAlignment
                 Case VertAlignment.Top : row = 0
                 Case VertAlignment.Center : row = 1
                 Case VertAlignment.Bottom : row = 2
@@ -109,7 +109,7 @@ Namespace DevExpress.Utils
         End Function
 
         Public Function GetHorizontalAlignment(defaultAlignment As HorizontalAlignment) As HorizontalAlignment
-            Select Case _h
+            Select Case _hAlignment
                 Case HorzAlignment.Near : Return HorizontalAlignment.Left
                 Case HorzAlignment.Center : Return HorizontalAlignment.Center
                 Case HorzAlignment.Far : Return HorizontalAlignment.Right
@@ -123,7 +123,7 @@ Namespace DevExpress.Utils
 
         Public Sub Assign(source As TextOptions)
             If source Is Nothing Then Return
-            _h = source.HAlignment : _v = source.VAlignment
+            _hAlignment = source.HAlignment : _vAlignment = source.VAlignment
             WordWrap = source.WordWrap : Trimming = source.Trimming : HotkeyPrefix = source.HotkeyPrefix
         End Sub
 

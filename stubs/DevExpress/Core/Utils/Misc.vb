@@ -45,8 +45,8 @@ Namespace DevExpress.Utils
         End Function
 
         Public Shared Function GetMouseArgs(control As Control, e As EventArgs) As DXMouseEventArgs
-            Dim me2 = TryCast(e, MouseEventArgs)
-            If me2 IsNot Nothing Then Return GetMouseArgs(me2)
+            Dim mouseArgs = TryCast(e, MouseEventArgs)
+            If mouseArgs IsNot Nothing Then Return GetMouseArgs(mouseArgs)
             Dim p = control.PointToClient(Control.MousePosition)
             Return New DXMouseEventArgs(Control.MouseButtons, 1, p.X, p.Y, 0)
         End Function

@@ -230,11 +230,11 @@ Namespace DevExpress.XtraTab
                 If _showTabHeader = value Then Return
                 If value = DefaultBoolean.False Then
                     _normalItemSize = ItemSize
-                    Appearance2 = TabAppearance.FlatButtons
+                    BaseAppearance = TabAppearance.FlatButtons
                     ItemSize = New Size(0, 1)
                     SizeMode = TabSizeMode.Fixed
                 ElseIf _showTabHeader = DefaultBoolean.False Then
-                    Appearance2 = TabAppearance.Normal
+                    BaseAppearance = TabAppearance.Normal
                     SizeMode = TabSizeMode.Normal
                     If Not _normalItemSize.IsEmpty Then ItemSize = _normalItemSize
                 End If
@@ -242,7 +242,7 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Private Property Appearance2 As TabAppearance
+        Private Property BaseAppearance As TabAppearance
             Get
                 Return MyBase.Appearance
             End Get
