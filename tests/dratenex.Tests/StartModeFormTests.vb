@@ -74,6 +74,9 @@ Public Class StartModeFormTests
             Click(kpi, "btnKPI_edit_edit")
             Find(kpi, "txtKPI_edit_value").Text = "42"
             Click(kpi, "btnKPI_edit_update")
+            ' Disposed in the KPI mode, the form ends the application (Application.Exit), and the
+            ' quit it leaves would end the next test's first modal dialog: the mode is left first.
+            modStart.GetField("StrApp").SetValue(Nothing, oldApp)
         End Using
 
         Dim update As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_update_KPI_transactions_2_6_C("))
