@@ -62,21 +62,24 @@ Public Class StartModeFormTests
         modStart.GetField("frmSplash").SetValue(Nothing, New Global.dratenex.SplashScreen1())
 
         Using kpi As New Global.dratenex.frmKPI
-            kpi.Show()
-            Click(kpi, "btnKPI_show_edit")
-            DirectCast(Find(kpi, "cmbKPI_edit_type"), ComboBox).SelectedIndex = 0
-            DirectCast(Find(kpi, "cmbKPI_edit_date"), ComboBox).SelectedIndex = 0
-            Click(kpi, "btnKPI_edit_show")
-            Dim grid As DataGridView = DirectCast(Find(kpi, "dgvKPI_edit"), DataGridView)
-            Dim cell As DataGridViewCell = grid.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-            grid.CurrentCell = cell
-            GetType(DataGridView).GetMethod("OnCellClick", Members).Invoke(grid, New Object() {New DataGridViewCellEventArgs(cell.ColumnIndex, 1)})
-            Click(kpi, "btnKPI_edit_edit")
-            Find(kpi, "txtKPI_edit_value").Text = "42"
-            Click(kpi, "btnKPI_edit_update")
-            ' Disposed in the KPI mode, the form ends the application (Application.Exit), and the
-            ' quit it leaves would end the next test's first modal dialog: the mode is left first.
-            modStart.GetField("StrApp").SetValue(Nothing, oldApp)
+            Try
+                kpi.Show()
+                Click(kpi, "btnKPI_show_edit")
+                DirectCast(Find(kpi, "cmbKPI_edit_type"), ComboBox).SelectedIndex = 0
+                DirectCast(Find(kpi, "cmbKPI_edit_date"), ComboBox).SelectedIndex = 0
+                Click(kpi, "btnKPI_edit_show")
+                Dim grid As DataGridView = DirectCast(Find(kpi, "dgvKPI_edit"), DataGridView)
+                Dim cell As DataGridViewCell = grid.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                grid.CurrentCell = cell
+                GetType(DataGridView).GetMethod("OnCellClick", Members).Invoke(grid, New Object() {New DataGridViewCellEventArgs(cell.ColumnIndex, 1)})
+                Click(kpi, "btnKPI_edit_edit")
+                Find(kpi, "txtKPI_edit_value").Text = "42"
+                Click(kpi, "btnKPI_edit_update")
+            Finally
+                ' Disposed in the KPI mode, the form ends the application (Application.Exit), and the
+                ' quit it leaves would end the next test's first modal dialog: the mode is left first.
+                modStart.GetField("StrApp").SetValue(Nothing, oldApp)
+            End Try
         End Using
 
         Dim update As String = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("Service1.fensavo_update_KPI_transactions_2_6_C("))
