@@ -11,7 +11,7 @@ Public Module Loader
     Public Sub update_exe()
         bolUpdate = True
         ' First check and download the zip file
-        StrZipURL = "http://www.fensavo.example/Download/client/" & StrCompany_id & "/fensavo_loader.zip"
+        StrZipURL = "https://www.fensavo.example/Download/client/" & StrCompany_id & "/fensavo_loader.zip"
         StrLocalZipFile = Application.StartupPath & "\fensavo_loader.zip"
         StrLocalExeDir = Application.StartupPath
         StrLocalExeFile = StrLocalExeDir & "\fensavo_loader.exe"
@@ -19,7 +19,7 @@ Public Module Loader
         check_for_new_file()
 
         ' First check and download the zip file
-        StrZipURL = "http://www.fensavo.example/Download/client/" & StrCompany_id & "/dratenex.zip"
+        StrZipURL = "https://www.fensavo.example/Download/client/" & StrCompany_id & "/dratenex.zip"
         StrLocalZipFile = Application.StartupPath & "\dratenex.zip"
         StrLocalExeDir = Application.StartupPath
         StrLocalExeFile = StrLocalExeDir & "\dratenex.exe"
@@ -50,7 +50,7 @@ Public Module Loader
         ' Kollar upp och laddar ned ifall det är något nytt
         bolUpdate = True
         ' First check and download the zip file
-        StrZipURL = "http://www.fensavo.example/Download/client/" & StrCompany_id & "/dratenex.zip"
+        StrZipURL = "https://www.fensavo.example/Download/client/" & StrCompany_id & "/dratenex.zip"
         StrLocalZipFile = Application.StartupPath & "\dratenex.zip"
         StrLocalExeDir = Application.StartupPath
         StrLocalExeFile = StrLocalExeDir & "\dratenex.exe"
@@ -94,13 +94,13 @@ Public Module Loader
             logg("get_new_version_loader 3): strUri.Host [" & strUri.Host.ToString & "]")
 
             logg("get_new_version_loader : strCompany_id was [" & StrCompany_id & "]" & vbCrLf & "Path checked : " &
-                 "http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip")
+                 strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip")
 
             Dim FileDownloaded As Boolean = False
             Try
-                If wcWeb_client.CheckURL("http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
-                    logg("get_new_version_loader, checkURL : http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
-                    wcWeb_client.DownloadFile(New Uri("http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
+                If wcWeb_client.CheckURL(strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
+                    logg("get_new_version_loader, checkURL : " & strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
+                    wcWeb_client.DownloadFile(New Uri(strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & "/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
                     FileDownloaded = True
                 End If
             Catch ex As Exception
@@ -109,9 +109,9 @@ Public Module Loader
 
             Try
                 If FileDownloaded = False Then
-                    If wcWeb_client.CheckURL("http://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
-                        logg("get_new_version_loader, checkURL : http://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
-                        wcWeb_client.DownloadFile(New Uri("http://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
+                    If wcWeb_client.CheckURL("https://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
+                        logg("get_new_version_loader, checkURL : https://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
+                        wcWeb_client.DownloadFile(New Uri("https://www.fensavolocal.example/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
                         FileDownloaded = True
                     End If
                 End If
@@ -121,9 +121,9 @@ Public Module Loader
 
             Try
                 If FileDownloaded = False Then
-                    If wcWeb_client.CheckURL("http://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
-                        logg("get_new_version_loader, checkURL : wcWeb_client.CheckURL(http://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
-                        wcWeb_client.DownloadFile(New Uri("http://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
+                    If wcWeb_client.CheckURL("https://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip") Then
+                        logg("get_new_version_loader, checkURL : wcWeb_client.CheckURL(https://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip returned TRUE ...")
+                        wcWeb_client.DownloadFile(New Uri("https://download.fensavo.example/download/client/" & StrCompany_id & "/fensavo_loader.zip"), "fensavo_loader.zip")
                         FileDownloaded = True
                     Else
                         MsgBox("No loader downloaded, both fensavolocal and fensavocentral unavailable." & vbCrLf & "Check your internet connection and/or security settings.", MsgBoxStyle.Information, "Fensavo")
@@ -201,13 +201,13 @@ Public Module Loader
                             .StartInfo.FileName = "fensavo_loader.exe"
                             .StartInfo.WorkingDirectory = System.IO.Directory.GetCurrentDirectory()
                             If StrCompany_id = "" Then
-                                .StartInfo.Arguments = StrDownload_company_id & " " & "http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & " " & strAppArgument
+                                .StartInfo.Arguments = StrDownload_company_id & " " & strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & " " & strAppArgument
                             Else
-                                .StartInfo.Arguments = StrCompany_id & " " & "http://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & " " & strAppArgument
+                                .StartInfo.Arguments = StrCompany_id & " " & strUri.Scheme & "://" & strUri.GetComponents(UriComponents.Host, UriFormat.SafeUnescaped) & " " & strAppArgument
                             End If
                             .StartInfo.Arguments += " /mac_adress" & modShared.get_mac_address() & ""
                             .StartInfo.Arguments += " /path" & Environment.CurrentDirectory & ""
-                            logg("Running loader with [" & StrDownload_company_id & "] as company_id and address [" & "http://" & strUri.GetComponents(UriComponents.HostAndPort, UriFormat.SafeUnescaped) & "] and arguments [" & .StartInfo.Arguments & "] ...")
+                            logg("Running loader with [" & StrDownload_company_id & "] as company_id and address [" & strUri.Scheme & "://" & strUri.GetComponents(UriComponents.HostAndPort, UriFormat.SafeUnescaped) & "] and arguments [" & .StartInfo.Arguments & "] ...")
                             .Start()
                         End With
                     Else

@@ -99,9 +99,9 @@ Public Class Form1
                 logg("company_id-inparameter was empty.")
             End If
             If strWS_inparameter = "" Then
-                If CheckURL("http://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip") = True Then
-                    logg("Started download from http://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip")
-                    wsWeb_client.DownloadFileAsync(New Uri("http://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip"), strSource_file)
+                If CheckURL("https://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip") = True Then
+                    logg("Started download from https://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip")
+                    wsWeb_client.DownloadFileAsync(New Uri("https://www.clientlocal.example/download/client/" & company_id & "/dratenex.zip"), strSource_file)
                     lblInfo.Text = lblInfo.Text & " using : " & vbCrLf & "www.clientlocal.example"
                 Else
                     bolUse_www_version = True
@@ -117,8 +117,8 @@ Public Class Form1
                 logg("Using ws-address : " & strWS_inparameter & "/download/client/" & company_id & "/dratenex.zip")
             End If
             If bolUse_www_version = True Then
-                logg("Started download from http://download.clientvendor.example/download/client/" & company_id & "/dratenex.zip")
-                wsWeb_client.DownloadFileAsync(New Uri("http://download.clientvendor.example/download/client/" & company_id & "/dratenex.zip"), strSource_file)
+                logg("Started download from https://download.clientvendor.example/download/client/" & company_id & "/dratenex.zip")
+                wsWeb_client.DownloadFileAsync(New Uri("https://download.clientvendor.example/download/client/" & company_id & "/dratenex.zip"), strSource_file)
                 lblInfo.Text = lblInfo.Text & " using : " & vbCrLf & "download.clientvendor.example"
             End If
             lblInfo.Refresh()
