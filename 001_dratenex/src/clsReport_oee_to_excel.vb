@@ -170,23 +170,23 @@ Public Class clsReport_oee_to_excel
             End Try
 
 
-            ' Only this branch fills strStart_date, which is the value sent to the web
-            ' service. The date is reformatted with the current culture's short date, and the
-            ' time text is appended unchanged.
+            ' strStart_date and strStop_date are the values sent to the web service. The date is
+            ' reformatted with the current culture's short date; a date_time text is appended
+            ' unchanged, a separate time in the culture's long time.
             If dictXml.ContainsKey("dtpStart_date") AndAlso dictXml.ContainsKey("dtpStart_date_time") Then
                 strStart_date = Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString & " " & get_tag_from_dictionary("dtpStart_date_time", "")
             ElseIf dictXml.ContainsKey("dtpStart_time") Then
-                dteStart_date = Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStart_time", "")).ToLongTimeString
+                strStart_date = Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStart_time", "")).ToLongTimeString
             Else
-                dteStart_date = Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString
+                strStart_date = Date.Parse(get_tag_from_dictionary("dtpStart_date", "")).ToShortDateString
             End If
 
             If dictXml.ContainsKey("dtpStop_date") AndAlso dictXml.ContainsKey("dtpStop_date_time") Then
                 strStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & get_tag_from_dictionary("dtpStop_date_time", "")
             ElseIf dictXml.ContainsKey("dtpStop_time") Then
-                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString
+                strStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString & " " & Date.Parse(get_tag_from_dictionary("dtpStop_time", "")).ToLongTimeString
             Else
-                dteStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
+                strStop_date = Date.Parse(get_tag_from_dictionary("dtpStop_date", "")).ToShortDateString
             End If
 
 

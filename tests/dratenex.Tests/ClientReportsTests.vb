@@ -232,4 +232,20 @@ Public Class ClientReportsTests
         EndTest(server, oldFolder, root)
     End Sub
 
+    <Fact>
+    Public Sub An_oee_to_excel_report_with_a_start_and_stop_time_sends_its_period()
+        StartClient()
+
+        ' A period given as dates with times of their own (no date_time keys).
+        Dim xml As String = "<Root><dtpStart_date>2026-12-01</dtpStart_date><dtpStart_time>06:00:00</dtpStart_time><dtpStop_date>2026-12-14</dtpStop_date><dtpStop_time>22:00:00</dtpStop_time><cmbGroupingCriteria>group_stop_reason</cmbGroupingCriteria></Root>"
+        Dim report As New Global.dratenex.clsReport_oee_to_excel("oee_to_excel", xml, False, workFolder, "oee", False, "", False)
+        report.CreateReport()
+
+        Dim start As String = Date.Parse("2026-12-01").ToShortDateString & " " & Date.Parse("06:00:00").ToLongTimeString
+        Dim [stop] As String = Date.Parse("2026-12-14").ToShortDateString & " " & Date.Parse("22:00:00").ToLongTimeString
+        Dim calls As String = Journal(dataFolder)
+        Assert.Contains("start_date=""" & start & """, stop_date=""" & [stop] & """", calls.Substring(calls.IndexOf("fensavo_report_oee_2_run_time_16_1_118")))
+        Assert.Contains("start_date=""" & start & """, stop_date=""" & [stop] & """", calls.Substring(calls.IndexOf("fensavo_report_oee_2_stop_time_16_1_118")))
+    End Sub
+
 End Class
