@@ -114,9 +114,8 @@ Partial Public Class clsReport_production_report_details
                     ' DBNull becomes "" so null part numbers and types compare like empty strings.
                     ' Contains is case-sensitive.
                     Dim part_no As String = IIf(IsDBNull(row.Item("part_no")), "", row.Item("part_no"))
-                    ' stop_time is matched on part number only. When only part types were
-                    ' selected, every stop_time row is removed.
-                    If Not listparts.Contains(part_no) Then
+                    Dim part_type_id As String = IIf(IsDBNull(row.Item("part_type_id")), "", row.Item("part_type_id"))
+                    If Not listparts.Contains(part_no) AndAlso Not listparttypes.Contains(part_type_id) Then
                         removeList.Add(row)
                     End If
                 Next

@@ -248,4 +248,29 @@ Public Class ClientReportsTests
         Assert.Contains("start_date=""" & start & """, stop_date=""" & [stop] & """", calls.Substring(calls.IndexOf("fensavo_report_oee_2_stop_time_16_1_118")))
     End Sub
 
+    <Fact>
+    Public Sub A_production_report_filtered_on_a_part_type_keeps_that_types_stops()
+        Dim report As New Global.dratenex.clsReport_production_report_details("production_report_details", "<Root></Root>", True, workFolder, "details", False, "", False)
+        Dim data As New DataSet("NewDataSet")
+        For Each name As String In {"stop_time", "run_time", "stop_time_and_run_time", "oee_data", "orders", "oee_data_machine", "stop_time_production_time", "stop_time_and_run_time_production_time", "oee_data_machine_work_order", "oee_data_machine_scrap", "stop_time_line_no"}
+            Dim table As DataTable = data.Tables.Add(name)
+            table.Columns.Add(If(name = "oee_data", "group_id", "part_no"), GetType(String))
+            table.Columns.Add("part_type_id", GetType(String))
+            table.Rows.Add("P-1", "TYPE-A")
+            table.Rows.Add("P-2", "TYPE-B")
+        Next
+        Dim fields As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim type As Type = GetType(Global.dratenex.clsReport_production_report_details)
+        type.GetField("dsDataset", fields).SetValue(report, data)
+        ' Part type A picked, no parts.
+        type.GetField("strMultiSelectPartType", fields).SetValue(report, "TYPE-A")
+        type.GetField("strMultiSelectPart", fields).SetValue(report, "")
+
+        type.GetMethod("RemoveUnwantedPartsAndPartTypes", fields).Invoke(report, Nothing)
+
+        For Each table As DataTable In data.Tables
+            Assert.Equal(New String() {"TYPE-A"}, table.Rows.Cast(Of DataRow)().Select(Function(r) r("part_type_id").ToString()).ToArray())
+        Next
+    End Sub
+
 End Class
