@@ -98,7 +98,7 @@ Public Class FensavoButtonPrevious
 
     Public Sub New()
 
-        Caption = tlFensavo.tl(2942) 'Nästa
+        Caption = tlFensavo.tl(823) 'Föregående
         Tag = FensavoButton.Previous
         ButtonStyle = ButtonStyle.PushButton
         Image = DevExpress.Images.ImageResourceCache.Default.GetImage("grayscaleimages/navigation/backward_32x32.png")
@@ -113,7 +113,7 @@ Public Class FensavoButtonDoublePrevious
 
     Public Sub New()
 
-        Caption = tlFensavo.tl(2942) 'Nästa
+        Caption = tlFensavo.tl(823) 'Föregående
         Tag = FensavoButton.DoublePrevious
         ButtonStyle = ButtonStyle.PushButton
         Image = DevExpress.Images.ImageResourceCache.Default.GetImage("grayscaleimages/arrows/doubleprev_32x32.png")
