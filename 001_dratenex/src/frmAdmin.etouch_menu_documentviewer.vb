@@ -222,6 +222,13 @@ Partial Public Class frmAdmin
                 blnpart_question_menu = False
             End If
 
+            ' The form has no boxes for the functions and my day menus, so they keep the values of
+            ' the row being edited (empty counts as shown, as the terminal reads it).
+            For Each drMenu As DataRow In CType(dgveTouch_menu.DataSource, DataTable).Select("record_no = " & intRecord_no)
+                blnfunctions_menu = IsDBNull(drMenu("functions_menu")) OrElse drMenu("functions_menu") = True
+                blnmy_day_menu = IsDBNull(drMenu("my_day_menu")) OrElse drMenu("my_day_menu") = True
+            Next
+
             query = "update object_touch_parameters set " &
                    "stop_reason_menu = '" & blnstop_reason_menu & "', " &
                    "scrap_menu = '" & blnscrap_menu & "', " &
