@@ -273,20 +273,20 @@ Partial Public Class frmAdmin_smart_chart_and_grid
             selectedRow = dgvPDF.SelectedRows(0)
 
             If Not IsNothing(selectedRow) Then
-                Me.txtPDF_object_id.Text = IIf(IsNothing(selectedRow.Cells("object_id").Value), "", selectedRow.Cells("object_id").Value)
-                Me.txtPDF_description.Text = IIf(IsNothing(selectedRow.Cells("description").Value), "", selectedRow.Cells("description").Value)
+                Me.txtPDF_object_id.Text = IIf(IsDBNull(selectedRow.Cells("object_id").Value), "", selectedRow.Cells("object_id").Value)
+                Me.txtPDF_description.Text = IIf(IsDBNull(selectedRow.Cells("description").Value), "", selectedRow.Cells("description").Value)
                 select_value_in_combobox(cbxPDF_file_category, selectedRow.Cells("DB_file_category_ID").Value)
                 select_value_in_combobox(cbxPDF_file, selectedRow.Cells("DB_file_ID").Value)
                 ' A box is checked only when the cell equals True; anything else leaves it
                 ' unchecked.
-                Me.chkPDF_header_bold.CheckState = IIf(selectedRow.Cells("header_bold").Value = True, CheckState.Checked, CheckState.Unchecked)
-                Me.chkPDF_header_italics.CheckState = IIf(selectedRow.Cells("header_italics").Value = True, CheckState.Checked, CheckState.Unchecked)
-                Me.chkPDF_header_underline.CheckState = IIf(selectedRow.Cells("header_underline").Value = True, CheckState.Checked, CheckState.Unchecked)
-                Me.txtPDF_header_text.Text = IIf(IsNothing(selectedRow.Cells("header_text").Value), "", selectedRow.Cells("header_text").Value)
-                Me.txtPDF_header_fontsize.Text = IIf(IsNothing(selectedRow.Cells("header_fontsize").Value), "", selectedRow.Cells("header_fontsize").Value)
+                Me.chkPDF_header_bold.CheckState = IIf(Not IsDBNull(selectedRow.Cells("header_bold").Value) AndAlso selectedRow.Cells("header_bold").Value = True, CheckState.Checked, CheckState.Unchecked)
+                Me.chkPDF_header_italics.CheckState = IIf(Not IsDBNull(selectedRow.Cells("header_italics").Value) AndAlso selectedRow.Cells("header_italics").Value = True, CheckState.Checked, CheckState.Unchecked)
+                Me.chkPDF_header_underline.CheckState = IIf(Not IsDBNull(selectedRow.Cells("header_underline").Value) AndAlso selectedRow.Cells("header_underline").Value = True, CheckState.Checked, CheckState.Unchecked)
+                Me.txtPDF_header_text.Text = IIf(IsDBNull(selectedRow.Cells("header_text").Value), "", selectedRow.Cells("header_text").Value)
+                Me.txtPDF_header_fontsize.Text = IIf(IsDBNull(selectedRow.Cells("header_fontsize").Value), "", selectedRow.Cells("header_fontsize").Value)
                 ' A missing header size becomes "0" rather than empty, so the preview always gets
                 ' a size value.
-                Me.txtPDF_header_size.Text = IIf(IsNothing(selectedRow.Cells("header_size").Value), "0", selectedRow.Cells("header_size").Value)
+                Me.txtPDF_header_size.Text = IIf(IsDBNull(selectedRow.Cells("header_size").Value), "0", selectedRow.Cells("header_size").Value)
                 select_value_in_combobox(Me.cbxPDF_header_font, selectedRow.Cells("header_font").Value)
                 ' This must run after every header field and the font combobox are set, because
                 ' the preview reads its values back from those controls.
