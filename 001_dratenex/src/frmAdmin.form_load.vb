@@ -144,7 +144,7 @@ Partial Public Class frmAdmin
         lhMachines_layout_handler.function_name = "admin_machine_table"
         lhMachines_layout_handler.custom_overview_menu_name = "table"
 
-        lhETouch_parameters_layout_handler = New Layout_Handler(gcDaytypes)
+        lhETouch_parameters_layout_handler = New Layout_Handler(gcEtouch_parameters)
         lhETouch_parameters_layout_handler.Owner = modLogin.usFensavo.Username
         lhETouch_parameters_layout_handler.function_name = "admin_etouch_parameters_table"
         lhETouch_parameters_layout_handler.custom_overview_menu_name = "table"
