@@ -358,7 +358,7 @@ Public Class frmArticleQuery
                     Case "10" ' Materialbehov
                         dgvPlanning.Rows(i).Cells("trans").Value = tlFensavo.Tl(2493)
                     Case "7" ' Justeringar
-                        dgvPlanning.Rows(i).Cells("trans").Value = tlFensavo.Tl(2493)
+                        dgvPlanning.Rows(i).Cells("trans").Value = tlFensavo.Tl(2494)
                 End Select
                 ' Change font color according to type of transaction i.e uniquely for  ("Tillverkning") & ("Materialbehov")
                 Select Case IIf(IsDBNull(dgvPlanning.Rows(i).Cells("trans").Value), "", dgvPlanning.Rows(i).Cells("trans").Value)
