@@ -242,4 +242,60 @@ Public Class AdminTests
         Assert.All(errors, Sub(ex) Assert.IsType(Of ObjectDisposedException)(ex))
     End Sub
 
+    <Fact>
+    Public Sub An_edited_etouch_menu_keeps_its_functions_and_my_day_menus()
+        ' Machine M1's terminal menus, the functions and my day menus shown.
+        WriteTable(dataFolder, "fensavo_get_object_touch_parameters_menu_list_2_6_C", "object_touch_parameters",
+                   {"record_no", "company_id", "company_key", "machine_id", "stop_reason_menu", "scrap_menu", "consumption_tool_menu", "print_menu", "machine_list_menu", "statistics_menu", "overview_menu", "activities_menu", "notes_menu", "other_menu", "material_menu", "good_qty_menu", "document_menu", "traceability_menu", "functions_menu", "my_day_menu", "label_menu", "friend_menu", "show_order_menu", "part_question_menu"},
+                   New Object() {5, "1", "standin-key-1", "M1", True, True, True, True, True, True, True, False, True, True, True, True, True, True, True, True, True, True, True, True})
+        StartAdmin()
+        DirectCast(Member(admin, "tsmie_touch_menu"), ToolStripMenuItem).PerformClick()
+        Dim menus As DataGridView = DirectCast(Member(admin, "dgveTouch_menu"), DataGridView)
+        WaitFor(Function() menus.Rows.Count > 0)
+
+        ' Edit on M1's row, then Update with nothing changed.
+        menus.CurrentCell = menus.Rows(0).Cells("machine_id")
+        DirectCast(Member(admin, "btneTouch_menu_edit"), Button).PerformClick()
+        DirectCast(Member(admin, "btneTouch_menu_update"), Button).PerformClick()
+        Dim update As String = Sql()
+        Assert.StartsWith("update object_touch_parameters set ", update)
+        Assert.Contains("functions_menu = 'True', my_day_menu = 'True', ", update)
+        Assert.EndsWith("where record_no = 5", update)
+    End Sub
+
+    <Fact>
+    Public Sub The_etouch_parameters_layouts_are_those_of_the_etouch_parameters_grid()
+        StartAdmin()
+        Dim handler As Object = Member(admin, "lhETouch_parameters_layout_handler")
+        Dim grid As Object = handler.GetType().GetField("gcGrid_control", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(handler)
+        Assert.Same(Member(admin, "gcEtouch_parameters"), grid)
+    End Sub
+
+    <Fact>
+    Public Sub A_pdf_slide_with_empty_description_and_header_size_is_loaded_for_editing()
+        ' PDF slide 3 without description, header size and header style.
+        WriteTable(dataFolder, "fensavo_get_attention_PDF_records", "object_attention_smart_PDF",
+                   {"record_no", "company_id", "object_id", "description", "header_text", "header_font", "header_fontsize", "header_size", "header_bold", "header_italics", "header_underline", "DB_file_ID", "DB_file_category_ID"},
+                   New Object() {1, "1", 3, DBNull.Value, "Welcome", "Arial", 12, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, 4, 2})
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiAttention_smartPDF"), ToolStripMenuItem).PerformClick()
+        Dim smart As Form = Application.OpenForms.OfType(Of Global.dratenex.frmAdmin_smart_chart_and_grid)().Single()
+        Try
+            Dim pdfs As DataGridView = DirectCast(Member(smart, "dgvPDF"), DataGridView)
+            WaitFor(Function() pdfs.Rows.Count > 0)
+
+            ' Edit on slide 3.
+            pdfs.Rows(0).Selected = True
+            DirectCast(Member(smart, "btnAdmin_attention_smartgrid_edit"), Button).PerformClick()
+            Assert.Equal("3", DirectCast(Member(smart, "txtPDF_object_id"), Control).Text)
+            Assert.Equal("", DirectCast(Member(smart, "txtPDF_description"), Control).Text)
+            Assert.Equal("Welcome", DirectCast(Member(smart, "txtPDF_header_text"), Control).Text)
+            Assert.Equal("12", DirectCast(Member(smart, "txtPDF_header_fontsize"), Control).Text)
+            Assert.Equal("0", DirectCast(Member(smart, "txtPDF_header_size"), Control).Text)
+            Assert.Equal(CheckState.Unchecked, DirectCast(Member(smart, "chkPDF_header_bold"), CheckBox).CheckState)
+        Finally
+            smart.Dispose()
+        End Try
+    End Sub
+
 End Class
