@@ -294,4 +294,35 @@ Public Class ClientCommandTests
         EndTest(server, oldFolder, root)
     End Sub
 
+    <Fact>
+    Public Sub Adjustment_rows_of_the_article_planning_are_not_shown_as_material_requirements()
+        ' Part P-100's planning: a material requirement (code 10) and an adjustment (code 7).
+        WriteTable(dataFolder, "fensavo_get_PartList_Monitor", "parts", {"artnr", "benamning"}, New Object() {"P-100", "Bracket"})
+        WriteTable(dataFolder, "fensavo_get_PartNo_Planning_2", "planning", {"artnr", "datum", "trans", "best", "reserverat", "saldo"},
+                   New Object() {"P-100", "2026-03-02", "10", 0, 4, 20}, New Object() {"P-100", "2026-03-03", "7", 2, 0, 20})
+        StartClient()
+        Dim translation As Object = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True).GetField("tlFensavo").GetValue(Nothing)
+        Dim texts As Object = translation.GetType().GetField("strTl").GetValue(translation)
+        Dim language(8000) As String
+        language(0) = ""
+        language(2493) = "Materialbehov"
+        language(2494) = "Justeringar"
+        translation.GetType().GetField("strTl").SetValue(translation, language)
+        ' As tsbtnArticle_query makes it, shown beside the client.
+        Dim article As New Global.dratenex.frmArticleQuery("M1", "1", "standin-key-1", "P-100", "ENG", "dratenex", "")
+        Try
+            article.Show()
+            Dim planning As DataGridView = DirectCast(Member(article, "dgvPlanning"), DataGridView)
+            WaitFor(Function() planning.Rows.Count >= 2 AndAlso planning.Columns.Contains("Disp.saldo"))
+
+            Assert.Equal("Materialbehov", planning.Rows(0).Cells("trans").Value)
+            Assert.Equal(Drawing.Color.Red, planning.Rows(0).Cells("trans").Style.ForeColor)
+            Assert.Equal("Justeringar", planning.Rows(1).Cells("trans").Value)
+            Assert.NotEqual(Drawing.Color.Red, planning.Rows(1).Cells("trans").Style.ForeColor)
+        Finally
+            article.Dispose()
+            translation.GetType().GetField("strTl").SetValue(translation, texts)
+        End Try
+    End Sub
+
 End Class
