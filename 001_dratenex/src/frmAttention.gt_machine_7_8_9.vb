@@ -207,6 +207,9 @@ Partial Public Class frmAttention
                 .LegendBox.ExtraEntries.Clear()
                 .ExtraLegendBoxes.Clear()
                 .DefaultElement.ShowValue = True
+                ' This runs before the extra legend box is added, which it would clear, and its
+                ' legend settings override any set earlier in this method.
+                setup_legendbox_GT(chart_running_24_hours_machine_789)
 
                 Dim dly2_ext_legend_box As LegendBox = New LegendBox
                 Dim dly2_ext_legend_entry As LegendEntry = New LegendEntry
@@ -238,8 +241,6 @@ Partial Public Class frmAttention
                 .SeriesCollection.Add(ctmTotCollection)
                 .LegendBox.Header.Label.Text = "Dygnsproduktion " & vbNewLine & "rullande 24 timmar"
                 .LegendBox.Header.Background.Color = .LegendBox.Background.Color
-                ' This runs last, so its legend settings override any set earlier in this method.
-                setup_legendbox_GT(chart_running_24_hours_machine_789)
             Catch ex As Exception
                 logg("Errors occurred in load_tabpGT_machine_7_8_9, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             End Try
