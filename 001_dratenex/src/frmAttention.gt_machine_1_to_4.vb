@@ -222,6 +222,9 @@ Partial Public Class frmAttention
 
                 chartRunning24_1_to_4.SeriesCollection.Add(coll1)
 
+                ' The shared legend layout comes before the extra legend box, which it would clear.
+                setup_legendbox_GT(chartRunning24_1_to_4)
+
                 'Draw the value in an extra legend box
                 chartRunning24_1_to_4.ExtraLegendBoxes.Clear()
                 lb = New LegendBox
@@ -249,8 +252,6 @@ Partial Public Class frmAttention
                 ' Gives the header the same background as the legend body so the two blend
                 ' together.
                 chartRunning24_1_to_4.LegendBox.Header.Background.Color = chartRunning24_1_to_4.LegendBox.Background.Color
-
-                setup_legendbox_GT(chartRunning24_1_to_4)
 
             Else
                 ' An invalid or empty info result skips the chart entirely and only logs a
