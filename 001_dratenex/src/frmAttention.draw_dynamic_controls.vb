@@ -55,7 +55,6 @@ Partial Public Class frmAttention
                         TextBox1.Font = tmpFont
                         TextBox1.TextAlign = HorizontalAlignment.Center
                         TextBox1.Text = ds.Tables(0).Rows(intC).Item("machine_id")
-                        tmpFont.Dispose()
                         ' Symbol 1 names do not contain intDynamic, so the same row index on both
                         ' tabs gives the same name.
                         TextBox1.Name = "txtDynamic_text_box_" & intC
@@ -167,8 +166,6 @@ Partial Public Class frmAttention
                         Else
                             txtControl_info.Text = ""
                         End If
-
-                        tmpFont.Dispose()
 
 
                         controlTooltip.InitialDelay = 0
