@@ -502,7 +502,6 @@ Partial Public Class frmAttention
             chart_1.SeriesCollection.Add(chart_series_1)
             chart_2.SeriesCollection.Add(chart_series_2)
             chart_3.SeriesCollection.Add(chart_series_3)
-            chart_4.SeriesCollection.Add(chart_series_4)
             chart_1.LegendBox.Template = "%icon%value%name"
             chart_2.LegendBox.Template = "%icon%value%name"
             chart_3.LegendBox.Template = "%icon%value%name"
