@@ -378,7 +378,7 @@ Partial Public Class frmAttention
                 End If
             Else
                 If IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")) Then
-                    legend_entry_value = Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), 0) + IIf(IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_2")), 0), 0)
+                    legend_entry_value = Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "110", "calculated_statistical_value_2")), 0) + If(IsNumeric(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_2")), Math.Round(CDbl(get_ds_value(ds_stat_values, 0, "machine_id", "100", "calculated_statistical_value_2")), 0), 0)
                 Else
                     legend_entry_value = "0"
                 End If
