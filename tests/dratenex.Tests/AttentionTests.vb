@@ -240,6 +240,27 @@ Public Class AttentionTests
         Assert.DoesNotContain("Errors occurred in draw_dynamic_controls", logs)
     End Sub
 
+    <Fact>
+    Public Sub The_tabular_overview_draws_its_charts_when_machine_100_has_no_statistics_yet()
+        ' Slide type 23 on the second site, as above, but machine 100 has no row of statistics.
+        HourTables({"machine_5", "machine_6", "machine_1_to_4", "machine_7_to_9"}, {"M1"}, {"B200"}, {"20", "M101"}, {"100", "110", "10"}).WriteXml(Path.Combine(dataFolder, "fensavo_get_GT_tabular_diagrams.xml"), XmlWriteMode.WriteSchema)
+        WriteTable(dataFolder, "fensavo_get_stat_values", "stat", {"machine_id", "calculated_statistical_value_1", "calculated_statistical_value_2", "calculated_statistical_value_3"},
+                   New Object() {"110", "1", "2", "3"}, New Object() {"10", "1", "2", "3"},
+                   New Object() {"20", "1", "2", "3"}, New Object() {"B200", "1", "2", "3"})
+        ShowSlides("1001", New Object() {902, 0, 0, 23, 60, 0, "", "Overview"})
+
+        Dim tabs As TabControl = DirectCast(Member(attention, "tabAttention"), TabControl)
+        WaitFor(Function() tabs.SelectedTab Is DirectCast(Member(attention, "tabpGT_tabular_diagram"), TabPage), 90)
+        Dim first As dotnetCHARTING.WinForms.Chart = DirectCast(Member(attention, "chartGT_tabular_diagrams_machine_5"), dotnetCHARTING.WinForms.Chart)
+        Dim second As dotnetCHARTING.WinForms.Chart = DirectCast(Member(attention, "chartGT_tabular_diagrams_machine_6"), dotnetCHARTING.WinForms.Chart)
+        Dim third As dotnetCHARTING.WinForms.Chart = DirectCast(Member(attention, "chartGT_tabular_diagrams_machines_1_to_4"), dotnetCHARTING.WinForms.Chart)
+        Assert.Equal({"Machine M1"}, first.SeriesCollection.Select(Function(s) s.Name).ToArray())
+        Assert.Equal({"Machine B200", "Total"}, second.SeriesCollection.Select(Function(s) s.Name).ToArray())
+        Assert.Equal({"Machine 20", "Machine M101", "Total"}, third.SeriesCollection.Select(Function(s) s.Name).ToArray())
+        ' The second box: machines 110 and B200, 2 each; machine 100 adds nothing.
+        Assert.Equal(4.0, CDbl(second.ExtraLegendBoxes.Single().ExtraEntries.Single().Value))
+    End Sub
+
     ''' <summary>
     ''' Starts the stand-in and the show of the given slides (slide_id, backdropsize_width,
     ''' backdropsize_height, slide_type_id, slide_duration, header_percent, slide_content, heading)
