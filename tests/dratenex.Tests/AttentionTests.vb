@@ -261,6 +261,31 @@ Public Class AttentionTests
         Assert.Equal(4.0, CDbl(second.ExtraLegendBoxes.Single().ExtraEntries.Single().Value))
     End Sub
 
+    <Fact>
+    Public Sub A_dynamic_slide_info_box_keeps_a_font_it_can_draw_with()
+        ' Slide type 11: one machine drawn as three text boxes (symbol type 2), running, its order
+        ' finished at a known time.
+        WriteTable(dataFolder, "attention_get_controls_placement_data_3_0", "controls", {"symbol_type", "x_size", "y_size", "x_pos", "y_pos", "font_size", "machine_id", "tooltip"},
+                   New Object() {"2", 160, 60, 100, 150, 14, "M2", "Lathe 2"})
+        WriteTable(dataFolder, "fensavo_get_machine_status_3_0_S", "machine_status", {"status", "current_stop_reason", "order_finished"},
+                   New Object() {"R", "", Date.Today.AddHours(15)})
+        ShowSlides("1", New Object() {952, 0, 0, 11, 60, 0, "", "Floor"})
+
+        Dim box As TextBox = Nothing
+        WaitFor(Function()
+                    box = attention.Controls.Find("txtControl_info_0", False).OfType(Of TextBox)().FirstOrDefault()
+                    Return box IsNot Nothing
+                End Function, 90)
+        Pump(2)
+        Assert.Equal(9.0F, box.Font.Size)
+        Assert.True(box.Font.GetHeight() > 0)
+        Using picture As New Bitmap(box.Width, box.Height)
+            box.DrawToBitmap(picture, New Rectangle(0, 0, box.Width, box.Height))
+        End Using
+        Dim logs As String = String.Concat(Directory.GetFiles(Path.Combine(workFolder, "fensavo_log")).Select(Function(f) ReadShared(f)))
+        Assert.DoesNotContain("Errors occurred in draw_dynamic_controls", logs)
+    End Sub
+
     ''' <summary>
     ''' Starts the stand-in and the show of the given slides (slide_id, backdropsize_width,
     ''' backdropsize_height, slide_type_id, slide_duration, header_percent, slide_content, heading)
