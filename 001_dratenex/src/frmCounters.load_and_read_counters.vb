@@ -140,11 +140,11 @@ Partial Public Class frmCounters
       sqlstring &= " isnull(coil_wo_3, 0) coil_work_order_no_3, " _
         & "isnull(coil_wo_4, 0) coil_work_order_no_4, "
       sqlstring = sqlstring & " isnull(coil_wo_5, 0) coil_work_order_no_5 " _
-        & " from object_coils where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
+        & " from object_coils where company_id = '" & Replace(StrCompany_id, "'", "''") & "' and machine_id = @machine_id"
 
-      ' Only the first row is used. If the company has no object_coils row yet, Rows(0) throws,
+      ' Only the first row is used. If this machine has no object_coils row yet, Rows(0) throws,
       ' the error is logged, and the coils keep their default work orders.
-      ds = fensavo_execsql_ds(sqlstring, connection_string, "init_coil_arraylist", "NewDataTable", 15)
+      ds = fensavo_execsql_ds(sqlstring, connection_string, "init_coil_arraylist", "NewDataTable", 15, {New SqlClient.SqlParameter("@machine_id", If(strMachine_id, ""))})
       '-- Reset members a-tll 
       coils(1).CoilWorkOrder = ds.Tables(0).Rows(0).Item("coil_work_order_no_1")
       coils(2).CoilWorkOrder = ds.Tables(0).Rows(0).Item("coil_work_order_no_2")
@@ -213,12 +213,12 @@ Partial Public Class frmCounters
     '-- Create a record in table object_coils for each coil if not exists yet.
     Dim sqlstring As String = ""
     Try
-      ' At most one row per company, not one per coil. The "if not exists" guard makes repeated
-      ' loads harmless.
+      ' At most one row per machine of the company, not one per coil. The "if not exists" guard
+      ' makes repeated loads harmless.
       sqlstring = "if not exists(select 1 from object_coils where company_id = '" _
-            & Replace(StrCompany_id, "'", "''") & "') begin insert into object_coils(company_id, machine_id) select '" _
+            & Replace(StrCompany_id, "'", "''") & "' and machine_id = @machine_id) begin insert into object_coils(company_id, machine_id) select '" _
             & Replace(StrCompany_id, "'", "''") & "', '" & Replace(machine_id, "'", "''") & "' end"
-      Fensavo_ExecSql_NoReturn(sqlstring, connection_string, "create_standard_records", 15)
+      Fensavo_ExecSql_NoReturn(sqlstring, connection_string, "create_standard_records", 15, {New SqlClient.SqlParameter("@machine_id", If(strMachine_id, ""))})
       Return True
     Catch ex As System.Exception
       logg("Errors occurred in create_standard_records, message : " & ex.Message)

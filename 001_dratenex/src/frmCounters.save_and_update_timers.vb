@@ -125,7 +125,7 @@ Partial Public Class frmCounters
         End Try
     End Sub
     ''' <summary>
-    ''' Writes all five slots in one UPDATE, so the counters, texts and work orders of a company
+    ''' Writes all five slots in one UPDATE, so the counters, texts and work orders of a machine
     ''' change together. Slots 1 to 5 map to columns _1 to _5, and index 0 is never read.
     ''' </summary>
     Private Sub save_counter_values()
@@ -179,10 +179,10 @@ Partial Public Class frmCounters
             ' The last column has no trailing comma because the WHERE clause follows directly.
             strSql = strSql & " last_known_counter_5 = '" & (IIf(IsNothing(arlCoils(5).LastKnownCoilCounter), "0", arlCoils(5).LastKnownCoilCounter)) & "' "
 
-            ' Every row of this company is updated, not a single coil row.
-            strSql = strSql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "'"
+            ' Only this machine's row of the company is updated.
+            strSql = strSql & " where company_id = '" & Replace(StrCompany_id, "'", "''") & "' and machine_id = @machine_id"
             logg("..." & strSql)
-            Fensavo_ExecSql_NoReturn(strSql, connection_string, "bgwSave_counter_values_DoWork", 15)
+            Fensavo_ExecSql_NoReturn(strSql, connection_string, "bgwSave_counter_values_DoWork", 15, {New SqlClient.SqlParameter("@machine_id", If(strMachine_id, ""))})
         Catch ex As Exception
             logg("Errors occurred in save_counter_values, message : " & ex.Message)
         End Try

@@ -119,8 +119,9 @@ Partial Public Class frmCounters
     ''' <summary>
     ''' Runs a query and returns its rows in a table named strTableName. On error it logs and
     ''' returns the DataSet as filled so far, possibly with no tables, so callers must check it.
+    ''' Values named in the SQL (@name) come in parameters, a fresh array for each call.
     ''' </summary>
-    Private Function fensavo_execsql_ds(ByVal sql_text As String, ByVal connection_string As String, Optional ByVal caller_name As String = "", Optional ByVal strTableName As String = "NewDataTable", Optional intTimeout As Integer = 15) As DataSet
+    Private Function fensavo_execsql_ds(ByVal sql_text As String, ByVal connection_string As String, Optional ByVal caller_name As String = "", Optional ByVal strTableName As String = "NewDataTable", Optional intTimeout As Integer = 15, Optional ByVal parameters As SqlParameter() = Nothing) As DataSet
 
         Dim dsData As New DataSet
         Dim dataSqlCmd As New SqlCommand
@@ -140,6 +141,7 @@ Partial Public Class frmCounters
             dataSqlConn.ConnectionString = connection_string
             dataSqlCmd.Connection = dataSqlConn
             dataSqlCmd.CommandText = sql_text
+            If parameters IsNot Nothing Then dataSqlCmd.Parameters.AddRange(parameters)
 
             dataSqlConn.Open()
 
@@ -169,9 +171,9 @@ Partial Public Class frmCounters
     ''' <summary>
     ''' Runs a command with no result set. Returns "ok" on success. On failure it returns a
     ''' multi-line text starting with "Not ok", so callers should compare the result to "ok"
-    ''' exactly.
+    ''' exactly. Values named in the SQL (@name) come in parameters, a fresh array for each call.
     ''' </summary>
-    Public Function Fensavo_ExecSql_NoReturn(ByVal strSql As String, ByVal strConnectionString As String, Optional ByVal CallerName As String = "", Optional intTimeout As Integer = 15) As String
+    Public Function Fensavo_ExecSql_NoReturn(ByVal strSql As String, ByVal strConnectionString As String, Optional ByVal CallerName As String = "", Optional intTimeout As Integer = 15, Optional ByVal parameters As SqlParameter() = Nothing) As String
         Dim sqlCmd As New SqlCommand
         Dim response As String = "ok"
         Dim cn As New SqlConnection
@@ -190,6 +192,7 @@ Partial Public Class frmCounters
 
             sqlCmd.Connection = cn
             sqlCmd.CommandText = strSql
+            If parameters IsNot Nothing Then sqlCmd.Parameters.AddRange(parameters)
 
             cn.Open()
             sqlCmd.ExecuteNonQuery()
