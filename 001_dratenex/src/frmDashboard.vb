@@ -537,7 +537,9 @@ Public Class frmDashboard
                 ' height_scale is always reset to 1 here, so children start with unscaled text.
                 height_scale = 1
 
-                runDelayedWindowState = True
+                ' The saved start size and state are applied later only when the dashboard entry
+                ' set them; otherwise they still hold their initial 0 by 0 and -5.
+                runDelayedWindowState = (all_setting(0)(0) = "dashboard")
 
 
                 logg("dashboard Starting size: " & starting_size.X & " - " & starting_size.Y)
@@ -2062,7 +2064,7 @@ Public Class frmDashboard
             tmrDelay_windowstate.Interval = 10000
             tmrDelay_windowstate.Stop()
             ' A saved user location of exactly 0, 0 is also IsEmpty and falls back to
-            ' starting_size. Without a saved layout row the form keeps its own size and state.
+            ' starting_size. Without a saved dashboard entry the form keeps its own size and state.
             If Not user_location.IsEmpty Then
                 Me.Location = user_location
                 Me.Size = user_size
