@@ -26,9 +26,10 @@ Partial Public Class frmExcel_viewer
 
                 If SplitOnMachine = True Then
                     ' The SortedList orders the sheets by machine id and skips repeated ids. A
-                    ' null machine_id becomes the key "".
+                    ' null machine_id becomes the key "<none>", the sheet of the rows without a
+                    ' machine.
                     For Each r As DataRow In dsDataset.Tables("card_history").Rows
-                        Dim machine_name As String = IIf(IsDBNull(r("machine_id")), "", r("machine_id"))
+                        Dim machine_name As String = IIf(IsDBNull(r("machine_id")), "<none>", r("machine_id"))
                         If sortedlist_machines.ContainsKey(machine_name) = False Then
                             sortedlist_machines.Add(machine_name, machine_name)
                         End If
@@ -92,8 +93,9 @@ Partial Public Class frmExcel_viewer
                     Dim dvResult As New DataView(dsDataset.Tables("card_history"))
                     dvResult.Sort = "start_date"
                     ' Apostrophes are doubled so the id stays one string literal in the RowFilter
-                    ' expression. For example, a'b becomes 'a''b'.
-                    If mach <> "<all>" Then dvResult.RowFilter = "machine_id = '" & mach.Replace("'", "''") & "'"
+                    ' expression. For example, a'b becomes 'a''b'. The "<none>" sheet takes the
+                    ' rows whose machine_id is null.
+                    If mach <> "<all>" Then dvResult.RowFilter = IIf(mach = "<none>", "machine_id is null", "machine_id = '" & mach.Replace("'", "''") & "'")
 
                     Dim dt_table As DataTable = dvResult.ToTable
                     Dim insertRowIndex As Integer = -1
