@@ -189,4 +189,26 @@ Public Class DashboardTests
         EndTest(server, oldFolder, root)
     End Sub
 
+    <Fact>
+    Public Sub A_settings_row_without_a_dashboard_entry_keeps_the_forms_size_and_raises_DashboardLoaded()
+        ' The back-end's settings row of a dashboard with no saved layout yet: no entries.
+        WriteTable(dataFolder, "fensavo_load_dashboard_settings_16_1_44", "t", {"sort_order", "window_settings"}, {0, ""})
+        Directory.CreateDirectory(Path.Combine(workFolder, "Dashboard"))
+        File.WriteAllText(Path.Combine(workFolder, "Dashboard", "fensavo_dashboard_ini.txt"), "1%standin-key-1%http://127.0.0.1:" & port & "/localws/Service1.asmx%M1%1" & Environment.NewLine)
+        server = StandInBackend.Start(port, dataFolder)
+        UiThread.UseThisThread()
+        Dim dashboard As New Global.dratenex.frmDashboard("", 0, False, -1, True)
+        shown.Add(dashboard)
+        Dim loaded As Boolean = False
+        AddHandler dashboard.DashboardLoaded, Sub() loaded = True
+        dashboard.Show()
+        WaitFor(Function() dashboard.MdiChildren.Length = 3, 60)
+
+        ' Past the delayed window state (5 s after the objects): the form keeps its size.
+        Dim size As Size = dashboard.Size
+        WaitFor(Function() loaded, 15)
+        Assert.True(dashboard.Visible)
+        Assert.Equal(size, dashboard.Size)
+    End Sub
+
 End Class
