@@ -273,4 +273,29 @@ Public Class ClientReportsTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub A_production_pace_workbook_split_on_machine_puts_the_rows_without_a_machine_on_a_sheet_of_their_own()
+        ' Card history of M1 and one card without a machine id.
+        Dim history As New DataSet("NewDataSet")
+        Dim cards As DataTable = history.Tables.Add("card_history")
+        cards.Columns.Add("machine_id", GetType(String))
+        cards.Columns.Add("start_date", GetType(Date))
+        cards.Columns.Add("part_no", GetType(String))
+        cards.Rows.Add("M1", New Date(2026, 12, 1, 6, 0, 0), "P-100")
+        cards.Rows.Add(DBNull.Value, New Date(2026, 12, 1, 7, 0, 0), "P-200")
+        Dim viewer As New Global.dratenex.frmExcel_viewer
+        ' The template: the part number field in A2 of its one sheet.
+        Dim book As DevExpress.Spreadsheet.Workbook = DirectCast(Member(viewer, "scControl"), DevExpress.XtraSpreadsheet.SpreadsheetControl).Document
+        book.DefinedNames.Add("field_part_no", book.Worksheets(0).Range("A2"))
+
+        Assert.Equal("", viewer.enter_production_pace_excel(history, True, False))
+
+        ' One sheet a machine, the card without a machine on its own; the workbook saves.
+        Assert.Equal(New String() {"<none>", "M1"}, book.Worksheets.Select(Function(w) w.Name).OrderBy(Function(n) n, StringComparer.Ordinal).ToArray())
+        Assert.Equal("P-100", book.Worksheets("M1").Cells(1, 0).Value.ToString())
+        Assert.Equal("P-200", book.Worksheets("<none>").Cells(1, 0).Value.ToString())
+        book.SaveDocument(Path.Combine(workFolder, "production_pace.xlsx"))
+        viewer.Dispose()
+    End Sub
+
 End Class
