@@ -341,7 +341,7 @@ Partial Public Class frmPlanned_order
                 ' produced_op_qty 0 on a new order.
                 clsRowsData("remaining_op_qty") = AlPlanned_order.Item(curPart).Plan_qty
                 clsRowsData("planned_start_time") = date_to_string(AlPlanned_order.Item(curPart).Starttime)
-                clsRowsData("planned_end_time") = date_to_string(AlPlanned_order.Item(curPart).Starttime)
+                clsRowsData("planned_end_time") = date_to_string(AlPlanned_order.Item(curPart).planned_end_time)
                 ' On a new order the progress counters start at zero: watch, quality, pack and
                 ' produced here, and scrap, previous and max quantities further down.
                 clsRowsData("watch_qty") = 0
@@ -358,7 +358,7 @@ Partial Public Class frmPlanned_order
                 clsRowsData("man_factor_setup") = AlPlanned_order.Item(curPart).man_factor_setup
                 clsRowsData("man_factor_run") = AlPlanned_order.Item(curPart).man_factor_run
                 ' The second time pair comes from the order's planned_start_time and
-                ' planned_end_time, separate from the Starttime values above. Both pairs go
+                ' planned_end_time; the pair above starts at Starttime instead. Both pairs go
                 ' through date_to_string into string columns.
                 clsRowsData("planned_start_time2") = date_to_string(AlPlanned_order.Item(curPart).planned_start_time)
                 clsRowsData("planned_end_time2") = date_to_string(AlPlanned_order.Item(curPart).planned_end_time)
@@ -494,7 +494,7 @@ Partial Public Class frmPlanned_order
                 clsRowsData("planned_op_qty") = AlPlanned_order.Item(curPart).Plan_qty
                 clsRowsData("remaining_op_qty") = AlPlanned_order.Item(curPart).Plan_qty
                 clsRowsData("planned_start_time") = date_to_string(AlPlanned_order.Item(curPart).Starttime)
-                clsRowsData("planned_end_time") = date_to_string(AlPlanned_order.Item(curPart).Starttime)
+                clsRowsData("planned_end_time") = date_to_string(AlPlanned_order.Item(curPart).planned_end_time)
                 clsRowsData("plan_cycle_time") = AlPlanned_order.Item(curPart).Plan_unit_time
                 clsRowsData("planned_setup_time") = AlPlanned_order.Item(curPart).Plan_setup_time
                 clsRowsData("op_number") = AlPlanned_order.Item(curPart).Op_number
