@@ -326,7 +326,7 @@ Partial Public Class frmPart_settings_main
                         End If
                     ElseIf gvAvailable_machine_property.SelectedRowsCount = 1 Then
                         intProperty_no = gvAvailable_machine_property.GetRow(gvAvailable_machine_property.GetSelectedRows()(0))("record_no")
-                        If Not objwsAdmin.fensavo_create_machine_setting_machine_property(StrCompany_id, StrCompany_key, strPart_properties_part_no, intProperty_no, frmDialog.Selected_Id) Then
+                        If Not objwsAdmin.fensavo_create_part_setting_part_property(StrCompany_id, StrCompany_key, strPart_properties_part_no, intProperty_no, frmDialog.Selected_Id) Then
                             MsgBox("Misslyckades med att lägga egenskapen på maskinen med det valda OPC värdet.", MsgBoxStyle.Exclamation, "OPC")
                         End If
                     End If
