@@ -103,4 +103,53 @@ Public Class ClientWorkOrderTests
         Assert.Contains("<planned_op_qty>7</planned_op_qty>", save)
     End Sub
 
+    <Fact>
+    Public Sub A_new_order_and_an_edited_one_save_the_planned_end_of_their_operation()
+        WriteTable(dataFolder, "fensavo_get_machine_list_3_0", "object_machines", {"object_no"}, {"M2"})
+        WriteTable(dataFolder, "fensavo_get_parts_info_part_no_3_0_R", "object_parts",
+                   {"part_description", "op_no", "machine_id", "op_name", "planned_setup_time", "planned_unit_time", "capacity_factor", "quantity_per_cycle"},
+                   {"Bracket", 10, "M2", "Press", 1.0, 2.0, 1.0, 1.0})
+        WriteTable(dataFolder, "fensavo_get_planned_orders_machine_16_1_62", "object_planned_orders", {"work_order", "card_no", "part_no", "planned_op_qty"}, {"WO-8001", "C-8001", "P-100", 50.0})
+        WriteTable(dataFolder, "fensavo_get_planned_work_order_details_work_order_no", "object_planned_work_order",
+                   {"card_no", "work_order_no", "part_no", "part_description", "planned_op_qty", "planned_start_time", "op_number", "machine_id", "op_description", "planned_setup_time", "plan_cycle_time", "capacity_factor", "planned_end_time", "man_factor_setup", "man_factor_run"},
+                   {"C-8001", "WO-8001", "P-100", "Bracket", 50.0, New Date(2030, 6, 3, 8, 0, 0), 10, "M2", "Press", 1.0, 2.0, 1.0, New Date(2030, 6, 5, 15, 30, 0), 0.0, 0.0})
+        StartClient()
+        client.usClient.Chosen_machine_id = "M2"
+        Click(client, "tsbtnWork_order")
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+
+        ' A new order planned from 1 May 2030 to 8 May 2030 16:30.
+        Click(client, "tsbtnCreate_work_order")
+        Dim planned As Global.dratenex.frmPlanned_order = DirectCast(Member(client, "frmPlanned_wo"), Global.dratenex.frmPlanned_order)
+        DirectCast(Member(planned, "txtPlanned_order_work_order_no"), Control).Text = "WO-7002"
+        DirectCast(Member(planned, "txtPlanned_order_part_no"), Control).Text = "P-100"
+        DirectCast(Member(planned, "txtPlanned_order_part_quantity"), Control).Text = "5"
+        DirectCast(Member(planned, "dtpStart_date"), DateTimePicker).Value = New Date(2030, 5, 1)
+        DirectCast(Member(planned, "dtpStop_date"), DateTimePicker).Value = New Date(2030, 5, 8)
+        DirectCast(Member(planned, "teStop_time"), DevExpress.XtraEditors.TimeEdit).EditValue = New Date(2030, 5, 8, 16, 30, 0)
+        DirectCast(Member(planned, "btnPlanned_order_create_operation"), Button).PerformClick()
+        DirectCast(Member(planned, "btnPlanned_order_create"), Button).PerformClick()
+        planned.Close()
+
+        ' The planned order WO-8001, planned to end 5 June 2030 15:30, saved again unchanged.
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(Member(client, "ucPlanned_wo"), "gvOrders"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() view.RowCount = 1)
+        view.FocusedRowHandle = 0
+        Click(client, "tsbtnEdit_work_order")
+        planned = DirectCast(Member(client, "frmPlanned_wo"), Global.dratenex.frmPlanned_order)
+        DirectCast(Member(planned, "btnPlanned_order_update"), Button).PerformClick()
+        timer.Stop()
+        planned.Close()
+
+        Dim lines As String() = Journal(dataFolder).Split(ChrW(10))
+        Assert.Contains("<planned_end_time>2030-05-08 16:30:00</planned_end_time>", lines.Single(Function(l) l.Contains("fensavo_save_planned_workorder_16_1_44")))
+        Assert.Contains("<planned_end_time>2030-06-05 15:30:00</planned_end_time>", lines.Single(Function(l) l.Contains("fensavo_update_planned_work_order_16_1_44")))
+    End Sub
+
 End Class
