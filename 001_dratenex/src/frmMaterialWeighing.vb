@@ -526,8 +526,16 @@ Public Class frmMaterialWeighing
                 btnMaterialWeighing_weight_60.BackColor = Color.Transparent
                 btnMaterialWeighing_weight_70.BackColor = Color.Transparent
                 btnMaterialWeighing_weight_80.BackColor = Color.Transparent
+                btnMaterialWeighing_weight_90.BackColor = Color.Transparent
+                btnMaterialWeighing_weight_100.BackColor = Color.Transparent
+                btnMaterialWeighing_MH_weight_66.BackColor = Color.Transparent
+                btnMaterialWeighing_MH_weight_76.BackColor = Color.Transparent
+                btnMaterialWeighing_width_38.BackColor = Color.Transparent
                 btnMaterialWeighing_width_57.BackColor = Color.Transparent
                 btnMaterialWeighing_width_70.BackColor = Color.Transparent
+                btnMaterialWeighing_width_100.BackColor = Color.Transparent
+                dblMaterialWeight = 0
+                dblMaterialWidth = 0
                 lblMaterialWeighing_scrap_amount.Text = ""
                 lblMaterial_weighing_batch_status.Text = "Angiven batch hittad"
                 lblMaterial_weighing_batch_status.Refresh()
