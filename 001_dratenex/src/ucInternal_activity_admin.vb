@@ -17,5 +17,5 @@ Partial Public Class ucInternal_activity_admin
     ''' Not WithEvents, so any events of this control need AddHandler, and a matching RemoveHandler
     ''' when it is replaced.
     ''' </summary>
-    Private activityMultipleChecklist As ucInternalActivityMultipleChecklists
+    Private activityMultipleChecklist As New ucInternalActivityMultipleChecklists
 End Class
