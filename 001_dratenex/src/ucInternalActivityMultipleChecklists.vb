@@ -30,20 +30,21 @@ Public Class ucInternalActivityMultipleChecklists
 
     Private ActivityRecordNo As Integer
     Private lstMultipleChecklists As List(Of MultipleChecklistItem) = New List(Of MultipleChecklistItem)
+    Private bolReload_pending As Boolean = False
     Public Property SelectedActivityRecordNo As Integer
         Get
             Return ActivityRecordNo
         End Get
         Set(value As Integer)
             ActivityRecordNo = value
-            ' Setting the activity always triggers a reload, but a reload requested while one is
-            ' still running is skipped.
+            ' Setting the activity always triggers a reload; one requested while a load is still
+            ' running is started again when that load completes.
             ReloadChecklists()
         End Set
     End Property
 
     Private Sub ReloadChecklists()
-        If Not bgwLoadLists.IsBusy Then bgwLoadLists.RunWorkerAsync()
+        If Not bgwLoadLists.IsBusy Then bgwLoadLists.RunWorkerAsync() Else bolReload_pending = True
     End Sub
 
     Private Sub bgwLoadLists_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadLists.DoWork
@@ -103,6 +104,12 @@ Public Class ucInternalActivityMultipleChecklists
     ''' </summary>
     Private Sub bgwLoadLists_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadLists.RunWorkerCompleted
         Try
+            ' The activity changed during this load: its lists are loaded instead.
+            If bolReload_pending Then
+                bolReload_pending = False
+                bgwLoadLists.RunWorkerAsync()
+                Exit Sub
+            End If
             lbxSelectedChecklists.Items.Clear()
             lbxUnselectedChecklists.Items.Clear()
 
