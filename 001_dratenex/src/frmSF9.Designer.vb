@@ -98,7 +98,7 @@ Partial Class frmSF9
         '
         'btnSF9_down
         '
-        Me.btnSF9_down.Enabled = False
+        Me.btnSF9_down.Enabled = True
         Me.btnSF9_down.Image = CType(resources.GetObject("btnSF9_down.Image"), System.Drawing.Image)
         Me.btnSF9_down.Location = New System.Drawing.Point(336, 558)
         Me.btnSF9_down.Name = "btnSF9_down"
