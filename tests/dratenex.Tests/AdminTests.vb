@@ -182,6 +182,47 @@ Public Class AdminTests
         Assert.Contains("[""2026-03-02 06:30:00""]", create)
     End Sub
 
+    <Fact>
+    Public Sub A_machines_selection_cleared_in_both_lists_is_announced_by_its_event()
+        WriteTable(dataFolder, "fensavo_get_machine_list_3_0", "object_machines", {"object_no", "object_description"}, New Object() {"100", "Press 100"})
+        WriteTable(dataFolder, "fensavo_get_internal_activity_types", "object_internal_activity_types", {"record_no", "description"}, New Object() {"1", "Oil check"})
+        WriteTable(dataFolder, "fensavo_get_internal_activity_selection_20_0_9", "selection", {"value"}, New Object() {"1"}, New Object() {"100"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_create_event_21_5_0.txt"), "true")
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiInternal_activities_machine"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucInternal_activity_machine")
+        Dim types As ListBox = DirectCast(Member(panel, "lbxType"), ListBox)
+        Dim machines As ListBox = DirectCast(Member(panel, "lbxMachine"), ListBox)
+        Assert.Equal(1, types.SelectedItems.Count)
+        Assert.Equal(1, machines.SelectedItems.Count)
+
+        ' Machine 100's type and machine unticked, then update.
+        types.ClearSelected()
+        machines.ClearSelected()
+        DirectCast(Member(panel, "btnUpdate"), Button).PerformClick()
+        Dim changed As String = Journal(dataFolder).Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Single(Function(l) l.Contains(".fensavo_create_event_21_5_0("))
+        Assert.Contains("record_link=""-1"", machine_id=""100"", event_type=""InternalActivitySelectionChanged""", changed)
+    End Sub
+
+    <Fact>
+    Public Sub An_activity_chosen_while_the_last_ones_checklists_load_gets_its_own_checklists()
+        WriteTable(dataFolder, "fensavo_get_checklist_3_0", "object_checklist", {"record_no", "description"}, New Object() {1, "Oil"})
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiInternal_activities_actions"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucInternal_activity")
+        Dim loader As ComponentModel.BackgroundWorker = DirectCast(Member(Member(panel, "activityMultipleChecklist"), "bgwLoadLists"), ComponentModel.BackgroundWorker)
+        WaitFor(Function() Journal(dataFolder).Contains(".fensavo_get_checklist_3_0(") AndAlso Not loader.IsBusy)
+
+        ' Activity 501 chosen, then activity 502 once 501's links were asked for but before they
+        ' are shown (no messages pumped in between).
+        panel.GetType().GetProperty("Record_no").SetValue(panel, 501)
+        Do Until Journal(dataFolder).Contains("""activity_record_no"":""501""")
+            Threading.Thread.Sleep(20)
+        Loop
+        panel.GetType().GetProperty("Record_no").SetValue(panel, 502)
+        WaitFor(Function() Journal(dataFolder).Contains("""activity_record_no"":""502""") AndAlso Not loader.IsBusy, 15)
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.

@@ -147,6 +147,21 @@ Public Class EtouchTests
         Return DirectCast(Member(etouch, name), Control).Text
     End Function
 
+    <Fact>
+    Public Sub Special_function_9s_down_key_moves_the_choice_down_its_list()
+        UiThread.UseThisThread()
+        Using sf9 As New Global.dratenex.frmSF9
+            sf9.Show()
+            Dim list As ListBox = DirectCast(Member(sf9, "lstSF9"), ListBox)
+            list.Items.AddRange(New Object() {"A", "B", "C"})
+            ' The first press chooses the first row, the second the row below it.
+            Dim down As Button = DirectCast(Member(sf9, "btnSF9_down"), Button)
+            down.PerformClick()
+            down.PerformClick()
+            Assert.Equal(1, list.SelectedIndex)
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If etouch IsNot Nothing Then etouch.Hide()
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)

@@ -1,9 +1,10 @@
 ' One test a start mode, each through its own form against the back-end stand-in
 ' (stubs/SoapBackend, on a free port with a copy of its shipped data folder plus the rows a test
 ' writes; its journal shows what the form sent): KPI's edit tab, server watch's probes, the
-' scheduler's timer file, SF90_printout's reprint. The forms' controls and fields are Friend or
-' Private, so they are reached by name or by reflection. The forms write their files and logs under
-' the working folder, so each test works in a temp folder of its own.
+' scheduler's timer file, SF90_printout's reprint, material weighing's scrap report. The forms'
+' controls and fields are Friend or Private, so they are reached by name or by reflection. The
+' forms write their files and logs under the working folder, so each test works in a temp folder of
+' its own.
 Imports System.Data
 Imports System.IO
 Imports System.Reflection
@@ -205,6 +206,50 @@ Public Class StartModeFormTests
         Assert.Contains("""internal_pallet_qty"":""12""", print)
         Assert.Contains("""record_no"":""123456""", print)
         Assert.Contains("""machine_id"":""M1""", print)
+    End Sub
+
+    <Fact>
+    Public Sub Material_weighing_reports_a_new_batch_without_the_weight_and_width_chosen_for_the_last()
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_check_existing_batch.txt"), "true")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_report_scrap_to_object_batch_units_16_1_23.txt"), "OK")
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_material_weighing_ini.txt"), {"1", "standin-key-1"})
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        ' As Main starts the material weighing mode.
+        app.GetType("dratenex.modStart").GetField("frmSplash").SetValue(Nothing, New Global.dratenex.SplashScreen1())
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                        f.Close()
+                                    Next
+                                End Sub
+        answer.Start()
+
+        Using frm As New Global.dratenex.frmMaterialWeighing
+            ' Closed, the form ends the process.
+            RemoveHandler frm.FormClosed, DirectCast([Delegate].CreateDelegate(GetType(FormClosedEventHandler), frm, "frmMaterialWeighing_FormClosed"), FormClosedEventHandler)
+            frm.Show()
+            ' Batch B1 reported with weight 90 and width 38, then batch B2 searched and 500 g entered.
+            For Each batch As String In {"B1", "B2"}
+                Find(frm, "txtMaterial_weighing_batch_no").Text = batch
+                Click(frm, "btnSearch")
+                If batch = "B1" Then
+                    Click(frm, "btnMaterialWeighing_weight_90")
+                    Click(frm, "btnMaterialWeighing_width_38")
+                End If
+                Find(frm, "txtMaterialWeighing_scrap_weight").Text = "500"
+                Click(frm, "btnMaterial_weighing_report_scrap")
+            Next
+        End Using
+        answer.Stop()
+
+        Dim reports As String() = Journal(dataFolder).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("fensavo_report_scrap_to_object_batch_units_16_1_23(")).ToArray()
+        Assert.Equal(2, reports.Length)
+        Assert.Contains("batch_unit_id=""B1"", batch_scrap_qty=""15"", dblMaterial_weight=""90"", dblMaterial_width=""38""", reports(0))
+        Assert.Contains("batch_unit_id=""B2"", ", reports(1))
+        Assert.DoesNotContain("dblMaterial_weight=""90""", reports(1))
+        Assert.DoesNotContain("dblMaterial_width=""38""", reports(1))
     End Sub
 
     ''' <summary>A table whose columns are "name" (string) or "name:System.Type".</summary>
