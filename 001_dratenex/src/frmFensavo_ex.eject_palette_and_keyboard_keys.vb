@@ -26,8 +26,8 @@ Partial Public Class frmFensavo_ex
                 Else
                     plEject.Type_id = dsView.Tables("fensavo_ex_palettes_view").Rows(0)("type_id")
                     plEject.Type_description = dsView.Tables("fensavo_ex_palettes_view").Rows(0)("type_description")
-                    ' Status is fixed to "out" here, before the quality and status checks that
-                    ' follow.
+                    ' Status is fixed to "out" here, the status the history is saved with. The
+                    ' status checks below read the palette's own status from the row.
                     plEject.Status = "out"
                     plEject.Part_no = dsView.Tables("fensavo_ex_palettes_view").Rows(0)("part_no")
                     plEject.Qty = dsView.Tables("fensavo_ex_palettes_view").Rows(0)("qty")
@@ -66,10 +66,10 @@ Partial Public Class frmFensavo_ex
                     If plEject.Quality = "bad" Then
                         plEject.Message = "Spärrat gods!"
                         bolOk = False
-                    ElseIf plEject.Status = "empty" Then
+                    ElseIf dsView.Tables("fensavo_ex_palettes_view").Rows(0)("status").ToString = "empty" Then
                         plEject.Message = "Tom palett!"
                         bolOk = False
-                    ElseIf plEject.Status = "raw" Then
+                    ElseIf dsView.Tables("fensavo_ex_palettes_view").Rows(0)("status").ToString = "raw" Then
                         plEject.Message = "Obearbetade kuts!"
                         bolOk = False
                     Else
