@@ -612,10 +612,12 @@ Partial Public Class frmFensavo_ex
                     txtInput_kuts_new_material_all_prod_batch.Text = strScannedText
                     strScannedText = ""
                 Case "N" 'N indicates standard production order
+                    strScannedText = ""
                 Case "Q"
                     txtInput_kuts_new_material_all_qty.Text = strScannedText
                     strScannedText = ""
                 Case "S"
+                    strScannedText = ""
                 Case Else
                     strScannedText = ""
             End Select
