@@ -94,7 +94,9 @@ Partial Public Class frmetouch
             fs = New System.IO.FileStream(strFile, IO.FileMode.Create, IO.FileAccess.ReadWrite)
             strValue = New System.IO.StreamWriter(fs)
 
-            For i = 1 To UBound(scrap_code, 1)
+            ' Slot 0 is written too (empty when the reasons came from the service), since
+            ' read_scrap_reason_from_file fills from slot 0 and the reasons are read from slot 1.
+            For i = 0 To UBound(scrap_code, 1)
                 strValue.WriteLine(scrap_code(i))
                 strValue.WriteLine(scrap_description(i))
             Next i
