@@ -102,6 +102,17 @@ Public Class ExTests
         Assert.Contains("fensavo_ex_save_palette_history(company_id=""1"", company_key=""standin-key-1"", type_id=""12"", RFID=""E0047""", Journal(dataFolder))
     End Sub
 
+    <Fact>
+    Public Sub A_scanned_N_or_S_code_does_not_hold_up_the_scans_after_it()
+        UiThread.UseThisThread()
+        ex = New Global.dratenex.frmFensavo_ex()
+        ' Each scan is its characters and a carriage return: an N code, an S code, then a quantity.
+        For Each key As Char In "N1001" & vbCr & "S20" & vbCr & "Q5" & vbCr
+            ex.TrapKey(key)
+        Next
+        Assert.Equal("Q5", Ctl("txtInput_kuts_new_material_all_qty").Text)
+    End Sub
+
     Private Function Ctl(name As String) As Control
         Return DirectCast(Member(ex, name), Control)
     End Function
@@ -113,9 +124,11 @@ Public Class ExTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ' The form stays undisposed (its Disposed handler ends the application): hidden, with its
-        ' timers stopped.
+        ' timers stopped once its reader worker is done (its end starts the poll timer again).
         If ex IsNot Nothing Then
             ex.Hide()
+            Dim worker As ComponentModel.BackgroundWorker = DirectCast(Member(ex, "bgwFensavo_ex"), ComponentModel.BackgroundWorker)
+            WaitFor(Function() Not worker.IsBusy, 30)
             Dim components As ComponentModel.IContainer = DirectCast(Member(ex, "components"), ComponentModel.IContainer)
             For Each timer As Windows.Forms.Timer In components.Components.OfType(Of Windows.Forms.Timer)()
                 timer.Stop()
