@@ -127,6 +127,22 @@ Public Class EtouchScrapTests
         Assert.Contains("card_no=""C1001"", scrap_reason=""K2""", scrap)
     End Sub
 
+    <Fact>
+    Public Sub The_scrap_reasons_saved_to_the_machine_s_file_are_all_listed_when_read_back()
+        StartEtouch()
+        ' The start loads K1 Crack and K2 Dent from the back-end and saves them to the file the
+        ' terminal falls back on when the back-end does not answer.
+        Dim file As String = Path.Combine(workFolder, "fensavo_touch_scrap_reason_M1.txt")
+        Dim list As ListBox = DirectCast(Member("lstScrap_reason"), ListBox)
+        WaitFor(Function() IO.File.Exists(file) AndAlso list.Items.Count = 2, 60)
+        ' The file's lines end CR LF, as the terminal writes them on Windows.
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf))
+        For Each method As String In {"read_scrap_reason_from_file", "fill_scrap_reasons"}
+            GetType(Global.dratenex.frmetouch).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(etouch, Nothing)
+        Next
+        Assert.Equal({"Crack", "Dent"}, list.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+    End Sub
+
     Private Sub StartEtouch()
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)
