@@ -175,15 +175,15 @@ Public Class ucAdmin_general_company_settings
             drSelectedRow = gvGeneral_company_settings.GetFocusedDataRow()
             If Not drSelectedRow Is Nothing Then
 
-                ' intSelected_recont no
-                intSelected_record_no = drSelectedRow("record_no")  '  record_no hidden
+                ' the record to delete; the one Edit chose for Update stays as it is
+                Dim intDelete_record_no As Integer = drSelectedRow("record_no")  '  record_no hidden
                 Dim blnDeleteMenuItem As Boolean = False
 
                 ' show messagebox to ask if the user is sure
                 Dim mlg As MsgBoxResult = MsgBox(tlFensavo.Tl(4563), MsgBoxStyle.YesNo, StrApp) ' 4563	Weet u zeker dat dit item wilt verwijderen?
                 If mlg = MsgBoxResult.Yes Then
                     ' removing
-                    blnDeleteMenuItem = objwsAdmin.fensavo_delete_general_company_settings_22_6_0(StrCompany_id, StrCompany_key, intSelected_record_no, StrApp, "std", usFensavo.Username)
+                    blnDeleteMenuItem = objwsAdmin.fensavo_delete_general_company_settings_22_6_0(StrCompany_id, StrCompany_key, intDelete_record_no, StrApp, "std", usFensavo.Username)
 
                     ' reload the grid
                     Call DataManager.loadData(clsData.enmDataType.GeneralCompanySettings, True)
@@ -284,10 +284,8 @@ Public Class ucAdmin_general_company_settings
             Else
                 ' update the item in the db
                 Dim blnInsertItem As Boolean = False
-                ' intSelected_record_no holds the row from the last Edit or Delete click, not the
-                ' row focused now. Delete sets it before asking for confirmation, so a refused
-                ' delete still changes which record this update writes, and before any click it is
-                ' 0.
+                ' intSelected_record_no holds the row from the last Edit click, not the row
+                ' focused now; before any click it is 0.
                 blnInsertItem = objwsAdmin.fensavo_update_general_company_settings_22_6_0(StrCompany_id, StrCompany_key, strField_name, strValue, strTable_name, strDescription, intSelected_record_no, StrApp, "std", usFensavo.Username)
 
                 ' empty the textboxes
