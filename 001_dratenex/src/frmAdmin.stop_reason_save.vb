@@ -447,7 +447,7 @@ Partial Public Class frmAdmin
             LeaveBreadCrumbs("Errors occurred frmAdmin - save_stopreason")
             bugsnagClient.Notify(ex)
         End Try
-        Return (True)
+        Return (strResult = "OK")
     End Function
     Private Sub tsmiBasic_stop_reasons_Click(sender As Object, e As EventArgs) Handles tsmiBasic_stop_reasons.Click
         empty_stopreason()
