@@ -189,7 +189,7 @@ Public Class frmReports_graph
         If BolProxy Then
             objws = webservicelocal_proxy()
         End If
-        report_grid_data = objws.fensavo_report_stopreason_analys_selection(StrCompany_id, StrCompany_key, StrUsername, strStop_reasons)
+        If i_stop_reason > 0 Then report_grid_data = objws.fensavo_report_stopreason_analys_selection(StrCompany_id, StrCompany_key, StrUsername, strStop_reasons)
         If report_grid_data Is Nothing Then
         Else
             convertFromLocalToDBTime(report_grid_data)
