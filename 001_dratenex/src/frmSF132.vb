@@ -300,14 +300,16 @@ Public Class frmSF132
         Try
             dr = ucSF132_stop_reason_grid.gvGrid_view.GetDataRow(index)
             For Each c As DataColumn In dr.Table.Columns
-                ' description and scrap_text_flag are kept. Boolean columns go back to False and
-                ' every other column to DBNull.
+                ' code, description and scrap_text_flag are kept. Boolean columns go back to
+                ' False and every other column to its default (the remarks to "", the rest to
+                ' DBNull).
                 If c.ColumnName <> "description" AndAlso
+                    c.ColumnName <> "code" AndAlso
                     c.ColumnName <> "scrap_text_flag" Then
                     If c.DataType.FullName = "System.Boolean" Then
                         dr.Item(c) = 0
                     Else
-                        dr.Item(c) = DBNull.Value
+                        dr.Item(c) = c.DefaultValue
                     End If
                 End If
             Next
