@@ -83,10 +83,12 @@ Public Class clsEventListener
                             Case "UpdateZone"
                                 dmDataManager.loadData(clsData.enmDataType.Zone, True)
                             Case "UpdateMachineScrapReasons"
+                                ' The machine's own scrap reasons, as the terminal keeps them.
                                 Dim params As New Dictionary(Of String, String)
                                 params.Add("machine_id", machine_id)
+                                params.Add("bolAll", False)
 
-                                Dim descriptor As New clsDataDescriptor(clsData.enmDataType.MachineSpecificSpecialFunctions, True, params)
+                                Dim descriptor As New clsDataDescriptor(clsData.enmDataType.MachineSpecificScrapReason, True, params)
                                 resultIndex = dmDataManager.loadData(descriptor)
                             Case "UpdateScrapReasons"
                                 dmDataManager.loadData(clsData.enmDataType.ScrapReason, True)
