@@ -223,6 +223,75 @@ Public Class AdminTests
         WaitFor(Function() Journal(dataFolder).Contains("""activity_record_no"":""502""") AndAlso Not loader.IsBusy, 15)
     End Sub
 
+    <Fact>
+    Public Sub An_edited_setting_is_updated_in_its_own_row_after_a_refused_delete_of_another()
+        WriteTable(dataFolder, "fensavo_get_general_company_settings", "fensavo_ex_multiTable", {"record_no", "companyId", "fieldname", "value", "tableName", "description"},
+                   New Object() {11, "1", "log_days", "30", "client", "Days logs are kept"}, New Object() {12, "1", "alternative_prefix_ID", "00", "sf132", "Scan prefix"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_general_company_settings_22_6_0.txt"), "true")
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiGeneral_company_settings"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucAdmin_general_company_settings")
+        Dim settings As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(panel, "gvGeneral_company_settings"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() settings.RowCount = 2)
+
+        ' Edit on record 11, its value changed to 45; then Delete on record 12, answered No; then Update.
+        settings.FocusedRowHandle = 0
+        settings.SelectRow(0)
+        DirectCast(Member(panel, "btnEdit"), Button).PerformClick()
+        DirectCast(Member(panel, "txtValue"), Control).Text = "45"
+        settings.FocusedRowHandle = 1
+        Assert.Equal(1, Answer(DialogResult.No, Sub() DirectCast(Member(panel, "btnDelete"), Button).PerformClick()))
+        DirectCast(Member(panel, "btnUpdate"), Button).PerformClick()
+
+        Dim update As String = Journal(dataFolder).Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains(".fensavo_update_general_company_settings_22_6_0("))
+        Assert.Contains("fieldname=""log_days"", value=""45"", tableName=""client"", description=""Days logs are kept"", record_no=""11"",", update)
+        Assert.DoesNotContain(".fensavo_delete_general_company_settings_22_6_0(", Journal(dataFolder))
+    End Sub
+
+    <Fact>
+    Public Sub A_stop_reason_the_backend_refuses_is_not_taken_for_saved()
+        ' The back-end refuses the insert: the stop code exists already.
+        File.WriteAllText(Path.Combine(dataFolder, "dratenex_sysadm_3_0.txt"), "Error:2627")
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_create_conditions.txt"), "5")
+        StartAdmin()
+        Text("txtStopreason_stopreason", "S10")
+        Text("txtStopreason_description", "Tool change")
+        Text("txtStopreason_scrap_percentage", "0")
+        Text("txtStopreason_stop_code_reuse_time", "0")
+        Text("txtStopreason_vieworder", "1")
+        Choose("cmbStopreason_code_type", "stop")
+        Choose("cmbStopreason_group", "G1 : Tools")
+
+        ' The save of a new stop reason, for no machine in particular (Yes), then the refusal's message.
+        Dim saved As Object = Nothing
+        Assert.Equal(2, Answer(DialogResult.Yes, Sub() saved = GetType(Global.dratenex.frmAdmin).GetMethod("save_stopreason", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(admin, New Object() {True})))
+        Assert.StartsWith("insert into object_stop_reasons ", Sql())
+        Assert.Equal(False, saved)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the act, answering each message box it shows with its button named for that result
+    ''' (closing a box without one); returns how many it showed.
+    ''' </summary>
+    Private Function Answer(result As DialogResult, act As Action) As Integer
+        Dim messages As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       Dim button As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
+                                       If button IsNot Nothing Then button.PerformClick() Else f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            act()
+        Finally
+            timer.Stop()
+        End Try
+        Return messages
+    End Function
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.

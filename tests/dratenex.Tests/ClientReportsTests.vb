@@ -222,6 +222,36 @@ Public Class ClientReportsTests
         timer.Start()
     End Sub
 
+    <Fact>
+    Public Sub The_stop_reason_analysis_grid_with_no_reason_listed_opens_without_a_broken_selection()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        ' The stop reason analysis chart with no stop reason in its list.
+        DirectCast(GetType(Global.dratenex.frmClient).Assembly.GetType("dratenex.modShared", True).GetField("arrStop_reason_report").GetValue(Nothing), ArrayList).Clear()
+        Dim graph As New Global.dratenex.frmReports_graph With {.BolStopreason_analys = True}
+        DirectCast(Member(graph, "btnReport_graph_grid"), Button).Visible = True
+        graph.Show()
+        Dim grids As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Global.dratenex.frmReport_grid In Application.OpenForms.OfType(Of Global.dratenex.frmReport_grid)().ToList()
+                                       grids += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            ' Its grid button: the grid opens, with no selection sent that leaves its clause open.
+            DirectCast(Member(graph, "btnReport_graph_grid"), Button).PerformClick()
+            Assert.Equal(1, grids)
+            Assert.DoesNotContain("stop_reason = '""", Journal(dataFolder))
+        Finally
+            timer.Stop()
+            graph.Dispose()
+        End Try
+    End Sub
+
     Private Sub StartClient()
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)

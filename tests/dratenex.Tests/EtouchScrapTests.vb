@@ -143,6 +143,97 @@ Public Class EtouchScrapTests
         Assert.Equal({"Crack", "Dent"}, list.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub A_deviation_reason_ticked_again_after_unticking_is_saved_under_its_code()
+        ' The deviation reasons (the stand-in's answer to every company setting, 30, is their category).
+        WriteTable(dataFolder, "fensavo_get_object_scrap_reason_per_category", "object_scrap_reason", {"code", "description", "scrap_text_flag", "scrap_reason_category"},
+                   New Object() {"K1", "Crack", "False", "30"}, New Object() {"K2", "Dent", "False", "30"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_SF132_save_scrap_by_base_roll_21_11_0.txt"), "OK")
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+        ' The terminal it is opened from (the default instance), running card C1001 of order 1001.
+        Dim forms As Object = GetType(Global.dratenex.frmSF132).Assembly.GetType("dratenex.My.MyProject", True).GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim terminal As Reflection.PropertyInfo = forms.GetType().GetProperty("frmetouch")
+        Dim running As Object = terminal.GetValue(forms)
+        GetType(Global.dratenex.frmetouch).GetField("r_cardno", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(running, New String() {Nothing, "C1001"})
+        GetType(Global.dratenex.frmetouch).GetField("p_order_no", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(running, "1001")
+        ' The base roll form with SF338: a deviation, on its reason page.
+        Dim sf132 As New Global.dratenex.frmSF132(False, False, False, True)
+        sf132.Show()
+        Dim messages As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            Dim pages As TabControl = DirectCast(StandInBackend.Member(sf132, "tabcSF132"), TabControl)
+            pages.SelectedIndex = 1
+            DirectCast(StandInBackend.Member(sf132, "btnSF338_deviation"), Button).PerformClick()
+            Assert.Same(pages.TabPages(2), pages.SelectedTab)
+
+            ' Crack ticked, unticked and ticked again; then the signature page, signed, and save.
+            Dim grid As Object = StandInBackend.Member(sf132, "ucSF132_stop_reason_grid")
+            DirectCast(StandInBackend.Member(grid, "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+            Dim tick As Reflection.MethodInfo = GetType(Global.dratenex.frmSF132).GetMethod("avrs1_clicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For i As Integer = 1 To 3
+                tick.Invoke(sf132, New Object() {Nothing, EventArgs.Empty})
+            Next
+            Dim [next] As Button = DirectCast(StandInBackend.Member(sf132, "btnSF132_next"), Button)
+            [next].PerformClick()
+            Assert.Same(pages.TabPages(3), pages.SelectedTab)
+            DirectCast(StandInBackend.Member(sf132, "txtSF131_sign_employee"), Control).Text = "E1"
+            [next].PerformClick()
+
+            Assert.Equal(0, messages)
+            Dim save As String = Journal().Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains(".fensavo_SF132_save_scrap_by_base_roll_21_11_0("))
+            Assert.Contains("[""K1""", save)
+        Finally
+            timer.Stop()
+            If Not sf132.IsDisposed Then sf132.Dispose()
+            terminal.SetValue(forms, Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_machine_scrap_reasons_event_reloads_the_machines_own_scrap_reasons()
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        ' Machine M1's own scrap reasons as the terminal keeps them: K1 and K2.
+        Dim manager As New Global.dratenex.clsDataManager("1", "standin-key-1")
+        Dim own As New Dictionary(Of String, String) From {{"machine_id", "M1"}, {"bolAll", "False"}}
+        Dim reasons As Func(Of DataSet) = Function() manager.loadSynchronusData(New Global.dratenex.clsDataDescriptor(Global.dratenex.clsData.enmDataType.MachineSpecificScrapReason, False, own))
+        Assert.Equal(2, reasons().Tables(0).Rows.Count)
+
+        ' M1 gets reason K3, and the back-end's event says so.
+        WriteTable(dataFolder, "fensavo_get_scrapreasons_for_machine_20_0_5", "object_scrap_reason", {"code", "description"},
+                   New Object() {"K1", "Crack"}, New Object() {"K2", "Dent"}, New Object() {"K3", "Burr"})
+        Dim events As DataSet = JsonAnswer()
+        Dim e As DataTable = events.Tables.Add("NewDataTable")
+        e.Columns.Add("record_no", GetType(Integer))
+        For Each c As String In {"company_id", "trans_time", "event_type", "event_status", "event_result_message", "event_message", "record_link", "machine_id"}
+            e.Columns.Add(c, GetType(String))
+        Next
+        e.Rows.Add(1, "1", DBNull.Value, "UpdateMachineScrapReasons", "N", "", "", DBNull.Value, "M1")
+        events.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_events.xml"), XmlWriteMode.WriteSchema)
+        Dim listener As New Global.dratenex.clsEventListener(manager)
+        manager.loadData(Global.dratenex.clsData.enmDataType.EventData, True)
+
+        WaitFor(Function() Journal().Split(New String() {vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains(".fensavo_get_scrapreasons_for_machine_20_0_5(")) = 2, 20)
+        WaitFor(Function()
+                    Dim now As DataSet = reasons()
+                    Return now IsNot Nothing AndAlso now.Tables(0).Rows.Count = 3
+                End Function, 10)
+    End Sub
+
     Private Sub StartEtouch()
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)
