@@ -74,9 +74,11 @@ Public Class MqTTSubscriber
     Friend WithEvents tmrPingMqtt As New System.Windows.Forms.Timer
     Public Async Function Subscribe() As Task
         If Not mqttClient.IsConnected Then
-            Await mqttClient.ConnectAsync(mqttOptions, CancellationToken.None)
+            ' The ping timer starts before the connect, so a broker that can't be reached yet is
+            ' connected and subscribed to by the timer's reconnect once it can.
             tmrPingMqtt.Interval = 5000
             tmrPingMqtt.Start()
+            Await mqttClient.ConnectAsync(mqttOptions, CancellationToken.None)
         End If
 
         Await mqttClient.SubscribeAsync(Broker.Subject)
