@@ -60,27 +60,27 @@ Partial Module modShared
                             strSF249_layout = dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("layout")
                             line_no = IIf(IsDBNull(dsTouch_parameters.Tables(0).Rows(0).Item("line_no")), "", dsTouch_parameters.Tables(0).Rows(0).Item("line_no"))    'Sätt machines rad_no
                             ' Each of these flag columns is off when it holds "no" after trimming,
-                            ' or holds False. Any other value turns the flag on. Or does not
-                            ' short-circuit in VB, so both comparisons are evaluated for every
-                            ' value.
-                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("log_enable")) = "no" Or dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("log_enable") = False Then
+                            ' or holds False. Any other value turns the flag on. OrElse leaves out
+                            ' the comparison with False for "no", which can't be read as a
+                            ' Boolean.
+                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("log_enable")) = "no" OrElse dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("log_enable") = False Then
                                 bolLog_enable = False
                             Else
                                 bolLog_enable = True
                             End If
-                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("auto_start")) = "no" Or dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("auto_start") = False Then
+                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("auto_start")) = "no" OrElse dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("auto_start") = False Then
                                 bolAuto_start = False
                             Else
                                 bolAuto_start = True
                             End If
                             strIP_fensavo_collector = dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("IP_fensavo_collector")
-                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("multi_orders")) = "no" Or dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("multi_orders") = False Then
+                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("multi_orders")) = "no" OrElse dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("multi_orders") = False Then
                                 bolMulti_orders = False
                             Else
                                 bolMulti_orders = True
                             End If
                             strOrt_code = dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("ort_code")
-                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("unique_stop_reasons")) = "no" Or dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("unique_stop_reasons") = False Then
+                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("unique_stop_reasons")) = "no" OrElse dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("unique_stop_reasons") = False Then
                                 bolUnique_stop_reasons = False
                             Else
                                 bolUnique_stop_reasons = True
@@ -98,7 +98,7 @@ Partial Module modShared
                             strPrepare_description = strPrepare_text
                             strDefault_green_printer = dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("green_card_printer")
                             strDefault_red_printer = dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("red_card_printer")
-                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("first_piece_control")) = "no" Or dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("first_piece_control") = False Then
+                            If Trim(dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("first_piece_control")) = "no" OrElse dsTouch_parameters.Tables("object_touch_parameters_view").Rows(0).Item("first_piece_control") = False Then
                                 bolFirst_piece_control = False
                             Else
                                 bolFirst_piece_control = True
