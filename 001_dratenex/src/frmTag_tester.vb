@@ -28,9 +28,9 @@ Public Class frmTag_tester
         MyBase.New
         InitializeComponent
 
-        ' The whole input is lowercased, so tag matching is case-insensitive and the output is
-        ' lowercase too. "Hi <%Name%>" becomes "hi <%name%>".
-        Me.strInput = strInput.ToLower
+        ' The input is kept as written; only the entered tags are replaced in the output. The
+        ' company_id tag is recognised in any case.
+        Me.strInput = strInput
         Me.Text = strTitle
     End Sub
 
@@ -50,7 +50,7 @@ Public Class frmTag_tester
                     Dim strTag As String = Me.strInput.Substring(index, indexE - index + 2)
 
                     ' The company_id tag is never asked for and stays in the output unchanged.
-                    If strTag <> "<%company_id%>" Then
+                    If strTag.ToLower <> "<%company_id%>" Then
                         Dim objData As ucTag_tester = New ucTag_tester(strTag)
                         If Not (objData Is Nothing) Then
                             Me.lstTag_tester.Add(objData)
@@ -106,7 +106,7 @@ Public Class frmTag_tester
             End If
 
             ' The check only needs both markers to be present somewhere, in any order.
-            Dim strInputReplacement As String = Me.strInput.Replace("<%company_id%>", "")
+            Dim strInputReplacement As String = Me.strInput.ToLower.Replace("<%company_id%>", "")
 
             If strInputReplacement.Contains("<%") AndAlso strInputReplacement.Contains("%>") Then
                 Return True
