@@ -48,7 +48,36 @@ Public Class MqttTests
         End Using
     End Function
 
-    ''' <summary>A mosquitto process on a free loopback port; its own publisher speaks raw MQTT 3.1.1.</summary>
+    ''' <summary>
+    ''' A topic subscribed through the manager while its broker is not yet listening: once the
+    ''' broker is up, the subscriber's reconnect subscribes and the topic's values arrive.
+    ''' </summary>
+    <Fact>
+    Public Sub A_topic_subscribed_while_its_broker_is_down_delivers_once_the_broker_is_up()
+        UiThread.UseThisThread()
+        ' The client's shared module is set up before a message reaches the manager, as in the program.
+        GetType(MqTTSubscriptionManager).Assembly.GetType("dratenex.modShared", True).GetField("LoggLevel").GetValue(Nothing)
+        Dim port As Integer = FreePort()
+        Dim manager As New MqTTSubscriptionManager()
+        Dim values As New List(Of String)
+        AddHandler manager.ProcessValueChange, Sub(e) values.Add(CStr(e.VTQ.Value))
+        manager.SubscribeValue(3, "127.0.0.1", port, "", "", "line/2/count", "", "default")
+        manager.StartManager()
+        Using broker As New MosquittoBroker(onPort:=port)
+            Dim deadline As Date = Date.Now.AddSeconds(20)
+            Do Until values.Count > 0 OrElse Date.Now > deadline
+                broker.Publish("line/2/count", "5")
+                For i As Integer = 1 To 50
+                    Application.DoEvents()
+                    Thread.Sleep(10)
+                Next
+            Loop
+        End Using
+        manager.StopManager()
+        Assert.Equal({"5"}, values.Distinct())
+    End Sub
+
+    ''' <summary>A mosquitto process on a free loopback port (or the one given); its own publisher speaks raw MQTT 3.1.1.</summary>
     Private NotInheritable Class MosquittoBroker
         Implements IDisposable
 
@@ -58,12 +87,12 @@ Public Class MqttTests
         Private ReadOnly username As String
         Private ReadOnly password As String
 
-        Public Sub New(Optional username As String = Nothing, Optional password As String = Nothing)
+        Public Sub New(Optional username As String = Nothing, Optional password As String = Nothing, Optional onPort As Integer = 0)
             Me.username = username
             Me.password = password
             folder = Path.Combine(Path.GetTempPath(), "dratenex-mqtt-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(folder)
-            Port = FreePort()
+            Port = If(onPort = 0, FreePort(), onPort)
 
             Dim config As New StringBuilder()
             config.AppendLine("listener " & Port & " 127.0.0.1")
