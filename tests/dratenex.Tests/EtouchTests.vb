@@ -138,6 +138,22 @@ Public Class EtouchTests
         Assert.Equal({"WO1", "P1", "Crack", "E1"}, {Text("lblScrap_history_work_order_no1"), Text("lblScrap_history_part_no1"), Text("lblScrap_history_reason1"), Text("lblScrap_history_employee1")})
     End Sub
 
+    <Fact>
+    Public Sub Touch_parameters_whose_log_flag_holds_no_are_all_read_with_logging_off()
+        ' Machine M1's settings row with log_enable "no" (the text that switches logging off).
+        Dim parameters As String = Path.Combine(dataFolder, "fensavo_execute_json.get_object_touch_parameters.xml")
+        File.WriteAllText(parameters, File.ReadAllText(parameters).Replace("<log_enable>True</log_enable>", "<log_enable>no</log_enable>"))
+        Dim modShared As Type = modStart.Assembly.GetType("dratenex.modShared", True)
+        modShared.GetField("bolLog_enable").SetValue(Nothing, True)
+        modShared.GetField("strDefault_green_printer").SetValue(Nothing, "")
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        ' Logging off, and the settings after the flag read too (the green card printer).
+        Assert.False(CBool(modShared.GetField("bolLog_enable").GetValue(Nothing)))
+        Assert.Equal("GreenPrinter", modShared.GetField("strDefault_green_printer").GetValue(Nothing))
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
