@@ -292,6 +292,21 @@ Public Class AdminTests
         Return messages
     End Function
 
+    <Fact>
+    Public Sub The_sql_query_tag_tester_replaces_only_the_tags()
+        ' The query the SQL query screen's test button hands to the tag tester, machine tag filled in.
+        Using tester As New Global.dratenex.frmTag_tester("SELECT Name FROM object_machines WHERE company_id = <%company_id%> AND Description = '<%Machine%>'", "Test")
+            tester.Show()
+            Dim panel As Control = DirectCast(Member(tester, "xscPanel"), Control)
+            WaitFor(Function() panel.Controls.Count > 0)
+            Assert.Equal(1, panel.Controls.Count)
+            DirectCast(Member(panel.Controls(0), "txtInput"), Control).Text = "Press 1"
+            DirectCast(Member(tester, "btnOk"), Button).PerformClick()
+            Assert.True(tester.Ok)
+            Assert.Equal("SELECT Name FROM object_machines WHERE company_id = <%company_id%> AND Description = 'Press 1'", tester.Output)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in, shows the client as the start does (StrApp dratenex, the client as
     ''' its default instance) and opens frmAdmin from its Tools > Options menu.
