@@ -220,8 +220,9 @@ Public Class ucInternal_activity_machine
             objws.fensavo_reset_internal_activity_selection_buffer(StrCompany_id, StrCompany_key)
             ' itm is the last item read by the loops above, from the machine list when any is
             ' ticked. With nothing ticked in either list the event links no record (-1).
-            If Not objws.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now, "", "", If(itm Is Nothing, -1, CInt(itm.Record_No)), machine_no, "InternalActivitySelectionChanged") Then
-                logg("ucInternal_activity_machine, failed creating InternalActivitySelectionChanged event for record_no [" & If(itm Is Nothing, "-1", itm.Record_No) & "]", , "yyyy-MM-dd HH:mm:ss")
+            Dim record_link As Integer = If(itm Is Nothing, -1, CInt(itm.Record_No))
+            If Not objws.fensavo_create_event_21_5_0(StrCompany_id, StrCompany_key, Now, "", "", record_link, machine_no, "InternalActivitySelectionChanged") Then
+                logg("ucInternal_activity_machine, failed creating InternalActivitySelectionChanged event for record_no [" & record_link & "]", , "yyyy-MM-dd HH:mm:ss")
             End If
         Catch ex As Exception
             logg("Exception in frmInternal_activities_type_chooser - btnOk_Click, message: " & ex.Message, , "yyyy-MM-dd HH:mm:ss")
