@@ -503,6 +503,30 @@ Partial Public Class frmAdmin
                     "', " & IIf(prepare_code_beyond_planned = "-", "NULL", "'" & prepare_code_beyond_planned & "'") &
                     ",'" & op_card_printer & "', " & label_layout & ")"
             Else
+                ' The form has no boxes for the special functions, so they keep the values of the
+                ' row being edited.
+                For Each drParameters As DataRow In CType(gcEtouch_parameters.DataSource, DataTable).Select("record_no = " & intRecord_no)
+                    special_function1 = IIf(IsDBNull(drParameters("special_function1")), 0, drParameters("special_function1"))
+                    special_function2 = IIf(IsDBNull(drParameters("special_function2")), 0, drParameters("special_function2"))
+                    special_function3 = IIf(IsDBNull(drParameters("special_function3")), 0, drParameters("special_function3"))
+                    special_function4 = IIf(IsDBNull(drParameters("special_function4")), 0, drParameters("special_function4"))
+                    special_function5 = IIf(IsDBNull(drParameters("special_function5")), 0, drParameters("special_function5"))
+                    special_function6 = IIf(IsDBNull(drParameters("special_function6")), 0, drParameters("special_function6"))
+                    special_function7 = IIf(IsDBNull(drParameters("special_function7")), 0, drParameters("special_function7"))
+                    special_function8 = IIf(IsDBNull(drParameters("special_function8")), 0, drParameters("special_function8"))
+                    special_function9 = IIf(IsDBNull(drParameters("special_function9")), 0, drParameters("special_function9"))
+                    special_function10 = IIf(IsDBNull(drParameters("special_function10")), 0, drParameters("special_function10"))
+                    special_function11 = IIf(IsDBNull(drParameters("special_function11")), 0, drParameters("special_function11"))
+                    special_function12 = IIf(IsDBNull(drParameters("special_function12")), 0, drParameters("special_function12"))
+                    special_function13 = IIf(IsDBNull(drParameters("special_function13")), 0, drParameters("special_function13"))
+                    special_function14 = IIf(IsDBNull(drParameters("special_function14")), 0, drParameters("special_function14"))
+                    special_function15 = IIf(IsDBNull(drParameters("special_function15")), 0, drParameters("special_function15"))
+                    special_function16 = IIf(IsDBNull(drParameters("special_function16")), 0, drParameters("special_function16"))
+                    special_function17 = IIf(IsDBNull(drParameters("special_function17")), 0, drParameters("special_function17"))
+                    special_function18 = IIf(IsDBNull(drParameters("special_function18")), 0, drParameters("special_function18"))
+                    special_function19 = IIf(IsDBNull(drParameters("special_function19")), 0, drParameters("special_function19"))
+                    special_function20 = IIf(IsDBNull(drParameters("special_function20")), 0, drParameters("special_function20"))
+                Next
                 strSQL = "update object_touch_parameters SET machine_id = '" & machine_id &
                     "', log_enable = '" & log_enable &
                     "', auto_start = '" & auto_start &

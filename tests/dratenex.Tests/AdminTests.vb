@@ -423,4 +423,30 @@ Public Class AdminTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Updated_etouch_parameters_keep_the_machines_special_functions()
+        ' Machine M1's parameters, record 5, with special functions 1 and 20 set.
+        Dim columns As New List(Of String) From {"record_no", "machine_id"}
+        Dim values As New List(Of Object) From {5, "M1"}
+        For n As Integer = 1 To 20
+            columns.Add("special_function" & n)
+            values.Add(If(n = 1, 3, If(n = 20, 7, 0)))
+        Next
+        WriteTable(dataFolder, "fensavo_get_object_touch_parameters_list", "object_touch_parameters", columns.ToArray(), values.ToArray())
+        StartAdmin()
+        ' The page's lists the stand-in has no rows for are each reported; the messages are closed.
+        Answer(DialogResult.OK, Sub() DirectCast(Member(admin, "tsmie_touch_parameters"), ToolStripMenuItem).PerformClick())
+        Dim grid As DevExpress.XtraGrid.GridControl = DirectCast(Member(admin, "gcEtouch_parameters"), DevExpress.XtraGrid.GridControl)
+        WaitFor(Function() TypeOf grid.DataSource Is System.Data.DataTable)
+
+        ' Update of record 5, as after Edit on its row; the missing settings' message is closed.
+        GetType(Global.dratenex.frmAdmin).GetField("intRecord_no", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(admin, 5)
+        Choose("cmbeTouch_parameters_machine_id", "M1 : Press 1")
+        Answer(DialogResult.OK, Sub() GetType(Global.dratenex.frmAdmin).GetMethod("save_eTouch_parameters", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(admin, New Object() {False}))
+        Dim update As String = Sql()
+        Assert.StartsWith("update object_touch_parameters SET machine_id = 'M1'", update)
+        Assert.Contains(", special_function1 = 3, special_function2 = 0,", update)
+        Assert.Contains(", special_function20 = 7,", update)
+    End Sub
+
 End Class
