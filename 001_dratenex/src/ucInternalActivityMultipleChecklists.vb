@@ -31,6 +31,11 @@ Public Class ucInternalActivityMultipleChecklists
     Private ActivityRecordNo As Integer
     Private lstMultipleChecklists As List(Of MultipleChecklistItem) = New List(Of MultipleChecklistItem)
     Private bolReload_pending As Boolean = False
+    ''' <summary>
+    ''' True while the saved links of the activity are not read: the lists do not show them then,
+    ''' and SaveSelection leaves the activity's links as they are.
+    ''' </summary>
+    Private bolLinks_unread As Boolean = False
     Public Property SelectedActivityRecordNo As Integer
         Get
             Return ActivityRecordNo
@@ -49,6 +54,7 @@ Public Class ucInternalActivityMultipleChecklists
 
     Private Sub bgwLoadLists_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadLists.DoWork
         Try
+            bolLinks_unread = True
             ' If this call throws, the list is not cleared, and the completed handler shows the
             ' previous contents again.
             Dim dsChecklists = objwsAdmin.fensavo_get_checklist_3_0(StrCompany_id, StrCompany_key)
@@ -65,10 +71,12 @@ Public Class ucInternalActivityMultipleChecklists
 
                 Dim result As FensavoReturnData = sendActivityType.Execute()
 
-                ' Links are only read when call_code is 0; otherwise every checklist is shown as
-                ' unselected.
+                ' Links are only read when call_code is 0; otherwise no checklist is listed, so none
+                ' is shown as unselected and the activity's update keeps its saved links.
                 If result.call_code = 0 Then
                     dsChecklistSelected = result.GetLastAddedData
+                Else
+                    Exit Sub
                 End If
             End If
 
@@ -93,6 +101,7 @@ Public Class ucInternalActivityMultipleChecklists
                     Next
                 Next
             End If
+            bolLinks_unread = False
 
         Catch ex As Exception
             logg("Exception in ucInternalActivityMultipleChecklist . bgwLoadLists_DoWork, message: " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
@@ -189,6 +198,7 @@ Public Class ucInternalActivityMultipleChecklists
     End Sub
 
     Private Sub SaveSelection(recordNo As Integer)
+        If bolLinks_unread AndAlso recordNo = ActivityRecordNo Then Exit Sub
         Dim lstSelected = GetSelectedChecklist()
 
         Dim multiChecklistData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.internal_activities_multiple_checklists)

@@ -224,6 +224,25 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub An_activitys_checklist_links_that_could_not_be_read_are_not_cleared_by_its_update()
+        WriteTable(dataFolder, "fensavo_get_checklist_3_0", "object_checklist", {"record_no", "description"}, New Object() {1, "Oil"})
+        ' The back-end refuses the activity's checklist links.
+        JsonAnswer(4, "Unspecified error").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.internal_activities_multiple_checklists.xml"), System.Data.XmlWriteMode.WriteSchema)
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiInternal_activities_actions"), ToolStripMenuItem).PerformClick()
+        Dim panel As Object = Member(admin, "ucInternal_activity")
+        Dim lists As Global.dratenex.ucInternalActivityMultipleChecklists = DirectCast(Member(panel, "activityMultipleChecklist"), Global.dratenex.ucInternalActivityMultipleChecklists)
+        Dim loader As ComponentModel.BackgroundWorker = DirectCast(Member(lists, "bgwLoadLists"), ComponentModel.BackgroundWorker)
+
+        ' Activity 501 chosen, then saved as its update saves it.
+        panel.GetType().GetProperty("Record_no").SetValue(panel, 501)
+        WaitFor(Function() Journal(dataFolder).Contains("""activity_record_no"":""501""") AndAlso Not loader.IsBusy)
+        Pump(1)
+        lists.SaveNew(501)
+        Assert.DoesNotContain("""feature"":""clear""", Journal(dataFolder))
+    End Sub
+
+    <Fact>
     Public Sub An_edited_setting_is_updated_in_its_own_row_after_a_refused_delete_of_another()
         WriteTable(dataFolder, "fensavo_get_general_company_settings", "fensavo_ex_multiTable", {"record_no", "companyId", "fieldname", "value", "tableName", "description"},
                    New Object() {11, "1", "log_days", "30", "client", "Days logs are kept"}, New Object() {12, "1", "alternative_prefix_ID", "00", "sf132", "Scan prefix"})
