@@ -280,7 +280,7 @@ Public Class frmImprovements
 
                 If update Then
                     ' Sends the same fields as a new save, plus intRecord_no, which is set only in
-                    ' btnEdit_Click and btnDelete_Click.
+                    ' btnEdit_Click and put back to 0 by clear_input.
                     If Not objws.fensavo_update_improvements(StrCompany_id, StrCompany_key, intRecord_no, str_date, str_description, str_department, str_zone, str_category, str_machine_id, str_tool_id, str_part_no, bol_availability_improvement, bol_performance_improvement, bol_quality_improvement, usFensavo.Username, dat_planned_finished, db_planned_time, db_planned_cost, str_owner, str_planned_comment, dat_finished_date, db_real_time, db_real_cost, int_status, bln_finished, str_finished_comment) Then
                         MsgBox(tlFensavo.Tl(3305) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(3301))
                         Return False
@@ -332,6 +332,8 @@ Public Class frmImprovements
         tbcStatus.Value = 0
         cbxFinished.Checked = False
         memFinished_comment.EditValue = ""
+        ' The cleared form edits no record, so a later Update writes none of the earlier ones.
+        intRecord_no = 0
 
 
     End Sub
@@ -560,9 +562,10 @@ Public Class frmImprovements
             Else
 
                 Dim int_row_handle As Integer = gvImprovements.GetSelectedRows(0)
-                intRecord_no = gvImprovements.GetRowCellValue(int_row_handle, "record_no")
+                ' The record to delete; the one Edit chose for Update stays as it is.
+                Dim intDelete_record_no As Integer = gvImprovements.GetRowCellValue(int_row_handle, "record_no")
 
-                If Not objws.fensavo_delete_improvements(StrCompany_id, StrCompany_key, intRecord_no, usFensavo.Username) Then
+                If Not objws.fensavo_delete_improvements(StrCompany_id, StrCompany_key, intDelete_record_no, usFensavo.Username) Then
                     MsgBox(tlFensavo.Tl(3308) & ".", MsgBoxStyle.Exclamation, tlFensavo.Tl(3301))
                 Else
                     load_improvements()

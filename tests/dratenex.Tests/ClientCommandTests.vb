@@ -281,6 +281,33 @@ Public Class ClientCommandTests
         stops.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub A_new_improvement_entered_after_an_update_does_not_write_over_the_updated_one()
+        ' Improvement 21 of owner demo; every update is accepted.
+        WriteTable(dataFolder, "fensavo_get_improvements", "improvements", {"record_no", "improvement_date", "improvement_description", "department", "zone", "category", "machine_id", "tool_id", "owner"},
+                   New Object() {21, New Date(2026, 12, 14, 6, 0, 0), "Guard on press", DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, "demo"})
+        WriteTable(dataFolder, "fensavo_get_users_3_0_N", "object_user", {"username", "first_name", "last_name"}, New Object() {"demo", "Demo", "User"})
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_update_improvements.txt"), "true")
+        StartClient()
+        DirectCast(Member(client, "tsmiImprovements_all"), ToolStripItem).PerformClick()
+        Dim improvements As Global.dratenex.frmImprovements = Application.OpenForms.OfType(Of Global.dratenex.frmImprovements)().Single()
+        Dim grid As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(improvements, "gvImprovements"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() grid.RowCount = 1 AndAlso DirectCast(Member(improvements, "cmbOwner"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Count = 2)
+
+        ' Edit on improvement 21 and Update; then a new text in the cleared form and Update again.
+        grid.SelectRow(0)
+        DirectCast(Member(improvements, "btnEdit"), Button).PerformClick()
+        DirectCast(Member(improvements, "btnUpdate"), Button).PerformClick()
+        DirectCast(Member(improvements, "memDescription"), Control).Text = "Light curtain"
+        DirectCast(Member(improvements, "btnUpdate"), Button).PerformClick()
+        improvements.Close()
+
+        Dim updates As String() = Journal(dataFolder).Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.Contains(".fensavo_update_improvements(")).ToArray()
+        Assert.Equal(2, updates.Length)
+        Assert.Contains("record_no=""21"", ", updates(0))
+        Assert.DoesNotContain("record_no=""21"", ", updates(1))
+    End Sub
+
     ''' <summary>
     ''' Logs in to the stand-in and shows the client, as the start does after a login.
     ''' </summary>
