@@ -313,9 +313,12 @@ Partial Public Class frmInternal_activities_new
                         objRA.AddValue("record_no", intRecord_no)
                         objRA.AddValue("deviation", strException_note)
                         objRet = objRA.Execute
-                        ' A failed server call is only logged; the grid is still updated below.
+                        ' A note the server did not store is reported as the row's failed save,
+                        ' and the grid is left as it was.
                         If objRet.call_code <> 0 Then
                             logg("frmInternal_activities_new.btnDeviation_click : Returnvalue from call to internal_activities_set_deviation was :" & objRet.call_message)
+                            MsgBox(tlFensavo.Tl(4378) + " " + strDeviation_text, vbExclamation)
+                            Exit Sub
                         End If
                         ' Updating the grid cell makes check_if_finished count the note as an
                         ' answer without reloading. The ENTER key is then sent to the grid.

@@ -20,9 +20,36 @@ Public Class ChecklistTests
 
     Private step_no As Integer = 0
     Private questions As New List(Of String)
+    Private note As String = Nothing
 
     <Fact>
     Public Sub A_checklist_activity_shows_its_rows_and_its_signing_is_sent()
+        Serve_the_checklist_activity()
+
+        UiThread.UseThisThread()
+        Dim user As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler user.Tick, AddressOf Play_the_user
+        user.Start()
+        ' As modStart's fensavo_internal_activities branch.
+        Dim frm As New Global.dratenex.frmInternal_activities_chooser("standalone", "", -1)
+        frm.ShowDialog()
+        frm.Dispose()
+        user.Stop()
+
+        Assert.Equal({"Oil level (mm)", "Pressure (bar)"}, questions)
+        Dim journal As String = StandInBackend.Journal(dataFolder)
+        Assert.Contains("Service1.fensavo_verify_employee(company_id=""1"", company_key=""standin-key-1"", machine_id="""", employee_id=""123"")", journal)
+        Assert.Contains("function_name=""update_internal_activity_owner"", json_data=""{""record_no"":""501"",""owner"":""123"",""user"":""123""", journal)
+        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9001"", entered_value=""50"", who=""123""", journal)
+        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9002"", entered_value=""6"", who=""123""", journal)
+        Assert.Matches("function_name=""fensavo_update_internal_activity_action_list_status"", json_data=""\{""record_no"":""501"",""who"":""123"",""finished_date"":""[^""]+"",""status"":""1""\}""", journal)
+    End Sub
+
+    ''' <summary>
+    ''' Activity 501 with its two checklist rows in a copy of the stand-in's data, and the client
+    ''' pointed at it.
+    ''' </summary>
+    Private Sub Serve_the_checklist_activity()
         CopyShippedData(dataFolder)
 
         Dim activities As DataSet = JsonAnswer()
@@ -40,7 +67,7 @@ Public Class ChecklistTests
 
         Dim checklist As DataSet = JsonAnswer()
         Dim rows As DataTable = checklist.Tables.Add("checklist")
-        For Each column As String In {"question", "entered_value", "exception_note", "value_unit", "work_order_no", "card_no", "machine_id", "part_no", "part_type_id", "tool_id", "p_order"}
+        For Each column As String In {"question", "deviation_text", "entered_value", "exception_note", "value_unit", "work_order_no", "card_no", "machine_id", "part_no", "part_type_id", "tool_id", "p_order"}
             rows.Columns.Add(column, GetType(String))
         Next
         For Each column As String In {"record_no", "row_number", "input_type", "checklist_status"}
@@ -69,24 +96,56 @@ Public Class ChecklistTests
         PointClientAtServer(port)
         modShared.GetField("StrCompany_id").SetValue(Nothing, "1")
         modShared.GetField("StrCompany_key").SetValue(Nothing, "standin-key-1")
+    End Sub
 
+    <Fact>
+    Public Sub A_deviation_note_the_backend_did_not_store_is_not_shown_as_the_rows_answer()
+        Serve_the_checklist_activity()
+        JsonAnswer(4, "Unspecified error").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.internal_activities_set_deviation.xml"), XmlWriteMode.WriteSchema)
         UiThread.UseThisThread()
         Dim user As New Windows.Forms.Timer With {.Interval = 300}
-        AddHandler user.Tick, AddressOf Play_the_user
+        AddHandler user.Tick, AddressOf Play_the_user_with_a_deviation
         user.Start()
-        ' As modStart's fensavo_internal_activities branch.
         Dim frm As New Global.dratenex.frmInternal_activities_chooser("standalone", "", -1)
         frm.ShowDialog()
         frm.Dispose()
         user.Stop()
 
-        Assert.Equal({"Oil level (mm)", "Pressure (bar)"}, questions)
-        Dim journal As String = StandInBackend.Journal(dataFolder)
-        Assert.Contains("Service1.fensavo_verify_employee(company_id=""1"", company_key=""standin-key-1"", machine_id="""", employee_id=""123"")", journal)
-        Assert.Contains("function_name=""update_internal_activity_owner"", json_data=""{""record_no"":""501"",""owner"":""123"",""user"":""123""", journal)
-        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9001"", entered_value=""50"", who=""123""", journal)
-        Assert.Contains("Service1.fensavo_update_internal_activity_action_list_checklist_21_8_0(company_id=""1"", company_key=""standin-key-1"", record_no=""9002"", entered_value=""6"", who=""123""", journal)
-        Assert.Matches("function_name=""fensavo_update_internal_activity_action_list_status"", json_data=""\{""record_no"":""501"",""who"":""123"",""finished_date"":""[^""]+"",""status"":""1""\}""", journal)
+        Assert.Contains("function_name=""internal_activities_set_deviation"", json_data=""{""record_no"":""9001"",""deviation"":""Gauge broken""}""", StandInBackend.Journal(dataFolder))
+        Assert.Equal("", note)
+    End Sub
+
+    ''' <summary>
+    ''' As Play_the_user up to the checklist; there a deviation note on the first row, then the
+    ''' row's note as the grid holds it, and the exit.
+    ''' </summary>
+    Private Sub Play_the_user_with_a_deviation(sender As Object, e As EventArgs)
+        Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToArray()
+        Dim checklist As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmInternal_activities_new)
+        Select Case step_no
+            Case 0, 1
+                Play_the_user(sender, e)
+            Case 2
+                If checklist Is Nothing Then Return
+                step_no = 3
+                checklist.BeginInvoke(New MethodInvoker(Sub() Raise(Member(Member(checklist, "keypad"), "btnDeviation"), "Click")))
+            Case 3
+                Dim keyboard As Form = forms.FirstOrDefault(Function(f) TypeOf f Is Global.dratenex.frmKeyboard)
+                If keyboard Is Nothing Then Return
+                step_no = 4
+                DirectCast(Member(keyboard, "txtInput_text"), TextBox).Text = "Gauge broken"
+                Raise(Member(keyboard, "btnKeyboard_text_save"), "Click")
+            Case 4
+                For Each box As Form In forms.Where(Function(f) f.GetType().Name = "MessageBoxForm")
+                    box.Close()
+                    Return
+                Next
+                If checklist Is Nothing OrElse forms.Any(Function(f) TypeOf f Is Global.dratenex.frmKeyboard) Then Return
+                step_no = 5
+                Dim lines As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(checklist, "gvLines"), DevExpress.XtraGrid.Views.Grid.GridView)
+                note = If(TypeOf lines.GetRowCellValue(0, "exception_note") Is String, CStr(lines.GetRowCellValue(0, "exception_note")), "")
+                Raise(Member(Member(checklist, "keypad"), "btnExit"), "Click")
+        End Select
     End Sub
 
     ''' <summary>
