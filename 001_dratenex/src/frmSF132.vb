@@ -724,8 +724,8 @@ Public Class frmSF132
                     ds = objws.fensavo_get_part_info_from_barcode(StrCompany_id, StrCompany_key, strText.Substring(2, 13))
 
                     ' The part fields are emptied before the lookup, so a failed lookup leaves
-                    ' them blank and the upper indicator unchanged. The scan text is kept in the
-                    ' box in that case.
+                    ' them blank and the upper indicator unchanged. The scan box is emptied either
+                    ' way, so the next scan is read on its own.
                     txtScan_baseroll_part_no_value.Text = ""
                     txtScan_baseroll_weight_value.Text = ""
                     txtScan_baseroll_barcode_value.Text = ""
@@ -738,8 +738,8 @@ Public Class frmSF132
                         txtScan_baseroll_weight_value.Text = trim_initial_zeros(StrReverse(StrReverse(strText).Substring(0, 6)))
                         txtScan_baseroll_barcode_value.Text = strText.Substring(2, 13)
                         SF131_set_barcode_verified_status(True, True)
-                        txtSF131_scanned_contents.Text = ""
                     End If
+                    txtSF131_scanned_contents.Text = ""
 
                 Case Else
                     'Remove the faulty scan.
