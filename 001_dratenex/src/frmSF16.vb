@@ -65,14 +65,16 @@ Public Class frmSF16
                 strVariant_choosen = "2"
             End If
 
-            ' The comparison ignores case, so "ok" counts as success; any other reply is logged as
-            ' an error.
+            ' The comparison ignores case, so "ok" counts as success; any other reply is logged and
+            ' shown as an error, and the form stays open.
             If UCase(strResult) <> "OK" Then
                 Throw New System.Exception("Error occurred in ws-function fensavo_set_production_variant, called from btnSF_choose_alt1_Click. Check ws-log for further details.")
             End If
 
         Catch ex As Exception
             logg("Errors occurred in btnSF_choose_alt1_Click, message : " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+            MsgBox("Produktionsvariant kunde inte sättas, se logg för ytterligare information.", MsgBoxStyle.Critical, "Fensavo - eTouch")
+            Exit Sub
         End Try
 
         MsgBox(tlFensavo.Tl(4955) + " " + strVariant_choosen + " " + tlFensavo.Tl(4956) + " " + strMachine_name + ".", vbInformation, "Fensavo - eTouch")
