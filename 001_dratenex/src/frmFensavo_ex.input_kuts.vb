@@ -605,7 +605,7 @@ Partial Public Class frmFensavo_ex
             ' end of a scan, strScannedText contents one barcode
             strQR = Mid(strScannedText, 1, 1)
             ' The first character of the scan picks the target field. The text is written
-            ' including that prefix letter.
+            ' without that prefix letter.
             Select Case strQR
                 'Översätt från första tecknet till beskrivande text
                 Case "H" 'H indicates X1 production order
@@ -614,7 +614,7 @@ Partial Public Class frmFensavo_ex
                 Case "N" 'N indicates standard production order
                     strScannedText = ""
                 Case "Q"
-                    txtInput_kuts_new_material_all_qty.Text = strScannedText
+                    txtInput_kuts_new_material_all_qty.Text = Mid(strScannedText, 2)
                     strScannedText = ""
                 Case "S"
                     strScannedText = ""
