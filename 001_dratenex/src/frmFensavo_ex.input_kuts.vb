@@ -609,7 +609,7 @@ Partial Public Class frmFensavo_ex
             Select Case strQR
                 'Översätt från första tecknet till beskrivande text
                 Case "H" 'H indicates X1 production order
-                    txtInput_kuts_new_material_all_prod_batch.Text = strScannedText
+                    txtInput_kuts_new_material_all_prod_batch.Text = Mid(strScannedText, 2)
                     strScannedText = ""
                 Case "N" 'N indicates standard production order
                     strScannedText = ""
