@@ -202,6 +202,28 @@ Public Class EtouchScrapTests
     End Sub
 
     <Fact>
+    Public Sub A_part_barcode_scanned_after_one_not_found_is_read_on_its_own()
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+        Dim sf132 As New Global.dratenex.frmSF132(False, False, False, False)
+        sf132.Show()
+        Try
+            ' Part barcode 7000000000001 is not found; then 7000000000002 is, as P-200.
+            Dim box As TextBox = DirectCast(StandInBackend.Member(sf132, "txtSF131_scanned_contents"), TextBox)
+            box.Text &= "017000000000001001250" & vbCr
+            WriteTable(dataFolder, "fensavo_get_part_info_from_barcode", "object_part", {"part_no"}, New Object() {"P-200"})
+            box.Text &= "017000000000002000450" & vbCr
+            Assert.Equal("7000000000002", DirectCast(StandInBackend.Member(sf132, "txtScan_baseroll_barcode_value"), Control).Text)
+            Assert.Equal("450", DirectCast(StandInBackend.Member(sf132, "txtScan_baseroll_weight_value"), Control).Text)
+        Finally
+            sf132.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub A_machine_scrap_reasons_event_reloads_the_machines_own_scrap_reasons()
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)

@@ -178,6 +178,42 @@ Public Class EtouchTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_production_variant_the_backend_refuses_is_not_reported_as_set()
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_set_production_variant.txt"), "ERROR")
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+        ' The terminal it is chosen from (the default instance) runs order WO1001 on machine M1.
+        Dim hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim forms As Object = modStart.Assembly.GetType("dratenex.My.MyProject", True).GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim terminal As Reflection.PropertyInfo = forms.GetType().GetProperty("frmetouch")
+        GetType(Global.dratenex.frmetouch).GetField("r_porder", hidden).SetValue(terminal.GetValue(forms), New String() {Nothing, "WO1001"})
+        modStart.Assembly.GetType("dratenex.modShared", True).GetField("strMachine_id").SetValue(Nothing, "M1")
+        Dim messages As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages.Add(CStr(f.GetType().GetField("msgbox_text", hidden).GetValue(f)))
+                                       f.Close()
+                                   Next
+                               End Sub
+        Dim sf16 As New Global.dratenex.frmSF16
+        sf16.Show()
+        timer.Start()
+        Try
+            DirectCast(Member(sf16, "btnSF_choose_alt1"), Button).PerformClick()
+            Assert.Contains(".fensavo_set_production_variant(", Journal(dataFolder))
+            Assert.Equal({"Produktionsvariant kunde inte sättas, se logg för ytterligare information."}, messages)
+            Assert.False(sf16.IsDisposed)
+        Finally
+            timer.Stop()
+            If Not sf16.IsDisposed Then sf16.Dispose()
+            terminal.SetValue(forms, Nothing)
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If etouch IsNot Nothing Then etouch.Hide()
         modStart.GetField("StrApp").SetValue(Nothing, oldApp)

@@ -110,7 +110,46 @@ Public Class ExTests
         For Each key As Char In "N1001" & vbCr & "S20" & vbCr & "Q5" & vbCr
             ex.TrapKey(key)
         Next
-        Assert.Equal("Q5", Ctl("txtInput_kuts_new_material_all_qty").Text)
+        Assert.Equal("5", Ctl("txtInput_kuts_new_material_all_qty").Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_scanned_batch_and_quantity_are_saved_without_their_prefix_letters()
+        Directory.CreateDirectory(dataFolder)
+        WriteTable(dataFolder, "fensavo_ex_planned_material_list", "fensavo_ex_planned_material_list",
+                   {"company_id", "palett", "prod_order", "material_no", "material_description", "melt_batch", "prod_batch", "qty_demand", "batch_qty", "demand_date"},
+                   New Object() {"1", "12, Euro", "T100", "MAT1", "Kuts 50", "", "", 40.0, 0.0, Date.Today})
+        Directory.CreateDirectory(workFolder)
+        File.WriteAllLines(Path.Combine(workFolder, "fensavo_ex_ini.txt"), {"1", "standin-key-1", "tabpInput_kuts_ongoing"})
+        CopyShippedPictures(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modStart", True).GetField("frmSplash").SetValue(Nothing, New Global.dratenex.SplashScreen1())
+        UiThread.UseThisThread()
+        ex = New Global.dratenex.frmFensavo_ex()
+        ex.Show()
+
+        ' The planned row started, then its batch (H code) and quantity (Q code) scanned.
+        Click("btnInput_kuts_ongoing_new_order_material")
+        Click("btnInput_kuts_list_start")
+        DirectCast(Ctl("txtInput_kuts_new_material_all_melt_batch"), TextBox).Text = "MB7"
+        For Each key As Char In "HPB3" & vbCr & "Q12" & vbCr
+            ex.TrapKey(key)
+        Next
+        ' A refused input is told in a message box.
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Click("btnInput_kuts_new_material_all_start")
+        timer.Stop()
+
+        Assert.Contains("melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", Journal(dataFolder))
     End Sub
 
     Private Function Ctl(name As String) As Control
