@@ -140,6 +140,7 @@ Public Class FileFetcherManager
     Private lstSubscriptions As List(Of FileSubscription) = New List(Of FileSubscription)
     Private lstNewSubscriptions As List(Of FileSubscription) = New List(Of FileSubscription)
     Private lstPendingRemovalSubscriptions As List(Of Integer) = New List(Of Integer)
+    Private lockQueues As New Object 'Guards the queues, filled on the caller's thread and emptied by the worker
     Private bgwSubscriber As Global.System.ComponentModel.BackgroundWorker = New Global.System.ComponentModel.BackgroundWorker() 'Runs search in a background thread
     Private tmrSubscriber As System.Windows.Forms.Timer = New System.Windows.Forms.Timer() 'Starts subscription runs
     Private dtLatest_run As DateTime
@@ -220,14 +221,18 @@ Public Class FileFetcherManager
         End If
 
         ' The change is only queued and takes effect on the next background run.
-        lstNewSubscriptions.Add(New FileSubscription(Record_no, IPAddress, Port, DestinationFolder, BackupFolder, InitializationMessage, SubscriptionRate, Encoding))
+        SyncLock lockQueues
+            lstNewSubscriptions.Add(New FileSubscription(Record_no, IPAddress, Port, DestinationFolder, BackupFolder, InitializationMessage, SubscriptionRate, Encoding))
 
-        'Remove subscriptions if it already exists
-        RemoveSubscription(Record_no)
+            'Remove subscriptions if it already exists
+            RemoveSubscription(Record_no)
+        End SyncLock
     End Sub
 
     Public Sub RemoveSubscription(Record_no As Integer)
-        lstPendingRemovalSubscriptions.Add(Record_no)
+        SyncLock lockQueues
+            lstPendingRemovalSubscriptions.Add(Record_no)
+        End SyncLock
     End Sub
     Private Sub PerformSubscriptionRemoval()
         If lstPendingRemovalSubscriptions.Count > 0 Then
@@ -297,8 +302,10 @@ Public Class FileFetcherManager
 
     Private Sub bgwSubscriber_DoWork(sender As Object, e As Global.System.ComponentModel.DoWorkEventArgs)
         Try
-            PerformSubscriptionRemoval()
-            PerformAddingOfSubscription()
+            SyncLock lockQueues
+                PerformSubscriptionRemoval()
+                PerformAddingOfSubscription()
+            End SyncLock
             PerformSubscription()
         Catch ex As Exception
             ' LoggValue raised from DoWork runs on the worker thread, so handlers that touch

@@ -126,6 +126,37 @@ Public Class OpcConnectorTests
         Assert.Equal(1, published)
     End Sub
 
+    ''' <summary>
+    ''' Subscriptions queued one after another while the file fetcher's runs go on, as its control
+    ''' panel (frmFile_fetcher_analyzer) adds them: every one is taken into its list.
+    ''' </summary>
+    <Fact>
+    Public Sub File_fetcher_subscriptions_queued_during_its_runs_are_all_kept()
+        UiThread.UseThisThread()
+        Dim manager As New FileFetcherManager()
+        Dim port As Integer = StandInBackend.FreePort()
+        Dim queued As Integer = 0
+        manager.StartManager()
+        Dim adding As Task = Task.Run(Sub()
+                                          Dim deadline As Date = Date.Now.AddSeconds(2)
+                                          Do While Date.Now < deadline
+                                              queued += 1
+                                              manager.SubscribeValue(queued, "127.0.0.1", port, "", "", "", 5000, FileFetcherManager.EncodingType.ASCII)
+                                              Threading.Thread.Sleep(1)
+                                          Loop
+                                      End Sub)
+        Pump(Function() adding.IsCompleted, 30)
+        ' A run that starts after the last one queued takes what is still waiting.
+        Dim since As Date = Date.Now
+        Pump(Function() manager.Latest_run > since, 60)
+        since = Date.Now
+        Pump(Function() manager.Latest_run > since, 60)
+        manager.StopManager()
+        Pump(Function() Not manager.IsRunning, 60)
+        adding.Wait()
+        Assert.Equal(queued, manager.SubscriptionCount)
+    End Sub
+
     ' Handles the test thread's timer ticks and worker completions until done or the time is up.
     Private Shared Sub Pump(done As Func(Of Boolean), seconds As Double)
         Dim deadline As Date = Date.Now.AddSeconds(seconds)
