@@ -6,7 +6,7 @@ Module TCPServer
 
     ''' <summary>
     ''' Echoes every chunk back in upper case. The loop never ends, so this blocks the calling
-    ''' thread until an exception occurs. Clients are served one at a time.
+    ''' thread until the listener fails. Clients are served one at a time.
     ''' </summary>
     Public Sub TCPListen(ByVal localAddr As System.Net.IPAddress, portNumber As Integer)
 
@@ -64,6 +64,10 @@ Module TCPServer
                     i = stream.Read(bytes, 0, bytes.Length)
                 End While
 
+                Catch ex As System.IO.IOException
+                ' A client whose connection fails ends only its own session; the listener waits
+                ' for the next one.
+                Call logg("Error TCPListen(), " + ex.Message)
                 Finally
                 ' Close connection
                 client.Close()

@@ -152,6 +152,39 @@ Public Class ExTests
         Assert.Contains("melt_batch=""MB7"", prod_batch=""PB3"", batch_qty=""12""", Journal(dataFolder))
     End Sub
 
+    ' TCPServer.TCPListen, the module's echo server: a client that resets its connection ends its
+    ' own session, and the next client is still answered.
+    <Fact>
+    Public Sub The_echo_listener_answers_the_next_client_after_one_resets_its_connection()
+        Directory.CreateDirectory(workFolder)
+        Directory.SetCurrentDirectory(workFolder)
+        Dim port As Integer = FreePort()
+        Dim listen As Reflection.MethodInfo = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.TCPServer", True).GetMethod("TCPListen")
+        Dim listener As New Threading.Thread(Sub() listen.Invoke(Nothing, New Object() {Net.IPAddress.Loopback, port})) With {.IsBackground = True}
+        listener.Start()
+        Dim first As Net.Sockets.TcpClient = Nothing
+        WaitFor(Function()
+                    Try
+                        first = New Net.Sockets.TcpClient("127.0.0.1", port)
+                        Return True
+                    Catch e As Net.Sockets.SocketException
+                        Return False
+                    End Try
+                End Function, 10)
+        first.GetStream().Write(Text.Encoding.ASCII.GetBytes("abc"), 0, 3)
+        first.LingerState = New Net.Sockets.LingerOption(True, 0)
+        first.Close()
+        Threading.Thread.Sleep(500)
+
+        Using second As New Net.Sockets.TcpClient("127.0.0.1", port)
+            second.ReceiveTimeout = 300000
+            second.GetStream().Write(Text.Encoding.ASCII.GetBytes("hello"), 0, 5)
+            Dim reply(15) As Byte
+            Dim n As Integer = second.GetStream().Read(reply, 0, reply.Length)
+            Assert.Equal("HELLO", Text.Encoding.ASCII.GetString(reply, 0, n))
+        End Using
+    End Sub
+
     Private Function Ctl(name As String) As Control
         Return DirectCast(Member(ex, name), Control)
     End Function
