@@ -183,6 +183,9 @@ Public Class ExTests
             Dim n As Integer = second.GetStream().Read(reply, 0, reply.Length)
             Assert.Equal("HELLO", Text.Encoding.ASCII.GetString(reply, 0, n))
         End Using
+        ' The listener never returns of itself: it is ended while its log still goes to this test's folder.
+        listener.Abort()
+        listener.Join(10000)
     End Sub
 
     Private Function Ctl(name As String) As Control
