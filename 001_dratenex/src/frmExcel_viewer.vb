@@ -239,15 +239,15 @@ Partial Public Class frmExcel_viewer
                             Next
                         Else
                             Dim cCellStart As Cell
-                            If lstStartPoints.Count > 0 Then
+                            If lstStartPoints.ContainsKey("startpoint" & i) Then
 
-                                ' Without a department split, every table index writes at
-                                ' startpoint1. Only the fallback path moves down between tables.
-                                cCellStart = WorksheetCurrent(lstStartPoints("startpoint1").X, lstStartPoints("startpoint1").Y)
+                                ' Without a department split, table index N writes at startpointN.
+                                ' Without that startpoint, tables stack in column A as below.
+                                cCellStart = WorksheetCurrent(lstStartPoints("startpoint" & i).X, lstStartPoints("startpoint" & i).Y)
                             Else
                                 cCellStart = WorksheetCurrent(intBasePointIndex, 0)
-                                intBasePointIndex += dtData.Rows.Count + 2
                             End If
+                            intBasePointIndex += dtData.Rows.Count + 2
 
                             dtData.Columns.Remove("department")
                             dtData.Columns.Remove("day_of_month")

@@ -328,4 +328,32 @@ Public Class ClientReportsTests
         viewer.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub A_follow_up_per_day_workbook_without_department_split_puts_each_table_at_its_own_startpoint()
+        ' December's good quantity (table 1) and scrap quantity (table 2) of M1, one department.
+        Dim data As New DataSet("NewDataSet")
+        data.Tables.Add("RawData").Columns.Add("department", GetType(String))
+        data.Tables("RawData").Rows.Add("D1")
+        For Each name As String In {"2026-12_1", "2026-12_2"}
+            Dim table As DataTable = data.Tables.Add(name)
+            For Each column As String In {"machine_id", "department", "day_of_month", "2026-12-01"}
+                table.Columns.Add(column, GetType(String))
+            Next
+            table.Rows.Add("M1", "D1", "1", If(name.EndsWith("_1"), "40", "3"))
+        Next
+        Dim viewer As New Global.dratenex.frmExcel_viewer
+        ' The template: table 1 from A3, table 2 from A10.
+        Dim book As DevExpress.Spreadsheet.Workbook = DirectCast(Member(viewer, "scControl"), DevExpress.XtraSpreadsheet.SpreadsheetControl).Document
+        book.DefinedNames.Add("startpoint1", book.Worksheets(0).Range("A3"))
+        book.DefinedNames.Add("startpoint2", book.Worksheets(0).Range("A10"))
+
+        Assert.Equal("", viewer.enter_production_follow_up_per_day_datasoutce(data, False, True, False))
+
+        ' Each under its header: machine, then the day's value.
+        Dim sheet As DevExpress.Spreadsheet.Worksheet = book.Worksheets("2026-12")
+        Assert.Equal("40", sheet.Cells(3, 1).Value.ToString())
+        Assert.Equal("3", sheet.Cells(10, 1).Value.ToString())
+        viewer.Dispose()
+    End Sub
+
 End Class
