@@ -3,6 +3,8 @@ Public Class ucGraphical_history_by_machine_new_interval
     Public pdtTo_time As Date
     Public Sub New(Optional ByVal dtFrom_time As Date = Nothing, Optional ByVal dtTo_time As Date = Nothing)
         InitializeComponent()
+        pdtFrom_time = dtFrom_time
+        pdtTo_time = dtTo_time
         dtFrom.Time = IIf(dtFrom_time <> Nothing, dtFrom_time, Now)
         dtTo.Time = IIf(dtTo_time <> Nothing, dtTo_time, Now)
 
@@ -45,12 +47,12 @@ Public Class ucGraphical_history_by_machine_new_interval
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-        close_main_form()
+        Me.ParentForm.Close()
     End Sub
 
     ''' <summary>
-    ''' Accept and Cancel both copy the editor times here before closing, so callers receive values
-    ''' either way.
+    ''' Accept copies the editor times here before closing. Cancel closes without them, so callers
+    ''' get back the times they gave.
     ''' </summary>
     Private Sub close_main_form()
         pdtFrom_time = dtFrom.Time

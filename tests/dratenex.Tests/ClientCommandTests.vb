@@ -352,4 +352,22 @@ Public Class ClientCommandTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub A_new_graphical_history_interval_cancelled_gives_back_the_interval_it_was_given()
+        ' As the graphical history's new interval command shows it: the shown interval, a new
+        ' start typed, then Cancel.
+        Dim from As New Date(2026, 12, 1, 6, 0, 0)
+        Dim [to] As New Date(2026, 12, 1, 14, 0, 0)
+        Dim chooser As New Global.dratenex.ucGraphical_history_by_machine_new_interval(from, [to])
+        Using dialog As New Global.dratenex.frmEmpty_user_control_form
+            dialog.Controls.Add(chooser)
+            dialog.Show()
+            DirectCast(Member(chooser, "dtFrom"), DevExpress.XtraEditors.TimeEdit).Time = from.AddHours(-2)
+            DirectCast(Member(chooser, "btnCancel"), Button).PerformClick()
+        End Using
+
+        Assert.Equal(from, chooser.pdtFrom_time)
+        Assert.Equal([to], chooser.pdtTo_time)
+    End Sub
+
 End Class
