@@ -44,6 +44,9 @@ Public Class ucOverviewTable_banded
                 grColumns(i) = New BandedGridColumn()
                 grColumns(i).Name = col.ColumnName
                 grColumns(i).Caption = col.Caption
+                grColumns(i).FieldName = col.ColumnName
+                grColumns(i).Visible = True
+                If advBanded_grid_view.Bands.Count > 0 Then grColumns(i).OwnerBand = advBanded_grid_view.Bands(0)
                 i = i + 1
             Next
         Catch ex As Exception

@@ -81,6 +81,24 @@ Public Class ClientOverviewTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub A_banded_overview_table_shows_the_rows_of_the_table_it_is_given()
+        CopyShippedPictures(workFolder)
+        Dim band As New DevExpress.XtraGrid.Views.BandedGrid.GridBand With {.Name = "gbMain"}
+        Using table As New Global.dratenex.ucOverviewTable_banded(1, "machine_overview", {band})
+            Dim machines As New DataTable("machines")
+            machines.Columns.Add("machine_id", GetType(String))
+            machines.Columns.Add("status", GetType(String))
+            machines.Rows.Add("M1", "R")
+            table.set_datasource(machines)
+
+            Dim view As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView = DirectCast(Member(table, "advBanded_grid_view"), DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView)
+            Assert.Equal(New String() {"machine_id", "status"}, view.VisibleColumns.Select(Function(c) c.FieldName).ToArray())
+            Assert.Equal("R", view.GetRowCellValue(0, view.Columns("status")))
+            Assert.Same(band, DirectCast(view.Columns("status"), DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn).OwnerBand)
+        End Using
+    End Sub
+
     Private Sub StartClient()
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
