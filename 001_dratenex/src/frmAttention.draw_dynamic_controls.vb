@@ -161,7 +161,7 @@ Partial Public Class frmAttention
 
                         txtControl_info.Font = tmpFont
 
-                        If Not IsNothing(ds1.Tables(0).Rows(0).Item("order_finished")) Then
+                        If Not IsDBNull(ds1.Tables(0).Rows(0).Item("order_finished")) Then
                             txtControl_info.Text = attention_date_format(ds1.Tables(0).Rows(0).Item("order_finished"))
                         Else
                             txtControl_info.Text = ""

@@ -286,6 +286,26 @@ Public Class AttentionTests
         Assert.DoesNotContain("Errors occurred in draw_dynamic_controls", logs)
     End Sub
 
+    <Fact>
+    Public Sub A_dynamic_slide_draws_the_machines_after_one_whose_order_has_no_finish_time()
+        ' Slide type 11: two machines drawn as text boxes (symbol type 2), running with no order
+        ' finish time.
+        WriteTable(dataFolder, "attention_get_controls_placement_data_3_0", "controls", {"symbol_type", "x_size", "y_size", "x_pos", "y_pos", "font_size", "machine_id", "tooltip"},
+                   New Object() {"2", 160, 60, 100, 150, 14, "M1", "Press 1"}, New Object() {"2", 160, 60, 300, 150, 14, "M2", "Lathe 2"})
+        WriteTable(dataFolder, "fensavo_get_machine_status_3_0_S", "machine_status", {"status", "current_stop_reason", "order_finished"},
+                   New Object() {"R", "", DBNull.Value})
+        ShowSlides("1", New Object() {953, 0, 0, 11, 60, 0, "", "Floor"})
+
+        Dim box As TextBox = Nothing
+        WaitFor(Function()
+                    box = attention.Controls.Find("txtControl_info_0", False).OfType(Of TextBox)().FirstOrDefault()
+                    Return box IsNot Nothing
+                End Function, 90)
+        Pump(2)
+        Assert.Equal("", box.Text)
+        Assert.Equal("M2", attention.Controls.Find("txtControl_machine_1", False).OfType(Of TextBox)().Single().Text)
+    End Sub
+
     ''' <summary>
     ''' Starts the stand-in and the show of the given slides (slide_id, backdropsize_width,
     ''' backdropsize_height, slide_type_id, slide_duration, header_percent, slide_content, heading)
