@@ -282,10 +282,10 @@ Partial Public Class frmetouch
 
         Try
             back_to_main_tab.Enabled = False
-            ' With sf171 and sf166 both active, reporting is blocked whenever the material table
-            ' holds more than one row, not only when several rows are selected.
+            ' With sf171 and sf166 both active, reporting is blocked when several material rows
+            ' are selected.
             If special_function171_status = "active" And special_function166_status = "active" Then
-                If Me.ucMaterials.data_source.Rows.Count > 1 Then
+                If Me.ucMaterials.get_selected_row_count > 1 Then
                     Dim log_message As String = tlFensavo.Tl(4073) ' "Det är endast tillåtet att göra en rapportering åt gången. Korrigera och försök igen, kontakta systemadministratören om problemet kvarstår."
 
                     show_three_second_message(log_message, Me, Nothing, 3)
