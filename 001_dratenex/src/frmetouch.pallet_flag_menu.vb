@@ -212,7 +212,7 @@ Partial Public Class frmetouch
                         frmsf90.p_order = r_porder(selected_running)
                         frmsf90.card_no = r_cardno(selected_running)
                         frmsf90.machine_id = strMachine_id
-                        frmsf90.work_order_no = r_porder(1)
+                        frmsf90.work_order_no = r_porder(selected_running)
                         If special_function162_status = "active" Then
                             ' Kontrollerar om ordern någon gång varit suspenderad/cancelled
                             Dim strSF162_errmsg As String = check_cancellationstatus_of_card(r_cardno(selected_running))
