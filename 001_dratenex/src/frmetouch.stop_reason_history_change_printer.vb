@@ -47,6 +47,7 @@ Partial Public Class frmetouch
                 ReDim stop_reason_stop_code(Upper_Index)
                 ReDim stop_reason_note(Upper_Index)
                 ReDim stop_reason_hst_machine_desc(Upper_Index)
+                ReDim stop_reason_hst_stopp_duration_formatted(Upper_Index)
 
                 For Each row As DataRow In dsh.Tables("object_stop_reason_history").Rows
                     ' Rows are read by the counter i rather than by the loop variable, so i must
@@ -94,6 +95,11 @@ Partial Public Class frmetouch
                         stop_reason_hst_machine_desc(i) = CStr(dsh.Tables("object_stop_reason_history").Rows(i)("object_description"))
                     Else
                         stop_reason_hst_machine_desc(i) = ""
+                    End If
+
+                    ' Special function 117 shows the duration as the back-end formats it.
+                    If special_function117_status = "active" AndAlso Not IsDBNull(dsh.Tables("object_stop_reason_history").Rows(i)("tot_stop_time_formatted")) Then
+                        stop_reason_hst_stopp_duration_formatted(i) = CStr(dsh.Tables("object_stop_reason_history").Rows(i)("tot_stop_time_formatted"))
                     End If
 
                     i = i + 1
