@@ -293,15 +293,16 @@ Partial Public Class frmetouch
                         set_SF174_tool_status(imgOrder_pl_material1, tlpPlanned_order_row_1, p_SF174_status(first_planned_order))
 
                         ' The labels are reused for different orders as the list scrolls, so
-                        ' colour and font are reset to black and regular on every fill. Without
-                        ' this, a row would keep the red or bold styling of the order shown there
-                        ' before. The overdue check below then applies on top of these clean
-                        ' defaults.
+                        ' colour and font are reset to black and regular on every fill, except
+                        ' that an order of priority below 3 keeps its order and operation red.
+                        ' Without this, a row would keep the red or bold styling of the order
+                        ' shown there before. The overdue check below then applies on top of
+                        ' these defaults.
                         progress = "10"
                         'set default fontsetting
-                        p_porder_1.ForeColor = Color.Black
+                        p_porder_1.ForeColor = IIf(p_priority(first_planned_order) < 3, Color.Red, Color.Black)
                         p_porder_1.Font = New System.Drawing.Font(p_porder_1.Font, FontStyle.Regular)
-                        lblPlan_op1.ForeColor = Color.Black
+                        lblPlan_op1.ForeColor = IIf(p_priority(first_planned_order) < 3, Color.Red, Color.Black)
                         lblPlan_op1.Font = New System.Drawing.Font(lblPlan_op1.Font, FontStyle.Regular)
                         p_partno_1.ForeColor = Color.Black
                         p_partno_1.Font = New System.Drawing.Font(p_partno_1.Font, FontStyle.Regular)
@@ -503,9 +504,9 @@ Partial Public Class frmetouch
 
                     set_SF174_tool_status(imgOrder_pl_material2, tlpPlanned_order_row_2, p_SF174_status(first_planned_order + 1))
                     'set default fontsetting
-                    p_porder_2.ForeColor = Color.Black
+                    p_porder_2.ForeColor = IIf(p_priority(first_planned_order + 1) < 3, Color.Red, Color.Black)
                     p_porder_2.Font = New System.Drawing.Font(p_porder_2.Font, FontStyle.Regular)
-                    lblPlan_op2.ForeColor = Color.Black
+                    lblPlan_op2.ForeColor = IIf(p_priority(first_planned_order + 1) < 3, Color.Red, Color.Black)
                     lblPlan_op2.Font = New System.Drawing.Font(lblPlan_op2.Font, FontStyle.Regular)
                     p_partno_2.ForeColor = Color.Black
                     p_partno_2.Font = New System.Drawing.Font(p_partno_2.Font, FontStyle.Regular)
@@ -669,9 +670,9 @@ Partial Public Class frmetouch
                     End If
                     set_SF174_tool_status(imgOrder_pl_material3, tlpPlanned_order_row_3, p_SF174_status(first_planned_order + 2))
                     'set default fontsetting
-                    p_porder_3.ForeColor = Color.Black
+                    p_porder_3.ForeColor = IIf(p_priority(first_planned_order + 2) < 3, Color.Red, Color.Black)
                     p_porder_3.Font = New System.Drawing.Font(p_porder_3.Font, FontStyle.Regular)
-                    lblPlan_op3.ForeColor = Color.Black
+                    lblPlan_op3.ForeColor = IIf(p_priority(first_planned_order + 2) < 3, Color.Red, Color.Black)
                     lblPlan_op3.Font = New System.Drawing.Font(lblPlan_op3.Font, FontStyle.Regular)
                     p_partno_3.ForeColor = Color.Black
                     p_partno_3.Font = New System.Drawing.Font(p_partno_3.Font, FontStyle.Regular)
@@ -830,9 +831,9 @@ Partial Public Class frmetouch
                     End If
                     set_SF174_tool_status(imgOrder_pl_material4, tlpPlanned_order_row_4, p_SF174_status(first_planned_order + 3))
                     'set default fontsetting
-                    p_porder_4.ForeColor = Color.Black
+                    p_porder_4.ForeColor = IIf(p_priority(first_planned_order + 3) < 3, Color.Red, Color.Black)
                     p_porder_4.Font = New System.Drawing.Font(p_porder_4.Font, FontStyle.Regular)
-                    lblPlan_op4.ForeColor = Color.Black
+                    lblPlan_op4.ForeColor = IIf(p_priority(first_planned_order + 3) < 3, Color.Red, Color.Black)
                     lblPlan_op4.Font = New System.Drawing.Font(lblPlan_op4.Font, FontStyle.Regular)
                     p_partno_4.ForeColor = Color.Black
                     p_partno_4.Font = New System.Drawing.Font(p_partno_4.Font, FontStyle.Regular)
@@ -990,9 +991,9 @@ Partial Public Class frmetouch
 
                     set_SF174_tool_status(imgOrder_pl_material5, tlpPlanned_order_row_5, p_SF174_status(first_planned_order + 4))
                     'set default fontsetting
-                    p_porder_5.ForeColor = Color.Black
+                    p_porder_5.ForeColor = IIf(p_priority(first_planned_order + 4) < 3, Color.Red, Color.Black)
                     p_porder_5.Font = New System.Drawing.Font(p_porder_5.Font, FontStyle.Regular)
-                    lblPlan_op5.ForeColor = Color.Black
+                    lblPlan_op5.ForeColor = IIf(p_priority(first_planned_order + 4) < 3, Color.Red, Color.Black)
                     lblPlan_op5.Font = New System.Drawing.Font(lblPlan_op5.Font, FontStyle.Regular)
                     p_partno_5.ForeColor = Color.Black
                     p_partno_5.Font = New System.Drawing.Font(p_partno_5.Font, FontStyle.Regular)
