@@ -154,6 +154,131 @@ Public Class EtouchTests
         Assert.Equal("GreenPrinter", modShared.GetField("strDefault_green_printer").GetValue(Nothing))
     End Sub
 
+    <Fact>
+    Public Sub A_planned_order_of_priority_below_3_is_shown_in_red()
+        ' The stand-in's planned orders have priority 1.
+        StartEtouch()
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
+        Assert.Equal(Color.Red, DirectCast(Member(etouch, "p_porder_1"), Control).ForeColor)
+        Assert.Equal(Color.Red, DirectCast(Member(etouch, "lblPlan_op1"), Control).ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub Special_function_90s_pallet_flag_of_the_second_running_order_gets_that_orders_work_order()
+        SpecialFunctions("90")
+        ' A second running order, work order WO1004 on card C1004; tool status 0, so that the row above it fills.
+        EditRunningOrders(Sub(orders)
+                              orders.Rows(0)("tool_status") = "0"
+                              Dim second As DataRow = orders.NewRow()
+                              second.ItemArray = orders.Rows(0).ItemArray
+                              second("card_no") = "C1004"
+                              second("work_order_no") = "WO1004"
+                              second("p_order") = "1004"
+                              orders.Rows.Add(second)
+                          End Sub)
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_2") = "WO1004", 60)
+
+        ' The second running order chosen, then the pallet flag print; the SF90 form it opens is read and closed.
+        Raise(DirectCast(Member(etouch, "r_porder_2"), Control), "Click")
+        Dim workOrder As String = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                                   For Each f As Global.dratenex.frmSF90 In Application.OpenForms.OfType(Of Global.dratenex.frmSF90)().ToList()
+                                       workOrder = f.work_order_no
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        DirectCast(Member(etouch, "print_menu_pallet_flag"), ToolStripMenuItem).PerformClick()
+        timer.Stop()
+        Assert.Equal("WO1004", workOrder)
+    End Sub
+
+    <Fact>
+    Public Sub Special_function_117s_stop_reason_history_shows_each_stops_formatted_duration()
+        SpecialFunctions("117")
+        ' One stop in the history, its duration formatted by the back-end as 0:30.
+        Dim history As New DataSet("NewDataSet")
+        Dim stops As DataTable = history.Tables.Add("object_stop_reason_history")
+        For Each c As String In {"machine_id", "object_description", "stop_description", "stop_reason", "note", "tot_stop_time_formatted"}
+            stops.Columns.Add(c, GetType(String))
+        Next
+        For Each c As String In {"mintime", "maxtime"}
+            stops.Columns.Add(c, GetType(Date)).DateTimeMode = DataSetDateTime.Unspecified
+        Next
+        For Each c As String In {"start_stop_time", "tot_stop_time", "stop"}
+            stops.Columns.Add(c, GetType(Double))
+        Next
+        stops.Rows.Add("M1", "Press 1", "Tool change", "S1", "", "0:30", #2026-01-05 08:00:00#, #2026-01-05 08:30:00#, 0, 1800, 11)
+        history.WriteXml(Path.Combine(dataFolder, "fensavo_get_extended_stop_reason_history_alt_interval_16_1_12.xml"), XmlWriteMode.WriteSchema)
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        Raise(DirectCast(Member(etouch, "btnStopreason_group_history"), Control), "Click")
+        ' The duration cells start at 42.
+        Dim cells As ArrayList = DirectCast(Member(etouch, "AlStop_reason_history_control"), ArrayList)
+        Assert.Equal("0:30", DirectCast(cells(42), Control).Text)
+    End Sub
+
+    <Fact>
+    Public Sub Special_functions_171_and_166_report_the_one_material_chosen_of_two()
+        SpecialFunctions("171", "166")
+        ' The running order's p_order a number, as the material page reads it.
+        EditRunningOrders(Sub(orders) orders.Rows(0)("p_order") = "1001")
+        WriteTable(dataFolder, "fensavo_workorder_materials_generic", "materials", {"material_no", "material_desc"},
+                   New Object() {"MA", "Steel"}, New Object() {"MB", "Paint"})
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        ' The running order's materials, the second one chosen, then its delivery: the batch choice opens for it.
+        Dim material As String = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Close()
+                                   Next
+                                   For Each f As Global.dratenex.frmSelect_batch_to_use In Application.OpenForms.OfType(Of Global.dratenex.frmSelect_batch_to_use)().ToList()
+                                       material = f.material_to_get_batch_for
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Raise(DirectCast(Member(etouch, "r_porder_1"), Control), "Click")
+        DirectCast(Member(etouch, "material_menu"), ToolStripItem).PerformClick()
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(Member(Member(etouch, "ucMaterials"), "gvGrid_view"), DevExpress.XtraGrid.Views.Grid.GridView)
+        WaitFor(Function() view.RowCount = 2, 30)
+        view.FocusedRowHandle = 1
+        view.SelectRow(1)
+        Raise(DirectCast(Member(etouch, "btnStock_balance_change_plus"), Control), "Click")
+        timer.Stop()
+        Assert.Equal("MB", material)
+    End Sub
+
+    ' The stand-in's running orders, edited.
+    Private Sub EditRunningOrders(edit As Action(Of DataTable))
+        Dim file As String = Path.Combine(dataFolder, "fensavo_get_running_orders_machine_ds_20_0_27.xml")
+        Dim running As New DataSet()
+        running.ReadXml(file, XmlReadMode.ReadSchema)
+        edit(running.Tables("running_orders"))
+        running.WriteXml(file, XmlWriteMode.WriteSchema)
+    End Sub
+
+    ' The machine's special functions as the back-end lists them, and a calendar without end, so
+    ' that the terminal starts on its order page.
+    Private Sub SpecialFunctions(ParamArray sf As String())
+        WriteTable(dataFolder, "fensavo_get_valid_calendars", "object_calendar_schedule_machine_view", {"object_no", "stop_date"}, {"M1", DBNull.Value})
+        Dim functions As DataSet = JsonAnswer()
+        functions.Tables.Add("special_functions").Columns.Add("sf", GetType(String))
+        For Each f As String In sf
+            functions.Tables("special_functions").Rows.Add(f)
+        Next
+        functions.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.get_machine_special_functions.xml"), XmlWriteMode.WriteSchema)
+    End Sub
+
     Private Sub StartEtouch()
         server = StandInBackend.Start(port, dataFolder)
         etouch = ShowEtouch(port, workFolder)
