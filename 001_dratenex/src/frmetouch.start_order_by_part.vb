@@ -279,11 +279,6 @@ Partial Public Class frmetouch
 
                 start_order_by_part(strPart_no, strPart_description, intOp_no, strOp_name, dblPlanned_setup_time, dblPlanned_unit_time, dblPlanned_speed, dblQuantity_per_cycle, dblQuantity_order, capacity_factor, iCycle_factor_ws, IIf(chkGold_part.Checked, True, False))
 
-                If special_function180_status = "active" Then
-                    If Not objws.fensavo_update_ow_after_wo_start_SF180(StrCompany_id, StrCompany_key, machine_id, txtStart_orders_by_parts_SF180_cycle_factor.Text) Then
-                        MsgBox(tlFensavo.Tl(4114), MsgBoxStyle.Critical, StrApp)
-                    End If
-                End If
                 show_tab(False)
 
             Else
@@ -422,7 +417,7 @@ Partial Public Class frmetouch
             ' Only update the FPP if the call to start the order was successful
             If special_function180_status = "active" And strResult = "OK" Then
                 If Not objws.fensavo_update_ow_after_wo_start_SF180(StrCompany_id, StrCompany_key, machine_id, iCycle_factor) Then
-                    MsgBox(tlFensavo.Tl(-1), 0 + 16, StrApp)
+                    MsgBox(tlFensavo.Tl(4114), 0 + 16, StrApp)
                 End If
             Else
                 If UCase(strResult) <> "OK" Then
