@@ -174,7 +174,7 @@ Partial Public Class frmetouch
                         ' Substring(0, 10) keeps the leading "yyyy-MM-dd" part of a "yyyy-MM-dd
                         ' HH:mm:ss" value. Start and end each go on their own line. Both values
                         ' must hold at least 10 characters.
-                        p_plan_start_1.Text = IIf(IsNothing(p_start_date(first_planned_order)), "1900-01-01 00:00:00", p_start_date(first_planned_order).Substring(0, 10)) & vbCrLf & IIf(IsNothing(p_end_date(first_planned_order)), "1900-01-01 00:00:00", p_end_date(first_planned_order).Substring(0, 10))
+                        p_plan_start_1.Text = If(IsNothing(p_start_date(first_planned_order)), "1900-01-01 00:00:00", p_start_date(first_planned_order).Substring(0, 10)) & vbCrLf & If(IsNothing(p_end_date(first_planned_order)), "1900-01-01 00:00:00", p_end_date(first_planned_order).Substring(0, 10))
 
                         ''----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------
                         ''SLUT
