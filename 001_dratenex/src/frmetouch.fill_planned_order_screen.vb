@@ -345,7 +345,7 @@ Partial Public Class frmetouch
                 End If
                 'per 11.10.2024
 
-                If special_function69_status = "active" Then
+                If special_function69_status = "active" And first_planned_order <= number_of_orders - 1 Then
                     ' SF69 replaces the previous-operation text with the formatted planned time.
                     ' Because it runs after the row is filled, its text is the one that stays.
                     lblPlan_rapp1.Text = SF69_format(p_planned_time(first_planned_order))
@@ -543,7 +543,7 @@ Partial Public Class frmetouch
                 progress = "15"
                 ' SF69 overrides the previous-operation text of row 2 after the row has been
                 ' filled.
-                If special_function69_status = "active" Then
+                If special_function69_status = "active" And (first_planned_order + 1) <= number_of_orders - 1 Then
                     lblPlan_rapp2.Text = SF69_format(p_planned_time(first_planned_order + 1))
                 End If
             End If
@@ -706,7 +706,7 @@ Partial Public Class frmetouch
                 End If
                 ' SF69 overrides the previous-operation text of row 3 after the row has been
                 ' filled.
-                If special_function69_status = "active" Then
+                If special_function69_status = "active" And (first_planned_order + 2) <= number_of_orders - 1 Then
                     lblPlan_rapp3.Text = SF69_format(p_planned_time(first_planned_order + 2))
                 End If
             End If
@@ -867,7 +867,7 @@ Partial Public Class frmetouch
                 End If
                 ' SF69 overrides the previous-operation text of row 4 after the row has been
                 ' filled.
-                If special_function69_status = "active" Then
+                If special_function69_status = "active" And (first_planned_order + 3) <= number_of_orders - 1 Then
                     lblPlan_rapp4.Text = SF69_format(p_planned_time(first_planned_order + 3))
                 End If
             End If
@@ -1027,7 +1027,7 @@ Partial Public Class frmetouch
                 End If
                 ' SF69 overrides the previous-operation text of row 5 after the row has been
                 ' filled.
-                If special_function69_status = "active" Then
+                If special_function69_status = "active" And (first_planned_order + 4) <= number_of_orders - 1 Then
                     lblPlan_rapp5.Text = SF69_format(p_planned_time(first_planned_order + 4))
                 End If
             End If
