@@ -164,8 +164,8 @@ Partial Public Class frmetouch
                             End If
                         Else
                             Dim consumed_qty As Double = 0
-                            If Not IsNothing(r_cardno(1)) And Not IsNothing(r_porder(1)) Then
-                                consumed_qty = objws.fensavo_get_consumed_qty_by_p_order(StrCompany_id, StrCompany_key, r_cardno(1), p_order_no)
+                            If Not IsNothing(r_cardno(intBatch_running)) And Not IsNothing(r_porder(intBatch_running)) Then
+                                consumed_qty = objws.fensavo_get_consumed_qty_by_p_order(StrCompany_id, StrCompany_key, r_cardno(intBatch_running), dsOrders.Tables(0).Rows(intBatch_running - 1)("p_order").ToString)
 
                                 If UCase(objws.fensavo_subtract_from_batch_3_0_S(StrCompany_id, StrCompany_key, r_batch_no(intBatch_running).ToString, consumed_qty)) = "OK" Then
                                     'ok do nothing
