@@ -258,6 +258,110 @@ Public Class EtouchTests
         Assert.Equal("MB", material)
     End Sub
 
+    <Fact>
+    Public Sub Special_function_180s_cycle_factor_is_not_sent_for_an_order_by_part_whose_start_failed()
+        SpecialFunctions("180")
+        ' The back-end answers the start with an empty text: the order did not start.
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_1") = "WO1001", 60)
+
+        ' Part P-100, operation 10, 10 pieces one a cycle, cycle factor 2, then the start key.
+        DirectCast(Member(etouch, "txtStart_order_by_parts_part_no"), Control).Text = "P-100"
+        DirectCast(Member(etouch, "lblStart_order_by_parts_op_no_text"), Control).Text = "10"
+        DirectCast(Member(etouch, "txtStart_order_by_parts_quantity"), Control).Text = "10"
+        DirectCast(Member(etouch, "txtStart_order_by_parts_quantity_per_cycle"), Control).Text = "1"
+        DirectCast(Member(etouch, "txtStart_orders_by_parts_SF180_cycle_factor"), Control).Text = "2"
+        Answer(DialogResult.OK, Sub() Raise(DirectCast(Member(etouch, "btnStart_order_by_parts_start"), Control), "Click"))
+
+        Assert.Contains(".fensavo_start_work_order_21_4_0(", Journal(dataFolder))
+        Assert.DoesNotContain("fensavo_update_ow_after_wo_start_SF180", Journal(dataFolder))
+    End Sub
+
+    <Fact>
+    Public Sub A_first_planned_order_without_an_end_time_shows_its_start_and_the_default_end()
+        ' The back-end's planned orders come without their end times.
+        EditPlannedOrders(Sub(orders) orders.Columns.Remove("planned_end_time"))
+        StartEtouch()
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
+        Assert.Equal("2026-12-15" & vbCrLf & "1900-01-01 00:00:00", Text("p_plan_start_1"))
+    End Sub
+
+    <Fact>
+    Public Sub Special_functions_69_and_152_still_format_the_dates_of_a_planned_list_scrolled_down()
+        SpecialFunctions("69", "152")
+        ' Four planned orders, WO1002 to WO1005; the second, WO1003, ends at 17:30.
+        EditPlannedOrders(Sub(orders)
+                              For Each n As String In {"4", "5"}
+                                  Dim order As DataRow = orders.NewRow()
+                                  order.ItemArray = orders.Rows(0).ItemArray
+                                  order("card_no") = "C100" & n
+                                  order("work_order_no") = "WO100" & n
+                                  orders.Rows.Add(order)
+                              Next
+                              orders.Rows(1)("planned_end_time") = "2026-12-16 17:30:00"
+                          End Sub)
+        StartEtouch()
+        WaitFor(Function() Text("p_porder_1") = "WO1002", 60)
+
+        ' One row down: WO1003 at the top, two orders below it.
+        Raise(DirectCast(Member(etouch, "order_down"), Control), "Click")
+        Assert.Equal("WO1003", Text("p_porder_1"))
+        Assert.Equal("17:30", Text("lblPlan_finished_SF152_1"))
+    End Sub
+
+    <Fact>
+    Public Sub Special_function_17s_roll_not_used_up_on_the_second_running_order_takes_that_orders_consumption()
+        SpecialFunctions("17")
+        ' A second running order, WO1004 on card C1004 (p_order 1004), whose roll is B4.
+        EditRunningOrders(Sub(orders)
+                              orders.Rows(0)("tool_status") = "0"
+                              orders.Rows(0)("p_order") = "1001"
+                              Dim second As DataRow = orders.NewRow()
+                              second.ItemArray = orders.Rows(0).ItemArray
+                              second("card_no") = "C1004"
+                              second("work_order_no") = "WO1004"
+                              second("p_order") = "1004"
+                              second("batch_no") = "B4"
+                              orders.Rows.Add(second)
+                          End Sub)
+        StartEtouch()
+        WaitFor(Function() Text("r_porder_2") = "WO1004", 60)
+
+        ' The second running order chosen, then the batch key; the roll is not used up.
+        Raise(DirectCast(Member(etouch, "r_porder_2"), Control), "Click")
+        Answer(DialogResult.No, Sub() DirectCast(Member(etouch, "batch_menu"), ToolStripItem).PerformClick())
+
+        Dim consumed As String = Journal(dataFolder).Split(New String() {vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains(".fensavo_get_consumed_qty_by_p_order("))
+        Assert.Contains("card_no=""C1004""", consumed)
+        Assert.Contains("p_order=""1004""", consumed)
+    End Sub
+
+    ' Answers each message box the act opens with the button of that result (else closes it).
+    Private Sub Answer(result As DialogResult, act As Action)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       Dim button As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
+                                       If button IsNot Nothing Then button.PerformClick() Else f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            act()
+        Finally
+            timer.Stop()
+        End Try
+    End Sub
+
+    ' The stand-in's planned orders, edited.
+    Private Sub EditPlannedOrders(edit As Action(Of DataTable))
+        Dim file As String = Path.Combine(dataFolder, "fensavo_get_planned_orders_machine_16_1_62.xml")
+        Dim planned As New DataSet()
+        planned.ReadXml(file, XmlReadMode.ReadSchema)
+        edit(planned.Tables("planned_orders"))
+        planned.WriteXml(file, XmlWriteMode.WriteSchema)
+    End Sub
+
     ' The stand-in's running orders, edited.
     Private Sub EditRunningOrders(edit As Action(Of DataTable))
         Dim file As String = Path.Combine(dataFolder, "fensavo_get_running_orders_machine_ds_20_0_27.xml")
