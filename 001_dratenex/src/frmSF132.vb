@@ -1081,9 +1081,9 @@ Public Class frmSF132
             End If
         Catch ex As Exception
             logg("Errors occurred in frmSF132, pbSF132_lower_barcode_verified_Paint, message : " & ex.Message & vbNewLine & ex.StackTrace &
-            vbNewLine & "IsNothing(pbSF132_lower_barcode_verified.image) : " & IsNothing(pbSF132_lower_barcode_verified.Image.Tag).ToString &
-            vbNewLine & "IsNothing(imgBarcode_verified) : " & IsNothing(imgBarcode_verified.Tag).ToString &
-            vbNewLine & "IsNothing(pbSF132_upper_barcode_verified) :" & IsNothing(pbSF132_upper_barcode_verified.Image.Tag).ToString)
+            vbNewLine & "IsNothing(pbSF132_lower_barcode_verified.image) : " & IsNothing(pbSF132_lower_barcode_verified.Image).ToString &
+            vbNewLine & "IsNothing(imgBarcode_verified) : " & IsNothing(imgBarcode_verified).ToString &
+            vbNewLine & "IsNothing(pbSF132_upper_barcode_verified) :" & IsNothing(pbSF132_upper_barcode_verified.Image).ToString)
         End Try
 
     End Sub
