@@ -277,9 +277,9 @@ Public Class frmSF145_tool_list
             ucDatatable.alternative_standard_settings_file = Directory.GetCurrentDirectory & "\user_files\eTouch_XML\etSF145_default.xml"
             ' Layouts are saved per machine, so machine "M12" gives etSF145_M12.xml.
             ucDatatable.functionspecific_settings_file = Directory.GetCurrentDirectory & "\user_files\eTouch_XML\etSF145_" & strMachine_id & ".xml"
-            ' This default file becomes the last fallback in restore_xml_settings for the inserts
-            ' grid. It must be set before any tool row can be clicked.
-            usFensavo.Overview_xml_filename = ucDatatable.alternative_standard_settings_file
+            ' The inserts grid's own default file, which its layout handler (with no file of its
+            ' own) falls back on. It must be set before any tool row can be clicked.
+            usFensavo.Overview_xml_filename = Directory.GetCurrentDirectory & "\user_files\eTouch_XML\etSF145_inserts_default.xml"
             ucDatatable.UseDeafultFont = False
             ucDatatable.forced_admin_rights = True
             ucDatatable.owner = strMachine_id
