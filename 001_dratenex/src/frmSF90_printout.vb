@@ -759,7 +759,7 @@ Exit_sub:
             cbxPrinter.Items.Clear()
             Dim printerSet As Boolean = False
             For Each row As DataRow In dsPrinters.Tables(0).Rows
-                If row("media") = cbxMedia.Text Then
+                If RemoveUnprintableCharacters(row("media")) = cbxMedia.Text Then
                     If Not cbxPrinter.Items.Contains(RemoveUnprintableCharacters(row("printer"))) Then
 
                         cbxPrinter.Items.Add(RemoveUnprintableCharacters(row("printer")))
