@@ -224,6 +224,50 @@ Public Class EtouchScrapTests
     End Sub
 
     <Fact>
+    Public Sub The_base_roll_form_paints_its_indicator_when_its_pictures_did_not_load()
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+        ' The red and green indicator pictures are missing, so they fail to load.
+        CopyShippedPictures(workFolder)
+        File.Delete(Path.Combine(workFolder, "images", "shape_red_32_32.png"))
+        File.Delete(Path.Combine(workFolder, "images", "shape_green_32_32.png"))
+        Dim sf132 As New Global.dratenex.frmSF132(False, False, False, False)
+        sf132.Show()
+        Try
+            Dim lower As PictureBox = DirectCast(StandInBackend.Member(sf132, "pbSF132_lower_barcode_verified"), PictureBox)
+            Using g As Graphics = lower.CreateGraphics()
+                Raise(lower, "Paint", New PaintEventArgs(g, lower.ClientRectangle))
+            End Using
+        Finally
+            sf132.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Clicking_a_tool_keeps_the_tool_list_s_own_default_layout_file()
+        WriteTable(dataFolder, "fensavo_show_tool_list", "tools", {"verktyg_nr", "fritext"}, New Object() {"T1", "Drill"})
+        WriteTable(dataFolder, "fensavo_get_tool_inserts", "inserts", {"insert_no"}, New Object() {"I1"})
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        LoginAsDemo(port)
+        UiThread.UseThisThread()
+        CopyShippedPictures(workFolder)
+        ' The tool list's default layout, as its save of standard settings writes it.
+        Dim folder As String = Path.Combine(workFolder, "user_files", "eTouch_XML")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "etSF145_default.xml"), "<XtraSerializer />")
+        Using sf145 As New Global.dratenex.frmSF145_tool_list With {.card_no = "C1001"}
+            sf145.Show()
+            Dim view As Object = StandInBackend.Member(StandInBackend.Member(sf145, "ucDatatable"), "gvGrid_view")
+            view.GetType().GetMethod("RaiseRowClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {0, Nothing, MouseButtons.Left, 1, Point.Empty})
+            Assert.Contains(".fensavo_get_tool_inserts(", Journal())
+        End Using
+        Assert.Equal("<XtraSerializer />", File.ReadAllText(Path.Combine(folder, "etSF145_default.xml")))
+    End Sub
+
+    <Fact>
     Public Sub A_machine_scrap_reasons_event_reloads_the_machines_own_scrap_reasons()
         Dim port As Integer = FreePort()
         server = StandInBackend.Start(port, dataFolder)

@@ -209,6 +209,35 @@ Public Class StartModeFormTests
     End Sub
 
     <Fact>
+    Public Sub SF90_lists_the_printer_of_a_media_stored_with_a_trailing_line_break()
+        Dim machines As DataTable = Table("object_machines", "object_no", "object_description")
+        machines.Rows.Add("M1", "Press 1")
+        Save(machines, "fensavo_get_machine_list_15_2_0")
+        Dim pallet As DataTable = Table("sf90", "record_no", "machine_id", "internal_pallet_qty:System.Int32")
+        pallet.Rows.Add("123456", "M1", 48)
+        Save(pallet, "fensavo_get_sf90_row_from_moulding")
+        ' Printer P1 for media "Label", stored with a line break after it.
+        Dim answer As DataSet = JsonAnswer()
+        answer.Tables.Add(Table("tblPrinter", "printer", "media", "trigger_file", "place_file_at", "excel_mapped_row"))
+        answer.Tables("tblPrinter").Rows.Add("P1", "Label" & vbCrLf, "pallet.btw", "/tmp", "1")
+        answer.Tables.Add(Table("tblMedia", "media"))
+        answer.Tables("tblMedia").Rows.Add("Label" & vbCrLf)
+        answer.WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.sf90_printout_reprint.xml"), XmlWriteMode.WriteSchema)
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+        UiThread.UseThisThread()
+
+        Using frm As New Global.dratenex.frmSF90_printout
+            frm.Show()
+            Application.DoEvents()
+            Scan(frm, "M1")
+            Scan(frm, "123456")
+            Assert.Equal("Label", Find(frm, "cbxMedia").Text)
+            Assert.Equal("P1", Find(frm, "cbxPrinter").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Material_weighing_reports_a_new_batch_without_the_weight_and_width_chosen_for_the_last()
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_check_existing_batch.txt"), "true")
         File.WriteAllText(Path.Combine(dataFolder, "fensavo_report_scrap_to_object_batch_units_16_1_23.txt"), "OK")
