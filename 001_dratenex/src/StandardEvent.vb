@@ -16,8 +16,9 @@ Public Class StandardEvent
     ''' <summary>
     ''' getComplementaryInfo must run before checkInternalActivityEvents because the tool_status it
     ''' sets is part of the activity query. Each step catches and logs its own exceptions, so one
-    ''' failing step does not stop the rest. The result is commit's, or False if an exception
-    ''' reaches the catch below.
+    ''' failing step does not stop the rest; only an activity check that fails before starting any
+    ''' activity throws on. The result is commit's, or False if an exception reaches the catch
+    ''' below, which leaves the event uncommitted for the next pass.
     ''' </summary>
     Public Overrides Function handleEvent() As Boolean
         Try
@@ -26,8 +27,8 @@ Public Class StandardEvent
             checkServiceCounter()
             informErpOfOrderStart()
             updateOrderFinishedAndOrderRemHours()
-            ' This is set to "C" even when a step above failed, since those failures are only
-            ' logged.
+            ' This is set to "C" even when a step above failed, as long as it only logged the
+            ' failure.
             event_status = "C"
             Return commit()
         Catch ex As Exception
@@ -111,6 +112,7 @@ Public Class StandardEvent
         Return event_type = BaseEvent.EventType.StopWorkOrder Or event_type = BaseEvent.EventType.StartWorkOrder
     End Function
     Private Sub checkInternalActivityEvents()
+        Dim str_act_started As String = ""
         Try
             Dim bolCheck_ts As Boolean = False
             Dim ds, ds_1 As DataSet
@@ -120,7 +122,6 @@ Public Class StandardEvent
             Dim objInternalActivity As Internal_activity
             Dim act_start_time As DateTime
             Dim int_min_time_between_creation As Integer = 0
-            Dim str_act_started As String = ""
             Dim str_act_failed As String = ""
             Dim str_result_message As String
             ds = objws.fensavo_get_internal_activity_events_active_16_1_57(company_id, company_key, company_id, machine_id, part_no, tool_id, EventTypeString, event_internal_activity, part_type_id, tool_status)
@@ -233,6 +234,8 @@ Public Class StandardEvent
             event_result_message = IIf(String.IsNullOrEmpty(str_result_message), "No activity started.", str_result_message)
         Catch ex As Exception
             logg("Exception in StandardEvent - checkInternalActivityEvents, message: " & ex.Message)
+            ' With no activity started yet, the event is left open for the next pass.
+            If String.IsNullOrEmpty(str_act_started) Then Throw
         End Try
     End Sub
     Public Sub New(record_no As Integer, company_id As String, company_key As String, trans_time As DateTime, event_type As BaseEvent.EventType, event_message As String, part_no As String, machine_id As String, tool_id As String, event_status As String, event_result_message As String, op_number As String,

@@ -29,6 +29,23 @@ Public Class SchedulerEventTests
         Assert.Contains("event_status=""C""", Journal(dataFolder))
     End Sub
 
+    <Fact>
+    Public Sub A_start_event_whose_activity_lookup_failed_is_left_open_for_the_next_pass()
+        Directory.CreateDirectory(dataFolder)
+        ' An answer the proxy cannot read: the stand-in fails the call.
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_get_internal_activity_events_active_16_1_57.xml"), "<NewDataSet><unfinished")
+        Directory.SetCurrentDirectory(root)
+        Dim port As Integer = FreePort()
+        server = StandInBackend.Start(port, dataFolder)
+        PointClientAtServer(port)
+
+        Dim startEvent As New Global.dratenex.StandardEvent(42, "1", "standin-key-1", Now, Global.dratenex.BaseEvent.EventType.StartWorkOrder, "M1;P-100", "P-100", "M1", "", "N", "", "", "", "", "", 0, "")
+
+        Assert.False(startEvent.handleEvent())
+        Assert.Contains("fensavo_get_internal_activity_events_active_16_1_57", Journal(dataFolder))
+        Assert.DoesNotContain("fensavo_update_occurred_event_status", Journal(dataFolder))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         EndTest(server, oldFolder, root)
     End Sub
