@@ -104,16 +104,10 @@ Public Class FileFetcherManager
                 Dim numBytesRead As Integer = NetStream.Read(rdata, 0, rdata.Length)
 
                 ' Loop to receive all the data sent by the host.
+                Dim received As New IO.MemoryStream
 
                 While numBytesRead > 0 And NetStream.CanRead
-                    Select Case Encoding
-                        Case EncodingType.ASCII
-                            StreamResponse += Text.Encoding.ASCII.GetString(rdata, 0, numBytesRead)
-                        Case EncodingType.UTF8
-                            StreamResponse += Text.Encoding.UTF8.GetString(rdata, 0, numBytesRead)
-                        Case EncodingType.UNICODE
-                            StreamResponse += Text.Encoding.Unicode.GetString(rdata, 0, numBytesRead)
-                    End Select
+                    received.Write(rdata, 0, numBytesRead)
 
                     If NetStream.DataAvailable Then
                         ' Read can return anything from 0 to numBytesToRead. 
@@ -124,6 +118,16 @@ Public Class FileFetcherManager
                     End If
 
                 End While
+
+                ' The reply is decoded whole, so a character split between two reads stays whole.
+                Select Case Encoding
+                    Case EncodingType.ASCII
+                        StreamResponse += Text.Encoding.ASCII.GetString(received.GetBuffer(), 0, CInt(received.Length))
+                    Case EncodingType.UTF8
+                        StreamResponse += Text.Encoding.UTF8.GetString(received.GetBuffer(), 0, CInt(received.Length))
+                    Case EncodingType.UNICODE
+                        StreamResponse += Text.Encoding.Unicode.GetString(received.GetBuffer(), 0, CInt(received.Length))
+                End Select
 
             End If
 

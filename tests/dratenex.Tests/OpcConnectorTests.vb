@@ -157,6 +157,47 @@ Public Class OpcConnectorTests
         Assert.Equal(queued, manager.SubscriptionCount)
     End Sub
 
+    ''' <summary>
+    ''' A UTF-8 reply of a file fetcher's device longer than one read, with a two-byte character
+    ''' across the end of the first read: the saved file holds the reply as it was sent.
+    ''' </summary>
+    <Fact>
+    Public Sub A_long_utf8_reply_of_a_file_fetcher_device_is_saved_as_sent()
+        UiThread.UseThisThread()
+        Dim reply As String = New String("a"c, 256) & "é" & New String("b"c, 300)
+        Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(reply)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "fetched_" & Guid.NewGuid().ToString("N"))
+        Dim device As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        device.Start()
+        Dim port As Integer = DirectCast(device.LocalEndpoint, Net.IPEndPoint).Port
+        ' The device answers each connection at once; a poll that looked before the answer came
+        ' saves nothing and polls again.
+        Dim answering As Task = Task.Run(Sub()
+                                             Try
+                                                 Do
+                                                     Using c As Net.Sockets.TcpClient = device.AcceptTcpClient()
+                                                         c.GetStream().Write(bytes, 0, bytes.Length)
+                                                         Threading.Thread.Sleep(200)
+                                                     End Using
+                                                 Loop
+                                             Catch ex As Exception
+                                             End Try
+                                         End Sub)
+        Dim manager As New FileFetcherManager()
+        manager.SubscribeValue(1, "127.0.0.1", port, folder, "", "", 100, FileFetcherManager.EncodingType.UTF8)
+        manager.StartManager()
+        Pump(Function() Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Length > 0, 60)
+        manager.StopManager()
+        Pump(Function() Not manager.IsRunning, 60)
+        device.Stop()
+        answering.Wait(5000)
+
+        Assert.True(Directory.Exists(folder), "the file fetcher saved no reply")
+        Dim saved As String = File.ReadAllText(Directory.GetFiles(folder).First())
+        Directory.Delete(folder, True)
+        Assert.Equal(reply, saved)
+    End Sub
+
     ' Handles the test thread's timer ticks and worker completions until done or the time is up.
     Private Shared Sub Pump(done As Func(Of Boolean), seconds As Double)
         Dim deadline As Date = Date.Now.AddSeconds(seconds)
