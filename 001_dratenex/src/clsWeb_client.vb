@@ -69,9 +69,10 @@ Public Class clsWeb_client
 
             Dim objResponse As System.Net.WebResponse = objRequest.GetResponse
 
-            ' Requires an exact string match with the final address. A redirect or Uri
-            ' normalisation, such as an added trailing slash, gives False.
-            If objResponse.ResponseUri.ToString = HostAddress Then
+            ' The final address must be the one asked for, compared as Uris, so that normalisation
+            ' such as an added trailing slash or a lower-cased host still matches. A redirect gives
+            ' False.
+            If objResponse.ResponseUri.Equals(objRequest.RequestUri) Then
                 CheckURL = True
             End If
 

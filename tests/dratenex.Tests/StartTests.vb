@@ -112,6 +112,30 @@ Public Class StartTests
         Assert.True(log.Contains("starting opc_connector place1"), log & errs)
     End Sub
 
+    ''' <summary>
+    ''' The update check (clsWeb_client.CheckURL, which Loader.get_new_version_loader asks before
+    ''' each download) of a reachable address whose host is written in capitals, as a server's
+    ''' name often is: the answer names it in lower case, and the address still counts as found.
+    ''' </summary>
+    <Fact>
+    Public Sub A_reachable_address_with_its_host_in_capitals_passes_the_update_check()
+        Dim port As Integer = StandInBackend.FreePort()
+        Using listener As New Net.HttpListener()
+            listener.Prefixes.Add("http://*:" & port & "/")
+            listener.Start()
+            Dim answering As Task = Task.Run(Sub()
+                                                 Dim ctx As Net.HttpListenerContext = listener.GetContext()
+                                                 ctx.Response.StatusCode = 200
+                                                 ctx.Response.Close()
+                                             End Sub)
+
+            Dim found As Boolean = New Global.dratenex.clsWeb_client().CheckURL("http://LOCALHOST:" & port & "/download/client/1/fensavo_loader.zip")
+
+            answering.Wait(5000)
+            Assert.True(found)
+        End Using
+    End Sub
+
     Private Shared Function GetValue(name As String) As Object
         Return modStart.GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
     End Function
