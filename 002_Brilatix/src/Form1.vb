@@ -465,7 +465,7 @@ Public Class Form1
         HostRequest = System.Net.WebRequest.Create(CheckUri)
         Try
             Dim Response As System.Net.WebResponse = HostRequest.GetResponse()
-            If Response.ResponseUri.ToString = HostAddress Then ReturnResult = True
+            If Response.ResponseUri.Equals(CheckUri) Then ReturnResult = True
             Response.Close()
             HostRequest = Nothing
         Catch ex As Exception
