@@ -203,23 +203,25 @@ Public Class ucInternalActivityMultipleChecklists
 
         Dim multiChecklistData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.internal_activities_multiple_checklists)
         ' The saved links are cleared first so that checklists moved back to the unselected list
-        ' are not kept. The current set is then created one call per checklist.
+        ' are not kept. The current set is then created one call per checklist; a refused call
+        ' ends the save (none is created over uncleared links) and the user is told.
         multiChecklistData.AddValue("feature", "clear")
         multiChecklistData.AddValue("activity_record_no", recordNo)
-        multiChecklistData.Execute()
+        Dim bolSaved As Boolean = multiChecklistData.Execute().call_code = 0
 
         For Each checklistItem In lstSelected
-            SaveChecklistItem(recordNo, checklistItem)
+            If bolSaved Then bolSaved = SaveChecklistItem(recordNo, checklistItem)
         Next
+        If Not bolSaved Then MsgBox(tlFensavo.Tl(3432) & " " & tlFensavo.Tl(898) & vbNewLine & tlFensavo.Tl(3437), MsgBoxStyle.Exclamation, tlFensavo.Tl(898))
     End Sub
 
-    Private Sub SaveChecklistItem(recordNo As Integer, checklistItem As MultipleChecklistItem)
+    Private Function SaveChecklistItem(recordNo As Integer, checklistItem As MultipleChecklistItem) As Boolean
         Dim multiChecklistData = New FensavoJsonSendData(FensavoJsonFunctions.Functions.internal_activities_multiple_checklists)
         multiChecklistData.AddValue("feature", "create")
         multiChecklistData.AddValue("activity_record_no", recordNo)
         multiChecklistData.AddValue("checklist_record_no", checklistItem.RecordNo)
         multiChecklistData.AddValue("sort_order", checklistItem.SortOrder)
-        multiChecklistData.Execute()
-    End Sub
+        Return multiChecklistData.Execute().call_code = 0
+    End Function
 
 End Class

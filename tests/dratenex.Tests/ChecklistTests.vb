@@ -192,6 +192,38 @@ Public Class ChecklistTests
         End Select
     End Sub
 
+    <Fact>
+    Public Sub Checklist_links_whose_clear_the_backend_refused_are_not_created_over_the_old_ones_and_the_user_is_told()
+        Serve_the_checklist_activity()
+        WriteTable(dataFolder, "fensavo_get_checklist_3_0", "object_checklist", {"record_no", "description"}, New Object() {1, "Oil"})
+        JsonAnswer(4, "Unspecified error").WriteXml(Path.Combine(dataFolder, "fensavo_execute_json.internal_activities_multiple_checklists.xml"), XmlWriteMode.WriteSchema)
+        UiThread.UseThisThread()
+        ' A new activity's lists (no saved links to read), checklist Oil chosen.
+        Dim lists As New Global.dratenex.ucInternalActivityMultipleChecklists()
+        lists.SelectedActivityRecordNo = -1
+        Dim unselected As ListBox = DirectCast(Member(lists, "lbxUnselectedChecklists"), ListBox)
+        WaitFor(Function() unselected.Items.Count = 1)
+        unselected.SelectedIndex = 0
+        Raise(DirectCast(Member(lists, "btnAdd"), Control), "Click")
+
+        Dim messages As Integer = 0
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        lists.SaveNew(601)
+        timer.Stop()
+
+        Dim journal As String = StandInBackend.Journal(dataFolder)
+        Assert.Contains("""feature"":""clear"",""activity_record_no"":""601""", journal)
+        Assert.DoesNotContain("""feature"":""create""", journal)
+        Assert.Equal(1, messages)
+    End Sub
+
     Private Shared Sub AddRow(rows As DataTable, record_no As Integer, row_number As Integer, question As String, nominal As Double, lower As Double, upper As Double, unit As String)
         Dim row As DataRow = rows.NewRow()
         row("record_no") = record_no
