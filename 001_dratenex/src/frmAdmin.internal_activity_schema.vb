@@ -447,6 +447,20 @@ Partial Public Class frmAdmin
 
             strSchema_id = strCode
 
+            Try
+
+                If BolProxy Then
+                    objws = webservicelocal_proxy()
+                End If
+
+                dgvInternal_activity_schema_lines.DataSource = objws.fensavo_get_internal_activity_schema_lines_schema_id(StrCompany_id, StrCompany_key, strSchema_id).Tables(0)
+
+            Catch ex As Exception
+
+                logg("Error btnInternal_activity_schema_lines_show_Click, " & ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
+
+            End Try
+
         Else
 
             MsgBox(tlFensavo.Tl(1038), , tlFensavo.Tl(974)) 'Select the schema first!

@@ -224,6 +224,22 @@ Public Class ChecklistTests
         Assert.Equal(1, messages)
     End Sub
 
+    <Fact>
+    Public Sub The_show_button_lists_the_lines_of_the_schema_chosen()
+        Serve_the_checklist_activity()
+        WriteTable(dataFolder, "fensavo_get_internal_activity_schema_lines_schema_id", "object_internal_activity_schema_lines", {"record_no", "company_id", "code", "rownumber", "start_time", "create_time", "end_time", "cancel_time", "frequency"}, New Object() {31, "1", "1", 1, "06:00", 10, 60, 120, "1"})
+        UiThread.UseThisThread()
+        Using admin As New Global.dratenex.frmAdmin()
+            Dim schemas As ComboBox = DirectCast(Member(admin, "cmbInternal_activity_schema_lines_id"), ComboBox)
+            schemas.SelectedIndex = schemas.Items.Add("1 : Day schema")
+            Raise(DirectCast(Member(admin, "btnInternal_activity_schema_lines_show"), Control), "Click")
+
+            Assert.Contains(".fensavo_get_internal_activity_schema_lines_schema_id(company_id=""1"", company_key=""standin-key-1"", schema_id=""1"")", StandInBackend.Journal(dataFolder))
+            Dim lines As DataTable = DirectCast(DirectCast(Member(admin, "dgvInternal_activity_schema_lines"), DataGridView).DataSource, DataTable)
+            Assert.Equal(31, CInt(lines.Rows.Cast(Of DataRow)().Single()("record_no")))
+        End Using
+    End Sub
+
     Private Shared Sub AddRow(rows As DataTable, record_no As Integer, row_number As Integer, question As String, nominal As Double, lower As Double, upper As Double, unit As String)
         Dim row As DataRow = rows.NewRow()
         row("record_no") = record_no
