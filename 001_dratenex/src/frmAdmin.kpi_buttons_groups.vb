@@ -337,10 +337,10 @@ Partial Public Class frmAdmin
 
         Try
             If txtKPI_KPI_code.Text <> "" And IsNumeric(txtKPI_KPI_target.Text) And txtKPI_KPI_description.Text <> "" Then
-                save_KPI_KPI(True)
-
-                empty_KPI_KPI()
-                load_KPI_KPI()
+                If save_KPI_KPI(True) Then
+                    empty_KPI_KPI()
+                    load_KPI_KPI()
+                End If
 
             Else
                 MsgBox(tlFensavo.Tl(535), MsgBoxStyle.OkOnly, tlFensavo.Tl(761))

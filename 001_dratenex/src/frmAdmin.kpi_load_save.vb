@@ -183,7 +183,7 @@ Partial Public Class frmAdmin
         End Try
 
     End Sub
-    Private Sub save_KPI_KPI(create_new As Boolean)
+    Private Function save_KPI_KPI(create_new As Boolean) As Boolean
         Dim strSQL As String = ""
         Dim Ans As String = ""
         Try
@@ -318,15 +318,17 @@ Partial Public Class frmAdmin
             logg("Error save_KPI_KPI, " + ex.Message, Nothing, "yyyy-MM-dd HH:mm:ss", "")
             LeaveBreadCrumbs(("Errors occurred frmAdmin - save_KPI_KPI"), BreadcrumbType.Log, Nothing)
             bugsnagClient.Notify(ex)
+            MsgBox(tlFensavo.Tl(1110) & ", " & tlFensavo.Tl(1111) & "!", MsgBoxStyle.OkOnly, tlFensavo.Tl(761))
         End Try
-
-    End Sub
+        Return (Ans = "OK")
+    End Function
     Private Sub btnKPI_KPI_update_Click(sender As Object, e As EventArgs) Handles btnKPI_KPI_update.Click
         Try
             If txtKPI_KPI_code.Text <> "" And txtKPI_KPI_description.Text <> "" Then
-                save_KPI_KPI(False)
-                empty_KPI_KPI()
-                load_KPI_KPI()
+                If save_KPI_KPI(False) Then
+                    empty_KPI_KPI()
+                    load_KPI_KPI()
+                End If
             Else
                 MsgBox(tlFensavo.Tl(535), MsgBoxStyle.OkOnly, tlFensavo.Tl(761))
             End If
