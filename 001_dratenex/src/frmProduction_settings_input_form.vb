@@ -542,7 +542,7 @@ Public Class frmProduction_settings_input_form
         Try
 
             ' This requires a completed search. Before that, DataSource is Nothing and the
-            ' exception is logged without saving.
+            ' exception is logged and reported without saving.
             Dim dt_settings As DataTable = DirectCast(gcSettings.DataSource, DataTable)
 
             Dim dt_part_settings As New DataTable
@@ -755,6 +755,7 @@ Public Class frmProduction_settings_input_form
 
         Catch ex As Exception
             logg("Exception in frmProduction_settings_input_form - btnUpdate_Click, message: " & ex.Message)
+            MsgBox("Misslyckades med att spara delar av inmatningsgruppen.", MsgBoxStyle.Exclamation, "Spara inmatningsgrupp")
         End Try
 
     End Sub
