@@ -213,11 +213,12 @@ Partial Module modReport
             Case Else
                 i = -1
         End Select
-        ' With -1 no report is built, and strRes keeps the value from an earlier build. The
-        ' warning box appears only when not writing to PDF.
+        ' With -1 no report is built, and the warning is returned. The warning box appears only
+        ' when not writing to PDF.
         If i < 0 Then
+            strRes = tlFensavo.Tl(172) & " " & tlFensavo.Tl(1370)
             If bolToPdf = False Then
-                MsgBox(tlFensavo.Tl(172) & " " & tlFensavo.Tl(1370), MsgBoxStyle.Exclamation, tlFensavo.Tl(34))
+                MsgBox(strRes, MsgBoxStyle.Exclamation, tlFensavo.Tl(34))
             End If
         Else
             ' Unlike the downtime report, this call takes the Date fields set above rather than
@@ -356,8 +357,9 @@ Partial Module modReport
         End Try
 
         If i < 0 Then
+            strRes = tlFensavo.Tl(172) & " " & tlFensavo.Tl(1370)
             If bolToPdf = False Then
-                MsgBox(tlFensavo.Tl(172) & " " & tlFensavo.Tl(1370), MsgBoxStyle.Exclamation, tlFensavo.Tl(34))
+                MsgBox(strRes, MsgBoxStyle.Exclamation, tlFensavo.Tl(34))
             End If
         Else
             strRes = stopreason_analys_2(usFensavo.Username, usFensavo.Lang_code, usFensavo.System_language, dteStart_date, dteStop_date, strDepartment_from, strDepartment_to, strDepartment_description_from, strDepartment_description_to,
