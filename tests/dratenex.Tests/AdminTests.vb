@@ -468,4 +468,50 @@ Public Class AdminTests
         Assert.Contains(", special_function20 = 7,", update)
     End Sub
 
+    <Fact>
+    Public Sub A_kpi_that_could_not_be_saved_keeps_its_input_and_says_so()
+        ' The KPI page's list, without KPIs; the back-end refuses the insert: the code exists already.
+        WriteTable(dataFolder, "fensavo_get_KPI_list_2_6_C", "object_KPI",
+                   {"record_no", "company_id", "code", "description", "unit", "target", "owner", "group_id", "view_order", "notes", "a_level_id", "b_level_id", "c_level_id", "stakeholder_level_id", "process_level_id",
+                    "owner2", "show_value", "target_color", "trend_color", "value_color", "min_y", "max_y", "value_should_be", "formula", "formula_decimals", "value_heading_w", "value_heading_x", "value_heading_y", "value_heading_z",
+                    "document_instruction", "formula_type", "symbol_type", "has_target", "target_type", "target_limit", "aggregate_from_daughter", "get_average_from_mother"})
+        File.WriteAllText(Path.Combine(dataFolder, "dratenex_sysadm_3_0.txt"), "Error:2627")
+        StartAdmin()
+        DirectCast(Member(admin, "tsmiKPI_KPI"), ToolStripMenuItem).PerformClick()
+        Text("txtKPI_KPI_code", "K1")
+        Text("txtKPI_KPI_description", "Scrap rate")
+        Text("txtKPI_KPI_target", "5")
+
+        ' Save (with or without a symbol type to choose): a message, and the KPI entered stays in the form.
+        Assert.Equal(1, Answer(DialogResult.OK, Sub() DirectCast(Member(admin, "btnKPI_KPI_save"), Button).PerformClick()))
+        Assert.Equal("K1", DirectCast(Member(admin, "txtKPI_KPI_code"), Control).Text)
+        Assert.Equal("Scrap rate", DirectCast(Member(admin, "txtKPI_KPI_description"), Control).Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_new_stop_reason_is_stored_with_its_reset_code_event_and_time()
+        File.WriteAllText(Path.Combine(dataFolder, "fensavo_create_conditions.txt"), "5")
+        StartAdmin()
+        Text("txtStopreason_stopreason", "S10")
+        Text("txtStopreason_description", "Tool change")
+        Text("txtStopreason_scrap_percentage", "0")
+        Text("txtStopreason_stop_code_reuse_time", "0")
+        Text("txtStopreason_vieworder", "1")
+        Choose("cmbStopreason_code_type", "stop")
+        Choose("cmbStopreason_group", "G1 : Tools")
+        ' Reset by code 12 on event 3 at 06:30.
+        Dim code As ComboBox = DirectCast(Member(admin, "cmbStopreason_reset_code"), ComboBox)
+        code.SelectedIndex = code.Items.Add(New Global.dratenex.TextToID(12, "Shift reset"))
+        Dim [event] As ComboBox = DirectCast(Member(admin, "cmbStopreason_reset_event"), ComboBox)
+        [event].SelectedIndex = [event].Items.Add(New Global.dratenex.TextToID(3, "Shift change"))
+        DirectCast(Member(admin, "dtpStopreason_reset_time"), DateTimePicker).Value = New Date(2026, 12, 14, 6, 30, 0)
+
+        ' The save of a new stop reason, for no machine in particular (Yes).
+        Answer(DialogResult.Yes, Sub() GetType(Global.dratenex.frmAdmin).GetMethod("save_stopreason", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(admin, New Object() {True}))
+        Dim insert As String = Sql()
+        Assert.StartsWith("insert into object_stop_reasons ", insert)
+        Assert.Contains(", opc_action_record_link, reset_code, reset_event, reset_time, ", insert)
+        Assert.Contains(", N'12', '3', '" & New Date(1900, 1, 1, 6, 30, 0).ToString & "', ", insert)
+    End Sub
+
 End Class

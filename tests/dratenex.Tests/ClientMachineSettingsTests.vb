@@ -140,6 +140,45 @@ Public Class ClientMachineSettingsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub A_production_setting_whose_save_fails_says_so()
+        server = StandInBackend.Start(port, dataFolder)
+        LoginAsDemo(port)
+        UiThread.UseThisThread()
+        Dim input As New Global.dratenex.frmProduction_settings_input_form("")
+        Try
+            input.Show()
+            ' Part P-100's setting 31 changed from 10 to 12.
+            Dim settings As New DataTable
+            For Each strColumn As String In {"setting_type", "property_set_value", "new_property_set_value", "omsmp_record_no", "value_priority"}
+                settings.Columns.Add(strColumn)
+            Next
+            settings.Rows.Add("part", "10", "12", "31", "0")
+            DirectCast(Member(input, "gcSettings"), DevExpress.XtraGrid.GridControl).DataSource = settings
+            input.Part_no = "P-100"
+            ' The back-end gone: the save's call fails.
+            server.Kill()
+            server.WaitForExit(5000)
+
+            Dim messages As Integer = 0
+            Dim timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                           messages += 1
+                                           f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            DirectCast(Member(input, "btnUpdate"), Control).Select()
+            DirectCast(Member(input, "btnUpdate"), Button).PerformClick()
+            timer.Stop()
+
+            Assert.Equal(1, messages)
+        Finally
+            input.Dispose()
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         HideClient(client)
         EndTest(server, oldFolder, root)

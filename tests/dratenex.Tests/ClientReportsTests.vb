@@ -252,6 +252,27 @@ Public Class ClientReportsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub A_stop_reason_analysis_saved_with_another_languages_date_type_gives_no_earlier_reports_result()
+        StartClient()
+        ' Text n of the language is "t" & n.
+        Dim translation As Object = GetType(Global.dratenex.Server_Item).Assembly.GetType("dratenex.modShared", True).GetField("tlFensavo").GetValue(Nothing)
+        Dim texts As Object = translation.GetType().GetField("strTl").GetValue(translation)
+        translation.GetType().GetField("strTl").SetValue(translation, Enumerable.Range(0, 8000).Select(Function(n) "t" & n).ToArray())
+        Dim generate As Reflection.MethodInfo = GetType(Global.dratenex.frmClient).Assembly.GetType("dratenex.modReport", True).GetMethod("generate_report_from_xml")
+        Dim xml As Func(Of String, String) = Function(type) "<Root><dtpStart_date>2026-12-01</dtpStart_date><dtpStop_date>2026-12-14</dtpStop_date><cmbShift_from>1 : Day</cmbShift_from><cmbShift_to>3 : Night</cmbShift_to><cmbType_of_date>" & type & "</cmbType_of_date></Root>"
+        Try
+            For Each name As String In {"stop_reason_analysis_old", "stop_reason_analysis"}
+                ' Per week (text 129): the back-end has no stops in the period (text 1662).
+                Assert.Equal("t1662", generate.Invoke(Nothing, New Object() {name, xml("t129"), True, workFolder, "stops", False, "", False}))
+                ' Then the same saved in another language: no report, and why, not the result before.
+                Assert.Equal("t172 t1370", generate.Invoke(Nothing, New Object() {name, xml("Vecka"), True, workFolder, "stops", False, "", False}))
+            Next
+        Finally
+            translation.GetType().GetField("strTl").SetValue(translation, texts)
+        End Try
+    End Sub
+
     Private Sub StartClient()
         server = StandInBackend.Start(port, dataFolder)
         client = StandInBackend.ShowClientAfterLogin(port, workFolder)
