@@ -288,29 +288,6 @@ Public Class AdminTests
         Assert.Equal(False, saved)
     End Sub
 
-    ''' <summary>
-    ''' Runs the act, answering each message box it shows with its button named for that result
-    ''' (closing a box without one); returns how many it showed.
-    ''' </summary>
-    Private Function Answer(result As DialogResult, act As Action) As Integer
-        Dim messages As Integer = 0
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
-                                       messages += 1
-                                       Dim button As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
-                                       If button IsNot Nothing Then button.PerformClick() Else f.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            act()
-        Finally
-            timer.Stop()
-        End Try
-        Return messages
-    End Function
-
     <Fact>
     Public Sub The_sql_query_tag_tester_replaces_only_the_tags()
         ' The query the SQL query screen's test button hands to the tag tester, machine tag filled in.

@@ -336,23 +336,6 @@ Public Class EtouchTests
         Assert.Contains("p_order=""1004""", consumed)
     End Sub
 
-    ' Answers each message box the act opens with the button of that result (else closes it).
-    Private Sub Answer(result As DialogResult, act As Action)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
-                                       Dim button As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
-                                       If button IsNot Nothing Then button.PerformClick() Else f.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            act()
-        Finally
-            timer.Stop()
-        End Try
-    End Sub
-
     ' The stand-in's planned orders, edited.
     Private Sub EditPlannedOrders(edit As Action(Of DataTable))
         Dim file As String = Path.Combine(dataFolder, "fensavo_get_planned_orders_machine_16_1_62.xml")

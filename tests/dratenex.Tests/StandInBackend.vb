@@ -304,4 +304,27 @@ Public Module StandInBackend
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
+    ''' <summary>
+    ''' Runs the act, answering each message box it shows with its button named for that result
+    ''' (closing a box without one); returns how many it showed.
+    ''' </summary>
+    Public Function Answer(result As DialogResult, act As Action) As Integer
+        Dim messages As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       messages += 1
+                                       Dim button As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = result.ToString())
+                                       If button IsNot Nothing Then button.PerformClick() Else f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            act()
+        Finally
+            timer.Stop()
+        End Try
+        Return messages
+    End Function
+
 End Module
